@@ -1,0 +1,53 @@
+Partial Class Form_Codigo_Tecnico_DB_SI
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents Ctrl_saidas_recintos As CTE.Control_saidas_recinto
+    Friend WithEvents Ctrl_sectores As CTE.Control_sectores
+    Friend WithEvents Ctrl_loxitudes_evacuacion As CTE.Control_loxitudes_evacuacion
+    Friend WithEvents Ctrl_dotacions As Control_dotacions
+    Friend WithEvents Ctrl_Elementos_de_evacuacion As Control_Elementos_de_evacuacion_DB_SI
+    Friend WithEvents Lbl_P23_05 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P23_08 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P23_04 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P23_07 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P23_03 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P23_06 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_07 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_06 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_09 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_05 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P24_08 As System.Windows.Forms.Label
+    Friend WithEvents Groupb39 As controles.Groupb
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Quavirix_P02_B_02_No As controles.control_radio_flat
+    Friend WithEvents Quavirix_P02_B_02_Si As controles.control_radio_flat
+    Friend WithEvents TPanel_P02_B_01 As controles.TransPanel
+    Friend WithEvents Lbl_P28_Resistencia_01 As System.Windows.Forms.Label
+    Friend WithEvents Panel_01 As System.Windows.Forms.Panel
+    Friend WithEvents Groupb41 As controles.Groupb
+    Friend WithEvents Groupb43 As controles.Groupb
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Quavirix_P01_No As controles.control_radio_flat
+    Friend WithEvents Quavirix_P01_Si As controles.control_radio_flat
+    Friend WithEvents Control_informacion_P01 As controles.Control_informacion
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P31_02 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_P31_01 As System.Windows.Forms.Label
+    Friend WithEvents Groupb42 As controles.Groupb
+    Friend WithEvents TPanel_P06C_01 As controles.TransPanel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Panel06_C As System.Windows.Forms.Panel
+    Friend WithEvents Ctrl_riscos_propagacion_horizontal_P06C_02 As CTE.Control_riscos_propagacion_horizontal_2
+    Friend WithEvents Ctrl_riscos_propagacion_horizontal_P06C_01 As CTE.Control_riscos_propagacion_horizontal_2
+    Friend WithEvents Panel06_D As System.Windows.Forms.Panel
+    Friend WithEvents Groupb44 As controles.Groupb
+    Friend WithEvents TPanel_P06D_01 As controles.TransPanel
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,59 @@
+Partial Class Form_DB_HE
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents tbFactorSolarHuecosSO_alta As controles.Textbox_num
+    Friend WithEvents Label341 As System.Windows.Forms.Label
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+    Friend WithEvents lb_nome_peche_6_alta As System.Windows.Forms.Label
+    Friend WithEvents link_nome_peche_6_alta As System.Windows.Forms.LinkLabel
+    Friend WithEvents tbSumTransmitanciasHuecosSO_alta As controles.Textbox_num
+    Friend WithEvents tbTransmitanciaHuecosSO_alta As controles.Textbox_num
+    Friend WithEvents Label344 As System.Windows.Forms.Label
+    Friend WithEvents Label345 As System.Windows.Forms.Label
+    Friend WithEvents Label346 As System.Windows.Forms.Label
+    Friend WithEvents Label347 As System.Windows.Forms.Label
+    Friend WithEvents tbAreaHuecosSO_alta As controles.Textbox_num
+    Friend WithEvents Label357 As System.Windows.Forms.Label
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents Label359 As System.Windows.Forms.Label
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents pnl_HE_Seccion1_13 As System.Windows.Forms.Panel
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Groupb241 As controles.Groupb
+    Friend WithEvents ctr_advertencia_alta_murosS As controles.control_advertencia
+    Friend WithEvents lb_Umedia_murosS_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents Panel53 As System.Windows.Forms.Panel
+    Friend WithEvents Label447 As System.Windows.Forms.Label
+    Friend WithEvents Label448 As System.Windows.Forms.Label
+    Friend WithEvents Label451 As System.Windows.Forms.Label
+    Friend WithEvents Label463 As System.Windows.Forms.Label
+    Friend WithEvents lb_Ulimite_murosS_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga4 As controles.control_DB_HE_ficha_peches_tipos_envolvente
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Groupb240 As controles.Groupb
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents ctr_advertencia_alta_murosO As controles.control_advertencia
+    Friend WithEvents lb_Umedia_murosO_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents lb_Ulimite_murosO_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga3 As controles.control_DB_HE_ficha_peches_tipos_envolvente
+    Friend WithEvents Panel52 As System.Windows.Forms.Panel
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label444 As System.Windows.Forms.Label
+    Friend WithEvents Label445 As System.Windows.Forms.Label
+    Friend WithEvents Label446 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Groupb239 As controles.Groupb
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga2 As controles.control_DB_HE_ficha_peches_tipos_envolvente
+    Friend WithEvents ctr_advertencia_alta_murosE As controles.control_advertencia
+    Friend WithEvents lb_Umedia_murosE_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents Panel51 As System.Windows.Forms.Panel
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents Label427 As System.Windows.Forms.Label
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents lb_Ulimite_murosE_alta_carga As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+
+End Class

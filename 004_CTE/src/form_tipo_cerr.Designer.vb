@@ -1,0 +1,57 @@
+Partial Class form_tipo_cerr
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado
+    Friend WithEvents btnAceptar As System.Windows.Forms.Button
+    Friend WithEvents btnCancelar As System.Windows.Forms.Button
+    Friend WithEvents ccf_ancho_aislante As controles.control_combo_flat
+    Friend WithEvents tb_area_caso1 As controles.Textbox_num
+    Friend WithEvents tb_perimetro_caso1 As controles.Textbox_num
+    Friend WithEvents tb_resistencia_caso1 As controles.Textbox_num
+    Friend WithEvents tb_transmitancia_caso1 As controles.Textbox_num
+    Friend WithEvents tb_transmitancia_caso2 As controles.Textbox_num
+    Friend WithEvents tb_profundidad_caso2 As controles.Textbox_num
+    Friend WithEvents tb_area_caso2 As controles.Textbox_num
+    Friend WithEvents tb_perimetro_caso2 As controles.Textbox_num
+    Friend WithEvents tb_resistencia_caso2 As controles.Textbox_num
+    Friend WithEvents link_resistencia_caso1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents link_solera_enterrada As System.Windows.Forms.LinkLabel
+    Friend WithEvents link_editar_solera_enterrada As System.Windows.Forms.LinkLabel
+    Friend WithEvents TransPanel_suelos_cto_terreno As controles.TransPanel
+    Friend WithEvents TransPanel_suelos_cto_espacio_no_hab As controles.TransPanel
+    Friend WithEvents TransPanel_suelos_cto_aire_exterior As controles.TransPanel
+    Friend WithEvents quavirix_suelo_apoyado_terreno As controles.control_radio_flat
+    Friend WithEvents quavirix_suelo_cto_espacio_nohabitables As controles.control_radio_flat
+    Friend WithEvents quavirix_suelos_aire_exterior As controles.control_radio_flat
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Groupb_particion_interior As controles.Groupb
+    Friend WithEvents ccf_estanqueidad_particiones_interiores As controles.control_combo_flat
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents quavirix_tipo_3 As controles.control_radio_flat
+    Friend WithEvents quavirix_tipo_2 As controles.control_radio_flat
+    Friend WithEvents quavirix_tipo_1 As controles.control_radio_flat
+    Friend WithEvents link_resistencia_particion_interior As System.Windows.Forms.LinkLabel
+    Friend WithEvents tb_transmitancia_paticiones_interiores As controles.Textbox_num
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents tb_area_interior_particion_interior As controles.Textbox_num
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents tb_area_exterior_particion_interior As controles.Textbox_num
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Pict_Imaxe_tipo_particion_interior As System.Windows.Forms.PictureBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents quavirix_camara_sanitaria_no As controles.control_radio_flat
+    Friend WithEvents quavirix_camara_sanitaria_si As controles.control_radio_flat
+    Friend WithEvents Groupb_camara_sanitaria As controles.Groupb
+    Friend WithEvents Groupb4 As controles.Groupb
+    Friend WithEvents ck_condiciones_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ck_condiciones_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Pict_Imaxe_camaras_sanitarias As System.Windows.Forms.PictureBox
+    Friend WithEvents Groupb5 As controles.Groupb
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents tb_transmitancia_camara_sanitaria As controles.Textbox_num
+End Class

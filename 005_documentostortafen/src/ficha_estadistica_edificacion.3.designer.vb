@@ -1,0 +1,84 @@
+Imports controles
+
+Partial Class ficha_estadistica_edificacion
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents Textbox_num165 As Textbox_num
+    Friend WithEvents Textbox_num164 As Textbox_num
+    Friend WithEvents Textbox_num163 As Textbox_num
+    Friend WithEvents Textbox_num162 As Textbox_num
+    Friend WithEvents Textbox_num161 As Textbox_num
+    Friend WithEvents Textbox_num160 As Textbox_num
+    Friend WithEvents Textbox_num159 As Textbox_num
+    Friend WithEvents Textbox_num158 As Textbox_num
+    Friend WithEvents Textbox_num157 As Textbox_num
+    Friend WithEvents Textbox_num156 As Textbox_num
+    Friend WithEvents Textbox_num155 As Textbox_num
+    Friend WithEvents Textbox_num154 As Textbox_num
+    Friend WithEvents Textbox_num153 As Textbox_num
+    Friend WithEvents Textbox_num152 As Textbox_num
+    Friend WithEvents Textbox_num151 As Textbox_num
+    Friend WithEvents Textbox_num150 As Textbox_num
+    Friend WithEvents Textbox_num149 As Textbox_num
+    Friend WithEvents Textbox_num189 As Textbox_num
+    Friend WithEvents Textbox_num190 As Textbox_num
+    Friend WithEvents Textbox_num191 As Textbox_num
+    Friend WithEvents Textbox_num192 As Textbox_num
+    Friend WithEvents Textbox_num193 As Textbox_num
+    Friend WithEvents Textbox_num194 As Textbox_num
+    Friend WithEvents Textbox_num142 As Textbox_num
+    Friend WithEvents Textbox_num143 As Textbox_num
+    Friend WithEvents Textbox_num144 As Textbox_num
+    Friend WithEvents radio_22 As control_radio_flat
+    Friend WithEvents radio_21 As control_radio_flat
+    Friend WithEvents radio_20 As control_radio_flat
+    Friend WithEvents radio_23 As control_radio_flat
+    Friend WithEvents radio_24 As control_radio_flat
+    Friend WithEvents radio_26 As control_radio_flat
+    Friend WithEvents radio_25 As control_radio_flat
+    Friend WithEvents radio_27 As control_radio_flat
+    Friend WithEvents radio_28 As control_radio_flat
+    Friend WithEvents radio_29 As control_radio_flat
+    Friend WithEvents radio_30 As control_radio_flat
+    Friend WithEvents radio_31 As control_radio_flat
+    Friend WithEvents radio_32 As control_radio_flat
+    Friend WithEvents radio_33 As control_radio_flat
+    Friend WithEvents Textbox_num61 As Textbox_num
+    Friend WithEvents Textbox_num62 As Textbox_num
+    Friend WithEvents Textbox_num63 As Textbox_num
+    Friend WithEvents Textbox_num64 As Textbox_num
+    Friend WithEvents Textbox_num65 As Textbox_num
+    Friend WithEvents Textbox_num66 As Textbox_num
+    Friend WithEvents Textbox_num67 As Textbox_num
+    Friend WithEvents Textbox_num68 As Textbox_num
+    Friend WithEvents Textbox_num69 As Textbox_num
+    Friend WithEvents Textbox_num70 As Textbox_num
+    Friend WithEvents Textbox_num71 As Textbox_num
+    Friend WithEvents Textbox_num72 As Textbox_num
+    Friend WithEvents Textbox_num73 As Textbox_num
+    Friend WithEvents Textbox_num74 As Textbox_num
+    Friend WithEvents Textbox_num75 As Textbox_num
+    Friend WithEvents Textbox_num76 As Textbox_num
+    Friend WithEvents Textbox_num77 As Textbox_num
+    Friend WithEvents Textbox_num78 As Textbox_num
+    Friend WithEvents Textbox_num79 As Textbox_num
+    Friend WithEvents Textbox_num80 As Textbox_num
+    Friend WithEvents Textbox_num100 As Textbox_num
+    Friend WithEvents Textbox_num99 As Textbox_num
+    Friend WithEvents Textbox_num98 As Textbox_num
+    Friend WithEvents Textbox_num97 As Textbox_num
+    Friend WithEvents Textbox_num96 As Textbox_num
+    Friend WithEvents Textbox_num95 As Textbox_num
+    Friend WithEvents Textbox_num94 As Textbox_num
+    Friend WithEvents Textbox_num93 As Textbox_num
+    Friend WithEvents Textbox_num92 As Textbox_num
+    Friend WithEvents Textbox_num91 As Textbox_num
+    Friend WithEvents Textbox_num90 As Textbox_num
+    Friend WithEvents Textbox_num89 As Textbox_num
+    Friend WithEvents Textbox_num88 As Textbox_num
+    Friend WithEvents Textbox_num87 As Textbox_num
+    Friend WithEvents Textbox_num86 As Textbox_num
+    Friend WithEvents Textbox_num85 As Textbox_num
+    Friend WithEvents Textbox_num84 As Textbox_num
+
+End Class

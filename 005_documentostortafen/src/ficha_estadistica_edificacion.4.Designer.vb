@@ -1,0 +1,52 @@
+Partial Class ficha_estadistica_edificacion
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents Textbox_num83 As controles.Textbox_num
+    Friend WithEvents Textbox_num82 As controles.Textbox_num
+    Friend WithEvents Textbox_num81 As controles.Textbox_num
+    Friend WithEvents Textbox_num120 As controles.Textbox_num
+    Friend WithEvents Textbox_num119 As controles.Textbox_num
+    Friend WithEvents Textbox_num118 As controles.Textbox_num
+    Friend WithEvents Textbox_num117 As controles.Textbox_num
+    Friend WithEvents Textbox_num116 As controles.Textbox_num
+    Friend WithEvents Textbox_num115 As controles.Textbox_num
+    Friend WithEvents Textbox_num114 As controles.Textbox_num
+    Friend WithEvents Textbox_num113 As controles.Textbox_num
+    Friend WithEvents Textbox_num112 As controles.Textbox_num
+    Friend WithEvents Textbox_num111 As controles.Textbox_num
+    Friend WithEvents Textbox_num110 As controles.Textbox_num
+    Friend WithEvents Textbox_num109 As controles.Textbox_num
+    Friend WithEvents Textbox_num108 As controles.Textbox_num
+    Friend WithEvents Textbox_num107 As controles.Textbox_num
+    Friend WithEvents Textbox_num106 As controles.Textbox_num
+    Friend WithEvents Textbox_num105 As controles.Textbox_num
+    Friend WithEvents Textbox_num104 As controles.Textbox_num
+    Friend WithEvents Textbox_num103 As controles.Textbox_num
+    Friend WithEvents Textbox_num102 As controles.Textbox_num
+    Friend WithEvents Textbox_num101 As controles.Textbox_num
+    Friend WithEvents Textbox_num140 As controles.Textbox_num
+    Friend WithEvents Textbox_num139 As controles.Textbox_num
+    Friend WithEvents Textbox_num138 As controles.Textbox_num
+    Friend WithEvents Textbox_num137 As controles.Textbox_num
+    Friend WithEvents Textbox_num136 As controles.Textbox_num
+    Friend WithEvents Textbox_num135 As controles.Textbox_num
+    Friend WithEvents Textbox_num134 As controles.Textbox_num
+    Friend WithEvents Textbox_num133 As controles.Textbox_num
+    Friend WithEvents Textbox_num132 As controles.Textbox_num
+    Friend WithEvents Textbox_num131 As controles.Textbox_num
+    Friend WithEvents Textbox_num130 As controles.Textbox_num
+    Friend WithEvents Textbox_num129 As controles.Textbox_num
+    Friend WithEvents Textbox_num128 As controles.Textbox_num
+    Friend WithEvents Textbox_num127 As controles.Textbox_num
+    Friend WithEvents Textbox_num126 As controles.Textbox_num
+    Friend WithEvents Textbox_num125 As controles.Textbox_num
+    Friend WithEvents Textbox_num124 As controles.Textbox_num
+    Friend WithEvents Textbox_num123 As controles.Textbox_num
+    Friend WithEvents Textbox_num122 As controles.Textbox_num
+    Friend WithEvents Textbox_num121 As controles.Textbox_num
+    Friend WithEvents tb_otros_carpinteria As System.Windows.Forms.TextBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents lbl_info As System.Windows.Forms.Label
+    Friend WithEvents Control_ir_a_01 As controles.Control_ir_a
+    Friend WithEvents Control_lista_axentes_cliente As Agentes.Control_lista_axentes
+End Class

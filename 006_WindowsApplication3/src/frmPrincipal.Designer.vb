@@ -1,0 +1,52 @@
+Partial Class frmPrincipal
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents MenuItemElementosObra As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivo As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoAbrir As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoGardar As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoGardarComo As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoExportar As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoImportar As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoInicio As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemArquivoSair As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPeches As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPechesXestionPeches As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPechesCalculoAcustico As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPechesCalculoAcusticoEngadir As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPechesCalculoAcusticoEliminar As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidades As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraDatos As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesBusquedaNormativa As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesInformacionUrbanistica As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesInformacionCatastral As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesDiccionarioVisualConstruccion As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesCalculoHonorarios As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemElementosEstudo As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoAxentes As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoPeches As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoPechesXestionPeches As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoPechesCalculoTermico As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoPechesCalculoAcustico As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEstudoAxentesXestion As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemFerramentas As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxuda As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraPechesCalculoCondensacion As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaAcercaMemorias As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaAcercaMemoriasDesenvolvemento As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaAcercaMemoriasXuntaGoberno As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaAcercaMemoriasCAT As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaAxuda As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaCondicionsUso As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaCodigoDeontoloxico As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAxudaPaxinaWeb As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraDatosNome As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraDatosDescripcion As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraDatosLocalizacion As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemObraDatosNumeroPlantas As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemFerramentasIdiomaEspanol As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemFerramentasIdiomaGalego As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemFerramentasActualizacionEnLinea As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUtilidadesConversionUnidades As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemFerramentasIdiomas As System.Windows.Forms.MenuItem
+End Class

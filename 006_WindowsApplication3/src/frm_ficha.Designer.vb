@@ -1,0 +1,71 @@
+Partial Class frm_ficha
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents WinTextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents WinListBox13 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox14 As System.Windows.Forms.ListBox
+    Friend WithEvents WinTextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents WinLabel14 As System.Windows.Forms.Label
+    Friend WithEvents WinListBox15 As System.Windows.Forms.ListBox
+    Friend WithEvents WinLinkLabel22 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel23 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinListBox16 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox17 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox18 As System.Windows.Forms.ListBox
+    Friend WithEvents WinLabel15 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel16 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel17 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel18 As System.Windows.Forms.Label
+    Friend WithEvents WinPanel5 As System.Windows.Forms.Panel
+    Friend WithEvents WinLabel19 As System.Windows.Forms.Label
+    Friend WithEvents WinTextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents WinLabel20 As System.Windows.Forms.Label
+    Friend WithEvents WinLinkLabel24 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel25 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel26 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel27 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinTextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents WinTextBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents WinTextBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents WinTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents WinTextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents WinListBox19 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox20 As System.Windows.Forms.ListBox
+    Friend WithEvents WinLabel21 As System.Windows.Forms.Label
+    Friend WithEvents WinListBox21 As System.Windows.Forms.ListBox
+    Friend WithEvents WinLinkLabel28 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel29 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinListBox22 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox23 As System.Windows.Forms.ListBox
+    Friend WithEvents WinListBox24 As System.Windows.Forms.ListBox
+    Friend WithEvents WinLabel22 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel23 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel24 As System.Windows.Forms.Label
+    Friend WithEvents WinTextBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents WinPanel6 As System.Windows.Forms.Panel
+    Friend WithEvents WinLabel25 As System.Windows.Forms.Label
+    Friend WithEvents WinGroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents WinTextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents WinLabel26 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel27 As System.Windows.Forms.Label
+    Friend WithEvents WinLabel28 As System.Windows.Forms.Label
+    Friend WithEvents progressCaracteristicas As controles.BarraProgreso
+    Friend WithEvents WinLabel30 As System.Windows.Forms.Label
+
+    Friend WithEvents Pict_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pict_10 As System.Windows.Forms.PictureBox
+
+    Friend WithEvents WinLabel32 As System.Windows.Forms.Label
+    Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado
+    Friend WithEvents btn_grabar_datos As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,64 @@
+Partial Class Form_Auga_Quente
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents progressCaracteristicas As controles.BarraProgreso
+    Friend WithEvents WinLinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinLinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LabelTubería As System.Windows.Forms.Label
+    Friend WithEvents WinLabel4 As System.Windows.Forms.Label
+    Friend WithEvents LabelPrograma_previsto As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Buttonvisualizar As System.Windows.Forms.Button
+    Friend WithEvents Label_caudal As System.Windows.Forms.Label
+    Friend WithEvents Label_ubicacion As System.Windows.Forms.Label
+    Friend WithEvents Label_Aparato_san As System.Windows.Forms.Label
+    Friend WithEvents Label_Normativa As System.Windows.Forms.Label
+    Friend WithEvents Panel_Normativa As System.Windows.Forms.Panel
+    Friend WithEvents Panel_partes_tuberia As System.Windows.Forms.Panel
+    Friend WithEvents Panel_partes_tuberia_retorno As System.Windows.Forms.Panel
+    Friend WithEvents Panel_partes_distribucion_interior As System.Windows.Forms.Panel
+    Friend WithEvents Label_distrib_inferio As System.Windows.Forms.Label
+    Friend WithEvents Panel_partes_tuberia_soporte As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents WinButton1 As System.Windows.Forms.Button
+    Friend WithEvents Panel_Equipo_productor_calor As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxCaudal_aparato As System.Windows.Forms.TextBox
+    Friend WithEvents LabelJustif_calculo As System.Windows.Forms.Label
+    Friend WithEvents WinLabel6 As System.Windows.Forms.Label
+    Friend WithEvents Label_equip_product_calor As System.Windows.Forms.Label
+    Friend WithEvents Panel_tuberia_retorno As System.Windows.Forms.Panel
+    Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents lb_titulo As System.Windows.Forms.Label
+    Friend WithEvents lb_cierra_form As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel_Eliminar_aparato As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel_Anhadir_Aparato As System.Windows.Forms.LinkLabel
+    Friend WithEvents Panel_aparatos As System.Windows.Forms.Panel
+    Friend WithEvents lbl_tipo_xeracion As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents quavirix_Vaillant As controles.control_radio_flat
+    Friend WithEvents pnl_xeracion_calor As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents quavirix_outro As controles.control_radio_flat
+    Friend WithEvents pnl_des_datos_vaillant As controles.Panel_des
+    Friend WithEvents pct_imaxe_vaillant As System.Windows.Forms.PictureBox
+    Friend WithEvents lnk_vaillant As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnl_caldeiras_vaillant As System.Windows.Forms.Panel
+    Friend WithEvents quavirix_Acumulador_de_ACS_indirecto As controles.control_radio_flat
+    Friend WithEvents quavirix_calentadores_agua_a_gas As controles.control_radio_flat
+    Friend WithEvents lbl_tipos_xeradores As System.Windows.Forms.Label
+    Friend WithEvents pnl_opcion_xeracion As System.Windows.Forms.Panel
+    Friend WithEvents panel_descripcion As System.Windows.Forms.Panel
+    Friend WithEvents pnl_tipo_xerador As System.Windows.Forms.Panel
+    Friend WithEvents quavirix_caldeira_gas_elec_mixta_acumulacion As controles.control_radio_flat
+    Friend WithEvents quavirix_caldeira_gas_elec_mixta As controles.control_radio_flat
+    Friend WithEvents quavirix_caldeira_gas_elec_condensacion As controles.control_radio_flat
+    Friend WithEvents quavirix_acumulador_agua_gas As controles.control_radio_flat
+    Friend WithEvents quavirix_sistema_solar As controles.control_radio_flat
+    Friend WithEvents quavirix_caldeira_pe_quemador_atmosferico As controles.control_radio_flat
+    Friend WithEvents quavirix_acumulador_indirecto_acero As controles.control_radio_flat
+    Friend WithEvents Gb_ubicacion_1 As controles.Groupb
+    Friend WithEvents Gb_combustible_1 As controles.Groupb
+
+End Class

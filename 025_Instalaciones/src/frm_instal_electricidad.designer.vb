@@ -1,0 +1,55 @@
+Partial Class frm_instal_electricidad
+    Inherits formulario_resx.form_resx
+
+    Friend WithEvents Label_puntos_utilizacion As System.Windows.Forms.Label
+    Friend WithEvents Panel_puntos_utilizacion As System.Windows.Forms.Panel
+    Friend WithEvents Label_aseo As System.Windows.Forms.Label
+    Friend WithEvents Label_int_puesta_tierra As System.Windows.Forms.Label
+    Friend WithEvents Panel_puesta_tierra As System.Windows.Forms.Panel
+    Friend WithEvents Label_pto_tierra As System.Windows.Forms.Label
+    Friend WithEvents Panel_pto_tierra As System.Windows.Forms.Panel
+    Friend WithEvents Panel_grado_elect As System.Windows.Forms.Panel
+    Friend WithEvents Label_Justif_calculo As System.Windows.Forms.Label
+    Friend WithEvents Panel_secciones_conductores As System.Windows.Forms.Panel
+    Friend WithEvents Label_lineas As System.Windows.Forms.Label
+    Friend WithEvents Label_grado_elect As System.Windows.Forms.Label
+    Friend WithEvents Label_anillo_enlace_tierra As System.Windows.Forms.Label
+    Friend WithEvents Panel_anillo_enlace_tierra As System.Windows.Forms.Panel
+    Friend WithEvents Label_ITC As System.Windows.Forms.Label
+    Friend WithEvents Panel_aseo As System.Windows.Forms.Panel
+    Friend WithEvents Panel_ITC As System.Windows.Forms.Panel
+    Friend WithEvents Label_ubic_acometida_red As System.Windows.Forms.Label
+    Friend WithEvents Label_Tipo As System.Windows.Forms.Label
+    Friend WithEvents Tb_acometida_red As System.Windows.Forms.TextBox
+    Friend WithEvents Label_potencia_total As System.Windows.Forms.Label
+    Friend WithEvents Tb_potencia_total As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Int_Control_Pot As System.Windows.Forms.Label
+    Friend WithEvents Tb_int_control_pot As System.Windows.Forms.TextBox
+    Friend WithEvents Label_ubic_cuadro_mando As System.Windows.Forms.Label
+    Friend WithEvents Label_caract_cuadro_mando As System.Windows.Forms.Label
+    Friend WithEvents Tb_cuadro_mando As System.Windows.Forms.TextBox
+    Friend WithEvents WinButton3 As System.Windows.Forms.Button
+    Public WithEvents lb_titulo As System.Windows.Forms.Label
+    Friend WithEvents lb_cierra_form As System.Windows.Forms.Label
+    Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel
+    Friend WithEvents TextControl_08_invisible As controles.TextControl_01
+    Friend WithEvents Panel0 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_P06_01 As System.Windows.Forms.Label
+    Friend WithEvents TPanel As controles.TransPanel
+    Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents TextControl_011 As controles.TextControl_01
+    Friend WithEvents Lkl_Seguinte As System.Windows.Forms.LinkLabel
+    Friend WithEvents Lkl_Anterior As System.Windows.Forms.LinkLabel
+    Friend WithEvents Ctrl_seccion_item_09 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_10 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_11 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_13 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_12 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_02 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_03 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_04 As Instalaciones.Ctrl_seccion_item
+    Friend WithEvents Ctrl_seccion_item_05 As Instalaciones.Ctrl_seccion_item
+End Class

@@ -1,0 +1,546 @@
+Option Strict Off
+Option Explicit On
+Imports Tipos_de_datos
+
+Partial Public Class funciones
+    ''' <summary>
+    ''' Maps a climate zone letter to its heating degree-day band. For example, "c" gives Inferior
+    ''' 801 and Superior 1300. Superior receives the number as text.
+    ''' </summary>
+    Public Shared Sub limites_grados_dia(ByRef Inferior As Integer, ByRef Superior As String, ByVal zona As String)
+
+        ' Uppercasing lets "b" match "B". A Nothing zone throws here.
+        zona = zona.ToUpper()
+        Select Case zona
+            Case "A"
+                Superior = 400
+                Inferior = -1000
+            Case "B"
+                Superior = 800
+                Inferior = 401
+            Case "C"
+                Superior = 1300
+                Inferior = 801
+            Case "D"
+                Superior = 1800
+                Inferior = 1301
+            Case "E"
+                Superior = 20000
+                Inferior = 1800
+            ' Any other letter, or an empty zone, gives Inferior -1 and Superior 0.
+            Case Else
+                Superior = 0
+                Inferior = -1
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' Creates each directory level in turn. For example, "C:\a\b" checks and creates "C:", then
+    ''' "C:\a", then "C:\a\b". Only DirectorySeparatorChar splits the path, so "/" stays inside a
+    ''' piece.
+    ''' </summary>
+    Public Shared Sub crea_ruta(ByVal ruta As String)
+        Dim v() As String
+        Dim Caminho As String
+        Dim i As Integer
+
+        v = ruta.Split(System.IO.Path.DirectorySeparatorChar)
+        Caminho = ""
+        For i = 0 To v.Length - 1
+            Caminho += v(i)
+            If Not System.IO.Directory.Exists(Caminho) Then
+                System.IO.Directory.CreateDirectory(Caminho)
+            End If
+            ' The separator is added after the check, so each check sees a prefix without a
+            ' trailing separator and the next piece is appended to a full prefix.
+            Caminho += System.IO.Path.DirectorySeparatorChar
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Strips the nine characters Windows forbids in file names, so "a/b:c" becomes "abc". Other
+    ''' characters and reserved device names pass unchanged.
+    ''' </summary>
+    Public Shared Function nome_ficheiro(ByVal sNome As String) As String
+
+        nome_ficheiro = Replace(sNome, "\", "")
+        nome_ficheiro = Replace(nome_ficheiro, "/", "")
+        nome_ficheiro = Replace(nome_ficheiro, ":", "")
+        nome_ficheiro = Replace(nome_ficheiro, "*", "")
+        nome_ficheiro = Replace(nome_ficheiro, "?", "")
+        nome_ficheiro = Replace(nome_ficheiro, """", "")
+        nome_ficheiro = Replace(nome_ficheiro, ">", "")
+        nome_ficheiro = Replace(nome_ficheiro, "<", "")
+        nome_ficheiro = Replace(nome_ficheiro, "|", "")
+
+    End Function
+
+    ''' <summary>
+    ''' Works on the raw RTF markup, so simbolo must match the RTF source as written, escapes
+    ''' included, not the displayed text. A missing file is left untouched.
+    ''' </summary>
+    Public Sub reemplaza_simbolo_en_rtf(ByVal archivo As String, ByVal simbolo As String, ByVal reemplazo As String)
+        Dim rrtb As New RichTextBox
+
+        If System.IO.File.Exists(archivo) Then
+            rrtb.LoadFile(archivo, RichTextBoxStreamType.RichText)
+            rrtb.Rtf = rrtb.Rtf.Replace(simbolo, reemplazo)
+            rrtb.SaveFile(archivo, RichTextBoxStreamType.RichText)
+            rrtb.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads and saves as plain text, so RTF control words are part of Text and can be matched too.
+    ''' reemplazo needs at least as many entries as simbolo. Pairs apply in order, so {"a","b"}
+    ''' -&gt; {"b","c"} turns "a" into "c".
+    ''' </summary>
+    Public Shared Sub reemplaza_simbolo_rtf(ByVal archivo As String, ByVal simbolo() As String, ByVal reemplazo() As String)
+        Dim rrtb As New RichTextBox
+        Dim i As Integer
+        If System.IO.File.Exists(archivo) Then
+            rrtb.LoadFile(archivo, RichTextBoxStreamType.PlainText)
+            For i = 0 To simbolo.Length - 1
+                rrtb.Text = rrtb.Text.Replace(simbolo(i), reemplazo(i))
+            Next
+            rrtb.SaveFile(archivo, RichTextBoxStreamType.PlainText)
+            rrtb.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Recurses through every descendant at any depth.
+    ''' </summary>
+    Public Shared Sub Activar_Controls(ByRef control As Control, ByVal valor As Boolean)
+        Dim j As Integer
+        Dim i As Control
+
+        control.Enabled = valor
+
+        For j = 0 To control.Controls.Count - 1
+            i = control.Controls(j)
+            Activar_Controls(i, valor)
+        Next
+    End Sub
+
+    Public Shared Sub Visualizar_Controls(ByRef control As Control, ByVal valor As Boolean)
+        Dim j As Integer
+        Dim i As Control
+
+        control.Visible = valor
+
+        For j = 0 To control.Controls.Count - 1
+            i = control.Controls(j)
+            Activar_Controls(i, valor)
+        Next
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Only leaf controls, those with no children, are changed; containers keep their own Enabled
+    ''' state. The type is matched by full name in lowercase.
+    ''' </summary>
+    Public Shared Sub Activar_Controls_Hijos(ByRef control As Control, ByVal valor As Boolean)
+        Dim i As Integer
+        Dim j As Control
+        Dim bot As controles.boton_color
+
+        If control.Controls.Count > 0 Then
+            For i = 0 To control.Controls.Count - 1
+                j = control.Controls.Item(i)
+                Activar_Controls_Hijos(j, valor)
+            Next
+        Else
+
+            If control.GetType().ToString.ToLower() = "controles.boton_color" Then
+                bot = control
+                ' The color button only toggles Enabled and keeps its own ForeColor.
+                bot.Enabled = valor
+            Else
+                control.Enabled = valor
+                If valor Then
+                    ' Other leaves also get a ForeColor: 92,120,143 when enabled and light gray
+                    ' when disabled.
+                    control.ForeColor = Color.FromArgb(92, 120, 143)
+                Else
+                    control.ForeColor = Color.LightGray
+                End If
+            End If
+
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Each call adds another handler, so calling twice attaches it twice.
+    ''' </summary>
+    Public Shared Sub activar_foco_con_click(ByRef control As Control)
+        AddHandler control.Click, AddressOf dar_foco_al_control
+    End Sub
+
+    Public Shared Sub dar_foco_al_control(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Late-bound under Option Strict Off, so the sender must expose Focus.
+        sender.Focus()
+    End Sub
+
+
+    ''' <summary>
+    ''' Updates the row with this name if it exists, otherwise inserts it. Color is stored as an
+    ''' ARGB integer. Returns True only when the write reports no error.
+    ''' </summary>
+    Public Shared Function guardar_material(ByVal material As Estructuras.material, ByVal conexion As OleDb.OleDbConnection) As Boolean
+        Dim acceso As New Acceso_datos.Acceso_datos
+        Dim des As DataSet
+        Dim consulta As String
+        Dim error_descripcion As String
+
+        acceso.conexion = conexion
+        des = acceso.ejecuta_consulta("SELECT * FROM material WHERE nombre = """ & Replace(material.nome, """", """""") & """ ", error_descripcion)
+        If des.Tables(0).Rows.Count > 0 Then
+            consulta = "UPDATE material SET en_norma = " & material.en_norma.ToString _
+                    & " ,conductividad= '" & material.conductividade & "'" _
+                    & ",resistividad= '" & Replace(material.resistividade, "'", "''") & "', color= " & material.cor.ToArgb _
+                    & " WHERE nombre= '" & Replace(material.nome, "'", "''") & "'"
+        Else
+            consulta = "INSERT INTO material (nombre,en_norma,conductividad,resistividad,color) "
+            consulta &= " VALUES ('" & Replace(material.nome, "'", "''") & "'," & material.en_norma & ",'" & material.conductividade _
+                      & "','" & Replace(material.resistividade, "'", "''") & "'," & material.cor.ToArgb() & ")"
+        End If
+        ' This overwrites any lookup error, so only the write decides the result.
+        error_descripcion = acceso.ejecuta_actualizacion(consulta)
+        acceso.cerrar_conexion()
+
+        If error_descripcion = "" Then
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Replaces the whole material table. If the delete fails, nothing is saved. A Nothing or empty
+    ''' array leaves the table empty. Results of each save are ignored.
+    ''' </summary>
+    Public Shared Sub guardar_materiales(ByVal materiales() As Estructuras.material, ByVal conexion As OleDb.OleDbConnection)
+        Dim acceso_bd As Acceso_datos.Acceso_datos
+        Dim consulta, error_descripcion As String
+        Dim des As DataSet
+        Dim i As Integer
+
+        'Borra os datos
+        consulta = "DELETE * FROM material"
+        error_descripcion = "A conexion é errónea"
+        acceso_bd = New Acceso_datos.Acceso_datos
+        If Not conexion Is Nothing Then
+            acceso_bd.conexion = conexion
+            error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+
+            If error_descripcion = "" Then
+                If Not materiales Is Nothing Then
+                    If materiales.Length > 0 Then
+                        For i = 0 To materiales.Length - 1
+                            guardar_material(materiales(i), conexion)
+                        Next
+                    End If
+                End If
+            End If
+        End If
+        acceso_bd.cerrar_conexion()
+    End Sub
+
+    ''' <summary>
+    ''' Only the first matching row is read. With no row, vacio is True. Each column has its own
+    ''' Try, so a missing or bad column falls back to its default (0, Silver, False or "") without
+    ''' losing the others. Only a failed name read marks the material vacio.
+    ''' </summary>
+    Public Shared Function cargar_material(ByVal nome_material As String, ByVal conexion As OleDb.OleDbConnection) As Estructuras.material
+        Dim acceso_bd As Acceso_datos.Acceso_datos
+        Dim error_descripcion As String
+        Dim des As DataSet
+        Dim material As New Estructuras.material
+        acceso_bd = New Acceso_datos.Acceso_datos
+        acceso_bd.conexion = conexion
+        des = acceso_bd.ejecuta_consulta("SELECT * FROM material WHERE nombre = '" & Replace(nome_material, "'", "''") & "' ORDER BY nombre", error_descripcion)
+        If des.Tables(0).Rows.Count > 0 Then
+            material.vacio = False
+            Try
+                material.nome = FixNull(des.Tables(0).Rows(0).Item("nombre"))
+            Catch ex As Exception
+                material.nome = ""
+                material.vacio = True
+            End Try
+
+            Try
+                material.conductividade = obten_doble(des.Tables(0).Rows(0).Item("conductividad"))
+            Catch ex As Exception
+                material.conductividade = 0
+            End Try
+
+            Try
+                material.resistividade = FixNull(des.Tables(0).Rows(0).Item("resistividad"))
+            Catch ex As Exception
+                material.resistividade = ""
+            End Try
+
+            Try
+                material.cor = Color.FromArgb(obten_entero(des.Tables(0).Rows(0).Item("color")))
+            Catch ex As Exception
+                material.cor = Color.Silver
+            End Try
+
+            Try
+                material.textura = FixNull(des.Tables(0).Rows(0).Item("textura"))
+            Catch ex As Exception
+                material.textura = ""
+            End Try
+
+            Try
+                material.tipo_material = FixNull(des.Tables(0).Rows(0).Item("tipo_material"))
+            Catch ex As Exception
+                material.tipo_material = ""
+            End Try
+
+
+            Try
+                material.en_norma = des.Tables(0).Rows(0).Item("en_norma")
+            Catch ex As Exception
+                material.en_norma = False
+            End Try
+
+            ' A freshly loaded material starts unmodified.
+            material.modificado = False
+        Else
+            material.vacio = True
+        End If
+
+        acceso_bd.cerrar_conexion()
+
+        Return material
+
+    End Function
+
+    ''' <summary>
+    ''' Returns Nothing, not an empty array, when there is no connection, the query fails or there
+    ''' are no rows. Each row is read again by name through cargar_material, one query per material,
+    ''' in nombre order.
+    ''' </summary>
+    Public Shared Function cargar_materiales(ByVal conexion As OleDb.OleDbConnection) As Estructuras.material()
+        Dim acceso As New Acceso_datos.Acceso_datos
+        Dim des As DataSet
+        Dim num_datos As Integer
+        Dim consulta As String
+        Dim error_descripcion As String
+
+        Dim materiales() As Estructuras.material
+        Dim i As Integer
+
+        consulta = "SELECT * FROM Material ORDER BY nombre"
+        If Not conexion Is Nothing Then
+
+            acceso.conexion = conexion
+            des = acceso.ejecuta_consulta(consulta, error_descripcion)
+            If error_descripcion = "" Then
+                num_datos = des.Tables(0).Rows.Count
+                If num_datos > 0 Then
+                    ReDim materiales(num_datos - 1)
+                    For i = 0 To num_datos - 1
+                        materiales(i) = cargar_material(des.Tables(0).Rows(i).Item("nombre"), conexion)
+                    Next
+                End If
+            End If
+        End If
+        acceso.cerrar_conexion()
+
+        Return materiales
+    End Function
+
+    ''' <summary>
+    ''' False when conexion is Nothing. Otherwise True when at least one row has this name.
+    ''' </summary>
+    Public Shared Function existe_material(ByVal nome_material As String, ByVal conexion As OleDb.OleDbConnection) As Boolean
+        Dim consulta As String
+        Dim acceso_bd As Acceso_datos.Acceso_datos
+        Dim error_descripcion As String
+        Dim des As DataSet
+
+        consulta = "SELECT * FROM material WHERE nombre = '" & Replace(nome_material, "'", "''") & "'"
+        acceso_bd = New Acceso_datos.Acceso_datos
+        existe_material = False
+        If Not conexion Is Nothing Then
+            acceso_bd.conexion = conexion
+            des = acceso_bd.ejecuta_consulta(consulta, error_descripcion)
+            If des.Tables(0).Rows.Count > 0 Then
+                existe_material = True
+            End If
+            acceso_bd.cerrar_conexion()
+        End If
+    End Function
+
+    Public Shared Function coincide_el_nombre_del_material_pero_no_el_de_sus_caracteristicas(ByVal material As Estructuras.material, ByVal conexion As OleDb.OleDbConnection) As Boolean
+
+        Dim consulta As String
+        Dim acceso_bd As Acceso_datos.Acceso_datos
+        Dim error_descripcion As String
+        Dim des As DataSet
+
+        consulta = "SELECT * FROM material WHERE nombre = '" & Replace(material.nome, "'", "''") & "' AND en_norma = " & material.en_norma _
+            & " AND resistividad = " & material.resistividade.ToString.Replace(",", ".") & " AND conductividad = " & material.conductividade.ToString.Replace(",", ".")
+        acceso_bd = New Acceso_datos.Acceso_datos
+        coincide_el_nombre_del_material_pero_no_el_de_sus_caracteristicas = False
+        consulta = "SELECT * FROM material WHERE nombre = '" & Replace(material.nome, "'", "''") & "'"
+        If Not conexion Is Nothing Then
+            acceso_bd.conexion = conexion
+            des = acceso_bd.ejecuta_consulta(consulta, error_descripcion)
+            If error_descripcion = "" Then
+                If des.Tables(0).Rows.Count > 0 Then
+                    ' Existe un material con ese nombre
+                    If des.Tables(0).Rows(0).Item("conductividad") <> material.conductividade Then
+                        coincide_el_nombre_del_material_pero_no_el_de_sus_caracteristicas = True
+                    End If
+                    If des.Tables(0).Rows(0).Item("resistividad") <> material.resistividade Then
+                        coincide_el_nombre_del_material_pero_no_el_de_sus_caracteristicas = True
+                    End If
+                    If des.Tables(0).Rows(0).Item("en_norma") <> material.en_norma Then
+                        coincide_el_nombre_del_material_pero_no_el_de_sus_caracteristicas = True
+                    End If
+                End If
+            End If
+            acceso_bd.cerrar_conexion()
+        End If
+    End Function
+
+    ''' <summary>
+    ''' valor is ByRef, so the caller's string has dots turned into commas even when parsing fails;
+    ''' "1.5" becomes "1,5". Parse uses the current culture. A Nothing value is caught and gives
+    ''' False.
+    ''' </summary>
+    Public Shared Function isDouble(ByRef valor As String) As Boolean
+        Try
+            valor = valor.Replace(".", ",")
+            Double.Parse(valor)
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
+    End Function
+
+
+    ''' <summary>
+    ''' Saves an assembly by name, then rewrites its layer rows. Returns "" on success or the error
+    ''' text. With no connection or an empty name, nothing runs and Nothing is returned.
+    ''' </summary>
+    Public Shared Function guardar_cerramiento(ByVal cerramiento As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean) As String
+        Dim i As Integer
+
+        Dim acceso_bd As New Acceso_datos.Acceso_datos
+        Dim error_descripcion As String
+        Dim consulta As String
+        Dim des As DataSet
+        Dim insertado_cerramiento As Boolean = False
+        Dim j As Integer
+
+        If Not conexion Is Nothing And cerramiento.nome <> "" Then
+            acceso_bd.conexion = conexion
+
+            ' Called before the queries that write creacionK, which need that column.
+            FTabla_inserta_campo_tabla("Cerramiento", "creacionK", " integer ", conexion)
+
+            consulta = "SELECT * FROM cerramiento WHERE nombre = '" & Replace(cerramiento.nome, "'", "''") & "'"
+            des = acceso_bd.ejecuta_consulta(consulta, error_descripcion)
+            If error_descripcion = "" Then
+                If des.Tables(0).Rows.Count > 0 Then
+                    consulta = "UPDATE cerramiento SET num_materiales = '" & cerramiento.num_materiais & "',"
+                    consulta &= "Kc = '" & cerramiento.Kc & "',"
+                    consulta &= "he = '" & cerramiento.He & "',"
+                    consulta &= "hi = '" & cerramiento.Hi & "',"
+                    consulta &= "sRutaImaxe = '" & Replace(fixNothing(cerramiento.ruta_imaxe), "'", "''") & "',"
+                    consulta &= "creacionK = " & cerramiento.creado
+                    consulta &= " WHERE nombre = '" & Replace(cerramiento.nome, "'", "''") & "'"
+                    error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+                    ' Set only on the update path, so old layer rows are deleted only for an
+                    ' existing assembly.
+                    insertado_cerramiento = True
+
+                    If error_descripcion <> "" Then
+                        Return error_descripcion
+                    End If
+                Else
+                    consulta = "INSERT INTO cerramiento (nombre,num_materiales,Kc,he,hi,sRutaImaxe,creacionK) "
+                    consulta &= " VALUES ('" & Replace(cerramiento.nome, "'", "''") & "','" & cerramiento.num_materiais & "','" & cerramiento.Kc & "','" & cerramiento.He & "','" & cerramiento.Hi & "','" & Replace(fixNothing(cerramiento.ruta_imaxe), "'", "''") _
+                             & "'," & cerramiento.creado & ")"
+
+                    error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+
+                    If error_descripcion <> "" Then
+                        Return error_descripcion
+                    End If
+
+                End If
+
+                If insertado_cerramiento Then
+                    consulta = "DELETE * FROM cerramientos_materiales WHERE nombre_cerramiento = '" & Replace(cerramiento.nome, "'", "''") & "'"
+                    acceso_bd.ejecuta_actualizacion(consulta)
+                End If
+
+                ' posicion stores the index, which keeps layer order from 0 upward. Only the last
+                ' layer insert's error reaches the return value.
+                For i = 0 To cerramiento.num_materiais - 1
+                    consulta = "INSERT INTO cerramientos_materiales (nombre_cerramiento,nombre_material,posicion,color,espesor) "
+                    consulta &= " VALUES ('" & Replace(cerramiento.nome, "'", "''") & "','" & Replace(cerramiento.materiais(i).nome, "'", "''") & "','" & i _
+                        & "'," & cerramiento.materiais(i).cor.ToArgb & ",'" & fixNothing(cerramiento.materiais(i).grosor) & "')"
+                    error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+                Next
+
+                ' Material save results are ignored and do not affect the returned text.
+                If guardar_materiales Then
+                    ' Gardamos os materiais se fose necesario
+                    For j = 0 To cerramiento.num_materiais - 1
+                        guardar_material(cerramiento.materiais(j), conexion)
+                    Next
+                End If
+            End If
+
+            acceso_bd.cerrar_conexion()
+        End If
+        Return error_descripcion
+    End Function
+
+    ''' <summary>
+    ''' Replaces all assemblies and all layer rows. If either delete fails, nothing is saved. Errors
+    ''' from each save are ignored.
+    ''' </summary>
+    Public Shared Sub guardar_cerramientos(ByVal peches() As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean)
+        Dim acceso_bd As Acceso_datos.Acceso_datos
+        Dim consulta, error_descripcion As String
+        Dim des As DataSet
+        Dim i As Integer
+
+        'Borra os datos
+        consulta = "DELETE * FROM cerramiento"
+        error_descripcion = "A conexion é errónea"
+        acceso_bd = New Acceso_datos.Acceso_datos
+        If Not conexion Is Nothing Then
+            acceso_bd.conexion = conexion
+            error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+
+            If error_descripcion = "" Then
+                consulta = "DELETE * FROM Cerramientos_Materiales"
+                error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
+
+                If error_descripcion = "" Then
+                    If Not peches Is Nothing Then
+                        If peches.Length > 0 Then
+                            For i = 0 To peches.Length - 1
+                                guardar_cerramiento(peches(i), conexion, guardar_materiales)
+                            Next
+                        End If
+                    End If
+                End If
+            End If
+        End If
+        acceso_bd.cerrar_conexion()
+    End Sub
+
+End Class
