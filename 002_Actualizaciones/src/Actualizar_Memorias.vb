@@ -1,5 +1,5 @@
 Imports Acceso_datos.Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data
 Imports funciones.funciones
 Imports System.Net
@@ -276,7 +276,7 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
         Dim conexion_gene As OleDbConnection
         If System.IO.File.Exists("General.mdb") Then
-            conexion_gene = New System.Data.OleDb.OleDbConnection( _
+            conexion_gene = New OleDb.OleDbConnection( _
                    "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
         Else
             conexion_gene = Nothing
@@ -284,7 +284,7 @@ Public Class Actualizar_Memorias
 
         Dim conexion_oledb_gene As OleDbConnection
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_gene = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_gene = New OleDb.OleDbConnection( _
                 "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             conexion_oledb_gene = Nothing
@@ -294,7 +294,7 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
         Dim conexion_oledb_proy As OleDbConnection
         If System.IO.File.Exists("P_000001.mdb") Then
-            conexion_oledb_proy = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proy = New OleDb.OleDbConnection( _
                                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=P_000001.mdb")
         Else
             conexion_oledb_proy = Nothing
@@ -486,7 +486,7 @@ Public Class Actualizar_Memorias
     ''' Existing names are left unchanged. Returns False without touching anything when
     ''' General_nueva.mdb is missing.
     ''' </summary>
-    Private Function actualizar_general_v1_0_03(ByVal conexionG As System.Data.OleDb.OleDbConnection) As Boolean
+    Private Function actualizar_general_v1_0_03(ByVal conexionG As OleDb.OleDbConnection) As Boolean
 
         Dim acceso_datos_gene As Acceso_datos.Acceso_datos
         Dim acceso_datos_other As Acceso_datos.Acceso_datos
@@ -503,7 +503,7 @@ Public Class Actualizar_Memorias
         Dim color_material As System.Drawing.Color
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexion_oledb_proy = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proy = New OleDb.OleDbConnection( _
                     "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_nueva.mdb")
         Else
             conexion_oledb_proy = Nothing
@@ -623,7 +623,7 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
         Dim conexion_gene As OleDbConnection
         If System.IO.File.Exists("General.mdb") Then
-            conexion_gene = New System.Data.OleDb.OleDbConnection( _
+            conexion_gene = New OleDb.OleDbConnection( _
                    "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
         Else
             conexion_gene = Nothing
@@ -631,7 +631,7 @@ Public Class Actualizar_Memorias
 
         Dim conexion_oledb_gene As OleDbConnection
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_gene = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_gene = New OleDb.OleDbConnection( _
                 "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             conexion_oledb_gene = Nothing
@@ -641,7 +641,7 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
         Dim conexion_oledb_proy As OleDbConnection
         If System.IO.File.Exists("P_000001.mdb") Then
-            conexion_oledb_proy = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proy = New OleDb.OleDbConnection( _
                                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=P_000001.mdb")
         Else
             conexion_oledb_proy = Nothing
@@ -715,11 +715,11 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_vella = New OleDb.OleDbConnection( _
                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+                conexion_oledb_vella = New OleDb.OleDbConnection( _
                               "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion_oledb_vella = Nothing
@@ -727,7 +727,7 @@ Public Class Actualizar_Memorias
         End If
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexion_oledb = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb = New OleDb.OleDbConnection( _
                           "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=general_nueva.mdb")
         Else
             conexion_oledb = Nothing
@@ -896,11 +896,11 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_vella = New OleDb.OleDbConnection( _
                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+                conexion_oledb_vella = New OleDb.OleDbConnection( _
                               "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion_oledb_vella = Nothing
@@ -908,7 +908,7 @@ Public Class Actualizar_Memorias
         End If
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexion_oledb = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb = New OleDb.OleDbConnection( _
                           "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=general_nueva.mdb")
         Else
             conexion_oledb = Nothing
@@ -1031,11 +1031,11 @@ Public Class Actualizar_Memorias
         'abrimos la conexion con la base de datos destino .....
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_vella = New OleDb.OleDbConnection( _
                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+                conexion_oledb_vella = New OleDb.OleDbConnection( _
                               "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion_oledb_vella = Nothing
@@ -1043,7 +1043,7 @@ Public Class Actualizar_Memorias
         End If
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexion_oledb = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb = New OleDb.OleDbConnection( _
                           "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=general_nueva.mdb")
         Else
             conexion_oledb = Nothing
@@ -1168,11 +1168,11 @@ Public Class Actualizar_Memorias
         Dim color_material As System.Drawing.Color
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_vella = New OleDb.OleDbConnection( _
                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion_oledb_vella = New System.Data.OleDb.OleDbConnection( _
+                conexion_oledb_vella = New OleDb.OleDbConnection( _
                               "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
 
             Else
@@ -1181,7 +1181,7 @@ Public Class Actualizar_Memorias
         End If
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexion_oledb_proy = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proy = New OleDb.OleDbConnection( _
                     "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_nueva.mdb")
         Else
             conexion_oledb_proy = Nothing
@@ -1287,11 +1287,11 @@ Public Class Actualizar_Memorias
         Dim consulta As String = "SELECT * FROM agentes_old"
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion = New System.Data.OleDb.OleDbConnection( _
+            conexion = New OleDb.OleDbConnection( _
                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion = New System.Data.OleDb.OleDbConnection( _
+                conexion = New OleDb.OleDbConnection( _
                      "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion = Nothing
@@ -1349,11 +1349,11 @@ Public Class Actualizar_Memorias
         Dim sql As String = "SELECT * FROM materiales_nuevos where tipo_material = 'ACRISTALAMIENTO'  AND en_norma = TRUE"
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexionX_bak = New System.Data.OleDb.OleDbConnection( _
+            conexionX_bak = New OleDb.OleDbConnection( _
                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexionX_bak = New System.Data.OleDb.OleDbConnection( _
+                conexionX_bak = New OleDb.OleDbConnection( _
                      "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexionX_bak = Nothing
@@ -1361,7 +1361,7 @@ Public Class Actualizar_Memorias
         End If
 
         If System.IO.File.Exists("bd" & System.IO.Path.DirectorySeparatorChar & "bd_radiadores.mdb") Then
-            conexion_RadiadoresBD = New System.Data.OleDb.OleDbConnection( _
+            conexion_RadiadoresBD = New OleDb.OleDbConnection( _
                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=bd\bd_radiadores.mdb")
             ' The result of this delete is not checked, and the step continues whether or not the
             ' radiadores table was found.
@@ -1375,7 +1375,7 @@ Public Class Actualizar_Memorias
 
 
         If System.IO.File.Exists("General_nueva.mdb") Then
-            conexionX_nueva = New System.Data.OleDb.OleDbConnection( _
+            conexionX_nueva = New OleDb.OleDbConnection( _
                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_nueva.mdb")
         Else
             conexionX_nueva = Nothing
@@ -1498,11 +1498,11 @@ Public Class Actualizar_Memorias
         Dim en_norma As String
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_agentes_LOE = New System.Data.OleDb.OleDbConnection( _
+            conexion_agentes_LOE = New OleDb.OleDbConnection( _
                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             If System.IO.File.Exists("General.mdb") Then
-                conexion_agentes_LOE = New System.Data.OleDb.OleDbConnection( _
+                conexion_agentes_LOE = New OleDb.OleDbConnection( _
                               "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion_agentes_LOE = Nothing
@@ -1570,17 +1570,17 @@ Public Class Actualizar_Memorias
         ' Changes column types of Materiales_nuevos in General_bak.mdb, or General.mdb, then
         ' merges the materials of General materiales.mdb. Each column change is checked at once,
         ' so the first failing column ends the step before the merge runs.
-        Dim conexion_oledb_proyecto As System.Data.OleDb.OleDbConnection
+        Dim conexion_oledb_proyecto As OleDb.OleDbConnection
         Dim resultado As Boolean
         Dim error_consulta As String = ""
 
         If System.IO.File.Exists("General_bak.mdb") Then
-            conexion_oledb_proyecto = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proyecto = New OleDb.OleDbConnection( _
                         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General_bak.mdb")
         Else
             conexion_oledb_proyecto = Nothing
             If System.IO.File.Exists("General.mdb") Then
-                conexion_oledb_proyecto = New System.Data.OleDb.OleDbConnection( _
+                conexion_oledb_proyecto = New OleDb.OleDbConnection( _
                             "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Else
                 conexion_oledb_proyecto = Nothing
@@ -1645,7 +1645,7 @@ Public Class Actualizar_Memorias
     ''' has run. Returns True without change when General materiales.mdb is missing or its table
     ''' cannot be read.
     ''' </summary>
-    Public Function Func_2_0_41_Actualizar_Taboa_Materiales(ByVal conexion_general As System.Data.OleDb.OleDbConnection) As Boolean
+    Public Function Func_2_0_41_Actualizar_Taboa_Materiales(ByVal conexion_general As OleDb.OleDbConnection) As Boolean
         Dim acceso_datos_aux_1 As Acceso_datos.Acceso_datos
         Dim acceso_datos_aux_2 As Acceso_datos.Acceso_datos
         Dim consulta As String
@@ -1660,7 +1660,7 @@ Public Class Actualizar_Memorias
 
 
         If System.IO.File.Exists("General materiales.mdb") Then
-            conexion_oledb_proy = New System.Data.OleDb.OleDbConnection( _
+            conexion_oledb_proy = New OleDb.OleDbConnection( _
                                  "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General materiales.mdb")
         Else
             conexion_oledb_proy = Nothing

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 
 
 Partial Public Class Actualizar_Proxecto

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.funciones
 Imports Log
 Imports Acceso_datos

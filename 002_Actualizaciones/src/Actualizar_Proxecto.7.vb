@@ -170,7 +170,7 @@ Partial Public Class Actualizar_Proxecto
         '   La columna bE_porta es OBLIGATORIA en 2.0.31
         Dim acceso As Acceso_datos.Acceso_datos
         ' The Jet 4.0 provider exists only for 32-bit processes, so this code needs to run as x86.
-        Dim conn2 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & _
+        Dim conn2 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & _
             _ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
         Dim valor_array As System.Data.DataSet
         Dim respuesta As String

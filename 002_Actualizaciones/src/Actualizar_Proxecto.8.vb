@@ -1,5 +1,5 @@
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Actualizar_Proxecto
 

@@ -1,6 +1,6 @@
 Imports Acceso_datos.Acceso_datos
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Actualizar_Proxecto
     Const NOME_LOG As String = "LogActualizacionProxecto.log"

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Actualizar_Proxecto
 

@@ -7,24 +7,24 @@ Public Class Control_DB_HE4_Contribucion_solar
     ''' <summary>
     ''' Project database, read for the building location and climate zone.
     ''' </summary>
-    Private _oconn_P As System.Data.OleDb.OleDbConnection
+    Private _oconn_P As OleDb.OleDbConnection
     ''' <summary>
     ''' Catalogue database holding the DB_HE4_contribucion_solar_ tables.
     ''' </summary>
-    Private _oconn_cat As System.Data.OleDb.OleDbConnection
-    Public Property conexionP() As System.Data.OleDb.OleDbConnection
+    Private _oconn_cat As OleDb.OleDbConnection
+    Public Property conexionP() As OleDb.OleDbConnection
         Get
             Return _oconn_P
         End Get
-        Set(ByVal value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal value As OleDb.OleDbConnection)
             _oconn_P = value
         End Set
     End Property
-    Public Property conexionCAT() As System.Data.OleDb.OleDbConnection
+    Public Property conexionCAT() As OleDb.OleDbConnection
         Get
             Return _oconn_cat
         End Get
-        Set(ByVal value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal value As OleDb.OleDbConnection)
             _oconn_cat = value
         End Set
     End Property

@@ -12,21 +12,21 @@ Public Class Control_DB_HE4_contribucion_piscina
     Private _oconn_cat As OleDb.OleDbConnection
     Private error_Txt As String = ""
     Private acceso_bd As New Acceso_datos.Acceso_datos
-    Public Property conexionP() As System.Data.OleDb.OleDbConnection
+    Public Property conexionP() As OleDb.OleDbConnection
         Get
             Return _oconn_P
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _oconn_P = Value
         End Set
     End Property
 
 
-    Public Property conexionCAT() As System.Data.OleDb.OleDbConnection
+    Public Property conexionCAT() As OleDb.OleDbConnection
         Get
             Return _oconn_cat
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _oconn_cat = Value
         End Set
     End Property

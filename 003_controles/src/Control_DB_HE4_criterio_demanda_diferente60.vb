@@ -33,7 +33,7 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
     Dim _color_de_fondo As Color = Color.White
 #End Region
 #Region "Constructor"
-    Public Sub New(ByVal oconn_Cat As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal oconn_Cat As OleDb.OleDbConnection)
         InitializeComponent()
         ' With Nothing, the list stays empty until conexionCAT is set.
         If oconn_Cat IsNot Nothing Then conexionCAT = oconn_Cat

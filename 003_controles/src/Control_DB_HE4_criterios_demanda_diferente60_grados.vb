@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos
 Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
 

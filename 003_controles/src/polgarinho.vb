@@ -1,6 +1,6 @@
 Imports Acceso_datos.Acc_datos
 Imports System.Windows.Forms
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Drawing.Color
 Partial Public Class polgarinho
 

@@ -22,9 +22,9 @@ Public Class Control_cond_extraccion_hib_HS3
     Private _tipo_de_obra As Enumerados.Tipo_de_obras = Enumerados.Tipo_de_obras.nueva_inspeccion
     Private _eliminar As Boolean = False
     Private _f_mapa As Mapas.form_mapa
-    Public _conexionP As System.Data.OleDb.OleDbConnection
-    Public _conexionCat As System.Data.OleDb.OleDbConnection
-    Public _conexionG As System.Data.OleDb.OleDbConnection
+    Public _conexionP As OleDb.OleDbConnection
+    Public _conexionCat As OleDb.OleDbConnection
+    Public _conexionG As OleDb.OleDbConnection
     ''' <summary>
     ''' Zone last picked on the map; get_elemento_valeiro copies it into new sections.
     ''' </summary>

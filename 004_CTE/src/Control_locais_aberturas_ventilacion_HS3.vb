@@ -3,7 +3,7 @@ Imports Tipos_de_datos.Enumerados
 Imports Tipos_de_datos.Estructuras
 Imports formularios_dinamicos
 
-Imports System.Data.OleDb
+Imports OleDb
 Imports forms_comunes
 Imports ACCESO_A_DATOS
 Imports FuncionsGlobais

@@ -2,7 +2,7 @@ Imports controles
 Imports funciones.funciones
 Imports Tipos_de_datos
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
 

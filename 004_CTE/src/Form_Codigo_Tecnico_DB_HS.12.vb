@@ -1,7 +1,7 @@
 Imports Idiomas.IdiomasUtilidades
 Imports funciones
 Imports funciones.funciones
-Imports System.Data.OleDb
+Imports OleDb
 Partial Public Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 

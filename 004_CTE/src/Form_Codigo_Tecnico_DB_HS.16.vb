@@ -1,6 +1,6 @@
 Imports System
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos
 Imports Tipos_de_datos.Estructuras
 Imports Tipos_de_datos.Enumerados

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Text
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports controles
 Imports funciones.funciones
 

@@ -1,6 +1,6 @@
 #Region "Imports"
 
-Imports System.Data.OleDb
+Imports OleDb
 Imports CTE.FuncionesGlobales
 Imports CTE.Funciones_de_Usuario
 Imports formulario_resx.DataGridViewNumericColumn

@@ -7,7 +7,7 @@ Imports formularios_comunes.utilidades_formularios
 Imports funciones.funciones
 
 Imports Tipos_de_datos.Estructuras
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     Inherits formulario_resx.form_resx

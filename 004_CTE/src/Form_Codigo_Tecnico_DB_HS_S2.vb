@@ -213,9 +213,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' fields, so any code holding the form can replace or close them without going through a
     ''' setter, and each one is Nothing until it is assigned.
     ''' </summary>
-    Public _conexionP As System.Data.OleDb.OleDbConnection
-    Public _conexionCat As System.Data.OleDb.OleDbConnection
-    Public _conexionG As System.Data.OleDb.OleDbConnection
+    Public _conexionP As OleDb.OleDbConnection
+    Public _conexionCat As OleDb.OleDbConnection
+    Public _conexionG As OleDb.OleDbConnection
 
     ''' <summary>
     ''' Windows Forms controls may be used only from the thread that created them. Any work running

@@ -293,17 +293,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' object. A command run on an OleDbConnection that is not open throws
     ''' InvalidOperationException.
     ''' </summary>
-    Public _conexionP As System.Data.OleDb.OleDbConnection
+    Public _conexionP As OleDb.OleDbConnection
     ''' <summary>
     ''' Same rules as _conexionP: replaceable from outside, and shared by every holder of the same
     ''' object.
     ''' </summary>
-    Public _conexionCat As System.Data.OleDb.OleDbConnection
+    Public _conexionCat As OleDb.OleDbConnection
     ''' <summary>
     ''' Same rules as _conexionP: replaceable from outside, and shared by every holder of the same
     ''' object.
     ''' </summary>
-    Public _conexionG As System.Data.OleDb.OleDbConnection
+    Public _conexionG As OleDb.OleDbConnection
     ''' <summary>
     ''' Defaults to 0 until a caller sets it.
     ''' </summary>

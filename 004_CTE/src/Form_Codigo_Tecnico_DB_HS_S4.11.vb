@@ -7,8 +7,8 @@ Imports System.IO
 Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
-    Public _conexionP As System.Data.OleDb.OleDbConnection
-    Public _conexionCAT As System.Data.OleDb.OleDbConnection
+    Public _conexionP As OleDb.OleDbConnection
+    Public _conexionCAT As OleDb.OleDbConnection
     Public _ruta_proxecto As String
     Public fichero As String
     Public directorio As String

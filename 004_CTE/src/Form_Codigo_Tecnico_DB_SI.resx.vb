@@ -1,6 +1,6 @@
 Imports Idiomas
 Imports Tipos_de_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports forms_comunes
 Imports funciones
 

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports VB = Microsoft.VisualBasic
 Imports funciones.funciones
 Imports formularios.funciones

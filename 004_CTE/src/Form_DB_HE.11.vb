@@ -45,7 +45,7 @@ Partial Public Class Form_DB_HE
     Private Controles_check() As System.Windows.Forms.CheckBox
     Private funciones As funciones.funciones
     Private acceso_bd As Acceso_datos.Acceso_datos
-    Public oconn_P As System.Data.OleDb.OleDbConnection
+    Public oconn_P As OleDb.OleDbConnection
     Public Arquivo As String
     Public Directorio As String
     Private array_radios_paneis() As controles.control_radio_flat

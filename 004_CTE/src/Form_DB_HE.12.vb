@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.funciones
 Imports Tipos_de_datos.Enumerados
 Imports Tipos_de_datos.Estructuras

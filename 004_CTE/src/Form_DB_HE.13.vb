@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports Tipos_de_datos.Estructuras
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos
 Imports funciones.funciones
 Imports Tipos_de_datos.Constantes

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports VB = Microsoft.VisualBasic
 Imports acceso_datos.acceso_bd
 Imports forms_comunes.forms_comunes

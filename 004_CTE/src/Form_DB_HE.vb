@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports Acceso_datos
 Imports funciones
 Imports formularios

@@ -11,7 +11,7 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
   ''' conexionG is the study database that gets saved to; conexionP_out is the other project, which
   ''' is only read. Both must be non-Nothing, or Load shows message 99 and closes.
   ''' </summary>
-  Public Sub New(ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal conexionP_out As System.Data.OleDb.OleDbConnection)
+  Public Sub New(ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP_out As OleDb.OleDbConnection)
     MyBase.New()
 
     'El Diseñador de Windows Forms requiere esta llamada.
@@ -41,8 +41,8 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
 
   Private SQL As String
 
-  Private oConexion_P_out As System.Data.OleDb.OleDbConnection
-  Private oConexion_G As System.Data.OleDb.OleDbConnection
+  Private oConexion_P_out As OleDb.OleDbConnection
+  Private oConexion_G As OleDb.OleDbConnection
 
   Private font_bold As System.Drawing.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
   Private font_normal As System.Drawing.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular)
@@ -298,7 +298,7 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
 
   End Sub
 
-  Private Sub cargar_nome_proxecto(ByRef lbl As System.Windows.Forms.Label, ByVal conexion As System.Data.OleDb.OleDbConnection)
+  Private Sub cargar_nome_proxecto(ByRef lbl As System.Windows.Forms.Label, ByVal conexion As OleDb.OleDbConnection)
 
     If Not conexion Is Nothing Then
 

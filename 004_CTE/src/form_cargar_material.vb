@@ -12,14 +12,14 @@ Public Class form_cargar_material
     Public error_txt As String
 
 
-    Private conexionG As System.Data.OleDb.OleDbConnection
-    Private conexionP As System.Data.OleDb.OleDbConnection
+    Private conexionG As OleDb.OleDbConnection
+    Private conexionP As OleDb.OleDbConnection
     Private tipo_conexion As tipo_conexion
 
     Private funciones As New funciones.funciones()
     Public aislantes As Boolean = False
 
-    Public Sub New(ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal conexionP As System.Data.OleDb.OleDbConnection, Optional ByVal tipo_conexion As tipo_conexion = tipo_conexion.access)
+    Public Sub New(ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP As OleDb.OleDbConnection, Optional ByVal tipo_conexion As tipo_conexion = tipo_conexion.access)
         MyBase.New()
 
         'obtemos as conexiones

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones
 Imports Tipos_de_datos
 

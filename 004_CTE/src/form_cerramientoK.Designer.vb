@@ -1,6 +1,6 @@
 Partial Class form_cerramientoK
 #Region " Windows Form Designer generated code "
-    Public Sub New(ByVal oConn_P As System.Data.OleDb.OleDbConnection, ByVal oConn_G As System.Data.OleDb.OleDbConnection, Optional ByVal Resistencia As Boolean = False)
+    Public Sub New(ByVal oConn_P As OleDb.OleDbConnection, ByVal oConn_G As OleDb.OleDbConnection, Optional ByVal Resistencia As Boolean = False)
         MyBase.New()
 
         'This call is required by the Windows Form Designer.

@@ -9,9 +9,9 @@ Public Class form_cerramientoK
     Dim _peche As New Tipos_de_datos.Estructuras.peche
     Dim _K As String
     Dim funciones As New funciones.funciones
-    Dim conexionG As System.Data.OleDb.OleDbConnection
-    Dim conexionP As System.Data.OleDb.OleDbConnection
-    Dim conexionCat As System.Data.OleDb.OleDbConnection
+    Dim conexionG As OleDb.OleDbConnection
+    Dim conexionP As OleDb.OleDbConnection
+    Dim conexionCat As OleDb.OleDbConnection
     Dim error_txt As String = ""
     Dim _esResistencia As Boolean
     Dim _color_deshabilitado As Color = Color.FromArgb(CType(226, Byte), CType(236, Byte), CType(242, Byte))

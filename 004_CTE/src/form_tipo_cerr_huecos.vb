@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.IO
 Imports Tipos_de_datos
 Imports Idiomas
@@ -23,7 +23,7 @@ Public Class form_tipo_cerr_huecos
 
     Private acceso_bd As New Acceso_datos.Acceso_datos
 
-    Public Sub New(ByVal conexionCat As System.Data.OleDb.OleDbConnection, ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal conexionP As System.Data.OleDb.OleDbConnection, ByVal tipo_conexion As Enumerados.tipo_conexion, ByVal forma_acceso As Enumerados.tipo_acceso, _
+    Public Sub New(ByVal conexionCat As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP As OleDb.OleDbConnection, ByVal tipo_conexion As Enumerados.tipo_conexion, ByVal forma_acceso As Enumerados.tipo_acceso, _
                    Optional ByVal tipo_orientacion As Tipos_de_datos.Enumerados.Orientacion = Tipos_de_datos.Enumerados.Orientacion.Orientacion_Non_Establecida)
         Me.conexionG = conexionG
         Me.conexionP = conexionP

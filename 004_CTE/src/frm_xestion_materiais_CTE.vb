@@ -1,5 +1,5 @@
 Imports System.Drawing.Color
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class frm_xestion_materiais_CTE
     Inherits formulario_resx.form_resx

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Xml
 Imports System.Xml.Xsl
 Imports Microsoft.Win32

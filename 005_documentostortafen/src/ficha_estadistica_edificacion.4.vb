@@ -3,7 +3,7 @@ Imports formulario_resx.form_resx
 Imports Idiomas.cambiar_idioma
 Imports VisualizadorRTF.visualizador
 Imports controles.controles
-Imports System.Data.OleDb
+Imports OleDb
 Imports Agentes
 Partial Public Class ficha_estadistica_edificacion
     Inherits formulario_resx.form_resx

@@ -2,7 +2,7 @@ Imports Proyecto_Basico
 Imports Agentes
 Imports Idiomas
 Imports VisualizadorRTF
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class ficha_estadistica_edificacion
     Inherits formulario_resx.form_resx

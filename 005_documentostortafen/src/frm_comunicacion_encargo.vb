@@ -4,9 +4,9 @@ Imports Tipos_datos_public.Tipos_datos_public_constantes
 Public Class frm_comunicacion_encargo
     Public Event evento_estado(ByVal menu As String)
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public ruta_proyecto As String
     Friend error_txt As String
     Friend modificado As Boolean = False

@@ -1,5 +1,5 @@
 Imports Idiomas
-Imports System.Data.OleDb
+Imports OleDb
 
 
 ''' <summary>
@@ -21,9 +21,9 @@ Public Class frm_final_direcc_obra
     ''' The caller must assign oConn_P before the form loads, because Load hands it to the four
     ''' agent lists. oConn_Cat is only used later, to look up the report file and folder.
     ''' </summary>
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public ruta_proyecto As String
     Friend error_txt As String
     ''' <summary>

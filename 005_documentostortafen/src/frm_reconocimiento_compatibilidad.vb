@@ -8,9 +8,9 @@ Imports funciones.funciones
 
 Public Class frm_reconocimiento_compatibilidad
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
     Public ruta_proyecto As String
 
     Friend error_txt As String

@@ -2,7 +2,7 @@ Imports formulario_resx.form_resx
 Imports Acceso_datos
 Imports System.Windows.Forms
 Imports funciones
-Imports System.Data.OleDb
+Imports OleDb
 Imports controles
 Imports Tipos_de_datos
 Imports Tipos_de_datos.Enumerados

@@ -122,7 +122,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
     ''' </summary>
     Public oConn_P As OleDb.OleDbConnection
     Public oConn_G As OleDb.OleDbConnection
-    Public oConn_CAT As System.Data.OleDb.OleDbConnection
+    Public oConn_CAT As OleDb.OleDbConnection
     Public ruta_proyecto As String
     ''' <summary>
     ''' This field stays Nothing until a budget form is created and assigned.

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Module var_global
     ''' <summary>
     ''' Relative file names resolve against the current working directory; Jet 4.0 loads only in

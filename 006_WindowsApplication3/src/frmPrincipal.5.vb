@@ -66,7 +66,7 @@ Partial Public Class frmPrincipal
             oConexion_G = Nothing
             File.Copy(Directory.GetCurrentDirectory & "\General.mdb", Directory.GetCurrentDirectory & "\General.mdb.bak", True)
             File.Copy(Directory.GetCurrentDirectory & "\General_bak.mdb", Directory.GetCurrentDirectory & "\General.mdb", True)
-            oConexion_G = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
+            oConexion_G = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
         End If
     End Sub
 
@@ -101,7 +101,7 @@ Partial Public Class frmPrincipal
 
             sruta_proyecto = obten_ruta_proyecto(id_proyecto)
 
-            oConexion = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & sruta_proyecto & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
+            oConexion = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & sruta_proyecto & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
             acceso = New Acceso_datos.Acceso_datos
             sql = "SELECT * FROM Datos_Proyecto"
 
@@ -216,7 +216,7 @@ Partial Public Class frmPrincipal
         End If
 
         If File.Exists(ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb") Then
-            oConexion_Proyecto = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
+            oConexion_Proyecto = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
             cargar_idioma_del_proyecto()
 
 
@@ -247,7 +247,7 @@ Partial Public Class frmPrincipal
             ' A missing project database is rebuilt from the P_000001.mdb template in the working
             ' directory, and then only its language is set.
             File.Copy(Directory.GetCurrentDirectory & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb", ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
-            oConexion_Proyecto = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
+            oConexion_Proyecto = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
 
             acceso_datos2 = New Acceso_datos.Acceso_datos
             acceso_datos2.conexion = oConexion_Proyecto
@@ -372,10 +372,10 @@ Partial Public Class frmPrincipal
         ' Rows are inserted only when the template database is freshly copied. An existing
         ' P_000001.mdb in the target folder is reused as it is.
         If File.Exists(ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb") Then
-            oConexion_Proyecto = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
+            oConexion_Proyecto = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
         Else
             File.Copy(Directory.GetCurrentDirectory & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb", ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
-            oConexion_Proyecto = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
+            oConexion_Proyecto = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb")
             Dim acceso_datos2 As New Acceso_datos.Acceso_datos
             Dim fecha As String
             ' Day/month/year with no zero padding, so day 5 of month 3 gives "5/3/" followed by

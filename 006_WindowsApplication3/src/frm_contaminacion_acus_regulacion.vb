@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 
 Partial Public Class frm_contaminacion_acus_regulacion

@@ -7,7 +7,7 @@ Public Class frm_conversion_unidades
     ''' Set when a kind is chosen. It picks formula or factor conversion in every handler.
     ''' </summary>
     Dim temperatura As Boolean
-    Dim oConexion As System.Data.OleDb.OleDbConnection
+    Dim oConexion As OleDb.OleDbConnection
 
 
     ''' <summary>
@@ -102,7 +102,7 @@ Public Class frm_conversion_unidades
 
         Dim medi As Double
 
-        Dim oConexion2 As System.Data.OleDb.OleDbConnection
+        Dim oConexion2 As OleDb.OleDbConnection
         oConexion2 = oConexion_CAT
 
         Dim consulta As String
@@ -162,7 +162,7 @@ Public Class frm_conversion_unidades
         Dim medida As String = TextBox1.Text.Replace(".", ",")
         Dim medi As Double
 
-        Dim oConexion As System.Data.OleDb.OleDbConnection
+        Dim oConexion As OleDb.OleDbConnection
         oConexion = var_global.oConexion_CAT
 
         acceso_bd.conexion = oConexion
@@ -303,7 +303,7 @@ Public Class frm_conversion_unidades
 
         Dim dsmargen As DataSet
 
-        Dim oConexion2 As System.Data.OleDb.OleDbConnection
+        Dim oConexion2 As OleDb.OleDbConnection
         oConexion2 = oConexion_CAT
 
         Dim consulta As String

@@ -1,7 +1,7 @@
 Imports Acceso_datos
 Imports funciones.funciones
 Imports funciones.funciones.tipo_formulario
-Imports System.Data.OleDb
+Imports OleDb
 Public Class frm_copy_proyecto
     Inherits formulario_resx.form_resx
 

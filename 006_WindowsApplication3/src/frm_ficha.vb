@@ -1,5 +1,5 @@
 #Region "Imports"
-Imports System.Data.OleDb
+Imports OleDb
 Imports VB = Microsoft.VisualBasic
 Imports System
 Imports System.Enum
@@ -100,9 +100,9 @@ Partial Public Class frm_ficha
     ''' This class never opens, closes or disposes the three OleDb connections, and Dispose below
     ''' leaves them alone, so whoever assigns them keeps ownership.
     ''' </summary>
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_cat As OleDb.OleDbConnection
     ''' <summary>
     ''' This flag starts False for every new instance of the form.
     ''' </summary>

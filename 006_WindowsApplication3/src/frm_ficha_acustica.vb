@@ -1,6 +1,6 @@
 Imports VB = Microsoft.VisualBasic
 Imports TXTextControl
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones
 
 Partial Public Class frm_ficha_acustica

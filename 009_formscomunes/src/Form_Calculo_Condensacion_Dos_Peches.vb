@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Drawing.Imaging
 Imports Tipos_de_datos.Enumerados
 Imports funciones.funciones

@@ -1,6 +1,6 @@
 Public Class Form_Importar_Peches_o_proxecto
 
-    Public Sub New(ByVal conexionP_in As System.Data.OleDb.OleDbConnection, ByVal conexionP_out As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal conexionP_in As OleDb.OleDbConnection, ByVal conexionP_out As OleDb.OleDbConnection)
         MyBase.New()
 
         'El Diseñador de Windows Forms requiere esta llamada.
@@ -23,8 +23,8 @@ Public Class Form_Importar_Peches_o_proxecto
     End Enum
     Dim SQL As String
 
-    Dim oConexion_P_out As System.Data.OleDb.OleDbConnection
-    Dim oConexion_P_in As System.Data.OleDb.OleDbConnection
+    Dim oConexion_P_out As OleDb.OleDbConnection
+    Dim oConexion_P_in As OleDb.OleDbConnection
 
     ''' <summary>
     ''' Bold marks the action buttons that are currently enabled.
@@ -278,7 +278,7 @@ Public Class Form_Importar_Peches_o_proxecto
     ''' <summary>
     ''' Appends the project name to the label's existing text, so each call adds another name.
     ''' </summary>
-    Private Sub cargar_nome_proxecto(ByRef lbl As System.Windows.Forms.Label, ByVal conexion As System.Data.OleDb.OleDbConnection)
+    Private Sub cargar_nome_proxecto(ByRef lbl As System.Windows.Forms.Label, ByVal conexion As OleDb.OleDbConnection)
         If Not conexion Is Nothing Then
             'cargamos a ruta do proxecto
             Dim acceso_d As New Acceso_datos.Acceso_datos()

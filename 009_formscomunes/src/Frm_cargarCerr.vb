@@ -2,7 +2,7 @@ Imports Idiomas.Mensajes
 Imports Idiomas.IdiomasUtilidades
 Imports Acceso_datos
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Permite seleccionar un cerramiento de los que están en la BBDD

@@ -1,6 +1,6 @@
 Imports Acceso_datos.Acceso_datos
 Imports controles.Textbox_num
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos.Estructuras
 Imports funciones.funciones
 

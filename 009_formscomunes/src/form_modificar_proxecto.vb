@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On 
 
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos.Enumerados
 Imports funciones.funciones
 Imports Tipos_de_datos.TiposDatosEnumerados

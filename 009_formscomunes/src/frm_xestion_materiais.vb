@@ -2,7 +2,7 @@ Imports funciones.Mensaxes.NET
 Imports funciones.Multiidioma
 
 Imports System.Data.SqlClient
-Imports System.Data.OleDb
+Imports OleDb
 Imports Acceso_datos.Acceso_datos
 Imports Tipos_de_datos
 Imports funciones

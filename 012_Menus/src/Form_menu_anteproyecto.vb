@@ -1,7 +1,7 @@
 Imports Tipos_de_datos
 Imports Estructuras_menus
 Imports funciones_menus
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Side menu form. Each link click highlights that link and raises lanza_evento with a fixed option

@@ -9,7 +9,7 @@ Public Class Form_menu_obra
     ''' carga_estado_desarrollo resizes the array to match the licence.
     ''' </summary>
     Public lista_links(NUM_LINKLABELS) As Estructuras_menus.control_desarrollo
-    Public oconn_p As System.Data.OleDb.OleDbConnection
+    Public oconn_p As OleDb.OleDbConnection
     ''' <summary>
     ''' This carries the option text of the chosen entry to the host.
     ''' </summary>

@@ -52,7 +52,7 @@ Partial Public Class Form_menu_proyecto_basico
     ''' value.
     ''' </summary>
     Public lista_links(25) As Estructuras_menus.control_desarrollo
-    Public oconn_p As System.Data.OleDb.OleDbConnection 'conexion a la base de datos
+    Public oconn_p As OleDb.OleDbConnection 'conexion a la base de datos
     ''' <summary>
     ''' This starts at the enum's zero value, the same value the field would hold with no
     ''' initializer.

@@ -9,7 +9,7 @@ Partial Class Form_menu_proyecto_ejec
     Private lklabel_actual As System.Windows.Forms.LinkLabel
     Private error_txt As String
     Public lista_links(40) As Estructuras_menus.control_desarrollo
-    Public oconn_p As System.Data.OleDb.OleDbConnection
+    Public oconn_p As OleDb.OleDbConnection
     Private _tipo_de_obra As Tipos_de_datos.Enumerados.Tipo_de_obras = 0
     Private _licenza_colexio As Tipos_de_datos.Enumerados.Colegios_arquitectos
 

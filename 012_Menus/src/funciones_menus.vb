@@ -4,7 +4,7 @@ Public Class funciones_menus
     ''' the first row, uses 0 when no row exists, and keeps the old value when the query reports an
     ''' error.
     ''' </summary>
-    Public Shared Sub carga_valor_links(ByRef lista_links() As Estructuras_menus.control_desarrollo, ByVal id_idioma As String, ByVal oConP As System.Data.OleDb.OleDbConnection)
+    Public Shared Sub carga_valor_links(ByRef lista_links() As Estructuras_menus.control_desarrollo, ByVal id_idioma As String, ByVal oConP As OleDb.OleDbConnection)
 
         Dim oAccesoDatos As New Acceso_datos.Acceso_datos
         oAccesoDatos.conexion = oConP

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.Funciones
 Imports Idiomas.IdiomasUtilidades
 

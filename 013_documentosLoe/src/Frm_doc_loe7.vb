@@ -1,7 +1,7 @@
 Imports Acceso_datos.Acceso_datos
 Imports VisualizadorRTF.visualizadorRTF
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports Idiomas.IdiomasUtilidades
 Imports System.Runtime.InteropServices
 

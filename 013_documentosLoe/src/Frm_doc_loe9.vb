@@ -1,7 +1,7 @@
 Imports System
 Imports System.IO
 Imports Microsoft.Win32
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Math
 Imports System.Runtime.InteropServices
 Imports funciones.funciones

@@ -1,5 +1,5 @@
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports Agentes
 
 Partial Public Class frm_LE_Agentes
@@ -198,7 +198,7 @@ Partial Public Class frm_LE_Agentes
     ''' Saves the members of one list control under nome_lista in nome_taboa. The whole batch goes
     ''' to ejecuta_multiples_actualizaciones in one call.
     ''' </summary>
-    Private Sub garda_listaAxente(ByVal lista As ctrl_ListaAxente, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As System.Data.OleDb.OleDbConnection)
+    Private Sub garda_listaAxente(ByVal lista As ctrl_ListaAxente, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As OleDb.OleDbConnection)
         Dim Acceso As New Acceso_datos.Acceso_datos
         Acceso.conexion = oConn
         Dim sql_statments(0) As String
@@ -229,7 +229,7 @@ Partial Public Class frm_LE_Agentes
     ''' Reads the rows saved under nome_lista and appends each agent to the control, both to
     ''' AxentesLOE and through cargarAxente.
     ''' </summary>
-    Private Sub carga_listaAxente(ByRef lista As ctrl_ListaAxente, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As System.Data.OleDb.OleDbConnection)
+    Private Sub carga_listaAxente(ByRef lista As ctrl_ListaAxente, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As OleDb.OleDbConnection)
         Dim msg As String
         Dim sql As String
         Dim dt As System.Data.DataSet

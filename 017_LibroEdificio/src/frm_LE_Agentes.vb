@@ -1,5 +1,5 @@
 Imports formulario_resx
-Imports System.Data.OleDb
+Imports OleDb
 Imports Funciones
 Imports forms_comunes
 Imports Tipos_de_datos

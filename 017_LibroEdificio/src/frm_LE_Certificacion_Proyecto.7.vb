@@ -1,7 +1,7 @@
 #Region " Imports "
 
 Imports System.Xml
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_Datos.funciones
 
 Imports Acceso_datos.Transacciones

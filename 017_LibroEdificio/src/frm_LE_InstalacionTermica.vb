@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class frm_LE_InstalacionTermica
     Inherits formulario_resx.form_resx

@@ -5,7 +5,7 @@ Imports System.threading
 Imports funciones.funciones
 Imports System.IO
 Imports System.Xml
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.Clase_paneis_estaticos
 
 Imports Microsoft.Win32

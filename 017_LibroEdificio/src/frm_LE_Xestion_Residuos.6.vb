@@ -4,7 +4,7 @@ Imports controles
 Imports Acceso_datos
 Imports funciones.funciones
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class frm_LE_Xestion_Residuos
     Inherits formulario_resx.form_resx

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones
 Imports formulario_resx
 Imports Acceso_datos.Acceso_datos

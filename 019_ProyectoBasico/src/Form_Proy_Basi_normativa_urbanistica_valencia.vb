@@ -5,9 +5,9 @@
 ''' </summary>
 Public Class Form_Proy_Basi_normativa_urbanistica_valencia
 
-    Public conexion_P As System.Data.OleDb.OleDbConnection
-    Public conexion_G As System.Data.OleDb.OleDbConnection
-    Public conexion_CAT As System.Data.OleDb.OleDbConnection
+    Public conexion_P As OleDb.OleDbConnection
+    Public conexion_G As OleDb.OleDbConnection
+    Public conexion_CAT As OleDb.OleDbConnection
     Public ruta_proyecto As String
     Public modificado As Boolean = False
     Public fichero As String

@@ -7,9 +7,9 @@ Imports Idiomas.IdiomasUtilidades
 Public Class Form_Proy_Basico_definicion_finca_e_entorno
     Inherits formulario_resx.form_resx
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public id_proyecto As Integer
     ''' <summary>
     ''' Holds the message from the last shared query. An empty value means that query succeeded.

@@ -1,5 +1,5 @@
 Imports System
-Imports System.Data.OleDb
+Imports OleDb
 
 Imports funciones
 Imports formularios

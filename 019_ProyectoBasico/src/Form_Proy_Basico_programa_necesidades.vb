@@ -1,6 +1,6 @@
 Imports System
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 
 Imports funciones
 Imports formularios

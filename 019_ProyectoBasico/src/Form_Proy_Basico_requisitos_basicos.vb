@@ -4,7 +4,7 @@ Imports System.Xml
 Imports System.IO
 Imports controles
 Imports System.Xml.Xsl
-Imports System.Data.OleDb
+Imports OleDb
 Imports VisualizadorRTF
 Imports Idiomas
 

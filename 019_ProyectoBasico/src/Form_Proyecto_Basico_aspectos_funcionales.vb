@@ -1,6 +1,6 @@
 Imports funciones.funciones
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.IO
 Imports System.Xml
 Imports System.Xml.Xsl
@@ -30,9 +30,9 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
 
 #End Region
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public id_proyecto As Integer
 
     Public error_txt As String = ""

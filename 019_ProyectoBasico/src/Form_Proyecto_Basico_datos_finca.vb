@@ -1,9 +1,9 @@
 Imports System.IO
 Public Class Form_Proyecto_Basico_datos_finca
     Inherits formulario_resx.form_resx
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public id_proyecto As Integer
     Public error_txt As String = ""
     Private modificado As Boolean = False

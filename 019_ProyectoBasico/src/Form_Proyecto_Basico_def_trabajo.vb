@@ -9,9 +9,9 @@ Partial Public Class Form_Proyecto_Basico_def_trabajo
     ' conexion con el proyecto
     Dim modificado As Boolean = False
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
 
     Dim acceso_bd As New Acceso_datos.Acceso_datos
     Public error_txt As String

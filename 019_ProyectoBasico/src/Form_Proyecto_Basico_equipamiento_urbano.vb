@@ -5,9 +5,9 @@
 Public Class Form_Proyecto_Basico_equipamiento_urbano
     Inherits formulario_resx.form_resx
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Friend modificado As Boolean = False
     Friend bool_cambio As Boolean = False
     Friend fichero As String

@@ -1,7 +1,7 @@
 Imports Acceso_datos.Acceso_datos
 Imports formulario_resx
 Imports funciones.funciones
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
     Inherits formulario_resx.form_resx

@@ -1,7 +1,7 @@
 Imports Acceso_datos.Acceso_datos
 Imports formularios.forms_comunes
 Imports Tipos_datos.Tipos_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.ComponentModel
 Imports funciones.funciones
 Imports formulario_resx.formularios_resx

@@ -42,9 +42,9 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         Dim lb_construida As System.Windows.Forms.Label
         Dim tipo_planta As String 'p si es planta sobre rasante, s si es bajo rasante
     End Structure
-    Public oConn_P As System.Data.OleDb.OleDbConnection 'conexion local Microsoft Access
-    Public oConn_G As System.Data.OleDb.OleDbConnection 'conexion local Microsoft Access
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection 'conexion local Microsoft Access
+    Public oConn_P As OleDb.OleDbConnection 'conexion local Microsoft Access
+    Public oConn_G As OleDb.OleDbConnection 'conexion local Microsoft Access
+    Public oConn_Cat As OleDb.OleDbConnection 'conexion local Microsoft Access
     Public id_proyecto As Integer
     Public ruta_proyecto As String
     Private modificado As Boolean = False
@@ -68,7 +68,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
     Private plantas() As struct_plantas
     Private plantas_construidas() As superf_construida
 
-    Public Sub New(ByVal conG_in As System.Data.OleDb.OleDbConnection, ByVal conP_in As System.Data.OleDb.OleDbConnection, ByVal conCAT_in As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal conG_in As OleDb.OleDbConnection, ByVal conP_in As OleDb.OleDbConnection, ByVal conCAT_in As OleDb.OleDbConnection)
 
         ' El Diseñador de Windows Forms requiere esta llamada.
         InitializeComponent()

@@ -11,9 +11,9 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
     Public Event evento_estado(ByVal menu As String)
 
     Private modificado As Boolean = False
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Private acceso_bd As Acceso_datos.Acceso_datos = New Acceso_datos.Acceso_datos
 
     Public error_txt As String

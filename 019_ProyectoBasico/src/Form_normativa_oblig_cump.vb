@@ -31,9 +31,9 @@ Public Class Form_normativa_oblig_cump
     Private modificado As Boolean = False
     Private form_visualizador As VisualizadorRTF.visualizadorRTF
 
-    Public _conexionP As System.Data.OleDb.OleDbConnection
-    Public _conexionG As System.Data.OleDb.OleDbConnection
-    Public _conexionCAT As System.Data.OleDb.OleDbConnection
+    Public _conexionP As OleDb.OleDbConnection
+    Public _conexionG As OleDb.OleDbConnection
+    Public _conexionCAT As OleDb.OleDbConnection
 
     'objeto de acceso a datos
     Private acceso_bd As New Acceso_datos.Acceso_datos()

@@ -27,9 +27,9 @@ Public Class Form_solucion_adoptada
         AddHandler btn_visualizar.Click, AddressOf Button3_Click
     End Sub
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Dim acceso_bd As New Acceso_datos.Acceso_datos
     Public error_txt As String
     Dim func As New funciones.funciones

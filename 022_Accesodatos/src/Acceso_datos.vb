@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 ''' <summary>
 ''' Wraps one shared OleDb connection. Text-returning methods give an empty string on success and
 ''' error text otherwise.

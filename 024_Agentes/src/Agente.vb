@@ -285,7 +285,7 @@ Public Class Agente
     ''' ejecuta_actualizacion. If an exception occurs, it returns "Error conectando con la base de
     ''' datos" followed by the exception message.
     ''' </summary>
-    Public Function gardar_en_bd(ByVal conexion As System.Data.OleDb.OleDbConnection, ByVal tipo_operacion As Agente.tipo_sentencia_sql, ByVal taboa As String) As String
+    Public Function gardar_en_bd(ByVal conexion As OleDb.OleDbConnection, ByVal tipo_operacion As Agente.tipo_sentencia_sql, ByVal taboa As String) As String
 
         Dim adAxendes As New Acceso_datos.Acceso_datos
         Dim sresult As String

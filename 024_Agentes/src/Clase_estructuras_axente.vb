@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class Clase_estructuras_axente
     ''' <summary>

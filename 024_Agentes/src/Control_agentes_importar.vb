@@ -54,7 +54,7 @@ Public Class Control_agentes_importar
     Private _modificado As Boolean = False
     Private _cargando_datos As Boolean = False
     Private _eliminar As Boolean = False
-    Public ConexionPrincipal As System.Data.OleDb.OleDbConnection
+    Public ConexionPrincipal As OleDb.OleDbConnection
     ''' <summary>
     ''' Integer.MaxValue means there is no limit unless the caller sets one.
     ''' </summary>

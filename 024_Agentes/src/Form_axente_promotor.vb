@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data
 Imports formularios.Form_gen.idiomas
 Imports System.Xml

@@ -10,9 +10,9 @@ Public Class Form_axentes_xestion_proxecto
   Inherits formulario_resx.form_resx
 
 #Region "Declaracions"
-  Private _conexionPrincipal As System.Data.OleDb.OleDbConnection
-  Private _conexionSecundaria As System.Data.OleDb.OleDbConnection
-  Private _conexionCAT As System.Data.OleDb.OleDbConnection
+  Private _conexionPrincipal As OleDb.OleDbConnection
+  Private _conexionSecundaria As OleDb.OleDbConnection
+  Private _conexionCAT As OleDb.OleDbConnection
   Private _modificado As Boolean = False
 #End Region
 
@@ -21,31 +21,31 @@ Public Class Form_axentes_xestion_proxecto
   ''' The setter passes the same connection to the hosted control, so form and control work on one
   ''' database.
   ''' </summary>
-  Public Property ConexionPrincipal() As System.Data.OleDb.OleDbConnection
+  Public Property ConexionPrincipal() As OleDb.OleDbConnection
     Get
       Return (_conexionPrincipal)
     End Get
-    Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+    Set(ByVal Value As OleDb.OleDbConnection)
       _conexionPrincipal = Value
       Me.Control_agentes1.ConexionPrincipal = Value
     End Set
   End Property
 
-  Public Property ConexionSecundaria() As System.Data.OleDb.OleDbConnection
+  Public Property ConexionSecundaria() As OleDb.OleDbConnection
     Get
       Return (_conexionSecundaria)
     End Get
-    Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+    Set(ByVal Value As OleDb.OleDbConnection)
       _conexionSecundaria = Value
       Me.Control_agentes1.ConexionSecundaria = Value
     End Set
   End Property
 
-  Public Property ConexionCAT() As System.Data.OleDb.OleDbConnection
+  Public Property ConexionCAT() As OleDb.OleDbConnection
     Get
       Return (_conexionCAT)
     End Get
-    Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+    Set(ByVal Value As OleDb.OleDbConnection)
       _conexionCAT = Value
       Me.Control_agentes1.ConexionCat = Value
     End Set

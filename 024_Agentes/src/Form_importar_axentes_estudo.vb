@@ -21,7 +21,7 @@ Public Class Form_importar_axentes_estudo
 
 #Region "Variables persoas"
     'Conexions BD
-    Private _conexionPrincipal As System.Data.OleDb.OleDbConnection
+    Private _conexionPrincipal As OleDb.OleDbConnection
     'Varible que controlará os axentes a listar.
     Public Agentes_de_entrada(-1) As Estructura_axente
     ''' <summary>
@@ -36,11 +36,11 @@ Public Class Form_importar_axentes_estudo
     ''' Must be set before Cargar_os_axentes_da_bd_na_lista; while it is Nothing, no query runs and
     ''' the user is told there are no agents.
     ''' </summary>
-    Public Property ConexionPrincipal() As System.Data.OleDb.OleDbConnection
+    Public Property ConexionPrincipal() As OleDb.OleDbConnection
         Get
             Return _conexionPrincipal
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _conexionPrincipal = Value
         End Set
     End Property

@@ -3,13 +3,13 @@ Imports Idiomas.IdiomasUtilidades
 
 Public Class Form_importar_axentes_proxecto
 
-    Private _conexionPrincipal As System.Data.OleDb.OleDbConnection
+    Private _conexionPrincipal As OleDb.OleDbConnection
 
-    Public Property ConexionPrincipal() As System.Data.OleDb.OleDbConnection
+    Public Property ConexionPrincipal() As OleDb.OleDbConnection
         Get
             Return _conexionPrincipal
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _conexionPrincipal = Value
         End Set
     End Property

@@ -3,35 +3,35 @@ Imports funciones.funciones
 
 Public Class Form_xestion_axentes_estudo
 
-    Private _conexionPrincipal As System.Data.OleDb.OleDbConnection
+    Private _conexionPrincipal As OleDb.OleDbConnection
 
-    Public Property ConexionPrincipal() As System.Data.OleDb.OleDbConnection
+    Public Property ConexionPrincipal() As OleDb.OleDbConnection
         Get
             Return _conexionPrincipal
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _conexionPrincipal = Value
         End Set
     End Property
 
-    Private _conexionSecundaria As System.Data.OleDb.OleDbConnection
+    Private _conexionSecundaria As OleDb.OleDbConnection
 
-    Public Property ConexionSecundaria() As System.Data.OleDb.OleDbConnection
+    Public Property ConexionSecundaria() As OleDb.OleDbConnection
         Get
             Return _conexionSecundaria
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _conexionSecundaria = Value
         End Set
     End Property
 
-    Private _conexionCAT As System.Data.OleDb.OleDbConnection
+    Private _conexionCAT As OleDb.OleDbConnection
 
-    Public Property ConexionCAT() As System.Data.OleDb.OleDbConnection
+    Public Property ConexionCAT() As OleDb.OleDbConnection
         Get
             Return _conexionCAT
         End Get
-        Set(ByVal Value As System.Data.OleDb.OleDbConnection)
+        Set(ByVal Value As OleDb.OleDbConnection)
             _conexionCAT = Value
         End Set
     End Property

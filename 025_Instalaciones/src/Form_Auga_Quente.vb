@@ -2,7 +2,7 @@ Imports Tipos_de_datos.Tipos_Publicos
 Imports Tipos_de_datos.Estructuras
 Imports System.Windows.Forms
 Imports TxTextControl
-Imports System.Data.OleDb
+Imports OleDb
 Imports Acceso_datos
 Imports funciones.clase_paneles_dinamicos
 Imports funciones.funciones

@@ -8,7 +8,7 @@ Module tipos_vaillant
     ''' The relative path is resolved against the current working directory, not the
     ''' executable's folder.
     ''' </summary>
-    Public oConexion_Vaillant As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=bd\Vaillant.mdb")
+    Public oConexion_Vaillant As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=bd\Vaillant.mdb")
 
 
     Public Enum tipo_caldera_vaillant

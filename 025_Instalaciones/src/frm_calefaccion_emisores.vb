@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.funciones
 Imports Acceso_datos.Acceso_datos
 Imports Instalaciones.constantes_Instalaciones

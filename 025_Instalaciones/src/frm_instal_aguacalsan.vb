@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Wizard form for the domestic hot-water section. Its pages live in paneles: Panel0 alone at

@@ -77,9 +77,9 @@ Partial Public Class frm_instal_aguaf
     ''' These connections are not created by this form: they stay Nothing until set, and the Dispose
     ''' below leaves them untouched.
     ''' </summary>
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Dim func As New funciones.funciones
     Public Plantilla As String = ""
 

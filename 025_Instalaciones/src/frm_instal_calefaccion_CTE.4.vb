@@ -1,6 +1,6 @@
 Imports funciones
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports Mapas
 Imports VisualizadorRTF
 Imports TXTextControl

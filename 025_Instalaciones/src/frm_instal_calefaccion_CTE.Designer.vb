@@ -33,9 +33,9 @@ Partial Class frm_instal_calefaccion_CTE
     Private acceso_bd_P As New Acceso_datos.Acceso_datos
     Private acceso_bd_G As New Acceso_datos.Acceso_datos
     Private acceso_bd_Cat As New Acceso_datos.Acceso_datos
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Private f As New funciones.funciones
     Private prog_necesidades As Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades
     Private frm_visualizadorRTF As VisualizadorRTF.visualizadorRTF
@@ -56,7 +56,7 @@ Partial Class frm_instal_calefaccion_CTE
     Public Event evento_estado As evento_estadoEventHandler
     Public Event evento_imagen As evento_imagenEventHandler
 
-    Public Sub New(ByVal id As Integer, ByVal conexionP As System.Data.OleDb.OleDbConnection, ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal conexionCAT As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal id As Integer, ByVal conexionP As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionCAT As OleDb.OleDbConnection)
         MyBase.New()
         id_proyecto = id
         InitializeComponent()

@@ -38,9 +38,9 @@ Public Class frm_instal_cpi
 #End Region
     Public promotor, ubicacion, tipo_obra As String
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
 
     Dim f As New funciones.funciones
     Dim prog_necesidades As Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades

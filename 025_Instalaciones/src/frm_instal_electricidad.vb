@@ -88,9 +88,9 @@ Partial Public Class frm_instal_electricidad
 	''' gets its own objects before any designer code executes.
 	''' </summary>
 	Private acceso_bd As New Acceso_datos.Acceso_datos
-	Public oConn_P As System.Data.OleDb.OleDbConnection
-	Public oConn_G As System.Data.OleDb.OleDbConnection
-	Public oConn_Cat As System.Data.OleDb.OleDbConnection
+	Public oConn_P As OleDb.OleDbConnection
+	Public oConn_G As OleDb.OleDbConnection
+	Public oConn_Cat As OleDb.OleDbConnection
 	Private func As New funciones.funciones
 	Private form_visualizadorRTF As VisualizadorRTF.visualizadorRTF
 	Private panel_din As funciones.clase_paneles_dinamicos

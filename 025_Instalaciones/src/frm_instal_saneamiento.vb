@@ -1,7 +1,7 @@
 Imports Acceso_datos
 Imports System.Text
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.IO
 Imports Idiomas.Eventos
 

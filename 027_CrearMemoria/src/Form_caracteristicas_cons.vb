@@ -1,6 +1,6 @@
 Imports funciones.funciones
 Imports Acceso_datos.Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class Form_caracteristicas_cons
     Inherits formulario_resx.form_resx

@@ -21,9 +21,9 @@ Public Class Form_crear_indice_planos
     ''' datos_proyecto and Datos_Agentes. The parameterless constructor leaves them Nothing, so they
     ''' must be set before Load.
     ''' </summary>
-    Public oConn_cat As System.Data.OleDb.OleDbConnection
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
+    Public oConn_cat As OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
 
     ''' <summary>
     ''' Must be set before Load, because document paths are built from it when the list is filled.
@@ -88,9 +88,9 @@ Public Class Form_crear_indice_planos
         'Add any initialization after the InitializeComponent() call
         AddHandler Ctrl_informacion_01.Click, AddressOf Ctrl_informacion_01_Click
     End Sub
-    Public Sub New(ByVal oConnCat As System.Data.OleDb.OleDbConnection, _
-                ByVal oConnP As System.Data.OleDb.OleDbConnection, _
-    ByVal oConnG As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal oConnCat As OleDb.OleDbConnection, _
+                ByVal oConnP As OleDb.OleDbConnection, _
+    ByVal oConnG As OleDb.OleDbConnection)
 
         MyBase.New()
 

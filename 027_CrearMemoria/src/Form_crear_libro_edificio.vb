@@ -1,6 +1,6 @@
 Imports Tipos_de_datos.Enumerados
 Imports Tipos_de_datos.Estructuras
-Imports System.Data.OleDb
+Imports OleDb
 Imports Acceso_datos
 Imports System.IO
 Imports System.Text

@@ -21,7 +21,7 @@ Public Class Form_crear_otros_documentos
     ''' ruta_proxecto is not set here. The caller must set it before the form loads, because Load
     ''' builds every document path from it.
     ''' </summary>
-    Public Sub New(ByVal oConnCat As System.Data.OleDb.OleDbConnection, ByVal oConnP As System.Data.OleDb.OleDbConnection, ByVal oConnG As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal oConnCat As OleDb.OleDbConnection, ByVal oConnP As OleDb.OleDbConnection, ByVal oConnG As OleDb.OleDbConnection)
         MyBase.New()
         Me.oConn_cat = oConnCat
         Me.oConn_P = oConnP
@@ -34,9 +34,9 @@ Public Class Form_crear_otros_documentos
         AddHandler Ctrl_informacion_01.Click, AddressOf Ctrl_informacion_01_Click
     End Sub
 
-    Public oConn_cat As System.Data.OleDb.OleDbConnection
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
+    Public oConn_cat As OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
     Public ruta_proxecto As String
     Public id_proyecto As Integer
 

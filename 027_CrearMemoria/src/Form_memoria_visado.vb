@@ -2,9 +2,9 @@ Imports System.Runtime.InteropServices
 
 Partial Public Class Form_memoria_visado
     Inherits formulario_resx.form_resx
-    Dim oConn_cat As System.Data.OleDb.OleDbConnection
-    Dim oConn_P As System.Data.OleDb.OleDbConnection
-    Dim oConn_G As System.Data.OleDb.OleDbConnection
+    Dim oConn_cat As OleDb.OleDbConnection
+    Dim oConn_P As OleDb.OleDbConnection
+    Dim oConn_G As OleDb.OleDbConnection
     Public ruta_proxecto As String
     Dim accesoBD As New Acceso_datos.Acceso_datos
     Dim error_txt As String = ""
@@ -39,7 +39,7 @@ Partial Public Class Form_memoria_visado
     ''' The connections are stored before InitializeComponent. The parameterless constructor leaves
     ''' them as Nothing.
     ''' </summary>
-    Public Sub New(ByVal oConnCat As System.Data.OleDb.OleDbConnection, ByVal oConnP As System.Data.OleDb.OleDbConnection, ByVal oConnG As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal oConnCat As OleDb.OleDbConnection, ByVal oConnP As OleDb.OleDbConnection, ByVal oConnG As OleDb.OleDbConnection)
         MyBase.New()
 
         'El Diseñador requiere esta llamada.

@@ -18,7 +18,7 @@ Partial Public Class Form_exportar_proxecto
     Private path_directorio_memoria As String = ""
     Private path_directorio_direccion As String = ""
     Private path_directorio_documentos As String = ""
-    Private oConnexion_P As System.Data.OleDb.OleDbConnection
+    Private oConnexion_P As OleDb.OleDbConnection
     Private path_directorio_proxecto As String = ""
     Private proxecto As tipo_proxecto
     'funciona a partir de 0 tendo en conta calás carpetas nomé se van a comprimir. Para iso ao principio
@@ -108,7 +108,7 @@ Partial Public Class Form_exportar_proxecto
         If File.Exists(path_proxecto & Path.DirectorySeparatorChar & "P_000001.mdb") = True Then
             path_directorio_proxecto = path_proxecto
             path_directorio_a_exportar_proxecto = path_proxecto
-            oConnexion_P = New System.Data.OleDb.OleDbConnection _
+            oConnexion_P = New OleDb.OleDbConnection _
                 ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & path_directorio_proxecto & Path.DirectorySeparatorChar & "P_000001.mdb")
             oAcceso_datos.conexion = oConnexion_P
             DataSet_proxecto = oAcceso_datos.ejecuta_consulta(xconsulta, err_bd)

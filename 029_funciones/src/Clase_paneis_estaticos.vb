@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On 
 Imports Acceso_datos.Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 
 
 ''' <summary>
@@ -322,7 +322,7 @@ Public Class Clase_paneis_estaticos
         If System.IO.File.Exists(bd) Then
             ' This overload opens its own Jet 4.0 connection from the file path. It does nothing
             ' when the file does not exist.
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bd)
+            Dim cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bd)
             Dim func As New Acceso_datos.Acceso_datos
             Dim sql, ext As String
             Dim campo As String = ""
@@ -382,7 +382,7 @@ Public Class Clase_paneis_estaticos
                                   ByVal campos() As String, _
                                   ByVal tipo_campos() As String, _
                                   ByVal indices() As String)
-        Dim cn As System.Data.OleDb.OleDbConnection
+        Dim cn As OleDb.OleDbConnection
 
         cn = conexion_BD
         Dim func As New Acceso_datos.Acceso_datos

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Drawing
 Imports System.Windows.Forms
 Imports controles

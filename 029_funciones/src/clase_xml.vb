@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data
 Imports System.Windows.Forms
 Imports System.Xml

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Imports Tipos_de_datos.Tipos
 Imports Tipos_de_datos.Enumerados
 Imports Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 
 
 Partial Public Class funciones
@@ -95,7 +95,7 @@ Partial Public Class funciones
         Return resultado
     End Function
 
-    Public Shared Function reencher_lista_axentes(ByVal conexion As System.Data.OleDb.OleDbConnection, ByVal nom_documento As String, ByVal id_tipo_axente As Integer, ByRef ck_list As System.Windows.Forms.CheckedListBox, ByRef ds As System.Data.DataSet) As Boolean
+    Public Shared Function reencher_lista_axentes(ByVal conexion As OleDb.OleDbConnection, ByVal nom_documento As String, ByVal id_tipo_axente As Integer, ByRef ck_list As System.Windows.Forms.CheckedListBox, ByRef ds As System.Data.DataSet) As Boolean
 
         Dim txt_error As String
         Dim oAD As New Acceso_datos.Acceso_datos
@@ -140,7 +140,7 @@ Partial Public Class funciones
             Return False
         End If
     End Function
-    Public Shared Function gardar_lista_axentes(ByVal conexion As System.Data.OleDb.OleDbConnection, ByVal nom_documento As String, ByVal id_tipo_axente As Integer, ByVal ck_list As System.Windows.Forms.CheckedListBox) As Boolean
+    Public Shared Function gardar_lista_axentes(ByVal conexion As OleDb.OleDbConnection, ByVal nom_documento As String, ByVal id_tipo_axente As Integer, ByVal ck_list As System.Windows.Forms.CheckedListBox) As Boolean
         Dim txt_error As String
         Dim ds_comp As System.Data.DataSet
         Dim oAD As New Acceso_datos.Acceso_datos
@@ -392,7 +392,7 @@ Partial Public Class funciones
     ''' Reads one column from the first row of Datos_Proyecto. Nothing is returned when the table is
     ''' empty or the query fails, and an unknown column name makes Item throw.
     ''' </summary>
-    Public Shared Function dato_campo_proyecto(ByVal conexion As System.Data.OleDb.OleDbConnection, ByVal campo As String) As String
+    Public Shared Function dato_campo_proyecto(ByVal conexion As OleDb.OleDbConnection, ByVal campo As String) As String
 
         Dim oAD As New Acceso_datos.Acceso_datos
         oAD.conexion = conexion
@@ -411,7 +411,7 @@ Partial Public Class funciones
         oAD.cerrar_conexion()
         Return dato
     End Function
-    Public Shared Function actualiza_campo_proyecto(ByVal conexionP As System.Data.OleDb.OleDbConnection, ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal campo As String, ByVal valor As String) As String
+    Public Shared Function actualiza_campo_proyecto(ByVal conexionP As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal campo As String, ByVal valor As String) As String
 
         Dim oAD As New Acceso_datos.Acceso_datos
         oAD.conexion = conexionP

@@ -1,6 +1,6 @@
 Imports System.Xml.XPath
 Imports Microsoft.Win32
-Imports System.Data.OleDb
+Imports OleDb
 Imports Tipos_de_datos.Estructuras
 Imports Tipos_de_datos.Enumerados
 Imports Tipos_de_datos.Constantes

@@ -1,7 +1,7 @@
 Imports Tipos_de_datos
 Imports System.Data
 Imports System.Data.Odbc
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
@@ -214,7 +214,7 @@ Partial Public Class funciones
     ''' <summary>
     ''' Asigna á altura da obra a zona climática correcta
     ''' </summary>
-    Public Shared Function calculaZonaClimaticaAltura(ByVal oconn_CAT As System.Data.OleDb.OleDbConnection, ByVal provincia As String, ByVal municipio As String, ByVal altura As Integer, ByVal altura_capital As Integer) As String
+    Public Shared Function calculaZonaClimaticaAltura(ByVal oconn_CAT As OleDb.OleDbConnection, ByVal provincia As String, ByVal municipio As String, ByVal altura As Integer, ByVal altura_capital As Integer) As String
 
         Dim acceso_P As New Acceso_datos.Acceso_datos
         Dim diferencia As Integer
@@ -278,7 +278,7 @@ Partial Public Class funciones
     ''' <summary>
     ''' Devolve a altura da capital de provincia de referencia para a localidade
     ''' </summary>
-    Public Shared Function calculaAlturaCapital(ByVal oconn_CAT As System.Data.OleDb.OleDbConnection, ByVal provincia As String, ByVal municipio As String)
+    Public Shared Function calculaAlturaCapital(ByVal oconn_CAT As OleDb.OleDbConnection, ByVal provincia As String, ByVal municipio As String)
         Dim acceso_P As New Acceso_datos.Acceso_datos
         Dim ds_1 As DataSet
         Dim Error_1 As String = ""
@@ -334,7 +334,7 @@ Partial Public Class funciones
     ''' Calcula temperatura, altura e humedade relativa da capital
     ''' </summary>
     ''' <param name="provincia">Provincia na que está representada o capital</param>
-    Public Shared Sub calcula_datos_capital(ByVal provincia As String, ByVal oconn_CAT As System.Data.OleDb.OleDbConnection, ByRef Temperatura_y_Presion As Estructuras.temperatura_presion_localidad)
+    Public Shared Sub calcula_datos_capital(ByVal provincia As String, ByVal oconn_CAT As OleDb.OleDbConnection, ByRef Temperatura_y_Presion As Estructuras.temperatura_presion_localidad)
 
         Dim acceso_P As New Acceso_datos.Acceso_datos
         Dim ds_1 As DataSet

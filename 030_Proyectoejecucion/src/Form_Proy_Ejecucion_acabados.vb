@@ -8,9 +8,9 @@ Partial Public Class Form_Proy_Ejecucion_acabados
     Inherits formulario_resx.form_resx
 
 
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Public id_proyecto As Integer
     Public error_txt As String = ""
 

@@ -1,9 +1,9 @@
 Public Class Form_Proy_Ejecucion_control_obra
 
 #Region "Declaracion de variables"
-    Public oConn_P As System.Data.OleDb.OleDbConnection  'Conexión da BD do proxecto
-    Public oConn_G As System.Data.OleDb.OleDbConnection  'Conexión da BD xeneral
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection  'Conexión da BD catálogo
+    Public oConn_P As OleDb.OleDbConnection  'Conexión da BD do proxecto
+    Public oConn_G As OleDb.OleDbConnection  'Conexión da BD xeneral
+    Public oConn_Cat As OleDb.OleDbConnection  'Conexión da BD catálogo
     Public id_proyecto As Integer 'Identificador único do proxecto
 
     'pasase a cadea error_txt da función grabar_taboas_formulario

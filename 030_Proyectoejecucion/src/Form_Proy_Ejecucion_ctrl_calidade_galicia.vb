@@ -1,7 +1,7 @@
 Imports System.IO
 Imports funciones.funciones
 Imports Acceso_datos.Acceso_datos
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Text
 Imports VisualizadorRTF.visualizadorRTF
 Imports Idiomas.IdiomasUtilidades

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones
 Imports Acceso_datos
 Imports Idiomas

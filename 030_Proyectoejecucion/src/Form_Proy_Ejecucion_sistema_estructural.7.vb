@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports funciones.funciones
 
 Partial Public Class Form_Proy_Ejecucion_sistema_estructural

@@ -1,6 +1,6 @@
 Imports Acceso_datos.Acceso_datos
 Imports formularios.forms_comunes.comunes
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.XML
 Imports System.Xml.Xsl
 Imports funciones.funciones

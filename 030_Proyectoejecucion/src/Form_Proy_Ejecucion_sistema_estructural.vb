@@ -3,7 +3,7 @@ Imports controles
 Imports Acceso_datos
 Imports VisualizadorRTF
 Imports Visualizador_RTF_XT
-Imports System.Data.OleDb
+Imports OleDb
 Imports formularios
 Imports Textos
 Imports Mapas

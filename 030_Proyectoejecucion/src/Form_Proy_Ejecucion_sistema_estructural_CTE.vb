@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
     Inherits formulario_resx.form_resx
 

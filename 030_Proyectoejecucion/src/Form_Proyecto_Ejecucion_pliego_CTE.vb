@@ -14,9 +14,9 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
     Public Event evento_estado(ByVal menu As String)
 
     Private error_txt As String
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_CAT As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_CAT As OleDb.OleDbConnection
     Private acceso_bd As New Acceso_datos.Acceso_datos
     Public ruta_proyecto As String
     Private modificado As Boolean = False

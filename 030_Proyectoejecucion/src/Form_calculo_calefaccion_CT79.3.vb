@@ -1,5 +1,5 @@
 Imports funciones.funciones
-Imports System.Data.OleDb
+Imports OleDb
 Imports clases_resx
 
 Partial Public Class Form_calculo_calefaccion_CT79

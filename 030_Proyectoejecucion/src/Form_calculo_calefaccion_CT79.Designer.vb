@@ -32,9 +32,9 @@ Partial Class Form_calculo_calefaccion_CT79
     Private acceso_bd_P As New Acceso_datos.Acceso_datos
     Private acceso_bd_G As New Acceso_datos.Acceso_datos
     Private acceso_bd_Cat As New Acceso_datos.Acceso_datos
-    Public oConn_P As System.Data.OleDb.OleDbConnection
-    Public oConn_G As System.Data.OleDb.OleDbConnection
-    Public oConn_Cat As System.Data.OleDb.OleDbConnection
+    Public oConn_P As OleDb.OleDbConnection
+    Public oConn_G As OleDb.OleDbConnection
+    Public oConn_Cat As OleDb.OleDbConnection
     Private prog_necesidades As Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades
     Private frm_visualizadorRTF As VisualizadorRTF.visualizadorRTF
     Private panel_din As funciones.clase_paneles_dinamicos
@@ -50,7 +50,7 @@ Partial Class Form_calculo_calefaccion_CT79
     Private form_axuda_GradosAnuais As New controles.form_informacion_grados_anuais
     Private const_dir_imaxes_peches_obra As String = ""
 
-    Public Sub New(ByVal id As Integer, ByVal conexionP As System.Data.OleDb.OleDbConnection, ByVal conexionG As System.Data.OleDb.OleDbConnection, ByVal conexionCAT As System.Data.OleDb.OleDbConnection)
+    Public Sub New(ByVal id As Integer, ByVal conexionP As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionCAT As OleDb.OleDbConnection)
         MyBase.New()
         id_proyecto = id
         InitializeComponent()

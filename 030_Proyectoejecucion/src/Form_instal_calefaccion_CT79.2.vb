@@ -1,6 +1,6 @@
 Imports System.Data
 Imports funciones.funciones
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Windows.Forms
 
 Imports funciones

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms
-Imports System.Data.OleDb
+Imports OleDb
 Imports VisualizadorRTF
 Imports System.IO
 Imports TXTextControl
