@@ -5,6 +5,7 @@ Public Class IdiomasUtilidades
     Public Enum Idiomas
         espanol
         galego
+        windows_default
     End Enum
 
     ''' <summary>
@@ -14,7 +15,7 @@ Public Class IdiomasUtilidades
     ''' <param name="idioma">Enumeracion co idioma a empregar</param>
     ''' <returns>Cadea de texto coa mensaxe</returns>
     ''' <remarks>Os arquivos de mensaxes son de tipo Resx e están incrustados con recursos no namespace Mensaxes</remarks>
-    Public Shared Function cargar_mensaxe(ByVal cod_msx As String, ByVal idioma As Idiomas) As String
+    Public Shared Function cargar_mensaxe(ByVal cod_msx As String, Optional ByVal idioma As Idiomas = Idiomas.windows_default) As String
         Dim fluxo As System.IO.Stream
         ' For example galego gives "mensaxes.gal".
         Dim arquivo As String = "mensaxes" + get_extension_del_idioma(idioma)
@@ -29,10 +30,10 @@ Public Class IdiomasUtilidades
             Dim findedNef As Boolean = False
             Dim foundTxa As Boolean = False
             Do While description.MoveNext
-                ' Keys are compared after trimming both sides but with case kept, and the first
+                ' Keys are compared after trimming both sides and ignoring case, and the first
                 ' matching entry ends the scan. If no key matches, the result stays an empty
                 ' string.
-                If (description.Key.ToString.Trim = cod_msx.Trim) Then
+                If (description.Key.ToString.Trim.ToLower = cod_msx.Trim.ToLower) Then
                     key = description.Value.ToString
                     foundTxa = True
                 End If
@@ -265,6 +266,11 @@ Public Class IdiomasUtilidades
                 extension = ".esp"
             Case Idiomas.galego
                 extension = ".gal"
+            Case Idiomas.windows_default
+                ' The Windows culture picks the language: Galician gives ".gal", any other ".esp".
+                If Application.CurrentCulture.ThreeLetterISOLanguageName.ToLower = "glg" Then
+                    extension = ".gal"
+                End If
         End Select
 
         Return extension
