@@ -2,6 +2,7 @@
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
+Imports Mono.Data.Sqlite
 
 Friend Module Jet
 
@@ -11,7 +12,7 @@ Friend Module Jet
     ''' String literals ('...' and Jet's "...") and #date# literals are set aside first, so that the rules touch only the
     ''' SQL around them; [bracketed] names are valid SQLite as they are.
     ''' </summary>
-    Friend Function Traducir(ByVal sql As String) As String
+    Friend Function Traducir(ByVal sql As String, ByVal conexion As SqliteConnection) As String
         Dim literales As New List(Of String)
         Dim codigo As New StringBuilder()
         Dim i As Integer = 0
@@ -53,6 +54,7 @@ Friend Module Jet
         End While
 
         Dim s As String = Reglas(codigo.ToString())
+        s = AlterarColumna(s, conexion)
 
         Return Regex.Replace(s, Marca & "(\d+)" & Marca, Function(m As Match) literales(CInt(m.Groups(1).Value)))
     End Function
@@ -89,6 +91,28 @@ Friend Module Jet
         s = Regex.Replace(s, "\bNOW\s*\(\s*\)", "datetime('now','localtime')", Op)
         s = Regex.Replace(s, "\bDATE\s*\(\s*\)", "date('now','localtime')", Op)
         Return s
+    End Function
+
+    ''' <summary>
+    ''' SQLite has no ALTER TABLE ... ALTER COLUMN: the table is made again from its CREATE statement with the column's new
+    ''' definition, and its rows are copied over, in one savepoint.
+    ''' </summary>
+    Private Function AlterarColumna(ByVal s As String, ByVal conexion As SqliteConnection) As String
+        Dim alterar As Match = Regex.Match(s, "^\s*ALTER\s+TABLE\s+\[?(\w+)\]?\s+ALTER\s+COLUMN\s+\[?(\w+)\]?\s+(.*?)\s*;?\s*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        If Not alterar.Success Then Return s
+        Dim tabla As String = alterar.Groups(1).Value
+        Dim creacion As String
+        Using lectura As New SqliteCommand("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = ? COLLATE NOCASE", conexion)
+            lectura.Parameters.Add(New SqliteParameter() With {.Value = tabla})
+            creacion = TryCast(lectura.ExecuteScalar(), String)
+        End Using
+        If creacion Is Nothing Then Throw New OleDbException("The Microsoft Jet database engine cannot find the input table or query '" & tabla & "'.", Nothing)
+        Dim columna As New Regex("([(,]\s*)(\[?" & Regex.Escape(alterar.Groups(2).Value) & "\]?|""" & Regex.Escape(alterar.Groups(2).Value) & """)\s+(?:[^,()]|\([^()]*\))*", RegexOptions.IgnoreCase)
+        If Not columna.IsMatch(creacion) Then Throw New OleDbException("Column '" & alterar.Groups(2).Value & "' not found in table '" & tabla & "'.", Nothing)
+        Dim nueva As String = columna.Replace(creacion, "$1$2 " & alterar.Groups(3).Value.Replace("$", "$$") & " ", 1)
+        nueva = Regex.Replace(nueva, "^\s*CREATE\s+TABLE\s+(\[[^\]]+\]|""[^""]+""|\w+)", "CREATE TABLE [" & tabla & "_jet_nueva]", RegexOptions.IgnoreCase)
+        Return "SAVEPOINT jet_alterar; " & nueva & "; INSERT INTO [" & tabla & "_jet_nueva] SELECT * FROM [" & tabla & "]; DROP TABLE [" & tabla & "]; " & _
+            "ALTER TABLE [" & tabla & "_jet_nueva] RENAME TO [" & tabla & "]; RELEASE jet_alterar"
     End Function
 
     ''' <summary>Jet reads #m/d/yyyy [h:mm:ss]# (or ISO); SQLite and Mono.Data.Sqlite keep dates as ISO text.</summary>

@@ -37,7 +37,7 @@ Public Class OleDbCommand
         If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
             Throw New InvalidOperationException(metodo & " requires an open and available Connection.")
         End If
-        Dim comando As New SqliteCommand(Jet.Traducir(CommandText), Connection.Sqlite)
+        Dim comando As New SqliteCommand(Jet.Traducir(CommandText, Connection.Sqlite), Connection.Sqlite)
         If Transaction IsNot Nothing Then comando.Transaction = Transaction.Sqlite
         For Each valor As Object In Parameters.Valores
             Dim parametro As New SqliteParameter()
