@@ -5,17 +5,17 @@ Imports OleDb
 ''' </summary>
 Public Class Acceso_datos
     Private oConexion As OleDbConnection
-    Public ReadOnly Property conexion() As OleDbConnection
+    ''' <summary>
+    ''' Must be set before any other method is called, since every method uses this connection directly.
+    ''' </summary>
+    Public Property conexion() As OleDbConnection
         Get
             Return oConexion
         End Get
+        Set(ByVal con As OleDbConnection)
+            oConexion = con
+        End Set
     End Property
-    ''' <summary>
-    ''' Must be called before any other method, since every method uses this connection directly.
-    ''' </summary>
-    Public Sub set_conexion(ByVal con As OleDbConnection)
-        oConexion = con
-    End Sub
     Public Function cerrar_conexion() As String
         Dim error_txt As String
         Try
