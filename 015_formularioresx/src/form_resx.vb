@@ -10,7 +10,7 @@ Public Class form_resx
 #Region "Variables"
 
     Private ruta_idiomas As String
-    Private dir_idiomas As String
+    Public dir_idiomas As String
     Private tipo_idioma As String
     Private rut_fichero_resx As String
     Private _Id_Form As Integer
@@ -105,6 +105,16 @@ Public Class form_resx
     '================================================================================================================
     Public Function get_idioma() As String
         get_idioma = Me.tipo_idioma
+    End Function
+
+    '================================================================================================================
+    ' Nombre:   idioma
+    ' Objetivo: Función que devolve o idioma do formulario ("espanol" ou "galego")
+    ' Recibe:   Nada
+    ' Devolve:  String: o idioma
+    '================================================================================================================
+    Public Function idioma() As String
+        Return Me.tipo_idioma
     End Function
 
 
@@ -276,6 +286,16 @@ Public Class form_resx
     '================================================================================================================
     Public Overridable Sub recargar_formulario()
 
+    End Sub
+    '================================================================================================================
+    ' Nombre:   poner_idioma
+    ' Objetivo: Cambia o idioma do formulario: carga os textos do seu resx e recarga o que cada formulario xera
+    ' Recibe:   idioma -> "espanol" ou "galego"
+    ' Devolve:  Nada
+    '================================================================================================================
+    Public Sub poner_idioma(ByVal idioma As String)
+        Me.cargar_idioma(idioma)
+        Me.recargar_formulario()
     End Sub
     '================================================================================================================
     ' Nombre:   mostrar_mensaje
