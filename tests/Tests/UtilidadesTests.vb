@@ -1,0 +1,47 @@
+Imports System.Globalization
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class UtilidadesTests
+
+    ' The calculators read numbers the way a Galician or Spanish machine writes them.
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
+    End Sub
+
+    Private Shared Function Caixa(ByVal f As Form, ByVal nome As String) As TextBox
+        Return CType(f.Controls.Find(nome, True)(0), TextBox)
+    End Function
+
+    <Fact>
+    Public Sub Deposito_auxiliar_de_alimentacion_da_o_volume_en_litros()
+        Using f As New Utilidades.Form_calc_deps_auxi_alim
+            Caixa(f, "Txt_Q").Text = "0.5"
+            Caixa(f, "Txt_t").Text = "15"
+            Assert.Equal(450.0, f.V)
+            Assert.Equal("450", Caixa(f, "Txt_V").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Deposito_de_presion_da_o_volume_util()
+        Using f As New Utilidades.Form_calc_deps_pres
+            Caixa(f, "Txt_Pb").Text = "2"
+            Caixa(f, "Txt_Va").Text = "100"
+            Caixa(f, "Txt_Pa").Text = "4"
+            Assert.Equal(50.0, f.Vn)
+            Assert.Equal("50", Caixa(f, "Txt_Vn").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Un_dato_que_non_e_un_numero_volve_ao_ultimo_valido()
+        Using f As New Utilidades.Form_calc_deps_auxi_alim
+            Caixa(f, "Txt_Q").Text = "0,5"
+            Caixa(f, "Txt_Q").Text = "abc"
+            Assert.Equal("0,5", Caixa(f, "Txt_Q").Text)
+            Assert.Equal(0.5, f.Q)
+        End Using
+    End Sub
+End Class
