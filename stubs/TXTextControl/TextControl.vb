@@ -1,0 +1,183 @@
+' Stand-in for the commercial TX Text Control editor (namespace TXTextControl), which can't be had here: only the
+' members the program calls, written from its callers. The text work (loading and saving RTF and text, selection,
+' find, printing) is handed on to Windows Forms' RichTextBox. RTF is also the stand-in's own internal format.
+Imports System.IO
+Imports System.Text
+
+Public Enum StreamType
+    RichTextFormat
+    InternalUnicodeFormat
+End Enum
+
+Public Enum StringStreamType
+    RichTextFormat
+    PlainTextUnicode
+End Enum
+
+Public Enum EditMode
+    Edit
+    [ReadOnly]
+End Enum
+
+''' <summary>The text editor: a RichTextBox with the editor's load, save, selection and line members.</summary>
+Public Class TextControl
+    Inherits RichTextBox
+
+    Private _editMode As EditMode = EditMode.Edit
+
+    ''' <summary>RTF files are ANSI (Windows-1252); the RTF they hold escapes the rest.</summary>
+    Friend Shared Function LeerFichero(ByVal ruta As String) As String
+        Return File.ReadAllText(ruta, Encoding.GetEncoding(1252))
+    End Function
+
+    Public Property EditMode() As EditMode
+        Get
+            Return _editMode
+        End Get
+        Set(ByVal value As EditMode)
+            _editMode = value
+            Me.ReadOnly = (value = EditMode.ReadOnly)
+        End Set
+    End Property
+
+    Public ReadOnly Property Selection() As Selection
+        Get
+            Return New Selection(Me)
+        End Get
+    End Property
+
+    ''' <summary>The document's lines; Start is the position of a line's first character, counted from 1.</summary>
+    Public Shadows ReadOnly Property Lines() As Line()
+        Get
+            Dim textos() As String = Me.Text.Split(ControlChars.Lf)
+            Dim resultado(textos.Length - 1) As Line
+            Dim inicio As Integer = 1
+            For i As Integer = 0 To textos.Length - 1
+                resultado(i) = New Line(inicio, textos(i))
+                inicio += textos(i).Length + 1
+            Next
+            Return resultado
+        End Get
+    End Property
+
+    Public ReadOnly Property Images() As ImageCollection
+        Get
+            Return New ImageCollection()
+        End Get
+    End Property
+
+    ''' <summary>Replaces the document with a file's content.</summary>
+    Public Overloads Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
+        Me.Rtf = LeerFichero(ruta)
+    End Sub
+
+    ''' <summary>Replaces the document with the given RTF or text.</summary>
+    Public Overloads Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
+        If tipo = StringStreamType.RichTextFormat Then
+            Me.Rtf = contenido
+        Else
+            Me.Text = contenido
+        End If
+    End Sub
+
+    Public Sub Save(ByVal ruta As String, ByVal tipo As StreamType)
+        File.WriteAllText(ruta, Me.Rtf, Encoding.GetEncoding(1252))
+    End Sub
+
+    ''' <summary>Finds the text from the position after the current selection and selects it; False when it isn't there.</summary>
+    Public Overloads Function Find(ByVal texto As String) As Boolean
+        Dim desde As Integer = Me.SelectionStart + Me.SelectionLength
+        If desde >= Me.TextLength Then desde = 0
+        Return MyBase.Find(texto, desde, RichTextBoxFinds.None) > -1
+    End Function
+
+    ''' <summary>Prints the document's text on the default printer.</summary>
+    Public Sub Print()
+        CrearDocumento().Print()
+    End Sub
+
+    ''' <summary>Shows the printed pages in Windows Forms' preview dialog.</summary>
+    Public Sub PrintPreview()
+        Using dialogo As New PrintPreviewDialog()
+            dialogo.Document = CrearDocumento()
+            dialogo.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>A printer document that lays the text out page after page within the margins.</summary>
+    Private Function CrearDocumento() As System.Drawing.Printing.PrintDocument
+        Dim documento As New System.Drawing.Printing.PrintDocument()
+        Dim restante As String = ""
+        AddHandler documento.BeginPrint, Sub(s, e) restante = Me.Text
+        AddHandler documento.PrintPage,
+            Sub(s As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+                Dim caracteres, lineas As Integer
+                e.Graphics.MeasureString(restante, Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, caracteres, lineas)
+                e.Graphics.DrawString(restante.Substring(0, caracteres), Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+                restante = restante.Substring(caracteres)
+                e.HasMorePages = restante.Length > 0
+            End Sub
+        Return documento
+    End Function
+End Class
+
+''' <summary>The current selection of a TextControl.</summary>
+Public Class Selection
+    Private ReadOnly _control As TextControl
+
+    Friend Sub New(ByVal control As TextControl)
+        _control = control
+    End Sub
+
+    Public Property Text() As String
+        Get
+            Return _control.SelectedText
+        End Get
+        Set(ByVal value As String)
+            _control.SelectedText = value
+        End Set
+    End Property
+
+    Public ReadOnly Property Length() As Integer
+        Get
+            Return _control.SelectionLength
+        End Get
+    End Property
+
+    ''' <summary>Replaces the selection with a file's content.</summary>
+    Public Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
+        _control.SelectedRtf = TextControl.LeerFichero(ruta)
+    End Sub
+
+    ''' <summary>Replaces the selection with the given RTF or text.</summary>
+    Public Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
+        If tipo = StringStreamType.RichTextFormat Then
+            _control.SelectedRtf = contenido
+        Else
+            _control.SelectedText = contenido
+        End If
+    End Sub
+End Class
+
+''' <summary>A line of the document's text.</summary>
+Public Class Line
+    Private ReadOnly _start As Integer
+    Private ReadOnly _text As String
+
+    Friend Sub New(ByVal start As Integer, ByVal text As String)
+        _start = start
+        _text = text
+    End Sub
+
+    Public ReadOnly Property Start() As Integer
+        Get
+            Return _start
+        End Get
+    End Property
+
+    Public ReadOnly Property Text() As String
+        Get
+            Return _text
+        End Get
+    End Property
+End Class
