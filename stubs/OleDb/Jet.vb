@@ -53,8 +53,8 @@ Friend Module Jet
             End If
         End While
 
-        Dim s As String = Reglas(codigo.ToString())
-        s = AlterarColumna(s, conexion)
+        Dim s As String = CopiarTabla(codigo.ToString(), conexion)
+        If s Is Nothing Then s = AlterarColumna(Reglas(codigo.ToString()), conexion)
 
         Return Regex.Replace(s, Marca & "(\d+)" & Marca, Function(m As Match) literales(CInt(m.Groups(1).Value)))
     End Function
@@ -94,6 +94,29 @@ Friend Module Jet
     End Function
 
     ''' <summary>
+    ''' Jet's SELECT * INTO new FROM old gives the new table the columns of the old one, types and counter included: the new
+    ''' table is made from the old one's CREATE statement and the rows are copied. Nothing when the SQL is another.
+    ''' </summary>
+    Private Function CopiarTabla(ByVal s As String, ByVal conexion As SqliteConnection) As String
+        Dim copia As Match = Regex.Match(s, "^\s*SELECT\s+\*\s+INTO\s+\[?(\w+)\]?\s+FROM\s+\[?(\w+)\]?\s*;?\s*$", RegexOptions.IgnoreCase)
+        If Not copia.Success Then Return Nothing
+        Dim creacion As String = CreacionTabla(copia.Groups(2).Value, conexion)
+        If creacion Is Nothing Then Return Nothing
+        Return RenombrarCreacion(creacion, copia.Groups(1).Value) & "; INSERT INTO [" & copia.Groups(1).Value & "] SELECT * FROM [" & copia.Groups(2).Value & "]"
+    End Function
+
+    Private Function CreacionTabla(ByVal tabla As String, ByVal conexion As SqliteConnection) As String
+        Using lectura As New SqliteCommand("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = ? COLLATE NOCASE", conexion)
+            lectura.Parameters.Add(New SqliteParameter() With {.Value = tabla})
+            Return TryCast(lectura.ExecuteScalar(), String)
+        End Using
+    End Function
+
+    Private Function RenombrarCreacion(ByVal creacion As String, ByVal nombre As String) As String
+        Return Regex.Replace(creacion, "^\s*CREATE\s+TABLE\s+(IF\s+NOT\s+EXISTS\s+)?(\[[^\]]+\]|""[^""]+""|\w+)", "CREATE TABLE [" & nombre & "]", RegexOptions.IgnoreCase)
+    End Function
+
+    ''' <summary>
     ''' SQLite has no ALTER TABLE ... ALTER COLUMN: the table is made again from its CREATE statement with the column's new
     ''' definition, and its rows are copied over, in one savepoint.
     ''' </summary>
@@ -101,16 +124,12 @@ Friend Module Jet
         Dim alterar As Match = Regex.Match(s, "^\s*ALTER\s+TABLE\s+\[?(\w+)\]?\s+ALTER\s+COLUMN\s+\[?(\w+)\]?\s+(.*?)\s*;?\s*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         If Not alterar.Success Then Return s
         Dim tabla As String = alterar.Groups(1).Value
-        Dim creacion As String
-        Using lectura As New SqliteCommand("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = ? COLLATE NOCASE", conexion)
-            lectura.Parameters.Add(New SqliteParameter() With {.Value = tabla})
-            creacion = TryCast(lectura.ExecuteScalar(), String)
-        End Using
+        Dim creacion As String = CreacionTabla(tabla, conexion)
         If creacion Is Nothing Then Throw New OleDbException("The Microsoft Jet database engine cannot find the input table or query '" & tabla & "'.", Nothing)
         Dim columna As New Regex("([(,]\s*)(\[?" & Regex.Escape(alterar.Groups(2).Value) & "\]?|""" & Regex.Escape(alterar.Groups(2).Value) & """)\s+(?:[^,()]|\([^()]*\))*", RegexOptions.IgnoreCase)
         If Not columna.IsMatch(creacion) Then Throw New OleDbException("Column '" & alterar.Groups(2).Value & "' not found in table '" & tabla & "'.", Nothing)
         Dim nueva As String = columna.Replace(creacion, "$1$2 " & alterar.Groups(3).Value.Replace("$", "$$") & " ", 1)
-        nueva = Regex.Replace(nueva, "^\s*CREATE\s+TABLE\s+(\[[^\]]+\]|""[^""]+""|\w+)", "CREATE TABLE [" & tabla & "_jet_nueva]", RegexOptions.IgnoreCase)
+        nueva = RenombrarCreacion(nueva, tabla & "_jet_nueva")
         Return "SAVEPOINT jet_alterar; " & nueva & "; INSERT INTO [" & tabla & "_jet_nueva] SELECT * FROM [" & tabla & "]; DROP TABLE [" & tabla & "]; " & _
             "ALTER TABLE [" & tabla & "_jet_nueva] RENAME TO [" & tabla & "]; RELEASE jet_alterar"
     End Function

@@ -1,0 +1,152 @@
+Imports OleDb
+Imports Xunit
+
+''' <summary>
+''' The program's databases, read and written through Acceso_datos over the Jet stand-in, and the Jet rules the jobs' SQL
+''' rests on. The working folder is the test assembly's folder, where the build lays out CAT.mdb, General.mdb and P_000001.mdb.
+''' </summary>
+Public Class AccesoDatosTests
+
+    Private Const Jet As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>An empty database of its own (SQLite reads an empty file as one), so a test leaves the program's files alone.</summary>
+    Private Function BaseDeProba() As Acceso_datos.Acceso_datos
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".mdb")
+        IO.File.WriteAllBytes(ruta, New Byte() {})
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = New OleDbConnection(Jet & ruta)
+        Return acceso
+    End Function
+
+    Private Function Ler(ByVal acceso As Acceso_datos.Acceso_datos, ByVal sql As String) As DataTable
+        Dim erro As String = ""
+        Dim ds As DataSet = acceso.ejecuta_consulta(sql, erro)
+        Assert.Equal("", erro)
+        Return ds.Tables("tabla")
+    End Function
+
+    <Fact>
+    Public Sub Le_e_escribe_CAT_General_e_P_000001_do_cartafol_de_traballo()
+        ' The connections var_global makes, by relative path.
+        Dim cat As New OleDbConnection(Jet & "CAT.mdb")
+        Dim xeral As New OleDbConnection(Jet & "General.mdb")
+        Dim proxecto As New OleDbConnection(Jet & "P_000001.mdb")
+        Dim acceso As New Acceso_datos.Acceso_datos
+
+        acceso.conexion = cat
+        Assert.Equal("Longitud", Ler(acceso, "Select * from unidades_tipo where id_idioma = 0").Rows(0).Item("tipo"))
+        Assert.Equal("", acceso.cerrar_conexion())
+
+        acceso.conexion = xeral
+        Dim ruta As String = "/tmp/proxecto " & Guid.NewGuid().ToString()
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Proyectos (nombre_proy, ruta_proyecto, num_plantas, version) VALUES (""Casa """"A"""""", """ & ruta & """, 2, ""2.0.41"")"))
+        Dim fila As DataRow = Ler(acceso, "SELECT * FROM Proyectos WHERE ruta_proyecto = """ & ruta & """").Rows(0)
+        Assert.Equal("Casa ""A""", fila.Item("nombre_proy"))
+        Assert.True(CInt(fila.Item("id_proyecto")) > 0)
+        Assert.Equal(1, Ler(acceso, "SELECT * FROM Datos_Programa_Memorias").Rows.Count)
+        acceso.cerrar_conexion()
+
+        acceso.conexion = proxecto
+        Dim formulario As Integer = New Random().Next(100000, 999999)
+        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"insert into estados (ID_FORM, ID_IDIOMA, ESTADO) values (" & formulario & ", 0, 1)", "", "update estados set estado = 2 where ID_FORM = " & formulario}))
+        Assert.Equal(2, Ler(acceso, "select * from estados where id_form = " & formulario & " and id_idioma = 0").Rows(0).Item("estado"))
+        Assert.Equal(ConnectionState.Open, proxecto.State)
+        acceso.cerrar_conexion()
+        Assert.Equal(ConnectionState.Closed, proxecto.State)
+    End Sub
+
+    <Fact>
+    Public Sub Unha_base_que_non_existe_non_se_abre_nin_se_crea()
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = New OleDbConnection(Jet & "non_existe.mdb")
+        Assert.Equal("Error en la apertura de la BD", acceso.abrir_conexion())
+        Dim erro As String = ""
+        Assert.Null(acceso.ejecuta_consulta("SELECT * FROM Proyectos", erro))
+        Assert.StartsWith("Error en la colsulta de la BD:", erro)
+        Assert.False(IO.File.Exists("non_existe.mdb"))
+    End Sub
+
+    <Fact>
+    Public Sub A_ruta_con_barras_de_Windows_e_outras_maiusculas_atopa_a_base()
+        Dim conexion As New OleDbConnection(Jet & "BD\VAILLANT.MDB")
+        conexion.Open()
+        Assert.Equal(ConnectionState.Open, conexion.State)
+        conexion.Close()
+    End Sub
+
+    <Fact>
+    Public Sub As_actualizacions_multiples_desfanse_todas_se_unha_falla()
+        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+        acceso.ejecuta_actualizacion("CREATE TABLE estados (ID_FORM integer, ID_IDIOMA integer, ESTADO integer)")
+        Dim erro As String = acceso.ejecuta_multiples_actualizaciones(New String() {"INSERT INTO estados VALUES (1, 0, 1)", "INSERT INTO non_hai VALUES (1)"})
+        Assert.StartsWith("Error en la actualización de BD:", erro)
+        Assert.Equal(0, Ler(acceso, "SELECT * FROM estados").Rows.Count)
+        Assert.StartsWith("Error en la actualizacion de la BD:", acceso.ejecuta_actualizacion("INSERT INTO non_hai VALUES (1)"))
+    End Sub
+
+    <Fact>
+    Public Sub Textos_entre_comiñas_dobres_verdadeiro_falso_e_datas_como_en_Jet()
+        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+        Assert.Equal("", acceso.ejecuta_actualizacion("CREATE TABLE Material (Nombre TEXT, en_norma BIT, Conductividad DOUBLE, Color LONG, data DATETIME)"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES (""d'auga """"fría"""""", TRUE, 0.5, 3, #12/31/2008#)"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES ('outro', False, 1, 4, #2009-01-02 10:30:00#)"))
+        Dim filas As DataTable = Ler(acceso, "SELECT * FROM Material WHERE en_norma = TRUE")
+        Assert.Equal(1, filas.Rows.Count)
+        Assert.Equal("d'auga ""fría""", filas.Rows(0).Item("Nombre"))
+        Assert.Equal(True, filas.Rows(0).Item("en_norma"))
+        Assert.Equal(3, filas.Rows(0).Item("Color"))
+        Assert.Equal(New DateTime(2008, 12, 31), filas.Rows(0).Item("data"))
+        ' Jet keeps True as -1, so SQL that compares with -1 finds the same row.
+        Assert.Equal(1, Ler(acceso, "SELECT * FROM Material WHERE en_norma = -1").Rows.Count)
+        Assert.Equal("", acceso.ejecuta_actualizacion("DELETE * FROM Material WHERE Nombre = ""outro"""))
+        Assert.Equal(1, Ler(acceso, "SELECT * FROM Material").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Os_parametros_van_por_orde_e_o_adaptador_deixa_pechada_a_conexion_pechada()
+        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+        acceso.ejecuta_actualizacion("CREATE TABLE Proyectos (id_proyecto COUNTER, nombre_proy TEXT(255), en_uso YESNO)")
+        acceso.cerrar_conexion()
+        Dim conexion As OleDbConnection = acceso.conexion
+        conexion.Open()
+        Dim comando As New OleDbCommand("INSERT INTO Proyectos (nombre_proy, en_uso) VALUES (?, ?)", conexion)
+        comando.Parameters.AddWithValue("?", "primeiro")
+        comando.Parameters.AddWithValue("?", True)
+        comando.ExecuteNonQuery()
+        conexion.Close()
+        Dim consulta As New OleDbCommand("SELECT * FROM Proyectos WHERE en_uso = TRUE AND nombre_proy = ?", conexion)
+        consulta.Parameters.AddWithValue("?", "primeiro")
+        Dim resultado As New DataSet
+        Call New OleDbDataAdapter(consulta).Fill(resultado)
+        Assert.Equal(ConnectionState.Closed, conexion.State)
+        Assert.Equal(1, resultado.Tables(0).Rows.Count)
+        Assert.Equal(1, resultado.Tables(0).Rows(0).Item("id_proyecto"))
+        Assert.Throws(Of InvalidOperationException)(Sub() comando.ExecuteNonQuery())
+    End Sub
+
+    <Fact>
+    Public Sub Cambiar_copiar_e_engadir_columnas_conserva_as_filas()
+        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+        acceso.ejecuta_actualizacion("CREATE TABLE Cerramientos_Materiales (id COUNTER, nombre_material TEXT(50), espesor TEXT(10))")
+        acceso.ejecuta_actualizacion("INSERT INTO Cerramientos_Materiales (nombre_material, espesor) VALUES ('ladrillo', '0.5')")
+        Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ALTER COLUMN espesor DOUBLE"))
+        Assert.Equal(0.5, Ler(acceso, "SELECT * FROM Cerramientos_Materiales").Rows(0).Item("espesor"))
+        Assert.NotEqual("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ALTER COLUMN non_hai DOUBLE"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ADD COLUMN color INTEGER"))
+
+        ' SELECT * INTO, as funciones.FTabla_copiar_tabla runs it, keeps the counter of the copied table.
+        Dim erro As String = ""
+        acceso.ejecuta_consulta("SELECT * INTO Copia FROM Cerramientos_Materiales", erro)
+        Assert.Equal("", erro)
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Copia (nombre_material, espesor) VALUES ('xeso', 0.01)"))
+        Dim copia As DataTable = Ler(acceso, "SELECT * FROM Copia ORDER BY id")
+        Assert.Equal(2, copia.Rows.Count)
+        Assert.Equal(2, CInt(copia.Rows(1).Item("id")))
+        Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Copia DROP COLUMN color"))
+        Assert.False(Ler(acceso, "SELECT * FROM Copia").Columns.Contains("color"))
+    End Sub
+End Class
