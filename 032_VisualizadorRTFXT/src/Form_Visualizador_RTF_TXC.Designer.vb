@@ -188,6 +188,7 @@ Partial Class Form_Visualizador_RTF_TXC
         Me.Controls.Add(Me.toolBar1)
         Me.Controls.Add(Me.TxStatusBar1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.IsMdiContainer = True
         Me.Name = "Form_Visualizador_RTF_TXC"
         Me.ResumeLayout(False)
 

@@ -170,7 +170,7 @@ Public Class Form_Visualizador_RTF_TXC
     ''' Handles button clicks, this is a very easy to handle with than
     ''' button controls
     ''' </summary>
-    Private Sub toolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+    Private Sub toolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles toolBar1.ButtonClick
         ' Commands are dispatched by the button's ImageIndex, so the designer's image indices
         ' double as command ids. Reordering the images changes which action a button runs.
         theToolBarHandler.ToolbarClickEventHandler(e.Button.ImageIndex)
