@@ -467,8 +467,8 @@ Public Class ZipUtil
             tamInicial += buffer.Length - 1
 
             fluxo.Read(buffer, 0, buffer.Length)
-            ' The entry name is the path as passed in, so its leading text must match the manifest
-            ' root for Descomprimir to place it.
+            ' The entry name is the path as passed in, stored by the package in its clean form, so
+            ' its leading text must match the manifest root for Descomprimir to place it.
             entrada = New ZipEntry(Ficheiro)
             Dim info_F As New FileInfo(Ficheiro)
 
@@ -657,6 +657,9 @@ Public Class ZipUtil
         ' ZipInputStream reads forward only, so the second pass reopens the archive from the
         ' start.
         getEntrada = New ZipInputStream(File.OpenRead(zipFic))
+        ' The package stores each entry name in its clean form (no drive or leading separator, "/"
+        ' between folders), so the root is cut from the names in that same form.
+        Dim raiz_entradas As Integer = ZipEntry.CleanName(dir_raiz).Length
         While True
             If Me.parar = True Then
                 Exit While
@@ -667,9 +670,9 @@ Public Class ZipUtil
             If Not direc Is Nothing Then
 
                 If directorio.EndsWith(System.IO.Path.DirectorySeparatorChar) Then
-                    fichero = directorio & direc.Name.Substring(dir_raiz.Length)
+                    fichero = directorio & direc.Name.Substring(raiz_entradas)
                 Else
-                    fichero = directorio & System.IO.Path.DirectorySeparatorChar & direc.Name.Substring(dir_raiz.Length)
+                    fichero = directorio & System.IO.Path.DirectorySeparatorChar & direc.Name.Substring(raiz_entradas)
                 End If
 
                 If rutas Is Nothing Then

@@ -1,0 +1,50 @@
+Imports System.Windows.Forms
+Imports Idiomas
+Imports Xunit
+
+Public Class IdiomasTests
+
+    <Fact>
+    Public Sub As_mensaxes_saen_no_idioma_escollido()
+        Assert.Equal("Proxecto exportado.", IdiomasUtilidades.cargar_mensaxe("144", IdiomasUtilidades.Idiomas.galego))
+        Dim espanol As String = IdiomasUtilidades.cargar_mensaxe("144", IdiomasUtilidades.Idiomas.espanol)
+        Assert.NotEqual("", espanol)
+        Assert.NotEqual("Proxecto exportado.", espanol)
+    End Sub
+
+    <Fact>
+    Public Sub A_pregunta_si_non_leva_os_botons_do_idioma_e_devolve_a_resposta()
+        Dim botons As String = ""
+        Dim reloxo As New Timer With {.Interval = 200}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        Dim fm As Form_mensaxe = TryCast(f, Form_mensaxe)
+                                        If fm IsNot Nothing Then
+                                            reloxo.Stop()
+                                            botons = fm.btn_aceptar.Text & "/" & fm.btn_cancelar.Text & "/" & fm.btn_cancelar.Visible
+                                            fm.btn_aceptar.PerformClick()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Dim resposta As MsgBoxResult = IdiomasUtilidades.MsgBox_mensaxe("ctrl_recintos_01", IdiomasUtilidades.Idiomas.galego, MsgBoxStyle.YesNo)
+        Assert.Equal("Si/Non/True", botons)
+        Assert.Equal(MsgBoxResult.Ok, resposta)
+    End Sub
+
+    <Fact>
+    Public Sub A_clave_busca_sen_mirar_maiusculas_e_sen_idioma_usa_o_de_windows()
+        ' The updater asks for keys in other cases and with no language (windows_default).
+        Assert.Equal(IdiomasUtilidades.cargar_mensaxe("Titulo", IdiomasUtilidades.Idiomas.galego), IdiomasUtilidades.cargar_mensaxe("TITULO ", IdiomasUtilidades.Idiomas.galego))
+        Dim esperado As IdiomasUtilidades.Idiomas = If(Application.CurrentCulture.ThreeLetterISOLanguageName = "glg", IdiomasUtilidades.Idiomas.galego, IdiomasUtilidades.Idiomas.espanol)
+        Assert.Equal(IdiomasUtilidades.cargar_mensaxe("144", esperado), IdiomasUtilidades.cargar_mensaxe("144"))
+        Assert.Equal("", IdiomasUtilidades.cargar_mensaxe("non_hai_tal_clave", IdiomasUtilidades.Idiomas.galego))
+    End Sub
+
+    <Fact>
+    Public Sub O_texto_pasa_a_rtf_cos_acentos_escapados()
+        Assert.Equal("a\'f1o cami\'f3n", IdiomasUtilidades.pasar_texto_a_texto_rtf("año camión"))
+        Assert.Equal("", IdiomasUtilidades.pasar_texto_a_texto_rtf(Nothing))
+    End Sub
+End Class

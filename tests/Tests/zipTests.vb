@@ -1,0 +1,51 @@
+Imports Xunit
+
+Public Class zipTests
+
+    Private Shared Function Proxecto(ByRef raiz As String) As String
+        raiz = IO.Path.Combine(IO.Path.GetTempPath(), "z" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim dir As String = IO.Path.Combine(raiz, "proxecto")
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "02 Planos"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "01 Memoria"))
+        IO.File.WriteAllText(IO.Path.Combine(dir, "inicio.prox"), "datos do proxecto")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "02 Planos", "plano.txt"), "plano")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "01 Memoria", "memoria.rtf"), "memoria")
+        Return dir
+    End Function
+
+    <Fact>
+    Public Sub Exportar_e_importar_un_proxecto_refai_os_seus_cartafoles()
+        Dim raiz As String = Nothing
+        Dim dir As String = Proxecto(raiz)
+        Dim exportado As String = IO.Path.Combine(raiz, "exportado")
+        Dim importado As String = IO.Path.Combine(raiz, "importado")
+        IO.Directory.CreateDirectory(importado)
+
+        Dim comprime As New zip.ZipUtil
+        comprime.Comprimir(dir, New String() {IO.Path.Combine(dir, "01 Memoria")}, "proxecto.mem", exportado, False, True, True)
+        Assert.Equal(New String() {"inicio.prox"}, IO.Directory.GetFiles(dir).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
+
+        Dim descomprime As New zip.ZipUtil
+        descomprime.Descomprimir(importado, IO.Path.Combine(exportado, "proxecto.mem"), False, False, True)
+
+        Dim novo As String = IO.Path.Combine(importado, "proxecto")
+        Assert.Equal(novo, descomprime.directorio_destino)
+        Assert.Equal("datos do proxecto", IO.File.ReadAllText(IO.Path.Combine(novo, "inicio.prox")))
+        Assert.Equal("plano", IO.File.ReadAllText(IO.Path.Combine(novo, "02 Planos", "plano.txt")))
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(novo, "01 Memoria")))
+        Assert.Equal(New String() {"proxecto"}, IO.Directory.GetFileSystemEntries(importado).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
+        Assert.Equal(New String() {"inicio.prox"}, IO.Directory.GetFiles(novo).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Cancelar_a_exportacion_non_deixa_nada_no_proxecto()
+        Dim raiz As String = Nothing
+        Dim dir As String = Proxecto(raiz)
+        Dim comprime As New zip.ZipUtil
+        comprime.parar = True
+        comprime.Comprimir(dir, Nothing, "proxecto.mem", IO.Path.Combine(raiz, "exportado"), False, True, True)
+        Assert.True(comprime.parado)
+        Assert.False(IO.File.Exists(IO.Path.Combine(raiz, "exportado", "proxecto.mem")))
+        Assert.Equal(New String() {"inicio.prox"}, IO.Directory.GetFiles(dir).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
+    End Sub
+End Class
