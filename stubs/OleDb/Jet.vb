@@ -79,6 +79,8 @@ Friend Module Jet
             s = Regex.Replace(s, "\b(COUNTER|AUTOINCREMENT|IDENTITY)(\s*\(\s*\d+\s*,\s*\d+\s*\))?(\s+(CONSTRAINT\s+\w+\s+)?PRIMARY\s+KEY)?", "INTEGER PRIMARY KEY AUTOINCREMENT", Op)
             s = Regex.Replace(s, "\b(INTEGER|LONG|INT4)\b(?!\s+PRIMARY\s+KEY\s+AUTOINCREMENT)", "INT", Op)
             s = Regex.Replace(s, "\bBYTE\b", "TINYINT", Op)
+            ' Jet compares text without regard to case.
+            s = Regex.Replace(s, "([\w\]]\s+)(TEXT|MEMO|CHAR|VARCHAR|LONGTEXT)\b(\s*\(\s*\d+\s*\))?", "$1$2$3 COLLATE NOCASE", Op)
         End If
         ' Jet string concatenation
         s = s.Replace("&", "||")

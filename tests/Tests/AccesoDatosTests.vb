@@ -89,7 +89,7 @@ Public Class AccesoDatosTests
     End Sub
 
     <Fact>
-    Public Sub Textos_entre_comiñas_dobres_verdadeiro_falso_e_datas_como_en_Jet()
+    Public Sub Textos_entre_comiñas_dobres_verdadeiro_falso_datas_e_maiusculas_como_en_Jet()
         Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
         Assert.Equal("", acceso.ejecuta_actualizacion("CREATE TABLE Material (Nombre TEXT, en_norma BIT, Conductividad DOUBLE, Color LONG, data DATETIME)"))
         Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES (""d'auga """"fría"""""", TRUE, 0.5, 3, #12/31/2008#)"))
@@ -100,8 +100,9 @@ Public Class AccesoDatosTests
         Assert.Equal(True, filas.Rows(0).Item("en_norma"))
         Assert.Equal(3, filas.Rows(0).Item("Color"))
         Assert.Equal(New DateTime(2008, 12, 31), filas.Rows(0).Item("data"))
-        ' Jet keeps True as -1, so SQL that compares with -1 finds the same row.
+        ' Jet keeps True as -1, so SQL that compares with -1 finds the same row; and it compares text without regard to case.
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Material WHERE en_norma = -1").Rows.Count)
+        Assert.Equal(1, Ler(acceso, "SELECT * FROM Material WHERE Nombre = 'OUTRO'").Rows.Count)
         Assert.Equal("", acceso.ejecuta_actualizacion("DELETE * FROM Material WHERE Nombre = ""outro"""))
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Material").Rows.Count)
     End Sub
