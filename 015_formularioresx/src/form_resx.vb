@@ -316,6 +316,12 @@ Public Class form_resx
         End If
     End Function
 
+    ' With only the code, the text of the message is returned and nothing is shown, as the labels
+    ' that take their caption from it expect.
+    Public Overloads Function mostrar_mensaje(ByVal cod_mensaje As Integer) As String
+        Return Me.mostrar_mensaje(cod_mensaje, False)
+    End Function
+
     Public Overloads Function mostrar_mensaje(ByVal cod_mensaje As String, ByVal mostrar As Boolean, Optional ByVal tipo_msj As MsgBoxStyle = MsgBoxStyle.Information, Optional ByVal add_texto As String = "") As String
         If mostrar Then
             Return Idiomas.IdiomasUtilidades.mostrar_mensaxe(cod_mensaje, Me.idiomaToInt(), tipo_msj, add_texto, False)

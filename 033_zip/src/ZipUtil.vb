@@ -196,7 +196,7 @@ Public Class ZipUtil
                     tam = CInt(tam + (fs.Length - 1))
                 Catch excepcion As Exception
                     Dim f As New Idiomas.Form_mensaxe(IdiomasUtilidades.cargar_mensaxe(123, CType(0, IdiomasUtilidades.Idiomas)) & " " & ficheiros(i) & IdiomasUtilidades.cargar_mensaxe(124, CType(0, IdiomasUtilidades.Idiomas)), "&Aceptar", "&Cancelar", "", MsgBoxStyle.DefaultButton2)
-                    If f.DialogResult = Windows.Forms.DialogResult.OK Then
+                    If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         ' OK retries the same file by stepping the index back. Cancel sets parar,
                         ' but the remaining files are still counted.
                         i -= 1

@@ -33,7 +33,7 @@ Public Class formularioresxTests
             Assert.True(f.recargada)
             Assert.Equal("galego", f.idioma)
             Assert.Equal(1, f.idiomaToInt())
-            Assert.Equal("Proxecto exportado.", f.mostrar_mensaje(144, False))
+            Assert.Equal("Proxecto exportado.", f.mostrar_mensaje(144))
             Assert.Equal("Título en galego", f.cargar_texto("fiestra.lbl_titulo"))
         End Using
     End Sub
