@@ -1,7 +1,10 @@
 namespace Tipos_de_datos
 {
     /// <summary>
-    /// Enumerados nests the enumerations shared by every part.
+    /// Enumerados holds no state; it only nests the enumerations the parts share. A value that a
+    /// combo box index, a stored number or another form fixes is written out; the other members
+    /// follow in the order their callers use them. Visual Basic callers bind to each name in any
+    /// case, so every name stands once.
     /// </summary>
     public class Enumerados
     {
@@ -9,48 +12,29 @@ namespace Tipos_de_datos
         {
         }
 
+        /// <summary>
+        /// Index into Control_Locais.C_TIPOS_RISCOS (220 normal, 221 and 222 special risk).
+        /// </summary>
         public enum Clasificacion_local
         {
-            _220,
+            _220 = 0,
             _221,
             _222,
-            clasif_especial_alto_1,
-            clasif_especial_bajo_2,
-            Local_de_publica_concurrencia,
-            O_outros,
+            clasif_especial_alto_1 = 1,
+            clasif_especial_bajo_2 = 2,
+            Local_de_publica_concurrencia = 3,
+            O_outros
         }
 
+        /// <summary>
+        /// Association code: funciones.ComprobaPermisoProxecto grants code c from bit c of the
+        /// permission string, FormTipoObra lists code c at item c - 1, and Datos_Proyecto.colexio
+        /// stores it.
+        /// </summary>
         public enum Colegios_arquitectos
         {
-            TORTAFEN,
+            Galicia = 1,
             Cscae,
-            A_andalucia,
-            A_aragon,
-            A_astur,
-            A_baleares,
-            A_canarias,
-            A_cantabria,
-            A_Mancha,
-            A_centro,
-            A_catalunha,
-            A_ceuta,
-            A_Extremadura,
-            A_Leon,
-            A_madrid,
-            A_melilla,
-            A_murcia,
-            A_rioja,
-            A_valencia,
-            A_vasco,
-            Almeria,
-            Cadiz,
-            Cordoba,
-            Granada,
-            Huelva,
-            Jaen,
-            Malaga,
-            Sevilla,
-            Galicia,
             Andalucia,
             Aragon,
             Asturias,
@@ -69,100 +53,134 @@ namespace Tipos_de_datos
             La_rioja,
             ComunidadValencia,
             VascoNavarro,
-            COA_Andalucia,
-            COA_Aragon,
-            COA_Asturias,
-            COA_Baleares,
-            COA_Canarias,
-            COA_Cantabria,
-            COA_CMancha,
-            COA_Castilla_Leon_Este,
-            COA_Cataluña,
-            COA_Ceuta,
-            COA_Extremadura,
-            COA_Leon,
-            COA_Madrid,
-            COA_Melilla,
-            COA_Murcia,
-            COA_La_Rioja,
-            COA_Valencia,
-            COA_Vasco_Navarro,
-            COA_Almeria,
-            COA_Cadiz,
-            COA_Cordoba,
-            COA_Granada,
-            COA_Huelva,
-            COA_Jaen,
-            COA_Malaga,
-            COA_Sevilla,
-            A_Coruña,
+            Almeria,
+            Cadiz,
+            Cordoba,
+            Granada,
+            Huelva,
+            Jaen,
+            Malaga,
+            Sevilla,
+            tortafen = Galicia,
+            Arquitectos_Coruna = Galicia,
+            A_andalucia = Andalucia,
+            A_aragon = Aragon,
+            A_astur = Asturias,
+            A_baleares = Baleares,
+            A_canarias = Canarias,
+            A_cantabria = Cantabria,
+            A_Mancha = Castilla_la_mancha,
+            A_centro = Castilla_leon_este,
+            A_catalunha = Cataluña,
+            A_ceuta = Ceuta,
+            A_Extremadura = Extremadura,
+            A_Leon = Leon,
+            A_madrid = Madrid,
+            A_melilla = Melilla,
+            A_murcia = Murcia,
+            A_rioja = La_rioja,
+            A_valencia = ComunidadValencia,
+            A_vasco = VascoNavarro,
+            COA_Andalucia = Andalucia,
+            COA_Aragon = Aragon,
+            COA_Asturias = Asturias,
+            COA_Baleares = Baleares,
+            COA_Canarias = Canarias,
+            COA_Cantabria = Cantabria,
+            COA_CMancha = Castilla_la_mancha,
+            COA_Castilla_Leon_Este = Castilla_leon_este,
+            COA_Cataluña = Cataluña,
+            COA_Ceuta = Ceuta,
+            COA_Extremadura = Extremadura,
+            COA_Leon = Leon,
+            COA_Madrid = Madrid,
+            COA_Melilla = Melilla,
+            COA_Murcia = Murcia,
+            COA_La_Rioja = La_rioja,
+            COA_Valencia = ComunidadValencia,
+            COA_Vasco_Navarro = VascoNavarro,
+            COA_Almeria = Almeria,
+            COA_Cadiz = Cadiz,
+            COA_Cordoba = Cordoba,
+            COA_Granada = Granada,
+            COA_Huelva = Huelva,
+            COA_Jaen = Jaen,
+            COA_Malaga = Malaga,
+            COA_Sevilla = Sevilla,
+            Catalunya = Cataluña,
+            COAM = Madrid,
+            VALENCIA = ComunidadValencia,
+            A_Coruña = 29,
             Lugo,
-            COAM,
-            VALENCIA,
-            ALICANTE_CASTELLON,
             santiago,
-            Catalunya,
             vigo,
-            Arquitectos,
-            PORTUGAL,
             Compostela,
             COATG,
-            Arquitectos_Coruna,
-        }
-
-        public enum DB_HE_Tipo_Peche_creacion
-        {
-            Parede_contra_solo,
-            Parede_contra_teito_NC_VC,
-            Parede_contra_garaxe,
-            Tipos_envolventes,
-            muro_baixa,
-            suelo_baixa,
-            muro_encontacto_terreo_baixa,
-            huecos,
+            Arquitectos,
+            PORTUGAL,
+            ALICANTE_CASTELLON
         }
 
         public enum DB_HE_peche_aire_exterior
         {
             muro,
             cuberta,
-            solo,
+            solo
         }
 
         public enum DB_HE_peche_contacto_terreo
         {
             muro_con_cuberta_en_contacto,
-            muro_contacto,
+            muro_contacto
         }
 
         public enum DB_HE_peche_solos
         {
-            exterior,
-            terreno,
-            no_habitable,
             suelo_contactoterreno_posicion_horizontal_menos_05metro,
             suelo_contactoterreno_posicion_horizontal_mas_05metro_pla,
             suelo_contactospaciosnoacondicionados_camarasanitaria_si,
             suelo_contactospaciosnoacondicionados_camarasanitaria_no,
             suelo_contactoaireexterior,
+            exterior,
+            terreno,
+            no_habitable,
             camara_sanitaria,
-            espazo_no_habitable,
+            espazo_no_habitable
         }
 
+        /// <summary>
+        /// The case number (1 to 3) of the checked radio.
+        /// </summary>
         public enum DB_HE_peche_solos_espazos_no_habitables
         {
-            tipo1,
-            tipo2,
-            tipo3,
-            Câmara_sanitaria_con_puerta_no_mejorable,
+            Câmara_sanitaria_con_puerta_no_mejorable = 1,
             Acceso_a_piscina_Vestibulos_de_independencia_con_puertas_suficientes,
             Locales_no_habitables_con_huecos,
+            tipo1 = 1,
+            tipo2,
+            tipo3
         }
 
         public enum DB_HE_peche_solos_illamento
         {
             horizontal,
-            vertical,
+            vertical
+        }
+
+        /// <summary>
+        /// Form_DB_HE.Obter_Tipo_peche_creacion gives the first four names, the form then switches
+        /// on the other four.
+        /// </summary>
+        public enum DB_HE_Tipo_Peche_creacion
+        {
+            Parede_contra_solo = 0,
+            Parede_contra_teito_NC_VC,
+            Parede_contra_garaxe,
+            Tipos_envolventes,
+            muro_baixa = Parede_contra_solo,
+            muro_encontacto_terreo_baixa = Parede_contra_teito_NC_VC,
+            suelo_baixa = Parede_contra_garaxe,
+            huecos = Tipos_envolventes
         }
 
         public enum Enumerado_tipo_axente_LOE
@@ -175,48 +193,61 @@ namespace Tipos_de_datos
             EntLabControlCalidad,
             Suministradores,
             PropietarioUsuario,
-            OutrosAxentes,
+            OutrosAxentes
         }
 
+        /// <summary>
+        /// Item order of Ccf_p_minima_proxecto.
+        /// </summary>
         public enum Escaleiras_Tipo_de_escaleira
         {
+            No_protexida = 0,
             Protexida,
             Especialmente_protexida,
-            Estanca,
-            No_protexida,
+            Estanca
         }
 
+        /// <summary>
+        /// Item order of Ccf_tipo_de_evacuacion.
+        /// </summary>
         public enum Escaleiras_Tipo_de_evacuacion
         {
-            Protexida,
-            Evacuacion_ascendente,
-            Ascendente,
+            Ascendente = 0,
             Descendente,
+            Protexida,
+            Evacuacion_ascendente = Ascendente
         }
 
+        /// <summary>
+        /// Item order of Ccf_Uso_previsto_de_escaleira.
+        /// </summary>
         public enum Escaleiras_Usos_previstos
         {
-            Residencial_vivienda,
-            Administrativo2,
-            Comercial,
-            Pública_concurrencia,
-            Usos_restantes,
-            Aparcamiento,
+            Residencial_Vivienda = 0,
             Administrativo_Docente,
             Comercial_Pu_blica_concurrencia,
             Residencial_Publico,
             Hospitalario_Zonas_de_hospitalizacion_e_tratamiento_intensivo,
             Hospitalario_Outras_zonas,
+            Aparcamiento,
+            Administrativo2 = Administrativo_Docente,
+            Comercial = Comercial_Pu_blica_concurrencia,
+            Pública_concurrencia = Comercial_Pu_blica_concurrencia,
+            Usos_restantes = Aparcamiento
         }
 
+        /// <summary>
+        /// Form_Calculo_Termico_Dos_Peches_CTE hands its value on to Form_datos_Condensaciones,
+        /// which reads it under the second names.
+        /// </summary>
         public enum Grafica_condensacion
         {
+            Pior_CASO = 0,
             solo_Rsi,
             con_higrotermia,
-            Pior_CASO,
-            grafica,
-            tabla_clima,
-            puntual,
+            grafica = Pior_CASO,
+            tabla_clima = solo_Rsi,
+            puntual = con_higrotermia
         }
 
         public enum Material_da_seccion_transversal_do_sector
@@ -227,10 +258,16 @@ namespace Tipos_de_datos
         {
         }
 
+        public enum mensaxes
+        {
+            ERROR_CARGA_CERRAMIENTOS,
+            ERROR_Abrindo_BD
+        }
+
         public enum Orientacion
         {
-            Orientacion_Non_Establecida,
-            Non_Orientado,
+            Orientacion_Non_Establecida = 0,
+            Non_Orientado
         }
 
         public enum Portas_de_evacuacion_num_persoas
@@ -238,7 +275,7 @@ namespace Tipos_de_datos
             persoas_ata_100,
             persoas_ata_200,
             persoas_ata_200_mais,
-            persoas_ata_50,
+            persoas_ata_50
         }
 
         public enum Portas_de_evacuacion_tipo_de_manobra
@@ -249,13 +286,67 @@ namespace Tipos_de_datos
             proteccion_neumatica,
             proteccion_hidraulica,
             Proteccion_mecanica,
-            Pole_de_emerxencia,
+            Pole_de_emerxencia
         }
 
         public enum Portas_de_evacuacion_tipo_de_porta
         {
             Pivotantes,
-            Correderas,
+            Correderas
+        }
+
+        /// <summary>
+        /// Index of the recinto_uso_1 to recinto_uso_10 messages in ccf_tipo_uso (CTE DB-SI table
+        /// 2.1 order).
+        /// </summary>
+        public enum recinto_tipo_de_uso
+        {
+            Aparcamento = 0,
+            Pública_concurrencia,
+            Residencial_vivendas,
+            Oficinas,
+            Reunión,
+            Sanitaria,
+            Docente_primario,
+            Parques_infantis,
+            Comercial,
+            ARCHIVOS_E_ALMACéNS,
+            General = 0,
+            ND = 6,
+            Ningun = 6,
+            Residencial_vivenda = 1,
+            Residencial_viviendas_reges_por_1978_estatal = 1,
+            VIV = 1,
+            Residencial_publico_Residencia_vivienda_hospedaxe_internado_G2 = 2,
+            RPU = 2,
+            DOCENTE_RESIDENCIAS_HABITACIóN = 2,
+            Residencial_publico = 3,
+            Aparcamiento_alternativo = 3,
+            APARCADOR = 3,
+            Administrativo = 4,
+            Docente = 5,
+            SANATORIAL_SOCCORIDO = 6,
+            ASISTENCIAL = 6,
+            Publica_concurrencia = 7,
+            Pblc_concdta = 7,
+            Publica_concurrencia_estacions_transporte = 7,
+            Publica_concurrencia_Outros_excepto_comercial = 9,
+            Outros = 9,
+            INDUSTRIAL = 10
+        }
+
+        public enum recinto_tipo_saida
+        {
+            Generico
+        }
+
+        /// <summary>
+        /// Index of the activity zone of a Docente recinto.
+        /// </summary>
+        public enum recinto_zona_actividade
+        {
+            primaria = 2,
+            escuela_infantil
         }
 
         public enum Resistencia_ao_lume_dos_elementos_estructurais_do_sector
@@ -264,156 +355,74 @@ namespace Tipos_de_datos
             _Sin_Resistencia,
             __EI30,
             __EI60,
-            __EI120,
+            __EI120
         }
 
-        public enum Tipo_Paramento_Peche
+        public enum resistencia_o_fogo_de_paredes_e_teitos
         {
-            MurosNorte,
-            MurosEste,
-            MurosOeste,
-            MurosSur,
-            MurosSureste,
-            MurosSuroeste,
-            MurosContraTerreno,
-            Suelos,
-            CubiertasLucernarios,
-            Lucernarios,
-            HuecosNorte,
-            HuecosEste,
-            HuecosOeste,
-            HuecosSur,
-            HuecosSureste,
-            HuecosSuroeste,
-            Fachada,
-            Peche_hoiza,
-            Forxado_cuberta,
-            Forxado_peche_hoiza,
-            Cuberta_inclinada,
-            Cuberta_plana,
-            Peche_cuberta,
-            Solo_en_contacto_terreo,
-            Solo_en_contacto_solo,
-            Solo_en_contacto_garaxe,
-            Particion_interior_forxado,
-            Particion_interior_vertical,
-            Particion_interior_horizontal_pav,
-            Medianeria,
-            Particion_interior_vertical0,
-            Particion_interior_horizontal_cub,
-            MurosN,
-            MurosE,
-            MurosO,
-            MurosS,
-            MurosSE,
-            MurosSO,
-            MurosC_Ter,
-            HuecosN,
-            HuecosE,
-            HuecosO,
-            HuecosS,
-            HuecosSE,
-            HuecosSO,
-            muros_Norte,
-            muros_Este,
-            muros_Oeste,
-            muros_Sur,
-            muros_SE,
-            muros_SO,
-            muros_compartimentacion_terreos,
-            cubiertas_lucernarios,
-            huecos_Norte,
-            huecos_Este,
-            huecos_Oeste,
-            huecos_Sur,
-            huecos_SE,
-            huecos_SO,
-            e_murosN,
-            e_murosE,
-            e_murosO,
-            e_murosS,
-            e_murosSE,
-            e_murosSO,
-            e_murosC_Ter,
-            e_CubiertasLucernarios,
-            e_Suelos,
-            e_Lucernarios,
-            e_huecosN,
-            e_huecosE,
-            e_huecosO,
-            e_huecosS,
-            e_huecosSE,
-            e_huecosSO,
-            transmitancia_baixa,
-            TIPO_ENVOLVENTE,
-            Esquina_Cerr_Exter,
-            Paso_rugoso,
-            Separacion_VN,
-            Conexion_cubierta_fachada,
-            Conexion_solera_fachada,
-            PAREDE_CONTRA_SOLO,
-            PAREDE_CON_SOLO_FORXADO,
-            PAREDE_CON_ESPACIO_SOBRE_TERREO,
-            PAREDE_CONTRA_CUBERTA_INCLI_MEN_50,
-            PAREDE_CONTRA_CUBERTA_INCLI_MAI_50,
-            PAREDE_CONTRA_PELVA_DE_SOLAR,
-            PAREDE_CONTRA_TEITO_NC_VC,
-            PAREDE_CONTRA_GARAXE,
-            PAREDE_CONTRA_FOXO_XERAL,
-            TERREO_SOBRE_SOLO,
-            Muro_Norte,
-            Muro_Este,
-            Muro_Oeste,
-            Muro_Sur,
-            Muro_Sureste,
-            Muro_Suroeste,
-            Muro_con_el_terreno,
-            Suelo,
-            Cubierta,
-            Lucernario,
-            huecos_sureste,
-            Huecos_suroeste,
-            Pilar,
-            Dintel__Padieira__arranque_arco_,
-            Piar_complexo,
-            paramento_solar,
-            coberta,
-            soleira,
-            CTerrenoSuperior,
-            Puente_Termico,
-            Pechos_Verticales_aire,
-            HuecosBajaCarga,
-            Fachada_con_cámara,
-            Lucernario_o_claraboya,
-            Cuberta,
-            Solo,
-            Muro,
-            Muro_exterior,
-            Muro_en_contacto_espacio_non_habitable_ven,
-            Muro_con_espacio_non_habitable,
-            Ocos_SO,
-            MuroEspacioNo,
-            Paramento,
-            peche_exterior_envolventes,
-            Huecos,
-            muro_ambiente_sup_ponte_termico_caixa_de_persiana,
-            hueco_fachada,
-            HUECOS_VIDRIO,
-            MUROS_TERRENO,
-            MUROS_ALTERADOS,
+        }
+
+        public enum resistencia_o_fogo_de_portas
+        {
+        }
+
+        public enum sector_usos_previstos
+        {
+        }
+
+        /// <summary>
+        /// 0 opens a new element, 1 an existing one (Form_Calculo_Termico_Dos_Peches).
+        /// </summary>
+        public enum tipo_acceso
+        {
+            nuevo = 0,
+            modificar,
+            acceso_comun = nuevo
         }
 
         public enum Tipo_aparcamento
         {
         }
 
+        /// <summary>
+        /// carga_termica 1 is high load and 2 low load; the low-load handlers pass Calor and the
+        /// high-load ones Frio.
+        /// </summary>
         public enum Tipo_carga_Termica
         {
-            Alta,
-            Baja,
-            Calor,
-            Frio,
-            baixa,
+            Alta = 1,
+            Baixa,
+            Baja = Baixa,
+            Calor = Baixa,
+            Frio = Alta
+        }
+
+        /// <summary>
+        /// Default 1 (access) as in forms_comunes.form_cargar_material; the other names pair the
+        /// general database (0) with the project's (1).
+        /// </summary>
+        public enum tipo_conexion
+        {
+            mysql = 0,
+            access,
+            Express,
+            firebird,
+            ACC = access,
+            ambas = access,
+            Global = 0,
+            Proxecto,
+            Proyecto = Proxecto,
+            globales = Global,
+            ESTUDO = Global,
+            OBRA = Proxecto,
+            Estudio_actual = Global,
+            Catalogo_de_peches = Proxecto,
+            central = Global,
+            local = Proxecto,
+            Conex_Access = Global,
+            Conex_Bd_peche = Proxecto,
+            CONEXION_BASE = Global,
+            Constructor_de_Opacos = 2
         }
 
         public enum Tipo_de_dato_Altura_do_edificio
@@ -424,83 +433,107 @@ namespace Tipos_de_datos
         {
         }
 
+        /// <summary>
+        /// Item order of Ccf_coef_permeabilidade; Clasificar (-1) is an element not classified yet.
+        /// </summary>
         public enum Tipo_de_dato_Coeficiente_de_permeabilidade
         {
-            K_10_a_16,
+            Clasificar = -1,
+            K_10_a_16 = 0,
             k_10_a_15,
             K_9,
-            Clasificar,
-            valores_menores_a,
+            valores_menores_a = 0,
             valores_menores_b,
-            valores_mayores,
+            valores_mayores
         }
 
+        /// <summary>
+        /// Item order of the grade combos ("1" to "5"); the grade is the value plus one.
+        /// </summary>
         public enum Tipo_de_dato_Grado_impermeabilidade
         {
-            Grado1,
+            Clasificar = -1,
+            Grado1 = 0,
             Grado2,
             Grado3,
             Grado4,
             Grado5,
-            Clasificar,
-            Grado_1,
+            Grado_1 = 0,
             Grado_2,
             Grado_3,
             Grado_4,
-            Grado_5,
+            Grado_5
         }
 
+        /// <summary>
+        /// Item order of Ccf_tipo_impermeabilizacion (interior, exterior, parcialmente estanco).
+        /// </summary>
         public enum Tipo_de_dato_Impermeabilizacion
         {
-            Tipo_I2,
-            Tipo_I2_mas_I3,
-            Tipo_V1,
+            Interior_Armarios = 0,
             Exterior,
-            Interior_Armarios,
+            Tipo_I2 = 0,
+            Tipo_I2_mas_I3,
+            Tipo_V1
         }
 
+        /// <summary>
+        /// Item order of Ccf_tipo_de_intervencion.
+        /// </summary>
         public enum Tipo_de_dato_Intervencion_no_terreo
         {
-            Clasificar,
-            ION_I,
+            Clasificar = -1,
+            ION_I = 0,
             ION_II,
-            ION_III,
+            ION_III
         }
 
+        /// <summary>
+        /// Item order of Ccf_presencia_auga; Clasificar (-1) is an element not classified yet.
+        /// </summary>
         public enum Tipo_de_dato_Presencia_auga
         {
-            Nula,
+            Clasificar = -1,
+            Nula = 0,
             Baixa,
             Alta,
-            Clasificar,
-            pequena,
+            pequena = 0,
             media,
-            grande,
+            grande
         }
 
+        /// <summary>
+        /// Item order of the Si/No combos.
+        /// </summary>
         public enum Tipo_de_dato_SI_NON
         {
-            No,
-            Si,
+            Si = 0,
+            No
         }
 
+        /// <summary>
+        /// Item order of Ccf_tipo_solo.
+        /// </summary>
         public enum Tipo_de_dato_Tipo_de_solo
         {
-            Clasificar,
-            TS_I,
+            Clasificar = -1,
+            TS_I = 0,
             TS_II,
-            TS_III,
+            TS_III
         }
 
+        /// <summary>
+        /// Item order of the wall type combos (gravedad, flexorresistente, pantalla).
+        /// </summary>
         public enum Tipo_de_dato_Tipo_muro
         {
+            Clasificar = -1,
+            Rigido = 0,
             Flexorresistente,
-            Rigido,
             Flexorresistente_con_camara_ventilada,
-            Clasificar,
-            TM_I,
+            TM_I = 0,
             TM_II,
-            TM_III,
+            TM_III
         }
 
         public enum Tipo_de_dato_Zona_eolica_CTE
@@ -511,8 +544,35 @@ namespace Tipos_de_datos
         {
         }
 
+        public enum tipo_de_directorio_para_o_proxecto
+        {
+            nombre_fora_de_Configuracion,
+            memoria_noutro_colexio,
+            directorio_de_proxecto,
+            directorio_admitido_que_estabiguo,
+            direcotiorio_non_existente,
+            directorio_valido,
+            ruta_de_rede
+        }
+
+        /// <summary>
+        /// 1 to 13 are the Tag values of the FormTipoObra radios.
+        /// </summary>
         public enum Tipo_de_obras
         {
+            vivienda = 1,
+            edificios_de_oficinas,
+            edificios_da_administracion,
+            hoteis,
+            Centro_de_ensino,
+            Centros_sanitarios,
+            Centros_socio_culturales,
+            Centros_deportivos,
+            Estacions,
+            Equipamentos_en_medio_natural,
+            locales_comercias,
+            Centros_de_produccion_e_artes_gaficas,
+            Naves_Industriales,
             Obra_existente,
             Nueva,
             casas_unifamiliares,
@@ -520,7 +580,6 @@ namespace Tipos_de_datos
             hospedaxes,
             residencias_de_anciaos_ou_persoas_dependentes,
             residencia_de_estudantes,
-            hoteis,
             hospitais,
             clinicas,
             garaxes,
@@ -601,18 +660,6 @@ namespace Tipos_de_datos
             OE_Con_soportes_sin_malla_contra_pajaros,
             OE_Con_soportes_con_malla_contra_pajaros,
             normal,
-            vivienda,
-            edificios_de_oficinas,
-            edificios_da_administracion,
-            Centro_de_ensino,
-            Centros_sanitarios,
-            Centros_socio_culturales,
-            Centros_deportivos,
-            Estacions,
-            Equipamentos_en_medio_natural,
-            locales_comercias,
-            Centros_de_produccion_e_artes_gaficas,
-            Naves_Industriales,
             ObraNueva,
             RHU,
             Terowa,
@@ -641,45 +688,215 @@ namespace Tipos_de_datos
             Edificio,
             Local,
             PARCIALMENTE_INTERVENIDO,
-            INTEGRALMENTE_INTERVENIDO,
+            INTEGRALMENTE_INTERVENIDO
         }
 
+        public enum tipo_documento_arbol
+        {
+            Pliego_cond_tec = 0,
+            Manual_Uso,
+            Manual_mantemento,
+            PCTE = Pliego_cond_tec,
+            MU = Manual_Uso,
+            MM = Manual_mantemento
+        }
+
+        /// <summary>
+        /// A row the user adds (RECINTO_COMPROBAR_CTE) keeps the use combo of Publica_concurrencia.
+        /// </summary>
         public enum Tipo_dotacion
         {
-            RECINTO_COMPROBAR_CTE,
-            O_XERAL,
+            O_XERAL = 0,
+            Publica_concurrencia,
+            REC,
+            LOC,
+            LRE,
             LOCAL_PREDEFINIDO,
             LOCAL_PREDEFINIDO_HOMOLOGADO,
             RECINTO_PREDEFINIDO,
-            LOC,
-            LRE,
-            REC,
-            Ningunidentificado,
-            Publica_concurrencia,
             Aparcamiento_exterior,
+            Aparcamiento_interior,
             Salas_de_maquinas_dentro_edificio_con_potencia_11,
             Subestacion_eléctrica,
-            Aparcamiento_interior,
-            Recinto,
-            Locales_de_riesgo_especial_baixo_ou_medio,
-            Locales_de_riesgo_especial_alto,
+            Ningunidentificado,
+            RECINTO_COMPROBAR_CTE = Publica_concurrencia,
+            Recinto = REC,
+            Locales_de_riesgo_especial_baixo_ou_medio = LOC,
+            Locales_de_riesgo_especial_alto = LRE
         }
 
+        public enum tipo_estado_bd
+        {
+            C_bd_con_problemas,
+            A_bd_aberta,
+            B_bd_pechada,
+            D_bd_non_existe
+        }
+
+        /// <summary>
+        /// Item order of the Si/No combos of the facilities.
+        /// </summary>
         public enum Tipo_estado_dotacion
         {
-            NON_EXIXINTE,
-            NON_INSTALADO,
-            Sen_datos,
-            Non,
+            si = 0,
             no,
-            si,
             no_procede,
             Facultativa,
             No_se_especifica,
+            Non = no,
+            NON_INSTALADO = no,
+            NON_EXIXINTE = no_procede,
+            Sen_datos = No_se_especifica
+        }
+
+        /// <summary>
+        /// The sixteen envelope groups of the DB HE forms, in the order of their panels (walls N,
+        /// E, O, S, SE, SO, walls against the ground, floors, roofs, skylights, openings N, E, O,
+        /// S, SE, SO); every name a form or panel uses for a group has its value.
+        /// </summary>
+        public enum Tipo_Paramento_Peche
+        {
+            MurosNorte = 0,
+            MurosEste,
+            MurosOeste,
+            MurosSur,
+            MurosSureste,
+            MurosSuroeste,
+            MurosContraTerreno,
+            Suelos,
+            CubiertasLucernarios,
+            Lucernarios,
+            HuecosNorte,
+            HuecosEste,
+            HuecosOeste,
+            HuecosSur,
+            HuecosSureste,
+            HuecosSuroeste,
+            transmitancia_baixa,
+            MurosN = MurosNorte,
+            e_murosN = MurosNorte,
+            muros_Norte = MurosNorte,
+            Muro_Norte = MurosNorte,
+            Fachada = MurosNorte,
+            PAREDE_CONTRA_SOLO = MurosNorte,
+            Muro_en_contacto_espacio_non_habitable_ven = MurosNorte,
+            MurosE = MurosEste,
+            e_murosE = MurosEste,
+            muros_Este = MurosEste,
+            Muro_Este = MurosEste,
+            Peche_hoiza = MurosEste,
+            PAREDE_CON_SOLO_FORXADO = MurosEste,
+            Paramento = MurosEste,
+            Muro_exterior = MurosEste,
+            MurosO = MurosOeste,
+            e_murosO = MurosOeste,
+            muros_Oeste = MurosOeste,
+            Muro_Oeste = MurosOeste,
+            Forxado_cuberta = MurosOeste,
+            PAREDE_CON_ESPACIO_SOBRE_TERREO = MurosOeste,
+            MuroEspacioNo = MurosOeste,
+            Muro_con_espacio_non_habitable = MurosOeste,
+            MurosS = MurosSur,
+            e_murosS = MurosSur,
+            muros_Sur = MurosSur,
+            Muro_Sur = MurosSur,
+            Forxado_peche_hoiza = MurosSur,
+            PAREDE_CONTRA_CUBERTA_INCLI_MEN_50 = MurosSur,
+            Muro = MurosSur,
+            MurosSE = MurosSureste,
+            e_murosSE = MurosSureste,
+            muros_SE = MurosSureste,
+            Muro_Sureste = MurosSureste,
+            Cuberta_inclinada = MurosSureste,
+            PAREDE_CONTRA_CUBERTA_INCLI_MAI_50 = MurosSureste,
+            Pechos_Verticales_aire = MurosSureste,
+            MUROS_ALTERADOS = MurosSureste,
+            MurosSO = MurosSuroeste,
+            e_murosSO = MurosSuroeste,
+            muros_SO = MurosSuroeste,
+            Muro_Suroeste = MurosSuroeste,
+            Cuberta_plana = MurosSuroeste,
+            PAREDE_CONTRA_PELVA_DE_SOLAR = MurosSuroeste,
+            Puente_Termico = MurosSuroeste,
+            muro_ambiente_sup_ponte_termico_caixa_de_persiana = MurosSuroeste,
+            MurosC_Ter = MurosContraTerreno,
+            e_murosC_Ter = MurosContraTerreno,
+            muros_compartimentacion_terreos = MurosContraTerreno,
+            Muro_con_el_terreno = MurosContraTerreno,
+            Peche_cuberta = MurosContraTerreno,
+            PAREDE_CONTRA_TEITO_NC_VC = MurosContraTerreno,
+            CTerrenoSuperior = MurosContraTerreno,
+            MUROS_TERRENO = MurosContraTerreno,
+            e_Suelos = Suelos,
+            Suelo = Suelos,
+            Solo_en_contacto_terreo = Suelos,
+            PAREDE_CONTRA_GARAXE = Suelos,
+            soleira = Suelos,
+            Solo = Suelos,
+            e_CubiertasLucernarios = CubiertasLucernarios,
+            cubiertas_lucernarios = CubiertasLucernarios,
+            Cubierta = CubiertasLucernarios,
+            Solo_en_contacto_solo = CubiertasLucernarios,
+            PAREDE_CONTRA_FOXO_XERAL = CubiertasLucernarios,
+            coberta = CubiertasLucernarios,
+            Cuberta = CubiertasLucernarios,
+            e_Lucernarios = Lucernarios,
+            Lucernario = Lucernarios,
+            Solo_en_contacto_garaxe = Lucernarios,
+            TERREO_SOBRE_SOLO = Lucernarios,
+            paramento_solar = Lucernarios,
+            HuecosN = HuecosNorte,
+            e_huecosN = HuecosNorte,
+            huecos_Norte = HuecosNorte,
+            Particion_interior_forxado = HuecosNorte,
+            TIPO_ENVOLVENTE = HuecosNorte,
+            Piar_complexo = HuecosNorte,
+            Lucernario_o_claraboya = HuecosNorte,
+            HuecosE = HuecosEste,
+            e_huecosE = HuecosEste,
+            huecos_Este = HuecosEste,
+            Particion_interior_vertical = HuecosEste,
+            Esquina_Cerr_Exter = HuecosEste,
+            Dintel__Padieira__arranque_arco_ = HuecosEste,
+            Fachada_con_cámara = HuecosEste,
+            HuecosO = HuecosOeste,
+            e_huecosO = HuecosOeste,
+            huecos_Oeste = HuecosOeste,
+            Particion_interior_horizontal_pav = HuecosOeste,
+            Paso_rugoso = HuecosOeste,
+            Pilar = HuecosOeste,
+            HuecosBajaCarga = HuecosOeste,
+            HuecosS = HuecosSur,
+            e_huecosS = HuecosSur,
+            huecos_Sur = HuecosSur,
+            Medianeria = HuecosSur,
+            Separacion_VN = HuecosSur,
+            hueco_fachada = HuecosSur,
+            Huecos = HuecosSur,
+            HuecosSE = HuecosSureste,
+            e_huecosSE = HuecosSureste,
+            huecos_SE = HuecosSureste,
+            huecos_sureste = HuecosSureste,
+            Particion_interior_vertical0 = HuecosSureste,
+            Conexion_cubierta_fachada = HuecosSureste,
+            peche_exterior_envolventes = HuecosSureste,
+            HuecosSO = HuecosSuroeste,
+            e_huecosSO = HuecosSuroeste,
+            huecos_SO = HuecosSuroeste,
+            Huecos_suroeste = HuecosSuroeste,
+            Particion_interior_horizontal_cub = HuecosSuroeste,
+            Conexion_solera_fachada = HuecosSuroeste,
+            Ocos_SO = HuecosSuroeste,
+            HUECOS_VIDRIO = HuecosSuroeste
         }
 
         public enum Tipos_de_alturas_de_evacuacion
         {
+        }
+
+        public enum tipos_de_usos
+        {
+            Servicio_Administrativo_Y_De_Gestion_De_Edificios_U_Oficinas_En_General
         }
 
         public enum Tipos_elementos_de_evacuacion
@@ -689,34 +906,52 @@ namespace Tipos_de_datos
             Escaleira_no_protexida,
             Escaleira_especialmente_protexida,
             Escaleira_estanca,
-            Porta,
+            Porta
         }
 
+        /// <summary>
+        /// PanelGraficoPeches draws the temperature or the pressure scale; the forms choose them as
+        /// centigrados and Kelvin.
+        /// </summary>
+        public enum unidades_termicas
+        {
+            temperatura = 0,
+            Presion,
+            centigrados = temperatura,
+            Kelvin = Presion,
+            kCal_H_M_C,
+            SI,
+            Imperial
+        }
+
+        /// <summary>
+        /// Index into Control_Locais.C_TIPOS_USOS and the ccf_01 combo; eUso_local stores it.
+        /// </summary>
         public enum Usos_dos_locales
         {
-            locais_uso_22,
-            locais_uso_16,
-            locais_uso_18,
-            _206,
-            _204,
+            _204 = 0,
             _205,
+            _206,
+            _207,
+            _208,
+            _209,
             _210,
             _211,
+            _212,
             _213,
             _214,
             _215,
-            _218,
-            _219,
-            locais_uso_17,
-            _207,
-            _209,
-            _212,
             _216,
             _217,
+            _218,
+            _219,
+            locais_uso_16,
+            locais_uso_17,
+            locais_uso_18,
             locais_uso_19,
             locais_uso_20,
             locais_uso_21,
-            _208,
+            locais_uso_22,
             locais_uso_23,
             Aparcamentos,
             Comercial,
@@ -725,175 +960,48 @@ namespace Tipos_de_datos
             Hospitalario_con_internamiento,
             Motor,
             Pública_con_ca200_persoas,
-            Residencial_Público,
+            Residencial_Público
         }
 
         public enum Usos_dos_locales_ventilacion
         {
-            dormitorio,
+            dormitorio
         }
 
+        /// <summary>
+        /// Ccf_uso item i stands for value i + 2; 0 and 1 are the special risk locals.
+        /// </summary>
         public enum Usos_previstos_dotacion
         {
-            VIVENDA,
-            TERCIARIO,
-            aparcamento,
-            comercial,
-            OFICINAS,
-            RESIDENCIAL_PUBLICA,
-            INDUSTRIAL,
+            LRE = 0,
             LOC_CRE_RIE_ESP_ALT,
-            LRE,
-            REC_VIV,
-            REC_RES_PUB,
-            REC_AP_SU_S_2,
-            REC_ADM,
-            REC_DOC,
-            REC_COM,
-            REC_PUB_CON,
-            GEN,
-            xeral,
-            residencial_vivenda,
-            hospitalario,
-            administrativo,
-            residencial_publico,
-            docente,
-            publica_concurrencia,
-            Residencial_vivienda,
-            Aparcamiento,
             General,
-            Locales_de_reisgo_especial_bujo_ou_medio,
-            Locales_de_riesgo_especial_alto,
-        }
-
-        public enum mensaxes
-        {
-            ERROR_CARGA_CERRAMIENTOS,
-            ERROR_Abrindo_BD,
-        }
-
-        public enum recinto_tipo_de_uso
-        {
-            Pública_concurrencia,
-            Sanitaria,
-            Residencial_vivendas,
-            Parques_infantis,
-            Reunión,
-            Docente_primario,
-            Oficinas,
-            Aparcamento,
-            VIV,
-            RPU,
+            Residencial_vivienda,
             Administrativo,
+            Residencial_publico,
+            hospitalario,
             Docente,
             Comercial,
-            PUBLICA_CONCURRENCIA,
-            General,
-            Ningun,
-            Outros,
-            Residencial_publico,
-            Residencial_vivenda,
-            Pblc_concdta,
-            DOCENTE_RESIDENCIAS_HABITACIóN,
-            APARCADOR,
-            SANATORIAL_SOCCORIDO,
-            ASISTENCIAL,
-            ARCHIVOS_E_ALMACéNS,
-            INDUSTRIAL,
-            Residencial_viviendas_reges_por_1978_estatal,
-            Residencial_publico_Residencia_vivienda_hospedaxe_internado_G2,
-            Aparcamiento_alternativo,
-            Publica_concurrencia_estacions_transporte,
-            ND,
-            Publica_concurrencia_Outros_excepto_comercial,
-        }
-
-        public enum resistencia_o_fogo_de_paredes_e_teitos
-        {
-        }
-
-        public enum resistencia_o_fogo_de_portas
-        {
-        }
-
-        public enum sector_usos_previstos
-        {
-        }
-
-        public enum tipo_acceso
-        {
-            nuevo,
-            modificar,
-            acceso_comun,
-        }
-
-        public enum tipo_conexion
-        {
-            Proyecto,
-            access,
-            firebird,
-            mysql,
-            Express,
-            ambas,
-            Conex_Access,
-            Conex_Bd_peche,
-            ACC,
-            ESTUDO,
-            OBRA,
-            CONEXION_BASE,
-            globales,
-            proxecto,
-            Constructor_de_Opacos,
-            Estudio_actual,
-            Catalogo_de_peches,
-            central,
-            local,
-            Global,
-        }
-
-        public enum tipo_de_directorio_para_o_proxecto
-        {
-            nombre_fora_de_Configuracion,
-            memoria_noutro_colexio,
-            directorio_de_proxecto,
-            directorio_admitido_que_estabiguo,
-            direcotiorio_non_existente,
-            directorio_valido,
-            ruta_de_rede,
-        }
-
-        public enum tipo_documento_arbol
-        {
-            PCTE,
-            MU,
-            MM,
-            Pliego_cond_tec,
-            Manual_Uso,
-            Manual_mantemento,
-        }
-
-        public enum tipo_estado_bd
-        {
-            C_bd_con_problemas,
-            A_bd_aberta,
-            B_bd_pechada,
-            D_bd_non_existe,
-        }
-
-        public enum tipos_de_usos
-        {
-            Servicio_Administrativo_Y_De_Gestion_De_Edificios_U_Oficinas_En_General,
-        }
-
-        public enum unidades_termicas
-        {
-            Presion,
-            temperatura,
-            kCal_H_M_C,
-            SI,
-            Kelvin,
-            centigrados,
-            Imperial,
+            Publica_concurrencia,
+            Aparcamiento,
+            Locales_de_riesgo_especial_alto = LRE,
+            Locales_de_reisgo_especial_bujo_ou_medio = LOC_CRE_RIE_ESP_ALT,
+            GEN = General,
+            xeral = General,
+            INDUSTRIAL = General,
+            REC_VIV = Residencial_vivienda,
+            VIVENDA = Residencial_vivienda,
+            residencial_vivenda = Residencial_vivienda,
+            REC_ADM = Administrativo,
+            OFICINAS = Administrativo,
+            TERCIARIO = Administrativo,
+            REC_RES_PUB = Residencial_publico,
+            RESIDENCIAL_PUBLICA = Residencial_publico,
+            REC_DOC = Docente,
+            REC_COM = Comercial,
+            REC_PUB_CON = Publica_concurrencia,
+            APARCAMENTO = Aparcamiento,
+            REC_AP_SU_S_2 = Aparcamiento
         }
     }
 }
