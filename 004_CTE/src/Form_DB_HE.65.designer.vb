@@ -704,7 +704,7 @@ Partial Public Class Form_DB_HE
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1.PorcentaxeOcos = ""
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1.Size = New System.Drawing.Size(452, 88)
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1.TabIndex = 200
-        Me.Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1.TipoEnvolvente = Tipos_de_datos.Enumerados.Tipo_Paramento_Peche.Suelo
+        Me.Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1.TipoEnvolvente = Tipos_de_datos.Enumerados.Tipo_Paramento_Peche.MurosNorte
         '
         'lb_Ulimite_murosN_alta_carga
         '

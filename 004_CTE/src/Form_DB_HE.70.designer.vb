@@ -262,7 +262,7 @@ Partial Class Form_DB_HE
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_5elem_alta_carga4.PorcentaxeOcos = Nothing
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_5elem_alta_carga4.Size = New System.Drawing.Size(224, 142)
         Me.Control_DB_HE_ficha_peches_tipos_envolvente_5elem_alta_carga4.TabIndex = 189
-        Me.Control_DB_HE_ficha_peches_tipos_envolvente_5elem_alta_carga4.TipoEnvolvente = Tipos_de_datos.Enumerados.Tipo_Paramento_Peche.huecos
+        Me.Control_DB_HE_ficha_peches_tipos_envolvente_5elem_alta_carga4.TipoEnvolvente = Tipos_de_datos.Enumerados.Tipo_Paramento_Peche.HuecosSureste
         Me.lb_Ulimite_OcosSE_alta_carga.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.lb_Ulimite_OcosSE_alta_carga.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lb_Ulimite_OcosSE_alta_carga.Location = New System.Drawing.Point(524, 44)

@@ -750,29 +750,29 @@ namespace Tipos_de_datos
         }
 
         /// <summary>
-        /// The sixteen envelope groups of the DB HE forms, in the order of their panels (walls N,
-        /// E, O, S, SE, SO, walls against the ground, floors, roofs, skylights, openings N, E, O,
-        /// S, SE, SO); every name a form or panel uses for a group has its value.
+        /// The sixteen envelope groups of the DB HE forms, with the codes
+        /// Form_DB_HE.comprobar_valores_max_y_med_peches passes for them (1 to 16); every name a
+        /// form or panel uses for a group has the group's code.
         /// </summary>
         public enum Tipo_Paramento_Peche
         {
-            MurosNorte = 0,
-            MurosEste,
-            MurosOeste,
-            MurosSur,
-            MurosSureste,
-            MurosSuroeste,
-            MurosContraTerreno,
-            Suelos,
-            CubiertasLucernarios,
-            Lucernarios,
-            HuecosNorte,
-            HuecosEste,
-            HuecosOeste,
-            HuecosSur,
-            HuecosSureste,
-            HuecosSuroeste,
-            transmitancia_baixa,
+            transmitancia_baixa = 0,
+            MurosEste = 1,
+            MurosOeste = 2,
+            MurosSur = 3,
+            MurosNorte = 4,
+            MurosSuroeste = 5,
+            MurosSureste = 6,
+            MurosContraTerreno = 7,
+            Suelos = 8,
+            CubiertasLucernarios = 9,
+            Lucernarios = 10,
+            HuecosEste = 11,
+            HuecosOeste = 12,
+            HuecosSur = 13,
+            HuecosNorte = 14,
+            HuecosSuroeste = 15,
+            HuecosSureste = 16,
             MurosN = MurosNorte,
             e_murosN = MurosNorte,
             muros_Norte = MurosNorte,
