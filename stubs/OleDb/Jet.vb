@@ -1,5 +1,4 @@
 ' Part of the Jet stand-in: turns the Jet SQL the program writes into SQLite SQL. The program's SQL stays as it is.
-Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -9,8 +8,8 @@ Friend Module Jet
     Private Const Marca As Char = ChrW(1)
 
     ''' <summary>
-    ''' String literals ('...' and Jet's "...") and #date# literals are set aside first, so that the rules touch only the
-    ''' SQL around them; [bracketed] names are valid SQLite as they are.
+    ''' String literals ('...' and Jet's "...") are set aside first, so that the rules touch only the SQL around them;
+    ''' [bracketed] names are valid SQLite as they are. Only the Jet forms that the program's SQL uses are translated.
     ''' </summary>
     Friend Function Traducir(ByVal sql As String, ByVal conexion As SqliteConnection) As String
         Dim literales As New List(Of String)
@@ -42,11 +41,6 @@ Friend Module Jet
                 If fin < 0 Then fin = sql.Length - 1
                 codigo.Append(sql, i, fin - i + 1)
                 i = fin + 1
-            ElseIf c = "#"c AndAlso sql.IndexOf("#"c, i + 1) > i Then
-                Dim fin As Integer = sql.IndexOf("#"c, i + 1)
-                literales.Add(FechaJet(sql.Substring(i + 1, fin - i - 1)))
-                codigo.Append(Marca & (literales.Count - 1).ToString() & Marca)
-                i = fin + 1
             Else
                 codigo.Append(c)
                 i += 1
@@ -61,37 +55,17 @@ Friend Module Jet
 
     Private Function Reglas(ByVal s As String) As String
         Const Op As RegexOptions = RegexOptions.IgnoreCase
-        ' DELETE * FROM t / DELETE t.* FROM t
-        s = Regex.Replace(s, "^\s*DELETE\s+(\w+\.)?\*\s+FROM\b", "DELETE FROM", Op)
+        ' DELETE * FROM t
+        s = Regex.Replace(s, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", Op)
         ' Jet's True is -1.
         s = Regex.Replace(s, "\bTRUE\b", "-1", Op)
         s = Regex.Replace(s, "\bFALSE\b", "0", Op)
-        ' SELECT ... INTO t FROM ...
-        Dim dentro As Match = Regex.Match(s, "^\s*SELECT\s+(.*?)\s+INTO\s+(\[[^\]]+\]|\w+)\s+(FROM\b.*)$", Op Or RegexOptions.Singleline)
-        If dentro.Success Then
-            s = "CREATE TABLE " & dentro.Groups(2).Value & " AS SELECT " & dentro.Groups(1).Value & " " & dentro.Groups(3).Value
-        End If
-        ' SELECT TOP n ... -> SELECT ... LIMIT n
-        Dim tope As Match = Regex.Match(s, "^(\s*SELECT\s+(?:DISTINCT\s+)?)TOP\s+(\d+)\s+(.*?)\s*;?\s*$", Op Or RegexOptions.Singleline)
-        If tope.Success Then s = tope.Groups(1).Value & tope.Groups(3).Value & " LIMIT " & tope.Groups(2).Value
         ' Jet column types in CREATE TABLE and ALTER TABLE, named as Mono.Data.Sqlite reads them into the same .NET types.
         If Regex.IsMatch(s, "^\s*(CREATE|ALTER)\s+TABLE\b", Op) Then
-            s = Regex.Replace(s, "\b(COUNTER|AUTOINCREMENT|IDENTITY)(\s*\(\s*\d+\s*,\s*\d+\s*\))?(\s+(CONSTRAINT\s+\w+\s+)?PRIMARY\s+KEY)?", "INTEGER PRIMARY KEY AUTOINCREMENT", Op)
-            s = Regex.Replace(s, "\b(INTEGER|LONG|INT4)\b(?!\s+PRIMARY\s+KEY\s+AUTOINCREMENT)", "INT", Op)
-            s = Regex.Replace(s, "\bBYTE\b", "TINYINT", Op)
+            s = Regex.Replace(s, "\b(INTEGER|LONG)\b", "INT", Op)
             ' Jet compares text without regard to case.
             s = Regex.Replace(s, "([\w\]]\s+)(TEXT|MEMO|CHAR|VARCHAR|LONGTEXT)\b(\s*\(\s*\d+\s*\))?", "$1$2$3 COLLATE NOCASE", Op)
         End If
-        ' Jet string concatenation
-        s = s.Replace("&", "||")
-        ' Jet functions with another name in SQLite
-        s = Regex.Replace(s, "\bUCASE\s*\(", "UPPER(", Op)
-        s = Regex.Replace(s, "\bLCASE\s*\(", "LOWER(", Op)
-        s = Regex.Replace(s, "\bMID\s*\(", "SUBSTR(", Op)
-        s = Regex.Replace(s, "\bLEN\s*\(", "LENGTH(", Op)
-        s = Regex.Replace(s, "\bNZ\s*\(", "IFNULL(", Op)
-        s = Regex.Replace(s, "\bNOW\s*\(\s*\)", "datetime('now','localtime')", Op)
-        s = Regex.Replace(s, "\bDATE\s*\(\s*\)", "date('now','localtime')", Op)
         Return s
     End Function
 
@@ -136,13 +110,4 @@ Friend Module Jet
             "ALTER TABLE [" & tabla & "_jet_nueva] RENAME TO [" & tabla & "]; RELEASE jet_alterar"
     End Function
 
-    ''' <summary>Jet reads #m/d/yyyy [h:mm:ss]# (or ISO); SQLite and Mono.Data.Sqlite keep dates as ISO text.</summary>
-    Private Function FechaJet(ByVal texto As String) As String
-        Dim fecha As DateTime
-        Dim formatos() As String = {"M/d/yyyy", "M/d/yyyy H:mm:ss", "M/d/yyyy H:mm", "M/d/yyyy h:mm:ss tt", "yyyy-M-d", "yyyy-M-d H:mm:ss", "yyyy/M/d", "yyyy/M/d H:mm:ss"}
-        If Not DateTime.TryParseExact(texto.Trim(), formatos, CultureInfo.InvariantCulture, DateTimeStyles.None, fecha) Then
-            Throw New OleDbException("Syntax error in date in query expression '#" & texto & "#'.", Nothing)
-        End If
-        Return "'" & fecha.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'"
-    End Function
 End Module

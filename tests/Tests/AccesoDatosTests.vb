@@ -89,17 +89,16 @@ Public Class AccesoDatosTests
     End Sub
 
     <Fact>
-    Public Sub Textos_entre_comiñas_dobres_verdadeiro_falso_datas_e_maiusculas_como_en_Jet()
+    Public Sub Textos_entre_comiñas_dobres_verdadeiro_falso_e_maiusculas_como_en_Jet()
         Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
-        Assert.Equal("", acceso.ejecuta_actualizacion("CREATE TABLE Material (Nombre TEXT, en_norma BIT, Conductividad DOUBLE, Color LONG, data DATETIME)"))
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES (""d'auga """"fría"""""", TRUE, 0.5, 3, #12/31/2008#)"))
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES ('outro', False, 1, 4, #2009-01-02 10:30:00#)"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("CREATE TABLE Material (Nombre TEXT, en_norma BIT, Conductividad DOUBLE, Color LONG)"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES (""d'auga """"fría"""""", TRUE, 0.5, 3)"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Material VALUES ('outro', False, 1, 4)"))
         Dim filas As DataTable = Ler(acceso, "SELECT * FROM Material WHERE en_norma = TRUE")
         Assert.Equal(1, filas.Rows.Count)
         Assert.Equal("d'auga ""fría""", filas.Rows(0).Item("Nombre"))
         Assert.Equal(True, filas.Rows(0).Item("en_norma"))
         Assert.Equal(3, filas.Rows(0).Item("Color"))
-        Assert.Equal(New DateTime(2008, 12, 31), filas.Rows(0).Item("data"))
         ' Jet keeps True as -1, so SQL that compares with -1 finds the same row; and it compares text without regard to case.
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Material WHERE en_norma = -1").Rows.Count)
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Material WHERE Nombre = 'OUTRO'").Rows.Count)
@@ -110,13 +109,14 @@ Public Class AccesoDatosTests
     <Fact>
     Public Sub Os_parametros_van_por_orde_e_o_adaptador_deixa_pechada_a_conexion_pechada()
         Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
-        acceso.ejecuta_actualizacion("CREATE TABLE Proyectos (id_proyecto COUNTER, nombre_proy TEXT(255), en_uso YESNO)")
+        acceso.ejecuta_actualizacion("CREATE TABLE Proyectos (nombre_proy TEXT(255), en_uso BIT, num_plantas INTEGER)")
         acceso.cerrar_conexion()
         Dim conexion As OleDbConnection = acceso.conexion
         conexion.Open()
-        Dim comando As New OleDbCommand("INSERT INTO Proyectos (nombre_proy, en_uso) VALUES (?, ?)", conexion)
+        Dim comando As New OleDbCommand("INSERT INTO Proyectos (nombre_proy, en_uso, num_plantas) VALUES (?, ?, ?)", conexion)
         comando.Parameters.AddWithValue("?", "primeiro")
         comando.Parameters.AddWithValue("?", True)
+        comando.Parameters.AddWithValue("?", 2)
         comando.ExecuteNonQuery()
         conexion.Close()
         Dim consulta As New OleDbCommand("SELECT * FROM Proyectos WHERE en_uso = TRUE AND nombre_proy = ?", conexion)
@@ -125,29 +125,38 @@ Public Class AccesoDatosTests
         Call New OleDbDataAdapter(consulta).Fill(resultado)
         Assert.Equal(ConnectionState.Closed, conexion.State)
         Assert.Equal(1, resultado.Tables(0).Rows.Count)
-        Assert.Equal(1, resultado.Tables(0).Rows(0).Item("id_proyecto"))
+        Assert.Equal(2, resultado.Tables(0).Rows(0).Item("num_plantas"))
         Assert.Throws(Of InvalidOperationException)(Sub() comando.ExecuteNonQuery())
     End Sub
 
     <Fact>
     Public Sub Cambiar_copiar_e_engadir_columnas_conserva_as_filas()
         Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
-        acceso.ejecuta_actualizacion("CREATE TABLE Cerramientos_Materiales (id COUNTER, nombre_material TEXT(50), espesor TEXT(10))")
+        acceso.ejecuta_actualizacion("CREATE TABLE Cerramientos_Materiales (nombre_material TEXT(50), espesor TEXT(10))")
         acceso.ejecuta_actualizacion("INSERT INTO Cerramientos_Materiales (nombre_material, espesor) VALUES ('ladrillo', '0.5')")
         Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ALTER COLUMN espesor DOUBLE"))
         Assert.Equal(0.5, Ler(acceso, "SELECT * FROM Cerramientos_Materiales").Rows(0).Item("espesor"))
         Assert.NotEqual("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ALTER COLUMN non_hai DOUBLE"))
         Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales ADD COLUMN color INTEGER"))
+        Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Cerramientos_Materiales DROP COLUMN color"))
+        Assert.False(Ler(acceso, "SELECT * FROM Cerramientos_Materiales").Columns.Contains("color"))
+    End Sub
 
-        ' SELECT * INTO, as funciones.FTabla_copiar_tabla runs it, keeps the counter of the copied table.
+    <Fact>
+    Public Sub Select_into_copia_a_taboa_co_seu_contador_como_fai_o_actualizador()
+        ' funciones.FTabla_copiar_tabla("Datos_Agentes", "Agentes_LOE", ...) on a copy of General.mdb.
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".mdb")
+        IO.File.Copy("General.mdb", ruta)
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = New OleDbConnection(Jet & ruta)
+        acceso.ejecuta_actualizacion("INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (4, 'Ana')")
         Dim erro As String = ""
-        acceso.ejecuta_consulta("SELECT * INTO Copia FROM Cerramientos_Materiales", erro)
+        acceso.ejecuta_consulta("SELECT * INTO Agentes_copia FROM Datos_Agentes", erro)
         Assert.Equal("", erro)
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Copia (nombre_material, espesor) VALUES ('xeso', 0.01)"))
-        Dim copia As DataTable = Ler(acceso, "SELECT * FROM Copia ORDER BY id")
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Agentes_copia (id_tipo, Nombre) VALUES (1, 'Brais')"))
+        Dim copia As DataTable = Ler(acceso, "SELECT * FROM Agentes_copia ORDER BY id")
         Assert.Equal(2, copia.Rows.Count)
-        Assert.Equal(2, CInt(copia.Rows(1).Item("id")))
-        Assert.Equal("", acceso.ejecuta_actualizacion("ALTER TABLE Copia DROP COLUMN color"))
-        Assert.False(Ler(acceso, "SELECT * FROM Copia").Columns.Contains("color"))
+        Assert.Equal("Ana", copia.Rows(0).Item("Nombre"))
+        Assert.Equal(CLng(copia.Rows(0).Item("id")) + 1, CLng(copia.Rows(1).Item("id")))
     End Sub
 End Class
