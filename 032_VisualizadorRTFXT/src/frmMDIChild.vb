@@ -54,7 +54,7 @@ Public Class frmMDIChild
     End Sub
 
     Private Sub tx_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tx.SelectionChanged
-        If MainToolbarHandler IsNot Nothing And Me.MdiParent IsNot Nothing Then MainToolbarHandler.EnableToolbarButtons()
+        If MainToolbarHandler IsNot Nothing AndAlso MainToolbarHandler.MainForm IsNot Nothing Then MainToolbarHandler.EnableToolbarButtons()
     End Sub
 
     Public ReadOnly Property CanCopy() As Boolean

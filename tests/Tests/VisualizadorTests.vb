@@ -68,7 +68,7 @@ Public Class VisualizadorTests
         Using editor As Visualizador_RTF_XT.Form_Visualizador_RTF_TXC = Editor_aberto()
             Dim barra As ToolBar = editor.Controls.OfType(Of ToolBar)().Single(Function(b) b.GetType() Is GetType(ToolBar))
             Dim botons As New Visualizador_RTF_XT.ToolbarHandler With {.MainForm = editor, .MainFormToolbar = barra}
-            ' With no document open, Save (button 2) and Print (button 4) are off.
+            ' With no document open, Save (button 2) and Print preview (button 4) are off.
             botons.EnableToolbarButtons()
             Assert.False(barra.Buttons(2).Enabled)
             Assert.False(barra.Buttons(4).Enabled)
