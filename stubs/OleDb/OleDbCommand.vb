@@ -5,17 +5,10 @@ Imports Mono.Data.Sqlite
 Public Class OleDbCommand
     Implements IDisposable
 
-    Public Property CommandText As String
-    Public Property Connection As OleDbConnection
+    Friend ReadOnly CommandText As String
+    Friend ReadOnly Connection As OleDbConnection
     Public Property Transaction As OleDbTransaction
     Public ReadOnly Property Parameters As New OleDbParameterCollection
-
-    Public Sub New()
-    End Sub
-
-    Public Sub New(ByVal cmdText As String)
-        CommandText = cmdText
-    End Sub
 
     Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
         CommandText = cmdText

@@ -6,28 +6,13 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 
 Public Class OleDbConnection
-    Implements IDisposable
 
-    Private cadena As String
+    Private ReadOnly cadena As String
     Friend Sqlite As SqliteConnection
-
-    Public Sub New()
-        cadena = ""
-    End Sub
 
     Public Sub New(ByVal connectionString As String)
         cadena = connectionString
     End Sub
-
-    Public Property ConnectionString() As String
-        Get
-            Return cadena
-        End Get
-        Set(ByVal value As String)
-            If State <> ConnectionState.Closed Then Throw New InvalidOperationException("The connection is open.")
-            cadena = value
-        End Set
-    End Property
 
     Public ReadOnly Property State() As ConnectionState
         Get
@@ -71,12 +56,8 @@ Public Class OleDbConnection
 
     Public Function BeginTransaction() As OleDbTransaction
         If State <> ConnectionState.Open Then Throw New InvalidOperationException("BeginTransaction requires an open connection.")
-        Return New OleDbTransaction(Me, Sqlite.BeginTransaction())
+        Return New OleDbTransaction(Sqlite.BeginTransaction())
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Close()
-    End Sub
 
     ''' <summary>Full path of the file, with "\" as separator too and each part matched without regard to case.</summary>
     Friend Shared Function RutaReal(ByVal ruta As String) As String

@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 Public Class OleDbDataAdapter
     Implements IDisposable
 
-    Public Property SelectCommand As OleDbCommand
+    Private ReadOnly SelectCommand As OleDbCommand
 
     Public Sub New(ByVal selectCommand As OleDbCommand)
         Me.SelectCommand = selectCommand

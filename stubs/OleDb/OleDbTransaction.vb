@@ -2,13 +2,10 @@
 Imports Mono.Data.Sqlite
 
 Public Class OleDbTransaction
-    Implements IDisposable
 
-    Friend ReadOnly Conexion As OleDbConnection
     Friend ReadOnly Sqlite As SqliteTransaction
 
-    Friend Sub New(ByVal con As OleDbConnection, ByVal trans As SqliteTransaction)
-        Conexion = con
+    Friend Sub New(ByVal trans As SqliteTransaction)
         Sqlite = trans
     End Sub
 
@@ -18,9 +15,5 @@ Public Class OleDbTransaction
 
     Public Sub Rollback()
         Sqlite.Rollback()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Sqlite.Dispose()
     End Sub
 End Class
