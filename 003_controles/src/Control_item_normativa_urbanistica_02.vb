@@ -14,7 +14,7 @@ Public Class Control_item_normativa_urbanistica_02
     Private _seleccionado As Boolean
     Private _color_seleccionado As Color = Color.FromArgb(&H5C, &H78, &H8F)
     Private _color_de_fondo As Color = Color.White
-    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.espanol
     Private _color_Readonly As Color = Color.FromArgb(&HE2, &HEC, &HF2)
     Private _color_no_Readonly As Color = Color.White
     Private _modificado As Boolean = False

@@ -79,7 +79,7 @@ Partial Public Class polgarinho
         Return bReturn
     End Function
 
-    Public Function AddPolgarinhoLink(ByVal strNewLinkLabel As String, ByVal indice) As Object
+    Public Function AddPolgarinhoLink(ByVal strNewLinkLabel As String, ByVal indice As Object) As Object
 
         iItemCount += 1
         Dim lblNewLink As New ctrl_Elem_estructura_menu()

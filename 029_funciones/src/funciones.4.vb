@@ -102,6 +102,19 @@ Partial Public Class funciones
         Return resultado
     End Function
 
+    ''' <summary>
+    ''' The picture of the active window, frame and caption included, as it stands on the screen.
+    ''' Throws when no window of the program is active.
+    ''' </summary>
+    Private Shared Function GetWindowCapture() As System.Drawing.Image
+        Dim limites As Rectangle = Form.ActiveForm.Bounds
+        Dim imaxe As New Bitmap(limites.Width, limites.Height)
+        Using g As Graphics = Graphics.FromImage(imaxe)
+            g.CopyFromScreen(limites.Location, Point.Empty, limites.Size)
+        End Using
+        Return imaxe
+    End Function
+
 
 
     ''' <summary>
