@@ -71,11 +71,14 @@ Public Class AccesoDatosTests
     End Sub
 
     <Fact>
-    Public Sub A_ruta_con_barras_de_Windows_e_outras_maiusculas_atopa_a_base()
-        Dim conexion As New OleDbConnection(Jet & "BD\VAILLANT.MDB")
-        conexion.Open()
-        Assert.Equal(ConnectionState.Open, conexion.State)
-        conexion.Close()
+    Public Sub A_ruta_con_barras_de_Windows_atopa_o_catalogo_de_Vaillant()
+        ' The connection string of Instalaciones.tipos_vaillant, and a name in other case as Windows would find it too.
+        Dim acceso As New Acceso_datos.Acceso_datos
+        For Each ruta As String In New String() {"bd\Vaillant.mdb", "BD\VAILLANT.MDB"}
+            acceso.conexion = New OleDbConnection(Jet & ruta)
+            Assert.Equal(0, Ler(acceso, "SELECT * FROM Xeradores_de_calor_Vaillant WHERE Gama in ('ecoTEC')").Rows.Count)
+            acceso.cerrar_conexion()
+        Next
     End Sub
 
     <Fact>
