@@ -31,6 +31,7 @@ CREATE TABLE cuestionario_estadistica_checks (Panel INT, indice INT, ck1 BIT, ck
 CREATE TABLE cuestionario_estadistica_radio_check (Panel INT, indice INT, checked BIT);
 CREATE TABLE cumplimiento_normativa_planeamiento (planeamiento MEMO COLLATE NOCASE, clasificacionurb MEMO COLLATE NOCASE, VolumenEdificado MEMO COLLATE NOCASE);
 CREATE TABLE Cumplimiento_Normativa_urb (posicion INT, Parametro TEXT COLLATE NOCASE, Normativa TEXT COLLATE NOCASE, Proyecto TEXT COLLATE NOCASE);
+CREATE TABLE Cumplimiento_normativa_urb_art59 (planeamiento MEMO COLLATE NOCASE, clasificacionurb MEMO COLLATE NOCASE, VolumenEdificado MEMO COLLATE NOCASE);
 CREATE TABLE Datos_Agentes (id INTEGER PRIMARY KEY AUTOINCREMENT, id_tipo INT, Nombre TEXT(255) COLLATE NOCASE, Apellido TEXT(255) COLLATE NOCASE, NIF TEXT(50) COLLATE NOCASE, Colegiado_Cod TEXT(50) COLLATE NOCASE, Colegio TEXT(255) COLLATE NOCASE, CCC TEXT(50) COLLATE NOCASE, Direccion TEXT(255) COLLATE NOCASE, CP TEXT(50) COLLATE NOCASE, Municipio TEXT(255) COLLATE NOCASE, Provincia TEXT(255) COLLATE NOCASE, Telefono TEXT(50) COLLATE NOCASE, Fax TEXT(50) COLLATE NOCASE, Movil TEXT(50) COLLATE NOCASE, Otro_Telefono TEXT(50) COLLATE NOCASE, correo_e TEXT(255) COLLATE NOCASE, Observaciones MEMO COLLATE NOCASE, fecha TEXT(50) COLLATE NOCASE, sexo TEXT(50) COLLATE NOCASE, Delegacion TEXT(255) COLLATE NOCASE, Representante TEXT(255) COLLATE NOCASE);
 CREATE TABLE datos_finca_lindes (id INT, ck1 BIT, ck2 BIT, ck3 BIT, otros TEXT COLLATE NOCASE);
 CREATE TABLE Datos_Localizacion (zona_temp_grados_dia TEXT COLLATE NOCASE, zona_temp_minima TEXT COLLATE NOCASE, zona_sismica TEXT COLLATE NOCASE, zona_eolica TEXT COLLATE NOCASE, sZonaEolicaCTE TEXT(255) COLLATE NOCASE, sZonaTermicaCTE TEXT(255) COLLATE NOCASE, temp_minima TEXT COLLATE NOCASE, raios_por_km2 DOUBLE, valor_zona_sismica TEXT COLLATE NOCASE, dValorAltura DOUBLE, temp_terreno TEXT COLLATE NOCASE, valor_zona_climatica_CTE INT, iValorZonaPluviometricaCTE INT, temp_grados_dia TEXT COLLATE NOCASE, temp_local_no_calefactado TEXT COLLATE NOCASE, temp_interior TEXT COLLATE NOCASE);
@@ -256,6 +257,7 @@ CREATE TABLE Pro_Nec_Dat_Fin (Desc_Top TEXT COLLATE NOCASE, Desc_Orientacion TEX
 CREATE TABLE Pro_Nec_Niv_Loc_Tab (id INTEGER PRIMARY KEY AUTOINCREMENT, id_nivel INT, nombre_local TEXT COLLATE NOCASE, superficie_local TEXT COLLATE NOCASE);
 CREATE TABLE Pro_Nec_Niv_Tab (util TEXT COLLATE NOCASE, total TEXT COLLATE NOCASE, computable TEXT COLLATE NOCASE);
 CREATE TABLE Proy_Basico_antecedentes (num_parcelacion TEXT COLLATE NOCASE, data_plan_parcial TEXT COLLATE NOCASE, Arquitecto TEXT COLLATE NOCASE, data_licenza TEXT COLLATE NOCASE, texto_antecedentes TEXT COLLATE NOCASE);
+CREATE TABLE Proy_Basico_datos_da_finca (Texto_situacion MEMO COLLATE NOCASE, Texto_superficie MEMO COLLATE NOCASE, Texto_forma MEMO COLLATE NOCASE, Texto_lindes MEMO COLLATE NOCASE);
 CREATE TABLE Proy_Basico_memoria_constructiva (Texto TEXT COLLATE NOCASE);
 CREATE TABLE Sectores (eTipo_elemento INT);
 CREATE TABLE Textos_proyecto (solucion_adoptada TEXT COLLATE NOCASE, servidumbres_aparentes TEXT COLLATE NOCASE, definicion_trabajo TEXT COLLATE NOCASE);
