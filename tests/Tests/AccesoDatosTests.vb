@@ -48,6 +48,8 @@ Public Class AccesoDatosTests
         Assert.Equal("Casa ""A""", fila.Item("nombre_proy"))
         Assert.True(CInt(fila.Item("id_proyecto")) > 0)
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Datos_Programa_Memorias").Rows.Count)
+        ' The working folder is shared with the other tests: the project goes again, as Elimina_proxecto removes it.
+        Assert.Equal("", acceso.ejecuta_actualizacion("DELETE FROM Proyectos WHERE id_proyecto = " & fila.Item("id_proyecto").ToString()))
         acceso.cerrar_conexion()
 
         acceso.conexion = proxecto
@@ -55,6 +57,7 @@ Public Class AccesoDatosTests
         Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"insert into estados (ID_FORM, ID_IDIOMA, ESTADO) values (" & formulario & ", 0, 1)", "", "update estados set estado = 2 where ID_FORM = " & formulario}))
         Assert.Equal(2, Ler(acceso, "select * from estados where id_form = " & formulario & " and id_idioma = 0").Rows(0).Item("estado"))
         Assert.Equal(ConnectionState.Open, proxecto.State)
+        acceso.ejecuta_actualizacion("DELETE * FROM estados WHERE ID_FORM = " & formulario)
         acceso.cerrar_conexion()
         Assert.Equal(ConnectionState.Closed, proxecto.State)
     End Sub
