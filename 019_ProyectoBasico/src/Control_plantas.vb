@@ -464,7 +464,7 @@ Public Class Control_plantas
                                       texto, _
                                       pe_de_paxina, _
                                       texto, _
-                                      Form_Informacion_Rtf.visualizar_rtf.visualizar)
+                                      Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     End Sub
@@ -472,7 +472,7 @@ Public Class Control_plantas
     Private Sub Lkl_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
         'Visualizar ficheiro obtido do RC   nome_fichero
-        Dim frm_information_rtf As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.visualizar)
+        Dim frm_information_rtf As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         frm_information_rtf.titulo_formulario = cargar_mensaxe("titulo_usos_previstos", _idioma)
         frm_information_rtf.Titulo = frm_information_rtf.titulo_formulario

@@ -341,12 +341,12 @@ Public Class Control_vivendas
                                                    Windows.Forms.RichTextBoxStreamType.RichText, _
                                                    nome_pestana, _
                                                     rtf, texto_nome_programa, _
-                                                    Form_Informacion_Rtf.visualizar_rtf.visualizador_catastro_rtf)
+                                                    Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     Private Sub Lkl_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
         Dim frm As Form_Informacion_Rtf
-        frm = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.visualizador_catastro_rtf)
+        frm = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("titulo_usos_previstos", Me._idioma)
         frm.Titulo = frm.titulo_formulario
         frm.pe_de_paxina = ""

@@ -113,9 +113,9 @@ Partial Public Class Form_Proy_Bas_orzamento
         PorcentaxeRestante = 100
 
         'Añadimos los campos iva gastos_gen y beneficio_ind
-        funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "iva", " double", conexion_p)
-        funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "gastos_gen", " double", conexion_p)
-        funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "beneficio_ind", " double", conexion_p)
+        funciones.funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "iva", " double", conexion_p)
+        funciones.funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "gastos_gen", " double", conexion_p)
+        funciones.funciones.FTabla_inserta_campo_tabla("Presupuesto_basico", "beneficio_ind", " double", conexion_p)
 
         'Creamos el array que nos permitirá cambiar de capítulo
         Dim i As Integer
@@ -148,7 +148,7 @@ Partial Public Class Form_Proy_Bas_orzamento
             Dim nom_archivo As String = "datos"
 
             ' This sets the directorio field that the file path below is built from.
-            directorio = get_directorio_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
+            directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
 
 
             ' The path is ruta_proyecto, then directorio, then "\datos.xml". No separator is

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.io
 Imports funciones.funciones
 Imports Acceso_datos
-Imports System.Data.oledb
+Imports OleDb
 Imports Idiomas
 
 Partial Public Class Form_Proy_Bas_orzamento
@@ -387,4 +387,49 @@ Partial Public Class Form_Proy_Bas_orzamento
         Next
     End Sub
 
+
+    Private Sub generar_rtf()
+        fichero = get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub linkAjustarPEM_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkAjustarPEM.LinkClicked
+        Dim valor As Double = obten_doble(InputBox(linkAjustarPEM.Text, Me.Text, lb_pem.Text))
+        If valor > 0 Then ajustar_a_pem(valor)
+    End Sub
+
+    Private Sub linkAjustarPEC_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkAjustarPEC.LinkClicked
+        Dim valor As Double = obten_doble(InputBox(linkAjustarPEC.Text, Me.Text, lb_Pec.Text))
+        Dim factor As Double = (1 + (obten_doble(tb_gg.Text) + obten_doble(tb_bi.Text)) / 100) * (1 + obten_doble(tb_iva.Text) / 100)
+        If valor > 0 Then ajustar_a_pem(valor / factor)
+    End Sub
+
+    Private Sub ajustar_a_pem(ByVal valor As Double)
+        Dim anterior As Double = PEM
+        PEM = valor
+        If Quavirix_orzamento_porcentaxes.Checked Then
+            ajusta_pem(1)
+        ElseIf anterior > 0 Then
+            ajusta_pem(valor / anterior)
+        End If
+        modificado = True
+    End Sub
 End Class

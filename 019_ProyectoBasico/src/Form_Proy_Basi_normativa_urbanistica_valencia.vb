@@ -356,13 +356,13 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         texto_rtf = Chr(60) & Chr(63) & "xml version=" & Chr(34) & "1.0" & Chr(34) & " encoding=" & Chr(34) & "UTF-8" & Chr(34) & " " & Chr(63) & Chr(62)
         texto_rtf &= "<" & Chr(63) & "xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & Chr(63) & ">"
         texto_rtf &= "<informe>"
-        texto_rtf &= "<titulo_rtf>" & Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.leer_arquivo_resx("titulo_general", CType(idiomaToInt(), Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
+        texto_rtf &= "<titulo_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_general", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
 
 
         If Quavirix_01_asistencia.Checked Then
             ' From here fichero names the template. The catalog name is kept in fic_aux.
             fichero = "plantilla_B_T1"
-            texto_rtf &= "<texto_rtf>" & Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.leer_arquivo_resx("just_norm_urba_valencia", CType(idiomaToInt(), Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
+            texto_rtf &= "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("just_norm_urba_valencia", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
             texto_rtf &= Xml_asistencia()
 
         ElseIf Quavirix_01_texto.Checked Then
@@ -597,4 +597,34 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         End If
     End Sub
 
+
+    Private Sub Form_Proyecto_Basico_normativa_urbanistica_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a_01_Evento_click_co_rato()
+        modificar_datos_proxecto(forms_comunes.tipo_datos_proxecto.nome_proxecto)
+    End Sub
+    Private Sub Control_ir_a_02_Evento_click_co_rato()
+        modificar_datos_proxecto(forms_comunes.tipo_datos_proxecto.localizacion)
+    End Sub
+    Private Sub Control_ir_a_03_Evento_click_co_rato()
+        modificar_datos_proxecto(forms_comunes.tipo_datos_proxecto.localizacion)
+    End Sub
+    Private Sub modificar_datos_proxecto(ByVal tipo As forms_comunes.tipo_datos_proxecto)
+        Dim formulario As New forms_comunes.form_modificar_proxecto(conexion_CAT, conexion_P, conexion_G, tipo)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim resultado_bd As String = ""
+        acceso_bd.conexion = conexion_P
+        Dim ds As DataSet = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto", resultado_bd)
+        If resultado_bd = "" AndAlso ds.Tables(0).Rows.Count > 0 Then
+            Txt_municipio.Text = funciones.funciones.FixNull(ds.Tables(0).Rows(0).Item("municipio"))
+            Txt_proyecto.Text = funciones.funciones.FixNull(ds.Tables(0).Rows(0).Item("nombre_proy"))
+            Txt_numero.Text = funciones.funciones.FixNull(ds.Tables(0).Rows(0).Item("numero_direccion"))
+            modificado = True
+        End If
+    End Sub
 End Class

@@ -727,4 +727,17 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
 #End Region
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+    End Sub
+
+    Private Sub Form_Estudio_Previo_datos_finca_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

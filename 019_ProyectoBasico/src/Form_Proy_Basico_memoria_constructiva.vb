@@ -59,7 +59,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
 
     Private Sub recargar_idioma()
         Dim titulo As String = mostrar_mensaje("titulo_memoria_constructiva", False, MsgBoxStyle.Information, "")
-        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_constructiva", False, MsgBoxStyle.Information, ""), titulo, "", titulo, Form_Informacion_Rtf.visualizar_rtf.abrir)
+        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_constructiva", False, MsgBoxStyle.Information, ""), titulo, "", titulo, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -270,4 +270,23 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
         modificado = True
     End Sub
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+    End Sub
+
+    Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Enum Form_estado
+        iniciado = 1
+        Finalizado = 2
+    End Enum
 End Class

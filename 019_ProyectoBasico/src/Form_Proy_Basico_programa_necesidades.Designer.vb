@@ -222,7 +222,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         '
         Me.Ctrl_plantas.BackColor = System.Drawing.Color.White
         Me.Ctrl_plantas.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_plantas.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Gallego
+        Me.Ctrl_plantas.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Ctrl_plantas.Location = New System.Drawing.Point(-1, -1)
         Me.Ctrl_plantas.Modificado = False
         Me.Ctrl_plantas.Name = "Ctrl_plantas"
@@ -253,7 +253,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         '
         Me.Ctrl_vivendas.BackColor = System.Drawing.Color.FromArgb(CType(226, Byte), CType(236, Byte), CType(242, Byte))
         Me.Ctrl_vivendas.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_vivendas.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Gallego
+        Me.Ctrl_vivendas.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Ctrl_vivendas.Location = New System.Drawing.Point(-1, -1)
         Me.Ctrl_vivendas.Modificado = False
         Me.Ctrl_vivendas.Name = "Ctrl_vivendas"
@@ -284,7 +284,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         '
         Me.Ctrl_locais.BackColor = System.Drawing.Color.FromArgb(CType(226, Byte), CType(236, Byte), CType(242, Byte))
         Me.Ctrl_locais.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_locais.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Gallego
+        Me.Ctrl_locais.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Ctrl_locais.Location = New System.Drawing.Point(-1, -1)
         Me.Ctrl_locais.Modificado = False
         Me.Ctrl_locais.Name = "Ctrl_locais"
@@ -318,7 +318,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         '
         Me.Ctrl_zonas_comunes.BackColor = System.Drawing.Color.FromArgb(CType(226, Byte), CType(236, Byte), CType(242, Byte))
         Me.Ctrl_zonas_comunes.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_zonas_comunes.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Gallego
+        Me.Ctrl_zonas_comunes.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Ctrl_zonas_comunes.Location = New System.Drawing.Point(-1, -1)
         Me.Ctrl_zonas_comunes.Modificado = False
         Me.Ctrl_zonas_comunes.Name = "Ctrl_zonas_comunes"

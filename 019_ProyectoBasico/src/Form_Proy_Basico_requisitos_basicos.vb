@@ -50,7 +50,7 @@ Public Class Form_Proy_Basico_requisitos_basicos
     Private Sub recargar_idioma()
 
         Dim titulo As String = mostrar_mensaje("titulo_requisitos_basicos", False, MsgBoxStyle.Information, "")
-        Control_informacion.Cargar_Texto(mostrar_mensaje("info_requisitos_basicos", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.si)
+        Control_informacion.Cargar_Texto(mostrar_mensaje("info_requisitos_basicos", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -192,7 +192,7 @@ Public Class Form_Proy_Basico_requisitos_basicos
             Doc_origen.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml")
 
         Catch ex As System.Exception
-            mostrar_mensaje(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
+            mostrar_mensaje(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation)
             ' If the XML cannot be read, no transform is attempted.
             Exit Sub
         End Try
@@ -210,7 +210,7 @@ Public Class Form_Proy_Basico_requisitos_basicos
             Texto.Close()
 
         Catch ex As System.Exception
-            mostrar_mensaje(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
+            mostrar_mensaje(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
@@ -222,5 +222,25 @@ Public Class Form_Proy_Basico_requisitos_basicos
 
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         modificado = True
+    End Sub
+
+    Private Sub Form_Estudio_Previo_datos_finca_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        generar_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
     End Sub
 End Class

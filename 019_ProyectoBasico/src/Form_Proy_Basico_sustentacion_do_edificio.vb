@@ -36,7 +36,7 @@ Partial Public Class Form_Proy_Basico_sustentacion_do_edificio
     End Sub
     Private Sub recargar_idioma()
         Dim titulo As String = mostrar_mensaje("titulo_memoria_constructiva", False, MsgBoxStyle.Information, "")
-        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_constructiva", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.visualizar_arriba)
+        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_constructiva", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -166,4 +166,17 @@ Partial Public Class Form_Proy_Basico_sustentacion_do_edificio
         modificado = True
     End Sub
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        genera_rtf()
+    End Sub
+
+    Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

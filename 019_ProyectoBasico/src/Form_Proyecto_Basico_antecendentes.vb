@@ -41,9 +41,9 @@ Public Class Form_Proyecto_Basico_antecendentes
     Private Sub recargar_idioma()
         Dim titulo_mensaje_box As String = Me.mostrar_mensaje("titulo_antecedentes", False, MsgBoxStyle.Information, "")
         ' The RTF resource name is "Info_antecedentes" plus the current language's extension.
-        Me.Control_informacion_02.Cargar_RTF(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Info_antecedentes" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt)), RichTextBoxStreamType.RichText, titulo_mensaje_box, "", titulo_mensaje_box, controles.Form_Informacion_Rtf.visualizar_rtf.Si)
+        Me.Control_informacion_02.Cargar_RTF(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Info_antecedentes" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt)), RichTextBoxStreamType.RichText, titulo_mensaje_box, "", titulo_mensaje_box, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
-        Me.Control_informacion.Cargar_Texto(Me.mostrar_mensaje("info_antecedentes", False, MsgBoxStyle.Information, ""), titulo_mensaje_box, "", titulo_mensaje_box, controles.Form_Informacion_Rtf.visualizar_rtf.Si)
+        Me.Control_informacion.Cargar_Texto(Me.mostrar_mensaje("info_antecedentes", False, MsgBoxStyle.Information, ""), titulo_mensaje_box, "", titulo_mensaje_box, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
     ''' <summary>
@@ -411,5 +411,19 @@ Public Class Form_Proyecto_Basico_antecendentes
 
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         Me.modificado = True
+    End Sub
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+    End Sub
+
+    Private Sub Form_Estudio_Previo_datos_finca_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
     End Sub
 End Class

@@ -629,4 +629,18 @@ Public Class Form_Proyecto_Basico_datos_finca
     Private Sub TextControl_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_desc_topografica.TextoModificado, TextControl_desc_orientacion.TextoModificado
         modificado = True
     End Sub
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+    End Sub
+
+    Private Sub Form_Estudio_Previo_datos_finca_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -61,4 +61,11 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
         MyBase.Dispose(disposing)
     End Sub
 
+
+    Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

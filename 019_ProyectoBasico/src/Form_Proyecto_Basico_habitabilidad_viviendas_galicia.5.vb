@@ -559,4 +559,11 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
 
 #End Region
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+    End Sub
 End Class

@@ -196,7 +196,7 @@ Partial Class Form_Proyecto_Basico_normativa_urbanistica
         'Control_lista_normativa_urbanistica
         '
         Me.Control_lista_normativa_urbanistica.Elementos = Nothing
-        Me.Control_lista_normativa_urbanistica.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gallego
+        Me.Control_lista_normativa_urbanistica.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_normativa_urbanistica.Location = New System.Drawing.Point(10, 8)
         Me.Control_lista_normativa_urbanistica.Modificado = False
         Me.Control_lista_normativa_urbanistica.Name = "Control_lista_normativa_urbanistica"

@@ -167,7 +167,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
 
     Private Sub recargar_idioma()
         Dim titulo_rtf As String = mostrar_mensaje("titulo_memoria_urbanistica", False, MsgBoxStyle.Information, "")
-        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_urbanistica", False, MsgBoxStyle.Information, ""), titulo_rtf, "", titulo_rtf, controles.Form_Informacion_Rtf.visualizar_rtf.normal)
+        Control_informacion.Cargar_Texto(mostrar_mensaje("info_memoria_urbanistica", False, MsgBoxStyle.Information, ""), titulo_rtf, "", titulo_rtf, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -365,10 +365,10 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         contenido = "<?xml version=" & Chr(34) & "1.0" & Chr(34) & " encoding=" & Chr(34) & "UTF-8" & Chr(34) & " ?>"
         contenido = contenido & "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) _
             & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?><informe>"
-        contenido = contenido & "<titulo_rtf>" & Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.leer_arquivo_resx("titulo_general", CType(Me.idiomaToInt, Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
+        contenido = contenido & "<titulo_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_general", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
         If Me.Quavirix_01_asistencia.Checked Then
             fichero = "plantilla_B_T1"
-            contenido = contenido & "<texto_rtf>" & Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.leer_arquivo_resx("just_norm_urba_general", CType(Me.idiomaToInt, Idiomas_proyecto_basico.Clase_idiomas_proyecto_basico.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
+            contenido = contenido & "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("just_norm_urba_general", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
             contenido = contenido & Xml_asistencia()
         ElseIf Me.Quavirix_01_texto.Checked Then
             fichero = "plantilla_A_T1"
@@ -509,4 +509,11 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         End If
     End Sub
 
+
+    Private Sub Form_Proyecto_Basico_normativa_urbanistica_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

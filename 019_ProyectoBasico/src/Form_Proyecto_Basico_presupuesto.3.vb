@@ -337,4 +337,45 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
     End Sub
 
 
+
+    Private Sub generar_rtf()
+        fichero = get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim actual As Double = obten_doble(lb_pem.Text)
+        Dim valor As Double = obten_doble(InputBox(Button1.Text, Me.Text, lb_pem.Text))
+        If actual > 0 And valor > 0 Then ajustar(valor / actual)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim actual As Double = obten_doble(lb_Pec.Text)
+        Dim valor As Double = obten_doble(InputBox(Button2.Text, Me.Text, lb_Pec.Text))
+        If actual > 0 And valor > 0 Then ajustar(valor / actual)
+    End Sub
+
+    Private Sub ajustar(ByVal relacion As Double)
+        ajusta_pem(relacion)
+        calcula_PEC()
+        modificado = True
+    End Sub
 End Class

@@ -1432,4 +1432,18 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
     End Sub
 
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+    End Sub
+
+    Private Sub Form_Proyecto_Basico_programa_necesidades_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -902,4 +902,11 @@ Public Class Form_normativa_oblig_cump
 
 #End Region
 
+
+    Private Sub Form_normativa_oblig_cump_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -105,7 +105,7 @@ Public Class Form_solucion_adoptada
         Dim cadena As String
         cadena = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         cadena = cadena + "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
-        cadena = cadena + "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_solucion_adoptada", False, MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "")) & "</titulo_rtf>"
+        cadena = cadena + "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_solucion_adoptada", False, MsgBoxStyle.Information Or MsgBoxStyle.OKOnly, "")) & "</titulo_rtf>"
         ' Accent conversion runs over the whole string after the title has been escaped.
         cadena = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(cadena)
         archivo.WriteLine(cadena)
@@ -133,7 +133,7 @@ Public Class Form_solucion_adoptada
             ' If loading fails, a message is shown and the transform still runs.
             xmlDoc_proc.Load(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml")
         Catch expt As System.Exception
-            mostrar_mensaje(expt.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly)
+            mostrar_mensaje(expt.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly)
         End Try
 
         'Creates a XslTransform object and loads the stylesheet.
@@ -148,7 +148,7 @@ Public Class Form_solucion_adoptada
             xslt.Transform(xmlDoc_proc, Nothing, writer_proc, Nothing)
             writer_proc.Close()
         Catch expt As Exception
-            mostrar_mensaje(expt.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly)
+            mostrar_mensaje(expt.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly)
 
         End Try
 
@@ -196,5 +196,27 @@ Public Class Form_solucion_adoptada
 
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         modificado = True
+    End Sub
+
+    Private Sub Form_Proyecto_Basico_def_trabajo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
+        generar_rtf(fichero, directorio)
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
     End Sub
 End Class
