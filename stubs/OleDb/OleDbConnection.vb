@@ -37,7 +37,7 @@ Public Class OleDbConnection
         If Not File.Exists(ruta) Then
             Throw New OleDbException("Could not find file '" & ruta & "'.", Nothing)
         End If
-        Dim conexion As New SqliteConnection("Data Source=" & ruta)
+        Dim conexion As New SqliteConnection(New SqliteConnectionStringBuilder() With {.DataSource = ruta}.ToString())
         Try
             conexion.Open()
         Catch ex As SqliteException
