@@ -26,9 +26,10 @@ CREATE TABLE CTE_Ins_Cal_Sis_Cal_Val (Id_proyecto INT, Id_Relacionado INT, Valor
 CREATE TABLE CTE_Ins_Cal_Tip_Edi_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Vas_Exp_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE cuestionario_estadistica (fecha TEXT COLLATE NOCASE, urbano TEXT COLLATE NOCASE, urbanizable TEXT COLLATE NOCASE, no_urbanizable TEXT COLLATE NOCASE, PO TEXT COLLATE NOCASE, no_PO TEXT COLLATE NOCASE, VPO TEXT COLLATE NOCASE, otra_VPO TEXT COLLATE NOCASE, num_VPO TEXT COLLATE NOCASE, tiempo_comienzo_obra TEXT COLLATE NOCASE, tiempo_duracion_obra TEXT COLLATE NOCASE, telef_tecnico TEXT COLLATE NOCASE, telef_promotor TEXT(50) COLLATE NOCASE, obras_edificios TEXT COLLATE NOCASE, obras_locales TEXT COLLATE NOCASE, nueva_planta TEXT COLLATE NOCASE, rehabilitacion TEXT COLLATE NOCASE, demolicion_exclusivamente TEXT COLLATE NOCASE, con_demolicion TEXT COLLATE NOCASE, sin_demolicion TEXT COLLATE NOCASE);
-CREATE TABLE cuestionario_estadistica_checkbox (Panel INT, indice INT, checked BIT);
-CREATE TABLE cuestionario_estadistica_checks (Panel INT, indice INT, ck1 BIT, ck2 BIT, ck3 BIT, ck4 BIT, ck5 BIT);
-CREATE TABLE cuestionario_estadistica_radio_check (Panel INT, indice INT, checked BIT);
+CREATE TABLE cuestionario_estadistica_checkbox (Panel TEXT COLLATE NOCASE, indice INT, checked BIT);
+CREATE TABLE cuestionario_estadistica_checks (Panel TEXT COLLATE NOCASE, indice INT, ck1 BIT, ck2 BIT, ck3 BIT, ck4 BIT, ck5 BIT);
+CREATE TABLE cuestionario_estadistica_radio_check (Panel TEXT COLLATE NOCASE, indice INT, checked BIT);
+CREATE TABLE cuestionario_estadistica_textbox (Panel TEXT(255) COLLATE NOCASE, indice INT, texto MEMO COLLATE NOCASE);
 CREATE TABLE cumplimiento_normativa_planeamiento (planeamiento MEMO COLLATE NOCASE, clasificacionurb MEMO COLLATE NOCASE, VolumenEdificado MEMO COLLATE NOCASE);
 CREATE TABLE Cumplimiento_Normativa_urb (posicion INT, Parametro TEXT COLLATE NOCASE, Normativa TEXT COLLATE NOCASE, Proyecto TEXT COLLATE NOCASE);
 CREATE TABLE Cumplimiento_normativa_urb_art59 (planeamiento MEMO COLLATE NOCASE, clasificacionurb MEMO COLLATE NOCASE, VolumenEdificado MEMO COLLATE NOCASE);
