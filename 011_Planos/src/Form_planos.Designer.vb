@@ -98,7 +98,7 @@ Partial Class Form_planos
         '
         'Control_lista_planos
         '
-        Me.Control_lista_planos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_planos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_planos.Location = New System.Drawing.Point(21, 104)
         Me.Control_lista_planos.Modificado = False
         Me.Control_lista_planos.Name = "Control_lista_planos"

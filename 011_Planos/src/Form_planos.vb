@@ -171,6 +171,18 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
         Me.Control_lista_planos.Modificado = False
     End Sub
 
+    ''' <summary>
+    ''' Joined in New. Changes still unsaved in the list are saved, as the save button does, when
+    ''' the form closes.
+    ''' </summary>
+    Private Sub Form_planos_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If Me.Control_lista_planos.Modificado Then
+            grabar_estado()
+            graba_datos()
+            Me.Control_lista_planos.Modificado = False
+        End If
+    End Sub
+
     Private Sub grabar_estado()
         ' Status 1 marks the section as modified; the event lets listeners refresh the
         ' "planos" entry.
@@ -334,7 +346,7 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
         Dim menu As String = titulo_ventana
         Dim imagen As String = ""
 
-        Control_informacion.Cargar_RTF(Recurso, RichTextBoxStreamType.RichText, nombre_ventana, imagen, menu, Form_Informacion_Rtf.visualizar_rtf.visualizar_con_barra)
+        Control_informacion.Cargar_RTF(Recurso, RichTextBoxStreamType.RichText, nombre_ventana, imagen, menu, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 

@@ -3,14 +3,6 @@ Imports funciones.funciones
 Partial Public Class form_mapa
     Inherits formulario_resx.form_resx
 
-    Public dValorZonaRaios As Double
-    Public dValorAltura As Double
-    Public iValorZonaClimaticaCTE As Integer
-    Public sZonaEolicaCTE As String
-    Public iValorZonaPluviometricaCTE As Integer
-
-    Public y_mapa As Integer
-
 
     'Esta función permite calcular la zona de grados-dia a partir de las coordenadas del pixel de la imagen
     Public Function calcular_grados_dia_anuales(ByVal x As Integer, ByVal y As Integer) As String
@@ -680,6 +672,14 @@ Partial Public Class form_mapa
 
     Private Sub btn_Cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancelar.Click
 
+        Me.Close()
+
+    End Sub
+
+    Private Sub btn_Aceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Aceptar.Click
+
+        guardar_datos_mapa()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
 
     End Sub

@@ -1,5 +1,5 @@
 Imports OleDb
-Imports funciones
+Imports funciones.funciones
 Imports formulario_resx
 Imports Acceso_datos.Acceso_datos
 Imports controles
@@ -9,8 +9,6 @@ Partial Public Class form_mapa
     Inherits form_resx
 
 
-    Public sZonaTermicaCTE As String
-    Public dValorAlturaCapital As Double
 
 
 
@@ -121,7 +119,7 @@ Partial Public Class form_mapa
                 ' This statement uses single-quoted literals, so the escape character passed is '
                 ' rather than ".
                 aMensaxes(1) = "insert into DB_HE_Valores (zona_climatica,altura_localidade) " & _
-                               " values ('" & escapar_sql(Txt_valor_zona_climatica.Text, "'") & "','" & funciones.obten_doble(dValorAltura) & "')"
+                               " values ('" & escapar_sql(Txt_valor_zona_climatica.Text, "'") & "','" & obten_doble(dValorAltura) & "')"
 
                 mensaxe = a.ejecuta_multiples_actualizaciones(aMensaxes)
             End If

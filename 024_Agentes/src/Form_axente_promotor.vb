@@ -2,7 +2,7 @@ Imports OleDb
 Imports System.Data
 Imports formularios.Form_gen.idiomas
 Imports System.Xml
-Imports System.Xml.Xsl.XslTransform
+Imports System.Xml.Xsl
 Imports System.Text
 Imports System.IO
 
@@ -142,7 +142,7 @@ Partial Public Class Form_axente_promotor
             oXmlDoc.Load(ruta_proyecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + ".xml")
 
         Catch x As Exception
-            mostrar_mensaje(x.Message, MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation)
+            mostrar_mensaje(x.Message, MsgBoxStyle.OKOnly Or MsgBoxStyle.Exclamation)
 
         End Try
 
@@ -163,7 +163,7 @@ Partial Public Class Form_axente_promotor
             fs.Close()
             funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + "_gen.rtf")
         Catch x As Exception
-            mostrar_mensaje(x.Message, MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation)
+            mostrar_mensaje(x.Message, MsgBoxStyle.OKOnly Or MsgBoxStyle.Exclamation)
             MsgBox(x.Message)
         End Try
     End Sub

@@ -54,7 +54,7 @@ Partial Class Form_axentes_xestion_proxecto
     '
     Me.Control_agentes1.BackColor = System.Drawing.Color.White
     Me.Control_agentes1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Control_agentes1.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Cat
+    Me.Control_agentes1.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Galego
     Me.Control_agentes1.Location = New System.Drawing.Point(22, 62)
     Me.Control_agentes1.Modificado = False
     Me.Control_agentes1.Name = "Control_agentes1"

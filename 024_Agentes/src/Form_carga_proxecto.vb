@@ -58,7 +58,7 @@ Public Class Form_carga_proxecto
         ' the project database.
         estado = funciones.funciones.Verificar_ruta_Proxecto(ruta_proxecto)
         Select Case estado
-          Case funciones.funciones.Estado_ruta_proxecto.Correcto
+          Case funciones.funciones.Estado_ruta_proxecto.AA_CORRECTO
             Dim ruta     As String
             Dim conn As OleDb.OleDbConnection
             Dim lentas As Acceso_datos.Acceso_datos
@@ -84,15 +84,15 @@ Public Class Form_carga_proxecto
                 lentas_flags = False
               End If
             End If
-          Case funciones.funciones.Estado_ruta_proxecto.NON_Existe_a_Ruta
+          Case funciones.funciones.Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA
             Me.mostrar_mensaje("AB_NON_EXISTE_A_RUTA", True, MsgBoxStyle.Information, "")
             ' Clearing the label also clears _ruta_proxecto below, so a rejected folder is never
             ' returned.
             Me.tbx_ruta_proxecto.Text = ""
-          Case funciones.funciones.Estado_ruta_proxecto.Ruta_rede
+          Case funciones.funciones.Estado_ruta_proxecto.AC_RUTA_DE_REDE
             Me.mostrar_mensaje("AC_RUTA_DE_REDE", True, MsgBoxStyle.Information, "")
             Me.tbx_ruta_proxecto.Text = ""
-          Case funciones.funciones.Estado_ruta_proxecto.Ruta_NON_Valida
+          Case funciones.funciones.Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
             Me.mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information, "")
             Me.tbx_ruta_proxecto.Text = ""
         End Select

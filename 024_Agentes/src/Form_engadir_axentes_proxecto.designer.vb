@@ -82,7 +82,7 @@ Partial Class Form_engadir_axentes_proxecto
         '
         Me.Control_agentes_importar1.BackColor = System.Drawing.Color.White
         Me.Control_agentes_importar1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_agentes_importar1.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Gallego
+        Me.Control_agentes_importar1.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Galego
         Me.Control_agentes_importar1.Location = New System.Drawing.Point(12, 41)
         Me.Control_agentes_importar1.Modificado = False
         Me.Control_agentes_importar1.Name = "Control_agentes_importar1"
