@@ -8,6 +8,10 @@ namespace Tipos_de_datos
     /// </summary>
     public class Enumerados
     {
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Actividade_do_sector
         {
         }
@@ -250,10 +254,18 @@ namespace Tipos_de_datos
             puntual = con_higrotermia
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Material_da_seccion_transversal_do_sector
         {
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Material_incendiado_do_sector
         {
         }
@@ -358,14 +370,26 @@ namespace Tipos_de_datos
             __EI120
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum resistencia_o_fogo_de_paredes_e_teitos
         {
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum resistencia_o_fogo_de_portas
         {
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum sector_usos_previstos
         {
         }
@@ -380,6 +404,10 @@ namespace Tipos_de_datos
             acceso_comun = nuevo
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipo_aparcamento
         {
         }
@@ -425,10 +453,18 @@ namespace Tipos_de_datos
             Constructor_de_Opacos = 2
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipo_de_dato_Altura_do_edificio
         {
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipo_de_dato_Clase_de_terreo
         {
         }
@@ -536,10 +572,18 @@ namespace Tipos_de_datos
             TM_III
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipo_de_dato_Zona_eolica_CTE
         {
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipo_de_dato_Zona_pluviometrica
         {
         }
@@ -890,6 +934,10 @@ namespace Tipos_de_datos
             HUECOS_VIDRIO = HuecosSuroeste
         }
 
+        /// <summary>
+        /// The callers name no member; a field of this type holds the stored number, the index of
+        /// its combo box where one shows it.
+        /// </summary>
         public enum Tipos_de_alturas_de_evacuacion
         {
         }
