@@ -47,7 +47,12 @@ Public Class TriStateTreeView
 
     Public Sub SetTreeNodeState(ByVal nodo As TreeNode, ByVal estado As CheckBoxState)
         _estados(nodo) = estado
-        nodo.StateImageIndex = CInt(estado) - 1
+        ' A box is shown only when the state image list holds its picture.
+        If Not Me.StateImageList Is Nothing AndAlso CInt(estado) - 1 < Me.StateImageList.Images.Count Then
+            nodo.StateImageIndex = CInt(estado) - 1
+        Else
+            nodo.StateImageIndex = -1
+        End If
         nodo.Checked = (estado = CheckBoxState.Checked Or estado = CheckBoxState.Indeterminate)
     End Sub
 

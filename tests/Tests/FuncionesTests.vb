@@ -1,0 +1,179 @@
+Imports System.Linq
+Imports OleDb
+Imports Xunit
+
+''' <summary>
+''' The services of 029 funciones that every document job rests on: the RTF template turned into
+''' XSLT and into the document &lt;nome&gt;_gen.rtf, the form's state, the static and dynamic
+''' panels saved to the project database and read back, the text controls' RTF files and the
+''' check of a project folder. Each test works in folders and databases of its own.
+''' </summary>
+Public Class FuncionesTests
+
+    Private Const Jet As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    Private Function Cartafol() As String
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(ruta)
+        Return ruta
+    End Function
+
+    ''' <summary>An empty database of its own, with the tables given.</summary>
+    Private Function Base(ByVal ParamArray sql() As String) As OleDbConnection
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".mdb")
+        IO.File.WriteAllBytes(ruta, New Byte() {})
+        Dim conexion As New OleDbConnection(Jet & ruta)
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = conexion
+        For Each s As String In sql
+            Assert.Equal("", acceso.ejecuta_actualizacion(s))
+        Next
+        acceso.cerrar_conexion()
+        Return conexion
+    End Function
+
+    Private Function Ler(ByVal conexion As OleDbConnection, ByVal sql As String) As DataTable
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = conexion
+        Dim erro As String = ""
+        Dim ds As DataSet = acceso.ejecuta_consulta(sql, erro)
+        acceso.cerrar_conexion()
+        Assert.Equal("", erro)
+        Return ds.Tables(0)
+    End Function
+
+    <Fact>
+    Public Sub O_modelo_RTF_da_o_documento_gen_rtf_cos_datos_do_XML()
+        Dim programa As String = Cartafol()
+        Dim proxecto As String = Cartafol()
+        Dim directorio As String = IO.Path.DirectorySeparatorChar & "plantillas"
+        IO.Directory.CreateDirectory(programa & directorio)
+        IO.Directory.CreateDirectory(proxecto & directorio)
+        IO.File.WriteAllText(programa & directorio & IO.Path.DirectorySeparatorChar & "informe.rtf", "{\rtf1\ansi Obra: @nome!\par Axentes: |axentes/axente!\par Ascensor: $ascensor!\par Garaxe: $garaxe!\par{\trowd\cellx2000 Planta\cell\row }{\trowd\cellx2000 #planta!@nome! (@superficie! m2)#planta!\cell\row }Fin\par}")
+        IO.File.WriteAllText(proxecto & directorio & IO.Path.DirectorySeparatorChar & "informe.xml", "<?xml version=""1.0"" encoding=""UTF-8""?><informe><nome>Casa &amp; Horta</nome><axentes><axente>Ana</axente><axente>Berta</axente><axente>Carlos</axente></axentes><ascensor value=""1""/><garaxe value=""0""/><planta><nome>Baixa</nome><superficie>120</superficie></planta><planta><nome>Primeira</nome><superficie>95</superficie></planta></informe>")
+        Environment.CurrentDirectory = programa
+
+        Dim xml As New funciones.clase_xml(Nothing, Nothing, proxecto, "galego")
+        xml.gen_rtf("informe", directorio, False, False, False, False, False, False, "", True)
+
+        Dim documento As String = IO.File.ReadAllText(proxecto & directorio & IO.Path.DirectorySeparatorChar & "informe_gen.rtf")
+        Assert.StartsWith("{\rtf1\ansi Obra: Casa & Horta\par ", documento)
+        Assert.Contains("Axentes: Ana, Berta y Carlos\par ", documento)
+        ' The table row marked with #planta! stands once for each planta, in its place.
+        Assert.Contains("Ascensor: X\par Garaxe: \par{\trowd\cellx2000 Planta\cell\row }{\trowd\cellx2000 Baixa (120 m2)\cell\row }{\trowd\cellx2000 Primeira (95 m2)\cell\row }Fin\par}", documento)
+        Assert.True(IO.File.Exists(proxecto & directorio & IO.Path.DirectorySeparatorChar & "informe.xslt"))
+    End Sub
+
+    <Fact>
+    Public Sub grabar_estado_crea_a_taboa_estados_e_garda_un_estado_por_formulario_e_idioma()
+        Dim conexion As OleDbConnection = Base()
+        funciones.funciones.grabar_estado(57, 1, 1, conexion)
+        funciones.funciones.grabar_estado(57, 0, 1, conexion)
+        funciones.funciones.grabar_estado(57, 1, 2, conexion)
+        Dim filas As DataTable = Ler(conexion, "select * from estados where id_form = 57 order by id_idioma")
+        Assert.Equal(2, filas.Rows.Count)
+        Assert.Equal(1, CInt(filas.Rows(0).Item("estado")))
+        Assert.Equal(2, CInt(filas.Rows(1).Item("estado")))
+    End Sub
+
+    <Fact>
+    Public Sub Os_paneis_estaticos_gardan_e_cargan_os_valores_dos_controis_con_tag()
+        Dim conexion As OleDbConnection = Base()
+        Using formulario As New Form
+            formulario.Name = "Form_proba"
+            Dim panel As New Panel With {.Name = "Panel1"}
+            Dim texto As New TextBox With {.Name = "Txt_superficie", .Tag = "P01", .Text = "O'Neil 120"}
+            Dim marca As New CheckBox With {.Name = "Ckb_ascensor", .Tag = "P02", .Checked = True}
+            Dim sen_tag As New TextBox With {.Name = "Txt_libre", .Text = "non se garda"}
+            panel.Controls.AddRange(New Control() {texto, marca, sen_tag})
+            formulario.Controls.Add(panel)
+
+            funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(formulario, conexion, "Form_proba_controis")
+            Dim filas As DataTable = Ler(conexion, "SELECT * FROM Form_proba_controis WHERE NOME_CONTROL = 'Form_proba.Panel1.Txt_superficie'")
+            Assert.Equal("O'Neil 120", filas.Rows(0).Item("VALOR"))
+            Assert.Equal(2, Ler(conexion, "SELECT * FROM Form_proba_controis").Rows.Count)
+
+            texto.Text = ""
+            marca.Checked = False
+            sen_tag.Text = "queda"
+            funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(formulario, conexion, "Form_proba_controis")
+            Assert.Equal("O'Neil 120", texto.Text)
+            Assert.True(marca.Checked)
+            Assert.Equal("queda", sen_tag.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Os_paneis_dinamicos_crean_os_controis_do_catalogo_e_gardan_os_seus_valores()
+        Dim cat As OleDbConnection = Base("CREATE TABLE Probaidioma (id INT, idioma INT, Tipo TEXT, Texto_Form TEXT, Texto_xml TEXT, Texto_Doc TEXT, Tabla TEXT)",
+            "INSERT INTO Probaidioma VALUES (1, 1, 'T', 'Superficie útil', 'superficie', '', 'No')",
+            "INSERT INTO Probaidioma VALUES (2, 1, 'C', 'Ten ascensor', 'ascensor', 'O edificio ten ascensor', 'No')",
+            "INSERT INTO Probaidioma VALUES (2, 0, 'C', 'Tiene ascensor', 'ascensor', 'El edificio tiene ascensor', 'No')")
+        Dim p As OleDbConnection = Base("CREATE TABLE ProbaVal (Id_Relacionado INT, Valor TEXT)")
+        Using formulario As New Form
+            Dim panel As New Panel With {.Name = "Panel_proba", .Width = 400, .Height = 300}
+            formulario.Controls.Add(panel)
+            Dim paneis(0) As funciones.clase_paneles_dinamicos.Controles_paneles
+            paneis(0).panel = panel
+            paneis(0).tabla = "Proba"
+            Dim dinamicos As New funciones.clase_paneles_dinamicos(p, cat, 1, paneis, "galego")
+
+            dinamicos.carga_panel_form(panel, "Proba")
+            Assert.Equal("", dinamicos.error_txt)
+            Dim texto As TextBox = panel.Controls.OfType(Of TextBox)().Single()
+            Dim marca As CheckBox = panel.Controls.OfType(Of CheckBox)().Single()
+            Assert.Equal("Ten ascensor", marca.Text.Trim())
+            texto.Text = "120"
+            marca.Checked = True
+            dinamicos.salva_paneles(panel, "Proba")
+            Assert.Equal(2, Ler(p, "SELECT * FROM ProbaVal").Rows.Count)
+
+            Dim xml As New funciones.clase_xml(p, cat, "", 1)
+            Assert.Equal("<superficie>120</superficie><ascensor><nombre_ascensor>O edificio ten ascensor</nombre_ascensor></ascensor>", xml.xml_panel(panel, "Proba"))
+
+            Dim outro As New Panel With {.Name = "Panel_proba", .Width = 400, .Height = 300}
+            formulario.Controls.Add(outro)
+            paneis(0).panel = outro
+            Dim de_novo As New funciones.clase_paneles_dinamicos(p, cat, 1, paneis, 1)
+            de_novo.carga_panel_form(outro, "Proba")
+            Assert.Equal("120", outro.Controls.OfType(Of TextBox)().Single().Text)
+            Dim marca_cargada As CheckBox = outro.Controls.OfType(Of CheckBox)().Single()
+            Assert.True(marca_cargada.Checked)
+
+            marca_cargada.Checked = False
+            de_novo.salva_paneles(outro, "Proba")
+            Assert.Equal(0, Ler(p, "SELECT * FROM ProbaVal WHERE Id_Relacionado = 2").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Os_textos_dos_TextControl_gardanse_e_cargan_como_RTF_no_cartafol_do_formulario()
+        Dim ruta As String = Cartafol()
+        Dim controis() As controles.TextControl_01 = {New controles.TextControl_01 With {.Name = "TextControl_011"}}
+        controis(0).TextControl.Text = "Memoria descritiva"
+        funciones.funciones.Gardar_TextControis(controis, ruta)
+        Assert.True(IO.File.Exists(IO.Path.Combine(ruta, "TextControl_011")))
+
+        Dim cargados() As controles.TextControl_01 = {New controles.TextControl_01 With {.Name = "TextControl_011"}}
+        funciones.funciones.Cargar_TextControis(cargados, ruta)
+        Assert.Equal("Memoria descritiva", cargados(0).TextControl.Text.Trim())
+    End Sub
+
+    <Fact>
+    Public Sub Verificar_ruta_Proxecto_recoñece_o_cartafol_dun_proxecto()
+        Dim proxecto As String = Cartafol()
+        IO.File.Copy("P_000001.mdb", IO.Path.Combine(proxecto, "P_000001.mdb"))
+        Assert.Equal(funciones.funciones.Estado_ruta_proxecto.AA_CORRECTO, funciones.funciones.Verificar_ruta_Proxecto(proxecto))
+
+        Dim sen_base As String = Cartafol()
+        Assert.Equal(funciones.funciones.Estado_ruta_proxecto.AD_RUTA_NON_VALIDA, funciones.funciones.Verificar_ruta_Proxecto(sen_base))
+        IO.File.WriteAllBytes(IO.Path.Combine(sen_base, "P_000001.mdb"), New Byte() {})
+        Assert.Equal(funciones.funciones.Estado_ruta_proxecto.AD_RUTA_NON_VALIDA, funciones.funciones.Verificar_ruta_Proxecto(sen_base))
+        Assert.Equal(funciones.funciones.Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA, funciones.funciones.Verificar_ruta_Proxecto(IO.Path.Combine(proxecto, "non_existe")))
+    End Sub
+
+End Class
