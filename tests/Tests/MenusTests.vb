@@ -18,6 +18,36 @@ Friend Module BD_temporal
         Return conexion
     End Function
 
+    ''' <summary>The program's working folder, laid out by the build beside the test assembly.</summary>
+    Friend Function Cartafol_de_traballo() As String
+        Return AppDomain.CurrentDomain.BaseDirectory
+    End Function
+
+    ''' <summary>A copy of one of the working folder's databases (CAT.mdb, General.mdb, P_000001.mdb).</summary>
+    Friend Function Copia(ByVal mdb As String, ByVal ParamArray sql() As String) As OleDb.OleDbConnection
+        Dim arquivo As String = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(Cartafol_de_traballo(), mdb), arquivo, True)
+        Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & arquivo)
+        Dim bd As New Acceso_datos.Acceso_datos
+        bd.conexion = conexion
+        For Each s As String In sql
+            Dim erro As String = bd.ejecuta_actualizacion(s)
+            If erro <> "" Then Throw New Exception(erro & " / " & s)
+        Next
+        bd.cerrar_conexion()
+        Return conexion
+    End Function
+
+    Friend Function Ler(ByVal conexion As OleDb.OleDbConnection, ByVal sql As String) As DataTable
+        Dim bd As New Acceso_datos.Acceso_datos
+        bd.conexion = conexion
+        Dim erro As String = ""
+        Dim ds As DataSet = bd.ejecuta_consulta(sql, erro)
+        bd.cerrar_conexion()
+        If erro <> "" Then Throw New Exception(erro & " / " & sql)
+        Return ds.Tables(0)
+    End Function
+
 End Module
 
 Public Class MenusTests
