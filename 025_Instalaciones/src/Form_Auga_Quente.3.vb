@@ -19,26 +19,26 @@ Partial Public Class Form_Auga_Quente
         Next
     End Sub
     Private Sub frm_instal_aguacalsan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        cargar_paneis_Solteria()
-        crea_tablas_Solteria()
+        cargar_paneis_Vaillant()
+        crea_tablas_Vaillant()
         cargar_paneles_estaticos()
         cargar_controles_estaticos()
-        ' Created after the Solteria panels and tables are prepared, and given pnl_tipo_xerador.
-        oSolteria = New Solteria(oConn_Cat, oConn_G, oConn_P, pnl_tipo_xerador, id_proyecto)
+        ' Created after the Vaillant panels and tables are prepared, and given pnl_tipo_xerador.
+        oVaillant = New Vaillant(oConn_Cat, oConn_G, oConn_P, pnl_tipo_xerador, id_proyecto)
         inicializaSistemaSolar()
 
 
         ' Zero size keeps the panel out of sight while its controls stay on the form.
-        pnl_des_datos_solteria.Size = New System.Drawing.Size(0, 0)
+        pnl_des_datos_vaillant.Size = New System.Drawing.Size(0, 0)
 
         paneles(0) = Panel1
         paneles(1) = pnl_xeracion_calor
         paneles(2) = Panel2
         paneles(3) = Panel3
         paneles(4) = Panel4
-        ' hide pnl_caldeiras_solteria
+        ' hide pnl_caldeiras_vaillant
 
-        pnl_caldeiras_solteria.Visible = False
+        pnl_caldeiras_vaillant.Visible = False
         ' hide all pannels
         Dim i As Integer
         ' All panels share the position (20, 28). Only the first starts visible, and panel_actual
@@ -220,7 +220,7 @@ Partial Public Class Form_Auga_Quente
         paneles_control(0).subpanel = Nothing
         paneles_control(0).tabla = "Ins_Agu_Cal_Nor_"
 
-        ' Index 1 is treated specially: grabar_datos skips it when quavirix_Solteria is checked, and
+        ' Index 1 is treated specially: grabar_datos skips it when quavirix_Vaillant is checked, and
         ' generar_rtf adds it only when quavirix_outro is checked.
         paneles_control(1).panel = panel_descripcion
         paneles_control(1).subpanel = Nothing
@@ -483,9 +483,9 @@ Partial Public Class Form_Auga_Quente
         Dim ii As Integer
 
         For i = 0 To paneles_control.Length - 1
-            ' With quavirix_Solteria checked, panel 1 is not saved, so its stored values stay as they
+            ' With quavirix_Vaillant checked, panel 1 is not saved, so its stored values stay as they
             ' were.
-            If (i = 1 And Me.quavirix_Solteria.Checked) Then
+            If (i = 1 And Me.quavirix_Vaillant.Checked) Then
             Else
                 panel_din.salva_paneles(paneles_control(i).panel, paneles_control(i).tabla)
             End If
@@ -520,9 +520,9 @@ Partial Public Class Form_Auga_Quente
         grabar_estado()
         'generamos el rtf
         If Caldeira_mixta Then
-            ' Only mixed boilers also save the heating data through oSolteria. The report is
+            ' Only mixed boilers also save the heating data through oVaillant. The report is
             ' generated again after this.
-            oSolteria.GrabaDatosCalefaccion(tipo_caldera_solteria, ControlesValoresSolteria)
+            oVaillant.GrabaDatosCalefaccion(tipo_caldera_vaillant, ControlesValoresVaillant)
         End If
 
         generar_rtf()
@@ -555,7 +555,7 @@ Partial Public Class Form_Auga_Quente
 
         Next
 
-        ' Starts at 1 because static panel 0 is added to the report only when quavirix_Solteria is
+        ' Starts at 1 because static panel 0 is added to the report only when quavirix_Vaillant is
         ' checked, further down.
         For ii = 1 To paneles_estaticos.Length - 1
             texto_xml = texto_xml & oXML.xml_panel(paneles_estaticos(ii).panel, paneles_estaticos(ii).tabla)
@@ -565,8 +565,8 @@ Partial Public Class Form_Auga_Quente
             texto_xml = texto_xml & oXML.xml_panel(paneles_control(1).panel, paneles_control(1).tabla)
         End If
 
-        If Me.quavirix_Solteria.Checked Then
-            ' buscar el modelo seleccionado en el combo del panel tal q pnl_des_datos_solteria
+        If Me.quavirix_Vaillant.Checked Then
+            ' buscar el modelo seleccionado en el combo del panel tal q pnl_des_datos_vaillant
 
             Dim Modelo As String
             Modelo = ""
@@ -574,7 +574,7 @@ Partial Public Class Form_Auga_Quente
             Modelo = NomeXeradorSolteria()
             If Modelo <> "" Then
                 'la descripcion se genera solo ya que se hace en el programa de calefaccion estanco
-                texto_xml = texto_xml & "<descripcion_modelo_solteria>" & oSolteria.obtener_caracteristicas_modelo(Modelo, idiomaToInt) & "</descripcion_modelo_solteria>"
+                texto_xml = texto_xml & "<descripcion_modelo_solteria>" & oVaillant.obtener_caracteristicas_modelo(Modelo, idiomaToInt) & "</descripcion_modelo_solteria>"
 
             End If
 

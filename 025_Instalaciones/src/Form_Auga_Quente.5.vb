@@ -338,17 +338,17 @@ Partial Public Class Form_Auga_Quente
     ''' Adding a new prefix there means adding its table here too.
     ''' </summary>
     Private Sub crea_tablas_Vaillant()
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_1_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_2_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_3_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_4_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_5_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_6_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_7_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_8_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_8_Solar_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
-        funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Marca_Xerador_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_1_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_2_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_3_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_4_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_5_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_6_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_7_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_8_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Vaillant_8_Solar_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
+        Global.funciones.funciones.compruebaExisteTabla("Ins_Agu_Cal_Marca_Xerador_Val", oConn_P, "( ID counter , Id_Proyecto int , Id_Relacionado int , Valor text NULL)")
     End Sub
 
 
@@ -500,7 +500,7 @@ Partial Public Class Form_Auga_Quente
     ''' pnl_tipo_xerador_8_solar on their own.
     ''' </summary>
     Private Sub inicializaSistemaSolar()
-        pnl_tipo_xerador_8.PanelFillo += pnl_tipo_xerador_8_solar
+        pnl_tipo_xerador_8.add_PanelFillo(pnl_tipo_xerador_8_solar)
         ' All six solar options share one Name, so they are treated as answers to a single
         ' question.
         quavirix_sistema_solar_1.Name = "sistema_solar_prefabricado"

@@ -74,7 +74,7 @@ Partial Public Class Form_Auga_Quente
     ''' <summary>
     ''' Also Nothing until assigned.
     ''' </summary>
-    Private panel_din As clase_paneles_dinamicos
+    Private panel_din As funciones.clase_paneles_dinamicos
 
     ''' <summary>
     ''' Declared with upper bound -1, so the array exists with zero elements instead of being

@@ -518,4 +518,17 @@ Partial Public Class frm_calefaccion_emisores
         ' hold -1 or "".
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
+
+    Private Sub LinkLabel_Anhadir_Aparato_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Dim formulario As New Form_engadir_radiador
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        oConn_calefaccion.Open()
+        Dim comando As New OleDbCommand("INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", oConn_calefaccion)
+        comando.Parameters.AddWithValue("nombre", formulario.nombre_radiador)
+        comando.Parameters.AddWithValue("w_h", formulario.w_h_radiador.ToString)
+        comando.ExecuteNonQuery()
+        oConn_calefaccion.Close()
+        cargar_marca_definidos_por_el_usuario()
+        ccf_usuario_nome_radiador.SelectedIndex = ccf_usuario_nome_radiador.Items.Count - 1
+    End Sub
 End Class

@@ -413,4 +413,9 @@ Public Class frm_calefaccion_perdidas
         form_axuda_Renovacions.Visible = False
     End Sub
 
+
+    Private Sub obtener_cerramientos_bd()
+        acceso_bd.conexion = oconn_p
+        ds_cerramiento = acceso_bd.ejecuta_consulta("SELECT * FROM Cerramiento", error_txt)
+    End Sub
 End Class

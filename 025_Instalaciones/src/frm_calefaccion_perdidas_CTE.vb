@@ -419,7 +419,7 @@ Public Class frm_calefaccion_perdidas_CTE
     ''' Keeps dRenovaciones current while typing. Button1_Click parses the text again.
     ''' </summary>
     Private Sub tb_renovaciones_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_renovaciones.TextChanged
-        dRenovaciones = funciones.funciones.obten_doble(Replace(tb_renovaciones.Text, ".", ","))
+        dRenovaciones = Global.funciones.funciones.obten_doble(Replace(tb_renovaciones.Text, ".", ","))
     End Sub
 
     Private Sub lb_axudaGradosDia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb_axudaGradosDia.Click
@@ -434,4 +434,15 @@ Public Class frm_calefaccion_perdidas_CTE
         Call pinta(0)
     End Sub
 #End Region
+
+    Private Sub lb_axudaGradosDia_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        form_axuda_Renovacions.Left = lb_axudaGradosDia.PointToScreen(New Point(0, 0)).X
+        form_axuda_Renovacions.Top = lb_axudaGradosDia.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda_Renovacions.Visible = True
+    End Sub
+
+    Private Sub obtener_cerramientos_bd()
+        acceso_bd.conexion = oconn_p
+        ds_cerramiento = acceso_bd.ejecuta_consulta("SELECT * FROM Cerramiento_CTE", error_txt)
+    End Sub
 End Class

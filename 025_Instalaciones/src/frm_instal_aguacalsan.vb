@@ -1084,4 +1084,30 @@ Public Class frm_instal_aguacalsan
         End If
         Return True
     End Function
+
+    Private Sub frm_instal_aguacalsan_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Buttonvisualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        generar_rtf()
+        If Not form_visualizadorRTF Is Nothing Then
+            form_visualizadorRTF.Close()
+        End If
+        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        form_visualizadorRTF.fichero = ruta_proyecto & Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        form_visualizadorRTF.MdiParent = Me.ParentForm
+        form_visualizadorRTF.Left = Me.Left
+        form_visualizadorRTF.Top = Me.Top
+        form_visualizadorRTF.Show()
+    End Sub
+
+    Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        form_axuda_caudales.Left = Lbl_axuda.PointToScreen(New Point(0, 0)).X
+        form_axuda_caudales.Top = Lbl_axuda.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda_caudales.ShowDialog()
+    End Sub
 End Class

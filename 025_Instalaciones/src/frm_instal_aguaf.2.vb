@@ -1,6 +1,6 @@
 Imports funciones
 Imports Tipos_de_datos.Enumerados
-Imports acceso_bd
+Imports funciones.funciones
 Imports Idiomas.ClassIdiomas
 
 Partial Public Class frm_instal_aguaf
@@ -394,9 +394,9 @@ Partial Public Class frm_instal_aguaf
     End Sub
 
     Private Sub carga_lista(ByVal tabla As String)
-        conexion = oConn_P
+        acceso_bd.conexion = oConn_P
         Dim consulta As String = "Select * from " & tabla
-        Dim registros As DataSet = ejecuta_consulta(consulta, error_txt)
+        Dim registros As DataSet = acceso_bd.ejecuta_consulta(consulta, error_txt)
         If error_txt = "" Then
             If registros.Tables(0).Rows.Count > 0 Then
                 ' Runs only when rows exist. On a query error the method returns before touching
@@ -492,20 +492,20 @@ Partial Public Class frm_instal_aguaf
     ''' <returns>cadea co valor</returns>
     ''' <remarks></remarks>
     Private Function obtener_valor(ByVal nombre As String, ByVal tabla As String) As String
-        conexion = oConn_Cat
+        acceso_bd.conexion = oConn_Cat
         ' The id comes from the catalog connection and the value from the project connection.
         ' conexion is switched before each ejecuta_consulta because that call uses whichever one
         ' is set.
         Dim consulta As String = " Select id from " & tabla & "idioma where Texto_xml=""" & nombre & """ and idioma = " & idiomaToInt.ToString
-        Dim registros As DataSet = ejecuta_consulta(consulta, error_txt)
+        Dim registros As DataSet = acceso_bd.ejecuta_consulta(consulta, error_txt)
         Dim id As Integer
         ' With no matching row, id stays 0 and the Val lookup searches Id_Relacionado=0.
         If registros.Tables(0).Rows.Count > 0 Then
             id = registros.Tables(0).Rows(0).Item("id")
         End If
-        conexion = oConn_P
+        acceso_bd.conexion = oConn_P
         consulta = " Select * from " & tabla & "Val where Id_Relacionado=" & id.ToString
-        registros = ejecuta_consulta(consulta, error_txt)
+        registros = acceso_bd.ejecuta_consulta(consulta, error_txt)
         ' With no Val row the function returns Nothing, and a valor that cannot be converted to
         ' String gives "".
         If registros.Tables(0).Rows.Count > 0 Then
@@ -523,9 +523,9 @@ Partial Public Class frm_instal_aguaf
     ''' <param name="quavirix">Elemento quavirix a cargar</param>
     ''' <remarks></remarks>
     Private Sub cargar_quavirix(ByRef quavirix As frm_instal_aguaf.quavirix_no_gen)
-        conexion = oConn_Cat
+        acceso_bd.conexion = oConn_Cat
         Dim consulta As String = " Select * from " & quavirix.tabla & "idioma where Texto_xml=""" & quavirix.nombre & """ and idioma = " & idiomaToInt.ToString
-        Dim registros As DataSet = ejecuta_consulta(consulta, error_txt)
+        Dim registros As DataSet = acceso_bd.ejecuta_consulta(consulta, error_txt)
         Dim id As Integer
         If registros.Tables(0).Rows.Count > 0 Then
             id = registros.Tables(0).Rows(0).Item("id")
@@ -535,9 +535,9 @@ Partial Public Class frm_instal_aguaf
                 quavirix.texto = ""
             End Try
         End If
-        conexion = oConn_P
+        acceso_bd.conexion = oConn_P
         consulta = " SELECT * FROM " & quavirix.tabla & "Val WHERE Id_Relacionado=" & id.ToString
-        registros = ejecuta_consulta(consulta, error_txt)
+        registros = acceso_bd.ejecuta_consulta(consulta, error_txt)
         If registros.Tables(0).Rows.Count > 0 Then
             Try
                 CType(quavirix.quavirix, RadioButton).Checked = CType(registros.Tables(0).Rows(0).Item("valor"), Boolean)
@@ -568,8 +568,8 @@ Partial Public Class frm_instal_aguaf
     End Sub
 
     Private Sub almacena_lista_bd(ByVal consulta As String)
-        conexion = oConn_P
-        error_txt = ejecuta_actualizacion(consulta)
+        acceso_bd.conexion = oConn_P
+        error_txt = acceso_bd.ejecuta_actualizacion(consulta)
     End Sub
 #End Region
 

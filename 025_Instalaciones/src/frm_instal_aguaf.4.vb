@@ -68,8 +68,8 @@ Partial Public Class frm_instal_aguaf
     Private Sub quavirix_pre_otr_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_pre_otr.CheckedChanged
         ' Unchecking does nothing here; the panels stay as they were.
         If Me.quavirix_pre_otr.Checked Then
-            Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Gru, False)
-            Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Otr, True)
+            funciones.funciones.Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Gru, False)
+            funciones.funciones.Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Otr, True)
             Me.Ins_Agu_Fri_Cal_Pre_Otr.Size = New System.Drawing.Size(0, 0)
             Me.Ins_Agu_Fri_Cal_Pre_Otr.mostrar_des()
         End If
@@ -105,5 +105,31 @@ Partial Public Class frm_instal_aguaf
         modificado = True
 
 
+    End Sub
+
+    Private Sub frm_instal_aguaf_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
+        generar_rtf()
+        If Not form_visualizadorRTF Is Nothing Then
+            form_visualizadorRTF.Close()
+        End If
+        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        form_visualizadorRTF.fichero = ruta_proyecto & Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        form_visualizadorRTF.MdiParent = Me.ParentForm
+        form_visualizadorRTF.Left = Me.Left
+        form_visualizadorRTF.Top = Me.Top
+        form_visualizadorRTF.Show()
+    End Sub
+
+    Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_axuda.Click
+        form_axuda_caudales.Left = Lbl_axuda.PointToScreen(New Point(0, 0)).X
+        form_axuda_caudales.Top = Lbl_axuda.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda_caudales.ShowDialog()
     End Sub
 End Class

@@ -126,7 +126,7 @@ Partial Public Class frm_instal_calefaccion_CTE
                 If valor_decimal > 0 Then
                     valor_entero_cal = valor_int + 1
                 Else
-                    valor_entero_cal = valor_int + 1
+                    valor_entero_cal = valor_int
                 End If
             End If
 
@@ -152,14 +152,14 @@ Partial Public Class frm_instal_calefaccion_CTE
             End If
 
             With array_locales(indice).cerramientos(i)
-                .sNombre_cerr = fixNull(ds_2.Tables(0).Rows(i)("Cerramiento"))
-                .sDescripcion = fixNull(ds_2.Tables(0).Rows(i)("Descripcion"))
-                .dSuperficie = fixNull(ds_2.Tables(0).Rows(i)("Superficie"))
-                .sUbicacion = fixNull(ds_2.Tables(0).Rows(i)("Ubicacion"))
-                .sOrientacion = fixNull(ds_2.Tables(0).Rows(i)("Orientacion"))
-                .dKc = fixNull(ds_2.Tables(0).Rows(i)("Coeficiente"))
-                .iExterior = fixNull(ds_2.Tables(0).Rows(i)("iExterior"))
-                .iUbicacion = fixNull(ds_2.Tables(0).Rows(i)("iUbicacion"))
+                .sNombre_cerr = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Cerramiento"))
+                .sDescripcion = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Descripcion"))
+                .dSuperficie = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Superficie"))
+                .sUbicacion = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Ubicacion"))
+                .sOrientacion = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Orientacion"))
+                .dKc = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("Coeficiente"))
+                .iExterior = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("iExterior"))
+                .iUbicacion = funciones.funciones.FixNull(ds_2.Tables(0).Rows(i)("iUbicacion"))
             End With
         Next
         ' With no rows the array is set to an empty array rather than left as Nothing. Later loops
@@ -502,7 +502,7 @@ Partial Public Class frm_instal_calefaccion_CTE
                 Catch ex As Exception
                     txt_exterior_temp_grados_dia.Text = 0
                 End Try
-                zona_grados_dia = fixNull(ds.Tables(0).Rows(0)("zona_temp_grados_dia"))
+                zona_grados_dia = funciones.funciones.FixNull(ds.Tables(0).Rows(0)("zona_temp_grados_dia"))
                 ' The help form gets the same zone string, so both show the same degree-day zone.
                 form_axuda_GradosAnuais.zona_grados_dia = zona_grados_dia
 
@@ -534,4 +534,88 @@ Partial Public Class frm_instal_calefaccion_CTE
     End Sub
 
 
+
+    Private Function indice_local(ByVal boton As Object) As Integer
+        For i As Integer = 0 To array_locales.Length - 1
+            If array_locales(i).control_perdidas Is boton.Parent Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Sub perdidas_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        If array_locales(i).cerramientos Is Nothing Then ReDim array_locales(i).cerramientos(-1)
+        Dim formulario As New frm_calefaccion_perdidas_CTE(oConn_G, oConn_P, oConn_Cat)
+        ReDim formulario.array_cerramientos(array_locales(i).cerramientos.Length - 1)
+        For h As Integer = 0 To array_locales(i).cerramientos.Length - 1
+            With array_locales(i).cerramientos(h)
+                formulario.array_cerramientos(h).sNombre_cerr = .sNombre_cerr
+                formulario.array_cerramientos(h).sDescripcion = .sDescripcion
+                formulario.array_cerramientos(h).sUbicacion = .sUbicacion
+                formulario.array_cerramientos(h).dSuperficie = .dSuperficie
+                formulario.array_cerramientos(h).sOrientacion = .sOrientacion
+                formulario.array_cerramientos(h).dKc = .dKc
+                formulario.array_cerramientos(h).iExterior = .iExterior
+                formulario.array_cerramientos(h).iUbicacion = .iUbicacion
+            End With
+        Next
+        formulario.dRenovaciones = array_locales(i).dRenovaciones
+        formulario.dVolumen = array_locales(i).dVolumen
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        ReDim array_locales(i).cerramientos(formulario.array_cerramientos.Length - 1)
+        For h As Integer = 0 To formulario.array_cerramientos.Length - 1
+            With formulario.array_cerramientos(h)
+                array_locales(i).cerramientos(h).sNombre_cerr = .sNombre_cerr
+                array_locales(i).cerramientos(h).sDescripcion = .sDescripcion
+                array_locales(i).cerramientos(h).sUbicacion = .sUbicacion
+                array_locales(i).cerramientos(h).dSuperficie = .dSuperficie
+                array_locales(i).cerramientos(h).sOrientacion = .sOrientacion
+                array_locales(i).cerramientos(h).dKc = .dKc
+                array_locales(i).cerramientos(h).iExterior = .iExterior
+                array_locales(i).cerramientos(h).iUbicacion = .iUbicacion
+            End With
+        Next
+        array_locales(i).dRenovaciones = formulario.dRenovaciones
+        calcular_perdidas(i)
+        calcula_elementos(i)
+        modificado = True
+    End Sub
+
+    Private Sub ganancias_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        Dim formulario As New frm_calefaccion_ganancias
+        formulario.dSuperficie = array_locales(i).dSuperficie
+        formulario.num_personas = array_locales(i).iNum_Personas
+        formulario.tipo_trabajo = array_locales(i).sTipo_trabajo
+        formulario.actividad = array_locales(i).sActividad
+        formulario.tipo_ilum = array_locales(i).sTipo_ilum
+        formulario.uso_local = array_locales(i).sUso_local
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        array_locales(i).dGanancia = formulario.ganancia
+        array_locales(i).iNum_Personas = formulario.num_personas
+        array_locales(i).sTipo_trabajo = formulario.tipo_trabajo
+        array_locales(i).sActividad = formulario.actividad
+        array_locales(i).sTipo_ilum = formulario.tipo_ilum
+        array_locales(i).sUso_local = formulario.uso_local
+        array_locales(i).control_perdidas.txt_ganancias.Text = formulario.ganancia.ToString
+        calcular_perdidas(i)
+        calcula_elementos(i)
+        modificado = True
+    End Sub
+
+    Private Sub emisores_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        Dim formulario As New frm_calefaccion_emisores(oConn_G, oConn_P)
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        array_locales(i).sNom_Emisor = formulario.nombre_radiador
+        array_locales(i).sNom_marca_emisor = formulario.nombre_marca
+        array_locales(i).iId_marca = formulario.id_marca
+        array_locales(i).dW_emitido = formulario.dW_emitidos
+        array_locales(i).control_perdidas.txt_emisores.Text = formulario.nombre_radiador
+        calcula_elementos(i)
+        modificado = True
+    End Sub
 End Class

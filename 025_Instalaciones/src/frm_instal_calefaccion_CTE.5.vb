@@ -409,4 +409,59 @@ Partial Public Class frm_instal_calefaccion_CTE
 
 #End Region
 
+
+    Private Sub frm_instal_calefaccion_CTE_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            graba_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
+        generar_rtf()
+        If Not frm_visualizadorRTF Is Nothing Then
+            frm_visualizadorRTF.Close()
+        End If
+        frm_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        frm_visualizadorRTF.fichero = ruta_proyecto & Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        frm_visualizadorRTF.MdiParent = Me.ParentForm
+        frm_visualizadorRTF.Left = Me.Left
+        frm_visualizadorRTF.Top = Me.Top
+        frm_visualizadorRTF.Show()
+    End Sub
+
+    Private Sub lb_axudaGradosDia_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_01.MouseEnter
+        form_axuda_GradosAnuais.Left = Ctrl_interrogacion_01.PointToScreen(New Point(0, 0)).X
+        form_axuda_GradosAnuais.Top = Ctrl_interrogacion_01.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda_GradosAnuais.Visible = True
+    End Sub
+
+    Private Sub lbl_Axuda_Exterior_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_02.MouseEnter
+        form_axuda.Left = Ctrl_interrogacion_02.PointToScreen(New Point(0, 0)).X
+        form_axuda.Top = Ctrl_interrogacion_02.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda.Visible = True
+    End Sub
+
+    Private Sub lbl_Axuda_Interior_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_03.MouseEnter
+        form_axuda.Left = Ctrl_interrogacion_03.PointToScreen(New Point(0, 0)).X
+        form_axuda.Top = Ctrl_interrogacion_03.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda.Visible = True
+    End Sub
+
+    Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
+        Dim mapa As New Mapas.form_mapa(oConn_Cat, oConn_P, oConn_G, True)
+        If mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            cargar_temperaturas_de_la_bd()
+            modificado = True
+        End If
+    End Sub
+
+    Private Sub Control_ir_a_02_Evento_click_co_rato() Handles Control_ir_a_02.Evento_click_co_rato
+        prog_necesidades = New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(oConn_G, oConn_P, oConn_Cat)
+        prog_necesidades.id_proyecto = id_proyecto
+        prog_necesidades.ruta_proyecto = ruta_proyecto
+        prog_necesidades.MdiParent = Me.MdiParent
+        AddHandler prog_necesidades.Closed, AddressOf valores_prog_nec
+        prog_necesidades.Show()
+    End Sub
 End Class

@@ -3,7 +3,7 @@ Imports funciones
 Imports System.io
 Imports System.Xml
 Imports Acceso_datos
-Imports System.Data.oledb
+Imports OleDb
 Imports System.Text
 Imports Idiomas.DAtos_idiomas
 
@@ -732,5 +732,34 @@ Public Class frm_instal_cpi
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         Me.modificado = True
 
+    End Sub
+
+    Private Sub frm_instal_cpi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Buttonvisualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        generar_rtf()
+        If Not form_visualizadorRTF Is Nothing Then
+            form_visualizadorRTF.Close()
+        End If
+        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        form_visualizadorRTF.fichero = ruta_proyecto & Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        form_visualizadorRTF.MdiParent = Me.ParentForm
+        form_visualizadorRTF.Left = Me.Left
+        form_visualizadorRTF.Top = Me.Top
+        form_visualizadorRTF.Show()
+    End Sub
+
+    Private Sub Control_ir_a_01_Evento_click_co_rato()
+        prog_necesidades = New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(oConn_G, oConn_P, oConn_Cat)
+        prog_necesidades.id_proyecto = id_proyecto
+        prog_necesidades.ruta_proyecto = ruta_proyecto
+        prog_necesidades.MdiParent = Me.MdiParent
+        AddHandler prog_necesidades.Closed, AddressOf valores_prog_nec
+        prog_necesidades.Show()
     End Sub
 End Class

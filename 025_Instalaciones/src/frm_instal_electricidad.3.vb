@@ -503,4 +503,24 @@ Partial Public Class frm_instal_electricidad
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         modificado = True
     End Sub
+
+    Private Sub frm_instal_electricidad_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
+        generar_rtf()
+        If Not form_visualizadorRTF Is Nothing Then
+            form_visualizadorRTF.Close()
+        End If
+        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        form_visualizadorRTF.fichero = ruta_proyecto & Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        form_visualizadorRTF.MdiParent = Me.ParentForm
+        form_visualizadorRTF.Left = Me.Left
+        form_visualizadorRTF.Top = Me.Top
+        form_visualizadorRTF.Show()
+    End Sub
 End Class
