@@ -650,4 +650,38 @@ Public Class contrato_pres_serv
 
 
 
+
+    Private Sub generar_rtf()
+        fichero = Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
+        directorio = Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub frm_doc_loe6_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a1_Evento_click_co_rato()
+        Dim formulario As New forms_comunes.form_modificar_proxecto(oConn_CAT, oConexionP, oConexionG, forms_comunes.tipo_datos_proxecto.localizacion)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        oAcceso_datos.conexion = oConexionP
+        Dim datos As DataSet = oAcceso_datos.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
+        If datos.Tables(0).Rows.Count > 0 Then
+            txt_concello.Text = Global.funciones.funciones.FixNull(datos.Tables(0).Rows(0).Item("municipio"))
+        End If
+        modificado = True
+    End Sub
 End Class

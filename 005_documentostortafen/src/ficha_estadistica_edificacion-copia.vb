@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Data.sql
-Imports System.data.OleDb
+Imports OleDb
 Imports funciones.funciones
 Imports funciones
 Imports System.Drawing.Printing

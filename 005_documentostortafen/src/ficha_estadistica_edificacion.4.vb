@@ -13,7 +13,7 @@ Partial Public Class ficha_estadistica_edificacion
     'La estructura "controles_paneles" indicará que radiobutons afectan al panel
     Public Structure controles_paneles
         Dim control() As Control
-        Dim radio() As control_radio_flat
+        Dim radio() As controles.control_radio_flat
         Dim checks() As checks
         Dim checkbox() As CheckBox
     End Structure
@@ -246,4 +246,37 @@ Partial Public Class ficha_estadistica_edificacion
         modificado = True
     End Sub
 
+
+    Private Sub generar_rtf(ByVal visualizar As Boolean)
+        fichero = Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
+        directorio = Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
+        montar_xml()
+        genera_rtf()
+        If visualizar Then
+            If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
+        presupuesto = New Proyecto_Basico.Form_Proyecto_Basico_presupuesto
+        presupuesto.conexion_p = oConexionP
+        presupuesto.conexion_g = oConexionG
+        presupuesto.oConn_Cat = oConn_CAT
+        presupuesto.ruta_proyecto = ruta_proyecto
+        presupuesto.MdiParent = Me.MdiParent
+        AddHandler presupuesto.Closed, AddressOf presupuesto_Closed
+        presupuesto.Show()
+    End Sub
+
+    Private Sub presupuesto_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+        cargar_presupuesto()
+    End Sub
 End Class

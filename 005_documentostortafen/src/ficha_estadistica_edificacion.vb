@@ -91,7 +91,7 @@ Partial Public Class ficha_estadistica_edificacion
     ''' form_visualizador and presupuesto are Nothing until created. A closed form that has been
     ''' disposed can still be referenced here but cannot be shown again.
     ''' </summary>
-    Private form_visualizador As visualizadorRTF
+    Private form_visualizador As VisualizadorRTF.visualizadorRTF
     Private presupuesto As Form_Proyecto_Basico_presupuesto
 #End Region
 

@@ -643,4 +643,35 @@ Partial Public Class ficha_oficio_direccion
     Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Agentes.Control_lista_axentes) Handles Control_lista_axentes_cliente.Evento_modificouse, Control_lista_axentes_arquitecto.Evento_modificouse
         Me.modificado = True
     End Sub
+
+    Private Sub generar_rtf()
+        fichero = Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
+        directorio = Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub ficha_oficio_direccion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a1_Evento_click_co_rato()
+        Dim formulario As New forms_comunes.form_modificar_proxecto(oConn_Cat, oConexionP, oConexionG, forms_comunes.tipo_datos_proxecto.localizacion)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        oAcceso_datos.conexion = oConexionP
+        CargaDatosProyecto()
+        modificado = True
+    End Sub
 End Class

@@ -184,7 +184,7 @@ Partial Public Class frm_FacturaHonorarios
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gallego
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 128)
@@ -198,7 +198,7 @@ Partial Public Class frm_FacturaHonorarios
         '
         Me.Control_lista_axentes_sociedad.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_sociedad.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_sociedad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gallego
+        Me.Control_lista_axentes_sociedad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_sociedad.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_sociedad.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_sociedad.Location = New System.Drawing.Point(250, 322)
@@ -212,7 +212,7 @@ Partial Public Class frm_FacturaHonorarios
         '
         Me.Control_lista_axentes_arquitecto.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gallego
+        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_arquitecto.Location = New System.Drawing.Point(250, 210)

@@ -920,4 +920,25 @@ Public Class frm_FacturaHonorarios
     Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Agentes.Control_lista_axentes) Handles Control_lista_axentes_sociedad.Evento_modificouse, Control_lista_axentes_cliente.Evento_modificouse, Control_lista_axentes_arquitecto.Evento_modificouse
         Me.modificado = True
     End Sub
+
+    Private Sub frm_FacturaHonorarios_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub boton_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        comprobar_as_listas_de_axentes()
+        Generar_RTF()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
 End Class

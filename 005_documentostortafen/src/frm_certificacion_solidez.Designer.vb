@@ -114,7 +114,7 @@ Partial Class frm_certificacion_solidez
         '
         Me.Control_lista_axentes_representante.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_representante.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_representante.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_representante.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_representante.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_representante.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_representante.Location = New System.Drawing.Point(234, 16)
@@ -229,7 +229,7 @@ Partial Class frm_certificacion_solidez
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 160)
@@ -243,7 +243,7 @@ Partial Class frm_certificacion_solidez
         '
         Me.Control_lista_axentes_arquitecto.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_arquitecto.Location = New System.Drawing.Point(250, 66)

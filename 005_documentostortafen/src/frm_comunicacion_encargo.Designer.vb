@@ -188,7 +188,7 @@ Partial Class frm_comunicacion_encargo
         '
         Me.Control_lista_axentes_representante.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_representante.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_representante.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_representante.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_representante.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_representante.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_representante.Location = New System.Drawing.Point(242, 8)
@@ -262,7 +262,7 @@ Partial Class frm_comunicacion_encargo
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 184)
@@ -276,7 +276,7 @@ Partial Class frm_comunicacion_encargo
         '
         Me.Control_lista_axentes_sociedad.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_sociedad.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_sociedad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_sociedad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_sociedad.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_sociedad.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_sociedad.Location = New System.Drawing.Point(250, 104)
@@ -290,7 +290,7 @@ Partial Class frm_comunicacion_encargo
         '
         Me.Control_lista_axentes_arquitecto.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_arquitecto.Location = New System.Drawing.Point(250, 24)

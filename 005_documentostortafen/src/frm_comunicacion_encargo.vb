@@ -822,4 +822,25 @@ Public Class frm_comunicacion_encargo
         modificado = True
     End Sub
 
+
+    Private Sub frm_comunicacion_encargo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        comprobar_as_listas_de_axentes()
+        generar_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
 End Class

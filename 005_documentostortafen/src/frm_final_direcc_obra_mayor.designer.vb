@@ -363,7 +363,7 @@ Partial Class frm_final_direcc_obra_mayor
         '
         Me.Control_lista_axentes_arquitecto.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastellanoEspaña
+        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_arquitecto.Location = New System.Drawing.Point(250, 24)
@@ -377,7 +377,7 @@ Partial Class frm_final_direcc_obra_mayor
         '
         Me.Control_lista_axentes_arquitecto_autor.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto_autor.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_arquitecto_autor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastellanoEspaña
+        Me.Control_lista_axentes_arquitecto_autor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto_autor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_arquitecto_autor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_arquitecto_autor.Location = New System.Drawing.Point(252, 154)
@@ -391,7 +391,7 @@ Partial Class frm_final_direcc_obra_mayor
         '
         Me.Control_lista_axentes_constructor.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_constructor.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastellanoEspaña
+        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_constructor.Location = New System.Drawing.Point(250, 224)
@@ -405,7 +405,7 @@ Partial Class frm_final_direcc_obra_mayor
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastellanoEspaña
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 314)
@@ -419,7 +419,7 @@ Partial Class frm_final_direcc_obra_mayor
         '
         Me.Control_lista_axentes_arquitecto_tecnico.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto_tecnico.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_arquitecto_tecnico.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastellanoEspaña
+        Me.Control_lista_axentes_arquitecto_tecnico.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto_tecnico.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_arquitecto_tecnico.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_arquitecto_tecnico.Location = New System.Drawing.Point(250, 24)

@@ -1,7 +1,7 @@
 Imports forms_comunes
 Imports Idiomas.IdiomasUtilidades
 Imports System
-Imports System.Data.Oledb
+Imports OleDb
 Imports Agentes.Clase_estructuras_axente
 Imports funciones.funciones
 
@@ -500,4 +500,29 @@ Public Class frm_final_direcc_obra_mayor
         modificado = True
     End Sub
 
+
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String, ByVal visualizar As Boolean)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+        If visualizar Then
+            If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+        End If
+    End Sub
+
+    Private Sub frm_final_direcc_obra_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

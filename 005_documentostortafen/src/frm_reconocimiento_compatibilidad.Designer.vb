@@ -234,7 +234,7 @@ Partial Class frm_reconocimiento_compatibilidad
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.es
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(258, 168)
@@ -248,7 +248,7 @@ Partial Class frm_reconocimiento_compatibilidad
         '
         Me.Control_lista_axentes_arquitecto.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_arquitecto.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.es
+        Me.Control_lista_axentes_arquitecto.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_arquitecto.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
         Me.Control_lista_axentes_arquitecto.Location = New System.Drawing.Point(258, 238)

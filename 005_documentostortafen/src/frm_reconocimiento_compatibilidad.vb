@@ -324,4 +324,40 @@ Public Class frm_reconocimiento_compatibilidad
 
 #End Region
 
+
+    Private Sub generar_rtf()
+        fichero = Global.funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
+        directorio = Global.funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub frm_reconocimiento_compatibilidad_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a1_Evento_click_co_rato()
+        Dim formulario As New forms_comunes.form_modificar_proxecto(oConn_Cat, oConn_P, oConn_G, forms_comunes.tipo_datos_proxecto.localizacion)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        acceso_bd.conexion = oConn_P
+        oData_set_general = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
+        If oData_set_general.Tables(0).Rows.Count > 0 Then
+            With oData_set_general.Tables(0).Rows(0)
+                txt_situacion_valor.Text = Global.funciones.funciones.FixNull(.Item("direccion")) & " " & Global.funciones.funciones.FixNull(.Item("numero_direccion")) & ", " & Global.funciones.funciones.FixNull(.Item("municipio")) & ", " & Global.funciones.funciones.FixNull(.Item("provincia"))
+            End With
+        End If
+        modificado = True
+    End Sub
 End Class
