@@ -662,4 +662,37 @@ Partial Public Class Actualizar_Proxecto
         End If
     End Function
 
+    '2.0.41
+
+    Private Function actualizacion_2_0_41() As mensaxe_actualizar_proxecto
+        Return actualizar_version_do_proxecto("2.0.41")
+    End Function
+
+    ''' <summary>
+    ''' Records the version a step has brought the project to in Datos_Proyecto.version of the
+    ''' project's P_000001.mdb, which the main program reads when it opens the project.
+    ''' </summary>
+    Private Function actualizar_version_do_proxecto(ByVal version As String) As mensaxe_actualizar_proxecto
+        Dim conexion_at As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & _ruta_proxecto & Path.DirectorySeparatorChar & "P_000001.mdb")
+        Try
+            conexion_at.Open()
+            Dim comando As New OleDbCommand("UPDATE Datos_Proyecto SET version = ?", conexion_at)
+            comando.Parameters.AddWithValue("version", version)
+            comando.ExecuteNonQuery()
+        Catch ex As Exception
+            Log.gardar_log("2.0.41 -> " & version & " - Non se puido gardar a versión na táboa Datos_Proyecto da base de datos do proxecto")
+            Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
+        Finally
+            conexion_at.Close()
+        End Try
+        Return mensaxe_actualizar_proxecto.actualizacion_exitosa
+    End Function
+
+    ''' <summary>
+    ''' The texts of the TextControl boxes stay as files under 07 BD\Textos\&lt;form&gt; in the
+    ''' project folder; the files name no change of them for 2.0.40, so none is made.
+    ''' </summary>
+    Private Sub Func_2_0_40_Actualizar_textos_TextControl()
+    End Sub
+
 End Class
