@@ -118,4 +118,76 @@ Public Class ActualizacionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A project folder holding a copy of the working folder's project database, run through the
+    ''' given SQL to make it look as an older project had it.
+    ''' </summary>
+    Private Function Proxecto_vello(ByVal ParamArray sql() As String) As String
+        Directory.CreateDirectory(raiz)
+        File.Copy("P_000001.mdb", Path.Combine(raiz, "P_000001.mdb"))
+        Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, "P_000001.mdb"))
+        conexion.Open()
+        For Each orde As String In sql
+            Dim comando As New OleDb.OleDbCommand(orde, conexion)
+            comando.ExecuteNonQuery()
+        Next
+        conexion.Close()
+        Return raiz
+    End Function
+
+    Private Function Consulta(ByVal sql As String) As DataTable
+        Dim datos As New DataSet
+        Dim adaptador As New OleDb.OleDbDataAdapter(sql, New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, "P_000001.mdb")))
+        adaptador.Fill(datos)
+        Return datos.Tables(0)
+    End Function
+
+    Private Function Actualizar_proxecto(ByVal version As String) As Actualizaciones.mensaxe_actualizar_proxecto
+        Dim actualizar As New Actualizaciones.Actualizar_Proxecto(version, "2.0.41", raiz, Nothing, Nothing, Environment.CurrentDirectory)
+        Return actualizar.actualizar_proxecto()
+    End Function
+
+    <Fact>
+    Public Sub Proxecto_2_0_31_pasa_a_2_0_41_coas_taboas_novas()
+        Proxecto_vello("DROP TABLE Agentes_LOE", "DROP TABLE Agentes_Documentos_LOE", "DROP TABLE planos_libro_edificio", "DROP TABLE Datos_Norm_Urb_valencia",
+                       "INSERT INTO Datos_Proyecto (id_proyecto, version) VALUES (1, '2.0.31')",
+                       "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (1, 'Ana')",
+                       "INSERT INTO Agentes_Documentos (id_agente, nom_documento) VALUES (1, 'final_obra_mayor_autor')")
+        Try
+            Assert.Equal(Actualizaciones.mensaxe_actualizar_proxecto.actualizacion_exitosa, Actualizar_proxecto("2.0.31"))
+            Assert.Equal("2.0.41", Consulta("SELECT version FROM Datos_Proyecto").Rows(0)("version"))
+            ' 2.0.40: the project's agents as LOE agents, their documents with the list that shows them.
+            Dim axente As DataRow = Consulta("SELECT Nombre, AgenteLOE_9 FROM Agentes_LOE").Rows(0)
+            Assert.Equal("Ana", axente("Nombre"))
+            Assert.True(CBool(axente("AgenteLOE_9")))
+            Dim documento As DataRow = Consulta("SELECT nom_documento, nom_control FROM Agentes_Documentos_LOE").Rows(0)
+            Assert.Equal("frm_final_direcc_obra_mayor", documento("nom_documento"))
+            Assert.Equal("Control_lista_axentes_arquitecto_autor", documento("nom_control"))
+            Assert.Equal(15, Consulta("SELECT * FROM Datos_Norm_Urb_valencia").Rows.Count)
+            Assert.False(File.Exists(Path.Combine(raiz, "LogActualizacionProxecto.log")))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Proxecto_mais_novo_non_cambia_e_un_fallo_queda_no_log()
+        Proxecto_vello("INSERT INTO Datos_Proyecto (id_proyecto, version) VALUES (1, '2.0.50')")
+        Try
+            Assert.Equal(Actualizaciones.mensaxe_actualizar_proxecto.version_proxecto_superior, Actualizar_proxecto("2.0.50"))
+            Assert.Equal("2.0.50", Consulta("SELECT version FROM Datos_Proyecto").Rows(0)("version"))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+        ' With no Datos_Proyecto table the version can't be recorded: the chain stops and says why.
+        Proxecto_vello("DROP TABLE Datos_Proyecto")
+        Try
+            Assert.Equal(Actualizaciones.mensaxe_actualizar_proxecto.fallo_na_actualizacion, Actualizar_proxecto("2.0.40"))
+            Assert.Contains("2.0.41", File.ReadAllText(Path.Combine(raiz, "LogActualizacionProxecto.log")))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
+
+
 End Class
