@@ -190,21 +190,21 @@ Partial Public Class funciones
     ''' Updates the row with this name if it exists, otherwise inserts it. Color is stored as an
     ''' ARGB integer. Returns True only when the write reports no error.
     ''' </summary>
-    Public Shared Function guardar_material(ByVal material As Estructuras.material, ByVal conexion As OleDb.OleDbConnection) As Boolean
+    Public Shared Function guardar_material(ByVal material As Estructuras.material, ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False) As Boolean
         Dim acceso As New Acceso_datos.Acceso_datos
         Dim des As DataSet
         Dim consulta As String
         Dim error_descripcion As String
 
         acceso.conexion = conexion
-        des = acceso.ejecuta_consulta("SELECT * FROM material WHERE nombre = """ & Replace(material.nome, """", """""") & """ ", error_descripcion)
+        des = acceso.ejecuta_consulta("SELECT * FROM " & taboa_materiais(cte) & " WHERE nombre = """ & Replace(material.nome, """", """""") & """ ", error_descripcion)
         If des.Tables(0).Rows.Count > 0 Then
-            consulta = "UPDATE material SET en_norma = " & material.en_norma.ToString _
+            consulta = "UPDATE " & taboa_materiais(cte) & " SET en_norma = " & material.en_norma.ToString _
                     & " ,conductividad= '" & material.conductividade & "'" _
                     & ",resistividad= '" & Replace(material.resistividade, "'", "''") & "', color= " & material.cor.ToArgb _
                     & " WHERE nombre= '" & Replace(material.nome, "'", "''") & "'"
         Else
-            consulta = "INSERT INTO material (nombre,en_norma,conductividad,resistividad,color) "
+            consulta = "INSERT INTO " & taboa_materiais(cte) & " (nombre,en_norma,conductividad,resistividad,color) "
             consulta &= " VALUES ('" & Replace(material.nome, "'", "''") & "'," & material.en_norma & ",'" & material.conductividade _
                       & "','" & Replace(material.resistividade, "'", "''") & "'," & material.cor.ToArgb() & ")"
         End If
@@ -223,14 +223,14 @@ Partial Public Class funciones
     ''' Replaces the whole material table. If the delete fails, nothing is saved. A Nothing or empty
     ''' array leaves the table empty. Results of each save are ignored.
     ''' </summary>
-    Public Shared Sub guardar_materiales(ByVal materiales() As Estructuras.material, ByVal conexion As OleDb.OleDbConnection)
+    Public Shared Sub guardar_materiales(ByVal materiales() As Estructuras.material, ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False)
         Dim acceso_bd As Acceso_datos.Acceso_datos
         Dim consulta, error_descripcion As String
         Dim des As DataSet
         Dim i As Integer
 
         'Borra os datos
-        consulta = "DELETE * FROM material"
+        consulta = "DELETE * FROM " & taboa_materiais(cte)
         error_descripcion = "A conexion é errónea"
         acceso_bd = New Acceso_datos.Acceso_datos
         If Not conexion Is Nothing Then
@@ -241,7 +241,7 @@ Partial Public Class funciones
                 If Not materiales Is Nothing Then
                     If materiales.Length > 0 Then
                         For i = 0 To materiales.Length - 1
-                            guardar_material(materiales(i), conexion)
+                            guardar_material(materiales(i), conexion, cte)
                         Next
                     End If
                 End If
@@ -255,14 +255,14 @@ Partial Public Class funciones
     ''' Try, so a missing or bad column falls back to its default (0, Silver, False or "") without
     ''' losing the others. Only a failed name read marks the material vacio.
     ''' </summary>
-    Public Shared Function cargar_material(ByVal nome_material As String, ByVal conexion As OleDb.OleDbConnection) As Estructuras.material
+    Public Shared Function cargar_material(ByVal nome_material As String, ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False) As Estructuras.material
         Dim acceso_bd As Acceso_datos.Acceso_datos
         Dim error_descripcion As String
         Dim des As DataSet
         Dim material As New Estructuras.material
         acceso_bd = New Acceso_datos.Acceso_datos
         acceso_bd.conexion = conexion
-        des = acceso_bd.ejecuta_consulta("SELECT * FROM material WHERE nombre = '" & Replace(nome_material, "'", "''") & "' ORDER BY nombre", error_descripcion)
+        des = acceso_bd.ejecuta_consulta("SELECT * FROM " & taboa_materiais(cte) & " WHERE nombre = '" & Replace(nome_material, "'", "''") & "' ORDER BY nombre", error_descripcion)
         If des.Tables(0).Rows.Count > 0 Then
             material.vacio = False
             Try
@@ -326,7 +326,7 @@ Partial Public Class funciones
     ''' are no rows. Each row is read again by name through cargar_material, one query per material,
     ''' in nombre order.
     ''' </summary>
-    Public Shared Function cargar_materiales(ByVal conexion As OleDb.OleDbConnection) As Estructuras.material()
+    Public Shared Function cargar_materiales(ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False) As Estructuras.material()
         Dim acceso As New Acceso_datos.Acceso_datos
         Dim des As DataSet
         Dim num_datos As Integer
@@ -336,7 +336,7 @@ Partial Public Class funciones
         Dim materiales() As Estructuras.material
         Dim i As Integer
 
-        consulta = "SELECT * FROM Material ORDER BY nombre"
+        consulta = "SELECT * FROM " & taboa_materiais(cte) & " ORDER BY nombre"
         If Not conexion Is Nothing Then
 
             acceso.conexion = conexion
@@ -346,7 +346,7 @@ Partial Public Class funciones
                 If num_datos > 0 Then
                     ReDim materiales(num_datos - 1)
                     For i = 0 To num_datos - 1
-                        materiales(i) = cargar_material(des.Tables(0).Rows(i).Item("nombre"), conexion)
+                        materiales(i) = cargar_material(des.Tables(0).Rows(i).Item("nombre"), conexion, cte)
                     Next
                 End If
             End If
@@ -431,7 +431,7 @@ Partial Public Class funciones
     ''' Saves an assembly by name, then rewrites its layer rows. Returns "" on success or the error
     ''' text. With no connection or an empty name, nothing runs and Nothing is returned.
     ''' </summary>
-    Public Shared Function guardar_cerramiento(ByVal cerramiento As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean) As String
+    Public Shared Function guardar_cerramiento(ByVal cerramiento As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean, Optional ByVal cte As Boolean = False) As String
         Dim i As Integer
 
         Dim acceso_bd As New Acceso_datos.Acceso_datos
@@ -445,13 +445,13 @@ Partial Public Class funciones
             acceso_bd.conexion = conexion
 
             ' Called before the queries that write creacionK, which need that column.
-            FTabla_inserta_campo_tabla("Cerramiento", "creacionK", " integer ", conexion)
+            FTabla_inserta_campo_tabla(taboa_peches(cte), "creacionK", " integer ", conexion)
 
-            consulta = "SELECT * FROM cerramiento WHERE nombre = '" & Replace(cerramiento.nome, "'", "''") & "'"
+            consulta = "SELECT * FROM " & taboa_peches(cte) & " WHERE nombre = '" & Replace(cerramiento.nome, "'", "''") & "'"
             des = acceso_bd.ejecuta_consulta(consulta, error_descripcion)
             If error_descripcion = "" Then
                 If des.Tables(0).Rows.Count > 0 Then
-                    consulta = "UPDATE cerramiento SET num_materiales = '" & cerramiento.num_materiais & "',"
+                    consulta = "UPDATE " & taboa_peches(cte) & " SET num_materiales = '" & cerramiento.num_materiais & "',"
                     consulta &= "Kc = '" & cerramiento.Kc & "',"
                     consulta &= "he = '" & cerramiento.He & "',"
                     consulta &= "hi = '" & cerramiento.Hi & "',"
@@ -467,7 +467,7 @@ Partial Public Class funciones
                         Return error_descripcion
                     End If
                 Else
-                    consulta = "INSERT INTO cerramiento (nombre,num_materiales,Kc,he,hi,sRutaImaxe,creacionK) "
+                    consulta = "INSERT INTO " & taboa_peches(cte) & " (nombre,num_materiales,Kc,he,hi,sRutaImaxe,creacionK) "
                     consulta &= " VALUES ('" & Replace(cerramiento.nome, "'", "''") & "','" & cerramiento.num_materiais & "','" & cerramiento.Kc & "','" & cerramiento.He & "','" & cerramiento.Hi & "','" & Replace(fixNothing(cerramiento.ruta_imaxe), "'", "''") _
                              & "'," & cerramiento.creado & ")"
 
@@ -480,14 +480,14 @@ Partial Public Class funciones
                 End If
 
                 If insertado_cerramiento Then
-                    consulta = "DELETE * FROM cerramientos_materiales WHERE nombre_cerramiento = '" & Replace(cerramiento.nome, "'", "''") & "'"
+                    consulta = "DELETE * FROM " & taboa_capas(cte) & " WHERE nombre_cerramiento = '" & Replace(cerramiento.nome, "'", "''") & "'"
                     acceso_bd.ejecuta_actualizacion(consulta)
                 End If
 
                 ' posicion stores the index, which keeps layer order from 0 upward. Only the last
                 ' layer insert's error reaches the return value.
                 For i = 0 To cerramiento.num_materiais - 1
-                    consulta = "INSERT INTO cerramientos_materiales (nombre_cerramiento,nombre_material,posicion,color,espesor) "
+                    consulta = "INSERT INTO " & taboa_capas(cte) & " (nombre_cerramiento,nombre_material,posicion,color,espesor) "
                     consulta &= " VALUES ('" & Replace(cerramiento.nome, "'", "''") & "','" & Replace(cerramiento.materiais(i).nome, "'", "''") & "','" & i _
                         & "'," & cerramiento.materiais(i).cor.ToArgb & ",'" & fixNothing(cerramiento.materiais(i).grosor) & "')"
                     error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
@@ -497,7 +497,7 @@ Partial Public Class funciones
                 If guardar_materiales Then
                     ' Gardamos os materiais se fose necesario
                     For j = 0 To cerramiento.num_materiais - 1
-                        guardar_material(cerramiento.materiais(j), conexion)
+                        guardar_material(cerramiento.materiais(j), conexion, cte)
                     Next
                 End If
             End If
@@ -511,14 +511,14 @@ Partial Public Class funciones
     ''' Replaces all assemblies and all layer rows. If either delete fails, nothing is saved. Errors
     ''' from each save are ignored.
     ''' </summary>
-    Public Shared Sub guardar_cerramientos(ByVal peches() As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean)
+    Public Shared Sub guardar_cerramientos(ByVal peches() As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean, Optional ByVal cte As Boolean = False)
         Dim acceso_bd As Acceso_datos.Acceso_datos
         Dim consulta, error_descripcion As String
         Dim des As DataSet
         Dim i As Integer
 
         'Borra os datos
-        consulta = "DELETE * FROM cerramiento"
+        consulta = "DELETE * FROM " & taboa_peches(cte)
         error_descripcion = "A conexion é errónea"
         acceso_bd = New Acceso_datos.Acceso_datos
         If Not conexion Is Nothing Then
@@ -526,14 +526,14 @@ Partial Public Class funciones
             error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
 
             If error_descripcion = "" Then
-                consulta = "DELETE * FROM Cerramientos_Materiales"
+                consulta = "DELETE * FROM " & taboa_capas(cte)
                 error_descripcion = acceso_bd.ejecuta_actualizacion(consulta)
 
                 If error_descripcion = "" Then
                     If Not peches Is Nothing Then
                         If peches.Length > 0 Then
                             For i = 0 To peches.Length - 1
-                                guardar_cerramiento(peches(i), conexion, guardar_materiales)
+                                guardar_cerramiento(peches(i), conexion, guardar_materiales, cte)
                             Next
                         End If
                     End If
@@ -542,5 +542,180 @@ Partial Public Class funciones
         End If
         acceso_bd.cerrar_conexion()
     End Sub
+
+#Region "Peches"
+
+    ''' <summary>
+    ''' Folder of the wall images, from the program's working folder (the study) and from a project's
+    ''' folder. A wall's ruta_imaxe is kept under the second one, relative to the project.
+    ''' </summary>
+    Public Const ruta_dinamica_das_imaxes_do_estudo As String = "\peches"
+    Public Const ruta_dinamica_das_imaxes_do_proxecto As String = "\05 Documentos asociados\imagenes\peches"
+
+    ''' <summary>
+    ''' The walls and materials of the CTE (DB-HE) are kept in tables of their own: cerramiento_CTE,
+    ''' Cerramientos_Materiales_CTE and the materials catalogue materiales_nuevos.
+    ''' </summary>
+    Private Shared Function taboa_materiais(ByVal cte As Boolean) As String
+        If cte Then Return "materiales_nuevos"
+        Return "material"
+    End Function
+
+    Private Shared Function taboa_peches(ByVal cte As Boolean) As String
+        If cte Then Return "cerramiento_CTE"
+        Return "cerramiento"
+    End Function
+
+    Private Shared Function taboa_capas(ByVal cte As Boolean) As String
+        If cte Then Return "Cerramientos_Materiales_CTE"
+        Return "Cerramientos_Materiales"
+    End Function
+
+    ''' <summary>
+    ''' The rows the query gives with its ? parameters in order; Nothing when it fails. The connection
+    ''' is left as it was found, open or closed.
+    ''' </summary>
+    Private Shared Function consulta_con_parametros(ByVal conexion As OleDb.OleDbConnection, ByVal consulta As String, ByVal ParamArray valores() As Object) As DataTable
+        Dim estaba_aberta As Boolean = (conexion.State = ConnectionState.Open)
+        Try
+            If Not estaba_aberta Then conexion.Open()
+            Dim comando As New OleDb.OleDbCommand(consulta, conexion)
+            For Each valor As Object In valores
+                comando.Parameters.AddWithValue("?", valor)
+            Next
+            Dim ds As New DataSet
+            Dim adaptador As New OleDb.OleDbDataAdapter(comando)
+            adaptador.Fill(ds)
+            Return ds.Tables(0)
+        Catch ex As Exception
+            Return Nothing
+        Finally
+            If Not estaba_aberta Then conexion.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Reads a wall saved by guardar_cerramiento: its row and its layers in order of posicion, each
+    ''' with the material's data, its colour and its thickness. With no row, vacio is True.
+    ''' </summary>
+    Public Shared Function cargar_cerramiento(ByVal nome_cerramiento As String, ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False) As Estructuras.peche
+        Dim cerramiento As New Estructuras.peche
+        cerramiento.vacio = True
+        If conexion Is Nothing Then Return cerramiento
+        Dim filas As DataTable = consulta_con_parametros(conexion, "SELECT * FROM " & taboa_peches(cte) & " WHERE nombre = ?", nome_cerramiento)
+        If filas Is Nothing OrElse filas.Rows.Count = 0 Then Return cerramiento
+        Dim fila As DataRow = filas.Rows(0)
+        cerramiento.nome = FixNull(fila.Item("nombre"))
+        cerramiento.Kc = obten_doble(fila.Item("Kc"))
+        cerramiento.He = obten_doble(fila.Item("he"))
+        cerramiento.Hi = obten_doble(fila.Item("hi"))
+        cerramiento.ruta_imaxe = Trim(FixNull(fila.Item("sRutaImaxe")))
+        If filas.Columns.Contains("creacionK") Then cerramiento.creado = obten_entero(fila.Item("creacionK"))
+
+        Dim capas As DataTable = consulta_con_parametros(conexion, "SELECT * FROM " & taboa_capas(cte) & " WHERE nombre_cerramiento = ? ORDER BY posicion", nome_cerramiento)
+        If capas Is Nothing Then capas = New DataTable
+        cerramiento.num_materiais = capas.Rows.Count
+        ReDim cerramiento.materiais(capas.Rows.Count - 1)
+        For i As Integer = 0 To capas.Rows.Count - 1
+            Dim nome_material As String = FixNull(capas.Rows(i).Item("nombre_material"))
+            cerramiento.materiais(i) = cargar_material(nome_material, conexion, cte)
+            cerramiento.materiais(i).nome = nome_material
+            cerramiento.materiais(i).cor = Color.FromArgb(obten_entero(capas.Rows(i).Item("color")))
+            cerramiento.materiais(i).grosor = obten_doble(capas.Rows(i).Item("espesor"))
+        Next
+        cerramiento.vacio = False
+        cerramiento.modificado = False
+        Return cerramiento
+    End Function
+
+    ''' <summary>
+    ''' Every wall of the database in order of name; Nothing when there is none.
+    ''' </summary>
+    Public Shared Function cargar_cerramientos(ByVal conexion As OleDb.OleDbConnection, Optional ByVal cte As Boolean = False) As Estructuras.peche()
+        If conexion Is Nothing Then Return Nothing
+        Dim filas As DataTable = consulta_con_parametros(conexion, "SELECT nombre FROM " & taboa_peches(cte) & " ORDER BY nombre")
+        If filas Is Nothing OrElse filas.Rows.Count = 0 Then Return Nothing
+        Dim peches(filas.Rows.Count - 1) As Estructuras.peche
+        For i As Integer = 0 To filas.Rows.Count - 1
+            peches(i) = cargar_cerramiento(FixNull(filas.Rows(i).Item("nombre")), conexion, cte)
+        Next
+        Return peches
+    End Function
+
+    Public Shared Function cargar_cerramiento_CTE(ByVal nome_cerramiento As String, ByVal conexion As OleDb.OleDbConnection) As Estructuras.peche
+        Return cargar_cerramiento(nome_cerramiento, conexion, True)
+    End Function
+
+    Public Shared Function cargar_cerramientos_CTE(ByVal conexion As OleDb.OleDbConnection) As Estructuras.peche()
+        Return cargar_cerramientos(conexion, True)
+    End Function
+
+    Public Shared Sub guardar_cerramientos_CTE(ByVal peches() As Estructuras.peche, ByVal conexion As OleDb.OleDbConnection, ByVal guardar_materiales As Boolean)
+        guardar_cerramientos(peches, conexion, guardar_materiales, True)
+    End Sub
+
+    Public Shared Function cargar_material_CTE(ByVal nome_material As String, ByVal conexion As OleDb.OleDbConnection) As Estructuras.material
+        Return cargar_material(nome_material, conexion, True)
+    End Function
+
+    Public Shared Function cargar_materiales_CTE(ByVal conexion As OleDb.OleDbConnection) As Estructuras.material()
+        Return cargar_materiales(conexion, True)
+    End Function
+
+    Public Shared Sub guardar_materiales_CTE(ByVal materiales() As Estructuras.material, ByVal conexion As OleDb.OleDbConnection)
+        guardar_materiales(materiales, conexion, True)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes a CTE wall and its layers. With eliminar_materiais, the materials that no other wall
+    ''' of the database uses go too, as guardar_cerramiento saved them with the wall. Returns "" or
+    ''' the error text.
+    ''' </summary>
+    Public Shared Function eliminar_cerramiento_CTE(ByVal nome_cerramiento As String, ByVal conexion As OleDb.OleDbConnection, ByVal eliminar_materiais As Boolean) As String
+        Dim estaba_aberta As Boolean = (conexion.State = ConnectionState.Open)
+        Dim sentencias As New List(Of String)
+        If eliminar_materiais Then
+            sentencias.Add("DELETE FROM materiales_nuevos WHERE nombre IN (SELECT nombre_material FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = ?) AND nombre NOT IN (SELECT nombre_material FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento <> ?)")
+        End If
+        sentencias.Add("DELETE FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = ?")
+        sentencias.Add("DELETE FROM cerramiento_CTE WHERE nombre = ?")
+        Try
+            If Not estaba_aberta Then conexion.Open()
+            For Each sentencia As String In sentencias
+                Dim comando As New OleDb.OleDbCommand(sentencia, conexion)
+                comando.Parameters.AddWithValue("?", nome_cerramiento)
+                If sentencia.StartsWith("DELETE FROM materiales_nuevos") Then comando.Parameters.AddWithValue("?", nome_cerramiento)
+                comando.ExecuteNonQuery()
+            Next
+            Return ""
+        Catch ex As Exception
+            Return ex.Message
+        Finally
+            If Not estaba_aberta Then conexion.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The folder of the wall images of the project open on conexionP.
+    ''' </summary>
+    Public Shared Function cargar_dir_imaxes_peches_obra(ByVal conexionP As OleDb.OleDbConnection) As String
+        Return dato_campo_proyecto(conexionP, "ruta_proyecto") & ruta_dinamica_das_imaxes_do_proxecto
+    End Function
+
+    ''' <summary>
+    ''' Copies a wall's image (the file at ruta_imaxe) into the folder directorio as
+    ''' &lt;wall name&gt;.Gif, making the folder when needed. False when it can't be copied.
+    ''' </summary>
+    Public Shared Function gardar_imaxe_do_peche(ByVal peche As Estructuras.peche, ByVal ruta_imaxe As String, ByVal directorio As String) As Boolean
+        Try
+            crea_ruta(directorio)
+            System.IO.File.Copy(ruta_imaxe, directorio & System.IO.Path.DirectorySeparatorChar & peche.nome & "." & System.Drawing.Imaging.ImageFormat.Gif.ToString, True)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+#End Region
 
 End Class

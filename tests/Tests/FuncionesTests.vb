@@ -176,4 +176,50 @@ Public Class FuncionesTests
         Assert.Equal(funciones.funciones.Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA, funciones.funciones.Verificar_ruta_Proxecto(IO.Path.Combine(proxecto, "non_existe")))
     End Sub
 
+    <Fact>
+    Public Sub Os_peches_CTE_gardanse_cos_seus_materiais_lense_por_capas_e_eliminanse()
+        ' The tables as Form_DB_HE makes them when they are missing.
+        Dim conexion As OleDbConnection = Base("CREATE TABLE Cerramiento_CTE (nombre text(255) NOT NULL , num_materiales int , Kc double, sRutaimaxe text NULL,he double, hi double, creacionK  int)",
+            "CREATE TABLE Cerramientos_Materiales_CTE (nombre_cerramiento text(255)  NULL , nombre_material text(255) NULL , posicion int, espesor double, color  int)",
+            "CREATE TABLE materiales_nuevos (nombre text(255) NOT NULL,en_norma bit,tipo_material text(255)  NULL,conductividad double,color long,textura text(255) NULL,resistividad text(50) NULL)")
+        Dim peches(1) As Tipos_de_datos.Estructuras.peche
+        For i As Integer = 0 To 1
+            peches(i).nome = "Muro " & i
+            peches(i).Kc = 0.55
+            peches(i).He = 25
+            peches(i).Hi = 7.7
+            peches(i).ruta_imaxe = "\05 Documentos asociados\imagenes\peches\Muro " & i & ".Gif"
+            peches(i).num_materiais = 2
+            ReDim peches(i).materiais(1)
+            peches(i).materiais(0).nome = "Ladrillo"
+            peches(i).materiais(0).conductividade = 0.49
+            peches(i).materiais(0).grosor = 0.12
+            peches(i).materiais(0).cor = Color.FromArgb(255, 200, 80, 40)
+            peches(i).materiais(1).nome = If(i = 0, "Illante", "Lan de rocha")
+            peches(i).materiais(1).conductividade = 0.034
+            peches(i).materiais(1).grosor = 0.05
+            peches(i).materiais(1).cor = Color.Yellow
+        Next
+        funciones.funciones.guardar_cerramientos_CTE(peches, conexion, True)
+
+        Dim muro As Tipos_de_datos.Estructuras.peche = funciones.funciones.cargar_cerramiento_CTE("Muro 0", conexion)
+        Assert.False(muro.vacio)
+        Assert.Equal(2, muro.num_materiais)
+        Assert.Equal("\05 Documentos asociados\imagenes\peches\Muro 0.Gif", muro.ruta_imaxe)
+        Assert.Equal("Ladrillo", muro.materiais(0).nome)
+        Assert.Equal(Color.Yellow.ToArgb(), muro.materiais(1).cor.ToArgb())
+        Assert.Equal(2, funciones.funciones.cargar_cerramientos_CTE(conexion).Length)
+        Assert.True(funciones.funciones.cargar_cerramiento_CTE("Non existe", conexion).vacio)
+
+        ' Deleting Muro 0 with its materials keeps the brick that Muro 1 still uses.
+        Assert.Equal("", funciones.funciones.eliminar_cerramiento_CTE("Muro 0", conexion, True))
+        Assert.True(funciones.funciones.cargar_cerramiento_CTE("Muro 0", conexion).vacio)
+        Dim materiais As New List(Of String)
+        For Each m As Tipos_de_datos.Estructuras.material In funciones.funciones.cargar_materiales_CTE(conexion)
+            materiais.Add(m.nome)
+        Next
+        Assert.Equal(New String() {"Ladrillo", "Lan de rocha"}, materiais.ToArray())
+        Assert.Equal(2, funciones.funciones.cargar_cerramiento_CTE("Muro 1", conexion).num_materiais)
+    End Sub
+
 End Class
