@@ -189,5 +189,44 @@ Public Class ActualizacionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Tras_actualizar_o_programa_as_bases_de_datos_pasan_de_2_0_31_a_2_0_41()
+        ' The program folder after the updater: its databases, with General.mdb as 2.0.31 had it.
+        Dim programa As String = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(raiz)
+        For Each bd As String In {"General.mdb", "P_000001.mdb", "General materiales.mdb"}
+            File.Copy(Path.Combine(programa, bd), Path.Combine(raiz, bd))
+        Next
+        Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, "General.mdb"))
+        conexion.Open()
+        For Each orde As String In {"DROP TABLE Agentes_LOE", "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (2, 'Brais')"}
+            Dim comando As New OleDb.OleDbCommand(orde, conexion)
+            comando.ExecuteNonQuery()
+        Next
+        conexion.Close()
+        Environment.CurrentDirectory = raiz
+        Try
+            Dim materiais As New DataSet
+            Dim fonte As New OleDb.OleDbDataAdapter("SELECT Nombre FROM Materiales_nuevos", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General materiales.mdb"))
+            fonte.Fill(materiais)
+            Assert.True(New Actualizaciones.Actualizar_Memorias("2.0.31", "2.0.41").iniciar_actualizacion())
+            Dim axentes As New DataSet
+            Dim xeral As New OleDb.OleDbDataAdapter("SELECT Nombre, AgenteLOE_9 FROM Agentes_LOE WHERE Nombre = 'Brais'", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb"))
+            xeral.Fill(axentes)
+            Assert.True(CBool(axentes.Tables(0).Rows(0)("AgenteLOE_9")))
+            For Each material As DataRow In materiais.Tables(0).Rows
+                Dim atopado As New DataSet
+                Dim novo As New OleDb.OleDbDataAdapter("SELECT * FROM Materiales_nuevos WHERE Nombre = '" & CStr(material("Nombre")).Replace("'", "''") & "'", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb"))
+                novo.Fill(atopado)
+                Assert.Equal(1, atopado.Tables(0).Rows.Count)
+            Next
+            ' The merged source and the log go.
+            Assert.False(File.Exists("General materiales.mdb"))
+            Assert.False(File.Exists("IncidenciasNaActualizacionMemorias.log"))
+        Finally
+            Environment.CurrentDirectory = programa
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
 
 End Class
