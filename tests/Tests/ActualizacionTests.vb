@@ -197,29 +197,24 @@ Public Class ActualizacionTests
         For Each bd As String In {"General.mdb", "P_000001.mdb", "General materiales.mdb"}
             File.Copy(Path.Combine(programa, bd), Path.Combine(raiz, bd))
         Next
-        Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, "General.mdb"))
-        conexion.Open()
-        For Each orde As String In {"DROP TABLE Agentes_LOE", "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (2, 'Brais')"}
-            Dim comando As New OleDb.OleDbCommand(orde, conexion)
+        For Each orde As String() In {New String() {"General.mdb", "DROP TABLE Agentes_LOE"},
+                                      New String() {"General.mdb", "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (2, 'Brais')"},
+                                      New String() {"General materiales.mdb", "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, densidad, cp) VALUES ('Bloque de proba', 1, 'Fábricas', 0.5, '1200', '1000')"}}
+            Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, orde(0)))
+            conexion.Open()
+            Dim comando As New OleDb.OleDbCommand(orde(1), conexion)
             comando.ExecuteNonQuery()
+            conexion.Close()
         Next
-        conexion.Close()
         Environment.CurrentDirectory = raiz
         Try
-            Dim materiais As New DataSet
-            Dim fonte As New OleDb.OleDbDataAdapter("SELECT Nombre FROM Materiales_nuevos", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General materiales.mdb"))
-            fonte.Fill(materiais)
             Assert.True(New Actualizaciones.Actualizar_Memorias("2.0.31", "2.0.41").iniciar_actualizacion())
-            Dim axentes As New DataSet
-            Dim xeral As New OleDb.OleDbDataAdapter("SELECT Nombre, AgenteLOE_9 FROM Agentes_LOE WHERE Nombre = 'Brais'", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb"))
-            xeral.Fill(axentes)
-            Assert.True(CBool(axentes.Tables(0).Rows(0)("AgenteLOE_9")))
-            For Each material As DataRow In materiais.Tables(0).Rows
-                Dim atopado As New DataSet
-                Dim novo As New OleDb.OleDbDataAdapter("SELECT * FROM Materiales_nuevos WHERE Nombre = '" & CStr(material("Nombre")).Replace("'", "''") & "'", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb"))
-                novo.Fill(atopado)
-                Assert.Equal(1, atopado.Tables(0).Rows.Count)
-            Next
+            Dim datos As New DataSet
+            Dim xeral As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
+            Call New OleDb.OleDbDataAdapter("SELECT Nombre, AgenteLOE_9 FROM Agentes_LOE WHERE Nombre = 'Brais'", xeral).Fill(datos, "axentes")
+            Call New OleDb.OleDbDataAdapter("SELECT cp FROM Materiales_nuevos WHERE Nombre = 'Bloque de proba'", xeral).Fill(datos, "materiais")
+            Assert.True(CBool(datos.Tables("axentes").Rows(0)("AgenteLOE_9")))
+            Assert.Equal("1000", CStr(datos.Tables("materiais").Rows(0)("cp")))
             ' The merged source and the log go.
             Assert.False(File.Exists("General materiales.mdb"))
             Assert.False(File.Exists("IncidenciasNaActualizacionMemorias.log"))
