@@ -19,10 +19,15 @@ Public Class ArquivosTests
     End Function
 
     <Fact>
-    Public Sub Mensaxe_da_xanela_sae_no_seu_idioma()
-        ' Message 98 (the project is already in the list) as frmPrincipal asks for it.
-        Assert.Equal("O proxecto xa está na lista.", Xanela("frmPrincipal", "galego").mostrar_mensaje(98, False))
-        Assert.Equal("El proyecto ya está en la lista.", Xanela("frmPrincipal", "espanol").mostrar_mensaje(98, False))
+    Public Sub O_menu_de_inicio_sae_co_idioma_escollido()
+        ' Form_menu_inicio reads idiomas\<language>\<CompanyName>\Form_menu_inicio.resx.
+        Using f As New Menus.Form_menu_inicio
+            f.add_dir_idiomas(IO.Path.Combine(Environment.CurrentDirectory, "idiomas") & IO.Path.DirectorySeparatorChar)
+            f.poner_idioma("galego")
+            Assert.Equal("Novo proxecto", f.Controls.Find("LinkLb_nuevo", True)(0).Text)
+            f.poner_idioma("espanol")
+            Assert.Equal("Nuevo proyecto", f.Controls.Find("LinkLb_nuevo", True)(0).Text)
+        End Using
     End Sub
 
     <Fact>
