@@ -325,4 +325,26 @@ Partial Public Class Frm_doc_loe10
     Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Agentes.Control_lista_axentes) Handles Control_lista_axentes_otros_entidad.Evento_modificouse, Control_lista_axentes_otros_laboratorio.Evento_modificouse, Control_lista_axentes_otros_constructor.Evento_modificouse, Control_lista_axentes_otros_subcontratista.Evento_modificouse, Control_lista_axentes_otros_suministrador.Evento_modificouse
         modificado = True
     End Sub
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_doc_loe4_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

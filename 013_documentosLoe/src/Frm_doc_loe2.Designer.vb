@@ -277,7 +277,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_director_ejec_obra.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_director_ejec_obra.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_director_ejec_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_director_ejec_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_director_ejec_obra.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_director_ejec_obra.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_director_ejec_obra.Location = New System.Drawing.Point(250, 128)
@@ -291,7 +291,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_director_de_obra.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_director_de_obra.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_director_de_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_director_de_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_director_de_obra.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_director_de_obra.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_director_de_obra.Location = New System.Drawing.Point(250, 24)
@@ -477,7 +477,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_proyectista.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_proyectista.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_proyectista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_proyectista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_proyectista.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_proyectista.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_proyectista.Location = New System.Drawing.Point(250, 450)
@@ -491,7 +491,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_ent_constructora.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_ent_constructora.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_ent_constructora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_ent_constructora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_ent_constructora.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_ent_constructora.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_ent_constructora.Location = New System.Drawing.Point(250, 372)
@@ -505,7 +505,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_ent_promotora.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_ent_promotora.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_ent_promotora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_ent_promotora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_ent_promotora.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_ent_promotora.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_ent_promotora.Location = New System.Drawing.Point(250, 216)
@@ -519,7 +519,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_constructor.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_constructor.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_constructor.Location = New System.Drawing.Point(250, 294)
@@ -533,7 +533,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 138)
@@ -717,7 +717,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_otros_suministrador.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_otros_suministrador.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_otros_suministrador.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_otros_suministrador.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_otros_suministrador.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 102)
         Me.Control_lista_axentes_otros_suministrador.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 102)
         Me.Control_lista_axentes_otros_suministrador.Location = New System.Drawing.Point(250, 302)
@@ -741,7 +741,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_otros_subcontratista.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_otros_subcontratista.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_otros_subcontratista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_otros_subcontratista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_otros_subcontratista.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 102)
         Me.Control_lista_axentes_otros_subcontratista.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 102)
         Me.Control_lista_axentes_otros_subcontratista.Location = New System.Drawing.Point(250, 174)
@@ -755,7 +755,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_otros_constructor.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_otros_constructor.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_otros_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_otros_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_otros_constructor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 102)
         Me.Control_lista_axentes_otros_constructor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 102)
         Me.Control_lista_axentes_otros_constructor.Location = New System.Drawing.Point(250, 46)
@@ -810,7 +810,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_otros_laboratorio.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_otros_laboratorio.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_otros_laboratorio.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_otros_laboratorio.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_otros_laboratorio.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 102)
         Me.Control_lista_axentes_otros_laboratorio.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 102)
         Me.Control_lista_axentes_otros_laboratorio.Location = New System.Drawing.Point(250, 174)
@@ -834,7 +834,7 @@ Partial Class Frm_doc_loe2
         '
         Me.Control_lista_axentes_otros_entidad.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_otros_entidad.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_otros_entidad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_lista_axentes_otros_entidad.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_otros_entidad.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 102)
         Me.Control_lista_axentes_otros_entidad.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 102)
         Me.Control_lista_axentes_otros_entidad.Location = New System.Drawing.Point(250, 46)

@@ -852,4 +852,46 @@ Partial Public Class Frm_doc_loe4
         modificado = True
     End Sub
 
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_doc_loe6_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Control_ir_a_01_Evento_click_co_rato()
+        Dim formulario As New forms_comunes.form_modificar_proxecto(oConn_Cat, oConn_P, oConn_G, forms_comunes.tipo_datos_proxecto.descripcion)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        acceso_bd.conexion = oConn_P
+        oData_set_general = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
+        With oData_set_general.Tables("tabla").Rows(0)
+            txt_edificio.Text = Global.funciones.funciones.PonCominhasNoFormulario(Global.funciones.funciones.FixNull(.Item("descripcion")))
+        End With
+    End Sub
+
+    Private Sub Control_ir_a_02_Evento_click_co_rato()
+        Dim formulario As New forms_comunes.form_modificar_proxecto(oConn_Cat, oConn_P, oConn_G, forms_comunes.tipo_datos_proxecto.localizacion)
+        If formulario.ShowDialog() <> DialogResult.OK Then Exit Sub
+        acceso_bd.conexion = oConn_P
+        oData_set_general = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
+        With oData_set_general.Tables("tabla").Rows(0)
+            txt_emplazamiento.Text = Global.funciones.funciones.PonCominhasNoFormulario(Global.funciones.funciones.FixNull(.Item("direccion"))) & " " & Global.funciones.funciones.PonCominhasNoFormulario(Global.funciones.funciones.FixNull(.Item("numero_direccion"))) & ", " & Global.funciones.funciones.PonCominhasNoFormulario(Global.funciones.funciones.FixNull(.Item("municipio")))
+        End With
+    End Sub
 End Class

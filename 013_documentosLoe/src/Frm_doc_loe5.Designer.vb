@@ -274,7 +274,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_director_de_obra.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_director_de_obra.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_director_de_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_director_de_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_director_de_obra.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_director_de_obra.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_director_de_obra.Location = New System.Drawing.Point(250, 24)
@@ -288,7 +288,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_director_ejec_obra.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_director_ejec_obra.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_director_ejec_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_director_ejec_obra.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_director_ejec_obra.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_director_ejec_obra.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_director_ejec_obra.Location = New System.Drawing.Point(250, 104)
@@ -326,7 +326,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_proyectista.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_proyectista.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_proyectista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_proyectista.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_proyectista.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_proyectista.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_proyectista.Location = New System.Drawing.Point(250, 404)
@@ -340,7 +340,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_ent_constructora.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_ent_constructora.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_ent_constructora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_ent_constructora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_ent_constructora.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_ent_constructora.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_ent_constructora.Location = New System.Drawing.Point(250, 326)
@@ -354,7 +354,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_constructor.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_constructor.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_constructor.Location = New System.Drawing.Point(250, 248)
@@ -368,7 +368,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_ent_promotora.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_ent_promotora.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_ent_promotora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_ent_promotora.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_ent_promotora.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_ent_promotora.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_ent_promotora.Location = New System.Drawing.Point(250, 170)
@@ -382,7 +382,7 @@ Partial Class Frm_doc_loe5
         '
         Me.Control_lista_axentes_cliente.BackColor = System.Drawing.Color.White
         Me.Control_lista_axentes_cliente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.gl
+        Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.galego
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 54)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 54)
         Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 92)

@@ -645,4 +645,26 @@ Partial Public Class Frm_doc_loe6
     Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Control_lista_axentes) Handles Control_lista_axentes_constructor.Evento_modificouse, Control_lista_axentes_director_de_obra.Evento_modificouse, Control_lista_axentes_director_ejec_obra.Evento_modificouse, Control_lista_axentes_ent_constructora.Evento_modificouse, Control_lista_axentes_ent_promotora.Evento_modificouse, Control_lista_axentes_cliente.Evento_modificouse, Control_lista_axentes_proyectista.Evento_modificouse
         modificado = True
     End Sub
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        genera_rtf()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.ParentForm
+        form_visualizador.Left = Me.Left
+        form_visualizador.Top = Me.Top
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_doc_loe6_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class
