@@ -17,12 +17,12 @@ Public Class Form_actualizacion
     Private Const C_ARQUIVO_ESTADO_ACTUALIZACION As String = "LOGEstadoActualizacion_2_0_41.log"
     Private Const C_ARQUIVO_EXE As String = "actualizacion_memorias_2_0_41.exe"
     Private Const C_ARQUIVO_VERSIONS As String = "versions.xml"
-    Private Const C_ARQUIVO_VERSION As String = "Version.xml"
+    Private Const C_ARQUIVO_VERSION As String = "version.xml"
     Private Const C_DIRECTORIO_TEMPORAL As String = "MemoriasTemp"
     Private Const C_ARQUIVO_APP As String = "AppStart.config"
     Private Const C_DIRECTORIO_MEMORIAS As String = "memorias"
     Private Const C_VERSION_NEW As String = "2.0.41"
-    Private Const C_OLDVERSION_XML As String = "OldVersion.XML"
+    Private Const C_OLDVERSION_XML As String = "OldVersion.xml"
     Private Const C_CLUF As String = "cluf_"
 #End Region
 

@@ -83,8 +83,8 @@ Public Class ActualizacionTests
             ' The program's files are in "memorias", with the new version and the old one for 002.
             Assert.Equal("datos", File.ReadAllText(Path.Combine(memorias, "General.mdb")))
             Assert.True(File.Exists(Path.Combine(memorias, "idiomas", "menus.resx")))
-            Assert.Contains("<AvailableVersion>2.0.41</AvailableVersion>", File.ReadAllText(Path.Combine(memorias, "Version.xml")))
-            Assert.Contains("2.0.40", File.ReadAllText(Path.Combine(memorias, "OldVersion.XML")))
+            Assert.Contains("<AvailableVersion>2.0.41</AvailableVersion>", File.ReadAllText(Path.Combine(memorias, "version.xml")))
+            Assert.Contains("2.0.40", File.ReadAllText(Path.Combine(memorias, "OldVersion.xml")))
             Assert.Contains("<AppFolderName>memorias</AppFolderName>", File.ReadAllText(Path.Combine(raiz, "AppStart.config")))
             ' The copy of the old version keeps its number; the package, temporary folders and logs are gone.
             Assert.Contains("2.0.40", File.ReadAllText(Path.Combine(raiz, "2.0.40", "version.xml")))
@@ -92,6 +92,8 @@ Public Class ActualizacionTests
             Assert.Empty(Directory.GetDirectories(raiz, "MemoriasTemp*"))
             Assert.False(File.Exists(Path.Combine(raiz, "LOGEstadoActualizacion_2_0_41.log")))
             Assert.False(File.Exists(Path.Combine(raiz, "LOGActualizacion_2_0_41.log")))
+            ' Run again, the updater finds 2.0.41 installed.
+            Assert.Equal({"La versión instalada ya es la 2.0.41. ¿Desea actualizarla de nuevo?"}, Actualizar(True).ToArray)
         Finally
             Directory.Delete(raiz, True)
         End Try
