@@ -35,7 +35,9 @@ Public Class ActualizacionTests
     ''' </summary>
     Private Function Actualizar(ByVal aceptar_licencia As Boolean) As List(Of String)
         Dim mensaxes As New List(Of String)
-        Dim xanela As New actualizacion_2_0_41.Form_actualizacion
+        ' The updater is a program of its own: its window is taken from the exe beside the tests.
+        Dim actualizador As Reflection.Assembly = Reflection.Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "actualizacion2041.exe"))
+        Dim xanela As Form = CType(Activator.CreateInstance(actualizador.GetType("actualizacion_2_0_41.Form_actualizacion")), Form)
         Dim iniciado As Boolean = False
         Dim reloxo As New Timer With {.Interval = 200}
         AddHandler reloxo.Tick, Sub()
@@ -59,8 +61,9 @@ Public Class ActualizacionTests
                                                 CType(f.Controls.Find("Btn_cancelar", True)(0), Button).PerformClick()
                                             End If
                                             Exit For
-                                        ElseIf TypeOf f Is actualizacion_2_0_41.Form_mensaxe_idioma AndAlso f.Visible Then
-                                            mensaxes.Add(CType(f, actualizacion_2_0_41.Form_mensaxe_idioma).mensaxe)
+                                        ElseIf f.GetType.Name = "Form_mensaxe_idioma" AndAlso f.Visible Then
+                                            Dim mensaxe As Object = f
+                                            mensaxes.Add(mensaxe.mensaxe)
                                             f.DialogResult = DialogResult.Cancel
                                             Exit For
                                         End If
