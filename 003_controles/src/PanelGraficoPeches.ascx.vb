@@ -996,7 +996,7 @@ Public Class PanelGraficoPeches
         seleccionado(materialSeleccionadoAnterior)
     End Sub
 
-    Private Function pasar_Temp_a_presionSat(ByVal temperatura As Double) As Double
+    Friend Shared Function pasar_Temp_a_presionSat(ByVal temperatura As Double) As Double
         If temperatura < 0 Then
             ' Below 0 °C a second coefficient set applies. Both branches give 610.5 Pa at exactly
             ' 0 °C, so the curve has no jump. Example: -5 °C gives about 401 Pa, 5 °C about 872

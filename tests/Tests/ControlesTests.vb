@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports Xunit
 
 ''' <summary>
@@ -109,6 +110,48 @@ Public Class ControlesTests
             Dim texto As RichTextBox = CType(axuda.Controls("TxC"), RichTextBox)
             Assert.Equal("Zona climatica C", texto.Text.Trim())
             Assert.True(texto.ReadOnly)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_ficha_de_condensacions_calcula_fRsi_e_as_presions_de_cada_capa_dende_o_peche()
+        Using formulario As New Form
+            Dim ficha As New controles.control_DB_HE_ficha_condensaciones_paramentos With {.Tag = "1"}
+            formulario.Controls.Add(ficha)
+            formulario.Show()
+            Dim capas As New List(Of Integer)
+            AddHandler ficha.CambiaPn_capa, Sub(menu As String, sender As Object, indice As Integer) If menu <> "" Then capas.Add(indice)
+            ficha.ccf_higrometria.Items.AddRange(New Object() {3, 4, 5})
+            ficha.Higrotermia = "4"
+            ficha.Frsmin = 0.69
+
+            ' Brick outside, insulation, and an inner lining that stops the vapour: no condensation.
+            Dim muro As New Tipos_de_datos.Estructuras.peche With {.nome = "Muro", .Kc = 0.618, .He = 0.04, .Hi = 0.13, .num_materiais = 3}
+            muro.materiais = New Tipos_de_datos.Estructuras.material(2) {}
+            muro.materiais(0).grosor = 12 : muro.materiais(0).conductividade = 0.49 : muro.materiais(0).resistividade = "2"
+            muro.materiais(1).grosor = 4 : muro.materiais(1).conductividade = 0.034 : muro.materiais(1).resistividade = "1"
+            muro.materiais(2).grosor = 1.5 : muro.materiais(2).conductividade = 0.57 : muro.materiais(2).resistividade = "100"
+            ficha.Peche = muro
+            ficha.Ponher_Temperaturas(5, 20, 80)
+            ficha.calcula_Presions(False)
+
+            Assert.Equal(0.85, ficha.Frsi, 2)
+            ' The vapour pressure reaches the interior's (2337 Pa at 20 C, 62 % for class 4) at the last layer.
+            Assert.Equal(2337.1 * 0.62, ficha.Pn_3, 0)
+            Assert.InRange(ficha.Pn_1, 872 * 0.8, ficha.Pn_2)
+            Assert.InRange(ficha.Psat_1, ficha.Pn_1, ficha.Psat_2)
+            Assert.Equal(0, ficha.Pn_4)
+            Assert.Equal(New Integer() {1, 2, 3}, capas.ToArray())
+            Dim aviso As controles.control_advertencia = ficha.Controls.OfType(Of controles.control_advertencia)().Single()
+            Assert.False(aviso.Visible)
+
+            ' A colder climate zone asking a higher fRsmin than the wall gives shows the warning.
+            ficha.Frsmin = 0.9
+            ficha.calcula_Presions(False)
+            Assert.True(aviso.Visible)
+            ficha.limpar_calculo_condensacion()
+            Assert.Equal("", ficha.Tipo)
+            Assert.Equal(0, ficha.Psat_1)
         End Using
     End Sub
 
