@@ -39,4 +39,29 @@ Public Class ArquivosTests
         Assert.Equal("&Arquivo", gal.cargar_texto("MenuItemArquivo"))
         Assert.Equal("&Archivo", esp.cargar_texto("MenuItemArquivo"))
     End Sub
+
+    <Fact>
+    Public Sub O_modelo_do_documento_pasa_a_rtf_cos_datos_da_xanela()
+        ' The work definition (Id_Form 12) in Galician: CAT.mdb's documentos names its template,
+        ' gen_xslt turns it into XSLT and the form's XML fills it in, as the document jobs do.
+        Dim cat As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "CAT.mdb"))
+        Dim nome As String = funciones.funciones.get_fichero_rtf(12, 1, cat)
+        Dim dir As String = funciones.funciones.get_directorio_rtf(12, 1, cat)
+        Dim proxecto As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim carpeta As String = dir.Replace("\"c, IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(proxecto & carpeta)
+        Assert.True(IO.File.Exists(Environment.CurrentDirectory & carpeta & nome & ".rtf"), nome)
+
+        Dim f As New funciones.funciones
+        f.gen_xslt(nome & ".rtf", dir, nome, proxecto, Environment.CurrentDirectory)
+        Dim xml As New Xml.XmlDocument
+        xml.LoadXml("<informe><titulo_rtf>Definición do traballo</titulo_rtf></informe>")
+        Dim xslt As New Xml.Xsl.XslCompiledTransform
+        xslt.Load(proxecto & carpeta & nome & ".xslt")
+        Dim rtf As New IO.StringWriter
+        xslt.Transform(xml, Nothing, rtf)
+        Assert.StartsWith("{\rtf1", rtf.ToString())
+        Assert.Contains("Definición do traballo", rtf.ToString())
+        Assert.Contains("mem_texto_rtf_mem", rtf.ToString())
+    End Sub
 End Class
