@@ -37,23 +37,23 @@ Partial Public Class form_mapa
     ''' directory rather than the executable's folder. If the working directory changes before the
     ''' form is constructed, all these paths point elsewhere.
     ''' </summary>
-    Public fich_mapa_grados_dia As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - graos dia.png"
-    Public fich_mapa_provincias As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - provincias.png"
-    Public fich_mapa_provincias_cor As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - provincias con cor.png"
-    Public fich_mapa_zonas_climaticas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - zoas climaticas.png"
-    Public fich_mapa_zonas_eolicas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - Zoa eolica.png"
-    Public fich_mapa_zonas_raios_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - Densidade impactos de raios sobre o terreo ao ano por km2.png"
-    Public fich_mapa_zonas_climaticas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - zoas climaticas CTE.png"
-    Public fich_mapa_zonas_eolicas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Eolica_CTE_cores.png"
-    Public fich_mapa_zonas_pluviometricas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Pluviometrica_CTE_cores.png"
-    Public mapa_zona_grados_dia As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_grados_dia.jpg"
-    Public mapa_zona_eolicas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_eolica.jpg"
-    Public mapa_zona_temp_minima As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zonas_climaticas.jpg"
-    Public mapa_zona_sismica As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_sismica.jpg"
-    Public mapa_zona_raios As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_Densidade impactos de raios sobre o terreo ao ano por km2.png"
-    Public mapa_zonas_climaticas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Climatica_CTE.png"
-    Public mapa_zona_eolicas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Eolica_CTE_gs.png"
-    Public mapa_zonas_pluviometricas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes\mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Pluviometrica_CTE.jpg"
+    Public fich_mapa_grados_dia As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - graos dia.png"
+    Public fich_mapa_provincias As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - provincias.png"
+    Public fich_mapa_provincias_cor As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - provincias con cor.png"
+    Public fich_mapa_zonas_climaticas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - zoas climaticas.png"
+    Public fich_mapa_zonas_eolicas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - Zoa eolica.png"
+    Public fich_mapa_zonas_raios_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - Densidade impactos de raios sobre o terreo ao ano por km2.png"
+    Public fich_mapa_zonas_climaticas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Galiza e colindantes - zoas climaticas CTE.png"
+    Public fich_mapa_zonas_eolicas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Eolica_CTE_cores.png"
+    Public fich_mapa_zonas_pluviometricas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Pluviometrica_CTE_cores.png"
+    Public mapa_zona_grados_dia As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_grados_dia.jpg"
+    Public mapa_zona_eolicas As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_eolica.jpg"
+    Public mapa_zona_temp_minima As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zonas_climaticas.jpg"
+    Public mapa_zona_sismica As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_sismica.jpg"
+    Public mapa_zona_raios As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "mapa_zona_Densidade impactos de raios sobre o terreo ao ano por km2.png"
+    Public mapa_zonas_climaticas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Climatica_CTE.png"
+    Public mapa_zona_eolicas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Eolica_CTE_gs.png"
+    Public mapa_zonas_pluviometricas_CTE As String = System.IO.Directory.GetCurrentDirectory + System.IO.Path.DirectorySeparatorChar + "imagenes" + System.IO.Path.DirectorySeparatorChar + "mapas" + System.IO.Path.DirectorySeparatorChar + "Mapa_Zona_Pluviometrica_CTE.jpg"
     Public x_mapa As Integer = 100, y_mapa As Integer = 115
     Public x_UTM As Double
     Public y_UTM As Double
@@ -86,7 +86,7 @@ Partial Public Class form_mapa
     ''' </summary>
     Public Sub New(ByVal conexion_Cat As OleDb.OleDbConnection, ByVal conexion_P As OleDb.OleDbConnection, ByVal conn_G As OleDb.OleDbConnection, ByVal gardar_in As Boolean)
         InitializeComponent()
-        conexion_CAT = conexion_Cat
+        Me.conexion_CAT = conexion_Cat
         Me.conexion_P = conexion_P
         conexion_G = conn_G
         gardar = gardar_in
