@@ -103,6 +103,31 @@ Public Class ActualizacionTests
     End Sub
 
     <Fact>
+    Public Sub Actualizador_continua_unha_actualizacion_interrompida()
+        ' Stopped after step 9: the copy in MemoriasTemp, the launcher pointed at it, the old
+        ' version renamed to "memorias", and the state file at the next step (5, copy the package).
+        Instalacion_vella("")
+        Try
+            Dim temporal As String = Path.Combine(raiz, "MemoriasTemp")
+            My.Computer.FileSystem.CopyDirectory(Path.Combine(raiz, "2.0.40"), temporal)
+            Directory.Move(Path.Combine(raiz, "2.0.40"), Path.Combine(raiz, "memorias"))
+            ' Only in "memorias": starting again from step 7 would replace that folder by the copy.
+            File.WriteAllText(Path.Combine(raiz, "memorias", "marca.txt"), "")
+            File.WriteAllText(Path.Combine(raiz, "AppStart.config"), "<AppStartConfig><AppFolderName>MemoriasTemp</AppFolderName></AppStartConfig>")
+            File.WriteAllText(Path.Combine(raiz, "LOGEstadoActualizacion_2_0_41.log"), "5 | " & temporal)
+            Assert.Equal({"¿Desea iniciar el programa ahora?"}, Actualizar(True).ToArray)
+            Assert.Contains("<AvailableVersion>2.0.41</AvailableVersion>", File.ReadAllText(Path.Combine(raiz, "memorias", "version.xml")))
+            Assert.Contains("2.0.40", File.ReadAllText(Path.Combine(raiz, "memorias", "OldVersion.xml")))
+            Assert.True(File.Exists(Path.Combine(raiz, "memorias", "marca.txt")))
+            Assert.Contains("2.0.40", File.ReadAllText(Path.Combine(raiz, "2.0.40", "version.xml")))
+            Assert.False(Directory.Exists(temporal))
+            Assert.Contains("<AppFolderName>memorias</AppFolderName>", File.ReadAllText(Path.Combine(raiz, "AppStart.config")))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Actualizador_sen_aceptar_a_licencia_nin_con_clave_non_cambia_nada()
         Instalacion_vella("")
         Try
