@@ -95,6 +95,14 @@ Partial Public Class funciones
         Return resultado
     End Function
 
+    ''' <summary>
+    ''' The catalogue table of document templates that get_fichero_rtf and get_directorio_rtf read
+    ''' for a project's CTE documents: documentos, which every college's projects share.
+    ''' </summary>
+    Public Shared Function Get_Cte_PermisoDirectorioDocumentos(ByVal id_idioma As Integer, ByVal conexionP As OleDbConnection) As String
+        Return "documentos"
+    End Function
+
     Public Shared Function reencher_lista_axentes(ByVal conexion As OleDb.OleDbConnection, ByVal nom_documento As String, ByVal id_tipo_axente As Integer, ByRef ck_list As System.Windows.Forms.CheckedListBox, ByRef ds As System.Data.DataSet) As Boolean
 
         Dim txt_error As String
