@@ -64,6 +64,15 @@ namespace Tipos_de_datos
             /// use a bool creado. It starts at 0.
             /// </summary>
             public int creado;
+            /// <summary>
+            /// The whole record: setting it replaces every field with those of the peche given, so a
+            /// closure read from the database fills an array slot in place.
+            /// </summary>
+            public Estructuras.peche parametros
+            {
+                get { return this; }
+                set { this = value; }
+            }
         }
 
         public struct peches_contacto_terreo
@@ -812,7 +821,7 @@ namespace Tipos_de_datos
             /// <summary>
             /// Array na estructura de escaleiras.
             /// </summary>
-            public Estructuras.Escaleira[] c;
+            public Estructuras.Escaleira[] escaleiras;
             /// <summary>
             /// Escalera seleccionada.
             /// </summary>
@@ -1101,7 +1110,7 @@ namespace Tipos_de_datos
             /// <summary>
             /// Esta variable é as saídas que están definidas neste recinto.
             /// </summary>
-            public Estructuras.Elemento_de_evacuacion[] b;
+            public Estructuras.Elemento_de_evacuacion[] elementos_de_evacuacion;
             /// <summary>
             /// O indice do elemento seleccionado.
             /// </summary>
@@ -1145,7 +1154,7 @@ namespace Tipos_de_datos
 
         public struct Densidades_de_ocupacion
         {
-            public Estructuras.Densidade_de_ocupacion[] a;
+            public Estructuras.Densidade_de_ocupacion[] densidades_de_ocupacion;
             public int Posicion_densidade_seleccionada;
         }
 
