@@ -443,4 +443,50 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Lists the closures of the connection chosen in New, loads the project's temperatures and
+    ''' opens the closure named in New, if any.
+    ''' </summary>
+    Private Sub inicializar_formularios_condensaciones()
+        Dim peches() As Tipos_de_datos.Estructuras.peche = cargar_cerramientos(acceso_bd.conexion)
+        cbx_Nome_Peche.Items.Clear()
+        If Not peches Is Nothing Then
+            For Each p As Tipos_de_datos.Estructuras.peche In peches
+                cbx_Nome_Peche.Items.Add(p.nome)
+            Next
+        End If
+        cargar_temperaturas_de_la_bd()
+        estado_group_box(False)
+        ' nome_peche is cleared so that selecting the closure loads it.
+        If nome_peche <> "" Then
+            Dim nome As String = nome_peche
+            nome_peche = ""
+            cbx_Nome_Peche.SelectedItem = nome
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the closure and hands it to the graph. False only when it could not be read.
+    ''' </summary>
+    Private Function cargar_cerr(ByVal nome As String) As Boolean
+        Try
+            _peche = cargar_cerramiento(nome, acceso_bd.conexion)
+            pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The temperatures belong to the heating installation: the dialog closes and ver_temperaturas
+    ''' tells the caller to open it.
+    ''' </summary>
+    Private Sub lb_imagen_info_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ver_temperaturas = True
+        acceso_bd.cerrar_conexion()
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
 End Class

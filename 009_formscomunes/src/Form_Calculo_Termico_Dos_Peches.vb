@@ -728,4 +728,86 @@ Public Class Form_Calculo_Termico_Dos_Peches
     End Sub
 
 
+    ''' <summary>
+    ''' The database the closure is read from and saved to, as Load chooses it.
+    ''' </summary>
+    Private Function conexion_do_peche() As OleDb.OleDbConnection
+        If Me.tipo_conexion = Tipos_de_datos.Enumerados.tipo_conexion.Catalogo_de_peches Then Return conexionP
+        Return conexionG
+    End Function
+
+    ''' <summary>
+    ''' Saves the closure under the name shown, with its layers and their materials.
+    ''' </summary>
+    Private Sub guardar_cerramiento()
+        _peche.nome = Me.lbl_nome_peche.Text
+        Dim resultado As String = funciones.funciones.guardar_cerramiento(_peche, conexion_do_peche(), True)
+        If resultado = "" Then
+            Me.sNom_peche = _peche.nome
+            peche_modificado = False
+        Else
+            mostrar_mensaje(resultado, MsgBoxStyle.Exclamation)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The caller reads the closure and its Kc from the peche property.
+    ''' </summary>
+    Private Sub btn_Aceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    ''' <summary>
+    ''' Saves the material of the selected layer in the materials table.
+    ''' </summary>
+    Private Sub btn_gardar_material_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim i As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
+        If i > 0 AndAlso _peche.materiais(i - 1).nome <> "" Then
+            funciones.funciones.guardar_material(_peche.materiais(i - 1), conexion_do_peche())
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The selected layer takes a material from the table, keeping its thickness.
+    ''' </summary>
+    Private Sub btn_cargar_material_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim i As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
+        If i < 1 Then Exit Sub
+        Dim f As New form_cargar_material(conexionG, conexionP, tipo_conexion)
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            Dim m As Tipos_de_datos.Estructuras.material = f.getMaterialCargado()
+            m.grosor = _peche.materiais(i - 1).grosor
+            m.boton = _peche.materiais(i - 1).boton
+            m.vacio = False
+            _peche.materiais(i - 1) = m
+            peche_modificado = True
+            valores(i)
+            calcula_kc()
+            Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche
+        End If
+        f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a saved closure in place of the one shown.
+    ''' </summary>
+    Private Sub btn_cargar_peche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim f As New frm_cargarCerr(conexion_do_peche(), tipo_conexion, False)
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            cargar_cerr(f.peche.nome, conexion_do_peche())
+            Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche
+            If _peche.num_materiais > 0 Then Me.pnl_Grafico_Dos_Peches.activar_boton(1)
+            Me.btn_gardar_peche.Enabled = True
+            peche_modificado = False
+        End If
+        f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Tells where the vapour resistivities come from.
+    ''' </summary>
+    Private Sub img_info_resistividad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        mostrar_mensaje(Me.lb_info_resistividad.Text, MsgBoxStyle.Information)
+    End Sub
+
 End Class

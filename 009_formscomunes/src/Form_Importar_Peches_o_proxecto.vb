@@ -526,4 +526,59 @@ Public Class Form_Importar_Peches_o_proxecto
         End If
     End Sub
 
+    ''' <summary>
+    ''' Adds the closure chosen in the other project to this project's list, with the materials of
+    ''' its layers. One of the same name is replaced with btn_actualizar instead.
+    ''' </summary>
+    Private Sub btn_engadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If lst_peches_proxecto_out.SelectedIndices.Count < 1 Then Exit Sub
+        Dim pos_out As Integer = lst_peches_proxecto_out.SelectedIndices(0)
+        Dim novo As Tipos_de_datos.Estructuras.peche = peches_do_proxecto_out(pos_out)
+        If existe_peche_nos_peches(novo, peches_do_proxecto_in) > -1 Then Exit Sub
+        Dim n As Integer = 0
+        If Not peches_do_proxecto_in Is Nothing Then n = peches_do_proxecto_in.Length
+        ReDim Preserve peches_do_proxecto_in(n)
+        ReDim Preserve estados_peches_proxecto_in(n)
+        novo.modificado = True
+        peches_do_proxecto_in(n) = novo
+        estados_peches_proxecto_in(n) = estados_peches_proxecto_out(pos_out)
+        engadir_materiais_do_peche(novo)
+        cargar_peches_na_lista(peches_do_proxecto_in, Me.lst_peches_proxecto_in)
+        actualizar_botones()
+    End Sub
+
+    ''' <summary>
+    ''' The closure selected in this project takes the layers and values of the one selected in
+    ''' the other project, keeping its own name.
+    ''' </summary>
+    Private Sub btn_actualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If lst_peches_proxecto_in.SelectedIndices.Count < 1 Or lst_peches_proxecto_out.SelectedIndices.Count < 1 Then Exit Sub
+        Dim pos_in As Integer = lst_peches_proxecto_in.SelectedIndices(0)
+        Dim pos_out As Integer = lst_peches_proxecto_out.SelectedIndices(0)
+        Dim novo As Tipos_de_datos.Estructuras.peche = peches_do_proxecto_out(pos_out)
+        novo.nome = peches_do_proxecto_in(pos_in).nome
+        novo.modificado = True
+        peches_do_proxecto_in(pos_in) = novo
+        estados_peches_proxecto_in(pos_in) = estados_peches_proxecto_out(pos_out)
+        engadir_materiais_do_peche(novo)
+        cargar_peches_na_lista(peches_do_proxecto_in, Me.lst_peches_proxecto_in)
+        actualizar_botones()
+    End Sub
+
+    ''' <summary>
+    ''' The materials of the closure's layers go into this project's materials, replacing those of
+    ''' the same name.
+    ''' </summary>
+    Private Sub engadir_materiais_do_peche(ByVal p As Tipos_de_datos.Estructuras.peche)
+        For i As Integer = 0 To p.num_materiais - 1
+            Dim pos As Integer = posicion_material(p.materiais(i), materiais_do_proxecto_in)
+            If pos < 0 Then
+                pos = 0
+                If Not materiais_do_proxecto_in Is Nothing Then pos = materiais_do_proxecto_in.Length
+                ReDim Preserve materiais_do_proxecto_in(pos)
+            End If
+            materiais_do_proxecto_in(pos) = p.materiais(i)
+        Next
+    End Sub
+
 End Class

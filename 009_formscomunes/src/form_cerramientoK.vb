@@ -109,4 +109,13 @@ Partial Public Class form_cerramientoK
         End If
     End Sub
 
+    ''' <summary>
+    ''' Saves the closure, with no layers and marked as made from its K, in each database given.
+    ''' </summary>
+    Private Sub garda_peche()
+        _peche.creado = 1
+        If Not conexionG Is Nothing Then error_txt = guardar_cerramiento(_peche, conexionG, False)
+        If Not conexionP Is Nothing Then error_txt = guardar_cerramiento(_peche, conexionP, False)
+    End Sub
+
 End Class

@@ -217,4 +217,28 @@ Partial Public Class form_modificar_proxecto
     Me.DialogResult = DialogResult.Cancel
   End Sub
 
+  ''' <summary>
+  ''' Opens the map, where the site is picked and saved; the province and municipality shown
+  ''' follow it.
+  ''' </summary>
+  Private Sub Control_ir_a_01_Evento_click_co_rato()
+    Dim mapa As New Mapas.form_mapa(conexionCat, conexionP, conexionG, True)
+    If mapa.ShowDialog(Me) = DialogResult.OK Then
+      txt_provincia_proxecto.Text = mapa.txt_provincia.Text
+      txt_concello_proxecto.Text = mapa.cbx_municipio.Text
+    End If
+    mapa.Dispose()
+  End Sub
+
 End Class
+
+''' <summary>
+''' The project data that form_modificar_proxecto shows: one panel each.
+''' </summary>
+Public Enum tipo_datos_proxecto
+  nome_proxecto
+  descripcion
+  localizacion
+  numero_plantas_sotos
+  Tipo_de_obra
+End Enum

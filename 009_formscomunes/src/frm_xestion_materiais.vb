@@ -500,4 +500,56 @@ Public Class frm_xestion_materiais
 #End Region
 
 
+    ''' <summary>
+    ''' Saves the material shown: the row with its name is updated, or a new one is inserted.
+    ''' </summary>
+    Private Sub btn_guardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txt_nombre_material.Text.Trim = "" Then Exit Sub
+        Dim m As Estructuras.material
+        m.nome = txt_nombre_material.Text
+        m.tipo_material = txt_tipo_material.Text
+        m.conductividade = obten_doble(txt_coef_conductividad.Text)
+        m.resistividade = txt_coef_resistividad.Text
+        m.en_norma = cbx_norma_material.Checked
+        m.cor = btn_color_material.BackColor
+        If guardar_material(m, conexion) Then
+            cargar_materiales()
+            lst_materiales.SelectedItem = m.nome
+            material_modificado = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the data of the material picked in the list.
+    ''' </summary>
+    Private Sub lst_materiais_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If lst_materiales.SelectedIndex < 0 Then Exit Sub
+        pos_material_anterior_seleccionado = pos_material_seleccionado
+        pos_material_seleccionado = lst_materiales.SelectedIndex
+        activar_caracteristicas(True)
+        cargar_datos_material()
+    End Sub
+
+    Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        mostrar_mensaje("axuda_xestion_materiais", True, MsgBoxStyle.Information, "")
+    End Sub
+
+    Private Sub frm_xestion_materiais_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If Not conexion Is Nothing Then acceso_bd.cerrar_conexion()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the closure chosen among those that use the material, with that material's layer
+    ''' selected, and shows the material again afterwards.
+    ''' </summary>
+    Private Sub cargar_cerramiento()
+        If lst_cerramientos.Text = "" Then Exit Sub
+        Dim f As New Form_Calculo_Termico_Dos_Peches(conexionG, conexionP, tipo_conexion, Enumerados.tipo_acceso.modificar)
+        f.sNom_peche = lst_cerramientos.Text
+        f.nome_material = txt_nombre_material.Text
+        f.ShowDialog(Me)
+        f.Dispose()
+        cargar_datos_material()
+    End Sub
+
 End Class
