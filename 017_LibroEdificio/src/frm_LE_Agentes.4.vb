@@ -9,7 +9,7 @@ Imports System.IO
 Partial Public Class frm_LE_Agentes
     Inherits formulario_resx.form_resx
 
-    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
         'como quedan despois de liberarse os paneles...
         'paneles-> 0- PanelAxente0... n- PanelAxenten
         'pasoactual= paneles+1
@@ -34,7 +34,7 @@ Partial Public Class frm_LE_Agentes
         comprobar_lb_siguiente_y_anterior()
     End Sub
 
-    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_seguinte.LinkClicked
         If panel_actual < paneles.Length - 1 Then
             panel_actual = panel_actual + 1
             Dim i As Integer
@@ -48,7 +48,7 @@ Partial Public Class frm_LE_Agentes
         comprobar_lb_siguiente_y_anterior()
     End Sub
 
-    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         Dim panelAmostrar As Integer
         Dim width As Integer = sender.size.width
         Dim totalPasos As Integer = progressCaracteristicas.PasosTotales
@@ -143,11 +143,11 @@ Partial Public Class frm_LE_Agentes
         End If
     End Sub
 
-    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Close()
     End Sub
 
-    Private Sub frm_LE_Agentes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_LE_Agentes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'inicializar o vector de paneles
         paneles(0) = Me.PanelAgente0
@@ -164,7 +164,7 @@ Partial Public Class frm_LE_Agentes
         ' form or a control loses the link to values saved before.
         funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, (Me.Name & "_controis"))
 
-        funciones.ComprobaCarpetaDocumentosLE(ruta_proyecto)
+        funciones.funciones.ComprobaCarpetaDocumentosLE(ruta_proyecto)
 
 
         cargarAxentesdaBd()
@@ -173,7 +173,7 @@ Partial Public Class frm_LE_Agentes
         Dim control() As controles.TextControl_01 = {Me.TextControl_011}
         ' Texts are read from "07 BD" > "Textos" > "<form name>" under the project folder. This is
         ' the same folder that ComprobaCarpetaDocumentosLE is run on above.
-        funciones.Cargar_TextControis(control, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Name)
+        funciones.funciones.Cargar_TextControis(control, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Name)
 
         Ctrl_ListaAxente1.Lista.DrawMode = DrawMode.OwnerDrawFixed
         Ctrl_ListaAxente_Proyectista.Lista.DrawMode = DrawMode.OwnerDrawFixed
@@ -232,34 +232,34 @@ Partial Public Class frm_LE_Agentes
 
         'hay que poner ya el rootnamespace en las propiedades del proyector por que sino no se ve por la carpeta documentacion
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_01 & extension)
-        Control_informacion_01.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_01.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_02 & extension)
-        Control_informacion_02.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_02.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_03 & extension)
-        Control_informacion_03.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_03.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         'info1
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_04 & extension)
-        Control_informacion_04.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_04.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_05 & extension)
-        Control_informacion_05.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_05.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_06 & extension)
-        Control_informacion_06.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_06.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'info1
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_07 & extension)
-        Control_informacion_07.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_07.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_08 & extension)
-        Control_informacion_08.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_08.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         pStream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_09 & extension)
-        Control_informacion_09.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.visible)
+        Control_informacion_09.Cargar_RTF(pStream, System.Windows.Forms.RichTextBoxStreamType.RichText, comentarios_autor, suffixe_arquivo, etiqueta_texto_autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public Class frm_LE_Agentes
         modificado = True
     End Sub
 
-    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
         grabar_estado()
     End Sub
 
@@ -346,7 +346,7 @@ Partial Public Class frm_LE_Agentes
 
     End Sub
 
-    Private Sub btn_Rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_Rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Rematar.Click
         grabar_estado_finalizar()
     End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class frm_LE_Agentes
         generar_rtf()
         ' The only difference from grabar_estado_finalizar is the state value passed here: 1 for
         ' saving, 2 for finishing.
-        funciones.grabar_estado(Id_Form, idiomaToInt(), 1, _conexionP)
+        funciones.funciones.grabar_estado(Id_Form, idiomaToInt(), 1, _conexionP)
         modificado = False
         RaiseEvent evento_estado("memoria")
     End Sub
@@ -367,7 +367,7 @@ Partial Public Class frm_LE_Agentes
     Private Sub grabar_estado_finalizar()
         GrabarDatos()
         generar_rtf()
-        funciones.grabar_estado(Id_Form, idiomaToInt(), 2, _conexionP)
+        funciones.funciones.grabar_estado(Id_Form, idiomaToInt(), 2, _conexionP)
         modificado = False
         RaiseEvent evento_estado("memoria")
     End Sub
@@ -380,8 +380,8 @@ Partial Public Class frm_LE_Agentes
 
         Dim Fich_XSLT As String
         Dim _xml As New funciones.clase_xml(_conexionP, _conexionCat, ruta_proyecto, idioma, Nothing)
-        fichero = funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
-        directorio = funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
 
         ' When the text box is ticked, fichero temporarily holds the template name. montar_xml and
         ' gen_rtf both read fichero, so the swap must happen before either of them runs.
@@ -403,7 +403,7 @@ Partial Public Class frm_LE_Agentes
             Dim textcontrols_a_meter_o_texto() As controles.TextControl_01 = {Me.TextControl_011}
             ' Puts the text typed in TextControl_011 into the "mem_texto_rtf_mem" place of the RTF
             ' just generated from the template.
-            funciones.Insertar_textos_TXTextControl(nombres_textcontrols_a_meter_o_texto, textcontrols_a_meter_o_texto, ruta_proyecto_mais_ruta_rtf, TextControl_08_invisible.TextControl, "_gen.rtf")
+            funciones.funciones.Insertar_textos_TXTextControl(nombres_textcontrols_a_meter_o_texto, textcontrols_a_meter_o_texto, ruta_proyecto_mais_ruta_rtf, TextControl_08_invisible.TextControl, "_gen.rtf")
             ' File.Move throws if the destination already exists, so any earlier output is deleted
             ' first. A failed delete or move is ignored and leaves the old file in place.
             If IO.File.Exists(ruta_fich_rtf_completa) Then
@@ -438,7 +438,7 @@ Partial Public Class frm_LE_Agentes
         ' the XML is shown when opened on its own.
         cadea = cadea & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
-        cadea = cadea & "<titulo_rtf>" & funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_LE_subcontrata", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
+        cadea = cadea & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_LE_subcontrata", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
         ' The agents block is only written when Quavirix_01_asistencia is ticked. Otherwise the report
         ' holds just the title.
         If Quavirix_01_asistencia.Checked Then
@@ -457,7 +457,7 @@ Partial Public Class frm_LE_Agentes
 
         ' The accent conversion runs over the whole string, including the XML declaration and the
         ' RTF control words. The closing tag is written after it, so it is not converted.
-        cadea = funciones.pasar_texto_a_texto_xml_rtf_acentos(cadea)
+        cadea = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(cadea)
 
 
         arquivo_xml.WriteLine(cadea)

@@ -25,7 +25,7 @@ Partial Public Class frm_LE_Agentes
         If msg = "" Then
             If TAxente.Tables(0).Rows.Count > 0 Then
                 objAxente = New Agentes.Agente
-                objAxente.cargar_dataset(TAxente)
+                objAxente.cargar_dataset(TAxente, 0, 0)
                 Return objAxente
             End If
         End If

@@ -133,7 +133,7 @@ Partial Public Class frm_LE_Agentes
     ''' Declared without WithEvents, so Handles clauses cannot target this field and its events need
     ''' AddHandler. It stays Nothing until a viewer is assigned.
     ''' </summary>
-    Private Form_visualizadorRTF As visualizadorRTF
+    Private Form_visualizadorRTF As VisualizadorRTF.visualizadorRTF
 
 #End Region
     ''' <summary>

@@ -91,7 +91,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
 #Region "Gestion Paneis"
 
-    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
         ' On the first panel the index stays put and the shown panel is unchanged.
         If panel_actual > 0 Then
             panel_actual = panel_actual - 1
@@ -108,7 +108,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         progressCaracteristicas.PosicionActual = panel_actual + 1
         comprobar_lb_siguiente_y_anterior()
     End Sub
-    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_seguinte.LinkClicked
         ' On the last panel the index stays put and the shown panel is unchanged.
         If panel_actual < paneles.Length - 1 Then
             panel_actual = panel_actual + 1
@@ -122,7 +122,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         progressCaracteristicas.PosicionActual = panel_actual + 1
         comprobar_lb_siguiente_y_anterior()
     End Sub
-    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         Dim anchura As Int32 = sender.size.width
         Dim pasos_anchura As Int32 = progressCaracteristicas.PasosTotales
         ' The bar is split into PasosTotales equal slices. For example, width 500 with 5 steps
@@ -228,7 +228,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         End Try
     End Sub
 
-    Private Sub frm_LE_Certificacion_Edificio_Terminado_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_LE_Certificacion_Edificio_Terminado_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each insert below goes after the panel added just before it, building Titulo_seccion_01,
         ' Panel0, Titulo_seccion_02, Titulo_seccion_03, Panel2. Reordering these calls changes the
         ' sequence, or drops a panel whose predecessor is not yet present.
@@ -532,7 +532,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         modificado = True
     End Sub
 
-    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
         Me.grabar_estado()
     End Sub
 

@@ -34,7 +34,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' <summary>
     ''' Finishing saves the form and then marks it with status 2.
     ''' </summary>
-    Private Sub btn_Rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Rematar.Click
         grabar_estado_finalizar()
 
     End Sub
@@ -69,31 +69,31 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         fuentep = ""
         fuentes = ""
 
-        Control_informacion1.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion1.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_02 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
-        Control_informacion2.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion2.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_03 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
-        Control_informacion3.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion3.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_04 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
-        Control_informacion4.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion4.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_05 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
-        Control_informacion5.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion5.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_06 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
         fuente = ""
         fuentep = ""
         fuentes = ""
-        Control_informacion6.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion6.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         mystream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_12 & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))
         fuente = ""
         fuentep = ""
         fuentes = ""
-        Control_informacion_guion.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.no_visualizar_previa)
+        Control_informacion_guion.Cargar_RTF(mystream, RichTextBoxStreamType.RichText, fuente, fuentep, fuentes, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     End Sub
@@ -423,7 +423,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' <summary>
     ''' Closes the form without saving.
     ''' </summary>
-    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Me.Close()
     End Sub
 #End Region

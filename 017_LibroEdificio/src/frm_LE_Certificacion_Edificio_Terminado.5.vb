@@ -29,7 +29,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Dim iI As Integer
         Dim iJ As Integer
         Dim valor As Integer
-        Dim imgRank, imgRankflecha As Image
+        Dim imgRank, imgRankflecha As System.Drawing.Image
         Dim lbs() As Label
 
         Dim texto_xml As String = ""
@@ -98,7 +98,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
                             ' Only checked rows are written, so the tabla_proy numbers can have
                             ' gaps.
                             texto_xml = texto_xml & "<tabla_proy" & (iI + 2) & ">" & _
-                                        funciones.pasar_texto_a_texto_xml_rtf(combos_vivienda(iI).Text) & _
+                                        funciones.funciones.pasar_texto_a_texto_xml_rtf(combos_vivienda(iI).Text) & _
                                         "</tabla_proy" & (iI + 2) & ">"
                         End If
 
@@ -139,7 +139,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
                         If checks_edificio(iI).Checked = True Then
 
                             texto_xml = texto_xml & "<tabla_proy" & (iI + 2) & ">" & _
-                                        funciones.pasar_texto_a_texto_xml_rtf(combos_edificio(iI).Text) & _
+                                        funciones.funciones.pasar_texto_a_texto_xml_rtf(combos_edificio(iI).Text) & _
                                         "</tabla_proy" & (iI + 2) & ">"
 
                         End If
@@ -242,7 +242,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         ' al escribir en el archivo
         ' no nos cause problemas,
         '-------------------------------------------
-        texto_xml = funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_xml)
+        texto_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_xml)
         ' The whole body goes out as a single line after the accent conversion. Only the closing
         ' tag is written on its own.
         archivo_xml.WriteLine(texto_xml)
@@ -299,10 +299,10 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' Any failure, including a resource that cannot be found or a stream that is not an image,
     ''' returns Nothing instead of throwing.
     ''' </summary>
-    Public Shared Function Cargar_Imaxe_Dun_Recurso_Incrustado(ByVal nome_imaxe As String) As Image
+    Public Shared Function Cargar_Imaxe_Dun_Recurso_Incrustado(ByVal nome_imaxe As String) As System.Drawing.Image
 
         Try
-            Return Image.FromStream(Get_Stream_Recurso_Incrustado(nome_imaxe))
+            Return System.Drawing.Image.FromStream(Get_Stream_Recurso_Incrustado(nome_imaxe))
         Catch ex As Exception
             Return Nothing
         End Try
@@ -352,7 +352,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         ' it depends on where the program was started.
         texto_a_introducir(1) = IO.Directory.GetCurrentDirectory().ToString & directorio & IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g.rtf"
 
-        funciones.Insertar_textos_TXTextControl(id_nombre, texto_a_introducir, texto_a_introducir(0), TextControl_08_invisible.TextControl, "_gen.rtf")
+        funciones.funciones.Insertar_textos_TXTextControl(id_nombre, texto_a_introducir, texto_a_introducir(0), TextControl_08_invisible.TextControl, "_gen.rtf")
 
     End Sub
 
@@ -391,7 +391,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     '               GENERAR WORD
     '--------------------------------------------------
     Private Sub btn_Visualizar_Click(ByVal sender As System.Object,
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles btn_Visualizar.Click
         CreaRTF()
     End Sub
     ''' <summary>
@@ -399,8 +399,8 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' so they must be refreshed before Xerar_rtf.
     ''' </summary>
     Private Sub CreaRTF(Optional ByVal visualiza As Boolean = True)
-        fichero = funciones.get_fichero_rtf(Id_Form, idiomaToInt(), _conexionCat, "documentos")
-        directorio = funciones.get_directorio_rtf(Id_Form, idiomaToInt(), _conexionCat, "documentos")
+        fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt(), _conexionCat, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt(), _conexionCat, "documentos")
         Xerar_rtf(fichero, directorio, visualiza)
     End Sub
 #Region "Ir a panel"
@@ -755,4 +755,19 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
 #End Region
 
+    Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String, ByVal visualiza As Boolean)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        introduce_tabla()
+        If visualiza Then
+            If Not Form_visualizadorRTF Is Nothing Then
+                Form_visualizadorRTF.Close()
+            End If
+            Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+            Form_visualizadorRTF.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+            Form_visualizadorRTF.MdiParent = Me.MdiParent
+            Form_visualizadorRTF.Show()
+        End If
+    End Sub
 End Class

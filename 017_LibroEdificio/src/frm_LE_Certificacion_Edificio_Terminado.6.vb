@@ -7,7 +7,6 @@ Imports formulario_resx.Controles
 Imports System.Windows.Forms
 Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     Inherits formulario_resx.form_resx
-    Public Property Calificacion_simplificada As String
 
     ''' <summary>
     ''' Lays out the housing option columns (lbPanel1 to lbPanel3) for the given panel. It then

@@ -37,14 +37,6 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 #End Region
 
 #Region "Propiedades de la Clase"
-    Public Property Tipo_edif() As Integer
-    Public Property Num_tabla() As Integer
-    ''' <summary>
-    ''' calcula_compacidad never writes this property. The computed ratio is kept only as text in
-    ''' tb_compacidad and as the flag _es_compacto.
-    ''' </summary>
-    Public Property Compacidad() As Integer
-    Public Property Calificacion() As String
 
 #End Region
 
@@ -172,7 +164,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' -----------------------------------------------------------------------------------------------------------
     Private Sub Mostrar_informacion(ByVal nome_rtf As String, ByVal codigo_mensaxe As String, _
                                     ByVal cod_titulo As String, ByVal titulo As String)
-        Dim formu As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.rtf_desde_texto)
+        Dim formu As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' A title code takes priority over a literal title. If neither is given, the title keeps
         ' whatever the form already had.
         If cod_titulo <> "" Then
@@ -523,7 +515,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     End Sub
 
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         ' Only types 0 and 1 run a check; any other value paints without one.
         Select Case Tipo_edif
             Case 0                  'si es una vivienda

@@ -108,7 +108,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
 #Region "funciones y manejadores de eventos"
 
-    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
 
         ' Stops at the first panel. The chapter, progress bar and links are still refreshed.
         If panel_actual > 0 Then
@@ -131,7 +131,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
     End Sub
 
-    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_seguinte.LinkClicked
 
         ' Stops at the last panel.
         If panel_actual < paneles.Length - 1 Then
@@ -154,7 +154,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
     End Sub
 
-    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
         Dim Ancho As Integer = sender.size.width
         Dim pasos_barra_progreso As Integer = progressCaracteristicas.PasosTotales
@@ -282,7 +282,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 #End Region
 
 #Region " AL CARGAR EL FORMULARIO "
-    Private Sub frm_LE_Certificacion_Proyecto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_LE_Certificacion_Proyecto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'modificacion para forzar que el panel_titulo_seccion1 sea el panel1
         paneles(0) = Panel_Titulo_seccion_01
@@ -589,7 +589,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     End Sub
 
 
-    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
         grabar_estado()
     End Sub
 

@@ -301,7 +301,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     End Function
 
 
-    Private Sub btn_Rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_Rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Rematar.Click
         grabar_estado_finalizar()
     End Sub
 
@@ -338,29 +338,29 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         ' idiomaToInt.
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
         cadena_temp = ""
-        Me.Control_informacion1.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion1.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
-        Me.Control_informacion2.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion2.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_03 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
 
-        Me.Control_informacion3.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion3.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_04 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
-        Me.Control_informacion4.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion4.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_05 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
-        Me.Control_informacion5.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion5.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_06 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
         cadena_temp = ""
-        Me.Control_informacion6.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion6.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
 
         stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_12 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))
         cadena_temp = ""
-        Me.Control_informacion_guion.Cargar_RTF(stream, , cadena_temp, , cadena_temp, )
+        Me.Control_informacion_guion.Cargar_RTF(stream, RichTextBoxStreamType.RichText, cadena_temp, , cadena_temp, )
 
 
     End Sub

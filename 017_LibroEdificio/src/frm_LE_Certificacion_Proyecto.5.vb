@@ -212,7 +212,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
     End Sub
 
-    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb_cierra_form_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Me.Close()
 
 
@@ -483,14 +483,14 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
         ' textos_rtf(0) is both the first source and the output file. The single bookmark name is
         ' inserted into that document.
-        textos_rtf(0) = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & funciones.get_fichero_rtf((Me.Id_Form), Me.idiomaToInt(), _conexionCat, "documentos") & "_gen.rtf"
+        textos_rtf(0) = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf((Me.Id_Form), Me.idiomaToInt(), _conexionCat, "documentos") & "_gen.rtf"
 
         ' Built from the process working directory rather than ruta_proyecto, and always uses the
         ' housing "_g" table file.
         textos_rtf(1) = System.IO.Directory.GetCurrentDirectory.ToString & directorio & System.IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g.rtf"
 
         nome_marcadores_texto(0) = "mem_EE_tabla_certificacion_mem"
-        funciones.Insertar_textos_TXTextControl(nome_marcadores_texto, textos_rtf, textos_rtf(0), TextControl_08_invisible.TextControl, "_gen.rtf")
+        funciones.funciones.Insertar_textos_TXTextControl(nome_marcadores_texto, textos_rtf, textos_rtf(0), TextControl_08_invisible.TextControl, "_gen.rtf")
 
     End Sub
 
@@ -515,7 +515,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         Return retorno
     End Function
 
-    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
 
         CreaRTF(True)
     End Sub
@@ -523,8 +523,8 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Private Sub CreaRTF(ByVal visualiza As Boolean)
         ' fichero and directorio are fields, and montar_xml later builds its output paths from
         ' them.
-        fichero = funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt(), _conexionCat, "documentos")
-        directorio = funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt(), _conexionCat, "documentos")
+        fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt(), _conexionCat, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt(), _conexionCat, "documentos")
 
         Xerar_rtf((fichero), (directorio), visualiza)
     End Sub
@@ -585,4 +585,19 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     End Sub
 
 
+    Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String, ByVal visualiza As Boolean)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        introduce_tabla()
+        If visualiza Then
+            If Not Form_visualizadorRTF Is Nothing Then
+                Form_visualizadorRTF.Close()
+            End If
+            Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+            Form_visualizadorRTF.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+            Form_visualizadorRTF.MdiParent = Me.MdiParent
+            Form_visualizadorRTF.Show()
+        End If
+    End Sub
 End Class

@@ -236,7 +236,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     ''' for the body.
     ''' </summary>
     Private Sub Mostrar_informacion(ByVal nome_rtf As String, ByVal codigo_mensaxe As String, ByVal cod_titulo As String, ByVal titulo As String)
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         If cod_titulo <> "" Then
             f.titulo_formulario = cargar_mensaxe(cod_titulo, idiomaToInt)
@@ -493,7 +493,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     End Sub
 
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         ' Only types 0 and 1 have a condition check, and other types do nothing on paint.
         Select Case Tipo_edif
             Case 0

@@ -22,10 +22,10 @@ Public Class frm_LE_Informacion
         ' The language is read only here, so a later language change does not reload either
         ' document.
         Dim Fuente_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_01 & (Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt)))
-		Me.Control_informacion_01.Cargar_RTF(Fuente_stream, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.edicion_externa)
+		Me.Control_informacion_01.Cargar_RTF(Fuente_stream, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 		' Fuente_stream is reused for the second document.
 		Fuente_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_02 & (Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt)))
-        Me.Control_informacion_02.Cargar_RTF(Fuente_stream, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.edicion_externa)
+        Me.Control_informacion_02.Cargar_RTF(Fuente_stream, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 	End Sub
 End Class

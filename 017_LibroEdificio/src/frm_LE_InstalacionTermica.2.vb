@@ -216,12 +216,12 @@ Partial Public Class frm_LE_InstalacionTermica
         Dim fonte As String = ""
         Dim tamano As String = ""
 
-        Control_informacion_info_01.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
-        Control_informacion_info_02.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
-        Control_informacion_info_03.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
-        Control_informacion_info_04.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
-        Control_informacion_info_05.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
-        Control_informacion_info_06.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.pechable_pixeis)
+        Control_informacion_info_01.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_info_02.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_info_03.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_info_04.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_info_05.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_info_06.Cargar_RTF(rtf_street, RichTextBoxStreamType.RichText, fonte, tamano, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         Try
 
@@ -294,7 +294,7 @@ Partial Public Class frm_LE_InstalacionTermica
         End If
     End Sub
 
-    Private Sub btn_P00_02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_P00_02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_P00_02.Click
         Dim archivo_a_copiar As String
         archivo_a_copiar = funciones.funciones.BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If archivo_a_copiar <> "" Then
@@ -323,7 +323,7 @@ Partial Public Class frm_LE_InstalacionTermica
         End If
     End Sub
 
-    Private Sub btn_P00_03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_P00_03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_P00_03.Click
         Dim archivo_a_copiar As String
         archivo_a_copiar = funciones.funciones.BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If archivo_a_copiar <> "" Then
@@ -352,7 +352,7 @@ Partial Public Class frm_LE_InstalacionTermica
         End If
     End Sub
 
-    Private Sub btn_P03_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_P03_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_P03_01.Click
         Dim archivo_a_copiar As String
         archivo_a_copiar = funciones.funciones.BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If archivo_a_copiar <> "" Then
@@ -381,7 +381,7 @@ Partial Public Class frm_LE_InstalacionTermica
         End If
     End Sub
 
-    Private Sub btn_P04_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_P04_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_P04_01.Click
         Dim archivo_a_copiar As String
         archivo_a_copiar = funciones.funciones.BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If archivo_a_copiar <> "" Then
@@ -408,7 +408,7 @@ Partial Public Class frm_LE_InstalacionTermica
         End If
     End Sub
 
-    Private Sub btn_P05_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_P05_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_P05_01.Click
         Dim archivo_a_copiar As String
         archivo_a_copiar = funciones.funciones.BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If archivo_a_copiar <> "" Then
@@ -562,29 +562,34 @@ Partial Public Class frm_LE_InstalacionTermica
 
     End Sub
 
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_01.Click, lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
         Ir_ao_panel(Panel_Titulo_seccion_01.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_02.Click, lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
         Ir_ao_panel(Panel_Titulo_seccion_02.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_03.Click, lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
         Ir_ao_panel(Panel_Titulo_seccion_03.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_04.Click, lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
         Ir_ao_panel(Panel_Titulo_seccion_04.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_05.Click, lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
         Ir_ao_panel(Panel_Titulo_seccion_05.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_06.Click, lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
         Ir_ao_panel(Panel_Titulo_seccion_06.Name)
     End Sub
 
 
+    Private Sub frm_LE_InstalacionTermica_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -113,4 +113,18 @@ Partial Public Class frm_LE_InstalacionTermica
 
     Public Delegate Sub evento_estadoEventHandler(ByVal menu As String)
 
- End Class
+     Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String, ByVal visualiza As Boolean)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        If visualiza Then
+            If Not Form_visualizadorRTF Is Nothing Then
+                Form_visualizadorRTF.Close()
+            End If
+            Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+            Form_visualizadorRTF.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+            Form_visualizadorRTF.MdiParent = Me.MdiParent
+            Form_visualizadorRTF.Show()
+        End If
+    End Sub
+End Class

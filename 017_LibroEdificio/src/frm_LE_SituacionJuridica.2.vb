@@ -23,7 +23,7 @@ Partial Class frm_LE_SituacionJuridica
 
 #Region "Control de paneis"
 
-    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
         ' At the first panel nothing moves, but the progress bar and links are still refreshed.
         If panel_actual > 0 Then
             panel_actual -= 1
@@ -308,15 +308,15 @@ Partial Class frm_LE_SituacionJuridica
 
         ' The same stream object is handed to all five information controls in turn.
         Control_informacion_info_01.Cargar_RTF(info_pot_est, RichTextBoxStreamType.RichText, _
-                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.lectura)
+                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_info_02.Cargar_RTF(info_pot_est, RichTextBoxStreamType.RichText, _
-                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.lectura)
+                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_info_03.Cargar_RTF(info_pot_est, RichTextBoxStreamType.RichText, _
-                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.lectura)
+                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_info_04.Cargar_RTF(info_pot_est, RichTextBoxStreamType.RichText, _
-                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.lectura)
+                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_info_05.Cargar_RTF(info_pot_est, RichTextBoxStreamType.RichText, _
-                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.lectura)
+                                               Nothing, Nothing, Nothing, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Try
         Catch ex As Exception
 
@@ -335,7 +335,7 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P00_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_01_Si.CheckedChanged
         ' Only the checked transition acts; clearing Si does not hide the panel, that is left to
         ' the No handler.
         If Quavirix_P00_01_Si.Checked Then
@@ -344,7 +344,7 @@ Partial Class frm_LE_SituacionJuridica
         End If
     End Sub
 
-    Private Sub Quavirix_P00_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_01_No.CheckedChanged
         If Quavirix_P00_02_No.Checked Then
             TPanel_P00_01.ocultar_des()
             TPanel_P00_01.Visible = False
@@ -359,21 +359,21 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_02.Visible = False
     End Sub
 
-    Private Sub Quavirix_P00_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_Si.CheckedChanged
         If Quavirix_P00_02_Si.Checked Then
             TPanel_P00_02.mostrar_des()
             TPanel_P00_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P00_02_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_02_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_No.CheckedChanged
         If Quavirix_P00_02_No.Checked Then
             TPanel_P00_02.ocultar_des()
             TPanel_P00_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_02_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_02_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_Si_escaneado.CheckedChanged
         ' Unlike the P03 to P05 handlers, this one also hides the button and list when the option
         ' is cleared.
         If Quavirix_P00_02_Si_escaneado.Checked Then
@@ -385,7 +385,7 @@ Partial Class frm_LE_SituacionJuridica
         End If
     End Sub
 
-    Private Sub btn_P00_02_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_P00_02_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_P00_02.Click
         Dim ruta As String
         ruta = BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         ' An empty path means no file was chosen, and nothing is copied or listed.
@@ -406,21 +406,21 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_03.ocultar_des()
         TPanel_P00_03.Visible = False
     End Sub
-    Private Sub Quavirix_P00_03_si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_03_si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_si.CheckedChanged
         If Quavirix_P00_03_si.Checked Then
             TPanel_P00_03.mostrar_des()
             TPanel_P00_03.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P00_03_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_03_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_No.CheckedChanged
         If Quavirix_P00_03_No.Checked Then
             TPanel_P00_03.ocultar_des()
             TPanel_P00_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_03_si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Quavirix_P00_03_si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_si_escaneado.CheckedChanged
         If Quavirix_P00_03_si_escaneado.Checked Then
             btn_P00_03.Visible = True
             Ctrl_ListaImaxen_P00_03.Visible = True
@@ -430,7 +430,7 @@ Partial Class frm_LE_SituacionJuridica
         End If
     End Sub
 
-    Private Sub btn_P00_03_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_P00_03_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_P00_03.Click
         Dim ruta As String
         ruta = BuscarArquivo("Imágenes (*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG")
         If ruta <> "" Then
@@ -701,4 +701,9 @@ Partial Class frm_LE_SituacionJuridica
 
     End Sub
 
+    Private Sub frm_LE_SituacionJuridica_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class

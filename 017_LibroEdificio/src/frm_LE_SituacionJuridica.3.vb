@@ -12,7 +12,7 @@ Partial Public Class frm_LE_SituacionJuridica
         GrabarDatos()
         CreaRTF(False)
 
-        funciones.grabar_estado(Me.Id_Form, Me.idiomaToInt, funciones.ESTADO_FORM.GRABADO, _conexionP)
+        funciones.funciones.grabar_estado(Me.Id_Form, Me.idiomaToInt, funciones.ESTADO_FORM.GRABADO, _conexionP)
 
         RaiseEvent evento_estado("memoria")
 
@@ -111,7 +111,7 @@ Partial Public Class frm_LE_SituacionJuridica
         linea = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         linea += "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
-        linea += "<titulo_rtf>" + funciones.pasar_texto_a_texto_xml_rtf(Me.mostrar_mensaje("titulo_LE_plano_situacion", False, MsgBoxStyle.Information, "")) + "</titulo_rtf>"
+        linea += "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.mostrar_mensaje("titulo_LE_plano_situacion", False, MsgBoxStyle.Information, "")) + "</titulo_rtf>"
 
         ReDim ImaxesEscaneados(-1)
 
@@ -144,7 +144,7 @@ Partial Public Class frm_LE_SituacionJuridica
 
         ' Accent conversion runs over the whole string built so far, while the closing informe tag
         ' is written separately after it.
-        linea = funciones.pasar_texto_a_texto_xml_rtf_acentos(linea)
+        linea = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(linea)
 
         WriterXML.WriteLine(linea)
 
@@ -156,7 +156,7 @@ Partial Public Class frm_LE_SituacionJuridica
 
         rtf.gen_rtf(fichero, directorio, True, True, False, False, False, False, "", True)
 
-        funciones.insertar_imagenes_en_etiquetas(ruta_proyecto + directorio + "\" + fichero + "_gen.rtf", ImaxesEscaneados)
+        funciones.funciones.insertar_imagenes_en_etiquetas(ruta_proyecto + directorio + "\" + fichero + "_gen.rtf", ImaxesEscaneados)
 
         'insertamos os textos do rtf
         nombre_pdf = ruta_proyecto + directorio + IO.Path.DirectorySeparatorChar + nombre_fichero_rtf + "_gen.rtf"
@@ -168,7 +168,7 @@ Partial Public Class frm_LE_SituacionJuridica
 
         elem(0) = "mem_texto_rtf_mem"
         controles(0) = Me.TextControl_011
-        funciones.Insertar_textos_TXTextControl(elem, controles, nombre_pdf, Me.TextControl_08_invisible.TextControl, "")
+        funciones.funciones.Insertar_textos_TXTextControl(elem, controles, nombre_pdf, Me.TextControl_08_invisible.TextControl, "")
 
     End Sub
     Private Function xmlListaImaxen(ByVal ListaImg As ctrl_ListaImaxen, ByRef ImaxesEscaneados() As Tipos_de_datos.Estructuras.imaxes_peches) As String
@@ -205,11 +205,25 @@ Partial Public Class frm_LE_SituacionJuridica
     ''' of the current language.
     ''' </summary>
     Private Sub CreaRTF(ByVal visualiza As Boolean)
-        Me.fichero = funciones.get_fichero_rtf(Id_Form, Me.idiomaToInt(), Me._conexionCat, funciones.Get_Cte_PermisoDirectorioDocumentos(Me.idiomaToInt, Me._conexionP))
-        Me.directorio = funciones.get_directorio_rtf(Id_Form, Me.idiomaToInt(), Me._conexionCat, funciones.Get_Cte_PermisoDirectorioDocumentos(Me.idiomaToInt, Me._conexionP))
+        Me.fichero = funciones.funciones.get_fichero_rtf(Id_Form, Me.idiomaToInt(), Me._conexionCat, funciones.funciones.Get_Cte_PermisoDirectorioDocumentos(Me.idiomaToInt, Me._conexionP))
+        Me.directorio = funciones.funciones.get_directorio_rtf(Id_Form, Me.idiomaToInt(), Me._conexionCat, funciones.funciones.Get_Cte_PermisoDirectorioDocumentos(Me.idiomaToInt, Me._conexionP))
 
         Xerar_rtf(Me.fichero, Me.directorio, visualiza)
     End Sub
 
     Public Delegate Sub evento_estadoEventHandler(ByVal menu As String)
+    Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String, ByVal visualiza As Boolean)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        If visualiza Then
+            If Not Form_visualizadorRTF Is Nothing Then
+                Form_visualizadorRTF.Close()
+            End If
+            Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+            Form_visualizadorRTF.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+            Form_visualizadorRTF.MdiParent = Me.MdiParent
+            Form_visualizadorRTF.Show()
+        End If
+    End Sub
 End Class

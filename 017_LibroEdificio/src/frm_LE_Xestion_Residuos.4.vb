@@ -377,4 +377,19 @@ Partial Public Class frm_LE_Xestion_Residuos
         Xerar_rtf(fichero, directorio)
     End Sub
 
+    Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+    Private Sub frm_LE_Xestion_Residuos_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -277,7 +277,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         modificado = True
     End Sub
 
-    Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01)
+    Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         modificado = True
     End Sub
 
@@ -419,26 +419,26 @@ Partial Public Class frm_LE_Xestion_Residuos
 
         informe1 = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt))
 
-        Control_informacion1.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.Ventana)
+        Control_informacion1.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         titulo = "Definiciones"
         autor = ""
         Fecha_modificacion = ""
         informe1 = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt))
-        Control_informacion2.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.Ventana)
+        Control_informacion2.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         ' titulo is not reset here, so this panel shows the title "Definiciones" as well.
         informe1 = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_03 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt))
-        Control_informacion3.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.Ventana)
+        Control_informacion3.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         titulo = "Real Decreto 105/2008 . Art 7"
         autor = ""
         Fecha_modificacion = ""
 
         informe1 = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_04 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt))
-        Control_informacion_articulo7.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.Ventana)
+        Control_informacion_articulo7.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         titulo = "Real Decreto 105/2008 . Art 8"
@@ -446,7 +446,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         Fecha_modificacion = ""
 
         informe1 = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_05 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt))
-        Control_informacion_art8.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.Ventana)
+        Control_informacion_art8.Cargar_RTF(informe1, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, Fecha_modificacion, autor, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     End Sub
