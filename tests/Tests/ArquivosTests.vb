@@ -64,4 +64,11 @@ Public Class ArquivosTests
         Assert.Contains("Definición do traballo", rtf.ToString())
         Assert.Contains("mem_texto_rtf_mem", rtf.ToString())
     End Sub
+
+    <Fact>
+    Public Sub O_texto_do_informe_sae_do_seu_arquivo_en_rtf()
+        ' The DB SI report reads its fixed texts from the textos_xml base in the chosen language.
+        Assert.Equal("Se a altura de evacuaci\'f3n excede de 24 m.", Idiomas.IdiomasUtilidades.leer_arquivo_resx("columna_seca_nota", Idiomas.IdiomasUtilidades.Idiomas.galego, "textos_xml", True))
+        Assert.Equal("Si la altura de evacuaci\'f3n excede de 24 m.", Idiomas.IdiomasUtilidades.leer_arquivo_resx("columna_seca_nota", Idiomas.IdiomasUtilidades.Idiomas.espanol, "textos_xml", True))
+    End Sub
 End Class
