@@ -1,3 +1,5 @@
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
@@ -48,9 +50,40 @@ Friend Module BD_temporal
         Return ds.Tables(0)
     End Function
 
+    ''' <summary>Clicks a link label as the user does, through its LinkClicked event.</summary>
+    Friend Sub Premer(ByVal f As Control, ByVal nome As String)
+        Dim l As LinkLabel = CType(f.Controls.Find(nome, True)(0), LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(l, New Object() {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
 End Module
 
 Public Class MenusTests
+
+    <Fact>
+    Public Sub Un_link_do_menu_pide_ao_programa_o_seu_formulario()
+        Using f As New Menus.Form_menu_estudio_previo
+            Dim pedido As String = Nothing
+            AddHandler f.lanza_evento, Sub(a As String) pedido = a
+            Premer(f, "LinkLabel10")
+            Assert.Equal("planos", pedido)
+            Assert.Equal("planos", f.opcion)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Os_links_deshabilitados_non_piden_nada()
+        Using f As New Menus.Form_menu_estudio_previo
+            Dim pedidos As Integer = 0
+            AddHandler f.lanza_evento, Sub(a As String) pedidos += 1
+            f.deshabilita_links()
+            Premer(f, "LinkLabel10")
+            Assert.Equal(0, pedidos)
+            f.habilita_links()
+            Premer(f, "LinkLabel10")
+            Assert.Equal(1, pedidos)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub O_estado_de_cada_documento_sae_da_taboa_estados_no_seu_idioma()
