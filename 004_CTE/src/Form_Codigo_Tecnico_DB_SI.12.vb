@@ -98,7 +98,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             reader_elemntos_de_evacuacion = New StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_taboa_elementos_de_evacuacion" & get_extension_del_idioma(idiomaToInt)))
             elementos_de_evacuacion = elementos_de_evacuacion & "<elementos_de_evacuacion>" & clase_xml.pasar_texto_a_texto_xml(reader_elemntos_de_evacuacion.ReadToEnd) & "</elementos_de_evacuacion>"
 
-            For Each elemento_de_evacuacion As CTE.Tipos_de_datos.Estructuras.Elemento_de_evacuacion In Ctrl_Elementos_de_evacuacion.Elementos_de_evacuacion.Elementos_de_evacuacion
+            For Each elemento_de_evacuacion As Tipos_de_datos.Estructuras.Elemento_de_evacuacion In Ctrl_Elementos_de_evacuacion.Elementos_de_evacuacion.Elementos_de_evacuacion
                 ' Elements with an empty name are left out. Only a named element clears the flag.
                 If elemento_de_evacuacion.sNome_elemento_de_evacucion <> "" Then
                     elementos_de_evacuacion_e_nulo = False
@@ -157,7 +157,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             ' a second time.
             XML_taboas_de_portas_de_evacuacion = XML_taboas_de_portas_de_evacuacion & clase_xml.pasar_texto_a_texto_xml(reader_portas_de_evacuacion.ReadToEnd)
 
-            For Each porta_de_evacuacion As CTE.Tipos_de_datos.Estructuras.Porta_de_evacuacion In Me.Ctrl_portas_de_evacuacion.Portas_de_evacuacion.Portas_de_evacuacion
+            For Each porta_de_evacuacion As Tipos_de_datos.Estructuras.Porta_de_evacuacion In Me.Ctrl_portas_de_evacuacion.Portas_de_evacuacion.Portas_de_evacuacion
                 If porta_de_evacuacion.Nome_porta_de_evacuacion <> "" Then
 
                     ' Reset per door, because these strings are read after the Selects and would

@@ -1025,7 +1025,7 @@ namespace Tipos_de_datos
             /// <summary>
             /// Array que almacena o nome das portas de evacuacion.            
             /// </summary>
-            public Estructuras.Porta_de_evacuacion[] d;
+            public Estructuras.Porta_de_evacuacion[] portas_de_evacuacion;
             /// <summary>
             /// Porta de evacuación seleccionada.
             /// </summary>
