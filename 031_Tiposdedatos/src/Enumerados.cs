@@ -17,7 +17,9 @@ namespace Tipos_de_datos
         }
 
         /// <summary>
-        /// Index into Control_Locais.C_TIPOS_RISCOS (220 normal, 221 and 222 special risk).
+        /// Index into Control_Locais.C_TIPOS_RISCOS (220 normal, 221 and 222 special risk); the two
+        /// special ones make a local a low or medium risk facility wherever a facility is built
+        /// from it.
         /// </summary>
         public enum Clasificacion_local
         {
@@ -26,8 +28,8 @@ namespace Tipos_de_datos
             _222,
             clasif_especial_alto_1 = 1,
             clasif_especial_bajo_2 = 2,
-            Local_de_publica_concurrencia = 3,
-            O_outros
+            Local_de_publica_concurrencia = 1,
+            O_outros = 2
         }
 
         /// <summary>
