@@ -780,16 +780,17 @@ namespace Tipos_de_datos
         }
 
         /// <summary>
-        /// Item order of the Si/No combos of the facilities.
+        /// Item order of the Si/No combos of the facilities; the two facility builders give a local
+        /// or recinto Facultativa or Non, and No_se_especifica or Sen_datos, in the same places.
         /// </summary>
         public enum Tipo_estado_dotacion
         {
             si = 0,
             no,
             no_procede,
-            Facultativa,
             No_se_especifica,
             Non = no,
+            Facultativa = no,
             NON_INSTALADO = no,
             NON_EXIXINTE = no_procede,
             Sen_datos = No_se_especifica
