@@ -74,4 +74,68 @@ Public Class formscomunesTests
         Assert.Equal(1, m.Rows.Count)
         Assert.Equal("Corcho", m.Rows(0)("nombre"))
     End Sub
+    <Fact>
+    Public Sub Modificar_o_nome_do_proxecto_cambiao_no_proxecto_e_na_lista()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Datos_Proyecto (nombre_proy, num_plantas, num_sotanos, ruta_proyecto, tipo_edificio) VALUES ('Vella', 2, 0, '/obras/a', '1')")
+        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb",
+            "INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Vella', '/obras/a')",
+            "INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Outra', '/obras/b')")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Using f As New forms_comunes.form_modificar_proxecto(cat, p, g, forms_comunes.tipo_datos_proxecto.nome_proxecto)
+            f.Show()
+            Dim nome As TextBox = Buscar(Of TextBox)(f, "txt_nome_proxecto")
+            Assert.Equal("Vella", nome.Text)
+            nome.Text = "Casa do Campo"
+            Buscar(Of Button)(f, "btn_aceptar").PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("Casa do Campo", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
+        Dim lista As DataTable = BD_temporal.Ler(g, "SELECT nombre_proy FROM Proyectos ORDER BY ruta_proyecto")
+        Assert.Equal("Casa do Campo", lista.Rows(0)(0))
+        Assert.Equal("Outra", lista.Rows(1)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Un_peche_de_K_coñecido_gardase_sen_capas()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Using f As New forms_comunes.form_cerramientoK(p, Nothing)
+            f.Show()
+            Buscar(Of TextBox)(f, "tbNombre").Text = "Fachada antiga"
+            Buscar(Of TextBox)(f, "tbK").Text = "1,25"
+            Buscar(Of Button)(f, "btnAceptar").PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Dim c As DataTable = BD_temporal.Ler(p, "SELECT nombre, num_materiales, Kc, creacionK FROM cerramiento")
+        Assert.Equal(1, c.Rows.Count)
+        Assert.Equal("Fachada antiga", c.Rows(0)("nombre"))
+        Assert.Equal(0, CInt(c.Rows(0)("num_materiales")))
+        Assert.Equal(1.25, Double.Parse(CStr(c.Rows(0)("Kc"))))
+        Assert.Equal(1, CInt(c.Rows(0)("creacionK")))
+    End Sub
+    <Fact>
+    Public Sub A_condensacion_abre_o_peche_coas_temperaturas_da_obra_e_garda_a_sua_imaxe()
+        ' The project folder is given relative to the working folder.
+        Dim antes As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Dim obra As String = IO.Path.GetRandomFileName()
+        IO.Directory.CreateDirectory(obra)
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Obra', '" & obra & "')",
+            "INSERT INTO Datos_Localizacion (temp_terreno, temp_minima, temp_interior, temp_local_no_calefactado) VALUES ('6', '-2', '20', '12')",
+            "INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
+            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
+            "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')")
+        Using f As New forms_comunes.Form_Calculo_Condensacion_Dos_Peches(Nothing, p, Nothing, Tipos_de_datos.Enumerados.tipo_conexion.proxecto, "Muro")
+            f.Show()
+            Assert.Equal("Muro", Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text)
+            Assert.Equal("-2", Buscar(Of TextBox)(f, "txt_Valor_Exterior_Exterior").Text)
+            Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
+            Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Environment.CurrentDirectory = antes
+        Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif",
+                        CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
+    End Sub
 End Class
