@@ -311,11 +311,12 @@ namespace Tipos_de_datos
 
         /// <summary>
         /// Index of the recinto_uso_1 to recinto_uso_10 messages in ccf_tipo_uso (CTE DB-SI table
-        /// 2.1 order).
+        /// 2.1 order), as the occupancy densities and evacuation lengths of the recinto controls
+        /// read it.
         /// </summary>
         public enum recinto_tipo_de_uso
         {
-            Aparcamento = 0,
+            General = 0,
             Pública_concurrencia,
             Residencial_vivendas,
             Oficinas,
@@ -325,7 +326,7 @@ namespace Tipos_de_datos
             Parques_infantis,
             Comercial,
             ARCHIVOS_E_ALMACéNS,
-            General = 0,
+            Aparcamento = 3,
             ND = 6,
             Ningun = 6,
             Residencial_vivenda = 1,
