@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports Xunit
 
 Public Class AgentesTests
@@ -52,5 +53,49 @@ Public Class AgentesTests
         Dim t As DataTable = BD_temporal.Ler(p, "SELECT Nombre FROM Agentes_LOE")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("Breixo", t.Rows(0)("Nombre"))
+    End Sub
+    <Fact>
+    Public Sub A_ficha_dun_axente_recolle_os_seus_datos_e_o_concello_da_provincia()
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Using f As New Agentes.Form_axentes_datos(cat)
+            f.Conexion_CAT = cat
+            f.Show()
+            f.Controls.Find("TextNIF", True)(0).Text = "12345678Z"
+            f.Controls.Find("TextNombre", True)(0).Text = "Rosalia"
+            Dim provincias As ComboBox = CType(f.Controls.Find("cbProvincias", True)(0), ComboBox)
+            provincias.SelectedItem = "Pontevedra"
+            Dim concellos As ComboBox = CType(f.Controls.Find("cbMunicipios", True)(0), ComboBox)
+            Assert.Equal(2, concellos.Items.Count)
+            concellos.SelectedItem = "Vigo"
+            CType(f.Controls.Find("Btn_aceptar", True)(0), Button).PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("Rosalia", f.Axente.axente.nombre)
+            Assert.Equal("12345678Z", f.Axente.axente.dni_nif)
+            Assert.Equal("Pontevedra", f.Axente.axente.provincia)
+            Assert.Equal("Vigo", f.Axente.axente.municipio)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Os_axentes_dun_documento_gardanse_por_control_e_volven_a_el()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Agentes_LOE (Nombre) VALUES ('Xoan')",
+            "INSERT INTO Agentes_LOE (Nombre) VALUES ('Breixo')",
+            "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (2, 'lista_construtor', 'Frm_doc')")
+        Dim axentes(0) As Agentes.Clase_estructuras_axente.Estructura_axente
+        axentes(0).axente = New Agentes.Agente
+        axentes(0).axente.id = 1
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_Documentos_LOE", "lista_promotor", "Frm_doc", axentes, p)
+
+        Dim promotor As New Agentes.Control_lista_axentes
+        promotor.Name = "lista_promotor"
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_Documentos_LOE", promotor, "Frm_doc", p)
+        Assert.Equal(1, promotor.Elementos.Length)
+        Assert.Equal("Xoan", promotor.Elementos(0).axente.nombre)
+        ' The other control's list of the same document stays as it was.
+        Dim construtor As New Agentes.Control_lista_axentes
+        construtor.Name = "lista_construtor"
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_Documentos_LOE", construtor, "Frm_doc", p)
+        Assert.Equal("Breixo", construtor.Elementos(0).axente.nombre)
     End Sub
 End Class
