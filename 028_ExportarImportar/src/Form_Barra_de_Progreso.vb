@@ -3,6 +3,8 @@ Imports formulario_resx.form_resx
 Partial Public Class Form_Barra_de_Progreso
 
     Public mensaxe As String
+    ' The window that opened this one, set before it is shown.
+    Public formulario_padre As Form
 
     Public Sub New()
         MyBase.New()

@@ -250,16 +250,21 @@ Partial Public Class Form_exportar_proxecto
     'función que enviamolas a un thread e que acceden as propiedades da clase zip para actualizar os datos
     'do formulario
     Private Sub formularioZip()
-        ' Wait for compression to start, then copy the percentage and current file into the
-        ' progress window until hilos(0) ends.
-        While zip.comprimindo = False
+        ' Wait for the progress window to be shown, then copy the percentage and current file into
+        ' it until hilos(0) ends. The window is only touched on its own thread.
+        While form_barra.IsHandleCreated = False
+            System.Threading.Thread.Sleep(10)
         End While
         While hilos(0).IsAlive = True
-            form_barra.setPorcentaxe(zip.porcentaxe)
-            form_barra.setNomeArquivo(zip.arquivo)
+            form_barra.Invoke(New MethodInvoker(AddressOf mostrar_progreso))
+            System.Threading.Thread.Sleep(50)
         End While
-        If hilos(2).IsAlive = True Then hilos(2).Abort()
-        form_barra.Close()
+        If hilos(1).IsAlive = True Then hilos(1).Abort()
+        form_barra.Invoke(New MethodInvoker(AddressOf form_barra.Close))
+    End Sub
+    Private Sub mostrar_progreso()
+        form_barra.setPorcentaxe(zip.porcentaxe)
+        form_barra.setNomeArquivo(zip.arquivo)
     End Sub
     'ao pulsar sobre o botón de formulario
     Private Sub btn_Exportar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exportar.Click
@@ -284,7 +289,7 @@ Partial Public Class Form_exportar_proxecto
             'chequeamos que o arquivo non esté xa creado
             If File.Exists(path_directorio_a_exportar_proxecto & Path.DirectorySeparatorChar & txt_Arquivo.Text & [extension]) Then
                 ' Yes continues and overwrites the file, while No cancels the export.
-                If mostrar_mensaje(143, False, MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
+                If Idiomas.IdiomasUtilidades.MsgBox_mensaxe("143", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), MsgBoxStyle.YesNo, "", False) = MsgBoxResult.Ok Then
                 Else
                     Exit Sub
                 End If

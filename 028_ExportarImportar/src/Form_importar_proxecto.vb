@@ -114,6 +114,68 @@ Partial Public Class Form_importar_proxecto
         zip.Descomprimir(path_directorio_a_importar_proxecto, nome_arquivo, False, False, True)
     End Sub
 
+    ''' <summary>
+    ''' Copies the unpacker's progress into the progress window until it ends, or until it waits
+    ''' because the project's folder already stands in the destination, and then closes the window.
+    ''' </summary>
+    Private Sub formularioZip()
+        While Not form_barra.IsHandleCreated
+            Thread.Sleep(10)
+        End While
+        While hilos(0).IsAlive And zip.flag_continuar
+            form_barra.Invoke(New MethodInvoker(AddressOf mostrar_progreso))
+            Thread.Sleep(50)
+        End While
+        form_barra.Invoke(New MethodInvoker(AddressOf form_barra.Close))
+    End Sub
+
+    Private Sub mostrar_progreso()
+        form_barra.setPorcentaxe(zip.porcentaxe)
+        form_barra.setNomeArquivo(zip.arquivo)
+    End Sub
+
+    ''' <summary>
+    ''' Unpacks the chosen .mem file into the chosen folder: the unpacker runs on hilos(0), the
+    ''' progress window is fed from hilos(1) and cancelar watches its button on hilos(2). The
+    ''' project's folder is left in ruta_proxecto for the caller to open.
+    ''' </summary>
+    Private Sub btn_Importar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        nome_arquivo = txt_Arquivo.Text
+        path_directorio_a_importar_proxecto = txt_Directorio.Text
+        If Not arquivo_correcto(nome_arquivo) Then
+            mostrar_mensaje(123, True, MsgBoxStyle.Exclamation, " " & nome_arquivo)
+            Exit Sub
+        End If
+        If Not directorio_correcto(path_directorio_a_importar_proxecto) Then
+            mostrar_mensaje(9, True, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
+        abortar = False
+        form_barra = New Form_Barra_de_Progreso
+        hilos(0) = New Thread(AddressOf descomprimir)
+        hilos(1) = New Thread(AddressOf formularioZip)
+        hilos(2) = New Thread(AddressOf cancelar)
+        hilos(0).Start()
+        hilos(1).Start()
+        hilos(2).Start()
+        form_barra.ShowDialog()
+        If hilos(2).IsAlive Then hilos(2).Abort()
+
+        If Not zip.flag_continuar Then
+            ' Nothing is written over a project that is already there.
+            zip.parar = True
+            hilos(0).Join()
+            zip.flag_continuar = True
+            mostrar_mensaje(6, True, MsgBoxStyle.Exclamation)
+        ElseIf Not abortar Then
+            hilos(0).Join()
+            ruta_proxecto = zip.directorio_destino
+            importacion_hecha = existe_P_000001(ruta_proxecto & Path.DirectorySeparatorChar)
+            Me.Close()
+        End If
+    End Sub
+
     Private Sub btn_Examinar_Arquivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Examinar_Arquivo.Click
         arquivo_dialog = New OpenFileDialog
         arquivo_dialog.Filter = "Proxectos de memoria (*.mem)|*.mem"
