@@ -47,7 +47,7 @@ Public Class Form_Libro_Edificio_Definir_Elemento_Arbol
 
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim dForm_txt As Visualizador_RTF_XT.Form_Visualizador_RTF_TX
+        Dim dForm_txt As Visualizador_RTF_XT.Form_Visualizador_RTF_TXC
         Dim sTexto As String = ""
         Dim sDirectorioElementos As String
         Dim sDirectorioBuscaFichero As String
@@ -65,7 +65,7 @@ Public Class Form_Libro_Edificio_Definir_Elemento_Arbol
         ' separator, so it must begin with one.
         sDirectorioElementos = System.IO.Directory.GetCurrentDirectory.ToString
         sDirectorioBuscaFichero = sDirectorioElementos & Directorio & System.IO.Path.DirectorySeparatorChar & Get_idioma_en_tres_caracteres() & System.IO.Path.DirectorySeparatorChar & "USU" & System.IO.Path.DirectorySeparatorChar
-        dForm_txt = New Visualizador_RTF_XT.Form_Visualizador_RTF_TX
+        dForm_txt = New Visualizador_RTF_XT.Form_Visualizador_RTF_TXC
         ' For example, MU with id 12 opens ...\<idioma>\USU\MU_12.rtf.
         sTexto = sDirectorioBuscaFichero & sTipoDocumento & "_" & id & ".rtf"
         If System.IO.File.Exists(sTexto) Then

@@ -52,7 +52,7 @@ Partial Public Class Form_Proy_Ejecucion_acabados
     Private Sub recargar_idioma()
         Dim titulo As String = mostrar_mensaje("titulo_acabados", False, MsgBoxStyle.Information, "")
 
-        Control_informacion_acabados.Cargar_Texto(mostrar_mensaje("info_acabados", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.visualizar)
+        Control_informacion_acabados.Cargar_Texto(mostrar_mensaje("info_acabados", False, MsgBoxStyle.Information, ""), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -226,4 +226,23 @@ Partial Public Class Form_Proy_Ejecucion_acabados
         modificado = True
     End Sub
 
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

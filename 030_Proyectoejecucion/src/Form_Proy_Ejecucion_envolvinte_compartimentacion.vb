@@ -141,11 +141,11 @@ Public Class Form_Proy_Ejecucion_envolvinte_compartimentacion
         str_titulo = Me.mostrar_mensaje("titulo_envolvinte", False, MsgBoxStyle.Information, "")
 
         Me.Control_informacion_envolvinte.Cargar_Texto(Me.mostrar_mensaje("info_envolvinte", False, MsgBoxStyle.Information, ""), _
-                                                       str_titulo, "", str_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.pdf)
+                                                       str_titulo, "", str_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         str_titulo = Me.mostrar_mensaje("titulo_compartimentacion", False, MsgBoxStyle.Information, "")
         Me.Control_informacion_compartimentacion.Cargar_Texto(Me.mostrar_mensaje("info_compartimentacion", False, MsgBoxStyle.Information, ""), _
-                                          str_titulo, "", str_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.pdf)
+                                          str_titulo, "", str_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -323,4 +323,23 @@ Public Class Form_Proy_Ejecucion_envolvinte_compartimentacion
 
 #End Region
 
+    Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

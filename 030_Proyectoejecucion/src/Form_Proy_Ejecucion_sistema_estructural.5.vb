@@ -434,9 +434,9 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                             texto_cimentacion_comp = ""
                             If funNum.FixNull(oDS.Tables(0).Rows(i)("Texto1")) <> "" Then
                                 Select Case idiomaToInt()
-                                    Case Idioma.castellano
+                                    Case Idiomas.IdiomasUtilidades.Idiomas.espanol
                                         texto_cimentacion_comp = "La cimentación complementaria se ha realizado mediante " & funNum.FixNull(oDS.Tables(0).Rows(i)("Texto1"))
-                                    Case Idioma.gallego
+                                    Case Idiomas.IdiomasUtilidades.Idiomas.galego
                                         texto_cimentacion_comp = "A cimentación complementaria realizouse mediante " & funNum.FixNull(oDS.Tables(0).Rows(i)("Texto1"))
                                 End Select
 

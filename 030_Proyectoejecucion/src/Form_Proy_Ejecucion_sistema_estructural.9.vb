@@ -650,4 +650,10 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
     End Sub
 
 
+    Private Sub Form_Proy_Ejecucion_sistema_estructural_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

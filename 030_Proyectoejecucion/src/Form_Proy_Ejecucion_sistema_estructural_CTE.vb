@@ -34,7 +34,7 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
         Dim titulo As String = mostrar_mensaje("titulo_calidade_galiza", False, MsgBoxStyle.Information, "")
         Dim stream_rtf As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Sistema_estructural_CTE_01" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas)))
         titulo = ""
-        Me.Control_informacion.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText, titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.si)
+        Me.Control_informacion.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText, titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -184,4 +184,23 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
     End Sub
 
         
+    Private Sub Xerar_rtf(ByVal fich As String, ByVal dir As String)
+        fichero = fich
+        directorio = dir
+        montar_xml()
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

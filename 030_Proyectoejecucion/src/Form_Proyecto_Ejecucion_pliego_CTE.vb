@@ -1007,4 +1007,22 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
         Me.Data_firma_documento.Value = sender.Value
 
     End Sub
+    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        grabar_datos()
+        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Proyecto_Ejecucion_pliego_CTE_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -120,7 +120,7 @@ Partial Public Class Form_Proyecto_Ejecucion_pliego_particulares
         fichero_xml = New System.IO.StreamWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml", False, System.Text.Encoding.UTF8)
 
         Select Case idiomaToInt()
-            Case Global.funciones.idiomas.gallego
+            Case Idiomas.IdiomasUtilidades.Idiomas.galego
                 Meses(0) = "Xaneiro"
                 Meses(1) = "Febreiro"
                 Meses(2) = "Marzo"
@@ -133,7 +133,7 @@ Partial Public Class Form_Proyecto_Ejecucion_pliego_particulares
                 Meses(9) = "Outubro"
                 Meses(10) = "Novembro"
                 Meses(11) = "Decembro"
-            Case Global.funciones.idiomas.castellano
+            Case Idiomas.IdiomasUtilidades.Idiomas.espanol
                 Meses(0) = "Enero"
                 Meses(1) = "Febrero"
                 Meses(2) = "Marzo"
@@ -427,4 +427,22 @@ Partial Public Class Form_Proyecto_Ejecucion_pliego_particulares
 
     End Sub
 
+    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        grabar_datos()
+        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_Proyecto_Ejecucion_pliego_particulares_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -470,7 +470,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
     End Sub
 
-    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_exterior.LostFocus
 
         ' A valid value marks the temperatures as changed and becomes the new fallback. An invalid
         ' one puts back the last accepted value.
@@ -529,7 +529,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
     End Sub
 
-    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_terreno.LostFocus
 
         If validar_temperatura(txt_exterior_temp_terreno.Text) Then
             temp_modificadas = True

@@ -507,4 +507,123 @@ Partial Public Class Form_instal_calefaccion_CT79
         End If
         datos_consulta = Nothing
     End Sub
+    Private Sub Form_instal_calefaccion_CT79_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            graba_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
+        generar_rtf()
+        If Not frm_visualizadorRTF Is Nothing Then
+            frm_visualizadorRTF.Close()
+        End If
+        frm_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        frm_visualizadorRTF.fichero = ruta_proyecto & get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos") & "_gen.rtf"
+        frm_visualizadorRTF.MdiParent = Me.MdiParent
+        frm_visualizadorRTF.Show()
+    End Sub
+
+    Private Sub lb_axudaGradosDia_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_01.MouseEnter
+        form_axuda_GradosAnuais.Left = Ctrl_interrogacion_01.PointToScreen(New Point(0, 0)).X
+        form_axuda_GradosAnuais.Top = Ctrl_interrogacion_01.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda_GradosAnuais.Visible = True
+    End Sub
+
+    Private Sub lbl_Axuda_Exterior_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_02.MouseEnter
+        form_axuda.Left = Ctrl_interrogacion_02.PointToScreen(New Point(0, 0)).X
+        form_axuda.Top = Ctrl_interrogacion_02.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda.Visible = True
+    End Sub
+
+    Private Sub lbl_Axuda_Interior_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_03.MouseEnter
+        form_axuda.Left = Ctrl_interrogacion_03.PointToScreen(New Point(0, 0)).X
+        form_axuda.Top = Ctrl_interrogacion_03.PointToScreen(New Point(0, 0)).Y + 28
+        form_axuda.Visible = True
+    End Sub
+
+    Private Function indice_local(ByVal boton As Object) As Integer
+        For i As Integer = 0 To array_locales.Length - 1
+            If array_locales(i).control_perdidas Is boton.Parent Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Sub perdidas_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        If array_locales(i).cerramientos Is Nothing Then ReDim array_locales(i).cerramientos(-1)
+        Dim formulario As New Instalaciones.frm_calefaccion_perdidas(oConn_G, oConn_P)
+        ReDim formulario.array_cerramientos(array_locales(i).cerramientos.Length - 1)
+        For h As Integer = 0 To array_locales(i).cerramientos.Length - 1
+            With array_locales(i).cerramientos(h)
+                formulario.array_cerramientos(h).sNombre_cerr = .sNombre_cerr
+                formulario.array_cerramientos(h).sDescripcion = .sDescripcion
+                formulario.array_cerramientos(h).sUbicacion = .sUbicacion
+                formulario.array_cerramientos(h).dSuperficie = .dSuperficie
+                formulario.array_cerramientos(h).sOrientacion = .sOrientacion
+                formulario.array_cerramientos(h).dKc = .dKc
+                formulario.array_cerramientos(h).iExterior = .iExterior
+                formulario.array_cerramientos(h).iUbicacion = .iUbicacion
+            End With
+        Next
+        formulario.dRenovaciones = array_locales(i).dRenovaciones
+        formulario.dVolumen = array_locales(i).dVolumen
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        ReDim array_locales(i).cerramientos(formulario.array_cerramientos.Length - 1)
+        For h As Integer = 0 To formulario.array_cerramientos.Length - 1
+            With formulario.array_cerramientos(h)
+                array_locales(i).cerramientos(h).sNombre_cerr = .sNombre_cerr
+                array_locales(i).cerramientos(h).sDescripcion = .sDescripcion
+                array_locales(i).cerramientos(h).sUbicacion = .sUbicacion
+                array_locales(i).cerramientos(h).dSuperficie = .dSuperficie
+                array_locales(i).cerramientos(h).sOrientacion = .sOrientacion
+                array_locales(i).cerramientos(h).dKc = .dKc
+                array_locales(i).cerramientos(h).iExterior = .iExterior
+                array_locales(i).cerramientos(h).iUbicacion = .iUbicacion
+            End With
+        Next
+        array_locales(i).dRenovaciones = formulario.dRenovaciones
+        calcular_perdidas(i)
+        calcula_elementos(i)
+        modificado = True
+    End Sub
+
+    Private Sub ganancias_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        Dim formulario As New Instalaciones.frm_calefaccion_ganancias
+        formulario.dSuperficie = array_locales(i).dSuperficie
+        formulario.num_personas = array_locales(i).iNum_Personas
+        formulario.tipo_trabajo = array_locales(i).sTipo_trabajo
+        formulario.actividad = array_locales(i).sActividad
+        formulario.tipo_ilum = array_locales(i).sTipo_ilum
+        formulario.uso_local = array_locales(i).sUso_local
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        array_locales(i).dGanancia = formulario.ganancia
+        array_locales(i).iNum_Personas = formulario.num_personas
+        array_locales(i).sTipo_trabajo = formulario.tipo_trabajo
+        array_locales(i).sActividad = formulario.actividad
+        array_locales(i).sTipo_ilum = formulario.tipo_ilum
+        array_locales(i).sUso_local = formulario.uso_local
+        array_locales(i).control_perdidas.txt_ganancias.Text = formulario.ganancia.ToString
+        calcular_perdidas(i)
+        calcula_elementos(i)
+        modificado = True
+    End Sub
+
+    Private Sub emisores_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim i As Integer = indice_local(sender)
+        If i < 0 Then Exit Sub
+        Dim formulario As New Instalaciones.frm_calefaccion_emisores(oConn_G, oConn_P)
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        array_locales(i).sNom_Emisor = formulario.nombre_radiador
+        array_locales(i).sNom_marca_emisor = formulario.nombre_marca
+        array_locales(i).iId_marca = formulario.id_marca
+        array_locales(i).dW_emitido = formulario.dW_emitidos
+        array_locales(i).control_perdidas.txt_emisores.Text = formulario.nombre_radiador
+        calcula_elementos(i)
+        modificado = True
+    End Sub
 End Class

@@ -476,7 +476,7 @@ Partial Public Class Form_instal_calefaccion_CT79
         form_axuda.Visible = False
     End Sub
 
-    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_exterior.LostFocus
 
 
         If validar_temperatura(txt_exterior_temp_exterior.Text) Then
@@ -521,7 +521,7 @@ Partial Public Class Form_instal_calefaccion_CT79
 
     End Sub
 
-    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_terreno.LostFocus
         If validar_temperatura(txt_exterior_temp_terreno.Text) Then
             temp_modificadas = True
             temp_terreno = Int32.Parse(txt_exterior_temp_terreno.Text)

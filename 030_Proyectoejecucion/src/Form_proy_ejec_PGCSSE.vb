@@ -168,7 +168,7 @@ Public Class Form_proy_ejec_PGCSSE
 
 
         Dim ruta As String = ""
-        Me.Control_informacion_P01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", ruta, "", controles.Form_Informacion_Rtf.visualizar_rtf.nada)
+        Me.Control_informacion_P01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", ruta, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -390,4 +390,22 @@ Public Class Form_proy_ejec_PGCSSE
     End Sub
 
 
+    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        grabar_datos()
+        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_proy_ejec_PGCSSE_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class

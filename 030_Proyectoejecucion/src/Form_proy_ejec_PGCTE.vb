@@ -191,7 +191,7 @@ Public Class Form_proy_ejec_PGCTE
       Dim csv_p3_1_RTF_documentos_columna As String = ""
 
 
-      Control_informacion_P01_01.Cargar_RTF(f, Windows.Forms.RichTextBoxStreamType.RichText, csv_p3_1_RTF_recurso_titulo, csv_p3_1_RTF_recurso_columna, csv_p3_1_RTF_documentos_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.texto_rtf)
+      Control_informacion_P01_01.Cargar_RTF(f, Windows.Forms.RichTextBoxStreamType.RichText, csv_p3_1_RTF_recurso_titulo, csv_p3_1_RTF_recurso_columna, csv_p3_1_RTF_documentos_titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
    End Sub
 
    Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
@@ -241,7 +241,7 @@ Public Class Form_proy_ejec_PGCTE
    Private Sub grabar_datos_textcontrol()
       Dim def(0) As controles.TextControl_01
       def(0) = TextControl_011
-      funciones.Gardar_TextControis(def, ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
+      funciones.funciones.Gardar_TextControis(def, ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
 
    End Sub
 
@@ -288,7 +288,7 @@ Public Class Form_proy_ejec_PGCTE
 
       texto = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
       texto &= "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
-      texto &= "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_pliego_cte", False, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "")) & "</titulo_rtf>"
+      texto &= "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_pliego_cte", False, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
       texto = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto)
 
@@ -308,7 +308,7 @@ Public Class Form_proy_ejec_PGCTE
       def(0) = "mem_texto_rtf_mem"
       datos(0) = TextControl_011
       ' def and datos are paired by index, so both arrays must keep the same length and order.
-      funciones.Insertar_textos_TXTextControl(def, datos, fich_base, TextControl_08_invisible.TextControl, "_gen.rtf")
+      funciones.funciones.Insertar_textos_TXTextControl(def, datos, fich_base, TextControl_08_invisible.TextControl, "_gen.rtf")
 
       'Convertimos el rtf anterior en el nuevo insertandole los valores de memoria
 
@@ -342,7 +342,7 @@ Public Class Form_proy_ejec_PGCTE
       def(0) = TextControl_011
 
       Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
-      funciones.Cargar_TextControis(def, ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
+      funciones.funciones.Cargar_TextControis(def, ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
       ' Reset last, so values set while loading do not count as user changes.
       modificado = False
    End Sub
@@ -375,5 +375,23 @@ Public Class Form_proy_ejec_PGCTE
 
    Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
       modificado = True
+   End Sub
+   Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+       grabar_datos()
+       fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+       directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+       If Not form_visualizador Is Nothing Then
+           form_visualizador.Close()
+       End If
+       form_visualizador = New VisualizadorRTF.visualizadorRTF
+       form_visualizador.fichero = ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+       form_visualizador.MdiParent = Me.MdiParent
+       form_visualizador.Show()
+   End Sub
+
+   Private Sub Form_proy_ejec_PGCTE_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+       If modificado Then
+           grabar_estado()
+       End If
    End Sub
 End Class

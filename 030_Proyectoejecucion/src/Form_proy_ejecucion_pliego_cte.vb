@@ -991,7 +991,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         Dim ID_Libro As String = ""
         Dim Id_Capitulo As String = ""
         Dim ID_Texto As String = ""
-        Control_informacion_01.Cargar_RTF(s_stream, RichTextBoxStreamType.RichText, ID_Libro, Id_Capitulo, ID_Texto, controles.Form_Informacion_Rtf.visualizar_rtf.Solo)
+        Control_informacion_01.Cargar_RTF(s_stream, RichTextBoxStreamType.RichText, ID_Libro, Id_Capitulo, ID_Texto, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
 #Region "TreeView Context Menu"
@@ -1206,4 +1206,22 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         End If
     End Sub
 
+    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        grabar_datos()
+        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
+        If Not form_visualizador Is Nothing Then
+            form_visualizador.Close()
+        End If
+        form_visualizador = New VisualizadorRTF.visualizadorRTF
+        form_visualizador.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        form_visualizador.MdiParent = Me.MdiParent
+        form_visualizador.Show()
+    End Sub
+
+    Private Sub Form_proy_ejecucion_pliego_cte_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
 End Class
