@@ -132,4 +132,22 @@ Public Class AgentesTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 11 AND ESTADO = 1").Rows.Count)
         Assert.Contains("D. Xoan Pena", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "encargo_proba_gen.rtf")))
     End Sub
+    <Fact>
+    Public Sub O_catalogo_de_axentes_do_estudo_gardase_en_General()
+        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
+        Using f As New Agentes.Form_xestion_axentes_estudo
+            f.ConexionPrincipal = g
+            f.Cargar_os_axentes_da_bd_na_lista()
+            Dim novo As New Agentes.Clase_estructuras_axente.Estructura_axente
+            novo.axente = New Agentes.Agente
+            novo.axente.nombre = "Estudio Ares"
+            novo.axente.AgenteLOE_2 = True
+            CType(f.Controls.Find("Control_agentes1", True)(0), Agentes.Control_agentes).Engadir_elemento(novo)
+            f.Show()
+            f.Close()
+        End Using
+        Dim t As DataTable = BD_temporal.Ler(g, "SELECT Nombre, AgenteLOE_2 FROM Agentes_LOE")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("Estudio Ares", t.Rows(0)("Nombre"))
+    End Sub
 End Class
