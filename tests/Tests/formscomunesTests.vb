@@ -138,4 +138,27 @@ Public Class formscomunesTests
         Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif",
                         CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
     End Sub
+    <Fact>
+    Public Sub Importar_un_peche_doutro_proxecto_traeo_cos_seus_materiais()
+        Dim muro As String() = {
+            "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Outra obra', '/obras/b')",
+            "INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
+            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
+            "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')"}
+        Dim outro As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", muro)
+        Dim este As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Esta obra', '/obras/a')")
+        Using f As New forms_comunes.Form_Importar_Peches_o_proxecto(este, outro)
+            f.Show()
+            Dim lista_outro As ListView = Buscar(Of ListView)(f, "lst_peches_proxecto_out")
+            Assert.Equal("Muro", lista_outro.Items(0).Text)
+            lista_outro.Items(0).Selected = True
+            Buscar(Of Button)(f, "btn_engadir").PerformClick()
+            Assert.Equal("Muro", Buscar(Of ListView)(f, "lst_peches_proxecto_in").Items(0).Text)
+            Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
+        End Using
+        Assert.Equal("Muro", BD_temporal.Ler(este, "SELECT nombre FROM cerramiento").Rows(0)(0))
+        Assert.Equal("Ladrillo", BD_temporal.Ler(este, "SELECT nombre_material FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro'").Rows(0)(0))
+        Assert.Equal(1, BD_temporal.Ler(este, "SELECT * FROM material WHERE nombre = 'Ladrillo'").Rows.Count)
+    End Sub
 End Class
