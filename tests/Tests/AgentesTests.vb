@@ -150,4 +150,24 @@ Public Class AgentesTests
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("Estudio Ares", t.Rows(0)("Nombre"))
     End Sub
+    <Fact>
+    Public Sub Importar_do_estudo_ofrece_so_os_axentes_que_o_proxecto_non_ten()
+        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb",
+            "INSERT INTO Agentes_LOE (Nombre) VALUES ('Ana')",
+            "INSERT INTO Agentes_LOE (Nombre) VALUES ('Breixo')")
+        Using f As New Agentes.Form_importar_axentes_estudo
+            f.ConexionPrincipal = g
+            ReDim f.Agentes_de_entrada(0)
+            f.Agentes_de_entrada(0).axente = New Agentes.Agente
+            f.Agentes_de_entrada(0).axente.nombre = "Ana"
+            Assert.True(f.Cargar_os_axentes_da_bd_na_lista())
+            f.Show()
+            Dim lista As Agentes.Control_agentes_importar = CType(f.Controls.Find("Control_agentes_importar1", True)(0), Agentes.Control_agentes_importar)
+            Assert.Equal(1, lista.Elementos.Length)
+            lista.Elementos(0).checkeado = True
+            CType(f.Controls.Find("Btn_aceptar", True)(0), Button).PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("Breixo", f.Agentes_resultado(0).axente.nombre)
+        End Using
+    End Sub
 End Class
