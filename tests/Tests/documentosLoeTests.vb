@@ -1,0 +1,79 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class documentosLoeTests
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>A project with its building, CAT naming the act's document, and the act's template in the program's folder.</summary>
+    Private Function Preparar(ByVal id_form As Integer, ByVal plantilla As String, ByRef p As OleDb.OleDbConnection, ByRef cat As OleDb.OleDbConnection) As String
+        p = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Datos_Proyecto (id_proyecto, descripcion, direccion, numero_direccion, municipio) VALUES (1, 'Vivenda unifamiliar', 'Rua do Vilar', '5', 'Santiago')")
+        cat = BD_temporal.Copia("CAT.mdb",
+            "DELETE FROM Documentos WHERE Id_form = " & id_form,
+            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (" & id_form & ", 1, 'loe_proba', '\00 Documentos')")
+        Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
+        IO.Directory.CreateDirectory(IO.Path.Combine(programa, "00 Documentos"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(proxecto, "00 Documentos"))
+        IO.File.WriteAllText(IO.Path.Combine(programa, "00 Documentos", "loe_proba.rtf"), plantilla)
+        Environment.CurrentDirectory = programa
+        Return proxecto
+    End Function
+
+    <Fact>
+    Public Sub A_acta_de_recepcion_garda_os_seus_datos_e_xera_o_documento()
+        Dim p, cat As OleDb.OleDbConnection
+        Dim proxecto As String = Preparar(47, "{\rtf1 Acta de @edificio! en @emplazamiento!, prazo @plazo!\par}", p, cat)
+
+        Using f As New documentos_Loe.Frm_doc_loe2
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("tb_licencia", True)(0), TextBox).Text = "L-27/2024"
+            CType(f.Controls.Find("tb_plazo", True)(0), TextBox).Text = "seis meses"
+            CType(f.Controls.Find("btn_grabar", True)(0), Button).PerformClick()
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT licencia_obra, plazo FROM doc_loe2")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("L-27/2024", t.Rows(0)("licencia_obra"))
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 47 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Dim documento As String = IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "loe_proba_gen.rtf"))
+        Assert.Contains("Acta de Vivenda unifamiliar en Rua do Vilar 5,Santiago, prazo seis meses", documento)
+    End Sub
+
+    <Fact>
+    Public Sub O_acta_editada_gardase_ao_pechala_e_sen_cambios_non()
+        Dim p, cat As OleDb.OleDbConnection
+        Dim proxecto As String = Preparar(51, "{\rtf1 Rexeitamento\par}", p, cat)
+
+        Using f As New documentos_Loe.Frm_doc_loe6
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            f.Close()
+        End Using
+        Assert.Equal(0, BD_temporal.Ler(p, "SELECT * FROM doc_loe6").Rows.Count)
+
+        Using f As New documentos_Loe.Frm_doc_loe6
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("tb_licencia", True)(0), TextBox).Text = "L-3/2025"
+            f.Close()
+        End Using
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT licencia_obra FROM doc_loe6")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("L-3/2025", t.Rows(0)("licencia_obra"))
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 51 AND ESTADO = 1").Rows.Count)
+    End Sub
+End Class
