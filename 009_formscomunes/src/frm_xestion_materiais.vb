@@ -530,8 +530,11 @@ Public Class frm_xestion_materiais
         cargar_datos_material()
     End Sub
 
+    ''' <summary>
+    ''' The help mark beside the resistivity note tells where the vapour resistivities come from.
+    ''' </summary>
     Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        mostrar_mensaje("axuda_xestion_materiais", True, MsgBoxStyle.Information, "")
+        mostrar_mensaje(Me.lb_info_rersistividad.Text, MsgBoxStyle.Information)
     End Sub
 
     Private Sub frm_xestion_materiais_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
