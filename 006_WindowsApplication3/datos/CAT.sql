@@ -271,6 +271,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (35, 1, 'instal_calefaccion_CT79_gal', '\01 Memoria\Expositiva y descriptiva', 'instal calefaccion CT79'),
  (36, 0, 'instal_electricidad_esp', '\01 Memoria\Justificativa', 'instal electricidad'),
  (36, 1, 'instal_electricidad_gal', '\01 Memoria\Justificativa', 'instal electricidad'),
+ (37, 0, 'instal_teleco_esp', '\01 Memoria\Justificativa', 'instal teleco'),
+ (37, 1, 'instal_teleco_gal', '\01 Memoria\Justificativa', 'instal teleco'),
  (38, 0, 'ficha_esp', '\01 Memoria\Justificativa', 'ficha'),
  (38, 1, 'ficha_gal', '\01 Memoria\Justificativa', 'ficha'),
  (39, 0, 'ficha_acustica_esp', '\01 Memoria\Justificativa', 'ficha acustica'),
