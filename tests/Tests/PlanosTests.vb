@@ -22,19 +22,22 @@ Public Class PlanosTests
         IO.Directory.CreateDirectory(IO.Path.Combine(proxecto, "02 Planos"))
         IO.File.WriteAllText(IO.Path.Combine(programa, "02 Planos", "planos_proba.rtf"), "{\rtf1 Lista de planos\par}")
         Environment.CurrentDirectory = programa
-
-        Using f As New Planos.Form_planos
-            f.capitulo = "estudio_previo"
-            f.oConn_P = p
-            f.oConn_CAT = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Dim lista As Planos.Control_lista_planos = CType(f.Controls.Find("Control_lista_planos", True)(0), Planos.Control_lista_planos)
-            Assert.Equal("Situacion", lista._controis(0).Descripcion_plano)
-            lista._controis(0).Descripcion_plano = "Situacion e emprazamento"
-            CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
-        End Using
+        Try
+            Using f As New Planos.Form_planos
+                f.capitulo = "estudio_previo"
+                f.oConn_P = p
+                f.oConn_CAT = cat
+                f.ruta_proyecto = proxecto
+                f.add_idioma("galego")
+                f.Show()
+                Dim lista As Planos.Control_lista_planos = CType(f.Controls.Find("Control_lista_planos", True)(0), Planos.Control_lista_planos)
+                Assert.Equal("Situacion", lista._controis(0).Descripcion_plano)
+                lista._controis(0).Descripcion_plano = "Situacion e emprazamento"
+                CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
+            End Using
+        Finally
+            Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        End Try
 
         Dim t As DataTable = BD_temporal.Ler(p, "SELECT Codigo_plano, Descripcion, Enlace FROM Planos_Estudio_Previo")
         Assert.Equal(1, t.Rows.Count)

@@ -4,10 +4,17 @@ Imports System.Windows.Forms
 Imports Xunit
 
 Public Class UtilidadesTests
+    Implements IDisposable
+
+    Private ReadOnly cultura_anterior As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     ' The calculators read numbers the way a Galician or Spanish machine writes them.
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = cultura_anterior
     End Sub
 
     Private Shared Function Caixa(ByVal f As Form, ByVal nome As String) As TextBox

@@ -4,10 +4,17 @@ Imports System.Windows.Forms
 Imports Xunit
 
 Public Class formscomunesTests
+    Implements IDisposable
+
+    Private ReadOnly cultura_anterior As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
         ' The forms read and write numbers the way a Galician or Spanish machine writes them.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = cultura_anterior
     End Sub
 
     Private Shared Function Buscar(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
