@@ -136,6 +136,7 @@ CREATE TABLE habitabilidad_radio (tag TEXT COLLATE NOCASE, valor TEXT COLLATE NO
 CREATE TABLE habitabilidad_textbox (tag TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
 CREATE TABLE Idioma_Proyecto (idioma TEXT(50) COLLATE NOCASE);
 CREATE TABLE imagen_portada (portada TEXT(50) COLLATE NOCASE, ruta_imagen TEXT COLLATE NOCASE);
+CREATE TABLE Ins_Agu_Cal_Apa_Tab (Id_Proyecto INT, Aparato TEXT COLLATE NOCASE, Ubicacion TEXT COLLATE NOCASE, Caudal TEXT COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Cal_Dis_Sop_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Cal_Equ_Pro_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Cal_Jus_Tub_Ret_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
@@ -155,6 +156,7 @@ CREATE TABLE Ins_Agu_Cal_Vaillant_7_Val (Id_proyecto INT, Id_Relacionado INT, Va
 CREATE TABLE Ins_Agu_Cal_Vaillant_mod1_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Cal_Vaillant_Val (Id_Relacionado INT, Valor TEXT COLLATE NOCASE, Id_proyecto INT);
 CREATE TABLE Ins_Agu_Cal_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
+CREATE TABLE Ins_Agu_Fri_Apa_Tab (Id_Proyecto INT, Aparato TEXT COLLATE NOCASE, Ubicacion TEXT COLLATE NOCASE, Caudal TEXT COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Fri_Cal_Pre_Gru_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Fri_Cal_Pre_Otr_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Agu_Fri_Cal_Pre_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
@@ -207,6 +209,7 @@ CREATE TABLE Ins_Ele_Ani_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO CO
 CREATE TABLE Ins_Ele_Ase_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Ele_Caj_Pro_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Ele_Car_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
+CREATE TABLE Ins_Ele_Con_Sec_Tab (Acometida_con TEXT COLLATE NOCASE, Der_empotrada_bajo_tubo_con TEXT COLLATE NOCASE, Der_enterrada_bajo_tubo_con TEXT COLLATE NOCASE, c1_con TEXT COLLATE NOCASE, c2_con TEXT COLLATE NOCASE, c3_con TEXT COLLATE NOCASE, c4_con TEXT COLLATE NOCASE, c5_con TEXT COLLATE NOCASE, c6_con TEXT COLLATE NOCASE, c7_con TEXT COLLATE NOCASE, c8_con TEXT COLLATE NOCASE, c9_con TEXT COLLATE NOCASE, c10_con TEXT COLLATE NOCASE, c11_con TEXT COLLATE NOCASE, c12_con TEXT COLLATE NOCASE, Acometida_sec TEXT COLLATE NOCASE, Der_empotrada_bajo_tubo_sec TEXT COLLATE NOCASE, Der_enterrada_bajo_tubo_sec TEXT COLLATE NOCASE, c1_sec TEXT COLLATE NOCASE, c2_sec TEXT COLLATE NOCASE, c3_sec TEXT COLLATE NOCASE, c4_sec TEXT COLLATE NOCASE, c5_sec TEXT COLLATE NOCASE, c6_sec TEXT COLLATE NOCASE, c7_sec TEXT COLLATE NOCASE, c8_sec TEXT COLLATE NOCASE, c9_sec TEXT COLLATE NOCASE, c10_sec TEXT COLLATE NOCASE, c11_sec TEXT COLLATE NOCASE, c12_sec TEXT COLLATE NOCASE);
 CREATE TABLE Ins_Ele_Con_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Ele_Cto_Med_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Ele_Cua_Man_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
