@@ -3,29 +3,16 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' An empty project database (SQLite under the Jet stand-in) in a temporary file, filled by the
-''' program's own data access.
+''' Databases of the program's working folder (SQLite under the Jet stand-in, laid out by the build
+''' beside the test assembly), copied to temporary files and filled by the program's own data access.
 ''' </summary>
 Friend Module BD_temporal
-    Friend Function Nova(ByVal ParamArray sql() As String) As OleDb.OleDbConnection
-        Dim arquivo As String = IO.Path.GetTempFileName()
-        Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & arquivo)
-        Dim bd As New Acceso_datos.Acceso_datos
-        bd.conexion = conexion
-        For Each s As String In sql
-            Dim erro As String = bd.ejecuta_actualizacion(s)
-            If erro <> "" Then Throw New Exception(erro & " / " & s)
-        Next
-        bd.cerrar_conexion()
-        Return conexion
-    End Function
-
     ''' <summary>The program's working folder, laid out by the build beside the test assembly.</summary>
     Friend Function Cartafol_de_traballo() As String
         Return AppDomain.CurrentDomain.BaseDirectory
     End Function
 
-    ''' <summary>A copy of one of the working folder's databases (CAT.mdb, General.mdb, P_000001.mdb).</summary>
+    ''' <summary>A copy of CAT.mdb, General.mdb or P_000001.mdb with the given statements run.</summary>
     Friend Function Copia(ByVal mdb As String, ByVal ParamArray sql() As String) As OleDb.OleDbConnection
         Dim arquivo As String = IO.Path.GetTempFileName()
         IO.File.Copy(IO.Path.Combine(Cartafol_de_traballo(), mdb), arquivo, True)
@@ -87,8 +74,7 @@ Public Class MenusTests
 
     <Fact>
     Public Sub O_estado_de_cada_documento_sae_da_taboa_estados_no_seu_idioma()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Nova(
-            "CREATE TABLE estados (id_form INTEGER, id_idioma INTEGER, estado INTEGER)",
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO estados VALUES (20, 1, 2)",
             "INSERT INTO estados VALUES (21, 0, 1)")
         Dim links(1) As Menus.Estructuras_menus.control_desarrollo
