@@ -753,4 +753,15 @@ Partial Public Class Form_caracteristicas_cons
         grabar_estado_finalizar()
     End Sub
 
+    ''' <summary>Changes not yet saved are saved on closing.</summary>
+    Private Sub Form_caracteristicas_cons_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If bool_cambio Then
+            graba_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
 End Class

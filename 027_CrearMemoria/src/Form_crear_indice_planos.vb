@@ -1175,4 +1175,18 @@ Public Class Form_crear_indice_planos
 
     End Function
 
+    ''' <summary>Composes the plans index and tells where it was saved.</summary>
+    Private Sub Crear_documento()
+        monta_indice_planos(True)
+        avisar_documento_creado(Me, "indice_planos", Me.ruta_proxecto + "\01 Memoria\Doc_indice_planos" + get_ext_rtf() + ".rtf")
+    End Sub
+
+    ''' <summary>The plans index's cover is id 7 of tabla_portada.</summary>
+    Private Function generar_portada() As Boolean
+        Return abrir_portada(Me, 7, ruta_proxecto, oConn_cat, oConn_P, oConn_G)
+    End Function
+
+    Private Sub Ctrl_informacion_01_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        amosar_lenda(Me)
+    End Sub
 End Class

@@ -1027,4 +1027,18 @@ Partial Public Class Form_crear_libro_edificio
 #End Region
 
 
+    ''' <summary>Composes the building book and tells where it was saved.</summary>
+    Private Sub boton_memoria()
+        monta_memoria(True)
+        avisar_documento_creado(Me, "libro_del_edificio", ruta_proxecto & "\01 Memoria\" & "memoria_libro_del_edificio" & get_ext_rtf() & ".rtf")
+    End Sub
+
+    ''' <summary>The building book's cover is id 9 of tabla_portada.</summary>
+    Private Function generar_portada() As Boolean
+        Return abrir_portada(Me, 9, ruta_proxecto, oConn_cat, oConn_P, oConn_G)
+    End Function
+
+    Private Sub Ctrl_informacion_01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_informacion_01.Click
+        amosar_lenda(Me)
+    End Sub
 End Class

@@ -1236,4 +1236,39 @@ Public Class Form_crear_memoria
     End Sub
 
 
+    ''' <summary>
+    ''' Composes the report of the chosen phase and tells where it was saved. Without Word nothing is composed.
+    ''' </summary>
+    Private Sub boton_memoria(ByVal caso As String)
+        Select Case caso
+            Case "estudo_previo"
+                xera_estudo_previo()
+            Case "anteproxecto"
+                xera_anteproxecto()
+            Case "proxecto_basico"
+                xera_proxecto_basico()
+            Case "proxecto_execucion"
+                xera_proxecto_execucion()
+            Case "proxecto_basico_execucion"
+                xera_proxecto_basico_execucion()
+        End Select
+        avisar_documento_creado(Me, caso, ruta_proxecto & "\01 Memoria\" & "memoria_" & caso & get_ext_rtf() & ".rtf")
+    End Sub
+
+    ''' <summary>
+    ''' The cover window itself asks: finishing it gives the report its cover, closing it leaves the report without one.
+    ''' </summary>
+    Private Function preguntar_por_portada() As Boolean
+        Return True
+    End Function
+
+    ''' <summary>The phases' covers are ids 1 to 5 of tabla_portada, in the order of Proxectos.</summary>
+    Private Function generar_portada(ByVal caso As String) As Boolean
+        Dim id_portada As Integer = Array.IndexOf(New String() {"estudo_previo", "anteproxecto", "proxecto_basico", "proxecto_execucion", "proxecto_basico_execucion"}, caso) + 1
+        Return abrir_portada(Me, id_portada, ruta_proxecto, oConn_cat, oConn_P, oConn_G)
+    End Function
+
+    Private Sub Ctrl_informacion_01_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        amosar_lenda(Me)
+    End Sub
 End Class

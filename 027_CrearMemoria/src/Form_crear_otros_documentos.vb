@@ -866,4 +866,18 @@ Public Class Form_crear_otros_documentos
     End Function
 #End Region
 
+    ''' <summary>Composes the other documents and tells where they were saved.</summary>
+    Private Sub Crear_documento()
+        monta_otros_documentos(True)
+        avisar_documento_creado(Me, "otros_documentos", ruta_proxecto & "\01 Memoria\Doc_otros_documentos" & get_ext_rtf() & ".rtf")
+    End Sub
+
+    ''' <summary>The other documents' cover is id 7 of tabla_portada.</summary>
+    Private Function generar_portada() As Boolean
+        Return abrir_portada(Me, 7, ruta_proxecto, oConn_cat, oConn_P, oConn_G)
+    End Function
+
+    Private Sub Ctrl_informacion_01_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        amosar_lenda(Me)
+    End Sub
 End Class

@@ -715,4 +715,15 @@ Partial Public Class Form_memoria_visado
         End If
         Version = ""
     End Sub
+    ''' <summary>Composes one document per ticked visa heading in the project's report folder, and tells where.</summary>
+    Private Sub boton_memoria(ByVal caso As String)
+        genera_proyecto("\01 Memoria")
+        Using aviso As New Form_aviso_visado
+            aviso.caso = caso
+            aviso.ruta = ruta_proxecto & "\01 Memoria"
+            aviso.add_dir_idiomas(dir_idiomas)
+            aviso.add_idioma(idioma)
+            aviso.ShowDialog()
+        End Using
+    End Sub
 End Class

@@ -1,10 +1,6 @@
 Imports acceso_adat = Acceso_datos
 Imports funciones.funciones
 
-Imports word97 = word97
-Imports word2000 = word2000
-Imports word2003 = word2003
-Imports word2002 = word2002
 Imports word2007 = Microsoft.Office.Interop.Word
 
 Imports System.Xml.XPath
