@@ -168,4 +168,22 @@ Public Class formscomunesTests
         Assert.Equal("Ladrillo", BD_temporal.Ler(este, "SELECT nombre_material FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro'").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(este, "SELECT * FROM material WHERE nombre = 'Ladrillo'").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub Cargar_un_peche_ofrece_so_os_que_teñen_capas_e_devolveo_enteiro()
+        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb",
+            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Sen capas', 0, '2', '0,06', '0,11')",
+            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
+            "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')")
+        Using f As New forms_comunes.frm_cargarCerr(g, Tipos_de_datos.Enumerados.tipo_conexion.central, False)
+            f.Show()
+            Dim lista As ComboBox = Buscar(Of ComboBox)(f, "cmb_cerramientos")
+            Assert.Equal(1, lista.Items.Count)
+            Assert.Equal("Muro", lista.Text)
+            Buscar(Of Button)(f, "Btn_Aceptar").PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(1, f.peche.num_materiais)
+            Assert.Equal("Ladrillo", f.peche.materiais(0).nome)
+            Assert.Equal(1.5, f.peche.Kc, 6)
+        End Using
+    End Sub
 End Class
