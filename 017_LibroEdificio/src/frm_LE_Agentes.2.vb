@@ -12,6 +12,7 @@ Imports Libro_Edificio.BD_funciones
 Imports Libro_Edificio.Agentes
 
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_LE_Agentes
     Inherits formulario_resx.form_resx
 

@@ -137,10 +137,10 @@ Partial Public Class frm_LE_Agentes
 
 #End Region
     ''' <summary>
-    ''' Stays Nothing until an array is assigned, so indexing it before then throws a
-    ''' NullReferenceException. With n panels the valid indexes run from 0 to n - 1.
+    ''' Starts with one slot, which Load fills with the first panel. With n panels the valid
+    ''' indexes run from 0 to n - 1.
     ''' </summary>
-    Private paneles() As Panel  'array de apuntadores a los paneles
+    Private paneles(0) As Panel  'array de apuntadores a los paneles
     ''' <summary>
     ''' Starts at 0, the first slot of paneles. Any step that moves it must keep it within 0 to
     ''' paneles.Length - 1, for example 0 to 9 for an array of ten panels, or indexing throws

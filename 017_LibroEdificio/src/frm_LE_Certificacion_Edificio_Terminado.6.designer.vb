@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_LE_Certificacion_Edificio_Terminado
     Inherits formulario_resx.form_resx
 

@@ -139,11 +139,10 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     Dim Form_visualizadorRTF As VisualizadorRTF.visualizadorRTF
 
     ''' <summary>
-    ''' The array is Nothing until it is created or assigned. Indexing it before then throws
-    ''' NullReferenceException. panel_actual starts at 0, which is the first valid index once the
-    ''' array holds at least one panel.
+    ''' Starts with one slot, which Load fills with the first panel. panel_actual starts at 0,
+    ''' the first valid index.
     ''' </summary>
-    Dim paneles() As Panel
+    Dim paneles(0) As Panel
     Dim panel_actual As Integer
 
     'Variable plantilla del formulario desde la que viene.

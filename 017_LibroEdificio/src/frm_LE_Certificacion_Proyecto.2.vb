@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_LE_Certificacion_Proyecto
 	Inherits formulario_resx.form_resx
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()

@@ -152,10 +152,9 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Private Const RTF_12 As String = "EE_info_guion"
 
     ''' <summary>
-    ''' The array is Nothing until assigned, so reading Length or any element before then throws
-    ''' NullReferenceException. panel_actual starts at 0.
+    ''' Starts with one slot, which Load fills with the first panel. panel_actual starts at 0.
     ''' </summary>
-    Private paneles() As Panel
+    Private paneles(0) As Panel
     Private panel_actual As Integer
 
     ''' <summary>
