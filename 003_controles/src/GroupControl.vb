@@ -19,7 +19,7 @@ Public Class Groupb
     End Property
 
     '--- we have to override the Text property to assign it to our internal text field
-    Private _text As String
+    Private _text As String = ""
     ''' <summary>
     ''' The value is kept only in _text and never passed to the base class, so everything drawn as
     ''' the caption comes from WndProc below.
@@ -29,7 +29,7 @@ Public Class Groupb
             Return _text
         End Get
         Set(ByVal Value As String)
-            _text = Value
+            _text = If(Value, "")
         End Set
     End Property
 
@@ -119,13 +119,13 @@ Public Class label_borde
     End Property
 
     '--- we have to override the Text property to assign it to our internal text field
-    Private _text As String
+    Private _text As String = ""
     Public Overrides Property Text() As String
         Get
             Return _text
         End Get
         Set(ByVal Value As String)
-            _text = Value
+            _text = If(Value, "")
         End Set
     End Property
 
@@ -204,13 +204,13 @@ Public Class label_color
     End Property
 
     '--- we have to override the Text property to assign it to our internal text field
-    Private _text As String
+    Private _text As String = ""
     Public Overrides Property Text() As String
         Get
             Return _text
         End Get
         Set(ByVal Value As String)
-            _text = Value
+            _text = If(Value, "")
         End Set
     End Property
 

@@ -30,7 +30,7 @@ Public Class boton_color
     Private _enabled As Boolean = True
     Private _cursorEnabled As Cursor = Cursors.Hand
     Private _cursorDesenabled As Cursor = Cursors.Default
-    Private _text As String
+    Private _text As String = ""
 
 #Region "Constructor"
     Public Sub New()
@@ -68,7 +68,7 @@ Public Class boton_color
             Return _text
         End Get
         Set(ByVal value As String)
-            _text = value
+            _text = If(value, "")
         End Set
     End Property
 

@@ -9,7 +9,7 @@ Public Class control_radio_flat
 
     Private _BorderColor As Color = Color.FromArgb(46, 94, 124)
     Private BorderBrush As Brush = New SolidBrush(_BorderColor)
-    Private _text As String
+    Private _text As String = ""
     Private color_Brush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New RectangleF(4.0!, 4.0!, 16.0!, 16.0!), Color.White, Color.FromArgb(46, 94, 124), Drawing2D.LinearGradientMode.Horizontal)
     Private _ButtonColor As Color = SystemColors.Control
     Private _nome_panel_asociado As String = ""
@@ -28,7 +28,7 @@ Public Class control_radio_flat
             Return _text
         End Get
         Set(ByVal Value As String)
-            add_texto_to_control(Value)
+            add_texto_to_control(If(Value, ""))
 
         End Set
     End Property

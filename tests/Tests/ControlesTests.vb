@@ -155,4 +155,32 @@ Public Class ControlesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_contribucion_solar_minima_le_o_catalogo_pola_zona_fonte_e_tramo_de_demanda()
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".mdb")
+        IO.File.WriteAllBytes(ruta, New Byte() {})
+        Dim cat As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta)
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = cat
+        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"CREATE TABLE DB_HE4_contribucion_solar_general (demanda INT, zona_climatica TEXT, valor TEXT)",
+            "INSERT INTO DB_HE4_contribucion_solar_general VALUES (50, 'III', '50')", "INSERT INTO DB_HE4_contribucion_solar_general VALUES (7000, 'III', '60')"}))
+        acceso.cerrar_conexion()
+
+        Using formulario As New Form
+            Dim contribucion As New controles.Control_DB_HE4_Contribucion_solar With {.conexionCAT = cat}
+            formulario.Controls.Add(contribucion)
+            formulario.Show()
+            contribucion.ZonaClimatica = "III"
+            contribucion.fuente_energetica = "general"
+            ' 7300 l/day falls in the bracket that starts at 7000.
+            contribucion.demanda = 7300
+            Assert.Equal(60, contribucion.ContribucionMinima)
+            contribucion.Contribucion_proyecto = 55
+            Assert.True(contribucion.advertencia_contribucion)
+            contribucion.demanda = 3000
+            Assert.Equal(50, contribucion.ContribucionMinima)
+            Assert.False(contribucion.advertencia_contribucion)
+        End Using
+    End Sub
+
 End Class
