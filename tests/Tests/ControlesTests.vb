@@ -183,4 +183,16 @@ Public Class ControlesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Acerca_de_mostra_as_notas_de_desenvolvemento_no_idioma_do_programa()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Using acerca As New controles.frm_acerca With {.opcion = 1}
+            acerca.add_idioma("galego")
+            acerca.Show()
+            Dim notas As RichTextBox = CType(acerca.Controls.Find("RichTextBox1", True)(0), RichTextBox)
+            Assert.Contains("Desenvolvemento", notas.Text)
+            Assert.True(notas.Parent.Visible)
+        End Using
+    End Sub
+
 End Class
