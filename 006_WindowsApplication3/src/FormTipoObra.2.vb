@@ -256,7 +256,7 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
 
 
         ' The help text is looked up by key through mostrar_mensaje and shown as RTF.
-        Me.Control_informacion.Cargar_RTF(mostrar_mensaje("info_tipo_de_obra", False, MsgBoxStyle.Information, ""), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.normal)
+        Me.Control_informacion.Cargar_RTF(mostrar_mensaje("info_tipo_de_obra", False, MsgBoxStyle.Information, ""), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     End Sub
@@ -362,6 +362,16 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
         End If
     End Function
 
+
+    ''' <summary>
+    ''' The location on the map (018): its province and municipality fill the work's address.
+    ''' </summary>
+    Private Sub btn_Situacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Situacion.Click
+        If form_mapa.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lbl_provincia.Text = form_mapa.txt_provincia.Text
+            lbl_valor_municipio.Text = form_mapa.cbx_municipio.Text
+        End If
+    End Sub
 
     Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
         RaiseEvent lanza_evento("cancelar")

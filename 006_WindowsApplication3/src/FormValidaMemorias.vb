@@ -140,6 +140,21 @@ ERRORWEB:
         TxtClave(2) = _TxtClave_2
         TxtClave(3) = _TxtClave_3
     End Sub
+    ''' <summary>
+    ''' A box that is full passes the cursor on to the next one, in tab order.
+    ''' </summary>
+    Private Sub TxtNumserie_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If Len(TxtNumserie.Text) = TxtNumserie.MaxLength Then TxtNumserie2.Focus()
+    End Sub
+    Private Sub _TxtClave_0_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If Len(_TxtClave_0.Text) = _TxtClave_0.MaxLength Then _TxtClave_1.Focus()
+    End Sub
+    Private Sub _TxtClave_1_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If Len(_TxtClave_1.Text) = _TxtClave_1.MaxLength Then _TxtClave_2.Focus()
+    End Sub
+    Private Sub _TxtClave_2_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If Len(_TxtClave_2.Text) = _TxtClave_2.MaxLength Then _TxtClave_3.Focus()
+    End Sub
     Sub LimpiaNumserie()
         identificador = ""
         numserie = ""
@@ -160,7 +175,7 @@ ERRORWEB:
         CompruebaNumserie = False
         cadenatemp = TrasporInversaNumSerie(numserie)
         cadenatemp = SumaUnCadaDixito(cadenatemp, 10)
-        serietemp = Left(cadenatemp, 5)
+        serietemp = Strings.Left(cadenatemp, 5)
         segundamitad = Mid(cadenatemp, 6, 5)
         If Len(Hex(CInt(serietemp))) = 1 Then segundamitad = Mid(segundamitad, 5, 1)
         If Len(Hex(CInt(serietemp))) = 2 Then segundamitad = Mid(segundamitad, 4, 2)

@@ -630,6 +630,16 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         Cursor = cursor_anterior
     End Sub
 
+    ''' <summary>
+    ''' Closing with unsaved changes saves them and marks the study in progress.
+    ''' </summary>
+    Private Sub Form_estudio_bas_seguridad_salud_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
     Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Me.Close()
 

@@ -375,6 +375,16 @@ Partial Public Class frm_ficha
     End Sub
 
 
+    ''' <summary>
+    ''' Closing with unsaved changes saves them and marks the sheet in progress.
+    ''' </summary>
+    Private Sub frm_ficha_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
     Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Me.Close()
     End Sub

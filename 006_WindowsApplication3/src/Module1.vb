@@ -16,4 +16,20 @@ End Module
 Module Module1
     Public form_ppal As frmPrincipal
     Public validando As struct_valida.Valida
+
+    ''' <summary>
+    ''' The program's start. The copy must be activated first: FormValidaMemorias closes once it has
+    ''' stored a key, and LeeClaveId reads it back; without one the main window does not open.
+    ''' </summary>
+    Sub Main()
+        Application.EnableVisualStyles()
+        validando = New struct_valida.Valida
+        validando.Unidad = System.IO.Directory.GetDirectoryRoot(System.IO.Directory.GetCurrentDirectory)
+        If Not validando.LeeClaveId(2) Then
+            Application.Run(New FormValidaMemorias)
+            If Not validando.LeeClaveId(2) Then Exit Sub
+        End If
+        form_ppal = New frmPrincipal
+        Application.Run(form_ppal)
+    End Sub
 End Module

@@ -44,7 +44,7 @@ Partial Public Class frmPrincipal
         ofrm_menu_libro_edificio = New Menus.Form_menu_libro_edificio
         ofrm_menu_obra = New Menus.Form_menu_obra
         ofrm_menu_crear_memoria = New Menus.Form_menu_crear_mem
-        demo_aviso = New Form_aviso_inicial
+        demo_aviso = New Actualizaciones.Form_aviso_inicial
         ofunciones = New funciones.funciones
         contador_splash = 0
         ' The upper bound is 9, so the array has ten slots, indices 0 to 9. Each slot is Nothing

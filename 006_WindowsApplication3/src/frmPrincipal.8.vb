@@ -102,7 +102,7 @@ Partial Public Class frmPrincipal
         Dim cadenaSelect As String
         Dim txt_error As String
         Select Case funciones.funciones.Verificar_ruta_Proxecto(path_proxecto)
-            Case funciones.funciones.Estado_ruta_proxecto.Correcto
+            Case funciones.funciones.Estado_ruta_proxecto.AA_CORRECTO
                 cadenaSelect = "SELECT * FROM Proyectos " & _
                 "WHERE ruta_proyecto = """ & texto_sql(path_proxecto) & """"
                 oAcceso = New Acceso_datos.Acceso_datos
@@ -115,8 +115,8 @@ Partial Public Class frmPrincipal
                         Dim ConexionMDB1 As Object
                         ConexionMDB1 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path_proxecto & Path.DirectorySeparatorChar & "P_000001.mdb")
                         Dim oAcceso2 As New Acceso_datos.Acceso_datos
-                        funciones.funciones.modifica_campo_tabla(" Datos_Proyecto ", " colexio ", " int", CType(ConexionMDB1, Data.OleDb.OleDbConnection), "")
-                        oAcceso2.conexion = CType(ConexionMDB1, Data.OleDb.OleDbConnection)
+                        funciones.funciones.modifica_campo_tabla(" Datos_Proyecto ", " colexio ", " int", CType(ConexionMDB1, OleDb.OleDbConnection), "")
+                        oAcceso2.conexion = CType(ConexionMDB1, OleDb.OleDbConnection)
                         Dim drC As DataSet = oAcceso2.ejecuta_consulta("SELECT * FROM Datos_Proyecto", txt_error)
                         If txt_error = "" Then
                             If drC.Tables(0).Rows.Count = 1 Then
@@ -159,9 +159,9 @@ Partial Public Class frmPrincipal
                     End If
                 End If
                 oAcceso.cerrar_conexion()
-            Case funciones.funciones.Estado_ruta_proxecto.NonExiste
-            Case funciones.funciones.Estado_ruta_proxecto.Rede
-            Case funciones.funciones.Estado_ruta_proxecto.NonValido
+            Case funciones.funciones.Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA
+            Case funciones.funciones.Estado_ruta_proxecto.AC_RUTA_DE_REDE
+            Case funciones.funciones.Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
         End Select
 
         Return cargar_proxecto_correcto
@@ -186,11 +186,11 @@ Partial Public Class frmPrincipal
         Dim txt_error As String
 
         Select Case funciones.funciones.Verificar_ruta_Proxecto(ruta)
-            Case funciones.funciones.Estado_ruta_proxecto.Correcto
+            Case funciones.funciones.Estado_ruta_proxecto.AA_CORRECTO
                 Dim ConexionMDB1 As Object
                 ConexionMDB1 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & ruta & Path.DirectorySeparatorChar & "P_000001.mdb")
                 Dim oAcceso2 As New Acceso_datos.Acceso_datos
-                oAcceso2.conexion = CType(ConexionMDB1, Data.OleDb.OleDbConnection)
+                oAcceso2.conexion = CType(ConexionMDB1, OleDb.OleDbConnection)
                 Dim drC As DataSet = oAcceso2.ejecuta_consulta("SELECT version FROM Datos_Proyecto", txt_error)
                 If txt_error = "" Then
                     If drC.Tables(0).Rows.Count > 0 Then
@@ -223,11 +223,11 @@ Partial Public Class frmPrincipal
                     End If
                 End If
                 oAcceso2.cerrar_conexion()
-            Case funciones.funciones.Estado_ruta_proxecto.NonExiste
+            Case funciones.funciones.Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA
                 mostrar_mensaje("AB_NON_EXISTE_A_RUTA", True, MsgBoxStyle.Exclamation, "")
-            Case funciones.funciones.Estado_ruta_proxecto.Rede
+            Case funciones.funciones.Estado_ruta_proxecto.AC_RUTA_DE_REDE
                 mostrar_mensaje("AC_RUTA_DE_REDE", True, MsgBoxStyle.Exclamation, "")
-            Case funciones.funciones.Estado_ruta_proxecto.NonValido
+            Case funciones.funciones.Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
                 mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Exclamation, "")
         End Select
     End Sub

@@ -69,6 +69,13 @@ Public Class frm_anadir_cerr
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' "Añadir nuevo cerramiento" opens the same thermal calculation of closures as the image button.
+    ''' </summary>
+    Private Sub WinLinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        WinImageButton1_Click(sender, e)
+    End Sub
+
     Private Sub WinImageButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinImageButton1.Click
         Dim frm_cerr As New forms_comunes.Form_Calculo_Termico_Dos_Peches(var_global.oConexion_G, var_global.oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.CONEXION_BASE, Tipos_de_datos.Enumerados.tipo_acceso.acceso_comun, False)
         Dim peche As Tipos_de_datos.Estructuras.peche

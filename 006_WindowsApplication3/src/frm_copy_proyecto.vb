@@ -112,7 +112,7 @@ Public Class frm_copy_proyecto
                 oProyecto.ruta = ruta_destino
                 If Copia_directorio(ruta_origen, ruta_destino, True) Then
                     Select Case Verificar_ruta_Proxecto(ruta_destino)
-                        Case Estado_ruta_proxecto.BD_INEXISTENTE
+                        Case Estado_ruta_proxecto.AA_CORRECTO
                             ' The copy's Datos_Proyecto is emptied so that only the one new row
                             ' remains after the insert.
                             sql_borra = "DELETE * FROM Datos_Proyecto"

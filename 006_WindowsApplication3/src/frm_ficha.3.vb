@@ -194,7 +194,7 @@ Partial Public Class frm_ficha
         paneles(0) = Panel0
 
         ' Stored control values are loaded before the list groups are wired up.
-        Cargar_valores_da_taboa_dun_formulario(Me, oConn_P, Me.Name + "_controis")
+        Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, oConn_P, Me.Name + "_controis")
 
         carga_listbox()
 
@@ -228,7 +228,7 @@ Partial Public Class frm_ficha
         'Texto information, TextControl  = REF  Documento para Carga en el TextControl
         Dim array_controles_texo(0) As controles.TextControl_01
         array_controles_texo(0) = TextControl_011
-        cargar_TextControis(array_controles_texo, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
+        funciones.funciones.Cargar_TextControis(array_controles_texo, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
 
         ' Cleared last so that the changes made while loading do not count as user edits.
         modificado = False
@@ -381,6 +381,29 @@ Partial Public Class frm_ficha
     ''' Shows the image when any companion value exceeds the limit. A limit of 0 turns the check off
     ''' and hides the image. Example: a limit of 5 with values 3 and 6 shows it.
     ''' </summary>
+    ''' <summary>
+    ''' "Añadir" of each closure group: a closure picked or made in frm_anadir_cerr joins the group's
+    ''' list with its Kc. A group holds as many closures as it has area boxes.
+    ''' </summary>
+    Private Sub WinLinkLabels_add_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WinLinkLabel1.LinkClicked, WinLinkLabel3.LinkClicked, WinLinkLabel5.LinkClicked, WinLinkLabel13.LinkClicked, WinLinkLabel15.LinkClicked, WinLinkLabel17.LinkClicked, WinLinkLabel19.LinkClicked, WinLinkLabel21.LinkClicked, WinLinkLabel23.LinkClicked, WinLinkLabel25.LinkClicked, WinLinkLabel27.LinkClicked, WinLinkLabel29.LinkClicked
+        Dim engadir() As LinkLabel = {WinLinkLabel1, WinLinkLabel3, WinLinkLabel5, WinLinkLabel17, WinLinkLabel15, WinLinkLabel13, WinLinkLabel23, WinLinkLabel21, WinLinkLabel19, WinLinkLabel29, WinLinkLabel27, WinLinkLabel25}
+        Dim avisos() As PictureBox = {Pict_1, Pict_2, Pict_3, Pict_4, Pict_5, Pict_6, Pict_7, Pict_8, Pict_9, Pict_10, Pict_11, Pict_12}
+        Dim grupo As Integer = Array.IndexOf(engadir, sender)
+        Dim escolla As New frm_anadir_cerr
+        If escolla.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        With Array_listas(grupo)
+            .lista.Items.Add(escolla.snombre)
+            .lista_kc.Items.Add(escolla.Kc)
+            Dim caixas As Integer = 0
+            For Each caixa As TextBox In New TextBox() {.box1, .box2, .box3, .box4, .box5}
+                If caixa IsNot Nothing Then caixas += 1
+            Next
+            If .lista.Items.Count >= caixas Then engadir(grupo).Enabled = False
+            comprueba_alerta(.lista, .lista_kc, array_valoresKc(grupo), avisos(grupo))
+        End With
+        modificado = True
+    End Sub
+
     Private Sub comprueba_alerta(ByVal lista1 As ListBox, ByVal lista2 As ListBox, ByVal valor As Double, ByVal imagen As PictureBox)
         Dim boleano_alerta As Boolean
         Dim i As Integer

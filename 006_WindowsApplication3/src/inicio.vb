@@ -116,12 +116,12 @@ Public Class inicio
 
         ' Only the three listed path states show a message; any other result opens the project.
         Select Case resultado_ruta
-            Case Estado_ruta_proxecto.inexistente
-                mostrar_mensaje("240", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
-            Case Estado_ruta_proxecto.rede
-                mostrar_mensaje("AC_RUTA_DE_REDE_02", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
-            Case Estado_ruta_proxecto.no_valida
-                mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA
+                mostrar_mensaje("240", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AC_RUTA_DE_REDE
+                mostrar_mensaje("AC_RUTA_DE_REDE_02", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
+                mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
             Case Else
                 RaiseEvent lanza_evento(Id)
         End Select
@@ -146,12 +146,12 @@ Public Class inicio
         resultado_ruta = Verificar_ruta_Proxecto(ruta)
 
         Select Case resultado_ruta
-            Case Estado_ruta_proxecto.inexistente
-                mostrar_mensaje("240", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
-            Case Estado_ruta_proxecto.rede
-                mostrar_mensaje("AC_RUTA_DE_REDE_02", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
-            Case Estado_ruta_proxecto.no_valida
-                mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AB_NON_EXISTE_A_RUTA
+                mostrar_mensaje("240", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AC_RUTA_DE_REDE
+                mostrar_mensaje("AC_RUTA_DE_REDE_02", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
+            Case Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
+                mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
             Case Else
                 RaiseEvent lanza_evento(Id)
         End Select
