@@ -84,6 +84,11 @@ Partial Public Class Control_locais_existentes_datos
         End Set
     End Property
 
+    ''' <summary>
+    ''' 0 = recinto, 1 = local (Form_mostrar_recintos_locais lists both kinds).
+    ''' </summary>
+    Public Property Tipo_elemento() As Integer
+
 #End Region
 
 #Region "Eventos"

@@ -13,7 +13,6 @@ Imports CTE.Funciones_de_CTE
 
 Partial Public Class Form_Codigo_Tecnico_DB_SI
     Inherits formulario_resx.form_resx
-    Private Property sectores As Tipos_de_datos.Estructuras.Sectores
 
 
 

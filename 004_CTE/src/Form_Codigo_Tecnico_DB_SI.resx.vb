@@ -11,7 +11,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 #Region "Declaracion de variables"
     '==========================
     'SECTORES
-    Private WithEvents sectores As Tipos_de_datos.Estructuras.Sectores
 #End Region
 
 

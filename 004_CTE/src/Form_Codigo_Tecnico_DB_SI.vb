@@ -385,6 +385,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' If it is raised from Fio, subscribers that touch controls must marshal back to the UI
     ''' thread.
     ''' </summary>
+    Public Delegate Sub evento_estadoEventHandler(ByVal menu As String)
     Public Event evento_estado As evento_estadoEventHandler
     Friend WithEvents Control_advertencia3 As controles.control_advertencia
     Friend WithEvents Control_radio_flat9 As controles.control_radio_flat

@@ -15,7 +15,7 @@ Public Class Form_mostrar_recintos_locais
 
 #Region "Obxetos"
     ' Dedicado a obxecto, recintos e locais
-    Private _controis_elementos() As Control_datos_recintos_locais
+    Private _controis_elementos() As Control_locais_existentes_datos
     Private _recintos As Recintos_novos
     Private _locais As Tipo_locais
 
@@ -174,7 +174,7 @@ Public Class Form_mostrar_recintos_locais
         End If
 
         ' Xeneroo novo control
-        _controis_elementos(_num_elementos) = New Control_datos_recintos_locais
+        _controis_elementos(_num_elementos) = New Control_locais_existentes_datos
         _controis_elementos(_num_elementos).Nome_elemento = nome
         _controis_elementos(_num_elementos).Tipo_elemento = tipo
         _controis_elementos(_num_elementos).Chequeado = ckb
@@ -204,7 +204,7 @@ Public Class Form_mostrar_recintos_locais
     End Sub
 
     ' Subrutina para controlar cando se check / uncheck calquera elemento
-    Private Sub Handler_evento_chequeado(ByVal c As Control_datos_recintos_locais)
+    Private Sub Handler_evento_chequeado(ByVal c As Control_locais_existentes_datos)
         Dim j As Integer = c.Posicion
         Dim i, m, n As Integer
 

@@ -1,0 +1,186 @@
+Imports Tipos_de_datos
+
+''' <summary>
+''' The fire sectors of the building (DB-SI 1): one Control_sector_datos row per sector with its
+''' name and surface, and links to add and delete sectors. Elementos holds the sectors; the
+''' other fields of each sector (use, situations, fire resistance) are kept as they come in.
+''' </summary>
+Public Class Control_sectores
+    Inherits System.Windows.Forms.UserControl
+
+    Public Event Evento_houbo_cambios(ByVal c As Control_sectores)
+
+    Friend Lbl_nome As New Label
+    Friend Lbl_superficie As New Label
+    Friend WithEvents Lkl_engadir As New LinkLabel
+    Friend WithEvents Lkl_eliminar As New LinkLabel
+    Friend Pnl_sectores As New Panel
+    Private _controis() As Control_sector_datos
+    Private _elementos As Estructuras.Sectores
+    Private _posicion_seleccionado As Integer = -1
+    Private _modificado As Boolean = False
+    Private _cargando As Boolean = False
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas
+    Private _numero_de_plantas As Integer
+    Private _tipo_de_obra As Enumerados.Tipo_de_obras
+
+    Public Sub New()
+        Me.Size = New Size(797, 422)
+        Lbl_nome.SetBounds(0, 0, 300, 20)
+        Lbl_nome.Text = "Sector"
+        Lbl_superficie.SetBounds(300, 0, 120, 20)
+        Lbl_superficie.Text = "Superficie (m2)"
+        Pnl_sectores.SetBounds(0, 22, 460, 370)
+        Pnl_sectores.AutoScroll = True
+        Lkl_engadir.SetBounds(0, 396, 150, 20)
+        Lkl_engadir.Text = "Engadir sector"
+        Lkl_eliminar.SetBounds(160, 396, 150, 20)
+        Lkl_eliminar.Text = "Eliminar sector"
+        Me.Controls.AddRange(New Control() {Lbl_nome, Lbl_superficie, Pnl_sectores, Lkl_engadir, Lkl_eliminar})
+    End Sub
+
+    Public Property Elementos() As Estructuras.Sectores
+        Get
+            Return _elementos
+        End Get
+        Set(ByVal value As Estructuras.Sectores)
+            _cargando = True
+            Valeirar()
+            _elementos = value
+            If _elementos.sectores IsNot Nothing Then
+                For i As Integer = 0 To _elementos.sectores.Length - 1
+                    Engadir_fila(i)
+                Next
+                If _elementos.sectores.Length > 0 Then Seleccionar(0)
+            End If
+            _cargando = False
+        End Set
+    End Property
+
+    Public ReadOnly Property Posicion_elemento_seleccionado() As Integer
+        Get
+            Return _posicion_seleccionado
+        End Get
+    End Property
+
+    Public Property Modificado() As Boolean
+        Get
+            Return _modificado
+        End Get
+        Set(ByVal value As Boolean)
+            _modificado = value
+        End Set
+    End Property
+
+    Public Property Idioma() As Idiomas.IdiomasUtilidades.Idiomas
+        Get
+            Return _idioma
+        End Get
+        Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = value
+        End Set
+    End Property
+
+    Public Property Numero_de_plantas_de_la_obra() As Integer
+        Get
+            Return _numero_de_plantas
+        End Get
+        Set(ByVal value As Integer)
+            _numero_de_plantas = value
+        End Set
+    End Property
+
+    Public Property Tipo_de_obra() As Enumerados.Tipo_de_obras
+        Get
+            Return _tipo_de_obra
+        End Get
+        Set(ByVal value As Enumerados.Tipo_de_obras)
+            _tipo_de_obra = value
+        End Set
+    End Property
+
+    Private Sub Valeirar()
+        If _controis IsNot Nothing Then
+            For Each c As Control_sector_datos In _controis
+                Pnl_sectores.Controls.Remove(c)
+            Next
+        End If
+        _controis = Nothing
+        _posicion_seleccionado = -1
+    End Sub
+
+    ' Rows stand one under the other; row i shows sector i.
+    Private Sub Engadir_fila(ByVal i As Integer)
+        If _controis Is Nothing Then
+            ReDim _controis(0)
+        Else
+            ReDim Preserve _controis(i)
+        End If
+        Dim c As New Control_sector_datos
+        c.Posicion = i
+        c.Valor_Txt_01 = _elementos.sectores(i).Nome
+        c.Valor_Txt_02 = CStr(_elementos.sectores(i).Superficie)
+        Pnl_sectores.Controls.Add(c)
+        If i > 0 Then
+            c.Location = New Point(0, _controis(i - 1).Location.Y + _controis(i - 1).Height)
+        Else
+            c.Location = New Point(0, 1)
+        End If
+        AddHandler c.Evento_Control_seleccionado, AddressOf Fila_seleccionada
+        AddHandler c.Evento_cambiou_o_valor_do_campo_01, AddressOf Cambiou_o_nome
+        AddHandler c.Evento_cambiou_o_valor_do_campo_02, AddressOf Cambiou_a_superficie
+        _controis(i) = c
+    End Sub
+
+    Private Sub Seleccionar(ByVal pos As Integer)
+        _posicion_seleccionado = pos
+        _elementos.sector_seleccionado = pos
+        For i As Integer = 0 To _controis.Length - 1
+            _controis(i).Seleccionado = (i = pos)
+        Next
+    End Sub
+
+    Private Sub Fila_seleccionada(ByVal c As Control_sector_datos)
+        If c.Posicion <> _posicion_seleccionado Then Seleccionar(c.Posicion)
+    End Sub
+
+    Private Sub Cambiou_o_nome(ByVal c As Control_sector_datos)
+        _elementos.sectores(c.Posicion).Nome = c.Valor_Txt_01
+        Houbo_cambios()
+    End Sub
+
+    Private Sub Cambiou_a_superficie(ByVal c As Control_sector_datos)
+        Dim v As Double = 0
+        Double.TryParse(c.Valor_Txt_02, v)
+        _elementos.sectores(c.Posicion).Superficie = v
+        Houbo_cambios()
+    End Sub
+
+    Private Sub Houbo_cambios()
+        If _cargando Then Exit Sub
+        _modificado = True
+        RaiseEvent Evento_houbo_cambios(Me)
+    End Sub
+
+    Private Sub Lkl_engadir_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles Lkl_engadir.LinkClicked
+        Dim n As Integer = 0
+        If _elementos.sectores IsNot Nothing Then n = _elementos.sectores.Length
+        ReDim Preserve _elementos.sectores(n)
+        _elementos.sectores(n) = New Estructuras.Sector
+        _elementos.sectores(n).Nome = ""
+        Engadir_fila(n)
+        Seleccionar(n)
+        _controis(n).Txt_01.Focus()
+        Houbo_cambios()
+    End Sub
+
+    Private Sub Lkl_eliminar_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles Lkl_eliminar.LinkClicked
+        If _posicion_seleccionado < 0 Or _elementos.sectores Is Nothing Then Exit Sub
+        Dim l As New List(Of Estructuras.Sector)(_elementos.sectores)
+        l.RemoveAt(_posicion_seleccionado)
+        Dim s As Estructuras.Sectores = _elementos
+        If l.Count > 0 Then s.sectores = l.ToArray() Else s.sectores = Nothing
+        Elementos = s
+        Houbo_cambios()
+    End Sub
+End Class

@@ -1,0 +1,107 @@
+''' <summary>
+''' One situation of vertical spread through the facade (DB-SI 2): the figure and the conditions
+''' the facade has to meet, with the answers "the situation exists" and "it meets the
+''' requirement". Pointing at the figure raises Evento_o_rato_esta_enriba.
+''' </summary>
+Public Class control_riscos_propagacion_vertical_2
+    Inherits System.Windows.Forms.UserControl
+
+    Public Event Evento_o_rato_esta_enriba(ByVal c As control_riscos_propagacion_vertical_2)
+    Public Event Evento_o_rato_sae(ByVal c As control_riscos_propagacion_vertical_2)
+
+    Friend WithEvents Pct_imaxe As New PictureBox
+    Friend Lbl_Titulo As New Label
+    Friend lbl_Condicions As New Label
+    Friend WithEvents Ckb_existe_situacion As New CheckBox
+    Friend WithEvents Ckb_cumpre_requisitos As New CheckBox
+    Private _imaxe_do_rato As Image
+
+    Public Sub New()
+        Me.Size = New Size(408, 172)
+        Pct_imaxe.SetBounds(2, 2, 130, 166)
+        Pct_imaxe.SizeMode = PictureBoxSizeMode.Zoom
+        Lbl_Titulo.SetBounds(136, 2, 268, 20)
+        lbl_Condicions.SetBounds(136, 24, 268, 84)
+        Ckb_existe_situacion.SetBounds(136, 112, 268, 22)
+        Ckb_existe_situacion.Text = "Existe la situación"
+        Ckb_cumpre_requisitos.SetBounds(136, 140, 268, 22)
+        Ckb_cumpre_requisitos.Text = "Cumple los requisitos"
+        Ckb_cumpre_requisitos.Enabled = False
+        Me.Controls.AddRange(New Control() {Pct_imaxe, Lbl_Titulo, lbl_Condicions, Ckb_existe_situacion, Ckb_cumpre_requisitos})
+    End Sub
+
+    Public Property TituloImaxe() As String
+        Get
+            Return Lbl_Titulo.Text
+        End Get
+        Set(ByVal value As String)
+            Lbl_Titulo.Text = value
+        End Set
+    End Property
+
+    Public Property Condicions() As String
+        Get
+            Return lbl_Condicions.Text
+        End Get
+        Set(ByVal value As String)
+            lbl_Condicions.Text = value
+        End Set
+    End Property
+
+    Public Property Imaxe() As Image
+        Get
+            Return Pct_imaxe.Image
+        End Get
+        Set(ByVal value As Image)
+            Pct_imaxe.Image = value
+        End Set
+    End Property
+
+    Public Property Imaxe_do_rato() As Image
+        Get
+            Return _imaxe_do_rato
+        End Get
+        Set(ByVal value As Image)
+            _imaxe_do_rato = value
+        End Set
+    End Property
+
+    Public Property ExisteSituacion() As Boolean
+        Get
+            Return Ckb_existe_situacion.Checked
+        End Get
+        Set(ByVal value As Boolean)
+            Ckb_existe_situacion.Checked = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The situation is the one chosen on this control.
+    ''' </summary>
+    Public ReadOnly Property EstaSeleccionado() As Boolean
+        Get
+            Return Ckb_existe_situacion.Checked
+        End Get
+    End Property
+
+    Public Property CumpleRequisistos() As Boolean
+        Get
+            Return Ckb_cumpre_requisitos.Checked
+        End Get
+        Set(ByVal value As Boolean)
+            Ckb_cumpre_requisitos.Checked = value
+        End Set
+    End Property
+
+    Private Sub Ckb_existe_situacion_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Ckb_existe_situacion.CheckedChanged
+        Ckb_cumpre_requisitos.Enabled = Ckb_existe_situacion.Checked
+    End Sub
+
+    Private Sub Pct_imaxe_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Pct_imaxe.MouseEnter
+        RaiseEvent Evento_o_rato_esta_enriba(Me)
+    End Sub
+
+    Private Sub Pct_imaxe_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Pct_imaxe.MouseLeave
+        RaiseEvent Evento_o_rato_sae(Me)
+    End Sub
+End Class
