@@ -76,4 +76,67 @@ Public Class documentosLoeTests
         Assert.Equal("L-3/2025", t.Rows(0)("licencia_obra"))
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 51 AND ESTADO = 1").Rows.Count)
     End Sub
+    ''' <summary>Fills the act's works licence, saves it, and checks its row, its state and its document.</summary>
+    Private Sub Gardar_acta(ByVal f As formulario_resx.form_resx, ByVal id_form As Integer, ByVal taboa As String)
+        Dim p, cat As OleDb.OleDbConnection
+        Dim proxecto As String = Preparar(id_form, "{\rtf1 Documento LOE\par}", p, cat)
+        Dim a As Object = f
+        a.oConn_P = p
+        a.oConn_Cat = cat
+        a.ruta_proyecto = proxecto
+        f.add_idioma("galego")
+        f.Show()
+        CType(f.Controls.Find("tb_licencia", True)(0), TextBox).Text = "L-9/2025"
+        CType(f.Controls.Find("btn_grabar", True)(0), Button).PerformClick()
+        f.Close()
+        Assert.Equal("L-9/2025", BD_temporal.Ler(p, "SELECT licencia_obra FROM " & taboa).Rows(0)(0))
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento LOE", IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "loe_proba_gen.rtf")))
+    End Sub
+
+    <Fact>
+    Public Sub A_acta_de_emenda_de_defectos_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe3, 48, "doc_loe3")
+    End Sub
+
+    <Fact>
+    Public Sub A_acta_de_recepcion_parcial_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe4, 49, "doc_loe4")
+    End Sub
+
+    <Fact>
+    Public Sub A_acta_de_emenda_de_reservas_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe5, 50, "doc_loe5")
+    End Sub
+
+    <Fact>
+    Public Sub A_acta_de_manifestacions_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe7, 52, "doc_loe7")
+    End Sub
+
+    <Fact>
+    Public Sub A_liquidacion_final_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe8, 53, "doc_loe8")
+    End Sub
+
+    <Fact>
+    Public Sub A_notificacion_final_gardase()
+        Gardar_acta(New documentos_Loe.Frm_doc_loe9, 54, "doc_loe9")
+    End Sub
+
+    <Fact>
+    Public Sub A_relacion_de_axentes_da_o_seu_documento()
+        Dim p, cat As OleDb.OleDbConnection
+        Dim proxecto As String = Preparar(55, "{\rtf1 Relacion de axentes\par}", p, cat)
+        Using f As New documentos_Loe.Frm_doc_loe10
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("btn_grabar", True)(0), Button).PerformClick()
+        End Using
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 55 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Relacion de axentes", IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "loe_proba_gen.rtf")))
+    End Sub
 End Class
