@@ -11,7 +11,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Panel_DB_HS_02_indice_01 As System.Windows.Forms.Panel
     Friend WithEvents Control_muros As CTE.Control_muros
 
-    Dim modificado As Boolean
    
     Public _ruta_proxecto As String
 

@@ -230,7 +230,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' </summary>
     Private F As controles.Form_Mensaxe_Estado
 
-    Public Directorio As String
 
     'Variables control instalaciones para las diferentes fichas rellenadas
 

@@ -155,6 +155,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Callers attach with AddHandler, or with Handles on a WithEvents variable of this form type.
     ''' </summary>
     Public Event Evento_estado As Evento_estadoEventHandler
+    Public Delegate Sub Evento_estadoEventHandler(ByVal menu As String)
+    Public Delegate Sub Evento_HS_e_de_aplicacionEventHandler()
+    Public Delegate Sub Evento_ir_a_seccionEventHandler(ByVal num_seccion As Integer)
     Friend WithEvents btn_grabar_datos As System.Windows.Forms.Button
     Friend WithEvents Control_informacion_P01_01 As controles.Control_informacion
     Friend WithEvents Label230 As System.Windows.Forms.Label
