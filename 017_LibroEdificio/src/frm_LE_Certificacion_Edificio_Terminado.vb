@@ -128,9 +128,9 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
 
     ''' <summary>
-    ''' Nothing until created or assigned. Calls through it before that throw.
+    ''' The form's own data access, created with it.
     ''' </summary>
-    Dim acceso_bd As Acceso_datos.Acceso_datos
+    Dim acceso_bd As New Acceso_datos.Acceso_datos
 
     ''' <summary>
     ''' Nothing until created. A check for Nothing tells whether the viewer already exists before it
@@ -149,29 +149,26 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     Public Plantilla As String
 
     ''' <summary>
-    ''' None of these arrays is given a size here, so each is Nothing until filled. A For Each or
-    ''' UBound on one of them before that throws rather than doing nothing.
+    ''' Sized for the table rows that initLabelsTabla puts in them.
     ''' </summary>
-    Dim lbPanel1() As Label
-    Dim lbPanel2() As Label
-    Dim lbPanel3() As Label
+    Dim lbPanel1(13) As Label
+    Dim lbPanel2(13) As Label
+    Dim lbPanel3(13) As Label
 
     ''' <summary>
-    ''' These three arrays are declared side by side, but nothing here sizes them. Code that walks
-    ''' them together by one index needs every one of them filled and at least as long as the index
-    ''' range.
+    ''' These three arrays are walked together by one index, so they share one size.
     ''' </summary>
-    Dim lbNombreElementos_Viv() As Label
-    Dim checks_vivienda() As CheckBox
-    Dim combos_vivienda() As controles.control_combo_flat
+    Dim lbNombreElementos_Viv(12) As Label
+    Dim checks_vivienda(12) As CheckBox
+    Dim combos_vivienda(12) As controles.control_combo_flat
 
-    Dim lbPanel4() As Label
-    Dim lbPanel5() As Label
-    Dim lbPanel6() As Label
+    Dim lbPanel4(16) As Label
+    Dim lbPanel5(16) As Label
+    Dim lbPanel6(16) As Label
 
-    Dim lbNombreElementos_Edif() As Label
-    Dim checks_edificio() As CheckBox
-    Dim combos_edificio() As controles.control_combo_flat
+    Dim lbNombreElementos_Edif(15) As Label
+    Dim checks_edificio(15) As CheckBox
+    Dim combos_edificio(15) As controles.control_combo_flat
 
     ''' <summary>
     ''' An Integer starts at 0, which is none of the values the comment lists. So 0 here means the

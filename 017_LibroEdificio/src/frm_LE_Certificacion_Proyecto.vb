@@ -126,10 +126,10 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Private modificado As Boolean
 
     ''' <summary>
-    ''' At class level Dim means Private. Both fields are Nothing until an instance is created and
-    ''' assigned.
+    ''' At class level Dim means Private. The data access is created with the form; the viewer is
+    ''' Nothing until one is shown.
     ''' </summary>
-    Dim acceso_bd As Acceso_datos.Acceso_datos
+    Dim acceso_bd As New Acceso_datos.Acceso_datos
     Dim Form_visualizadorRTF As VisualizadorRTF.visualizadorRTF
 
     ''' <summary>
@@ -163,31 +163,27 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Public Plantilla As String
 
     ''' <summary>
-    ''' In VB one As clause after a comma-separated list types every name in it, so lbPanel1,
-    ''' lbPanel2 and lbPanel3 are all Label arrays. Each is Nothing until assigned.
+    ''' Sized for the table rows that initLabelsTabla puts in them.
     ''' </summary>
-    Private lbPanel1, lbPanel2, lbPanel3 As Label()
+    Private lbPanel1(13), lbPanel2(13), lbPanel3(13) As Label
     ''' <summary>
-    ''' Each of these arrays is Nothing until assigned. Indexing one earlier throws
-    ''' NullReferenceException, and indexing past its upper bound throws IndexOutOfRangeException.
+    ''' These three arrays are walked together by one index, so they share one size.
     ''' </summary>
-    Private lbNombreElementos_Viv() As Label
-    Private checks_vivienda() As CheckBox
-    Private combos_vivienda() As controles.control_combo_flat
+    Private lbNombreElementos_Viv(12) As Label
+    Private checks_vivienda(12) As CheckBox
+    Private combos_vivienda(12) As controles.control_combo_flat
 
 
     ''' <summary>
-    ''' The single As clause also makes lbPanel4, lbPanel5 and lbPanel6 all Label arrays, each
-    ''' Nothing until assigned.
+    ''' Sized like lbPanel1 to lbPanel3, for the building table's rows.
     ''' </summary>
-    Private lbPanel4, lbPanel5, lbPanel6 As Label()
+    Private lbPanel4(16), lbPanel5(16), lbPanel6(16) As Label
     ''' <summary>
-    ''' Each of these arrays is Nothing until assigned, with the same exceptions on early or
-    ''' out-of-range indexing as the dwelling arrays.
+    ''' Walked together by one index, like the dwelling arrays.
     ''' </summary>
-    Private lbNombreElementos_Edif() As Label
-    Private checks_edificio() As CheckBox
-    Private combos_edificio() As controles.control_combo_flat
+    Private lbNombreElementos_Edif(15) As Label
+    Private checks_edificio(15) As CheckBox
+    Private combos_edificio(15) As controles.control_combo_flat
 
     ''' <summary>
     ''' All seven names share this As clause, so each is a Color structure starting as Color.Empty.
