@@ -181,6 +181,11 @@ Partial Public Class funciones
                                 texto_rtf.Text = texto_rtf.Text.Insert(texto_rtf.Text.IndexOf(etiqueta.tag), "\tab")
                                 texto_rtf.Text = texto_rtf.Text.Replace(etiqueta.tag, imaxe_temporal.SelectedText)
                             End If
+                        Else
+                            ' Where the RichTextBox takes no bitmap from the clipboard (Mono's), the
+                            ' picture group is written from the image itself.
+                            texto_rtf.Text = texto_rtf.Text.Insert(iniciotag, "\tab")
+                            texto_rtf.Text = texto_rtf.Text.Replace(etiqueta.tag, grupo_pict(imaxe))
                         End If
                     End If
                     Try
@@ -213,6 +218,19 @@ Partial Public Class funciones
             texto_rtf.Dispose()
         End If
     End Sub
+
+    ''' <summary>
+    ''' The RTF picture group of an image, as PNG at the image's size (a pixel is 15 twips).
+    ''' </summary>
+    Private Shared Function grupo_pict(ByVal imaxe As System.Drawing.Image) As String
+        Dim png As New System.IO.MemoryStream
+        imaxe.Save(png, System.Drawing.Imaging.ImageFormat.Png)
+        Dim grupo As New System.Text.StringBuilder("{\pict\pngblip\picw" & imaxe.Width & "\pich" & imaxe.Height & "\picwgoal" & imaxe.Width * 15 & "\pichgoal" & imaxe.Height * 15 & " ")
+        For Each octeto As Byte In png.ToArray()
+            grupo.Append(octeto.ToString("x2"))
+        Next
+        Return grupo.Append("}").ToString()
+    End Function
 
     ''' <summary>
     ''' funcion que pode colocar varias imaxes de etiquetas nun rtf
@@ -276,6 +294,9 @@ Partial Public Class funciones
                                 texto_rtf.Text = texto_rtf.Text.Insert(texto_rtf.Text.IndexOf(etiqueta_tag), "\tab")
                                 texto_rtf.Text = texto_rtf.Text.Replace(etiqueta_tag, imaxe_temporal.SelectedText)
                             End If
+                        Else
+                            texto_rtf.Text = texto_rtf.Text.Insert(iniciotag, "\tab")
+                            texto_rtf.Text = texto_rtf.Text.Replace(etiqueta_tag, grupo_pict(imaxe3))
                         End If
                     End If
                 End If

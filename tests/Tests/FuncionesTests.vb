@@ -222,4 +222,32 @@ Public Class FuncionesTests
         Assert.Equal(2, funciones.funciones.cargar_cerramiento_CTE("Muro 1", conexion).num_materiais)
     End Sub
 
+    <Fact>
+    Public Sub A_imaxe_dun_peche_entra_no_documento_no_sitio_da_sua_etiqueta()
+        Dim dir As String = Cartafol()
+        Dim documento As String = IO.Path.Combine(dir, "informe_gen.rtf")
+        IO.File.WriteAllText(documento, "{\rtf1\ansi Muro:\par @imaxe_muro! \par Fin\par}")
+        Dim imaxe As String = IO.Path.Combine(dir, "Muro.Gif")
+        Using b As New Bitmap(100, 40)
+            b.Save(imaxe, Imaging.ImageFormat.Gif)
+        End Using
+        Dim etiquetas(1) As Tipos_de_datos.Estructuras.imaxes_peches
+        etiquetas(0).tag = "@imaxe_muro!"
+        etiquetas(0).ruta = imaxe
+        ' A wall without its picture file only loses its tag.
+        etiquetas(1).tag = "Fin"
+        etiquetas(1).ruta = IO.Path.Combine(dir, "non_existe.Gif")
+        funciones.funciones.insertar_imagenes_en_etiquetas(documento, etiquetas)
+
+        Dim rtf As String = IO.File.ReadAllText(documento)
+        Assert.DoesNotContain("@imaxe_muro!", rtf)
+        Assert.DoesNotContain("Fin", rtf)
+        ' Scaled to 500 pixels wide, keeping its proportions.
+        Assert.Matches("Muro:\\par \\tab\{\\pict\\[a-z]+blip.*\\picw500\\pich200", rtf)
+        Using leido As New RichTextBox
+            leido.Rtf = rtf
+            Assert.StartsWith("Muro:", leido.Text)
+        End Using
+    End Sub
+
 End Class
