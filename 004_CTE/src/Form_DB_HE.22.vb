@@ -13,12 +13,10 @@ Partial Public Class Form_DB_HE
     ''' Each element array is indexed by the "indice" column of its table, so every array must
     ''' already be dimensioned to cover the highest stored indice before any loader runs.
     ''' </summary>
-    Private arrayMurosE_baja(), arrayMurosO_baja(), arrayMurosS_baja(), arrayMurosN_baja(), arrayMurosSO_baja(), arrayMurosSE_baja(), _
-    arrayMurosC_Ter_baja() As paramentos_peches
+    Private arrayMurosE_baja() As paramentos_peches
 
 
-    Private arrayMurosE_alta(), arrayMurosO_alta(), arrayMurosS_alta(), arrayMurosN_alta(), arrayMurosSO_alta(), arrayMurosSE_alta(), _
-    arrayMurosC_Ter_alta() As paramentos_peches
+    Private arrayMurosE_alta() As paramentos_peches
 
 
     ''' <summary>
