@@ -250,4 +250,19 @@ Public Class FuncionesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Os_textos_dos_TextControl_entran_no_documento_no_sitio_da_sua_sinal()
+        Dim documento As String = IO.Path.Combine(Cartafol(), "memoria")
+        IO.File.WriteAllText(documento & "_gen.rtf", "{\rtf1\ansi Introducion\par @texto_memoria@\par Fin\par}")
+        Dim texto As New controles.TextControl_01
+        texto.TextControl.Text = "Memoria descritiva da obra"
+        Using temporal As New TXTextControl.TextControl
+            funciones.funciones.Insertar_textos_TXTextControl(New String() {"@texto_memoria@"}, New Object() {texto}, documento, temporal)
+        End Using
+        Using leido As New RichTextBox
+            leido.Rtf = IO.File.ReadAllText(documento & "_gen.rtf")
+            Assert.Equal("Introducion" & vbLf & "Memoria descritiva da obra" & vbLf & "Fin", leido.Text.Trim())
+        End Using
+    End Sub
+
 End Class
