@@ -265,4 +265,30 @@ Public Class FuncionesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Os_axentes_marcados_dun_documento_gardanse_e_volven_marcados()
+        Dim ruta As String = IO.Path.Combine(Cartafol(), "P_000001.mdb")
+        IO.File.Copy("P_000001.mdb", ruta)
+        Dim conexion As New OleDbConnection(Jet & ruta)
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = conexion
+        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (1, 'Ana', 'Pazos')",
+            "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (1, 'Xan', 'Lema')", "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Promotora', 'SL')"}))
+        acceso.cerrar_conexion()
+
+        Dim lista As New CheckedListBox
+        Dim axentes As DataSet = Nothing
+        Assert.True(funciones.funciones.reencher_lista_axentes(conexion, "memoria ""A""", 1, lista, axentes))
+        Assert.Equal(New String() {"Ana  Pazos", "Xan  Lema"}, lista.Items.Cast(Of String)().ToArray())
+        lista.SetItemChecked(1, True)
+        Assert.True(funciones.funciones.gardar_lista_axentes(conexion, "memoria ""A""", 1, lista))
+
+        Dim de_novo As New CheckedListBox
+        funciones.funciones.reencher_lista_axentes(conexion, "memoria ""A""", 1, de_novo, axentes)
+        Assert.Equal(New Integer() {1}, de_novo.CheckedIndices.Cast(Of Integer)().ToArray())
+        de_novo.SetItemChecked(1, False)
+        funciones.funciones.gardar_lista_axentes(conexion, "memoria ""A""", 1, de_novo)
+        Assert.Equal(0, Ler(conexion, "SELECT * FROM Agentes_Documentos").Rows.Count)
+    End Sub
+
 End Class
