@@ -56,9 +56,12 @@ Public Class FuncionesTests
         IO.File.WriteAllText(programa & directorio & IO.Path.DirectorySeparatorChar & "informe.rtf", "{\rtf1\ansi Obra: @nome!\par Axentes: |axentes/axente!\par Ascensor: $ascensor!\par Garaxe: $garaxe!\par{\trowd\cellx2000 Planta\cell\row }{\trowd\cellx2000 #planta!@nome! (@superficie! m2)#planta!\cell\row }Fin\par}")
         IO.File.WriteAllText(proxecto & directorio & IO.Path.DirectorySeparatorChar & "informe.xml", "<?xml version=""1.0"" encoding=""UTF-8""?><informe><nome>Casa &amp; Horta</nome><axentes><axente>Ana</axente><axente>Berta</axente><axente>Carlos</axente></axentes><ascensor value=""1""/><garaxe value=""0""/><planta><nome>Baixa</nome><superficie>120</superficie></planta><planta><nome>Primeira</nome><superficie>95</superficie></planta></informe>")
         Environment.CurrentDirectory = programa
-
-        Dim xml As New funciones.clase_xml(Nothing, Nothing, proxecto, "galego")
-        xml.gen_rtf("informe", directorio, False, False, False, False, False, False, "", True)
+        Try
+            Dim xml As New funciones.clase_xml(Nothing, Nothing, proxecto, "galego")
+            xml.gen_rtf("informe", directorio, False, False, False, False, False, False, "", True)
+        Finally
+            Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        End Try
 
         Dim documento As String = IO.File.ReadAllText(proxecto & directorio & IO.Path.DirectorySeparatorChar & "informe_gen.rtf")
         Assert.StartsWith("{\rtf1\ansi Obra: Casa & Horta\par ", documento)
