@@ -31,7 +31,7 @@ CREATE TABLE Documentos_planos (MENU TEXT(255) COLLATE NOCASE, ORDEN INT, orden_
 CREATE TABLE Documentos_proyecto_basico (MENU TEXT(255) COLLATE NOCASE, ORDEN INT, orden_memoria INT, Id_form INT, TIPO_OBRA TEXT(255) COLLATE NOCASE, colexios TEXT(255) COLLATE NOCASE);
 CREATE TABLE Documentos_proyecto_basico_ejecucion (MENU TEXT(255) COLLATE NOCASE, ORDEN INT, orden_memoria INT, Id_form INT, TIPO_OBRA TEXT(255) COLLATE NOCASE, colexios TEXT(255) COLLATE NOCASE);
 CREATE TABLE Documentos_proyecto_ejecucion (MENU TEXT(255) COLLATE NOCASE, ORDEN INT, orden_memoria INT, Id_form INT, TIPO_OBRA TEXT(255) COLLATE NOCASE, colexios TEXT(255) COLLATE NOCASE);
-CREATE TABLE Documentos_visado_memoria (id_visado INT, id_memoria INT);
+CREATE TABLE Documentos_visado_memoria (id_visado INT, id_memoria INT, proxecto INT);
 CREATE TABLE Documentos_visado_nombres (id INT, idioma INT, nombre TEXT(255) COLLATE NOCASE, ruta TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Ace_Sis_Idioma (id INT, idioma INT, texto TEXT COLLATE NOCASE);
 CREATE TABLE Est_Aceiro_Datos (Clase_aceiro TEXT COLLATE NOCASE, Caracteristicas TEXT COLLATE NOCASE);
@@ -468,3 +468,21 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 44, 125),
  ('proxecto_basico_execucion', 1, 45, 80),
  ('proxecto_basico_execucion', 1, 46, 81);
+CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
+INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
+ (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),
+ (1, 1, 'portada_estudo_previo_gal', '\01 Memoria\Portada', 'Estudo previo'),
+ (2, 0, 'portada_anteproxecto_esp', '\01 Memoria\Portada', 'Anteproyecto'),
+ (2, 1, 'portada_anteproxecto_gal', '\01 Memoria\Portada', 'Anteproxecto'),
+ (3, 0, 'portada_proxecto_basico_esp', '\01 Memoria\Portada', 'Proyecto básico'),
+ (3, 1, 'portada_proxecto_basico_gal', '\01 Memoria\Portada', 'Proxecto básico'),
+ (4, 0, 'portada_proxecto_execucion_esp', '\01 Memoria\Portada', 'Proyecto de ejecución'),
+ (4, 1, 'portada_proxecto_execucion_gal', '\01 Memoria\Portada', 'Proxecto de execución'),
+ (5, 0, 'portada_proxecto_basico_execucion_esp', '\01 Memoria\Portada', 'Proyecto básico y de ejecución'),
+ (5, 1, 'portada_proxecto_basico_execucion_gal', '\01 Memoria\Portada', 'Proxecto básico e de execución'),
+ (7, 0, 'portada_planos_e_outros_documentos_esp', '\01 Memoria\Portada', 'Planos y otros documentos'),
+ (7, 1, 'portada_planos_e_outros_documentos_gal', '\01 Memoria\Portada', 'Planos e outros documentos'),
+ (9, 0, 'portada_libro_do_edificio_esp', '\01 Memoria\Portada', 'Libro del edificio'),
+ (9, 1, 'portada_libro_do_edificio_gal', '\01 Memoria\Portada', 'Libro do edificio'),
+ (6, 0, 'introduccion_esp', '\01 Memoria\Portada', 'Introducción'),
+ (6, 1, 'introduccion_gal', '\01 Memoria\Portada', 'Introdución');

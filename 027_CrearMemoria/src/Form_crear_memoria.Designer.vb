@@ -142,7 +142,7 @@ Partial Class Form_crear_memoria
         Me.Groupb1.Size = New System.Drawing.Size(818, 186)
         Me.Groupb1.TabIndex = 356
         Me.Groupb1.TabStop = False
-        Me.Groupb1.Text = Nothing
+        Me.Groupb1.Text = ""
         '
         'Lbl_a_01
         '

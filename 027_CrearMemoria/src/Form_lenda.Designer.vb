@@ -47,7 +47,7 @@ Partial Class Form_lenda
         Me.Groupb2.Size = New System.Drawing.Size(580, 150)
         Me.Groupb2.TabIndex = 366
         Me.Groupb2.TabStop = False
-        Me.Groupb2.Text = Nothing
+        Me.Groupb2.Text = ""
         '
         'ListView1
         '

@@ -112,7 +112,7 @@ Partial Class Form_memoria_visado
         Me.Groupb1.Size = New System.Drawing.Size(392, 180)
         Me.Groupb1.TabIndex = 356
         Me.Groupb1.TabStop = False
-        Me.Groupb1.Text = Nothing
+        Me.Groupb1.Text = ""
         '
         'lbl_proxecto
         '

@@ -90,6 +90,7 @@ Public Class Documento
     Private cabeceira As String = "\rtf1\ansi\ansicpg1252\deff0"
     Private fontes As New List(Of String)
     Private cores As New List(Of String)
+    Private formato As String = ""
     Private corpo As New StringBuilder
     Friend cursor As Integer
     Private ReadOnly _seleccion As Seleccion
@@ -180,6 +181,9 @@ Public Class Documento
         resto = corpo_lido.ToString()
     End Sub
 
+    ''' <summary>The page size and margins that lead a document's body.</summary>
+    Private Shared ReadOnly Formato_paxina As New Regex("^\s*((\\(paperw|paperh|margl|margr|margt|margb|gutter)\d+)\s*)*")
+
     ''' <summary>Takes the RTF of a template or an opened file as the whole document.</summary>
     Friend Sub Cargar(ByVal rtf As String)
         Dim f As New Dictionary(Of Integer, String)
@@ -191,7 +195,9 @@ Public Class Documento
             fontes.Add(If(f.ContainsKey(n), f(n), "\fswiss Arial;"))
         Next
         cores = c
-        corpo = New StringBuilder(resto)
+        Dim m As Match = Formato_paxina.Match(resto)
+        formato = m.Value.Trim()
+        corpo = New StringBuilder(resto.Substring(m.Length))
         cursor = 0
     End Sub
 
@@ -214,6 +220,8 @@ Public Class Documento
             fontes.Add(If(f.ContainsKey(n), f(n), "\fswiss Arial;"))
         Next
         cores.AddRange(c)
+        ' An inserted file keeps its text, not its page setup.
+        resto = Regex.Replace(resto, "\\(paperw|paperh|margl|margr|margt|margb|gutter)\d+ ?", "")
         resto = Regex.Replace(resto, "(?<!\\)\\f(\d+)(?![a-z])", Function(m) "\f" & (base_fontes + CInt(m.Groups(1).Value)))
         resto = Regex.Replace(resto, "(?<!\\)\\(cf|cb|highlight|chcbpat|cbpat|cfpat|clcbpat|clcfpat|brdrcf)(\d+)(?![a-z])", Function(m) "\" & m.Groups(1).Value & (base_cores + CInt(m.Groups(2).Value)))
         Inserir("{" & resto & "}")
@@ -226,7 +234,7 @@ Public Class Documento
         Next
         sb.Append("}")
         If cores.Count > 0 Then sb.Append("{\colortbl" & String.Join(";", cores) & ";}")
-        sb.Append(vbCrLf & _pagina.Rtf() & corpo.ToString() & "}")
+        sb.Append(vbCrLf & formato & _pagina.Rtf() & corpo.ToString() & "}")
         File.WriteAllText(CStr(FileName), sb.ToString(), Encoding.GetEncoding(1252))
     End Sub
 
