@@ -24,7 +24,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
     Private _posicion_elemento_seleccionado As Integer = -1
     Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Galego
 #End Region
-    Private WithEvents form_informacion As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.html)
+    Private WithEvents form_informacion As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 #Region "Propiedades"
     Public Property idioma() As Idiomas.IdiomasUtilidades.Idiomas
         Get
@@ -238,7 +238,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
 
     Private Sub Lbl_Info_Preguntas_elemento_de_evacuacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim f As New Form_Informacion_Rtf
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(301, _idioma)
         f.Titulo = f.titulo_formulario
         f.pe_de_paxina = ""
@@ -265,7 +265,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
 
     End Sub
     Private Sub Lbl_Tipo_elemento_de_evacuacion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lbl_Tipo_elemento_de_evacuacion.LinkClicked
-        Dim f As New Form_Informacion_Rtf
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(300, _idioma)
         f.Titulo = f.titulo_formulario
         f.pe_de_paxina = ""
@@ -275,7 +275,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         f.ShowDialog()
     End Sub
     Private Sub Lbl_Pregunta_elemento_de_evacuacion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lbl_Pregunta_elemento_de_evacuacion.LinkClicked
-        Dim f As New Form_Informacion_Rtf
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(301, _idioma)
         f.Titulo = f.titulo_formulario
         f.pe_de_paxina = ""

@@ -284,17 +284,17 @@ Public Class Control_escaleiras_DB_SI
         tmpstr = leer_arquivo_resx("info_escaleiras_01", _idioma, "DB_SI_rtfs", False)
         tmpkey = ""
         txtnull = ""
-        Me.Control_informacion_01.Cargar_RTF(tmpstr, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_prediseñado)
+        Me.Control_informacion_01.Cargar_RTF(tmpstr, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         '*********************************
         strstream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_INFO_TIPO_ESCALEIRA & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma))
         tmpkey = cargar_mensaxe(342, _idioma)
         txtnull = ""
-        Me.Control_informacion_02.Cargar_RTF(strstream, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_prediseñado)
+        Me.Control_informacion_02.Cargar_RTF(strstream, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         '*********************************
         strstream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_Taboa_5_1" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma))
         tmpkey = ""
         txtnull = ""
-        Me.Control_informacion_03.Cargar_RTF(strstream, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_prediseñado)
+        Me.Control_informacion_03.Cargar_RTF(strstream, System.Windows.Forms.RichTextBoxStreamType.RichText, tmpkey, txtnull, tmpkey, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '*********************************
         Me.LinkLabel_Engadir_escaleira.Text = cargar_mensaxe(310, idioma)
@@ -309,7 +309,7 @@ Public Class Control_escaleiras_DB_SI
     End Sub
 
     Private Sub lkl_usos_previstos_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lkl_usos_previstos.LinkClicked
-        Dim tmp As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_prediseñado)
+        Dim tmp As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         tmp.titulo_formulario = cargar_mensaxe(341, _idioma)
         tmp.Titulo = tmp.titulo_formulario
         tmp.pe_de_paxina = ""

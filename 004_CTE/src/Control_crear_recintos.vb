@@ -9,7 +9,7 @@ Public Class Control_crear_recintos
     ''' plus one. The row array and the entry array are always resized together to this index.
     ''' </summary>
     Private _numero_de_recintos As Integer = -1
-    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.espanol
     Private _total_recintos As Integer = 0
     Private _estado_control As Boolean = True
     Private _recintos As Tipos_de_datos.Estructuras.Recintos_novos
@@ -603,7 +603,7 @@ Public Class Control_crear_recintos
     Private Sub lkl_usos_previstos_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lkl_usos_previstos.LinkClicked
 
         Dim v As controles.Form_Informacion_Rtf = _
-        New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Fixo, _idioma)
+        New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         v.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(341, _idioma)
         v.Titulo = v.titulo_formulario
         v.pe_de_paxina = ""

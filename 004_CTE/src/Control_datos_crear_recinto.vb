@@ -147,7 +147,7 @@ Public Class Control_datos_crear_recinto
     Private _color_seleccionado As Color = Color.FromArgb(92, 120, 143)
     Private _color_de_fondo As Color = Color.White
     Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Galego
-    Private _form_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.cte)
+    Private _form_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     Private _color_Readonly As Color = Color.FromArgb(226, 236, 242)
     Private _color_no_Readonly As Color = Color.White
@@ -173,7 +173,7 @@ Public Class Control_datos_crear_recinto
         Dim titulo As String
         _idioma = idioma
         titulo = cargar_mensaxe(262, idioma)
-        Me.Control_informacion.Cargar_Texto(cargar_mensaxe(261, idioma), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.cte)
+        Me.Control_informacion.Cargar_Texto(cargar_mensaxe(261, idioma), titulo, "", titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         _carga_de_datos = True
         ' Clearing the use list drops the selection, so the room is reloaded afterwards to restore
         ' the use, the zone and the translated texts.

@@ -22,11 +22,11 @@ Partial Public Class Control_dotacions
         mensaxe = encabezado
 
         Control_informacion_P01_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P04_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P07_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         titulo_RTF = Idiomas.IdiomasUtilidades.leer_arquivo_resx("info_dotacion_columna_seca",
                                                                   _idioma, "DB_SI_rtfs", False)
@@ -34,17 +34,17 @@ Partial Public Class Control_dotacions
         mensaxe = encabezado
 
         Control_informacion_P04_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P05_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P07_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P08_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P09_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P10_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         titulo_RTF = Idiomas.IdiomasUtilidades.leer_arquivo_resx("info_dotacion_hidrantes_exteriores",
                                                                   _idioma, "DB_SI_rtfs", False)
@@ -52,17 +52,17 @@ Partial Public Class Control_dotacions
         mensaxe = encabezado
 
         Control_informacion_P04_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P05_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P07_04.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P08_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P09_04.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P10_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         titulo_RTF = Idiomas.IdiomasUtilidades.leer_arquivo_resx("info_dotacion_bocas_de_incendio",
                                                                   _idioma, "DB_SI_rtfs", False)
@@ -70,15 +70,15 @@ Partial Public Class Control_dotacions
         mensaxe = encabezado
 
         Control_informacion_P05_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P07_02.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P08_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P09_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Control_informacion_P10_01.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         titulo_RTF = Idiomas.IdiomasUtilidades.leer_arquivo_resx("info_dotacion_sistema_deteccion_incendio",
                                                                   _idioma, "DB_SI_rtfs", False)
@@ -86,7 +86,7 @@ Partial Public Class Control_dotacions
         mensaxe = encabezado
 
         Control_informacion_P09_03.Cargar_RTF(titulo_RTF, RichTextBoxStreamType.RichText, encabezado,
-                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.RTF_interno)
+                                              titulo_pestana, mensaxe, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         ' The three multi-dwelling work types get message A. Every other work type gets message B.
         Select Case _tipo_de_obra

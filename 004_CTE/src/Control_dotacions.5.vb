@@ -438,7 +438,7 @@ Partial Public Class Control_dotacions
 #Region "Otros"
     Private Sub lkl_usos_previstos_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lkl_usos_previstos.LinkClicked
         ' The form is shown modally below, so the panel waits until the help window is closed.
-        Dim form As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.rtf)
+        Dim form As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' Message 341 in the current language gives the window title, which is also copied to
         ' Titulo.
         form.titulo_formulario = cargar_mensaxe(341, Me._idioma)
@@ -475,4 +475,56 @@ Partial Public Class Control_dotacions
         End If
     End Sub
 #End Region
+    ''' <summary>
+    ''' Shows the equipment of the selected element in every combo that stands for it, holding back
+    ''' the change handlers, and tells the host that the control changed.
+    ''' </summary>
+    Private Sub Actualizar_datos_dotacion()
+        If _elementos Is Nothing OrElse _posicion_elemento_seleccionado < 0 OrElse _posicion_elemento_seleccionado > _num_elementos Then Exit Sub
+        Dim cargando As Boolean = _se_estan_cargando_elementos
+        _se_estan_cargando_elementos = True
+        With _elementos(_posicion_elemento_seleccionado)
+            If .eExtintor_portatil < Ccf_P01_01.Items.Count Then Ccf_P01_01.SelectedIndex = .eExtintor_portatil
+            If .eAscensor_de_emergencia < Ccf_P01_02.Items.Count Then Ccf_P01_02.SelectedIndex = .eAscensor_de_emergencia
+            If .eHidrantes_exteriores < Ccf_P01_03.Items.Count Then Ccf_P01_03.SelectedIndex = .eHidrantes_exteriores
+            If .eInstalacion_automatica_extincion < Ccf_P01_04.Items.Count Then Ccf_P01_04.SelectedIndex = .eInstalacion_automatica_extincion
+            If .eExtintor_portatil < Ccf_P02_01.Items.Count Then Ccf_P02_01.SelectedIndex = .eExtintor_portatil
+            If .eBocas_de_incendio < Ccf_P03_01.Items.Count Then Ccf_P03_01.SelectedIndex = .eBocas_de_incendio
+            If .eColumna_seca < Ccf_P04_01.Items.Count Then Ccf_P04_01.SelectedIndex = .eColumna_seca
+            If .eSistema_deteccion_y_alarma < Ccf_P04_02.Items.Count Then Ccf_P04_02.SelectedIndex = .eSistema_deteccion_y_alarma
+            If .eAscensor_de_emergencia < Ccf_P04_03.Items.Count Then Ccf_P04_03.SelectedIndex = .eAscensor_de_emergencia
+            If .eHidrantes_exteriores < Ccf_P04_04.Items.Count Then Ccf_P04_04.SelectedIndex = .eHidrantes_exteriores
+            If .eBocas_de_incendio < Ccf_P05_01.Items.Count Then Ccf_P05_01.SelectedIndex = .eBocas_de_incendio
+            If .eColumna_seca < Ccf_P05_02.Items.Count Then Ccf_P05_02.SelectedIndex = .eColumna_seca
+            If .eSistema_alarma < Ccf_P05_03.Items.Count Then Ccf_P05_03.SelectedIndex = .eSistema_alarma
+            If .eSistema_deteccion < Ccf_P05_04.Items.Count Then Ccf_P05_04.SelectedIndex = .eSistema_deteccion
+            If .eHidrantes_exteriores < Ccf_P05_05.Items.Count Then Ccf_P05_05.SelectedIndex = .eHidrantes_exteriores
+            If .eExtintor_portatil < Ccf_P07_01.Items.Count Then Ccf_P07_01.SelectedIndex = .eExtintor_portatil
+            If .eColumna_seca < Ccf_P07_02.Items.Count Then Ccf_P07_02.SelectedIndex = .eColumna_seca
+            If .eBocas_de_incendio < Ccf_P07_03.Items.Count Then Ccf_P07_03.SelectedIndex = .eBocas_de_incendio
+            If .eSistema_deteccion_y_alarma < Ccf_P07_04.Items.Count Then Ccf_P07_04.SelectedIndex = .eSistema_deteccion_y_alarma
+            If .eAscensor_de_emergencia < Ccf_P07_05.Items.Count Then Ccf_P07_05.SelectedIndex = .eAscensor_de_emergencia
+            If .eHidrantes_exteriores < Ccf_P07_06.Items.Count Then Ccf_P07_06.SelectedIndex = .eHidrantes_exteriores
+            If .eBocas_de_incendio < Ccf_P08_01.Items.Count Then Ccf_P08_01.SelectedIndex = .eBocas_de_incendio
+            If .eColumna_seca < Ccf_P08_02.Items.Count Then Ccf_P08_02.SelectedIndex = .eColumna_seca
+            If .eSistema_deteccion_y_alarma < Ccf_P08_03.Items.Count Then Ccf_P08_03.SelectedIndex = .eSistema_deteccion_y_alarma
+            If .eHidrantes_exteriores < Ccf_P08_04.Items.Count Then Ccf_P08_04.SelectedIndex = .eHidrantes_exteriores
+            If .eInstalacion_automatica_extincion < Ccf_P08_05.Items.Count Then Ccf_P08_05.SelectedIndex = .eInstalacion_automatica_extincion
+            If .eExtintor_portatil < Ccf_P09_01.Items.Count Then Ccf_P09_01.SelectedIndex = .eExtintor_portatil
+            If .eBocas_de_incendio < Ccf_P09_02.Items.Count Then Ccf_P09_02.SelectedIndex = .eBocas_de_incendio
+            If .eColumna_seca < Ccf_P09_03.Items.Count Then Ccf_P09_03.SelectedIndex = .eColumna_seca
+            If .eSistema_alarma < Ccf_P09_04.Items.Count Then Ccf_P09_04.SelectedIndex = .eSistema_alarma
+            If .eSistema_deteccion < Ccf_P09_05.Items.Count Then Ccf_P09_05.SelectedIndex = .eSistema_deteccion
+            If .eInstalacion_automatica_extincion < Ccf_P09_06.Items.Count Then Ccf_P09_06.SelectedIndex = .eInstalacion_automatica_extincion
+            If .eHidrantes_exteriores < Ccf_P09_07.Items.Count Then Ccf_P09_07.SelectedIndex = .eHidrantes_exteriores
+            If .eBocas_de_incendio < Ccf_P10_01.Items.Count Then Ccf_P10_01.SelectedIndex = .eBocas_de_incendio
+            If .eColumna_seca < Ccf_P10_02.Items.Count Then Ccf_P10_02.SelectedIndex = .eColumna_seca
+            If .eSistema_deteccion < Ccf_P10_03.Items.Count Then Ccf_P10_03.SelectedIndex = .eSistema_deteccion
+            If .eHidrantes_exteriores < Ccf_P10_04.Items.Count Then Ccf_P10_04.SelectedIndex = .eHidrantes_exteriores
+            If .eInstalacion_automatica_extincion < Ccf_P10_05.Items.Count Then Ccf_P10_05.SelectedIndex = .eInstalacion_automatica_extincion
+        End With
+        _se_estan_cargando_elementos = cargando
+        If Not cargando Then RaiseEvent Evento_modificouse_o_control(Me)
+    End Sub
+
 End Class

@@ -109,7 +109,7 @@ Public Class Control_lonxitude_evacuacion_datos
     Private _color_seleccionado As Color = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
 
     Private _color_de_fondo As Color = Color.White
-    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.espanol
 
     Private _color_Readonly As Color = Color.FromArgb(226, 236, 242)
     Private _color_no_Readonly As Color = Color.White

@@ -18,7 +18,7 @@ Public Class Control_loxitudes_evacuacion
     ''' _recintos.Recintos then hold _numero_de_recintos + 1 entries, kept in step by index.
     ''' </summary>
     Private _numero_de_recintos As Integer = -1
-    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = IdiomasUtilidades.Idiomas.Español
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = IdiomasUtilidades.Idiomas.espanol
     Private _estado_control As Boolean = True
     Private _recintos As Tipos_de_datos.Estructuras.Recintos_novos
     Private _cargando_datos As Boolean = False

@@ -37,7 +37,7 @@ Public Class Control_saidas_recinto
     ''' Holds the last valid index of _controis_recintos; -1 means no rooms.
     ''' </summary>
     Private _numero_de_recintos As Integer = -1
-    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+    Private _idioma As Idiomas.IdiomasUtilidades.Idiomas = Idiomas.IdiomasUtilidades.Idiomas.espanol
     Private _estado_control As Boolean = True
     Private _recintos As Recintos_novos
     ''' <summary>
@@ -188,13 +188,13 @@ Public Class Control_saidas_recinto
         rtf = titulo
         texto = ""
         ' The title, text and rtf arguments are reset before each info control is loaded.
-        Control_informacion_01.Cargar_RTF(ruta, RichTextBoxStreamType.RichText, titulo, texto, rtf, controles.Form_Informacion_Rtf.visualizar_rtf.unicamente_formatear_nomes)
+        Control_informacion_01.Cargar_RTF(ruta, RichTextBoxStreamType.RichText, titulo, texto, rtf, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         'obter a ruta co resource onde está gardado o arquivo
         ruta = Idiomas.IdiomasUtilidades.leer_arquivo_resx("info_saidas_recintos_02", _idioma, "DB_SI_rtfs", False)
         titulo = ""
         rtf = titulo
         texto = ""
-        Control_informacion_02.Cargar_RTF(ruta, RichTextBoxStreamType.RichText, titulo, texto, rtf, controles.Form_Informacion_Rtf.visualizar_rtf.unicamente_formatear_nomes)
+        Control_informacion_02.Cargar_RTF(ruta, RichTextBoxStreamType.RichText, titulo, texto, rtf, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
 #End Region

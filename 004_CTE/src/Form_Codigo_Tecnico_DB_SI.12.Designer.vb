@@ -627,7 +627,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_recintos.Desactivar_control = True
         Me.Ctrl_recintos.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_recintos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+        Me.Ctrl_recintos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_recintos.Location = New System.Drawing.Point(9, 28)
         Me.Ctrl_recintos.Modificado = False
         Me.Ctrl_recintos.Name = "Ctrl_recintos"
@@ -665,7 +665,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_saidas_recintos.Desactivar_control = True
         Me.Ctrl_saidas_recintos.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_saidas_recintos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+        Me.Ctrl_saidas_recintos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_saidas_recintos.Location = New System.Drawing.Point(9, 28)
         Me.Ctrl_saidas_recintos.Modificado = False
         Me.Ctrl_saidas_recintos.Name = "Ctrl_saidas_recintos"
@@ -714,7 +714,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_Elementos_de_evacuacion.BackColor = System.Drawing.Color.White
         Me.Ctrl_Elementos_de_evacuacion.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_Elementos_de_evacuacion.idioma = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+        Me.Ctrl_Elementos_de_evacuacion.idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_Elementos_de_evacuacion.Location = New System.Drawing.Point(9, 28)
         Me.Ctrl_Elementos_de_evacuacion.Modificado = True
         Me.Ctrl_Elementos_de_evacuacion.Name = "Ctrl_Elementos_de_evacuacion"

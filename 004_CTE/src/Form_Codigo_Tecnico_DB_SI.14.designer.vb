@@ -473,7 +473,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Ctrl_portas_de_evacuacion.Controls.Add(Me.TransPanel2)
         Me.Ctrl_portas_de_evacuacion.Controls.Add(Me.TransPanel3)
         Me.Ctrl_portas_de_evacuacion.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_portas_de_evacuacion.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastelanEspaña
+        Me.Ctrl_portas_de_evacuacion.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_portas_de_evacuacion.Location = New System.Drawing.Point(0, 0)
         Me.Ctrl_portas_de_evacuacion.Modificouse = False
         Me.Ctrl_portas_de_evacuacion.Mostrar_portas_de_evacuacion = False
@@ -605,7 +605,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Ctrl_dotacions.Elementos = Nothing
         Me.Ctrl_dotacions.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ctrl_dotacions.Hai_xeral = False
-        Me.Ctrl_dotacions.Idioma = Idiomas.IdiomasUtilidades.Idiomas.CastelanEspaña
+        Me.Ctrl_dotacions.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_dotacions.Location = New System.Drawing.Point(9, 28)
         Me.Ctrl_dotacions.Modificado = False
         Me.Ctrl_dotacions.Name = "Ctrl_dotacions"

@@ -154,7 +154,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_listado_sectores.BackColor = System.Drawing.Color.White
         Me.Ctrl_listado_sectores.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_listado_sectores.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+        Me.Ctrl_listado_sectores.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_listado_sectores.Location = New System.Drawing.Point(-1, -1)
         Me.Ctrl_listado_sectores.Name = "Ctrl_listado_sectores"
         Me.Ctrl_listado_sectores.Seleccionar_sector = -1

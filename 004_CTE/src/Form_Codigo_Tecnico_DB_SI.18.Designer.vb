@@ -19,7 +19,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_sectores.BackColor = System.Drawing.Color.White
         Me.Ctrl_sectores.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_sectores.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castelan
+        Me.Ctrl_sectores.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_sectores.Location = New System.Drawing.Point(9, 28)
         Me.Ctrl_sectores.Modificado = False
         Me.Ctrl_sectores.Name = "Ctrl_sectores"

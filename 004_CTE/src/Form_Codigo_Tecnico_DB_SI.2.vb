@@ -33,7 +33,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' <summary>
     ''' Created once when the form is constructed and reused for the life of the form.
     ''' </summary>
-    Private form_rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.icontrol)
+    Private form_rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     ''' <summary>

@@ -142,6 +142,49 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Grabando_datos()
     End Sub
 
+    Private Sub btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_visualizar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Try
+            generar_rtf()
+        Catch ex As Exception
+        End Try
+        If Not F Is Nothing Then F.Close()
+    End Sub
+
+    ' The status window shows while the data are saved and the report is made; a failure skips
+    ' the later steps, and the window is closed either way.
+    Private Sub Grabando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Try
+            grabar_datos()
+            generar_rtf()
+            grabar_estado()
+        Catch ex As Exception
+        End Try
+        If Not F Is Nothing Then F.Close()
+    End Sub
+
+    Private Sub Rematando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Try
+            grabar_datos()
+            generar_rtf()
+            grabar_estado_finalizar()
+        Catch ex As Exception
+        End Try
+        If Not F Is Nothing Then F.Close()
+    End Sub
+
+    Private Sub Form_Codigo_Tecnico_DB_SI_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If Modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
 #End Region
 
 
@@ -214,7 +257,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' arguments empty, the dialog opens with no body text.
     ''' </summary>
     Private Sub Mostrar_informacion(ByVal nome_rtf As String, ByVal codigo_mensaxe As String, ByVal cod_titulo As String, ByVal titulo As String)
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_TXT)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         If cod_titulo <> "" Then
             f.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(cod_titulo, Me.idiomaToInt())
@@ -359,7 +402,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         ' which language's resource is loaded.
         s = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
         texto = ""
-        Control_informacion_P01.Cargar_RTF(s, RichTextBoxStreamType.RichText, "", "", texto, controles.Form_Informacion_Rtf.visualizar_rtf.Visualizar_TXT)
+        Control_informacion_P01.Cargar_RTF(s, RichTextBoxStreamType.RichText, "", "", texto, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 #End Region
 

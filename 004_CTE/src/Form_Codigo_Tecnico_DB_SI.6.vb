@@ -11,7 +11,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' until it is closed.
     ''' </summary>
     Private Sub Lkl_P14_01_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         ' mostrar_mensaje is called with False, and its result is used as text for the window
         ' title.
         frm_pos.titulo_formulario = mostrar_mensaje(317, False, MsgBoxStyle.Information, "")
@@ -109,7 +109,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' resource.
     ''' </summary>
     Private Sub Lkl_P17_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         frm_pos.titulo_formulario = mostrar_mensaje(352, False, MsgBoxStyle.Information, "")
         frm_pos.Titulo = frm_pos.titulo_formulario
         frm_pos.pe_de_paxina = ""
@@ -122,7 +122,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' This uses message 353 and the 3.8.2 resource, and is otherwise the same as the 3.8.1 link.
     ''' </summary>
     Private Sub Lkl_P17_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         frm_pos.titulo_formulario = mostrar_mensaje(353, False, MsgBoxStyle.Information, "")
         frm_pos.Titulo = frm_pos.titulo_formulario
         frm_pos.pe_de_paxina = ""
@@ -342,7 +342,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Cargar_idioma_Panel25(ByVal idioma As IdiomasUtilidades.Idiomas)
         ' The same message key, 397, supplies both the title and the caption, and the footer is
         ' empty. The RTF uses the language passed in, not the current one.
-        Control_informacion_P25_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P25_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("397", idioma), "", cargar_mensaxe("397", idioma), Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Control_informacion_P25_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P25_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("397", idioma), "", cargar_mensaxe("397", idioma), Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         Control_advertencia_P25_01.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P25_01, False, MsgBoxStyle.Information, "")
         Control_advertencia_P25_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P25_02, False, MsgBoxStyle.Information, "")
     End Sub
@@ -438,7 +438,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Cargar_idioma_Panel26(ByVal idioma As IdiomasUtilidades.Idiomas)
         ' Key 400 supplies the title and caption of the approach information shown by
         ' Mostrar_aproximacion.
-        Control_informacion_P26_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P26_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("400", idioma), "", cargar_mensaxe("400", idioma), Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Control_informacion_P26_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P26_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("400", idioma), "", cargar_mensaxe("400", idioma), Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         Control_advertencia_P26_01.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P26_01, False, MsgBoxStyle.Information, "")
         Control_advertencia_P26_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P26_01, False, MsgBoxStyle.Information, "")
         Control_advertencia_P26_03.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P26_01, False, MsgBoxStyle.Information, "")
@@ -532,7 +532,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     End Sub
     Private Sub Cargar_idioma_Panel27(ByVal idioma As IdiomasUtilidades.Idiomas)
         ' Key 403 supplies the title and caption of the Panel27 information control.
-        Control_informacion_P27_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P27_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("403", idioma), "", cargar_mensaxe("403", idioma), Form_Informacion_Rtf.visualizar_rtf.frm_hide)
+        Control_informacion_P27_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P27_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, cargar_mensaxe("403", idioma), "", cargar_mensaxe("403", idioma), Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         Control_advertencia_P27_01.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P27_01, False, MsgBoxStyle.Information, "")
         Control_advertencia_P27_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P23_01, False, MsgBoxStyle.Information, "")
     End Sub

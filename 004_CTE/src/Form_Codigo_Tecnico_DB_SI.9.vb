@@ -48,10 +48,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             ' Label text goes through pasar_texto_a_texto_xml_rtf, while embedded file text goes
             ' through clase_xml.pasar_texto_a_texto_xml. Keep each value with the converter
             ' already used for that kind of source.
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal1.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -72,10 +72,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_horizontal2.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_2" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal>"
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal2.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -94,10 +94,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_horizontal3.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_3" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal>"
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal3.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -116,10 +116,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_horizontal4.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_4" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal>"
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal4.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -137,10 +137,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_horizontal5.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_5" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal>"
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal5.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -158,10 +158,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_horizontal6.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_6" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal>"
-            AuxTexto &= "<situacion_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.Lbl_Titulo.Text) & "</situacion_horizontal>"
+            AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
-            AuxTexto &= "<angulo_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_angulo.Text) & "</angulo_horizontal>"
-            AuxTexto &= "<distancia_horizontal>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
+            AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_angulo.Text) & "</angulo_horizontal>"
+            AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal6.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal>" & cumpre & "</cumpre_horizontal>"
             Else
@@ -217,10 +217,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Ctrl_riscos_propagacion_horizontal_P06C_01.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_2_02" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal_02>"
-            AuxTexto &= "<situacion_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
+            AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
-            AuxTexto &= "<angulo_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_angulo.Text) & "</angulo_horizontal_02>"
-            AuxTexto &= "<distancia_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
+            AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_angulo.Text) & "</angulo_horizontal_02>"
+            AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_01.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal_02>" & cumpre & "</cumpre_horizontal_02>"
             Else
@@ -237,10 +237,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Ctrl_riscos_propagacion_horizontal_P06C_02.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_3_02" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal_02>"
-            AuxTexto &= "<situacion_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
+            AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
-            AuxTexto &= "<angulo_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
-            AuxTexto &= "<distancia_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
+            AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
+            AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_02.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal_02>" & cumpre & "</cumpre_horizontal_02>"
             Else
@@ -257,10 +257,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Ctrl_riscos_propagacion_horizontal_P06C_03.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_4_02" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal_02>"
-            AuxTexto &= "<situacion_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
+            AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
-            AuxTexto &= "<angulo_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
-            AuxTexto &= "<distancia_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
+            AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
+            AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_03.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal_02>" & cumpre & "</cumpre_horizontal_02>"
             Else
@@ -276,10 +276,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Ctrl_riscos_propagacion_horizontal_P06D_02.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_5_02" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal_02>"
-            AuxTexto &= "<situacion_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
+            AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
-            AuxTexto &= "<angulo_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
-            AuxTexto &= "<distancia_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
+            AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
+            AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06D_02.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal_02>" & cumpre & "</cumpre_horizontal_02>"
             Else
@@ -295,10 +295,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Ctrl_riscos_propagacion_horizontal_P06D_03.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPH_figura_1_6_02" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_horizontal_02>"
-            AuxTexto &= "<situacion_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
+            AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
-            AuxTexto &= "<angulo_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
-            AuxTexto &= "<distancia_horizontal_02>" & funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
+            AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
+            AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06D_03.CumpleRequisistos) Then
                 AuxTexto &= "<cumpre_horizontal_02>" & cumpre & "</cumpre_horizontal_02>"
             Else
@@ -360,10 +360,10 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_vertical1.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPV_figura_1_7" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_vertical>"
-            AuxTexto &= "<situacion_vertical>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.Lbl_Titulo.Text) & "</situacion_vertical>"
+            AuxTexto &= "<situacion_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.Lbl_Titulo.Text) & "</situacion_vertical>"
             AuxTexto &= "<grafico_vertical>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_vertical>"
             ' Vertical cases report a conditions label instead of an angle and a distance.
-            AuxTexto &= "<condicions_vertical>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.lbl_Condicions.Text) & "</condicions_vertical>"
+            AuxTexto &= "<condicions_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.lbl_Condicions.Text) & "</condicions_vertical>"
             If (Control_riscos_propagacion_vertical1.CumpleRequisistos = True) Then
                 AuxTexto &= "<cumpre_forxado_fachada>" & cumpre & "</cumpre_forxado_fachada>"
                 ' Only figure 1.7 sets this flag.
@@ -380,9 +380,9 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         If Control_riscos_propagacion_vertical2.ExisteSituacion Then
             arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_RPV_figura_1_8" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
             AuxTexto &= "<risco_vertical>"
-            AuxTexto &= "<situacion_vertical>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.Lbl_Titulo.Text) & "</situacion_vertical>"
+            AuxTexto &= "<situacion_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.Lbl_Titulo.Text) & "</situacion_vertical>"
             AuxTexto &= "<grafico_vertical>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_vertical>"
-            AuxTexto &= "<condicions_vertical>" & funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.lbl_Condicions.Text) & "</condicions_vertical>"
+            AuxTexto &= "<condicions_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.lbl_Condicions.Text) & "</condicions_vertical>"
             If (Control_riscos_propagacion_vertical2.CumpleRequisistos = True) Then
                 AuxTexto &= "<cumpre_forxado_fachada>" & cumpre & "</cumpre_forxado_fachada>"
                 ' Only figure 1.8 sets this flag.

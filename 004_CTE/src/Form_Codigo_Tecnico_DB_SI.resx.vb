@@ -90,7 +90,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             texto_rtf += XML_6_5()
             texto_rtf += XML_6_6()
             texto_rtf += XML_Anexo()
-            texto_rtf = Idiomas.pasar_texto_a_texto_rtf(texto_rtf)
+            texto_rtf = Idiomas.IdiomasUtilidades.pasar_texto_a_texto_rtf(texto_rtf)
         ElseIf Me.Quavirix_P01_No.Checked Then
             nome_plantilla_orixinal = nome_plantilla_dcu
             ' The short report uses the fixed template "plantilla_DB_SI". Its generated RTF is
@@ -163,7 +163,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim sr As System.IO.StreamReader
 
         ' The embedded resource name is the base name plus the extension for the current language.
-        sr = New System.IO.StreamReader(Idiomas.Get_Stream_Recurso_Incrustado("DB_SI_sectores_vivenda" & get_extension_del_idioma(idiomaToInt)))
+        sr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_sectores_vivenda" & get_extension_del_idioma(idiomaToInt)))
         '----------------------------------
         '1.1.	Sectores de incendios.
         'Identificar cada un dos sectores de incendios: 
@@ -233,12 +233,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     If es_baleiro Then
                         Texto &= "<locais_vivenda> </locais_vivenda>"
                     Else
-                        sr = New System.IO.StreamReader(Idiomas.Get_Stream_Recurso_Incrustado("DB_SI_locais_vivenda" & get_extension_del_idioma(idiomaToInt)))
+                        sr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_locais_vivenda" & get_extension_del_idioma(idiomaToInt)))
                         Texto &= "<locais_vivenda>" & sr.ReadToEnd() & "</locais_vivenda>"
                         Texto &= XML_locais()
                         ' The info table is added only when every entry meets its conditions.
                         If Not hai_algun_local_que_non_cumpre_condicions Then
-                            sr = New System.IO.StreamReader(Idiomas.Get_Stream_Recurso_Incrustado("DB_SI_taboa_info_locais" & get_extension_del_idioma(idiomaToInt)))
+                            sr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_info_locais" & get_extension_del_idioma(idiomaToInt)))
                             Texto &= "<taboa_info_locais>" & sr.ReadToEnd() & "</taboa_info_locais>"
                         End If
                     End If

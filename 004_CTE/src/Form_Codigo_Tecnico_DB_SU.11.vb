@@ -247,7 +247,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P22_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P22_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '*** Advertencias del panel DB_SU_22 y 23 ****
         Me.CAdvertencia_P22_01.mensaxe = Me.mostrar_mensaje("CAdvertencia_P22_01", False, MsgBoxStyle.Information, "")
@@ -387,7 +387,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P24_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P24_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         '    Informacion del Panel DB_SU_24_02
@@ -398,7 +398,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P24_02.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P24_02.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '*** Advertencias del panel DB_SU_24  ****
         Me.CAdvertencia_P24_01.mensaxe = Me.mostrar_mensaje("CAdvertencia_P24_01", False, MsgBoxStyle.Information, "")
@@ -458,7 +458,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P25_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P25_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '    Informacion del Panel DB_SU_25_02
         ' ---------------------------------------------------
@@ -468,7 +468,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P25_02.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P25_02.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '*** Advertencias del panel DB_SU_25 ****
         Me.CAdvertencia_P25_01.mensaxe = Me.mostrar_mensaje("CAdvertencia_P25_01", False, MsgBoxStyle.Information, "")
@@ -630,7 +630,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P27_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P27_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         '*** Advertencias del panel DB_SU_27 ****
         Me.CAdvertencia_P27_01.mensaxe = Me.mostrar_mensaje("CAdvertencia_P27_01", False, MsgBoxStyle.Information, "")
@@ -678,7 +678,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Titulo_menu = Titulo_Info1
         Cadea = ""
-        Me.CInformacion_P28_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.mostrar)
+        Me.CInformacion_P28_01.Cargar_RTF(Stream, System.Windows.Forms.RichTextBoxStreamType.RichText, Titulo_Info1, Cadea, Titulo_menu, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         '*** Advertencias del panel DB_SU_28 ****

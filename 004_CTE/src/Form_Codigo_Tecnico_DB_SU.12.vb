@@ -286,21 +286,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       ' stays empty for every control.
       texto_pregunta = texto
 
-      CInformacion_P33_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.Informacion)
+      CInformacion_P33_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
       flujo_destino_rtf = IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P33_02" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
 
       texto = mostrar_mensaje("Titulo_DB_SU_Info_P33_02", False, MsgBoxStyle.Information, "")
       texto_pregunta = texto
 
-      CInformacion_P33_02.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.Informacion)
+      CInformacion_P33_02.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
       flujo_destino_rtf = IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P33_03" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
 
       texto = mostrar_mensaje("Titulo_DB_SU_Info_P33_03", False, MsgBoxStyle.Information, "")
       texto_pregunta = texto
 
-      CInformacion_P33_03.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.Informacion)
+      CInformacion_P33_03.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
       CAdvertencia_P33_01.mensaxe = mens_adv
       CAdvertencia_P33_02.mensaxe = mens_adv
@@ -416,7 +416,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       texto = mostrar_mensaje("Titulo_DB_SU_Info_P34_01", False, MsgBoxStyle.Information, "")
       texto_pregunta = texto
 
-      CInformacion_P34_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.Informacion)
+      CInformacion_P34_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
       ' The panel 35 information control is loaded here rather than in Cargar_idioma_Panel35. It
       ' gets an empty title and question, unlike the controls above.
@@ -424,7 +424,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       texto = ""
       texto_pregunta = texto
 
-      CInformacion_P35_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.Informacion)
+      CInformacion_P35_01.Cargar_RTF(flujo_destino_rtf, RichTextBoxStreamType.RichText, texto, texto_info, texto_pregunta, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
       CAdvertencia_P34_01.mensaxe = mens_adv
       CAdvertencia_P34_02.mensaxe = mens_adv

@@ -361,6 +361,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
 #Region "Funcions Codigo_Tecnico_DB_SU_Form xerar RTF"
     'Subs que lanzan o formulario de progreso e despois xera o RTF,  
+    ' The status window shows while the step runs; the step closes it.
+    Private Sub Grabando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Rematando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Sub_Rematando_datos()
+    End Sub
+
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Sub_Xerando_datos()
+    End Sub
+
+    Private Sub Form_Codigo_Tecnico_DB_SU_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
     Private Sub Sub_Xerando_datos()
         ' A failure while building the RTF is discarded. The progress window below is still
         ' closed.

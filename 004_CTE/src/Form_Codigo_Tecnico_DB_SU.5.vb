@@ -114,7 +114,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             f.TituloImaxe = sTexto_imaxe
             f.ShowDialog()
         Else
-            Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.modo_informacion)
+            Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas))), RichTextBoxStreamType.RichText)
 
             f.StartPosition = FormStartPosition.CenterScreen

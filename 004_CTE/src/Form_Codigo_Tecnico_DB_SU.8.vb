@@ -179,7 +179,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' The titles and footer passed to the viewer are empty strings.
     ''' </summary>
     Private Sub Cargar_idioma_Panel_01(ByVal idioma As IdiomasUtilidades.Idiomas)
-        Control_informacion_P01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P01 & get_extenxion_rtf_del_idioma(idioma)))
+        Control_informacion_P01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText)
 
         Dim titulo As String
         titulo = ""
@@ -225,7 +225,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' </summary>
     Private Sub Lkl_P01_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim visorRTF As Form_Informacion_Rtf
-        visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.completo)
+        visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         visorRTF.titulo_formulario = mostrar_mensaje("DB_SU_Terminoloxia")
         visorRTF.Titulo = visorRTF.titulo_formulario
         visorRTF.pe_de_paxina = ""
@@ -235,7 +235,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
     Private Sub Lkl_P01_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim visorRTF As Form_Informacion_Rtf
-        visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.completo)
+        visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         visorRTF.titulo_formulario = mostrar_mensaje("488")
         visorRTF.Titulo = visorRTF.titulo_formulario
         visorRTF.pe_de_paxina = ""
@@ -348,8 +348,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' </summary>
     Private Sub Mostrar_informacion(ByVal nome_rtf As String, ByVal codigo_mensaxe As String, ByVal cod_titulo As String, ByVal titulo As String)
         Dim visor As Form_Informacion_Rtf
-        visor = New Form_Informacion_Rtf()
-        visor.tipo_visualizador = Form_Informacion_Rtf.visualizar_rtf.completo
+        visor = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         If cod_titulo <> "" Then
             visor.titulo_formulario = IdiomasUtilidades.cargar_mensaxe(cod_titulo, idiomaToInt)
         ElseIf titulo <> "" Then

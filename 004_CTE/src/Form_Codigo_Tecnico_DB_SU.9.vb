@@ -161,7 +161,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' and help text stay separate for each version (CAdvertencia_P07_01_A / _B,
             ' CInformacion_P07_01_A / _B).
             Select Case _tipo_de_obra
-                Case Tipo_de_obras.OE_Sin_soportes_sin_malla_contra_pajaros, Tipo_de_obras.Sin_soportes_con_malla_contra_pajaros, Tipo_de_obras.OE_Con_soportes_sin_malla_contra_pajaros, Tipo_de_obras.OE_Con_soportes_con_malla_contra_pajaros
+                Case Tipos_de_datos.Enumerados.Tipo_de_obras.OE_Sin_soportes_sin_malla_contra_pajaros, Tipos_de_datos.Enumerados.Tipo_de_obras.Sin_soportes_con_malla_contra_pajaros, Tipos_de_datos.Enumerados.Tipo_de_obras.OE_Con_soportes_sin_malla_contra_pajaros, Tipos_de_datos.Enumerados.Tipo_de_obras.OE_Con_soportes_con_malla_contra_pajaros
                     ' Only one of the A/B versions may be visible at a time. The version not
                     ' chosen is hidden first, so a version shown on an earlier tick does not stay
                     ' next to the new one.

@@ -700,7 +700,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Ctrl_loxitudes_evacuacion.Desactivar_control = True
         Me.Ctrl_loxitudes_evacuacion.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_loxitudes_evacuacion.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Ctrl_loxitudes_evacuacion.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_loxitudes_evacuacion.Location = New System.Drawing.Point(9, 28)
     End Sub
 End Class

@@ -1,0 +1,250 @@
+Imports Idiomas.IdiomasUtilidades
+Imports Tipos_de_datos
+Imports Tipos_de_datos.Estructuras
+Imports controles
+
+Partial Public Class Form_Codigo_Tecnico_DB_SI
+    Inherits formulario_resx.form_resx
+
+#Region "Sectores, recintos, locais, portas e escaleiras na BD"
+    ''' <summary>
+    ''' Writes one row per element into taboa, replacing what it held: each public field of the
+    ''' structure goes into the column of the same name, where the table has one. Values go as
+    ''' parameters.
+    ''' </summary>
+    Private Sub Gardar_estruturas_na_BD(ByVal taboa As String, ByVal elementos As IList)
+        Dim acceso As New Acceso_datos.Acceso_datos
+        Dim sError As String = ""
+        acceso.conexion = _conexionP
+        Dim ds As DataSet = acceso.ejecuta_consulta("SELECT * FROM " & taboa, sError)
+        If sError <> "" Then Exit Sub
+        Dim columnas As DataColumnCollection = ds.Tables(0).Columns
+        Dim abrir As Boolean = _conexionP.State <> ConnectionState.Open
+        If abrir Then _conexionP.Open()
+        Try
+            Dim borrar As New OleDb.OleDbCommand("DELETE FROM " & taboa, _conexionP)
+            borrar.ExecuteNonQuery()
+            If elementos Is Nothing Then Exit Sub
+            For Each e As Object In elementos
+                Dim nomes As New List(Of String)
+                Dim insercion As New OleDb.OleDbCommand("", _conexionP)
+                Dim valores As New List(Of Object)
+                For Each f As Reflection.FieldInfo In e.GetType().GetFields()
+                    If columnas.Contains(f.Name) AndAlso (f.FieldType.IsPrimitive Or f.FieldType.IsEnum Or f.FieldType Is GetType(String)) Then
+                        nomes.Add(f.Name)
+                        Dim v As Object = f.GetValue(e)
+                        If v Is Nothing Then v = ""
+                        If f.FieldType.IsEnum Then v = Convert.ToInt32(v)
+                        valores.Add(v)
+                    End If
+                Next
+                Dim comando As New OleDb.OleDbCommand("INSERT INTO " & taboa & " (" & String.Join(", ", nomes.ToArray()) & ") VALUES (" & _
+                                                      String.Join(", ", Array.ConvertAll(nomes.ToArray(), Function(n As String) "?")) & ")", _conexionP)
+                For i As Integer = 0 To nomes.Count - 1
+                    comando.Parameters.AddWithValue(nomes(i), valores(i))
+                Next
+                comando.ExecuteNonQuery()
+            Next
+        Finally
+            If abrir Then _conexionP.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads taboa in the order of columna_orde into structures of type tipo, each field from the
+    ''' column of the same name. Nothing when the table is missing or empty.
+    ''' </summary>
+    Private Function Cargar_estruturas_da_BD(ByVal taboa As String, ByVal columna_orde As String, ByVal tipo As Type) As Array
+        Dim acceso As New Acceso_datos.Acceso_datos
+        Dim sError As String = ""
+        acceso.conexion = _conexionP
+        Dim ds As DataSet = acceso.ejecuta_consulta("SELECT * FROM " & taboa & " ORDER BY " & columna_orde, sError)
+        If sError <> "" OrElse ds.Tables(0).Rows.Count = 0 Then Return Nothing
+        Dim elementos As Array = Array.CreateInstance(tipo, ds.Tables(0).Rows.Count)
+        For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
+            Dim dr As DataRow = ds.Tables(0).Rows(i)
+            Dim e As Object = Activator.CreateInstance(tipo)
+            For Each f As Reflection.FieldInfo In tipo.GetFields()
+                If ds.Tables(0).Columns.Contains(f.Name) AndAlso Not IsDBNull(dr(f.Name)) Then
+                    Dim v As Object = dr(f.Name)
+                    If f.FieldType.IsEnum Then
+                        v = [Enum].ToObject(f.FieldType, Convert.ToInt32(v))
+                    ElseIf f.FieldType Is GetType(Boolean) Then
+                        v = CBool(v)
+                    ElseIf f.FieldType.IsPrimitive Or f.FieldType Is GetType(String) Then
+                        v = Convert.ChangeType(v, f.FieldType)
+                    Else
+                        Continue For
+                    End If
+                    f.SetValue(e, v)
+                End If
+            Next
+            elementos.SetValue(e, i)
+        Next
+        Return elementos
+    End Function
+
+    Private Function Cargar_os_sectores_da_BD() As Estructuras.Sectores
+        Dim s As New Estructuras.Sectores
+        s.sectores = CType(Cargar_estruturas_da_BD("DB_SI_Sectores", "iPosicion_sector", GetType(Estructuras.Sector)), Estructuras.Sector())
+        Return s
+    End Function
+
+    Private Sub Gardar_sectores_na_BD(ByVal s As Estructuras.Sectores)
+        If s.sectores IsNot Nothing Then
+            For i As Integer = 0 To s.sectores.Length - 1
+                s.sectores(i).iPosicion_sector = i
+            Next
+        End If
+        Gardar_estruturas_na_BD("DB_SI_Sectores", s.sectores)
+    End Sub
+
+    Private Sub Cargar_os_locais_da_BD()
+        Dim l As New Estructuras.Tipo_locais
+        l.Locais = CType(Cargar_estruturas_da_BD("DB_SI_Locais", "posicion_local", GetType(Estructuras.Tipo_local)), Estructuras.Tipo_local())
+        Ctrl_locais.Locais = l
+        Ctrl_dotacions.Locais = l
+    End Sub
+
+    Private Sub Gardar_Locais_na_BD(ByVal l As Estructuras.Tipo_locais)
+        If l.Locais IsNot Nothing Then
+            For i As Integer = 0 To l.Locais.Length - 1
+                l.Locais(i).posicion_local = i
+            Next
+        End If
+        Gardar_estruturas_na_BD("DB_SI_Locais", l.Locais)
+    End Sub
+
+    ''' <summary>
+    ''' The rooms, with their exits, go to every control that lists them.
+    ''' </summary>
+    Private Sub Cargar_os_recintos_da_BD()
+        Dim rs As New Estructuras.Recintos_novos
+        rs.Recintos = CType(Cargar_estruturas_da_BD("DB_SI_Recintos", "ID_recinto", GetType(Estructuras.Recinto_novo)), Estructuras.Recinto_novo())
+        Cargar_as_saidas_dos_recintos_da_BD(rs)
+        Ctrl_recintos.Recintos = rs
+        Ctrl_saidas_recintos.Recintos = rs
+        Ctrl_loxitudes_evacuacion.Recintos = rs
+        Ctrl_dotacions.Recintos = rs
+        Ctrl_portas_de_evacuacion.Engadir_recinto(rs, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Named rooms only, numbered in order as Gardar_as_saidas_dos_recintos_BD numbers them, so
+    ''' each room finds its exits again.
+    ''' </summary>
+    Private Sub Gardar_Recintos_na_BD(ByVal rs As Estructuras.Recintos_novos)
+        Dim gardar As New List(Of Estructuras.Recinto_novo)
+        If rs.Recintos IsNot Nothing Then
+            For Each r As Estructuras.Recinto_novo In rs.Recintos
+                If r.Nome_recinto <> "" Then
+                    r.ID_recinto = gardar.Count
+                    gardar.Add(r)
+                End If
+            Next
+        End If
+        Gardar_estruturas_na_BD("DB_SI_Recintos", gardar)
+        Gardar_as_saidas_dos_recintos_BD(rs)
+    End Sub
+
+    Private Sub Cargar_as_portas_de_evacuacion_da_BD()
+        Dim p As New Estructuras.Portas_de_evacuacion
+        p.portas_de_evacuacion = CType(Cargar_estruturas_da_BD("DB_SI_Portas_de_evacuacion", "Posicion", GetType(Estructuras.Porta_de_evacuacion)), Estructuras.Porta_de_evacuacion())
+        Ctrl_portas_de_evacuacion.Portas_de_evacuacion = p
+    End Sub
+
+    Private Sub Gardar_portas_de_evacuacion_na_BD(ByVal p As Estructuras.Portas_de_evacuacion)
+        Gardar_estruturas_na_BD("DB_SI_Portas_de_evacuacion", p.portas_de_evacuacion)
+    End Sub
+
+    Private Sub Cargar_as_escaleiras_da_BD()
+        Dim e As New Estructuras.Escaleiras
+        e.escaleiras = CType(Cargar_estruturas_da_BD("DB_SI_Escaleiras", "Posicion", GetType(Estructuras.Escaleira)), Estructuras.Escaleira())
+        Ctrl_escaleiras.Escaleiras = e
+    End Sub
+
+    Private Sub Gardar_Escaleiras_na_BD(ByVal e As Estructuras.Escaleiras)
+        If e.escaleiras IsNot Nothing Then
+            For i As Integer = 0 To e.escaleiras.Length - 1
+                e.escaleiras(i).Posicion = i
+            Next
+        End If
+        Gardar_estruturas_na_BD("DB_SI_Escaleiras", e.escaleiras)
+    End Sub
+#End Region
+
+#Region "Resistencia ao lume da estrutura (DB-SI 6)"
+    ''' <summary>
+    ''' Shows the structural fire data of sector pos of the list in panel 28.
+    ''' </summary>
+    Private Sub Cargar_datos_do_sector_do_listado(ByVal s As Estructuras.Sectores, ByVal pos As Integer)
+        If s.sectores Is Nothing OrElse pos < 0 OrElse pos >= s.sectores.Length Then
+            Txt_P28_uso_sector.Text = ""
+            Exit Sub
+        End If
+        Txt_P28_uso_sector.Text = s.sectores(pos).sUso_previsto
+        Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(s.sectores(pos)))
+        Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Text = CStr(s.sectores(pos).Tempo_equivalente_de_exposicion_ao_lume)
+    End Sub
+
+    ''' <summary>
+    ''' Equivalent time of fire exposure, DB-SI annex B: te = kb wf kc qf,d, with the design fire
+    ''' load qf,d = qf,k m dq1 dq2 dn dc and the ventilation factor
+    ''' wf = (6/H)^0.3 [0.62 + 90 (0.4 - av)^4 / (1 + bv ah)], at least 0.5, where av = Av/Af,
+    ''' ah = Ah/Af and bv = 12.5 (1 + 10 av - av^2). In minutes, rounded.
+    ''' </summary>
+    Private Function Calcular_tempo_equivalente_de_exposicion_DB_SI(ByVal s As Estructuras.Sector) As Double
+        If s.Superficie_construida_do_solo_do_sector_Af <= 0 Or s.Altura_H_do_sector_H <= 0 Then Return 0
+        Dim av As Double = Math.Min(Math.Max(s.Superficie_das_aberturas_en_fachada_Av / s.Superficie_construida_do_solo_do_sector_Af, 0.025), 0.25)
+        Dim ah As Double = s.Superficie_das_aberturas_en_teito_Ah / s.Superficie_construida_do_solo_do_sector_Af
+        Dim bv As Double = 12.5 * (1 + 10 * av - av ^ 2)
+        Dim wf As Double = Math.Max((6 / s.Altura_H_do_sector_H) ^ 0.3 * (0.62 + 90 * (0.4 - av) ^ 4 / (1 + bv * ah)), 0.5)
+        Dim qfd As Double = s.Valor_densidade_de_carga_do_lume_Qfk * s.Valor_material_incendiado_m * s.Valor_superficie_Q1q * _
+                            s.Valor_actividade_Q2q * s.Valor_medidas_activas_voluntarias_Qn * s.Valor_Altura_de_evacuacion_Qc
+        Return Math.Round(s.Coeficiente_de_conversion_Kb * wf * s.Valor_material_da_seccion_transversal_Kc * qfd)
+    End Function
+#End Region
+
+#Region "paneis 28, 30 e 31"
+    Private Sub Cargar_idioma_Panel28(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Control_advertencia_P28_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P28_02, False, MsgBoxStyle.Information, "")
+        For Each c As control_advertencia In New control_advertencia() {Control_advertencia_P28_01A, Control_advertencia_P28_01B, Control_advertencia_P28_01C, Control_advertencia_P28_01D, Control_advertencia_P28_01E}
+            c.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P28_01, False, MsgBoxStyle.Information, "")
+        Next
+    End Sub
+
+    Private Sub Cargar_idioma_Panel30(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Control_informacion_P30_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P30_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
+        Control_informacion_P30_02.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P30_02 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
+        Control_advertencia_P30_01.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P30_01, False, MsgBoxStyle.Information, "")
+        Control_advertencia_P30_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P30_01, False, MsgBoxStyle.Information, "")
+    End Sub
+
+    Private Sub Cargar_idioma_Panel31(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Control_informacion_P31_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P31_01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
+        Control_informacion_P31_02.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P31_02 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
+    End Sub
+
+    Private Sub Ocultar_controis_panel30()
+        Control_advertencia_P30_01.Visible = False
+        Control_advertencia_P30_02.Visible = False
+    End Sub
+#End Region
+
+#Region "Dotacions"
+    ''' <summary>
+    ''' The general installations of the building (DB-SI 4), with nothing installed yet.
+    ''' </summary>
+    Private Function Crear_dotacion_xeral_nova() As Estructuras.Dotacion
+        Dim d As New Estructuras.Dotacion
+        d.ID_local = -1
+        d.ID_recinto = -1
+        d.eTipo_dotacion = Enumerados.Tipo_dotacion.O_XERAL
+        d.sNome_dotacion = cargar_mensaxe("dotacion_xeral", idiomaToInt)
+        d.sTipo_dotacion = ""
+        d.sUso_previsto = ""
+        Return d
+    End Function
+#End Region
+
+End Class
