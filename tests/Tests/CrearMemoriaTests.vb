@@ -203,4 +203,22 @@ Public Class CrearMemoriaTests
         End Using
         Assert.Contains("Planta baixa", Ler(IO.Path.Combine(dir, "01 Memoria", "Memoria descritiva_gal.rtf")))
     End Sub
+    <Fact>
+    Public Sub Un_documento_sen_o_seu_rtf_xerado_non_se_compon()
+        Dim p As OleDb.OleDbConnection = Nothing
+        Dim dir As String = Proxecto(p, 20)
+        IO.File.Delete(IO.Path.Combine(dir, "02 Planos", "planos_proba_gen.rtf"))
+        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_estudio_previo", "estudo_previo", 20)
+        Using d As New Dialogos(True), f As New Crear_Memoria.Form_crear_memoria(cat, p, BD_temporal.Copia("General.mdb"))
+            f.ruta_proxecto = dir
+            f.add_idioma("galego")
+            f.Show()
+            Control(Of RadioButton)(f, "Quavirix_estudo_previo").Checked = True
+            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
+            ' Saved in the states table, but with no generated file: only the notice that nothing can be composed.
+            Assert.Single(d.mensaxes)
+            Assert.Empty(d.avisos)
+        End Using
+        Assert.False(IO.File.Exists(IO.Path.Combine(dir, "01 Memoria", "memoria_estudo_previo_gal.rtf")))
+    End Sub
 End Class

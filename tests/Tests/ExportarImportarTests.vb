@@ -30,40 +30,69 @@ Public Class ExportarImportarTests
         Return dir
     End Function
 
-    <Fact>
-    Public Sub Un_proxecto_exportado_a_mem_importase_noutro_cartafol()
-        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim dir As String = Proxecto(raiz)
-        Dim saida As String = IO.Path.Combine(raiz, "exportados")
-        Dim destino As String = IO.Path.Combine(raiz, "importados")
+    ''' <summary>Exports the project through the export window, the attached documents left out; gives the .mem file.</summary>
+    Private Shared Function Exportar(ByVal dir As String, ByVal saida As String) As String
         IO.Directory.CreateDirectory(saida)
-        IO.Directory.CreateDirectory(destino)
-
         Using f As New ExportarImportar.Form_exportar_proxecto(dir)
             Assert.True(f.proxecto_cargado)
             f.Show()
             Assert.Equal("Casa.mem", Control(Of TextBox)(f, "txt_Arquivo").Text)
             Control(Of TextBox)(f, "txt_Directorio").Text = saida
-            ' The attached documents stay out of the export.
             Control(Of CheckBox)(f, "chk_docAsociados").Checked = False
             Control(Of Button)(f, "btn_Exportar").PerformClick()
         End Using
-        Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
+        Return IO.Path.Combine(saida, "Casa.mem")
+    End Function
 
-        Dim importado As String
+    ''' <summary>Imports the .mem file into destino through the import window; gives the project folder it made, or "".</summary>
+    Private Shared Function Importar(ByVal mem As String, ByVal destino As String) As String
         Using f As New ExportarImportar.Form_importar_proxecto
             f.Show()
-            f.Arquivo_mem = IO.Path.Combine(saida, "Casa.mem")
+            f.Arquivo_mem = mem
             Control(Of TextBox)(f, "txt_Directorio").Text = destino
             Control(Of Button)(f, "btn_Importar").PerformClick()
-            Assert.True(f.importacion_hecha)
-            importado = f.ruta_proxecto
+            Return If(f.importacion_hecha, f.ruta_proxecto, "")
         End Using
+    End Function
+
+    <Fact>
+    Public Sub Un_proxecto_exportado_a_mem_importase_noutro_cartafol()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
+        Dim destino As String = IO.Path.Combine(raiz, "importados")
+        IO.Directory.CreateDirectory(destino)
+
+        Dim importado As String = Importar(mem, destino)
 
         Assert.Equal(IO.Path.Combine(destino, "Casa"), importado)
         Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
         Assert.False(IO.File.Exists(IO.Path.Combine(importado, "05 Documentos asociados", "foto.txt")))
         Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(importado, "P_000001.mdb"))
         Assert.Equal("Casa", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Importar_onde_xa_esta_o_proxecto_non_o_sobrescribe()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
+        Dim destino As String = IO.Path.Combine(raiz, "importados")
+        IO.Directory.CreateDirectory(destino)
+        Dim memoria As String = IO.Path.Combine(Importar(mem, destino), "01 Memoria", "memoria.rtf")
+        IO.File.WriteAllText(memoria, "cambiada")
+
+        ' The notice that the folder is already there is answered as it shows.
+        Dim avisos As Integer = 0
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is Idiomas.Form_mensaxe).ToArray()
+                                            avisos += 1
+                                            f.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Assert.Equal("", Importar(mem, destino))
+        End Using
+        Assert.Equal(1, avisos)
+        Assert.Equal("cambiada", IO.File.ReadAllText(memoria))
     End Sub
 End Class
