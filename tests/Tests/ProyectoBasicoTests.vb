@@ -1,0 +1,57 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class ProyectoBasicoTests
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>
+    ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
+    ''' with a project folder inside it; the current directory moves to the program folder.
+    ''' </summary>
+    Friend Shared Function Cartafoles(ByVal dir As String, ByVal nom As String, ByVal modelo As String) As String
+        Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
+        IO.Directory.CreateDirectory(programa & dir.Replace("\", IO.Path.DirectorySeparatorChar))
+        IO.Directory.CreateDirectory(proxecto & dir.Replace("\", IO.Path.DirectorySeparatorChar))
+        IO.File.WriteAllText(programa & dir.Replace("\", IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar & nom & ".rtf", "{\rtf1 " & modelo & "\par}")
+        Environment.CurrentDirectory = programa
+        Return proxecto
+    End Function
+
+    Friend Shared Function Xerado(ByVal proxecto As String, ByVal dir As String, ByVal nom As String) As String
+        Return IO.File.ReadAllText(proxecto & dir.Replace("\", IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar & nom & "_gen.rtf")
+    End Function
+
+    Friend Shared Sub Premer(ByVal f As Form, ByVal boton As String)
+        CType(f.Controls.Find(boton, True)(0), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Os_datos_da_parcela_gardanse_e_dan_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_datos_finca_gal", "Datos da parcela")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_datos_finca
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            f.Controls.Find("tb_superficie_parcela", True)(0).Text = "850"
+            f.Controls.Find("tb_linde_N", True)(0).Text = "Rua Nova"
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Superficie_parcela, Linde_norte FROM Pro_Nec_Dat_Fin")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal(850.0, CDbl(t.Rows(0)("Superficie_parcela")))
+        Assert.Equal("Rua Nova", t.Rows(0)("Linde_norte").ToString())
+        Assert.Equal(4, BD_temporal.Ler(p, "SELECT * FROM datos_finca_lindes").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 13 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Datos da parcela", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_datos_finca_gal"))
+    End Sub
+End Class
