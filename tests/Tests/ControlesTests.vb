@@ -195,4 +195,19 @@ Public Class ControlesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub O_compas_devolve_a_orientacion_premida()
+        Using brujula As New controles.Form_brujula
+            brujula.Show()
+            Dim botons = brujula.Controls.OfType(Of Button)().Where(Function(b) b.Text <> "").ToList()
+            Assert.Equal(8, botons.Count)
+            ' North stands above south, east to the right of west.
+            Dim boton As Func(Of String, Button) = Function(t) botons.Single(Function(b) b.Text = t)
+            Assert.True(boton("N").Top < boton("S").Top And boton("E").Left > boton("O").Left)
+            boton("SE").PerformClick()
+            Assert.Equal("SE", brujula.opcion)
+            Assert.Equal(DialogResult.OK, brujula.DialogResult)
+        End Using
+    End Sub
+
 End Class
