@@ -7,6 +7,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
 #Region "xml do apartado"
 
+    ''' <summary>
+    ''' Sections 2 to 7 carry their text under DB_SU_seccion_N, as section 8 does.
+    ''' </summary>
+    Private Function XML_DB_SU_Seccion(ByVal n As Integer) As String
+        Return "<DB_SU_seccion_" & n & ">" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_seccion_" & n, idiomaToInt, "Textos_xml_DB_SU", False) & "</DB_SU_seccion_" & n & ">"
+    End Function
+
+    Private Function XML_DB_SU_Seccion_2() As String
+        Return XML_DB_SU_Seccion(2)
+    End Function
+
+    Private Function XML_DB_SU_Seccion_3() As String
+        Return XML_DB_SU_Seccion(3)
+    End Function
+
+    Private Function XML_DB_SU_Seccion_4() As String
+        Return XML_DB_SU_Seccion(4)
+    End Function
+
+    Private Function XML_DB_SU_Seccion_5() As String
+        Return XML_DB_SU_Seccion(5)
+    End Function
+
+    Private Function XML_DB_SU_Seccion_6() As String
+        Return XML_DB_SU_Seccion(6)
+    End Function
+
+    Private Function XML_DB_SU_Seccion_7() As String
+        Return XML_DB_SU_Seccion(7)
+    End Function
+
     Private Function XML_DB_SU_Seccion_8() As String
 
         Dim xml As String
