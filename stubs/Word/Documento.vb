@@ -45,6 +45,7 @@ Public Class Aplicacion
         End Get
     End Property
 
+    ''' <summary>The window of the active document, whose Selection is the application's.</summary>
     Public ReadOnly Property ActiveWindow As Aplicacion
         Get
             Return Me

@@ -1,5 +1,6 @@
 ' The interop namespaces of each Word release the program tries, newest first: each Application is the stand-in word
-' processor (Documento.vb) reporting its own release number, and makes documents of its own Document class.
+' processor (Documento.vb) reporting its own release number, and makes documents of its own Document class; CreateObject finds
+' each release's ApplicationClass by its ProgId (Word.Application.8 to Word.Application.12).
 
 Namespace Global.word97
     ''' <summary>Word 97.</summary>
@@ -15,6 +16,7 @@ Namespace Global.word97
         End Function
     End Class
 
+    <System.Runtime.InteropServices.ProgId("Word.Application.8")>
     Public Class ApplicationClass
         Inherits Application
     End Class
@@ -51,6 +53,7 @@ Namespace Global.word2000
         End Function
     End Class
 
+    <System.Runtime.InteropServices.ProgId("Word.Application.9")>
     Public Class ApplicationClass
         Inherits Application
     End Class
@@ -87,6 +90,7 @@ Namespace Global.word2002
         End Function
     End Class
 
+    <System.Runtime.InteropServices.ProgId("Word.Application.10")>
     Public Class ApplicationClass
         Inherits Application
     End Class
@@ -123,6 +127,7 @@ Namespace Global.word2003
         End Function
     End Class
 
+    <System.Runtime.InteropServices.ProgId("Word.Application.11")>
     Public Class ApplicationClass
         Inherits Application
     End Class
@@ -163,6 +168,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Function
     End Class
 
+    <System.Runtime.InteropServices.ProgId("Word.Application.12")>
     Public Class ApplicationClass
         Inherits Application
     End Class
