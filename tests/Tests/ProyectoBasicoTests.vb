@@ -54,4 +54,25 @@ Public Class ProyectoBasicoTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 13 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
         Assert.Contains("Datos da parcela", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_datos_finca_gal"))
     End Sub
+    <Fact>
+    Public Sub A_definicion_do_traballo_garda_o_texto_e_o_pon_no_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        ' The text goes in through the general template (Plantilla), at its mark.
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Plantilla", "Definicion: mem_texto_rtf_mem")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_def_trabajo
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("TextControl_011", True)(0), controles.TextControl_01).TextControl.Text = "Vivenda unifamiliar"
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 12 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.True(IO.File.Exists(proxecto & "/07 BD/Textos/Form_Proyecto_Basico_def_trabajo/TextControl_011"))
+        Assert.Contains("Vivenda unifamiliar", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_def_trabajo_gal"))
+    End Sub
 End Class

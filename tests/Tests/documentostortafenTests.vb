@@ -72,4 +72,25 @@ Public Class documentostortafenTests
         Assert.Equal("EXP-42", BD_temporal.Ler(p, "SELECT expediente FROM tortafen_solicitud_visado").Rows(0)(0).ToString())
         Assert.Contains("Expediente EXP-42", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "solicitud_visado_gal"))
     End Sub
+    <Fact>
+    Public Sub O_certificado_de_solidez_garda_o_destino_do_local_e_o_certifica()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_certificacion_solidez", "Control_lista_axentes_representante", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "certificacion_solidez_gal", "Local destinado a @local_funcion!, en @local_direccion!")
+
+        Using f As New documentos_tortafen.frm_certificacion_solidez
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            f.Controls.Find("tb_destino_local", True)(0).Text = "oficina"
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal("oficina", BD_temporal.Ler(p, "SELECT local_funcion FROM tortafen_certificacion_solidez").Rows(0)(0).ToString())
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 7 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Local destinado a oficina, en Rua Nova 3", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "certificacion_solidez_gal"))
+    End Sub
 End Class
