@@ -20,19 +20,19 @@ Partial Public Class Form_DB_HE
 
                 ' FixNull is applied to every column so an empty database field does not reach the
                 ' Text property directly.
-                Me.ccf_PorcentaxeOcos_alta_N.Text = funciones.FixNull(dr("N_alta"))
-                Me.ccf_PorcentaxeOcos_alta_E.Text = funciones.FixNull(dr("E_alta"))
-                Me.ccf_PorcentaxeOcos_alta_O.Text = funciones.FixNull(dr("O_alta"))
-                Me.ccf_PorcentaxeOcos_alta_S.Text = funciones.FixNull(dr("S_alta"))
-                Me.ccf_PorcentaxeOcos_alta_SE.Text = funciones.FixNull(dr("SE_alta"))
-                Me.ccf_PorcentaxeOcos_alta_SO.Text = funciones.FixNull(dr("SO_alta"))
+                Me.ccf_PorcentaxeOcos_alta_N.Text = funciones.funciones.FixNull(dr("N_alta"))
+                Me.ccf_PorcentaxeOcos_alta_E.Text = funciones.funciones.FixNull(dr("E_alta"))
+                Me.ccf_PorcentaxeOcos_alta_O.Text = funciones.funciones.FixNull(dr("O_alta"))
+                Me.ccf_PorcentaxeOcos_alta_S.Text = funciones.funciones.FixNull(dr("S_alta"))
+                Me.ccf_PorcentaxeOcos_alta_SE.Text = funciones.funciones.FixNull(dr("SE_alta"))
+                Me.ccf_PorcentaxeOcos_alta_SO.Text = funciones.funciones.FixNull(dr("SO_alta"))
 
-                Me.ccf_PorcentaxeOcos_baixa_N.Text = funciones.FixNull(dr("N_baja"))
-                Me.ccf_PorcentaxeOcos_baixa_E.Text = funciones.FixNull(dr("E_baja"))
-                Me.ccf_PorcentaxeOcos_baixa_O.Text = funciones.FixNull(dr("O_baja"))
-                Me.ccf_PorcentaxeOcos_baixa_S.Text = funciones.FixNull(dr("S_baja"))
-                Me.ccf_PorcentaxeOcos_baixa_SE.Text = funciones.FixNull(dr("SE_baja"))
-                Me.ccf_PorcentaxeOcos_baixa_SO.Text = funciones.FixNull(dr("SO_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_N.Text = funciones.funciones.FixNull(dr("N_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_E.Text = funciones.funciones.FixNull(dr("E_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_O.Text = funciones.funciones.FixNull(dr("O_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_S.Text = funciones.funciones.FixNull(dr("S_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_SE.Text = funciones.funciones.FixNull(dr("SE_baja"))
+                Me.ccf_PorcentaxeOcos_baixa_SO.Text = funciones.funciones.FixNull(dr("SO_baja"))
                 dr = Nothing
             End If
         End If
@@ -43,7 +43,6 @@ Partial Public Class Form_DB_HE
     Friend bool_cambio As Boolean
     Private Controles_radio() As ControlRadioFlat
     Private Controles_check() As System.Windows.Forms.CheckBox
-    Private funciones As funciones.funciones
     Private acceso_bd As Acceso_datos.Acceso_datos
     Public oconn_P As OleDb.OleDbConnection
     Public Arquivo As String
@@ -173,25 +172,25 @@ Partial Public Class Form_DB_HE
                     ElseIf t = "T" Then
                         If .Rows(i)("id") >= 0 And .Rows(i)("id") < array_textbox_paneis.Length Then
                             If array_textbox_paneis(.Rows(i)("id")).Name = ds.Tables(0).Rows(i).Item("Nome") Then
-                                array_textbox_paneis(.Rows(i)("id")).Text = funciones.FixNull(.Rows(i).Item("Descripcion"))
+                                array_textbox_paneis(.Rows(i)("id")).Text = funciones.funciones.FixNull(.Rows(i).Item("Descripcion"))
                             End If
                         End If
                     ElseIf t = "RT" Then
                         If .Rows(i)("id") >= 0 And .Rows(i)("id") < array_RichTb_paneis.Length Then
                             If array_RichTb_paneis(.Rows(i)("id")).Name = ds.Tables(0).Rows(i).Item("Nome") Then
-                                array_RichTb_paneis(.Rows(i)("id")).Text = funciones.FixNull(.Rows(i).Item("Descripcion"))
+                                array_RichTb_paneis(.Rows(i)("id")).Text = funciones.funciones.FixNull(.Rows(i).Item("Descripcion"))
                             End If
                         End If
                     ElseIf t = "CB" Then
                         If .Rows(i)("id") >= 0 And .Rows(i)("id") < array_combos_paneis.Length Then
                             If array_combos_paneis(.Rows(i)("id")).Name = ds.Tables(0).Rows(i).Item("Nome") Then
-                                array_combos_paneis(.Rows(i)("id")).Text = funciones.FixNull(.Rows(i).Item("Descripcion"))
+                                array_combos_paneis(.Rows(i)("id")).Text = funciones.funciones.FixNull(.Rows(i).Item("Descripcion"))
                             End If
                         End If
                     ElseIf t = "TN" Then
                         If .Rows(i)("id") >= 0 And .Rows(i)("id") < array_textbox_num_paneis.Length Then
                             If array_textbox_num_paneis(.Rows(i)("id")).Name = ds.Tables(0).Rows(i).Item("Nome") Then
-                                array_textbox_num_paneis(.Rows(i)("id")).Text = funciones.FixNull(.Rows(i).Item("Descripcion"))
+                                array_textbox_num_paneis(.Rows(i)("id")).Text = funciones.funciones.FixNull(.Rows(i).Item("Descripcion"))
                             End If
                         End If
 
@@ -233,10 +232,10 @@ Partial Public Class Form_DB_HE
             ' With no row, the local variables stay empty, so the climate-record combo may be set
             ' to an empty string below.
             If ds.Tables(0).Rows.Count > 0 Then
-                localidade = funciones.FixNull(ds.Tables(0).Rows(0)("zona_climatica"))
-                valores_tabulados = funciones.FixNull(ds.Tables(0).Rows(0)("valores_tabulados"))
-                registros_climaticos = funciones.FixNull(ds.Tables(0).Rows(0)("registros_climaticos"))
-                Me.tb_altura_localidad.Text = funciones.obten_entero(ds.Tables(0).Rows(0)("altura_localidade"))
+                localidade = funciones.funciones.FixNull(ds.Tables(0).Rows(0)("zona_climatica"))
+                valores_tabulados = funciones.funciones.FixNull(ds.Tables(0).Rows(0)("valores_tabulados"))
+                registros_climaticos = funciones.funciones.FixNull(ds.Tables(0).Rows(0)("registros_climaticos"))
+                Me.tb_altura_localidad.Text = funciones.funciones.obten_entero(ds.Tables(0).Rows(0)("altura_localidade"))
             End If
         End If
 

@@ -51,7 +51,7 @@ Partial Public Class Form_DB_HE
             sRes += "<locales_descripcion>"
             ' The room name goes through the XML/RTF conversion. Other fields are written as they
             ' are.
-            sRes += "<nombre_local>" & funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
+            sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             If estruct_locais(iIndice).boolTipoZona = True Then
                 sRes += "<zona_local> Zona de representación </zona_local>"
 
@@ -76,7 +76,7 @@ Partial Public Class Form_DB_HE
             sRes += "</locales_descripcion>"
 
             sRes += "<locales_calculo>"
-            sRes += "<nombre_local>" & funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
+            sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             sRes += "<puntos_local>" & estruct_locais(iIndice).iNumeroPuntos & "</puntos_local>"
             sRes += "<fm_local>" & estruct_locais(iIndice).Fm & "</fm_local>"
             sRes += "<em_local>" & estruct_locais(iIndice).Em & "</em_local>"
@@ -88,7 +88,7 @@ Partial Public Class Form_DB_HE
             sRes += "</locales_calculo>"
 
             sRes += "<locales_sistema_control>"
-            sRes += "<nombre_local>" & funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
+            sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             sepa = ""
             ' The captions of the checked control options are joined as RTF paragraphs, so they
             ' follow the form's current language. With none checked the element is empty.
@@ -142,7 +142,7 @@ Partial Public Class Form_DB_HE
             sSepa += " \par "
             ' The RTF control words are built first, and the whole fragment is then converted for
             ' XML.
-            sRes += funciones.pasar_texto_a_texto_xml_rtf(sSepa)
+            sRes += funciones.funciones.pasar_texto_a_texto_xml_rtf(sSepa)
         End If
 
         Return sRes

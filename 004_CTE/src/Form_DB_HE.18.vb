@@ -19,7 +19,7 @@ Partial Public Class Form_DB_HE
     Private Sub PorTransmitanciaLimiteMuros(ByVal valor As Double)
         Me.lb_Ulimite_murosN_alta_carga.Text = valor : Me.lb_Ulimite_murosE_alta_carga.Text = valor : Me.lb_Ulimite_murosO_alta_carga.Text = valor : Me.lb_Ulimite_murosS_alta_carga.Text = valor : Me.lb_Ulimite_murosSE_alta_carga.Text = valor : Me.lb_Ulimite_murosSO_alta_carga.Text = valor : Me.lb_Ulimite_murosCTer_alta_carga.Text = valor
         Me.lb_Ulimite_murosN_baja_carga.Text = valor : Me.lb_Ulimite_murosE_baja_carga.Text = valor : Me.lb_Ulimite_murosO_baja_carga.Text = valor : Me.lb_Ulimite_murosS_baja_carga.Text = valor : Me.lb_Ulimite_murosSE_baja_carga.Text = valor : Me.lb_Ulimite_murosSO_baja_carga.Text = valor : Me.lb_Ulimite_murosCTer_baja_carga.Text = valor
-        ValoresUlimite.Ulimite_muros = funciones.obten_doble(valor)
+        ValoresUlimite.Ulimite_muros = funciones.funciones.obten_doble(valor)
     End Sub
     ''' <summary>
     ''' The floor, roof and skylight setters below follow the same pattern: both load panels get the
@@ -27,15 +27,15 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Sub PorTransmitanciaLimiteChan(ByVal valor As Double)
         Me.lb_Ulimite_Solo_alta_carga.Text = valor : Me.lb_Ulimite_Solo_baja_carga.Text = valor
-        ValoresUlimite.Ulimite_chan = funciones.obten_doble(valor)
+        ValoresUlimite.Ulimite_chan = funciones.funciones.obten_doble(valor)
     End Sub
     Private Sub PorTransmitanciaLimiteCuberta(ByVal valor As Double)
         Me.lb_Ulimite_Cuberta_alta_carga.Text = valor : Me.lb_Ulimite_Cuberta_baja_carga.Text = valor
-        ValoresUlimite.Ulimite_cuberta = funciones.obten_doble(valor)
+        ValoresUlimite.Ulimite_cuberta = funciones.funciones.obten_doble(valor)
     End Sub
     Private Sub PorFactorSolarLimiteLucernario(ByVal valor As Double)
         Me.lb_Ulimite_Lucernario_alta_carga.Text = valor : Me.lb_Ulimite_Lucernario_baja_carga.Text = valor
-        ValoresUlimite.Ulimite_lucernario = funciones.obten_doble(valor)
+        ValoresUlimite.Ulimite_lucernario = funciones.funciones.obten_doble(valor)
     End Sub
     ''' <summary>
     ''' Sets the lower mean transmittance from the first letter of the climate zone, in either case.

@@ -22,7 +22,7 @@ Partial Public Class Form_DB_HE
         ' Frsmin follows from the hygrometry class passed in menu, and is set before the build-up
         ' is recalculated below.
         sender.Frsmin = carga_frsimin(obten_entero(menu))
-        sender.Ponher_Temperaturas(T_localidad, dTemperatura_interior, Hr_localidad)
+        sender.Ponher_Temperaturas(Temp_e_Pres.T_localidad, dTemperatura_interior, Temp_e_Pres.Hr_localidad)
         Dim id_contenedor As Integer = sender.Tag
         ' The stored hygrometry class is read back from the control's combo text rather than from
         ' menu.
@@ -136,7 +136,7 @@ Partial Public Class Form_DB_HE
             .Peche = Peche_condensaciones_baixa
             ' Temperatures are set before either calculation below, since both work from the
             ' control's current climate values.
-            .Ponher_Temperaturas(T_localidad, dTemperatura_interior, Hr_localidad)
+            .Ponher_Temperaturas(Temp_e_Pres.T_localidad, dTemperatura_interior, Temp_e_Pres.Hr_localidad)
             If bool_atopado Then
                 ' A build-up with material layers gets the full vapour-pressure calculation. One
                 ' without layers can only yield the surface factor, so the pressure table is
@@ -214,7 +214,7 @@ Partial Public Class Form_DB_HE
     Private Sub Control_DB_HE_ficha_condensaciones_paramentos_alta_CambiaHigrometria(menu As String, sender As Object) _
     Handles Control_DB_HE_ficha_condensaciones_paramentos_alta1.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta2.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta3.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta4.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta5.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta6.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta7.CambiaHigrometria, Control_DB_HE_ficha_condensaciones_paramentos_alta8.CambiaHigrometria
         sender.Frsmin = carga_frsimin(obten_entero(menu))
-        sender.Ponher_Temperaturas(T_localidad, dTemperatura_interior, Hr_localidad)
+        sender.Ponher_Temperaturas(Temp_e_Pres.T_localidad, dTemperatura_interior, Temp_e_Pres.Hr_localidad)
         Dim id_contenedor As Integer = sender.Tag
         If id_contenedor > 0 Then array_oCondensaciones_alta(id_contenedor - 1).iHigrometria = obten_entero(sender.ccf_higrometria.Text)
         Dim id As Integer = sender.Tag

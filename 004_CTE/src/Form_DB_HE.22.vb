@@ -46,13 +46,13 @@ Partial Public Class Form_DB_HE
                 Me.arrayMurosC_Ter_alta(indice_parametro).peche_contacto_terreo.peches = New peche(1) {}
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1")) <> "" Then
                     With Me.arrayMurosC_Ter_alta(indice_parametro).peche_contacto_terreo.peches(0)
-                        .parametros = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1"), Me.oconn_P)
+                        .parametros = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1"), Me.oconn_P)
                     End With
                 End If
 
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2")) <> "" Then
                     With Me.arrayMurosC_Ter_alta(indice_parametro).peche_contacto_terreo.peches(1)
-                        .parametros = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2"), Me.oconn_P)
+                        .parametros = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2"), Me.oconn_P)
 
                     End With
                 End If
@@ -76,14 +76,14 @@ Partial Public Class Form_DB_HE
                 Me.arrayMurosC_Ter_baja(indice_parametro).peche_contacto_terreo.peches = New peche(1) {}
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1")) <> "" Then
                     With Me.arrayMurosC_Ter_baja(indice_parametro).peche_contacto_terreo.peches(0)
-                        .parametros = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1"), Me.oconn_P)
+                        .parametros = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche1"), Me.oconn_P)
 
                     End With
                 End If
 
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2")) <> "" Then
                     With Me.arrayMurosC_Ter_baja(indice_parametro).peche_contacto_terreo.peches(1)
-                        .parametros = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2"), Me.oconn_P)
+                        .parametros = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche2"), Me.oconn_P)
 
                     End With
                 End If
@@ -114,12 +114,12 @@ Partial Public Class Form_DB_HE
                 ' the element keeps whatever it held before, including values from an earlier row
                 ' with the same indice.
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche")) <> "" Then
-                    Me.arraySuelos_alta(indice_parametro).peche_solos.peche = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
+                    Me.arraySuelos_alta(indice_parametro).peche_solos.peche = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
                 End If
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("nome_material")) <> "" Then
                     ' Insulation materials are read through oconn_G, while closures and the saved
                     ' element data use oconn_P. Both connections must be set before loading.
-                    Me.arraySuelos_alta(indice_parametro).peche_solos.material_illamento = funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
+                    Me.arraySuelos_alta(indice_parametro).peche_solos.material_illamento = funciones.funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
                 End If
                 Me.arraySuelos_alta(indice_parametro).peche_solos.opcion = db_carga_peches.Tables(0).Rows(i).Item("tipo_suelo")
                 Me.arraySuelos_alta(indice_parametro).peche_solos.posicion_illamento = db_carga_peches.Tables(0).Rows(i).Item("posicion_aislamiento")
@@ -152,10 +152,10 @@ Partial Public Class Form_DB_HE
                 indice_bd = db_carga_peches.Tables(0).Rows(i).Item("indice")
                 indice_parametro = indice_bd
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche")) <> "" Then
-                    Me.arraySuelos_baja(indice_parametro).peche_solos.peche = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
+                    Me.arraySuelos_baja(indice_parametro).peche_solos.peche = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
                 End If
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("nome_material")) <> "" Then
-                    Me.arraySuelos_baja(indice_parametro).peche_solos.material_illamento = funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
+                    Me.arraySuelos_baja(indice_parametro).peche_solos.material_illamento = funciones.funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
                 End If
                 Me.arraySuelos_baja(indice_parametro).peche_solos.opcion = db_carga_peches.Tables(0).Rows(i).Item("tipo_suelo")
                 Me.arraySuelos_baja(indice_parametro).peche_solos.posicion_illamento = db_carga_peches.Tables(0).Rows(i).Item("posicion_aislamiento")
@@ -214,10 +214,10 @@ Partial Public Class Form_DB_HE
                 indice_bd = db_carga_peches.Tables(0).Rows(i).Item("indice")
                 indice_parametro = indice_bd
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche")) <> "" Then
-                    array_alta(indice_parametro).peche_solos.peche = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
+                    array_alta(indice_parametro).peche_solos.peche = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
                 End If
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("nome_material")) <> "" Then
-                    array_alta(indice_parametro).peche_solos.material_illamento = funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
+                    array_alta(indice_parametro).peche_solos.material_illamento = funciones.funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
                 End If
                 ' The wall tables reuse the floor column tipo_suelo for the element option.
                 array_alta(indice_parametro).peche_solos.opcion = db_carga_peches.Tables(0).Rows(i).Item("tipo_suelo")
@@ -249,10 +249,10 @@ Partial Public Class Form_DB_HE
                 indice_bd = db_carga_peches.Tables(0).Rows(i).Item("indice")
                 indice_parametro = indice_bd
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche")) <> "" Then
-                    array_baja(indice_parametro).peche_solos.peche = funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
+                    array_baja(indice_parametro).peche_solos.peche = funciones.funciones.cargar_cerramiento_CTE(db_carga_peches.Tables(0).Rows(i).Item("Nome_peche"), Me.oconn_P)
                 End If
                 If FixNull(db_carga_peches.Tables(0).Rows(i).Item("nome_material")) <> "" Then
-                    array_baja(indice_parametro).peche_solos.material_illamento = funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
+                    array_baja(indice_parametro).peche_solos.material_illamento = funciones.funciones.cargar_material_CTE(db_carga_peches.Tables(0).Rows(i).Item("nome_material"), Me.oconn_G)
                 End If
                 array_baja(indice_parametro).peche_solos.opcion = db_carga_peches.Tables(0).Rows(i).Item("tipo_suelo")
                 array_baja(indice_parametro).peche_solos.posicion_illamento = db_carga_peches.Tables(0).Rows(i).Item("posicion_aislamiento")

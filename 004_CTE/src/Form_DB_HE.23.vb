@@ -49,14 +49,14 @@ Partial Public Class Form_DB_HE
                     ReDim array_alta(k).peches_ocos.peches(1)
 
 
-                    If funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
-                        array_alta(k).peches_ocos.peches(0) = funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
+                        array_alta(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
 
 
                     End If
 
-                    If funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
-                        array_alta(k).peches_ocos.peches(1) = funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
+                        array_alta(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
 
                     End If
 
@@ -94,13 +94,13 @@ Partial Public Class Form_DB_HE
                     ReDim array_baja(k).peches_ocos.peches(1)
 
 
-                    If funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
-                        array_baja(k).peches_ocos.peches(0) = funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
+                        array_baja(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
 
                     End If
 
-                    If funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
-                        array_baja(k).peches_ocos.peches(1) = funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
+                        array_baja(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
 
                     End If
 
@@ -273,7 +273,7 @@ Partial Public Class Form_DB_HE
     Private Sub tb_altura_localidad_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_altura_localidad.TextChanged
         Dim dato_int As Integer
 
-        dato_int = funciones.obten_entero(sender.text)
+        dato_int = funciones.funciones.obten_entero(sender.text)
         Temp_e_Pres.Altura_localidade = dato_int
         ' Each band is 200 m wide. For example, site 850 m and capital 500 m give a difference of
         ' 350, which is row 1. A site below the capital (negative difference) falls into row 0,
@@ -295,8 +295,8 @@ Partial Public Class Form_DB_HE
                 If ccf_zona_climatica_valores_tabulados.Items.Count > 0 Then ccf_zona_climatica_valores_tabulados.SelectedIndex = 5
         End Select
 
-        funciones.calcula_temperatura_localidad(Temp_e_Pres)
-        funciones.calcula_humedad_relativa_localidad(Temp_e_Pres)
+        funciones.funciones.calcula_temperatura_localidad(Temp_e_Pres)
+        funciones.funciones.calcula_humedad_relativa_localidad(Temp_e_Pres)
 
 
 

@@ -20,8 +20,8 @@ Partial Public Class Form_DB_HE
         Dim d_contribucion_solar_piscina As Double
         Dim temperatura_referencia As String
         ' Column names here must match those used in the inserts below and in cargar_criterios.
-        funciones.compruebaExisteTabla("DB_HE4_valores_criterios", oconn_P, "(Nome_criterio text(255) NULL,Unidade_medida text(50) NULL,Numero_unidades double,Litros double,Demanda double,posicion int,Temperatura_agua_fria double,Temperatura_referencia double)")
-        funciones.compruebaExisteTabla("DB_HE4_valores_contribucion_solar", oconn_P, "(temperatura_referencia text(50) NULL , gasoleo bit,electricidad bit,contribucion_solar double,si_piscina bit,no_piscina bit,contribucion_solar_piscina double,texto_justificacion_no_cumplimiento text NULL)")
+        funciones.funciones.compruebaExisteTabla("DB_HE4_valores_criterios", oconn_P, "(Nome_criterio text(255) NULL,Unidade_medida text(50) NULL,Numero_unidades double,Litros double,Demanda double,posicion int,Temperatura_agua_fria double,Temperatura_referencia double)")
+        funciones.funciones.compruebaExisteTabla("DB_HE4_valores_contribucion_solar", oconn_P, "(temperatura_referencia text(50) NULL , gasoleo bit,electricidad bit,contribucion_solar double,si_piscina bit,no_piscina bit,contribucion_solar_piscina double,texto_justificacion_no_cumplimiento text NULL)")
         sSentencia(0) = "delete from DB_HE4_valores_criterios"
         ' When there is no criteria array nothing is written at all, not even the solar
         ' contribution row or the justification text.
@@ -151,7 +151,7 @@ Partial Public Class Form_DB_HE
                 Me.ccf_db_HE4_criterios_demanda.Text = temperatura_referencia
                 Control_DB_HE4_Contribucion_solar1.Contribucion_proyecto = int_contribucion_solar_general
                 Control_DB_HE4_contribucion_piscina.Contribucion_proyecto = int_contribucion_solar_piscina
-                Me.RichTb_justificacion_imposibilidad_contribucion_solar.Text = funciones.FixNull(just_no_cumplimiento)
+                Me.RichTb_justificacion_imposibilidad_contribucion_solar.Text = funciones.funciones.FixNull(just_no_cumplimiento)
             End If
         End If
     End Sub
@@ -361,7 +361,7 @@ Partial Public Class Form_DB_HE
     Private Sub tb_volumen_botellin_purga_aire_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_volumen_botellin_purga_aire.TextChanged
         If sender.text <> "" Then
             If Me.quavirix_circuito_hidraulico_desaireador_no.Checked = True Then
-                Dim res As Double = funciones.obten_doble(Me.tb_volumen_botellin_purga_aire.Text)
+                Dim res As Double = funciones.funciones.obten_doble(Me.tb_volumen_botellin_purga_aire.Text)
                 If res <> 0 Then
                     ' Control_advertencia52 is shown only when the no-deaerator answer is checked
                     ' and the volume is above 0 and at most 100. For example, 80 shows it, while
@@ -418,7 +418,7 @@ Partial Public Class Form_DB_HE
     Private Sub tb_superficie_captadores_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_superficie_captadores.TextChanged
         ' Empty text leaves dSuperficie_captadores and all panels unchanged.
         If Me.tb_superficie_captadores.Text <> "" Then
-            Me.dSuperficie_captadores = funciones.obten_doble(sender.text)
+            Me.dSuperficie_captadores = funciones.funciones.obten_doble(sender.text)
             ' Thresholds on collector area: 15 shows the up-to-20 panel. 35 shows the over-20
             ' panel, with the no answer of question 8 visible and TransPanel39 hidden. 60 also
             ' checks the si answer, hides the no answer and shows TransPanel39. Exactly 20 counts

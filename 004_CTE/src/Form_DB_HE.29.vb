@@ -69,6 +69,31 @@ Partial Class Form_DB_HE
 
     Private adv_apartado5 As controles.control_advertencia
 
+    ' Limit values of the climatic zone (CargaValoresLimiteZonas, PorTransmitanciaLimite*).
+    Private ValoresUlimite As Ulimite
+    ' Panels the progress bar steps through: eleven at the start, coloca_paneles ReDims it.
+    Private paneles(10) As Panel
+    Private panel_actual As Integer
+    Private panel_mensaxe As New controles.Form_informacion
+    ' Mean-U warnings: 0 to 5 walls, 6 ground contact, 7 floors, 8 roofs, 9 skylights, 10 to 15 openings.
+    Private Advertencias_Um_baja(15) As Advertencia
+    ' Maximum-U warnings of sheet 2 and the nine college (Galicia) warnings beside them.
+    Private Advertencias_Umax_baja(8), Advertencias_Umax_alta(8) As Advertencia
+    Private Advertencias_Umax_baja_colexio(8), Advertencias_Umax_alta_colexio(8) As controles.control_advertencia_azul
+    Private ctr_advertencia_max_colexio_baja1, ctr_advertencia_max_colexio_baja2, ctr_advertencia_max_colexio_baja3, ctr_advertencia_max_colexio_baja4, ctr_advertencia_max_colexio_baja5, ctr_advertencia_max_colexio_baja6, ctr_advertencia_max_colexio_baja7, ctr_advertencia_max_colexio_baja8, ctr_advertencia_max_colexio_baja9 As controles.control_advertencia_azul
+    Private ctr_advertencia_max_colexio_alta1, ctr_advertencia_max_colexio_alta2, ctr_advertencia_max_colexio_alta3, ctr_advertencia_max_colexio_alta4, ctr_advertencia_max_colexio_alta5, ctr_advertencia_max_colexio_alta6, ctr_advertencia_max_colexio_alta7, ctr_advertencia_max_colexio_alta8, ctr_advertencia_max_colexio_alta9 As controles.control_advertencia_azul
+    Private array_advertencias_baja(7), array_advertencias_alta(7) As controles.control_advertencia
+    Private array_advertencias_baja_colexio(7), array_advertencias_alta_colexio(7) As controles.control_advertencia_azul
+    Private array_controles_condensaciones_baixa(7), array_controles_condensaciones_alta(7) As controles.control_DB_HE_ficha_condensaciones_paramentos
+    Private arrayNomesParamentos_baixa(), arrayNomesPeches_baixa(), arrayNomesParamentos_alta(), arrayNomesPeches_alta() As String
+    Private arrayFm_alta() As String
+    Private adv_permeabilidad, adv_condensaciones_superficiales, adv_condensaciones_intersticiales As controles.control_advertencia
+    Private iColexio As Integer
+    Private _zona_climatica As String
+    Private _dTemperatura_interior As Double
+    Private dSuperficie_captadores As Double
+    Private oLocais_iluminacion_calculo(), oLocais_iluminacion_SistemaControl() As controles.control_DB_HE_3_locales_descripcion
+
     ''' <summary>
     ''' Recalculates one element type of the alta set: picks its array, recomputes the averages,
     ''' refreshes the warnings, then checks that type against its maximum transmittance.
