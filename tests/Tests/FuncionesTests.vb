@@ -294,4 +294,24 @@ Public Class FuncionesTests
         Assert.Equal(0, Ler(conexion, "SELECT * FROM Agentes_Documentos").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub As_listas_de_imaxes_dun_formulario_gardanse_e_cargan_por_lista()
+        Dim conexion As OleDbConnection = Base()
+        Dim lista As New ListBox
+        lista.Items.AddRange(New Object() {"planta baixa.jpg", "fachada d'Ana.png"})
+        funciones.funciones.garda_listaImaxes(lista, "Ctrl_ListaImaxen_P00_01", "frm_LE_InstalacionTermica_listas", conexion)
+        Dim outra As New ListBox
+        outra.Items.Add("caldeira.jpg")
+        funciones.funciones.garda_listaImaxes(outra, "Ctrl_ListaImaxen_P00_02", "frm_LE_InstalacionTermica_listas", conexion)
+        lista.Items.RemoveAt(0)
+        funciones.funciones.garda_listaImaxes(lista, "Ctrl_ListaImaxen_P00_01", "frm_LE_InstalacionTermica_listas", conexion)
+
+        Dim cargada As New ListBox
+        cargada.Items.Add("vella.jpg")
+        funciones.funciones.carga_listaImaxes(cargada, "Ctrl_ListaImaxen_P00_01", "frm_LE_InstalacionTermica_listas", conexion)
+        Assert.Equal(New String() {"fachada d'Ana.png"}, cargada.Items.Cast(Of String)().ToArray())
+        funciones.funciones.carga_listaImaxes(cargada, "Ctrl_ListaImaxen_P00_02", "frm_LE_InstalacionTermica_listas", conexion)
+        Assert.Equal(New String() {"caldeira.jpg"}, cargada.Items.Cast(Of String)().ToArray())
+    End Sub
+
 End Class
