@@ -30,6 +30,33 @@ Public Class ProyectoBasicoTests
     End Sub
 
     <Fact>
+    Public Sub O_orzamento_garda_PEM_e_PEC_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Presupuesto", "Proy_Bas_orzamento_gal", "PEM @PEM!")
+
+        Using f As New Proyecto_Basico.Form_Proy_Bas_orzamento
+            f.conexion_p = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_orzamento_valores", True)(0), RadioButton).Checked = True
+            f.Controls.Find("tb_gg", True)(0).Text = "13"
+            f.Controls.Find("tb_bi", True)(0).Text = "6"
+            f.Controls.Find("tb_iva", True)(0).Text = "21"
+            f.Controls.Find("tb1", True)(0).Text = "100000"
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT pem, pec FROM Presupuesto_basico")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("100000", t.Rows(0)("pem").ToString())
+        Assert.Equal("143990", t.Rows(0)("pec").ToString())
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 21 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("PEM 100000", Xerado(proxecto, "\01 Memoria\Presupuesto", "Proy_Bas_orzamento_gal"))
+    End Sub
+    <Fact>
     Public Sub Os_datos_da_parcela_gardanse_e_dan_o_seu_documento()
         Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
         Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")

@@ -1,0 +1,84 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class InstalacionesTests
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    Private Shared Sub Perder_o_foco(ByVal c As Control)
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub As_telecomunicacions_dimensionan_o_recinto_polo_numero_de_vivendas()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_teleco_gal", "Recinto @dimensiones!, tubos @num_tubos!")
+
+        Using f As New Instalaciones.frm_instal_teleco(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            Dim vivendas As Control = f.Controls.Find("Tb_num_viviendas", True)(0)
+            vivendas.Text = "30"
+            Perder_o_foco(vivendas)
+            ProyectoBasicoTests.Premer(f, "WinButton1")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 37 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Recinto 600x600x800, tubos 5", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_teleco_gal"))
+    End Sub
+    <Fact>
+    Public Sub A_auga_fria_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_aguaf_gal", "Auga fria")
+
+        Using f As New Instalaciones.frm_instal_aguaf(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            ProyectoBasicoTests.Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 32 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Auga fria", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_aguaf_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_electricidade_garda_as_seccions_dos_condutores()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_electricidad_gal", "Electricidade")
+
+        Using f As New Instalaciones.frm_instal_electricidad(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            Dim acometida As Instalaciones.Ctrl_seccion_item = CType(f.Controls.Find("Ctrl_seccion_item_01", True)(0), Instalaciones.Ctrl_seccion_item)
+            acometida.Tipo_de_conductor = "Cobre"
+            acometida.Seccion = "16"
+            ProyectoBasicoTests.Premer(f, "WinButton1")
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Acometida_con, Acometida_sec FROM Ins_Ele_Con_Sec_Tab")
+        Assert.Equal("Cobre", t.Rows(0)("Acometida_con").ToString())
+        Assert.Equal("16", t.Rows(0)("Acometida_sec").ToString())
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 36 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Electricidade", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_electricidad_gal"))
+    End Sub
+End Class
