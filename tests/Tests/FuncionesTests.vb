@@ -314,4 +314,25 @@ Public Class FuncionesTests
         Assert.Equal(New String() {"caldeira.jpg"}, cargada.Items.Cast(Of String)().ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Os_datos_do_proxecto_lense_e_cambian_na_sua_base_e_na_lista_de_proxectos()
+        Dim dir As String = Cartafol()
+        IO.File.Copy("P_000001.mdb", IO.Path.Combine(dir, "P_000001.mdb"))
+        IO.File.Copy("General.mdb", IO.Path.Combine(dir, "General.mdb"))
+        Dim p As New OleDbConnection(Jet & IO.Path.Combine(dir, "P_000001.mdb"))
+        Dim g As New OleDbConnection(Jet & IO.Path.Combine(dir, "General.mdb"))
+        Dim acceso As New Acceso_datos.Acceso_datos
+        acceso.conexion = p
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto, version) VALUES ('Casa', '" & dir & "', '2.0.41')"))
+        acceso.conexion = g
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Casa', '" & dir & "')"))
+        acceso.cerrar_conexion()
+
+        Assert.Equal("Casa", funciones.funciones.dato_campo_proyecto(p, "nombre_proy"))
+        Assert.Equal("Casa ""Nova""", funciones.funciones.actualiza_campo_proyecto(p, g, "nombre_proy", "Casa ""Nova"""))
+        Assert.Equal("Casa ""Nova""", funciones.funciones.dato_campo_proyecto(p, "nombre_proy"))
+        Assert.Equal("Casa ""Nova""", Ler(g, "SELECT * FROM Proyectos").Rows(0).Item("nombre_proy"))
+        Assert.Equal(dir & funciones.funciones.ruta_dinamica_das_imaxes_do_proxecto, funciones.funciones.cargar_dir_imaxes_peches_obra(p))
+    End Sub
+
 End Class
