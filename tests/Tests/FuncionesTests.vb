@@ -335,4 +335,16 @@ Public Class FuncionesTests
         Assert.Equal(dir & funciones.funciones.ruta_dinamica_das_imaxes_do_proxecto, funciones.funciones.cargar_dir_imaxes_peches_obra(p))
     End Sub
 
+    <Fact>
+    Public Sub As_taboas_e_columnas_que_faltan_engadense_ao_abrir_un_proxecto_vello()
+        Dim conexion As OleDbConnection = Base()
+        Assert.True(funciones.funciones.compruebaExisteTabla("Pliego_generales_datos", conexion, " (data_licencia DATETIME, numero_licencia text(255)) "))
+        Assert.False(funciones.funciones.compruebaExisteTabla("Pliego_generales_datos", conexion, " (data_licencia DATETIME) "))
+        funciones.funciones.FTabla_inserta_campo_tabla("Pliego_generales_datos", "data_firma_documento", " DATETIME ", conexion)
+        funciones.funciones.FTabla_inserta_campo_tabla("Pliego_generales_datos", "data_firma_documento", " DATETIME ", conexion)
+        Assert.Equal(3, Ler(conexion, "SELECT * FROM Pliego_generales_datos").Columns.Count)
+        Assert.Equal("", funciones.funciones.FTabla_elimina_campo_tabla("Pliego_generales_datos", "numero_licencia", conexion))
+        Assert.False(Ler(conexion, "SELECT * FROM Pliego_generales_datos").Columns.Contains("numero_licencia"))
+    End Sub
+
 End Class
