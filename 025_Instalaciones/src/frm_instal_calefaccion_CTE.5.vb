@@ -140,7 +140,7 @@ Partial Public Class frm_instal_calefaccion_CTE
 #End Region
 
 #Region "validar_Temperaturas"
-    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_exterior_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_exterior.LostFocus
 
         If funciones.funciones.validar_temperatura(txt_exterior_temp_exterior.Text) Then
             temp_modificadas = True
@@ -192,7 +192,7 @@ Partial Public Class frm_instal_calefaccion_CTE
 
     End Sub
 
-    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_exterior_temp_terreno_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_exterior_temp_terreno.LostFocus
 
         If funciones.funciones.validar_temperatura(txt_exterior_temp_terreno.Text) Then
             temp_modificadas = True

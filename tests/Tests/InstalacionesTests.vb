@@ -81,4 +81,55 @@ Public Class InstalacionesTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 36 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
         Assert.Contains("Electricidade", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_electricidad_gal"))
     End Sub
+    ''' <summary>Answers the next modal window of type T that the code opens, then closes it with OK.</summary>
+    Private Shared Sub Responder(Of T As Form)(ByVal resposta As Action(Of T))
+        Dim reloxo As New Timer With {.Interval = 50}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each aberto As Form In Application.OpenForms
+                                        If TypeOf aberto Is T Then
+                                            reloxo.Stop()
+                                            resposta(CType(aberto, T))
+                                            aberto.DialogResult = DialogResult.OK
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+    End Sub
+
+    <Fact>
+    Public Sub A_calefaccion_conta_os_elementos_do_emisor_polas_perdas_do_local()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
+            "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos) VALUES (1, 0)",
+            "INSERT INTO Pro_Nec_Niv_Loc_Tab (id, id_nivel, nombre_local, superficie_local) VALUES (1, 0, 'Salon', '20')")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+
+        Using f As New Instalaciones.frm_instal_calefaccion_CTE(1, p, p, cat)
+            f.ruta_proyecto = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_calefaccion_CTE_gal", "Calefaccion")
+            f.add_idioma("galego")
+            f.Show()
+            ' 20 degrees inside, 0 outside: a wall of 50 m2 with U = 1 to the south loses 1.1 x 1000 W.
+            CType(f.Controls.Find("panel_locales", True)(0).Controls(0), controles.control_locales_calefaccion).ck.Checked = True
+            Dim local As controles.control_perdidas_local = CType(f.Controls.Find("Panel_perdidas", True)(0).Controls(0), controles.control_perdidas_local)
+            Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
+                                                                       ReDim perdas.array_cerramientos(0)
+                                                                       perdas.array_cerramientos(0).sNombre_cerr = "Muro"
+                                                                       perdas.array_cerramientos(0).dKc = 1
+                                                                       perdas.array_cerramientos(0).dSuperficie = 50
+                                                                       perdas.array_cerramientos(0).sOrientacion = "S"
+                                                                       perdas.array_cerramientos(0).iExterior = 2
+                                                                       perdas.dRenovaciones = 0
+                                                                   End Sub)
+            local.btn_perdida.PerformClick()
+            Assert.Equal("1100", local.txt_perdidas.Text)
+            ' 110 W an element: 1100 W take exactly ten.
+            Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisor)
+                                                                  emisor.nombre_radiador = "Radiador 110"
+                                                                  emisor.dW_emitidos = 110
+                                                              End Sub)
+            local.btn_emisor.PerformClick()
+            Assert.Equal("Radiador 110", local.txt_emisores.Text)
+            Assert.Equal("10", local.txt_num_elementos.Text)
+        End Using
+    End Sub
 End Class
