@@ -33,7 +33,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       '
       Me.Ctrl_cond_extraccion_mec_HS3.BackColor = System.Drawing.Color.White
       Me.Ctrl_cond_extraccion_mec_HS3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Ctrl_cond_extraccion_mec_HS3.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Español
+      Me.Ctrl_cond_extraccion_mec_HS3.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
       Me.Ctrl_cond_extraccion_mec_HS3.Location = New System.Drawing.Point(8, 28)
       Me.Ctrl_cond_extraccion_mec_HS3.Modificado = False
       Me.Ctrl_cond_extraccion_mec_HS3.Name = "Ctrl_cond_extraccion_mec_HS3"
@@ -315,7 +315,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       '
       Me.Ctrl_locais_ventas_portas_HS3.BackColor = System.Drawing.Color.White
       Me.Ctrl_locais_ventas_portas_HS3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Ctrl_locais_ventas_portas_HS3.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Español
+      Me.Ctrl_locais_ventas_portas_HS3.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
       Me.Ctrl_locais_ventas_portas_HS3.Locais_programa_de_necesidades = Nothing
       Me.Ctrl_locais_ventas_portas_HS3.Location = New System.Drawing.Point(10, 28)
       Me.Ctrl_locais_ventas_portas_HS3.Modificado = False

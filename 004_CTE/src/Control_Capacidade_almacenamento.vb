@@ -129,7 +129,7 @@ Public Class Control_Capacidade_almacenamento
             form_info_img.ShowDialog()
         Else
             'cargamos o ficheiro
-            form_info = New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.edicion_simple)
+            form_info = New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             ' The resource name is the base name plus the extension for the current language.
             form_info.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
             form_info.StartPosition = FormStartPosition.CenterScreen
@@ -169,7 +169,7 @@ Public Class Control_Capacidade_almacenamento
 #End Region
 
     Private Sub Txt_Pv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Pv.TextChanged
-        Dim d As Double = funciones.obten_doble_NaN(Me.Txt_Pv.Text)
+        Dim d As Double = funciones.funciones.obten_doble_NaN(Me.Txt_Pv.Text)
 
         If (Me._elementos.Espacios_de_almacenamiento_inmediato Is Nothing) Then Exit Sub
         If (Me._elementos.Espacios_de_almacenamiento_inmediato.Length < 1) Then Exit Sub

@@ -251,7 +251,7 @@ Public Class Control_Espazos_de_reserva
             imaxe_01.TituloImaxe = sTexto_imaxe
             imaxe_01.ShowDialog()
         Else
-            Dim forminfo_n_1_o As New controles.Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.solo_visualizacion)
+            Dim forminfo_n_1_o As New controles.Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             ' Text resources are named without an extension and get the extension for the current
             ' language. Images take sArquivo as given, so image names carry ".png".
             forminfo_n_1_o.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)

@@ -267,7 +267,7 @@ Public Class Control_almacens
     Private Sub Cargar_idioma_informacion(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Mensaxe As String = ""
         Dim Sarquivo As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_INFO_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion.Cargar_RTF(Sarquivo, RichTextBoxStreamType.RichText, Mensaxe, "", "", controles.Form_Informacion_Rtf.visualizar_rtf.Pestana)
+        Control_informacion.Cargar_RTF(Sarquivo, RichTextBoxStreamType.RichText, Mensaxe, "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -645,7 +645,7 @@ Public Class Control_almacens
             f.ShowDialog()
 
         Else
-            Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Pestana)
+            Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
             f.StartPosition = FormStartPosition.CenterScreen
 

@@ -345,7 +345,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("478", _idioma)
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""
@@ -648,7 +648,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_01.LinkClicked
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = ""
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""
@@ -657,7 +657,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_02.LinkClicked
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = ""
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""
@@ -666,7 +666,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_04_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_04.LinkClicked
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = ""
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""
@@ -675,7 +675,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_05.LinkClicked
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = ""
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""
@@ -684,7 +684,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Lkl_07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_07.LinkClicked
-        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.informacion)
+        Dim f_informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         f_informacion.titulo_formulario = ""
         f_informacion.Titulo = f_informacion.titulo_formulario
         f_informacion.pe_de_paxina = ""

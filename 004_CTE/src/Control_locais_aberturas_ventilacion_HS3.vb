@@ -385,22 +385,22 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Me.Ckb_03.Checked = e.bTipo_abertura_03
         Me.Ckb_04.Checked = e.bTipo_abertura_04
 
-        Me.Txt_01_01.Text = Format(e.dQv_01, "##########0.##")
-        Me.Txt_02_01.Text = Format(e.dQva_01, "##########0.##")
-        Me.Txt_04_01.Text = Format(e.dArea_proyecto_01, "##########0.##")
+        Me.Txt_01_01.Text = Strings.Format(e.dQv_01, "##########0.##")
+        Me.Txt_02_01.Text = Strings.Format(e.dQva_01, "##########0.##")
+        Me.Txt_04_01.Text = Strings.Format(e.dArea_proyecto_01, "##########0.##")
 
-        Me.Txt_01_02.Text = Format(e.dQv_02, "##########0.##")
-        Me.Txt_02_02.Text = Format(e.dQve_02, "##########0.##")
-        Me.Txt_04_02.Text = Format(e.dArea_proyecto_02, "##########0.##")
+        Me.Txt_01_02.Text = Strings.Format(e.dQv_02, "##########0.##")
+        Me.Txt_02_02.Text = Strings.Format(e.dQve_02, "##########0.##")
+        Me.Txt_04_02.Text = Strings.Format(e.dArea_proyecto_02, "##########0.##")
 
         ' Transfer and mixed openings have a single flow field each.
-        Me.Txt_01_03.Text = Format(e.dQvp_03, "##########0.##")
+        Me.Txt_01_03.Text = Strings.Format(e.dQvp_03, "##########0.##")
 
-        Me.Txt_04_03.Text = Format(e.dArea_proyecto_03, "##########0.##")
+        Me.Txt_04_03.Text = Strings.Format(e.dArea_proyecto_03, "##########0.##")
 
-        Me.Txt_01_04.Text = Format(e.dQv_04, "##########0.##")
+        Me.Txt_01_04.Text = Strings.Format(e.dQv_04, "##########0.##")
 
-        Me.Txt_04_04.Text = Format(e.dArea_proyecto_04, "##########0.##")
+        Me.Txt_04_04.Text = Strings.Format(e.dArea_proyecto_04, "##########0.##")
 
         ' The text handlers recalculate only when a value differs, so the minimums and warnings
         ' are refreshed here for the row just loaded.
@@ -565,7 +565,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = IdiomasUtilidades.cargar_mensaxe("478", _idioma)
         f.Titulo = f.titulo_formulario
@@ -588,7 +588,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Catch ex As Exception
             ' _posicion_control_actual is used unchecked here, so it must point at a valid row
             ' whenever this field can change.
-            Txt_01_01.Text = Format(_elementos.vLocais(_posicion_control_actual).dQv_01, "##########0.##")
+            Txt_01_01.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQv_01, "##########0.##")
             Exit Sub
         End Try
 
@@ -618,7 +618,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_02_01.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_02_01.Text = Format(_elementos.vLocais(_posicion_control_actual).dQva_01, "##########0.##")
+            Txt_02_01.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQva_01, "##########0.##")
             Exit Sub
         End Try
 
@@ -645,7 +645,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_04_01.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_04_01.Text = Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_01, "##########0.##")
+            Txt_04_01.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_01, "##########0.##")
             Exit Sub
         End Try
 
@@ -693,7 +693,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             End If
             ' The format shows at most two decimals and drops trailing zeros, so 48 is shown as
             ' "48" and 48.5 as "48.5".
-            Me.Txt_03_01.Text = Format(e.dArea_DBHS3_01, "#########0.##")
+            Me.Txt_03_01.Text = Strings.Format(e.dArea_DBHS3_01, "#########0.##")
 
             ' The comparison is strict. A project area of exactly 48 against a minimum of 48 shows
             ' no warning.
@@ -719,7 +719,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             If valor02 > e.dArea_DBHS3_02 Then
                 e.dArea_DBHS3_02 = valor02
             End If
-            Me.Txt_03_02.Text = Format(e.dArea_DBHS3_02, "#########0.##")
+            Me.Txt_03_02.Text = Strings.Format(e.dArea_DBHS3_02, "#########0.##")
 
             If e.dArea_DBHS3_02 > e.dArea_proyecto_02 Then
                 Me.Control_advertencia_02.Visible = True
@@ -743,7 +743,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             If valor02 > e.dArea_DBHS3_03 Then
                 e.dArea_DBHS3_03 = valor02
             End If
-            Me.Txt_03_03.Text = Format(e.dArea_DBHS3_03, "#########0.##")
+            Me.Txt_03_03.Text = Strings.Format(e.dArea_DBHS3_03, "#########0.##")
 
             If e.dArea_DBHS3_03 > e.dArea_proyecto_03 Then
                 Me.Control_advertencia_03.Visible = True
@@ -763,7 +763,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             valor01 = 8.0 * e.dQv_04
             e.dArea_DBHS3_04 = valor01
 
-            Me.Txt_03_04.Text = Format(e.dArea_DBHS3_04, "#########0.##")
+            Me.Txt_03_04.Text = Strings.Format(e.dArea_DBHS3_04, "#########0.##")
 
             If e.dArea_DBHS3_04 > e.dArea_proyecto_04 Then
                 Me.Control_advertencia_04.Visible = True
@@ -1081,7 +1081,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_01_02.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_01_02.Text = Format(_elementos.vLocais(_posicion_control_actual).dQv_02, "##########0.##")
+            Txt_01_02.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQv_02, "##########0.##")
             Exit Sub
         End Try
 
@@ -1107,7 +1107,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_02_02.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_02_02.Text = Format(_elementos.vLocais(_posicion_control_actual).dQve_02, "##########0.##")
+            Txt_02_02.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQve_02, "##########0.##")
             Exit Sub
         End Try
 
@@ -1135,7 +1135,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_04_02.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_04_02.Text = Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_02, "##########0.##")
+            Txt_04_02.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_02, "##########0.##")
             Exit Sub
         End Try
 
@@ -1160,7 +1160,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_01_03.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_01_03.Text = Format(_elementos.vLocais(_posicion_control_actual).dQvp_03, "##########0.##")
+            Txt_01_03.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQvp_03, "##########0.##")
             Exit Sub
         End Try
 
@@ -1189,7 +1189,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_04_03.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_04_03.Text = Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_03, "##########0.##")
+            Txt_04_03.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_03, "##########0.##")
             Exit Sub
         End Try
 
@@ -1215,7 +1215,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_01_04.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_01_04.Text = Format(_elementos.vLocais(_posicion_control_actual).dQv_04, "##########0.##")
+            Txt_01_04.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQv_04, "##########0.##")
             Exit Sub
         End Try
 
@@ -1242,7 +1242,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Try
             d = Double.Parse(Txt_04_04.Text.Replace(".", ","))
         Catch ex As Exception
-            Txt_04_04.Text = Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_04, "##########0.##")
+            Txt_04_04.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dArea_proyecto_04, "##########0.##")
             Exit Sub
         End Try
         If d <> _elementos.vLocais(_posicion_control_actual).dArea_proyecto_04 Then
@@ -1258,7 +1258,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_05.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1274,7 +1274,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' One handler serves the three Qv labels.
     ''' </summary>
     Private Sub Lkl_06_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_06_03.LinkClicked, Lkl_06_02.LinkClicked, Lkl_06_01.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1286,7 +1286,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_07.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1297,7 +1297,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_08_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_08.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1308,7 +1308,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_09_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_09.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1322,7 +1322,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' One handler serves the four minimum-area labels.
     ''' </summary>
     Private Sub Lkl_10_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_10_04.LinkClicked, Lkl_10_03.LinkClicked, Lkl_10_02.LinkClicked, Lkl_10_01.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1335,7 +1335,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Only the intake and mixed panels have a linked project-area label, each with its own text.
     ''' </summary>
     Private Sub Lkl_11_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_11_01.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario
@@ -1346,7 +1346,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Lkl_11_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_11_02.LinkClicked
-        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = ""
         f.Titulo = f.titulo_formulario

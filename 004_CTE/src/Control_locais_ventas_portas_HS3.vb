@@ -338,7 +338,7 @@ Public Class Control_locais_ventas_portas_HS3
 
 #Region "Información ampliada"
     Private Sub Lkl_04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.documento_metodo_calculo)
+        Dim rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         rtf.titulo_formulario = cargar_mensaxe("478", Me._idioma)
         rtf.Titulo = rtf.titulo_formulario
         rtf.pe_de_paxina = ""
@@ -469,7 +469,7 @@ Public Class Control_locais_ventas_portas_HS3
     End Sub
 
     Private Sub Lkl_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_03.LinkClicked
-        Dim informacion As controles.Form_Informacion_Rtf = New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.documento_metodo_calculo)
+        Dim informacion As controles.Form_Informacion_Rtf = New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         informacion.titulo_formulario = ""
         informacion.Titulo = informacion.titulo_formulario
         informacion.pe_de_paxina = ""

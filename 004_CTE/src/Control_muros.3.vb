@@ -746,7 +746,7 @@ Partial Public Class Control_muros
     ''' return until the dialog is closed.
     ''' </summary>
     Private Sub Lkl_presencia_auga_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_presencia_auga.LinkClicked
-        Dim rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.texto_rtf)
+        Dim rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rtf.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("DB_HS_muros_titulo_01", _idioma)
 

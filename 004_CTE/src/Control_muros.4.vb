@@ -454,7 +454,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_03.LinkClicked
         Dim titulo As String = cargar_mensaxe("DB_HS_muros_titulo_02", _idioma)
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -474,7 +474,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_condicions_muro_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_condicions_muro.LinkClicked
         Dim titulo As String = cargar_mensaxe("DB_HS_muros_titulo_03", _idioma)
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -492,7 +492,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_2_1_2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_1_2.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -510,7 +510,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_2_1_1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_2_1.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -529,7 +529,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_C_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_C.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -543,7 +543,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_I_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_I.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -557,7 +557,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_D_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_D.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -571,7 +571,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_V_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_V.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -585,7 +585,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_grao_impermeabilidade_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_grao_impermeabilidade.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -599,7 +599,7 @@ Partial Public Class Control_muros
     Private Sub Lkl_muros_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_muros.LinkClicked
         Dim titulo As String = ""
 
-        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.solo_visulizacion)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         f.titulo_formulario = titulo
         f.Titulo = titulo
@@ -639,13 +639,13 @@ Partial Public Class Control_muros
     ''' </summary>
     Private Sub Calcular_o_ancho_dos_controis_control_combo_flat()
 
-        Me.Ccf_coef_permeabilidade.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_coef_permeabilidade)
-        Me.Ccf_e_in_situ.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_e_in_situ)
-        Me.Ccf_grado_impermeabilidade.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_grado_impermeabilidade)
-        Me.ccf_muro_fabrica.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.ccf_muro_fabrica)
-        Me.Ccf_presencia_auga.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_presencia_auga)
-        Me.Ccf_tipo_impermeabilizacion.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_tipo_impermeabilizacion)
-        Me.ccf_tipo_muro.DropDownWidth = funciones.Calcular_ancho_do_control_combo_flat(Me.ccf_tipo_muro)
+        Me.Ccf_coef_permeabilidade.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_coef_permeabilidade)
+        Me.Ccf_e_in_situ.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_e_in_situ)
+        Me.Ccf_grado_impermeabilidade.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_grado_impermeabilidade)
+        Me.ccf_muro_fabrica.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.ccf_muro_fabrica)
+        Me.Ccf_presencia_auga.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_presencia_auga)
+        Me.Ccf_tipo_impermeabilizacion.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.Ccf_tipo_impermeabilizacion)
+        Me.ccf_tipo_muro.DropDownWidth = funciones.funciones.Calcular_ancho_do_control_combo_flat(Me.ccf_tipo_muro)
 
     End Sub
 #End Region

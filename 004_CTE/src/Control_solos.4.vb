@@ -11,7 +11,7 @@ Partial Public Class Control_solos
         ' Opens the embedded help text for water presence as a modal dialog. The resource name is
         ' the constant plus the extension for the current language, so each language needs its own
         ' embedded file under that name.
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' Both title properties get the same localized title, and the footer is left blank.
         formulario.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("DB_HS_muros_titulo_01", Me._idioma)
         formulario.Titulo = formulario.titulo_formulario
@@ -488,7 +488,7 @@ Partial Public Class Control_solos
     ''' blank one.
     ''' </summary>
     Private Sub Lkl_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_03.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("DB_HS_muros_titulo_02", Me._idioma)
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -501,7 +501,7 @@ Partial Public Class Control_solos
     ''' blank one.
     ''' </summary>
     Private Sub Lkl_condicions_muro_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_condicions_muro.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe("DB_HS_muros_titulo_03", Me._idioma)
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -510,7 +510,7 @@ Partial Public Class Control_solos
     End Sub
 
     Private Sub Lkl_2_2_1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_2_1.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' The section links set no title, so the dialog opens untitled and only the
         ' language-specific text changes.
         formulario.titulo_formulario = ""
@@ -520,7 +520,7 @@ Partial Public Class Control_solos
         formulario.ShowDialog()
     End Sub
     Private Sub Lkl_2_2_2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_2_2.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -532,7 +532,7 @@ Partial Public Class Control_solos
     ''' current language, untitled, as a modal dialog.
     ''' </summary>
     Private Sub Lkl_C_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_C.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -540,7 +540,7 @@ Partial Public Class Control_solos
         formulario.ShowDialog()
     End Sub
     Private Sub Lkl_D_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_D.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -549,7 +549,7 @@ Partial Public Class Control_solos
     End Sub
 
     Private Sub Lkl_I_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_I.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -558,7 +558,7 @@ Partial Public Class Control_solos
     End Sub
 
     Private Sub Lkl_P_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -566,7 +566,7 @@ Partial Public Class Control_solos
         formulario.ShowDialog()
     End Sub
     Private Sub Lkl_S_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_S.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""
@@ -575,7 +575,7 @@ Partial Public Class Control_solos
     End Sub
 
     Private Sub Lkl_V_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_V.LinkClicked
-        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Incrustado)
+        Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         formulario.titulo_formulario = ""
         formulario.Titulo = formulario.titulo_formulario
         formulario.pe_de_paxina = ""

@@ -7,7 +7,7 @@ Partial Public Class Control_solos
     Public Delegate Sub Evento_modificouseEventHandler(ByVal c As Control_solos)
 
     Private Sub Lkl_grao_impermeabilidade_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_grao_impermeabilidade.LinkClicked
-        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         o_formulario.titulo_formulario = ""
         ' Runs after titulo_formulario is cleared, so the window title is also empty.
         o_formulario.Titulo = o_formulario.titulo_formulario
@@ -19,7 +19,7 @@ Partial Public Class Control_solos
         o_formulario.ShowDialog()
     End Sub
     Private Sub Lkl_tipo_muro_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_tipo_muro.LinkClicked
-        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         o_formulario.titulo_formulario = ""
         o_formulario.Titulo = o_formulario.titulo_formulario
         o_formulario.pe_de_paxina = ""
@@ -28,7 +28,7 @@ Partial Public Class Control_solos
         o_formulario.ShowDialog()
     End Sub
     Private Sub Lkl_tipo_solo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_tipo_solo.LinkClicked
-        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.si)
+        Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         o_formulario.titulo_formulario = ""
         o_formulario.Titulo = o_formulario.titulo_formulario
         o_formulario.pe_de_paxina = ""

@@ -168,7 +168,7 @@ Public Class FCodigo_Tecnico_DB_HS
             FormInformacion_P03_RES.TituloImaxe = sTexto_imaxe
             FormInformacion_P03_RES.ShowDialog()
         Else
-            Dim F_info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Visualizador_simple)
+            Dim F_info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             F_info.Cargar_rtf(Get_Stream_Recurso_Incrustado(sArquivo & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))), RichTextBoxStreamType.RichText)
             F_info.StartPosition = FormStartPosition.CenterScreen
             ' An empty id_titulo leaves the window title empty.
@@ -665,7 +665,7 @@ Public Class FCodigo_Tecnico_DB_HS
         Dim ipo_documento As String = ""
         Dim titulo As String = ""
         Me.Control_informacion_P01.Cargar_RTF(recurso_incrustado, System.Windows.Forms.RichTextBoxStreamType.RichText, ipo_documento, _
-                           titulo, ipo_documento, controles.Form_Informacion_Rtf.visualizar_rtf.Visualizador_simple)
+                           titulo, ipo_documento, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         ' Fichero and Directorio depend on the language, so they are looked up again and the saved
         ' values reloaded whenever the language is applied.

@@ -317,7 +317,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Control_info_muros.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Control_info_muros.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_info_muros.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_info_muros.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         ' Shifted by one pixel so it covers the panel's FixedSingle border on the left and top.
         Me.Control_info_muros.Location = New System.Drawing.Point(-1, -1)
         Me.Control_info_muros.Name = "Control_info_muros"
@@ -328,7 +328,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Control_info_solos.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Control_info_solos.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Control_info_solos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Castellano
+        Me.Control_info_solos.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_info_solos.Location = New System.Drawing.Point(-1, -1)
         Me.Control_info_solos.Name = "Control_info_solos"
         Me.Control_info_solos.Size = New System.Drawing.Size(378, 174)

@@ -604,11 +604,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Cargar_idioma_Panel_01(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_P04_04_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P02 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.todos)
+        Control_informacion_P04_04_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P02 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub Cargar_idioma_Panel_03(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_P03_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.todos)
+        Control_informacion_P03_01.Cargar_RTF(Get_Stream_Recurso_Incrustado(RTF_P01 & get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     ''' <summary>

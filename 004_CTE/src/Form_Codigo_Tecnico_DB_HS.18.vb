@@ -1,3 +1,4 @@
+Imports funciones.funciones
 Imports funciones
 Partial Public Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
@@ -117,26 +118,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 For i = 0 To fin - 1
 
                     resultado.Fachadas(i).Nome_fachada = FixNull(Tabla_consulta.Tables(0).Rows(i).Item("Nome_fachada"))
-                    resultado.Fachadas(i).bComposicion_da_folla_C1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bComposicion_da_folla_C1"))
-                    resultado.Fachadas(i).bComposicion_da_folla_C2 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bComposicion_da_folla_C2"))
-                    resultado.Fachadas(i).bHigroscopicidade_do_material_H1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bHigroscopicidade_do_material_H1"))
-                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B1"))
-                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B2 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B2"))
-                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B3 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B3"))
-                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R1"))
-                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R2 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R2"))
-                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R3 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R3"))
-                    resultado.Fachadas(i).bResistencia_filtracion_juntas_J1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_juntas_J1"))
-                    resultado.Fachadas(i).bResistencia_filtracion_juntas_J2 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_juntas_J2"))
-                    resultado.Fachadas(i).bResistencia_filtracion_revestimento_N1 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_revestimento_N1"))
-                    resultado.Fachadas(i).bResistencia_filtracion_revestimento_N2 = funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_revestimento_N2"))
-                    resultado.Fachadas(i).eAltura_do_edificio = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eAltura_do_edificio"))
-                    resultado.Fachadas(i).eClase_de_terreo = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eClase_de_terreo"))
-                    resultado.Fachadas(i).eE_dunha_folla = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eE_dunha_folla"))
-                    resultado.Fachadas(i).eExiste_revestimento_exterior = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eExiste_revestimento_exterior"))
-                    resultado.Fachadas(i).eGrao_de_impermeabilidade = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eGrao_de_impermeabilidade"))
-                    resultado.Fachadas(i).eZona_eolica = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eZona_eolica"))
-                    resultado.Fachadas(i).eZona_pluviometrica = funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eZona_pluviometrica"))
+                    resultado.Fachadas(i).bComposicion_da_folla_C1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bComposicion_da_folla_C1"))
+                    resultado.Fachadas(i).bComposicion_da_folla_C2 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bComposicion_da_folla_C2"))
+                    resultado.Fachadas(i).bHigroscopicidade_do_material_H1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bHigroscopicidade_do_material_H1"))
+                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B1"))
+                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B2 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B2"))
+                    resultado.Fachadas(i).bResistencia_filtracion_barrera_B3 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_barrera_B3"))
+                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R1"))
+                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R2 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R2"))
+                    resultado.Fachadas(i).bResistencia_filtracion_exterior_R3 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_exterior_R3"))
+                    resultado.Fachadas(i).bResistencia_filtracion_juntas_J1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_juntas_J1"))
+                    resultado.Fachadas(i).bResistencia_filtracion_juntas_J2 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_juntas_J2"))
+                    resultado.Fachadas(i).bResistencia_filtracion_revestimento_N1 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_revestimento_N1"))
+                    resultado.Fachadas(i).bResistencia_filtracion_revestimento_N2 = funciones.funciones.Obten_boolean(Tabla_consulta.Tables(0).Rows(i).Item("bResistencia_filtracion_revestimento_N2"))
+                    resultado.Fachadas(i).eAltura_do_edificio = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eAltura_do_edificio"))
+                    resultado.Fachadas(i).eClase_de_terreo = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eClase_de_terreo"))
+                    resultado.Fachadas(i).eE_dunha_folla = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eE_dunha_folla"))
+                    resultado.Fachadas(i).eExiste_revestimento_exterior = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eExiste_revestimento_exterior"))
+                    resultado.Fachadas(i).eGrao_de_impermeabilidade = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eGrao_de_impermeabilidade"))
+                    resultado.Fachadas(i).eZona_eolica = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eZona_eolica"))
+                    resultado.Fachadas(i).eZona_pluviometrica = funciones.funciones.obten_entero(Tabla_consulta.Tables(0).Rows(i).Item("eZona_pluviometrica"))
                 Next
             End If
         End If

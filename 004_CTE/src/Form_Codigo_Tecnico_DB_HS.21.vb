@@ -21,10 +21,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' get_extenxion_rtf_del_idioma returns for idioma. The same text is therefore looked up
         ' once per language.
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_02_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_02_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_02_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' La siguiente información son necesarios para los bloqueos
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_02_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_02_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_02_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -89,12 +89,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Panel_DB_HS_06_03 shows RTF_P06_03_01 in two of its information controls and
         ' RTF_P06_03_02 in the other, each read from a stream of its own.
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_03_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_03_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_03_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_03_02 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_03_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_03_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' La siguiente información son necesarios para los bloqueos
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_03_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_03_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_03_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -197,12 +197,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Panel_DB_HS_06_05 takes its first two texts from RTF_P06_04_01 and its third from
         ' RTF_P31_01.
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_04_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_05_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_05_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_04_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_05_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_05_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         ' La siguiente información son necesarios para los bloqueos
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P31_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_05_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_05_03.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Panel_DB_HS_06_02. The loaders for Panel_DB_HS_06_07 and Panel_DB_HS_06_08 below use it
         ' as well.
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_02_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_06_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_06_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim nombre_tabla_ventana As String = ""
 
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_02_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_07_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_07_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -429,9 +429,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim nombre_tabla_ventana As String = ""
 
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_02_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_08_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_08_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
-        Me.Control_informacion_P06_08_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_08_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -539,10 +539,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Both information controls of Panel_DB_HS_06_09 get the RTF_P06_09_01 text, each from its
         ' own stream.
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_09_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_09_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_09_01.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         buff_text = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_09_01 & get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_09_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.barra_de_titulo_siempre)
+        Me.Control_informacion_P06_09_02.Cargar_RTF(buff_text, System.Windows.Forms.RichTextBoxStreamType.RichText, password, nombre_tabla_ventana, titulo, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     ''' <summary>

@@ -96,12 +96,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         Dim ruta_inter0 As String = ruta_inter
         ' All six controls receive the same Asm stream object, not a stream each.
-        Control_informacion_P11_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P11_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P11_03.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P11_04.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P11_05.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P11_06.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
+        Control_informacion_P11_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P11_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P11_03.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P11_04.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P11_05.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P11_06.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 #End Region
@@ -259,8 +259,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim ruta_inter As String = ""
 
         Dim ruta_inter0 As String = ruta_inter
-        Control_informacion_P12_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P12_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
+        Control_informacion_P12_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P12_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -704,7 +704,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim ruta_inter As String = ""
 
         Dim ruta_inter0 As String = ruta_inter
-        Control_informacion_P13_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
+        Control_informacion_P13_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -883,9 +883,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         Dim ruta_inter0 As String = ruta_inter
         ' One stream object is passed to all three controls.
-        Control_informacion_P16_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P16_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
-        Control_informacion_P16_03.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
+        Control_informacion_P16_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P16_02.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P16_03.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -1031,7 +1031,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim ruta_inter As String = ""
 
         Dim ruta_inter0 As String = ruta_inter
-        Control_informacion_P17_01_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.general)
+        Control_informacion_P17_01_01.Cargar_RTF(Asm, RichTextBoxStreamType.RichText, ruta_inter, "", ruta_inter0, Controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 

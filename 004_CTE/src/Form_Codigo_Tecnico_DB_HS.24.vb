@@ -285,7 +285,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' </summary>
     Private Sub Cargar_idioma_Panel_DB_HS_22(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P22_01_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P2201_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
+        Control_informacion_P2201_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
     ''' These are the same placement rules as the P22 block in the P19 Si handler. A change here
@@ -491,7 +491,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Private Sub Cargar_idioma_Panel_DB_HS_24(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P24_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P24_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
+        Control_informacion_P24_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
     ''' Si shows all three follow-ups of P24_01 together, and No hides all three.
@@ -636,8 +636,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Private Sub Cargar_idioma_Panel_DB_HS_31(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P31_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P37_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
-        Control_informacion_P38_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
+        Control_informacion_P37_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_P38_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub Quavirix_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P32_01_Si.CheckedChanged
@@ -830,7 +830,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Private Sub Cargar_idioma_Panel_DB_HS_35(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P35_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P35_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
+        Control_informacion_P35_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     Private Sub Quavirix_P35_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P35_01_Si.CheckedChanged
         If CType(Quavirix_P35_01_Si, System.Windows.Forms.RadioButton).Checked Then
@@ -913,7 +913,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Private Sub Cargar_idioma_Panel_DB_HS_38(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P38_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P38_02.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.escritura)
+        Control_informacion_P38_02.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
 End Class

@@ -21,7 +21,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                                                   RichTextBoxStreamType.RichText, , _
                                                     , _
                                                    , _
-                                                   controles.Form_Informacion_Rtf.visualizar_rtf.RichTextBox_SinControles)
+                                                   controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 #End Region
 

@@ -43,7 +43,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                                               pass,
                                               mem_str_2,
                                               pass,
-                                              Controles.Form_Informacion_RTF.visualizar_rtf.opcion_1)
+                                              Controles.Form_Informacion_RTF.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                                               pass,
                                               mem_str_2,
                                               pass,
-                                              Controles.Form_Informacion_RTF.visualizar_rtf.opcion_1)
+                                              Controles.Form_Informacion_RTF.visualizar_rtf.ata_que_se_peche)
 
     End Sub
     Private Sub Inicio_Panel_DB_HS_76()

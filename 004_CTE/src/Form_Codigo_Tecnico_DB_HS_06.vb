@@ -231,8 +231,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' The resource name is the base constant followed by the extension for the chosen
         ' language. Each language therefore needs its own embedded resource under that base name.
         RTF_INFO = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06_11_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_11_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.HtmlHelpeditor)
-        Me.Control_informacion_P06_11_02.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.HtmlHelpeditor)
+        Me.Control_informacion_P06_11_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Me.Control_informacion_P06_11_02.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     Private Sub Quavirix_P06_11_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_01_Si.CheckedChanged
         If Me.Quavirix_P06_11_01_Si.Checked Then
@@ -404,7 +404,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim direccion_RTF_Pie As String = ""
 
         RTF_INFO = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P31_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P06_14_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.HtmlHelpeditor)
+        Me.Control_informacion_P06_14_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
     ''' <summary>
@@ -478,12 +478,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim direccion_RTF_Pie As String = ""
 
         RTF_INFO = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P07_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P07_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.HtmlHelpeditor)
+        Me.Control_informacion_P07_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         ' RTF_INFO is reassigned here, so Control_informacion_P07_02 gets its own resource,
         ' separate from the one loaded for P07_01.
         RTF_INFO = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P07_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P07_02.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.HtmlHelpeditor)
+        Me.Control_informacion_P07_02.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 

@@ -167,7 +167,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P04B_01.Visible = False
         Me.Ctrl_Espazos_de_reserva.BackColor = System.Drawing.Color.White
         Me.Ctrl_Espazos_de_reserva.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_Espazos_de_reserva.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Español
+        Me.Ctrl_Espazos_de_reserva.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_Espazos_de_reserva.Location = New System.Drawing.Point(0, 0)
         Me.Ctrl_Espazos_de_reserva.Modificado = True
         Me.Ctrl_Espazos_de_reserva.Name = "Ctrl_Espazos_de_reserva"
@@ -278,7 +278,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb49.Text = "Capacidad de almacenamiento (artículo 2.3.3)"
         Me.Ctrl_Capacidade_almacenamento.BackColor = System.Drawing.Color.White
         Me.Ctrl_Capacidade_almacenamento.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ctrl_Capacidade_almacenamento.Idioma = Idiomas.IdiomasUtilidades.Idiomas.Español
+        Me.Ctrl_Capacidade_almacenamento.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Ctrl_Capacidade_almacenamento.Location = New System.Drawing.Point(4, 28)
         Me.Ctrl_Capacidade_almacenamento.Modificado = True
         Me.Ctrl_Capacidade_almacenamento.Name = "Ctrl_Capacidade_almacenamento"

@@ -125,7 +125,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
 
         Else
-            F1 = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.rtf_visual)
+            F1 = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             ' The language-specific RTF extension is appended to the resource name. Image
             ' resources are opened by their name as given.
             F1.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(idiomaToInt())), RichTextBoxStreamType.RichText)
@@ -329,8 +329,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     End Sub
 
     Sub Iniciar_Ficheiro_RTF()
-        Fichero = funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
-        Directorio = funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        Fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        Directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
         ' A missing or unreadable file is ignored and leaves the invisible control empty.
         Try
             TextControl_09_invisible.TextControl.Load(_ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "\07 BD\Textos\FCodigo_Tecnico_DB_HS\TextControl_011", StreamType.RichTextFormat)
@@ -450,7 +450,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             sTextos_nome_interno(0) = "mem_texto_rtf_mem"
 
             ctrl(0) = TextControl_011
-            funciones.Insertar_textos_TXTextControl(sTextos_nome_interno, ctrl, sDirectorio, _
+            funciones.funciones.Insertar_textos_TXTextControl(sTextos_nome_interno, ctrl, sDirectorio, _
                                                     TextControl_08_invisible.TextControl, "_gen.rtf")
         End If
 

@@ -95,9 +95,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Dim rtf_stream As System.IO.Stream
 
         rtf_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P05_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P11_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P11_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
-        Control_informacion_P11_02.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P11_02.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     '#Seccion P_12_01
@@ -129,7 +129,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Dim rtf_stream As System.IO.Stream
 
         rtf_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P13_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P13_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P13_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -140,14 +140,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Dim rtf_stream As System.IO.Stream
 
         rtf_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P14_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P14_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P14_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rtf_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P14_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P14_02.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P14_02.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
-        Control_informacion_P14_03.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P14_03.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
-        Control_informacion_P14_04.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P14_04.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
     ''' <summary>
@@ -159,7 +159,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         rtf_stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P19_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
 
 
-        Control_informacion_P19_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+        Control_informacion_P19_01.Cargar_RTF(rtf_stream, Nothing, "", Nothing, "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 

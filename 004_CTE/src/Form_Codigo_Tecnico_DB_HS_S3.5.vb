@@ -1,3 +1,4 @@
+Imports funciones.funciones
 Imports funciones
 Imports controles
 Imports Microsoft.VisualBasic.ApplicationServices
@@ -127,7 +128,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub Cargar_idioma_Panel_DB_HS3_01(ByVal idioma As Idiomas.idiomasutilidades.idiomas)
         control_informacion_P01_01.Cargar_RTF( _
             Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), _
-            RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.solo_lectura)
+            RichTextBoxStreamType.RichText, "", "", "", Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
 #Region "Sub para o control"
@@ -149,22 +150,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' Each path is <project><directory>\<catalogue document name>_gen.rtf. For example, a
         ' catalogue name "hs1" gives ...\hs1_gen.rtf.
         RutasRtf(0) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
         RutasRtf(1) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS1, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS1, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
         RutasRtf(2) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS2, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS2, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
         RutasRtf(3) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS3, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS3, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
         RutasRtf(4) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS4, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS4, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
         RutasRtf(5) = _ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar _
-                        + funciones.get_fichero_rtf(Id_Form_DB_HS5, idiomaToInt, _conexionCat, "documentos") _
+                        + funciones.funciones.get_fichero_rtf(Id_Form_DB_HS5, idiomaToInt, _conexionCat, "documentos") _
                         + "_gen.rtf"
 
         nomes_temp_insert_text(0) = "mem_db_hs_seccion_01_mem"
@@ -272,7 +273,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         f2.WriteLine("      <?xml-stylesheet href=""" + ruta + ".xslt"" type=""text/xsl""?>")
 
         f2.WriteLine(" <informe> ")
-        texto_a_meter_xml = funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_a_meter_xml)
+        texto_a_meter_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_a_meter_xml)
         f2.WriteLine(texto_a_meter_xml)
         f2.WriteLine(" </informe> ")
         f2.Close()
@@ -363,7 +364,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         f2.WriteLine(" <informe> ")
         ' Accent conversion is applied once to the whole assembled fragment, tags included.
-        texto_a_meter_xml = funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_a_meter_xml)
+        texto_a_meter_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_a_meter_xml)
         f2.WriteLine(texto_a_meter_xml)
         f2.WriteLine(" </informe> ")
         f2.Close()
@@ -417,4 +418,390 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     End Sub
 
 
+#Region "Carga, paneis e botons"
+    Private Sub Form_Codigo_Tecnico_DB_HS_S3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim Paneles(1)
+        Paneles(0) = Panel_DB_HS3_00_indice
+        Paneles(1) = Panel_DB_HS3_01
+        Paneles(0).BringToFront()
+        panel_actual = 0
+        progressCaracteristicas.PasosTotales = 2
+        recargar_formulario()
+        funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        Dim aTextcontrols(0) As controles.TextControl_01
+        aTextcontrols(0) = TextControl_011
+        funciones.funciones.Cargar_TextControis(aTextcontrols, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
+        Sub_Quavirix_P01_01_Si()
+        directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        Comprobar_lbl_siguiente_y_anterior()
+        modificado = False
+    End Sub
+
+    Public Overrides Sub recargar_formulario()
+        Cargar_idioma_Panel_DB_HS3_01(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_10(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_11(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_12(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_18(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_22(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_24(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS3_25(idiomaToInt)
+    End Sub
+
+    Private Sub Quavirix_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged
+        Sub_Quavirix_P01_01_Si()
+    End Sub
+
+    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+        Colocar_paneles_QUAVIRIX_01_asistencia()
+    End Sub
+
+    ' Guided answers lay out the questionnaire (3 to 8 and the panels the answers call for); free text
+    ' keeps only the text box of panel 02.
+    Private Sub Colocar_paneles_QUAVIRIX_01_asistencia()
+        If Array.IndexOf(Paneles, Panel_DB_HS3_02) = -1 Then Exit Sub
+        If Quavirix_01_asistencia.Checked Then
+            TPanel_P01_01_01.ocultar_des()
+            TPanel_P01_01_01.Visible = False
+            Poner_Panel(Panel_DB_HS3_03, Panel_DB_HS3_02)
+            Poner_Panel(Panel_DB_HS3_04, Panel_DB_HS3_03)
+            Colocar_paneles_Quavirix_P04_01()
+        ElseIf Quavirix_01_texto.Checked Then
+            TPanel_P01_01_01.mostrar_des()
+            TPanel_P01_01_01.Visible = True
+            Dim n As Integer = Array.IndexOf(Paneles, Panel_DB_HS3_02)
+            ReDim Preserve Paneles(n)
+            progressCaracteristicas.PasosTotales = Paneles.Length
+            If panel_actual > n Then panel_actual = n
+            Comprobar_lbl_siguiente_y_anterior()
+        End If
+    End Sub
+
+    ' Dwellings (P04 Si) bring the dwelling panels 05 to 08; the rest follows from the other answers.
+    Private Sub Colocar_paneles_Quavirix_P04_01()
+        If Quavirix_P04_01_Si.Checked Then
+            Poner_Panel(Panel_DB_HS3_05, Panel_DB_HS3_04)
+            Poner_Panel(Panel_DB_HS3_06, Panel_DB_HS3_05)
+            Poner_Panel(Panel_DB_HS3_07, Panel_DB_HS3_06)
+            Poner_Panel(Panel_DB_HS3_08, Panel_DB_HS3_07)
+            Poner_Panel(Panel_DB_HS3_09, Panel_DB_HS3_08)
+        Else
+            Quitar_Panel(Panel_DB_HS3_05)
+            Quitar_Panel(Panel_DB_HS3_06)
+            Quitar_Panel(Panel_DB_HS3_07)
+            Quitar_Panel(Panel_DB_HS3_08)
+            Poner_Panel(Panel_DB_HS3_09, Panel_DB_HS3_04)
+        End If
+        Colocar_paneles_Quavirix_P09_01_Si()
+        Comprobar_abertura_de_admision()
+        Comprobar_abertura_de_mixta()
+        Comprobar_abertura_de_paso()
+        Comprobar_abertura_de_ventilacion()
+        Comprobar_ventilacion_hibrida()
+        Comprobar_conductos_extraccion_para_ventilacion_hibrida()
+        Comprobar_conductos_extraccion_para_ventilacion_mecanica()
+    End Sub
+
+    Private Sub Quavirix_P04_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_Si.CheckedChanged, Quavirix_P04_01_No.CheckedChanged
+        If Array.IndexOf(Paneles, Panel_DB_HS3_04) > -1 Then Colocar_paneles_Quavirix_P04_01()
+    End Sub
+
+    ' The general ventilation system of the dwellings (hybrid or mechanical) decides the duct panels.
+    Private Sub Ckb_P04_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P04_01.CheckedChanged, Ckb_P04_02.CheckedChanged
+        Comprobar_abertura_de_ventilacion()
+        Comprobar_ventilacion_hibrida()
+        Comprobar_conductos_extraccion_para_ventilacion_hibrida()
+        Comprobar_conductos_extraccion_para_ventilacion_mecanica()
+    End Sub
+
+    ' The window class (0 or 1, 2 to 4) decides the admission openings.
+    Private Sub Ckb_P06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P06_01.CheckedChanged, Ckb_P06_01_02.CheckedChanged, Ckb_P06_02.CheckedChanged, Ckb_P06_02_02.CheckedChanged
+        Comprobar_abertura_de_admision()
+    End Sub
+
+    Private Sub Sub_poner_opciones_extraccion_hibrida()
+        If Array.IndexOf(Paneles, Panel_DB_HS3_28) > -1 Then
+            Poner_Panel(Panel_DB_HS3_29, Panel_DB_HS3_28)
+        ElseIf Array.IndexOf(Paneles, Panel_DB_HS3_27) > -1 Then
+            Poner_Panel(Panel_DB_HS3_29, Panel_DB_HS3_27)
+        Else
+            Poner_Panel(Panel_DB_HS3_29, Panel_DB_HS3_26)
+        End If
+        Poner_Panel(Panel_DB_HS3_30, Panel_DB_HS3_29)
+        If Array.IndexOf(Paneles, Panel_DB_HS3_36) > -1 Then
+            Poner_Panel(Panel_DB_HS3_37, Panel_DB_HS3_36)
+        Else
+            Poner_Panel(Panel_DB_HS3_37, Panel_DB_HS3_35)
+        End If
+        Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
+    End Sub
+
+    ' Mechanical ventilation (dwellings with a mechanical system, or a reform or partial work that
+    ' adds mechanical extraction) brings the mechanical duct panel 38.
+    Private Sub Comprobar_conductos_extraccion_para_ventilacion_mecanica()
+        Dim mecanica As Boolean = False
+        If Quavirix_P04_01_Si.Checked And Ckb_P04_02.Checked Then mecanica = True
+        If Quavirix_P09_01_Si.Checked And Ckb_P09_02.Checked And Quavirix_P12_01_No.Checked Then mecanica = True
+        If Quavirix_P15_01_Si.Checked And Ckb_P15_02.Checked And Quavirix_P18_01_No.Checked And Quavirix_P18_02_No.Checked Then mecanica = True
+        If mecanica Then
+            If Array.IndexOf(Paneles, Panel_DB_HS3_37) > -1 Then
+                Poner_Panel(Panel_Db_HS3_38, Panel_DB_HS3_37)
+            ElseIf Array.IndexOf(Paneles, Panel_DB_HS3_36) > -1 Then
+                Poner_Panel(Panel_Db_HS3_38, Panel_DB_HS3_36)
+            Else
+                Poner_Panel(Panel_Db_HS3_38, Panel_DB_HS3_35)
+            End If
+        Else
+            Quitar_Panel(Panel_Db_HS3_38)
+        End If
+        Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
+    End Sub
+
+    ' Panel 39 (hybrid and mechanical extractors) stands while either duct panel does.
+    Private Sub Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
+        If Array.IndexOf(Paneles, Panel_DB_HS3_37) > -1 Or Array.IndexOf(Paneles, Panel_Db_HS3_38) > -1 Then
+            If Array.IndexOf(Paneles, Panel_Db_HS3_38) > -1 Then
+                Poner_Panel(Panel_DB_HS3_39, Panel_Db_HS3_38)
+            Else
+                Poner_Panel(Panel_DB_HS3_39, Panel_DB_HS3_37)
+            End If
+        Else
+            Quitar_Panel(Panel_DB_HS3_39)
+        End If
+    End Sub
+
+    Private Sub Poner_Panel(ByVal p As Panel, ByVal p_anterior As Panel)
+        Dim indice As Integer = Array.IndexOf(Paneles, p_anterior)
+        If Array.IndexOf(Paneles, p) = -1 And indice > -1 Then
+            Dim n_paneis As Integer = Paneles.Length
+            ReDim Preserve Paneles(n_paneis)
+            For i As Integer = n_paneis To indice + 2 Step -1
+                Paneles(i) = Paneles(i - 1)
+            Next
+            Paneles(indice + 1) = p
+            progressCaracteristicas.PasosTotales = Paneles.Length
+        End If
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub Quitar_Panel(ByVal p As Panel)
+        Dim indice As Integer = Array.IndexOf(Paneles, p)
+        If indice > -1 Then
+            Dim n_paneis As Integer = Paneles.Length
+            For i As Integer = indice To n_paneis - 2
+                Paneles(i) = Paneles(i + 1)
+            Next
+            ReDim Preserve Paneles(n_paneis - 2)
+            progressCaracteristicas.PasosTotales = Paneles.Length
+            If panel_actual > Paneles.Length - 1 Then panel_actual = Paneles.Length - 1
+        End If
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub Comprobar_lbl_siguiente_y_anterior()
+        If Paneles Is Nothing Then Exit Sub
+        If Paneles.Length - 1 = panel_actual Then
+            Lbl_info_sig_ant.Text = mostrar_mensaje("lbl_db_hs_ant_sig_04", False, MsgBoxStyle.Information, "")
+            Lbl_info_sig_ant.Visible = True
+        ElseIf panel_actual = 0 Then
+            Lbl_info_sig_ant.Text = mostrar_mensaje("lbl_db_hs_ant_sig_08", False, MsgBoxStyle.Information, "")
+            Lbl_info_sig_ant.Visible = True
+        Else
+            Lbl_info_sig_ant.Visible = False
+        End If
+    End Sub
+
+    Private Sub Lkl_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
+        If panel_actual > 0 Then
+            panel_actual -= 1
+            Paneles(panel_actual).BringToFront()
+        Else
+            RaiseEvent Evento_ir_a_seccion(2)
+        End If
+        progressCaracteristicas.PosicionActual = panel_actual + 1
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub Lkl_seguinte_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_seguinte.LinkClicked
+        If panel_actual < Paneles.Length - 1 Then
+            panel_actual += 1
+            Paneles(panel_actual).BringToFront()
+        Else
+            RaiseEvent Evento_ir_a_seccion(4)
+        End If
+        progressCaracteristicas.PosicionActual = panel_actual + 1
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
+        Dim ancho As Integer = CInt(sender.size.width)
+        Dim posicion As Integer = CInt(Math.Floor(e.X / (ancho / progressCaracteristicas.PasosTotales)))
+        If posicion < Paneles.Length And posicion >= 0 And posicion <> panel_actual Then
+            panel_actual = posicion
+            Paneles(panel_actual).BringToFront()
+        End If
+        progressCaracteristicas.PosicionActual = panel_actual + 1
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub Mostrar_informacion(ByVal nome_rtf As String, ByVal codigo_mensaxe As String, ByVal cod_titulo As String, ByVal titulo As String)
+        Dim visor As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        If cod_titulo <> "" Then
+            visor.titulo_formulario = cargar_mensaxe(cod_titulo, idiomaToInt)
+        ElseIf titulo <> "" Then
+            visor.titulo_formulario = titulo
+        End If
+        visor.Titulo = visor.titulo_formulario
+        visor.pe_de_paxina = ""
+        If nome_rtf <> "" Then
+            visor.Cargar_rtf(Get_Stream_Recurso_Incrustado(nome_rtf & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
+        ElseIf codigo_mensaxe <> "" Then
+            visor.Texto = mostrar_mensaje(codigo_mensaxe)
+        End If
+        visor.ShowDialog()
+    End Sub
+
+    Private Sub Lkl_P06_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P06_01.LinkClicked, Lkl_P06_03.LinkClicked
+        Mostrar_informacion(RTF_P06_01, "", "", CType(sender, LinkLabel).Text)
+    End Sub
+
+    Private Sub Lkl_P06_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P06_02.LinkClicked, Lkl_P06_04.LinkClicked
+        Mostrar_informacion(RTF_P06_02, "", "", CType(sender, LinkLabel).Text)
+    End Sub
+
+    Private Sub Ctrl_imagen_Evento_click_sobre_la_imagen(ByVal c As controles.Ctrl_imagen) Handles Ctrl_imagen_P16_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P17_01.Evento_click_sobre_la_imagen, _
+        Ctrl_imagen_P18_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P19_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P20_01.Evento_click_sobre_la_imagen, _
+        Ctrl_imagen_P24_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P27_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P31_01.Evento_click_sobre_la_imagen, _
+        Ctrl_imagen_P34_01.Evento_click_sobre_la_imagen, Ctrl_imagen_P37_02.Evento_click_sobre_la_imagen
+        Dim frm As New controles.Form_mostrar_imaxe
+        frm.TituloFormulario = ""
+        frm.TituloImaxe = c.Titulo
+        frm.Imaxe = c.Imagen
+        frm.ShowDialog()
+    End Sub
+
+    Private Function XML_locais_aberturas_ventilacion() As String
+        Dim resultado As String = ""
+        Dim locais As Tipos_de_datos.Estructuras.Tipo_locais_aberturas_ventilacion_HS3 = Ctrl_locais_aberturas_ventilacion_HS3.Locais
+        If locais.vLocais Is Nothing Then Return ""
+        For Each l As Tipos_de_datos.Estructuras.Tipo_local_aberturas_ventilacion_HS3 In locais.vLocais
+            resultado &= "<local_abertura_ventilacion>" & _
+                "<nome>" & pasar_texto_a_texto_xml_rtf(l.sNome_local) & "</nome>" & _
+                "<uso>" & pasar_texto_a_texto_xml_rtf(l.sUso_local) & "</uso>" & _
+                "<qv_admision>" & l.dQv_01 & "</qv_admision><area_admision_db_hs3>" & l.dArea_DBHS3_01 & "</area_admision_db_hs3><area_admision_proxecto>" & l.dArea_proyecto_01 & "</area_admision_proxecto>" & _
+                "<qv_extraccion>" & l.dQv_02 & "</qv_extraccion><area_extraccion_db_hs3>" & l.dArea_DBHS3_02 & "</area_extraccion_db_hs3><area_extraccion_proxecto>" & l.dArea_proyecto_02 & "</area_extraccion_proxecto>" & _
+                "<qv_paso>" & l.dQvp_03 & "</qv_paso><area_paso_db_hs3>" & l.dArea_DBHS3_03 & "</area_paso_db_hs3><area_paso_proxecto>" & l.dArea_proyecto_03 & "</area_paso_proxecto>" & _
+                "</local_abertura_ventilacion>"
+        Next
+        If resultado <> "" Then resultado = "<locais_aberturas_ventilacion>" & resultado & "</locais_aberturas_ventilacion>"
+        Return resultado
+    End Function
+
+    Private Function XML_locais_ventas_portas() As String
+        Dim resultado As String = ""
+        Dim locais As Tipos_de_datos.Estructuras.Tipo_locais_ventas_portas_HS3 = Ctrl_locais_ventas_portas_HS3.Locais
+        If locais.vLocais Is Nothing Then Return ""
+        For Each l As Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3 In locais.vLocais
+            resultado &= "<local_ventas_portas><nome>" & pasar_texto_a_texto_xml_rtf(l.sNome) & "</nome>" & _
+                "<superficie_util>" & l.dSupUtil & "</superficie_util><superficie_minima_db_hs3>" & l.dSupMinimaHS3 & "</superficie_minima_db_hs3>" & _
+                "<superficie_minima_proxecto>" & l.dSupMinimaProyecto & "</superficie_minima_proxecto></local_ventas_portas>"
+        Next
+        If resultado <> "" Then resultado = "<locais_ventas_portas>" & resultado & "</locais_ventas_portas>"
+        Return resultado
+    End Function
+
+    Private Function XML_tramos_conds_extraccion_hibrida() As String
+        Dim resultado As String = ""
+        Dim conds As Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3 = Ctrl_cond_extraccion_hib_HS3.Elementos
+        If conds.vConds_extraccion_hib Is Nothing Then Return ""
+        For Each c As Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3 In conds.vConds_extraccion_hib
+            resultado &= "<tramo_extraccion_hibrida><nome>" & pasar_texto_a_texto_xml_rtf(c.sNome) & "</nome>" & _
+                "<zona_termica>" & pasar_texto_a_texto_xml_rtf(c.sZona_Termica) & "</zona_termica><plantas>" & pasar_texto_a_texto_xml_rtf(c.sNumPlantas) & "</plantas>" & _
+                "<clase_tiro>" & pasar_texto_a_texto_xml_rtf(c.sClasesDeTiro) & "</clase_tiro><qvt>" & c.dQvt & "</qvt>" & _
+                "<seccion_db_hs3>" & c.dSeccion_de_conds_extraccion_minima_DBHS3 & "</seccion_db_hs3><seccion_proxecto>" & c.dSeccion_de_conds_extraccion_minima_proyecto & "</seccion_proxecto></tramo_extraccion_hibrida>"
+        Next
+        If resultado <> "" Then resultado = "<tramos_extraccion_hibrida>" & resultado & "</tramos_extraccion_hibrida>"
+        Return resultado
+    End Function
+
+    Private Function XML_tramos_conds_extraccion_mecanica() As String
+        Dim resultado As String = ""
+        Dim conds As Tipos_de_datos.Estructuras.Tipo_conds_extraccion_mec_HS3 = Ctrl_cond_extraccion_mec_HS3.Elementos
+        If conds.vConds_extraccion_mec Is Nothing Then Return ""
+        For Each c As Tipos_de_datos.Estructuras.Tipo_cond_extraccion_mec_HS3 In conds.vConds_extraccion_mec
+            resultado &= "<tramo_extraccion_mecanica><nome>" & pasar_texto_a_texto_xml_rtf(c.sNome) & "</nome>" & _
+                "<situacion>" & pasar_texto_a_texto_xml_rtf(c.sSituacion) & "</situacion><qvt>" & c.dQvt & "</qvt>" & _
+                "<seccion_db_hs3>" & c.dSeccion_de_nominal_minima_DBHS3 & "</seccion_db_hs3><seccion_proxecto>" & c.dSeccion_de_nominal_minima_proyecto & "</seccion_proxecto></tramo_extraccion_mecanica>"
+        Next
+        If resultado <> "" Then resultado = "<tramos_extraccion_mecanica>" & resultado & "</tramos_extraccion_mecanica>"
+        Return resultado
+    End Function
+
+    Private Sub grabar_datos()
+        Dim lista_TXT(0) As controles.TextControl_01
+        lista_TXT(0) = TextControl_011
+        funciones.funciones.Gardar_TextControis(lista_TXT, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
+        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        modificado = False
+    End Sub
+
+    Private Sub grabar_estado()
+        funciones.funciones.grabar_estado(Id_Form, Me.idiomaToInt, 1, Me._conexionP)
+        RaiseEvent Evento_estado("memoria")
+    End Sub
+
+    Private Sub grabar_estado_finalizar()
+        funciones.funciones.grabar_estado(Id_Form, Me.idiomaToInt, 2, Me._conexionP)
+        RaiseEvent Evento_estado("memoria")
+    End Sub
+
+    Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Sub_Rematando_datos()
+    End Sub
+
+    Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Sub_Xerando_datos()
+    End Sub
+
+    Private Sub Form_Codigo_Tecnico_DB_HS_S3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Lbl_P77_DB_HS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_01.Click, Lbl_P77_02.Click, Lbl_P77_03.Click
+        RaiseEvent Evento_ir_a_seccion(0)
+    End Sub
+
+    Private Sub Lbl_P77_07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_07.Click
+        RaiseEvent Evento_ir_a_seccion(1)
+    End Sub
+
+    Private Sub Lbl_P77_08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_08.Click
+        RaiseEvent Evento_ir_a_seccion(2)
+    End Sub
+
+    Private Sub Lbl_P77_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_10.Click
+        RaiseEvent Evento_ir_a_seccion(4)
+    End Sub
+
+    Private Sub Lbl_P77_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_11.Click
+        RaiseEvent Evento_ir_a_seccion(5)
+    End Sub
+#End Region
 End Class

@@ -100,7 +100,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P22_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P22_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
     ''' Both radios call the same layout, so it runs twice per switch. The second run makes no
@@ -205,7 +205,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P24_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P24_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         'cargamos el archivo rtf dependiendo del idioma
@@ -215,7 +215,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P24_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P24_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
     ''' Minimum networks from _n_plazas: 1 up to 15, 2 up to 80, above that 1 + plazas/40, rounded.
@@ -294,7 +294,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P25_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P25_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
         'cargamos el archivo rtf dependiendo del idioma
@@ -304,7 +304,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P25_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P25_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -313,7 +313,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P27_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P27_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -322,7 +322,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P29_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P29_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -331,7 +331,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P29_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P29_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -340,7 +340,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P31_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P31_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -349,7 +349,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P35_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P35_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -358,7 +358,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P35_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P35_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -367,7 +367,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P35_03.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P35_03.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -376,7 +376,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P26_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P26_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -385,7 +385,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P44_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P44_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         'cargamos el archivo rtf dependiendo del idioma
         Font_RTF = ""
@@ -394,7 +394,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Font_RTF = ""
         color_RTF = Font_RTF
         texto_seleccionado = ""
-        Control_informacion_P49_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.VISUALIZAR_RTF)
+        Control_informacion_P49_01.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
     ''' The groups are tested in order and the first match wins. If none matches, the admission box

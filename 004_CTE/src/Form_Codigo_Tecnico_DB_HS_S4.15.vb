@@ -1,3 +1,4 @@
+Imports funciones.funciones
 Imports CTE.Idiomas.IdiomasUtilidades
 Imports funciones
 
@@ -69,7 +70,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             ' These clauses sit directly under 5_1, so only the section flag and
             ' mostrarSubseccion1 are raised.
-            resultado = resultado & "<db_hs_s4_5_1_01>" & funciones.pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_01>"
+            resultado = resultado & "<db_hs_s4_5_1_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_01>"
 
         End If
 
@@ -81,7 +82,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             mostrarSubseccion1 = True
 
-            resultado = resultado & "<db_hs_s4_5_1_02>" & funciones.pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_02>"
+            resultado = resultado & "<db_hs_s4_5_1_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_02>"
 
         End If
 

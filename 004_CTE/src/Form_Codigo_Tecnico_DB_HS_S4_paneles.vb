@@ -8,7 +8,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         ' The resource name is the RTF base name plus a language-specific extension, so each
         ' language needs its own embedded file under the same base name.
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P01_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P01_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Cargar_idioma_Panel_DB_HS4_17(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P17_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P17_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P17_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -400,7 +400,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Cargar_idioma_Panel_DB_HS4_19(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P19_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P19_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P19_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Cargar_idioma_Panel_DB_HS4_23(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P23_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P23_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P23_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -456,7 +456,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Cargar_idioma_Panel_DB_HS4_24(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P24_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P24_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P24_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -467,10 +467,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Cargar_idioma_Panel_DB_HS4_25(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         Dim Stream_idioma As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P25_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P25_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P25_01.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         Stream_idioma = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P25_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Control_informacion_P25_02.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.solo_visualizar)
+        Control_informacion_P25_02.Cargar_RTF(Stream_idioma, Nothing, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         Control_interrogacion_P25_01.mensaxe = mostrar_mensaje("db_hs4_control_interrogacion_p25_01", False, MsgBoxStyle.Information, "")
     End Sub

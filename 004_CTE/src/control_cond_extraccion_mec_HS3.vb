@@ -293,7 +293,7 @@ Public Class Control_cond_extraccion_mec_HS3
     Private Sub Lkl_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
         Dim frm_rtf As Form_Informacion_Rtf
-        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Verdadeiro)
+        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm_rtf.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(478, _idioma)
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
@@ -410,7 +410,7 @@ Public Class Control_cond_extraccion_mec_HS3
     Private Sub Lkl_04_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_04.LinkClicked
 
         Dim frm_rtf As Form_Informacion_Rtf
-        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Verdadeiro)
+        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm_rtf.titulo_formulario = ""
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
@@ -422,7 +422,7 @@ Public Class Control_cond_extraccion_mec_HS3
 
     Private Sub Lkl_01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_01.LinkClicked
         Dim frm_rtf As Form_Informacion_Rtf
-        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Verdadeiro)
+        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm_rtf.titulo_formulario = ""
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
@@ -433,7 +433,7 @@ Public Class Control_cond_extraccion_mec_HS3
 
     Private Sub Lkl_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_02.LinkClicked
         Dim frm_rtf As Form_Informacion_Rtf
-        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Verdadeiro)
+        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm_rtf.titulo_formulario = ""
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
@@ -444,7 +444,7 @@ Public Class Control_cond_extraccion_mec_HS3
 
     Private Sub Lkl_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_03.LinkClicked
         Dim frm_rtf As Form_Informacion_Rtf
-        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.Verdadeiro)
+        frm_rtf = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         frm_rtf.titulo_formulario = ""
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
