@@ -1034,7 +1034,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
             frm_imaxe.TituloImaxe = sTexto_imaxe
             frm_imaxe.ShowDialog()
         Else
-            Dim info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Ver)
+            Dim info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
             info.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo), RichTextBoxStreamType.RichText)
             info.StartPosition = FormStartPosition.CenterScreen
@@ -1049,7 +1049,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
 
     Private Sub Por_informacions(ByVal control As controles.Control_informacion, ByVal rtf As String, Optional ByVal titulo As String = "", Optional ByVal titulo_form As String = "", Optional ByVal pe_de_paxina As String = "")
         Dim st As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(rtf)
-        control.Cargar_RTF(st, RichTextBoxStreamType.RichText, titulo, pe_de_paxina, titulo_form, controles.Form_Informacion_Rtf.visualizar_rtf.Ver)
+        control.Cargar_RTF(st, RichTextBoxStreamType.RichText, titulo, pe_de_paxina, titulo_form, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     Private Sub Control_informacion1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_informacion1.Load

@@ -466,7 +466,7 @@ Partial Public Class Form_DB_HE
             oFormularioInfo.TituloImaxe = sTexto_imaxe
             oFormularioInfo.ShowDialog()
         Else
-            Dim oFormularioInfoRtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.apartado_limitacion_demanda_ayuda)
+            Dim oFormularioInfoRtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             oFormularioInfoRtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo), RichTextBoxStreamType.RichText)
             oFormularioInfoRtf.StartPosition = FormStartPosition.CenterScreen
             oFormularioInfoRtf.pe_de_paxina = ""

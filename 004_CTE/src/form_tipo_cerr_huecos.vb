@@ -308,7 +308,7 @@ Public Class form_tipo_cerr_huecos
             form_Informacion.ShowDialog()
 
         Else
-            Dim form_Informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.Formulario)
+            Dim form_Informacion As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             rtf = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo)
             form_Informacion.Cargar_rtf(rtf, RichTextBoxStreamType.RichText)
             form_Informacion.StartPosition = FormStartPosition.CenterScreen
@@ -380,7 +380,7 @@ Public Class form_tipo_cerr_huecos
     ''' </summary>
     Private Sub Por_informacions(ByVal control As controles.Control_informacion, ByVal rtf As String, Optional ByVal titulo As String = "", Optional ByVal titulo_form As String = "", Optional ByVal pe_de_paxina As String = "")
         Dim rtfs As Stream = IdiomasUtilidades.Get_Stream_Recurso_Incrustado(rtf)
-        control.Cargar_RTF(rtfs, RichTextBoxStreamType.RichText, titulo, pe_de_paxina, titulo_form, controles.Form_Informacion_Rtf.visualizar_rtf.Formulario)
+        control.Cargar_RTF(rtfs, RichTextBoxStreamType.RichText, titulo, pe_de_paxina, titulo_form, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
 
     End Sub
