@@ -606,4 +606,59 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
 
 
 
+  ''' <summary>
+  ''' Adds the assembly chosen in the other project to the study's list, with the materials of its
+  ''' layers. One of the same name is replaced with btn_actualizar instead.
+  ''' </summary>
+  Private Sub btn_engadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    If lst_peches_proxecto_out.SelectedIndices.Count < 1 Then Exit Sub
+    Dim pos_out As Integer = lst_peches_proxecto_out.SelectedIndices(0)
+    Dim novo As peche = peches_do_proxecto_out(pos_out)
+    If existe_peche_nos_peches(novo, peches_do_estudo) > -1 Then Exit Sub
+    Dim n As Integer = 0
+    If Not peches_do_estudo Is Nothing Then n = peches_do_estudo.Length
+    ReDim Preserve peches_do_estudo(n)
+    ReDim Preserve estados_peches_estudo(n)
+    novo.modificado = True
+    peches_do_estudo(n) = novo
+    estados_peches_estudo(n) = estados_peches_proxecto_out(pos_out)
+    engadir_materiais_do_peche(novo)
+    cargar_peches_na_lista(peches_do_estudo, Me.lst_peches_estudo)
+    actualizar_botones()
+  End Sub
+
+  ''' <summary>
+  ''' The assembly selected in the study takes the layers and values of the one selected in the
+  ''' other project, keeping its own name.
+  ''' </summary>
+  Private Sub btn_actualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    If lst_peches_estudo.SelectedIndices.Count < 1 Or lst_peches_proxecto_out.SelectedIndices.Count < 1 Then Exit Sub
+    Dim pos_in As Integer = lst_peches_estudo.SelectedIndices(0)
+    Dim pos_out As Integer = lst_peches_proxecto_out.SelectedIndices(0)
+    Dim novo As peche = peches_do_proxecto_out(pos_out)
+    novo.nome = peches_do_estudo(pos_in).nome
+    novo.modificado = True
+    peches_do_estudo(pos_in) = novo
+    estados_peches_estudo(pos_in) = estados_peches_proxecto_out(pos_out)
+    engadir_materiais_do_peche(novo)
+    cargar_peches_na_lista(peches_do_estudo, Me.lst_peches_estudo)
+    actualizar_botones()
+  End Sub
+
+  ''' <summary>
+  ''' The materials of the assembly's layers go into the study's materials, replacing those of the
+  ''' same name.
+  ''' </summary>
+  Private Sub engadir_materiais_do_peche(ByVal p As peche)
+    For i As Integer = 0 To p.num_materiais - 1
+      Dim pos As Integer = posicion_material(p.materiais(i), materiais_do_estudo)
+      If pos < 0 Then
+        pos = 0
+        If Not materiais_do_estudo Is Nothing Then pos = materiais_do_estudo.Length
+        ReDim Preserve materiais_do_estudo(pos)
+      End If
+      materiais_do_estudo(pos) = p.materiais(i)
+    Next
+  End Sub
+
 End Class

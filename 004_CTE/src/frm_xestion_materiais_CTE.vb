@@ -142,7 +142,7 @@ Public Class frm_xestion_materiais_CTE
             SQL = "DELETE  FROM  Materiales_nuevos where nombre = """ & texto_sql(lst_materiales.Text, """") & """ "
             error_txt = acceso_bd.ejecuta_actualizacion(SQL)
             ' Reloads with the current type filter still applied.
-            cargar_materiales(funciones.FixNull(ccf_tipo_material.Text))
+            cargar_materiales(funciones.funciones.FixNull(ccf_tipo_material.Text))
             If error_txt = "" Then
                 If lst_materiales.Items.Count < 1 Then
                     material_modificado = False
@@ -240,7 +240,7 @@ Public Class frm_xestion_materiais_CTE
 
     Private Sub txt_coef_conductividad_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_coef_conductividad.LostFocus
 
-        If Not funciones.isDouble(Me.txt_coef_conductividad.Text) Then
+        If Not funciones.funciones.isDouble(Me.txt_coef_conductividad.Text) Then
             Me.mostrar_aviso_conductividad = False
             Me.mostrar_mensaje(129, True, MsgBoxStyle.Exclamation, "")
             Me.txt_coef_conductividad.Text = Me.valor_anterior_de_txt_conductividad
@@ -264,7 +264,7 @@ Public Class frm_xestion_materiais_CTE
     Private Sub txt_coef_resistividad_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_coef_resistividad.LostFocus
         ' Unlike conductivity, a blank resistivity is accepted and goes through the change check
         ' below.
-        If Not funciones.isDouble(Me.txt_coef_resistividad.Text) And Me.txt_coef_resistividad.Text.Trim <> "" Then
+        If Not funciones.funciones.isDouble(Me.txt_coef_resistividad.Text) And Me.txt_coef_resistividad.Text.Trim <> "" Then
             Me.mostrar_aviso_resistividad = False
             Me.mostrar_mensaje(130, True, MsgBoxStyle.Exclamation, "")
             Me.txt_coef_resistividad.Text = Me.valor_anterior_de_txt_resistividad
@@ -298,7 +298,7 @@ Public Class frm_xestion_materiais_CTE
             Me.ccf_tipo_material.Items.Clear()
             If ds.Tables(0).Rows.Count > 0 Then
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    Me.ccf_tipo_material.Items.Add(funciones.FixNull(ds.Tables(0).Rows(i).Item("tipo_material")))
+                    Me.ccf_tipo_material.Items.Add(funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("tipo_material")))
                 Next
             End If
         End If
@@ -319,14 +319,14 @@ Public Class frm_xestion_materiais_CTE
                 If error_txt = "" Then
                     If ds.Tables(0).Rows.Count > 0 Then
                         With ds.Tables(0).Rows(0)
-                            Me.txt_nombre_material.Text = funciones.FixNull(.Item("nombre"))
+                            Me.txt_nombre_material.Text = funciones.funciones.FixNull(.Item("nombre"))
                             ' Conductivity passes through obten_doble, but resistivity is shown as
                             ' stored.
-                            Me.txt_coef_conductividad.Text = funciones.FixNull(funciones.obten_doble(.Item("conductividad")))
+                            Me.txt_coef_conductividad.Text = funciones.funciones.FixNull(funciones.funciones.obten_doble(.Item("conductividad")))
                             valor_anterior_de_txt_conductividad = Me.txt_coef_conductividad.Text
-                            Me.txt_coef_resistividad.Text = funciones.FixNull(.Item("resistividad"))
+                            Me.txt_coef_resistividad.Text = funciones.funciones.FixNull(.Item("resistividad"))
                             valor_anterior_de_txt_resistividad = Me.txt_coef_resistividad.Text
-                            Me.ccf_tipo_material.SelectedItem = funciones.FixNull(.Item("tipo_material"))
+                            Me.ccf_tipo_material.SelectedItem = funciones.funciones.FixNull(.Item("tipo_material"))
                             Try
                                 ' A value that does not parse as a Boolean, including null, leaves
                                 ' the standard flag cleared.
@@ -337,7 +337,7 @@ Public Class frm_xestion_materiais_CTE
                             Try
                                 ' The colour is stored as a packed ARGB integer, e.g. -1 is opaque
                                 ' white. Anything unparsable falls back to SteelBlue.
-                                Me.btn_color_material.BackColor = Drawing.Color.FromArgb(Integer.Parse(funciones.FixNull(.Item("color"))))
+                                Me.btn_color_material.BackColor = Drawing.Color.FromArgb(Integer.Parse(funciones.funciones.FixNull(.Item("color"))))
                             Catch ex As Exception
                                 Me.btn_color_material.BackColor = Drawing.Color.SteelBlue
                             End Try
@@ -406,11 +406,11 @@ Public Class frm_xestion_materiais_CTE
             If error_txt = "" Then
                 If ds.Tables(0).Rows.Count < 1 Then
                     material_modificado = False
-                    cargar_materiales(funciones.FixNull(Me.ccf_tipo_material.Text))
+                    cargar_materiales(funciones.funciones.FixNull(Me.ccf_tipo_material.Text))
                 End If
             Else
                 material_modificado = False
-                cargar_materiales(funciones.FixNull(Me.ccf_tipo_material.Text))
+                cargar_materiales(funciones.funciones.FixNull(Me.ccf_tipo_material.Text))
             End If
         End If
     End Sub
@@ -442,4 +442,64 @@ Public Class frm_xestion_materiais_CTE
         If Me.tipo_conexion = Tipos_de_datos.Enumerados.tipo_conexion.MySql Then valor = valor.Replace("\", "\\")
         Return valor.Replace(comilla, comilla & comilla)
     End Function
+    Private Sub btn_nuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        material_modificado = False
+        activar_caracteristicas(True)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the material shown in Materiales_nuevos: the row with its name is updated, or a new one is inserted.
+    ''' </summary>
+    Private Sub btn_guardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txt_nombre_material.Text.Trim = "" Then Exit Sub
+        Dim m As Tipos_de_datos.Estructuras.material
+        m.nome = txt_nombre_material.Text
+        m.tipo_material = ccf_tipo_material.Text
+        m.conductividade = funciones.funciones.obten_doble(txt_coef_conductividad.Text)
+        m.resistividade = txt_coef_resistividad.Text
+        m.en_norma = cbx_norma_material.Checked
+        m.cor = btn_color_material.BackColor
+        If funciones.funciones.guardar_material(m, conexion, True) Then
+            cargaMaterialesTipo()
+            lst_materiales.SelectedItem = m.nome
+            material_modificado = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the data of the material picked in the list.
+    ''' </summary>
+    Private Sub lst_materiais_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If lst_materiales.SelectedIndex < 0 Then Exit Sub
+        pos_material_anterior_seleccionado = pos_material_seleccionado
+        pos_material_seleccionado = lst_materiales.SelectedIndex
+        activar_caracteristicas(True)
+        cargar_datos_material()
+    End Sub
+
+    Private Sub frm_xestion_materiais_CTE_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If Not conexion Is Nothing Then acceso_bd.cerrar_conexion()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the materials of the type chosen in the combo.
+    ''' </summary>
+    Private Sub cargaMaterialesTipo()
+        cargar_materiales(funciones.funciones.FixNull(ccf_tipo_material.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Opens the enclosure chosen among those that use the material, with that material selected,
+    ''' and shows the material again afterwards.
+    ''' </summary>
+    Private Sub cargar_cerramiento()
+        If lst_cerramientos.Text = "" Then Exit Sub
+        Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(conexionG, conexionP, conexionCat, tipo_conexion, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        f.sNom_peche = lst_cerramientos.Text
+        f.nome_material = txt_nombre_material.Text
+        f.ShowDialog(Me)
+        f.Dispose()
+        cargar_datos_material()
+    End Sub
+
 End Class

@@ -286,4 +286,55 @@ Partial Public Class frm_xestion_peches_CTE
         ToolTip_peches.SetToolTip(Me.tb_nombre, tb_nombre.Text)
     End Sub
 
+    ''' <summary>
+    ''' Reads the enclosures of the study (ESTUDO) or of the project (OBRA) into peches.
+    ''' </summary>
+    Private Sub cargar_peches_da_bd()
+        Sub_Cargando_datos()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the enclosure calculator, empty (nuevo) or on the selected enclosure (modificar), over
+    ''' the database of this window, and lists the enclosures again when it closes.
+    ''' </summary>
+    Private Sub abrir_calculo_peche(ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso)
+        Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(conexionG, conexionP, conexionCAT, tipo_conexion, forma_acceso)
+        If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then
+            If peche_seleccionado < 0 Then Exit Sub
+            f.sNom_peche = peches(peche_seleccionado).nome
+        End If
+        f.ShowDialog(Me)
+        f.Dispose()
+        cargar_peches_da_bd()
+        carga_peches_na_lista()
+        peche_seleccionado = -1
+        If ListPeches.Items.Count > 0 Then ListPeches.SelectedIndex = 0
+    End Sub
+
+    Private Sub btn_nuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_nuevo.Click, btn_nuevo_peche_obra.Click
+        abrir_calculo_peche(Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+    End Sub
+
+    Private Sub btn_editar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_editar.Click
+        abrir_calculo_peche(Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+    End Sub
+
+    Private Sub btn_editar_peche_obra_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_editar_peche_obra.Click
+        abrir_calculo_peche(Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+    End Sub
+
+    ''' <summary>
+    ''' Brings enclosures of the study into the project: the import window saves into the project
+    ''' database what it reads from the study's.
+    ''' </summary>
+    Private Sub btn_agregar_peche_obra_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_agregar_peche_obra.Click
+        Dim f As New Form_Importar_Peches_o_estudo_CTE(conexionP, conexionG)
+        f.ShowDialog(Me)
+        f.Dispose()
+        cargar_peches_da_bd()
+        carga_peches_na_lista()
+        peche_seleccionado = -1
+        If ListPeches.Items.Count > 0 Then ListPeches.SelectedIndex = 0
+    End Sub
+
 End Class
