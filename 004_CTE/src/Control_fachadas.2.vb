@@ -493,4 +493,301 @@ Partial Public Class Control_fachadas
         Calcular_o_ancho_dos_controis_control_combo_flat()
     End Sub
 
+#Region "Datos da fachada seleccionada"
+    ' Degree of exposure to wind (V1 strongest .. V3) by building height (rows: <=15, 16-40, 41-100,
+    ' >100 m) and wind zone A, B, C, for a rough (E1) and an open (E0) setting.
+    Private Shared ReadOnly Exposicion_E1(,) As Integer = {{3, 3, 3}, {3, 3, 2}, {2, 2, 1}, {2, 2, 1}}
+    Private Shared ReadOnly Exposicion_E0(,) As Integer = {{3, 3, 2}, {2, 2, 1}, {1, 1, 1}, {1, 1, 1}}
+    ' Minimum degree of impermeability by exposure (V1, V2, V3) and rain zone I .. V.
+    Private Shared ReadOnly Grao_minimo(,) As Integer = {{5, 5, 4, 3, 2}, {5, 4, 3, 3, 2}, {5, 4, 3, 2, 1}}
+
+    Private Sub Control_fachadas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Cargar_idioma(_idioma)
+    End Sub
+
+    ' Setting (terrain types I-III open E0, IV-V rough E1), exposure to wind and the minimum degree
+    ' of impermeability of the selected facade.
+    Private Sub actualizar_control()
+        If _elementos.Fachadas Is Nothing Or _posicion_control_actual < 0 Then Exit Sub
+        Dim f As Tipos_de_datos.Estructuras.Item_fachada = _elementos.Fachadas(_posicion_control_actual)
+        Dim terreo As Integer = Ccf_tipo_terreo.SelectedIndex
+        Dim zona_eolica As Integer = Ccf_zona_eolica.SelectedIndex
+        Dim altura As Integer = Ccf_altura_edificio.SelectedIndex
+        Dim zona_pluviometrica As Integer = Ccf_zona_pluviometrica_promedios.SelectedIndex
+        If terreo > -1 Then Txt_entorno_edificio.Text = If(terreo <= 2, "E0", "E1")
+        If terreo > -1 And zona_eolica > -1 And altura > -1 Then
+            Dim v As Integer = If(terreo <= 2, Exposicion_E0(altura, zona_eolica), Exposicion_E1(altura, zona_eolica))
+            Txt_grado_de_exposicion_ao_vento.Text = "V" & v
+            If zona_pluviometrica > -1 Then
+                Txt_grao_impermeabilidade_CTE.Text = CStr(Grao_minimo(v - 1, zona_pluviometrica))
+            End If
+        End If
+    End Sub
+
+    ' Warns when the degree chosen for the facade is below the minimum the site calls for.
+    Private Sub Cargar_o_mensaxe_da_advertencia(ByVal e As Tipos_de_datos.Estructuras.Item_fachada, ByVal pos As Integer)
+        If pos < 0 Then Exit Sub
+        Dim grao_minimo_CTE As Integer = 0
+        Integer.TryParse(e.sGrao_impermeabilidade_CTE, grao_minimo_CTE)
+        Dim advertir As Boolean = grao_minimo_CTE > 0 And e.eGrao_de_impermeabilidade > -1 And e.eGrao_de_impermeabilidade + 1 < grao_minimo_CTE
+        Control_advertencia_grao_impermeabilidade.Visible = advertir
+        _controis_nomes(pos).Mostrar_advertencia = advertir
+        _controis_nomes(pos).Mensaxe_de_advertencia = If(advertir, Control_advertencia_grao_impermeabilidade.mensaxe, "")
+    End Sub
+
+    Private Sub Cambiou_a_fachada()
+        actualizar_control()
+        Cargar_o_mensaxe_da_advertencia(_elementos.Fachadas(_posicion_control_actual), _posicion_control_actual)
+        If Not _cargando_datos Then
+            Modificado = True
+            RaiseEvent Evento_cambiou_os_datos_do_elemento_seleccionado(Me)
+        End If
+    End Sub
+
+    Private Sub Ccf_zona_pluviometrica_promedios_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_zona_pluviometrica_promedios.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eZona_pluviometrica = Ccf_zona_pluviometrica_promedios.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sZona_pluviometrica = CStr(Ccf_zona_pluviometrica_promedios.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_tipo_terreo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_tipo_terreo.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eClase_de_terreo = Ccf_tipo_terreo.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sClase_de_terreo = CStr(Ccf_tipo_terreo.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_zona_eolica_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_zona_eolica.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eZona_eolica = Ccf_zona_eolica.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sZona_eolica = CStr(Ccf_zona_eolica.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_altura_edificio_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_altura_edificio.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eAltura_do_edificio = Ccf_altura_edificio.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sAltura_do_edificio = CStr(Ccf_altura_edificio.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_grao_impermeabilidade_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_grao_impermeabilidade.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eGrao_de_impermeabilidade = Ccf_grao_impermeabilidade.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sGrao_de_impermeabilidade = CStr(Ccf_grao_impermeabilidade.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_E_dunha_folla_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_E_dunha_folla.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eE_dunha_folla = Ccf_E_dunha_folla.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sE_dunha_folla = CStr(Ccf_E_dunha_folla.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ccf_revestimento_exterior_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ccf_revestimento_exterior.SelectedIndexChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).eExiste_revestimento_exterior = Ccf_revestimento_exterior.SelectedIndex
+            _elementos.Fachadas(_posicion_control_actual).sExiste_revestimento_exterior = CStr(Ccf_revestimento_exterior.SelectedItem)
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_B1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_B1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_barrera_B1 = Ckb_B1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_B2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_B2.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_barrera_B2 = Ckb_B2.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_B3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_B3.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_barrera_B3 = Ckb_B3.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_C1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_C1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bComposicion_da_folla_C1 = Ckb_C1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_C2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_C2.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bComposicion_da_folla_C2 = Ckb_C2.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_H1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_H1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bHigroscopicidade_do_material_H1 = Ckb_H1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_J1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_J1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_juntas_J1 = Ckb_J1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_J2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_J2.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_juntas_J2 = Ckb_J2.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_N1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_N1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_revestimento_N1 = Ckb_N1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_N2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_N2.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_revestimento_N2 = Ckb_N2.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_R1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_R1.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_exterior_R1 = Ckb_R1.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_R2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_R2.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_exterior_R2 = Ckb_R2.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Ckb_R3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_R3.CheckedChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).bResistencia_filtracion_exterior_R3 = Ckb_R3.Checked
+            Cambiou_a_fachada()
+        End If
+    End Sub
+
+    Private Sub Txt_entorno_edificio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_entorno_edificio.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).sClase_de_entorno = Txt_entorno_edificio.Text
+            Cargar_o_mensaxe_da_advertencia(_elementos.Fachadas(_posicion_control_actual), _posicion_control_actual)
+        End If
+    End Sub
+
+    Private Sub Txt_grado_de_exposicion_ao_vento_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_grado_de_exposicion_ao_vento.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).sGrao_de_exposicion_ao_vento = Txt_grado_de_exposicion_ao_vento.Text
+            Cargar_o_mensaxe_da_advertencia(_elementos.Fachadas(_posicion_control_actual), _posicion_control_actual)
+        End If
+    End Sub
+
+    Private Sub Txt_grao_impermeabilidade_CTE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_grao_impermeabilidade_CTE.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).sGrao_impermeabilidade_CTE = Txt_grao_impermeabilidade_CTE.Text
+            Cargar_o_mensaxe_da_advertencia(_elementos.Fachadas(_posicion_control_actual), _posicion_control_actual)
+        End If
+    End Sub
+
+    Private Sub Txt_condicions_solo_CTE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_condicions_solo_CTE.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Fachadas Is Nothing Then
+            _elementos.Fachadas(_posicion_control_actual).sCondicions_da_solucion_da_fachada = Txt_condicions_solo_CTE.Text
+            Cargar_o_mensaxe_da_advertencia(_elementos.Fachadas(_posicion_control_actual), _posicion_control_actual)
+        End If
+    End Sub
+
+    Private Sub control_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_condicions_solo_CTE.MouseHover, Txt_entorno_edificio.MouseHover, Txt_grado_de_exposicion_ao_vento.MouseHover, Txt_grao_impermeabilidade_CTE.MouseHover
+        Dim caixa As TextBox = CType(sender, TextBox)
+        ToolTip.SetToolTip(caixa, caixa.Text)
+    End Sub
+
+    Private Sub Mostrar_rtf(ByVal nome_rtf As String, ByVal titulo As String)
+        Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        f.titulo_formulario = titulo
+        f.Titulo = titulo
+        f.pe_de_paxina = ""
+        f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(nome_rtf & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
+        f.ShowDialog()
+    End Sub
+
+    Private Sub Lkl_2_3_1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_3_1.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_2_3_1, Lkl_2_3_1.Text)
+    End Sub
+
+    Private Sub Lkl_2_3_2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_3_2.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_2_3_2, Lkl_2_3_2.Text)
+    End Sub
+
+    Private Sub Lkl_B_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_B.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_B, Lkl_B.Text)
+    End Sub
+
+    Private Sub Lkl_C_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_C.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_C, Lkl_C.Text)
+    End Sub
+
+    Private Sub Lkl_H_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_H.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_H, Lkl_H.Text)
+    End Sub
+
+    Private Sub Lkl_J_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_J.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_J, Lkl_J.Text)
+    End Sub
+
+    Private Sub Lkl_N_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_N.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_N, Lkl_N.Text)
+    End Sub
+
+    Private Sub Lkl_R_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_R.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_R, Lkl_R.Text)
+    End Sub
+
+    Private Sub Lkl_clase_entorno_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_clase_entorno.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_CLASE_ENTORNO, Lkl_clase_entorno.Text)
+    End Sub
+
+    Private Sub Lkl_condicions_muro_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_condicions_muro.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_CONDICIONS_ESIXIDAS, Lkl_condicions_muro.Text)
+    End Sub
+
+    Private Sub Lkl_grao_impermeabilidade_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_grao_impermeabilidade.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_GRAO_IMPERMEABILIDADE, Lkl_grao_impermeabilidade.Text)
+    End Sub
+
+    Private Sub Lkl_tipo_terreo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_tipo_terreo.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_TIPO_TERREO, Lkl_tipo_terreo.Text)
+    End Sub
+
+    Private Sub Lkl_zona_eolica_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_zona_eolica.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_ZONA_EOLICA, Lkl_zona_eolica.Text)
+    End Sub
+
+    Private Sub Lkl_zona_pluviometrica_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_zona_pluviometrica.LinkClicked
+        Mostrar_rtf(C_RTF_FACHADAS_ZONA_PLUVIOMETRICA, Lkl_zona_pluviometrica.Text)
+    End Sub
+
+#End Region
 End Class

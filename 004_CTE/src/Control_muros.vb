@@ -107,7 +107,7 @@ Partial Public Class Control_muros
             _modificado = Value
             ' Only a change to True raises Evento_modificouse. Clearing the flag with False
             ' notifies no one.
-            If Value Then RaiseEvent Evento_modificouse()
+            If Value Then RaiseEvent Evento_modificouse(Me)
         End Set
     End Property
 

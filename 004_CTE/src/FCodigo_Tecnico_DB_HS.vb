@@ -671,4 +671,28 @@ Public Class FCodigo_Tecnico_DB_HS
         ' values reloaded whenever the language is applied.
         Iniciar_Ficheiro_RTF()
     End Sub
+    Private Sub Grabando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Rematando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Sub_Rematando_datos()
+    End Sub
+
+    Private Sub btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Sub_Visualizando_datos()
+    End Sub
+
+    Private Sub FCodigo_Tecnico_DB_HS_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -408,7 +408,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Else
             ' Backward navigation leaves through DB_HE_VIVIENDA_JOVEN, while forward navigation
             ' leaves through DB_HE_VIVIENDA. The two ends raise different targets.
-            RaiseEvent Evento_ir_a_seccion(Apartados_CTE.DB_HE_VIVIENDA_JOVEN)
+            RaiseEvent Evento_ir_a_seccion(0)
         End If
         ' Runs after both branches, so the links are refreshed even when the event is raised and
         ' no panel changed.
@@ -429,7 +429,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             paneles(panel_actual).BringToFront()
             Me.progressCaracteristicas.PosicionActual = panel_actual + 1
         Else
-            RaiseEvent Evento_ir_a_seccion(Apartados_CTE.DB_HE_VIVIENDA)
+            RaiseEvent Evento_ir_a_seccion(2)
         End If
         Comprobar_lbl_siguiente_y_anterior()
     End Sub

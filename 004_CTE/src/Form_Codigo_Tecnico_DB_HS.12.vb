@@ -70,9 +70,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             form_imaxe.TituloImaxe = sTexto_imaxe
             form_imaxe.ShowDialog()
         Else
-            Dim form_info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche, "", False)
+            Dim form_info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             ' The language-specific rtf extension is appended to the resource name.
-            form_info.Cargar_rtf(Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(idiomaToInt())))
+            form_info.Cargar_rtf(Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(idiomaToInt())), RichTextBoxStreamType.RichText)
             form_info.StartPosition = FormStartPosition.CenterScreen
             ' An empty id_titulo leaves both titles empty.
             If id_titulo <> "" Then

@@ -1,3 +1,4 @@
+Imports funciones.funciones
 Imports System.IO
 Imports Idiomas.IdiomasUtilidades
 Imports System.Text
@@ -652,4 +653,102 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     
+#Region "Campos, botons e informe dos elementos"
+    Private Const RTF_P01 As String = "DB_HS_P01"
+    Private Const RTF_P02 As String = "DB_HS_P02"
+    Private Const RTF_P05_02_01 As String = "DB_HS_P05_02_01"
+    Private Const RTF_P05_02_02 As String = "DB_HS_P05_02_02"
+    Private Const RTF_P06_02_01 As String = "DB_HS_P06_02_01"
+    Private Const RTF_P06_03_01 As String = "DB_HS_P06_03_01"
+    Private Const RTF_P06_03_02 As String = "DB_HS_P06_03_02"
+    Private Const RTF_P06_04_01 As String = "DB_HS_P06_04_01"
+    Private Const RTF_P06_09_01 As String = "DB_HS_P06_09_01"
+    Private Const RTF_P22_01_01 As String = "DB_HS_P22_01_01"
+    Private Const RTF_P24_01 As String = "DB_HS_P24_01"
+    Private Const RTF_P35_01 As String = "DB_HS_P35_01"
+    Private Const RTF_P38_02 As String = "DB_HS_P38_02"
+
+    Public Es_de_aplicacion As Boolean
+    Private _num_sotos As Integer
+    Private _Visualizar As Boolean
+    Private acceso_bd As Acceso_datos.Acceso_datos
+    Private funciones_recursos As Funciones_Instalaciones
+    Private func As funciones.funciones
+
+    Private Sub Grabando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Rematando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Sub_Rematando_datos()
+    End Sub
+
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Sub_Visualizando_datos()
+    End Sub
+
+    Private Sub Form_Codigo_Tecnico_DB_HS_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    ' Each wall, floor and facade goes into the report with its data and the solutions it calls for.
+    Private Function Xerar_XML_muros() As String
+        Dim texto As String = ""
+        Dim ms As Tipos_de_datos.Estructuras.Item_muros = Control_muros.Muros
+        If ms.Muros Is Nothing Then Return ""
+        For Each m As Tipos_de_datos.Estructuras.Item_muro In ms.Muros
+            texto &= "<muro><nome>" & pasar_texto_a_texto_xml_rtf(m.Nome_muro) & "</nome>" & _
+                "<tipo>" & pasar_texto_a_texto_xml_rtf(m.sTipo_de_muro) & "</tipo>" & _
+                "<impermeabilizacion>" & pasar_texto_a_texto_xml_rtf(m.sTipo_impermeabilizacion_muro) & "</impermeabilizacion>" & _
+                "<presencia_auga>" & pasar_texto_a_texto_xml_rtf(m.sPresencia_de_auga) & "</presencia_auga>" & _
+                "<coeficiente_permeabilidade>" & pasar_texto_a_texto_xml_rtf(m.sCoeficiente_permeabilidade) & "</coeficiente_permeabilidade>" & _
+                "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(m.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
+                "<condicions>" & pasar_texto_a_texto_xml_rtf(m.sCondicions_do_muro) & "</condicions></muro>"
+        Next
+        If texto <> "" Then texto = "<db_hs_muros>" & texto & "</db_hs_muros>"
+        Return texto
+    End Function
+
+    Private Function Xerar_XML_solos() As String
+        Dim texto As String = ""
+        Dim ss As Tipos_de_datos.Estructuras.Item_solos = Control_solos.solos
+        If ss.Solos Is Nothing Then Return ""
+        For Each s As Tipos_de_datos.Estructuras.Item_solo In ss.Solos
+            texto &= "<solo><nome>" & pasar_texto_a_texto_xml_rtf(s.Nome_solo) & "</nome>" & _
+                "<tipo_muro>" & pasar_texto_a_texto_xml_rtf(s.sTipo_de_muro) & "</tipo_muro>" & _
+                "<tipo_solo>" & pasar_texto_a_texto_xml_rtf(s.sTipo_de_solo) & "</tipo_solo>" & _
+                "<intervencion_terreo>" & pasar_texto_a_texto_xml_rtf(s.sTipo_intervencion_no_terreo) & "</intervencion_terreo>" & _
+                "<presencia_auga>" & pasar_texto_a_texto_xml_rtf(s.sPresencia_de_auga) & "</presencia_auga>" & _
+                "<coeficiente_permeabilidade>" & pasar_texto_a_texto_xml_rtf(s.sCoeficiente_permeabilidade) & "</coeficiente_permeabilidade>" & _
+                "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(s.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
+                "<condicions>" & pasar_texto_a_texto_xml_rtf(s.sCondicions_do_solo) & "</condicions></solo>"
+        Next
+        If texto <> "" Then texto = "<db_hs_solos>" & texto & "</db_hs_solos>"
+        Return texto
+    End Function
+
+    Private Function Xerar_XML_fachadas() As String
+        Dim texto As String = ""
+        Dim fs As Tipos_de_datos.Estructuras.Item_fachadas = control_fachadas.Fachadas
+        If fs.Fachadas Is Nothing Then Return ""
+        For Each f As Tipos_de_datos.Estructuras.Item_fachada In fs.Fachadas
+            texto &= "<fachada><nome>" & pasar_texto_a_texto_xml_rtf(f.Nome_fachada) & "</nome>" & _
+                "<zona_pluviometrica>" & pasar_texto_a_texto_xml_rtf(f.sZona_pluviometrica) & "</zona_pluviometrica>" & _
+                "<grao_exposicion_vento>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_exposicion_ao_vento) & "</grao_exposicion_vento>" & _
+                "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_impermeabilidade) & "</grao_impermeabilidade>" & _
+                "<condicions>" & pasar_texto_a_texto_xml_rtf(f.sCondicions_da_solucion_da_fachada) & "</condicions></fachada>"
+        Next
+        If texto <> "" Then texto = "<db_hs_fachadas>" & texto & "</db_hs_fachadas>"
+        Return texto
+    End Function
+#End Region
 End Class

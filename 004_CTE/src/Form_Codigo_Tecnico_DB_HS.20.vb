@@ -195,9 +195,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' The resource name is the base name from RTF_P05_02_01 followed by the RTF extension for
         ' the chosen language. Each language therefore needs its own embedded file under that
         ' name.
-        Me.Control_informacion_P05_02_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P05_02_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)))
+        Me.Control_informacion_P05_02_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P05_02_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText)
 
-        Me.Control_informacion_P05_02_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P05_02_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)))
+        Me.Control_informacion_P05_02_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P05_02_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText)
 
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Private Sub Cargar_idioma_Panel_DB_HS_53(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Control_informacion_P53_01.Cargar_RTF(
-        Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P53_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)))
+        Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P53_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText)
     End Sub
 
 

@@ -475,4 +475,176 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     End Sub
 
 #End Region
+#Region "Almacens, botons e paneis"
+    Private Sub Cargar_idiomas_nos_paneis()
+        Cargar_idioma_Panel_DB_HS_11(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS_13(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS_14(idiomaToInt)
+        Cargar_idioma_Panel_DB_HS2_19(idiomaToInt)
+    End Sub
+
+    ' The storage room and reserve space the section always asks for, and the immediate storage
+    ' spaces with the fractions saved for them.
+    Private Sub Inicio_almacens()
+        Engadir_almacen_obrigatorio()
+        Engadir_espacios_de_almacenamento_inmediato()
+        Dim x As Tipos_de_datos.Estructuras.Item_Espacios_de_almacenamiento_inmediato = Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato
+        If x.Espacios_de_almacenamiento_inmediato IsNot Nothing Then
+            For i As Integer = 0 To x.Espacios_de_almacenamiento_inmediato.Length - 1
+                Dim gardadas As Tipos_de_datos.Estructuras.Item_fraccions_e_a_i = Cargar_as_fraccions_dos_espazos_de_a_i_da_BD(x.Espacios_de_almacenamiento_inmediato(i))
+                If gardadas.Fraccions IsNot Nothing Then x.Espacios_de_almacenamiento_inmediato(i).vFraccions = gardadas
+            Next
+            Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato = x
+        End If
+        Actualizar_ocupacion()
+    End Sub
+
+    Private Sub Txt_ocupacion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_ocupacion.TextChanged
+        Actualizar_ocupacion()
+    End Sub
+
+    ' The occupation (persons) sizes the storage room, the reserve spaces and the immediate storage.
+    Private Sub Actualizar_ocupacion()
+        Dim ocupacion As Double = funciones.funciones.obten_doble(Txt_ocupacion.Text)
+        Ctrl_almacens.Ocupacion = ocupacion
+        Ctrl_Espazos_de_reserva.Ocupacion = ocupacion
+        Ctrl_Capacidade_almacenamento.Ocupacion = ocupacion
+    End Sub
+
+    Private Sub Ctrl_almacens_Evento_modificouse(ByVal c As CTE.Control_almacens) Handles Ctrl_almacens.Evento_modificouse
+        modificado = True
+    End Sub
+
+    Private Sub Poner_Panel(ByVal p As Panel, ByVal p_anterior As Panel)
+        Dim indice As Integer = Array.IndexOf(paneles, p_anterior)
+        If Array.IndexOf(paneles, p) = -1 And indice > -1 Then
+            Dim n_paneis As Integer = paneles.Length
+            ReDim Preserve paneles(n_paneis)
+            For i As Integer = n_paneis To indice + 2 Step -1
+                paneles(i) = paneles(i - 1)
+            Next
+            paneles(indice + 1) = p
+            progressCaracteristicas.PasosTotales = paneles.Length
+        End If
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub Quitar_Panel(ByVal p As Panel)
+        Dim indice As Integer = Array.IndexOf(paneles, p)
+        If indice > -1 Then
+            Dim n_paneis As Integer = paneles.Length
+            For i As Integer = indice To n_paneis - 2
+                paneles(i) = paneles(i + 1)
+            Next
+            ReDim Preserve paneles(n_paneis - 2)
+            progressCaracteristicas.PasosTotales = paneles.Length
+            If panel_actual > paneles.Length - 1 Then panel_actual = paneles.Length - 1
+        End If
+        Comprobar_lbl_siguiente_y_anterior()
+    End Sub
+
+    Private Sub grabar_datos()
+        Dim lista_TXT(0) As controles.TextControl_01
+        lista_TXT(0) = TextControl_011
+        funciones.funciones.Gardar_TextControis(lista_TXT, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
+        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        Gardar_Fraccions_e_a_i_na_BD(Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato)
+        modificado = False
+    End Sub
+
+    Private Sub grabar_estado()
+        funciones.funciones.grabar_estado(Id_Form, Me.idiomaToInt, 1, Me._conexionP)
+        RaiseEvent Evento_estado("memoria")
+    End Sub
+
+    Private Sub grabar_estado_finalizar()
+        funciones.funciones.grabar_estado(Id_Form, Me.idiomaToInt, 2, Me._conexionP)
+        RaiseEvent Evento_estado("memoria")
+    End Sub
+
+    Private Sub Sub_Grabando_datos()
+        Try
+            grabar_datos()
+            xerar_rtf()
+            grabar_estado()
+        Catch ex As Exception
+        End Try
+        If Not F Is Nothing Then F.Close()
+    End Sub
+
+    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A2_Grabando)
+        F.Show()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Rematando_datos()
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A0_Finalizando)
+        F.Show()
+        Sub_Rematando_datos()
+    End Sub
+
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
+        F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
+        F.Show()
+        Sub_Visualizando_datos()
+    End Sub
+
+    Private Sub Form_Codigo_Tecnico_DB_HS_S2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
+    Private Sub Lbl_P77_DB_HS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_01.Click, Lbl_P77_02.Click, Lbl_P77_03.Click
+        RaiseEvent Evento_ir_a_seccion(0)
+    End Sub
+
+    Private Sub Lbl_P77_07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_07.Click
+        RaiseEvent Evento_ir_a_seccion(1)
+    End Sub
+
+    Private Sub Lbl_P77_09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_09.Click
+        RaiseEvent Evento_ir_a_seccion(3)
+    End Sub
+
+    Private Sub Lbl_P77_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_10.Click
+        RaiseEvent Evento_ir_a_seccion(4)
+    End Sub
+
+    Private Sub Lbl_P77_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_P77_11.Click
+        RaiseEvent Evento_ir_a_seccion(5)
+    End Sub
+
+    ' Storage rooms, reserve spaces and immediate storage with their fractions, as the controls hold them.
+    Private Function Xerar_XML_HS2() As String
+        Dim texto As String = "<ocupacion>" & pasar_texto_a_texto_xml_rtf(Txt_ocupacion.Text) & "</ocupacion>"
+        Dim almacens As Tipos_de_datos.Estructuras.Item_almacens = Ctrl_almacens.Almacens
+        If almacens.Almacens IsNot Nothing Then
+            For Each a As Tipos_de_datos.Estructuras.Item_almacen In almacens.Almacens
+                texto &= "<almacen><nome>" & pasar_texto_a_texto_xml_rtf(a.sNome_almacen) & "</nome><situacion>" & pasar_texto_a_texto_xml_rtf(a.sSituacion) & "</situacion></almacen>"
+            Next
+        End If
+        Dim reserva As Tipos_de_datos.Estructuras.Item_Espacios_de_reserva = Ctrl_Espazos_de_reserva.Espacios_de_reserva
+        If reserva.Espacios_de_reserva IsNot Nothing Then
+            For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In reserva.Espacios_de_reserva
+                texto &= "<espazo_reserva><nome>" & pasar_texto_a_texto_xml_rtf(r.sNome_espacio) & "</nome><superficie_db_hs>" & r.dSrHS & "</superficie_db_hs><superficie_proxecto>" & r.dSrP & "</superficie_proxecto></espazo_reserva>"
+            Next
+        End If
+        Dim inmediato As Tipos_de_datos.Estructuras.Item_Espacios_de_almacenamiento_inmediato = Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato
+        If inmediato.Espacios_de_almacenamiento_inmediato IsNot Nothing Then
+            For Each ei As Tipos_de_datos.Estructuras.Item_Espacio_de_almacenamiento_inmediato In inmediato.Espacios_de_almacenamiento_inmediato
+                texto &= "<almacenamento_inmediato><nome>" & pasar_texto_a_texto_xml_rtf(ei.sNome_espacio) & "</nome>"
+                If ei.vFraccions.Fraccions IsNot Nothing Then
+                    For Each fr As Tipos_de_datos.Estructuras.Item_fraccion_e_a_i In ei.vFraccions.Fraccions
+                        If fr.bCheckeado Then texto &= "<fraccion><nome>" & pasar_texto_a_texto_xml_rtf(fr.sNome_fraccion) & "</nome><capacidade_db_hs>" & fr.dC_HS & "</capacidade_db_hs><capacidade_proxecto>" & fr.dC_P & "</capacidade_proxecto><situacion>" & pasar_texto_a_texto_xml_rtf(fr.sSituacion) & "</situacion></fraccion>"
+                    Next
+                End If
+                texto &= "</almacenamento_inmediato>"
+            Next
+        End If
+        Return texto
+    End Function
+#End Region
 End Class

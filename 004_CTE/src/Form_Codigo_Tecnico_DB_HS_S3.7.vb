@@ -169,11 +169,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' same stream feeds both Control_informacion_P10_01 and Control_informacion_P16_01, so the
         ' two questions always show the same help text.
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P10_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P10_01.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P16_01.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P10_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P16_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P10_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P10_02.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P10_02.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
 
     End Sub
 #End Region
@@ -211,16 +211,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim stream_rtf As Stream = Nothing
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P11_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P11_01.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P13_01.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P11_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P13_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P11_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P11_03.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P13_03.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P11_03.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P13_03.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P11_03 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P11_04.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P13_04.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P11_04.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P13_04.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
     End Sub
 #End Region
 
@@ -305,14 +305,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim stream_rtf As Stream = Nothing
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P12_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P12_01.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P12_02.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P14_01.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P14_02.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P12_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P12_02.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P14_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P14_02.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P12_02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P12_03.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P14_03.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P12_03.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P14_03.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
     End Sub
 #End Region
 
@@ -696,8 +696,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim stream_rtf As Stream = Nothing
 
         stream_rtf = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_P18_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-        Me.Control_informacion_P18_01.Cargar_RTF(stream_rtf)
-        Me.Control_informacion_P20_01.Cargar_RTF(stream_rtf)
+        Me.Control_informacion_P18_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
+        Me.Control_informacion_P20_01.Cargar_RTF(stream_rtf, RichTextBoxStreamType.RichText)
     End Sub
 #End Region
 

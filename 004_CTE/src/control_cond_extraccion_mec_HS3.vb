@@ -298,7 +298,7 @@ Public Class Control_cond_extraccion_mec_HS3
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
 
-        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)))
+        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         frm_rtf.ShowDialog()
 
     End Sub
@@ -415,7 +415,7 @@ Public Class Control_cond_extraccion_mec_HS3
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
 
-        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)))
+        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         frm_rtf.ShowDialog()
 
     End Sub
@@ -427,7 +427,7 @@ Public Class Control_cond_extraccion_mec_HS3
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
 
-        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)))
+        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         frm_rtf.ShowDialog()
     End Sub
 
@@ -438,7 +438,7 @@ Public Class Control_cond_extraccion_mec_HS3
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
 
-        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_03 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)))
+        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_03 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         frm_rtf.ShowDialog()
     End Sub
 
@@ -449,7 +449,7 @@ Public Class Control_cond_extraccion_mec_HS3
         frm_rtf.Titulo = frm_rtf.titulo_formulario
         frm_rtf.pe_de_paxina = ""
 
-        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_04 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)))
+        frm_rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_04 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         frm_rtf.ShowDialog()
     End Sub
 End Class
