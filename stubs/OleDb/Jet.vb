@@ -1,4 +1,5 @@
 ' Part of the Jet stand-in: turns the Jet SQL the program writes into SQLite SQL. The program's SQL stays as it is.
+Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -109,5 +110,51 @@ Friend Module Jet
         Return "SAVEPOINT jet_alterar; " & nueva & "; INSERT INTO [" & tabla & "_jet_nueva] SELECT * FROM [" & tabla & "]; DROP TABLE [" & tabla & "]; " & _
             "ALTER TABLE [" & tabla & "_jet_nueva] RENAME TO [" & tabla & "]; RELEASE jet_alterar"
     End Function
+
+    ''' <summary>
+    ''' Jet reads text written into a number column as a number in the locale's format ('0,55' is 0.55 under a comma-decimal
+    ''' locale); SQLite keeps as text what it can't read as a number. After an INSERT or UPDATE, such text in the table's number
+    ''' columns is read by the current culture and stored as the number.
+    ''' </summary>
+    Friend Sub NumerosDeTexto(ByVal sql As String, ByVal comando As SqliteCommand)
+        Dim escritura As Match = Regex.Match(sql, "^\s*(?:INSERT\s+INTO|UPDATE)\s+(?:\[([^\]]+)\]|(\w+))", RegexOptions.IgnoreCase)
+        If Not escritura.Success Then Return
+        Dim tabla As String = "[" & escritura.Groups(1).Value & escritura.Groups(2).Value & "]"
+        Dim columnas As New List(Of String)
+        Using info As New SqliteCommand("PRAGMA table_info(" & tabla & ")", comando.Connection, comando.Transaction)
+            Using lector As SqliteDataReader = info.ExecuteReader()
+                While lector.Read()
+                    If Regex.IsMatch(lector("type").ToString(), "INT|REAL|FLOA|DOUB", RegexOptions.IgnoreCase) Then columnas.Add("[" & lector("name").ToString() & "]")
+                End While
+            End Using
+        End Using
+        If columnas.Count = 0 Then Return
+        Dim cambios As New List(Of Object())
+        ' Read through an expression, which has no declared type, so the reader hands the text on as it is.
+        Dim textos As New List(Of String)
+        For Each columna As String In columnas
+            textos.Add("CASE WHEN typeof(" & columna & ") = 'text' THEN " & columna & " END")
+        Next
+        Using lectura As New SqliteCommand("SELECT rowid, " & String.Join(", ", textos) & " FROM " & tabla & " WHERE typeof(" & _
+                                           String.Join(") = 'text' OR typeof(", columnas) & ") = 'text'", comando.Connection, comando.Transaction)
+            Using lector As SqliteDataReader = lectura.ExecuteReader()
+                While lector.Read()
+                    For i As Integer = 1 To columnas.Count
+                        Dim numero As Double
+                        If Not lector.IsDBNull(i) AndAlso Double.TryParse(lector.GetValue(i).ToString(), NumberStyles.Float, CultureInfo.CurrentCulture, numero) Then
+                            cambios.Add(New Object() {columnas(i - 1), numero, lector.GetInt64(0)})
+                        End If
+                    Next
+                End While
+            End Using
+        End Using
+        For Each cambio As Object() In cambios
+            Using numero As New SqliteCommand("UPDATE " & tabla & " SET " & CStr(cambio(0)) & " = ? WHERE rowid = ?", comando.Connection, comando.Transaction)
+                numero.Parameters.Add(New SqliteParameter() With {.Value = cambio(1)})
+                numero.Parameters.Add(New SqliteParameter() With {.Value = cambio(2)})
+                numero.ExecuteNonQuery()
+            End Using
+        Next
+    End Sub
 
 End Module

@@ -18,7 +18,9 @@ Public Class OleDbCommand
     Public Function ExecuteNonQuery() As Integer
         Using comando As SqliteCommand = CrearSqlite("ExecuteNonQuery")
             Try
-                Return comando.ExecuteNonQuery()
+                Dim filas As Integer = comando.ExecuteNonQuery()
+                Jet.NumerosDeTexto(CommandText, comando)
+                Return filas
             Catch ex As SqliteException
                 Throw New OleDbException(ex.Message, ex)
             End Try

@@ -165,4 +165,21 @@ Public Class AccesoDatosTests
         Assert.Equal("Ana", copia.Rows(0).Item("Nombre"))
         Assert.Equal(CLng(copia.Rows(0).Item("id")) + 1, CLng(copia.Rows(1).Item("id")))
     End Sub
+
+    <Fact>
+    Public Sub Un_numero_escrito_como_texto_le_se_co_formato_do_idioma_como_en_Jet()
+        ' guardar_material writes the conductivity as text in the user's format: '0,04' under a comma-decimal locale.
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+            acceso.ejecuta_actualizacion("CREATE TABLE [Material CTE] (nombre TEXT(50), conductividad DOUBLE, resistividad TEXT(50))")
+            Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO [Material CTE] (nombre, conductividad, resistividad) VALUES ('ladrillo', '0,04', '0,55')"))
+            Dim fila As DataRow = Ler(acceso, "SELECT * FROM [Material CTE]").Rows(0)
+            Assert.Equal(0.04, fila.Item("conductividad"))
+            Assert.Equal("0,55", fila.Item("resistividad"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
 End Class
