@@ -260,6 +260,12 @@ Partial Public Class ficha_estadistica_edificacion
         oAcceso_datos.conexion = oConexionP
         For i As Integer = 0 To array_controles_paneles(indice).control.Length - 1
             ReDim Preserve insert_controles(insert_controles.Length)
+            Dim comando As New OleDb.OleDbCommand("INSERT INTO cuestionario_estadistica_textbox (Panel,indice,texto) VALUES (?, ?, ?)", oConexionP)
+            comando.Parameters.AddWithValue("Panel", panel)
+            comando.Parameters.AddWithValue("indice", i)
+            comando.Parameters.AddWithValue("texto", array_controles_paneles(indice).control(i).Text)
+            If oConexionP.State = ConnectionState.Closed Then oConexionP.Open()
+            comando.ExecuteNonQuery()
 
         Next
 

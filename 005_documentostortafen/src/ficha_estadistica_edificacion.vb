@@ -110,4 +110,19 @@ Partial Public Class ficha_estadistica_edificacion
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        ReDim paneles(2)
+        ReDim fases_paneles(7)
+        ReDim fases(7)
+        ReDim array_controles_paneles(10)
+        ReDim array_checks(34)
+        ReDim caracteristicas_viviendas_nueva(19)
+        ReDim caracteristicas_viviendas_rehab(9)
+        ReDim nueva_tipo_edif(7)
+        oAcceso_datos = New Acceso_datos.Acceso_datos
+        meses = New String() {"Xaneiro", "Febreiro", "Marzal", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+    End Sub
 End Class

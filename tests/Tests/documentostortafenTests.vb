@@ -93,4 +93,29 @@ Public Class documentostortafenTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 7 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
         Assert.Contains("Local destinado a oficina, en Rua Nova 3", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "certificacion_solidez_gal"))
     End Sub
+    <Fact>
+    Public Sub A_ficha_estatistica_le_o_orzamento_e_remata_o_cuestionario()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("ficha_estadistica_edificacion", "Control_lista_axentes_cliente")
+        Dim bd As New Acceso_datos.Acceso_datos
+        bd.conexion = p
+        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO Presupuesto_basico (pem, pec) VALUES ('100000', '143990')"))
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "ficha_estadistica_edificacion_gal", "Promotor @nombre_cliente!")
+
+        Using f As New documentos_tortafen.ficha_estadistica_edificacion
+            f.oConexionP = p
+            f.oConexionG = p
+            f.oConn_CAT = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Assert.Equal("100000", f.Controls.Find("lb_presupuesto", True)(0).Text)
+            f.Controls.Find("TextBox2", True)(0).Text = "4"
+            ProyectoBasicoTests.Premer(f, "WinButton3")
+        End Using
+
+        Assert.Equal("4", BD_temporal.Ler(p, "SELECT texto FROM cuestionario_estadistica_textbox WHERE Panel = 'Panel2' AND indice = 0").Rows(0)(0).ToString())
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 57 AND ID_IDIOMA = 1 AND ESTADO = 2").Rows.Count)
+        Assert.Contains("Promotor Xoan", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "ficha_estadistica_edificacion_gal"))
+    End Sub
 End Class
