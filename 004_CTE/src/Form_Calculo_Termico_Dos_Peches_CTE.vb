@@ -334,7 +334,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
         'establece el diàlogo del sistema que permite la selección del color
         Dim relleno As New System.Drawing.Color
 
-        Dim pos_material As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado()
+        Dim pos_material As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
 
         Me.ColorDialog1.Color = Me._peche.materiais(pos_material - 1).cor
         Me.ColorDialog1.ShowDialog(Me)
@@ -1055,4 +1055,79 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     Private Sub Control_informacion1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_informacion1.Load
         Por_informacions(Me.Control_informacion1, "Calculo_PechesCTE_Condensaciones_" & Me.Get_idioma_en_tres_caracteres & ".rtf", "Ensayo condensaciones", "", "")
     End Sub
+    ''' <summary>
+    ''' The database the enclosure lives in: the project's for Proyecto, the study's otherwise (as
+    ''' on loading).
+    ''' </summary>
+    Private Function conexion_do_peche() As OleDbConnection
+        If Me.tipo_conexion = Enumerados.tipo_conexion.Proyecto Then Return conexionP
+        Return conexionG
+    End Function
+
+    ''' <summary>
+    ''' Saves the enclosure under the name shown in Cerramiento_CTE, with its layers and their
+    ''' materials.
+    ''' </summary>
+    Private Sub guardar_cerramiento()
+        _peche.nome = Me.lbl_nome_peche.Text
+        Dim resultado As String = funciones.funciones.guardar_cerramiento(_peche, conexion_do_peche(), True, True)
+        If resultado = "" Then
+            Me.sNom_peche = _peche.nome
+            peche_modificado = False
+        Else
+            mostrar_mensaje(resultado, MsgBoxStyle.Exclamation)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The caller reads the enclosure and its U from the peche property.
+    ''' </summary>
+    Private Sub btn_Aceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    ''' <summary>
+    ''' Saves the material of the selected layer in the CTE materials table.
+    ''' </summary>
+    Private Sub btn_gardar_material_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim i As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
+        If i > 0 AndAlso _peche.materiais(i - 1).nome <> "" Then
+            funciones.funciones.guardar_material(_peche.materiais(i - 1), conexion_do_peche(), True)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The selected layer takes a material from the table, keeping its thickness.
+    ''' </summary>
+    Private Sub btn_cargar_material_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim i As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
+        If i < 1 Then Exit Sub
+        Dim f As New form_cargar_material(conexionG, conexionP, tipo_conexion)
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            Dim m As Estructuras.material = f.getMaterialCargado()
+            m.grosor = _peche.materiais(i - 1).grosor
+            m.boton = _peche.materiais(i - 1).boton
+            m.vacio = False
+            _peche.materiais(i - 1) = m
+            peche_modificado = True
+            valores(i)
+            calcula_kc()
+            Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche
+        End If
+        f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a saved enclosure in place of the one shown.
+    ''' </summary>
+    Private Sub btn_cargar_peche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim f As New frm_cargarCerr(conexion_do_peche(), tipo_conexion, False)
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            cargar_cerr(f.peche.nome, conexion_do_peche())
+            Me.btn_gardar_peche.Enabled = True
+            peche_modificado = False
+        End If
+        f.Dispose()
+    End Sub
+
 End Class

@@ -174,4 +174,14 @@ Public Class form_cerramientoK
     Private Sub MarchaRatodeEnriba(ByVal sender As System.Object, ByVal e As System.EventArgs)
         panel_mensaxe.Visible = False
     End Sub
+    ''' <summary>
+    ''' The known-U enclosure (no layers, creado = 1) goes into Cerramiento_CTE of each database given.
+    ''' </summary>
+    Private Sub garda_peche()
+        _peche.creado = 1
+        If Not conexionG Is Nothing Then error_txt = Global.funciones.funciones.guardar_cerramiento(_peche, conexionG, False, True)
+        If Not conexionP Is Nothing Then error_txt = Global.funciones.funciones.guardar_cerramiento(_peche, conexionP, False, True)
+    End Sub
+
+
 End Class

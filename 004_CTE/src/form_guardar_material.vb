@@ -57,4 +57,14 @@ Public Class form_guardar_material
         Return material_a_guardar
     End Function
 
+    ''' <summary>
+    ''' Saves the material in the CTE materials of the study or of the project, after tipo_conexion.
+    ''' </summary>
+    Private Sub insertar_bd()
+        Dim conexion As OleDb.OleDbConnection = conexionG
+        If tipo_conexion = Tipos_de_datos.Enumerados.tipo_conexion.Proyecto Then conexion = conexionP
+        funciones.funciones.guardar_material(material_a_guardar, conexion, True)
+    End Sub
+
+
 End Class

@@ -67,4 +67,18 @@ Public Class frm_engadir_cerr
     Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' "Add new enclosure": the CTE calculator opens empty on the project; the enclosure it saves
+    ''' is offered in the list.
+    ''' </summary>
+    Private Sub WinLinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(oConn_G, oConn_p, oConn_CAT, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+        If f.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK AndAlso f.sNom_peche <> "" Then
+            If Not cmb_cerramientos.Items.Contains(f.sNom_peche) Then cmb_cerramientos.Items.Add(f.sNom_peche)
+            cmb_cerramientos.Text = f.sNom_peche
+        End If
+        f.Dispose()
+    End Sub
+
 End Class
