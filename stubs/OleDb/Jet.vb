@@ -64,8 +64,10 @@ Friend Module Jet
         ' Jet column types in CREATE TABLE and ALTER TABLE, named as Mono.Data.Sqlite reads them into the same .NET types.
         If Regex.IsMatch(s, "^\s*(CREATE|ALTER)\s+TABLE\b", Op) Then
             s = Regex.Replace(s, "\b(INTEGER|LONG)\b", "INT", Op)
+            ' Jet's counter numbers the rows it adds: SQLite's autoincrement key does the same.
+            s = Regex.Replace(s, "\bCOUNTER\b(\s*\(\s*\d+\s*,\s*\d+\s*\))?", "INTEGER PRIMARY KEY AUTOINCREMENT", Op)
             ' Jet compares text without regard to case.
-            s = Regex.Replace(s, "([\w\]]\s+)(TEXT|MEMO|CHAR|VARCHAR|LONGTEXT)\b(\s*\(\s*\d+\s*\))?", "$1$2$3 COLLATE NOCASE", Op)
+            s = Regex.Replace(s, "([\w\]]\s+)(TEXT|MEMO|CHAR|VARCHAR|LONGTEXT)\b(\s*\(\s*\d+\s*\))?", "$1$2$3 COLLATE NOCASE ", Op)
         End If
         Return s
     End Function

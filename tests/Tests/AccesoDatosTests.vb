@@ -182,4 +182,14 @@ Public Class AccesoDatosTests
             Threading.Thread.CurrentThread.CurrentCulture = cultura
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Un_contador_numera_as_filas_que_se_engaden()
+        ' The heating window's locals table, as frm_instal_calefaccion_CTE creates it; its rows are found again by max(Id).
+        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
+        Assert.Equal("", acceso.ejecuta_actualizacion("CREATE TABLE Ins_Cal_Loc_Tab_CTE ( Id counter , Id_local int , Local_CTE text(255)NULL )"))
+        acceso.ejecuta_actualizacion("INSERT INTO Ins_Cal_Loc_Tab_CTE (Id_local, Local_CTE) VALUES (7, 'cociña')")
+        acceso.ejecuta_actualizacion("INSERT INTO Ins_Cal_Loc_Tab_CTE (Id_local, Local_CTE) VALUES (7, 'baño')")
+        Assert.Equal(2, CInt(Ler(acceso, "Select max (Id) as Id from Ins_Cal_Loc_Tab_CTE").Rows(0).Item("Id")))
+    End Sub
 End Class
