@@ -337,7 +337,7 @@ Public Class Control_locais_ventas_portas_HS3
 #End Region
 
 #Region "Información ampliada"
-    Private Sub Lkl_04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_04.LinkClicked
         Dim rtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         rtf.titulo_formulario = cargar_mensaxe("478", Me._idioma)
         rtf.Titulo = rtf.titulo_formulario

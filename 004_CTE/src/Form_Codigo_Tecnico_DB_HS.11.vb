@@ -396,7 +396,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <param name="sender"> Boton </param>
     ''' <param name="e"> Argumentos </param>
     ''' <remarks></remarks>
-    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
         ' On the first panel, panel_actual stays at 0 and the host is asked to open another
         ' section instead of moving.
         If panel_actual > 0 Then
@@ -421,7 +421,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <param name="sender"> Boton </param>
     ''' <param name="e"> Argumentos </param>
     ''' <remarks></remarks>
-    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel_siguiente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_seguinte.LinkClicked
         ' Only moves while a later panel exists. On the last panel, panel_actual stays as it is
         ' and the host is asked to switch section instead.
         If panel_actual < paneles.Length - 1 Then
@@ -442,7 +442,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <param name="sender"> Barra de progreso </param>
     ''' <param name="e"> Argumentos </param>
     ''' <remarks></remarks>
-    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         Dim ancho As Integer = sender.size.width
         Dim pasos As Integer = progressCaracteristicas.PasosTotales
         ' The click is mapped to a step by its share of the bar's width. With a width of 800 and 8

@@ -306,7 +306,7 @@ salta:
         End If
     End Sub
 
-    Private Sub btn_Rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Rematar.Click
         Rematando_datos()
     End Sub
 

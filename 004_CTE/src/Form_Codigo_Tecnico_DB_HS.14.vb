@@ -451,7 +451,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         RaiseEvent evento_estado("memoria")
     End Sub
 
-    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
         Grabando_datos()
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
         Colocacion_seccion_DB_HS_1()
     End Sub
 

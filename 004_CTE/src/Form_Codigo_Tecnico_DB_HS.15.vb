@@ -790,7 +790,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' No Handles clause, so this runs only if attached elsewhere with AddHandler.
     ''' </summary>
-    Private Sub Quavirix_P03_01_No_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Quavirix_P03_01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P03_01_No.CheckedChanged
 
         ' Rebuilds the first section rather than calling Colocacion_Asistencia_programa.
         Colocacion_seccion_DB_HS_1()

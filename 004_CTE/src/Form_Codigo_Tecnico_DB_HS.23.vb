@@ -112,7 +112,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes shows follow-up
     ''' panel P11_01_01; the matching No handler hides it.
     ''' </summary>
-    Private Sub Quavirix_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si.CheckedChanged
 
         If Quavirix_P11_01_Si.Checked = True Then
             TPanel_P11_01_01.mostrar_des()
@@ -125,7 +125,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Hides the same panel the Yes handler shows, calling ocultar_des before clearing Visible,
     ''' mirroring the Yes order.
     ''' </summary>
-    Private Sub Quavirix_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_No.CheckedChanged
 
         If Quavirix_P11_01_No.Checked = True Then
             TPanel_P11_01_01.ocultar_des()
@@ -134,7 +134,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si.CheckedChanged
 
         If Quavirix_P11_02_Si.Checked = True Then
             TPanel_P11_02_01.mostrar_des()
@@ -143,7 +143,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_No.CheckedChanged
 
         If Quavirix_P11_02_No.Checked = True Then
             TPanel_P11_02_01.ocultar_des()
@@ -152,7 +152,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si.CheckedChanged
 
         If Quavirix_P11_03_Si.Checked = True Then
             TPanel_P11_03_01.mostrar_des()
@@ -161,7 +161,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_No.CheckedChanged
 
         If Quavirix_P11_03_No.Checked = True Then
             TPanel_P11_03_01.ocultar_des()
@@ -178,7 +178,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes hides warning
     ''' P11_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P11_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si_01_Si.CheckedChanged
 
         If Quavirix_P11_01_Si_01_Si.Checked = True Then
 
@@ -188,7 +188,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si_01_No.CheckedChanged
 
         If Quavirix_P11_01_Si_01_No.Checked = True Then
 
@@ -199,7 +199,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_Si.CheckedChanged
 
         If Quavirix_P11_02_Si_01_Si.Checked = True Then
 
@@ -209,7 +209,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_No.CheckedChanged
 
         If Quavirix_P11_02_Si_01_No.Checked = True Then
 
@@ -219,7 +219,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si_01_Si.CheckedChanged
 
         If Quavirix_P11_03_Si_01_Si.Checked = True Then
 
@@ -229,7 +229,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P11_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si_01_No.CheckedChanged
 
         If Quavirix_P11_03_Si_01_No.Checked = True Then
 
@@ -813,7 +813,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. As with P12_01, Yes
     ''' hides follow-up panel P15_01_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si.CheckedChanged
 
         If Quavirix_P15_01_Si.Checked = True Then
 
@@ -824,7 +824,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_No.CheckedChanged
 
         If Quavirix_P15_01_No.Checked = True Then
 
@@ -843,7 +843,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes hides warning
     ''' P15_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P15_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P15_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si_01_Si.CheckedChanged
 
         If Quavirix_P15_01_Si_01_Si.Checked = True Then
 
@@ -854,7 +854,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P15_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si_01_No.CheckedChanged
 
         If Quavirix_P15_01_Si_01_No.Checked = True Then
 
@@ -1043,7 +1043,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Panel 17_02 always
     ''' anchors on 17_01; the later boxes search for the nearest panel present.
     ''' </summary>
-    Private Sub Ckb_P17_01_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_01.CheckedChanged
 
         If Ckb_P17_01_01.Checked = True Then
 
@@ -1062,7 +1062,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Panel 17_03 anchors on 17_02 when that panel is in paneles, and on 17_01 otherwise.
     ''' </summary>
-    Private Sub Ckb_P17_01_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_02.CheckedChanged
 
         If Ckb_P17_01_02.Checked = True Then
 
@@ -1090,7 +1090,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Checks 17_03, then 17_02, then falls back to 17_01, keeping the numeric order whatever order
     ''' the boxes were checked in.
     ''' </summary>
-    Private Sub Ckb_P17_01_03_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_03_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_03.CheckedChanged
 
         If Ckb_P17_01_03.Checked = True Then
 
@@ -1124,7 +1124,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' placed and 17_03 absent, 17_05 goes after 17_04; with none of them placed, it goes after
     ''' 17_01.
     ''' </summary>
-    Private Sub Ckb_P17_01_04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_04.CheckedChanged
 
         If Ckb_P17_01_04.Checked = True Then
 
@@ -1158,7 +1158,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Ckb_P17_01_05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_05.CheckedChanged
 
         If Ckb_P17_01_05.Checked = True Then
 
@@ -1199,7 +1199,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The same backward search over five candidates. 17_01 is the fallback every 17_xx panel ends
     ''' on when no later one is present.
     ''' </summary>
-    Private Sub Ckb_P17_01_06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ckb_P17_01_06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ckb_P17_01_06.CheckedChanged
 
         If Ckb_P17_01_06.Checked = True Then
 

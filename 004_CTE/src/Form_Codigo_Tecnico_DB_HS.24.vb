@@ -9,14 +9,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' the check, so each handler acts only when its own button is checked. While neither Si nor No
     ''' is selected, the warning keeps whatever visibility it had.
     ''' </summary>
-    Private Sub Quavirix_P17_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_02_01_Si.CheckedChanged
         If CType(Quavirix_P17_02_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_02_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_02_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_02_01_No.CheckedChanged
         If CType(Quavirix_P17_02_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = True
@@ -24,14 +24,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P17_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_03_01_Si.CheckedChanged
         If CType(Quavirix_P17_03_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_03_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_03_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_03_01_No.CheckedChanged
         If CType(Quavirix_P17_03_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = True
@@ -39,14 +39,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P17_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_04_01_Si.CheckedChanged
         If CType(Quavirix_P17_04_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_04_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_04_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_04_01_No.CheckedChanged
         If CType(Quavirix_P17_04_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = True
@@ -54,14 +54,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P17_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_05_01_Si.CheckedChanged
         If CType(Quavirix_P17_05_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_05_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_05_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_05_01_No.CheckedChanged
         If CType(Quavirix_P17_05_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = True
@@ -69,7 +69,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P17_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Quavirix_P17_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_06_01_Si.CheckedChanged
         If CType(Quavirix_P17_06_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_06_01.Visible = False

@@ -352,16 +352,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 #Region "Comprobar si se modifican los datos del formulario"
 
 
-    Private Sub Label277_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label277_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label277.Click
         ' Three labels all send index 0. None of the handlers here raise index 1.
         RaiseEvent Evento_ir_a_seccion(0)
     End Sub
 
-    Private Sub Label274_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label274_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label274.Click
         RaiseEvent Evento_ir_a_seccion(0)
     End Sub
 
-    Private Sub Label251_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label251_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label251.Click
         RaiseEvent Evento_ir_a_seccion(0)
     End Sub
 

@@ -266,10 +266,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P65_01_Aislamiento térmico en conductos de agua
-    Private Sub Quavirix_P65_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P65_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P65_01_Si.CheckedChanged
         Sub_Quavirix_P65_01_Si()
     End Sub
-    Private Sub Quavirix_P65_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P65_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P65_01_No.CheckedChanged
         Sub_Quavirix_P65_01_Si()
     End Sub
 
@@ -300,10 +300,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 
     'P69_01_Aislamiento térmico y acústico en conductos de extracción de aire
-    Private Sub Quavirix_P69_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P69_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P69_01_Si.CheckedChanged
         Sub_Quavirix_P69_01_Si()
     End Sub
-    Private Sub Quavirix_P69_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P69_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P69_01_No.CheckedChanged
         Sub_Quavirix_P69_01_Si()
     End Sub
 
@@ -327,10 +327,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P70_01_Barandillas
-    Private Sub Quavirix_P70_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P70_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P70_01_Si.CheckedChanged
         Sub_Quavirix_P70_01_Si()
     End Sub
-    Private Sub Quavirix_P70_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P70_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P70_01_No.CheckedChanged
         Sub_Quavirix_P70_01_Si()
     End Sub
 
