@@ -633,7 +633,7 @@ Partial Public Class form_tipo_cerr
             ' text under a comma-decimal culture gives "0,5" and the SQL literal needs "0.5". The
             ' value returned is the transmittance U itself, looked up in DB_HE_peches_Tabla_E3
             ' between the B and Ra bounds found above.
-            resistencia_soporte = obtener_valor_U_suelo_caso1(longitud_caracteristica, longitud_caracteristica_inferior, longitud_caracteristica_superior, resistencia_carga, resistencia_aislante_inf, resistencia_aislante_sup, "DB_HE_peches_Tabla_E3", "B", "Ra", " and D=" & Replace(resistencia_aislante, ",", "."))
+            resistencia_soporte = obtener_valor_U_suelo_camara_sanitaria(longitud_caracteristica, longitud_caracteristica_inferior, longitud_caracteristica_superior, resistencia_carga, resistencia_aislante_inf, resistencia_aislante_sup, "DB_HE_peches_Tabla_E3", "B", "Ra", " and D=" & Replace(resistencia_aislante, ",", "."))
             resultado = resistencia_soporte
         End If
 

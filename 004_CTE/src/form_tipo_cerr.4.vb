@@ -342,4 +342,171 @@ Partial Public Class form_tipo_cerr
 
 #End Region
 
+#Region "Peches abertos na calculadora CTE"
+
+    ''' <summary>
+    ''' Opens the CTE enclosure calculator on the enclosure named (modificar) or empty to make one
+    ''' (nuevo), with the surface resistances given; returns the enclosure accepted, or an empty one
+    ''' (no name) when it is closed without accepting.
+    ''' </summary>
+    Friend Shared Function abrir_calculo_peche(ByVal conexionCat As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP As OleDb.OleDbConnection, ByVal tipo_conexion As Tipos_de_datos.Enumerados.tipo_conexion, ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso, ByVal he As Double, ByVal hi As Double, ByVal Rse_Rsi_definidas As Boolean, ByVal particion_interior As Boolean) As Tipos_de_datos.Estructuras.peche
+        Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(conexionG, conexionP, conexionCat, tipo_conexion, forma_acceso)
+        f.sNom_peche = nome
+        f.he_definido = he
+        f.hi_definido = hi
+        f.peche_Rse_Rsi_definidas = Rse_Rsi_definidas
+        f.peche_situacion_particion_interior = particion_interior
+        Dim resultado As New Tipos_de_datos.Estructuras.peche
+        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then resultado = f.peche
+        f.Dispose()
+        Return resultado
+    End Function
+
+    Private Function editar_cerramiento_contacto_aire_exterior(ByVal nome As String, Optional ByVal he As Double = 0, Optional ByVal hi As Double = 0, Optional ByVal Rse_Rsi_definidas As Boolean = False, Optional ByVal particion_interior As Boolean = False) As Tipos_de_datos.Estructuras.peche
+        Return abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, he, hi, Rse_Rsi_definidas, particion_interior)
+    End Function
+
+    Private Function crear_cerramiento(ByVal he As Double, ByVal hi As Double, ByVal Rse_Rsi_definidas As Boolean, ByVal particion_interior As Boolean) As Tipos_de_datos.Estructuras.peche
+        Return abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, he, hi, Rse_Rsi_definidas, particion_interior)
+    End Function
+
+    ''' <summary>
+    ''' Floor in contact with outside air: the new enclosure and its U fill the panel.
+    ''' </summary>
+    Private Sub crear_peches_cto_aire()
+        Dim p As Tipos_de_datos.Estructuras.peche = crear_cerramiento(0.04, 0.1, True, False)
+        If p.nome <> "" AndAlso Not p.vacio Then
+            _peche_solo.peche = p
+            sNombre = p.nome
+            tb_transmitancia_peche_contacto_aire.Text = FormatNumber(p.Kc, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            tb_nome_peche_contacto_aire.Text = sNombre
+            link_editar_peche_contacto_aire.Visible = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Floor over an unheated space (E.1.1): the new enclosure's U goes to its box.
+    ''' </summary>
+    Private Sub crear_peches_camara_sanitaria_E11()
+        Dim p As Tipos_de_datos.Estructuras.peche = crear_cerramiento(0.04, 0.1, True, False)
+        If p.nome <> "" AndAlso Not p.vacio Then
+            _peche_solo.peche = p
+            sNombre = p.nome
+            tb_transmitancia_peche_camara_san_E11.Text = FormatNumber(p.Kc, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Partition to an unheated space (E.1.3.1): the new enclosure's U goes to its box.
+    ''' </summary>
+    Private Sub crear_peches_camara_sanitaria_E131()
+        Dim p As Tipos_de_datos.Estructuras.peche = crear_cerramiento(0.1, 0.1, True, False)
+        If p.nome <> "" AndAlso Not p.vacio Then
+            _peche_solo.peche = p
+            _peche.nome = p.nome
+            tb_transmitancia_peche_camara_san_E131.Text = FormatNumber(p.Kc, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Crawl space floor: the layers' resistance Rt = 1/U - (Rsi + Rse) goes to its box.
+    ''' </summary>
+    Private Sub crear_peches_camara_sanitaria()
+        Dim p As Tipos_de_datos.Estructuras.peche = crear_cerramiento(0.0, 0.0, True, True)
+        If p.nome <> "" AndAlso Not p.vacio AndAlso p.Kc <> 0 Then
+            _peche_solo.peche = p
+            _peche.nome = p.nome
+            tb_resistencia_camara_sanitaria.Text = FormatNumber(1 / p.Kc - (p.Hi + p.He), 3)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Interior partition to an unheated space: the new enclosure's U goes to the partition box.
+    ''' </summary>
+    Private Sub crear_peches_no_hab()
+        ponher_peche_no_hab(crear_cerramiento(0.13, 0.13, True, True))
+    End Sub
+
+    Private Sub link_editar_resistencia_particion_interior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_editar_resistencia_particion_interior.LinkClicked
+        If _peche_solo.peche.nome <> "" Then ponher_peche_no_hab(editar_cerramiento_contacto_aire_exterior(_peche_solo.peche.nome, 0.13, 0.13, True, True))
+    End Sub
+
+    Private Sub ponher_peche_no_hab(ByVal p As Tipos_de_datos.Estructuras.peche)
+        If p.nome <> "" AndAlso Not p.vacio Then
+            _peche_solo.peche = p
+            _peche.nome = p.nome
+            tb_transmitancia_peche_particion_interior.Text = FormatNumber(p.Kc, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Buried slab (case 2): the insulation material chosen gives the resistance e / lambda.
+    ''' </summary>
+    Private Sub link_solera_enterrada_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_solera_enterrada.LinkClicked, link_editar_solera_enterrada.LinkClicked
+        Dim form_material As New form_cargar_material(conexionG, conexionP, Tipos_de_datos.Enumerados.tipo_conexion.ambas)
+        form_material.aislantes = True
+        If _peche_solo.material_illamento.nome <> "" Then form_material.setMaterialCargado(_peche_solo.material_illamento)
+        If form_material.ShowDialog = Windows.Forms.DialogResult.OK Then
+            _peche_solo.material_illamento = form_material.getMaterialCargado
+            With _peche_solo.material_illamento
+                If .conductividade <> 0 Then
+                    tb_resistencia_caso2.Text = Format((.grosor / 100) / .conductividade, "0.00#")
+                    _peche.nome = .nome
+                End If
+            End With
+        End If
+    End Sub
+
+#End Region
+
+#Region "Solera enterrada e interpolación nas táboas"
+
+    ''' <summary>
+    ''' Brackets of a table axis: the two listed values around valor, both the end value outside.
+    ''' </summary>
+    Private Shared Sub corchetes(ByVal valor As Double, ByVal valores() As Double, ByRef inferior As Double, ByRef superior As Double)
+        inferior = valores(0) : superior = valores(0)
+        If valor <= valores(0) Then Exit Sub
+        For i As Integer = 1 To valores.Length - 1
+            If valor <= valores(i) Then
+                inferior = IIf(valor = valores(i), valores(i), valores(i - 1))
+                superior = valores(i)
+                Exit Sub
+            End If
+        Next
+        inferior = valores(valores.Length - 1) : superior = inferior
+    End Sub
+
+    ''' <summary>
+    ''' U of a slab buried deeper than 0.5 m (case 2): looked up in DB_HE_peches_Tabla_E3 by the
+    ''' characteristic length B' of the case 2 area and perimeter and the insulation resistance Ra,
+    ''' without perimeter insulation (D = 0).
+    ''' </summary>
+    Private Function calcula_U_suelo_caso2(ByVal tb_resistencia As controles.Textbox_num) As Double
+        If tb_resistencia.Text = "" Then Return 0
+        Dim Ra As Double = funciones.obten_doble(tb_resistencia.Text)
+        Dim B As Double = obten_longitud_caracteristica(True)
+        Dim B_inf, B_sup, Ra_inf, Ra_sup As Double
+        corchetes(Ra, New Double() {0.5, 1, 1.5, 2, 2.5}, Ra_inf, Ra_sup)
+        corchetes(B, New Double() {1, 5, 6, 7, 8, 9, 10, 12, 14, 16, 18, 20}, B_inf, B_sup)
+        Return obtener_valor_U_suelo_camara_sanitaria(B, B_inf, B_sup, Ra, Ra_inf, Ra_sup, "DB_HE_peches_Tabla_E3", "B", "Ra", " and D=0")
+    End Function
+
+    ''' <summary>
+    ''' Bilinear interpolation between the four corners U11 (B inf, Ra inf), U12 (B inf, Ra sup),
+    ''' U21 (B sup, Ra inf) and U22 (B sup, Ra sup); an axis whose brackets coincide is not
+    ''' interpolated.
+    ''' </summary>
+    Private Function interpola_valores(ByVal B As Double, ByVal Ra As Double, ByVal U11 As Double, ByVal U12 As Double, ByVal U21 As Double, ByVal U22 As Double, ByVal B_inf As Double, ByVal B_sup As Double, ByVal Ra_inf As Double, ByVal Ra_sup As Double) As Double
+        Dim tB As Double = 0
+        Dim tRa As Double = 0
+        If B_sup <> B_inf Then tB = (B - B_inf) / (B_sup - B_inf)
+        If Ra_sup <> Ra_inf Then tRa = (Ra - Ra_inf) / (Ra_sup - Ra_inf)
+        Dim U_inf As Double = U11 + (U12 - U11) * tRa
+        Dim U_sup As Double = U21 + (U22 - U21) * tRa
+        Return U_inf + (U_sup - U_inf) * tB
+    End Function
+
+#End Region
+
 End Class

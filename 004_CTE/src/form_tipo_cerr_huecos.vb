@@ -405,4 +405,25 @@ Public Class form_tipo_cerr_huecos
 
 
 
+
+    ''' <summary>
+    ''' Makes in the CTE calculator the glazing (0) or the frame (1) of the opening; its U goes to
+    ''' that part's box, which recalculates the opening.
+    ''' </summary>
+    Private Sub crear_peches(ByVal indice As Integer)
+        Dim p As Tipos_de_datos.Estructuras.peche = form_tipo_cerr.abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, 0, 0, False, False)
+        If p.nome = "" OrElse p.vacio Then Exit Sub
+        If _peche_oco.peches Is Nothing Then ReDim _peche_oco.peches(1)
+        _peche_oco.peches(indice) = p
+        If indice = 0 Then
+            tb_U_semitransparente.Text = Format(p.Kc, "0.00##")
+        Else
+            tb_U_marco.Text = Format(p.Kc, "0.00##")
+        End If
+    End Sub
+
+    Private Function editar_cerramiento_contacto_aire_exterior(ByVal nome As String) As Tipos_de_datos.Estructuras.peche
+        Return form_tipo_cerr.abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, 0, 0, False, False)
+    End Function
+
 End Class
