@@ -98,6 +98,27 @@ Public Class InstalacionesTests
     End Sub
 
     <Fact>
+    Public Sub A_auga_quente_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "Auga_Quente_gal", "Auga quente")
+
+        Using f As New Instalaciones.frm_instal_aguacalsan(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            ProyectoBasicoTests.Premer(f, "WinButton1")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 33 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Auga quente", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "Auga_Quente_gal"))
+    End Sub
+
+    <Fact>
     Public Sub A_calefaccion_conta_os_elementos_do_emisor_polas_perdas_do_local()
         Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos) VALUES (1, 0)",

@@ -102,4 +102,33 @@ Public Class ProyectoBasicoTests
         Assert.True(IO.File.Exists(proxecto & "/07 BD/Textos/Form_Proyecto_Basico_def_trabajo/TextControl_011"))
         Assert.Contains("Vivenda unifamiliar", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_def_trabajo_gal"))
     End Sub
+    <Fact>
+    Public Sub A_normativa_urbanistica_garda_os_parametros_e_o_planeamento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        ' With the program's assistance the document comes from the general template plantilla_B_T1.
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "plantilla_B_T1", "Planeamento: @planeamiento!")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_normativa_urbanistica
+            f.oConn_P = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            f.Controls.Find("tbPlaneamiento", True)(0).Text = "Plan xeral de Lugo"
+            Dim altura As New Tipos_de_datos.Clase_parametro_urbanistico
+            altura.Parametro = "Altura"
+            altura.Normativa = "7 m"
+            altura.Proxecto = "6,5 m"
+            CType(f.Controls.Find("Control_lista_normativa_urbanistica", True)(0), controles.Control_lista_normativa_urbanistica).Engadir_elemento(altura)
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Parametro, Normativa, Proyecto FROM Cumplimiento_Normativa_urb")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("Altura", t.Rows(0)("Parametro").ToString())
+        Assert.Equal("6,5 m", t.Rows(0)("Proyecto").ToString())
+        Assert.Contains("Planeamento: Plan xeral de Lugo", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proy_Basi_normativa_urbanistica_valencia_gal"))
+    End Sub
 End Class
