@@ -416,7 +416,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             nombre_fichero_rtf_original = Plantilla
 
 
-            contenido = contenido & "<titulo_rtf>" & mostrar_mensaje("titulo_calefaccion") & "</titulo_rtf>"
+            contenido = contenido & "<titulo_rtf>" & mostrar_mensaje("titulo_calefaccion", False, MsgBoxStyle.Information, "") & "</titulo_rtf>"
 
         ElseIf Quavirix_01_asistencia.Checked = True Then
 
