@@ -126,4 +126,21 @@ Public Class ProyectoejecucionTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 83 AND ESTADO = 1").Rows.Count)
         Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
     End Sub
+    <Fact>
+    Public Sub O_prego_do_CTE_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p, cat As OleDb.OleDbConnection
+        Dim proxecto As String = Preparar(125, "Plantilla.rtf", "{\rtf1 Prego CTE\par mem_texto_rtf_mem\par}", p, cat)
+        Using f As New Proyecto_ejecucion.Form_proy_ejec_PGCTE
+            f.oConn_P = p
+            f.oConn_CAT = cat
+            f.ruta_proxecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Dim texto As Object = f.Controls.Find("Quavirix_01_texto", True)(0)
+            texto.Checked = True
+            CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
+        End Using
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 125 AND ESTADO = 1").Rows.Count)
+        Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
+    End Sub
 End Class
