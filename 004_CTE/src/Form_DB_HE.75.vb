@@ -118,4 +118,200 @@ Partial Public Class Form_DB_HE
         Return resultado
     End Function
 
+    ' Mean-U warnings of the high-load sheets, in the order of Advertencias_Um_baja.
+    Private Advertencias_Um_alta(15) As Advertencia
+
+#Region "Valores medios e advertencias"
+
+    ''' <summary>
+    ''' The group of an element array (by reference), or transmitancia_baixa when it is none of them.
+    ''' </summary>
+    Private Function grupo_do_array(ByVal array() As paramentos_peches, ByVal alta As Boolean) As Tipo_Paramento_Peche
+        Dim grupos() As Tipo_Paramento_Peche = {Tipo_Paramento_Peche.MurosN, Tipo_Paramento_Peche.MurosE, Tipo_Paramento_Peche.MurosO, Tipo_Paramento_Peche.MurosS, Tipo_Paramento_Peche.MurosSE, Tipo_Paramento_Peche.MurosSO, Tipo_Paramento_Peche.MurosC_Ter, Tipo_Paramento_Peche.Suelos, Tipo_Paramento_Peche.CubiertasLucernarios, Tipo_Paramento_Peche.Lucernarios, Tipo_Paramento_Peche.HuecosN, Tipo_Paramento_Peche.HuecosE, Tipo_Paramento_Peche.HuecosO, Tipo_Paramento_Peche.HuecosS, Tipo_Paramento_Peche.HuecosSE, Tipo_Paramento_Peche.HuecosSO}
+        For Each g As Tipo_Paramento_Peche In grupos
+            If array_do_grupo(g, alta) Is array Then Return g
+        Next
+        Return Tipo_Paramento_Peche.transmitancia_baixa
+    End Function
+
+    Private Function array_do_grupo(ByVal grupo As Tipo_Paramento_Peche, ByVal alta As Boolean) As paramentos_peches()
+        Dim anterior As paramentos_peches_seleccionado = ParamentoActual
+        ParamentoActual.sNombreGrupoParamentos = grupo
+        Dim resultado() As paramentos_peches
+        If alta Then resultado = ObtenDatosParamentos_AltaCarga() Else resultado = ObtenDatosParamentos()
+        ParamentoActual = anterior
+        Return resultado
+    End Function
+
+    ''' <summary>
+    ''' Index of the group in the mean-U warnings (0 to 5 walls N, E, O, S, SE, SO, 6 ground contact,
+    ''' 7 floors, 8 roofs, 9 skylights, 10 to 15 openings N, E, O, S, SE, SO), or -1.
+    ''' </summary>
+    Private Function indice_advertencia(ByVal grupo As Tipo_Paramento_Peche) As Integer
+        Select Case grupo
+            Case Tipo_Paramento_Peche.MurosN : Return 0
+            Case Tipo_Paramento_Peche.MurosE : Return 1
+            Case Tipo_Paramento_Peche.MurosO : Return 2
+            Case Tipo_Paramento_Peche.MurosS : Return 3
+            Case Tipo_Paramento_Peche.MurosSE : Return 4
+            Case Tipo_Paramento_Peche.MurosSO : Return 5
+            Case Tipo_Paramento_Peche.MurosC_Ter : Return 6
+            Case Tipo_Paramento_Peche.Suelos : Return 7
+            Case Tipo_Paramento_Peche.CubiertasLucernarios : Return 8
+            Case Tipo_Paramento_Peche.Lucernarios : Return 9
+            Case Tipo_Paramento_Peche.HuecosN : Return 10
+            Case Tipo_Paramento_Peche.HuecosE : Return 11
+            Case Tipo_Paramento_Peche.HuecosO : Return 12
+            Case Tipo_Paramento_Peche.HuecosS : Return 13
+            Case Tipo_Paramento_Peche.HuecosSE : Return 14
+            Case Tipo_Paramento_Peche.HuecosSO : Return 15
+        End Select
+        Return -1
+    End Function
+
+    ''' <summary>
+    ''' Mean transmittance of a group, weighted by area: Um = sum(A U) / sum(A), shown on the group's
+    ''' label of sheet 2; for openings also the mean solar factor F = sum(A F) / sum(A) (E, O, S, SE, SO
+    ''' into arrayFm). por_tipo says whether tipo names the group; otherwise the array itself tells.
+    ''' </summary>
+    Private Sub calcula_valores(ByVal array() As paramentos_peches, ByVal por_tipo As Boolean, ByVal tipo As Tipo_Paramento_Peche, ByVal alta As Boolean)
+        If array Is Nothing Then Exit Sub
+        If Not por_tipo Then tipo = grupo_do_array(array, alta)
+        Dim indice As Integer = indice_advertencia(tipo)
+        If indice < 0 Then Exit Sub
+        Dim suma_A, suma_AU, suma_AF As Double
+        For Each p As paramentos_peches In array
+            suma_A += p.dArea
+            suma_AU += p.dArea * p.dTransmitancia
+            suma_AF += p.dArea * p.dFactorSolar
+        Next
+        Dim etiqueta As Control
+        If alta Then etiqueta = Advertencias_Um_alta(indice).valor Else etiqueta = Advertencias_Um_baja(indice).valor
+        If etiqueta Is Nothing Then Exit Sub
+        If suma_A > 0 Then etiqueta.Text = Format(suma_AU / suma_A, "0.00") Else etiqueta.Text = ""
+        If indice >= 11 Then
+            If alta Then
+                If arrayFm_alta Is Nothing Then ReDim arrayFm_alta(4)
+                If suma_A > 0 Then arrayFm_alta(indice - 11) = Format(suma_AF / suma_A, "0.00") Else arrayFm_alta(indice - 11) = ""
+            Else
+                If arrayFm_baja Is Nothing Then ReDim arrayFm_baja(4)
+                If suma_A > 0 Then arrayFm_baja(indice - 11) = Format(suma_AF / suma_A, "0.00") Else arrayFm_baja(indice - 11) = ""
+            End If
+        End If
+    End Sub
+
+    Private Sub calcula_valores_baja(ByVal array() As paramentos_peches, ByVal por_tipo As Boolean, ByVal tipo As Tipo_Paramento_Peche)
+        calcula_valores(array, por_tipo, tipo, False)
+    End Sub
+
+    Private Sub calcula_valores_alta(ByVal array() As paramentos_peches, ByVal por_tipo As Boolean, ByVal tipo As Tipo_Paramento_Peche)
+        calcula_valores(array, por_tipo, tipo, True)
+    End Sub
+
+    ''' <summary>
+    ''' Highest U of the project in the computed rows of sheet 2: facade walls (row 1), floors (row 4)
+    ''' and roofs (row 5); then the maximum-U warnings.
+    ''' </summary>
+    Private Sub comprueba_valor_max(ByVal tipo As Tipo_Paramento_Peche, ByVal alta As Boolean)
+        Dim grupos() As Tipo_Paramento_Peche
+        Dim fila As Integer
+        Select Case tipo
+            Case Tipo_Paramento_Peche.MurosN, Tipo_Paramento_Peche.MurosE, Tipo_Paramento_Peche.MurosO, Tipo_Paramento_Peche.MurosS, Tipo_Paramento_Peche.MurosSE, Tipo_Paramento_Peche.MurosSO
+                grupos = New Tipo_Paramento_Peche() {Tipo_Paramento_Peche.MurosN, Tipo_Paramento_Peche.MurosE, Tipo_Paramento_Peche.MurosO, Tipo_Paramento_Peche.MurosS, Tipo_Paramento_Peche.MurosSE, Tipo_Paramento_Peche.MurosSO}
+                fila = 0
+            Case Tipo_Paramento_Peche.Suelos
+                grupos = New Tipo_Paramento_Peche() {Tipo_Paramento_Peche.Suelos}
+                fila = 3
+            Case Tipo_Paramento_Peche.CubiertasLucernarios
+                grupos = New Tipo_Paramento_Peche() {Tipo_Paramento_Peche.CubiertasLucernarios}
+                fila = 4
+            Case Else
+                Exit Sub
+        End Select
+        Dim maximo As Double = 0
+        For Each g As Tipo_Paramento_Peche In grupos
+            Dim array() As paramentos_peches = array_do_grupo(g, alta)
+            If Not array Is Nothing Then
+                For Each p As paramentos_peches In array
+                    If p.dArea > 0 And p.dTransmitancia > maximo Then maximo = p.dTransmitancia
+                Next
+            End If
+        Next
+        Dim etiqueta As Control
+        If alta Then etiqueta = Advertencias_Umax_alta(fila).valor Else etiqueta = Advertencias_Umax_baja(fila).valor
+        If etiqueta Is Nothing Then Exit Sub
+        If maximo > 0 Then etiqueta.Text = Format(maximo, "0.00") Else etiqueta.Text = ""
+        If alta Then ComprobaAdvertencias_max_alta() Else ComprobaAdvertencias_max_baja()
+    End Sub
+
+    Private Sub comprueba_valor_max_baixa(ByVal tipo As Tipo_Paramento_Peche)
+        comprueba_valor_max(tipo, False)
+    End Sub
+
+    Private Sub comprueba_valor_max_alta(ByVal tipo As Tipo_Paramento_Peche)
+        comprueba_valor_max(tipo, True)
+    End Sub
+
+    ''' <summary>
+    ''' Shows each warning whose value is above its limit; an empty value or limit shows none.
+    ''' </summary>
+    Private Sub comproba_advertencias(ByVal advertencias() As Advertencia)
+        For Each a As Advertencia In advertencias
+            If a.advertencias Is Nothing Then Continue For
+            Dim excede As Boolean = False
+            If Not a.valor Is Nothing AndAlso Not a.limite Is Nothing Then
+                If a.valor.Text <> "" And a.limite.Text <> "" Then
+                    excede = funciones.funciones.obten_doble(a.valor.Text) > funciones.funciones.obten_doble(a.limite.Text)
+                End If
+            End If
+            a.advertencias.Visible = excede
+        Next
+    End Sub
+
+    Private Sub ComprobaAdvertencias_baja()
+        comproba_advertencias(Advertencias_Um_baja)
+    End Sub
+
+    Private Sub ComprobaAdvertencias_alta()
+        comproba_advertencias(Advertencias_Um_alta)
+    End Sub
+
+    Private Sub ComprobaAdvertencias_max_baja()
+        comproba_advertencias(Advertencias_Umax_baja)
+    End Sub
+
+    Private Sub ComprobaAdvertencias_max_alta()
+        comproba_advertencias(Advertencias_Umax_alta)
+    End Sub
+
+    ''' <summary>
+    ''' High-load counterpart of CargarAdvertencias_baja: where each mean-U and maximum-U warning
+    ''' reads its value and limit.
+    ''' </summary>
+    Private Sub CargarAdvertencias_alta()
+        Dim valores() As Control = {lb_Umedia_murosN_alta_carga, lb_Umedia_murosE_alta_carga, lb_Umedia_murosO_alta_carga, lb_Umedia_murosS_alta_carga, lb_Umedia_murosSE_alta_carga, lb_Umedia_murosSO_alta_carga, lb_Umedia_murosCTer_alta_carga, lb_Umedia_Solo_alta_carga, lb_Umedia_Cuberta_alta_carga, lb_Umedia_Lucernario_alta_carga, lb_Umedia_OcosN_alta_carga, lb_Umedia_OcosE_alta_carga, lb_Umedia_OcosO_alta_carga, lb_Umedia_OcosS_alta_carga, lb_Umedia_OcosSE_alta_carga, lb_Umedia_OcosSO_alta_carga}
+        Dim limites() As Control = {lb_Ulimite_murosN_alta_carga, lb_Ulimite_murosE_alta_carga, lb_Ulimite_murosO_alta_carga, lb_Ulimite_murosS_alta_carga, lb_Ulimite_murosSE_alta_carga, lb_Ulimite_murosSO_alta_carga, lb_Ulimite_murosCTer_alta_carga, lb_Ulimite_Solo_alta_carga, lb_Ulimite_Cuberta_alta_carga, lb_Ulimite_Lucernario_alta_carga, lb_Ulimite_OcosN_alta_carga, lb_Ulimite_OcosE_alta_carga, lb_Ulimite_OcosO_alta_carga, lb_Ulimite_OcosS_alta_carga, lb_Ulimite_OcosSE_alta_carga, lb_Ulimite_OcosSO_alta_carga}
+        Dim avisos() As controles.control_advertencia = {ctr_advertencia_alta_murosN, ctr_advertencia_alta_murosE, ctr_advertencia_alta_murosO, ctr_advertencia_alta_murosS, ctr_advertencia_alta_murosSE, ctr_advertencia_alta_murosSO, ctr_advertencia_alta_murosCTer, ctr_advertencia_alta_suelos, ctr_advertencia_alta_cubertas, ctr_advertencia_alta_lucernarios, ctr_advertencia_alta_ocosN, ctr_advertencia_alta_ocosE, ctr_advertencia_alta_ocosO, ctr_advertencia_alta_ocosS, ctr_advertencia_alta_ocosSE, ctr_advertencia_alta_ocosSO}
+        For i As Integer = 0 To Advertencias_Um_alta.Length - 1
+            Advertencias_Um_alta(i).valor = valores(i)
+            Advertencias_Um_alta(i).limite = limites(i)
+            Advertencias_Um_alta(i).advertencias = avisos(i)
+            avisos(i).Visible = False
+        Next
+
+        Dim valores_max() As Control = {lb_ficha2_proy_alta1, tb_ficha2_alta1, tb_ficha2_alta2, lb_ficha2_proy_alta4, lb_ficha2_proy_alta5, tb_ficha2_alta6, tb_ficha2_alta3, tb_ficha2_alta4, tb_ficha2_alta5}
+        Dim limites_max() As Control = {lb_ficha2_max_alta1, lb_ficha2_max_alta2, lb_ficha2_max_alta3, lb_ficha2_max_alta4, lb_ficha2_max_alta5, lb_ficha2_max_alta6, lb_ficha2_max_alta7, lb_ficha2_max_alta8, lb_ficha2_max_alta9}
+        Dim avisos_max() As controles.control_advertencia = {ctr_advertencia_max_alta1, ctr_advertencia_max_alta2, ctr_advertencia_max_alta3, ctr_advertencia_max_alta4, ctr_advertencia_max_alta5, ctr_advertencia_max_alta6, ctr_advertencia_max_alta7, ctr_advertencia_max_alta8, ctr_advertencia_max_alta9}
+        For i As Integer = 0 To Advertencias_Umax_alta.Length - 1
+            Advertencias_Umax_alta(i).valor = valores_max(i)
+            Advertencias_Umax_alta(i).limite = limites_max(i)
+            Advertencias_Umax_alta(i).advertencias = avisos_max(i)
+            avisos_max(i).Visible = False
+            avisos_max(i).mensaxe = " Ningún cerramiento puede tener un valor de transmitancia superior al valor de transmitancia máximo. "
+        Next
+        CrearAdvertenciasUmaxColexioFicha2_alta()
+    End Sub
+
+#End Region
+
 End Class
