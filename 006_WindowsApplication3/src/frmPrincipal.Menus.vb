@@ -203,7 +203,6 @@ Partial Public Class frmPrincipal
                     Case "quitar"
                         Quita_proxecto_da_lista(id)
                     Case "eliminar"
-                        If MsgBox(mostrar_mensaje(309, False) & " " & ofrminicio.WinListView1.SelectedItems(0).Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Exit Sub
                         Elimina_proxecto(id)
                     Case "copiar"
                         Dim copia As New frm_copy_proyecto
@@ -419,7 +418,82 @@ Partial Public Class frmPrincipal
                     AddHandler form_LE_Eficiencia_Edif_Terminado.Closed, AddressOf LE_Closed
                 End If
                 abrir_capitulo(form_LE_Eficiencia_Edif_Terminado, opcion)
-            Case "xestion_residuos"
+            Case "contrato_pres"
+                abrir_capitulo(New documentos_tortafen.contrato_pres_serv, opcion)
+            Case "comunicacion_encargo"
+                abrir_capitulo(New documentos_tortafen.frm_comunicacion_encargo, opcion)
+            Case "minuta", "Fact_honorarios"
+                abrir_capitulo(New documentos_tortafen.frm_FacturaHonorarios, opcion)
+            Case "oficio_direcc"
+                abrir_capitulo(New documentos_tortafen.ficha_oficio_direccion, opcion)
+            Case "final_obra_mayor"
+                abrir_capitulo(New documentos_tortafen.frm_final_direcc_obra_mayor, opcion)
+            Case "final_obra_menor"
+                abrir_capitulo(New documentos_tortafen.frm_final_direcc_obra, opcion)
+            Case "certificacion_tecnica_solidez"
+                abrir_capitulo(New documentos_tortafen.frm_certificacion_solidez, opcion)
+            Case "declaracion_compatibilidad", "reconocimento_comp"
+                abrir_capitulo(New documentos_tortafen.frm_reconocimiento_compatibilidad, opcion)
+            Case "solicitud_visado"
+                abrir_capitulo(New documentos_tortafen.frm_solicitud_visado, opcion)
+            Case "cuestionario_estadistica"
+                abrir_capitulo(New documentos_tortafen.ficha_estadistica_edificacion, opcion)
+            Case "definicion_trabajo"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_def_trabajo, opcion)
+            Case "antecedentes"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_antecendentes, opcion)
+            Case "datos_finca"
+                If m_frmmenu_actual Is ofrm_menu_Proy_Bas Then
+                    abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_definicion_finca_e_entorno, opcion)
+                Else
+                    abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_datos_finca, opcion)
+                End If
+            Case "equipamientos_urbanos"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_equipamiento_urbano, opcion)
+            Case "servidumbres_aparentes"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_servidumbres_aparentes, opcion)
+            Case "programa_necesidades"
+                If m_frmmenu_actual Is ofrm_menu_Proy_Bas Then
+                    abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_programa_necesidades(oConexion_G, oConexion_Proyecto, oConexion_CAT), opcion)
+                Else
+                    abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(oConexion_G, oConexion_Proyecto, oConexion_CAT), opcion)
+                End If
+            Case "soluciones_adoptar"
+                abrir_capitulo(New Proyecto_Basico.Form_solucion_adoptada, opcion)
+            Case "cumplimiento_CTE"
+                abrir_capitulo(New Proyecto_Basico.Form_cumplimiento_CTE, opcion)
+            Case "normativa_urbanistica"
+                If ObtenColexiodoProxecto() = Tipos_de_datos.Enumerados.Colegios_arquitectos.ComunidadValencia Then
+                    abrir_capitulo(New Proyecto_Basico.Form_Proy_Basi_normativa_urbanistica_valencia, opcion)
+                Else
+                    abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_normativa_urbanistica, opcion)
+                End If
+            Case "habitabilidad_galicia"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_habitabilidad_viviendas_galicia, opcion)
+            Case "presupuesto"
+                If m_frmmenu_actual Is ofrm_menu_Proy_Bas Then
+                    abrir_capitulo(New Proyecto_Basico.Form_Proy_Bas_orzamento, opcion)
+                Else
+                    abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_presupuesto, opcion)
+                End If
+            Case "Normativa_obligado_cumplimiento"
+                abrir_capitulo(New Proyecto_Basico.Form_normativa_oblig_cump, opcion)
+            Case "para_prev_tecn"
+                abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_param_prev_tecn, opcion)
+            Case "requisitos_basicos"
+                abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_requisitos_basicos, opcion)
+            Case "sustentacion_edificio"
+                abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_sustentacion_do_edificio, opcion)
+            Case "crear_memoria"
+                abrir_capitulo(New Crear_Memoria.Form_crear_memoria(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
+            Case "comp_planos"
+                abrir_capitulo(New Crear_Memoria.Form_crear_indice_planos(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
+            Case "comp_otros_doc"
+                abrir_capitulo(New Crear_Memoria.Form_crear_otros_documentos(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
+            Case "comp_libro_edificio"
+                abrir_capitulo(New Crear_Memoria.Form_crear_libro_edificio(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
+            Case "xestion_residuos", "xestion_residuos_informacion", "xestion_residuos_ambito", "xestion_residuos_identificacion", "xestion_residuos_gestion", _
+                "xestion_residuos_medidas", "xestion_residuos_lugares", "xestion_residuos_costes", "xestion_residuos_financiacion", "xestion_residuos_procedimiento"
                 If form_xestion_residuos Is Nothing Then
                     form_xestion_residuos = New Libro_Edificio.frm_LE_Xestion_Residuos
                     AddHandler form_xestion_residuos.Closed, AddressOf LE_Closed
