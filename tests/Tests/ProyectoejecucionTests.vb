@@ -100,10 +100,10 @@ Public Class ProyectoejecucionTests
         Assert.False(CBool(t.Rows(1)("valor")))
         Assert.Contains("Prego de edificacion", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba.rtf")))
     End Sub
-    <Fact>
-    Public Sub A_calefaccion_garda_os_locais_do_proxecto_e_o_seu_documento()
+    ''' <summary>A project with one room, saved from a heating window built as the menu builds it.</summary>
+    Private Sub Gardar_calefaccion(ByVal tipo As Type, ByVal id_form As Integer)
         Dim p, cat As OleDb.OleDbConnection
-        Dim proxecto As String = Preparar(83, "seccion_proba.rtf", "{\rtf1 Calefaccion\par}", p, cat)
+        Dim proxecto As String = Preparar(id_form, "seccion_proba.rtf", "{\rtf1 Calefaccion\par}", p, cat)
         IO.File.WriteAllText(IO.Path.Combine(Environment.CurrentDirectory, "01 Memoria", "Plantilla.rtf"), "{\rtf1 Calefaccion\par}")
         Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
         Dim bd As New Acceso_datos.Acceso_datos
@@ -112,9 +112,10 @@ Public Class ProyectoejecucionTests
         bd.ejecuta_actualizacion("INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (1, 'Salon', '20')")
         bd.cerrar_conexion()
 
-        Using f As New Proyecto_ejecucion.Form_calculo_calefaccion_CT79(1, p, g, cat)
-            f.ruta_proyecto = proxecto
-            f.Plantilla = "Plantilla"
+        Using f As formulario_resx.form_resx = CType(Activator.CreateInstance(tipo, 1, p, g, cat), formulario_resx.form_resx)
+            Dim c As Object = f
+            c.ruta_proyecto = proxecto
+            c.Plantilla = "Plantilla"
             f.add_idioma("galego")
             f.Show()
             CType(f.Controls.Find("WinButton1", True)(0), Button).PerformClick()
@@ -123,8 +124,18 @@ Public Class ProyectoejecucionTests
         Dim t As DataTable = BD_temporal.Ler(p, "SELECT Local, Superficie FROM Ins_Cal_Loc_Tab")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("Salon", t.Rows(0)("Local"))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 83 AND ESTADO = 1").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = 1").Rows.Count)
         Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
+    End Sub
+
+    <Fact>
+    Public Sub O_calculo_de_calefaccion_garda_os_locais_e_o_seu_documento()
+        Gardar_calefaccion(GetType(Proyecto_ejecucion.Form_calculo_calefaccion_CT79), 83)
+    End Sub
+
+    <Fact>
+    Public Sub A_instalacion_de_calefaccion_garda_os_locais_e_o_seu_documento()
+        Gardar_calefaccion(GetType(Proyecto_ejecucion.Form_instal_calefaccion_CT79), 35)
     End Sub
     <Fact>
     Public Sub O_prego_do_CTE_garda_o_seu_estado_e_da_o_seu_documento()
