@@ -314,4 +314,134 @@ Partial Public Class Form_DB_HE
 
 #End Region
 
+#Region "Edición dos peches da envolvente"
+
+    Private Function abrir_peche_proxecto(ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
+        Return form_tipo_cerr.abrir_calculo_peche(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, nome, forma_acceso, 0, 0, False, False)
+    End Function
+
+    ''' <summary>
+    ''' A facade enclosure in contact with outside air is made in the CTE calculator.
+    ''' </summary>
+    Private Function crear_cerramiento_contacto_aire_exterior_fachadas() As peche
+        Return abrir_peche_proxecto("", Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+    End Function
+
+    Private Function editar_cerramiento_contacto_aire_exterior_fachada(ByVal nome_peche As String) As peche
+        Return abrir_peche_proxecto(nome_peche, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+    End Function
+
+    ''' <summary>
+    ''' An enclosure to an unheated space goes through the interior partition dialog, which gives
+    ''' its U from the reduction factor b.
+    ''' </summary>
+    Private Function peche_no_hab(ByVal anterior As peche, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
+        Dim f As New form_tipo_cerr_particion_interior(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, forma_acceso)
+        If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then f.oPeche = anterior
+        Dim resultado As New peche
+        If f.ShowDialog(Me) = DialogResult.OK Then resultado = f.oPeche
+        f.Dispose()
+        Return resultado
+    End Function
+
+    Private Function crear_cerramiento_contacto_aire_exterior_no_hab(ByRef oParamento As paramentos_peches, ByVal tipo_peche_exterior As Tipos_de_datos.Enumerados.DB_HE_peche_aire_exterior) As peche
+        Dim resultado As peche = peche_no_hab(New peche, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+        If resultado.nome <> "" Then oParamento.peche_solos.peche = resultado
+        Return resultado
+    End Function
+
+    Private Function editar_cerramiento_contacto_aire_exterior_no_hab(ByRef peche_solos As peches_solos, ByVal tipo_aire_exterior As Tipos_de_datos.Enumerados.DB_HE_peche_aire_exterior) As peche
+        Dim resultado As peche = peche_no_hab(peche_solos.peche, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        If resultado.nome <> "" Then peche_solos.peche = resultado
+        Return resultado
+    End Function
+
+    ''' <summary>
+    ''' A floor (on the ground, buried, over a crawl space or an unheated space) is worked out in the
+    ''' floor-type dialog, which keeps its data in peche_solos.
+    ''' </summary>
+    Private Function peche_solo(ByRef peche_solos As peches_solos, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_solos, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
+        Dim f As New form_tipo_cerr(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, forma_acceso)
+        f.inicializa_peches(tipo_peche)
+        If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then f.Datos_peche = peche_solos
+        Dim resultado As New peche
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            peche_solos = f.Datos_peche
+            resultado = f.oPeche
+        End If
+        f.Dispose()
+        Return resultado
+    End Function
+
+    Private Function crear_cerramiento_suelo_contacto_terreno(ByRef peche_solos As peches_solos, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_solos) As peche
+        Return peche_solo(peche_solos, tipo_peche, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+    End Function
+
+    Private Function edicion_cerramiento_suelo_contacto_terreno(ByRef peche_solos As peches_solos, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_solos) As peche
+        Return peche_solo(peche_solos, tipo_peche, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+    End Function
+
+    ''' <summary>
+    ''' A wall in contact with the ground is made in the CTE calculator and kept as the first
+    ''' enclosure of peche_contacto_terreo.
+    ''' </summary>
+    Private Function peche_muro_terreo(ByRef peche_contacto_terreo As peches_contacto_terreo, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_contacto_terreo, ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
+        Dim resultado As peche = abrir_peche_proxecto(nome, forma_acceso)
+        If resultado.nome <> "" AndAlso Not resultado.vacio Then
+            If peche_contacto_terreo.peches Is Nothing Then ReDim peche_contacto_terreo.peches(0)
+            peche_contacto_terreo.peches(0) = resultado
+            peche_contacto_terreo.opcion = tipo_peche
+            peche_contacto_terreo.creado = True
+        End If
+        Return resultado
+    End Function
+
+    Private Function crear_cerramiento_muro_contacto_terreno(ByRef peche_contacto_terreo As peches_contacto_terreo, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_contacto_terreo) As peche
+        Return peche_muro_terreo(peche_contacto_terreo, tipo_peche, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+    End Function
+
+    Private Function edicion_cerramiento_muro_contacto_terreno(ByRef peche_contacto_terreo As peches_contacto_terreo, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_contacto_terreo) As peche
+        Dim nome As String = ""
+        If Not peche_contacto_terreo.peches Is Nothing AndAlso peche_contacto_terreo.peches.Length > 0 Then nome = peche_contacto_terreo.peches(0).nome
+        Return peche_muro_terreo(peche_contacto_terreo, tipo_peche, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+    End Function
+
+    ''' <summary>
+    ''' An opening (glazing and frame) is worked out in the opening dialog; factor_solar takes the
+    ''' solar factor it gives.
+    ''' </summary>
+    Private Function editar_cerramiento_huecos(ByRef peches_ocos As peches_ocos, ByRef factor_solar As Double, ByVal lucernario As Boolean) As peche
+        Dim f As New form_tipo_cerr_huecos(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        f.Datos_peche = peches_ocos
+        Dim resultado As New peche
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            peches_ocos = f.Datos_peche
+            factor_solar = f.F_peche
+            resultado = f.oPeche
+        End If
+        f.Dispose()
+        Return resultado
+    End Function
+
+    ''' <summary>
+    ''' The enclosure of a condensation sheet is edited in the CTE calculator with the interior
+    ''' hygrometry and the site temperatures; the sheet then shows it again.
+    ''' </summary>
+    Private Sub editaPecheCondensaciones(ByVal sender As Object)
+        Dim oPeche As peche = sender.Peche
+        If oPeche.nome = "" Then Exit Sub
+        Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(oconn_G, oconn_P, oconn_CAT, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        f.sNom_peche = oPeche.nome
+        f.graficas_valores = Tipos_de_datos.Enumerados.Grafica_condensacion.con_higrotermia
+        f.Higrotermia = sender.Higrotermia
+        f.Temperatura_e_Presion = Temp_e_Pres
+        If f.ShowDialog(Me) = DialogResult.OK Then
+            sender.Peche = f.peche
+            sender.Ponher_Temperaturas(Temp_e_Pres.T_localidad, dTemperatura_interior, Temp_e_Pres.Hr_localidad)
+        End If
+        f.Dispose()
+    End Sub
+
+#End Region
+
 End Class
