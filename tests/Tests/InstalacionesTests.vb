@@ -119,6 +119,48 @@ Public Class InstalacionesTests
     End Sub
 
     <Fact>
+    Public Sub O_saneamento_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_saneamiento_gal", "Saneamento")
+
+        Using f As New Instalaciones.frm_instal_saneamiento(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            ProyectoBasicoTests.Premer(f, "WinButton1")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 34 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Saneamento", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_saneamiento_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_proteccion_contra_incendios_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_cpi_gal", "Proteccion contra incendios")
+
+        Using f As New Instalaciones.frm_instal_cpi(1)
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
+            ProyectoBasicoTests.Premer(f, "WinButton1")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 26 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Proteccion contra incendios", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_cpi_gal"))
+    End Sub
+
+    <Fact>
     Public Sub A_calefaccion_conta_os_elementos_do_emisor_polas_perdas_do_local()
         Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos) VALUES (1, 0)",

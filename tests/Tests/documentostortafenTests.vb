@@ -118,4 +118,103 @@ Public Class documentostortafenTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 57 AND ID_IDIOMA = 1 AND ESTADO = 2").Rows.Count)
         Assert.Contains("Promotor Xoan", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "ficha_estadistica_edificacion_gal"))
     End Sub
+    <Fact>
+    Public Sub O_contrato_de_prestacion_de_servizos_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("contrato_pres_serv", "Control_lista_axentes_representante", "Control_lista_axentes_cliente", "Control_lista_axentes_sociedad", "Control_lista_axentes_arquitecto")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "contrato_pres_serv_gal", "Documento")
+
+        Using f As New documentos_tortafen.contrato_pres_serv
+            f.oConexionP = p
+            f.oConexionG = p
+            f.oConn_CAT = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 1 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "contrato_pres_serv_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_comunicacion_de_encargo_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Control_lista_axentes_arquitecto", "Control_lista_axentes_representante", "Control_lista_axentes_cliente")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "comunicacion_encargo_gal", "Documento")
+
+        Using f As New documentos_tortafen.frm_comunicacion_encargo
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "Btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 18 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "comunicacion_encargo_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub O_oficio_de_direccion_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("ficha_oficio_direccion", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "ficha_oficio_direccion_gal", "Documento")
+
+        Using f As New documentos_tortafen.ficha_oficio_direccion
+            f.oConexionP = p
+            f.oConexionG = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 4 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "ficha_oficio_direccion_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub O_certificado_final_de_obra_maior_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_final_direcc_obra_mayor", "Control_lista_axentes_arquitecto", "Control_lista_axentes_arquitecto_autor", "Control_lista_axentes_constructor", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto_tecnico")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "final_direcc_obra_mayor_gal", "Documento")
+
+        Using f As New documentos_tortafen.frm_final_direcc_obra_mayor
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 5 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "final_direcc_obra_mayor_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub O_recoñecemento_de_compatibilidade_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_reconocimiento_compatibilidad", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "reconocimiento_compatibilidad_gal", "Documento")
+
+        Using f As New documentos_tortafen.frm_reconocimiento_compatibilidad
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 19 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "reconocimiento_compatibilidad_gal"))
+    End Sub
 End Class
