@@ -557,11 +557,16 @@ Partial Public Class frmPrincipal
     ''' <summary>
     ''' Closures of another project: into the study's database or into the open project's.
     ''' </summary>
-    Private Sub importar_peches(ByVal destino As OleDb.OleDbConnection)
+    Private Function proxecto_escollido_conexion() As OleDb.OleDbConnection
         Dim cartafol As New FolderBrowserDialog
         cartafol.SelectedPath = _ruta_proxectos
-        If cartafol.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        Dim orixe As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cartafol.SelectedPath & Path.DirectorySeparatorChar & "P_000001.mdb")
+        If cartafol.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return Nothing
+        Return New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cartafol.SelectedPath & Path.DirectorySeparatorChar & "P_000001.mdb")
+    End Function
+
+    Private Sub importar_peches(ByVal destino As OleDb.OleDbConnection)
+        Dim orixe As OleDb.OleDbConnection = proxecto_escollido_conexion()
+        If orixe Is Nothing Then Exit Sub
         Dim importar As New forms_comunes.Form_Importar_Peches_o_proxecto(orixe, destino)
         importar.ShowDialog()
     End Sub
@@ -572,6 +577,28 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemObraPechesImportarPeches_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesImportarPeches.Click
         importar_peches(oConexion_Proyecto)
+    End Sub
+
+    Private Sub MenuItemEstudoPechesXestionPeches_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionPeches_CTE.Click
+        Dim peches As New CTE.frm_xestion_peches_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        peches.ShowDialog()
+    End Sub
+
+    Private Sub MenuItemObraPechesXestionPeches_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesXestionPeches_CTE.Click
+        Dim peches As New CTE.frm_xestion_peches_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.OBRA)
+        peches.ShowDialog()
+    End Sub
+
+    Private Sub MenuItemEstudoPechesXestionMateriais_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionMateriais_CTE.Click
+        Dim materiais As New CTE.frm_xestion_materiais_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        materiais.ShowDialog()
+    End Sub
+
+    Private Sub MenuItemEstudoPechesImportarPeches_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesImportarPeches_CTE.Click
+        Dim orixe As OleDb.OleDbConnection = proxecto_escollido_conexion()
+        If orixe Is Nothing Then Exit Sub
+        Dim importar As New CTE.Form_Importar_Peches_o_estudo_CTE(oConexion_G, orixe)
+        importar.ShowDialog()
     End Sub
 
     ''' <summary>
