@@ -14,3 +14,11 @@ Public Class constantes
     End Enum
 
 End Class
+
+''' <summary>
+''' estados.estado of a window (the menus paint 1 as started and 2 as finished); GRABADO is what
+''' a window's grabar_estado_finalizar records, as its siblings record 2.
+''' </summary>
+Public Enum ESTADO_FORM
+    GRABADO = 2
+End Enum
