@@ -18,8 +18,14 @@ CREATE TABLE CTE_Ins_Cal_Tip_Edi_idioma (id INT, idioma INT, tipo_obra TEXT COLL
 CREATE TABLE CTE_Ins_Cal_Vas_Exp_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE datos_finca_textos (idioma INT, obra_ampliacion_arq MEMO COLLATE NOCASE);
 CREATE TABLE DB_HE4_contribucion_solar_ (demanda TEXT COLLATE NOCASE, zona_climatica TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
+CREATE TABLE DB_HE4_contribucion_solar_general (demanda INT, zona_climatica TEXT COLLATE NOCASE, valor INT);
+INSERT INTO DB_HE4_contribucion_solar_general VALUES (50,'I',30),(50,'II',30),(50,'III',50),(50,'IV',60),(50,'V',70),(5000,'I',30),(5000,'II',30),(5000,'III',55),(5000,'IV',65),(5000,'V',70),(6000,'I',30),(6000,'II',35),(6000,'III',61),(6000,'IV',70),(6000,'V',70),(7000,'I',30),(7000,'II',45),(7000,'III',63),(7000,'IV',70),(7000,'V',70),(8000,'I',30),(8000,'II',52),(8000,'III',65),(8000,'IV',70),(8000,'V',70),(9000,'I',30),(9000,'II',55),(9000,'III',70),(9000,'IV',70),(9000,'V',70),(10000,'I',30),(10000,'II',65),(10000,'III',70),(10000,'IV',70),(10000,'V',70),(12500,'I',30),(12500,'II',70),(12500,'III',70),(12500,'IV',70),(12500,'V',70),(15000,'I',35),(15000,'II',70),(15000,'III',70),(15000,'IV',70),(15000,'V',70),(17500,'I',45),(17500,'II',70),(17500,'III',70),(17500,'IV',70),(17500,'V',70),(20000,'I',52),(20000,'II',70),(20000,'III',70),(20000,'IV',70),(20000,'V',70);
+CREATE TABLE DB_HE4_contribucion_solar_joule (demanda INT, zona_climatica TEXT COLLATE NOCASE, valor INT);
+INSERT INTO DB_HE4_contribucion_solar_joule VALUES (50,'I',50),(50,'II',60),(50,'III',70),(50,'IV',70),(50,'V',70),(1000,'I',50),(1000,'II',63),(1000,'III',70),(1000,'IV',70),(1000,'V',70),(2000,'I',50),(2000,'II',66),(2000,'III',70),(2000,'IV',70),(2000,'V',70),(3000,'I',51),(3000,'II',69),(3000,'III',70),(3000,'IV',70),(3000,'V',70),(4000,'I',58),(4000,'II',70),(4000,'III',70),(4000,'IV',70),(4000,'V',70),(5000,'I',62),(5000,'II',70),(5000,'III',70),(5000,'IV',70),(5000,'V',70),(6000,'I',70),(6000,'II',70),(6000,'III',70),(6000,'IV',70),(6000,'V',70);
 CREATE TABLE DB_HE_Seccion4_criterios_demanda (Criterio_demanda TEXT COLLATE NOCASE);
-CREATE TABLE DB_HE_Tabla_zona_climatica_localidad (id_Provincia INT, Nombre_capital TEXT(255) COLLATE NOCASE, Zona_capital TEXT(50) COLLATE NOCASE, Altura_referencia DOUBLE, Tmed DOUBLE, HRmed DOUBLE);
+CREATE TABLE DB_HE_Tabla_zona_climatica_localidad (id_Provincia INT, Nombre_capital TEXT(255) COLLATE NOCASE, Zona_capital TEXT(50) COLLATE NOCASE, Altura_referencia DOUBLE, Tmed DOUBLE, HRmed DOUBLE, Desnivel_1 TEXT(50) COLLATE NOCASE, Desnivel_2 TEXT(50) COLLATE NOCASE, Desnivel_3 TEXT(50) COLLATE NOCASE, Desnivel_4 TEXT(50) COLLATE NOCASE, Desnivel_5 TEXT(50) COLLATE NOCASE);
+-- CTE DB-HE 1 appendix D: the capital's climate zone and those 200-400, 400-600, 600-800, 800-1000 and over 1000 m above it; January mean temperature and humidity
+INSERT INTO DB_HE_Tabla_zona_climatica_localidad VALUES (15, 'A Coruña', 'C1', 0, 10.2, 77, 'C1', 'D1', 'D1', 'E1', 'E1'), (27, 'Lugo', 'D1', 412, 5.4, 86, 'E1', 'E1', 'E1', 'E1', 'E1'), (32, 'Ourense', 'C2', 327, 7.3, 83, 'D1', 'E1', 'E1', 'E1', 'E1'), (36, 'Pontevedra', 'C1', 77, 9.8, 79, 'C1', 'D1', 'D1', 'E1', 'E1');
 CREATE TABLE DB_HE_Valores_limite_zona_climatica (zona_climatica TEXT COLLATE NOCASE, transmitancia_muros TEXT COLLATE NOCASE, transmitancia_suelos TEXT COLLATE NOCASE, transmitancia_cubiertas TEXT COLLATE NOCASE, factor_solar_lucernarios TEXT COLLATE NOCASE);
 CREATE TABLE DB_HE_valores_transmitancia_huecos (zona_climatica TEXT COLLATE NOCASE, porcentaje_huecos TEXT COLLATE NOCASE);
 CREATE TABLE Documentos (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE, menu INT);
@@ -206,7 +212,7 @@ CREATE TABLE Provincias (CodigoProvincia INT, Provincia TEXT(255) COLLATE NOCASE
 CREATE TABLE Tipo_edificacion (id INT, nombre TEXT(255) COLLATE NOCASE, idioma INT);
 CREATE TABLE Unidades (id_tipo INT, unidad TEXT(255) COLLATE NOCASE, conversion DOUBLE, id_idioma INT);
 CREATE TABLE unidades_tipo (id INT, tipo TEXT(255) COLLATE NOCASE, id_idioma INT);
-INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital) VALUES (15, 'A Coruña', 'A Coruña'), (27, 'Lugo', 'Lugo'), (32, 'Ourense', 'Ourense'), (36, 'Pontevedra', 'Pontevedra');
+INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital, ZonaTermicaMenos800, ZonaTermicaMas800, color) VALUES (15, 'A Coruña', 'A Coruña', 'Z', 'Y', '255000000'), (27, 'Lugo', 'Lugo', 'Y', 'X', '000255000'), (32, 'Ourense', 'Ourense', 'Y', 'X', '000000255'), (36, 'Pontevedra', 'Pontevedra', 'Z', 'Y', '255255000');
 INSERT INTO Municipios (CodigoProvincia, municipio) VALUES (15, 'A Coruña'), (15, 'Santiago de Compostela'), (27, 'Lugo'), (32, 'Ourense'), (36, 'Pontevedra'), (36, 'Vigo');
 -- the building types of Tipos_de_datos.Enumerados.Tipo_de_obras, which Proyectos.tipo_edificio holds
 INSERT INTO Tipo_edificacion (id, nombre) VALUES (1, 'vivienda'), (2, 'edificios de oficinas'), (3, 'edificios da administracion'), (4, 'hoteis'), (5, 'Centro de ensino'), (6, 'Centros sanitarios'), (7, 'Centros socio culturales'), (8, 'Centros deportivos'), (9, 'Estacions'), (10, 'Equipamentos en medio natural'), (11, 'locales comercias'), (12, 'Centros de produccion e artes gaficas'), (13, 'Naves Industriales');
@@ -229,6 +235,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (7, 1, 'certificacion_solidez_gal', '\00 Documentos\Otros', 'certificacion solidez'),
  (9, 0, 'solicitud_visado_esp', '\00 Documentos\Otros', 'solicitud visado'),
  (9, 1, 'solicitud_visado_gal', '\00 Documentos\Otros', 'solicitud visado'),
+ (11, 0, 'axente_promotor_esp', '\01 Memoria\Expositiva y descriptiva', 'axente promotor'),
+ (11, 1, 'axente_promotor_gal', '\01 Memoria\Expositiva y descriptiva', 'axente promotor'),
  (12, 0, 'Proyecto_Basico_def_trabajo_esp', '\01 Memoria\Expositiva y descriptiva', 'Proyecto Basico def trabajo'),
  (12, 1, 'Proyecto_Basico_def_trabajo_gal', '\01 Memoria\Expositiva y descriptiva', 'Proyecto Basico def trabajo'),
  (13, 0, 'Proyecto_Basico_datos_finca_esp', '\01 Memoria\Expositiva y descriptiva', 'Proyecto Basico datos finca'),
@@ -245,6 +253,14 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (19, 1, 'reconocimiento_compatibilidad_gal', '\00 Documentos\Otros', 'reconocimiento compatibilidad'),
  (20, 0, 'planos_esp', '\02 Planos', 'planos'),
  (20, 1, 'planos_gal', '\02 Planos', 'planos'),
+ (84, 0, 'planos_anteproxecto_esp', '\02 Planos', 'planos anteproxecto'),
+ (84, 1, 'planos_anteproxecto_gal', '\02 Planos', 'planos anteproxecto'),
+ (85, 0, 'planos_proxecto_basico_esp', '\02 Planos', 'planos proxecto basico'),
+ (85, 1, 'planos_proxecto_basico_gal', '\02 Planos', 'planos proxecto basico'),
+ (86, 0, 'planos_proxecto_execucion_esp', '\02 Planos', 'planos proxecto execucion'),
+ (86, 1, 'planos_proxecto_execucion_gal', '\02 Planos', 'planos proxecto execucion'),
+ (124, 0, 'planos_libro_edificio_esp', '\02 Planos', 'planos libro edificio'),
+ (124, 1, 'planos_libro_edificio_gal', '\02 Planos', 'planos libro edificio'),
  (21, 0, 'Proy_Bas_orzamento_esp', '\01 Memoria\Presupuesto', 'Proy Bas orzamento'),
  (21, 1, 'Proy_Bas_orzamento_gal', '\01 Memoria\Presupuesto', 'Proy Bas orzamento'),
  (23, 0, 'Proy_Basi_normativa_urbanistica_valencia_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Basi normativa urbanistica valencia'),

@@ -8,7 +8,7 @@ CREATE TABLE CA_valores_ficha (id_lista INT, lista1 TEXT COLLATE NOCASE, lista2 
 CREATE TABLE cerramiento (srutaimaxe TEXT COLLATE NOCASE, creacionK INT, nombre TEXT COLLATE NOCASE, num_materiales INT, Kc TEXT COLLATE NOCASE, he TEXT COLLATE NOCASE, hi TEXT COLLATE NOCASE);
 CREATE TABLE cerramiento_CTE (nombre TEXT COLLATE NOCASE, kc TEXT COLLATE NOCASE, num_materiales INT, srutaimaxe TEXT COLLATE NOCASE, he TEXT COLLATE NOCASE, hi TEXT COLLATE NOCASE, creacionK INT);
 CREATE TABLE Cerramientos_Materiales (espesor DOUBLE, nombre_cerramiento TEXT COLLATE NOCASE, nombre_material TEXT COLLATE NOCASE, posicion INT, color TEXT COLLATE NOCASE);
-CREATE TABLE Cerramientos_Materiales_CTE (nombre_cerramiento TEXT COLLATE NOCASE);
+CREATE TABLE Cerramientos_Materiales_CTE (nombre_cerramiento TEXT(255) COLLATE NOCASE, nombre_material TEXT(255) COLLATE NOCASE, posicion INT, espesor DOUBLE, color INT);
 CREATE TABLE contrato_pres_serv (importe_int_visado TEXT COLLATE NOCASE, cli_ret_tra_ofi_col TEXT COLLATE NOCASE, cli_ret_tra_est_arq TEXT COLLATE NOCASE, doc_aportada TEXT COLLATE NOCASE, honorarios TEXT COLLATE NOCASE, forma_pago TEXT COLLATE NOCASE, entrega_a_cuenta TEXT COLLATE NOCASE, otras_condiciones TEXT COLLATE NOCASE, fecha TEXT COLLATE NOCASE, fase_estudio_previo TEXT COLLATE NOCASE, fase_anteproyecto TEXT COLLATE NOCASE, fase_proy_basico TEXT COLLATE NOCASE, fase_proy_ejecucion TEXT COLLATE NOCASE, fase_dir_obra TEXT COLLATE NOCASE, fase_documentacion TEXT COLLATE NOCASE);
 CREATE TABLE Coordenadas_Mapa (huso_utm TEXT COLLATE NOCASE, coordenada_x_utm TEXT COLLATE NOCASE, coordenada_y_utm TEXT COLLATE NOCASE, coordenada_x TEXT COLLATE NOCASE, coordenada_y TEXT COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Bom_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
@@ -250,7 +250,11 @@ CREATE TABLE Kc_valores_ficha (volumen TEXT COLLATE NOCASE, provincia TEXT COLLA
 CREATE TABLE material (resistividad TEXT(50) COLLATE NOCASE, nombre TEXT COLLATE NOCASE, en_norma BIT, conductividad DOUBLE, color INT, Tipo_Material TEXT COLLATE NOCASE, Textura TEXT COLLATE NOCASE, Nome TEXT COLLATE NOCASE);
 CREATE TABLE Materiales_nuevos (Nombre TEXT COLLATE NOCASE, en_norma BIT, Tipo_Material TEXT COLLATE NOCASE, Conductividad DOUBLE, Color INT, Textura TEXT COLLATE NOCASE, Resistividad TEXT(50) COLLATE NOCASE, subtipo_material TEXT COLLATE NOCASE, densidad TEXT COLLATE NOCASE, cp TEXT COLLATE NOCASE);
 CREATE TABLE oficio_obra (fecha TEXT COLLATE NOCASE);
-CREATE TABLE planos_libro_edificio (descripcion TEXT COLLATE NOCASE);
+CREATE TABLE Planos_Anteproyecto (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
+CREATE TABLE Planos_Basico (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
+CREATE TABLE Planos_Ejecucion (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
+CREATE TABLE Planos_Estudio_Previo (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
+CREATE TABLE planos_libro_edificio (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
 CREATE TABLE pliego_condiciones_generales (incorporacion TEXT(50) COLLATE NOCASE, valor BIT);
 CREATE TABLE pliego_condiciones_particulares (incorporacion TEXT(50) COLLATE NOCASE, valor BIT);
 CREATE TABLE Pliego_CTE (Id INT, checkeado TEXT COLLATE NOCASE);
