@@ -131,4 +131,163 @@ Public Class ProyectoBasicoTests
         Assert.Equal("6,5 m", t.Rows(0)("Proyecto").ToString())
         Assert.Contains("Planeamento: Plan xeral de Lugo", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proy_Basi_normativa_urbanistica_valencia_gal"))
     End Sub
+    <Fact>
+    Public Sub O_equipamento_urbano_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_equipamiento_urbano_gal", "Capitulo 58")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_equipamiento_urbano
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 58 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 58", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_equipamiento_urbano_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub As_servidumes_aparentes_gardan_o_seu_estado_e_dan_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Plantilla", "Capitulo 59")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_servidumbres_aparentes
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 59 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 59", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_servidumbres_aparentes_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_solucion_adoptada_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Plantilla", "Capitulo 15")
+
+        Using f As New Proyecto_Basico.Form_solucion_adoptada
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 15 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 15", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "solucion_adoptada_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub O_cumprimento_do_CTE_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Plantilla", "Capitulo 91")
+
+        Using f As New Proyecto_Basico.Form_cumplimiento_CTE
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 91 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 91", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "cumplimiento_CTE_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub Os_requisitos_basicos_gardan_o_seu_estado_e_dan_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Plantilla", "Capitulo 82")
+
+        Using f As New Proyecto_Basico.Form_Proy_Basico_requisitos_basicos
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 82 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 82", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proy_Basico_requisitos_basicos_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub Os_antecedentes_gardan_o_seu_estado_e_dan_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_antecendentes_gal", "Capitulo 67")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_antecendentes
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 67 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 67", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_antecendentes_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_finca_e_o_seu_contorno_gardan_o_seu_estado_e_dan_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno_gal", "Capitulo 68")
+
+        Using f As New Proyecto_Basico.Form_Proy_Basico_definicion_finca_e_entorno
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 68 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 68", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno_gal"))
+    End Sub
+
+    <Fact>
+    Public Sub A_habitabilidade_das_vivendas_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_habitabilidad_viviendas_galicia_gal", "Capitulo 27")
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_Proyecto (nombre_proy, direccion, municipio, provincia, ruta_proyecto) VALUES ('Casa', 'Rua Nova', 'Lugo', 'Lugo', '" & proxecto & "')")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_habitabilidad_viviendas_galicia
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Premer(f, "boton_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 27 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Capitulo 27", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_habitabilidad_viviendas_galicia_gal"))
+    End Sub
 End Class
