@@ -1,0 +1,242 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The main program (006) behind its activation: frmPrincipal as the start builds it, its menus and
+''' toolbar, and the projects it creates and opens. General.mdb is a temporary copy whose projects
+''' folder is a temporary one.
+''' </summary>
+Public Class ProgramaTests
+    Implements IDisposable
+
+    Private ReadOnly proxectos As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly xeral As OleDb.OleDbConnection
+    Private ReadOnly f As WindowsApplication3.frmPrincipal
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        IO.Directory.CreateDirectory(proxectos)
+        xeral = BD_temporal.Copia("General.mdb", "UPDATE Datos_Programa_Memorias SET ruta_proxectos = '" & proxectos & "'")
+        GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("oConexion_G").SetValue(Nothing, xeral)
+        f = New WindowsApplication3.frmPrincipal
+        f.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not f.IsDisposed Then f.Dispose()
+    End Sub
+
+    Private Function Campo(ByVal nome As String) As Object
+        Return GetType(WindowsApplication3.frmPrincipal).GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Private Function Elemento(ByVal nome As String) As MenuItem
+        Return CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MenuItem)
+    End Function
+
+    ''' <summary>Clicks a menu item and gives the type of the window it opens modally, which is closed.</summary>
+    Private Function Abre(ByVal nome As String) As String
+        Dim aberta As String = Nothing
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal Then
+                                            If aberta Is Nothing Then aberta = x.GetType().Name
+                                            x.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Elemento(nome).PerformClick()
+        reloxo.Stop()
+        ' The thermal calculation makes the executable's folder current, which under the runner is not the working folder.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Return aberta
+    End Function
+
+    Private Shared Function Control(ByVal pai As Control, ByVal nome As String) As Control
+        Return pai.Controls.Find(nome, True)(0)
+    End Function
+
+    Private Shared Sub Clic(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A new work as the new-work window's Aceptar hands it to the main window.</summary>
+    Private Function Novo_proxecto(ByVal nome As String) As String
+        Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
+        Dim tipo As Form = CType(Campo("ofrmtipo_obra"), Form)
+        Assert.True(tipo.Visible)
+        Control(tipo, "txt_nome_proxecto").Text = nome
+        Control(tipo, "TextBox2").Text = "Vivenda unifamiliar"
+        Control(tipo, "TextBox3").Text = "Rúa Nova"
+        Control(tipo, "TextBox4").Text = "3"
+        Control(tipo, "lbl_provincia").Text = "Lugo"
+        Control(tipo, "lbl_valor_municipio").Text = "Lugo"
+        Control(tipo, "tb_num_plantas").Text = "2"
+        Control(tipo, "tb_num_sotanos").Text = "0"
+        f.nueva_obra("aceptar")
+        Return Control(tipo, "txt_ruta").Text
+    End Function
+
+    <Fact>
+    Public Sub A_xanela_principal_abre_co_menu_de_inicio_e_a_lista_de_proxectos()
+        Assert.Same(f.ofrm_menu_inicio, f.m_frmmenu_actual)
+        Assert.Same(f, f.ofrm_menu_inicio.MdiParent)
+        Assert.Equal(192, f.ofrm_menu_inicio.Width)
+        Assert.True(f.ofrminicio.Visible)
+        ' The menu texts come from idiomas\espanol, the language General.mdb keeps.
+        Assert.Equal("&Archivo", f.Menu.MenuItems(0).Text)
+        Assert.False(Control(f, "Panel_botones").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Un_proxecto_novo_crease_e_volve_abrirse_desde_a_lista()
+        Dim ruta As String = Novo_proxecto("Obra de proba")
+        Assert.Equal(IO.Path.Combine(proxectos, "Obra de proba"), ruta)
+        Assert.True(IO.File.Exists(IO.Path.Combine(ruta, "P_000001.mdb")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(ruta, "inicio.prox")))
+        Assert.True(IO.Directory.Exists(IO.Path.Combine(ruta, "07 BD")))
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra de proba'").Rows.Count)
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
+        Assert.Equal("Rúa Nova", BD_temporal.Ler(p, "SELECT direccion FROM Datos_Proyecto").Rows(0)(0))
+
+        ' Back to the start screen, the work is in the list and opens again.
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Assert.Same(f.ofrm_menu_inicio, f.m_frmmenu_actual)
+        Control(f, "lbl_nome_proxecto").Text = ""
+        Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra de proba").Selected = True
+        CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        Assert.Equal("Obra de proba", Control(f, "lbl_nome_proxecto").Text)
+        Assert.Same(f.ofrm_menu_vacio, f.m_frmmenu_actual)
+        Assert.True(Control(f, "Panel_botones").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Os_botons_da_barra_mostran_o_seu_menu_e_os_links_abren_a_sua_xanela()
+        Novo_proxecto("Obra dos menus")
+        Clic(Control(f, "lb_estudio_previo"))
+        Assert.Same(f.ofrm_menu_estudio_previo, f.m_frmmenu_actual)
+        Assert.Equal(192, f.ofrm_menu_estudio_previo.Width)
+        Assert.Equal(BorderStyle.FixedSingle, CType(Control(f, "lb_estudio_previo"), Label).BorderStyle)
+
+        ' The plans link (id 20) opens the plans window beside the menu, on the open project.
+        Premer(f.ofrm_menu_estudio_previo, "LinkLabel10")
+        Assert.IsType(Of Planos.Form_planos)(f.m_frm_actual)
+        Assert.Same(f, f.m_frm_actual.MdiParent)
+        Assert.Equal(IO.Path.Combine(proxectos, "Obra dos menus"), CType(f.m_frm_actual, Planos.Form_planos).ruta_proyecto)
+
+        Clic(Control(f, "lb_final_obra"))
+        Assert.Same(f.ofrm_menu_libro_edificio, f.m_frmmenu_actual)
+        Assert.Null(f.m_frm_actual)
+    End Sub
+
+    <Fact>
+    Public Sub Un_proxecto_quitase_da_lista_engadese_de_novo_e_eliminase()
+        Dim ruta As String = Novo_proxecto("Obra a quitar")
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
+        Premer(f.ofrm_menu_inicio, "LinkLb_quitar")
+        Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
+        Assert.True(IO.Directory.Exists(ruta))
+
+        ' Its folder, added again, goes back on the list and opens.
+        f.Abrir_Proxecto_exterior(ruta)
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
+        Assert.Equal("Obra a quitar", Control(f, "lbl_nome_proxecto").Text)
+
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
+        Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
+        Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
+        Assert.False(IO.Directory.Exists(ruta))
+        Assert.False(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra a quitar"))
+    End Sub
+
+    <Fact>
+    Public Sub Os_elementos_do_menu_abren_a_xanela_que_nomean()
+        Assert.Equal("frm_conversion_unidades", Abre("MenuItemUtilidadesConversionUnidades"))
+        Assert.Equal("Form_calc_deps_auxi_alim", Abre("MenuItemUtilidadesCalcGrpPresion_01"))
+        Assert.Equal("Form_xestion_axentes_estudo", Abre("MenuItemEstudoAxentesXestion"))
+        Assert.Equal("frm_cargarCerr", Abre("MenuItemEstudoPechesXestionPeches"))
+        Assert.Equal("Form_Calculo_Termico_Dos_Peches", Abre("MenuItemEstudoPechesCalculoTermico"))
+        Assert.Equal("frm_acerca", Abre("MenuItemAxudaAcercaMemoriasDesenvolvemento"))
+        Assert.Equal("Form_aviso_inicial", Abre("MenuItemAxudaCondicionsUso"))
+        Assert.Equal("Form_importar_proxecto", Abre("MenuItemArquivoImportar"))
+        ' With a project open, the works menus act on it.
+        Novo_proxecto("Obra do menu")
+        Assert.Equal("Form_exportar_proxecto", Abre("MenuItemArquivoExportar"))
+        Assert.Equal("form_modificar_proxecto", Abre("MenuItemObraDatosNome"))
+        Assert.Equal("Form_Calculo_Condensacion_Dos_Peches", Abre("MenuItemObraPechesCalculoCondensacion"))
+    End Sub
+
+    <Fact>
+    Public Sub O_idioma_cambia_nos_menus()
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("&Arquivo", f.Menu.MenuItems(0).Text)
+        Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
+        Assert.True(Elemento("MenuItemFerramentasIdiomaGalego").Checked)
+        Assert.False(Elemento("MenuItemFerramentasIdiomaEspanol").Checked)
+    End Sub
+
+    <Fact>
+    Public Sub Ao_sair_gardase_unha_copia_de_General_e_o_idioma()
+        Dim copia As String = IO.Path.Combine(Environment.CurrentDirectory, "General_bak.mdb")
+        IO.File.Delete(copia)
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Elemento("MenuItemArquivoSair").PerformClick()
+        Assert.True(IO.File.Exists(copia))
+        Assert.Equal("galego", BD_temporal.Ler(xeral, "SELECT Idioma FROM idioma_memoria").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Un_proxecto_copiase_co_seu_cartafol_e_os_seus_datos()
+        Dim ruta As String = Novo_proxecto("Obra orixinal")
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal").Selected = True
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf x Is WindowsApplication3.frm_copy_proyecto Then
+                                            Control(x, "lb_ruta_destino").Text = proxectos
+                                            Control(x, "tb_nombre_destino").Text = "Obra copiada"
+                                            CType(Control(x, "btn_aceptar"), Button).PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Premer(f.ofrm_menu_inicio, "LinkLb_copiar")
+        reloxo.Stop()
+        Dim copia As String = IO.Path.Combine(proxectos, "Obra copiada")
+        Assert.True(IO.File.Exists(IO.Path.Combine(copia, "P_000001.mdb")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(ruta, "P_000001.mdb")))
+        Assert.Equal(copia, BD_temporal.Ler(xeral, "SELECT ruta_proyecto FROM Proyectos WHERE nombre_proy = 'Obra copiada'").Rows(0)(0))
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(copia, "P_000001.mdb"))
+        Assert.Equal("Obra copiada", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
+        Assert.True(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra copiada"))
+    End Sub
+
+    <Fact>
+    Public Sub Un_proxecto_dunha_version_anterior_actualizase_ao_abrilo()
+        Dim ruta As String = Novo_proxecto("Obra vella")
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
+        Dim bd As New Acceso_datos.Acceso_datos
+        bd.conexion = p
+        Assert.Equal("", bd.ejecuta_actualizacion("UPDATE Datos_Proyecto SET version = '2.0.31'"))
+        bd.cerrar_conexion()
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra vella").Selected = True
+        CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        Assert.Equal("2.0.41", BD_temporal.Ler(p, "SELECT version FROM Datos_Proyecto").Rows(0)(0))
+        Assert.Equal("2.0.41", BD_temporal.Ler(xeral, "SELECT version FROM Proyectos WHERE nombre_proy = 'Obra vella'").Rows(0)(0))
+        Assert.Equal("Obra vella", Control(f, "lbl_nome_proxecto").Text)
+    End Sub
+
+End Class
