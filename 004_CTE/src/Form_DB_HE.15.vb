@@ -70,7 +70,7 @@ Partial Public Class Form_DB_HE
                 ' 5, h = 2.5 gives 50 / 37.5 = 1.33, written as "1.33". The guard above leaves
                 ' k_local out when h is zero or L + W is zero, so there is no division by zero.
                 dK = (estruct_locais(iIndice).dLonxitude * estruct_locais(iIndice).dAnchura) / (estruct_locais(iIndice).dDistanciaLuminarias * (estruct_locais(iIndice).dLonxitude + estruct_locais(iIndice).dAnchura))
-                sRes += "<k_local>" & Format(dK, "0.00") & "</k_local>"
+                sRes += "<k_local>" & Microsoft.VisualBasic.Strings.Format(dK, "0.00") & "</k_local>"
             End If
 
             sRes += "</locales_descripcion>"

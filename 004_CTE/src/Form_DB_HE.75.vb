@@ -444,4 +444,471 @@ Partial Public Class Form_DB_HE
 
 #End Region
 
+
+
+#Region "Gardar os datos do DB-HE e o informe"
+
+    ''' <summary>
+    ''' Replaces the rows of a project table with filas, each holding the values of columnas, passed
+    ''' as parameters. A row with carga (or any column) set filters nothing: the whole table is
+    ''' rewritten.
+    ''' </summary>
+    Private Sub gardar_filas(ByVal taboa As String, ByVal columnas() As String, ByVal filas As List(Of Object()))
+        Dim abrir As Boolean = oconn_P.State <> ConnectionState.Open
+        If abrir Then oconn_P.Open()
+        Try
+            Dim borrar As New OleDb.OleDbCommand("DELETE FROM " & taboa, oconn_P)
+            borrar.ExecuteNonQuery()
+            Dim marcas(columnas.Length - 1) As String
+            For i As Integer = 0 To marcas.Length - 1
+                marcas(i) = "?"
+            Next
+            For Each fila As Object() In filas
+                Dim insercion As New OleDb.OleDbCommand("INSERT INTO " & taboa & " (" & String.Join(", ", columnas) & ") VALUES (" & String.Join(", ", marcas) & ")", oconn_P)
+                For i As Integer = 0 To columnas.Length - 1
+                    Dim valor As Object = fila(i)
+                    If valor Is Nothing Then valor = ""
+                    insercion.Parameters.AddWithValue(columnas(i), valor)
+                Next
+                insercion.ExecuteNonQuery()
+            Next
+        Finally
+            If abrir Then oconn_P.Close()
+        End Try
+    End Sub
+
+    Private Sub Grabando_datos()
+        Sub_Grabando_datos()
+    End Sub
+
+    Private Sub Rematando_datos()
+        Sub_Rematando_datos()
+    End Sub
+
+    ''' <summary>
+    ''' Climatic zone, how it was found and the altitude (DB_HE_Valores, one row also written by the
+    ''' map window: the row is updated when it exists).
+    ''' </summary>
+    Private Sub grabar_valores_xerais()
+        acceso_bd.conexion = oconn_P
+        Dim ds As DataSet = acceso_bd.ejecuta_consulta("select * from DB_HE_Valores", error_txt)
+        Dim sql As String
+        If error_txt = "" AndAlso ds.Tables(0).Rows.Count > 0 Then
+            sql = "UPDATE DB_HE_Valores SET zona_climatica = ?, valores_tabulados = ?, registros_climaticos = ?, altura_localidade = ?"
+        Else
+            sql = "INSERT INTO DB_HE_Valores (zona_climatica, valores_tabulados, registros_climaticos, altura_localidade) VALUES (?, ?, ?, ?)"
+        End If
+        Dim abrir As Boolean = oconn_P.State <> ConnectionState.Open
+        If abrir Then oconn_P.Open()
+        Try
+            Dim comando As New OleDb.OleDbCommand(sql, oconn_P)
+            comando.Parameters.AddWithValue("zona_climatica", fixNothing(sZona_climatica))
+            comando.Parameters.AddWithValue("valores_tabulados", IIf(quavirix_zona_climatica_registros_climaticos.Checked, "", fixNothing(sZona_climatica)))
+            comando.Parameters.AddWithValue("registros_climaticos", IIf(quavirix_zona_climatica_registros_climaticos.Checked, ccf_zona_climatica_registros_climaticos.Text, ""))
+            comando.Parameters.AddWithValue("altura_localidade", funciones.funciones.obten_entero(tb_altura_localidad.Text))
+            comando.ExecuteNonQuery()
+        Finally
+            If abrir Then oconn_P.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The answers of every section (DB_HE_Controles, read back by cargar_valores_radio): checked
+    ''' radios and checks by their list index, and the texts of the boxes and combos.
+    ''' </summary>
+    Private Sub grabar_quavirix()
+        Dim filas As New List(Of Object())
+        For i As Integer = 0 To Controles_radio.Length - 1
+            If Not Controles_radio(i).quavirix Is Nothing AndAlso Controles_radio(i).quavirix.Checked Then filas.Add(New Object() {Controles_radio(i).quavirix.Name, "", "R", i})
+        Next
+        For i As Integer = 0 To array_radios_paneis.Length - 1
+            If Not array_radios_paneis(i) Is Nothing AndAlso array_radios_paneis(i).Checked Then filas.Add(New Object() {array_radios_paneis(i).Name, "", "R4", i})
+        Next
+        For i As Integer = 0 To array_checks_paneis.Length - 1
+            If Not array_checks_paneis(i) Is Nothing AndAlso array_checks_paneis(i).Checked Then filas.Add(New Object() {array_checks_paneis(i).Name, "", "C4", i})
+        Next
+        For i As Integer = 0 To Controles_check.Length - 1
+            If Not Controles_check(i) Is Nothing AndAlso Controles_check(i).Checked Then filas.Add(New Object() {Controles_check(i).Name, "", "C", i})
+        Next
+        For i As Integer = 0 To array_textbox_paneis.Length - 1
+            If Not array_textbox_paneis(i) Is Nothing Then filas.Add(New Object() {array_textbox_paneis(i).Name, array_textbox_paneis(i).Text, "T", i})
+        Next
+        For i As Integer = 0 To array_RichTb_paneis.Length - 1
+            If Not array_RichTb_paneis(i) Is Nothing Then filas.Add(New Object() {array_RichTb_paneis(i).Name, array_RichTb_paneis(i).Text, "RT", i})
+        Next
+        For i As Integer = 0 To array_combos_paneis.Length - 1
+            If Not array_combos_paneis(i) Is Nothing Then filas.Add(New Object() {array_combos_paneis(i).Name, array_combos_paneis(i).Text, "CB", i})
+        Next
+        For i As Integer = 0 To array_textbox_num_paneis.Length - 1
+            If Not array_textbox_num_paneis(i) Is Nothing Then filas.Add(New Object() {array_textbox_num_paneis(i).Name, array_textbox_num_paneis(i).Text, "TN", i})
+        Next
+        gardar_filas("DB_HE_Controles", New String() {"Nome", "Descripcion", "Tipo", "id"}, filas)
+    End Sub
+
+    Private ReadOnly grupos_ficha1() As Tipo_Paramento_Peche = {Tipo_Paramento_Peche.MurosN, Tipo_Paramento_Peche.MurosE, Tipo_Paramento_Peche.MurosO, Tipo_Paramento_Peche.MurosS, Tipo_Paramento_Peche.MurosSE, Tipo_Paramento_Peche.MurosSO, Tipo_Paramento_Peche.MurosC_Ter, Tipo_Paramento_Peche.Suelos, Tipo_Paramento_Peche.CubiertasLucernarios, Tipo_Paramento_Peche.Lucernarios, Tipo_Paramento_Peche.HuecosN, Tipo_Paramento_Peche.HuecosE, Tipo_Paramento_Peche.HuecosO, Tipo_Paramento_Peche.HuecosS, Tipo_Paramento_Peche.HuecosSE, Tipo_Paramento_Peche.HuecosSO}
+    Private ReadOnly columnas_ficha1() As String = {"carga_termica", "ubicacion", "indice", "Nome", "Tipo", "area", "NomePeche", "Transmitancia", "FactorSolar", "PorcentajeOcos"}
+
+    ''' <summary>
+    ''' The elements of justification sheet 1, per load (carga_termica 1 high, 2 low), group
+    ''' (ubicacion) and slot (DB_HE_Estructuras_Ficha1, as ModificacionesTablasBD makes it).
+    ''' </summary>
+    Private Sub grabar_estructuras_ficha1()
+        Dim filas As New List(Of Object())
+        For carga As Integer = 1 To 2
+            For Each g As Tipo_Paramento_Peche In grupos_ficha1
+                Dim array() As paramentos_peches = array_do_grupo(g, carga = 1)
+                If array Is Nothing Then Continue For
+                For i As Integer = 0 To array.Length - 1
+                    With array(i)
+                        If fixNothing(.sNome) <> "" Or .dArea <> 0 Or .dTransmitancia <> 0 Then
+                            filas.Add(New Object() {carga, CInt(g), i, fixNothing(.sNome), fixNothing(.sTipo), .dArea, fixNothing(.sNomePeche), .dTransmitancia, .dFactorSolar, .iPorcentajeHuecos})
+                        End If
+                    End With
+                Next
+            Next
+        Next
+        gardar_filas("DB_HE_Estructuras_Ficha1", columnas_ficha1, filas)
+    End Sub
+
+    Private Sub carga_estructura_ficha1()
+        acceso_bd.conexion = oconn_P
+        Dim ds As DataSet = acceso_bd.ejecuta_consulta("select * from DB_HE_Estructuras_Ficha1", error_txt)
+        If error_txt <> "" Then Exit Sub
+        Dim anterior As paramentos_peches_seleccionado = ParamentoActual
+        For Each fila As DataRow In ds.Tables(0).Rows
+            ParamentoActual.sNombreGrupoParamentos = CType(funciones.funciones.obten_entero(fila("ubicacion")), Tipo_Paramento_Peche)
+            Dim array() As paramentos_peches
+            If funciones.funciones.obten_entero(fila("carga_termica")) = 1 Then array = ObtenDatosParamentos_AltaCarga() Else array = ObtenDatosParamentos()
+            Dim i As Integer = funciones.funciones.obten_entero(fila("indice"))
+            If array Is Nothing OrElse i < 0 OrElse i > array.Length - 1 Then Continue For
+            array(i).sNome = funciones.funciones.FixNull(fila("Nome"))
+            array(i).sTipo = funciones.funciones.FixNull(fila("Tipo"))
+            array(i).dArea = funciones.funciones.obten_doble(fila("area"))
+            array(i).sNomePeche = funciones.funciones.FixNull(fila("NomePeche"))
+            array(i).dTransmitancia = funciones.funciones.obten_doble(fila("Transmitancia"))
+            array(i).dFactorSolar = funciones.funciones.obten_doble(fila("FactorSolar"))
+            array(i).iPorcentajeHuecos = funciones.funciones.obten_entero(fila("PorcentajeOcos"))
+        Next
+        ParamentoActual = anterior
+    End Sub
+
+    ''' <summary>
+    ''' Sheet 2 per load (carga_termica 2 low, 1 high): which rows apply and their values, in the
+    ''' column order carga_tb_ficha2_baixa reads (ck3 is row 6, ck4 row 3, ck5 row 4, valor6 row 5).
+    ''' </summary>
+    Private Sub graba_tb_ficha2()
+        Dim filas As New List(Of Object())
+        filas.Add(New Object() {2, ck_ficha2_baixa1.Checked, ck_ficha2_baixa2.Checked, ck_ficha2_baixa6.Checked, ck_ficha2_baixa3.Checked, ck_ficha2_baixa4.Checked, tb_ficha2_baixa1.Text, tb_ficha2_baixa2.Text, tb_ficha2_baixa6.Text, tb_ficha2_baixa3.Text, tb_ficha2_baixa4.Text, tb_ficha2_baixa5.Text})
+        filas.Add(New Object() {1, ck_ficha2_alta1.Checked, ck_ficha2_alta2.Checked, ck_ficha2_alta6.Checked, ck_ficha2_alta3.Checked, ck_ficha2_alta4.Checked, tb_ficha2_alta1.Text, tb_ficha2_alta2.Text, tb_ficha2_alta6.Text, tb_ficha2_alta3.Text, tb_ficha2_alta4.Text, tb_ficha2_alta5.Text})
+        gardar_filas("DB_HE_Ficha2_valores", New String() {"carga_termica", "ck1", "ck2", "ck3", "ck4", "ck5", "valor1", "valor2", "valor3", "valor4", "valor5", "valor6"}, filas)
+    End Sub
+
+    Private Sub carga_tb_ficha2()
+        carga_tb_ficha2_baixa()
+        acceso_bd.conexion = oconn_P
+        Dim ods As DataSet = acceso_bd.ejecuta_consulta("select * from DB_HE_Ficha2_valores where carga_termica=1", error_txt)
+        If error_txt = "" AndAlso ods.Tables(0).Rows.Count > 0 Then
+            With ods.Tables(0).Rows(0)
+                ck_ficha2_alta1.Checked = CBool(.Item("ck1"))
+                ck_ficha2_alta2.Checked = CBool(.Item("ck2"))
+                ck_ficha2_alta6.Checked = CBool(.Item("ck3"))
+                ck_ficha2_alta3.Checked = CBool(.Item("ck4"))
+                ck_ficha2_alta4.Checked = CBool(.Item("ck5"))
+                tb_ficha2_alta5.Text = funciones.funciones.FixNull(.Item("valor6"))
+            End With
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The condensation sheets, low (carga_termica 2) then high (1) load, in the order
+    ''' cargar_condensaciones reads them back (DB_HE_Datos_Condensaciones).
+    ''' </summary>
+    Private Sub grabar_condensaciones()
+        Dim filas As New List(Of Object())
+        For Each par As Object() In New Object()() {New Object() {2, array_controles_condensaciones_baixa}, New Object() {1, array_controles_condensaciones_alta}}
+            For Each c As controles.control_DB_HE_ficha_condensaciones_paramentos In CType(par(1), controles.control_DB_HE_ficha_condensaciones_paramentos())
+                If c Is Nothing Then Continue For
+                filas.Add(New Object() {par(0), fixNothing(c.Tipo), funciones.funciones.obten_entero(c.Higrotermia), c.Frsi, c.Psat_1, c.Psat_2, c.Psat_3, c.Psat_4, c.Psat_5, c.Psat_6, c.Psat_7, c.Pn_1, c.Pn_2, c.Pn_3, c.Pn_4, c.Pn_5, c.Pn_6, c.Pn_7})
+            Next
+        Next
+        gardar_filas("DB_HE_Datos_Condensaciones", New String() {"carga_termica", "sTipo", "iHigrometria", "dFrsi", "Psat_1", "Psat_2", "Psat_3", "Psat_4", "Psat_5", "Psat_6", "Psat_7", "Pn_1", "Pn_2", "Pn_3", "Pn_4", "Pn_5", "Pn_6", "Pn_7"}, filas)
+    End Sub
+
+    ''' <summary>
+    ''' The lighting rooms of HE3 (DB_HE_Estructuras_locales).
+    ''' </summary>
+    Private Sub grabar_estructura_locales()
+        Dim filas As New List(Of Object())
+        If Not estruct_locais Is Nothing Then
+            For Each l As DB_HE_locais_iluminacion In estruct_locais
+                filas.Add(New Object() {fixNothing(l.sNome), fixNothing(l.sActividade), l.boolTipoZona, l.dLonxitude, l.dAnchura, l.dSuperficie, l.dDistanciaLuminarias, l.dIndice_local, l.iNumeroPuntos, l.iNumeroPuntosProxecto, l.Fm, l.Em, l.UGR, l.Ra, l.P, l.VEEI, l.VEEI_limit, l.bool_SistemaControl1, l.bool_SistemaControl2, l.bool_SistemaControl3, l.bool_SistemaControl4})
+            Next
+        End If
+        gardar_filas("DB_HE_Estructuras_locales", New String() {"sNome", "sActividade", "boolTipoZona", "dLonxitude", "dAnchura", "dSuperficie", "dDistanciaLuminarias", "dIndice_local", "iNumeroPuntos", "iNumeroPuntosProyecto", "Fm", "Em", "UGR", "Ra", "P", "VEEI", "VEEI_limit", "bool_SistemaControl1", "bool_SistemaControl2", "bool_SistemaControl3", "bool_SistemaControl4"}, filas)
+    End Sub
+
+    ''' <summary>
+    ''' The maintenance plan of the lighting (DB_HE_Textos_mantenimiento_iluminacion, one row).
+    ''' </summary>
+    Private Sub grabar_mantenimiento_iluminacion()
+        Dim filas As New List(Of Object())
+        filas.Add(New Object() {rtb_reposicion_lamparas.Text, rtb_frecuencia_reposicion_lamparas.Text, rtb_metodologia_limpieza_luminarias.Text, rtb_periodicidad_metodologia_limpieza_luminarias.Text, Replace(rtb_limpieza_zona_iluminada.Text, vbLf, " \par "), rtb_periodicidad_limpieza_zona_iluminada.Text, rtb_mantenimiento_sistemas_regulacion.Text})
+        gardar_filas("DB_HE_Textos_mantenimiento_iluminacion", New String() {"iluminacion1", "iluminacion2", "iluminacion3", "iluminacion4", "iluminacion5", "iluminacion6", "iluminacion7"}, filas)
+    End Sub
+
+    ''' <summary>
+    ''' Walls in contact with the ground (DB_HE_Datos_Peches_Contacto_Terreo), as cargar_peches_cto_terreo reads them.
+    ''' </summary>
+    Private Sub grabar_peches_cto_terreo()
+        Dim filas As New List(Of Object())
+        For carga As Integer = 1 To 2
+            Dim array() As paramentos_peches = IIf(carga = 1, arrayMurosC_Ter_alta, arrayMurosC_Ter_baja)
+            If array Is Nothing Then Continue For
+            For i As Integer = 0 To array.Length - 1
+                With array(i).peche_contacto_terreo
+                    If .peches Is Nothing Then Continue For
+                    Dim nome1 As String = "", nome2 As String = ""
+                    If .peches.Length > 0 Then nome1 = fixNothing(.peches(0).parametros.nome)
+                    If nome1 = "" AndAlso .peches.Length > 0 Then nome1 = fixNothing(.peches(0).nome)
+                    If .peches.Length > 1 Then nome2 = fixNothing(.peches(1).parametros.nome)
+                    filas.Add(New Object() {carga, i, nome1, nome2, CInt(.opcion), .profundidade_peche1, .profundidade_peche2, .creado})
+                End With
+            Next
+        Next
+        gardar_filas("DB_HE_Datos_Peches_Contacto_Terreo", New String() {"carga", "indice", "Nome_peche1", "Nome_peche2", "opcion", "profundidad1", "profundidad2", "creado"}, filas)
+    End Sub
+
+    Private Sub grabar_peches_suelo()
+        gardar_peches_solos("DB_HE_Datos_Peches_Suelos", arraySuelos_alta, arraySuelos_baja)
+    End Sub
+
+    ''' <summary>
+    ''' Enclosures used in the envelope (low load), for the report: name, U and layers.
+    ''' </summary>
+    Private Function xml_desc_peches() As String
+        Dim xml As String = "<desc_peches>"
+        For Each nome As String In obten_peches_empregados_baixa()
+            If nome = "" Then Continue For
+            Dim p As peche = funciones.funciones.cargar_cerramiento_CTE(nome, oconn_P)
+            xml &= "<peche><nome>" & funciones.clase_xml.pasar_texto_a_texto_xml(nome) & "</nome><U>" & Format(p.Kc, "0.00") & "</U>"
+            For i As Integer = 0 To p.num_materiais - 1
+                xml &= "<capa><material>" & funciones.clase_xml.pasar_texto_a_texto_xml(p.materiais(i).nome) & "</material><espesor>" & p.materiais(i).grosor & "</espesor></capa>"
+            Next
+            xml &= "</peche>"
+        Next
+        Return xml & "</desc_peches>"
+    End Function
+
+    ''' <summary>
+    ''' Writes the document's XML (the sections in the order of the form) beside the template of the
+    ''' document and turns it into RTF (RPT path of funciones.clase_xml.gen_rtf).
+    ''' </summary>
+    Private Sub xerar_rtf(ByVal nome_documento As String, ByVal ruta_documento As String)
+        Dim t_rtf As String = ""
+        t_rtf &= xml_generales()
+        If quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+            t_rtf &= xml_texto_opcion_calculo()
+            t_rtf &= xml_valores_limite()
+            t_rtf &= xml_estructura_ficha1_carga("baja") & xml_estructura_ficha1_carga("alta")
+            t_rtf &= xml_estructura_ficha2_carga("baja") & xml_estructura_ficha2_carga_alta("alta")
+            t_rtf &= xml_texto_condensaciones()
+            t_rtf &= xml_texto_permeabilidad()
+            t_rtf &= xml_texto_caracteristicas_productos()
+            t_rtf &= xml_texto_apendice_terminologia()
+        End If
+        t_rtf &= xml_texto_articulo5()
+        t_rtf &= xml_texto_aplcacion_HE3()
+        If quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
+            t_rtf &= xml_estructuras_locales()
+            t_rtf &= xml_texto_mantenimiento_iluminacion()
+            t_rtf &= xml_texto_productos_construccion()
+            t_rtf &= xml_texto_apendice_HE3()
+        End If
+        If quavirix_contribucion_solar_minima_si.Checked Then
+            t_rtf &= xml_texto_HE4_panel4() & xml_texto_HE4_condiciones_generales() & xml_texto_HE4_condiciones_generales_usuario()
+            t_rtf &= xml_texto_HE4_panel5() & xml_texto_HE4_panel6() & xml_texto_HE4_panel7()
+            t_rtf &= xml_texto_HE4_panel37_bombas() & xml_texto_HE4_panel38_tuberias() & xml_texto_HE4_panel39_valvulas() & xml_texto_HE4_panel40_vasos_expansion()
+            t_rtf &= xml_texto_HE4_panel42_purgadores() & xml_texto_HE4_panel43_sistema_llenado() & xml_texto_HE4_panel45_sistema_electrico()
+            t_rtf &= xml_texto_HE4_panel_final_perdidas() & xml_texto_HE4_plan_mantenimiento()
+        End If
+
+        Dim carpeta As String = ruta_proyecto & ruta_documento
+        IO.Directory.CreateDirectory(carpeta)
+        Dim escritor As New IO.StreamWriter(carpeta & IO.Path.DirectorySeparatorChar & nome_documento & ".xml", False, System.Text.Encoding.UTF8)
+        escritor.WriteLine("<?xml version=""1.0"" encoding=""UTF-8"" ?>")
+        escritor.WriteLine("      <?xml-stylesheet href=""" & nome_documento & ".xslt"" type=""text/xsl""?>")
+        escritor.WriteLine(" <informe> ")
+        escritor.WriteLine(funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(t_rtf))
+        escritor.WriteLine(" </informe> ")
+        escritor.Close()
+
+        Dim obx As New funciones.clase_xml(oconn_P, oconn_CAT, ruta_proyecto, idioma, Nothing)
+        obx.gen_rtf(nome_documento, ruta_documento, True, True, False, False, False, False, "", True)
+    End Sub
+
+#End Region
+
+#Region "Peches das fichas, locais e axudas"
+
+    ''' <summary>
+    ''' Walls to unheated spaces and roofs, per orientation table, with the columns
+    ''' cargar_peches_muros_no_hab_orientacion reads (the floors' columns).
+    ''' </summary>
+    Private Sub compruebaExitenTablasMuros()
+        For Each taboa As String In New String() {"DB_HE_Datos_Peches_Muros_nohab_N", "DB_HE_Datos_Peches_Muros_nohab_S", "DB_HE_Datos_Peches_Muros_nohab_E", "DB_HE_Datos_Peches_Muros_nohab_O", "DB_HE_Datos_Peches_Muros_nohab_SE", "DB_HE_Datos_Peches_Muros_nohab_SO", "DB_HE_Datos_Peches_Cubertas"}
+            funciones.funciones.compruebaExisteTabla(taboa, oconn_P, "(Nome_peche text(255) NULL ,tipo_suelo int, posicion_aislamiento int ,nome_material text(255) NULL ,grosor_material double,ancho text(50) NULL,longitud double,area double,profundidad double,creado bit,carga int,indice int,espazos_non_hab int,area_interior double,area_exterior double,index_nivel_estanqueidad int,cond_camara_sanitaria1 bit,cond_camara_sanitaria2 bit)")
+        Next
+    End Sub
+
+    Private Sub gardar_peches_solos(ByVal taboa As String, ByVal array_alta() As paramentos_peches, ByVal array_baja() As paramentos_peches)
+        Dim filas As New List(Of Object())
+        For carga As Integer = 1 To 2
+            Dim array() As paramentos_peches = IIf(carga = 1, array_alta, array_baja)
+            If array Is Nothing Then Continue For
+            For i As Integer = 0 To array.Length - 1
+                With array(i).peche_solos
+                    If fixNothing(.peche.nome) = "" And fixNothing(.material_illamento.nome) = "" Then Continue For
+                    filas.Add(New Object() {carga, i, fixNothing(.peche.nome), fixNothing(.material_illamento.nome), CInt(.opcion), CInt(.posicion_illamento), .material_illamento.grosor, .ancho, .lonxitude, .area, .profundidade, .creado, .opcion_espazos_no_hab, .area_interior, .area_exterior, .index_nivel_estanqueidad, .camara_sanitaria_condicion1, .camara_sanitaria_condicion2})
+                End With
+            Next
+        Next
+        gardar_filas(taboa, New String() {"carga", "indice", "Nome_peche", "nome_material", "tipo_suelo", "posicion_aislamiento", "grosor_material", "ancho", "longitud", "area", "profundidad", "creado", "espazos_non_hab", "area_interior", "area_exterior", "index_nivel_estanqueidad", "cond_camara_sanitaria1", "cond_camara_sanitaria2"}, filas)
+    End Sub
+
+    Private Sub grabar_peches_muros_nohab()
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_N", arrayMurosN_alta, arrayMurosN_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_S", arrayMurosS_alta, arrayMurosS_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_E", arrayMurosE_alta, arrayMurosE_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_O", arrayMurosO_alta, arrayMurosO_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_SE", arrayMurosSE_alta, arrayMurosSE_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Muros_nohab_SO", arrayMurosSO_alta, arrayMurosSO_baja)
+        gardar_peches_solos("DB_HE_Datos_Peches_Cubertas", arrayCubiertasLucernarios_alta, arrayCubiertasLucernarios_baja)
+    End Sub
+
+    ''' <summary>
+    ''' Openings per orientation and skylights, as cargar_peches_huecos_N reads them: glazing and
+    ''' frame enclosures, frame fraction, shading factor, g and absorptivity.
+    ''' </summary>
+    Private Sub gardar_peches_ocos(ByVal taboa As String, ByVal array_alta() As paramentos_peches, ByVal array_baja() As paramentos_peches)
+        Dim filas As New List(Of Object())
+        For carga As Integer = 1 To 2
+            Dim array() As paramentos_peches = IIf(carga = 1, array_alta, array_baja)
+            If array Is Nothing Then Continue For
+            For i As Integer = 0 To array.Length - 1
+                With array(i).peches_ocos
+                    If .peches Is Nothing Then Continue For
+                    Dim nome1 As String = "", nome2 As String = ""
+                    If .peches.Length > 0 Then nome1 = fixNothing(.peches(0).nome)
+                    If .peches.Length > 1 Then nome2 = fixNothing(.peches(1).nome)
+                    filas.Add(New Object() {carga, i, fixNothing(.nome), nome1, nome2, .FM, .Factor_sombra, .g, .Absortividad, .creado})
+                End With
+            Next
+        Next
+        gardar_filas(taboa, New String() {"carga", "indice", "Nome", "nome_peche1", "nome_peche2", "FM", "factor_sombra", "g", "absortividad", "creado"}, filas)
+    End Sub
+
+    Private Sub grabar_peches_huecos()
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos", arrayHuecosN_alta, arrayHuecosN_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos_S", arrayHuecosS_alta, arrayHuecosS_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos_E", arrayHuecosE_alta, arrayHuecosE_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos_O", arrayHuecosO_alta, arrayHuecosO_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos_SO", arrayHuecosSO_alta, arrayHuecosSO_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Huecos_SE", arrayHuecosSE_alta, arrayHuecosSE_baja)
+        gardar_peches_ocos("DB_HE_Datos_Peches_Lucernarios", arrayLucernarios_alta, arrayLucernarios_baja)
+    End Sub
+
+    ''' <summary>
+    ''' The lighting rooms of HE3: one entry per stored room (DB_HE_Estructuras_locales), each
+    ''' with its card in the description, calculation and control-system lists.
+    ''' </summary>
+    Private Sub PonherLocais()
+        acceso_bd.conexion = oconn_P
+        Dim ds As DataSet = acceso_bd.ejecuta_consulta("select * from DB_HE_Estructuras_locales", error_txt)
+        Dim n As Integer = 0
+        If error_txt = "" Then n = ds.Tables(0).Rows.Count
+        ReDim estruct_locais(n - 1)
+        ReDim oLocais_iluminacion(n - 1)
+        ReDim oLocais_iluminacion_calculo(n - 1)
+        ReDim oLocais_iluminacion_SistemaControl(n - 1)
+        For i As Integer = 0 To n - 1
+            Dim nome As String = funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("sNome"))
+            oLocais_iluminacion(i) = novo_local(i, nome)
+            oLocais_iluminacion_calculo(i) = novo_local(i, nome)
+            oLocais_iluminacion_SistemaControl(i) = novo_local(i, nome)
+        Next
+    End Sub
+
+    Private Function novo_local(ByVal id As Integer, ByVal nome As String) As controles.control_DB_HE_3_locales_descripcion
+        Dim c As New controles.control_DB_HE_3_locales_descripcion
+        c.id = id
+        c.Nombre = nome
+        Return c
+    End Function
+
+    ''' <summary>
+    ''' Help texts of the HE1 sheets' information marks, in the program's language.
+    ''' </summary>
+    Private Sub cargar_infos()
+        Dim infos() As controles.Control_informacion = {Control_informacion_HE1_1, Control_informacion_HE1_3, Control_informacion_HE1_4, Control_informacion_HE1_5, Control_informacion_HE1_6, Control_informacion_HE1_7, Control_informacion_HE1_8, Control_informacion_HE1_9, Control_informacion_HE1_10}
+        For Each c As controles.Control_informacion In infos
+            Por_informacions(c, Replace(c.Name, "Control_informacion_HE1_", "DB_HE1_info_") & "_" & Get_idioma_en_tres_caracteres() & ".rtf")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes an element's area, U and A x U (and solar factor where the panel has it) into the
+    ''' boxes of characteristics panel numero (1 to 6; 32, 41 and 42 are panels 3 and 4).
+    ''' </summary>
+    Private Sub cargarTextboxCaracteristicas(ByVal numero As Integer, ByVal p As paramentos_peches)
+        Select Case numero
+            Case 32 : numero = 3
+            Case 41, 42 : numero = 4
+        End Select
+        Dim panel As Control = Me.Controls.Find("TPanel_Caracteristicas" & numero, True).FirstOrDefault()
+        If panel Is Nothing Then Exit Sub
+        ponher_caixas(panel, p)
+    End Sub
+
+    Private Sub ponher_caixas(ByVal contedor As Control, ByVal p As paramentos_peches)
+        For Each c As Control In contedor.Controls
+            If c.Name.StartsWith("tbArea") Then
+                c.Text = Format(p.dArea, "0.00")
+            ElseIf c.Name.StartsWith("tbTransmitancia") Then
+                c.Text = Format(p.dTransmitancia, "0.00##")
+            ElseIf c.Name.StartsWith("tbSumTransmitancia") Then
+                c.Text = Format(p.dArea * p.dTransmitancia, "0.00")
+            ElseIf c.Name.StartsWith("tbFactorSolar") Then
+                c.Text = Format(p.dFactorSolar, "0.00")
+            ElseIf c.Name.StartsWith("tbSumFactorSolar") Then
+                c.Text = Format(p.dArea * p.dFactorSolar, "0.00")
+            ElseIf c.HasChildren Then
+                ponher_caixas(c, p)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the characteristics boxes of the selected element of the low (or high) load set.
+    ''' </summary>
+    Private Sub actualiza_caixas_caracteristicas(ByVal alta As Boolean)
+        Dim array() As paramentos_peches
+        If alta Then array = ObtenDatosParamentos_AltaCarga() Else array = ObtenDatosParamentos()
+        Dim i As Integer = ParamentoActual.iParamentoSeleccionado
+        If array Is Nothing OrElse i < 0 OrElse i > array.Length - 1 Then Exit Sub
+        For n As Integer = 1 To 6
+            Dim panel As Control = Me.Controls.Find("TPanel_Caracteristicas" & n & IIf(alta, "_AltaCarga", ""), True).FirstOrDefault()
+            If Not panel Is Nothing AndAlso panel.Visible Then ponher_caixas(panel, array(i))
+        Next
+    End Sub
+
+    Private Sub actualizaValorTbCaracteristicas()
+        actualiza_caixas_caracteristicas(False)
+    End Sub
+
+    Private Sub actualizaValorTbCaracteristicas_AltaCarga()
+        actualiza_caixas_caracteristicas(True)
+    End Sub
+
+#End Region
+
 End Class
