@@ -911,4 +911,58 @@ Partial Public Class Form_DB_HE
 
 #End Region
 
+#Region "Eventos das fichas"
+
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
+        Sub_Xerando_datos()
+    End Sub
+
+    Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The name links of the characteristics panels edit the element as its name label does.
+    ''' </summary>
+    Private Sub link_nome_peche_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
+    Handles link_nome_peche_1_alta.LinkClicked, link_nome_peche_1_baja.LinkClicked, link_nome_peche_2_alta.LinkClicked, link_nome_peche_2_baja.LinkClicked, _
+    link_nome_peche_3_alta.LinkClicked, link_nome_peche_3_baja.LinkClicked, link_nome_peche_3b_alta.LinkClicked, link_nome_peche_3b_baja.LinkClicked, _
+    link_nome_peche_4_baja.LinkClicked, link_nome_peche_4b_baja.LinkClicked, link_nome_peche_5_baja.LinkClicked, link_nome_peche_6_alta.LinkClicked
+        Dim etiqueta As Control = Me.Controls.Find(Replace(sender.Name, "link_", "lb_"), True).FirstOrDefault()
+        If Not etiqueta Is Nothing Then lb_nome_peche_Click(etiqueta, e)
+    End Sub
+
+    ''' <summary>
+    ''' Area, U or solar factor typed in a characteristics panel goes to the selected element of
+    ''' its load set, and the group's mean and maximum values and warnings follow.
+    ''' </summary>
+    Private Sub caracteristicas_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles tbArea.TextChanged, tbArea1_alta.TextChanged, tbArea2.TextChanged, tbArea2_alta.TextChanged, tbArea3.TextChanged, tbArea3_alta.TextChanged, _
+    tbArea3_lucernarios.TextChanged, tbArea3_otros_alta.TextChanged, tbAreaHuecosN.TextChanged, tbAreaHuecosOtros.TextChanged, tbAreaHuecosS.TextChanged, tbAreaHuecosSO_alta.TextChanged, _
+    tbFactorSolar3_alta.TextChanged, tbFactorSolarHuecosOtros.TextChanged, tbFactorSolarHuecosOtros_alta.TextChanged, tbFactorSolarHuecosS.TextChanged, tbFactorSolarHuecosSO_alta.TextChanged, _
+    tbTransmitancia.TextChanged, tbTransmitancia1_alta.TextChanged, tbTransmitancia2.TextChanged, tbTransmitancia2_alta.TextChanged, tbTransmitancia3.TextChanged, _
+    tbTransmitancia3_lucernarios.TextChanged, tbTransmitanciaHuecosN.TextChanged, tbTransmitanciaHuecosOtros.TextChanged, tbTransmitanciaHuecosS.TextChanged, _
+    tbTransmitanciaHuecosSO_alta.TextChanged, tbTransmitancias3_alta.TextChanged
+        Dim nome As String = sender.Name
+        If sender.Text = "" Then Exit Sub
+        Dim alta As Boolean = nome.EndsWith("_alta")
+        Dim array() As paramentos_peches
+        If alta Then array = ObtenDatosParamentos_AltaCarga() Else array = ObtenDatosParamentos()
+        Dim i As Integer = ParamentoActual.iParamentoSeleccionado
+        If array Is Nothing OrElse i < 0 OrElse i > array.Length - 1 Then Exit Sub
+        Dim valor As Double = funciones.funciones.obten_doble(sender.Text)
+        If nome.StartsWith("tbTransmitancia") Then
+            array(i).dTransmitancia = valor
+        ElseIf nome.StartsWith("tbArea") Then
+            array(i).dArea = valor
+        ElseIf nome.StartsWith("tbFactorSolar") Then
+            array(i).dFactorSolar = valor
+        End If
+        calcula_valores(array, True, ParamentoActual.sNombreGrupoParamentos, alta)
+        comprueba_valor_max(ParamentoActual.sNombreGrupoParamentos, alta)
+        If alta Then ComprobaAdvertencias_alta() Else ComprobaAdvertencias_baja()
+    End Sub
+
+#End Region
+
 End Class
