@@ -290,4 +290,35 @@ Public Class ProyectoBasicoTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 27 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
         Assert.Contains("Capitulo 27", Xerado(proxecto, "\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_habitabilidad_viviendas_galicia_gal"))
     End Sub
+    <Fact>
+    Public Sub O_programa_de_necesidades_garda_os_locais_de_cada_planta()
+        Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proy_Basico_programa_necesidades_gal", "Programa")
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos, ruta_proyecto) VALUES (1, 0, '" & proxecto & "')")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+
+        Using f As New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(p, p, cat)
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ' The first room row of the ground floor: its name box, left of its area box.
+            Dim superficie As controles.Textbox_num = Nothing
+            Dim pila As New Stack(Of Control)
+            pila.Push(f)
+            While pila.Count > 0 AndAlso superficie Is Nothing
+                Dim c As Control = pila.Pop()
+                If TypeOf c Is controles.Textbox_num AndAlso c.Location = New Drawing.Point(232, 0) Then superficie = CType(c, controles.Textbox_num)
+                For Each h As Control In c.Controls
+                    pila.Push(h)
+                Next
+            End While
+            Dim nome As Control = superficie.Parent.GetChildAtPoint(New Drawing.Point(20, 2))
+            nome.Text = "Cocina"
+            Premer(f, "btn_grabar_datos")
+        End Using
+
+        Dim t As DataTable = BD_temporal.Ler(p, "SELECT id_nivel, nombre_local, superficie_local FROM Pro_Nec_Niv_Loc_Tab")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("Cocina", t.Rows(0)("nombre_local").ToString())
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 14 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+    End Sub
 End Class
