@@ -311,7 +311,7 @@ Partial Public Class frmPrincipal
     Private Sub poner_subformulario(ByVal formulario As formulario_resx.form_resx, ByVal nombre As String, ByVal mostrar As Boolean)
         cierra_form_actual()
         formulario.add_dir_idiomas(dir_idiomas)
-        formulario.poner_idioma(idioma())
+        formulario.cargar_idioma(idioma())
         formulario.MdiParent = Me
         formulario.StartPosition = FormStartPosition.Manual
         formulario.Location = New Point(192, 0)

@@ -133,6 +133,14 @@ Public Class ProgramaTests
         Clic(Control(f, "lb_final_obra"))
         Assert.Same(f.ofrm_menu_libro_edificio, f.m_frmmenu_actual)
         Assert.Null(f.m_frm_actual)
+
+        ' The project's agents, and the browser of its associated documents.
+        Clic(Control(f, "lb_agentes"))
+        Premer(f.ofrm_menu_agentes, "Lkl_Agentes")
+        Assert.IsType(Of Agentes.Form_axentes_xestion_proxecto)(f.m_frm_actual)
+        Clic(Control(f, "lb_navegador"))
+        Assert.Equal("Form_visor", f.m_frm_actual.GetType().Name)
+        Assert.True(IO.Directory.Exists(IO.Path.Combine(proxectos, "Obra dos menus", "05 Documentos asociados")))
     End Sub
 
     <Fact>
