@@ -346,10 +346,8 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub abrir_capitulo(ByVal formulario As formulario_resx.form_resx, ByVal nombre As String)
-        lanza_thread_cargadatos(0)
         pasar_datos_proxecto(formulario)
         poner_subformulario(formulario, nombre, True)
-        Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>
