@@ -482,6 +482,14 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_requisitos_basicos, opcion)
             Case "sustentacion_edificio"
                 abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_sustentacion_do_edificio, opcion)
+            Case "CPI"
+                abrir_capitulo(New Instalaciones.frm_instal_cpi(id_proyecto), opcion)
+            Case "justificativa_DB_SI", "DB_SI_S1", "DB_SI_S2", "DB_SI_S3", "DB_SI_S4", "DB_SI_S5", "DB_SI_S6"
+                If Formulario_DB_SI Is Nothing Then
+                    Formulario_DB_SI = New CTE.Form_Codigo_Tecnico_DB_SI
+                    AddHandler Formulario_DB_SI.Closed, AddressOf DBS_Closed
+                End If
+                abrir_capitulo(Formulario_DB_SI, opcion)
             Case "crear_memoria"
                 abrir_capitulo(New Crear_Memoria.Form_crear_memoria(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
             Case "comp_planos"
