@@ -321,4 +321,42 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Cocina", t.Rows(0)("nombre_local").ToString())
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 14 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub Axustar_o_PEC_escala_os_capitulos_do_orzamento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Presupuesto", "Proy_Bas_orzamento_gal", "PEM @PEM!")
+
+        Using f As New Proyecto_Basico.Form_Proy_Bas_orzamento
+            f.conexion_p = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            CType(f.Controls.Find("Quavirix_orzamento_valores", True)(0), RadioButton).Checked = True
+            f.Controls.Find("tb_gg", True)(0).Text = "13"
+            f.Controls.Find("tb_bi", True)(0).Text = "6"
+            f.Controls.Find("tb_iva", True)(0).Text = "21"
+            f.Controls.Find("tb1", True)(0).Text = "100000"
+            ' The wanted PEC is asked in a box: twice the present one doubles every chapter.
+            Dim reloxo As New Timer With {.Interval = 50}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each aberto As Form In Application.OpenForms
+                                            If aberto IsNot f Then
+                                                reloxo.Stop()
+                                                For Each c As Control In aberto.Controls
+                                                    If TypeOf c Is TextBox Then c.Text = "287980"
+                                                Next
+                                                aberto.DialogResult = DialogResult.OK
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Dim axustar As LinkLabel = CType(f.Controls.Find("linkAjustarPEC", True)(0), LinkLabel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(axustar, New Object() {New LinkLabelLinkClickedEventArgs(axustar.Links(0))})
+            Assert.Equal("200000", f.Controls.Find("tb1", True)(0).Text)
+            Assert.Equal("287980", f.Controls.Find("lb_Pec", True)(0).Text)
+        End Using
+    End Sub
 End Class
