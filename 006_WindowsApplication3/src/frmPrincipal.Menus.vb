@@ -422,7 +422,7 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New documentos_tortafen.frm_comunicacion_encargo, opcion)
             Case "minuta", "Fact_honorarios"
                 abrir_capitulo(New documentos_tortafen.frm_FacturaHonorarios, opcion)
-            Case "oficio_direcc"
+            Case "oficio_direcc", "oficio de direccion"
                 abrir_capitulo(New documentos_tortafen.ficha_oficio_direccion, opcion)
             Case "final_obra_mayor"
                 abrir_capitulo(New documentos_tortafen.frm_final_direcc_obra_mayor, opcion)
@@ -490,6 +490,83 @@ Partial Public Class frmPrincipal
                     AddHandler Formulario_DB_SI.Closed, AddressOf DBS_Closed
                 End If
                 abrir_capitulo(Formulario_DB_SI, opcion)
+            Case "Agua_fria"
+                abrir_capitulo(New Instalaciones.frm_instal_aguaf(id_proyecto), opcion)
+            Case "Agua_caliente"
+                abrir_capitulo(New Instalaciones.frm_instal_aguacalsan(id_proyecto), opcion)
+            Case "Saneamiento"
+                abrir_capitulo(New Instalaciones.frm_instal_saneamiento(id_proyecto), opcion)
+            Case "Electricidad"
+                abrir_capitulo(New Instalaciones.frm_instal_electricidad(id_proyecto), opcion)
+            Case "Telecomunicaciones"
+                abrir_capitulo(New Instalaciones.frm_instal_teleco(id_proyecto), opcion)
+            Case "Calefaccion_CTE"
+                abrir_capitulo(New Instalaciones.frm_instal_calefaccion_CTE(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT), opcion)
+            Case "Calefaccion"
+                abrir_capitulo(New Proyecto_ejecucion.Form_instal_calefaccion_CT79(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT), opcion)
+            Case "sistema_estructural_cte"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_estructural_CTE, opcion)
+            Case "Memoria_estructuras"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_estructural, opcion)
+            Case "envolvinte_compartimentacion"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_envolvinte_compartimentacion, opcion)
+            Case "sistema_de_acabados"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_acabados, opcion)
+            Case "sistema_acondicionamento"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_acodicionamento, opcion)
+            Case "control_calidade_galiza"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_ctrl_calidade_galicia, opcion)
+            Case "control_obra"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_control_obra, opcion)
+            Case "pliego_condiciones_CTE"
+                abrir_capitulo(New Proyecto_ejecucion.Form_proy_ejecucion_pliego_cte, opcion)
+            Case "seguridad_salud_CTE"
+                abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_Pliego_cond_Seg_Sal, opcion)
+            Case "seguridad_salud"
+                abrir_capitulo(New Form_estudio_bas_seguridad_salud, opcion)
+            Case "NBE CT/79"
+                abrir_capitulo(New frm_ficha(id_proyecto), opcion)
+            Case "NBE CA/88"
+                abrir_capitulo(New frm_ficha_acustica, opcion)
+            Case "acustica_galicia"
+                abrir_capitulo(New frm_contaminacion_acus_regulacion, opcion)
+            Case "DB_SE"
+                abrir_capitulo(New CTE.Form_Codigo_Tecnico_DB_SE, opcion)
+            Case "justificativa_DB_HE", "DB_HE_S1", "DB_HE_S2", "DB_HE_S3", "DB_HE_S4", "DB_HE_S5"
+                If Formulario_DB_HE Is Nothing Then
+                    Formulario_DB_HE = New CTE.Form_DB_HE
+                    AddHandler Formulario_DB_HE.Closed, AddressOf DBS_Closed
+                End If
+                abrir_capitulo(Formulario_DB_HE, opcion)
+            Case "justificativa_DB_SU", "DB_SU_S1", "DB_SU_S2", "DB_SU_S3", "DB_SU_S4", "DB_SU_S5", "DB_SU_S6", "DB_SU_S7", "DB_SU_S8"
+                If Formulario_DB_SU Is Nothing Then
+                    Formulario_DB_SU = New CTE.Form_Codigo_Tecnico_DB_SU
+                    AddHandler Formulario_DB_SU.Closed, AddressOf DBS_Closed
+                End If
+                abrir_capitulo(Formulario_DB_SU, opcion)
+            Case "DB_HS"
+                Formulario_DB_HS = New CTE.FCodigo_Tecnico_DB_HS
+                AddHandler Formulario_DB_HS.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions
+                abrir_capitulo(Formulario_DB_HS, opcion)
+            Case "DB_HS1"
+                Formulario_DB_HS1 = New CTE.Form_Codigo_Tecnico_DB_HS
+                AddHandler Formulario_DB_HS1.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions
+                AddHandler Formulario_DB_HS1.Evento_HS_e_de_aplicacion, AddressOf DB_HS_e_de_aplicacion
+                abrir_capitulo(Formulario_DB_HS1, opcion)
+            Case "DB_HS2"
+                Formulario_DB_HS2 = New CTE.Form_Codigo_Tecnico_DB_HS_S2
+                AddHandler Formulario_DB_HS2.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions
+                AddHandler Formulario_DB_HS2.Evento_HS_e_de_aplicacion, AddressOf DB_HS_e_de_aplicacion
+                abrir_capitulo(Formulario_DB_HS2, opcion)
+            Case "DB_HS3"
+                Formulario_DB_HS3 = New CTE.Form_Codigo_Tecnico_DB_HS_S3
+                abrir_capitulo(Formulario_DB_HS3, opcion)
+            Case "DB_HS4"
+                Formulario_DB_HS4 = New CTE.Form_Codigo_Tecnico_DB_HS_S4
+                abrir_capitulo(Formulario_DB_HS4, opcion)
+            Case "DB_HS5"
+                Formulario_DB_HS5 = New CTE.Form_Codigo_Tecnico_DB_HS_S5
+                abrir_capitulo(Formulario_DB_HS5, opcion)
             Case "crear_memoria"
                 abrir_capitulo(New Crear_Memoria.Form_crear_memoria(oConexion_CAT, oConexion_Proyecto, oConexion_G), opcion)
             Case "comp_planos"
