@@ -217,4 +217,23 @@ Public Class documentostortafenTests
         Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 19 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
         Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "reconocimiento_compatibilidad_gal"))
     End Sub
+    <Fact>
+    Public Sub O_certificado_final_de_obra_menor_garda_o_seu_estado_e_da_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_final_direcc_obra", "Control_lista_axentes_constructor", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto", "Control_lista_axentes_arquitecto_autor", "Control_lista_axentes_arquitecto_tecnico")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "final_direcc_obra_gal", "Documento")
+
+        Using f As New documentos_tortafen.frm_final_direcc_obra
+            f.oConn_P = p
+            f.oConn_G = p
+            f.oConn_Cat = cat
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ProyectoBasicoTests.Premer(f, "btn_grabar")
+        End Using
+
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 6 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "final_direcc_obra_gal"))
+    End Sub
 End Class
