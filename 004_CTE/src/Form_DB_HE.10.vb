@@ -252,7 +252,7 @@ Partial Public Class Form_DB_HE
     ''' and columns. The panel array is filled before it is hidden and stacked, before progress is
     ''' sized from it, and before eventos_paneles runs.
     ''' </summary>
-    Private Sub frm_DB_HE_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_DB_HE_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ModificacionesTablasBD()
 

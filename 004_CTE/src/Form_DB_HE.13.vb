@@ -13,7 +13,7 @@ Partial Public Class Form_DB_HE
     Inherits formulario_resx.form_resx
     'plantilla baja carga
     Dim arrayFm_baja() As String
-    Dim array_oCondensaciones_baixa() As paramentos_condensaciones
+    Dim array_oCondensaciones_baixa(7) As paramentos_condensaciones
 
     Friend WithEvents lb_ficha2_proy_baixa1 As System.Windows.Forms.Label
     Friend WithEvents tb_ficha2_baixa1 As controles.Textbox_num

@@ -11,7 +11,7 @@ Partial Public Class Form_DB_HE
     ''' One entry per wall, addressed by the sending control's Tag minus 1. These hold the Pn and
     ''' Psat values typed for layers 1 to 7.
     ''' </summary>
-    Dim array_oCondensaciones_alta() As Tipos_de_datos.Estructuras.paramentos_condensaciones
+    Dim array_oCondensaciones_alta(7) As Tipos_de_datos.Estructuras.paramentos_condensaciones
     'Variable que almacena la temperatura y la presion de la localidad que 
     'tomaremos como base para calcular
 

@@ -6,6 +6,12 @@ Partial Public Class Form_DB_HE
 
     Public Event evento_estado As evento_estadoEventHandler
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+
     ' Kinds of works (Datos_Proyecto.tipo_edificio) for which the lighting rooms of HE3 are not asked.
     Private Enum esta_obra
         nueva_const_o_reforma_sin_cambio_de_uso = 1
