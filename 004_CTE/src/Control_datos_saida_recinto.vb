@@ -26,6 +26,10 @@ Public Class Control_datos_saida_recinto
     Private _Color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        Txt_nome_saida.Name = "Txt_nome_saida"
+        Ccf_tipo_saida.Name = "Ccf_tipo_saida"
+        Txt_ocupantes.Name = "Txt_ocupantes"
+        Ccf_porta.Name = "Ccf_porta"
         Me.Size = New Size(770, 24)
         Me.BackColor = _Color_no_seleccionado
         Txt_nome_saida.SetBounds(0, 1, 250, 22)

@@ -14,6 +14,7 @@ Public Class Control_datos_sector_listado
     Private _Color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        txt_Nome.Name = "txt_Nome"
         Me.Size = New Size(300, 22)
         txt_Nome.BorderStyle = BorderStyle.FixedSingle
         txt_Nome.SetBounds(0, 0, 300, 22)

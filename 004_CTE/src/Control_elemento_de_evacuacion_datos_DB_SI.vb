@@ -29,6 +29,14 @@ Public Class Control_elemento_de_evacuacion_datos_DB_SI
     Private _Color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        Txt_nome_elemento_de_evacuacion.Name = "Txt_nome_elemento_de_evacuacion"
+        Txt_tipo.Name = "Txt_tipo"
+        Txt_P.Name = "Txt_P"
+        Txt_E.Name = "Txt_E"
+        Txt_S.Name = "Txt_S"
+        Txt_anchura.Name = "Txt_anchura"
+        Ccf_cumpre.Name = "Ccf_cumpre"
+        Txt_anchura_proxecto.Name = "Txt_anchura_proxecto"
         Me.Size = New Size(760, 24)
         Me.BackColor = _Color_no_seleccionado
         Txt_nome_elemento_de_evacuacion.SetBounds(0, 1, 152, 22)

@@ -32,6 +32,15 @@ Public Class Control_portas_de_evacuacion
     Private _tipo_de_obra As Enumerados.Tipo_de_obras
 
     Public Sub New()
+        Pnl_portas.Name = "Pnl_portas"
+        Lkl_engadir.Name = "Lkl_engadir"
+        Lkl_eliminar.Name = "Lkl_eliminar"
+        Cbx_recinto.Name = "Cbx_recinto"
+        Lbl_ocupacion.Name = "Lbl_ocupacion"
+        Cbx_tipo_de_porta.Name = "Cbx_tipo_de_porta"
+        Cbx_manobra.Name = "Cbx_manobra"
+        Ckb_abre_no_sentido.Name = "Ckb_abre_no_sentido"
+        Lbl_cumpre.Name = "Lbl_cumpre"
         Me.Size = New Size(796, 345)
         Pnl_portas.SetBounds(0, 0, 300, 310)
         Pnl_portas.AutoScroll = True

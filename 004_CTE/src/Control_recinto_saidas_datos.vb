@@ -28,6 +28,11 @@ Public Class Control_recinto_saidas_datos
     Private _Color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        Txt_nome_recinto.Name = "Txt_nome_recinto"
+        Ccf_01.Name = "Ccf_01"
+        Ccf_02.Name = "Ccf_02"
+        Txt_num_personas.Name = "Txt_num_personas"
+        Control_advertencia_01.Name = "Control_advertencia_01"
         Me.Size = New Size(770, 24)
         Me.BackColor = _Color_no_seleccionado
         Txt_nome_recinto.SetBounds(0, 1, 250, 22)

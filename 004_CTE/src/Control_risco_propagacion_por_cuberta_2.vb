@@ -23,6 +23,9 @@ Public Class Control_risco_propagacion_por_cuberta_2
     Private _color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        Pct_imaxe.Name = "Pct_imaxe"
+        Lbl_Titulo.Name = "Lbl_Titulo"
+        Ckb_cumpre_requisitos.Name = "Ckb_cumpre_requisitos"
         Me.Size = New Size(408, 296)
         Pct_imaxe.SetBounds(2, 24, 160, 240)
         Pct_imaxe.SizeMode = PictureBoxSizeMode.Zoom

@@ -18,6 +18,12 @@ Public Class Control_riscos_propagacion_horizontal_2
     Private _imaxe_sobre_o_rato As Image
 
     Public Sub New()
+        Pct_imaxe.Name = "Pct_imaxe"
+        Lbl_Titulo.Name = "Lbl_Titulo"
+        lbl_angulo.Name = "lbl_angulo"
+        lbl_Distancia_Minima.Name = "lbl_Distancia_Minima"
+        Ckb_existe_situacion.Name = "Ckb_existe_situacion"
+        Ckb_cumpre_requisitos.Name = "Ckb_cumpre_requisitos"
         Me.Size = New Size(408, 112)
         Pct_imaxe.SetBounds(2, 2, 104, 104)
         Pct_imaxe.SizeMode = PictureBoxSizeMode.Zoom

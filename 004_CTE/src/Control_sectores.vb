@@ -25,6 +25,11 @@ Public Class Control_sectores
     Private _tipo_de_obra As Enumerados.Tipo_de_obras
 
     Public Sub New()
+        Lbl_nome.Name = "Lbl_nome"
+        Lbl_superficie.Name = "Lbl_superficie"
+        Lkl_engadir.Name = "Lkl_engadir"
+        Lkl_eliminar.Name = "Lkl_eliminar"
+        Pnl_sectores.Name = "Pnl_sectores"
         Me.Size = New Size(797, 422)
         Lbl_nome.SetBounds(0, 0, 300, 20)
         Lbl_nome.Text = "Sector"

@@ -244,7 +244,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Dim sXml As String
 
         sXml = ""
-        sXml = sXml & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_SE")) & "</titulo_rtf>"
+        sXml = sXml & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_SE", False)) & "</titulo_rtf>"
 
         ' The section's body is added only in assisted mode. In text mode the XML holds just the
         ' title, and the body comes from the text control after generation.
@@ -320,7 +320,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
                     sXml = sXml & "<inicio_db_se_m>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_m", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_m>"
                 End If
             Else
-                sXml = sXml & "<texto_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_SE")) & "</texto_rtf>"
+                sXml = sXml & "<texto_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_SE", False)) & "</texto_rtf>"
             End If
         End If
 

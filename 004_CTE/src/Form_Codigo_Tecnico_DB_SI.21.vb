@@ -63,7 +63,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim elementos As Array = Array.CreateInstance(tipo, ds.Tables(0).Rows.Count)
         For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
             Dim dr As DataRow = ds.Tables(0).Rows(i)
-            Dim e As Object = Activator.CreateInstance(tipo)
+            Dim e As ValueType = CType(Activator.CreateInstance(tipo), ValueType)
             For Each f As Reflection.FieldInfo In tipo.GetFields()
                 If ds.Tables(0).Columns.Contains(f.Name) AndAlso Not IsDBNull(dr(f.Name)) Then
                     Dim v As Object = dr(f.Name)

@@ -234,7 +234,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub Cargar_idioma_Panel01(ByVal idioma As IdiomasUtilidades.Idiomas)
 
         Dim titulo As String
-        titulo = mostrar_mensaje("Titulo_DB_SU_Info_P01_02")
+        titulo = mostrar_mensaje("Titulo_DB_SU_Info_P01_02", False)
         Dim pe_de_paxina As String
         pe_de_paxina = ""
 
@@ -244,9 +244,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
            titulo,
            pe_de_paxina, titulo)
 
-        CAdvertencia_P01_01.mensaxe = mostrar_mensaje("487")
+        CAdvertencia_P01_01.mensaxe = mostrar_mensaje("487", False)
 
-        CAdvertencia_P01_02.mensaxe = mostrar_mensaje("465")
+        CAdvertencia_P01_02.mensaxe = mostrar_mensaje("465", False)
     End Sub
 
 
@@ -257,7 +257,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub Lkl_P01_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim visorRTF As Form_Informacion_Rtf
         visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
-        visorRTF.titulo_formulario = mostrar_mensaje("DB_SU_Terminoloxia")
+        visorRTF.titulo_formulario = mostrar_mensaje("DB_SU_Terminoloxia", False)
         visorRTF.Titulo = visorRTF.titulo_formulario
         visorRTF.pe_de_paxina = ""
         visorRTF.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P01_01" & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
@@ -267,7 +267,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub Lkl_P01_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim visorRTF As Form_Informacion_Rtf
         visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
-        visorRTF.titulo_formulario = mostrar_mensaje("488")
+        visorRTF.titulo_formulario = mostrar_mensaje("488", False)
         visorRTF.Titulo = visorRTF.titulo_formulario
         visorRTF.pe_de_paxina = ""
         visorRTF.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P01_03" & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
@@ -471,15 +471,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
         CInformacion_P04_01.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P04_01" & get_extenxion_rtf_del_idioma(idioma)),
                        RichTextBoxStreamType.RichText, _
-                 mostrar_mensaje("Titulo_DB_SU_Info_P04_01"))
+                 mostrar_mensaje("Titulo_DB_SU_Info_P04_01", False))
 
         CInformacion_P04_02.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P04_02" & get_extenxion_rtf_del_idioma(idioma)),
                      RichTextBoxStreamType.RichText, _
-                mostrar_mensaje("Titulo_DB_SU_Info_P04_02"))
+                mostrar_mensaje("Titulo_DB_SU_Info_P04_02", False))
 
         ' Both P04 warnings reuse the P03_01 message key and show the same text in every language.
-        CAdvertencia_P04_01.mensaxe = mostrar_mensaje("CAdvertencia_P03_01")
-        CAdvertencia_P04_02.mensaxe = mostrar_mensaje("CAdvertencia_P03_01")
+        CAdvertencia_P04_01.mensaxe = mostrar_mensaje("CAdvertencia_P03_01", False)
+        CAdvertencia_P04_02.mensaxe = mostrar_mensaje("CAdvertencia_P03_01", False)
 
     End Sub
 
@@ -515,25 +515,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub Cargar_idioma_Panel05(ByVal idioma As IdiomasUtilidades.Idiomas)
         CInformacion_P05_01.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P05_01" & get_extenxion_rtf_del_idioma(idioma)),
                        RichTextBoxStreamType.RichText, _
-                 mostrar_mensaje("DB_SU_Terminoloxia"))
+                 mostrar_mensaje("DB_SU_Terminoloxia", False))
 
         Cinformacion_P05_02.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P05_02" & get_extenxion_rtf_del_idioma(idioma)),
                      RichTextBoxStreamType.RichText, _
-                mostrar_mensaje("Titulo_DB_SU_Info_P05_02"))
+                mostrar_mensaje("Titulo_DB_SU_Info_P05_02", False))
 
         CInformacion_P05_03.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P05_03" & get_extenxion_rtf_del_idioma(idioma)),
                      RichTextBoxStreamType.RichText, _
-                mostrar_mensaje("Titulo_DB_SU_Info_P05_03"))
+                mostrar_mensaje("Titulo_DB_SU_Info_P05_03", False))
 
         CInformacion_P05_04.Cargar_RTF(Get_Stream_Recurso_Incrustado("DB_SU_Info_P05_04" & get_extenxion_rtf_del_idioma(idioma)),
                      RichTextBoxStreamType.RichText, _
-                mostrar_mensaje("Titulo_DB_SU_Info_P05_04"))
+                mostrar_mensaje("Titulo_DB_SU_Info_P05_04", False))
 
         ' Both P05 warnings share one message key.
-        Me.CAdvertencia_P05_01.mensaxe = mostrar_mensaje("CAdvertencia_P05_01")
-        Me.CAdvertencia_P05_02.mensaxe = mostrar_mensaje("CAdvertencia_P05_01")
+        Me.CAdvertencia_P05_01.mensaxe = mostrar_mensaje("CAdvertencia_P05_01", False)
+        Me.CAdvertencia_P05_02.mensaxe = mostrar_mensaje("CAdvertencia_P05_01", False)
 
-        Me.CAdvertencia_P05_03.mensaxe = mostrar_mensaje("465")
+        Me.CAdvertencia_P05_03.mensaxe = mostrar_mensaje("465", False)
     End Sub
 
 

@@ -25,6 +25,11 @@ Public Class control_datos_densidade
     Private _Color_no_seleccionado As Color = Color.White
 
     Public Sub New()
+        Txt_uso.Name = "Txt_uso"
+        Txt_zona.Name = "Txt_zona"
+        Txt_superficie.Name = "Txt_superficie"
+        Txt_m2_persoa.Name = "Txt_m2_persoa"
+        Txt_numero_persoas.Name = "Txt_numero_persoas"
         Me.Size = New Size(700, 24)
         Me.BackColor = _Color_no_seleccionado
         Txt_uso.SetBounds(0, 1, 200, 22)

@@ -17,6 +17,11 @@ Public Class control_riscos_propagacion_vertical_2
     Private _imaxe_do_rato As Image
 
     Public Sub New()
+        Pct_imaxe.Name = "Pct_imaxe"
+        Lbl_Titulo.Name = "Lbl_Titulo"
+        lbl_Condicions.Name = "lbl_Condicions"
+        Ckb_existe_situacion.Name = "Ckb_existe_situacion"
+        Ckb_cumpre_requisitos.Name = "Ckb_cumpre_requisitos"
         Me.Size = New Size(408, 172)
         Pct_imaxe.SetBounds(2, 2, 130, 166)
         Pct_imaxe.SizeMode = PictureBoxSizeMode.Zoom
