@@ -971,4 +971,35 @@ Partial Public Class Form_DB_HE
 
 #End Region
 
+#Region "Mapa"
+
+    ''' <summary>
+    ''' The site's altitude for the tabulated climatic zone is taken from the map.
+    ''' </summary>
+    Private Sub Control_ir_a_AlturaLocalidad_Evento_click_co_rato() Handles Control_ir_a_AlturaLocalidad.Evento_click_co_rato
+        Dim f As New Mapas.form_mapa(oconn_CAT, oconn_P, oconn_G, True)
+        If f.ShowDialog(Me) = DialogResult.OK Then tb_altura_localidad.Text = CInt(f.dValorAltura)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' With no site located yet, the map locates it (saving Datos_Localizacion) and the HE4
+    ''' climatic zone is worked out again.
+    ''' </summary>
+    Private Sub Link_zona_climatica_DB_HE_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_zona_climatica_DB_HE.LinkClicked
+        Dim f As New Mapas.form_mapa(oconn_CAT, oconn_P, oconn_G, True)
+        If f.ShowDialog(Me) = DialogResult.OK Then calcular_zona_climatica()
+        f.Dispose()
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The U of the interior partitions of sheet 2 (high load) is worked out in the partition dialog.
+    ''' </summary>
+    Private Sub Link_calcular_particiones_interiores_alta_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_calcular_particiones_interiores_alta.LinkClicked
+        Dim p As peche = peche_no_hab(New peche, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+        If p.nome <> "" Then tb_ficha2_alta2.Text = Format(p.Kc, "0.00")
+    End Sub
+
 End Class
