@@ -40,7 +40,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 
         Dim txtxml_titulo_texto As String = ""
-        txtxml_titulo_texto = txtxml_titulo_texto & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_HS")) & "</titulo_rtf>"
+        txtxml_titulo_texto = txtxml_titulo_texto & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_HS", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
         dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis", error_txt)
         If error_txt = "" Then
@@ -101,7 +101,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             End If
         Else
             txtresultado_si_no = "plantilla_DB_SI"
-            txtxml_titulo_texto = txtxml_titulo_texto & "<texto_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_HS_01")) & "</texto_rtf>"
+            txtxml_titulo_texto = txtxml_titulo_texto & "<texto_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_HS_01", False, MsgBoxStyle.Information, "")) & "</texto_rtf>"
         End If
 
         ' The XML takes the template's name and overwrites any earlier copy. The stylesheet line

@@ -105,4 +105,48 @@ Public Class CTE_HSTests
             Assert.Equal("4", c.Fachadas.Fachadas(0).sGrao_impermeabilidade_CTE)
         End Using
     End Sub
+    <Fact>
+    Public Sub O_HS1_garda_os_muros_e_o_estado_do_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_B_T2", "HS1")
+
+        Using f As New CTE.Form_Codigo_Tecnico_DB_HS
+            f._conexionP = p
+            f._conexionCat = cat
+            f._ruta_proxecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Dim ms As New Tipos_de_datos.Estructuras.Item_muros
+            ReDim ms.Muros(0)
+            ms.Muros(0).Nome_muro = "Muro de soto"
+            Atopar(Of CTE.Control_muros)(f, "Control_muros").Muros = ms
+            Atopar(Of RadioButton)(f, "Quavirix_P03_01_No").Checked = True
+            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
+        End Using
+
+        Assert.Equal(1, Estados(p, 88, 1))
+        Assert.True(IO.File.Exists(proxecto & "/01 Memoria/Justificativa/DB_HS_S1_gal_gen.rtf"))
+        Assert.Equal("Muro de soto", BD_temporal.Ler(p, "SELECT Nome_muro FROM DB_HS_Muros").Rows(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub O_documento_HS_garda_a_aplicacion_e_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_B_T2", "HS")
+
+        Using f As New CTE.FCodigo_Tecnico_DB_HS
+            f._conexionP = p
+            f._conexionCat = cat
+            f._ruta_proxecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Atopar(Of RadioButton)(f, "Quavirix_P01_No").Checked = True
+            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
+        End Using
+
+        Assert.Equal(1, Estados(p, 88, 1))
+        Assert.NotEqual(0, BD_temporal.Ler(p, "SELECT * FROM FCodigo_Tecnico_DB_HS_controis").Rows.Count)
+    End Sub
 End Class
