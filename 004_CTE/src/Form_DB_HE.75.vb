@@ -1002,4 +1002,11 @@ Partial Public Class Form_DB_HE
         If p.nome <> "" Then tb_ficha2_alta2.Text = Format(p.Kc, "0.00")
     End Sub
 
+    ''' <summary>
+    ''' A value typed in sheet 2 (high load) is checked at once against its maximum U.
+    ''' </summary>
+    Private Sub tb_ficha2_alta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_ficha2_alta1.TextChanged, tb_ficha2_alta2.TextChanged, tb_ficha2_alta3.TextChanged, tb_ficha2_alta4.TextChanged, tb_ficha2_alta5.TextChanged, tb_ficha2_alta6.TextChanged
+        If Advertencias_Umax_alta(0).valor IsNot Nothing Then ComprobaAdvertencias_max_alta()
+    End Sub
+
 End Class
