@@ -177,14 +177,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' <summary>
     ''' Shows the structural fire data of sector pos of the list in panel 28.
     ''' </summary>
+    Private _cargando_P28 As Boolean = False
+
+    ' The boxes show numbers in the current culture, and are read back the same way.
+    Private Shared Function Numero_P28(ByVal texto As String) As Double
+        Dim d As Double = 0
+        Double.TryParse(texto, d)
+        Return d
+    End Function
+
     Private Sub Cargar_datos_do_sector_do_listado(ByVal s As Estructuras.Sectores, ByVal pos As Integer)
         If s.sectores Is Nothing OrElse pos < 0 OrElse pos >= s.sectores.Length Then
             Txt_P28_uso_sector.Text = ""
             Exit Sub
         End If
-        Txt_P28_uso_sector.Text = s.sectores(pos).sUso_previsto
-        Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(s.sectores(pos)))
-        Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Text = CStr(s.sectores(pos).Tempo_equivalente_de_exposicion_ao_lume)
+        _cargando_P28 = True
+        With s.sectores(pos)
+            Txt_P28_uso_sector.Text = .sUso_previsto
+            Txt_P28_01_Coe_conversion.Text = CStr(.Coeficiente_de_conversion_Kb)
+            Txt_P28_02_Sup_Abe_fachada.Text = CStr(.Superficie_das_aberturas_en_fachada_Av)
+            Txt_P28_03_Sup_Abe_Teito.Text = CStr(.Superficie_das_aberturas_en_teito_Ah)
+            Txt_P28_04_Sup_Con_solo.Text = CStr(.Superficie_construida_do_solo_do_sector_Af)
+            Txt_P28_05_Alt_H.Text = CStr(.Altura_H_do_sector_H)
+            Txt_P28_06_Sup_Tot_envolvente.Text = CStr(.Superficie_total_da_envolvinte_At)
+            Txt_P28_07_altura_promedio_dos_ocos_verticais.Text = CStr(.Altura_promedio_dos_ocos_verticais_h)
+            Txt_P28_08_Den_Car_lume.Text = CStr(.Valor_densidade_de_carga_do_lume_Qfk)
+            Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Text = CStr(.Tempo_equivalente_de_exposicion_ao_lume)
+            Cbx_P28_01_Det_automatica.Checked = .Medidas_activas_voluntarias_Deteccion_automatica
+            Cbx_P28_02_Ala_Aut_Incendios.Checked = .Medidas_activas_voluntarias_Alarma_automatica
+            Cbx_P28_03_Ext_automatica.Checked = .Medidas_activas_voluntarias_Extincion_automatica
+            Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(s.sectores(pos)))
+        End With
+        _cargando_P28 = False
     End Sub
 
     ''' <summary>
@@ -228,6 +252,99 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Ocultar_controis_panel30()
         Control_advertencia_P30_01.Visible = False
         Control_advertencia_P30_02.Visible = False
+    End Sub
+#End Region
+
+#Region "Eventos do panel 28 e dos controis"
+    Private Sub Ctrl_listado_sectores_Cambiou_sector_seleccionado(ByVal c As Control_listado_sectores) Handles Ctrl_listado_sectores.Cambiou_sector_seleccionado
+        pos_sector_listado_seleccionado = c.posicion_sector_seleccionado
+        Cargar_datos_do_sector_do_listado(Ctrl_sectores.Elementos, pos_sector_listado_seleccionado)
+    End Sub
+
+    ''' <summary>
+    ''' The structural fire data typed in panel 28 go to the sector chosen in the list, and its
+    ''' equivalent exposure time is worked out again.
+    ''' </summary>
+    Private Sub Datos_do_sector_P28_cambiaron(ByVal sender As Object, ByVal e As EventArgs) Handles _
+            Txt_P28_01_Coe_conversion.TextChanged, Txt_P28_02_Sup_Abe_fachada.TextChanged, Txt_P28_03_Sup_Abe_Teito.TextChanged, _
+            Txt_P28_04_Sup_Con_solo.TextChanged, Txt_P28_05_Alt_H.TextChanged, Txt_P28_06_Sup_Tot_envolvente.TextChanged, _
+            Txt_P28_07_Sup_sector.TextChanged, Txt_P28_07_altura_promedio_dos_ocos_verticais.TextChanged, Txt_P28_08_Den_Car_lume.TextChanged, _
+            Txt_P28_10_Tem_Equ_Exp_lume_proxecto.TextChanged, _
+            Cbx_P28_01_Det_automatica.CheckedChanged, Cbx_P28_02_Ala_Aut_Incendios.CheckedChanged, Cbx_P28_03_Ext_automatica.CheckedChanged, _
+            Ccf_P28_03_Resistencia_01.SelectedIndexChanged, Ccf_P28_03_Resistencia_02.SelectedIndexChanged, Ccf_P28_03_Resistencia_03.SelectedIndexChanged, _
+            Ccf_P28_03_Resistencia_04.SelectedIndexChanged, Ccf_P28_03_Resistencia_05.SelectedIndexChanged, Ccf_P28_04_Mat_sec_transversal.SelectedIndexChanged, _
+            Ccf_P28_05_Mat_incendiado.SelectedIndexChanged, Ccf_P28_07_Actividade.SelectedIndexChanged, Ccf_P28_09_Alt_evacuacion.SelectedIndexChanged
+        Dim ss As Estructuras.Sectores = Ctrl_sectores.Elementos
+        Dim pos As Integer = pos_sector_listado_seleccionado
+        If _cargando_P28 OrElse ss.sectores Is Nothing OrElse pos < 0 OrElse pos >= ss.sectores.Length Then Exit Sub
+        With ss.sectores(pos)
+            .Coeficiente_de_conversion_Kb = Numero_P28(Txt_P28_01_Coe_conversion.Text)
+            .Superficie_das_aberturas_en_fachada_Av = Numero_P28(Txt_P28_02_Sup_Abe_fachada.Text)
+            .Superficie_das_aberturas_en_teito_Ah = Numero_P28(Txt_P28_03_Sup_Abe_Teito.Text)
+            .Superficie_construida_do_solo_do_sector_Af = Numero_P28(Txt_P28_04_Sup_Con_solo.Text)
+            .Altura_H_do_sector_H = Numero_P28(Txt_P28_05_Alt_H.Text)
+            .Superficie_total_da_envolvinte_At = Numero_P28(Txt_P28_06_Sup_Tot_envolvente.Text)
+            .Altura_promedio_dos_ocos_verticais_h = Numero_P28(Txt_P28_07_altura_promedio_dos_ocos_verticais.Text)
+            .Valor_densidade_de_carga_do_lume_Qfk = Numero_P28(Txt_P28_08_Den_Car_lume.Text)
+            .Tempo_equivalente_de_exposicion_ao_lume = Numero_P28(Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Text)
+            .Medidas_activas_voluntarias_Deteccion_automatica = Cbx_P28_01_Det_automatica.Checked
+            .Medidas_activas_voluntarias_Alarma_automatica = Cbx_P28_02_Ala_Aut_Incendios.Checked
+            .Medidas_activas_voluntarias_Extincion_automatica = Cbx_P28_03_Ext_automatica.Checked
+            ' Active measures lower the design fire load: detection 0.87, alarm 0.87, extinction 0.61.
+            .Valor_Medidas_activas_voluntarias_Deteccion_automatica_Qn1 = IIf(.Medidas_activas_voluntarias_Deteccion_automatica, 0.87, 1.0)
+            .Valor_Medidas_activas_voluntarias_Alarma_automatica_Qn2 = IIf(.Medidas_activas_voluntarias_Alarma_automatica, 0.87, 1.0)
+            .Valor_Medidas_activas_voluntarias_Extincion_automatica_Qn3 = IIf(.Medidas_activas_voluntarias_Extincion_automatica, 0.61, 1.0)
+            .Valor_medidas_activas_voluntarias_Qn = .Valor_Medidas_activas_voluntarias_Deteccion_automatica_Qn1 * .Valor_Medidas_activas_voluntarias_Alarma_automatica_Qn2 * .Valor_Medidas_activas_voluntarias_Extincion_automatica_Qn3
+            .sResistencia_ao_lume_dos_elementos_estructurais_01 = Ccf_P28_03_Resistencia_01.Text
+            .sResistencia_ao_lume_dos_elementos_estructurais_02 = Ccf_P28_03_Resistencia_02.Text
+            .sResistencia_ao_lume_dos_elementos_estructurais_03 = Ccf_P28_03_Resistencia_03.Text
+            .sResistencia_ao_lume_dos_elementos_estructurais_04 = Ccf_P28_03_Resistencia_04.Text
+            .sResistencia_ao_lume_dos_elementos_estructurais_05 = Ccf_P28_03_Resistencia_05.Text
+            .sMaterial_da_seccion_transversal = Ccf_P28_04_Mat_sec_transversal.Text
+            .sMaterial_incendiado = Ccf_P28_05_Mat_incendiado.Text
+            .sAltura_de_evacuacion_Qc = Ccf_P28_09_Alt_evacuacion.Text
+        End With
+        Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(ss.sectores(pos)))
+        Modificado = True
+    End Sub
+
+    Private Sub Lkl_P29_01_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles Lkl_P29_01.LinkClicked
+        Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        f.titulo_formulario = Lkl_P29_01.Text
+        f.Titulo = f.titulo_formulario
+        f.pe_de_paxina = ""
+        f.Cargar_rtf(Get_Stream_Recurso_Incrustado(RTF_P28_01 & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
+        f.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Changes in the rooms' exits, their lengths or the rooms of an installation leave the form
+    ''' to be saved.
+    ''' </summary>
+    Private Sub Cambiaron_as_saidas(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal pos_s As Integer) Handles _
+            Ctrl_saidas_recintos.Evento_cambiou_o_nome_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_o_tipo_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_os_ocupantes_dunha_saida
+        Modificado = True
+    End Sub
+
+    Private Sub Cambiou_a_porta_dunha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal pos_s As Integer, ByVal valor As Boolean) Handles Ctrl_saidas_recintos.Evento_cambiou_a_porta_dunha_saida
+        Modificado = True
+    End Sub
+
+    Private Sub Engadiuse_unha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal id_r As Integer) Handles Ctrl_saidas_recintos.Evento_Engadiuse_unha_saida
+        Modificado = True
+    End Sub
+
+    Private Sub Eliminouse_unha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal id_r As Integer, ByVal id_s As Integer) Handles Ctrl_saidas_recintos.Evento_Eliminouse_unha_saida
+        Modificado = True
+    End Sub
+
+    Private Sub Cambiou_a_lonxitude(ByVal c As Control_loxitudes_evacuacion, ByVal pos_recinto As Integer) Handles _
+            Ctrl_loxitudes_evacuacion.Evento_cambiou_a_lonxitude_dun_recinto, Ctrl_loxitudes_evacuacion.Evento_cambiou_a_lonxitude_dos_percorridos_dun_recinto
+        Modificado = True
+    End Sub
+
+    Private Sub Ctrl_dotacions_Evento_modificaronse_os_recintos_ou_os_locis(ByVal c As Control_dotacions) Handles Ctrl_dotacions.Evento_modificaronse_os_recintos_ou_os_locis
+        Modificado = True
     End Sub
 #End Region
 
