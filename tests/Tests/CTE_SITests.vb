@@ -47,6 +47,7 @@ Public Class CTE_SITests
             BD_temporal.Premer(sectores, "Lkl_engadir")
             Atopar(Of TextBox)(sectores, "Txt_01").Text = "Vivendas"
             Atopar(Of TextBox)(sectores, "Txt_02").Text = "250"
+            Atopar(Of RadioButton)(f, "Quavirix_P01_Si").Checked = True
             Premer_boton(f, "btn_grabar_datos")
         End Using
 
@@ -55,6 +56,7 @@ Public Class CTE_SITests
         Assert.Equal("Vivendas", t.Rows(0)("Nome").ToString())
         Assert.Equal(250.0, CDbl(t.Rows(0)("Superficie")))
         Assert.Equal(1, Estados(p, 65, 1))
+        Assert.Contains("DB SI", IO.File.ReadAllText(proxecto & "/01 Memoria/Justificativa/DB_SI_gal_gen.rtf"))
 
         Using f As New CTE.Form_Codigo_Tecnico_DB_SI
             f.conexionP = p
