@@ -1,7 +1,6 @@
 ' Stand-in for the Internet Explorer browser ActiveX control (AxSHDocVw / SHDocVw interop), which can't be had here.
 ' The program only navigates it to the RTF documents it writes, to show them read-only: the stand-in shows the
 ' document in a read-only Windows Forms RichTextBox. Only the members the program calls (008 visualizadorRTF).
-Imports System.ComponentModel
 
 Namespace SHDocVw
 
