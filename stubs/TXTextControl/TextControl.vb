@@ -1,8 +1,6 @@
 ' Stand-in for the commercial TX Text Control editor (namespace TXTextControl), which can't be had here: only the
 ' members the program calls, written from its callers. The text work (loading and saving RTF and text, selection,
 ' find, printing) is handed on to Windows Forms' RichTextBox. RTF is also the stand-in's own internal format.
-Imports System.IO
-Imports System.Text
 
 Public Enum StreamType
     RichTextFormat
