@@ -2,10 +2,6 @@
 ' word2002, word2003, Microsoft.Office.Interop.Word): a host program that can't be had here. Only the members the program
 ' calls, written from its callers. A document is RTF text: inserting a file splices its body in at the insertion point
 ' (its fonts and colours renumbered into the document's tables), and SaveAs writes the composed RTF to the file named.
-Imports System.IO
-Imports System.Linq
-Imports System.Text
-Imports System.Text.RegularExpressions
 
 ''' <summary>The word processor: its documents, the active one and its insertion point.</summary>
 Public Class Aplicacion
