@@ -131,6 +131,25 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
+    Public Sub O_risco_de_raio_do_DB_SU_sae_da_densidade_de_raios_do_lugar()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_localizacion (Raios_por_Km2) VALUES (2)")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_DB_SI", "DB SU")
+
+        Using f As New CTE.Form_Codigo_Tecnico_DB_SU
+            f._conexionP = p
+            f._conexionCat = cat
+            f._ruta_proxecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            ' Ne = Ng Ae C1 / 10^6: 2 strikes/km2, 5000 m2, isolated building (C1 = 2).
+            Atopar(Of ComboBox)(f, "Ccf_P35_01").SelectedIndex = 3
+            Atopar(Of TextBox)(f, "Txt_P35_Ae").Text = "5000"
+            Assert.Equal(Format(0.02, "#0.0000"), Atopar(Of TextBox)(f, "Txt_P35_Ne").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub O_DB_SE_garda_o_texto_e_o_estado()
         Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
         Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
