@@ -35,6 +35,9 @@ Public Class Control_riscos_propagacion_horizontal_2
         Ckb_cumpre_requisitos.SetBounds(110, 76, 294, 22)
         Ckb_cumpre_requisitos.Text = "Cumple los requisitos"
         Ckb_cumpre_requisitos.Enabled = False
+        ' Tagged, so the form's saved values keep both answers.
+        Ckb_existe_situacion.Tag = "1"
+        Ckb_cumpre_requisitos.Tag = "1"
         Me.Controls.AddRange(New Control() {Pct_imaxe, Lbl_Titulo, lbl_angulo, lbl_Distancia_Minima, Ckb_existe_situacion, Ckb_cumpre_requisitos})
     End Sub
 

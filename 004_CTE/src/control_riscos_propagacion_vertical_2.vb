@@ -32,6 +32,9 @@ Public Class control_riscos_propagacion_vertical_2
         Ckb_cumpre_requisitos.SetBounds(136, 140, 268, 22)
         Ckb_cumpre_requisitos.Text = "Cumple los requisitos"
         Ckb_cumpre_requisitos.Enabled = False
+        ' Tagged, so the form's saved values keep both answers.
+        Ckb_existe_situacion.Tag = "1"
+        Ckb_cumpre_requisitos.Tag = "1"
         Me.Controls.AddRange(New Control() {Pct_imaxe, Lbl_Titulo, lbl_Condicions, Ckb_existe_situacion, Ckb_cumpre_requisitos})
     End Sub
 
