@@ -60,20 +60,21 @@ Public Class CrearMemoriaTests
         IO.File.WriteAllText(IO.Path.Combine(dir, "02 Planos", "planos_proba_gen.rtf"), "{\rtf1\ansi{\fonttbl{\f0\froman Times;}}\pard\f0 Planta baixa\par}")
         p = BD_temporal.Copia("P_000001.mdb",
             "DELETE FROM Datos_Proyecto",
-            "INSERT INTO Datos_Proyecto (nombre_proy, descripcion, direccion) VALUES ('Casa Lugo', 'Vivenda unifamiliar', 'Rua Nova 3')",
-            "INSERT INTO estados (ID_FORM, ID_IDIOMA, ESTADO) VALUES (" & id_form & ", 1, 2)")
+            "INSERT INTO Datos_Proyecto (nombre_proy, descripcion, direccion) VALUES ('Casa Lugo', 'Vivenda unifamiliar', 'Rua Nova 3')")
+        BD_temporal.Executar(p, "INSERT INTO estados (ID_FORM, ID_IDIOMA, ESTADO) VALUES (?, 1, 2)", id_form)
         Return dir
     End Function
 
     ''' <summary>The catalogue, with the document of form id_form listed in the composing table taboa.</summary>
     Private Shared Function Catalogo(ByVal taboa As String, ByVal menu As String, ByVal id_form As Integer, ByVal ParamArray mais() As String) As OleDb.OleDbConnection
-        Dim sql As New List(Of String) From {
-            "DELETE FROM " & taboa,
-            "INSERT INTO " & taboa & " (MENU, ORDEN, orden_memoria, Id_form) VALUES ('" & menu & "', 1, 1, " & id_form & ")",
-            "DELETE FROM Documentos WHERE Id_form = " & id_form,
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES (" & id_form & ", 1, 'planos_proba', '\02 Planos', 'Planos')"}
-        sql.AddRange(mais)
-        Return BD_temporal.Copia("CAT.mdb", sql.ToArray())
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb", "DELETE FROM " & taboa)
+        BD_temporal.Executar(cat, "INSERT INTO " & taboa & " (MENU, ORDEN, orden_memoria, Id_form) VALUES (?, 1, 1, ?)", menu, id_form)
+        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
+        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES (?, 1, 'planos_proba', '\02 Planos', 'Planos')", id_form)
+        For Each s As String In mais
+            BD_temporal.Executar(cat, s)
+        Next
+        Return cat
     End Function
 
     Private Shared Function Ler(ByVal ruta As String) As String
@@ -112,10 +113,7 @@ Public Class CrearMemoriaTests
         Using b As New Drawing.Bitmap(4, 3)
             b.Save(imaxe, Drawing.Imaging.ImageFormat.Png)
         End Using
-        Dim bd As New Acceso_datos.Acceso_datos
-        bd.conexion = p
-        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO imagen_portada (portada, ruta_imagen) VALUES ('portada_anteproxecto_gal', '" & imaxe & "')"))
-        bd.cerrar_conexion()
+        BD_temporal.Executar(p, "INSERT INTO imagen_portada (portada, ruta_imagen) VALUES ('portada_anteproxecto_gal', ?)", imaxe)
         Using f As New Crear_Memoria.form_portada
             f.Id_Form = 2
             f.ruta_proyecto = dir

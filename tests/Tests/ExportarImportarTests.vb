@@ -21,12 +21,10 @@ Public Class ExportarImportarTests
         IO.File.Copy(IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "P_000001.mdb"), IO.Path.Combine(dir, "P_000001.mdb"))
         Dim bd As New Acceso_datos.Acceso_datos
         bd.conexion = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(dir, "P_000001.mdb"))
-        For Each s As String In New String() {"DELETE FROM Datos_Proyecto",
-            "INSERT INTO Datos_Proyecto (id_proyecto, nombre_proy, descripcion, fecha, direccion, numero_direccion, municipio, provincia, num_plantas, num_sotanos, ruta_proyecto, tipo_edificio, version) " &
-            "VALUES (1, 'Casa', 'Vivenda', '01/02/2026', 'Rua Nova', '3', 'Lugo', 'Lugo', 2, 0, '" & dir & "', 'vivenda', '2.0.41')"}
-            Assert.Equal("", bd.ejecuta_actualizacion(s))
-        Next
+        Assert.Equal("", bd.ejecuta_actualizacion("DELETE FROM Datos_Proyecto"))
         bd.cerrar_conexion()
+        BD_temporal.Executar(bd.conexion, "INSERT INTO Datos_Proyecto (id_proyecto, nombre_proy, descripcion, fecha, direccion, numero_direccion, municipio, provincia, num_plantas, num_sotanos, ruta_proyecto, tipo_edificio, version) " &
+            "VALUES (1, 'Casa', 'Vivenda', '01/02/2026', 'Rua Nova', '3', 'Lugo', 'Lugo', 2, 0, ?, 'vivenda', '2.0.41')", dir)
         Return dir
     End Function
 

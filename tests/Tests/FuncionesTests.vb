@@ -321,12 +321,8 @@ Public Class FuncionesTests
         IO.File.Copy("General.mdb", IO.Path.Combine(dir, "General.mdb"))
         Dim p As New OleDbConnection(Jet & IO.Path.Combine(dir, "P_000001.mdb"))
         Dim g As New OleDbConnection(Jet & IO.Path.Combine(dir, "General.mdb"))
-        Dim acceso As New Acceso_datos.Acceso_datos
-        acceso.conexion = p
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto, version) VALUES ('Casa', '" & dir & "', '2.0.41')"))
-        acceso.conexion = g
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Casa', '" & dir & "')"))
-        acceso.cerrar_conexion()
+        BD_temporal.Executar(p, "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto, version) VALUES ('Casa', ?, '2.0.41')", dir)
+        BD_temporal.Executar(g, "INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Casa', ?)", dir)
 
         Assert.Equal("Casa", funciones.funciones.dato_campo_proyecto(p, "nombre_proy"))
         Assert.Equal("Casa ""Nova""", funciones.funciones.actualiza_campo_proyecto(p, g, "nombre_proy", "Casa ""Nova"""))

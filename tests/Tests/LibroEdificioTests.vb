@@ -57,9 +57,9 @@ Public Class LibroEdificioTests
     End Sub
     ''' <summary>Opens a book section on a project with CAT naming its document, saves it, and returns the project.</summary>
     Private Function Gardar_seccion(ByVal f As formulario_resx.form_resx, ByVal id_form As Integer, ByVal p As OleDb.OleDbConnection) As String
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = " & id_form,
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (" & id_form & ", 1, 'le_proba', '\00 Documentos')")
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
+        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (?, 1, 'le_proba', '\00 Documentos')", id_form)
         Dim proxecto As String = Cartafoles("{\rtf1 Libro do edificio\par}")
         IO.File.WriteAllText(IO.Path.Combine(Environment.CurrentDirectory, "00 Documentos", "plantilla_02.rtf"), "{\rtf1 Libro do edificio\par}")
         Dim s As Object = f
@@ -80,7 +80,7 @@ Public Class LibroEdificioTests
         Next
         CType(f.Controls.Find("btn_grabar_datos", True).Concat(f.Controls.Find("btn_Grabar", True)).First(), Button).PerformClick()
         f.Close()
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = 1").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
         Assert.Contains("Libro do edificio", IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "le_proba_gen.rtf")))
         Return proxecto
     End Function

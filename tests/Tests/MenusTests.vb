@@ -27,7 +27,32 @@ Friend Module BD_temporal
         Return conexion
     End Function
 
-    Friend Function Ler(ByVal conexion As OleDb.OleDbConnection, ByVal sql As String) As DataTable
+    ''' <summary>Runs one statement whose values are given as its ? parameters, in order.</summary>
+    Friend Sub Executar(ByVal conexion As OleDb.OleDbConnection, ByVal sql As String, ByVal ParamArray valores() As Object)
+        Dim estaba_aberta As Boolean = (conexion.State = ConnectionState.Open)
+        If Not estaba_aberta Then conexion.Open()
+        Try
+            Dim comando As New OleDb.OleDbCommand(sql, conexion)
+            For Each valor As Object In valores
+                comando.Parameters.AddWithValue("?", valor)
+            Next
+            comando.ExecuteNonQuery()
+        Finally
+            If Not estaba_aberta Then conexion.Close()
+        End Try
+    End Sub
+
+    Friend Function Ler(ByVal conexion As OleDb.OleDbConnection, ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        If valores.Length > 0 Then
+            Dim comando As New OleDb.OleDbCommand(sql, conexion)
+            For Each valor As Object In valores
+                comando.Parameters.AddWithValue("?", valor)
+            Next
+            Dim filas As New DataSet
+            Dim adaptador As New OleDb.OleDbDataAdapter(comando)
+            adaptador.Fill(filas)
+            Return filas.Tables(0)
+        End If
         Dim bd As New Acceso_datos.Acceso_datos
         bd.conexion = conexion
         Dim erro As String = ""

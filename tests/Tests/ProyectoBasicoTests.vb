@@ -274,7 +274,8 @@ Public Class ProyectoBasicoTests
     <Fact>
     Public Sub A_habitabilidade_das_vivendas_garda_o_seu_estado_e_da_o_seu_documento()
         Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proyecto_Basico_habitabilidad_viviendas_galicia_gal", "Capitulo 27")
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_Proyecto (nombre_proy, direccion, municipio, provincia, ruta_proyecto) VALUES ('Casa', 'Rua Nova', 'Lugo', 'Lugo', '" & proxecto & "')")
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        BD_temporal.Executar(p, "INSERT INTO Datos_Proyecto (nombre_proy, direccion, municipio, provincia, ruta_proyecto) VALUES ('Casa', 'Rua Nova', 'Lugo', 'Lugo', ?)", proxecto)
         Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
 
         Using f As New Proyecto_Basico.Form_Proyecto_Basico_habitabilidad_viviendas_galicia
@@ -293,7 +294,8 @@ Public Class ProyectoBasicoTests
     <Fact>
     Public Sub O_programa_de_necesidades_garda_os_locais_de_cada_planta()
         Dim proxecto As String = Cartafoles("\01 Memoria\Expositiva y descriptiva", "Proy_Basico_programa_necesidades_gal", "Programa")
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos, ruta_proyecto) VALUES (1, 0, '" & proxecto & "')")
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        BD_temporal.Executar(p, "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos, ruta_proyecto) VALUES (1, 0, ?)", proxecto)
         Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
 
         Using f As New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(p, p, cat)

@@ -11,9 +11,9 @@ Public Class ProyectoejecucionTests
     Private Function Preparar(ByVal id_form As Integer, ByVal modelo As String, ByVal plantilla As String, ByRef p As OleDb.OleDbConnection, ByRef cat As OleDb.OleDbConnection) As String
         p = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (id_proyecto, descripcion, direccion, numero_direccion, municipio) VALUES (1, 'Vivenda unifamiliar', 'Rua do Vilar', '5', 'Santiago')")
-        cat = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = " & id_form,
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (" & id_form & ", 1, 'seccion_proba', '\01 Memoria')")
+        cat = BD_temporal.Copia("CAT.mdb")
+        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
+        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (?, 1, 'seccion_proba', '\01 Memoria')", id_form)
         Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
         IO.Directory.CreateDirectory(IO.Path.Combine(programa, "01 Memoria"))
@@ -38,7 +38,7 @@ Public Class ProyectoejecucionTests
         CType(f.Controls.Find("TextControl_011", True)(0), controles.TextControl_01).TextControl.Text = texto
         CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
         f.Close()
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ID_IDIOMA = 1 AND ESTADO = 1", id_form).Rows.Count)
         Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "07 BD", "Textos", f.Name, "TextControl_011")))
         Return IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf"))
     End Function
@@ -124,7 +124,7 @@ Public Class ProyectoejecucionTests
         Dim t As DataTable = BD_temporal.Ler(p, "SELECT Local, Superficie FROM Ins_Cal_Loc_Tab")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("Salon", t.Rows(0)("Local"))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = 1").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
         Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
     End Sub
 

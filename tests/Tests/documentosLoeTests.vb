@@ -11,9 +11,9 @@ Public Class documentosLoeTests
     Private Function Preparar(ByVal id_form As Integer, ByVal plantilla As String, ByRef p As OleDb.OleDbConnection, ByRef cat As OleDb.OleDbConnection) As String
         p = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (id_proyecto, descripcion, direccion, numero_direccion, municipio) VALUES (1, 'Vivenda unifamiliar', 'Rua do Vilar', '5', 'Santiago')")
-        cat = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = " & id_form,
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (" & id_form & ", 1, 'loe_proba', '\00 Documentos')")
+        cat = BD_temporal.Copia("CAT.mdb")
+        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
+        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (?, 1, 'loe_proba', '\00 Documentos')", id_form)
         Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
         IO.Directory.CreateDirectory(IO.Path.Combine(programa, "00 Documentos"))
@@ -90,7 +90,7 @@ Public Class documentosLoeTests
         CType(f.Controls.Find("btn_grabar", True)(0), Button).PerformClick()
         f.Close()
         Assert.Equal("L-9/2025", BD_temporal.Ler(p, "SELECT licencia_obra FROM " & taboa).Rows(0)(0))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = 1").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
         Assert.Contains("Documento LOE", IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "loe_proba_gen.rtf")))
     End Sub
 

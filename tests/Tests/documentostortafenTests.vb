@@ -12,10 +12,11 @@ Public Class documentostortafenTests
         Dim sql As New List(Of String)
         sql.Add("INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Xoan', 'Pena', '11111111H')")
         sql.Add("INSERT INTO Datos_Proyecto (nombre_proy, direccion, numero_direccion, municipio, provincia) VALUES ('Casa', 'Rua Nova', '3', 'Lugo', 'Lugo')")
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", sql.ToArray())
         For Each lista As String In listas
-            sql.Add("INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, '" & lista & "', '" & formulario & "')")
+            BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, ?, ?)", lista, formulario)
         Next
-        Return BD_temporal.Copia("P_000001.mdb", sql.ToArray())
+        Return p
     End Function
 
     <Fact>

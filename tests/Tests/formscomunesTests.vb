@@ -128,11 +128,11 @@ Public Class formscomunesTests
         Dim obra As String = IO.Path.GetRandomFileName()
         IO.Directory.CreateDirectory(obra)
         Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Obra', '" & obra & "')",
             "INSERT INTO Datos_Localizacion (temp_terreno, temp_minima, temp_interior, temp_local_no_calefactado) VALUES ('6', '-2', '20', '12')",
             "INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
             "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
             "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')")
+        BD_temporal.Executar(p, "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Obra', ?)", obra)
         Using f As New forms_comunes.Form_Calculo_Condensacion_Dos_Peches(Nothing, p, Nothing, Tipos_de_datos.Enumerados.tipo_conexion.proxecto, "Muro")
             f.Show()
             Assert.Equal("Muro", Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text)
