@@ -114,19 +114,25 @@ Friend Module Jet
     End Function
 
     ''' <summary>
-    ''' Jet reads text written into a number column as a number in the locale's format ('0,55' is 0.55 under a comma-decimal
-    ''' locale); SQLite keeps as text what it can't read as a number. After an INSERT or UPDATE, such text in the table's number
-    ''' columns is read by the current culture and stored as the number.
+    ''' Jet reads text written into a number or date column by the locale's formats ('0,55' is 0.55 and '14/12/2026' the
+    ''' 14th of December under a Spanish locale); SQLite keeps such text as it is, and the reader reads it back as 0 or fails on
+    ''' the date. After an INSERT or UPDATE, such text in the table's number and date columns is read by the current culture
+    ''' and stored as the number or date (a date as the ISO text that Mono.Data.Sqlite reads back).
     ''' </summary>
-    Friend Sub NumerosDeTexto(ByVal sql As String, ByVal comando As SqliteCommand)
+    Friend Sub ConvertirTexto(ByVal sql As String, ByVal comando As SqliteCommand)
         Dim escritura As Match = Regex.Match(sql, "^\s*(?:INSERT\s+INTO|UPDATE)\s+(?:\[([^\]]+)\]|(\w+))", RegexOptions.IgnoreCase)
         If Not escritura.Success Then Return
         Dim tabla As String = "[" & escritura.Groups(1).Value & escritura.Groups(2).Value & "]"
         Dim columnas As New List(Of String)
+        Dim fechas As New List(Of Boolean)
         Using info As New SqliteCommand("PRAGMA table_info(" & tabla & ")", comando.Connection, comando.Transaction)
             Using lector As SqliteDataReader = info.ExecuteReader()
                 While lector.Read()
-                    If Regex.IsMatch(lector("type").ToString(), "INT|REAL|FLOA|DOUB", RegexOptions.IgnoreCase) Then columnas.Add("[" & lector("name").ToString() & "]")
+                    Dim tipo As String = lector("type").ToString()
+                    If Regex.IsMatch(tipo, "INT|REAL|FLOA|DOUB|DATE|TIME", RegexOptions.IgnoreCase) Then
+                        columnas.Add("[" & lector("name").ToString() & "]")
+                        fechas.Add(Regex.IsMatch(tipo, "DATE|TIME", RegexOptions.IgnoreCase))
+                    End If
                 End While
             End Using
         End Using
@@ -142,19 +148,24 @@ Friend Module Jet
             Using lector As SqliteDataReader = lectura.ExecuteReader()
                 While lector.Read()
                     For i As Integer = 1 To columnas.Count
+                        If lector.IsDBNull(i) Then Continue For
+                        Dim texto As String = lector.GetValue(i).ToString()
                         Dim numero As Double
-                        If Not lector.IsDBNull(i) AndAlso Double.TryParse(lector.GetValue(i).ToString(), NumberStyles.Float, CultureInfo.CurrentCulture, numero) Then
+                        Dim fecha As Date
+                        If Not fechas(i - 1) AndAlso Double.TryParse(texto, NumberStyles.Float, CultureInfo.CurrentCulture, numero) Then
                             cambios.Add(New Object() {columnas(i - 1), numero, lector.GetInt64(0)})
+                        ElseIf fechas(i - 1) AndAlso Not Regex.IsMatch(texto, "^\d{4}-\d\d-\d\d") AndAlso Date.TryParse(texto, CultureInfo.CurrentCulture, DateTimeStyles.None, fecha) Then
+                            cambios.Add(New Object() {columnas(i - 1), fecha, lector.GetInt64(0)})
                         End If
                     Next
                 End While
             End Using
         End Using
         For Each cambio As Object() In cambios
-            Using numero As New SqliteCommand("UPDATE " & tabla & " SET " & CStr(cambio(0)) & " = ? WHERE rowid = ?", comando.Connection, comando.Transaction)
-                numero.Parameters.Add(New SqliteParameter() With {.Value = cambio(1)})
-                numero.Parameters.Add(New SqliteParameter() With {.Value = cambio(2)})
-                numero.ExecuteNonQuery()
+            Using valor As New SqliteCommand("UPDATE " & tabla & " SET " & CStr(cambio(0)) & " = ? WHERE rowid = ?", comando.Connection, comando.Transaction)
+                valor.Parameters.Add(New SqliteParameter() With {.Value = cambio(1)})
+                valor.Parameters.Add(New SqliteParameter() With {.Value = cambio(2)})
+                valor.ExecuteNonQuery()
             End Using
         Next
     End Sub

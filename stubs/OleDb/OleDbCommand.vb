@@ -19,7 +19,7 @@ Public Class OleDbCommand
         Using comando As SqliteCommand = CrearSqlite("ExecuteNonQuery")
             Try
                 Dim filas As Integer = comando.ExecuteNonQuery()
-                Jet.NumerosDeTexto(CommandText, comando)
+                Jet.ConvertirTexto(CommandText, comando)
                 Return filas
             Catch ex As SqliteException
                 Throw New OleDbException(ex.Message, ex)

@@ -167,17 +167,19 @@ Public Class AccesoDatosTests
     End Sub
 
     <Fact>
-    Public Sub Un_numero_escrito_como_texto_le_se_co_formato_do_idioma_como_en_Jet()
-        ' guardar_material writes the conductivity as text in the user's format: '0,04' under a comma-decimal locale.
+    Public Sub Numeros_e_datas_escritos_como_texto_len_se_co_formato_do_idioma_como_en_Jet()
+        ' guardar_material writes the conductivity as text in the user's format, '0,04' under a comma-decimal locale; the
+        ' basic project's background writes its dates with ToShortDateString.
         Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
         Try
             Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
-            acceso.ejecuta_actualizacion("CREATE TABLE [Material CTE] (nombre TEXT(50), conductividad DOUBLE, resistividad TEXT(50))")
-            Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO [Material CTE] (nombre, conductividad, resistividad) VALUES ('ladrillo', '0,04', '0,55')"))
+            acceso.ejecuta_actualizacion("CREATE TABLE [Material CTE] (nombre TEXT(50), conductividad DOUBLE, resistividad TEXT(50), data_licenza DATE)")
+            Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO [Material CTE] (nombre, conductividad, resistividad, data_licenza) VALUES ('ladrillo', '0,04', '0,55', """ & New Date(2026, 12, 14).ToShortDateString() & """)"))
             Dim fila As DataRow = Ler(acceso, "SELECT * FROM [Material CTE]").Rows(0)
             Assert.Equal(0.04, fila.Item("conductividad"))
             Assert.Equal("0,55", fila.Item("resistividad"))
+            Assert.Equal(New Date(2026, 12, 14), fila.Item("data_licenza"))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = cultura
         End Try
