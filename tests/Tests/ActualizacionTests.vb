@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Xunit
-
 ''' <summary>
 ''' The updater (001) on a folder laid out as an installed older version, and the project update
 ''' (002) on an older project database.

@@ -1,5 +1,3 @@
-Imports Xunit
-
 ''' <summary>
 ''' The files the program reads at run time: the messages embedded in Idiomas and the window
 ''' captions under idiomas\ in the working folder (the test assembly's folder).

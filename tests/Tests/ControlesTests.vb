@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports Xunit
-
 ''' <summary>
 ''' The shared controls of 003 controles that the jobs rest on: the tree of sections of the
 ''' execution project's specifications (ticking, adding and moving sections) and the help window

@@ -1,6 +1,4 @@
-Imports System.Linq
 Imports OleDb
-Imports Xunit
 
 ''' <summary>
 ''' The services of 029 funciones that every document job rests on: the RTF template turned into

@@ -1,6 +1,4 @@
-Imports System.Windows.Forms
 Imports Idiomas
-Imports Xunit
 
 Public Class IdiomasTests
 

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class LogTests
     <Fact>
     Public Sub Gardar_log_engade_a_mensaxe_ao_arquivo()

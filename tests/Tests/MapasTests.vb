@@ -1,8 +1,3 @@
-Imports System.Drawing
-Imports System.Drawing.Imaging
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class MapasTests
 
     ''' <summary>

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 ''' <summary>
 ''' Databases of the program's working folder (SQLite under the Jet stand-in, laid out by the build
 ''' beside the test assembly), copied to temporary files and filled by the program's own data access.

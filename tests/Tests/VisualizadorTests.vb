@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class VisualizadorTests
 
     ''' <summary>A document as a job leaves it: &lt;document&gt;_gen.rtf, ANSI, in the project's folder.</summary>

@@ -1,6 +1,4 @@
-Imports System.Windows.Forms
 Imports clases_resx
-Imports Xunit
 
 Public Class clasesresxTests
 

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class documentosLoeTests
 
     Public Sub New()

@@ -1,7 +1,4 @@
-Imports System.Globalization
 Imports System.Threading
-Imports System.Windows.Forms
-Imports Xunit
 
 Public Class formscomunesTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class zipTests
 
     Private Shared Function Proxecto(ByRef raiz As String) As String
