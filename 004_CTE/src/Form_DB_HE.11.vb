@@ -41,18 +41,18 @@ Partial Public Class Form_DB_HE
 #End Region
 #Region "Variables"
     Friend bool_cambio As Boolean
-    Private Controles_radio() As ControlRadioFlat
-    Private Controles_check() As System.Windows.Forms.CheckBox
-    Private acceso_bd As Acceso_datos.Acceso_datos
+    Private Controles_radio(27) As ControlRadioFlat
+    Private Controles_check(19) As System.Windows.Forms.CheckBox
+    Private acceso_bd As New Acceso_datos.Acceso_datos
     Public oconn_P As OleDb.OleDbConnection
     Public Arquivo As String
     Public Directorio As String
-    Private array_radios_paneis() As controles.control_radio_flat
-    Private array_checks_paneis() As System.Windows.Forms.CheckBox
-    Private array_textbox_paneis() As System.Windows.Forms.TextBox
-    Private array_textbox_num_paneis() As controles.Textbox_num
-    Private array_RichTb_paneis() As System.Windows.Forms.RichTextBox
-    Private array_combos_paneis() As controles.control_combo_flat
+    Private array_radios_paneis(-1) As controles.control_radio_flat
+    Private array_checks_paneis(-1) As System.Windows.Forms.CheckBox
+    Private array_textbox_paneis(-1) As System.Windows.Forms.TextBox
+    Private array_textbox_num_paneis(-1) As controles.Textbox_num
+    Private array_RichTb_paneis(-1) As System.Windows.Forms.RichTextBox
+    Private array_combos_paneis(-1) As controles.control_combo_flat
 
     Friend WithEvents ck_ficha2_baixa1 As System.Windows.Forms.CheckBox
     Friend WithEvents ck_ficha2_baixa2 As System.Windows.Forms.CheckBox

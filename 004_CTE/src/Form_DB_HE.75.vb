@@ -9,6 +9,7 @@ Partial Public Class Form_DB_HE
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        crear_textControlHE3()
     End Sub
 
 

@@ -80,4 +80,23 @@ Public Class CTE_HETests
         Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Ladrillo proba'").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub O_DB_HE_garda_os_seus_datos_e_xera_o_seu_documento()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+        Dim proxecto As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Using f As New CTE.Form_DB_HE
+            f.oconn_P = p
+            f.oconn_G = BD_temporal.Copia("General.mdb")
+            f.oconn_CAT = BD_temporal.Copia("CAT.mdb")
+            f.ruta_proyecto = proxecto
+            f.add_idioma("galego")
+            f.Show()
+            Atopar(Of Control)(f, "ccf_PorcentaxeOcos_baixa_N").Text = "10"
+            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
+        End Using
+        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 69 AND ESTADO = 1").Rows.Count)
+        Assert.Equal("10", BD_temporal.Ler(p, "SELECT N_baja FROM DB_HE1_porcentaxe_ocos").Rows(0)(0).ToString())
+        Assert.True(IO.File.Exists(proxecto & "/01 Memoria/Justificativa/DB_HE_gal_gen.rtf"))
+    End Sub
+
 End Class
