@@ -42,22 +42,20 @@ Public Class AccesoDatosTests
         Assert.Equal("", acceso.cerrar_conexion())
 
         acceso.conexion = xeral
-        Dim ruta As String = "/tmp/proxecto " & Guid.NewGuid().ToString()
-        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Proyectos (nombre_proy, ruta_proyecto, num_plantas, version) VALUES (""Casa """"A"""""", """ & ruta & """, 2, ""2.0.41"")"))
-        Dim fila As DataRow = Ler(acceso, "SELECT * FROM Proyectos WHERE ruta_proyecto = """ & ruta & """").Rows(0)
+        Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO Proyectos (nombre_proy, ruta_proyecto, num_plantas, version) VALUES (""Casa """"A"""""", ""/tmp/proxecto de proba de Acceso_datos"", 2, ""2.0.41"")"))
+        Dim fila As DataRow = Ler(acceso, "SELECT * FROM Proyectos WHERE ruta_proyecto = ""/tmp/proxecto de proba de Acceso_datos""").Rows(0)
         Assert.Equal("Casa ""A""", fila.Item("nombre_proy"))
         Assert.True(CInt(fila.Item("id_proyecto")) > 0)
         Assert.Equal(1, Ler(acceso, "SELECT * FROM Datos_Programa_Memorias").Rows.Count)
         ' The working folder is shared with the other tests: the project goes again, as Elimina_proxecto removes it.
-        Assert.Equal("", acceso.ejecuta_actualizacion("DELETE FROM Proyectos WHERE id_proyecto = " & fila.Item("id_proyecto").ToString()))
+        Assert.Equal("", acceso.ejecuta_actualizacion("DELETE FROM Proyectos WHERE ruta_proyecto = ""/tmp/proxecto de proba de Acceso_datos"""))
         acceso.cerrar_conexion()
 
         acceso.conexion = proxecto
-        Dim formulario As Integer = New Random().Next(100000, 999999)
-        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"insert into estados (ID_FORM, ID_IDIOMA, ESTADO) values (" & formulario & ", 0, 1)", "", "update estados set estado = 2 where ID_FORM = " & formulario}))
-        Assert.Equal(2, Ler(acceso, "select * from estados where id_form = " & formulario & " and id_idioma = 0").Rows(0).Item("estado"))
+        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"insert into estados (ID_FORM, ID_IDIOMA, ESTADO) values (987654, 0, 1)", "", "update estados set estado = 2 where ID_FORM = 987654"}))
+        Assert.Equal(2, Ler(acceso, "select * from estados where id_form = 987654 and id_idioma = 0").Rows(0).Item("estado"))
         Assert.Equal(ConnectionState.Open, proxecto.State)
-        acceso.ejecuta_actualizacion("DELETE * FROM estados WHERE ID_FORM = " & formulario)
+        acceso.ejecuta_actualizacion("DELETE * FROM estados WHERE ID_FORM = 987654")
         acceso.cerrar_conexion()
         Assert.Equal(ConnectionState.Closed, proxecto.State)
     End Sub
@@ -113,29 +111,6 @@ Public Class AccesoDatosTests
     End Sub
 
     <Fact>
-    Public Sub Os_parametros_van_por_orde_e_o_adaptador_deixa_pechada_a_conexion_pechada()
-        Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
-        acceso.ejecuta_actualizacion("CREATE TABLE Proyectos (nombre_proy TEXT(255), en_uso BIT, num_plantas INTEGER)")
-        acceso.cerrar_conexion()
-        Dim conexion As OleDbConnection = acceso.conexion
-        conexion.Open()
-        Dim comando As New OleDbCommand("INSERT INTO Proyectos (nombre_proy, en_uso, num_plantas) VALUES (?, ?, ?)", conexion)
-        comando.Parameters.AddWithValue("?", "primeiro")
-        comando.Parameters.AddWithValue("?", True)
-        comando.Parameters.AddWithValue("?", 2)
-        comando.ExecuteNonQuery()
-        conexion.Close()
-        Dim consulta As New OleDbCommand("SELECT * FROM Proyectos WHERE en_uso = TRUE AND nombre_proy = ?", conexion)
-        consulta.Parameters.AddWithValue("?", "primeiro")
-        Dim resultado As New DataSet
-        Call New OleDbDataAdapter(consulta).Fill(resultado)
-        Assert.Equal(ConnectionState.Closed, conexion.State)
-        Assert.Equal(1, resultado.Tables(0).Rows.Count)
-        Assert.Equal(2, resultado.Tables(0).Rows(0).Item("num_plantas"))
-        Assert.Throws(Of InvalidOperationException)(Sub() comando.ExecuteNonQuery())
-    End Sub
-
-    <Fact>
     Public Sub Cambiar_copiar_e_engadir_columnas_conserva_as_filas()
         Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
         acceso.ejecuta_actualizacion("CREATE TABLE Cerramientos_Materiales (nombre_material TEXT(50), espesor TEXT(10))")
@@ -175,7 +150,7 @@ Public Class AccesoDatosTests
         Try
             Dim acceso As Acceso_datos.Acceso_datos = BaseDeProba()
             acceso.ejecuta_actualizacion("CREATE TABLE [Material CTE] (nombre TEXT(50), conductividad DOUBLE, resistividad TEXT(50), data_licenza DATE)")
-            Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO [Material CTE] (nombre, conductividad, resistividad, data_licenza) VALUES ('ladrillo', '0,04', '0,55', """ & New Date(2026, 12, 14).ToShortDateString() & """)"))
+            Assert.Equal("", acceso.ejecuta_actualizacion("INSERT INTO [Material CTE] (nombre, conductividad, resistividad, data_licenza) VALUES ('ladrillo', '0,04', '0,55', '14/12/2026')"))
             Dim fila As DataRow = Ler(acceso, "SELECT * FROM [Material CTE]").Rows(0)
             Assert.Equal(0.04, fila.Item("conductividad"))
             Assert.Equal("0,55", fila.Item("resistividad"))

@@ -28,7 +28,7 @@ Public Class CTE_SITests
     End Sub
 
     Private Shared Function Estados(ByVal p As OleDb.OleDbConnection, ByVal id_form As Integer, ByVal estado As Integer) As Integer
-        Return BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = " & id_form & " AND ESTADO = " & estado).Rows.Count
+        Return BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = ?", id_form, estado).Rows.Count
     End Function
 
     <Fact>

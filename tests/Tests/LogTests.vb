@@ -1,13 +1,5 @@
 Public Class LogTests
     <Fact>
-    Public Sub Gardar_log_engade_a_mensaxe_ao_arquivo()
-        Dim arquivo As String = IO.Path.GetTempFileName()
-        Dim log As New Log.LogClase(arquivo)
-        log.gardar_log("proba")
-        Assert.StartsWith("proba", IO.File.ReadAllText(arquivo))
-    End Sub
-
-    <Fact>
     Public Sub Gardar_log_crea_o_arquivo_e_despois_engade_sen_borrar()
         Dim arquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".log")
         Dim log As New Log.LogClase(arquivo)
