@@ -33,7 +33,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private _n_redes_DB_HS3 As Integer = 1
 
 
-    Dim Es_de_aplicacion As Boolean = False
+    Public Es_de_aplicacion As Boolean = False
 
     ''' <summary>
     ''' InitializeComponent creates the designer controls. Until it runs, every WithEvents control

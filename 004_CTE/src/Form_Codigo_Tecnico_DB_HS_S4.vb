@@ -30,7 +30,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 	Dim Id_Form_DB_HS4 As Integer = 0
 	Dim Id_Form_DB_HS5 As Integer = 0
 	Dim _Visualizar As Boolean = True
-	Dim Es_de_aplicacion As Boolean = False
+	Public Es_de_aplicacion As Boolean = False
 	''' <summary>
 	''' Nothing until a writer is assigned, so any write must first check for Nothing.
 	''' </summary>
