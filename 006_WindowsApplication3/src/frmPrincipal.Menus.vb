@@ -104,6 +104,7 @@ Partial Public Class frmPrincipal
         AddHandler ofrm_menu_anteproyecto.lanza_evento, AddressOf menu_capitulo
         AddHandler ofrm_menu_documentacion.lanza_evento, AddressOf menu_capitulo
         AddHandler ofrm_menu_Proy_Bas.lanza_evento, AddressOf menu_capitulo
+        AddHandler ofrm_menu_proyecto_ejec.lanza_evento, AddressOf menu_capitulo
         AddHandler ofrm_menu_obra.lanza_evento, AddressOf menu_capitulo
         AddHandler ofrm_menu_libro_edificio.lanza_evento, AddressOf menu_capitulo
         AddHandler ofrm_menu_crear_memoria.lanza_evento, AddressOf menu_capitulo

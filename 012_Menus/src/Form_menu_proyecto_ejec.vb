@@ -9,7 +9,7 @@ Partial Public Class Form_menu_proyecto_ejec
     ''' Shadows hides any base-class member with this name. Listeners must subscribe to this
     ''' declaration to receive the option text.
     ''' </summary>
-    Private Shadows Event lanza_evento As lanza_eventoEventHandler
+    Public Shadows Event lanza_evento As lanza_eventoEventHandler
     ''' <summary>
     ''' Plain storage. Unlike licencia_colexio, assigning it has no side effect on the menu.
     ''' </summary>

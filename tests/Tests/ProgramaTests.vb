@@ -144,6 +144,16 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub O_menu_do_proxecto_de_execucion_abre_a_xanela_da_sua_ligazon()
+        Novo_proxecto("Obra de execucion")
+        Clic(Control(f, "lb_proyecto_ejecucion"))
+        Assert.Same(f.ofrm_menu_proyecto_ejec, f.m_frmmenu_actual)
+        Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel7")
+        Assert.IsType(Of Instalaciones.frm_instal_aguaf)(f.m_frm_actual)
+        Assert.Same(f, f.m_frm_actual.MdiParent)
+    End Sub
+
+    <Fact>
     Public Sub Un_proxecto_quitase_da_lista_engadese_de_novo_e_eliminase()
         Dim ruta As String = Novo_proxecto("Obra a quitar")
         Elemento("MenuItemArquivoInicio").PerformClick()
