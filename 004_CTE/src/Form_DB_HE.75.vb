@@ -972,6 +972,103 @@ Partial Public Class Form_DB_HE
 
 #End Region
 
+#Region "Locais de iluminación (HE3)"
+
+    ''' <summary>The lighting room (index in estruct_locais) that the HE3 room panel edits.</summary>
+    Private iLocal_actual As Integer
+
+    Private Function hai_local() As Boolean
+        Return Not estruct_locais Is Nothing AndAlso iLocal_actual >= 0 AndAlso iLocal_actual < estruct_locais.Length
+    End Function
+
+    ''' <summary>
+    ''' The room's length, width and luminaire height give its surface (L x W) and its index
+    ''' K = L x W / (h x (L + W)).
+    ''' </summary>
+    Private Sub local_dimensions_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_Lonxitude.TextChanged, tb_Anchura.TextChanged, tb_distanciaLuminarias.TextChanged
+        If Not hai_local() Then Exit Sub
+        With estruct_locais(iLocal_actual)
+            .dLonxitude = funciones.funciones.obten_doble(tb_Lonxitude.Text)
+            .dAnchura = funciones.funciones.obten_doble(tb_Anchura.Text)
+            .dDistanciaLuminarias = funciones.funciones.obten_doble(tb_distanciaLuminarias.Text)
+            lb_SuperficieLocal.Text = Format(.dLonxitude * .dAnchura, "0.00")
+            If .dDistanciaLuminarias > 0 And .dLonxitude + .dAnchura > 0 Then lb_KLocal.Text = Format(.dLonxitude * .dAnchura / (.dDistanciaLuminarias * (.dLonxitude + .dAnchura)), "0.00") Else lb_KLocal.Text = ""
+        End With
+    End Sub
+
+    Private Sub lb_SuperficieLocal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_SuperficieLocal.TextChanged
+        If Not hai_local() Then Exit Sub
+        estruct_locais(iLocal_actual).dSuperficie = funciones.funciones.obten_doble(lb_SuperficieLocal.Text)
+        calcula_VEEI()
+    End Sub
+
+    ''' <summary>The index K gives the minimum number of points of the DB-HE (K under 1, 2, 3 or more: 4, 9, 16, 25).</summary>
+    Private Sub lb_KLocal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_KLocal.TextChanged
+        If Not hai_local() Then Exit Sub
+        Dim k As Double = funciones.funciones.obten_doble(lb_KLocal.Text)
+        estruct_locais(iLocal_actual).dIndice_local = k
+        estruct_locais(iLocal_actual).iNumeroPuntos = (Math.Min(Math.Floor(k), 3) + 2) ^ 2
+        lb_numero_puntos_valor.Text = estruct_locais(iLocal_actual).iNumeroPuntos
+        tb_puntos_local_TextChanged(sender, e)
+    End Sub
+
+    Private Sub tb_puntos_local_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_puntos_local.TextChanged
+        If Not hai_local() Then Exit Sub
+        With estruct_locais(iLocal_actual)
+            .iNumeroPuntosProxecto = funciones.funciones.obten_doble(tb_puntos_local.Text)
+            adv_numeroPuntos_proxecto.Visible = .iNumeroPuntosProxecto < .iNumeroPuntos
+        End With
+        bool_cambio = True
+    End Sub
+
+    ''' <summary>Maintenance factor, illuminance, UGR, Ra and total power of the room; the VEEI follows.</summary>
+    Private Sub local_calculo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_FM.TextChanged, tb_Em.TextChanged, tb_UGR.TextChanged, tb_Ra.TextChanged, tb_Potencia_total.TextChanged
+        If Not hai_local() Then Exit Sub
+        With estruct_locais(iLocal_actual)
+            .Fm = funciones.funciones.obten_doble(tb_FM.Text)
+            .Em = funciones.funciones.obten_doble(tb_Em.Text)
+            .UGR = funciones.funciones.obten_doble(tb_UGR.Text)
+            .Ra = funciones.funciones.obten_doble(tb_Ra.Text)
+            .P = funciones.funciones.obten_doble(tb_Potencia_total.Text)
+        End With
+        calcula_VEEI()
+    End Sub
+
+    ''' <summary>VEEI = P x 100 / (S x Em), in W/m² per 100 lux.</summary>
+    Private Sub calcula_VEEI()
+        With estruct_locais(iLocal_actual)
+            If .dSuperficie > 0 And .Em > 0 Then lb_VEEI.Text = Format(.P * 100 / (.dSuperficie * .Em), "0.00") Else lb_VEEI.Text = ""
+        End With
+    End Sub
+
+    ''' <summary>The VEEI and its limit are stored, and the warning shows while the VEEI is not under its limit.</summary>
+    Private Sub lb_VEEI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_VEEI.TextChanged, lb_VEEIlimite.TextChanged
+        If Not hai_local() Then Exit Sub
+        With estruct_locais(iLocal_actual)
+            .VEEI = funciones.funciones.obten_doble(lb_VEEI.Text)
+            .VEEI_limit = funciones.funciones.obten_doble(lb_VEEIlimite.Text)
+            Advertencia_VEEI.Visible = .VEEI_limit > 0 And .VEEI >= .VEEI_limit
+        End With
+    End Sub
+
+    Private Sub ccf_local_TipoActividad_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_local_TipoActividad.SelectedIndexChanged
+        If Not hai_local() Then Exit Sub
+        estruct_locais(iLocal_actual).sActividade = ccf_local_TipoActividad.Text
+        bool_cambio = True
+    End Sub
+
+    Private Sub ck_SistemaControl_luz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_SistemaControl_luz_1.CheckedChanged, ck_SistemaControl_luz_2.CheckedChanged, ck_SistemaControl_luz_3.CheckedChanged, ck_SistemaControl_luz_4.CheckedChanged
+        If Not hai_local() Then Exit Sub
+        With estruct_locais(iLocal_actual)
+            .bool_SistemaControl1 = ck_SistemaControl_luz_1.Checked
+            .bool_SistemaControl2 = ck_SistemaControl_luz_2.Checked
+            .bool_SistemaControl3 = ck_SistemaControl_luz_3.Checked
+            .bool_SistemaControl4 = ck_SistemaControl_luz_4.Checked
+        End With
+    End Sub
+
+#End Region
+
 #Region "Mapa"
 
     ''' <summary>

@@ -99,4 +99,30 @@ Public Class CTE_HETests
         Assert.True(IO.File.Exists(proxecto & "/01 Memoria/Justificativa/DB_HE_gal_gen.rtf"))
     End Sub
 
+    <Fact>
+    Public Sub Os_valores_de_iluminacion_dun_local_dan_a_sua_superficie_e_VEEI_e_gardanse()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO DB_HE_Estructuras_locales (sNome, boolTipoZona, bool_SistemaControl1, bool_SistemaControl2, bool_SistemaControl3, bool_SistemaControl4) VALUES ('Oficina', 0, 0, 0, 0, 0)")
+        Using f As New CTE.Form_DB_HE
+            f.oconn_P = p
+            f.oconn_G = BD_temporal.Copia("General.mdb")
+            f.oconn_CAT = BD_temporal.Copia("CAT.mdb")
+            f.ruta_proyecto = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+            f.add_idioma("galego")
+            f.Show()
+            Atopar(Of RadioButton)(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Checked = True
+            Atopar(Of Control)(f, "tb_Lonxitude").Text = "10"
+            Atopar(Of Control)(f, "tb_Anchura").Text = "5"
+            Atopar(Of Control)(f, "tb_distanciaLuminarias").Text = "2"
+            Atopar(Of Control)(f, "tb_Em").Text = "500"
+            Atopar(Of Control)(f, "tb_Potencia_total").Text = "250"
+            Assert.Equal("50,00", Atopar(Of Label)(f, "lb_SuperficieLocal").Text)
+            Assert.Equal("1,67", Atopar(Of Label)(f, "lb_KLocal").Text)
+            Assert.Equal("1,00", Atopar(Of Label)(f, "lb_VEEI").Text)
+            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
+        End Using
+        Dim fila As DataRow = BD_temporal.Ler(p, "SELECT dSuperficie, iNumeroPuntos FROM DB_HE_Estructuras_locales").Rows(0)
+        Assert.Equal(50.0, CDbl(fila(0)))
+        Assert.Equal(9, CInt(fila(1)))
+    End Sub
+
 End Class
