@@ -110,43 +110,66 @@ Public Class CTE_SITests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The DB-SU window's designer code is one very large method: as in the program, where it runs on the main thread,
+    ''' the window is built on a thread with the main thread's 8 MB stack, not on the runner's smaller one.
+    ''' </summary>
+    Private Shared Sub No_fio_principal(ByVal proba As Action)
+        Dim erro As Exception = Nothing
+        Dim fio As New Threading.Thread(Sub()
+                                            Try
+                                                proba()
+                                            Catch ex As Exception
+                                                erro = ex
+                                            End Try
+                                        End Sub, 8 * 1024 * 1024)
+        fio.SetApartmentState(Threading.ApartmentState.STA)
+        fio.Start()
+        fio.Join()
+        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+    End Sub
+
     <Fact>
     Public Sub O_DB_SU_garda_as_respostas_e_o_estado()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_DB_SI", "DB SU")
+        No_fio_principal(Sub()
+            Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
+            Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+            Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_DB_SI", "DB SU")
 
-        Using f As New CTE.Form_Codigo_Tecnico_DB_SU
-            f._conexionP = p
-            f._conexionCat = cat
-            f._ruta_proxecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Atopar(Of RadioButton)(f, "Quavirix_P01_No").Checked = True
-            Premer_boton(f, "btn_Grabar")
-        End Using
+            Using f As New CTE.Form_Codigo_Tecnico_DB_SU
+                f._conexionP = p
+                f._conexionCat = cat
+                f._ruta_proxecto = proxecto
+                f.add_idioma("galego")
+                f.Show()
+                Atopar(Of RadioButton)(f, "Quavirix_P01_No").Checked = True
+                Premer_boton(f, "btn_Grabar")
+            End Using
 
-        Assert.Equal(1, Estados(p, 62, 1))
-        Assert.NotEqual(0, BD_temporal.Ler(p, "SELECT * FROM Form_Codigo_Tecnico_DB_SU_controis").Rows.Count)
+            Assert.Equal(1, Estados(p, 62, 1))
+            Assert.NotEqual(0, BD_temporal.Ler(p, "SELECT * FROM Form_Codigo_Tecnico_DB_SU_controis").Rows.Count)
+                         End Sub)
     End Sub
 
     <Fact>
     Public Sub O_risco_de_raio_do_DB_SU_sae_da_densidade_de_raios_do_lugar()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_localizacion (Raios_por_Km2) VALUES (2)")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_DB_SI", "DB SU")
+        No_fio_principal(Sub()
+            Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Datos_localizacion (Raios_por_Km2) VALUES (2)")
+            Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+            Dim proxecto As String = Cartafoles("\01 Memoria\Justificativa", "plantilla_DB_SI", "DB SU")
 
-        Using f As New CTE.Form_Codigo_Tecnico_DB_SU
-            f._conexionP = p
-            f._conexionCat = cat
-            f._ruta_proxecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ' Ne = Ng Ae C1 / 10^6: 2 strikes/km2, 5000 m2, isolated building (C1 = 2).
-            Atopar(Of ComboBox)(f, "Ccf_P35_01").SelectedIndex = 3
-            Atopar(Of TextBox)(f, "Txt_P35_Ae").Text = "5000"
-            Assert.Equal(Format(0.02, "#0.0000"), Atopar(Of TextBox)(f, "Txt_P35_Ne").Text)
-        End Using
+            Using f As New CTE.Form_Codigo_Tecnico_DB_SU
+                f._conexionP = p
+                f._conexionCat = cat
+                f._ruta_proxecto = proxecto
+                f.add_idioma("galego")
+                f.Show()
+                ' Ne = Ng Ae C1 / 10^6: 2 strikes/km2, 5000 m2, isolated building (C1 = 2).
+                Atopar(Of ComboBox)(f, "Ccf_P35_01").SelectedIndex = 3
+                Atopar(Of TextBox)(f, "Txt_P35_Ae").Text = "5000"
+                Assert.Equal(Format(0.02, "#0.0000"), Atopar(Of TextBox)(f, "Txt_P35_Ne").Text)
+            End Using
+                         End Sub)
     End Sub
 
     <Fact>
