@@ -5,7 +5,7 @@ CREATE TABLE Agentes_LOE (id INTEGER PRIMARY KEY AUTOINCREMENT, Nombre TEXT(255)
 CREATE TABLE Agentes_Proyectos (id_proyecto INT, id_agente INT);
 CREATE TABLE Calefaccion_emisores (Marca TEXT COLLATE NOCASE, id INTEGER PRIMARY KEY AUTOINCREMENT, modelo TEXT COLLATE NOCASE);
 CREATE TABLE Calefaccion_marca (marca TEXT COLLATE NOCASE);
-CREATE TABLE cerramiento (srutaimaxe TEXT COLLATE NOCASE, creacionK INT, nombre TEXT COLLATE NOCASE, num_materiales INT, Kc TEXT COLLATE NOCASE, he TEXT COLLATE NOCASE, hi TEXT COLLATE NOCASE);
+CREATE TABLE cerramiento (srutaimaxe TEXT COLLATE NOCASE, creacionK INT, nombre TEXT COLLATE NOCASE, num_materiales INT, Kc DOUBLE, he TEXT COLLATE NOCASE, hi TEXT COLLATE NOCASE);
 CREATE TABLE cerramiento_CTE (nombre TEXT COLLATE NOCASE, kc TEXT COLLATE NOCASE, num_materiales INT, srutaimaxe TEXT COLLATE NOCASE, he TEXT COLLATE NOCASE, hi TEXT COLLATE NOCASE, creacionK INT);
 CREATE TABLE Cerramientos_Materiales (espesor DOUBLE, nombre_cerramiento TEXT COLLATE NOCASE, nombre_material TEXT COLLATE NOCASE, posicion INT, color TEXT COLLATE NOCASE);
 CREATE TABLE Cerramientos_Materiales_CTE (nombre_cerramiento TEXT(255) COLLATE NOCASE, nombre_material TEXT(255) COLLATE NOCASE, posicion INT, espesor DOUBLE, color INT);

@@ -324,6 +324,67 @@ Partial Public Class frm_ficha_acustica
     End Sub
 
     ''' <summary>
+    ''' "Añadir" of each element group: a closure picked in frm_anadir_cerr joins the group with the
+    ''' mass m in kg/m² the user gives and its insulation by the mass law of NBE-CA-88 (annex 3). A
+    ''' facade row also takes a window closure, both surfaces and the glass thickness; its global
+    ''' insulation Ag comes from calcula_Ag. A cancelled or non-positive value adds nothing.
+    ''' </summary>
+    Private Sub WinLinkLabels_engadir_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WinLinkLabel1.LinkClicked, WinLinkLabel3.LinkClicked, WinLinkLabel5.LinkClicked, WinLinkLabel7.LinkClicked, WinLinkLabel9.LinkClicked, WinLinkLabel13.LinkClicked, WinLinkLabel17.LinkClicked, WinLinkLabel19.LinkClicked, WinLinkLabel21.LinkClicked
+        Dim engadir() As LinkLabel = {WinLinkLabel1, WinLinkLabel3, WinLinkLabel5, WinLinkLabel7, WinLinkLabel9, WinLinkLabel13, WinLinkLabel17, WinLinkLabel19, WinLinkLabel21}
+        Dim avisos() As PictureBox = {Pictb_Vertical1, Pictb_Vertical2, Pictb_Vertical3, Pictb_Vertical4, Pictb_Vertical5, Pictb_Fachada1, Pictb_Horizontal1, Pictb_Horizontal2, Pictb_Horizontal3}
+        Dim grupo As Integer = Array.IndexOf(engadir, sender)
+        Dim escolla As New frm_anadir_cerr
+        If escolla.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If grupo <> 5 Then
+            Dim masa As Double = obten_doble(InputBox(Label1.Text, escolla.snombre))
+            If masa <= 0 Then Exit Sub
+            With listas_ficha(grupo)
+                .lista1.Items.Add(escolla.snombre)
+                .lista2.Items.Add(masa)
+                .lista3.Items.Add(Math.Round(aislamento_pola_masa(masa), 1))
+                .lista_id_cerr1.Items.Add(escolla.snombre)
+                comprueba_alerta(.lista1, .lista3, array_valores_dBA(grupo), avisos(grupo))
+            End With
+        Else
+            Dim sup_c As Double = obten_doble(InputBox(Label3.Text & ": " & Label9.Text, escolla.snombre))
+            Dim masa_f As Double = obten_doble(InputBox(Label3.Text & ": " & Label6.Text, escolla.snombre))
+            Dim ventana As New frm_anadir_cerr
+            If ventana.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+            Dim sup_v As Double = obten_doble(InputBox(Label4.Text & ": " & Label13.Text, ventana.snombre))
+            Dim espesor As Double = obten_doble(InputBox(Label4.Text & ": " & Label15.Text, ventana.snombre))
+            If sup_c <= 0 Or masa_f <= 0 Or sup_v <= 0 Or espesor <= 0 Then Exit Sub
+            Dim dba_c As Double = Math.Round(aislamento_pola_masa(masa_f), 1)
+            ' Single glazing: R = 13.3 lg e + 14.5 dBA, e in mm.
+            Dim dba_v As Double = Math.Round(13.3 * Math.Log10(espesor) + 14.5, 1)
+            With listas_ficha(5)
+                .lista1.Items.Add(escolla.snombre)
+                .lista2.Items.Add(sup_c)
+                .lista3.Items.Add(masa_f)
+                .lista4.Items.Add(dba_c)
+                .lista5.Items.Add(sup_v)
+                .lista6.Items.Add(espesor)
+                .lista7.Items.Add(dba_v)
+                .lista8.Items.Add(sup_c + sup_v)
+                .lista9.Items.Add(Math.Round(dba_c - dba_v, 1))
+                .lista10.Items.Add(Math.Round(calcula_Ag(sup_c, sup_v, dba_c, dba_v), 1))
+                .lista_id_cerr1.Items.Add(escolla.snombre)
+                .lista_id_cerr2.Items.Add(ventana.snombre)
+                comprueba_alerta(.lista1, .lista10, array_valores_dBA(5), avisos(5))
+            End With
+        End If
+        Modificado = True
+    End Sub
+
+    ''' <summary>
+    ''' Airborne sound insulation in dBA of a closure of mass m kg/m² (NBE-CA-88, annex 3):
+    ''' 16.6 lg m + 2 up to 150 kg/m², 36.5 lg m - 41.5 above.
+    ''' </summary>
+    Private Function aislamento_pola_masa(ByVal masa As Double) As Double
+        If masa <= 150 Then Return 16.6 * Math.Log10(masa) + 2
+        Return 36.5 * Math.Log10(masa) - 41.5
+    End Function
+
+    ''' <summary>
     ''' Shows the warning image when any row's value in lista2 is below the required value. When
     ''' valor is 0 the check is skipped and the image is hidden, and an empty list also hides it.
     ''' The loop counts rows in lista1 but reads lista2, so lista2 must hold at least as many items

@@ -493,7 +493,7 @@ Partial Public Class frm_ficha_acustica
                     sup_v = listas_ficha(i).lista8.Items(j).ToString
                     espesor = listas_ficha(i).lista9.Items(j).ToString
                     dba_v = listas_ficha(i).lista10.Items(j).ToString
-                    id_cerr2 = listas_ficha(i).lista_id_cerr1.Items(j).ToString()
+                    id_cerr2 = listas_ficha(i).lista_id_cerr2.Items(j).ToString()
                 Else
                     ' Lists other than 5 store empty strings in columns lista4 to lista10 and in
                     ' lista_id2.

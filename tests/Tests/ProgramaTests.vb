@@ -154,6 +154,44 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub A_ficha_NBE_CA_88_engade_un_peche_coa_sua_masa_e_gardao()
+        Dim ruta As String = Novo_proxecto("Obra acustica")
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
+        Dim bd As New Acceso_datos.Acceso_datos
+        bd.conexion = p
+        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Muro de ladrillo', '1,2')"))
+        bd.cerrar_conexion()
+        Clic(Control(f, "lb_proyecto_ejecucion"))
+        Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel18")
+        Dim ficha As Form = f.m_frm_actual
+        Assert.IsType(Of WindowsApplication3.frm_ficha_acustica)(ficha)
+
+        ' The closure is picked in frm_anadir_cerr, and its mass of 200 kg/m² is typed in the input box.
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
+                                            CType(Control(x, "WinButton1"), Button).PerformClick()
+                                        ElseIf x.Modal AndAlso x.GetType() Is GetType(Form) Then
+                                            x.Controls.OfType(Of TextBox)().First().Text = "200"
+                                            CType(x.AcceptButton, Button).PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Premer(ficha, "WinLinkLabel1")
+        reloxo.Stop()
+        Assert.Equal("Muro de ladrillo", CType(Control(ficha, "ListBox1"), ListBox).Items(0))
+        ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA.
+        Assert.Equal(42.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(0)))
+
+        CType(Control(ficha, "Btn_grabar_datos"), Button).PerformClick()
+        Dim fila As DataRow = BD_temporal.Ler(p, "SELECT * FROM CA_valores_ficha").Rows(0)
+        Assert.Equal("Muro de ladrillo", fila("lista1"))
+        Assert.Equal(42.5, CDbl(fila("lista3")))
+    End Sub
+
+    <Fact>
     Public Sub Un_proxecto_quitase_da_lista_engadese_de_novo_e_eliminase()
         Dim ruta As String = Novo_proxecto("Obra a quitar")
         Elemento("MenuItemArquivoInicio").PerformClick()
