@@ -141,6 +141,14 @@ Public Class ProgramaTests
         Clic(Control(f, "lb_navegador"))
         Assert.Equal("Form_visor", f.m_frm_actual.GetType().Name)
         Assert.True(IO.Directory.Exists(IO.Path.Combine(proxectos, "Obra dos menus", "05 Documentos asociados")))
+
+        ' Each other label shows its own stage menu.
+        Dim barra As New Dictionary(Of String, Form) From {{"lb_documentacion", f.ofrm_menu_documentacion}, {"lb_anteproyecto", f.ofrm_menu_anteproyecto},
+            {"lb_proyecto_basico", f.ofrm_menu_Proy_Bas}, {"lb_direccion_obra", f.ofrm_menu_obra}, {"lb_composicion_memorias", f.ofrm_menu_crear_memoria}}
+        For Each boton As KeyValuePair(Of String, Form) In barra
+            Clic(Control(f, boton.Key))
+            Assert.Same(boton.Value, f.m_frmmenu_actual)
+        Next
     End Sub
 
     <Fact>
@@ -218,6 +226,12 @@ Public Class ProgramaTests
     Public Sub Os_elementos_do_menu_abren_a_xanela_que_nomean()
         Assert.Equal("frm_conversion_unidades", Abre("MenuItemUtilidadesConversionUnidades"))
         Assert.Equal("Form_calc_deps_auxi_alim", Abre("MenuItemUtilidadesCalcGrpPresion_01"))
+        Assert.Equal("Form_calc_deps_pres", Abre("MenuItemUtilidadesCalcGrpPresion_02"))
+        Assert.Equal("frm_xestion_materiais", Abre("MenuItemEstudoPechesXestionMateriais"))
+        Assert.Equal("frm_xestion_peches_CTE", Abre("MenuItemEstudoPechesXestionPeches_CTE"))
+        Assert.Equal("frm_xestion_materiais_CTE", Abre("MenuItemEstudoPechesXestionMateriais_CTE"))
+        ' With no update file in the working folder, the online update names the running version (message 173).
+        Assert.Equal("Form_mensaxe", Abre("MenuItemFerramentasActualizacionEnLinea"))
         Assert.Equal("Form_xestion_axentes_estudo", Abre("MenuItemEstudoAxentesXestion"))
         Assert.Equal("frm_cargarCerr", Abre("MenuItemEstudoPechesXestionPeches"))
         Assert.Equal("Form_Calculo_Termico_Dos_Peches", Abre("MenuItemEstudoPechesCalculoTermico"))
