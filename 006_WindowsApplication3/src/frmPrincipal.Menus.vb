@@ -374,6 +374,12 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New Proyecto_ejecucion.Form_Liquidacion_advertencias, opcion)
             Case "nombre_encargo"
                 abrir_capitulo(New Agentes.Form_axente_promotor(oConexion_Proyecto, oConexion_G), opcion)
+            Case "archivos"
+                ' The site supervision's files: the document browser on the project's "03 Direccion de obra" folder.
+                Dim arquivos As New Direccion_de_obra.Form_visor
+                pasar_datos_proxecto(arquivos)
+                arquivos.ruta_proyecto = ruta_proyectos & Path.DirectorySeparatorChar & "03 Direccion de obra"
+                poner_subformulario(arquivos, opcion, True)
             Case "planos", "le_planos"
                 abrir_capitulo(New Planos.Form_planos, opcion)
             Case "acta_recepcion_edificio_terminado"

@@ -144,11 +144,15 @@ Public Class ProgramaTests
 
         ' Each other label shows its own stage menu.
         Dim barra As New Dictionary(Of String, Form) From {{"lb_documentacion", f.ofrm_menu_documentacion}, {"lb_anteproyecto", f.ofrm_menu_anteproyecto},
-            {"lb_proyecto_basico", f.ofrm_menu_Proy_Bas}, {"lb_direccion_obra", f.ofrm_menu_obra}, {"lb_composicion_memorias", f.ofrm_menu_crear_memoria}}
+            {"lb_proyecto_basico", f.ofrm_menu_Proy_Bas}, {"lb_composicion_memorias", f.ofrm_menu_crear_memoria}, {"lb_direccion_obra", f.ofrm_menu_obra}}
         For Each boton As KeyValuePair(Of String, Form) In barra
             Clic(Control(f, boton.Key))
             Assert.Same(boton.Value, f.m_frmmenu_actual)
         Next
+        ' The site supervision's files are browsed in its own folder.
+        Premer(f.ofrm_menu_obra, "Lkl_doc_archivos")
+        Assert.Equal("Form_visor", f.m_frm_actual.GetType().Name)
+        Assert.Equal(IO.Path.Combine(proxectos, "Obra dos menus", "03 Direccion de obra"), f.m_frm_actual.GetType().GetField("ruta_proyecto").GetValue(f.m_frm_actual))
     End Sub
 
     <Fact>
