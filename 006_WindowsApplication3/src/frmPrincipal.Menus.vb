@@ -484,6 +484,8 @@ Partial Public Class frmPrincipal
                 End If
             Case "Normativa_obligado_cumplimiento"
                 abrir_capitulo(New Proyecto_Basico.Form_normativa_oblig_cump, opcion)
+            Case "decreto_de_accesibilidad"
+                abrir_capitulo(New Proyecto_Basico.Form_Proyecto_Basico_accesibilidad_edificios, opcion)
             Case "para_prev_tecn"
                 abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_param_prev_tecn, opcion)
             Case "requisitos_basicos"
