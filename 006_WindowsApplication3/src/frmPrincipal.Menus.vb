@@ -532,6 +532,8 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New Proyecto_ejecucion.Form_proy_ejecucion_pliego_cte, opcion)
             Case "seguridad_salud_CTE"
                 abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_Pliego_cond_Seg_Sal, opcion)
+            Case "PGCTE"
+                abrir_capitulo(New Proyecto_ejecucion.Form_proy_ejec_PGCTE, opcion)
             Case "seguridad_salud"
                 abrir_capitulo(New Form_estudio_bas_seguridad_salud, opcion)
             Case "NBE CT/79"
@@ -540,6 +542,8 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New frm_ficha_acustica, opcion)
             Case "acustica_galicia"
                 abrir_capitulo(New frm_contaminacion_acus_regulacion, opcion)
+            Case "DB_HR"
+                abrir_capitulo(New CTE.Form_DB_HR, opcion)
             Case "DB_SE"
                 abrir_capitulo(New CTE.Form_Codigo_Tecnico_DB_SE, opcion)
             Case "justificativa_DB_HE", "DB_HE_S1", "DB_HE_S2", "DB_HE_S3", "DB_HE_S4", "DB_HE_S5"

@@ -166,6 +166,10 @@ Public Class ProgramaTests
         Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel7")
         Assert.IsType(Of Instalaciones.frm_instal_aguaf)(f.m_frm_actual)
         Assert.Same(f, f.m_frm_actual.MdiParent)
+        Premer(f.ofrm_menu_proyecto_ejec, "Lkl_DB_HR")
+        Assert.IsType(Of CTE.Form_DB_HR)(f.m_frm_actual)
+        Premer(f.ofrm_menu_proyecto_ejec, "Lkl_PGCTE")
+        Assert.IsType(Of Proyecto_ejecucion.Form_proy_ejec_PGCTE)(f.m_frm_actual)
     End Sub
 
     <Fact>
