@@ -83,6 +83,27 @@ Public Class ProgramaTests
     End Function
 
     <Fact>
+    Public Sub Sen_clave_gardada_o_arranque_so_mostra_a_activacion()
+        Dim programa As Type = GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.Module1")
+        Dim primeira As String = Nothing
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf x Is WindowsApplication3.FormValidaMemorias Then
+                                            primeira = x.GetType().Name
+                                            x.Close()
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        programa.GetMethod("Main", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+        reloxo.Stop()
+        Assert.Equal("FormValidaMemorias", primeira)
+        ' Closed without a key, the start ends before the main window.
+        Assert.Null(programa.GetField("form_ppal").GetValue(Nothing))
+    End Sub
+
+    <Fact>
     Public Sub A_xanela_principal_abre_co_menu_de_inicio_e_a_lista_de_proxectos()
         Assert.Same(f.ofrm_menu_inicio, f.m_frmmenu_actual)
         Assert.Same(f, f.ofrm_menu_inicio.MdiParent)
