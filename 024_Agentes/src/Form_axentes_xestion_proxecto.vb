@@ -62,7 +62,7 @@ Public Class Form_axentes_xestion_proxecto
   End Sub
 
   Public Overrides Sub recargar_formulario()
-    Me.Control_agentes1.Idioma = Me.idioma
+    Me.Control_agentes1.Idioma = Me.idiomaToInt
 
 
   End Sub

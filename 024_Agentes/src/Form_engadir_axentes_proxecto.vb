@@ -31,7 +31,7 @@ Public Class Form_engadir_axentes_proxecto
     End Property
     Public Numero_de_agentes_a_seleccionar As Integer = Integer.MaxValue
     Public Overrides Sub recargar_formulario()
-        Control_agentes_importar1.Idioma = idioma
+        Control_agentes_importar1.Idioma = idiomaToInt()
     End Sub
     ''' <summary>
     ''' Returns True only when at least one agent not already in Agentes_de_entrada was added to the

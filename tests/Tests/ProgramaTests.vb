@@ -278,12 +278,16 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
-    Public Sub O_idioma_cambia_nos_menus()
+    Public Sub O_idioma_cambia_nos_menus_e_na_xanela_aberta()
+        Novo_proxecto("Obra do idioma")
+        Clic(Control(f, "lb_agentes"))
+        Premer(f.ofrm_menu_agentes, "Lkl_Agentes")
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Equal("&Arquivo", f.Menu.MenuItems(0).Text)
         Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
         Assert.True(Elemento("MenuItemFerramentasIdiomaGalego").Checked)
         Assert.False(Elemento("MenuItemFerramentasIdiomaEspanol").Checked)
+        Assert.Equal(Idiomas.IdiomasUtilidades.Idiomas.galego, CType(Control(f.m_frm_actual, "Control_agentes1"), Agentes.Control_agentes).Idioma)
     End Sub
 
     <Fact>
