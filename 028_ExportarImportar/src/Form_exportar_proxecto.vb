@@ -273,15 +273,15 @@ Partial Public Class Form_exportar_proxecto
             ' Export needs at least one folder present on disk, since only those boxes are
             ' enabled, and at least one box checked.
             If chk_Memoria.Checked = False And chk_docAsociados.Checked = False And chk_dirObra.Checked = False Then
-                mostrar_mensaje(135)
+                mostrar_mensaje(135, True)
                 Exit Sub
             End If
             If txt_Arquivo.Text = "" Then
-                mostrar_mensaje(133)
+                mostrar_mensaje(133, True)
                 Exit Sub
             End If
             If System.IO.Directory.Exists(txt_Directorio.Text) = False Then
-                mostrar_mensaje(134)
+                mostrar_mensaje(134, True)
                 Exit Sub
             Else
                 path_directorio_a_exportar_proxecto = txt_Directorio.Text

@@ -67,6 +67,31 @@ Public Class ExportarImportarTests
     End Sub
 
     <Fact>
+    Public Sub Exportar_a_un_cartafol_que_non_existe_avisa_e_non_escribe_nada()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim dir As String = Proxecto(raiz)
+        Dim aviso As String = Nothing
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal Then
+                                            aviso = x.GetType().Name
+                                            x.Close()
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Using f As New ExportarImportar.Form_exportar_proxecto(dir)
+            f.Show()
+            Control(Of TextBox)(f, "txt_Directorio").Text = IO.Path.Combine(raiz, "non_existe")
+            Control(Of Button)(f, "btn_Exportar").PerformClick()
+        End Using
+        reloxo.Stop()
+        Assert.Equal("Form_mensaxe", aviso)
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(raiz, "non_existe")))
+    End Sub
+
+    <Fact>
     Public Sub Importar_onde_xa_esta_o_proxecto_non_o_sobrescribe()
         Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
