@@ -287,15 +287,14 @@ Partial Public Class Form_exportar_proxecto
                 path_directorio_a_exportar_proxecto = txt_Directorio.Text
             End If
             'chequeamos que o arquivo non esté xa creado
-            If File.Exists(path_directorio_a_exportar_proxecto & Path.DirectorySeparatorChar & txt_Arquivo.Text & [extension]) Then
+            If File.Exists(path_directorio_a_exportar_proxecto & Path.DirectorySeparatorChar & txt_Arquivo.Text) Then
                 ' Yes continues and overwrites the file, while No cancels the export.
                 If Idiomas.IdiomasUtilidades.MsgBox_mensaxe("143", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), MsgBoxStyle.YesNo, "", False) = MsgBoxResult.Ok Then
                 Else
                     Exit Sub
                 End If
             End If
-            ' nome_arquivo is taken exactly as typed. The existence check above appends
-            ' [extension] to it.
+            ' nome_arquivo is taken exactly as typed, as the existence check above reads it.
             nome_arquivo = txt_Arquivo.Text
             ' hilos(1) is created here but is not started in this method.
             hilos(0) = New System.Threading.Thread(AddressOf comprimir)

@@ -67,28 +67,36 @@ Public Class ExportarImportarTests
     End Sub
 
     <Fact>
-    Public Sub Exportar_a_un_cartafol_que_non_existe_avisa_e_non_escribe_nada()
+    Public Sub Exportar_avisa_sen_cartafol_e_pregunta_antes_de_sobrescribir()
         Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim dir As String = Proxecto(raiz)
-        Dim aviso As String = Nothing
+        Dim avisos As Integer = 0
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If x.Modal Then
-                                            aviso = x.GetType().Name
+                                        If x.Modal AndAlso x.GetType().Name = "Form_mensaxe" Then
+                                            avisos += 1
                                             x.Close()
                                         End If
                                     Next
                                 End Sub
         reloxo.Start()
+        Dim saida As String = IO.Path.Combine(raiz, "exportados")
         Using f As New ExportarImportar.Form_exportar_proxecto(dir)
             f.Show()
-            Control(Of TextBox)(f, "txt_Directorio").Text = IO.Path.Combine(raiz, "non_existe")
+            Control(Of TextBox)(f, "txt_Directorio").Text = saida
             Control(Of Button)(f, "btn_Exportar").PerformClick()
+            Assert.Equal(1, avisos)
+            Assert.False(IO.Directory.Exists(saida))
+
+            ' A .mem already there is overwritten only when the question is accepted; closed, it stays.
+            IO.Directory.CreateDirectory(saida)
+            IO.File.WriteAllText(IO.Path.Combine(saida, "Casa.mem"), "anterior")
+            Control(Of Button)(f, "btn_Exportar").PerformClick()
+            Assert.Equal(2, avisos)
         End Using
         reloxo.Stop()
-        Assert.Equal("Form_mensaxe", aviso)
-        Assert.False(IO.Directory.Exists(IO.Path.Combine(raiz, "non_existe")))
+        Assert.Equal("anterior", IO.File.ReadAllText(IO.Path.Combine(saida, "Casa.mem")))
     End Sub
 
     <Fact>
