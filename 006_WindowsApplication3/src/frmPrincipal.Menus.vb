@@ -381,7 +381,20 @@ Partial Public Class frmPrincipal
                 arquivos.ruta_proyecto = ruta_proyectos & Path.DirectorySeparatorChar & "03 Direccion de obra"
                 poner_subformulario(arquivos, opcion, True)
             Case "planos", "le_planos"
-                abrir_capitulo(New Planos.Form_planos, opcion)
+                ' One plans window serves every stage: the menu showing names its table, and its link's id the
+                ' state and the document.
+                Dim planos As New Planos.Form_planos
+                planos.capitulo = "estudio_previo"
+                If m_frmmenu_actual Is ofrm_menu_anteproyecto Then
+                    planos.capitulo = "anteproyecto" : planos.Id_Form = 84
+                ElseIf m_frmmenu_actual Is ofrm_menu_Proy_Bas Then
+                    planos.capitulo = "proyecto_basico" : planos.Id_Form = 85
+                ElseIf m_frmmenu_actual Is ofrm_menu_proyecto_ejec Then
+                    planos.capitulo = "proyecto_ejecucion" : planos.Id_Form = 86
+                ElseIf m_frmmenu_actual Is ofrm_menu_libro_edificio Then
+                    planos.capitulo = "libro_edificio" : planos.Id_Form = 124
+                End If
+                abrir_capitulo(planos, opcion)
             Case "acta_recepcion_edificio_terminado"
                 abrir_capitulo(New documentos_Loe.Frm_doc_loe2, opcion)
             Case "acta_subsanacion_defectos_edificio_terminado"

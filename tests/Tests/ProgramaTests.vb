@@ -150,6 +150,12 @@ Public Class ProgramaTests
         Assert.IsType(Of Planos.Form_planos)(f.m_frm_actual)
         Assert.Same(f, f.m_frm_actual.MdiParent)
         Assert.Equal(IO.Path.Combine(proxectos, "Obra dos menus"), CType(f.m_frm_actual, Planos.Form_planos).ruta_proyecto)
+        Assert.Equal("estudio_previo", CType(f.m_frm_actual, Planos.Form_planos).capitulo)
+        ' The draft project's plans link (id 84) opens the same window on its own table.
+        Clic(Control(f, "lb_anteproyecto"))
+        Premer(f.ofrm_menu_anteproyecto, "LinkLabel10")
+        Assert.Equal("anteproyecto", CType(f.m_frm_actual, Planos.Form_planos).capitulo)
+        Assert.Equal(84, CType(f.m_frm_actual, Planos.Form_planos).Id_Form)
 
         Clic(Control(f, "lb_final_obra"))
         Assert.Same(f.ofrm_menu_libro_edificio, f.m_frmmenu_actual)
