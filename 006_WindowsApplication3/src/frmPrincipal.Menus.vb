@@ -92,7 +92,6 @@ Partial Public Class frmPrincipal
             xanela.Location = New Point(192, 0)
         Next
         ofrmtipo_obra.ruta_proxectos = _ruta_proxectos
-        ofrmtipo_obra.Permisos_COAS = _Permisos_COAS
         ofrmayuda_ppal.Show()
         ofrminicio.Show()
         ofrminicio.BringToFront()
