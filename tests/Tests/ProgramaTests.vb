@@ -10,22 +10,13 @@ Imports Xunit
 Public Class ProgramaTests
     Implements IDisposable
 
-    Private ReadOnly proxectos As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-    Private ReadOnly xeral As OleDb.OleDbConnection
-    Private ReadOnly f As WindowsApplication3.frmPrincipal
-
-    Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        IO.Directory.CreateDirectory(proxectos)
-        xeral = BD_temporal.Copia("General.mdb", "UPDATE Datos_Programa_Memorias SET ruta_proxectos = '" & proxectos & "'")
-        GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("oConexion_G").SetValue(Nothing, xeral)
-        f = New WindowsApplication3.frmPrincipal
-        f.Show()
-        Application.DoEvents()
-    End Sub
+    Private ReadOnly principal As New Programa
+    Private ReadOnly proxectos As String = principal.proxectos
+    Private ReadOnly xeral As OleDb.OleDbConnection = principal.xeral
+    Private ReadOnly f As WindowsApplication3.frmPrincipal = principal.f
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not f.IsDisposed Then f.Dispose()
+        principal.Dispose()
     End Sub
 
     Private Function Campo(ByVal nome As String) As Object
@@ -58,28 +49,15 @@ Public Class ProgramaTests
     End Function
 
     Private Shared Function Control(ByVal pai As Control, ByVal nome As String) As Control
-        Return pai.Controls.Find(nome, True)(0)
+        Return Programa.Control(pai, nome)
     End Function
 
     Private Shared Sub Clic(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Programa.Clic(c)
     End Sub
 
-    ''' <summary>A new work as the new-work window's Aceptar hands it to the main window.</summary>
     Private Function Novo_proxecto(ByVal nome As String) As String
-        Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
-        Dim tipo As Form = CType(Campo("ofrmtipo_obra"), Form)
-        Assert.True(tipo.Visible)
-        Control(tipo, "txt_nome_proxecto").Text = nome
-        Control(tipo, "TextBox2").Text = "Vivenda unifamiliar"
-        Control(tipo, "TextBox3").Text = "Rúa Nova"
-        Control(tipo, "TextBox4").Text = "3"
-        Control(tipo, "lbl_provincia").Text = "Lugo"
-        Control(tipo, "lbl_valor_municipio").Text = "Lugo"
-        Control(tipo, "tb_num_plantas").Text = "2"
-        Control(tipo, "tb_num_sotanos").Text = "0"
-        f.nueva_obra("aceptar")
-        Return Control(tipo, "txt_ruta").Text
+        Return principal.Novo_proxecto(nome)
     End Function
 
     <Fact>
