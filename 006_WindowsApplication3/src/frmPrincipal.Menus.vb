@@ -325,24 +325,37 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Hands the open project to a chapter window under the names its fields have (oConn_P,
-    ''' _conexionP or conexion_P for the project, likewise G and CAT, ruta_proyecto or ruta_proxecto,
-    ''' id_proyecto, nombre_proy, Plantilla).
+    ''' Hands the open project to a chapter window under the names its fields or writable properties
+    ''' have (oConn_P, _conexionP, conexion_P or oConexionP for the project, likewise G and CAT,
+    ''' ruta_proyecto or Ruta_proxecto, id_proyecto, nombre_proy, Plantilla, Tipo_de_obra, Tipo_de_colexio).
     ''' </summary>
     Private Sub pasar_datos_proxecto(ByVal formulario As Object)
-        For Each campo As Reflection.FieldInfo In formulario.GetType().GetFields()
+        Dim membros As New List(Of Reflection.MemberInfo)(formulario.GetType().GetFields())
+        membros.AddRange(formulario.GetType().GetProperties())
+        For Each membro As Reflection.MemberInfo In membros
             Dim valor As Object = Nothing
-            Select Case campo.Name.ToLower.Replace("_", "")
-                Case "oconnp", "conexionp" : valor = oConexion_Proyecto
-                Case "oconng", "conexiong" : valor = oConexion_G
+            Select Case membro.Name.ToLower.Replace("_", "")
+                Case "oconnp", "conexionp", "oconexionp" : valor = oConexion_Proyecto
+                Case "oconng", "conexiong", "oconexiong" : valor = oConexion_G
                 Case "oconncat", "conexioncat" : valor = oConexion_CAT
                 Case "rutaproyecto", "rutaproxecto", "rutaproyectoactual" : valor = ruta_proyectos
                 Case "idproyecto" : valor = id_proyecto
                 Case "nombreproy" : valor = nombre_proy
                 Case "plantilla" : valor = _plantilla
+                Case "tipodeobra" : valor = tipo_obra
+                Case "tipodecolexio" : valor = ObtenColexiodoProxecto()
                 Case Else : Continue For
             End Select
-            If campo.FieldType.IsAssignableFrom(valor.GetType) Then campo.SetValue(formulario, valor)
+            Dim campo As Reflection.FieldInfo = TryCast(membro, Reflection.FieldInfo)
+            Dim propiedade As Reflection.PropertyInfo = TryCast(membro, Reflection.PropertyInfo)
+            Dim tipo As Type = If(campo IsNot Nothing, campo.FieldType, propiedade.PropertyType)
+            If tipo.IsEnum Then valor = [Enum].ToObject(tipo, CInt(Val(CStr(valor))))
+            If valor Is Nothing OrElse Not tipo.IsAssignableFrom(valor.GetType) Then Continue For
+            If campo IsNot Nothing Then
+                campo.SetValue(formulario, valor)
+            ElseIf propiedade.CanWrite AndAlso propiedade.GetIndexParameters().Length = 0 Then
+                propiedade.SetValue(formulario, valor, Nothing)
+            End If
         Next
     End Sub
 
