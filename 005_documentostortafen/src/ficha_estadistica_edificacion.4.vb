@@ -271,6 +271,11 @@ Partial Public Class ficha_estadistica_edificacion
         presupuesto.conexion_g = oConexionG
         presupuesto.oConn_Cat = oConn_CAT
         presupuesto.ruta_proyecto = ruta_proyecto
+        ' Placed and in the language as the main window places its chapter windows.
+        presupuesto.add_dir_idiomas(get_dir_idiomas())
+        presupuesto.cargar_idioma(idioma())
+        presupuesto.StartPosition = FormStartPosition.Manual
+        presupuesto.Location = Me.Location
         presupuesto.MdiParent = Me.MdiParent
         AddHandler presupuesto.Closed, AddressOf presupuesto_Closed
         presupuesto.Show()

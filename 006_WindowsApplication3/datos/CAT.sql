@@ -216,8 +216,8 @@ INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital, ZonaTermicaM
 INSERT INTO Municipios (CodigoProvincia, municipio) VALUES (15, 'A Coruña'), (15, 'Santiago de Compostela'), (27, 'Lugo'), (32, 'Ourense'), (36, 'Pontevedra'), (36, 'Vigo');
 -- the building types of Tipos_de_datos.Enumerados.Tipo_de_obras, which Proyectos.tipo_edificio holds
 INSERT INTO Tipo_edificacion (id, nombre) VALUES (1, 'vivienda'), (2, 'edificios de oficinas'), (3, 'edificios da administracion'), (4, 'hoteis'), (5, 'Centro de ensino'), (6, 'Centros sanitarios'), (7, 'Centros socio culturales'), (8, 'Centros deportivos'), (9, 'Estacions'), (10, 'Equipamentos en medio natural'), (11, 'locales comercias'), (12, 'Centros de produccion e artes gaficas'), (13, 'Naves Industriales');
-INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1);
-INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1);
+INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1), (2, 'Temperatura', 0), (2, 'Temperatura', 1);
+INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1), (2, 'Celsius', 1, 0), (2, 'Fahrenheit', 1, 0), (2, 'Kelvin', 1, 0), (2, 'Rankine', 1, 0), (2, 'Celsius', 1, 1), (2, 'Fahrenheit', 1, 1), (2, 'Kelvin', 1, 1), (2, 'Rankine', 1, 1);
 INSERT INTO meses (id_mes, id_idioma, nombre_mes) VALUES (1, 0, 'enero'), (2, 0, 'febrero'), (3, 0, 'marzo'), (4, 0, 'abril'), (5, 0, 'mayo'), (6, 0, 'junio'), (7, 0, 'julio'), (8, 0, 'agosto'), (9, 0, 'septiembre'), (10, 0, 'octubre'), (11, 0, 'noviembre'), (12, 0, 'diciembre'),
  (1, 1, 'xaneiro'), (2, 1, 'febreiro'), (3, 1, 'marzo'), (4, 1, 'abril'), (5, 1, 'maio'), (6, 1, 'xuño'), (7, 1, 'xullo'), (8, 1, 'agosto'), (9, 1, 'setembro'), (10, 1, 'outubro'), (11, 1, 'novembro'), (12, 1, 'decembro');
 INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES

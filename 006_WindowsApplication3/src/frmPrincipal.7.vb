@@ -218,13 +218,6 @@ Partial Public Class frmPrincipal
         ' This saves the language after the connections above have been closed.
         Call guardar_idioma()
 
-        Try
-            ' Any exception from disposing during the closing event is swallowed, so closing is
-            ' never interrupted here.
-            Me.Dispose()
-        Catch ex As Exception
-        End Try
-
     End Sub
     Private Sub MenuItemAxudaCodigoDeontoloxico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAxudaCodigoDeontoloxico.Click
         Try

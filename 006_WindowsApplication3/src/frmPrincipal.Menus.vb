@@ -380,7 +380,12 @@ Partial Public Class frmPrincipal
                 If m_frmmenu_actual Is ofrm_menu_obra Then
                     abrir_capitulo(New Proyecto_ejecucion.Form_Direccion_obra_advertencias, opcion)
                 Else
-                    abrir_capitulo(New Estudio_Previo.Form_Estudio_Previo_advertencias, opcion)
+                    ' Its two texts are the working folder's advertencias\memoria_<language>.rtf and plano_<language>.rtf.
+                    Dim advertencias As New Estudio_Previo.Form_Estudio_Previo_advertencias
+                    advertencias.ruta_mem = "advertencias" & Path.DirectorySeparatorChar & "memoria"
+                    advertencias.ruta_plano = "advertencias" & Path.DirectorySeparatorChar & "plano"
+                    abrir_capitulo(advertencias, opcion)
+                    advertencias.recargar_formulario()
                 End If
             Case "advertencias final obra"
                 abrir_capitulo(New Proyecto_ejecucion.Form_Liquidacion_advertencias, opcion)
@@ -643,6 +648,7 @@ Partial Public Class frmPrincipal
         axentes.ConexionCAT = oConexion_CAT
         axentes.Ruta_proxectos = _ruta_proxectos
         axentes.Version = Version
+        axentes.Cargar_os_axentes_da_bd_na_lista()
         axentes.ShowDialog()
     End Sub
 
@@ -729,8 +735,11 @@ Partial Public Class frmPrincipal
     Private Sub modificar_proxecto(ByVal tipo As forms_comunes.tipo_datos_proxecto)
         Dim modificar As New forms_comunes.form_modificar_proxecto(oConexion_CAT, oConexion_Proyecto, oConexion_G, tipo)
         If modificar.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The open work's name and basements as saved; obtener_ubicacion reads the rest.
             obtener_ubicacion()
-            abrir_proxecto(ruta_proyectos)
+            nombre_proy = modificar.txt_nome_proxecto.Text
+            lbl_nome_proxecto.Text = nombre_proy
+            _num_sotos = CInt(modificar.txt_numero_sotos_proxecto.Text)
         End If
     End Sub
 
@@ -767,6 +776,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemUtilidadesConversionUnidades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesConversionUnidades.Click
         Dim conversion As New frm_conversion_unidades
+        conversion.add_dir_idiomas(dir_idiomas)
+        conversion.add_idioma(idioma())
         conversion.ShowDialog()
     End Sub
 

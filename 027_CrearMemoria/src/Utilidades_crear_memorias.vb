@@ -27,7 +27,13 @@ Public Module Utilidades_crear_memorias
             aviso.ruta = ruta
             aviso.add_dir_idiomas(formulario.dir_idiomas)
             aviso.add_idioma(formulario.idioma)
-            If aviso.ShowDialog() = DialogResult.OK Then Process.Start(ruta)
+            If aviso.ShowDialog() = DialogResult.OK Then
+                Try
+                    Process.Start(ruta)
+                Catch ex As Exception
+                    Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", formulario.idiomaToInt, MsgBoxStyle.Exclamation, ruta, False)
+                End Try
+            End If
         End Using
     End Sub
 

@@ -286,6 +286,8 @@ Partial Public Class Form_exportar_proxecto
             Else
                 path_directorio_a_exportar_proxecto = txt_Directorio.Text
             End If
+            ' The import reads only names ending in .mem.
+            If Not txt_Arquivo.Text.EndsWith([extension]) Then txt_Arquivo.Text &= [extension]
             'chequeamos que o arquivo non esté xa creado
             If File.Exists(path_directorio_a_exportar_proxecto & Path.DirectorySeparatorChar & txt_Arquivo.Text) Then
                 ' Yes continues and overwrites the file, while No cancels the export.
