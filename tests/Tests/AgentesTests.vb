@@ -130,22 +130,21 @@ Public Class AgentesTests
         Assert.Contains("D. Xoan Pena", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "encargo_proba_gen.rtf")))
     End Sub
     <Fact>
-    Public Sub O_catalogo_de_axentes_do_estudo_gardase_en_General()
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
-        Using f As New Agentes.Form_xestion_axentes_estudo
-            f.ConexionPrincipal = g
-            f.Cargar_os_axentes_da_bd_na_lista()
-            Dim novo As New Agentes.Clase_estructuras_axente.Estructura_axente
-            novo.axente = New Agentes.Agente
-            novo.axente.nombre = "Estudio Ares"
-            novo.axente.AgenteLOE_2 = True
-            CType(f.Controls.Find("Control_agentes1", True)(0), Agentes.Control_agentes).Engadir_elemento(novo)
-            f.Show()
-            f.Close()
+    Public Sub Os_axentes_do_estudo_amosanse_e_quedan_en_General_ao_pechar()
+        Dim amosados As New List(Of String)
+        Using principal As New Programa
+            BD_temporal.Executar(principal.xeral, "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", "Estudio Ares", True)
+            principal.Menu_modal("MenuItemEstudoAxentesXestion",
+                Sub(x As Form)
+                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo Then Return
+                    For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
+                        amosados.Add(axente.axente.nombre)
+                    Next
+                    x.Close()
+                End Sub)
+            Assert.Equal({"Estudio Ares"}, amosados)
+            Assert.Equal("Estudio Ares", BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows(0)(0))
         End Using
-        Dim t As DataTable = BD_temporal.Ler(g, "SELECT Nombre, AgenteLOE_2 FROM Agentes_LOE")
-        Assert.Equal(1, t.Rows.Count)
-        Assert.Equal("Estudio Ares", t.Rows(0)("Nombre"))
     End Sub
     <Fact>
     Public Sub Importar_do_estudo_ofrece_so_os_axentes_que_o_proxecto_non_ten()

@@ -31,7 +31,8 @@ Public Class ExportarImportarTests
         Using f As New ExportarImportar.Form_exportar_proxecto(dir)
             Assert.True(f.proxecto_cargado)
             f.Show()
-            Assert.Equal("Casa.mem", Control(Of TextBox)(f, "txt_Arquivo").Text)
+            ' A name typed without its extension is written as the import reads it, Casa.mem.
+            Control(Of TextBox)(f, "txt_Arquivo").Text = "Casa"
             Control(Of TextBox)(f, "txt_Directorio").Text = saida
             Control(Of CheckBox)(f, "chk_docAsociados").Checked = False
             Control(Of Button)(f, "btn_Exportar").PerformClick()

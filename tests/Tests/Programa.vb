@@ -31,6 +31,24 @@ Friend Class Programa
         Return New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
     End Function
 
+    ''' <summary>A menu item of the main window's menu bar (MenuItemArquivoSair, ...).</summary>
+    Public Function Elemento(ByVal nome As String) As MenuItem
+        Return CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MenuItem)
+    End Function
+
+    ''' <summary>Clicks a menu item whose window opens modally; con runs on each open form until the window is closed.</summary>
+    Public Sub Menu_modal(ByVal nome As String, ByVal con As Action(Of Form))
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal Then con(x)
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Elemento(nome).PerformClick()
+        reloxo.Stop()
+    End Sub
+
     Public Shared Function Control(ByVal pai As Control, ByVal nome As String) As Control
         Return pai.Controls.Find(nome, True)(0)
     End Function

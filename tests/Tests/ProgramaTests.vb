@@ -24,7 +24,7 @@ Public Class ProgramaTests
     End Function
 
     Private Function Elemento(ByVal nome As String) As MenuItem
-        Return CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MenuItem)
+        Return principal.Elemento(nome)
     End Function
 
     ''' <summary>Clicks a menu item and gives the type of the window it opens modally, which is closed.</summary>
@@ -275,13 +275,40 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
-    Public Sub Ao_sair_gardase_unha_copia_de_General_e_o_idioma()
+    Public Sub Salir_garda_unha_copia_de_General_e_o_idioma_e_remata_o_programa()
         Dim copia As String = IO.Path.Combine(Environment.CurrentDirectory, "General_bak.mdb")
         IO.File.Delete(copia)
+        Novo_proxecto("Obra ao sair")
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        Elemento("MenuItemArquivoSair").PerformClick()
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    reloxo.Stop()
+                                    Elemento("MenuItemArquivoSair").PerformClick()
+                                End Sub
+        reloxo.Start()
+        ' As the start runs it: the message loop returns once Salir has closed the main window.
+        Application.Run(f)
+        Assert.True(f.IsDisposed)
         Assert.True(IO.File.Exists(copia))
         Assert.Equal("galego", BD_temporal.Ler(xeral, "SELECT Idioma FROM idioma_memoria").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Cambiar_o_nome_da_obra_amosao_sen_avisos()
+        Novo_proxecto("Obra sen renomear")
+        Dim avisos As New List(Of String)
+        principal.Menu_modal("MenuItemObraDatosNome", Sub(x As Form)
+                                                           If TypeOf x Is forms_comunes.form_modificar_proxecto Then
+                                                               Control(x, "txt_nome_proxecto").Text = "Obra renomeada"
+                                                               CType(Control(x, "btn_aceptar"), Button).PerformClick()
+                                                           ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
+                                                               avisos.Add(String.Join(" ", x.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                                               x.Close()
+                                                           End If
+                                                       End Sub)
+        Assert.Empty(avisos)
+        Assert.Equal("Obra renomeada", Control(f, "lbl_nome_proxecto").Text)
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra renomeada'").Rows.Count)
     End Sub
 
     <Fact>

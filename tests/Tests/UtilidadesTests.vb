@@ -19,6 +19,26 @@ Public Class UtilidadesTests
     End Function
 
     <Fact>
+    Public Sub A_conversion_de_unidades_converte_lonxitudes_e_temperaturas()
+        Dim resultados As New List(Of String)
+        Using principal As New Programa
+            principal.Menu_modal("MenuItemUtilidadesConversionUnidades",
+                Sub(x As Form)
+                    If Not TypeOf x Is WindowsApplication3.frm_conversion_unidades Then Return
+                    For Each conversion As String() In {New String() {"Longitud", "m", "cm", "2"}, New String() {"Temperatura", "Celsius", "Fahrenheit", "100"}}
+                        CType(Programa.Control(x, "Control_combo_flat1"), ComboBox).SelectedItem = conversion(0)
+                        CType(Programa.Control(x, "Control_combo_flat2"), ComboBox).SelectedItem = conversion(1)
+                        CType(Programa.Control(x, "Control_combo_flat3"), ComboBox).SelectedItem = conversion(2)
+                        Programa.Control(x, "TextBox1").Text = conversion(3)
+                        resultados.Add(Programa.Control(x, "Label5").Text)
+                    Next
+                    x.Close()
+                End Sub)
+        End Using
+        Assert.Equal({"200,00", "212,00"}, resultados)
+    End Sub
+
+    <Fact>
     Public Sub Deposito_auxiliar_de_alimentacion_da_o_volume_en_litros()
         Using f As New Utilidades.Form_calc_deps_auxi_alim
             Caixa(f, "Txt_Q").Text = "0.5"
