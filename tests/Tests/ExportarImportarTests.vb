@@ -52,34 +52,19 @@ Public Class ExportarImportarTests
     End Function
 
     <Fact>
-    Public Sub Unha_obra_exportada_desde_o_menu_sen_escribir_mem_importase()
-        Using principal As New Programa
-            Dim ruta As String = principal.Novo_proxecto("Casa")
-            IO.File.WriteAllText(IO.Path.Combine(ruta, "01 Memoria", "memoria.rtf"), "{\rtf1 memoria\par}")
-            Dim saida As String = IO.Path.Combine(principal.proxectos, "exportados")
-            Dim destino As String = IO.Path.Combine(principal.proxectos, "importados")
-            IO.Directory.CreateDirectory(saida)
-            IO.Directory.CreateDirectory(destino)
-            Dim feito As Boolean = False
-            principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
-                                                                 If TypeOf x Is ExportarImportar.Form_exportar_proxecto AndAlso Not feito Then
-                                                                     feito = True
-                                                                     ' The name is typed without its extension.
-                                                                     Control(Of TextBox)(x, "txt_Arquivo").Text = "Casa"
-                                                                     Control(Of TextBox)(x, "txt_Directorio").Text = saida
-                                                                     ' Clicked after this tick, so that the timer answers the progress window's messages.
-                                                                     x.BeginInvoke(New Action(Sub()
-                                                                                                  Control(Of Button)(x, "btn_Exportar").PerformClick()
-                                                                                                  x.Close()
-                                                                                              End Sub))
-                                                                 ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
-                                                                     x.Close()
-                                                                 End If
-                                                             End Sub)
-            Dim importado As String = Importar(IO.Path.Combine(saida, "Casa.mem"), destino)
-            Assert.Equal(IO.Path.Combine(destino, "Casa"), importado)
-            Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
-        End Using
+    Public Sub Un_proxecto_exportado_a_mem_importase_noutro_cartafol()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
+        Dim destino As String = IO.Path.Combine(raiz, "importados")
+        IO.Directory.CreateDirectory(destino)
+
+        Dim importado As String = Importar(mem, destino)
+
+        Assert.Equal(IO.Path.Combine(destino, "Casa"), importado)
+        Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
+        Assert.False(IO.File.Exists(IO.Path.Combine(importado, "05 Documentos asociados", "foto.txt")))
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(importado, "P_000001.mdb"))
+        Assert.Equal("Casa", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
     End Sub
 
     <Fact>
