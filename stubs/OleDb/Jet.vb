@@ -114,6 +114,29 @@ Friend Module Jet
     End Function
 
     ''' <summary>
+    ''' The names Jet gives the columns of a result: a name that more than one column has (a SELECT * over a join) is
+    ''' qualified by the column's table, as Table.column.
+    ''' </summary>
+    Friend Function NomesDeColumnas(ByVal lector As SqliteDataReader) As String()
+        Dim nomes(lector.FieldCount - 1) As String
+        For i As Integer = 0 To nomes.Length - 1
+            nomes(i) = lector.GetName(i)
+        Next
+        Dim esquema As DataTable = Nothing
+        Dim qualificados(nomes.Length - 1) As String
+        For i As Integer = 0 To nomes.Length - 1
+            Dim nome As String = nomes(i)
+            qualificados(i) = nome
+            If Array.FindAll(nomes, Function(n As String) String.Equals(n, nome, StringComparison.OrdinalIgnoreCase)).Length > 1 Then
+                If esquema Is Nothing Then esquema = lector.GetSchemaTable()
+                Dim tabla As String = esquema.Rows(i)("BaseTableName").ToString()
+                If tabla <> "" Then qualificados(i) = tabla & "." & nome
+            End If
+        Next
+        Return qualificados
+    End Function
+
+    ''' <summary>
     ''' Jet reads text written into a number or date column by the locale's formats ('0,55' is 0.55 and '14/12/2026' the
     ''' 14th of December under a Spanish locale); SQLite keeps such text as it is, and the reader reads it back as 0 or fails on
     ''' the date. After an INSERT or UPDATE, such text in the table's number and date columns is read by the current culture
