@@ -484,6 +484,57 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 44, 125),
  ('proxecto_basico_execucion', 1, 45, 80),
  ('proxecto_basico_execucion', 1, 46, 81);
+INSERT INTO Documentos_estudio_previo (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('estudo_previo', 1, 1, 12),
+ ('estudo_previo', 1, 2, 13),
+ ('estudo_previo', 1, 3, 14),
+ ('estudo_previo', 1, 4, 15),
+ ('estudo_previo', 1, 5, 23),
+ ('estudo_previo', 1, 6, 21);
+INSERT INTO Documentos_anteproyecto (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('anteproxecto', 1, 1, 12),
+ ('anteproxecto', 1, 2, 13),
+ ('anteproxecto', 1, 3, 14),
+ ('anteproxecto', 1, 4, 15),
+ ('anteproxecto', 1, 5, 23),
+ ('anteproxecto', 1, 6, 21);
+INSERT INTO Documentos_planos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('planos', 1, 1, 20),
+ ('planos', 1, 2, 84),
+ ('planos', 1, 3, 85),
+ ('planos', 1, 4, 86),
+ ('planos', 1, 5, 124);
+INSERT INTO Documentos_otros_documentos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('outros_documentos', 1, 1, 1),
+ ('outros_documentos', 1, 2, 18),
+ ('outros_documentos', 1, 3, 17),
+ ('outros_documentos', 1, 4, 4),
+ ('outros_documentos', 1, 5, 5),
+ ('outros_documentos', 1, 6, 6),
+ ('outros_documentos', 1, 7, 7),
+ ('outros_documentos', 1, 8, 9),
+ ('outros_documentos', 1, 9, 19),
+ ('outros_documentos', 1, 10, 57),
+ ('outros_documentos', 1, 11, 47),
+ ('outros_documentos', 1, 12, 48),
+ ('outros_documentos', 1, 13, 49),
+ ('outros_documentos', 1, 14, 50),
+ ('outros_documentos', 1, 15, 51),
+ ('outros_documentos', 1, 16, 52),
+ ('outros_documentos', 1, 17, 53),
+ ('outros_documentos', 1, 18, 54),
+ ('outros_documentos', 1, 19, 55);
+INSERT INTO Documentos_libro_del_edificio (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('libro_edificio', 1, 1, 105),
+ ('libro_edificio', 1, 2, 108),
+ ('libro_edificio', 1, 3, 112),
+ ('libro_edificio', 1, 4, 113),
+ ('libro_edificio', 1, 5, 116),
+ ('libro_edificio', 1, 6, 118),
+ ('libro_edificio', 1, 7, 47),
+ ('libro_edificio', 1, 8, 49),
+ ('libro_edificio', 1, 9, 51),
+ ('libro_edificio', 1, 10, 124);
 CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
 INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
  (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),

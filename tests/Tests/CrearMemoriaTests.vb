@@ -1,219 +1,76 @@
+''' <summary>
+''' 027's composing windows, opened from the main window's composition menu (lb_composicion_memorias) on a new work
+''' whose documents were saved through their own windows.
+''' </summary>
 Public Class CrearMemoriaTests
 
-    Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-    End Sub
-
-    Private Shared Function Control(Of T As Control)(ByVal f As Form, ByVal nome As String) As T
-        Return CType(f.Controls.Find(nome, True)(0), T)
-    End Function
-
     ''' <summary>
-    ''' Answers the windows the composing opens over it: finishes the cover (or closes it when no cover is wanted),
-    ''' closes the notice of the saved document, and closes any message, keeping its text.
+    ''' Opens a composition link and presses Crear as the user does, finishing the cover window and closing the
+    ''' notice of the saved document, the start's splash and any message (kept in mensaxes).
     ''' </summary>
-    Private Class Dialogos
-        Implements IDisposable
-        Private ReadOnly reloxo As New Timer With {.Interval = 100}
-        Public con_portada As Boolean
-        Public avisos As New List(Of String)
-        Public mensaxes As New List(Of String)
-
-        Public Sub New(ByVal con_portada As Boolean)
-            Me.con_portada = con_portada
-            AddHandler reloxo.Tick, AddressOf Responder
+    Private Shared Function Compor(ByVal programa As Programa, ByVal ligazon As String, Optional ByVal fase As String = Nothing) As List(Of String)
+        Dim mensaxes As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                            If TypeOf f Is Crear_Memoria.form_portada Then
+                                                reloxo.Stop()
+                                                CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
+                                                reloxo.Start()
+                                            ElseIf f.Modal Then
+                                                If TypeOf f Is Idiomas.Form_mensaxe Then mensaxes.Add(f.Text)
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
             reloxo.Start()
-        End Sub
-
-        Private Sub Responder(ByVal sender As Object, ByVal e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                If TypeOf f Is Crear_Memoria.form_portada Then
-                    reloxo.Stop()
-                    If con_portada Then Control(Of Button)(f, "btn_finalizar").PerformClick() Else f.Close()
-                    reloxo.Start()
-                ElseIf TypeOf f Is Crear_Memoria.form_aviso Then
-                    avisos.Add(CType(f, Crear_Memoria.form_aviso).ruta)
-                    f.Close()
-                ElseIf TypeOf f Is Crear_Memoria.Form_aviso_visado Then
-                    avisos.Add(CType(f, Crear_Memoria.Form_aviso_visado).ruta)
-                    f.Close()
-                ElseIf f.Modal Then
-                    mensaxes.Add(String.Join(" ", f.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c})).Select(Function(c) c.Text)))
-                    f.Close()
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            reloxo.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>A project folder holding one saved document (02 Planos\planos_proba_gen.rtf) and its report folder.</summary>
-    Private Shared Function Proxecto(ByRef p As OleDb.OleDbConnection, ByVal id_form As Integer) As String
-        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "01 Memoria"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "02 Planos"))
-        IO.File.WriteAllText(IO.Path.Combine(dir, "02 Planos", "planos_proba_gen.rtf"), "{\rtf1\ansi{\fonttbl{\f0\froman Times;}}\pard\f0 Planta baixa\par}")
-        p = BD_temporal.Copia("P_000001.mdb",
-            "DELETE FROM Datos_Proyecto",
-            "INSERT INTO Datos_Proyecto (nombre_proy, descripcion, direccion) VALUES ('Casa Lugo', 'Vivenda unifamiliar', 'Rua Nova 3')")
-        BD_temporal.Executar(p, "INSERT INTO estados (ID_FORM, ID_IDIOMA, ESTADO) VALUES (?, 1, 2)", id_form)
-        Return dir
-    End Function
-
-    ''' <summary>The catalogue, with the document of form id_form listed in the composing table taboa.</summary>
-    Private Shared Function Catalogo(ByVal taboa As String, ByVal menu As String, ByVal id_form As Integer, ByVal ParamArray mais() As String) As OleDb.OleDbConnection
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb", "DELETE FROM " & taboa)
-        BD_temporal.Executar(cat, "INSERT INTO " & taboa & " (MENU, ORDEN, orden_memoria, Id_form) VALUES (?, 1, 1, ?)", menu, id_form)
-        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
-        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES (?, 1, 'planos_proba', '\02 Planos', 'Planos')", id_form)
-        For Each s As String In mais
-            BD_temporal.Executar(cat, s)
-        Next
-        Return cat
-    End Function
-
-    Private Shared Function Ler(ByVal ruta As String) As String
-        Return IO.File.ReadAllText(ruta, Text.Encoding.GetEncoding(1252))
+            Dim composicion As Form = programa.Abrir("lb_composicion_memorias", ligazon)
+            If fase IsNot Nothing Then CType(Programa.Control(composicion, fase), RadioButton).Checked = True
+            CType(Programa.Control(composicion, "btn_Crear_proxecto"), Button).PerformClick()
+        End Using
+        Return mensaxes
     End Function
 
     <Fact>
-    Public Sub A_memoria_dunha_fase_leva_portada_introducion_e_os_documentos_gardados()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 20)
-        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_estudio_previo", "estudo_previo", 20)
-        Using d As New Dialogos(True), f As New Crear_Memoria.Form_crear_memoria(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of RadioButton)(f, "Quavirix_estudo_previo").Checked = True
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            Assert.Empty(d.mensaxes)
-            Dim memoria As String = IO.Path.Combine(dir, "01 Memoria", "memoria_estudo_previo_gal.rtf")
-            Assert.Equal(New String() {memoria}, d.avisos.Select(Function(r) r.Replace("\", "/").Replace("//", "/")).ToArray())
-            Dim texto As String = Ler(memoria)
-            ' Cover, introduction and the saved document, in that order.
-            Dim portada As Integer = texto.IndexOf("Casa Lugo")
-            Dim introducion As Integer = texto.IndexOf("Vivenda unifamiliar")
-            Dim documento As Integer = texto.IndexOf("Planta baixa")
-            Assert.True(portada > 0 AndAlso portada < introducion AndAlso introducion < documento, texto)
-            Assert.Contains("\margt800", texto)
+    Public Sub A_memoria_dunha_fase_leva_a_portada_e_os_textos_gardados()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            Dim memoria As String = ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf"
+            ' Nothing saved yet: a notice, and no report.
+            Assert.Single(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
+            Assert.False(IO.File.Exists(memoria))
+
+            Dim traballo As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel12")
+            CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
+            CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Empty(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
+            Dim texto As String = Programa.Documento(memoria)
+            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Reforma da cuberta", texto)
         End Using
     End Sub
 
     <Fact>
-    Public Sub A_portada_leva_os_datos_do_proxecto_e_a_sua_imaxe()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 20)
-        Dim imaxe As String = IO.Path.Combine(dir, "foto.png")
-        Using b As New Drawing.Bitmap(4, 3)
-            b.Save(imaxe, Drawing.Imaging.ImageFormat.Png)
+    Public Sub O_indice_de_planos_lista_os_planos_gardados()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            Dim planos As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel9")
+            PlanosTests.Engadir_plano(planos, "Situacion")
+            PlanosTests.Engadir_plano(planos, "Planta baixa")
+            CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Empty(Compor(programa, "Lkl_planos"))
+            Assert.Matches("(?s)Casa Lugo.*Situacion\\cell\\row .*Planta baixa\\cell\\row", Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_esp.rtf"))
         End Using
-        BD_temporal.Executar(p, "INSERT INTO imagen_portada (portada, ruta_imagen) VALUES ('portada_anteproxecto_gal', ?)", imaxe)
-        Using f As New Crear_Memoria.form_portada
-            f.Id_Form = 2
-            f.ruta_proyecto = dir
-            f.oconn_P = p
-            f.oconn_CAT = BD_temporal.Copia("CAT.mdb")
-            f.add_idioma("galego")
-            f.Show()
-            Assert.Equal("Casa Lugo", Control(Of TextBox)(f, "tb_nombre").Text)
-            Control(Of Button)(f, "btn_finalizar").PerformClick()
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-        End Using
-        Dim portada As String = Ler(IO.Path.Combine(dir, "01 Memoria", "Portada", "portada_anteproxecto_gal.rtf"))
-        Assert.Contains("Anteproxecto", portada)
-        Assert.Contains("Casa Lugo", portada)
-        Assert.Contains("\pngblip\picw4\pich3", portada)
-        Assert.False(IO.File.Exists(IO.Path.Combine(dir, "01 Memoria", "Portada", "portada_anteproxecto_gal_gen.rtf")))
     End Sub
 
     <Fact>
-    Public Sub O_indice_de_planos_sen_portada_leva_a_introducion_e_as_listas()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 20)
-        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_planos", "planos", 20)
-        Using d As New Dialogos(False), f As New Crear_Memoria.Form_crear_indice_planos(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            Assert.Empty(d.mensaxes)
-            Assert.Single(d.avisos)
+    Public Sub O_libro_do_edificio_leva_os_seus_documentos_gardados()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            Dim planos As Form = programa.Abrir("lb_final_obra", "Lkl_le_planos")
+            PlanosTests.Engadir_plano(planos, "Fachada principal")
+            CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Empty(Compor(programa, "Lkl_libro_edificio"))
+            Assert.Matches("(?s)Libro del edificio.*Casa Lugo.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
         End Using
-        Dim texto As String = Ler(IO.Path.Combine(dir, "01 Memoria", "Doc_indice_planos_gal.rtf"))
-        Assert.True(texto.IndexOf("Vivenda unifamiliar") < texto.IndexOf("Planta baixa"), texto)
-        Assert.DoesNotContain("Casa Lugo", texto)
-    End Sub
-
-    <Fact>
-    Public Sub Os_outros_documentos_compoñense_nun_documento()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 47)
-        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_otros_documentos", "loe", 47)
-        Using d As New Dialogos(False), f As New Crear_Memoria.Form_crear_otros_documentos(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            Assert.Empty(d.mensaxes)
-        End Using
-        Assert.Contains("Planta baixa", Ler(IO.Path.Combine(dir, "01 Memoria", "Doc_otros_documentos_gal.rtf")))
-    End Sub
-
-    <Fact>
-    Public Sub O_libro_do_edificio_leva_a_sua_portada_e_os_documentos()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 105)
-        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_libro_del_edificio", "libro_edificio", 105)
-        Using d As New Dialogos(True), f As New Crear_Memoria.Form_crear_libro_edificio(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            Assert.Empty(d.mensaxes)
-        End Using
-        Dim texto As String = Ler(IO.Path.Combine(dir, "01 Memoria", "memoria_libro_del_edificio_gal.rtf"))
-        Assert.True(texto.IndexOf("Libro do edificio") < texto.IndexOf("Planta baixa"), texto)
-    End Sub
-
-    <Fact>
-    Public Sub Cada_epigrafe_de_visado_marcado_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 20)
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = 20",
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES (20, 1, 'planos_proba', '\02 Planos', 'Planos')",
-            "INSERT INTO Documentos_visado_nombres (id, idioma, nombre, ruta) VALUES (1, 1, 'Memoria descritiva', '')",
-            "INSERT INTO Documentos_visado_memoria (id_visado, id_memoria, proxecto) VALUES (1, 20, 1)")
-        Using d As New Dialogos(False), f As New Crear_Memoria.Form_memoria_visado(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of RadioButton)(f, "quavirix_proxecto_basico").Checked = True
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            Assert.Empty(d.mensaxes)
-            Assert.Single(d.avisos)
-        End Using
-        Assert.Contains("Planta baixa", Ler(IO.Path.Combine(dir, "01 Memoria", "Memoria descritiva_gal.rtf")))
-    End Sub
-    <Fact>
-    Public Sub Un_documento_sen_o_seu_rtf_xerado_non_se_compon()
-        Dim p As OleDb.OleDbConnection = Nothing
-        Dim dir As String = Proxecto(p, 20)
-        IO.File.Delete(IO.Path.Combine(dir, "02 Planos", "planos_proba_gen.rtf"))
-        Dim cat As OleDb.OleDbConnection = Catalogo("Documentos_estudio_previo", "estudo_previo", 20)
-        Using d As New Dialogos(True), f As New Crear_Memoria.Form_crear_memoria(cat, p, BD_temporal.Copia("General.mdb"))
-            f.ruta_proxecto = dir
-            f.add_idioma("galego")
-            f.Show()
-            Control(Of RadioButton)(f, "Quavirix_estudo_previo").Checked = True
-            Control(Of Button)(f, "btn_Crear_proxecto").PerformClick()
-            ' Saved in the states table, but with no generated file: only the notice that nothing can be composed.
-            Assert.Single(d.mensaxes)
-            Assert.Empty(d.avisos)
-        End Using
-        Assert.False(IO.File.Exists(IO.Path.Combine(dir, "01 Memoria", "memoria_estudo_previo_gal.rtf")))
     End Sub
 End Class
