@@ -327,6 +327,7 @@ Partial Public Class Form_DB_HE
         '-INICIALIZO OS PANEIS--
 
         cargar_valores()
+        seleccionar_local(0, Me)
         cargar_porcentaxe_ocos()
         cargar_peches_cto_terreo()
         cargar_peches_solo()

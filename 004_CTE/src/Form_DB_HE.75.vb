@@ -10,6 +10,59 @@ Partial Public Class Form_DB_HE
         MyBase.New()
         InitializeComponent()
         crear_textControlHE3()
+        preparar_fichas_peches()
+    End Sub
+
+    ''' <summary>
+    ''' Each envelope card's rows get their element slots in the group's array (one per row), and
+    ''' a row taking the focus becomes the selected element whose values the characteristics panel edits.
+    ''' </summary>
+    Private Sub preparar_fichas_peches()
+        arrayMurosN_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosN, True) : arrayMurosN_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosN, False)
+        arrayMurosE_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosE, True) : arrayMurosE_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosE, False)
+        arrayMurosO_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosO, True) : arrayMurosO_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosO, False)
+        arrayMurosS_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosS, True) : arrayMurosS_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosS, False)
+        arrayMurosSE_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosSE, True) : arrayMurosSE_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosSE, False)
+        arrayMurosSO_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosSO, True) : arrayMurosSO_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosSO, False)
+        arrayMurosC_Ter_alta = filas_da_ficha(Tipo_Paramento_Peche.MurosC_Ter, True) : arrayMurosC_Ter_baja = filas_da_ficha(Tipo_Paramento_Peche.MurosC_Ter, False)
+        arraySuelos_alta = filas_da_ficha(Tipo_Paramento_Peche.Suelos, True) : arraySuelos_baja = filas_da_ficha(Tipo_Paramento_Peche.Suelos, False)
+        arrayCubiertasLucernarios_alta = filas_da_ficha(Tipo_Paramento_Peche.CubiertasLucernarios, True) : arrayCubiertasLucernarios_baja = filas_da_ficha(Tipo_Paramento_Peche.CubiertasLucernarios, False)
+        arrayLucernarios_alta = filas_da_ficha(Tipo_Paramento_Peche.Lucernarios, True) : arrayLucernarios_baja = filas_da_ficha(Tipo_Paramento_Peche.Lucernarios, False)
+        arrayHuecosN_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosN, True) : arrayHuecosN_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosN, False)
+        arrayHuecosE_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosE, True) : arrayHuecosE_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosE, False)
+        arrayHuecosO_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosO, True) : arrayHuecosO_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosO, False)
+        arrayHuecosS_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosS, True) : arrayHuecosS_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosS, False)
+        arrayHuecosSE_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosSE, True) : arrayHuecosSE_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosSE, False)
+        arrayHuecosSO_alta = filas_da_ficha(Tipo_Paramento_Peche.HuecosSO, True) : arrayHuecosSO_baja = filas_da_ficha(Tipo_Paramento_Peche.HuecosSO, False)
+    End Sub
+
+    Private Function filas_da_ficha(ByVal grupo As Tipo_Paramento_Peche, ByVal alta As Boolean) As paramentos_peches()
+        Dim ficha As Object = If(alta, obten_control_alta(grupo), obten_control_baja(grupo))
+        If TypeOf ficha Is controles.control_DB_HE_ficha_peches_tipos_envolvente Then
+            AddHandler CType(ficha, controles.control_DB_HE_ficha_peches_tipos_envolvente).evento_focus, AddressOf peche_seleccionado
+        Else
+            AddHandler CType(ficha, controles.control_DB_HE_ficha_peches_tipos_envolvente_5elem).evento_focus, AddressOf peche_seleccionado
+        End If
+        Dim filas(ficha.peches.Length - 1) As paramentos_peches
+        Return filas
+    End Function
+
+    ''' <summary>A card's row takes the focus: it is selected and its values go to its group's characteristics panel (1 to 6).</summary>
+    Private Sub peche_seleccionado(ByVal tipo As Tipo_Paramento_Peche, ByVal id As Integer, ByVal sender As Object)
+        Dim grupo As Tipo_Paramento_Peche = sender.TipoEnvolvente
+        Dim array() As paramentos_peches = array_do_grupo(grupo, sender.Name.Contains("alta"))
+        If array Is Nothing OrElse id > array.Length - 1 Then Exit Sub
+        Dim panel As Integer
+        Select Case grupo
+            Case Tipo_Paramento_Peche.MurosN, Tipo_Paramento_Peche.MurosE, Tipo_Paramento_Peche.MurosO, Tipo_Paramento_Peche.MurosS : panel = 1
+            Case Tipo_Paramento_Peche.MurosSE, Tipo_Paramento_Peche.MurosSO, Tipo_Paramento_Peche.MurosC_Ter : panel = 2
+            Case Tipo_Paramento_Peche.Suelos, Tipo_Paramento_Peche.CubiertasLucernarios, Tipo_Paramento_Peche.Lucernarios : panel = 3
+            Case Tipo_Paramento_Peche.HuecosN, Tipo_Paramento_Peche.HuecosE, Tipo_Paramento_Peche.HuecosO : panel = 4
+            Case Tipo_Paramento_Peche.HuecosS, Tipo_Paramento_Peche.HuecosSE : panel = 5
+            Case Else : panel = 6
+        End Select
+        PorValoresParamentoNoPanel(array(id), grupo, id, panel)
+        sender.Seleccionar(id)
     End Sub
 
 
@@ -831,6 +884,8 @@ Partial Public Class Form_DB_HE
     Private Sub PonherLocais()
         acceso_bd.conexion = oconn_P
         Dim ds As DataSet = acceso_bd.ejecuta_consulta("select * from DB_HE_Estructuras_locales", error_txt)
+        ' Until the rooms are saved here, they are the rooms of the work's programme of needs.
+        If error_txt = "" AndAlso ds.Tables(0).Rows.Count = 0 Then ds = acceso_bd.ejecuta_consulta("select nombre_local as sNome from Pro_Nec_Niv_Loc_Tab", error_txt)
         Dim n As Integer = 0
         If error_txt = "" Then n = ds.Tables(0).Rows.Count
         ReDim estruct_locais(n - 1)
@@ -839,18 +894,50 @@ Partial Public Class Form_DB_HE
         ReDim oLocais_iluminacion_SistemaControl(n - 1)
         For i As Integer = 0 To n - 1
             Dim nome As String = funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("sNome"))
-            oLocais_iluminacion(i) = novo_local(i, nome)
-            oLocais_iluminacion_calculo(i) = novo_local(i, nome)
-            oLocais_iluminacion_SistemaControl(i) = novo_local(i, nome)
+            estruct_locais(i).sNome = nome
+            oLocais_iluminacion(i) = novo_local(i, nome, TPanel_locais_iluminacion)
+            oLocais_iluminacion_calculo(i) = novo_local(i, nome, TPanel_locais_iluminacion_calculo)
+            oLocais_iluminacion_SistemaControl(i) = novo_local(i, nome, TPanel_locais_iluminacion_SistemaControl)
         Next
     End Sub
 
-    Private Function novo_local(ByVal id As Integer, ByVal nome As String) As controles.control_DB_HE_3_locales_descripcion
+    ''' <summary>A room's card, one under another below the panel's heading; clicking it selects the room.</summary>
+    Private Function novo_local(ByVal id As Integer, ByVal nome As String, ByVal panel As Control) As controles.control_DB_HE_3_locales_descripcion
         Dim c As New controles.control_DB_HE_3_locales_descripcion
         c.id = id
         c.Nombre = nome
+        c.Location = New Point(8, 48 + id * c.Height)
+        panel.Controls.Add(c)
+        AddHandler c.evento_focus, AddressOf seleccionar_local
         Return c
     End Function
+
+    ''' <summary>
+    ''' Makes room id the one the HE3 boxes edit: its cards are marked in the three room lists and
+    ''' its stored values are put in the boxes, whose handlers then work out its surface, K and VEEI.
+    ''' </summary>
+    Private Sub seleccionar_local(ByVal id As Integer, ByVal sender As Object)
+        If estruct_locais Is Nothing OrElse id < 0 OrElse id > estruct_locais.Length - 1 Then Exit Sub
+        For Each lista As controles.control_DB_HE_3_locales_descripcion() In New Object() {oLocais_iluminacion, oLocais_iluminacion_calculo, oLocais_iluminacion_SistemaControl}
+            For Each c As controles.control_DB_HE_3_locales_descripcion In lista
+                If c.id = id Then c.Seleccionar() Else c.Deseleccionar()
+            Next
+        Next
+        Dim l As DB_HE_locais_iluminacion = estruct_locais(id)
+        iLocal_actual = -1
+        tb_Lonxitude.Text = l.dLonxitude : tb_Anchura.Text = l.dAnchura : tb_distanciaLuminarias.Text = l.dDistanciaLuminarias
+        tb_FM.Text = l.Fm : tb_Em.Text = l.Em : tb_UGR.Text = l.UGR : tb_Ra.Text = l.Ra : tb_Potencia_total.Text = l.P
+        tb_puntos_local.Text = l.iNumeroPuntosProxecto
+        ccf_local_TipoActividad.Text = l.sActividade
+        ck_SistemaControl_luz_1.Checked = l.bool_SistemaControl1 : ck_SistemaControl_luz_2.Checked = l.bool_SistemaControl2
+        ck_SistemaControl_luz_3.Checked = l.bool_SistemaControl3 : ck_SistemaControl_luz_4.Checked = l.bool_SistemaControl4
+        iLocal_actual = id
+        local_dimensions_TextChanged(sender, EventArgs.Empty)
+        local_calculo_TextChanged(sender, EventArgs.Empty)
+        ck_SistemaControl_luz_CheckedChanged(sender, EventArgs.Empty)
+        estruct_locais(id).sActividade = l.sActividade
+        estruct_locais(id).iNumeroPuntosProxecto = l.iNumeroPuntosProxecto
+    End Sub
 
     ''' <summary>
     ''' Help texts of the HE1 sheets' information marks, in the program's language.
