@@ -28,7 +28,8 @@ Public Class CTE_HETests
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If x.Modal Then
-                                            textos.Add(String.Join(" ", x.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                            Dim texto As FieldInfo = x.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                            textos.Add(If(texto Is Nothing, x.Text, CStr(texto.GetValue(x))))
                                             x.Close()
                                         End If
                                     Next
