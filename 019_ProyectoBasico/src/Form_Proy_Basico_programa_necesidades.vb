@@ -1,4 +1,4 @@
-Imports System
+﻿Imports System
 Imports System.Data
 Imports OleDb
 
@@ -183,13 +183,29 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
 
  
     Private Sub Form_Proy_Basico_programa_necesidades_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The wizard starts with just Pnl_01, and Poner_Panel later inserts Pnl_02 after it.
-        ReDim paneles(0)
+        ' The level counts size the arrays crear_paneles makes, and the room boxes must exist before
+        ' cargar_datos fills them. The wizard is one panel per level and then the drawing of
+        ' basements and floors (Pnl_02), the extra step crear_paneles leaves room for.
+        obtener_niveles()
+        crear_paneles()
+        Dim n_paneles As Integer = Me.Numero_plantas + Me.Numero_sotos
+        For i As Integer = 0 To n_paneles - 1
+            ' The level's totals (útil, computable, construida) as saved and written to the document.
+            Me.plantas_construidas(i).lb_util = New Label
+            Me.plantas_construidas(i).lb_comp = New Label
+            Me.plantas_construidas(i).lb_construida = New Label
+            poner_textbox(paneles(i), i)
+        Next
+        paneles(n_paneles) = Pnl_02
+        cargar_datos()
+        Dibuxar_edificio()
 
-        paneles(0) = Pnl_01
-
+        For i As Integer = 0 To paneles.Length - 1
+            paneles(i).Visible = False
+        Next
         paneles(0).Visible = True
         paneles(0).BringToFront()
+        comprobar_lb_siguiente_y_anterior()
 
         modificado = False
     End Sub
