@@ -265,13 +265,14 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
         End If
         numfilas = dt_pro_nec_dat_finca.Tables(0).Rows.Count
         If numfilas > 0 Then
-            Me.tb_superficie_parcela.Text = dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Superficie_parcela")
+            Me.tb_superficie_parcela.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Superficie_parcela"))
             Me.tb_linde_N.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Linde_Norte"))
             Me.tb_linde_S.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Linde_Sur"))
             Me.tb_linde_E.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Linde_Este"))
             Me.tb_linde_O.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Linde_Oeste"))
             Me.TextControl_05.TextControl.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Desc_Top"))
-            Quavirix_01_Si.Checked = (dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo"))
+            ' The antecedents window writes its row without the plot columns, which stay null.
+            If Not IsDBNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo")) Then Quavirix_01_Si.Checked = (dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo"))
             Me.TextControl_03.TextControl.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Desc_Orientacion"))
         End If
 

@@ -207,14 +207,15 @@ Public Class Form_Proyecto_Basico_datos_finca
         acceso = Nothing
         If error_txt = "" Then
             If oDataex.Tables(0).Rows.Count > 0 Then
-                tb_superficie_parcela.Text = oDataex.Tables(0).Rows(0).Item("Superficie_parcela")
+                tb_superficie_parcela.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Superficie_parcela"))
                 tb_linde_N.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Linde_Norte"))
                 tb_linde_S.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Linde_Sur"))
                 tb_linde_E.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Linde_Este"))
                 tb_linde_O.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Linde_Oeste"))
 
                 TextControl_desc_topografica.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Desc_Top"))
-                ck_informe_geo.Checked = oDataex.Tables(0).Rows(0).Item("Informe_geo")
+                ' The antecedents window writes its row without the plot columns, which stay null.
+                If Not IsDBNull(oDataex.Tables(0).Rows(0).Item("Informe_geo")) Then ck_informe_geo.Checked = oDataex.Tables(0).Rows(0).Item("Informe_geo")
                 TextControl_desc_orientacion.Text = funciones.funciones.FixNull(oDataex.Tables(0).Rows(0).Item("Desc_Orientacion"))
             End If
             ' Handlers are attached only after the stored values are copied in, so loading doesn't
