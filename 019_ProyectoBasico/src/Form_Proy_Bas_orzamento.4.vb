@@ -181,6 +181,18 @@ Partial Public Class Form_Proy_Bas_orzamento
         ' The execution cost is computed after the building, urbanization and cc_ss values above.
         calcula_PEC()
 
+        ' In percentage mode the chapters are shares of the PEM that was given and saved, not of
+        ' the sum of their amounts (shares under 100 % would come back enlarged).
+        If Quavirix_orzamento_porcentaxes.Checked Then
+            oAcceso_datos.conexion = conexion_p
+            Dim gardado As DataSet = oAcceso_datos.ejecuta_consulta("SELECT pem FROM Presupuesto_basico", error_txt)
+            If error_txt = "" AndAlso gardado.Tables(0).Rows.Count > 0 AndAlso funciones.funciones.obten_doble(gardado.Tables(0).Rows(0)("pem").ToString) > 0 Then
+                PEM = funciones.funciones.obten_doble(gardado.Tables(0).Rows(0)("pem").ToString)
+                CalculaPorcentaxesParticulares()
+                ajusta_pem(1)
+            End If
+        End If
+
         ' Handlers are attached last, so text and check changes made during loading and
         ' calculation never set modificado.
         asigna_eventos(Controls)
