@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 ''' <summary>
 ''' The basic-project windows (019) as a user reaches them: a new work, the stage menu's link, values typed into the
 ''' window, Grabar, the window reopened, and the document generated from the shipped templates.
@@ -46,6 +48,105 @@ Public Class ProyectoBasicoTests
         For Each nome As String In {"Coci\'f1a", "Sal\'f3n", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub A_finca_e_o_seu_contorno_recarga_as_suas_caixas_despois_dos_antecedentes()
+        principal.Novo_proxecto("Obra da finca")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_antecedentes")
+        Caixa(f, "tb_parcelacion").Text = "P-12"
+        Premer(f, "btn_grabar_datos")
+        f = principal.Abrir("lb_proyecto_basico", "LinkLabel13")
+        Caixa(f, "tb_superficie_parcela").Text = "850"
+        Caixa(f, "tb_linde_N").Text = "Camiño real"
+        Caixa(f, "tb_linde_O").Text = "Parcela 14"
+        CType(Caixa(f, "ck_norte_3"), CheckBox).Checked = True
+        Caixa(f, "tb_norte_otros").Text = "Catastro"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
+        Assert.Equal("850", Caixa(f, "tb_superficie_parcela").Text)
+        Assert.Equal("Camiño real", Caixa(f, "tb_linde_N").Text)
+        Assert.Equal("Parcela 14", Caixa(f, "tb_linde_O").Text)
+        Assert.Equal("Catastro", Caixa(f, "tb_norte_otros").Text)
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
+        Assert.Contains("850", documento)
+        Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("Parcela 14", documento)
+    End Sub
+
+    <Fact>
+    Public Sub Os_datos_da_parcela_do_estudo_previo_van_ao_seu_documento()
+        principal.Novo_proxecto("Obra da parcela")
+        Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel13")
+        Caixa(f, "tb_superficie_parcela").Text = "620"
+        Caixa(f, "tb_linde_S").Text = "Rego do Muíño"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+        Assert.Equal("620", Caixa(f, "tb_superficie_parcela").Text)
+        Assert.Equal("Rego do Muíño", Caixa(f, "tb_linde_S").Text)
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
+        Assert.Contains("R\'faa Nova 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("620 m2", documento)
+        Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
+    End Sub
+
+    <Fact>
+    Public Sub O_orzamento_por_porcentaxes_do_PEC_pedido_recarga_as_porcentaxes_gardadas()
+        principal.Novo_proxecto("Obra do orzamento")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
+        CType(Caixa(f, "Quavirix_orzamento_porcentaxes"), RadioButton).Checked = True
+        Caixa(f, "tb_gg").Text = "13"
+        Caixa(f, "tb_bi").Text = "6"
+        Caixa(f, "tb_iva").Text = "21"
+        ' The wanted PEC is asked in a box; the PEM is what gives it after overheads, profit and VAT.
+        Dim reloxo As New Timer With {.Interval = 50}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each aberto As Form In Application.OpenForms
+                                        If aberto.Modal Then
+                                            reloxo.Stop()
+                                            For Each c As Control In aberto.Controls
+                                                If TypeOf c Is TextBox Then c.Text = "143990"
+                                            Next
+                                            aberto.DialogResult = DialogResult.OK
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Dim axustar As LinkLabel = CType(Caixa(f, "linkAjustarPEC"), LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(axustar, New Object() {New LinkLabelLinkClickedEventArgs(axustar.Links(0))})
+        Caixa(f, "Txt_p_01").Text = "31"
+        Caixa(f, "Txt_p_02").Text = "65"
+        Assert.Equal("31000", Caixa(f, "tb1").Text)
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        Assert.True(CType(Caixa(f, "Quavirix_orzamento_porcentaxes"), RadioButton).Checked)
+        Assert.Equal("31", Caixa(f, "Txt_p_01").Text)
+        Assert.Equal("65", Caixa(f, "Txt_p_02").Text)
+        Assert.Equal("21", Caixa(f, "tb_iva").Text)
+        Assert.Equal("143990", Caixa(f, "lb_Pec").Text)
+        Assert.Contains("143990", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
+    End Sub
+
+    <Fact>
+    Public Sub O_orzamento_do_estudo_previo_recarga_as_porcentaxes_gardadas()
+        principal.Novo_proxecto("Obra do estudo")
+        Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel7")
+        Caixa(f, "tb1").Text = "50000"
+        Caixa(f, "tb_gg").Text = "12"
+        Caixa(f, "tb_bi").Text = "5"
+        Caixa(f, "tb_iva").Text = "21"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel7")
+        Assert.Equal("50000", Caixa(f, "tb1").Text)
+        Assert.Equal("12", Caixa(f, "tb_gg").Text)
+        Assert.Equal("5", Caixa(f, "tb_bi").Text)
+        Assert.Equal("21", Caixa(f, "tb_iva").Text)
+        Assert.Contains("70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
     End Sub
 
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
