@@ -149,6 +149,31 @@ Public Class ProyectoBasicoTests
         Assert.Contains("70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
     End Sub
 
+    <Fact>
+    Public Sub A_normativa_urbanistica_garda_os_parametros_e_os_pon_todos_na_taboa_do_documento()
+        principal.Novo_proxecto("Obra da normativa")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel20")
+        CType(Caixa(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Caixa(f, "tbPlaneamiento").Text = "Plan xeral de Lugo"
+        Dim valores(,) As String = {{"Altura", "7 m", "6,5 m"}, {"Ocupación", "60 %", "45 %"}}
+        For n As Integer = 0 To 1
+            Premer(f, "btn_engadir")
+            f.Controls.Find("Txt_parametro", True)(n).Text = valores(n, 0)
+            f.Controls.Find("Txt_normativa", True)(n).Text = valores(n, 1)
+            f.Controls.Find("Txt_proyecto", True)(n).Text = valores(n, 2)
+        Next
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
+        Assert.Equal("Plan xeral de Lugo", Caixa(f, "tbPlaneamiento").Text)
+        Assert.Equal({"Altura", "Ocupación"}, f.Controls.Find("Txt_parametro", True).Select(Function(c) c.Text).OrderBy(Function(t) t).ToArray())
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basi_normativa_urbanistica_valencia")
+        Assert.Contains("Plan xeral de Lugo", documento)
+        Assert.Contains("6,5 m", documento)
+        Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("45 %", documento)
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
