@@ -174,6 +174,51 @@ Public Class ProyectoBasicoTests
         Assert.Contains("45 %", documento)
     End Sub
 
+    Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
+        Return CType(Caixa(f, nome), controles.TextControl_01).TextControl
+    End Function
+
+    <Fact>
+    Public Sub Os_antecedentes_gardan_a_parcelacion_e_a_reforma_e_van_ao_documento()
+        principal.Novo_proxecto("Obra dos antecedentes")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_antecedentes")
+        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        Caixa(f, "tb_parcelacion").Text = "P-12"
+        CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked = True
+        Caixa(f, "tb_arq_reforma").Text = "Ana Pena"
+        Texto(f, "TextControl_011").Text = "Vivenda de 1960"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_antecedentes")
+        Assert.Equal("P-12", Caixa(f, "tb_parcelacion").Text)
+        Assert.True(CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked)
+        Assert.Equal("Ana Pena", Caixa(f, "tb_arq_reforma").Text)
+        Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
+        Assert.Contains("P-12", documento)
+        Assert.Contains("Ana Pena", documento)
+        Assert.Contains("Vivenda de 1960", documento)
+    End Sub
+
+    <Fact>
+    Public Sub O_equipamento_urbano_garda_os_servizos_e_o_texto_e_van_ao_documento()
+        principal.Novo_proxecto("Obra do equipamento")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel4")
+        CType(Caixa(f, "ck_1"), CheckBox).Checked = True
+        CType(Caixa(f, "ck_6"), CheckBox).Checked = True
+        Texto(f, "TextControl_011").Text = "Fosa séptica"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel4")
+        Assert.True(CType(Caixa(f, "ck_1"), CheckBox).Checked)
+        Assert.False(CType(Caixa(f, "ck_2"), CheckBox).Checked)
+        Assert.True(CType(Caixa(f, "ck_6"), CheckBox).Checked)
+        Assert.Equal("Fosa séptica", Texto(f, "TextControl_011").Text.TrimEnd())
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_equipamiento_urbano")
+        Assert.Contains(Caixa(f, "ck_1").Text, documento)
+        Assert.Contains("Fosa s\'e9ptica", documento, StringComparison.OrdinalIgnoreCase)
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
