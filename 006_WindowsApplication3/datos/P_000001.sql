@@ -108,6 +108,7 @@ CREATE TABLE Est_Bas_Seg_Sal_Tod_Equ_Val (Id_proyecto INT, Id_Relacionado INT, V
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Med_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Rie_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Com_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
+CREATE TABLE Est_Cim_Com_Tip_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Com_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Con_Cli_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
