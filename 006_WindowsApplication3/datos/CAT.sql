@@ -362,6 +362,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (88, 1, 'DB_HS_gal', '\01 Memoria\Justificativa', 'DB HS'),
  (89, 0, 'DB_SE_esp', '\01 Memoria\Justificativa', 'DB SE'),
  (89, 1, 'DB_SE_gal', '\01 Memoria\Justificativa', 'DB SE'),
+ (90, 0, 'Proy_Ejecucion_sistema_estructural_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
+ (90, 1, 'Proy_Ejecucion_sistema_estructural_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
  (91, 0, 'cumplimiento_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (91, 1, 'cumplimiento_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (92, 0, 'Proy_Ejecucion_sistema_acodicionamento_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema acodicionamento'),
