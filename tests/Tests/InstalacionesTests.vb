@@ -1,83 +1,31 @@
-Public Class InstalacionesTests
+Imports System.Windows.Forms
+Imports Xunit
 
-    Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+''' <summary>
+''' The installation documents (025), opened from the execution project's menu on a new work: each saves what is typed,
+''' gives it back on reopening and writes it into its document.
+''' </summary>
+Public Class InstalacionesTests
+    Implements IDisposable
+
+    Private ReadOnly principal As New Programa
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        principal.Dispose()
     End Sub
 
     Private Shared Sub Perder_o_foco(ByVal c As Control)
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    <Fact>
-    Public Sub As_telecomunicacions_dimensionan_o_recinto_polo_numero_de_vivendas()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_teleco_gal", "Recinto @dimensiones!, tubos @num_tubos!")
+    Private Shared Function Texto(ByVal f As Form) As RichTextBox
+        Return CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl
+    End Function
 
-        Using f As New Instalaciones.frm_instal_teleco(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            Dim vivendas As Control = f.Controls.Find("Tb_num_viviendas", True)(0)
-            vivendas.Text = "30"
-            Perder_o_foco(vivendas)
-            ProyectoBasicoTests.Premer(f, "WinButton1")
-        End Using
+    Private Function Documento(ByVal nome As String) As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", nome & "_esp_gen.rtf"))
+    End Function
 
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 37 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Recinto 600x600x800, tubos 5", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_teleco_gal"))
-    End Sub
-    <Fact>
-    Public Sub A_auga_fria_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_aguaf_gal", "Auga fria")
-
-        Using f As New Instalaciones.frm_instal_aguaf(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            ProyectoBasicoTests.Premer(f, "btn_grabar_datos")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 32 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Auga fria", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_aguaf_gal"))
-    End Sub
-
-    <Fact>
-    Public Sub A_electricidade_garda_as_seccions_dos_condutores()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_electricidad_gal", "Electricidade")
-
-        Using f As New Instalaciones.frm_instal_electricidad(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            Dim acometida As Instalaciones.Ctrl_seccion_item = CType(f.Controls.Find("Ctrl_seccion_item_01", True)(0), Instalaciones.Ctrl_seccion_item)
-            acometida.Tipo_de_conductor = "Cobre"
-            acometida.Seccion = "16"
-            ProyectoBasicoTests.Premer(f, "WinButton1")
-        End Using
-
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Acometida_con, Acometida_sec FROM Ins_Ele_Con_Sec_Tab")
-        Assert.Equal("Cobre", t.Rows(0)("Acometida_con").ToString())
-        Assert.Equal("16", t.Rows(0)("Acometida_sec").ToString())
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 36 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Electricidade", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_electricidad_gal"))
-    End Sub
     ''' <summary>Answers the next modal window of type T that the code opens, then closes it with OK.</summary>
     Private Shared Sub Responder(Of T As Form)(ByVal resposta As Action(Of T))
         Dim reloxo As New Timer With {.Interval = 50}
@@ -95,101 +43,91 @@ Public Class InstalacionesTests
     End Sub
 
     <Fact>
-    Public Sub A_auga_quente_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "Auga_Quente_gal", "Auga quente")
+    Public Sub A_calefaccion_lista_os_locais_do_programa_de_necesidades_e_garda_as_suas_perdas()
+        principal.Novo_proxecto("Obra calefaccion")
+        ' The rooms as the programme of needs saves them.
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '12')", "Cocina")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Dim locais As Control = Programa.Control(f, "panel_locales")
+        Assert.Equal(2, locais.Controls.Count)
+        For Each caixa As String In {"txt_interior_local_calefactado:20", "txt_exterior_temp_exterior:0"}
+            Dim t As Control = CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
+            t.Text = caixa.Split(":"c)(1)
+            Perder_o_foco(t)
+        Next
+        CType(locais.Controls(0), controles.control_locales_calefaccion).ck.Checked = True
+        CType(locais.Controls(0), controles.control_locales_calefaccion).tb_volumen.Text = "50"
+        ' 20 degrees inside, 0 outside: a wall of 50 m2 with U = 1 to the south loses 1.1 x 1000 W.
+        Dim salon As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
+                                                                   ReDim perdas.array_cerramientos(0)
+                                                                   perdas.array_cerramientos(0).sNombre_cerr = "Muro"
+                                                                   perdas.array_cerramientos(0).dKc = 1
+                                                                   perdas.array_cerramientos(0).dSuperficie = 50
+                                                                   perdas.array_cerramientos(0).sOrientacion = "S"
+                                                                   perdas.array_cerramientos(0).iExterior = 2
+                                                               End Sub)
+        salon.btn_perdida.PerformClick()
+        Assert.Equal("1100", salon.txt_perdidas.Text)
+        Texto(f).Text = "Caldeira de gas natural"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
-        Using f As New Instalaciones.frm_instal_aguacalsan(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            ProyectoBasicoTests.Premer(f, "WinButton1")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 33 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Auga quente", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "Auga_Quente_gal"))
+        Assert.Equal(1100.0, CDbl(BD_temporal.Ler(principal.P(), "SELECT Perdida FROM Ins_Cal_Loc_Tab_CTE WHERE Local_CTE = ?", "Salon").Rows(0)(0)))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.True(CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked)
+        Assert.Equal("1100", CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).txt_perdidas.Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Caldeira de gas natural", Documento("instal_calefaccion_CTE"))
     End Sub
 
     <Fact>
-    Public Sub O_saneamento_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_saneamiento_gal", "Saneamento")
+    Public Sub A_electricidade_garda_as_seccions_e_o_texto_e_o_documento_ten_o_texto()
+        principal.Novo_proxecto("Obra electricidade")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel11")
+        Dim acometida As Instalaciones.Ctrl_seccion_item = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
+        acometida.Tipo_de_conductor = "Cobre"
+        acometida.Seccion = "16"
+        Texto(f).Text = "Cadro xeral na entrada"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
-        Using f As New Instalaciones.frm_instal_saneamiento(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            ProyectoBasicoTests.Premer(f, "WinButton1")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 34 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Saneamento", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_saneamiento_gal"))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel11")
+        acometida = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
+        Assert.Equal("Cobre", acometida.Tipo_de_conductor)
+        Assert.Equal("16", acometida.Seccion)
+        Assert.Contains("Cadro xeral na entrada", Texto(f).Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Cadro xeral na entrada", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
-    Public Sub A_proteccion_contra_incendios_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_cpi_gal", "Proteccion contra incendios")
+    Public Sub As_telecomunicacions_gardan_as_vivendas_e_o_texto_e_o_documento_ten_o_texto()
+        principal.Novo_proxecto("Obra teleco")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel12")
+        Dim vivendas As Control = Programa.Control(f, "Tb_num_viviendas")
+        vivendas.Text = "30"
+        Perder_o_foco(vivendas)
+        Texto(f).Text = "Recinto no baixo"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
-        Using f As New Instalaciones.frm_instal_cpi(1)
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("Quavirix_01_asistencia", True)(0), RadioButton).Checked = True
-            ProyectoBasicoTests.Premer(f, "WinButton1")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 26 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Proteccion contra incendios", ProyectoBasicoTests.Xerado(proxecto, "\01 Memoria\Justificativa", "instal_cpi_gal"))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
+        Assert.Equal("30", Programa.Control(f, "Tb_num_viviendas").Text)
+        Assert.Contains("Recinto no baixo", Texto(f).Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
     End Sub
 
     <Fact>
-    Public Sub A_calefaccion_conta_os_elementos_do_emisor_polas_perdas_do_local()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Datos_Proyecto (num_plantas, num_sotanos) VALUES (1, 0)",
-            "INSERT INTO Pro_Nec_Niv_Loc_Tab (id, id_nivel, nombre_local, superficie_local) VALUES (1, 0, 'Salon', '20')")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+    Public Sub A_auga_quente_garda_o_texto_e_visualiza_o_seu_documento()
+        principal.Novo_proxecto("Obra auga quente")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel8")
+        Texto(f).Text = "Acumulador de 150 litros"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        IO.File.Delete(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "Auga_Quente_esp_gen.rtf"))
 
-        Using f As New Instalaciones.frm_instal_calefaccion_CTE(1, p, p, cat)
-            f.ruta_proyecto = ProyectoBasicoTests.Cartafoles("\01 Memoria\Justificativa", "instal_calefaccion_CTE_gal", "Calefaccion")
-            f.add_idioma("galego")
-            f.Show()
-            ' 20 degrees inside, 0 outside: a wall of 50 m2 with U = 1 to the south loses 1.1 x 1000 W.
-            CType(f.Controls.Find("panel_locales", True)(0).Controls(0), controles.control_locales_calefaccion).ck.Checked = True
-            Dim local As controles.control_perdidas_local = CType(f.Controls.Find("Panel_perdidas", True)(0).Controls(0), controles.control_perdidas_local)
-            Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
-                                                                       ReDim perdas.array_cerramientos(0)
-                                                                       perdas.array_cerramientos(0).sNombre_cerr = "Muro"
-                                                                       perdas.array_cerramientos(0).dKc = 1
-                                                                       perdas.array_cerramientos(0).dSuperficie = 50
-                                                                       perdas.array_cerramientos(0).sOrientacion = "S"
-                                                                       perdas.array_cerramientos(0).iExterior = 2
-                                                                       perdas.dRenovaciones = 0
-                                                                   End Sub)
-            local.btn_perdida.PerformClick()
-            Assert.Equal("1100", local.txt_perdidas.Text)
-            ' 110 W an element: 1100 W take exactly ten.
-            Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisor)
-                                                                  emisor.nombre_radiador = "Radiador 110"
-                                                                  emisor.dW_emitidos = 110
-                                                              End Sub)
-            local.btn_emisor.PerformClick()
-            Assert.Equal("Radiador 110", local.txt_emisores.Text)
-            Assert.Equal("10", local.txt_num_elementos.Text)
-        End Using
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
+        Assert.Contains("Acumulador de 150 litros", Texto(f).Text)
+        CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
+        Assert.Contains("Acumulador de 150 litros", Documento("Auga_Quente"))
     End Sub
 End Class

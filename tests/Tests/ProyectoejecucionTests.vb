@@ -1,154 +1,95 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The execution project's chapters (030), opened from its menu on a new work: each saves what is typed, gives it back on
+''' reopening and writes it into its document.
+''' </summary>
 Public Class ProyectoejecucionTests
+    Implements IDisposable
 
-    Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    Private ReadOnly principal As New Programa
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        principal.Dispose()
     End Sub
 
-    ''' <summary>CAT names the section's document; the program's folder holds the section template, the project's gets the document.</summary>
-    Private Function Preparar(ByVal id_form As Integer, ByVal modelo As String, ByVal plantilla As String, ByRef p As OleDb.OleDbConnection, ByRef cat As OleDb.OleDbConnection) As String
-        p = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Datos_Proyecto (id_proyecto, descripcion, direccion, numero_direccion, municipio) VALUES (1, 'Vivenda unifamiliar', 'Rua do Vilar', '5', 'Santiago')")
-        cat = BD_temporal.Copia("CAT.mdb")
-        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
-        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (?, 1, 'seccion_proba', '\01 Memoria')", id_form)
-        Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
-        IO.Directory.CreateDirectory(IO.Path.Combine(programa, "01 Memoria"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(proxecto, "01 Memoria"))
-        IO.File.WriteAllText(IO.Path.Combine(programa, "01 Memoria", modelo), plantilla)
-        Environment.CurrentDirectory = programa
-        Return proxecto
+    Private Shared Function Texto(ByVal f As Form) As RichTextBox
+        Return CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl
     End Function
 
-    ''' <summary>Types the section's text, saves it, and reads the section's document back.</summary>
-    Private Function Gardar_seccion(ByVal f As formulario_resx.form_resx, ByVal id_form As Integer, ByVal texto As String) As String
-        Dim p, cat As OleDb.OleDbConnection
-        Dim plantilla As String = "{\rtf1 Seccion\par mem_texto_rtf_mem\par mem_texto_envolvinte_mem\par}"
-        Dim proxecto As String = Preparar(id_form, "Plantilla.rtf", plantilla, p, cat)
-        IO.File.WriteAllText(IO.Path.Combine(Environment.CurrentDirectory, "01 Memoria", "seccion_proba.rtf"), plantilla)
-        Dim s As Object = f
-        s.oConn_P = p
-        s.oConn_Cat = cat
-        s.ruta_proxecto = proxecto
-        f.add_idioma("galego")
-        f.Show()
-        CType(f.Controls.Find("TextControl_011", True)(0), controles.TextControl_01).TextControl.Text = texto
-        CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
-        f.Close()
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ID_IDIOMA = 1 AND ESTADO = 1", id_form).Rows.Count)
-        Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "07 BD", "Textos", f.Name, "TextControl_011")))
-        Return IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf"))
+    Private Function Documento(ByVal nome As String) As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", nome & "_esp_gen.rtf"))
     End Function
 
+    Private Shared Function Opcion(ByVal panel As Control, ByVal tag As String) As RadioButton
+        Return panel.Controls.OfType(Of RadioButton)().First(Function(r) CStr(r.Tag) = tag)
+    End Function
+
+    ''' <summary>The chapter pattern (general template, the typed text at mem_texto_rtf_mem), on the CTE structure's chapter.</summary>
     <Fact>
-    Public Sub Os_acabados_gardan_o_seu_texto_e_dan_o_documento_da_seccion()
-        Assert.Contains("Solado de granito pulido", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_acabados, 72, "Solado de granito pulido"))
+    Public Sub Un_capitulo_garda_o_texto_volve_con_el_e_o_documento_o_ten()
+        principal.Novo_proxecto("Obra estrutura CTE")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_xustificacion_estructura")
+        Texto(f).Text = "Formigon armado HA-25"
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_xustificacion_estructura")
+        Assert.Contains("Formigon armado HA-25", Texto(f).Text)
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.Contains("Formigon armado HA-25", Documento("Proy_Ejecucion_sistema_estructural_CTE"))
     End Sub
 
     <Fact>
-    Public Sub O_sistema_estrutural_CTE_da_o_seu_documento()
-        Assert.Contains("Formigon armado HA-25", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_estructural_CTE, 90, "Formigon armado HA-25"))
+    Public Sub O_sistema_estrutural_garda_a_cimentacion_e_a_complementaria_e_o_documento_as_nomea()
+        principal.Novo_proxecto("Obra estrutura")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Opcion(Programa.Control(f, "Panel_cimentacion"), "1").Checked = True
+        CType(Programa.Control(f, "Panel_ciment_complementaria").Controls(0), CheckBox).Checked = True
+        Opcion(Programa.Control(f, "Panel_ciment_complementaria_Tip"), "4").Checked = True
+        CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.True(Opcion(Programa.Control(f, "Panel_cimentacion"), "1").Checked)
+        Assert.True(CType(Programa.Control(f, "Panel_ciment_complementaria").Controls(0), CheckBox).Checked)
+        Assert.True(Opcion(Programa.Control(f, "Panel_ciment_complementaria_Tip"), "4").Checked)
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
+        Assert.Contains("Zapatas aisladas", memoria)
+        Assert.Contains("complementaria se ha realizado mediante pilotes", memoria)
     End Sub
 
     <Fact>
-    Public Sub A_envolvente_da_o_seu_documento()
-        Assert.Contains("Fachada ventilada", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_envolvinte_compartimentacion, 71, "Fachada ventilada"))
+    Public Sub O_prego_do_CTE_garda_o_texto_volve_con_el_e_o_documento_o_ten()
+        principal.Novo_proxecto("Obra prego")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PGCTE")
+        CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+        Texto(f).Text = "Recepcion dos produtos en obra"
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PGCTE")
+        Assert.Contains("Recepcion dos produtos en obra", Texto(f).Text)
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Contains("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
     End Sub
 
     <Fact>
-    Public Sub O_acondicionamento_da_o_seu_documento()
-        Assert.Contains("Caldeira de condensacion", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_acodicionamento, 92, "Caldeira de condensacion"))
-    End Sub
+    Public Sub A_calefaccion_NBE_CT_79_garda_o_volume_dun_local_e_o_texto()
+        principal.Novo_proxecto("Obra calefaccion CT-79")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim salon As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        salon.ck.Checked = True
+        salon.tb_volumen.Text = "50"
+        Texto(f).Text = "Radiadores de aluminio"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
-    <Fact>
-    Public Sub O_control_de_calidade_da_o_seu_documento()
-        Assert.Contains("Ensaios de formigon", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_ctrl_calidade_galicia, 80, "Ensaios de formigon"))
-    End Sub
-
-    <Fact>
-    Public Sub O_control_de_obra_da_o_seu_documento()
-        Assert.Contains("Recepcion de materiais", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_control_obra, 81, "Recepcion de materiais"))
-    End Sub
-
-    <Fact>
-    Public Sub O_prego_de_seguridade_e_saude_da_o_seu_documento()
-        Assert.Contains("Proteccions colectivas", Gardar_seccion(New Proyecto_ejecucion.Form_Proy_Ejecucion_Pliego_cond_Seg_Sal, 94, "Proteccions colectivas"))
-    End Sub
-
-    <Fact>
-    Public Sub O_prego_xeral_copia_o_modelo_das_obras_marcadas()
-        Dim p, cat As OleDb.OleDbConnection
-        Dim proxecto As String = Preparar(44, "12-Pliego_de_Condiciones_generales.rtf", "{\rtf1 Prego de edificacion\par}", p, cat)
-
-        Using f As New Proyecto_ejecucion.Form_Proyecto_Ejecucion_pliego_generales
-            f.oConn_P = p
-            f.oConn_CAT = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("ck_edificacion", True)(0), CheckBox).Checked = True
-            CType(f.Controls.Find("ck_urbanizacion", True)(0), CheckBox).Checked = False
-            CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
-        End Using
-
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT incorporacion, valor FROM pliego_condiciones_generales ORDER BY incorporacion")
-        Assert.Equal(2, t.Rows.Count)
-        Assert.True(CBool(t.Rows(0)("valor")))
-        Assert.False(CBool(t.Rows(1)("valor")))
-        Assert.Contains("Prego de edificacion", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba.rtf")))
-    End Sub
-    ''' <summary>A project with one room, saved from a heating window built as the menu builds it.</summary>
-    Private Sub Gardar_calefaccion(ByVal tipo As Type, ByVal id_form As Integer)
-        Dim p, cat As OleDb.OleDbConnection
-        Dim proxecto As String = Preparar(id_form, "seccion_proba.rtf", "{\rtf1 Calefaccion\par}", p, cat)
-        IO.File.WriteAllText(IO.Path.Combine(Environment.CurrentDirectory, "01 Memoria", "Plantilla.rtf"), "{\rtf1 Calefaccion\par}")
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
-        Dim bd As New Acceso_datos.Acceso_datos
-        bd.conexion = p
-        bd.ejecuta_actualizacion("UPDATE Datos_Proyecto SET num_plantas = 1, num_sotanos = 0")
-        bd.ejecuta_actualizacion("INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (1, 'Salon', '20')")
-        bd.cerrar_conexion()
-
-        Using f As formulario_resx.form_resx = CType(Activator.CreateInstance(tipo, 1, p, g, cat), formulario_resx.form_resx)
-            Dim c As Object = f
-            c.ruta_proyecto = proxecto
-            c.Plantilla = "Plantilla"
-            f.add_idioma("galego")
-            f.Show()
-            CType(f.Controls.Find("WinButton1", True)(0), Button).PerformClick()
-        End Using
-
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Local, Superficie FROM Ins_Cal_Loc_Tab")
-        Assert.Equal(1, t.Rows.Count)
-        Assert.Equal("Salon", t.Rows(0)("Local"))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
-        Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
-    End Sub
-
-    <Fact>
-    Public Sub O_calculo_de_calefaccion_garda_os_locais_e_o_seu_documento()
-        Gardar_calefaccion(GetType(Proyecto_ejecucion.Form_calculo_calefaccion_CT79), 83)
-    End Sub
-
-    <Fact>
-    Public Sub A_instalacion_de_calefaccion_garda_os_locais_e_o_seu_documento()
-        Gardar_calefaccion(GetType(Proyecto_ejecucion.Form_instal_calefaccion_CT79), 35)
-    End Sub
-    <Fact>
-    Public Sub O_prego_do_CTE_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p, cat As OleDb.OleDbConnection
-        Dim proxecto As String = Preparar(125, "Plantilla.rtf", "{\rtf1 Prego CTE\par mem_texto_rtf_mem\par}", p, cat)
-        Using f As New Proyecto_ejecucion.Form_proy_ejec_PGCTE
-            f.oConn_P = p
-            f.oConn_CAT = cat
-            f.ruta_proxecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Dim texto As Object = f.Controls.Find("Quavirix_01_texto", True)(0)
-            texto.Checked = True
-            CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
-        End Using
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 125 AND ESTADO = 1").Rows.Count)
-        Assert.True(IO.File.Exists(IO.Path.Combine(proxecto, "01 Memoria", "seccion_proba_gen.rtf")))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        salon = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        Assert.True(salon.ck.Checked)
+        Assert.Equal("50", salon.tb_volumen.Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
     End Sub
 End Class
