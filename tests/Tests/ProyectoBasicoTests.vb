@@ -219,6 +219,31 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Fosa s\'e9ptica", documento, StringComparison.OrdinalIgnoreCase)
     End Sub
 
+    ''' <summary>
+    ''' A chapter window of one typed text and the general template (plantilla): the text is saved, comes back on reopening
+    ''' and stands in the chapter's document under its title.
+    ''' </summary>
+    Private Sub Capitulo(ByVal ligazon As String, ByVal documento As String)
+        principal.Novo_proxecto("Obra do capítulo")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", ligazon)
+        Texto(f, "TextControl_011").Text = "Vivenda unifamiliar illada"
+        Premer(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", ligazon)
+        Assert.Equal("Vivenda unifamiliar illada", Texto(f, "TextControl_011").Text.TrimEnd())
+        Assert.Contains("Vivenda unifamiliar illada", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", documento))
+    End Sub
+
+    <Fact>
+    Public Sub A_definicion_do_traballo_garda_o_seu_texto_e_o_pon_no_documento()
+        Capitulo("LinkLabel12", "Proyecto_Basico_def_trabajo")
+    End Sub
+
+    <Fact>
+    Public Sub A_sustentacion_do_edificio_garda_o_seu_texto_e_o_pon_no_documento()
+        Capitulo("Lkl_memoria_constructiva", "Proy_Basico_sustentacion_do_edificio")
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
