@@ -217,8 +217,8 @@ INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital, ZonaTermicaM
 INSERT INTO Municipios (CodigoProvincia, municipio) VALUES (15, 'A Coruña'), (15, 'Santiago de Compostela'), (27, 'Lugo'), (32, 'Ourense'), (36, 'Pontevedra'), (36, 'Vigo');
 -- the building types of Tipos_de_datos.Enumerados.Tipo_de_obras, which Proyectos.tipo_edificio holds
 INSERT INTO Tipo_edificacion (id, nombre) VALUES (1, 'vivienda'), (2, 'edificios de oficinas'), (3, 'edificios da administracion'), (4, 'hoteis'), (5, 'Centro de ensino'), (6, 'Centros sanitarios'), (7, 'Centros socio culturales'), (8, 'Centros deportivos'), (9, 'Estacions'), (10, 'Equipamentos en medio natural'), (11, 'locales comercias'), (12, 'Centros de produccion e artes gaficas'), (13, 'Naves Industriales');
-INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1);
-INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1);
+INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1), (2, 'Temperatura', 0), (2, 'Temperatura', 1);
+INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1), (2, 'Celsius', 1, 0), (2, 'Fahrenheit', 1, 0), (2, 'Kelvin', 1, 0), (2, 'Rankine', 1, 0), (2, 'Celsius', 1, 1), (2, 'Fahrenheit', 1, 1), (2, 'Kelvin', 1, 1), (2, 'Rankine', 1, 1);
 INSERT INTO meses (id_mes, id_idioma, nombre_mes) VALUES (1, 0, 'enero'), (2, 0, 'febrero'), (3, 0, 'marzo'), (4, 0, 'abril'), (5, 0, 'mayo'), (6, 0, 'junio'), (7, 0, 'julio'), (8, 0, 'agosto'), (9, 0, 'septiembre'), (10, 0, 'octubre'), (11, 0, 'noviembre'), (12, 0, 'diciembre'),
  (1, 1, 'xaneiro'), (2, 1, 'febreiro'), (3, 1, 'marzo'), (4, 1, 'abril'), (5, 1, 'maio'), (6, 1, 'xuño'), (7, 1, 'xullo'), (8, 1, 'agosto'), (9, 1, 'setembro'), (10, 1, 'outubro'), (11, 1, 'novembro'), (12, 1, 'decembro');
 INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
@@ -485,6 +485,57 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 44, 125),
  ('proxecto_basico_execucion', 1, 45, 80),
  ('proxecto_basico_execucion', 1, 46, 81);
+INSERT INTO Documentos_estudio_previo (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('estudo_previo', 1, 1, 12),
+ ('estudo_previo', 1, 2, 13),
+ ('estudo_previo', 1, 3, 14),
+ ('estudo_previo', 1, 4, 15),
+ ('estudo_previo', 1, 5, 23),
+ ('estudo_previo', 1, 6, 21);
+INSERT INTO Documentos_anteproyecto (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('anteproxecto', 1, 1, 12),
+ ('anteproxecto', 1, 2, 13),
+ ('anteproxecto', 1, 3, 14),
+ ('anteproxecto', 1, 4, 15),
+ ('anteproxecto', 1, 5, 23),
+ ('anteproxecto', 1, 6, 21);
+INSERT INTO Documentos_planos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('planos', 1, 1, 20),
+ ('planos', 1, 2, 84),
+ ('planos', 1, 3, 85),
+ ('planos', 1, 4, 86),
+ ('planos', 1, 5, 124);
+INSERT INTO Documentos_otros_documentos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('outros_documentos', 1, 1, 1),
+ ('outros_documentos', 1, 2, 18),
+ ('outros_documentos', 1, 3, 17),
+ ('outros_documentos', 1, 4, 4),
+ ('outros_documentos', 1, 5, 5),
+ ('outros_documentos', 1, 6, 6),
+ ('outros_documentos', 1, 7, 7),
+ ('outros_documentos', 1, 8, 9),
+ ('outros_documentos', 1, 9, 19),
+ ('outros_documentos', 1, 10, 57),
+ ('outros_documentos', 1, 11, 47),
+ ('outros_documentos', 1, 12, 48),
+ ('outros_documentos', 1, 13, 49),
+ ('outros_documentos', 1, 14, 50),
+ ('outros_documentos', 1, 15, 51),
+ ('outros_documentos', 1, 16, 52),
+ ('outros_documentos', 1, 17, 53),
+ ('outros_documentos', 1, 18, 54),
+ ('outros_documentos', 1, 19, 55);
+INSERT INTO Documentos_libro_del_edificio (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('libro_edificio', 1, 1, 105),
+ ('libro_edificio', 1, 2, 108),
+ ('libro_edificio', 1, 3, 112),
+ ('libro_edificio', 1, 4, 113),
+ ('libro_edificio', 1, 5, 116),
+ ('libro_edificio', 1, 6, 118),
+ ('libro_edificio', 1, 7, 47),
+ ('libro_edificio', 1, 8, 49),
+ ('libro_edificio', 1, 9, 51),
+ ('libro_edificio', 1, 10, 124);
 CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
 INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
  (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),
