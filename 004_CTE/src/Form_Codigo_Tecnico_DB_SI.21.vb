@@ -207,8 +207,62 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Cbx_P28_02_Ala_Aut_Incendios.Checked = .Medidas_activas_voluntarias_Alarma_automatica
             Cbx_P28_03_Ext_automatica.Checked = .Medidas_activas_voluntarias_Extincion_automatica
             Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(s.sectores(pos)))
+            Ccf_P28_04_Mat_sec_transversal.SelectedIndex = Array.IndexOf(P28_material_seccion, .sMaterial_da_seccion_transversal)
+            Ccf_P28_05_Mat_incendiado.SelectedIndex = Array.IndexOf(P28_material_incendiado, .sMaterial_incendiado)
+            Ccf_P28_07_Actividade.SelectedIndex = CInt(.Actividade_Q2q) - 1
+            Ccf_P28_09_Alt_evacuacion.SelectedIndex = Array.IndexOf(P28_altura, .sAltura_de_evacuacion_Qc)
+            Dim resistencias() As String = {.sResistencia_ao_lume_dos_elementos_estructurais_01, .sResistencia_ao_lume_dos_elementos_estructurais_02, .sResistencia_ao_lume_dos_elementos_estructurais_03, .sResistencia_ao_lume_dos_elementos_estructurais_04, .sResistencia_ao_lume_dos_elementos_estructurais_05}
+            Dim combos() As ComboBox = {Ccf_P28_03_Resistencia_01, Ccf_P28_03_Resistencia_02, Ccf_P28_03_Resistencia_03, Ccf_P28_03_Resistencia_04, Ccf_P28_03_Resistencia_05}
+            For i As Integer = 0 To 4
+                combos(i).SelectedIndex = Array.IndexOf(P28_resistencias, resistencias(i))
+            Next
         End With
         _cargando_P28 = False
+    End Sub
+
+    ' The lists of panel 28 and their coefficients, from DB-SI annex SI B: kc of the structural
+    ' material (table B.1; unprotected steel 13.7 O, with the opening factor O = Av h^0.5 / At), the
+    ' combustion factor m (0.8 for cellulosic materials, else 1), dq2 of the activity (table B.3), dc
+    ' of the evacuation height (table B.5) and dq1 of the sector's surface Af (table B.2, interpolated).
+    Private Shared ReadOnly P28_material_seccion() As String = {"Hormigón armado", "Acero protegido", "Acero sin proteger"}
+    Private Shared ReadOnly P28_material_incendiado() As String = {"Material celulósico (madera, papel, tejidos)", "Otro material"}
+    Private Shared ReadOnly P28_m() As Double = {0.8, 1.0}
+    Private Shared ReadOnly P28_actividade() As String = {"Sala de exposiciones, museo, piscina", "Oficinas, vivienda, hotel, fábrica de papel", "Fábrica de maquinaria y motores", "Laboratorio químico, taller de pintura", "Fábrica de artículos pirotécnicos o de pinturas"}
+    Private Shared ReadOnly P28_q2() As Double = {0.78, 1.0, 1.22, 1.44, 1.66}
+    Private Shared ReadOnly P28_altura() As String = {"Altura de evacuación descendente de menos de 15 m", "Altura de evacuación descendente entre 15 y 28 m o ascendente hasta 2,80 m", "Altura de evacuación descendente de más de 28 m o ascendente de más de 2,80 m"}
+    Private Shared ReadOnly P28_qc() As Double = {1.0, 1.5, 2.0}
+    Private Shared ReadOnly P28_Af() As Double = {25, 250, 2500, 5000, 10000}
+    Private Shared ReadOnly P28_q1() As Double = {1.1, 1.5, 1.9, 2.0, 2.13}
+    Private Shared ReadOnly P28_resistencias() As String = {"R 30", "R 60", "R 90", "R 120", "R 180", "R 240"}
+
+    Private Sub Encher_listas_P28()
+        If Ccf_P28_04_Mat_sec_transversal.Items.Count > 0 Then Exit Sub
+        For Each par As KeyValuePair(Of ComboBox, String()) In New Dictionary(Of ComboBox, String()) From { _
+                {Ccf_P28_04_Mat_sec_transversal, P28_material_seccion}, {Ccf_P28_05_Mat_incendiado, P28_material_incendiado}, _
+                {Ccf_P28_07_Actividade, P28_actividade}, {Ccf_P28_09_Alt_evacuacion, P28_altura}, _
+                {Ccf_P28_03_Resistencia_01, P28_resistencias}, {Ccf_P28_03_Resistencia_02, P28_resistencias}, {Ccf_P28_03_Resistencia_03, P28_resistencias}, _
+                {Ccf_P28_03_Resistencia_04, P28_resistencias}, {Ccf_P28_03_Resistencia_05, P28_resistencias}}
+            par.Key.Items.AddRange(par.Value)
+        Next
+    End Sub
+
+    ''' <summary>The coefficients of annex SI B for what the sector's lists chose (0 while one is not chosen).</summary>
+    Private Shared Sub Coeficientes_P28(ByRef s As Estructuras.Sector)
+        Dim i As Integer = Array.IndexOf(P28_material_seccion, s.sMaterial_da_seccion_transversal)
+        s.Coeficientes_de_aberturas_m1_2 = If(s.Superficie_total_da_envolvinte_At > 0, s.Superficie_das_aberturas_en_fachada_Av * Math.Sqrt(s.Altura_promedio_dos_ocos_verticais_h) / s.Superficie_total_da_envolvinte_At, 0)
+        s.Valor_material_da_seccion_transversal_Kc = If(i = 2, 13.7 * s.Coeficientes_de_aberturas_m1_2, If(i >= 0, 1.0, 0))
+        i = Array.IndexOf(P28_material_incendiado, s.sMaterial_incendiado)
+        s.Valor_material_incendiado_m = If(i >= 0, P28_m(i), 0)
+        i = CInt(s.Actividade_Q2q) - 1
+        s.Valor_actividade_Q2q = If(i >= 0 And i < P28_q2.Length, P28_q2(i), 0)
+        i = Array.IndexOf(P28_altura, s.sAltura_de_evacuacion_Qc)
+        s.Valor_Altura_de_evacuacion_Qc = If(i >= 0, P28_qc(i), 0)
+        Dim af As Double = Math.Min(Math.Max(s.Superficie_construida_do_solo_do_sector_Af, P28_Af(0)), P28_Af(P28_Af.Length - 1))
+        i = 0
+        While i < P28_Af.Length - 2 AndAlso af > P28_Af(i + 1)
+            i += 1
+        End While
+        s.Valor_superficie_Q1q = P28_q1(i) + (P28_q1(i + 1) - P28_q1(i)) * (af - P28_Af(i)) / (P28_Af(i + 1) - P28_Af(i))
     End Sub
 
     ''' <summary>
@@ -231,6 +285,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
 #Region "paneis 28, 30 e 31"
     Private Sub Cargar_idioma_Panel28(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Encher_listas_P28()
         Control_advertencia_P28_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P28_02, False, MsgBoxStyle.Information, "")
         For Each c As control_advertencia In New control_advertencia() {Control_advertencia_P28_01A, Control_advertencia_P28_01B, Control_advertencia_P28_01C, Control_advertencia_P28_01D, Control_advertencia_P28_01E}
             c.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P28_01, False, MsgBoxStyle.Information, "")
@@ -303,7 +358,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             .sMaterial_da_seccion_transversal = Ccf_P28_04_Mat_sec_transversal.Text
             .sMaterial_incendiado = Ccf_P28_05_Mat_incendiado.Text
             .sAltura_de_evacuacion_Qc = Ccf_P28_09_Alt_evacuacion.Text
+            .Actividade_Q2q = CType(Ccf_P28_07_Actividade.SelectedIndex + 1, Enumerados.Actividade_do_sector)
         End With
+        Coeficientes_P28(ss.sectores(pos))
         Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Text = CStr(Calcular_tempo_equivalente_de_exposicion_DB_SI(ss.sectores(pos)))
         Modificado = True
     End Sub
@@ -318,23 +375,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     End Sub
 
     ''' <summary>
-    ''' Changes in the rooms' exits, their lengths or the rooms of an installation leave the form
-    ''' to be saved.
+    ''' Changes in the rooms' exits go to the rooms (whose exits are saved and written in the
+    ''' document); they, their lengths or the rooms of an installation leave the form to be saved.
     ''' </summary>
     Private Sub Cambiaron_as_saidas(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal pos_s As Integer) Handles _
             Ctrl_saidas_recintos.Evento_cambiou_o_nome_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_o_tipo_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_os_ocupantes_dunha_saida
-        Modificado = True
+        Pasar_as_saidas(c, pos_r)
     End Sub
 
     Private Sub Cambiou_a_porta_dunha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal pos_s As Integer, ByVal valor As Boolean) Handles Ctrl_saidas_recintos.Evento_cambiou_a_porta_dunha_saida
-        Modificado = True
+        Pasar_as_saidas(c, pos_r)
     End Sub
 
     Private Sub Engadiuse_unha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal id_r As Integer) Handles Ctrl_saidas_recintos.Evento_Engadiuse_unha_saida
-        Modificado = True
+        Pasar_as_saidas(c, pos_r)
     End Sub
 
     Private Sub Eliminouse_unha_saida(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal id_r As Integer, ByVal id_s As Integer) Handles Ctrl_saidas_recintos.Evento_Eliminouse_unha_saida
+        Pasar_as_saidas(c, pos_r)
+    End Sub
+
+    Private Sub Pasar_as_saidas(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer)
+        Dim rs As Estructuras.Recintos_novos = Ctrl_recintos.Recintos
+        If rs.Recintos IsNot Nothing AndAlso pos_r > -1 AndAlso pos_r < rs.Recintos.Length Then
+            rs.Recintos(pos_r).Saidas = c.Recintos.Recintos(pos_r).Saidas
+            rs.Recintos(pos_r).iNumero_de_salidas = c.Recintos.Recintos(pos_r).iNumero_de_salidas
+        End If
         Modificado = True
     End Sub
 

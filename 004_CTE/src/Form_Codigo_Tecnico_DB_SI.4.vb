@@ -428,6 +428,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         'Cargar os sectores no Ctrl_listado_sectores
         Me.Ctrl_listado_sectores.sectores = Me.Ctrl_sectores.Elementos
+        If Me.pos_sector_listado_seleccionado > -1 Then Me.Ctrl_listado_sectores.Seleccionar_sector = Me.pos_sector_listado_seleccionado
 
         'Cargar os locais
         Cargar_os_locais_da_BD()
@@ -736,6 +737,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
 
         Me.Ctrl_listado_sectores.sectores = Me.Ctrl_sectores.Elementos
+        If Me.pos_sector_listado_seleccionado > -1 Then Me.Ctrl_listado_sectores.Seleccionar_sector = Me.pos_sector_listado_seleccionado
 
         ' Only a missing array is handled here; an empty one is covered by the Length checks in
         ' Actualizar_controis.
