@@ -451,7 +451,10 @@ Public Class frm_xestion_materiais_CTE
     ''' Saves the material shown in Materiales_nuevos: the row with its name is updated, or a new one is inserted.
     ''' </summary>
     Private Sub btn_guardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If txt_nombre_material.Text.Trim = "" Then Exit Sub
+        If txt_nombre_material.Text.Trim = "" Then
+            Me.mostrar_mensaje(146, True, MsgBoxStyle.Exclamation, "")
+            Exit Sub
+        End If
         Dim m As Tipos_de_datos.Estructuras.material
         m.nome = txt_nombre_material.Text
         m.tipo_material = ccf_tipo_material.Text

@@ -719,6 +719,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoPechesXestionMateriais_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionMateriais_CTE.Click
         Dim materiais As New CTE.frm_xestion_materiais_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        materiais.add_dir_idiomas(dir_idiomas)
+        materiais.add_idioma(idioma())
         materiais.ShowDialog()
     End Sub
 

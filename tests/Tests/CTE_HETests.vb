@@ -21,18 +21,34 @@ Public Class CTE_HETests
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
-    ''' <summary>Answers every message box the program shows while accion runs; gives their texts.</summary>
-    Friend Shared Function Avisos(ByVal accion As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs accion, during which each window the program opens modally gets the next of pasos (run
+    ''' beside it as the user acts on it) and each message is answered (any other window closed); gives the messages' texts.
+    ''' </summary>
+    Friend Shared Function Avisos(ByVal accion As Action, ByVal ParamArray pasos() As Action(Of Form)) As List(Of String)
         Dim textos As New List(Of String)
+        Dim paso As Integer = 0
+        Dim ultima As Form = Nothing
+        Dim pechadas As New List(Of Form)
         Dim reloxo As New Timer With {.Interval = 200}
         AddHandler reloxo.Tick, Sub()
-                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If x.Modal Then
-                                            Dim texto As FieldInfo = x.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                            textos.Add(If(texto Is Nothing, x.Text, CStr(texto.GetValue(x))))
-                                            x.Close()
-                                        End If
-                                    Next
+                                    Dim x As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Modal)
+                                    If x Is Nothing OrElse x Is ultima Then Exit Sub
+                                    Dim texto As FieldInfo = x.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                    Dim mensaxe As Boolean = texto IsNot Nothing OrElse TypeOf x Is Idiomas.Form_mensaxe
+                                    If pechadas.Contains(x) Then
+                                        x.Close()
+                                    ElseIf mensaxe OrElse paso >= pasos.Length Then
+                                        If TypeOf x Is Idiomas.Form_mensaxe Then textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                        If texto IsNot Nothing Then textos.Add(CStr(texto.GetValue(x)))
+                                        pechadas.Add(x)
+                                        x.Close()
+                                    Else
+                                        ultima = x
+                                        Dim p As Action(Of Form) = pasos(paso)
+                                        paso += 1
+                                        x.BeginInvoke(Sub() p(x))
+                                    End If
                                 End Sub
         reloxo.Start()
         Try
@@ -42,6 +58,22 @@ Public Class CTE_HETests
         End Try
         Return textos
     End Function
+
+    Private Sub Menu(ByVal elemento As String)
+        CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(elemento, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), MenuItem).PerformClick()
+        ' The thermal calculation makes the executable's folder current, which under the runner is not the working folder.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>A layer of the enclosure calculator: chosen in its drawing, named, and given its thickness (cm) and conductivity.</summary>
+    Private Shared Sub Capa(ByVal f As Form, ByVal n As Integer, ByVal nome As String, ByVal espesor As String, ByVal lambda As String)
+        CObj(Programa.Control(f, "pnl_Grafico_Dos_Peches")).activar_boton(n)
+        Dim caixa As Control = Programa.Control(f, "txt_nom_mat")
+        caixa.Text = nome
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {EventArgs.Empty})
+        Programa.Control(f, "txt_espesor").Text = espesor
+        Programa.Control(f, "txt_conductividad_material").Text = lambda
+    End Sub
 
     ''' <summary>A row of an envelope card takes the focus and gets its name, as when the user types it.</summary>
     Private Shared Sub Fila(ByVal ficha As Control, ByVal i As Integer, ByVal nome As String)
@@ -85,5 +117,40 @@ Public Class CTE_HETests
         Assert.Contains("12,50", documento)
         Assert.Contains("0,43", documento)
         Assert.Contains("Oficina", documento)
+    End Sub
+
+    <Fact>
+    Public Sub Un_peche_CTE_de_dúas_capas_gárdase_na_obra_coa_súa_U()
+        principal.Novo_proxecto("Obra peches")
+        Dim u As Double
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
+            Sub(xestion) CType(Programa.Control(xestion, "btn_nuevo_peche_obra"), Button).PerformClick(),
+            Sub(calculo)
+                Programa.Control(calculo, "lbl_nome_peche").Text = "Muro de dúas capas"
+                CType(Programa.Control(calculo, "Control_combo_flat1"), ComboBox).SelectedIndex = 1
+                Capa(calculo, 1, "Ladrillo perforado", "24", "0,6")
+                Capa(calculo, 2, "Lá mineral", "5", "0,04")
+                u = CType(calculo, CTE.Form_Calculo_Termico_Dos_Peches_CTE).peche.Kc
+                CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
+            End Sub,
+            Sub(xestion) xestion.Close())
+        Assert.Empty(avisos)
+        ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
+        Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
+        Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)
+        Dim capas As DataTable = BD_temporal.Ler(principal.P(), "SELECT nombre_material FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = 'Muro de dúas capas' ORDER BY posicion")
+        Assert.Equal({"Ladrillo perforado", "Lá mineral"}, capas.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Un_material_CTE_sen_nome_non_se_garda_e_dío()
+        principal.Novo_proxecto("Obra materiais")
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemEstudoPechesXestionMateriais_CTE"),
+            Sub(materiais)
+                CType(Programa.Control(materiais, "btn_nuevo"), Button).PerformClick()
+                CType(Programa.Control(materiais, "btn_guardar"), Button).PerformClick()
+            End Sub,
+            Sub(materiais) materiais.Close())
+        Assert.Equal({"Falta el nombre del material"}, avisos.ToArray())
     End Sub
 End Class
