@@ -40,4 +40,46 @@ Public Class CTE_HSTests
         Assert.Contains("Fachada sur", documento)
         Assert.Contains("Muro de soto", documento)
     End Sub
+
+    ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
+    <Theory>
+    <InlineData("Lkl_DB_HS", "Quavirix_P01_No", "btn_Grabar", 88)>
+    <InlineData("Lkl_DB_HS_S3", "Quavirix_P01_01_No", "btn_grabar_datos", 102)>
+    <InlineData("Lkl_DB_HS_S4", "Quavirix_P01_01_Si", "btn_grabar_datos", 103)>
+    <InlineData("Lkl_DB_SE", "Quavirix_P01_No", "btn_Grabar", 89)>
+    Public Sub Unha_seccion_garda_a_sua_resposta_e_o_seu_estado(ByVal ligazon As String, ByVal resposta As String, ByVal gardar As String, ByVal id_form As Integer)
+        principal.Novo_proxecto("Obra " & ligazon)
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", ligazon)
+        CType(Programa.Control(f, resposta), RadioButton).Checked = True
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, gardar), Button).PerformClick()))
+        Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon)
+        Assert.True(CType(Programa.Control(f, resposta), RadioButton).Checked)
+    End Sub
+
+    <Fact>
+    Public Sub Unha_fachada_toma_a_exposicion_ao_vento_e_o_grao_minimo_do_seu_sitio()
+        Using c As New CTE.Control_fachadas
+            c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
+            BD_temporal.Premer(c, "Lkl_Engadir")
+            CType(Programa.Control(c, "Ccf_tipo_terreo"), ComboBox).SelectedIndex = 4
+            CType(Programa.Control(c, "Ccf_zona_eolica"), ComboBox).SelectedIndex = 2
+            CType(Programa.Control(c, "Ccf_altura_edificio"), ComboBox).SelectedIndex = 1
+            CType(Programa.Control(c, "Ccf_zona_pluviometrica_promedios"), ComboBox).SelectedIndex = 1
+            Assert.Equal("V2", Programa.Control(c, "Txt_grado_de_exposicion_ao_vento").Text)
+            Assert.Equal("4", c.Fachadas.Fachadas(0).sGrao_impermeabilidade_CTE)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub O_HS2_garda_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
+        principal.Novo_proxecto("Obra HS2")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
+        Programa.Control(f, "Txt_ocupacion").Text = "4"
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+        Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 101 AND ESTADO = 1").Rows.Count)
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
+        Assert.Equal("4", Programa.Control(f, "Txt_ocupacion").Text)
+    End Sub
 End Class
