@@ -74,4 +74,95 @@ Public Class CTE_SITests
             Assert.Contains(texto, documento)
         Next
     End Sub
+
+    ''' <summary>
+    ''' The DB-SU window's designer code is one very large method: as in the program, where it runs on the main thread,
+    ''' the main window and its windows are built on a thread with the main thread's 8 MB stack, not on the runner's smaller one.
+    ''' </summary>
+    Private Shared Sub No_fio_principal(ByVal proba As Action(Of Programa))
+        Dim erro As Exception = Nothing
+        Dim fio As New Threading.Thread(Sub()
+                                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+                                            Try
+                                                Using p As New Programa
+                                                    proba(p)
+                                                End Using
+                                            Catch ex As Exception
+                                                erro = ex
+                                            End Try
+                                        End Sub, 8 * 1024 * 1024)
+        fio.SetApartmentState(Threading.ApartmentState.STA)
+        fio.Start()
+        fio.Join()
+        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+    End Sub
+
+    <Fact>
+    Public Sub O_risco_de_raio_do_DB_SU_sae_da_densidade_do_lugar_e_a_superficie_gardase()
+        No_fio_principal(Sub(p)
+                             p.Novo_proxecto("Obra SU")
+                             Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
+                             CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             ' Ne = Ng Ae C1 / 10^6, isolated building (C1 = 2); Ng is the site's (shown, not typed)
+                             Escoller(f, "Ccf_P35_01", 3)
+                             Programa.Control(f, "Txt_P35_Ae").Text = "5000"
+                             Dim ng As Double = Double.Parse(Programa.Control(f, "Txt_P35_Ng").Text)
+                             Assert.Equal(Format(ng * 5000 * 2 / 1000000.0, "#0.0000"), Programa.Control(f, "Txt_P35_Ne").Text)
+                             Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+                             Assert.Equal(1, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
+                             f = p.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
+                             Assert.Equal("5000", Programa.Control(f, "Txt_P35_Ae").Text)
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub O_DB_HR_pon_o_texto_no_seu_documento()
+        principal.Novo_proxecto("Obra HR")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HR")
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Illamento acustico"
+        Gardar(f)
+        Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 126 AND ESTADO = 1").Rows.Count)
+        Assert.Contains("Illamento acustico", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HR_esp_gen.rtf")))
+    End Sub
+
+    <Fact>
+    Public Sub Unha_porta_para_mais_de_50_persoas_cumpre_so_abatible_e_abrindo_cara_a_evacuacion()
+        Dim rs As New Tipos_de_datos.Estructuras.Recintos_novos
+        ReDim rs.Recintos(0)
+        rs.Recintos(0).Nome_recinto = "Aula"
+        rs.Recintos(0).iRecinto_num_persoas = 120
+        Using c As New CTE.Control_portas_de_evacuacion
+            c.Engadir_recinto(rs, 0)
+            BD_temporal.Premer(c, "Lkl_engadir")
+            Escoller(c, "Cbx_recinto", 0)
+            Escoller(c, "Cbx_tipo_de_porta", 1)
+            Dim porta As Tipos_de_datos.Estructuras.Porta_de_evacuacion = c.Portas_de_evacuacion.portas_de_evacuacion(0)
+            Assert.Equal(120, porta.iOcupacion)
+            Assert.Equal(Tipos_de_datos.Enumerados.Portas_de_evacuacion_num_persoas.persoas_ata_200, porta.eNum_persoas_porta_de_evacuacion)
+            Assert.False(porta.bCumpre_requisitos)
+
+            Escoller(c, "Cbx_tipo_de_porta", 0)
+            CType(Programa.Control(c, "Ckb_abre_no_sentido"), CheckBox).Checked = True
+            Assert.True(c.Portas_de_evacuacion.portas_de_evacuacion(0).bCumpre_requisitos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub O_ancho_minimo_dun_elemento_de_evacuacion_segue_a_sua_formula()
+        Using c As New CTE.Control_elemento_de_evacuacion_datos_DB_SI
+            Dim e As New Tipos_de_datos.Estructuras.Elemento_de_evacuacion
+            e.eTipo_elemento_de_evacuacion = Tipos_de_datos.Enumerados.Tipos_elementos_de_evacuacion.Porta
+            c.Elemento_de_evacuacion = e
+            Programa.Control(c, "Txt_P").Text = "100"
+            Assert.Equal(0.8, c.Elemento_de_evacuacion.dAnchura)
+            Programa.Control(c, "Txt_P").Text = "300"
+            Assert.Equal(1.5, c.Elemento_de_evacuacion.dAnchura)
+
+            e.eTipo_elemento_de_evacuacion = Tipos_de_datos.Enumerados.Tipos_elementos_de_evacuacion.Escaleira_protexida
+            c.Elemento_de_evacuacion = e
+            Programa.Control(c, "Txt_E").Text = "400"
+            Programa.Control(c, "Txt_S").Text = "40"
+            Assert.Equal(1.75, c.Elemento_de_evacuacion.dAnchura)
+        End Using
+    End Sub
 End Class
