@@ -153,4 +153,30 @@ Public Class CTE_HETests
             Sub(materiais) materiais.Close())
         Assert.Equal({"Falta el nombre del material"}, avisos.ToArray())
     End Sub
+
+    ''' <summary>An enclosure of one layer: 24 cm of a material of conductivity 0.6, in another project.</summary>
+    Private Shared Function Con_muro(ByVal mdb As String) As OleDb.OleDbConnection
+        Return BD_temporal.Copia(mdb,
+            "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro proba', '1.75', 1, '', '0.04', '0.13', 0)",
+            "INSERT INTO Cerramientos_Materiales_CTE (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro proba', 'Ladrillo proba', 1, 24, -16777216)",
+            "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, Color, Resistividad) VALUES ('Ladrillo proba', 0, 'Fabricas', 0.6, -16777216, '10')")
+    End Function
+
+    <Fact>
+    Public Sub Importar_un_peche_doutro_proxecto_trae_as_suas_capas()
+        Dim estudo As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
+        Dim outro As OleDb.OleDbConnection = Con_muro("P_000001.mdb")
+        Using f As New CTE.Form_Importar_Peches_o_estudo_CTE(estudo, outro)
+            f.Show()
+            Dim lista As ListView = CType(Programa.Control(f, "lst_peches_proxecto_out"), ListView)
+            lista.Items(0).Selected = True
+            CType(Programa.Control(f, "btn_engadir"), Button).PerformClick()
+            CType(Programa.Control(f, "btn_Aceptar"), Button).PerformClick()
+        End Using
+        Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM cerramiento_CTE WHERE nombre = 'Muro proba'").Rows.Count)
+        Dim capas As DataTable = BD_temporal.Ler(estudo, "SELECT nombre_material, espesor FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = 'Muro proba'")
+        Assert.Equal(1, capas.Rows.Count)
+        Assert.Equal("Ladrillo proba", capas.Rows(0)(0).ToString())
+        Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Ladrillo proba'").Rows.Count)
+    End Sub
 End Class
