@@ -373,6 +373,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (103, 1, 'DB_HS_S4_gal', '\01 Memoria\Justificativa', 'DB HS S4'),
  (105, 0, 'LE_Proyecto_esp', '\00 Documentos\Libro Edificio', 'LE Proyecto'),
  (105, 1, 'LE_Proyecto_gal', '\00 Documentos\Libro Edificio', 'LE Proyecto'),
+ (106, 0, 'LE_Agentes_esp', '\00 Documentos\Libro Edificio', 'LE Agentes'),
+ (106, 1, 'LE_Agentes_gal', '\00 Documentos\Libro Edificio', 'LE Agentes'),
  (108, 0, 'LE_InstalacionTermica_esp', '\00 Documentos\Libro Edificio', 'LE InstalacionTermica'),
  (108, 1, 'LE_InstalacionTermica_gal', '\00 Documentos\Libro Edificio', 'LE InstalacionTermica'),
  (112, 0, 'LE_SituacionJuridica_esp', '\00 Documentos\Libro Edificio', 'LE SituacionJuridica'),

@@ -37,7 +37,7 @@ Partial Public Class funciones
 
     ''' <summary>
     ''' Creates each directory level in turn. For example, "C:\a\b" checks and creates "C:", then
-    ''' "C:\a", then "C:\a\b". Only DirectorySeparatorChar splits the path, so "/" stays inside a
+    ''' "C:\a", then "C:\a\b"; the empty first piece of "/a/b" is skipped. Only DirectorySeparatorChar splits the path, so "/" stays inside a
     ''' piece.
     ''' </summary>
     Public Shared Sub crea_ruta(ByVal ruta As String)
@@ -49,7 +49,7 @@ Partial Public Class funciones
         Caminho = ""
         For i = 0 To v.Length - 1
             Caminho += v(i)
-            If Not System.IO.Directory.Exists(Caminho) Then
+            If Caminho <> "" AndAlso Not System.IO.Directory.Exists(Caminho) Then
                 System.IO.Directory.CreateDirectory(Caminho)
             End If
             ' The separator is added after the check, so each check sees a prefix without a
