@@ -351,7 +351,6 @@ Public Class frm_FacturaHonorarios
 
                 xml = xml & "<cliente_nombre>" & _
                     Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos & " " & _
                     Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos & "</cliente_nombre>"
                 xml = xml & "<cliente_domicilio>" & _
                     Me.Control_lista_axentes_cliente.Elementos(j).axente.direccion & "</cliente_domicilio>"
