@@ -274,7 +274,7 @@ Partial Public Class frmPrincipal
             ' associated with PDF files, and the Catch turns that into a message.
             System.Diagnostics.Process.Start(".\documentacion\VISADO - ANEXO EDIFICACION.pdf")
         Catch ex As Exception
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\RGTO VISADO II.doc", False)
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\VISADO - ANEXO EDIFICACION.pdf", False)
         End Try
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class frmPrincipal
         Try
             System.Diagnostics.Process.Start(".\documentacion\VISADO - ANEXO URBANISMO.pdf")
         Catch ex As Exception
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\RGTO VISADO II.doc", False)
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\VISADO - ANEXO URBANISMO.pdf", False)
         End Try
     End Sub
 #End Region

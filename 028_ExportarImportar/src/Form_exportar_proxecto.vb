@@ -273,7 +273,7 @@ Partial Public Class Form_exportar_proxecto
             ' Export needs at least one folder present on disk, since only those boxes are
             ' enabled, and at least one box checked.
             If chk_Memoria.Checked = False And chk_docAsociados.Checked = False And chk_dirObra.Checked = False Then
-                mostrar_mensaje(135, True)
+                mostrar_mensaje(136, True)
                 Exit Sub
             End If
             If txt_Arquivo.Text = "" Then
@@ -289,7 +289,7 @@ Partial Public Class Form_exportar_proxecto
             'chequeamos que o arquivo non esté xa creado
             If File.Exists(path_directorio_a_exportar_proxecto & Path.DirectorySeparatorChar & txt_Arquivo.Text) Then
                 ' Yes continues and overwrites the file, while No cancels the export.
-                If Idiomas.IdiomasUtilidades.MsgBox_mensaxe("143", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), MsgBoxStyle.YesNo, "", False) = MsgBoxResult.Ok Then
+                If Idiomas.IdiomasUtilidades.MsgBox_mensaxe("145", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), MsgBoxStyle.YesNo, "", False) = MsgBoxResult.Ok Then
                 Else
                     Exit Sub
                 End If

@@ -11,6 +11,19 @@ Public Class IdiomasTests
     End Sub
 
     <Fact>
+    Public Sub Os_titulos_dos_xestores_de_peches_e_as_negativas_da_exportacion_len_ben()
+        ' 142/143 are the closure managers' "(estudo)"/"(obra)" titles; the export asks and refuses with 145, 136, 133, 134.
+        For Each idioma As IdiomasUtilidades.Idiomas In {IdiomasUtilidades.Idiomas.espanol, IdiomasUtilidades.Idiomas.galego}
+            Assert.Equal("(obra)", IdiomasUtilidades.cargar_mensaxe("143", idioma))
+            Dim textos As New HashSet(Of String)
+            For Each n As String In {"133", "134", "135", "136", "145"}
+                Assert.True(textos.Add(IdiomasUtilidades.cargar_mensaxe(n, idioma)) AndAlso IdiomasUtilidades.cargar_mensaxe(n, idioma) <> "", n)
+            Next
+        Next
+        Assert.Equal("O arquivo xa existe. Desexa substituílo?", IdiomasUtilidades.cargar_mensaxe("145", IdiomasUtilidades.Idiomas.galego))
+    End Sub
+
+    <Fact>
     Public Sub A_pregunta_si_non_leva_os_botons_do_idioma_e_devolve_a_resposta()
         Dim botons As String = ""
         Dim reloxo As New Timer With {.Interval = 200}
