@@ -325,24 +325,37 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Hands the open project to a chapter window under the names its fields have (oConn_P,
-    ''' _conexionP or conexion_P for the project, likewise G and CAT, ruta_proyecto or ruta_proxecto,
-    ''' id_proyecto, nombre_proy, Plantilla).
+    ''' Hands the open project to a chapter window under the names its fields or writable properties
+    ''' have (oConn_P, _conexionP, conexion_P or oConexionP for the project, likewise G and CAT,
+    ''' ruta_proyecto or Ruta_proxecto, id_proyecto, nombre_proy, Plantilla, Tipo_de_obra, Tipo_de_colexio).
     ''' </summary>
     Private Sub pasar_datos_proxecto(ByVal formulario As Object)
-        For Each campo As Reflection.FieldInfo In formulario.GetType().GetFields()
+        Dim membros As New List(Of Reflection.MemberInfo)(formulario.GetType().GetFields())
+        membros.AddRange(formulario.GetType().GetProperties())
+        For Each membro As Reflection.MemberInfo In membros
             Dim valor As Object = Nothing
-            Select Case campo.Name.ToLower.Replace("_", "")
-                Case "oconnp", "conexionp" : valor = oConexion_Proyecto
-                Case "oconng", "conexiong" : valor = oConexion_G
+            Select Case membro.Name.ToLower.Replace("_", "")
+                Case "oconnp", "conexionp", "oconexionp" : valor = oConexion_Proyecto
+                Case "oconng", "conexiong", "oconexiong" : valor = oConexion_G
                 Case "oconncat", "conexioncat" : valor = oConexion_CAT
                 Case "rutaproyecto", "rutaproxecto", "rutaproyectoactual" : valor = ruta_proyectos
                 Case "idproyecto" : valor = id_proyecto
                 Case "nombreproy" : valor = nombre_proy
                 Case "plantilla" : valor = _plantilla
+                Case "tipodeobra" : valor = tipo_obra
+                Case "tipodecolexio" : valor = ObtenColexiodoProxecto()
                 Case Else : Continue For
             End Select
-            If campo.FieldType.IsAssignableFrom(valor.GetType) Then campo.SetValue(formulario, valor)
+            Dim campo As Reflection.FieldInfo = TryCast(membro, Reflection.FieldInfo)
+            Dim propiedade As Reflection.PropertyInfo = TryCast(membro, Reflection.PropertyInfo)
+            Dim tipo As Type = If(campo IsNot Nothing, campo.FieldType, propiedade.PropertyType)
+            If tipo.IsEnum Then valor = [Enum].ToObject(tipo, CInt(Val(CStr(valor))))
+            If valor Is Nothing OrElse Not tipo.IsAssignableFrom(valor.GetType) Then Continue For
+            If campo IsNot Nothing Then
+                campo.SetValue(formulario, valor)
+            ElseIf propiedade.CanWrite AndAlso propiedade.GetIndexParameters().Length = 0 Then
+                propiedade.SetValue(formulario, valor, Nothing)
+            End If
         Next
     End Sub
 
@@ -367,7 +380,12 @@ Partial Public Class frmPrincipal
                 If m_frmmenu_actual Is ofrm_menu_obra Then
                     abrir_capitulo(New Proyecto_ejecucion.Form_Direccion_obra_advertencias, opcion)
                 Else
-                    abrir_capitulo(New Estudio_Previo.Form_Estudio_Previo_advertencias, opcion)
+                    ' Its two texts are the working folder's advertencias\memoria_<language>.rtf and plano_<language>.rtf.
+                    Dim advertencias As New Estudio_Previo.Form_Estudio_Previo_advertencias
+                    advertencias.ruta_mem = "advertencias" & Path.DirectorySeparatorChar & "memoria"
+                    advertencias.ruta_plano = "advertencias" & Path.DirectorySeparatorChar & "plano"
+                    abrir_capitulo(advertencias, opcion)
+                    advertencias.recargar_formulario()
                 End If
             Case "advertencias final obra"
                 abrir_capitulo(New Proyecto_ejecucion.Form_Liquidacion_advertencias, opcion)
@@ -630,6 +648,7 @@ Partial Public Class frmPrincipal
         axentes.ConexionCAT = oConexion_CAT
         axentes.Ruta_proxectos = _ruta_proxectos
         axentes.Version = Version
+        axentes.Cargar_os_axentes_da_bd_na_lista()
         axentes.ShowDialog()
     End Sub
 
@@ -716,8 +735,11 @@ Partial Public Class frmPrincipal
     Private Sub modificar_proxecto(ByVal tipo As forms_comunes.tipo_datos_proxecto)
         Dim modificar As New forms_comunes.form_modificar_proxecto(oConexion_CAT, oConexion_Proyecto, oConexion_G, tipo)
         If modificar.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The open work's name and basements as saved; obtener_ubicacion reads the rest.
             obtener_ubicacion()
-            abrir_proxecto(ruta_proyectos)
+            nombre_proy = modificar.txt_nome_proxecto.Text
+            lbl_nome_proxecto.Text = nombre_proy
+            _num_sotos = CInt(modificar.txt_numero_sotos_proxecto.Text)
         End If
     End Sub
 
@@ -754,6 +776,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemUtilidadesConversionUnidades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesConversionUnidades.Click
         Dim conversion As New frm_conversion_unidades
+        conversion.add_dir_idiomas(dir_idiomas)
+        conversion.add_idioma(idioma())
         conversion.ShowDialog()
     End Sub
 
