@@ -54,6 +54,7 @@ Partial Public Class ficha_oficio_direccion
 
         oAcceso_datos.conexion = Me.oConexionP
         oData_set_fecha = oAcceso_datos.ejecuta_consulta("SELECT fecha FROM oficio_obra", error_txt)
+        If oData_set_fecha.Tables(0).Rows.Count > 0 Then DateTimePicker1.Value = CDate(oData_set_fecha.Tables(0).Rows(0).Item("fecha"))
 
         Control_lista_axentes_arquitecto.ConexionPrincipal = oConexionP
         Control_lista_axentes_cliente.ConexionPrincipal = Me.oConexionP
@@ -506,6 +507,8 @@ Partial Public Class ficha_oficio_direccion
         Gardar_datos_lista_axentes("Agentes_documentos_LOE", Me.Control_lista_axentes_cliente.Name, Me.Name, Me.Control_lista_axentes_cliente.Elementos, Me.oConexionP)
 
         Me.oAcceso_datos.conexion = Me.oConexionP
+        ' The one row the notice keeps is made on its first save.
+        If Me.oAcceso_datos.ejecuta_consulta("SELECT fecha FROM oficio_obra", error_txt).Tables(0).Rows.Count = 0 Then Me.oAcceso_datos.ejecuta_actualizacion("INSERT INTO oficio_obra (fecha) VALUES (NULL)")
         ' With no WHERE clause this sets fecha on every row of oficio_obra. The stored value is
         ' the short date text in the current culture's format.
         Me.error_txt = Me.oAcceso_datos.ejecuta_actualizacion("UPDATE oficio_obra SET " & " fecha=""" & Me.DateTimePicker1.Value.ToShortDateString & """")

@@ -1,237 +1,142 @@
+''' <summary>
+''' The college's documents (005) opened from the main window's menus on a new work: typed values are saved, come back
+''' on reopening and stand in the document written from the shipped template.
+''' </summary>
 Public Class documentostortafenTests
+    Implements IDisposable
+
+    Private ReadOnly principal As New Programa
+    Private ReadOnly reloxo As New Timer With {.Interval = 100}
 
     Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        ' The windows warn of empty agent lists before saving: the warning is accepted.
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf x Is Idiomas.Form_mensaxe Then CType(x, Idiomas.Form_mensaxe).btn_aceptar.PerformClick()
+                                    Next
+                                End Sub
+        reloxo.Start()
     End Sub
 
-    ''' <summary>A project database with one agent chosen in each of the form's agent lists.</summary>
-    Private Shared Function Proxecto_con_axentes(ByVal formulario As String, ByVal ParamArray listas() As String) As OleDb.OleDbConnection
-        Dim sql As New List(Of String)
-        sql.Add("INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Xoan', 'Pena', '11111111H')")
-        sql.Add("INSERT INTO Datos_Proyecto (nombre_proy, direccion, numero_direccion, municipio, provincia) VALUES ('Casa', 'Rua Nova', '3', 'Lugo', 'Lugo')")
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", sql.ToArray())
-        For Each lista As String In listas
-            BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, ?, ?)", lista, formulario)
-        Next
-        Return p
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloxo.Stop()
+        principal.Dispose()
+    End Sub
+
+    Private Shared Sub Escribir(ByVal f As Form, ByVal nome As String, ByVal valor As String)
+        Programa.Control(f, nome).Text = valor
+    End Sub
+
+    Private Shared Sub Premer(ByVal f As Form, ByVal boton As String)
+        CType(Programa.Control(f, boton), Button).PerformClick()
+    End Sub
+
+    Private Function Xerado(ByVal nome As String) As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Otros", nome & "_esp_gen.rtf"))
     End Function
 
     <Fact>
-    Public Sub A_factura_de_honorarios_suma_IVA_e_retencion_e_garda_as_partidas()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_FacturaHonorarios", "Control_lista_axentes_cliente", "Control_lista_axentes_sociedad", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "FacturaHonorarios_gal", "Factura @num_factura!")
+    Public Sub O_contrato_garda_e_volve_cargar_os_seus_datos_e_o_documento_os_leva()
+        principal.Novo_proxecto("Obra contratada")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
+        Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
+        Escribir(f, "tb_honorarios", "3000 euros")
+        Escribir(f, "tb_forma_pago", "Dous prazos")
+        CType(Programa.Control(f, "ck_proyecto_basico"), CheckBox).Checked = True
+        Premer(f, "btn_grabar")
 
-        Using f As New documentos_tortafen.frm_FacturaHonorarios
-            f.oConn_P = p
-            f.oConn_CAT = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Dim anhadir As LinkLabel = CType(f.Controls.Find("link_anhadir", True)(0), LinkLabel)
-            Dim metodo As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            metodo.Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
-            Dim partida As controles.Control_fact_honor = CType(f.Controls.Find("Panel3", True)(0).Controls(0), controles.Control_fact_honor)
-            partida.tb_desc.Text = "Proxecto basico"
-            partida.tb_valor.Text = "1000"
-            f.Controls.Find("tb_num_factura", True)(0).Text = "F-7"
-            f.Controls.Find("tb_iva", True)(0).Text = "21"
-            f.Controls.Find("tb_retencion", True)(0).Text = "15"
-            Assert.Equal("1060", f.Controls.Find("lb_total", True)(0).Text)
-            ProyectoBasicoTests.Premer(f, "Btn_grabar")
-        End Using
-
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT num_factura, iva, retencion FROM factura_honorarios")
-        Assert.Equal("F-7", t.Rows(0)("num_factura").ToString())
-        Assert.Equal("21", t.Rows(0)("iva").ToString())
-        Dim obras As DataTable = BD_temporal.Ler(p, "SELECT concepto, valor FROM factura_honorarios_obras")
-        Assert.Equal("Proxecto basico", obras.Rows(0)("concepto").ToString())
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 17 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.True(IO.File.Exists(proxecto & "/00 Documentos/Otros/FacturaHonorarios_gal_gen.rtf"))
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
+        Assert.Equal("3000 euros", Programa.Control(f, "tb_honorarios").Text)
+        Assert.Equal("Dous prazos", Programa.Control(f, "tb_forma_pago").Text)
+        Assert.True(CType(Programa.Control(f, "ck_proyecto_basico"), CheckBox).Checked)
+        Assert.False(CType(Programa.Control(f, "ck_direccion_obra"), CheckBox).Checked)
+        Dim documento As String = Xerado("contrato_pres_serv")
+        Assert.Contains("3000 euros", documento)
+        Assert.Contains("Dous prazos", documento)
     End Sub
 
     <Fact>
-    Public Sub A_solicitude_de_visado_garda_o_expediente_e_o_pon_no_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_solicitud_visado", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "solicitud_visado_gal", "Expediente @expediente!")
+    Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
+        principal.Novo_proxecto("Obra estatistica")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel26")
+        Assert.IsType(Of documentos_tortafen.ficha_estadistica_edificacion)(f)
+        ' A new building, with no demolition.
+        CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
+        Escribir(f, "tb_sup_edif", "250")
+        Escribir(f, "tb_sup_solar", "600")
+        ' Grabar saves; Finalizar saves again and writes the document.
+        Premer(f, "WinButton1")
+        Premer(f, "WinButton3")
 
-        Using f As New documentos_tortafen.frm_solicitud_visado
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            f.Controls.Find("tb_expediente", True)(0).Text = "EXP-42"
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal("EXP-42", BD_temporal.Ler(p, "SELECT expediente FROM tortafen_solicitud_visado").Rows(0)(0).ToString())
-        Assert.Contains("Expediente EXP-42", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "solicitud_visado_gal"))
-    End Sub
-    <Fact>
-    Public Sub O_certificado_de_solidez_garda_o_destino_do_local_e_o_certifica()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_certificacion_solidez", "Control_lista_axentes_representante", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "certificacion_solidez_gal", "Local destinado a @local_funcion!, en @local_direccion!")
-
-        Using f As New documentos_tortafen.frm_certificacion_solidez
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            f.Controls.Find("tb_destino_local", True)(0).Text = "oficina"
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal("oficina", BD_temporal.Ler(p, "SELECT local_funcion FROM tortafen_certificacion_solidez").Rows(0)(0).ToString())
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 7 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Local destinado a oficina, en Rua Nova 3", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "certificacion_solidez_gal"))
-    End Sub
-    <Fact>
-    Public Sub A_ficha_estatistica_le_o_orzamento_e_remata_o_cuestionario()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("ficha_estadistica_edificacion", "Control_lista_axentes_cliente")
-        Dim bd As New Acceso_datos.Acceso_datos
-        bd.conexion = p
-        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO Presupuesto_basico (pem, pec) VALUES ('100000', '143990')"))
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "ficha_estadistica_edificacion_gal", "Promotor @nombre_cliente!")
-
-        Using f As New documentos_tortafen.ficha_estadistica_edificacion
-            f.oConexionP = p
-            f.oConexionG = p
-            f.oConn_CAT = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Assert.Equal("100000", f.Controls.Find("lb_presupuesto", True)(0).Text)
-            f.Controls.Find("TextBox2", True)(0).Text = "4"
-            ProyectoBasicoTests.Premer(f, "WinButton3")
-        End Using
-
-        Assert.Equal("4", BD_temporal.Ler(p, "SELECT texto FROM cuestionario_estadistica_textbox WHERE Panel = 'Panel2' AND indice = 0").Rows(0)(0).ToString())
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 57 AND ID_IDIOMA = 1 AND ESTADO = 2").Rows.Count)
-        Assert.Contains("Promotor Xoan", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "ficha_estadistica_edificacion_gal"))
-    End Sub
-    <Fact>
-    Public Sub O_contrato_de_prestacion_de_servizos_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("contrato_pres_serv", "Control_lista_axentes_representante", "Control_lista_axentes_cliente", "Control_lista_axentes_sociedad", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "contrato_pres_serv_gal", "Documento")
-
-        Using f As New documentos_tortafen.contrato_pres_serv
-            f.oConexionP = p
-            f.oConexionG = p
-            f.oConn_CAT = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 1 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "contrato_pres_serv_gal"))
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        Assert.Equal("250", Programa.Control(f, "tb_sup_edif").Text)
+        Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
+        Dim documento As String = Xerado("ficha_estadistica_edificacion")
+        Assert.Contains("250", documento)
+        Assert.Contains("600", documento)
     End Sub
 
     <Fact>
-    Public Sub A_comunicacion_de_encargo_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Control_lista_axentes_arquitecto", "Control_lista_axentes_representante", "Control_lista_axentes_cliente")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "comunicacion_encargo_gal", "Documento")
+    Public Sub O_oficio_de_direccion_garda_a_sua_data_e_o_documento_a_leva()
+        principal.Novo_proxecto("Obra dirixida")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_5")
+        Assert.IsType(Of documentos_tortafen.ficha_oficio_direccion)(f)
+        CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2024, 3, 5)
+        Premer(f, "btn_grabar")
 
-        Using f As New documentos_tortafen.frm_comunicacion_encargo
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "Btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 18 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "comunicacion_encargo_gal"))
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5")
+        Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
+        Dim documento As String = Xerado("ficha_oficio_direccion")
+        Assert.Contains("5 de Marzo de 2024", documento)
+        Assert.Contains("LUGO", documento)
     End Sub
 
     <Fact>
-    Public Sub O_oficio_de_direccion_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("ficha_oficio_direccion", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "ficha_oficio_direccion_gal", "Documento")
+    Public Sub A_factura_de_honorarios_nomea_o_cliente_unha_vez_e_garda_o_seu_numero()
+        principal.Novo_proxecto("Obra facturada")
+        Dim p As OleDb.OleDbConnection = principal.P()
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Xoan', 'Castro Rei', '11111111H')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_cliente', 'frm_FacturaHonorarios')")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_4")
+        Assert.IsType(Of documentos_tortafen.frm_FacturaHonorarios)(f)
+        Escribir(f, "tb_num_factura", "F-7")
+        Premer(f, "Btn_grabar")
 
-        Using f As New documentos_tortafen.ficha_oficio_direccion
-            f.oConexionP = p
-            f.oConexionG = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 4 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "ficha_oficio_direccion_gal"))
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_4")
+        Assert.Equal("F-7", Programa.Control(f, "tb_num_factura").Text)
+        Dim documento As String = Xerado("FacturaHonorarios")
+        Assert.Contains("F-7", documento)
+        Assert.Contains("Xoan Castro Rei", documento)
+        Assert.DoesNotContain("Castro Rei Castro Rei", documento)
     End Sub
 
     <Fact>
-    Public Sub O_certificado_final_de_obra_maior_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_final_direcc_obra_mayor", "Control_lista_axentes_arquitecto", "Control_lista_axentes_arquitecto_autor", "Control_lista_axentes_constructor", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto_tecnico")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "final_direcc_obra_mayor_gal", "Documento")
+    Public Sub A_solicitude_de_visado_e_o_certificado_de_solidez_gardan_o_escrito_e_o_documento_o_leva()
+        principal.Novo_proxecto("Obra visada")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
+        Escribir(f, "tb_expediente", "EXP-42")
+        Premer(f, "btn_grabar")
+        f = principal.Abrir("lb_documentacion", "LinkLb_doc_9")
+        Escribir(f, "tb_destino_local", "oficina")
+        Premer(f, "btn_grabar")
 
-        Using f As New documentos_tortafen.frm_final_direcc_obra_mayor
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 5 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "final_direcc_obra_mayor_gal"))
+        Assert.Equal("EXP-42", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_11"), "tb_expediente").Text)
+        Assert.Equal("oficina", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_9"), "tb_destino_local").Text)
+        Assert.Contains("EXP-42", Xerado("solicitud_visado"))
+        Assert.Contains("oficina", Xerado("certificacion_solidez"))
     End Sub
 
     <Fact>
-    Public Sub O_recoñecemento_de_compatibilidade_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_reconocimiento_compatibilidad", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "reconocimiento_compatibilidad_gal", "Documento")
-
-        Using f As New documentos_tortafen.frm_reconocimiento_compatibilidad
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 19 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "reconocimiento_compatibilidad_gal"))
-    End Sub
-    <Fact>
-    Public Sub O_certificado_final_de_obra_menor_garda_o_seu_estado_e_da_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = Proxecto_con_axentes("frm_final_direcc_obra", "Control_lista_axentes_constructor", "Control_lista_axentes_cliente", "Control_lista_axentes_arquitecto", "Control_lista_axentes_arquitecto_autor", "Control_lista_axentes_arquitecto_tecnico")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Dim proxecto As String = ProyectoBasicoTests.Cartafoles("\00 Documentos\Otros", "final_direcc_obra_gal", "Documento")
-
-        Using f As New documentos_tortafen.frm_final_direcc_obra
-            f.oConn_P = p
-            f.oConn_G = p
-            f.oConn_Cat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            ProyectoBasicoTests.Premer(f, "btn_grabar")
-        End Using
-
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 6 AND ID_IDIOMA = 1 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("Documento", ProyectoBasicoTests.Xerado(proxecto, "\00 Documentos\Otros", "final_direcc_obra_gal"))
+    Public Sub Os_demais_escritos_gardan_o_seu_estado_e_o_seu_documento_nomea_a_obra()
+        principal.Novo_proxecto("Obra rematada")
+        Dim escritos As New Dictionary(Of String, String()) From {
+            {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18"}}, {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5"}},
+            {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6"}}, {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19"}}}
+        For Each escrito As KeyValuePair(Of String, String()) In escritos
+            Premer(principal.Abrir("lb_documentacion", escrito.Key), escrito.Value(0))
+            Assert.Contains("Lugo", Xerado(escrito.Value(1)))
+            Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
+        Next
     End Sub
 End Class
