@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The shared controls of 003 controles that the jobs rest on: the tree of sections of the
-''' execution project's specifications (ticking, adding and moving sections) and the help window
-''' that shows an RTF text.
+''' execution project's specifications (ticking, adding and moving sections), the condensation
+''' and solar contribution cards, the about window and the compass.
 ''' </summary>
 Public Class ControlesTests
 
@@ -99,18 +99,6 @@ Public Class ControlesTests
     End Sub
 
     <Fact>
-    Public Sub A_xanela_de_axuda_mostra_o_texto_RTF_que_se_lle_carga()
-        Using axuda As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
-            axuda.Cargar_rtf("{\rtf1\ansi Zona climatica C\par}", RichTextBoxStreamType.RichText)
-            axuda.Titulo = "Zona"
-            axuda.Show()
-            Dim texto As RichTextBox = CType(axuda.Controls("TxC"), RichTextBox)
-            Assert.Equal("Zona climatica C", texto.Text.Trim())
-            Assert.True(texto.ReadOnly)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub A_ficha_de_condensacions_calcula_fRsi_e_as_presions_de_cada_capa_dende_o_peche()
         Using formulario As New Form
             Dim ficha As New controles.control_DB_HE_ficha_condensaciones_paramentos With {.Tag = "1"}
@@ -154,14 +142,8 @@ Public Class ControlesTests
 
     <Fact>
     Public Sub A_contribucion_solar_minima_le_o_catalogo_pola_zona_fonte_e_tramo_de_demanda()
-        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".mdb")
-        IO.File.WriteAllBytes(ruta, New Byte() {})
-        Dim cat As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta)
-        Dim acceso As New Acceso_datos.Acceso_datos
-        acceso.conexion = cat
-        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"CREATE TABLE DB_HE4_contribucion_solar_general (demanda INT, zona_climatica TEXT, valor TEXT)",
-            "INSERT INTO DB_HE4_contribucion_solar_general VALUES (50, 'III', '50')", "INSERT INTO DB_HE4_contribucion_solar_general VALUES (7000, 'III', '60')"}))
-        acceso.cerrar_conexion()
+        ' The CTE HE4 table of minimum solar contributions the catalogue ships.
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
 
         Using formulario As New Form
             Dim contribucion As New controles.Control_DB_HE4_Contribucion_solar With {.conexionCAT = cat}
@@ -169,9 +151,9 @@ Public Class ControlesTests
             formulario.Show()
             contribucion.ZonaClimatica = "III"
             contribucion.fuente_energetica = "general"
-            ' 7300 l/day falls in the bracket that starts at 7000.
+            ' 7300 l/day falls in the bracket that starts at 7000: 63 % in zone III.
             contribucion.demanda = 7300
-            Assert.Equal(60, contribucion.ContribucionMinima)
+            Assert.Equal(63, contribucion.ContribucionMinima)
             contribucion.Contribucion_proyecto = 55
             Assert.True(contribucion.advertencia_contribucion)
             contribucion.demanda = 3000

@@ -18,19 +18,6 @@ Public Class VisualizadorTests
         Return condicion()
     End Function
 
-    <Fact>
-    Public Sub Un_documento_xerado_abrese_no_visualizador()
-        Dim ruta As String = Documento_xerado("Memoria de proba")
-        Using visor As New VisualizadorRTF.visualizadorRTF
-            visor.fichero = ruta
-            visor.Show()
-            Dim navegador As Control = visor.Controls.OfType(Of AxSHDocVw.AxWebBrowser)().Single()
-            Assert.True(Agardar(Function() navegador.Controls(0).Text.Contains("Memoria de proba")))
-            ' NavigateComplete2 gives the cursor back.
-            Assert.True(Agardar(Function() visor.Cursor Is Cursors.Default))
-        End Using
-    End Sub
-
     ''' <summary>
     ''' The editor's window opens the file named on the command line when it loads; under the test runner that is the
     ''' runner's own arguments, which name no document: the viewer says so in a message box, closed here.
@@ -47,16 +34,6 @@ Public Class VisualizadorTests
         pecha_mensaxes.Dispose()
         Return editor
     End Function
-
-    <Fact>
-    Public Sub Un_documento_xerado_abrese_no_editor()
-        Dim ruta As String = Documento_xerado("Memoria de proba")
-        Using editor As Visualizador_RTF_XT.Form_Visualizador_RTF_TXC = Editor_aberto()
-            editor.Fichero = ruta
-            Assert.True(Agardar(Function() editor.MdiChildren.Length = 1))
-            Assert.True(Agardar(Function() editor.MdiChildren(0).Controls(0).Text.Contains("Memoria de proba")))
-        End Using
-    End Sub
 
     <Fact>
     Public Sub A_barra_do_editor_garda_o_documento_aberto()

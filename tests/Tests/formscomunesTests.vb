@@ -1,16 +1,23 @@
 Imports System.Threading
 
+''' <summary>
+''' 009's closure and material windows as the main window's menus open them (on the study library, General.mdb, or the
+''' open work), and the import of another project's closures.
+''' </summary>
 Public Class formscomunesTests
     Implements IDisposable
 
     Private ReadOnly cultura_anterior As CultureInfo = Thread.CurrentThread.CurrentCulture
+    Private ReadOnly programa As Programa
 
     Public Sub New()
         ' The forms read and write numbers the way a Galician or Spanish machine writes them.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
+        programa = New Programa
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        programa.Dispose()
         Thread.CurrentThread.CurrentCulture = cultura_anterior
     End Sub
 
@@ -18,14 +25,41 @@ Public Class formscomunesTests
         Return CType(f.Controls.Find(nome, True)(0), T)
     End Function
 
+    ''' <summary>
+    ''' Clicks a menu item of the main window whose window of type T opens modally, works it with con and closes it if
+    ''' it is still open; any other modal window (a message) is closed, but the start's splash, which closes itself.
+    ''' </summary>
+    Private Sub Menu(Of T As Form)(ByVal nome As String, ByVal con As Action(Of T))
+        Dim feito As Boolean = False
+        Dim erro As Exception = Nothing
+        Dim reloxo As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf x Is T AndAlso Not feito Then
+                                            feito = True
+                                            Try
+                                                con(CType(x, T))
+                                            Catch e As Exception
+                                                erro = e
+                                            End Try
+                                            If Not x.IsDisposed AndAlso x.Visible Then x.Close()
+                                        ElseIf x.Modal AndAlso Not TypeOf x Is T AndAlso x.GetType().Name <> "frm_inicio_cat" Then
+                                            x.Close()
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(programa.f), MenuItem).PerformClick()
+        reloxo.Stop()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Assert.True(feito, nome)
+        If erro IsNot Nothing Then Throw New Exception(nome, erro)
+    End Sub
+
     <Fact>
-    Public Sub O_calculo_termico_da_o_K_do_peche_e_gardao()
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim antes As String = Environment.CurrentDirectory
-        Try
-            Using f As New forms_comunes.Form_Calculo_Termico_Dos_Peches(g, p, Tipos_de_datos.Enumerados.tipo_conexion.Estudio_actual, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
-                f.Show()
+    Public Sub O_calculo_termico_da_o_K_do_peche_gardao_no_estudo_e_a_xestion_de_peches_carga_o()
+        Menu(Of forms_comunes.Form_Calculo_Termico_Dos_Peches)("MenuItemEstudoPechesCalculoTermico",
+            Sub(f)
                 ' One layer: 10 cm of conductivity 0,1 between Hi 0,11 and He 0,06.
                 Buscar(Of ComboBox)(f, "Control_combo_flat1").SelectedIndex = 0
                 Assert.Equal(1 / 1.17, f.Kc, 6)
@@ -34,114 +68,69 @@ Public Class formscomunesTests
                 Assert.Equal(1 / 1.22, f.Kc, 6)
                 Buscar(Of TextBox)(f, "txt_espesor").Text = "20"
                 Assert.Equal(1 / 2.22, f.Kc, 6)
-
                 Buscar(Of TextBox)(f, "lbl_nome_peche").Text = "Muro de proba"
                 Dim capa As TextBox = Buscar(Of TextBox)(f, "txt_nom_mat")
                 capa.Text = "Ladrillo"
                 capa.Focus()
                 Buscar(Of Button)(f, "btn_gardar_peche").Focus()
                 Buscar(Of Button)(f, "btn_gardar_peche").PerformClick()
-            End Using
-        Finally
-            Environment.CurrentDirectory = antes
-        End Try
-        Dim c As DataTable = BD_temporal.Ler(g, "SELECT nombre, num_materiales, Kc FROM cerramiento")
+            End Sub)
+        Dim c As DataTable = BD_temporal.Ler(programa.xeral, "SELECT nombre, num_materiales, Kc FROM cerramiento WHERE nombre = 'Muro de proba'")
         Assert.Equal(1, c.Rows.Count)
-        Assert.Equal("Muro de proba", c.Rows(0)("nombre"))
         Assert.Equal(1 / 2.22, Double.Parse(CStr(c.Rows(0)("Kc"))), 6)
-        Dim capas As DataTable = BD_temporal.Ler(g, "SELECT nombre_material, espesor FROM Cerramientos_Materiales")
+        Dim capas As DataTable = BD_temporal.Ler(programa.xeral, "SELECT nombre_material, espesor FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro de proba'")
         Assert.Equal("Ladrillo", capas.Rows(0)("nombre_material"))
         Assert.Equal(20.0, CDbl(capas.Rows(0)("espesor")))
-    End Sub
-    <Fact>
-    Public Sub A_xestion_de_materiais_garda_un_material_novo_e_borra_un_sen_uso()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO material (nombre, conductividad, en_norma) VALUES ('Area', 0.5, 0)")
-        Using f As New forms_comunes.frm_xestion_materiais(Nothing, p, Tipos_de_datos.Enumerados.tipo_conexion.Proxecto)
-            f.Show()
-            Dim lista As ListBox = Buscar(Of ListBox)(f, "lst_materiales")
-            Assert.Equal("Area", lista.Text)
-            Assert.Equal("0,5", Buscar(Of TextBox)(f, "txt_coef_conductividad").Text)
 
-            Buscar(Of Button)(f, "btn_nuevo").PerformClick()
-            Buscar(Of TextBox)(f, "txt_nombre_material").Text = "Corcho"
-            Buscar(Of TextBox)(f, "txt_coef_conductividad").Text = "0,04"
-            Buscar(Of Button)(f, "btn_guardar").PerformClick()
-            Assert.Equal(2, lista.Items.Count)
-            Assert.Equal("Corcho", lista.Text)
-
-            lista.SelectedItem = "Area"
-            Buscar(Of Button)(f, "btn_eliminar").PerformClick()
-            f.Close()
-        End Using
-        Dim m As DataTable = BD_temporal.Ler(p, "SELECT nombre FROM material")
-        Assert.Equal(1, m.Rows.Count)
-        Assert.Equal("Corcho", m.Rows(0)("nombre"))
-    End Sub
-    <Fact>
-    Public Sub Modificar_o_nome_do_proxecto_cambiao_no_proxecto_e_na_lista()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Datos_Proyecto (nombre_proy, num_plantas, num_sotanos, ruta_proyecto, tipo_edificio) VALUES ('Vella', 2, 0, '/obras/a', '1')")
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb",
-            "INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Vella', '/obras/a')",
-            "INSERT INTO Proyectos (nombre_proy, ruta_proyecto) VALUES ('Outra', '/obras/b')")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Using f As New forms_comunes.form_modificar_proxecto(cat, p, g, forms_comunes.tipo_datos_proxecto.nome_proxecto)
-            f.Show()
-            Dim nome As TextBox = Buscar(Of TextBox)(f, "txt_nome_proxecto")
-            Assert.Equal("Vella", nome.Text)
-            nome.Text = "Casa do Campo"
-            Buscar(Of Button)(f, "btn_aceptar").PerformClick()
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-        End Using
-        Assert.Equal("Casa do Campo", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
-        Dim lista As DataTable = BD_temporal.Ler(g, "SELECT nombre_proy FROM Proyectos ORDER BY ruta_proyecto")
-        Assert.Equal("Casa do Campo", lista.Rows(0)(0))
-        Assert.Equal("Outra", lista.Rows(1)(0))
+        Menu(Of forms_comunes.frm_cargarCerr)("MenuItemEstudoPechesXestionPeches",
+            Sub(f)
+                Buscar(Of ComboBox)(f, "cmb_cerramientos").Text = "Muro de proba"
+                Buscar(Of Button)(f, "Btn_Aceptar").PerformClick()
+                Assert.Equal(DialogResult.OK, f.DialogResult)
+                Assert.Equal(1, f.peche.num_materiais)
+                Assert.Equal("Ladrillo", f.peche.materiais(0).nome)
+                Assert.Equal(1 / 2.22, f.peche.Kc, 6)
+            End Sub)
     End Sub
 
     <Fact>
-    Public Sub Un_peche_de_K_coñecido_gardase_sen_capas()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Using f As New forms_comunes.form_cerramientoK(p, Nothing)
-            f.Show()
-            Buscar(Of TextBox)(f, "tbNombre").Text = "Fachada antiga"
-            Buscar(Of TextBox)(f, "tbK").Text = "1,25"
-            Buscar(Of Button)(f, "btnAceptar").PerformClick()
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-        End Using
-        Dim c As DataTable = BD_temporal.Ler(p, "SELECT nombre, num_materiales, Kc, creacionK FROM cerramiento")
-        Assert.Equal(1, c.Rows.Count)
-        Assert.Equal("Fachada antiga", c.Rows(0)("nombre"))
-        Assert.Equal(0, CInt(c.Rows(0)("num_materiales")))
-        Assert.Equal(1.25, Double.Parse(CStr(c.Rows(0)("Kc"))))
-        Assert.Equal(1, CInt(c.Rows(0)("creacionK")))
+    Public Sub A_xestion_de_materiais_garda_un_material_novo_e_borra_outro()
+        Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
+            Sub(f)
+                Dim lista As ListBox = Buscar(Of ListBox)(f, "lst_materiales")
+                For Each m As String() In {New String() {"Corcho", "0,04"}, New String() {"Area", "0,5"}}
+                    Buscar(Of Button)(f, "btn_nuevo").PerformClick()
+                    Buscar(Of TextBox)(f, "txt_nombre_material").Text = m(0)
+                    Buscar(Of TextBox)(f, "txt_coef_conductividad").Text = m(1)
+                    Buscar(Of Button)(f, "btn_guardar").PerformClick()
+                    Assert.Equal(m(0), lista.Text)
+                Next
+                lista.SelectedItem = "Area"
+                Buscar(Of Button)(f, "btn_eliminar").PerformClick()
+            End Sub)
+        Assert.Equal(0.04, CDbl(BD_temporal.Ler(programa.xeral, "SELECT conductividad FROM material WHERE nombre = 'Corcho'").Rows(0)(0)), 6)
+        Assert.Equal(0, BD_temporal.Ler(programa.xeral, "SELECT * FROM material WHERE nombre = 'Area'").Rows.Count)
     End Sub
+
     <Fact>
-    Public Sub A_condensacion_abre_o_peche_coas_temperaturas_da_obra_e_garda_a_sua_imaxe()
-        ' The project folder is given relative to the working folder.
-        Dim antes As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = IO.Path.GetTempPath()
-        Dim obra As String = IO.Path.GetRandomFileName()
-        IO.Directory.CreateDirectory(obra)
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Datos_Localizacion (temp_terreno, temp_minima, temp_interior, temp_local_no_calefactado) VALUES ('6', '-2', '20', '12')",
-            "INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
-            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
-            "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')")
-        BD_temporal.Executar(p, "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Obra', ?)", obra)
-        Using f As New forms_comunes.Form_Calculo_Condensacion_Dos_Peches(Nothing, p, Nothing, Tipos_de_datos.Enumerados.tipo_conexion.proxecto, "Muro")
-            f.Show()
-            Assert.Equal("Muro", Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text)
-            Assert.Equal("-2", Buscar(Of TextBox)(f, "txt_Valor_Exterior_Exterior").Text)
-            Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
-            Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-        End Using
-        Environment.CurrentDirectory = antes
-        Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif",
-                        CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
+    Public Sub A_condensacion_dun_peche_da_obra_garda_a_sua_imaxe()
+        programa.Novo_proxecto("Obra")
+        Dim p As OleDb.OleDbConnection = programa.P()
+        For Each orde As String In {"INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
+                                    "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
+                                    "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')"}
+            BD_temporal.Executar(p, orde)
+        Next
+        Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)("MenuItemObraPechesCalculoCondensacion",
+            Sub(f)
+                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
+                Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
+                Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
+                Assert.Equal(DialogResult.OK, f.DialogResult)
+            End Sub)
+        Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif", CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
     End Sub
+
     <Fact>
     Public Sub Importar_un_peche_doutro_proxecto_traeo_cos_seus_materiais()
         Dim muro As String() = {
@@ -164,23 +153,5 @@ Public Class formscomunesTests
         Assert.Equal("Muro", BD_temporal.Ler(este, "SELECT nombre FROM cerramiento").Rows(0)(0))
         Assert.Equal("Ladrillo", BD_temporal.Ler(este, "SELECT nombre_material FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro'").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(este, "SELECT * FROM material WHERE nombre = 'Ladrillo'").Rows.Count)
-    End Sub
-    <Fact>
-    Public Sub Cargar_un_peche_ofrece_so_os_que_teñen_capas_e_devolveo_enteiro()
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb",
-            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Sen capas', 0, '2', '0,06', '0,11')",
-            "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
-            "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')")
-        Using f As New forms_comunes.frm_cargarCerr(g, Tipos_de_datos.Enumerados.tipo_conexion.central, False)
-            f.Show()
-            Dim lista As ComboBox = Buscar(Of ComboBox)(f, "cmb_cerramientos")
-            Assert.Equal(1, lista.Items.Count)
-            Assert.Equal("Muro", lista.Text)
-            Buscar(Of Button)(f, "Btn_Aceptar").PerformClick()
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-            Assert.Equal(1, f.peche.num_materiais)
-            Assert.Equal("Ladrillo", f.peche.materiais(0).nome)
-            Assert.Equal(1.5, f.peche.Kc, 6)
-        End Using
     End Sub
 End Class

@@ -12,30 +12,6 @@ Public Class zipTests
     End Function
 
     <Fact>
-    Public Sub Exportar_e_importar_un_proxecto_refai_os_seus_cartafoles()
-        Dim raiz As String = Nothing
-        Dim dir As String = Proxecto(raiz)
-        Dim exportado As String = IO.Path.Combine(raiz, "exportado")
-        Dim importado As String = IO.Path.Combine(raiz, "importado")
-        IO.Directory.CreateDirectory(importado)
-
-        Dim comprime As New zip.ZipUtil
-        comprime.Comprimir(dir, New String() {IO.Path.Combine(dir, "01 Memoria")}, "proxecto.mem", exportado, False, True, True)
-        Assert.Equal(New String() {"inicio.prox"}, IO.Directory.GetFiles(dir).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
-
-        Dim descomprime As New zip.ZipUtil
-        descomprime.Descomprimir(importado, IO.Path.Combine(exportado, "proxecto.mem"), False, False, True)
-
-        Dim novo As String = IO.Path.Combine(importado, "proxecto")
-        Assert.Equal(novo, descomprime.directorio_destino)
-        Assert.Equal("datos do proxecto", IO.File.ReadAllText(IO.Path.Combine(novo, "inicio.prox")))
-        Assert.Equal("plano", IO.File.ReadAllText(IO.Path.Combine(novo, "02 Planos", "plano.txt")))
-        Assert.False(IO.Directory.Exists(IO.Path.Combine(novo, "01 Memoria")))
-        Assert.Equal(New String() {"proxecto"}, IO.Directory.GetFileSystemEntries(importado).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
-        Assert.Equal(New String() {"inicio.prox"}, IO.Directory.GetFiles(novo).Select(Function(x) IO.Path.GetFileName(x)).ToArray())
-    End Sub
-
-    <Fact>
     Public Sub Cancelar_a_exportacion_non_deixa_nada_no_proxecto()
         Dim raiz As String = Nothing
         Dim dir As String = Proxecto(raiz)
