@@ -13,7 +13,9 @@ Public Class CrearMemoriaTests
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                            If TypeOf f Is Crear_Memoria.form_portada Then
+                                            If Not f.Visible Then
+                                                Continue For
+                                            ElseIf TypeOf f Is Crear_Memoria.form_portada Then
                                                 reloxo.Stop()
                                                 CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
                                                 reloxo.Start()

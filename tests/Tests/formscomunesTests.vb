@@ -35,7 +35,7 @@ Public Class formscomunesTests
         Dim reloxo As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If TypeOf x Is T AndAlso Not feito Then
+                                        If TypeOf x Is T AndAlso x.Visible AndAlso Not feito Then
                                             feito = True
                                             Try
                                                 con(CType(x, T))
@@ -43,7 +43,7 @@ Public Class formscomunesTests
                                                 erro = e
                                             End Try
                                             If Not x.IsDisposed AndAlso x.Visible Then x.Close()
-                                        ElseIf x.Modal AndAlso Not TypeOf x Is T AndAlso x.GetType().Name <> "frm_inicio_cat" Then
+                                        ElseIf x.Modal AndAlso x.Visible AndAlso Not TypeOf x Is T AndAlso x.GetType().Name <> "frm_inicio_cat" Then
                                             x.Close()
                                         End If
                                     Next
