@@ -205,6 +205,7 @@ CREATE TABLE Ins_Tel_Inf_Rtv_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE 
 CREATE TABLE Ins_Tel_Nor_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Ins_Tel_Obj_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Ins_Tel_Ser_Pre_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE LE_Gestion_Residuos (Codigo TEXT(50) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Nivel INT);
 CREATE TABLE LibroEdificioEficiencia_Tablas (tipo_edificio TEXT COLLATE NOCASE, num_tabla TEXT COLLATE NOCASE, compacidad TEXT COLLATE NOCASE, texto_tabla_zona TEXT COLLATE NOCASE, opcion TEXT COLLATE NOCASE, texto_compacidad TEXT COLLATE NOCASE, calefaccion1 TEXT COLLATE NOCASE, calefaccion2 TEXT COLLATE NOCASE, calefaccion3 TEXT COLLATE NOCASE, calefaccion4 TEXT COLLATE NOCASE, calefaccion5 TEXT COLLATE NOCASE, calefaccion6 TEXT COLLATE NOCASE, calefaccion7 TEXT COLLATE NOCASE, calefaccion8 TEXT COLLATE NOCASE, calefaccion9 TEXT COLLATE NOCASE, refrigeracion1 TEXT COLLATE NOCASE, refrigeracion2 TEXT COLLATE NOCASE, refrigeracion3 TEXT COLLATE NOCASE, acs1 TEXT COLLATE NOCASE, acs2 TEXT COLLATE NOCASE, acs3 TEXT COLLATE NOCASE, acs4 TEXT COLLATE NOCASE);
 CREATE TABLE meses (id_mes INT, id_idioma INT, nombre_mes TEXT(50) COLLATE NOCASE);
 CREATE TABLE Municipios (CodigoProvincia INT, municipio TEXT(255) COLLATE NOCASE, Aceleracion_sismica DOUBLE);
@@ -216,6 +217,64 @@ INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital, ZonaTermicaM
 INSERT INTO Municipios (CodigoProvincia, municipio) VALUES (15, 'A Coruña'), (15, 'Santiago de Compostela'), (27, 'Lugo'), (32, 'Ourense'), (36, 'Pontevedra'), (36, 'Vigo');
 -- the building types of Tipos_de_datos.Enumerados.Tipo_de_obras, which Proyectos.tipo_edificio holds
 INSERT INTO Tipo_edificacion (id, nombre) VALUES (1, 'vivienda'), (2, 'edificios de oficinas'), (3, 'edificios da administracion'), (4, 'hoteis'), (5, 'Centro de ensino'), (6, 'Centros sanitarios'), (7, 'Centros socio culturales'), (8, 'Centros deportivos'), (9, 'Estacions'), (10, 'Equipamentos en medio natural'), (11, 'locales comercias'), (12, 'Centros de produccion e artes gaficas'), (13, 'Naves Industriales');
+INSERT INTO LE_Gestion_Residuos (Codigo, Descripcion, Nivel) VALUES
+ ('17 05 04', 'Tierra y piedras distintas de las especificadas en el código 17 05 03.', 1),
+ ('17 05 06', 'Lodos de drenaje distintos de los especificados en el código 17 05 05.', 1),
+ ('17 05 08', 'Balasto de vías férreas distinto del especificado en el código 17 05 07.', 1),
+ ('17 03 02', 'Mezclas bituminosas distintas de las especificadas en el código 17 03 01.', 2),
+ ('17 02 01', 'Madera.', 2),
+ ('17 04 01', 'Cobre, bronce, latón.', 2),
+ ('17 04 02', 'Aluminio.', 2),
+ ('17 04 03', 'Plomo.', 2),
+ ('17 04 04', 'Zinc.', 2),
+ ('17 04 05', 'Hierro y acero.', 2),
+ ('17 04 06', 'Estaño.', 2),
+ ('17 04 07', 'Metales mezclados.', 2),
+ ('17 04 11', 'Cables distintos de los especificados en el código 17 04 10.', 2),
+ ('20 01 01', 'Papel y cartón.', 2),
+ ('17 02 03', 'Plástico.', 2),
+ ('17 02 02', 'Vidrio.', 2),
+ ('17 08 02', 'Materiales de construcción a partir de yeso distintos de los especificados en el código 17 08 01.', 2),
+ ('01 04 08', 'Residuos de grava y rocas trituradas distintos de los mencionados en el código 01 04 07.', 2),
+ ('01 04 09', 'Residuos de arena y arcillas.', 2),
+ ('17 01 01', 'Hormigón.', 2),
+ ('17 01 02', 'Ladrillos.', 2),
+ ('17 01 03', 'Tejas y materiales cerámicos.', 2),
+ ('17 01 07', 'Mezclas de hormigón, ladrillos, tejas y materiales cerámicos distintas de las especificadas en el código 17 01 06.', 2),
+ ('17 09 04', 'Residuos mezclados de construcción y demolición distintos de los especificados en los códigos 17 09 01, 17 09 02 y 17 09 03.', 2),
+ ('20 02 01', 'Residuos biodegradables.', 2),
+ ('20 03 01', 'Mezclas de residuos municipales.', 2),
+ ('17 01 06*', 'Mezclas, o fracciones separadas, de hormigón, ladrillos, tejas y materiales cerámicos que contienen sustancias peligrosas.', 2),
+ ('17 02 04*', 'Vidrio, plástico y madera que contienen sustancias peligrosas o están contaminados por ellas.', 2),
+ ('17 03 01*', 'Mezclas bituminosas que contienen alquitrán de hulla.', 2),
+ ('17 03 03*', 'Alquitrán de hulla y productos alquitranados.', 2),
+ ('17 04 09*', 'Residuos metálicos contaminados con sustancias peligrosas.', 2),
+ ('17 04 10*', 'Cables que contienen hidrocarburos, alquitrán de hulla y otras sustancias peligrosas.', 2),
+ ('17 06 01*', 'Materiales de aislamiento que contienen amianto.', 2),
+ ('17 06 03*', 'Otros materiales de aislamiento que consisten en, o contienen, sustancias peligrosas.', 2),
+ ('17 06 05*', 'Materiales de construcción que contienen amianto.', 2),
+ ('17 08 01*', 'Materiales de construcción a partir de yeso contaminados con sustancias peligrosas.', 2),
+ ('17 09 01*', 'Residuos de construcción y demolición que contienen mercurio.', 2),
+ ('17 09 02*', 'Residuos de construcción y demolición que contienen PCB.', 2),
+ ('17 09 03*', 'Otros residuos de construcción y demolición (incluidos los residuos mezclados) que contienen sustancias peligrosas.', 2),
+ ('17 06 04', 'Materiales de aislamiento distintos de los especificados en los códigos 17 06 01 y 17 06 03.', 2),
+ ('17 05 03*', 'Tierra y piedras que contienen sustancias peligrosas.', 2),
+ ('17 05 05*', 'Lodos de drenaje que contienen sustancias peligrosas.', 2),
+ ('17 05 07*', 'Balasto de vías férreas que contiene sustancias peligrosas.', 2),
+ ('15 02 02*', 'Absorbentes, materiales de filtración, trapos de limpieza y ropas protectoras contaminados por sustancias peligrosas.', 2),
+ ('13 02 05*', 'Aceites minerales no clorados de motor, de transmisión mecánica y lubricantes.', 2),
+ ('13 07 03*', 'Otros combustibles (incluidas mezclas).', 2),
+ ('16 01 07*', 'Filtros de aceite.', 2),
+ ('15 01 10*', 'Envases que contienen restos de sustancias peligrosas o están contaminados por ellas.', 2),
+ ('16 06 01*', 'Baterías de plomo.', 2),
+ ('16 06 03*', 'Pilas que contienen mercurio.', 2),
+ ('16 06 04', 'Pilas alcalinas (excepto 16 06 03).', 2),
+ ('20 01 21*', 'Tubos fluorescentes y otros residuos que contienen mercurio.', 2),
+ ('08 01 11*', 'Residuos de pintura y barniz que contienen disolventes orgánicos u otras sustancias peligrosas.', 2),
+ ('14 06 03*', 'Otros disolventes y mezclas de disolventes.', 2),
+ ('07 07 01*', 'Líquidos de limpieza y licores madre acuosos.', 2),
+ ('16 05 04*', 'Gases en recipientes a presión (incluidos los halones) que contienen sustancias peligrosas.', 2),
+ ('08 04 09*', 'Residuos de adhesivos y sellantes que contienen disolventes orgánicos u otras sustancias peligrosas.', 2);
 INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1);
 INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1);
 INSERT INTO meses (id_mes, id_idioma, nombre_mes) VALUES (1, 0, 'enero'), (2, 0, 'febrero'), (3, 0, 'marzo'), (4, 0, 'abril'), (5, 0, 'mayo'), (6, 0, 'junio'), (7, 0, 'julio'), (8, 0, 'agosto'), (9, 0, 'septiembre'), (10, 0, 'octubre'), (11, 0, 'noviembre'), (12, 0, 'diciembre'),

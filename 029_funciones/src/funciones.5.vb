@@ -427,8 +427,7 @@ Partial Public Class funciones
 #Region "Libro de Edificio"
     Public Shared Sub ComprobaCarpetaDocumentosLE(ByVal rutaP)
         Dim carpetaImaxes As String
-        ' The subfolders are joined with literal backslashes, not DirectorySeparatorChar.
-        carpetaImaxes = rutaP & Path.DirectorySeparatorChar & "00 Documentos\Libro Edificio\Docs"
+        carpetaImaxes = rutaP & Path.DirectorySeparatorChar & Path.Combine("00 Documentos", "Libro Edificio", "Docs")
         If Directory.Exists(carpetaImaxes) = False Then
             crea_ruta(carpetaImaxes)
         End If
@@ -439,7 +438,7 @@ Partial Public Class funciones
     ''' </summary>
     Public Shared Function DevuelveCarpetaDocumentosLE(ByVal rutaP) As String
         Dim carpetaImaxes As String
-        carpetaImaxes = rutaP & Path.DirectorySeparatorChar & "00 Documentos\Libro Edificio\Docs"
+        carpetaImaxes = rutaP & Path.DirectorySeparatorChar & Path.Combine("00 Documentos", "Libro Edificio", "Docs")
 
         Return carpetaImaxes
     End Function

@@ -1,109 +1,183 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The building book (017) as a user fills it: a new work, each window opened from the building-book menu
+''' (lb_final_obra), values typed, saved, the window opened again, and the document it writes on the shipped
+''' working folder.
+''' </summary>
 Public Class LibroEdificioTests
+    Implements IDisposable
+
+    Private ReadOnly principal As New Programa
+    Private ReadOnly vixia As New Timer With {.Interval = 500}
 
     Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        AddHandler vixia.Tick, Sub()
+                                   For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then
+                                           Console.Error.WriteLine("MSG: " & String.Join(" | ", Todos(x).Select(Function(c) c.Text)) & " " & Environment.StackTrace)
+                                           x.Close()
+                                       End If
+                                   Next
+                               End Sub
+        vixia.Start()
     End Sub
 
-    ''' <summary>A program folder holding the section's template and a project folder for its document.</summary>
-    Private Function Cartafoles(ByVal plantilla As String) As String
-        Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
-        IO.Directory.CreateDirectory(IO.Path.Combine(programa, "00 Documentos"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(proxecto, "00 Documentos", "Libro Edificio", "Docs"))
-        IO.File.WriteAllText(IO.Path.Combine(programa, "00 Documentos", "le_proba.rtf"), plantilla)
-        Environment.CurrentDirectory = programa
-        Return proxecto
+    Public Sub Dispose() Implements IDisposable.Dispose
+        principal.Dispose()
+    End Sub
+
+    ''' <summary>Runs a click that opens a modal dialog and answers the dialog with responder, again until it closes.</summary>
+    Private Shared Sub Con_dialogo(ByVal clic As Action, ByVal responder As Action(Of Form))
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal AndAlso x.Visible AndAlso Not x.GetType().Name.Contains("MessageBox") Then
+                                            responder(x)
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        clic()
+        reloxo.Stop()
+    End Sub
+
+    Private Shared Sub Marcar(ByVal f As Form, ByVal ParamArray opcions() As String)
+        For Each o As String In opcions
+            CType(Programa.Control(f, o), Object).Checked = True
+        Next
+    End Sub
+
+    Private Shared Sub Boton(ByVal f As Form, ByVal nome As String)
+        CType(Programa.Control(f, nome), Button).PerformClick()
+    End Sub
+
+    ''' <summary>The document the work holds under that name, in the window's language.</summary>
+    Private Function Documento(ByVal nome As String) As String
+        Return Programa.Documento(IO.Directory.GetFiles(principal.ruta, nome & "_*_gen.rtf", IO.SearchOption.AllDirectories).Single())
     End Function
 
     <Fact>
-    Public Sub Os_axentes_do_libro_cargan_por_papel_e_gardanse_sen_o_eliminado()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
-            "INSERT INTO Agentes_LOE (id, Nombre, Apellido) VALUES (7, 'Ana', 'Souto')",
-            "INSERT INTO Agentes_LOE (id, Nombre, Apellido) VALUES (8, 'Xan', 'Vidal')",
-            "CREATE TABLE frm_LE_Agentes_listas (nomeLista TEXT(255) NOT NULL, idAxente INT)",
-            "INSERT INTO frm_LE_Agentes_listas VALUES ('Ctrl_ListaAxente_Proyectista', 7)",
-            "INSERT INTO frm_LE_Agentes_listas VALUES ('Ctrl_ListaAxente_Constructor', 8)",
-            "INSERT INTO frm_LE_Agentes_listas VALUES ('Ctrl_ListaAxente_Constructor', 7)")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = 106",
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (106, 1, 'le_proba', '\00 Documentos')")
-        Dim proxecto As String = Cartafoles("{\rtf1 Axentes\par}")
+    Public Sub Os_axentes_do_libro_gardanse_volven_e_estan_no_documento()
+        principal.Novo_proxecto("Libro dos axentes")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal')")
+        Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
+        Marcar(f, "Quavirix_01_asistencia")
+        Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"),
+                    Sub(d)
+                        For Each c As CheckBox In d.Controls.Find("Ckb_01", True)
+                            c.Checked = True
+                        Next
+                        Boton(d, "Btn_aceptar")
+                    End Sub)
+        Boton(f, "btn_Grabar")
 
-        Using f As New Libro_Edificio.frm_LE_Agentes
-            f._conexionP = p
-            f._conexionCat = cat
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Dim proxectista As Libro_Edificio.ctrl_ListaAxente = CType(f.Controls.Find("Ctrl_ListaAxente_Proyectista", True)(0), Libro_Edificio.ctrl_ListaAxente)
-            Dim construtor As Libro_Edificio.ctrl_ListaAxente = CType(f.Controls.Find("Ctrl_ListaAxente_Constructor", True)(0), Libro_Edificio.ctrl_ListaAxente)
-            Assert.Equal(New Object() {"Ana Souto"}, proxectista.Lista.Items.Cast(Of Object).ToArray())
-            Assert.Equal(New Object() {"Xan Vidal", "Ana Souto"}, construtor.Lista.Items.Cast(Of Object).ToArray())
-            Assert.Equal("Souto", proxectista.AxentesLOE(0).axente.apellidos)
-            construtor.Lista.SelectedIndex = 0
-            construtor.Eliminar_elemento()
-            CType(f.Controls.Find("btn_Grabar", True)(0), Button).PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Dim construtor As Libro_Edificio.ctrl_ListaAxente = CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente)
+        Assert.Equal(New String() {"Ana Souto", "Xan Vidal"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+        Dim texto As String = Documento("LE_Agentes")
+        Assert.Contains("Ana Souto", texto)
+        Assert.Contains("Xan Vidal", texto)
+    End Sub
+
+    ''' <summary>Adds an image as a document through a window's "Añadir documento" button and its file dialog.</summary>
+    Private Shared Sub Engadir_documento(ByVal f As Form, ByVal nome_boton As String, ByVal ficheiro As String)
+        Con_dialogo(Sub() Boton(f, nome_boton),
+                    Sub(d)
+                        ' Mono's file dialog is a form whose owner is the OpenFileDialog the window made: the file's name typed, and Open.
+                        Dim dialogo As Object = d.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogo), ComboBox).Text = ficheiro
+                        Todos(d).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                    End Sub)
+    End Sub
+
+    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Todos(x)))
+    End Function
+
+    Private Shared Function Imaxe(ByVal nome As String) As String
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(ruta)
+        ruta = IO.Path.Combine(ruta, nome)
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(ruta, Drawing.Imaging.ImageFormat.Png)
         End Using
-
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT nomeLista, idAxente FROM frm_LE_Agentes_listas ORDER BY nomeLista")
-        Assert.Equal(2, t.Rows.Count)
-        Assert.Equal("Ctrl_ListaAxente_Constructor", t.Rows(0)("nomeLista"))
-        Assert.Equal(7, CInt(t.Rows(0)("idAxente")))
-        Assert.Equal("Ctrl_ListaAxente_Proyectista", t.Rows(1)("nomeLista"))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 106 AND ESTADO = 1").Rows.Count)
-    End Sub
-    ''' <summary>Opens a book section on a project with CAT naming its document, saves it, and returns the project.</summary>
-    Private Function Gardar_seccion(ByVal f As formulario_resx.form_resx, ByVal id_form As Integer, ByVal p As OleDb.OleDbConnection) As String
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        BD_temporal.Executar(cat, "DELETE FROM Documentos WHERE Id_form = ?", id_form)
-        BD_temporal.Executar(cat, "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (?, 1, 'le_proba', '\00 Documentos')", id_form)
-        Dim proxecto As String = Cartafoles("{\rtf1 Libro do edificio\par}")
-        IO.File.WriteAllText(IO.Path.Combine(Environment.CurrentDirectory, "00 Documentos", "plantilla_02.rtf"), "{\rtf1 Libro do edificio\par}")
-        Dim s As Object = f
-        If TypeOf f Is Libro_Edificio.frm_LE_Proyecto Then
-            s.conexion_P = p
-            s.conexion_Cat = cat
-            s.ruta_proxecto = proxecto
-        Else
-            s._conexionP = p
-            s._conexionCat = cat
-            s._conexionG = BD_temporal.Copia("General.mdb")
-            s.ruta_proyecto = proxecto
-        End If
-        f.add_idioma("galego")
-        f.Show()
-        For Each si As Object In f.Controls.Find("Quavirix_P01_01_Si", True)
-            si.Checked = True
-        Next
-        CType(f.Controls.Find("btn_grabar_datos", True).Concat(f.Controls.Find("btn_Grabar", True)).First(), Button).PerformClick()
-        f.Close()
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
-        Assert.Contains("Libro do edificio", IO.File.ReadAllText(IO.Path.Combine(proxecto, "00 Documentos", "le_proba_gen.rtf")))
-        Return proxecto
+        Return ruta
     End Function
 
     <Fact>
-    Public Sub Os_datos_do_proxecto_no_libro_gardanse()
-        Gardar_seccion(New Libro_Edificio.frm_LE_Proyecto, 105, BD_temporal.Copia("P_000001.mdb"))
+    Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto_esta_no_documento()
+        principal.Novo_proxecto("Libro situacion")
+        Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
+        Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
+        Engadir_documento(f, "btn_P00_02", Imaxe("licenza.png"))
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo"
+        Boton(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza.png")))
+        Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Documento("LE_SituacionJuridica"))
     End Sub
 
     <Fact>
-    Public Sub A_instalacion_termica_do_libro_garda_as_suas_listas()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Gardar_seccion(New Libro_Edificio.frm_LE_InstalacionTermica, 108, p)
-        Assert.Equal(0, BD_temporal.Ler(p, "SELECT * FROM frm_LE_InstalacionTermica_listas").Rows.Count)
+    Public Sub A_instalacion_termica_garda_o_seu_documento_e_esta_no_documento()
+        principal.Novo_proxecto("Libro instalacion")
+        Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Marcar(f, "Quavirix_P00_01_escaneado")
+        Engadir_documento(f, "btn_P00_01", Imaxe("caldeira.png"))
+        Boton(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.Contains("\pict", Documento("LE_InstalacionTermica"))
     End Sub
 
     <Fact>
-    Public Sub A_situacion_xuridica_do_libro_gardase()
-        Gardar_seccion(New Libro_Edificio.frm_LE_SituacionJuridica, 112, BD_temporal.Copia("P_000001.mdb"))
-    End Sub
-    <Fact>
-    Public Sub As_certificacions_de_eficiencia_gardanse_e_dan_o_seu_documento()
-        For Each c As Object() In {New Object() {New Libro_Edificio.frm_LE_Certificacion_Proyecto, 116}, New Object() {New Libro_Edificio.frm_LE_Certificacion_Edificio_Terminado, 118}}
-            Gardar_seccion(CType(c(0), formulario_resx.form_resx), CInt(c(1)), BD_temporal.Copia("P_000001.mdb",
-                "INSERT INTO Datos_Proyecto (id_proyecto, nombre_proy, descripcion, direccion, numero_direccion, municipio, provincia, tipo_edificio) VALUES (1, 'Casa', 'Vivenda', 'Rua', '5', 'Santiago', 'A Coruña', '1')",
-                "INSERT INTO Datos_Localizacion (dValorAltura, sZonaTermicaCTE) VALUES (200, 'C1')"))
+    Public Sub As_certificacions_de_eficiencia_gardan_volume_e_superficie_e_estan_no_documento()
+        principal.Novo_proxecto("Libro eficiencia")
+        For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado"}}
+            Dim f As Form = principal.Abrir("lb_final_obra", c(0))
+            Programa.Control(f, "tb_volumen_compacidad").Text = "450"
+            Programa.Control(f, "tb_superficie_compacidad").Text = "300"
+            Boton(f, "btn_Grabar")
+
+            f = principal.Volver_abrir("lb_final_obra", c(0))
+            Assert.Equal("450", Programa.Control(f, "tb_volumen_compacidad").Text)
+            Assert.Equal("300", Programa.Control(f, "tb_superficie_compacidad").Text)
+            Dim texto As String = Documento(c(1))
+            Assert.Contains("450", texto)
+            Assert.Contains("300", texto)
+            principal.f.m_frm_actual.Close()
         Next
+    End Sub
+
+    <Fact>
+    Public Sub O_estudo_de_residuos_garda_dous_residuos_coas_suas_cantidades_e_estan_no_documento()
+        principal.Novo_proxecto("Obra dos residuos")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Marcar(f, "Quavirix_Aplicacion_Si", "Quavirix_01_asistencia")
+        ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity.
+        For Each r As String() In {New String() {"ctrl_MAM_NivII_2", "58"}, New String() {"ctrl_MAM_NivII_17", "731"}}
+            Dim residuo As Control = Programa.Control(f, r(0))
+            CType(Programa.Control(residuo, "ck"), CheckBox).Checked = True
+            Programa.Control(residuo, "tb_Cantidad").Text = r(1)
+        Next
+        Boton(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.True(CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_2"), "ck"), CheckBox).Checked)
+        Assert.Equal("731", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_17"), "tb_Cantidad").Text)
+        Dim texto As String = Documento("LE_Xestion_Residuos")
+        Assert.Contains("17 02 01", texto)
+        Assert.Contains("17 01 01", texto)
+        Assert.Contains("731", texto)
+        Assert.Contains("58", texto)
     End Sub
 End Class
