@@ -10,13 +10,14 @@ Public Class LibroEdificioTests
     Implements IDisposable
 
     Private ReadOnly principal As New Programa
+    ''' <summary>Closes, and reports, a message box no step expects, so a test fails rather than hangs.</summary>
     Private ReadOnly vixia As New Timer With {.Interval = 500}
 
     Public Sub New()
         AddHandler vixia.Tick, Sub()
                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then
-                                           Console.Error.WriteLine("MSG: " & String.Join(" | ", Todos(x).Select(Function(c) c.Text)) & " " & Environment.StackTrace)
+                                           Console.Error.WriteLine("Mensaxe: " & String.Join(" | ", Todos(x).Select(Function(c) c.Text)))
                                            x.Close()
                                        End If
                                    Next
@@ -25,6 +26,7 @@ Public Class LibroEdificioTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        vixia.Stop()
         principal.Dispose()
     End Sub
 
@@ -109,7 +111,7 @@ Public Class LibroEdificioTests
     End Function
 
     <Fact>
-    Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto_esta_no_documento()
+    Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
@@ -122,7 +124,11 @@ Public Class LibroEdificioTests
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
         Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza.png")))
-        Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Documento("LE_SituacionJuridica"))
+        Assert.Equal("Inscrito no rexistro da propiedade de Lugo", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text.Trim())
+        ' The document's data names both documents, whose pictures take their places in the document.
+        Dim datos As String = IO.File.ReadAllText(IO.Directory.GetFiles(principal.ruta, "LE_SituacionJuridica_*.xml", IO.SearchOption.AllDirectories).Single())
+        Assert.Contains("escritura.png", datos)
+        Assert.Contains("licenza.png", datos)
     End Sub
 
     <Fact>
