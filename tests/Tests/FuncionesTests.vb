@@ -165,6 +165,13 @@ Public Class FuncionesTests
     End Sub
 
     <Fact>
+    Public Sub crea_ruta_crea_cada_nivel_dunha_ruta_absoluta()
+        Dim ruta As String = IO.Path.Combine(Cartafol(), "00 Documentos", "Libro Edificio", "Docs")
+        funciones.funciones.crea_ruta(ruta)
+        Assert.True(IO.Directory.Exists(ruta))
+    End Sub
+
+    <Fact>
     Public Sub Verificar_ruta_Proxecto_recoñece_o_cartafol_dun_proxecto()
         Dim proxecto As String = Cartafol()
         IO.File.Copy("P_000001.mdb", IO.Path.Combine(proxecto, "P_000001.mdb"))
