@@ -62,6 +62,18 @@ Public Class LibroEdificioTests
     End Function
 
     <Fact>
+    Public Sub Os_datos_do_proxecto_no_libro_gardanse_e_dan_o_seu_documento()
+        principal.Novo_proxecto("Libro do proxecto")
+        Dim f As Form = principal.Abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Marcar(f, "Quavirix_P01_01_Si")
+        Boton(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
+        Assert.StartsWith("{\rtf1", Documento("LE_Proyecto"))
+    End Sub
+
+    <Fact>
     Public Sub Os_axentes_do_libro_gardanse_volven_e_estan_no_documento()
         principal.Novo_proxecto("Libro dos axentes")
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
