@@ -16,7 +16,8 @@ CREATE TABLE CTE_Ins_Cal_Red_Tub_idioma (id INT, idioma INT, tipo_obra TEXT COLL
 CREATE TABLE CTE_Ins_Cal_Sis_Cal_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Tip_Edi_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Vas_Exp_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
-CREATE TABLE datos_finca_textos (idioma INT, obra_ampliacion_arq MEMO COLLATE NOCASE);
+CREATE TABLE datos_finca_textos (idioma INT, obra_ampliacion_arq MEMO COLLATE NOCASE, obra_ampliacion_no_arq MEMO COLLATE NOCASE, situacion_parcela MEMO COLLATE NOCASE, superficie_parcela MEMO COLLATE NOCASE, lindes MEMO COLLATE NOCASE);
+INSERT INTO datos_finca_textos (idioma, obra_ampliacion_arq, obra_ampliacion_no_arq, situacion_parcela, superficie_parcela, lindes) VALUES (0, '@arquitecto_reforma!, ', '', '@direccion_parcela! @numero_parcela!, @municipio_parcela! (@provincia_parcela!)', '@superficie_parcela! m2', ''), (1, '@arquitecto_reforma!, ', '', '@direccion_parcela! @numero_parcela!, @municipio_parcela! (@provincia_parcela!)', '@superficie_parcela! m2', '');
 CREATE TABLE DB_HE4_contribucion_solar_ (demanda TEXT COLLATE NOCASE, zona_climatica TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
 CREATE TABLE DB_HE4_contribucion_solar_general (demanda INT, zona_climatica TEXT COLLATE NOCASE, valor INT);
 INSERT INTO DB_HE4_contribucion_solar_general VALUES (50,'I',30),(50,'II',30),(50,'III',50),(50,'IV',60),(50,'V',70),(5000,'I',30),(5000,'II',30),(5000,'III',55),(5000,'IV',65),(5000,'V',70),(6000,'I',30),(6000,'II',35),(6000,'III',61),(6000,'IV',70),(6000,'V',70),(7000,'I',30),(7000,'II',45),(7000,'III',63),(7000,'IV',70),(7000,'V',70),(8000,'I',30),(8000,'II',52),(8000,'III',65),(8000,'IV',70),(8000,'V',70),(9000,'I',30),(9000,'II',55),(9000,'III',70),(9000,'IV',70),(9000,'V',70),(10000,'I',30),(10000,'II',65),(10000,'III',70),(10000,'IV',70),(10000,'V',70),(12500,'I',30),(12500,'II',70),(12500,'III',70),(12500,'IV',70),(12500,'V',70),(15000,'I',35),(15000,'II',70),(15000,'III',70),(15000,'IV',70),(15000,'V',70),(17500,'I',45),(17500,'II',70),(17500,'III',70),(17500,'IV',70),(17500,'V',70),(20000,'I',52),(20000,'II',70),(20000,'III',70),(20000,'IV',70),(20000,'V',70);
@@ -78,10 +79,19 @@ CREATE TABLE Est_Bas_Seg_Sal_Rie_Evi_idioma (id INT, idioma INT, tipo_obra TEXT 
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Equ_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Med_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Rie_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+-- the H&S study's boxes saved by name (Form_estudio_bas_seguridad_salud.cargar_controles_no_almacenados), captions from its designer
+INSERT INTO Est_Bas_Seg_Sal_Fas_idioma (id, idioma, Tipo, Texto_Form, Texto_xml) VALUES (1, 0, 'C', 'Demoliciones', 'fases_obra1'), (1, 1, 'C', 'Demolicións', 'fases_obra1'), (2, 0, 'C', 'Movimiento de tierras', 'fases_obra2'), (2, 1, 'C', 'Movemento de terras', 'fases_obra2'), (3, 0, 'C', 'Cimentación y estructuras', 'fases_obra3'), (3, 1, 'C', 'Cimentación e estruturas', 'fases_obra3'), (4, 0, 'C', 'Cubiertas', 'fases_obra4'), (4, 1, 'C', 'Cubertas', 'fases_obra4'), (5, 0, 'C', 'Albañilería y cerramientos', 'fases_obra5'), (5, 1, 'C', 'Albanelaría e peches', 'fases_obra5'), (6, 0, 'C', 'Acabados', 'fases_obra6'), (6, 1, 'C', 'Acabados', 'fases_obra6'), (7, 0, 'C', 'Instalaciones', 'fases_obra7'), (7, 1, 'C', 'Instalacións', 'fases_obra7');
+INSERT INTO Est_Bas_Seg_Sal_Jus_idioma (id, idioma, Tipo, Texto_Form, Texto_xml) VALUES (1, 0, 'N', '¿Presupuesto de ejecución material (PEM)?', 'PEM'), (1, 1, 'N', 'Orzamento de execución material (PEM)?', 'PEM'), (2, 0, 'N', '% Gastos generados', 'gastos_generales'), (2, 1, 'N', '% Gastos xerais', 'gastos_generales'), (3, 0, 'N', '% Beneficio industrial', 'beneficio_industrial'), (3, 1, 'N', '% Beneficio industrial', 'beneficio_industrial'), (4, 0, 'N', '% I.V.A.', 'iva'), (4, 1, 'N', '% I.V.E.', 'iva'), (5, 0, 'N', 'Presupuesto Ejecución por Contrata (PEC)', 'PEC_total'), (5, 1, 'N', 'Orzamento de execución por contrata (PEC)', 'PEC_total'), (6, 0, 'N', 'Plazo de ejecución previsto', 'plazo_ejecucion'), (6, 1, 'N', 'Prazo de execución previsto', 'plazo_ejecucion'), (7, 0, 'N', 'Número de trabajadores que trabajan simultáneamente', 'numero_trabajadores'), (7, 1, 'N', 'Número de traballadores que traballan simultaneamente', 'numero_trabajadores'), (8, 0, 'N', 'Número aproximado de jornadas', 'numero_jornadas'), (8, 1, 'N', 'Número aproximado de xornadas', 'numero_jornadas'), (9, 0, 'R', 'Sí', 'tipo_obra1'), (9, 1, 'R', 'Si', 'tipo_obra1'), (10, 0, 'R', 'No', 'tipo_obra2'), (10, 1, 'R', 'Non', 'tipo_obra2'), (11, 0, 'T', 'Coordinador de Seguridad y Salud', 'coordinador_ss_obra'), (11, 1, 'T', 'Coordinador de seguridade e saúde', 'coordinador_ss_obra');
 CREATE TABLE Est_Caract_Acero (id INT, idioma INT, tabla_acero MEMO COLLATE NOCASE);
 CREATE TABLE Est_Caract_Materiales (id INT, idioma INT, tabla_acero MEMO COLLATE NOCASE, texto1 MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Com_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Cim_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE Est_Cim_Com_Tip_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE Est_Cim_Textos (Id INT, idioma INT, Nombre TEXT(255) COLLATE NOCASE, Texto1 MEMO COLLATE NOCASE);
+INSERT INTO Est_Cim_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'R', 'Zapatas aisladas', 'cimentacion_zapatas_aisladas', 'No'), (1, 1, 'R', 'Zapatas illadas', 'cimentacion_zapatas_aisladas', 'No'), (2, 0, 'R', 'Zapatas corridas', 'cimentacion_zapatas_corridas', 'No'), (2, 1, 'R', 'Zapatas corridas', 'cimentacion_zapatas_corridas', 'No'), (3, 0, 'R', 'Losa de cimentación', 'cimentacion_losa', 'No'), (3, 1, 'R', 'Lousa de cimentación', 'cimentacion_losa', 'No'), (4, 0, 'R', 'Pilotes', 'cimentacion_pilotes', 'No'), (4, 1, 'R', 'Pilotes', 'cimentacion_pilotes', 'No');
+INSERT INTO Est_Cim_Com_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'C', 'Cimentación complementaria', 'cimentacion_complementaria', 'Tip'), (1, 1, 'C', 'Cimentación complementaria', 'cimentacion_complementaria', 'Tip');
+INSERT INTO Est_Cim_Com_Tip_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'R', 'Zapatas aisladas', 'cimentacion_comp_zapatas_aisladas', 'No'), (1, 1, 'R', 'Zapatas illadas', 'cimentacion_comp_zapatas_aisladas', 'No'), (2, 0, 'R', 'Zapatas corridas', 'cimentacion_comp_zapatas_corridas', 'No'), (2, 1, 'R', 'Zapatas corridas', 'cimentacion_comp_zapatas_corridas', 'No'), (3, 0, 'R', 'Losa de cimentación', 'cimentacion_comp_losa', 'No'), (3, 1, 'R', 'Lousa de cimentación', 'cimentacion_comp_losa', 'No'), (4, 0, 'R', 'Pilotes', 'cimentacion_comp_pilotes', 'No'), (4, 1, 'R', 'Pilotes', 'cimentacion_comp_pilotes', 'No');
+INSERT INTO Est_Cim_Textos (Id, idioma, Nombre, Texto1) VALUES (1, 0, 'Zapatas aisladas', 'zapatas aisladas'), (1, 1, 'Zapatas illadas', 'zapatas illadas'), (2, 0, 'Zapatas corridas', 'zapatas corridas'), (2, 1, 'Zapatas corridas', 'zapatas corridas'), (3, 0, 'Losa de cimentación', 'losa de cimentación'), (3, 1, 'Lousa de cimentación', 'lousa de cimentación'), (4, 0, 'Pilotes', 'pilotes'), (4, 1, 'Pilotes', 'pilotes');
 CREATE TABLE Est_Com_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Con_Cli_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Emp_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
@@ -275,8 +285,8 @@ INSERT INTO LE_Gestion_Residuos (Codigo, Descripcion, Nivel) VALUES
  ('07 07 01*', 'Líquidos de limpieza y licores madre acuosos.', 2),
  ('16 05 04*', 'Gases en recipientes a presión (incluidos los halones) que contienen sustancias peligrosas.', 2),
  ('08 04 09*', 'Residuos de adhesivos y sellantes que contienen disolventes orgánicos u otras sustancias peligrosas.', 2);
-INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1);
-INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1);
+INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1), (2, 'Temperatura', 0), (2, 'Temperatura', 1);
+INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1), (2, 'Celsius', 1, 0), (2, 'Fahrenheit', 1, 0), (2, 'Kelvin', 1, 0), (2, 'Rankine', 1, 0), (2, 'Celsius', 1, 1), (2, 'Fahrenheit', 1, 1), (2, 'Kelvin', 1, 1), (2, 'Rankine', 1, 1);
 INSERT INTO meses (id_mes, id_idioma, nombre_mes) VALUES (1, 0, 'enero'), (2, 0, 'febrero'), (3, 0, 'marzo'), (4, 0, 'abril'), (5, 0, 'mayo'), (6, 0, 'junio'), (7, 0, 'julio'), (8, 0, 'agosto'), (9, 0, 'septiembre'), (10, 0, 'octubre'), (11, 0, 'noviembre'), (12, 0, 'diciembre'),
  (1, 1, 'xaneiro'), (2, 1, 'febreiro'), (3, 1, 'marzo'), (4, 1, 'abril'), (5, 1, 'maio'), (6, 1, 'xuño'), (7, 1, 'xullo'), (8, 1, 'agosto'), (9, 1, 'setembro'), (10, 1, 'outubro'), (11, 1, 'novembro'), (12, 1, 'decembro');
 INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
@@ -414,6 +424,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (88, 1, 'DB_HS_gal', '\01 Memoria\Justificativa', 'DB HS'),
  (89, 0, 'DB_SE_esp', '\01 Memoria\Justificativa', 'DB SE'),
  (89, 1, 'DB_SE_gal', '\01 Memoria\Justificativa', 'DB SE'),
+ (90, 0, 'Proy_Ejecucion_sistema_estructural_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
+ (90, 1, 'Proy_Ejecucion_sistema_estructural_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
  (91, 0, 'cumplimiento_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (91, 1, 'cumplimiento_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (92, 0, 'Proy_Ejecucion_sistema_acodicionamento_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema acodicionamento'),
@@ -545,6 +557,57 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 44, 125),
  ('proxecto_basico_execucion', 1, 45, 80),
  ('proxecto_basico_execucion', 1, 46, 81);
+INSERT INTO Documentos_estudio_previo (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('estudo_previo', 1, 1, 12),
+ ('estudo_previo', 1, 2, 13),
+ ('estudo_previo', 1, 3, 14),
+ ('estudo_previo', 1, 4, 15),
+ ('estudo_previo', 1, 5, 23),
+ ('estudo_previo', 1, 6, 21);
+INSERT INTO Documentos_anteproyecto (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('anteproxecto', 1, 1, 12),
+ ('anteproxecto', 1, 2, 13),
+ ('anteproxecto', 1, 3, 14),
+ ('anteproxecto', 1, 4, 15),
+ ('anteproxecto', 1, 5, 23),
+ ('anteproxecto', 1, 6, 21);
+INSERT INTO Documentos_planos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('planos', 1, 1, 20),
+ ('planos', 1, 2, 84),
+ ('planos', 1, 3, 85),
+ ('planos', 1, 4, 86),
+ ('planos', 1, 5, 124);
+INSERT INTO Documentos_otros_documentos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('outros_documentos', 1, 1, 1),
+ ('outros_documentos', 1, 2, 18),
+ ('outros_documentos', 1, 3, 17),
+ ('outros_documentos', 1, 4, 4),
+ ('outros_documentos', 1, 5, 5),
+ ('outros_documentos', 1, 6, 6),
+ ('outros_documentos', 1, 7, 7),
+ ('outros_documentos', 1, 8, 9),
+ ('outros_documentos', 1, 9, 19),
+ ('outros_documentos', 1, 10, 57),
+ ('outros_documentos', 1, 11, 47),
+ ('outros_documentos', 1, 12, 48),
+ ('outros_documentos', 1, 13, 49),
+ ('outros_documentos', 1, 14, 50),
+ ('outros_documentos', 1, 15, 51),
+ ('outros_documentos', 1, 16, 52),
+ ('outros_documentos', 1, 17, 53),
+ ('outros_documentos', 1, 18, 54),
+ ('outros_documentos', 1, 19, 55);
+INSERT INTO Documentos_libro_del_edificio (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('libro_edificio', 1, 1, 105),
+ ('libro_edificio', 1, 2, 108),
+ ('libro_edificio', 1, 3, 112),
+ ('libro_edificio', 1, 4, 113),
+ ('libro_edificio', 1, 5, 116),
+ ('libro_edificio', 1, 6, 118),
+ ('libro_edificio', 1, 7, 47),
+ ('libro_edificio', 1, 8, 49),
+ ('libro_edificio', 1, 9, 51),
+ ('libro_edificio', 1, 10, 124);
 CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
 INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
  (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),

@@ -108,6 +108,7 @@ CREATE TABLE Est_Bas_Seg_Sal_Tod_Equ_Val (Id_proyecto INT, Id_Relacionado INT, V
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Med_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Rie_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Com_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
+CREATE TABLE Est_Cim_Com_Tip_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Com_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Est_Con_Cli_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
@@ -176,7 +177,7 @@ CREATE TABLE Ins_Agu_Fri_Red_Pre_Suf_Val (Id_proyecto INT, Id_Relacionado INT, V
 CREATE TABLE Ins_Agu_Fri_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Bom_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_cal_Cer_Tab (Id_local INT, Cerramiento TEXT COLLATE NOCASE, Ubicacion TEXT COLLATE NOCASE, Superficie TEXT COLLATE NOCASE, Coeficiente TEXT COLLATE NOCASE, Orientacion TEXT COLLATE NOCASE, Descripcion TEXT COLLATE NOCASE, iExterior INT, iUbicacion INT);
-CREATE TABLE Ins_Cal_Cer_Tab_CTE (Id_local INT, Cerramiento TEXT COLLATE NOCASE, Ubicacion TEXT COLLATE NOCASE, Superficie TEXT COLLATE NOCASE, Coeficiente TEXT COLLATE NOCASE, Orientacion TEXT COLLATE NOCASE, Descripcion TEXT COLLATE NOCASE, iExterior INT, iUbicacion INT);
+CREATE TABLE Ins_Cal_Cer_Tab_CTE (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_local INT, cerramiento TEXT(255) COLLATE NOCASE, Ubicacion TEXT(255) COLLATE NOCASE, Superficie TEXT(255) COLLATE NOCASE, Coeficiente TEXT(255) COLLATE NOCASE, Orientacion TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, iUbicacion INT, iExterior INT);
 CREATE TABLE Ins_Cal_Chi_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Com_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Con_Ext_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
@@ -185,7 +186,7 @@ CREATE TABLE Ins_Cal_Des_Viv_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEM
 CREATE TABLE Ins_Cal_Gen_Cal_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Jus_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Loc_Tab (Id_Local INT, Local TEXT COLLATE NOCASE, Superficie TEXT COLLATE NOCASE, Volumen TEXT COLLATE NOCASE, Demanda TEXT COLLATE NOCASE, Perdida TEXT COLLATE NOCASE, Ganancia TEXT COLLATE NOCASE, num_renov TEXT COLLATE NOCASE, nombre_emisor TEXT COLLATE NOCASE, w_emitidos TEXT COLLATE NOCASE, num_elementos TEXT COLLATE NOCASE, num_personas TEXT COLLATE NOCASE, Actividad TEXT COLLATE NOCASE, Tipo_ilum TEXT COLLATE NOCASE, Uso_local TEXT COLLATE NOCASE, Tipo_trabajo TEXT COLLATE NOCASE, modif TEXT COLLATE NOCASE, id_marca INT, nombre_marca_emisor TEXT COLLATE NOCASE);
-CREATE TABLE Ins_Cal_Loc_Tab_CTE (Id_Local INT, Local_CTE TEXT COLLATE NOCASE, Superficie TEXT COLLATE NOCASE, Volumen TEXT COLLATE NOCASE, Demanda TEXT COLLATE NOCASE, Perdida TEXT COLLATE NOCASE, Ganancia TEXT COLLATE NOCASE, num_renov TEXT COLLATE NOCASE, nombre_emisor TEXT COLLATE NOCASE, w_emitidos TEXT COLLATE NOCASE, num_elementos TEXT COLLATE NOCASE, num_personas TEXT COLLATE NOCASE, Actividad TEXT COLLATE NOCASE, Tipo_ilum TEXT COLLATE NOCASE, Uso_local TEXT COLLATE NOCASE, Tipo_trabajo TEXT COLLATE NOCASE, modif TEXT COLLATE NOCASE, id_marca INT, nombre_marca_emisor TEXT COLLATE NOCASE);
+CREATE TABLE Ins_Cal_Loc_Tab_CTE (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_local INT, Local_CTE TEXT(255) COLLATE NOCASE, superficie DOUBLE, volumen DOUBLE, demanda DOUBLE, Num_renov DOUBLE, Num_personas INT, Actividad TEXT(255) COLLATE NOCASE, Tipo_ilum TEXT(255) COLLATE NOCASE, Uso_local TEXT(255) COLLATE NOCASE, Perdida DOUBLE, Ganancia DOUBLE, nombre_emisor TEXT(255) COLLATE NOCASE, w_emitidos DOUBLE, num_elementos INT, tipo_trabajo TEXT(255) COLLATE NOCASE, modif INT, id_marca INT, nombre_marca_emisor TEXT(255) COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Nor_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Pot_Cal_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
 CREATE TABLE Ins_Cal_Red_Tub_Val (Id_proyecto INT, Id_Relacionado INT, Valor MEMO COLLATE NOCASE);
