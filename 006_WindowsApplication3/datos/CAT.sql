@@ -16,7 +16,8 @@ CREATE TABLE CTE_Ins_Cal_Red_Tub_idioma (id INT, idioma INT, tipo_obra TEXT COLL
 CREATE TABLE CTE_Ins_Cal_Sis_Cal_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Tip_Edi_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE CTE_Ins_Cal_Vas_Exp_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
-CREATE TABLE datos_finca_textos (idioma INT, obra_ampliacion_arq MEMO COLLATE NOCASE);
+CREATE TABLE datos_finca_textos (idioma INT, obra_ampliacion_arq MEMO COLLATE NOCASE, obra_ampliacion_no_arq MEMO COLLATE NOCASE, situacion_parcela MEMO COLLATE NOCASE, superficie_parcela MEMO COLLATE NOCASE, lindes MEMO COLLATE NOCASE);
+INSERT INTO datos_finca_textos (idioma, obra_ampliacion_arq, obra_ampliacion_no_arq, situacion_parcela, superficie_parcela, lindes) VALUES (0, '@arquitecto_reforma!, ', '', '@direccion_parcela! @numero_parcela!, @municipio_parcela! (@provincia_parcela!)', '@superficie_parcela! m2', ''), (1, '@arquitecto_reforma!, ', '', '@direccion_parcela! @numero_parcela!, @municipio_parcela! (@provincia_parcela!)', '@superficie_parcela! m2', '');
 CREATE TABLE DB_HE4_contribucion_solar_ (demanda TEXT COLLATE NOCASE, zona_climatica TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
 CREATE TABLE DB_HE4_contribucion_solar_general (demanda INT, zona_climatica TEXT COLLATE NOCASE, valor INT);
 INSERT INTO DB_HE4_contribucion_solar_general VALUES (50,'I',30),(50,'II',30),(50,'III',50),(50,'IV',60),(50,'V',70),(5000,'I',30),(5000,'II',30),(5000,'III',55),(5000,'IV',65),(5000,'V',70),(6000,'I',30),(6000,'II',35),(6000,'III',61),(6000,'IV',70),(6000,'V',70),(7000,'I',30),(7000,'II',45),(7000,'III',63),(7000,'IV',70),(7000,'V',70),(8000,'I',30),(8000,'II',52),(8000,'III',65),(8000,'IV',70),(8000,'V',70),(9000,'I',30),(9000,'II',55),(9000,'III',70),(9000,'IV',70),(9000,'V',70),(10000,'I',30),(10000,'II',65),(10000,'III',70),(10000,'IV',70),(10000,'V',70),(12500,'I',30),(12500,'II',70),(12500,'III',70),(12500,'IV',70),(12500,'V',70),(15000,'I',35),(15000,'II',70),(15000,'III',70),(15000,'IV',70),(15000,'V',70),(17500,'I',45),(17500,'II',70),(17500,'III',70),(17500,'IV',70),(17500,'V',70),(20000,'I',52),(20000,'II',70),(20000,'III',70),(20000,'IV',70),(20000,'V',70);
@@ -78,10 +79,19 @@ CREATE TABLE Est_Bas_Seg_Sal_Rie_Evi_idioma (id INT, idioma INT, tipo_obra TEXT 
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Equ_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Med_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_Tod_Rie_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+-- the H&S study's boxes saved by name (Form_estudio_bas_seguridad_salud.cargar_controles_no_almacenados), captions from its designer
+INSERT INTO Est_Bas_Seg_Sal_Fas_idioma (id, idioma, Tipo, Texto_Form, Texto_xml) VALUES (1, 0, 'C', 'Demoliciones', 'fases_obra1'), (1, 1, 'C', 'Demolicións', 'fases_obra1'), (2, 0, 'C', 'Movimiento de tierras', 'fases_obra2'), (2, 1, 'C', 'Movemento de terras', 'fases_obra2'), (3, 0, 'C', 'Cimentación y estructuras', 'fases_obra3'), (3, 1, 'C', 'Cimentación e estruturas', 'fases_obra3'), (4, 0, 'C', 'Cubiertas', 'fases_obra4'), (4, 1, 'C', 'Cubertas', 'fases_obra4'), (5, 0, 'C', 'Albañilería y cerramientos', 'fases_obra5'), (5, 1, 'C', 'Albanelaría e peches', 'fases_obra5'), (6, 0, 'C', 'Acabados', 'fases_obra6'), (6, 1, 'C', 'Acabados', 'fases_obra6'), (7, 0, 'C', 'Instalaciones', 'fases_obra7'), (7, 1, 'C', 'Instalacións', 'fases_obra7');
+INSERT INTO Est_Bas_Seg_Sal_Jus_idioma (id, idioma, Tipo, Texto_Form, Texto_xml) VALUES (1, 0, 'N', '¿Presupuesto de ejecución material (PEM)?', 'PEM'), (1, 1, 'N', 'Orzamento de execución material (PEM)?', 'PEM'), (2, 0, 'N', '% Gastos generados', 'gastos_generales'), (2, 1, 'N', '% Gastos xerais', 'gastos_generales'), (3, 0, 'N', '% Beneficio industrial', 'beneficio_industrial'), (3, 1, 'N', '% Beneficio industrial', 'beneficio_industrial'), (4, 0, 'N', '% I.V.A.', 'iva'), (4, 1, 'N', '% I.V.E.', 'iva'), (5, 0, 'N', 'Presupuesto Ejecución por Contrata (PEC)', 'PEC_total'), (5, 1, 'N', 'Orzamento de execución por contrata (PEC)', 'PEC_total'), (6, 0, 'N', 'Plazo de ejecución previsto', 'plazo_ejecucion'), (6, 1, 'N', 'Prazo de execución previsto', 'plazo_ejecucion'), (7, 0, 'N', 'Número de trabajadores que trabajan simultáneamente', 'numero_trabajadores'), (7, 1, 'N', 'Número de traballadores que traballan simultaneamente', 'numero_trabajadores'), (8, 0, 'N', 'Número aproximado de jornadas', 'numero_jornadas'), (8, 1, 'N', 'Número aproximado de xornadas', 'numero_jornadas'), (9, 0, 'R', 'Sí', 'tipo_obra1'), (9, 1, 'R', 'Si', 'tipo_obra1'), (10, 0, 'R', 'No', 'tipo_obra2'), (10, 1, 'R', 'Non', 'tipo_obra2'), (11, 0, 'T', 'Coordinador de Seguridad y Salud', 'coordinador_ss_obra'), (11, 1, 'T', 'Coordinador de seguridade e saúde', 'coordinador_ss_obra');
 CREATE TABLE Est_Caract_Acero (id INT, idioma INT, tabla_acero MEMO COLLATE NOCASE);
 CREATE TABLE Est_Caract_Materiales (id INT, idioma INT, tabla_acero MEMO COLLATE NOCASE, texto1 MEMO COLLATE NOCASE);
 CREATE TABLE Est_Cim_Com_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Cim_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE Est_Cim_Com_Tip_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE Est_Cim_Textos (Id INT, idioma INT, Nombre TEXT(255) COLLATE NOCASE, Texto1 MEMO COLLATE NOCASE);
+INSERT INTO Est_Cim_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'R', 'Zapatas aisladas', 'cimentacion_zapatas_aisladas', 'No'), (1, 1, 'R', 'Zapatas illadas', 'cimentacion_zapatas_aisladas', 'No'), (2, 0, 'R', 'Zapatas corridas', 'cimentacion_zapatas_corridas', 'No'), (2, 1, 'R', 'Zapatas corridas', 'cimentacion_zapatas_corridas', 'No'), (3, 0, 'R', 'Losa de cimentación', 'cimentacion_losa', 'No'), (3, 1, 'R', 'Lousa de cimentación', 'cimentacion_losa', 'No'), (4, 0, 'R', 'Pilotes', 'cimentacion_pilotes', 'No'), (4, 1, 'R', 'Pilotes', 'cimentacion_pilotes', 'No');
+INSERT INTO Est_Cim_Com_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'C', 'Cimentación complementaria', 'cimentacion_complementaria', 'Tip'), (1, 1, 'C', 'Cimentación complementaria', 'cimentacion_complementaria', 'Tip');
+INSERT INTO Est_Cim_Com_Tip_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Tabla) VALUES (1, 0, 'R', 'Zapatas aisladas', 'cimentacion_comp_zapatas_aisladas', 'No'), (1, 1, 'R', 'Zapatas illadas', 'cimentacion_comp_zapatas_aisladas', 'No'), (2, 0, 'R', 'Zapatas corridas', 'cimentacion_comp_zapatas_corridas', 'No'), (2, 1, 'R', 'Zapatas corridas', 'cimentacion_comp_zapatas_corridas', 'No'), (3, 0, 'R', 'Losa de cimentación', 'cimentacion_comp_losa', 'No'), (3, 1, 'R', 'Lousa de cimentación', 'cimentacion_comp_losa', 'No'), (4, 0, 'R', 'Pilotes', 'cimentacion_comp_pilotes', 'No'), (4, 1, 'R', 'Pilotes', 'cimentacion_comp_pilotes', 'No');
+INSERT INTO Est_Cim_Textos (Id, idioma, Nombre, Texto1) VALUES (1, 0, 'Zapatas aisladas', 'zapatas aisladas'), (1, 1, 'Zapatas illadas', 'zapatas illadas'), (2, 0, 'Zapatas corridas', 'zapatas corridas'), (2, 1, 'Zapatas corridas', 'zapatas corridas'), (3, 0, 'Losa de cimentación', 'losa de cimentación'), (3, 1, 'Lousa de cimentación', 'lousa de cimentación'), (4, 0, 'Pilotes', 'pilotes'), (4, 1, 'Pilotes', 'pilotes');
 CREATE TABLE Est_Com_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Con_Cli_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Emp_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
@@ -205,6 +215,7 @@ CREATE TABLE Ins_Tel_Inf_Rtv_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE 
 CREATE TABLE Ins_Tel_Nor_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Ins_Tel_Obj_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Ins_Tel_Ser_Pre_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
+CREATE TABLE LE_Gestion_Residuos (Codigo TEXT(50) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Nivel INT);
 CREATE TABLE LibroEdificioEficiencia_Tablas (tipo_edificio TEXT COLLATE NOCASE, num_tabla TEXT COLLATE NOCASE, compacidad TEXT COLLATE NOCASE, texto_tabla_zona TEXT COLLATE NOCASE, opcion TEXT COLLATE NOCASE, texto_compacidad TEXT COLLATE NOCASE, calefaccion1 TEXT COLLATE NOCASE, calefaccion2 TEXT COLLATE NOCASE, calefaccion3 TEXT COLLATE NOCASE, calefaccion4 TEXT COLLATE NOCASE, calefaccion5 TEXT COLLATE NOCASE, calefaccion6 TEXT COLLATE NOCASE, calefaccion7 TEXT COLLATE NOCASE, calefaccion8 TEXT COLLATE NOCASE, calefaccion9 TEXT COLLATE NOCASE, refrigeracion1 TEXT COLLATE NOCASE, refrigeracion2 TEXT COLLATE NOCASE, refrigeracion3 TEXT COLLATE NOCASE, acs1 TEXT COLLATE NOCASE, acs2 TEXT COLLATE NOCASE, acs3 TEXT COLLATE NOCASE, acs4 TEXT COLLATE NOCASE);
 CREATE TABLE meses (id_mes INT, id_idioma INT, nombre_mes TEXT(50) COLLATE NOCASE);
 CREATE TABLE Municipios (CodigoProvincia INT, municipio TEXT(255) COLLATE NOCASE, Aceleracion_sismica DOUBLE);
@@ -216,6 +227,64 @@ INSERT INTO Provincias (CodigoProvincia, Provincia, Nombre_capital, ZonaTermicaM
 INSERT INTO Municipios (CodigoProvincia, municipio) VALUES (15, 'A Coruña'), (15, 'Santiago de Compostela'), (27, 'Lugo'), (32, 'Ourense'), (36, 'Pontevedra'), (36, 'Vigo');
 -- the building types of Tipos_de_datos.Enumerados.Tipo_de_obras, which Proyectos.tipo_edificio holds
 INSERT INTO Tipo_edificacion (id, nombre) VALUES (1, 'vivienda'), (2, 'edificios de oficinas'), (3, 'edificios da administracion'), (4, 'hoteis'), (5, 'Centro de ensino'), (6, 'Centros sanitarios'), (7, 'Centros socio culturales'), (8, 'Centros deportivos'), (9, 'Estacions'), (10, 'Equipamentos en medio natural'), (11, 'locales comercias'), (12, 'Centros de produccion e artes gaficas'), (13, 'Naves Industriales');
+INSERT INTO LE_Gestion_Residuos (Codigo, Descripcion, Nivel) VALUES
+ ('17 05 04', 'Tierra y piedras distintas de las especificadas en el código 17 05 03.', 1),
+ ('17 05 06', 'Lodos de drenaje distintos de los especificados en el código 17 05 05.', 1),
+ ('17 05 08', 'Balasto de vías férreas distinto del especificado en el código 17 05 07.', 1),
+ ('17 03 02', 'Mezclas bituminosas distintas de las especificadas en el código 17 03 01.', 2),
+ ('17 02 01', 'Madera.', 2),
+ ('17 04 01', 'Cobre, bronce, latón.', 2),
+ ('17 04 02', 'Aluminio.', 2),
+ ('17 04 03', 'Plomo.', 2),
+ ('17 04 04', 'Zinc.', 2),
+ ('17 04 05', 'Hierro y acero.', 2),
+ ('17 04 06', 'Estaño.', 2),
+ ('17 04 07', 'Metales mezclados.', 2),
+ ('17 04 11', 'Cables distintos de los especificados en el código 17 04 10.', 2),
+ ('20 01 01', 'Papel y cartón.', 2),
+ ('17 02 03', 'Plástico.', 2),
+ ('17 02 02', 'Vidrio.', 2),
+ ('17 08 02', 'Materiales de construcción a partir de yeso distintos de los especificados en el código 17 08 01.', 2),
+ ('01 04 08', 'Residuos de grava y rocas trituradas distintos de los mencionados en el código 01 04 07.', 2),
+ ('01 04 09', 'Residuos de arena y arcillas.', 2),
+ ('17 01 01', 'Hormigón.', 2),
+ ('17 01 02', 'Ladrillos.', 2),
+ ('17 01 03', 'Tejas y materiales cerámicos.', 2),
+ ('17 01 07', 'Mezclas de hormigón, ladrillos, tejas y materiales cerámicos distintas de las especificadas en el código 17 01 06.', 2),
+ ('17 09 04', 'Residuos mezclados de construcción y demolición distintos de los especificados en los códigos 17 09 01, 17 09 02 y 17 09 03.', 2),
+ ('20 02 01', 'Residuos biodegradables.', 2),
+ ('20 03 01', 'Mezclas de residuos municipales.', 2),
+ ('17 01 06*', 'Mezclas, o fracciones separadas, de hormigón, ladrillos, tejas y materiales cerámicos que contienen sustancias peligrosas.', 2),
+ ('17 02 04*', 'Vidrio, plástico y madera que contienen sustancias peligrosas o están contaminados por ellas.', 2),
+ ('17 03 01*', 'Mezclas bituminosas que contienen alquitrán de hulla.', 2),
+ ('17 03 03*', 'Alquitrán de hulla y productos alquitranados.', 2),
+ ('17 04 09*', 'Residuos metálicos contaminados con sustancias peligrosas.', 2),
+ ('17 04 10*', 'Cables que contienen hidrocarburos, alquitrán de hulla y otras sustancias peligrosas.', 2),
+ ('17 06 01*', 'Materiales de aislamiento que contienen amianto.', 2),
+ ('17 06 03*', 'Otros materiales de aislamiento que consisten en, o contienen, sustancias peligrosas.', 2),
+ ('17 06 05*', 'Materiales de construcción que contienen amianto.', 2),
+ ('17 08 01*', 'Materiales de construcción a partir de yeso contaminados con sustancias peligrosas.', 2),
+ ('17 09 01*', 'Residuos de construcción y demolición que contienen mercurio.', 2),
+ ('17 09 02*', 'Residuos de construcción y demolición que contienen PCB.', 2),
+ ('17 09 03*', 'Otros residuos de construcción y demolición (incluidos los residuos mezclados) que contienen sustancias peligrosas.', 2),
+ ('17 06 04', 'Materiales de aislamiento distintos de los especificados en los códigos 17 06 01 y 17 06 03.', 2),
+ ('17 05 03*', 'Tierra y piedras que contienen sustancias peligrosas.', 2),
+ ('17 05 05*', 'Lodos de drenaje que contienen sustancias peligrosas.', 2),
+ ('17 05 07*', 'Balasto de vías férreas que contiene sustancias peligrosas.', 2),
+ ('15 02 02*', 'Absorbentes, materiales de filtración, trapos de limpieza y ropas protectoras contaminados por sustancias peligrosas.', 2),
+ ('13 02 05*', 'Aceites minerales no clorados de motor, de transmisión mecánica y lubricantes.', 2),
+ ('13 07 03*', 'Otros combustibles (incluidas mezclas).', 2),
+ ('16 01 07*', 'Filtros de aceite.', 2),
+ ('15 01 10*', 'Envases que contienen restos de sustancias peligrosas o están contaminados por ellas.', 2),
+ ('16 06 01*', 'Baterías de plomo.', 2),
+ ('16 06 03*', 'Pilas que contienen mercurio.', 2),
+ ('16 06 04', 'Pilas alcalinas (excepto 16 06 03).', 2),
+ ('20 01 21*', 'Tubos fluorescentes y otros residuos que contienen mercurio.', 2),
+ ('08 01 11*', 'Residuos de pintura y barniz que contienen disolventes orgánicos u otras sustancias peligrosas.', 2),
+ ('14 06 03*', 'Otros disolventes y mezclas de disolventes.', 2),
+ ('07 07 01*', 'Líquidos de limpieza y licores madre acuosos.', 2),
+ ('16 05 04*', 'Gases en recipientes a presión (incluidos los halones) que contienen sustancias peligrosas.', 2),
+ ('08 04 09*', 'Residuos de adhesivos y sellantes que contienen disolventes orgánicos u otras sustancias peligrosas.', 2);
 INSERT INTO unidades_tipo (id, tipo, id_idioma) VALUES (1, 'Longitud', 0), (1, 'Lonxitude', 1), (2, 'Temperatura', 0), (2, 'Temperatura', 1);
 INSERT INTO Unidades (id_tipo, unidad, conversion, id_idioma) VALUES (1, 'm', 1, 0), (1, 'cm', 0.01, 0), (1, 'mm', 0.001, 0), (1, 'm', 1, 1), (1, 'cm', 0.01, 1), (1, 'mm', 0.001, 1), (2, 'Celsius', 1, 0), (2, 'Fahrenheit', 1, 0), (2, 'Kelvin', 1, 0), (2, 'Rankine', 1, 0), (2, 'Celsius', 1, 1), (2, 'Fahrenheit', 1, 1), (2, 'Kelvin', 1, 1), (2, 'Rankine', 1, 1);
 INSERT INTO meses (id_mes, id_idioma, nombre_mes) VALUES (1, 0, 'enero'), (2, 0, 'febrero'), (3, 0, 'marzo'), (4, 0, 'abril'), (5, 0, 'mayo'), (6, 0, 'junio'), (7, 0, 'julio'), (8, 0, 'agosto'), (9, 0, 'septiembre'), (10, 0, 'octubre'), (11, 0, 'noviembre'), (12, 0, 'diciembre'),
@@ -355,6 +424,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (88, 1, 'DB_HS_gal', '\01 Memoria\Justificativa', 'DB HS'),
  (89, 0, 'DB_SE_esp', '\01 Memoria\Justificativa', 'DB SE'),
  (89, 1, 'DB_SE_gal', '\01 Memoria\Justificativa', 'DB SE'),
+ (90, 0, 'Proy_Ejecucion_sistema_estructural_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
+ (90, 1, 'Proy_Ejecucion_sistema_estructural_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema estructural CTE'),
  (91, 0, 'cumplimiento_CTE_esp', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (91, 1, 'cumplimiento_CTE_gal', '\01 Memoria\Expositiva y descriptiva', 'cumplimiento CTE'),
  (92, 0, 'Proy_Ejecucion_sistema_acodicionamento_esp', '\01 Memoria\Expositiva y descriptiva', 'Proy Ejecucion sistema acodicionamento'),
@@ -373,6 +444,8 @@ INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VA
  (103, 1, 'DB_HS_S4_gal', '\01 Memoria\Justificativa', 'DB HS S4'),
  (105, 0, 'LE_Proyecto_esp', '\00 Documentos\Libro Edificio', 'LE Proyecto'),
  (105, 1, 'LE_Proyecto_gal', '\00 Documentos\Libro Edificio', 'LE Proyecto'),
+ (106, 0, 'LE_Agentes_esp', '\00 Documentos\Libro Edificio', 'LE Agentes'),
+ (106, 1, 'LE_Agentes_gal', '\00 Documentos\Libro Edificio', 'LE Agentes'),
  (108, 0, 'LE_InstalacionTermica_esp', '\00 Documentos\Libro Edificio', 'LE InstalacionTermica'),
  (108, 1, 'LE_InstalacionTermica_gal', '\00 Documentos\Libro Edificio', 'LE InstalacionTermica'),
  (112, 0, 'LE_SituacionJuridica_esp', '\00 Documentos\Libro Edificio', 'LE SituacionJuridica'),
@@ -484,6 +557,57 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 44, 125),
  ('proxecto_basico_execucion', 1, 45, 80),
  ('proxecto_basico_execucion', 1, 46, 81);
+INSERT INTO Documentos_estudio_previo (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('estudo_previo', 1, 1, 12),
+ ('estudo_previo', 1, 2, 13),
+ ('estudo_previo', 1, 3, 14),
+ ('estudo_previo', 1, 4, 15),
+ ('estudo_previo', 1, 5, 23),
+ ('estudo_previo', 1, 6, 21);
+INSERT INTO Documentos_anteproyecto (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('anteproxecto', 1, 1, 12),
+ ('anteproxecto', 1, 2, 13),
+ ('anteproxecto', 1, 3, 14),
+ ('anteproxecto', 1, 4, 15),
+ ('anteproxecto', 1, 5, 23),
+ ('anteproxecto', 1, 6, 21);
+INSERT INTO Documentos_planos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('planos', 1, 1, 20),
+ ('planos', 1, 2, 84),
+ ('planos', 1, 3, 85),
+ ('planos', 1, 4, 86),
+ ('planos', 1, 5, 124);
+INSERT INTO Documentos_otros_documentos (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('outros_documentos', 1, 1, 1),
+ ('outros_documentos', 1, 2, 18),
+ ('outros_documentos', 1, 3, 17),
+ ('outros_documentos', 1, 4, 4),
+ ('outros_documentos', 1, 5, 5),
+ ('outros_documentos', 1, 6, 6),
+ ('outros_documentos', 1, 7, 7),
+ ('outros_documentos', 1, 8, 9),
+ ('outros_documentos', 1, 9, 19),
+ ('outros_documentos', 1, 10, 57),
+ ('outros_documentos', 1, 11, 47),
+ ('outros_documentos', 1, 12, 48),
+ ('outros_documentos', 1, 13, 49),
+ ('outros_documentos', 1, 14, 50),
+ ('outros_documentos', 1, 15, 51),
+ ('outros_documentos', 1, 16, 52),
+ ('outros_documentos', 1, 17, 53),
+ ('outros_documentos', 1, 18, 54),
+ ('outros_documentos', 1, 19, 55);
+INSERT INTO Documentos_libro_del_edificio (MENU, ORDEN, orden_memoria, Id_form) VALUES
+ ('libro_edificio', 1, 1, 105),
+ ('libro_edificio', 1, 2, 108),
+ ('libro_edificio', 1, 3, 112),
+ ('libro_edificio', 1, 4, 113),
+ ('libro_edificio', 1, 5, 116),
+ ('libro_edificio', 1, 6, 118),
+ ('libro_edificio', 1, 7, 47),
+ ('libro_edificio', 1, 8, 49),
+ ('libro_edificio', 1, 9, 51),
+ ('libro_edificio', 1, 10, 124);
 CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
 INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
  (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),

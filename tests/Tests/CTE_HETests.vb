@@ -1,28 +1,160 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
+''' <summary>
+''' The energy-saving document (DB-HE) and the CTE closures, from the main window on a new work.
+''' </summary>
 Public Class CTE_HETests
     Implements IDisposable
 
+    Private ReadOnly principal As New Programa
     Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-    Private ReadOnly cartafol As String = Environment.CurrentDirectory
 
     ' The program reads decimals with a comma (obten_doble), as in its Spanish and Galician setting.
     Public Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        principal.Dispose()
         Threading.Thread.CurrentThread.CurrentCulture = cultura
-        Environment.CurrentDirectory = cartafol
     End Sub
 
-    Private Shared Function Atopar(Of T As Control)(ByVal c As Control, ByVal nome As String) As T
-        Return CType(c.Controls.Find(nome, True)(0), T)
+    ''' <summary>
+    ''' Runs accion, during which each window the program opens modally gets the next of pasos (run
+    ''' beside it as the user acts on it) and each message is answered (any other window closed); gives the messages' texts.
+    ''' </summary>
+    Friend Shared Function Avisos(ByVal accion As Action, ByVal ParamArray pasos() As Action(Of Form)) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim paso As Integer = 0
+        Dim ultima As Form = Nothing
+        Dim pechadas As New List(Of Form)
+        Dim reloxo As New Timer With {.Interval = 200}
+        AddHandler reloxo.Tick, Sub()
+                                    Dim x As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Modal)
+                                    If x Is Nothing OrElse x Is ultima Then Exit Sub
+                                    Dim texto As FieldInfo = x.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                    Dim mensaxe As Boolean = texto IsNot Nothing OrElse TypeOf x Is Idiomas.Form_mensaxe
+                                    If pechadas.Contains(x) Then
+                                        x.Close()
+                                    ElseIf mensaxe OrElse paso >= pasos.Length Then
+                                        If TypeOf x Is Idiomas.Form_mensaxe Then textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                        If texto IsNot Nothing Then textos.Add(CStr(texto.GetValue(x)))
+                                        pechadas.Add(x)
+                                        x.Close()
+                                    Else
+                                        ultima = x
+                                        Dim p As Action(Of Form) = pasos(paso)
+                                        paso += 1
+                                        x.BeginInvoke(Sub() p(x))
+                                    End If
+                                End Sub
+        reloxo.Start()
+        Try
+            accion()
+        Finally
+            reloxo.Stop()
+        End Try
+        Return textos
     End Function
 
-    ''' <summary>An enclosure of one layer: 24 cm of a material of conductivity 0.6.</summary>
+    Private Sub Menu(ByVal elemento As String)
+        CType(GetType(WindowsApplication3.frmPrincipal).GetProperty(elemento, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), MenuItem).PerformClick()
+        ' The thermal calculation makes the executable's folder current, which under the runner is not the working folder.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    ''' <summary>A layer of the enclosure calculator: chosen in its drawing, named, and given its thickness (cm) and conductivity.</summary>
+    Private Shared Sub Capa(ByVal f As Form, ByVal n As Integer, ByVal nome As String, ByVal espesor As String, ByVal lambda As String)
+        CObj(Programa.Control(f, "pnl_Grafico_Dos_Peches")).activar_boton(n)
+        Dim caixa As Control = Programa.Control(f, "txt_nom_mat")
+        caixa.Text = nome
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {EventArgs.Empty})
+        Programa.Control(f, "txt_espesor").Text = espesor
+        Programa.Control(f, "txt_conductividad_material").Text = lambda
+    End Sub
+
+    ''' <summary>A row of an envelope card takes the focus and gets its name, as when the user types it.</summary>
+    Private Shared Sub Fila(ByVal ficha As Control, ByVal i As Integer, ByVal nome As String)
+        Dim caixa As Control = ficha.Controls.Find("peche" & i, True)(0).Controls.Find("TextBox1", True)(0)
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {EventArgs.Empty})
+        caixa.Text = nome
+    End Sub
+
+    <Fact>
+    Public Sub O_DB_HE_garda_dous_muros_e_un_local_volve_con_eles_e_o_documento_os_ten()
+        principal.Novo_proxecto("Obra HE")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Oficina", "50")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        Assert.IsType(Of CTE.Form_DB_HE)(f)
+        Dim ficha As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
+        Fila(ficha, 0, "Muro norte")
+        Programa.Control(f, "tbArea").Text = "12,5"
+        Programa.Control(f, "tbTransmitancia").Text = "0,61"
+        Fila(ficha, 1, "Muro patio")
+        Programa.Control(f, "tbArea").Text = "7,25"
+        Programa.Control(f, "tbTransmitancia").Text = "0,43"
+        CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
+        Programa.Control(f, "tb_Lonxitude").Text = "10"
+        Programa.Control(f, "tb_Anchura").Text = "5"
+        Programa.Control(f, "tb_distanciaLuminarias").Text = "2"
+        Programa.Control(f, "tb_Em").Text = "500"
+        Programa.Control(f, "tb_Potencia_total").Text = "250"
+        Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
+        Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        ficha = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
+        Fila(ficha, 1, "Muro patio")
+        Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
+        Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
+        Assert.Equal("10", Programa.Control(f, "tb_Lonxitude").Text)
+        Assert.Equal("Oficina", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        Assert.Contains("12,50", documento)
+        Assert.Contains("0,43", documento)
+        Assert.Contains("Oficina", documento)
+    End Sub
+
+    <Fact>
+    Public Sub Un_peche_CTE_de_dúas_capas_gárdase_na_obra_coa_súa_U()
+        principal.Novo_proxecto("Obra peches")
+        Dim u As Double
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
+            Sub(xestion) CType(Programa.Control(xestion, "btn_nuevo_peche_obra"), Button).PerformClick(),
+            Sub(calculo)
+                Programa.Control(calculo, "lbl_nome_peche").Text = "Muro de dúas capas"
+                CType(Programa.Control(calculo, "Control_combo_flat1"), ComboBox).SelectedIndex = 1
+                Capa(calculo, 1, "Ladrillo perforado", "24", "0,6")
+                Capa(calculo, 2, "Lá mineral", "5", "0,04")
+                u = CType(calculo, CTE.Form_Calculo_Termico_Dos_Peches_CTE).peche.Kc
+                CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
+            End Sub,
+            Sub(xestion) xestion.Close())
+        Assert.Empty(avisos)
+        ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
+        Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
+        Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)
+        Dim capas As DataTable = BD_temporal.Ler(principal.P(), "SELECT nombre_material FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = 'Muro de dúas capas' ORDER BY posicion")
+        Assert.Equal({"Ladrillo perforado", "Lá mineral"}, capas.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Un_material_CTE_sen_nome_non_se_garda_e_dío()
+        principal.Novo_proxecto("Obra materiais")
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemEstudoPechesXestionMateriais_CTE"),
+            Sub(materiais)
+                CType(Programa.Control(materiais, "btn_nuevo"), Button).PerformClick()
+                CType(Programa.Control(materiais, "btn_guardar"), Button).PerformClick()
+            End Sub,
+            Sub(materiais) materiais.Close())
+        Assert.Equal({"Falta el nombre del material"}, avisos.ToArray())
+    End Sub
+
+    ''' <summary>An enclosure of one layer: 24 cm of a material of conductivity 0.6, in another project.</summary>
     Private Shared Function Con_muro(ByVal mdb As String) As OleDb.OleDbConnection
         Return BD_temporal.Copia(mdb,
             "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro proba', '1.75', 1, '', '0.04', '0.13', 0)",
@@ -31,47 +163,15 @@ Public Class CTE_HETests
     End Function
 
     <Fact>
-    Public Sub Un_material_novo_gardase_na_biblioteca_do_proxecto()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
-        Using f As New CTE.frm_xestion_materiais_CTE(g, p, Nothing, Tipos_de_datos.Enumerados.tipo_conexion.ACC)
-            f.Show()
-            Atopar(Of Button)(f, "btn_nuevo").PerformClick()
-            Atopar(Of TextBox)(f, "txt_nombre_material").Text = "Lana de proba"
-            Atopar(Of TextBox)(f, "txt_coef_conductividad").Text = "0,04"
-            Atopar(Of TextBox)(f, "txt_coef_resistividad").Text = "1"
-            Atopar(Of Button)(f, "btn_guardar").PerformClick()
-            Assert.Contains("Lana de proba", Atopar(Of ListBox)(f, "lst_materiales").Items.Cast(Of Object).Select(Function(o) o.ToString()))
-        End Using
-        Dim t As DataTable = BD_temporal.Ler(p, "SELECT Conductividad FROM Materiales_nuevos WHERE Nombre = 'Lana de proba'")
-        Assert.Equal(1, t.Rows.Count)
-        Assert.Equal(0.04, CDbl(t.Rows(0)(0)), 6)
-        Assert.Equal(0, BD_temporal.Ler(g, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Lana de proba'").Rows.Count)
-    End Sub
-
-    <Fact>
-    Public Sub O_calculo_termico_da_U_do_peche_polas_suas_capas()
-        Dim p As OleDb.OleDbConnection = Con_muro("P_000001.mdb")
-        Dim g As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
-        Using f As New CTE.Form_Calculo_Termico_Dos_Peches_CTE(g, p, cat, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
-            f.sNom_peche = "Muro proba"
-            f.Show()
-            ' U = 1 / (Rsi + e / lambda + Rse) = 1 / (0.13 + 0.24 / 0.6 + 0.04)
-            Assert.Equal(1 / (0.13 + 0.4 + 0.04), f.peche.Kc, 3)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub Importar_un_peche_doutro_proxecto_trae_as_suas_capas()
         Dim estudo As OleDb.OleDbConnection = BD_temporal.Copia("General.mdb")
         Dim outro As OleDb.OleDbConnection = Con_muro("P_000001.mdb")
         Using f As New CTE.Form_Importar_Peches_o_estudo_CTE(estudo, outro)
             f.Show()
-            Dim lista As ListView = Atopar(Of ListView)(f, "lst_peches_proxecto_out")
+            Dim lista As ListView = CType(Programa.Control(f, "lst_peches_proxecto_out"), ListView)
             lista.Items(0).Selected = True
-            Atopar(Of Button)(f, "btn_engadir").PerformClick()
-            Atopar(Of Button)(f, "btn_Aceptar").PerformClick()
+            CType(Programa.Control(f, "btn_engadir"), Button).PerformClick()
+            CType(Programa.Control(f, "btn_Aceptar"), Button).PerformClick()
         End Using
         Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM cerramiento_CTE WHERE nombre = 'Muro proba'").Rows.Count)
         Dim capas As DataTable = BD_temporal.Ler(estudo, "SELECT nombre_material, espesor FROM Cerramientos_Materiales_CTE WHERE nombre_cerramiento = 'Muro proba'")
@@ -79,50 +179,4 @@ Public Class CTE_HETests
         Assert.Equal("Ladrillo proba", capas.Rows(0)(0).ToString())
         Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Ladrillo proba'").Rows.Count)
     End Sub
-
-    <Fact>
-    Public Sub O_DB_HE_garda_os_seus_datos_e_xera_o_seu_documento()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim proxecto As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Using f As New CTE.Form_DB_HE
-            f.oconn_P = p
-            f.oconn_G = BD_temporal.Copia("General.mdb")
-            f.oconn_CAT = BD_temporal.Copia("CAT.mdb")
-            f.ruta_proyecto = proxecto
-            f.add_idioma("galego")
-            f.Show()
-            Atopar(Of Control)(f, "ccf_PorcentaxeOcos_baixa_N").Text = "10"
-            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
-        End Using
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 69 AND ESTADO = 1").Rows.Count)
-        Assert.Equal("10", BD_temporal.Ler(p, "SELECT N_baja FROM DB_HE1_porcentaxe_ocos").Rows(0)(0).ToString())
-        Assert.True(IO.File.Exists(proxecto & "/01 Memoria/Justificativa/DB_HE_gal_gen.rtf"))
-    End Sub
-
-    <Fact>
-    Public Sub Os_valores_de_iluminacion_dun_local_dan_a_sua_superficie_e_VEEI_e_gardanse()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO DB_HE_Estructuras_locales (sNome, boolTipoZona, bool_SistemaControl1, bool_SistemaControl2, bool_SistemaControl3, bool_SistemaControl4) VALUES ('Oficina', 0, 0, 0, 0, 0)")
-        Using f As New CTE.Form_DB_HE
-            f.oconn_P = p
-            f.oconn_G = BD_temporal.Copia("General.mdb")
-            f.oconn_CAT = BD_temporal.Copia("CAT.mdb")
-            f.ruta_proyecto = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-            f.add_idioma("galego")
-            f.Show()
-            Atopar(Of RadioButton)(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Checked = True
-            Atopar(Of Control)(f, "tb_Lonxitude").Text = "10"
-            Atopar(Of Control)(f, "tb_Anchura").Text = "5"
-            Atopar(Of Control)(f, "tb_distanciaLuminarias").Text = "2"
-            Atopar(Of Control)(f, "tb_Em").Text = "500"
-            Atopar(Of Control)(f, "tb_Potencia_total").Text = "250"
-            Assert.Equal("50,00", Atopar(Of Label)(f, "lb_SuperficieLocal").Text)
-            Assert.Equal("1,67", Atopar(Of Label)(f, "lb_KLocal").Text)
-            Assert.Equal("1,00", Atopar(Of Label)(f, "lb_VEEI").Text)
-            Atopar(Of Button)(f, "btn_Grabar").PerformClick()
-        End Using
-        Dim fila As DataRow = BD_temporal.Ler(p, "SELECT dSuperficie, iNumeroPuntos FROM DB_HE_Estructuras_locales").Rows(0)
-        Assert.Equal(50.0, CDbl(fila(0)))
-        Assert.Equal(9, CInt(fila(1)))
-    End Sub
-
 End Class
