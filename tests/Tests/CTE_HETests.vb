@@ -22,7 +22,7 @@ Public Class CTE_HETests
     End Sub
 
     ''' <summary>
-    ''' Runs accion, during which each window the program opens modally gets the next of pasos (run
+    ''' Runs accion, during which each CTE window the program opens modally gets the next of pasos (run
     ''' beside it as the user acts on it) and each message is answered (any other window closed); gives the messages' texts.
     ''' </summary>
     Friend Shared Function Avisos(ByVal accion As Action, ByVal ParamArray pasos() As Action(Of Form)) As List(Of String)
@@ -38,11 +38,12 @@ Public Class CTE_HETests
                                     Dim mensaxe As Boolean = texto IsNot Nothing OrElse TypeOf x Is Idiomas.Form_mensaxe
                                     If pechadas.Contains(x) Then
                                         x.Close()
-                                    ElseIf mensaxe OrElse paso >= pasos.Length Then
+                                    ElseIf mensaxe OrElse paso >= pasos.Length OrElse x.GetType().Namespace <> "CTE" Then
                                         If TypeOf x Is Idiomas.Form_mensaxe Then textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
                                         If texto IsNot Nothing Then textos.Add(CStr(texto.GetValue(x)))
                                         pechadas.Add(x)
                                         x.Close()
+                                        ultima = Nothing
                                     Else
                                         ultima = x
                                         Dim p As Action(Of Form) = pasos(paso)
