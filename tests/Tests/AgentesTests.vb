@@ -136,7 +136,8 @@ Public Class AgentesTests
             BD_temporal.Executar(principal.xeral, "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", "Estudio Ares", True)
             principal.Menu_modal("MenuItemEstudoAxentesXestion",
                 Sub(x As Form)
-                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo Then Return
+                    ' Read once: the timer may tick again before the closed window leaves the open forms.
+                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo OrElse amosados.Count > 0 Then Return
                     For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
                         amosados.Add(axente.axente.nombre)
                     Next

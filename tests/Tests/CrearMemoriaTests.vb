@@ -10,6 +10,8 @@ Public Class CrearMemoriaTests
     ''' </summary>
     Private Shared Function Compor(ByVal programa As Programa, ByVal ligazon As String, Optional ByVal fase As String = Nothing) As List(Of String)
         Dim mensaxes As New List(Of String)
+        ' A closed window may stay among the open forms for another tick: each is answered once.
+        Dim pechadas As New HashSet(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
@@ -19,7 +21,7 @@ Public Class CrearMemoriaTests
                                                 reloxo.Stop()
                                                 CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
                                                 reloxo.Start()
-                                            ElseIf f.Modal Then
+                                            ElseIf f.Modal AndAlso pechadas.Add(f) Then
                                                 If TypeOf f Is Idiomas.Form_mensaxe Then mensaxes.Add(f.Text)
                                                 f.Close()
                                             End If
