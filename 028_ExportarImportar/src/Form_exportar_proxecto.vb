@@ -260,7 +260,8 @@ Partial Public Class Form_exportar_proxecto
             System.Threading.Thread.Sleep(50)
         End While
         If hilos(1).IsAlive = True Then hilos(1).Abort()
-        form_barra.Invoke(New MethodInvoker(AddressOf form_barra.Close))
+        ' A modal window ends through its DialogResult: Mono drops a Close while another modal window (the start's splash) is over it.
+        form_barra.Invoke(New MethodInvoker(Sub() form_barra.DialogResult = DialogResult.OK))
     End Sub
     Private Sub mostrar_progreso()
         form_barra.setPorcentaxe(zip.porcentaxe)

@@ -126,7 +126,8 @@ Partial Public Class Form_importar_proxecto
             form_barra.Invoke(New MethodInvoker(AddressOf mostrar_progreso))
             Thread.Sleep(50)
         End While
-        form_barra.Invoke(New MethodInvoker(AddressOf form_barra.Close))
+        ' A modal window ends through its DialogResult: Mono drops a Close while another modal window (the start's splash) is over it.
+        form_barra.Invoke(New MethodInvoker(Sub() form_barra.DialogResult = DialogResult.OK))
     End Sub
 
     Private Sub mostrar_progreso()

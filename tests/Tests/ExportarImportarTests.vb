@@ -52,19 +52,58 @@ Public Class ExportarImportarTests
     End Function
 
     <Fact>
-    Public Sub Un_proxecto_exportado_a_mem_importase_noutro_cartafol()
-        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
-        Dim destino As String = IO.Path.Combine(raiz, "importados")
-        IO.Directory.CreateDirectory(destino)
-
-        Dim importado As String = Importar(mem, destino)
-
-        Assert.Equal(IO.Path.Combine(destino, "Casa"), importado)
-        Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
-        Assert.False(IO.File.Exists(IO.Path.Combine(importado, "05 Documentos asociados", "foto.txt")))
-        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(importado, "P_000001.mdb"))
-        Assert.Equal("Casa", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
+    Public Sub Unha_obra_exportada_desde_o_menu_sen_escribir_mem_importase_e_abrese()
+        Using principal As New Programa
+            Dim ruta As String = principal.Novo_proxecto("Casa")
+            IO.File.WriteAllText(IO.Path.Combine(ruta, "01 Memoria", "memoria.rtf"), "{\rtf1 memoria\par}")
+            Dim saida As String = IO.Path.Combine(principal.proxectos, "exportados")
+            Dim destino As String = IO.Path.Combine(principal.proxectos, "importados")
+            IO.Directory.CreateDirectory(saida)
+            IO.Directory.CreateDirectory(destino)
+            Dim avisos As New List(Of String)
+            ' Each window is filled once the user can type in it, then its buttons clicked after this tick, so that the timer answers what follows.
+            Dim enchida As Form = Nothing
+            Dim encher As Action(Of Form, String(), Action(Of Form)) =
+                Sub(x As Form, botons As String(), datos As Action(Of Form))
+                    If x Is enchida OrElse Not x.Enabled Then Return
+                    enchida = x
+                    datos(x)
+                    x.BeginInvoke(New Action(Sub()
+                                                 For Each b As String In botons
+                                                     Control(Of Button)(x, b).PerformClick()
+                                                 Next
+                                             End Sub))
+                End Sub
+            Dim mensaxes As Action(Of Form) = Sub(x As Form)
+                                                  avisos.Add(String.Join(" ", x.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                                  x.Close()
+                                              End Sub
+            principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
+                                                                 If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
+                                                                     encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form)
+                                                                                                   Control(Of TextBox)(e, "txt_Arquivo").Text = "Casa"
+                                                                                                   Control(Of TextBox)(e, "txt_Directorio").Text = saida
+                                                                                               End Sub)
+                                                                 ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
+                                                                     mensaxes(x)
+                                                                 End If
+                                                             End Sub)
+            Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
+            principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
+                                                                 If TypeOf x Is ExportarImportar.Form_importar_proxecto Then
+                                                                     encher(x, {"btn_Importar"}, Sub(i As Form)
+                                                                                                   CType(i, ExportarImportar.Form_importar_proxecto).Arquivo_mem = IO.Path.Combine(saida, "Casa.mem")
+                                                                                                   Control(Of TextBox)(i, "txt_Directorio").Text = destino
+                                                                                               End Sub)
+                                                                 ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
+                                                                     mensaxes(x)
+                                                                 End If
+                                                             End Sub)
+            Dim importado As String = IO.Path.Combine(destino, "Casa")
+            Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
+            Assert.Equal(importado, GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("ruta_proyectos").GetValue(Nothing))
+            Assert.Empty(avisos)
+        End Using
     End Sub
 
     <Fact>
