@@ -136,11 +136,13 @@ Public Class AgentesTests
             BD_temporal.Executar(principal.xeral, "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", "Estudio Ares", True)
             principal.Menu_modal("MenuItemEstudoAxentesXestion",
                 Sub(x As Form)
-                    ' Read once: the timer may tick again before the closed window leaves the open forms.
-                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo OrElse amosados.Count > 0 Then Return
-                    For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
-                        amosados.Add(axente.axente.nombre)
-                    Next
+                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo Then Return
+                    ' Read once, closed at every tick: a Close Mono drops while the start's splash stands is asked again.
+                    If amosados.Count = 0 Then
+                        For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
+                            amosados.Add(axente.axente.nombre)
+                        Next
+                    End If
                     x.Close()
                 End Sub)
             Assert.Equal({"Estudio Ares"}, amosados)

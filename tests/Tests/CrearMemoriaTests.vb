@@ -10,7 +10,7 @@ Public Class CrearMemoriaTests
     ''' </summary>
     Private Shared Function Compor(ByVal programa As Programa, ByVal ligazon As String, Optional ByVal fase As String = Nothing) As List(Of String)
         Dim mensaxes As New List(Of String)
-        ' A closed window may stay among the open forms for another tick: each is answered once.
+        ' A closed window may stay among the open forms for another tick: each message is counted once.
         Dim pechadas As New HashSet(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
@@ -21,8 +21,8 @@ Public Class CrearMemoriaTests
                                                 reloxo.Stop()
                                                 CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
                                                 reloxo.Start()
-                                            ElseIf f.Modal AndAlso pechadas.Add(f) Then
-                                                If TypeOf f Is Idiomas.Form_mensaxe Then mensaxes.Add(f.Text)
+                                            ElseIf f.Modal Then
+                                                If TypeOf f Is Idiomas.Form_mensaxe AndAlso pechadas.Add(f) Then mensaxes.Add(f.Text)
                                                 f.Close()
                                             End If
                                         Next

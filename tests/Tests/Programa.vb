@@ -41,7 +41,8 @@ Friend Class Programa
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If x.Modal Then con(x)
+                                        ' A window the start's splash disables takes no click, and Mono drops its Close: it waits.
+                                        If x.Modal AndAlso x.Enabled Then con(x)
                                     Next
                                 End Sub
         reloxo.Start()

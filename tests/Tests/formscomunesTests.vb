@@ -35,13 +35,17 @@ Public Class formscomunesTests
         Dim reloxo As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If TypeOf x Is T AndAlso x.Visible AndAlso Not feito Then
-                                            feito = True
-                                            Try
-                                                con(CType(x, T))
-                                            Catch e As Exception
-                                                erro = e
-                                            End Try
+                                        If TypeOf x Is T AndAlso x.Visible AndAlso x.Enabled Then
+                                            ' Worked once the start's splash no longer disables it, and closed at every tick
+                                            ' (Mono drops a Close while the splash stands).
+                                            If Not feito Then
+                                                feito = True
+                                                Try
+                                                    con(CType(x, T))
+                                                Catch e As Exception
+                                                    erro = e
+                                                End Try
+                                            End If
                                             If Not x.IsDisposed AndAlso x.Visible Then x.Close()
                                         ElseIf x.Modal AndAlso x.Visible AndAlso Not TypeOf x Is T AndAlso x.GetType().Name <> "frm_inicio_cat" Then
                                             x.Close()
