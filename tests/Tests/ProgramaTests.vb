@@ -282,6 +282,8 @@ Public Class ProgramaTests
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
+                                    ' Once the start's splash is gone: while it stands the main window takes no click.
+                                    If Not f.Enabled OrElse Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Modal) Then Return
                                     reloxo.Stop()
                                     Elemento("MenuItemArquivoSair").PerformClick()
                                 End Sub
