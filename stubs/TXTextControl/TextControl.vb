@@ -1,6 +1,7 @@
 ' Stand-in for the commercial TX Text Control editor (namespace TXTextControl), which can't be had here: only the
 ' members the program calls, written from its callers. The text work (loading and saving RTF and text, selection,
-' find, printing) is handed on to Windows Forms' RichTextBox. RTF is also the stand-in's own internal format.
+' find, printing) is handed on to Windows Forms' RichTextBox. RTF is also the stand-in's own internal format. Mono's
+' RichTextBox drops pictures, so each {\pict ...} group loaded stands in the text as a marker until the document is saved.
 
 Public Enum StreamType
     RichTextFormat
@@ -22,10 +23,30 @@ Public Class TextControl
     Inherits RichTextBox
 
     Private _editMode As EditMode = EditMode.Edit
+    ''' <summary>The picture groups loaded; the text holds [imaxe_N] where the Nth stands.</summary>
+    Private ReadOnly imaxes As New List(Of String)
 
     ''' <summary>RTF files are ANSI (Windows-1252); the RTF they hold escapes the rest.</summary>
     Friend Shared Function LeerFichero(ByVal ruta As String) As String
         Return File.ReadAllText(ruta, Encoding.GetEncoding(1252))
+    End Function
+
+    ''' <summary>The RTF with each picture group put aside and its marker in its place.</summary>
+    Friend Function Apartar_imaxes(ByVal rtf As String) As String
+        Dim inicio As Integer = rtf.IndexOf("{\pict")
+        While inicio > -1
+            Dim fin As Integer = inicio
+            Dim nivel As Integer = 0
+            Do
+                If rtf(fin) = "{"c Then nivel += 1
+                If rtf(fin) = "}"c Then nivel -= 1
+                fin += 1
+            Loop Until nivel = 0
+            imaxes.Add(rtf.Substring(inicio, fin - inicio))
+            rtf = rtf.Substring(0, inicio) & "[imaxe_" & (imaxes.Count - 1) & "]" & rtf.Substring(fin)
+            inicio = rtf.IndexOf("{\pict", inicio)
+        End While
+        Return rtf
     End Function
 
     Public Property EditMode() As EditMode
@@ -66,20 +87,24 @@ Public Class TextControl
 
     ''' <summary>Replaces the document with a file's content.</summary>
     Public Overloads Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
-        Me.Rtf = LeerFichero(ruta)
+        Me.Rtf = Apartar_imaxes(LeerFichero(ruta))
     End Sub
 
     ''' <summary>Replaces the document with the given RTF or text.</summary>
     Public Overloads Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
         If tipo = StringStreamType.RichTextFormat Then
-            Me.Rtf = contenido
+            Me.Rtf = Apartar_imaxes(contenido)
         Else
             Me.Text = contenido
         End If
     End Sub
 
     Public Sub Save(ByVal ruta As String, ByVal tipo As StreamType)
-        File.WriteAllText(ruta, Me.Rtf, Encoding.GetEncoding(1252))
+        Dim rtf As String = Me.Rtf
+        For i As Integer = 0 To imaxes.Count - 1
+            rtf = rtf.Replace("[imaxe_" & i & "]", imaxes(i))
+        Next
+        File.WriteAllText(ruta, rtf, Encoding.GetEncoding(1252))
     End Sub
 
     ''' <summary>Finds the text from the position after the current selection and selects it; False when it isn't there.</summary>
@@ -144,13 +169,13 @@ Public Class Selection
 
     ''' <summary>Replaces the selection with a file's content.</summary>
     Public Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
-        _control.SelectedRtf = TextControl.LeerFichero(ruta)
+        _control.SelectedRtf = _control.Apartar_imaxes(TextControl.LeerFichero(ruta))
     End Sub
 
     ''' <summary>Replaces the selection with the given RTF or text.</summary>
     Public Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
         If tipo = StringStreamType.RichTextFormat Then
-            _control.SelectedRtf = contenido
+            _control.SelectedRtf = _control.Apartar_imaxes(contenido)
         Else
             _control.SelectedText = contenido
         End If

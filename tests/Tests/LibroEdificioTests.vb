@@ -6,7 +6,7 @@ Imports Xunit
 ''' (lb_final_obra), values typed, saved, the window opened again, and the document it writes on the shipped
 ''' working folder.
 ''' </summary>
-Public Class LibroEdificio_en_revision
+Public Class LibroEdificioTests
     Implements IDisposable
 
     Private ReadOnly principal As New Programa
@@ -17,7 +17,7 @@ Public Class LibroEdificio_en_revision
         AddHandler vixia.Tick, Sub()
                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then
-                                           Console.Error.WriteLine("Mensaxe: " & String.Join(" | ", Todos(x).Select(Function(c) c.Text)))
+                                           Console.Error.WriteLine("Mensaxe: " & CStr(x.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(x)))
                                            x.Close()
                                        End If
                                    Next
@@ -99,6 +99,8 @@ Public Class LibroEdificio_en_revision
 
     ''' <summary>Adds an image as a document through a window's "Añadir documento" button and its file dialog.</summary>
     Private Shared Sub Engadir_documento(ByVal f As Form, ByVal nome_boton As String, ByVal ficheiro As String)
+        ' Mono's file dialog starts on the desktop folder; on a bare machine without one it warns in a message box no Close reaches.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Desktop"))
         Con_dialogo(Sub() Boton(f, nome_boton),
                     Sub(d)
                         ' Mono's file dialog is a form whose owner is the OpenFileDialog the window made: the file's name typed, and Open.
@@ -122,7 +124,7 @@ Public Class LibroEdificio_en_revision
         Return ruta
     End Function
 
-    <Fact(Skip:="Hangs now and then under Mono: the file dialog of Añadir documento meets the start's splash; issue 25 stays open for this job")>
+    <Fact>
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
@@ -141,6 +143,9 @@ Public Class LibroEdificio_en_revision
         Dim datos As String = IO.File.ReadAllText(IO.Directory.GetFiles(principal.ruta, "LE_SituacionJuridica_*.xml", IO.SearchOption.AllDirectories).Single())
         Assert.Contains("escritura.png", datos)
         Assert.Contains("licenza.png", datos)
+        Dim texto As String = Documento("LE_SituacionJuridica")
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
+        Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
     End Sub
 
     <Fact>
