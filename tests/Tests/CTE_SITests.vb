@@ -165,4 +165,28 @@ Public Class CTE_SITests
             Assert.Equal(1.75, c.Elemento_de_evacuacion.dAnchura)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub O_documento_do_DB_SU_ten_Ne_Na_E_e_o_nivel_de_proteccion()
+        No_fio_principal(Sub(p)
+                             MapasTests.Obra_no_mapa(p, "Obra SU documento", 151, 93)
+                             Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
+                             CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             Escoller(f, "Ccf_P35_01", 3)
+                             Programa.Control(f, "Txt_P35_Ae").Text = "20000"
+                             ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
+                             For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}
+                                 Escoller(f, CStr(lista_indice(0)), CInt(lista_indice(1)))
+                             Next
+                             Dim valores As String() = {"Txt_P35_Ne", "Txt_P36_01_Na", "Txt_P35_E", "Txt_P35_Nivel_de_proteccion"}.Select(Function(n) Programa.Control(f, n).Text).ToArray()
+                             Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+                             Dim documento As String = Programa.Documento(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", "DB_SU_esp_gen.rtf"))
+                             ' Ne and Na, then E and the protection level on the lines that follow each other in the template
+                             For Each v As String In {valores(0), valores(1), valores(2) & "\par" & vbLf & valores(3)}
+                                 Assert.Contains(vbLf & v & "\par" & vbLf, documento)
+                             Next
+                             Assert.Contains(vbLf & "Es necesaria la instalaci\'f3n", documento)
+                             Assert.DoesNotContain("mem_", documento)
+                         End Sub)
+    End Sub
 End Class

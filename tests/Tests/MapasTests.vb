@@ -7,7 +7,7 @@ Imports Xunit
 Public Class MapasTests
 
     ''' <summary>A new work made in the new-work window, whose place the user picks by clicking the map at pixel (x, y).</summary>
-    Private Shared Sub Obra_no_mapa(ByVal principal As Programa, ByVal nome As String, ByVal x As Integer, ByVal y As Integer)
+    Friend Shared Sub Obra_no_mapa(ByVal principal As Programa, ByVal nome As String, ByVal x As Integer, ByVal y As Integer)
         Premer(principal.f.ofrm_menu_inicio, "Linklb_nuevo")
         Dim tipo As Form = CType(GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), Form)
         Programa.Control(tipo, "txt_nome_proxecto").Text = nome
