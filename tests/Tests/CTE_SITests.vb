@@ -167,6 +167,40 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
+    Public Sub O_documento_do_DB_SI_ten_o_segundo_sector_o_segundo_recinto_e_os_tempos_do_panel_28()
+        principal.Novo_proxecto("Obra SI tempos")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
+        CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
+        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "613")
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Cociña", "Txt_recinto_superficie", "27")
+        Gardar(f)
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        CType(Programa.Control(f, "Quavirix_P28_02_tempo_equivalente"), RadioButton).Checked = True
+        Dim tempos As New List(Of String)
+        For Each sector_carga_proxecto As String() In {({"0", "650", "90"}), ({"1", "50", "30"})}
+            CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).Seleccionar_sector = CInt(sector_carga_proxecto(0))
+            For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}), ({"Txt_P28_05_Alt_H", "3"}),
+                                                  ({"Txt_P28_06_Sup_Tot_envolvente", "400"}), ({"Txt_P28_08_Den_Car_lume", sector_carga_proxecto(1)}), ({"Txt_P28_10_Tem_Equ_Exp_lume_proxecto", sector_carga_proxecto(2)})}
+                Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
+            Next
+            Escoller(f, "Ccf_P28_04_Mat_sec_transversal", 0)
+            Escoller(f, "Ccf_P28_05_Mat_incendiado", 1)
+            Escoller(f, "Ccf_P28_07_Actividade", 1)
+            Escoller(f, "Ccf_P28_09_Alt_evacuacion", 0)
+            tempos.Add(Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
+        Next
+        Assert.Equal({"93", "7"}, tempos.ToArray())
+        Gardar(f)
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
+        Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
+        Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
+        Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
+        Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
+    End Sub
+
+    <Fact>
     Public Sub O_documento_do_DB_SU_ten_Ne_Na_E_e_o_nivel_de_proteccion()
         No_fio_principal(Sub(p)
                              MapasTests.Obra_no_mapa(p, "Obra SU documento", 151, 93)
