@@ -82,4 +82,25 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         Assert.Equal("4", Programa.Control(f, "Txt_ocupacion").Text)
     End Sub
+
+    <Fact>
+    Public Sub O_documento_do_HS1_ten_a_zona_a_exposicion_e_o_grao_de_cada_fachada()
+        principal.Novo_proxecto("Obra HS fachadas")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Dim c As Control = Programa.Control(f, "control_fachadas")
+        Engadir(c, "Fachada norte")
+        Engadir(c, "Fachada sur")
+        ' The second facade: terrain IV (setting E1), wind zone C, 16-40 m high, rain zone II
+        For Each lista_indice As Object() In {({"Ccf_tipo_terreo", 4}), ({"Ccf_zona_eolica", 2}), ({"Ccf_altura_edificio", 1}), ({"Ccf_zona_pluviometrica_promedios", 1}), ({"Ccf_grao_impermeabilidade", 3})}
+            CType(Programa.Control(c, CStr(lista_indice(0))), ComboBox).SelectedIndex = CInt(lista_indice(1))
+        Next
+        Assert.Equal("V2", Programa.Control(c, "Txt_grado_de_exposicion_ao_vento").Text)
+        Dim zona As String = Programa.Control(c, "Ccf_zona_pluviometrica_promedios").Text
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
+        Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
+        Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+    End Sub
 End Class
