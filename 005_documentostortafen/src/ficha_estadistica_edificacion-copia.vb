@@ -500,7 +500,7 @@ Partial Public Class ficha_estadistica_edificacion
         xml = xml + xml_textbox(TextBox17, "igrexas")
         xml = xml + xml_textbox(TextBox18, "outros")
 
-        xml = xml + xml_textbox(Label_PEM, "pem")
+        xml = xml + xml_textbox(lb_presupuesto, "pem")
         ' Land class is written from the three radios loaded from urbano, urbanizable and
         ' no_urbanizable.
         xml = xml + xml_checked(radio_20, "urbano")

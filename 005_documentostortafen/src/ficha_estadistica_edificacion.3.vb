@@ -336,8 +336,8 @@ Partial Public Class ficha_estadistica_edificacion
         Dim num_VPO As String = tb60.Text.Replace(Chr(34), Chr(34) & Chr(34))
         Dim tiempo_comienzo_obra As String = tb61.Text.Replace(Chr(34), Chr(34) & Chr(34))
         Dim tiempo_duracion_obra As String = tb62.Text.Replace(Chr(34), Chr(34) & Chr(34))
-        Dim telef_promotor As String = TextBox195.Text.Replace(Chr(34), Chr(34) & Chr(34))
-        Dim telef_tecnico As String = TextBox196.Text.Replace(Chr(34), Chr(34) & Chr(34))
+        Dim telef_promotor As String = TextBox196.Text.Replace(Chr(34), Chr(34) & Chr(34))
+        Dim telef_tecnico As String = TextBox195.Text.Replace(Chr(34), Chr(34) & Chr(34))
         Dim coord_seguridad_si As Boolean = CheckBox1.Checked
         Dim coord_seguridad_no As Boolean = CheckBox2.Checked
         'Obra
