@@ -58,13 +58,23 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
         principal.Novo_proxecto("Obra estatistica")
-        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel26")
+        ' The basic project's budget gives the sheet its PEM.
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
+        CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
+        Escribir(f, "tb1", "48000")
+        Premer(f, "btn_grabar_datos")
+        f = principal.Abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.IsType(Of documentos_tortafen.ficha_estadistica_edificacion)(f)
         ' A new building, with no demolition.
         CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
         CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
         Escribir(f, "tb_sup_edif", "250")
         Escribir(f, "tb_sup_solar", "600")
+        Escribir(f, "tb61", "2")
+        Escribir(f, "tb62", "14")
+        Escribir(f, "TextBox3", "5")
+        Escribir(f, "TextBox196", "981111111")
+        Escribir(f, "TextBox195", "982222222")
         ' Grabar saves; Finalizar saves again and writes the document.
         Premer(f, "WinButton1")
         Premer(f, "WinButton3")
@@ -72,9 +82,14 @@ Public Class documentostortafenTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.Equal("250", Programa.Control(f, "tb_sup_edif").Text)
         Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
+        Assert.Equal("981111111", Programa.Control(f, "TextBox196").Text)
+        Assert.Equal("982222222", Programa.Control(f, "TextBox195").Text)
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 "}
+            Assert.Contains(texto, documento)
+        Next
     End Sub
 
     <Fact>
@@ -98,17 +113,36 @@ Public Class documentostortafenTests
         Dim p As OleDb.OleDbConnection = principal.P()
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Xoan', 'Castro Rei', '11111111H')")
         BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_cliente', 'frm_FacturaHonorarios')")
+        ' Two architects, each with his own row in the document.
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF, Colegiado_Cod) VALUES ('Ana', 'Pena Sar', '22222222J', '1306')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF, Colegiado_Cod) VALUES ('Luis', 'Mato Gil', '33333333P', '1307')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT id, 'Control_lista_axentes_arquitecto', 'frm_FacturaHonorarios' FROM Agentes_LOE WHERE id > 1")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_4")
         Assert.IsType(Of documentos_tortafen.frm_FacturaHonorarios)(f)
         Escribir(f, "tb_num_factura", "F-7")
+        ' Two works, each added with its link.
+        Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
+        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800"}}
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
+            Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
+            Programa.Control(fila, "tb_desc").Text = traballo(0)
+            Programa.Control(fila, "tb_valor").Text = traballo(1)
+        Next
         Premer(f, "Btn_grabar")
 
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_4")
         Assert.Equal("F-7", Programa.Control(f, "tb_num_factura").Text)
+        Dim segunda As Control = Programa.Control(f, "Panel3").Controls(1)
+        Assert.Equal("Direccion de obra", Programa.Control(segunda, "tb_desc").Text)
+        Assert.Equal("800", Programa.Control(segunda, "tb_valor").Text)
         Dim documento As String = Xerado("FacturaHonorarios")
         Assert.Contains("F-7", documento)
         Assert.Contains("Xoan Castro Rei", documento)
         Assert.DoesNotContain("Castro Rei Castro Rei", documento)
+        Assert.Contains("Ana Pena Sar\cell 1306\cell 22222222J\cell", documento)
+        Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
+        Assert.Contains("Proxecto basico\cell 1200\cell", documento)
+        Assert.Contains("Direccion de obra\cell 800\cell", documento)
     End Sub
 
     <Fact>
