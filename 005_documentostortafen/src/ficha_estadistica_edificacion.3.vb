@@ -317,14 +317,14 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
     Private Sub grabar_datos_generales()
         'fase
-        Dim obras_edificios As Boolean = radio_20.Checked
-        Dim obras_locales As Boolean = radio_21.Checked
+        Dim obras_edificios As Boolean = CheckBox1.Checked
+        Dim obras_locales As Boolean = CheckBox2.Checked
 
-        Dim urbano As Boolean = radio_22.Checked
-        Dim urbanizable As Boolean = radio_24.Checked
-        Dim no_urbanizable As Boolean = radio_23.Checked
-        Dim PO As Boolean = radio_25.Checked
-        Dim no_PO As Boolean = radio_26.Checked
+        Dim urbano As Boolean = radio_20.Checked
+        Dim urbanizable As Boolean = radio_21.Checked
+        Dim no_urbanizable As Boolean = radio_22.Checked
+        Dim PO As Boolean = radio_24.Checked
+        Dim no_PO As Boolean = radio_23.Checked
 
         Dim nueva_planta As Boolean
         Dim rehabilitacion As Boolean
@@ -369,8 +369,8 @@ Partial Public Class ficha_estadistica_edificacion
             consulta &= " , no_urbanizable=" & no_urbanizable.ToString
             consulta &= " , PO=" & PO.ToString
             consulta &= " , no_PO=" & no_PO.ToString
-            consulta &= " , VPO=" & rehabilitacion.ToString
-            consulta &= " , otra_VPO=" & no_PO.ToString
+            consulta &= " , VPO=" & radio_25.Checked.ToString
+            consulta &= " , otra_VPO=" & radio_26.Checked.ToString
             consulta &= " , obras_edificios=" & obras_edificios.ToString
             consulta &= " , obras_locales=" & obras_locales.ToString
             consulta &= " , nueva_planta=" & nueva_planta.ToString
@@ -395,8 +395,8 @@ Partial Public Class ficha_estadistica_edificacion
             consulta &= " , " & no_urbanizable.ToString
             consulta &= " , " & PO.ToString
             consulta &= " , " & no_PO.ToString
-            consulta &= " , " & rehabilitacion.ToString
-            consulta &= " , " & no_PO.ToString
+            consulta &= " , " & radio_25.Checked.ToString
+            consulta &= " , " & radio_26.Checked.ToString
             consulta &= " , " & obras_edificios.ToString
             consulta &= " , " & obras_locales.ToString
             consulta &= " , " & nueva_planta.ToString
@@ -427,7 +427,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     ''' <summary>
-    ''' The extra panel is shown only while urbanizable is selected.
+    ''' The extra panel (kind of protection, dwellings) is shown only while official protection is answered Si.
     ''' </summary>
     Private Sub radio_24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_24.CheckedChanged
         If radio_24.Checked = True Then

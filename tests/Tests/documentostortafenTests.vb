@@ -68,6 +68,10 @@ Public Class documentostortafenTests
         ' A new building, with no demolition.
         CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
         CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
+        ' Urbanizable land, official protection (Si) as VPO, works on buildings.
+        For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
+            CObj(Programa.Control(f, nome)).Checked = True
+        Next
         Escribir(f, "tb_sup_edif", "250")
         Escribir(f, "tb_sup_solar", "600")
         Escribir(f, "tb61", "2")
@@ -84,6 +88,9 @@ Public Class documentostortafenTests
         Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
         Assert.Equal("981111111", Programa.Control(f, "TextBox196").Text)
         Assert.Equal("982222222", Programa.Control(f, "TextBox195").Text)
+        For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
+            Assert.True(CBool(CObj(Programa.Control(f, nome)).Checked), nome)
+        Next
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
