@@ -64,6 +64,8 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_norte_otros").Text = "Catastro"
         Texto(f, "TextControl_01").Text = "Solar en esquina"
         Texto(f, "TextControl_02").Text = "Rectangular"
+        Texto(f, "TextControl_05").Text = "Chan"
+        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
@@ -75,6 +77,7 @@ Public Class ProyectoBasicoTests
         Assert.Contains("850", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
+        Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
