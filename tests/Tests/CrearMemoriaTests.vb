@@ -77,4 +77,17 @@ Public Class CrearMemoriaTests
             Assert.Matches("(?s)Libro del edificio.*Casa Lugo.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
         End Using
     End Sub
+
+    ''' <summary>The composition tables name their sections by message keys: the section row and its title show the message.</summary>
+    <Fact>
+    Public Sub A_composicion_do_libro_do_edificio_nomea_a_seccion()
+        Using programa As New Programa
+            programa.Novo_proxecto("Casa Lugo")
+            Dim composicion As Form = programa.Abrir("lb_composicion_memorias", "Lkl_libro_edificio")
+            Dim seccions As ListView = CType(Programa.Control(composicion, "lst_seccions"), ListView)
+            Assert.Equal("Libro del edificio", seccions.Items(0).Text)
+            seccions.Items(0).Selected = True
+            Assert.Equal("Libro del edificio", Programa.Control(composicion, "lbl_titulo_seccion").Text)
+        End Using
+    End Sub
 End Class
