@@ -258,7 +258,7 @@ CREATE TABLE Planos_Estudio_Previo (Codigo_plano TEXT(255) COLLATE NOCASE, Descr
 CREATE TABLE planos_libro_edificio (Codigo_plano TEXT(255) COLLATE NOCASE, Descripcion TEXT(255) COLLATE NOCASE, Enlace TEXT(255) COLLATE NOCASE);
 CREATE TABLE pliego_condiciones_generales (incorporacion TEXT(50) COLLATE NOCASE, valor BIT);
 CREATE TABLE pliego_condiciones_particulares (incorporacion TEXT(50) COLLATE NOCASE, valor BIT);
-CREATE TABLE Pliego_CTE (Id INT, checkeado TEXT COLLATE NOCASE);
+CREATE TABLE Pliego_CTE (Id TEXT(255) COLLATE NOCASE, checkeado INT);
 CREATE TABLE Pliego_generales_datos (data_licencia TEXT COLLATE NOCASE, data_firma_documento TEXT COLLATE NOCASE, numero_licencia TEXT COLLATE NOCASE);
 CREATE TABLE Pliego_particulares_datos (data_licencia TEXT COLLATE NOCASE, data_firma_documento TEXT COLLATE NOCASE, numero_licencia TEXT COLLATE NOCASE);
 CREATE TABLE Presupuesto_basico (pec TEXT COLLATE NOCASE, pem TEXT COLLATE NOCASE, gastos_gen TEXT COLLATE NOCASE, beneficio_ind TEXT COLLATE NOCASE, iva TEXT COLLATE NOCASE);

@@ -92,4 +92,84 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
     End Sub
+
+    Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
+        Return Programa.Control(f, "Panel_treeView").Controls.OfType(Of controles.TriStateTreeView)().First()
+    End Function
+
+    ''' <summary>Clicks a tree node's box as the user does.</summary>
+    Private Shared Sub Marcar(ByVal nodo As TreeNode)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, nodo.Bounds.Left - 8, nodo.Bounds.Top + 4, 0)
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(nodo.TreeView, New Object() {e})
+    End Sub
+
+    ''' <summary>
+    ''' The specifications (the tree window the menu opens). Assisted mode: an element added from the tree's menu, its text
+    ''' written in the editor that opens on the shipped example, comes back checked in the tree and its text is in the
+    ''' document; then the typed-text mode.
+    ''' </summary>
+    <Fact>
+    Public Sub O_prego_de_condicions_engade_un_elemento_co_seu_texto_e_o_documento_o_ten()
+        principal.Novo_proxecto("Obra prego de condicions")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Arbore(f).SelectedNode = Arbore(f).Nodes(0)
+        Dim texto_elemento As String = Nothing
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                            If Not x.Modal OrElse Not x.Enabled Then Continue For
+                                            If TypeOf x Is Proyecto_ejecucion.Form_Libro_Edificio_Definir_Elemento_Arbol Then
+                                                If Programa.Control(x, "TextBox1").Text = "" Then
+                                                    ' Its text's editor is modal too: it opens from the window's own loop, where this timer still ticks.
+                                                    Programa.Control(x, "TextBox1").Text = "Ensaios"
+                                                    x.BeginInvoke(Sub() BD_temporal.Premer(x, "LinkLabel1"))
+                                                Else
+                                                    CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick()
+                                                End If
+                                            ElseIf TypeOf x Is Visualizador_RTF_XT.Form_Visualizador_RTF_TXC Then
+                                                ' The editor, on the element's copy of the shipped example: the text is typed and saved.
+                                                Dim documento As Visualizador_RTF_XT.frmMDIChild = x.MdiChildren.OfType(Of Visualizador_RTF_XT.frmMDIChild)().FirstOrDefault(Function(c) c.DocumentFileName <> "")
+                                                If documento Is Nothing Then Continue For
+                                                texto_elemento = documento.DocumentFileName
+                                                documento.Controls(0).Text = "Probetas de formigon"
+                                                documento.FileSave()
+                                                x.Close()
+                                            Else
+                                                ' The editor's message on the runner's arguments, which name no document.
+                                                x.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Dim menu As ContextMenu = CType(f.GetType().GetProperty("oContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenu)
+            menu.MenuItems(0).PerformClick()
+        End Using
+        Try
+            Assert.EndsWith("PCTE_0_8.rtf", texto_elemento)
+            Marcar(Arbore(f).Nodes(0).Nodes(1))
+            Marcar(Arbore(f).Nodes(0).Nodes(7))
+            CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+
+            f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+            Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+            Assert.Equal("Ensaios", Arbore(f).Nodes(0).Nodes(7).Text)
+            Assert.True(Arbore(f).Nodes(0).Nodes(1).Checked)
+            Assert.True(Arbore(f).Nodes(0).Nodes(7).Checked)
+            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+            Assert.Matches("(?s)PLIEGO DE CONDICIONES.*Probetas de formigon", Documento("Proyecto_Ejecucion_pliego_CTE"))
+
+            ' The other mode: the typed text.
+            CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+            Texto(f).Text = "Recepcion dos materiais"
+            CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+            f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+            Assert.Contains("Recepcion dos materiais", Texto(f).Text)
+            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+            Assert.Contains("Recepcion dos materiais", Documento("Proyecto_Ejecucion_pliego_CTE"))
+        Finally
+            ' The element's text goes to the user's texts in the working folder, shared by every work.
+            If texto_elemento IsNot Nothing Then IO.File.Delete(texto_elemento)
+        End Try
+    End Sub
 End Class
