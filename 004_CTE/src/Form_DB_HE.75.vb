@@ -648,6 +648,10 @@ Partial Public Class Form_DB_HE
             array(i).dTransmitancia = funciones.funciones.obten_doble(fila("Transmitancia"))
             array(i).dFactorSolar = funciones.funciones.obten_doble(fila("FactorSolar"))
             array(i).iPorcentajeHuecos = funciones.funciones.obten_entero(fila("PorcentajeOcos"))
+            ' The element's row on its card shows its name and type again.
+            Dim ficha As Object = If(funciones.funciones.obten_entero(fila("carga_termica")) = 1, obten_control_alta(ParamentoActual.sNombreGrupoParamentos), obten_control_baja(ParamentoActual.sNombreGrupoParamentos))
+            ficha.peches(i).sNombre = array(i).sNome
+            ficha.peches(i).sTipo = array(i).sTipo
         Next
         ParamentoActual = anterior
     End Sub

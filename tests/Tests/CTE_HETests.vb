@@ -76,11 +76,16 @@ Public Class CTE_HETests
         Programa.Control(f, "txt_conductividad_material").Text = lambda
     End Sub
 
-    ''' <summary>A row of an envelope card takes the focus and gets its name, as when the user types it.</summary>
-    Private Shared Sub Fila(ByVal ficha As Control, ByVal i As Integer, ByVal nome As String)
-        Dim caixa As Control = ficha.Controls.Find("peche" & i, True)(0).Controls.Find("TextBox1", True)(0)
-        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {EventArgs.Empty})
-        caixa.Text = nome
+    ''' <summary>The name box (TextBox1) or the type list (Control_combo_flat1) of row i of an envelope card.</summary>
+    Private Shared Function Caixa(ByVal ficha As Control, ByVal i As Integer, ByVal nome As String) As Control
+        Return ficha.Controls.Find("peche" & i, True)(0).Controls.Find(nome, True)(0)
+    End Function
+
+    ''' <summary>A row of an envelope card takes the focus and gets its name and type, as when the user types them.</summary>
+    Private Shared Sub Fila(ByVal ficha As Control, ByVal i As Integer, ByVal nome As String, ByVal tipo As Integer)
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, i, "TextBox1"), New Object() {EventArgs.Empty})
+        Caixa(ficha, i, "TextBox1").Text = nome
+        CType(Caixa(ficha, i, "Control_combo_flat1"), ComboBox).SelectedIndex = tipo
     End Sub
 
     <Fact>
@@ -90,10 +95,10 @@ Public Class CTE_HETests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.IsType(Of CTE.Form_DB_HE)(f)
         Dim ficha As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
-        Fila(ficha, 0, "Muro norte")
+        Fila(ficha, 0, "Muro norte", 0)
         Programa.Control(f, "tbArea").Text = "12,5"
         Programa.Control(f, "tbTransmitancia").Text = "0,61"
-        Fila(ficha, 1, "Muro patio")
+        Fila(ficha, 1, "Muro patio", 1)
         Programa.Control(f, "tbArea").Text = "7,25"
         Programa.Control(f, "tbTransmitancia").Text = "0,43"
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
@@ -108,7 +113,9 @@ Public Class CTE_HETests
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         ficha = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
-        Fila(ficha, 1, "Muro patio")
+        Assert.Equal("Muro patio", Caixa(ficha, 1, "TextBox1").Text)
+        Assert.Equal("Muro en contacto con espacios no habitables", Caixa(ficha, 1, "Control_combo_flat1").Text)
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 1, "TextBox1"), New Object() {EventArgs.Empty})
         Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
         Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
         Assert.Equal("10", Programa.Control(f, "tb_Lonxitude").Text)
@@ -116,6 +123,8 @@ Public Class CTE_HETests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("12,50", documento)
+        Assert.Contains("Muro en contacto con el aire", documento)
+        Assert.Contains("Muro en contacto con espacios no habitables", documento)
         Assert.Contains("0,43", documento)
         Assert.Contains("Oficina", documento)
     End Sub
