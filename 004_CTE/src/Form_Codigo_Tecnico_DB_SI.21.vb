@@ -7,86 +7,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Inherits formulario_resx.form_resx
 
 #Region "Sectores, recintos, locais, portas e escaleiras na BD"
-    ''' <summary>
-    ''' Writes one row per element into taboa, replacing what it held: each public field of the
-    ''' structure goes into the column of the same name, where the table has one. Values go as
-    ''' parameters.
-    ''' </summary>
-    Private Sub Gardar_estruturas_na_BD(ByVal taboa As String, ByVal elementos As IList)
-        Dim acceso As New Acceso_datos.Acceso_datos
-        Dim sError As String = ""
-        acceso.conexion = _conexionP
-        Dim ds As DataSet = acceso.ejecuta_consulta("SELECT * FROM " & taboa, sError)
-        If sError <> "" Then Exit Sub
-        Dim columnas As DataColumnCollection = ds.Tables(0).Columns
-        Dim abrir As Boolean = _conexionP.State <> ConnectionState.Open
-        If abrir Then _conexionP.Open()
-        Try
-            Dim borrar As New OleDb.OleDbCommand("DELETE FROM " & taboa, _conexionP)
-            borrar.ExecuteNonQuery()
-            If elementos Is Nothing Then Exit Sub
-            For Each e As Object In elementos
-                Dim nomes As New List(Of String)
-                Dim insercion As New OleDb.OleDbCommand("", _conexionP)
-                Dim valores As New List(Of Object)
-                For Each f As Reflection.FieldInfo In e.GetType().GetFields()
-                    If columnas.Contains(f.Name) AndAlso (f.FieldType.IsPrimitive Or f.FieldType.IsEnum Or f.FieldType Is GetType(String)) Then
-                        nomes.Add(f.Name)
-                        Dim v As Object = f.GetValue(e)
-                        If v Is Nothing Then v = ""
-                        If f.FieldType.IsEnum Then v = Convert.ToInt32(v)
-                        valores.Add(v)
-                    End If
-                Next
-                Dim comando As New OleDb.OleDbCommand("INSERT INTO " & taboa & " (" & String.Join(", ", nomes.ToArray()) & ") VALUES (" & _
-                                                      String.Join(", ", Array.ConvertAll(nomes.ToArray(), Function(n As String) "?")) & ")", _conexionP)
-                For i As Integer = 0 To nomes.Count - 1
-                    comando.Parameters.AddWithValue(nomes(i), valores(i))
-                Next
-                comando.ExecuteNonQuery()
-            Next
-        Finally
-            If abrir Then _conexionP.Close()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Reads taboa in the order of columna_orde into structures of type tipo, each field from the
-    ''' column of the same name. Nothing when the table is missing or empty.
-    ''' </summary>
-    Private Function Cargar_estruturas_da_BD(ByVal taboa As String, ByVal columna_orde As String, ByVal tipo As Type) As Array
-        Dim acceso As New Acceso_datos.Acceso_datos
-        Dim sError As String = ""
-        acceso.conexion = _conexionP
-        Dim ds As DataSet = acceso.ejecuta_consulta("SELECT * FROM " & taboa & " ORDER BY " & columna_orde, sError)
-        If sError <> "" OrElse ds.Tables(0).Rows.Count = 0 Then Return Nothing
-        Dim elementos As Array = Array.CreateInstance(tipo, ds.Tables(0).Rows.Count)
-        For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-            Dim dr As DataRow = ds.Tables(0).Rows(i)
-            Dim e As ValueType = CType(Activator.CreateInstance(tipo), ValueType)
-            For Each f As Reflection.FieldInfo In tipo.GetFields()
-                If ds.Tables(0).Columns.Contains(f.Name) AndAlso Not IsDBNull(dr(f.Name)) Then
-                    Dim v As Object = dr(f.Name)
-                    If f.FieldType.IsEnum Then
-                        v = [Enum].ToObject(f.FieldType, Convert.ToInt32(v))
-                    ElseIf f.FieldType Is GetType(Boolean) Then
-                        v = CBool(v)
-                    ElseIf f.FieldType.IsPrimitive Or f.FieldType Is GetType(String) Then
-                        v = Convert.ChangeType(v, f.FieldType)
-                    Else
-                        Continue For
-                    End If
-                    f.SetValue(e, v)
-                End If
-            Next
-            elementos.SetValue(e, i)
-        Next
-        Return elementos
-    End Function
-
     Private Function Cargar_os_sectores_da_BD() As Estructuras.Sectores
         Dim s As New Estructuras.Sectores
-        s.sectores = CType(Cargar_estruturas_da_BD("DB_SI_Sectores", "iPosicion_sector", GetType(Estructuras.Sector)), Estructuras.Sector())
+        s.sectores = CType(Cargar_estruturas_da_BD(_conexionP, "DB_SI_Sectores", "iPosicion_sector", GetType(Estructuras.Sector)), Estructuras.Sector())
         Return s
     End Function
 
@@ -96,12 +19,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 s.sectores(i).iPosicion_sector = i
             Next
         End If
-        Gardar_estruturas_na_BD("DB_SI_Sectores", s.sectores)
+        Gardar_estruturas_na_BD(_conexionP, "DB_SI_Sectores", s.sectores)
     End Sub
 
     Private Sub Cargar_os_locais_da_BD()
         Dim l As New Estructuras.Tipo_locais
-        l.Locais = CType(Cargar_estruturas_da_BD("DB_SI_Locais", "posicion_local", GetType(Estructuras.Tipo_local)), Estructuras.Tipo_local())
+        l.Locais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_SI_Locais", "posicion_local", GetType(Estructuras.Tipo_local)), Estructuras.Tipo_local())
         Ctrl_locais.Locais = l
         Ctrl_dotacions.Locais = l
     End Sub
@@ -112,7 +35,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 l.Locais(i).posicion_local = i
             Next
         End If
-        Gardar_estruturas_na_BD("DB_SI_Locais", l.Locais)
+        Gardar_estruturas_na_BD(_conexionP, "DB_SI_Locais", l.Locais)
     End Sub
 
     ''' <summary>
@@ -120,7 +43,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' </summary>
     Private Sub Cargar_os_recintos_da_BD()
         Dim rs As New Estructuras.Recintos_novos
-        rs.Recintos = CType(Cargar_estruturas_da_BD("DB_SI_Recintos", "ID_recinto", GetType(Estructuras.Recinto_novo)), Estructuras.Recinto_novo())
+        rs.Recintos = CType(Cargar_estruturas_da_BD(_conexionP, "DB_SI_Recintos", "ID_recinto", GetType(Estructuras.Recinto_novo)), Estructuras.Recinto_novo())
         Cargar_as_saidas_dos_recintos_da_BD(rs)
         Ctrl_recintos.Recintos = rs
         Ctrl_saidas_recintos.Recintos = rs
@@ -143,23 +66,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 End If
             Next
         End If
-        Gardar_estruturas_na_BD("DB_SI_Recintos", gardar)
+        Gardar_estruturas_na_BD(_conexionP, "DB_SI_Recintos", gardar)
         Gardar_as_saidas_dos_recintos_BD(rs)
     End Sub
 
     Private Sub Cargar_as_portas_de_evacuacion_da_BD()
         Dim p As New Estructuras.Portas_de_evacuacion
-        p.portas_de_evacuacion = CType(Cargar_estruturas_da_BD("DB_SI_Portas_de_evacuacion", "Posicion", GetType(Estructuras.Porta_de_evacuacion)), Estructuras.Porta_de_evacuacion())
+        p.portas_de_evacuacion = CType(Cargar_estruturas_da_BD(_conexionP, "DB_SI_Portas_de_evacuacion", "Posicion", GetType(Estructuras.Porta_de_evacuacion)), Estructuras.Porta_de_evacuacion())
         Ctrl_portas_de_evacuacion.Portas_de_evacuacion = p
     End Sub
 
     Private Sub Gardar_portas_de_evacuacion_na_BD(ByVal p As Estructuras.Portas_de_evacuacion)
-        Gardar_estruturas_na_BD("DB_SI_Portas_de_evacuacion", p.portas_de_evacuacion)
+        Gardar_estruturas_na_BD(_conexionP, "DB_SI_Portas_de_evacuacion", p.portas_de_evacuacion)
     End Sub
 
     Private Sub Cargar_as_escaleiras_da_BD()
         Dim e As New Estructuras.Escaleiras
-        e.escaleiras = CType(Cargar_estruturas_da_BD("DB_SI_Escaleiras", "Posicion", GetType(Estructuras.Escaleira)), Estructuras.Escaleira())
+        e.escaleiras = CType(Cargar_estruturas_da_BD(_conexionP, "DB_SI_Escaleiras", "Posicion", GetType(Estructuras.Escaleira)), Estructuras.Escaleira())
         Ctrl_escaleiras.Escaleiras = e
     End Sub
 
@@ -169,7 +92,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 e.escaleiras(i).Posicion = i
             Next
         End If
-        Gardar_estruturas_na_BD("DB_SI_Escaleiras", e.escaleiras)
+        Gardar_estruturas_na_BD(_conexionP, "DB_SI_Escaleiras", e.escaleiras)
     End Sub
 #End Region
 
