@@ -499,11 +499,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     End Sub
 
     ''' <summary>
-    ''' A new room is pushed to exits, occupancy and doors before Actualizar_controis redraws the
-    ''' form.
+    ''' A new room is pushed to exits, evacuation lengths, occupancy and doors before Actualizar_controis
+    ''' redraws the form.
     ''' </summary>
     Private Sub Ctrl_recintos_Evento_pulsou_Engadir_Recinto(ByVal c As Control_crear_recintos, ByVal pos_recinto As Integer) Handles Ctrl_recintos.Evento_pulsou_Engadir_Recinto
         Me.Ctrl_saidas_recintos.Engadir_recinto(c.Recintos.Recintos(pos_recinto))
+        Me.Ctrl_loxitudes_evacuacion.Engadir_recinto(c.Recintos.Recintos(pos_recinto))
 
         Me.Ctrl_dotacions.Recintos = c.Recintos
 

@@ -327,8 +327,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Modificado = True
     End Sub
 
+    ''' <summary>
+    ''' A room's lengths go to the rooms (saved and written in the document), found by its ID, which
+    ''' is its position among them.
+    ''' </summary>
     Private Sub Cambiou_a_lonxitude(ByVal c As Control_loxitudes_evacuacion, ByVal pos_recinto As Integer) Handles _
             Ctrl_loxitudes_evacuacion.Evento_cambiou_a_lonxitude_dun_recinto, Ctrl_loxitudes_evacuacion.Evento_cambiou_a_lonxitude_dos_percorridos_dun_recinto
+        Dim r As Estructuras.Recinto_novo = c.Recintos.Recintos(pos_recinto)
+        Dim rs As Estructuras.Recintos_novos = Ctrl_recintos.Recintos
+        If rs.Recintos IsNot Nothing AndAlso r.ID_recinto > -1 AndAlso r.ID_recinto < rs.Recintos.Length Then
+            rs.Recintos(r.ID_recinto).dRecinto_lonxitude_max_proxecto = r.dRecinto_lonxitude_max_proxecto
+            rs.Recintos(r.ID_recinto).dRecinto_lonxitude_max_dos_recorridos_proxecto = r.dRecinto_lonxitude_max_dos_recorridos_proxecto
+        End If
         Modificado = True
     End Sub
 

@@ -36,7 +36,7 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
-    Public Sub O_DB_SI_garda_dous_sectores_dúas_saídas_e_o_tempo_de_exposicion_e_o_documento_os_ten()
+    Public Sub O_DB_SI_garda_dous_sectores_a_lonxitude_dun_recinto_dúas_saídas_e_o_tempo_de_exposicion_e_o_documento_os_ten()
         principal.Novo_proxecto("Obra SI")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.IsType(Of CTE.Form_Codigo_Tecnico_DB_SI)(f)
@@ -44,6 +44,8 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "80")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón", "Txt_recinto_superficie", "40")
+        ' The room added has its evacuation length row at once.
+        Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text = "18"
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta principal")
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta do patio")
         Gardar(f)
@@ -51,6 +53,7 @@ Public Class CTE_SITests
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        Assert.Equal("18", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text)
         Assert.Equal(0, CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).posicion_sector_seleccionado)
         For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}),
                                               ({"Txt_P28_05_Alt_H", "3"}), ({"Txt_P28_06_Sup_Tot_envolvente", "400"}), ({"Txt_P28_08_Den_Car_lume", "650"})}
@@ -70,7 +73,7 @@ Public Class CTE_SITests
         Assert.Equal("R 60", Programa.Control(f, "Ccf_P28_03_Resistencia_03").Text)
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0"}
             Assert.Contains(texto, documento)
         Next
     End Sub
