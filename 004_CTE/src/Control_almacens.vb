@@ -596,6 +596,15 @@ Public Class Control_almacens
         End If
     End Sub
 
+    Private Sub Txt_Nome_almacen_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Nome_almacen.TextChanged
+        If Not _elementos.Almacens Is Nothing Then
+            If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.Almacens.Length Then
+                _elementos.Almacens(_posicion_control_actual).sNome_almacen = Txt_Nome_almacen.Text
+                Marcar_modificado()
+            End If
+        End If
+    End Sub
+
     Private Sub Txt_situacion_almacen_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_situacion_almacen.TextChanged
         If Not _elementos.Almacens Is Nothing Then
             If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.Almacens.Length Then

@@ -483,9 +483,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Cargar_idioma_Panel_DB_HS2_19(idiomaToInt)
     End Sub
 
-    ' The storage room and reserve space the section always asks for, and the immediate storage
-    ' spaces with the fractions saved for them.
+    ' The storage rooms saved (name, situation and useful area), else the one the section always asks
+    ' for; the reserve space, and the immediate storage spaces with the fractions saved for them.
     Private Sub Inicio_almacens()
+        Dim gardados As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_almacen))
+        If gardados IsNot Nothing Then
+            For Each a As Tipos_de_datos.Estructuras.Item_almacen In gardados
+                Dim almacen As Tipos_de_datos.Estructuras.Item_almacen = Ctrl_almacens.Get_elemento_valeiro(a.sNome_almacen)
+                almacen.sSituacion = a.sSituacion
+                almacen.dSUt_P = a.dSUt_P
+                Ctrl_almacens.Engadir_elemento(almacen)
+            Next
+        End If
         Engadir_almacen_obrigatorio()
         Engadir_espacios_de_almacenamento_inmediato()
         Dim x As Tipos_de_datos.Estructuras.Item_Espacios_de_almacenamiento_inmediato = Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato
@@ -549,6 +558,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         funciones.funciones.Gardar_TextControis(lista_TXT, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Gardar_Fraccions_e_a_i_na_BD(Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens", Ctrl_almacens.Almacens.Almacens)
         modificado = False
     End Sub
 

@@ -428,6 +428,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         progressCaracteristicas.PasosTotales = 2
         recargar_formulario()
         funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        ' The rooms ventilated through openings and those through windows and doors, as saved.
+        Dim aberturas As New Tipos_de_datos.Estructuras.Tipo_locais_aberturas_ventilacion_HS3
+        aberturas.vLocais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_locais_aberturas_ventiladas", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_local_aberturas_ventilacion_HS3)), Tipos_de_datos.Estructuras.Tipo_local_aberturas_ventilacion_HS3())
+        Ctrl_locais_aberturas_ventilacion_HS3.Locais = aberturas
+        Dim ventas As New Tipos_de_datos.Estructuras.Tipo_locais_ventas_portas_HS3
+        ventas.vLocais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_locais_ventas_portas", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3)), Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3())
+        Ctrl_locais_ventas_portas_HS3.Locais = ventas
         Dim aTextcontrols(0) As controles.TextControl_01
         aTextcontrols(0) = TextControl_011
         funciones.funciones.Cargar_TextControis(aTextcontrols, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
@@ -743,6 +750,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         lista_TXT(0) = TextControl_011
         funciones.funciones.Gardar_TextControis(lista_TXT, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS3_locais_aberturas_ventiladas", Ctrl_locais_aberturas_ventilacion_HS3.Locais.vLocais)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS3_locais_ventas_portas", Ctrl_locais_ventas_portas_HS3.Locais.vLocais)
         modificado = False
     End Sub
 

@@ -13,11 +13,16 @@ Public Class CTE_HSTests
         principal.Dispose()
     End Sub
 
-    ''' <summary>Adds an element to a list control (facades, walls) and names it as the user types it.</summary>
-    Private Shared Sub Engadir(ByVal lista As Control, ByVal nome As String)
+    ''' <summary>Adds an element to a list control (facades, walls, rooms) and names it in its name box as the user types it.</summary>
+    Private Shared Sub Engadir(ByVal lista As Control, ByVal nome As String, Optional ByVal caixa As String = "Txt_Nome_elemento")
         BD_temporal.Premer(lista, "Lkl_Engadir")
-        lista.Controls.Find("Txt_Nome_elemento", True).Last().Text = nome
+        lista.Controls.Find(caixa, True).Last().Text = nome
     End Sub
+
+    ''' <summary>The texts of the boxes of a name in a control, in order.</summary>
+    Private Shared Function Textos(ByVal c As Control, ByVal caixa As String) As String()
+        Return c.Controls.Find(caixa, True).Select(Function(t) t.Text).ToArray()
+    End Function
 
     <Fact>
     Public Sub O_HS1_garda_dúas_fachadas_e_un_muro_volve_con_eles_e_o_documento_os_ten()
@@ -33,8 +38,7 @@ Public Class CTE_HSTests
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
         Assert.Equal("Muro de soto", BD_temporal.Ler(principal.P(), "SELECT Nome_muro FROM DB_HS_Muros").Rows(0)(0))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-        Dim fachadas As Control() = Programa.Control(f, "control_fachadas").Controls.Find("Txt_Nome_elemento", True)
-        Assert.Equal({"Fachada norte", "Fachada sur"}, fachadas.Select(Function(c) c.Text).ToArray())
+        Assert.Equal({"Fachada norte", "Fachada sur"}, Textos(Programa.Control(f, "control_fachadas"), "Txt_Nome_elemento"))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         Assert.Contains("Fachada sur", documento)
@@ -72,14 +76,38 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
-    Public Sub O_HS2_garda_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
+    Public Sub O_HS2_garda_o_almacen_e_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
         principal.Novo_proxecto("Obra HS2")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
-        Programa.Control(f, "Txt_ocupacion").Text = "4"
+        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto do lixo"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12"})}
+        For Each caixa_valor As String() In almacen
+            Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
+        Next
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 101 AND ESTADO = 1").Rows.Count)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
-        Assert.Equal("4", Programa.Control(f, "Txt_ocupacion").Text)
+        For Each caixa_valor As String() In almacen
+            Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
+        Next
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
+        Assert.Contains("Cuarto do lixo", documento)
+        Assert.Contains("Planta baixa", documento)
+    End Sub
+
+    <Fact>
+    Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_e_volve_con_eles()
+        principal.Novo_proxecto("Obra HS3")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
+        Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
+        Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
+        Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
+        Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
     End Sub
 End Class
