@@ -110,4 +110,15 @@ Public Class CTE_HSTests
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
         Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
     End Sub
+
+    <Fact>
+    Public Sub O_HS5_garda_se_é_de_aplicacion_e_a_xanela_principal_leo()
+        principal.Novo_proxecto("Obra HS5")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
+        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
+        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked)
+        Assert.True(CType(f, CTE.Form_Codigo_Tecnico_DB_HS_S5).Es_de_aplicacion)
+    End Sub
 End Class
