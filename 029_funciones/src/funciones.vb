@@ -190,7 +190,7 @@ Partial Public Class funciones
             'Variable tipo RichTextBox
             Dim Rtfx As New RichTextBox()
             'Leemos el documento RTF
-            Dim ficheroLectura As New IO.StreamReader(fich_rtf)
+            Dim ficheroLectura As New IO.StreamReader(fich_rtf, System.Text.Encoding.Default)
             Dim volverHacer As Boolean = False
 
             Try
@@ -213,7 +213,7 @@ Partial Public Class funciones
                     If Cadena.IndexOf("&lt;") > -1 Then volverHacer = True
                 Loop While volverHacer
 
-                Dim ficheroescritura As New IO.StreamWriter(fich_rtf, False)
+                Dim ficheroescritura As New IO.StreamWriter(fich_rtf, False, System.Text.Encoding.Default)
                 ' WriteLine adds a line break at the end of the rewritten file.
                 ficheroescritura.WriteLine(Cadena)
                 ficheroescritura.Close()

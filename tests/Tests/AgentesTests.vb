@@ -97,37 +97,21 @@ Public Class AgentesTests
     End Sub
     <Fact>
     Public Sub O_documento_do_promotor_garda_os_promotores_e_nomeaos()
-        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb")
-        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb",
-            "DELETE FROM Documentos WHERE Id_form = 11",
-            "INSERT INTO Documentos (Id_form, Id_idioma, nom_archivo, dir_archivo) VALUES (11, 0, 'encargo_proba', '\01 Memoria')")
-        Dim programa As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Dim proxecto As String = IO.Path.Combine(programa, "proxecto")
-        IO.Directory.CreateDirectory(IO.Path.Combine(programa, "01 Memoria"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(proxecto, "01 Memoria"))
-        IO.File.WriteAllText(IO.Path.Combine(programa, "01 Memoria", "encargo_proba.rtf"), "{\rtf1 Promotor: @nombre_promotor!\par}")
-        Dim antes As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = programa
-        Try
-            Using f As New Agentes.Form_axente_promotor(p, Nothing)
-                f.oConn_Cat = cat
-                f.ruta_proyecto = proxecto
-                f.add_idioma("espanol")
-                f.Show()
-                Dim promotor As New Agentes.Clase_estructuras_axente.Estructura_axente
-                promotor.axente = New Agentes.Agente
-                promotor.axente.nombre = "Xoan"
-                promotor.axente.apellidos = "Pena"
-                promotor.axente.municipio = "Lugo"
-                CType(f.Controls.Find("Control_lista_axentes1", True)(0), Agentes.Control_lista_axentes).Engadir_elemento(promotor)
-                CType(f.Controls.Find("btn_grabar_datos", True)(0), Button).PerformClick()
-            End Using
-        Finally
-            Environment.CurrentDirectory = antes
-        End Try
-        Assert.Equal("Xoan", BD_temporal.Ler(p, "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows(0)(0))
-        Assert.Equal(1, BD_temporal.Ler(p, "SELECT * FROM estados WHERE ID_FORM = 11 AND ESTADO = 1").Rows.Count)
-        Assert.Contains("D. Xoan Pena", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "encargo_proba_gen.rtf")))
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra do promotor")
+            Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel11")
+            Dim promotor As New Agentes.Clase_estructuras_axente.Estructura_axente
+            promotor.axente = New Agentes.Agente
+            promotor.axente.nombre = "Xoan"
+            promotor.axente.apellidos = "Argüelles"
+            promotor.axente.municipio = "Lugo"
+            CType(Programa.Control(f, "Control_lista_axentes1"), Agentes.Control_lista_axentes).Engadir_elemento(promotor)
+            CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Equal("Xoan", BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows(0)(0))
+            Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 11 AND ESTADO = 1").Rows.Count)
+            ' The shipped template of form 11 (CAT's Documentos row) names the promoters, in the document's code page.
+            Assert.Contains("D. Xoan Argüelles", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
+        End Using
     End Sub
     <Fact>
     Public Sub Os_axentes_do_estudo_amosanse_e_quedan_en_General_ao_pechar()
