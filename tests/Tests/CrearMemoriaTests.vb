@@ -49,7 +49,8 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
             Dim texto As String = Programa.Documento(memoria)
-            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Reforma da cuberta", texto)
+            ' The introduction holds the work's address as the new-work window took it, accent and all.
+            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta", texto)
         End Using
     End Sub
 

@@ -119,6 +119,7 @@ Public Class ProyectoBasicoTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(axustar, New Object() {New LinkLabelLinkClickedEventArgs(axustar.Links(0))})
         Caixa(f, "Txt_p_01").Text = "31"
         Caixa(f, "Txt_p_02").Text = "65"
+        Caixa(f, "Txt_p_43").Text = "4"
         Assert.Equal("31000", Caixa(f, "tb1").Text)
         Premer(f, "btn_grabar_datos")
 
@@ -128,7 +129,9 @@ Public Class ProyectoBasicoTests
         Assert.Equal("65", Caixa(f, "Txt_p_02").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
         Assert.Equal("143990", Caixa(f, "lb_Pec").Text)
-        Assert.Contains("143990", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento")
+        Assert.Contains("143990", documento)
+        Assert.Contains("SEÑALIZACIÓN Y EQUIPAMIENTO \par Indicadores \tab 4000", documento)
     End Sub
 
     <Fact>
