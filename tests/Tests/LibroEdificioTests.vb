@@ -70,7 +70,7 @@ Public Class LibroEdificioTests
 
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
-        Assert.StartsWith("{\rtf1", Documento("LE_Proyecto"))
+        Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
     End Sub
 
     <Fact>
@@ -159,7 +159,7 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
-        Assert.Contains("\pict", Documento("LE_InstalacionTermica"))
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(Documento("LE_InstalacionTermica"), "\\pict").Count)
     End Sub
 
     <Fact>
