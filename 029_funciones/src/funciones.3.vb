@@ -100,11 +100,11 @@ Partial Public Class funciones
         Dim rrtb As New RichTextBox
         Dim i As Integer
         If System.IO.File.Exists(archivo) Then
-            rrtb.LoadFile(archivo, RichTextBoxStreamType.PlainText)
+            rrtb.Text = IO.File.ReadAllText(archivo, System.Text.Encoding.Default)
             For i = 0 To simbolo.Length - 1
                 rrtb.Text = rrtb.Text.Replace(simbolo(i), reemplazo(i))
             Next
-            rrtb.SaveFile(archivo, RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(archivo, rrtb.Text, System.Text.Encoding.Default)
             rrtb.Dispose()
         End If
     End Sub

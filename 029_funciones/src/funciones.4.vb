@@ -134,7 +134,7 @@ Partial Public Class funciones
             Dim texto_rtf As New RichTextBox
             ' Loaded as PlainText, so Text holds the raw RTF source. Tags and picture groups are
             ' edited as markup, and the file is written back the same way.
-            texto_rtf.LoadFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            texto_rtf.Text = IO.File.ReadAllText(arquivo_rtf, System.Text.Encoding.Default)
             If IO.File.Exists(etiqueta.ruta) Then
                 Dim imaxe1 As System.Drawing.Bitmap
                 imaxe1 = New Bitmap(etiqueta.ruta)
@@ -214,7 +214,7 @@ Partial Public Class funciones
                     texto_rtf.Text = texto_rtf.Text.Replace(etiqueta.tag, "")
                 End If
             End If
-            texto_rtf.SaveFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(arquivo_rtf, texto_rtf.Text, System.Text.Encoding.Default)
             texto_rtf.Dispose()
         End If
     End Sub
@@ -255,7 +255,7 @@ Partial Public Class funciones
     Public Shared Sub Insertar_Imagen_en_etiqueta_recurso_incrustado(ByVal arquivo_rtf As String, ByVal etiqueta_tag As String, ByVal imaxe_incrustada As System.Drawing.Image, Optional ByVal redimensionar As Boolean = True)
         If System.IO.File.Exists(arquivo_rtf) Then
             Dim texto_rtf As New RichTextBox
-            texto_rtf.LoadFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            texto_rtf.Text = IO.File.ReadAllText(arquivo_rtf, System.Text.Encoding.Default)
             If (imaxe_incrustada IsNot Nothing) Then
                 Dim imaxe1 As System.Drawing.Bitmap
                 imaxe1 = New Bitmap(imaxe_incrustada)
@@ -305,7 +305,7 @@ Partial Public Class funciones
                     texto_rtf.Text = texto_rtf.Text.Replace(etiqueta_tag, "")
                 End If
             End If
-            texto_rtf.SaveFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(arquivo_rtf, texto_rtf.Text, System.Text.Encoding.Default)
         End If
     End Sub
 

@@ -408,7 +408,7 @@ Partial Public Class funciones
             Dim posicion As Integer
             Dim RTF As RichTextBox
             RTF = New RichTextBox
-            RTF.LoadFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            RTF.Text = IO.File.ReadAllText(arquivo_rtf, System.Text.Encoding.Default)
             ' Empty tags are skipped because IndexOf("") returns 0 and String.Replace throws
             ' ArgumentException on an empty search string.
             If (etiqueta <> "") Then
@@ -418,7 +418,7 @@ Partial Public Class funciones
                 End If
             End If
             ' The file is rewritten even when the tag was not found.
-            RTF.SaveFile(arquivo_rtf, RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(arquivo_rtf, RTF.Text, System.Text.Encoding.Default)
         End If
     End Sub
 

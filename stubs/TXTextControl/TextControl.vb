@@ -31,8 +31,21 @@ Public Class TextControl
         Return File.ReadAllText(ruta, Encoding.GetEncoding(1252))
     End Function
 
-    ''' <summary>The RTF with each picture group put aside and its marker in its place.</summary>
+    ''' <summary>The RTF as Mono's RichTextBox reads it: each character beyond ASCII escaped (its reader turns a raw one,
+    ''' which RTF in code page 1252 may hold, into "?"), and each picture group put aside with its marker in its place.</summary>
     Friend Function Apartar_imaxes(ByVal rtf As String) As String
+        Dim escapado As New StringBuilder()
+        For Each c As Char In rtf
+            Dim ansi() As Byte = Encoding.GetEncoding(1252).GetBytes(c)
+            If AscW(c) < 128 Then
+                escapado.Append(c)
+            ElseIf ansi(0) <> 63 Then
+                escapado.Append("\'" & Hex(ansi(0)).ToLower())
+            Else
+                escapado.Append("\u" & AscW(c) & "?")
+            End If
+        Next
+        rtf = escapado.ToString()
         Dim inicio As Integer = rtf.IndexOf("{\pict")
         While inicio > -1
             Dim fin As Integer = inicio

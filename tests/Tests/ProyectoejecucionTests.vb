@@ -91,6 +91,7 @@ Public Class ProyectoejecucionTests
         Assert.Equal("50", salon.tb_volumen.Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
+        Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
