@@ -538,9 +538,10 @@ Partial Public Class ficha_estadistica_edificacion
         End If
 
 
+        ' New build with total demolition (radio_30) emits the new-build block, then the demolition one.
         If radio_27.Checked And radio_30.Checked = True Then
             xml = xml + xml_nueva_dem()
-            xml = xml + xml_rehabilitacion_dem()
+            xml = xml + xml_demolicion()
         End If
 
 
