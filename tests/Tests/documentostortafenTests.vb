@@ -77,6 +77,9 @@ Public Class documentostortafenTests
         Escribir(f, "tb61", "2")
         Escribir(f, "tb62", "14")
         Escribir(f, "TextBox3", "5")
+        Escribir(f, "tb60", "3")
+        ' A building of type H, four storeys above ground.
+        Escribir(f, "Textbox_num27", "4")
         Escribir(f, "TextBox196", "981111111")
         Escribir(f, "TextBox195", "982222222")
         ' Grabar saves; Finalizar saves again and writes the document.
@@ -88,13 +91,14 @@ Public Class documentostortafenTests
         Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
         Assert.Equal("981111111", Programa.Control(f, "TextBox196").Text)
         Assert.Equal("982222222", Programa.Control(f, "TextBox195").Text)
+        Assert.Equal("4", Programa.Control(f, "Textbox_num27").Text)
         For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
             Assert.True(CBool(CObj(Programa.Control(f, nome)).Checked), nome)
         Next
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
-        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 "}
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 "}
             Assert.Contains(texto, documento)
         Next
     End Sub
