@@ -306,6 +306,7 @@ Partial Public Class frmPrincipal
         ofrm_menu_anteproyecto.Refresh()
         ofrm_menu_Proy_Bas.Refresh()
         ofrm_menu_proyecto_ejec.Refresh()
+        ofrm_menu_libro_edificio.Refresh()
 
     End Sub
 
