@@ -560,6 +560,16 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_control_obra, opcion)
             Case "pliego_condiciones_CTE"
                 abrir_capitulo(New Proyecto_ejecucion.Form_proy_ejecucion_pliego_cte, opcion)
+            Case "manual_uso", "manual_mantenimiento"
+                ' The building book's two manuals are the specifications' tree window: the link's id names the
+                ' document and its state, the type the tree's texts and the header the document starts with.
+                Dim manual As New Proyecto_ejecucion.Form_proy_ejecucion_pliego_cte
+                If opcion = "manual_uso" Then
+                    manual.Id_Form = 114 : manual.TipoDocumento = Tipos_de_datos.Enumerados.tipo_documento_arbol.Manual_Uso
+                Else
+                    manual.Id_Form = 115 : manual.TipoDocumento = Tipos_de_datos.Enumerados.tipo_documento_arbol.Manual_mantemento
+                End If
+                abrir_capitulo(manual, opcion)
             Case "seguridad_salud_CTE"
                 abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_Pliego_cond_Seg_Sal, opcion)
             Case "PGCTE"

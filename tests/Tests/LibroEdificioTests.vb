@@ -203,4 +203,21 @@ Public Class LibroEdificioTests
         Assert.Contains("731", texto)
         Assert.Contains("58", texto)
     End Sub
+
+    <Fact>
+    Public Sub O_manual_de_uso_garda_o_seu_texto_e_esta_no_documento_baixo_o_seu_titulo()
+        principal.Novo_proxecto("Libro manuais")
+        Dim f As Form = principal.Abrir("lb_final_obra", "Link_manual_uso")
+        Marcar(f, "Quavirix_01_texto")
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Revisar os canlons cada outono"
+        Boton(f, "btn_grabar_datos")
+
+        f = principal.Volver_abrir("lb_final_obra", "Link_manual_uso")
+        ' The link's square shows the saved state once the window has closed.
+        Assert.Equal(1, CType(principal.f.m_frmmenu_actual, Menus.Form_menu_libro_edificio).lista_links(8).valor)
+        Assert.Contains("Revisar os canlons cada outono", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
+        Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
+        Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
+    End Sub
 End Class
