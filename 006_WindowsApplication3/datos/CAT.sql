@@ -612,7 +612,9 @@ INSERT INTO Documentos_libro_del_edificio (MENU, ORDEN, orden_memoria, Id_form) 
  ('libro_edificio', 1, 8, 49),
  ('libro_edificio', 1, 9, 51),
  ('libro_edificio', 1, 10, 124),
- ('libro_edificio', 1, 11, 106);
+ ('libro_edificio', 1, 11, 106),
+ ('libro_edificio', 1, 12, 114),
+ ('libro_edificio', 1, 13, 115);
 CREATE TABLE tabla_portada (Id_form INT, Id_idioma INT, nom_archivo TEXT(255) COLLATE NOCASE, dir_archivo TEXT(255) COLLATE NOCASE, titulo TEXT(255) COLLATE NOCASE);
 INSERT INTO tabla_portada (Id_form, Id_idioma, nom_archivo, dir_archivo, titulo) VALUES
  (1, 0, 'portada_estudo_previo_esp', '\01 Memoria\Portada', 'Estudio previo'),
