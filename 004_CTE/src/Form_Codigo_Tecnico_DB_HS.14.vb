@@ -743,6 +743,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         For Each f As Tipos_de_datos.Estructuras.Item_fachada In fs.Fachadas
             texto &= "<fachada><nome>" & pasar_texto_a_texto_xml_rtf(f.Nome_fachada) & "</nome>" & _
                 "<zona_pluviometrica>" & pasar_texto_a_texto_xml_rtf(f.sZona_pluviometrica) & "</zona_pluviometrica>" & _
+                "<clase_entorno>" & pasar_texto_a_texto_xml_rtf(f.sClase_de_entorno) & "</clase_entorno>" & _
                 "<grao_exposicion_vento>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_exposicion_ao_vento) & "</grao_exposicion_vento>" & _
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_impermeabilidade) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(f.sCondicions_da_solucion_da_fachada) & "</condicions></fachada>"

@@ -139,7 +139,7 @@ Public Class CTE_HSTests
         Dim zona As String = Programa.Control(c, "Ccf_zona_pluviometrica_promedios").Text
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
-        Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
+        Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
     End Sub
 End Class
