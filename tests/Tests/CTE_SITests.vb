@@ -195,12 +195,17 @@ Public Class CTE_SITests
             tempos.Add(Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
         Next
         Assert.Equal({"93", "7"}, tempos.ToArray())
+        For Each situacion As String In {"Control_riscos_propagacion_horizontal1", "Control_riscos_propagacion_horizontal2"}
+            CType(Programa.Control(Programa.Control(f, situacion), "Ckb_existe_situacion"), CheckBox).Checked = True
+        Next
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
+        ' The second horizontal-spread situation has its own row: title, angle, minimum distance
+        Assert.Contains("Fachadas a 135\'ba\line \cell\pard\intbl 45\'ba\cell\pard\intbl 2,75\cell", documento)
     End Sub
 
     <Fact>
