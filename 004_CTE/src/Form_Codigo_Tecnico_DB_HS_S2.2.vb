@@ -47,10 +47,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     Private func As New funciones.funciones
     'Ficheros
     Public Id_Form_DB_HS As Integer = 0
-    Private Id_Form_DB_HS1 As Integer = 0
-    Private Id_Form_DB_HS2 As Integer = 0
-    Private Id_Form_DB_HS3 As Integer = 0
-    Private Id_Form_DB_HS4 As Integer = 0
+    Public Id_Form_DB_HS1 As Integer = 0
+    Public Id_Form_DB_HS2 As Integer = 0
+    Public Id_Form_DB_HS3 As Integer = 0
+    Public Id_Form_DB_HS4 As Integer = 0
     Private Id_Form_DB_HS5 As Integer = 0
     'Por configuracion
     Private _Visualizar As Boolean = True

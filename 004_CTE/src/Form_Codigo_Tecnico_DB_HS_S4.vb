@@ -23,11 +23,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 	''' </summary>
 	Dim Paneles(1) As System.Windows.Forms.Panel
 	Dim panel_actual As Integer = 0
-	Dim Id_Form_DB_HS As Integer = 0
-	Dim Id_Form_DB_HS1 As Integer = 0
-	Dim Id_Form_DB_HS2 As Integer = 0
-	Dim Id_Form_DB_HS3 As Integer = 0
-	Dim Id_Form_DB_HS4 As Integer = 0
+	Public Id_Form_DB_HS As Integer = 0
+	Public Id_Form_DB_HS1 As Integer = 0
+	Public Id_Form_DB_HS2 As Integer = 0
+	Public Id_Form_DB_HS3 As Integer = 0
+	Public Id_Form_DB_HS4 As Integer = 0
 	Dim Id_Form_DB_HS5 As Integer = 0
 	Dim _Visualizar As Boolean = True
 	Public Es_de_aplicacion As Boolean = False

@@ -344,6 +344,12 @@ Partial Public Class frmPrincipal
                 Case "plantilla" : valor = _plantilla
                 Case "tipodeobra" : valor = tipo_obra
                 Case "tipodecolexio" : valor = ObtenColexiodoProxecto()
+                ' The DB-HS windows put the sections' documents (CAT documentos 100-103) into the summary's (88).
+                Case "idformdbhs" : valor = 88
+                Case "idformdbhs1" : valor = 100
+                Case "idformdbhs2" : valor = 101
+                Case "idformdbhs3" : valor = 102
+                Case "idformdbhs4" : valor = 103
                 Case Else : Continue For
             End Select
             Dim campo As Reflection.FieldInfo = TryCast(membro, Reflection.FieldInfo)

@@ -43,6 +43,9 @@ Public Class CTE_HSTests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         Assert.Contains("Fachada sur", documento)
         Assert.Contains("Muro de soto", documento)
+        ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
+        Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
+        Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
     End Sub
 
     ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
