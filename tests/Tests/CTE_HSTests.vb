@@ -43,6 +43,9 @@ Public Class CTE_HSTests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         Assert.Contains("Fachada sur", documento)
         Assert.Contains("Muro de soto", documento)
+        ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
+        Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
+        Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
     End Sub
 
     ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
@@ -139,7 +142,7 @@ Public Class CTE_HSTests
         Dim zona As String = Programa.Control(c, "Ccf_zona_pluviometrica_promedios").Text
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
-        Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
+        Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
     End Sub
 End Class
