@@ -464,54 +464,131 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Colocar_paneles_QUAVIRIX_01_asistencia()
     End Sub
 
-    ' Guided answers lay out the questionnaire (3 to 8 and the panels the answers call for); free text
-    ' keeps only the text box of panel 02.
+    ''' <summary>
+    ''' Decides the questionnaire from the justification answer, as HS4's Colocacion_Asistencia_programa
+    ''' does. Guided: the chain runs from panel 02 to 49 in numerical order; the panels that hang on an
+    ''' answer (05-08 on P04, 10-14 on P09, 16-20 on P15, 22-24 on P21, 27-30 and 36-39 on the
+    ''' Comprobar_ checks) are left out and placed after their anchors by the replays below. Free text
+    ''' keeps only the text box of panel 02.
+    ''' </summary>
     Private Sub Colocar_paneles_QUAVIRIX_01_asistencia()
-        If Array.IndexOf(Paneles, Panel_DB_HS3_02) = -1 Then Exit Sub
         If Quavirix_01_asistencia.Checked Then
             TPanel_P01_01_01.ocultar_des()
             TPanel_P01_01_01.Visible = False
             Poner_Panel(Panel_DB_HS3_03, Panel_DB_HS3_02)
             Poner_Panel(Panel_DB_HS3_04, Panel_DB_HS3_03)
-            Colocar_paneles_Quavirix_P04_01()
+            Poner_Panel(Panel_DB_HS3_09, Panel_DB_HS3_04)
+            Poner_Panel(Panel_DB_HS3_15, Panel_DB_HS3_09)
+            Poner_Panel(Panel_DB_HS3_21, Panel_DB_HS3_15)
+            Poner_Panel(Panel_DB_HS3_25, Panel_DB_HS3_21)
+            Poner_Panel(Panel_DB_HS3_26, Panel_DB_HS3_25)
+            Poner_Panel(Panel_DB_HS3_31, Panel_DB_HS3_26)
+            Poner_Panel(Panel_DB_HS3_32, Panel_DB_HS3_31)
+            Poner_Panel(Panel_DB_HS3_33, Panel_DB_HS3_32)
+            Poner_Panel(Panel_DB_HS3_34, Panel_DB_HS3_33)
+            Poner_Panel(Panel_DB_HS3_35, Panel_DB_HS3_34)
+            Poner_Panel(Panel_DB_HS3_40, Panel_DB_HS3_35)
+            Poner_Panel(Panel_DB_HS3_41, Panel_DB_HS3_40)
+            Poner_Panel(Panel_DB_HS3_42, Panel_DB_HS3_41)
+            Poner_Panel(Panel_DB_HS3_43, Panel_DB_HS3_42)
+            Poner_Panel(Panel_DB_HS3_43_b, Panel_DB_HS3_43)
+            Poner_Panel(Panel_Db_HS3_44, Panel_DB_HS3_43_b)
+            Poner_Panel(Panel_DB_HS3_45, Panel_Db_HS3_44)
+            Poner_Panel(Panel_DB_HS3_46, Panel_DB_HS3_45)
+            Poner_Panel(Panel_DB_HS3_47, Panel_DB_HS3_46)
+            Poner_Panel(Panel_DB_HS3_48, Panel_DB_HS3_47)
+            Poner_Panel(Panel_DB_HS3_49, Panel_DB_HS3_48)
+
+            ' Replays each parent question's current answer after the chain exists, so its panels
+            ' and, through the Comprobar_ checks, those of the openings and ducts come back.
+            Colocar_paneles_Quavirix_P04_01_Si()
+            Colocar_paneles_Quavirix_P09_01_Si()
+            Colocar_paneles_Quavirix_P15_01_Si()
+            Colocar_paneles_Quavirix_P21_01_Si()
+
         ElseIf Quavirix_01_texto.Checked Then
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
-            Dim n As Integer = Array.IndexOf(Paneles, Panel_DB_HS3_02)
-            ReDim Preserve Paneles(n)
-            progressCaracteristicas.PasosTotales = Paneles.Length
-            If panel_actual > n Then panel_actual = n
-            Comprobar_lbl_siguiente_y_anterior()
-        End If
-    End Sub
-
-    ' Dwellings (P04 Si) bring the dwelling panels 05 to 08; the rest follows from the other answers.
-    Private Sub Colocar_paneles_Quavirix_P04_01()
-        If Quavirix_P04_01_Si.Checked Then
-            Poner_Panel(Panel_DB_HS3_05, Panel_DB_HS3_04)
-            Poner_Panel(Panel_DB_HS3_06, Panel_DB_HS3_05)
-            Poner_Panel(Panel_DB_HS3_07, Panel_DB_HS3_06)
-            Poner_Panel(Panel_DB_HS3_08, Panel_DB_HS3_07)
-            Poner_Panel(Panel_DB_HS3_09, Panel_DB_HS3_08)
-        Else
+            Quitar_Panel(Panel_DB_HS3_03)
+            Quitar_Panel(Panel_DB_HS3_04)
             Quitar_Panel(Panel_DB_HS3_05)
             Quitar_Panel(Panel_DB_HS3_06)
             Quitar_Panel(Panel_DB_HS3_07)
             Quitar_Panel(Panel_DB_HS3_08)
-            Poner_Panel(Panel_DB_HS3_09, Panel_DB_HS3_04)
+            Quitar_Panel(Panel_DB_HS3_09)
+            Quitar_Panel(Panel_DB_HS3_10)
+            Quitar_Panel(Panel_DB_HS3_11)
+            Quitar_Panel(Panel_DB_HS3_12)
+            Quitar_Panel(Panel_DB_HS3_13)
+            Quitar_Panel(Panel_DB_HS3_14)
+            Quitar_Panel(Panel_DB_HS3_15)
+            Quitar_Panel(Panel_DB_HS3_16)
+            Quitar_Panel(Panel_DB_HS3_17)
+            Quitar_Panel(Panel_DB_HS3_18)
+            Quitar_Panel(Panel_DB_HS3_19)
+            Quitar_Panel(Panel_DB_HS3_20)
+            Quitar_Panel(Panel_DB_HS3_21)
+            Quitar_Panel(Panel_DB_HS3_22)
+            Quitar_Panel(Panel_DB_HS3_23)
+            Quitar_Panel(Panel_DB_HS3_24)
+            Quitar_Panel(Panel_DB_HS3_25)
+            Quitar_Panel(Panel_DB_HS3_26)
+            Quitar_Panel(Panel_DB_HS3_27)
+            Quitar_Panel(Panel_DB_HS3_28)
+            Quitar_Panel(Panel_DB_HS3_29)
+            Quitar_Panel(Panel_DB_HS3_30)
+            Quitar_Panel(Panel_DB_HS3_31)
+            Quitar_Panel(Panel_DB_HS3_32)
+            Quitar_Panel(Panel_DB_HS3_33)
+            Quitar_Panel(Panel_DB_HS3_34)
+            Quitar_Panel(Panel_DB_HS3_35)
+            Quitar_Panel(Panel_DB_HS3_36)
+            Quitar_Panel(Panel_DB_HS3_37)
+            Quitar_Panel(Panel_Db_HS3_38)
+            Quitar_Panel(Panel_DB_HS3_39)
+            Quitar_Panel(Panel_DB_HS3_40)
+            Quitar_Panel(Panel_DB_HS3_41)
+            Quitar_Panel(Panel_DB_HS3_42)
+            Quitar_Panel(Panel_DB_HS3_43)
+            Quitar_Panel(Panel_DB_HS3_43_b)
+            Quitar_Panel(Panel_Db_HS3_44)
+            Quitar_Panel(Panel_DB_HS3_45)
+            Quitar_Panel(Panel_DB_HS3_46)
+            Quitar_Panel(Panel_DB_HS3_47)
+            Quitar_Panel(Panel_DB_HS3_48)
+            Quitar_Panel(Panel_DB_HS3_49)
         End If
-        Colocar_paneles_Quavirix_P09_01_Si()
+    End Sub
+
+    ''' <summary>
+    ''' Same pattern as Colocar_paneles_Quavirix_P09_01_Si: dwellings (P04 Si) show the choice of
+    ''' their ventilation system and bring the dwelling panels 05 to 08 after panel 04.
+    ''' </summary>
+    Private Sub Colocar_paneles_Quavirix_P04_01_Si()
+        If Quavirix_P04_01_Si.Checked Then
+            TPanel_P04_02.mostrar_des()
+            TPanel_P04_02.Visible = True
+            Poner_Panel(Panel_DB_HS3_05, Panel_DB_HS3_04)
+            Poner_Panel(Panel_DB_HS3_06, Panel_DB_HS3_05)
+            Poner_Panel(Panel_DB_HS3_07, Panel_DB_HS3_06)
+            Poner_Panel(Panel_DB_HS3_08, Panel_DB_HS3_07)
+        ElseIf Quavirix_P04_01_No.Checked Then
+            TPanel_P04_02.ocultar_des()
+            TPanel_P04_02.Visible = False
+            Quitar_Panel(Panel_DB_HS3_05)
+            Quitar_Panel(Panel_DB_HS3_06)
+            Quitar_Panel(Panel_DB_HS3_07)
+            Quitar_Panel(Panel_DB_HS3_08)
+        End If
         Comprobar_abertura_de_admision()
-        Comprobar_abertura_de_mixta()
         Comprobar_abertura_de_paso()
         Comprobar_abertura_de_ventilacion()
         Comprobar_ventilacion_hibrida()
-        Comprobar_conductos_extraccion_para_ventilacion_hibrida()
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
     Private Sub Quavirix_P04_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_Si.CheckedChanged, Quavirix_P04_01_No.CheckedChanged
-        If Array.IndexOf(Paneles, Panel_DB_HS3_04) > -1 Then Colocar_paneles_Quavirix_P04_01()
+        Colocar_paneles_Quavirix_P04_01_Si()
     End Sub
 
     ' The general ventilation system of the dwellings (hybrid or mechanical) decides the duct panels.
@@ -544,13 +621,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
     End Sub
 
-    ' Mechanical ventilation (dwellings with a mechanical system, or a reform or partial work that
-    ' adds mechanical extraction) brings the mechanical duct panel 38.
+    ' Mechanical extraction ducts (panel 38): dwellings with a mechanical system, and, as
+    ' Comprobar_conductos_extraccion_para_ventilacion_hibrida reads the hybrid answers, the waste
+    ' stores (13, 14) and storage rooms (19, 20) ventilated mechanically with extraction, and the
+    ' garages with a mechanical system.
     Private Sub Comprobar_conductos_extraccion_para_ventilacion_mecanica()
         Dim mecanica As Boolean = False
         If Quavirix_P04_01_Si.Checked And Ckb_P04_02.Checked Then mecanica = True
-        If Quavirix_P09_01_Si.Checked And Ckb_P09_02.Checked And Quavirix_P12_01_No.Checked Then mecanica = True
-        If Quavirix_P15_01_Si.Checked And Ckb_P15_02.Checked And Quavirix_P18_01_No.Checked And Quavirix_P18_02_No.Checked Then mecanica = True
+        If Quavirix_P09_01_Si.Checked And Ckb_P09_03.Checked And ((Quavirix_P13_02_Si.Checked And Quavirix_P13_02_Si_01_Si.Checked) Or Quavirix_P14_01_Si.Checked) Then mecanica = True
+        If Quavirix_P15_01_Si.Checked And Ckb_P15_03.Checked And ((Quavirix_P19_01_Si.Checked And Quavirix_P19_01_Si_01_Si.Checked) Or Quavirix_P20_01_Si.Checked Or Quavirix_P20_02_Si.Checked) Then mecanica = True
+        If Quavirix_P21_01_Si.Checked And Ckb_P21_02.Checked Then mecanica = True
         If mecanica Then
             If Array.IndexOf(Paneles, Panel_DB_HS3_37) > -1 Then
                 Poner_Panel(Panel_Db_HS3_38, Panel_DB_HS3_37)

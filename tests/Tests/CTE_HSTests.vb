@@ -100,13 +100,32 @@ Public Class CTE_HSTests
         Assert.Contains("Planta baixa", documento)
     End Sub
 
+    ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
+    Private Shared Function Ata(ByVal f As Form, ByVal nome As String) As Control
+        Dim c As Control = Programa.Control(f, nome)
+        Dim paxina As Control = c
+        Do Until paxina.Parent Is f
+            paxina = paxina.Parent
+        Loop
+        For i As Integer = 1 To 50
+            If f.Controls.GetChildIndex(paxina) = 0 Then Return c
+            BD_temporal.Premer(f, "Lkl_seguinte")
+        Next
+        Throw New Xunit.Sdk.XunitException(paxina.Name & " never comes")
+    End Function
+
     <Fact>
     Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_e_volve_con_eles()
         principal.Novo_proxecto("Obra HS3")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
+        ' The section applies, justified by the program's assistance; dwellings ventilated mechanically
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si"}
+            CType(Ata(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
+        Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
-        Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
+        Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
