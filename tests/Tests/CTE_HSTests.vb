@@ -115,7 +115,7 @@ Public Class CTE_HSTests
     End Function
 
     <Fact>
-    Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_e_volve_con_eles()
+    Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_volve_con_eles_e_o_documento_os_ten()
         principal.Novo_proxecto("Obra HS3")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         ' The section applies, justified by the program's assistance; dwellings ventilated mechanically
@@ -131,6 +131,10 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
         Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
+        ' Each room is a row of its table
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
+        Assert.Contains("\intbl Aseo\cell", documento)
+        Assert.Contains("\intbl Lavadoiro\cell", documento)
     End Sub
 
     <Fact>
