@@ -92,4 +92,27 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
     End Sub
+
+    <Fact>
+    Public Sub O_sistema_estrutural_garda_os_porticos_o_formigon_e_o_forxado_escollidos_e_o_documento_os_nomea()
+        principal.Novo_proxecto("Obra porticos")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked = True
+        CType(Programa.Control(f, "cb_resis_car_Formigon"), ComboBox).SelectedIndex = 2
+        CType(Programa.Control(f, "combo_forjado1"), ComboBox).SelectedIndex = 4
+        CType(Programa.Control(f, "comboForj3_dato12"), ComboBox).SelectedIndex = 0
+        Programa.Control(f, "tbForj3_dato11").Text = "7"
+        CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.True(CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked)
+        Assert.Equal("35", Programa.Control(f, "cb_resis_car_Formigon").Text)
+        Assert.Equal("bidirec. de HA (F. reticulares)", Programa.Control(f, "combo_forjado1").Text)
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
+        Assert.Contains("p\'f3rticos de hormig\'f3n armado", memoria)
+        Assert.Contains("35\par", memoria)
+        Assert.Contains("Forjado bidirec. de HA (F. reticulares)Espesor de la losa superior: 7cm", memoria)
+    End Sub
 End Class
