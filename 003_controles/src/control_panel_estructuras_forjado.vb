@@ -278,31 +278,31 @@ Public Class control_panel_estructuras_forjado
 
     End Sub
     Private Sub cambio3(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sCanto_total = panel_car_actual.DATO3.Text
+        array_controles(panel_resaltado.Tag).sCanto_total = sender.Text
     End Sub
     Private Sub cambio8(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        array_controles(panel_resaltado.Tag).sBloque_alig = panel_car_actual.DATO8.Text
+        array_controles(panel_resaltado.Tag).sBloque_alig = sender.Text
 
     End Sub
     Private Sub cambio9(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sAncho_vigueta = panel_car_actual.DATO9.Text
+        array_controles(panel_resaltado.Tag).sAncho_vigueta = sender.Text
 
     End Sub
     Private Sub cambio10(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sIntereje_vigueta = panel_car_actual.DATO10.Text
+        array_controles(panel_resaltado.Tag).sIntereje_vigueta = sender.Text
 
     End Sub
     Private Sub cambio11(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sEspesor_CC = panel_car_actual.DATO11.Text
+        array_controles(panel_resaltado.Tag).sEspesor_CC = sender.Text
 
     End Sub
     Private Sub cambio11a(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sEspesor_tablero = panel_car_actual.DATO11a.Text
+        array_controles(panel_resaltado.Tag).sEspesor_tablero = sender.Text
 
     End Sub
     Private Sub cambio12(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        array_controles(panel_resaltado.Tag).sBloque_alig_ret = panel_car_actual.DATO12.Text
+        array_controles(panel_resaltado.Tag).sBloque_alig_ret = sender.Text
 
     End Sub
 
