@@ -20,7 +20,7 @@ Public Class frm_anadir_cerr
         Dim sentencia As String
         Dim data As DataSet
         Dim oConex As OleDb.OleDbConnection
-        oConex = oConexion_Proyecto
+        oConex = oConexion_G
         acceso_bd.conexion = oConex
         sentencia = "Select * from cerramiento "
         data = acceso_bd.ejecuta_consulta(sentencia, error_txt)
@@ -38,7 +38,7 @@ Public Class frm_anadir_cerr
     End Sub
     Private Sub WinButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton1.Click
         Dim oConex As OleDb.OleDbConnection
-        oConex = oConexion_Proyecto
+        oConex = oConexion_G
         acceso_bd.conexion = oConex
         Dim data As DataSet
         If cmb_cerramientos.Text <> "" Then
@@ -58,12 +58,11 @@ Public Class frm_anadir_cerr
                 End Try
             End If
             Me.DialogResult = Windows.Forms.DialogResult.OK
+            Dim prsn As String
+            ' Kc is given with five decimals: "0,45" becomes "0,45000".
+            prsn = FormatNumber(Kc, 5)
+            Kc = prsn
         End If
-        Dim prsn As String
-        ' This runs even when no row matched, reformatting whatever Kc already holds. For example,
-        ' "0.45" becomes "0.45000".
-        prsn = FormatNumber(Kc, 5)
-        Kc = prsn
     End Sub
     Private Sub WinButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton2.Click
         Me.Close()
@@ -80,6 +79,7 @@ Public Class frm_anadir_cerr
         Dim frm_cerr As New forms_comunes.Form_Calculo_Termico_Dos_Peches(var_global.oConexion_G, var_global.oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.CONEXION_BASE, Tipos_de_datos.Enumerados.tipo_acceso.acceso_comun, False)
         Dim peche As Tipos_de_datos.Estructuras.peche
         If frm_cerr.ShowDialog = Windows.Forms.DialogResult.OK Then
+            peche = frm_cerr.peche
 
             Kc = peche.Kc
             Dim prsn As String

@@ -182,7 +182,7 @@ Public Class ProgramaTests
         Dim ruta As String = Novo_proxecto("Obra acustica")
         Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
         Dim bd As New Acceso_datos.Acceso_datos
-        bd.conexion = p
+        bd.conexion = xeral
         Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Muro de ladrillo', '1,2')"))
         bd.cerrar_conexion()
         Clic(Control(f, "lb_proyecto_ejecucion"))

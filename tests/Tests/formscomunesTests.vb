@@ -2,7 +2,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' 009's closure and material windows as the main window's menus open them (on the study library, General.mdb, or the
-''' open work), and the import of another project's closures.
+''' open work), the import of another project's closures, and the closures the NBE-CT-79 sheet adds from them.
 ''' </summary>
 Public Class formscomunesTests
     Implements IDisposable
@@ -60,6 +60,37 @@ Public Class formscomunesTests
         If erro IsNot Nothing Then Throw New Exception(nome, erro)
     End Sub
 
+    ''' <summary>
+    ''' Runs abrir and works with con, once, each modal window it opens (those opened from them too) once the start's
+    ''' splash no longer disables it; a window con fails on is closed.
+    ''' </summary>
+    Private Shared Sub Modais(ByVal abrir As Action, ByVal con As Action(Of Form))
+        Dim feitos As New List(Of Form)
+        Dim erro As Exception = Nothing
+        Dim reloxo As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal AndAlso x.Visible AndAlso x.Enabled AndAlso Not feitos.Contains(x) AndAlso x.GetType().Name <> "frm_inicio_cat" Then
+                                            feitos.Add(x)
+                                            ' Later, from the message loop: Mono does not tick the timer again inside its own tick,
+                                            ' so the windows this one opens are worked too.
+                                            x.BeginInvoke(Sub()
+                                                              Try
+                                                                  con(x)
+                                                              Catch e As Exception
+                                                                  erro = e
+                                                                  x.Close()
+                                                              End Try
+                                                          End Sub)
+                                        End If
+                                    Next
+                                End Sub
+        reloxo.Start()
+        abrir()
+        reloxo.Stop()
+        If erro IsNot Nothing Then Throw New Exception("Modais", erro)
+    End Sub
+
     <Fact>
     Public Sub O_calculo_termico_da_o_K_do_peche_gardao_no_estudo_e_a_xestion_de_peches_carga_o()
         Menu(Of forms_comunes.Form_Calculo_Termico_Dos_Peches)("MenuItemEstudoPechesCalculoTermico",
@@ -95,6 +126,45 @@ Public Class formscomunesTests
                 Assert.Equal("Ladrillo", f.peche.materiais(0).nome)
                 Assert.Equal(1 / 2.22, f.peche.Kc, 6)
             End Sub)
+
+        ' The NBE-CT-79 sheet of a work lists it in its add dialog and adds it with its Kc.
+        programa.Novo_proxecto("Obra CT-79")
+        Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Modais(Sub() Premer(ficha, "WinLinkLabel17"),
+            Sub(x)
+                Dim peches As ComboBox = Buscar(Of ComboBox)(x, "cmb_cerramientos")
+                Assert.Contains("Muro de proba", peches.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+                peches.Text = "Muro de proba"
+                Buscar(Of Button)(x, "WinButton1").PerformClick()
+            End Sub)
+        Assert.Equal("Muro de proba", Buscar(Of ListBox)(ficha, "WinListBox12").Items(0))
+        Assert.Equal("0,45045", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0))
+    End Sub
+
+    <Fact>
+    Public Sub A_ficha_NBE_CT_79_engade_un_peche_novo_co_seu_nome_e_o_seu_K()
+        programa.Novo_proxecto("Obra CT-79")
+        Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Modais(Sub() Premer(ficha, "WinLinkLabel17"),
+            Sub(x)
+                If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
+                    Premer(x, "WinLinkLabel1")
+                ElseIf TypeOf x Is forms_comunes.Form_Calculo_Termico_Dos_Peches Then
+                    ' One layer: 10 cm of conductivity 0,1 between Hi 0,11 and He 0,06.
+                    Buscar(Of ComboBox)(x, "Control_combo_flat1").SelectedIndex = 0
+                    Buscar(Of TextBox)(x, "lbl_nome_peche").Text = "Muro novo"
+                    Dim capa As TextBox = Buscar(Of TextBox)(x, "txt_nom_mat")
+                    capa.Text = "Ladrillo"
+                    capa.Focus()
+                    Buscar(Of Button)(x, "btn_gardar_peche").Focus()
+                    Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
+                    Buscar(Of Button)(x, "btn_Aceptar").PerformClick()
+                Else
+                    x.Close()
+                End If
+            End Sub)
+        Assert.Equal("Muro novo", Buscar(Of ListBox)(ficha, "WinListBox12").Items(0))
+        Assert.Equal("0,85470", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0))
     End Sub
 
     <Fact>
