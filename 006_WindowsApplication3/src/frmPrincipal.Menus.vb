@@ -711,7 +711,7 @@ Partial Public Class frmPrincipal
     Private Sub importar_peches(ByVal destino As OleDb.OleDbConnection)
         Dim orixe As OleDb.OleDbConnection = proxecto_escollido_conexion()
         If orixe Is Nothing Then Exit Sub
-        Dim importar As New forms_comunes.Form_Importar_Peches_o_proxecto(orixe, destino)
+        Dim importar As New forms_comunes.Form_Importar_Peches_o_proxecto(destino, orixe)
         importar.ShowDialog()
     End Sub
 
