@@ -181,6 +181,8 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_resis_car_Formigon"), ComboBox).SelectedIndex = 2
+        CType(Programa.Control(f, "cb_tipo_cemento"), ComboBox).SelectedIndex = 1
+        CType(Programa.Control(f, "cb_consistencia"), ComboBox).SelectedIndex = 2
         CType(Programa.Control(f, "combo_forjado1"), ComboBox).SelectedIndex = 4
         CType(Programa.Control(f, "comboForj3_dato12"), ComboBox).SelectedIndex = 0
         Programa.Control(f, "tbForj3_dato11").Text = "7"
@@ -189,11 +191,17 @@ Public Class ProyectoejecucionTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         Assert.True(CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked)
         Assert.Equal("35", Programa.Control(f, "cb_resis_car_Formigon").Text)
+        Assert.Equal("CEM II", Programa.Control(f, "cb_tipo_cemento").Text)
+        Assert.Equal("Blanda", Programa.Control(f, "cb_consistencia").Text)
         Assert.Equal("bidirec. de HA (F. reticulares)", Programa.Control(f, "combo_forjado1").Text)
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
         Assert.Contains("p\'f3rticos de hormig\'f3n armado", memoria)
         Assert.Contains("35\par", memoria)
+        Assert.Contains("CEM II\par", memoria)
+        Assert.Contains("Blanda\par", memoria)
+        Assert.Contains("6 - 9 cm\par", memoria)
+        Assert.Contains("Forjado reticular bidireccional de hormig\'f3n armado", memoria)
         Assert.Contains("Forjado bidirec. de HA (F. reticulares)Espesor de la losa superior: 7cm", memoria)
     End Sub
 End Class
