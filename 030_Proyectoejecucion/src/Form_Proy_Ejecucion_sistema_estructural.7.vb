@@ -144,7 +144,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         calculo &= "<consistencia_cim>" & cb_consistencia_cim.Text & "</consistencia_cim>"
         ' True selects the consistency combo and the tag names for the foundation.
         calculo &= valores_compactacion(True)
-        calculo &= "<nivel_control_cim>" & cb_nivel_control.Text & "</nivel_control_cim>"
+        calculo &= "<nivel_control_cim>" & cb_nivel_control_cim.Text & "</nivel_control_cim>"
         calculo &= "<tam_arido_cim>" & tb_tam_arido_cim1.Text & "</tam_arido_cim>"
         If rd_situacion_accidental_cim.Checked = True Then
             coef_resis = 1.3
