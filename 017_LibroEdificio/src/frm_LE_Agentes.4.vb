@@ -346,6 +346,17 @@ Partial Public Class frm_LE_Agentes
 
     End Sub
 
+    Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
+        generar_rtf()
+        If Not Form_visualizadorRTF Is Nothing Then
+            Form_visualizadorRTF.Close()
+        End If
+        Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        Form_visualizadorRTF.fichero = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
+        Form_visualizadorRTF.MdiParent = Me.MdiParent
+        Form_visualizadorRTF.Show()
+    End Sub
+
     Private Sub btn_Rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Rematar.Click
         grabar_estado_finalizar()
     End Sub

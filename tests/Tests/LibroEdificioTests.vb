@@ -87,6 +87,8 @@ Public Class LibroEdificioTests
                         Next
                         Boton(d, "Btn_aceptar")
                     End Sub)
+        Boton(f, "btn_Visualizar")
+        Assert.Contains("Xan Vidal", Visualizado())
         Boton(f, "btn_Grabar")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
@@ -96,6 +98,16 @@ Public Class LibroEdificioTests
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
     End Sub
+
+    ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
+    Private Function Visualizado() As String
+        Dim texto As RichTextBox = Todos(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)().Last()).OfType(Of RichTextBox)().Single()
+        Dim reloxo As Stopwatch = Stopwatch.StartNew()
+        While texto.Text = "" AndAlso reloxo.ElapsedMilliseconds < 10000
+            Application.DoEvents()
+        End While
+        Return texto.Text
+    End Function
 
     ''' <summary>Adds an image as a document through a window's "Añadir documento" button and its file dialog.</summary>
     Private Shared Sub Engadir_documento(ByVal f As Form, ByVal nome_boton As String, ByVal ficheiro As String)
