@@ -1,6 +1,7 @@
 ' Stand-in for the Internet Explorer browser ActiveX control (AxSHDocVw / SHDocVw interop), which can't be had here.
 ' The program only navigates it to the RTF documents it writes, to show them read-only: the stand-in shows the
-' document in a read-only Windows Forms RichTextBox. Only the members the program calls (008 visualizadorRTF).
+' document read-only in the TXTextControl stand-in's editor, a RichTextBox that keeps aside the pictures Mono's
+' RichTextBox can't load. Only the members the program calls (008 visualizadorRTF).
 
 Namespace SHDocVw
 
@@ -33,7 +34,7 @@ Namespace AxSHDocVw
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly documento As New RichTextBox
+        Private ReadOnly documento As New TXTextControl.TextControl
 
         Public Event NavigateComplete2 As DWebBrowserEvents2_NavigateComplete2EventHandler
 
@@ -60,7 +61,7 @@ Namespace AxSHDocVw
                 If URL.StartsWith("file:", StringComparison.OrdinalIgnoreCase) Then ruta = New Uri(URL).LocalPath
                 Dim contido As String = System.IO.File.ReadAllText(ruta, System.Text.Encoding.GetEncoding(1252))
                 If contido.StartsWith("{\rtf") Then
-                    documento.Rtf = contido
+                    documento.Load(contido, TXTextControl.StringStreamType.RichTextFormat)
                 Else
                     documento.Text = contido
                 End If

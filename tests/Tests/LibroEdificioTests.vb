@@ -158,6 +158,8 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_SituacionJuridica")
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
+        Boton(f, "btn_visualizar")
+        Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
     End Sub
 
     <Fact>
