@@ -449,8 +449,12 @@ Public Class Control_agentes
                                     If Not (agentes Is Nothing) Then
                                         If agentes.Length > 0 Then
                                             ' Imported agents are appended one by one, and each
-                                            ' one becomes the selected item as it is added.
+                                            ' one becomes the selected item as it is added. Each
+                                            ' comes as a new agent (id -1): its id is the other
+                                            ' database's, and saving would update the row of
+                                            ' that id here instead of inserting it.
                                             For index1 = 0 To agentes.Length - 1
+                                                agentes(index1).axente.id = -1
                                                 Me.Engadir_elemento(agentes(index1))
                                             Next
                                         End If
@@ -474,6 +478,7 @@ Public Class Control_agentes
                         If Not (agentes Is Nothing) Then
                             If agentes.Length > 0 Then
                                 For index1 = 0 To agentes.Length - 1
+                                    agentes(index1).axente.id = -1
                                     Me.Engadir_elemento(agentes(index1))
                                 Next
                             End If

@@ -130,24 +130,70 @@ Public Class AgentesTests
         Assert.Contains("D. Xoan Pena", IO.File.ReadAllText(IO.Path.Combine(proxecto, "01 Memoria", "encargo_proba_gen.rtf")))
     End Sub
     <Fact>
-    Public Sub Os_axentes_do_estudo_amosanse_e_quedan_en_General_ao_pechar()
-        Dim amosados As New List(Of String)
+    Public Sub Os_axentes_do_estudo_amosanse_e_os_importados_dunha_obra_engadense_ao_pechar()
         Using principal As New Programa
-            BD_temporal.Executar(principal.xeral, "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", "Estudio Ares", True)
-            principal.Menu_modal("MenuItemEstudoAxentesXestion",
+            For Each nome As String In {"Estudio Ares", "Estudio Brea"}
+                BD_temporal.Executar(principal.xeral, "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", nome, True)
+            Next
+            Dim obra As String = principal.Novo_proxecto("Obra dos axentes")
+            For Each nome As String In {"Obra Castro", "Obra Dopazo"}
+                BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_1) VALUES (?, ?)", nome, True)
+            Next
+            ' Importar: the work's folder chosen in the folder dialog, both its agents ticked; the window saves on closing.
+            Dim feitos As New HashSet(Of Form)
+            Dim importado As Boolean = False
+            Dim amosados As List(Of String) = Axentes_do_estudo(principal,
                 Sub(x As Form)
-                    If Not TypeOf x Is Agentes.Form_xestion_axentes_estudo Then Return
-                    ' Read once, closed at every tick: a Close Mono drops while the start's splash stands is asked again.
-                    If amosados.Count = 0 Then
-                        For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
-                            amosados.Add(axente.axente.nombre)
+                    If Not feitos.Add(x) Then Return
+                    If TypeOf x Is Agentes.Form_xestion_axentes_estudo Then
+                        x.BeginInvoke(New Action(Sub()
+                                                     Premer_boton(x, "Btn_importar")
+                                                     importado = True
+                                                 End Sub))
+                    ElseIf TypeOf x Is Agentes.Form_carga_proxecto Then
+                        x.BeginInvoke(New Action(Sub()
+                                                     Premer_boton(x, "btn_buscar")
+                                                     Premer_boton(x, "Button1")
+                                                 End Sub))
+                    ElseIf TypeOf x Is Agentes.Form_importar_axentes_proxecto Then
+                        For Each c As CheckBox In x.Controls.Find("Ckb_01", True)
+                            c.Checked = True
                         Next
+                        Premer_boton(x, "Btn_aceptar")
+                    Else
+                        ' Mono's folder dialog: a form whose owner is the FolderBrowserDialog the window made.
+                        Dim dialogo As FolderBrowserDialog = CType(x.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(x), FolderBrowserDialog)
+                        dialogo.SelectedPath = obra
+                        CType(GetType(FolderBrowserDialog).GetField("okButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
                     End If
-                    x.Close()
-                End Sub)
-            Assert.Equal({"Estudio Ares"}, amosados)
-            Assert.Equal("Estudio Ares", BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows(0)(0))
+                End Sub, Function() importado)
+            Assert.Equal({"Estudio Ares", "Estudio Brea"}, amosados)
+            amosados = Axentes_do_estudo(principal, Sub(x As Form)
+                                                    End Sub, Function() True)
+            Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
+            Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
         End Using
+    End Sub
+
+    ''' <summary>Opens Estudo > Axentes > Xestión, works its modal windows with traballar and closes it once feito; the agents it showed on opening.</summary>
+    Private Shared Function Axentes_do_estudo(ByVal principal As Programa, ByVal traballar As Action(Of Form), ByVal feito As Func(Of Boolean)) As List(Of String)
+        Dim amosados As New List(Of String)
+        principal.Menu_modal("MenuItemEstudoAxentesXestion",
+            Sub(x As Form)
+                If TypeOf x Is Agentes.Form_xestion_axentes_estudo AndAlso amosados.Count = 0 Then
+                    For Each axente As Agentes.Clase_estructuras_axente.Estructura_axente In CType(Programa.Control(x, "Control_agentes1"), Agentes.Control_agentes).Elementos
+                        amosados.Add(axente.axente.nombre)
+                    Next
+                End If
+                traballar(x)
+                ' Closed at every tick: a Close Mono drops while the start's splash stands is asked again.
+                If TypeOf x Is Agentes.Form_xestion_axentes_estudo AndAlso feito() Then x.Close()
+            End Sub)
+        Return amosados
+    End Function
+
+    Private Shared Sub Premer_boton(ByVal f As Form, ByVal nome As String)
+        CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
     End Sub
     <Fact>
     Public Sub Importar_do_estudo_ofrece_so_os_axentes_que_o_proxecto_non_ten()
