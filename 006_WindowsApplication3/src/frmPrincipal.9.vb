@@ -58,6 +58,44 @@ Partial Public Class frmPrincipal
             Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_web", idiomaToInt, MsgBoxStyle.Exclamation, "http://maps.live.com", False)
         End Try
     End Sub
+    Private Sub MenuItemUtilidadesDiccionarioVisualConstruccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesDiccionarioVisualConstruccion.Click
+        Try
+            System.Diagnostics.Process.Start(".\documentacion\DICCIONARIO VISUAL DE LA CONSTRUCCION.pdf")
+        Catch ex As Exception
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\DICCIONARIO VISUAL DE LA CONSTRUCCION.pdf", False)
+        End Try
+    End Sub
+    Private Sub MenuItemUtilidadesBusquedaNormativa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesBusquedaNormativa.Click
+        Try
+            System.Diagnostics.Process.Start("http://www.normativa.example")
+
+        Catch ex As Exception
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_web", idiomaToInt, MsgBoxStyle.Exclamation, "http://www.normativa.example", False)
+        End Try
+    End Sub
+    Private Sub MenuItemUtilidadesInformacionUrbanistica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesInformacionUrbanistica.Click
+        Try
+            System.Diagnostics.Process.Start("http://www.urbanismo.example")
+
+        Catch ex As Exception
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_web", idiomaToInt, MsgBoxStyle.Exclamation, "http://www.urbanismo.example", False)
+        End Try
+    End Sub
+    Private Sub MenuItemUtilidadesInformacionCatastral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesInformacionCatastral.Click
+        Try
+            System.Diagnostics.Process.Start("http://www.catastro.example")
+
+        Catch ex As Exception
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_web", idiomaToInt, MsgBoxStyle.Exclamation, "http://www.catastro.example", False)
+        End Try
+    End Sub
+    Private Sub MenuItemUtilidadesFollaValoracion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesFollaValoracion.Click
+        Try
+            System.Diagnostics.Process.Start(".\documentacion\FOLLA DE VALORACION.pdf")
+        Catch ex As Exception
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("editor_doc", idiomaToInt, MsgBoxStyle.Exclamation, System.IO.Directory.GetCurrentDirectory & "\documentacion\FOLLA DE VALORACION.pdf", False)
+        End Try
+    End Sub
 
 #End Region
 

@@ -39,6 +39,33 @@ Public Class UtilidadesTests
     End Sub
 
     <Fact>
+    Public Sub Os_documentos_e_paxinas_das_utilidades_danse_ao_sistema()
+        ' The search path holds no program here, so nothing is launched: each item tells what it couldn't open.
+        Dim camino As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
+        Dim mensaxes As New Dictionary(Of Form, String)
+        Try
+            Using principal As New Programa
+                For Each elemento As String In {"DiccionarioVisualConstruccion", "BusquedaNormativa", "InformacionUrbanistica", "InformacionCatastral", "FollaValoracion"}
+                    principal.Menu_modal("MenuItemUtilidades" & elemento,
+                        Sub(x As Form)
+                            If Not TypeOf x Is Idiomas.Form_mensaxe Then Return
+                            mensaxes(x) = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
+                            x.Close()
+                        End Sub)
+                Next
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", camino)
+        End Try
+        Dim destinos() As String = {"\documentacion\DICCIONARIO VISUAL DE LA CONSTRUCCION.pdf", "http://www.normativa.example", "http://www.urbanismo.example", "http://www.catastro.example", "\documentacion\FOLLA DE VALORACION.pdf"}
+        Assert.Equal(destinos.Length, mensaxes.Count)
+        For i As Integer = 0 To destinos.Length - 1
+            Assert.EndsWith(destinos(i), mensaxes.Values.ElementAt(i))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Deposito_auxiliar_de_alimentacion_da_o_volume_en_litros()
         Using f As New Utilidades.Form_calc_deps_auxi_alim
             Caixa(f, "Txt_Q").Text = "0.5"
