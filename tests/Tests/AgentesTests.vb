@@ -140,21 +140,22 @@ Public Class AgentesTests
                 BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_1) VALUES (?, ?)", nome, True)
             Next
             ' Importar: the work's folder chosen in the folder dialog, both its agents ticked; the window saves on closing.
-            Dim feitos As New HashSet(Of Form)
+            ' A step is asked at every tick until it has started (Mono drops what a window gets while the start's splash stands), and runs once.
+            Dim empezados As New HashSet(Of Form)
+            Dim unha_vez As Action(Of Form, Action) = Sub(x As Form, paso As Action) x.BeginInvoke(New Action(Sub() If empezados.Add(x) Then paso()))
             Dim importado As Boolean = False
             Dim amosados As List(Of String) = Axentes_do_estudo(principal,
                 Sub(x As Form)
-                    If Not feitos.Add(x) Then Return
                     If TypeOf x Is Agentes.Form_xestion_axentes_estudo Then
-                        x.BeginInvoke(New Action(Sub()
-                                                     Premer_boton(x, "Btn_importar")
-                                                     importado = True
-                                                 End Sub))
+                        unha_vez(x, Sub()
+                                        Premer_boton(x, "Btn_importar")
+                                        importado = True
+                                    End Sub)
                     ElseIf TypeOf x Is Agentes.Form_carga_proxecto Then
-                        x.BeginInvoke(New Action(Sub()
-                                                     Premer_boton(x, "btn_buscar")
-                                                     Premer_boton(x, "Button1")
-                                                 End Sub))
+                        unha_vez(x, Sub()
+                                        Premer_boton(x, "btn_buscar")
+                                        Premer_boton(x, "Button1")
+                                    End Sub)
                     ElseIf TypeOf x Is Agentes.Form_importar_axentes_proxecto Then
                         For Each c As CheckBox In x.Controls.Find("Ckb_01", True)
                             c.Checked = True
@@ -162,7 +163,8 @@ Public Class AgentesTests
                         Premer_boton(x, "Btn_aceptar")
                     Else
                         ' Mono's folder dialog: a form whose owner is the FolderBrowserDialog the window made.
-                        Dim dialogo As FolderBrowserDialog = CType(x.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(x), FolderBrowserDialog)
+                        Dim dialogo As FolderBrowserDialog = TryCast(x.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(x), FolderBrowserDialog)
+                        If dialogo Is Nothing Then Return
                         dialogo.SelectedPath = obra
                         CType(GetType(FolderBrowserDialog).GetField("okButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
                     End If
