@@ -36,11 +36,13 @@ Public Class TextControl
     Friend Function Apartar_imaxes(ByVal rtf As String) As String
         Dim escapado As New StringBuilder()
         For Each c As Char In rtf
-            Dim ansi() As Byte = Encoding.GetEncoding(1252).GetBytes(c)
             If AscW(c) < 128 Then
                 escapado.Append(c)
-            ElseIf ansi(0) <> 63 Then
-                escapado.Append("\'" & Hex(ansi(0)).ToLower())
+                Continue For
+            End If
+            Dim ansi As Byte = Encoding.GetEncoding(1252).GetBytes(c)(0)
+            If ansi <> 63 Then
+                escapado.Append("\'" & Hex(ansi).ToLower())
             Else
                 escapado.Append("\u" & AscW(c) & "?")
             End If
