@@ -184,6 +184,7 @@ Public Class Form_actualizacion
                         If Me.mostrar_mensaxe("16", False, MsgBoxStyle.YesNo) = MsgBoxResult.Ok Then
                             Process.Start(Me.directorio_raiz_memorias & DirectorySeparatorChar & "AppStart.exe")
                         End If
+                        Me.Enabled = True
                         Me.Close()
 
                         'TERMINOU CON ERROS AVISAMOS
@@ -194,6 +195,7 @@ Public Class Form_actualizacion
                     'VERSION ANTIGA MAIOR QUE A NOVA
                 Else
                     Me.mostrar_mensaxe("2", False, MsgBoxStyle.OkOnly)
+                    Me.Enabled = True
                     Me.Close()
                 End If
 

@@ -5,6 +5,8 @@
 Public Class ActualizacionTests
 
     Private ReadOnly raiz As String
+    ''' <summary>Whether the updater's window closed itself when the click on Aceptar was over.</summary>
+    Private pechada As Boolean
 
     Public Sub New()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -45,6 +47,7 @@ Public Class ActualizacionTests
                                         ' dialogs are open; the click returns when the update is over.
                                         xanela.BeginInvoke(Sub()
                                                                CType(xanela.Controls.Find("btn_Aceptar", True)(0), Button).PerformClick()
+                                                               pechada = xanela.IsDisposed
                                                                If Not xanela.IsDisposed Then xanela.Close()
                                                            End Sub)
                                         Return
@@ -79,6 +82,7 @@ Public Class ActualizacionTests
         Try
             Dim mensaxes As List(Of String) = Actualizar(True)
             Assert.Equal({"¿Desea iniciar el programa ahora?"}, mensaxes.ToArray)
+            Assert.True(pechada)
             Dim memorias As String = Path.Combine(raiz, "memorias")
             ' The program's files are in "memorias", with the new version and the old one for 002.
             Assert.Equal("datos", File.ReadAllText(Path.Combine(memorias, "General.mdb")))
