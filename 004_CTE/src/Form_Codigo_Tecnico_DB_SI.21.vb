@@ -299,7 +299,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
     ''' <summary>
     ''' Changes in the rooms' exits go to the rooms (whose exits are saved and written in the
-    ''' document); they, their lengths or the rooms of an installation leave the form to be saved.
+    ''' document), to the room's length row and to the panels (the lengths panel shows once a room
+    ''' has exits); they, their lengths or the rooms of an installation leave the form to be saved.
     ''' </summary>
     Private Sub Cambiaron_as_saidas(ByVal c As Control_saidas_recinto, ByVal pos_r As Integer, ByVal pos_s As Integer) Handles _
             Ctrl_saidas_recintos.Evento_cambiou_o_nome_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_o_tipo_dunha_saida, Ctrl_saidas_recintos.Evento_cambiou_os_ocupantes_dunha_saida
@@ -323,6 +324,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         If rs.Recintos IsNot Nothing AndAlso pos_r > -1 AndAlso pos_r < rs.Recintos.Length Then
             rs.Recintos(pos_r).Saidas = c.Recintos.Recintos(pos_r).Saidas
             rs.Recintos(pos_r).iNumero_de_salidas = c.Recintos.Recintos(pos_r).iNumero_de_salidas
+            Me.Ctrl_loxitudes_evacuacion.Actualizar_datos_dun_recinto(rs.Recintos(pos_r))
+            Me.Actualizar_controis()
         End If
         Modificado = True
     End Sub

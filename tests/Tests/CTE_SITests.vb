@@ -46,14 +46,22 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón", "Txt_recinto_superficie", "40")
         ' The room added has its evacuation length row at once.
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text = "18"
+        ' Siguiente up to the exits panel; once the room has two exits, Siguiente shows the lengths panel with the two-route box.
+        For i As Integer = 1 To 30
+            If f.Controls.GetChildIndex(Programa.Control(f, "Panel11")) > 0 Then BD_temporal.Premer(f, "LinkLabel_siguiente")
+        Next
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta principal")
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta do patio")
+        BD_temporal.Premer(f, "LinkLabel_siguiente")
+        Assert.Equal(0, f.Controls.GetChildIndex(Programa.Control(f, "Panel11_B")))
+        Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text = "12"
         Gardar(f)
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_SI_Saidas_dos_recintos").Rows.Count)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.Equal("18", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text)
+        Assert.Equal("12", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text)
         Assert.Equal(0, CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).posicion_sector_seleccionado)
         For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}),
                                               ({"Txt_P28_05_Alt_H", "3"}), ({"Txt_P28_06_Sup_Tot_envolvente", "400"}), ({"Txt_P28_08_Den_Car_lume", "650"})}
@@ -73,7 +81,7 @@ Public Class CTE_SITests
         Assert.Equal("R 60", Programa.Control(f, "Ccf_P28_03_Resistencia_03").Text)
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
     End Sub
