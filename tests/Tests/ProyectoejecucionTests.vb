@@ -177,15 +177,19 @@ Public Class ProyectoejecucionTests
     <Fact>
     Public Sub O_sistema_estrutural_garda_os_porticos_o_formigon_e_o_forxado_escollidos_e_o_documento_os_nomea()
         principal.Novo_proxecto("Obra porticos")
+        ' Two floors and a basement: the roof, two intermediate slabs and the ground slab.
+        BD_temporal.Executar(principal.xeral, "UPDATE Proyectos SET num_sotanos = 1")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked = True
+        CType(Programa.Control(f, "tipo_calculo_hor2"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_resis_car_Formigon"), ComboBox).SelectedIndex = 2
         CType(Programa.Control(f, "cb_tipo_cemento"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(f, "cb_consistencia"), ComboBox).SelectedIndex = 2
         CType(Programa.Control(f, "combo_forjado1"), ComboBox).SelectedIndex = 4
         CType(Programa.Control(f, "comboForj3_dato12"), ComboBox).SelectedIndex = 0
         Programa.Control(f, "tbForj3_dato11").Text = "7"
+        CType(Programa.Control(f, "combo_forjado2"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -197,11 +201,24 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
         Assert.Contains("p\'f3rticos de hormig\'f3n armado", memoria)
-        Assert.Contains("35\par", memoria)
+        Assert.Contains("{\b SISTEMA ESTRUCTURAL}", memoria)
+        Assert.Contains("Resistencia caracter\'edstica a 28 d\'edas: 35 N/mm\'b2\par", memoria)
         Assert.Contains("CEM II\par", memoria)
         Assert.Contains("Blanda\par", memoria)
         Assert.Contains("6 - 9 cm\par", memoria)
         Assert.Contains("Forjado reticular bidireccional de hormig\'f3n armado", memoria)
-        Assert.Contains("Forjado bidirec. de HA (F. reticulares)Espesor de la losa superior: 7cm", memoria)
+        ' A row per intermediate level (the ground floor's slab, then the first floor's), its slab and its depth apart.
+        Dim fila As String = "\pard\intbl - Forjado {0}\cell\pard\intbl {1}\cell\row }}"
+        Assert.Contains(String.Format(fila, CType(Programa.Control(f, "combo_forjado2"), ComboBox).Text, " con un canto total de 0cm. (desglose 0+0 cm.)"), memoria)
+        Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
+        ' The loads annex: a row per level, the basement's too.
+        Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
+        Assert.Contains("\pard\intbl Forxado de s\'f3tano 1\cell", memoria)
+        ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
+        Assert.Contains("M\'e9todo de c\'e1lculo: La estructura se ha calculado con el programa CYPE, que obtiene las solicitaciones por el m\'e9todo matricial", memoria)
+        Assert.Contains("Estados l\'edmite de servicio: Se comprueban los estados l\'edmite de fisuraci\'f3n", memoria)
+        ' The typed text's mark belongs to the text mode's template; no mark is left.
+        Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
+        Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
     End Sub
 End Class
