@@ -19,27 +19,38 @@ Public Class EstudioSeguridadeTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.IsType(Of WindowsApplication3.Form_estudio_bas_seguridad_salud)(f)
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
-        Programa.Control(f, "tb_coordinador").Text = "Ana Souto"
+        Programa.Control(f, "tb_coordinador").Text = "Ánxela Souto"
         Programa.Control(f, "TextBox8").Text = "120"
+        Programa.Control(f, "TextBox7").Text = "6"
         ' The budget: PEM, % general expenses, % industrial profit and % VAT give the amounts and the PEC.
         For Each caixa As String() In {New String() {"TextBox1", "100000"}, New String() {"TextBox2", "13"}, New String() {"TextBox3", "6"}, New String() {"TextBox4", "21"}}
             Programa.Control(f, caixa(0)).Text = caixa(1)
         Next
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = True
+        CType(Programa.Control(f, "CheckBox3"), CheckBox).Checked = True
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
-        Assert.Equal("Ana Souto", Programa.Control(f, "tb_coordinador").Text)
+        Assert.Equal("Ánxela Souto", Programa.Control(f, "tb_coordinador").Text)
         Assert.Equal("120", Programa.Control(f, "TextBox8").Text)
         Assert.Equal("13000", Programa.Control(f, "TextBox10").Text)
         Assert.Equal("143990", Programa.Control(f, "TextBox9").Text)
         Assert.True(CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked)
         Assert.False(CType(Programa.Control(f, "CheckBox1"), CheckBox).Checked)
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_esp_gen.rtf"))
-        Assert.Contains("Ana Souto", documento)
-        Assert.Contains("120", documento)
-        Assert.Contains("13000", documento)
-        Assert.Contains("24990", documento)
-        Assert.Contains("143990", documento)
+        ' Each value under its label, the title, and the two phases marked in the phases' rows.
+        Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
+        Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
+        Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
+        Assert.Contains("simult\'e1neamente: 6\par", documento)
+        Assert.Contains("Gastos generales: 13000 \'80\par", documento)
+        Assert.Contains("I.V.A.: 24990 \'80\par", documento)
+        Assert.Contains("(PEC): 143990 \'80\par", documento)
+        Assert.Contains("Demoliciones\cell\pard\intbl \cell", documento)
+        Assert.Contains("Movimiento de tierras\cell\pard\intbl X\cell", documento)
+        Assert.Contains("Cimentaci\'f3n y estructuras\cell\pard\intbl X\cell", documento)
+        ' The typed text's mark belongs to the text mode's template.
+        Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+        Assert.DoesNotMatch("@\w+!", documento)
     End Sub
 End Class
