@@ -89,6 +89,8 @@ Public Class ProyectoBasicoTests
         Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel13")
         Caixa(f, "tb_superficie_parcela").Text = "620"
         Caixa(f, "tb_linde_S").Text = "Rego do Muíño"
+        Texto(f, "TextControl_desc_topografica").Text = "Pendente suave cara ao río"
+        Texto(f, "TextControl_desc_orientacion").Text = "Fachada principal ao mediodía"
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
@@ -98,6 +100,53 @@ Public Class ProyectoBasicoTests
         Assert.Contains("R\'faa Nova 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
+        ' The typed topography and orientation, each under its label, where the template's marks stood.
+        Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
+        Assert.DoesNotContain("des_topografica", documento)
+        Assert.DoesNotContain("des_orientacion", documento)
+    End Sub
+
+    ''' <summary>
+    ''' The mandatory rules annex: two chapters of the national rules ticked and Finalizar; after each chapter's heading
+    ''' and each rule's line the text goes on in a new paragraph (a fragment ending in a bare \par ran into the next word).
+    ''' </summary>
+    <Fact>
+    Public Sub O_anexo_de_normativa_separa_cada_capitulo_do_texto_que_o_segue()
+        principal.Novo_proxecto("Obra da normativa obrigada")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel29")
+        CType(Caixa(f, "Ckb_P01_01"), CheckBox).Checked = True
+        Dim capitulos As CheckBox() = Caixa(f, "Panel1_NOC_Nacional").Controls.OfType(Of CheckBox)().OrderBy(Function(c) c.Top).Take(2).ToArray()
+        Assert.Equal(2, capitulos.Length)
+        For Each c As CheckBox In capitulos
+            c.Checked = True
+        Next
+        Premer(f, "WinButton3")
+
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Justificativa", "normativa_oblig_cump")
+        Assert.Contains("NORMATIVA ESTATAL DE OBLIGADO CUMPLIMIENTO", documento)
+        ' An RTF control word is lower case: \par followed by a capital is a paragraph mark run into the next word.
+        Assert.Matches("\\par[ \r\n]+Real Decreto", documento)
+        Assert.DoesNotMatch("\\par[A-Z]", documento)
+    End Sub
+
+    ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
+    <Fact>
+    Public Sub A_ficha_de_habitabilidade_di_que_non_se_abre_para_este_tipo_de_obra()
+        principal.Novo_proxecto("Obra sen habitabilidade")
+        Dim mensaxes As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                            If TypeOf x Is Idiomas.Form_mensaxe AndAlso x.Modal Then
+                                                mensaxes.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                x.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            principal.Abrir("lb_proyecto_basico", "Lkl_habitabilidad_galicia")
+        End Using
+        Assert.Equal({"La ficha de habitabilidad no se abre para este tipo de obra."}, mensaxes.ToArray())
     End Sub
 
     <Fact>
