@@ -808,6 +808,12 @@ Partial Public Class Form_DB_HE
 
         Dim obx As New funciones.clase_xml(oconn_P, oconn_CAT, ruta_proyecto, idioma, Nothing)
         obx.gen_rtf(nome_documento, ruta_documento, True, True, False, False, False, False, "", True)
+        ' Work types 1 to 3 justify HE3 with the text typed in TextControl_011 (grabar_textcontrol_HE3),
+        ' which takes the place of the mark xml_texto_aplcacion_HE3 writes for them.
+        Select Case obtener_tipo_obra()
+            Case 1, 2, 3
+                funciones.funciones.Insertar_textos_TXTextControl(New String() {"mem_texto_rtf_mem"}, New Object() {TextControl_011}, carpeta & IO.Path.DirectorySeparatorChar & nome_documento, TextControl_invisible.TextControl, "_gen.rtf")
+        End Select
     End Sub
 
 #End Region

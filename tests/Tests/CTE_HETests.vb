@@ -90,8 +90,11 @@ Public Class CTE_HETests
 
     <Fact>
     Public Sub O_DB_HE_garda_dous_muros_e_un_local_volve_con_eles_e_o_documento_os_ten()
+        ' A public building (not a single-family house, whose HE3 is typed text): its lighting rooms are justified here.
+        CType(Programa.Control(CType(GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), Form), "Quavirix_10"), RadioButton).Checked = True
         principal.Novo_proxecto("Obra HE")
-        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Oficina", "50")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Salón", "32")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Cociña", "12")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.IsType(Of CTE.Form_DB_HE)(f)
         Dim ficha As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
@@ -102,12 +105,13 @@ Public Class CTE_HETests
         Programa.Control(f, "tbArea").Text = "7,25"
         Programa.Control(f, "tbTransmitancia").Text = "0,43"
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
-        Programa.Control(f, "tb_Lonxitude").Text = "10"
-        Programa.Control(f, "tb_Anchura").Text = "5"
-        Programa.Control(f, "tb_distanciaLuminarias").Text = "2"
-        Programa.Control(f, "tb_Em").Text = "500"
-        Programa.Control(f, "tb_Potencia_total").Text = "250"
+        ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
+        Local(f, "8", "4", "300", "120")
+        Assert.Equal("1,25", Programa.Control(f, "lb_VEEI").Text)
+        Programa.Clic(Programa.Control(Programa.Control(f, "TPanel_locais_iluminacion").Controls.OfType(Of controles.control_DB_HE_3_locales_descripcion)().First(Function(c) c.id = 1), "lb_nome_local"))
+        Local(f, "4", "3", "500", "60")
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
@@ -118,15 +122,31 @@ Public Class CTE_HETests
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 1, "TextBox1"), New Object() {EventArgs.Empty})
         Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
         Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
-        Assert.Equal("10", Programa.Control(f, "tb_Lonxitude").Text)
-        Assert.Equal("Oficina", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
+        Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
+        Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("12,50", documento)
         Assert.Contains("Muro en contacto con el aire", documento)
         Assert.Contains("Muro en contacto con espacios no habitables", documento)
         Assert.Contains("0,43", documento)
-        Assert.Contains("Oficina", documento)
+        ' A row per room in each HE3 table, under the headings: the kitchen's calculation row has its own Em and VEEI.
+        Assert.Contains("{\b VEEI l\'edmite}", documento)
+        Assert.Contains("{\b Actividad}", documento)
+        Assert.Contains("Sal\'f3n\cell", documento)
+        Assert.Matches("Coci\\'f1a\\cell\\pard\\intbl 4\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl 500\\cell.*\\intbl 1\\cell", documento)
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(documento, "Coci\\'f1a\\cell").Count)
+        Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+        Assert.DoesNotContain("@", documento)
+    End Sub
+
+    ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
+    Private Shared Sub Local(ByVal f As Form, ByVal lonxitude As String, ByVal anchura As String, ByVal em As String, ByVal potencia As String)
+        Programa.Control(f, "tb_Lonxitude").Text = lonxitude
+        Programa.Control(f, "tb_Anchura").Text = anchura
+        Programa.Control(f, "tb_distanciaLuminarias").Text = "2"
+        Programa.Control(f, "tb_Em").Text = em
+        Programa.Control(f, "tb_Potencia_total").Text = potencia
     End Sub
 
     <Fact>
