@@ -228,4 +228,38 @@ Public Class formscomunesTests
         Assert.Equal("Ladrillo", BD_temporal.Ler(este, "SELECT nombre_material FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro'").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(este, "SELECT * FROM material WHERE nombre = 'Ladrillo'").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub A_ficha_NBE_CT_79_imprime_unha_fila_por_peche_e_o_titulo()
+        BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, Kc) VALUES (?, ?)", "Medianeira da cociña", 0.5)
+        BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, Kc) VALUES (?, ?)", "Muro de ladrillo", 1.2)
+        programa.Novo_proxecto("Obra CT-79")
+        Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        For Each peche As String In {"Medianeira da cociña", "Muro de ladrillo"}
+            Modais(Sub() Premer(ficha, "WinLinkLabel17"),
+                Sub(x)
+                    Buscar(Of ComboBox)(x, "cmb_cerramientos").Text = peche
+                    Buscar(Of Button)(x, "WinButton1").PerformClick()
+                End Sub)
+        Next
+        ' 20 m² at Kc 0,5 and 15 m² at Kc 1,2 of the separation walls (factor 0,5), in 450 m³.
+        Buscar(Of TextBox)(ficha, "WinTextBox18").Text = "20"
+        Buscar(Of TextBox)(ficha, "WinTextBox17").Text = "15"
+        Buscar(Of TextBox)(ficha, "WinTextBox38").Text = "450"
+        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Buscar(Of Button)(ficha, "Btn_grabar_datos").PerformClick()
+        ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick()
+        Dim documento As String = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_esp_gen.rtf"))
+        Assert.Contains("Justificaci\'f3n de la norma NBE-CT-79", documento)
+        Assert.Contains("{\b Cerramientos verticales de separaci\'f3n con locales no calefactados o medianer\'edas}", documento)
+        Assert.Contains("{\b S\'b7Kc}", documento)
+        Assert.Matches("\\intbl 20\\cell\\pard\\intbl 0,50\\cell\\pard\\intbl \d+,\d\d\\cell", documento)
+        Assert.Matches("\\intbl 15\\cell\\pard\\intbl 1,20\\cell\\pard\\intbl \d+,\d\d\\cell", documento)
+        Assert.Matches("\{\\b Suma ponderada}\\cell\\pard\\intbl \\cell\\pard\\intbl [1-9]\d*,\d\d\\cell", documento)
+        Assert.Contains("Volumen (m\'b3): 450", documento)
+        Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+        Assert.DoesNotContain("@", documento)
+    End Sub
 End Class
