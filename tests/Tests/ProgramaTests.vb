@@ -184,35 +184,56 @@ Public Class ProgramaTests
         Dim bd As New Acceso_datos.Acceso_datos
         bd.conexion = xeral
         Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Muro de ladrillo', '1,2')"))
+        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Tabique da cociña', '2,1')"))
         bd.cerrar_conexion()
         Clic(Control(f, "lb_proyecto_ejecucion"))
         Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel18")
         Dim ficha As Form = f.m_frm_actual
         Assert.IsType(Of WindowsApplication3.frm_ficha_acustica)(ficha)
 
-        ' The closure is picked in frm_anadir_cerr, and its mass of 200 kg/m² is typed in the input box.
+        ' Each closure is picked in frm_anadir_cerr, and its mass (200, then 120 kg/m²) is typed in the input box.
+        Dim peche As String = "Muro de ladrillo", masa As String = "200"
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
+                                            Control(x, "cmb_cerramientos").Text = peche
                                             CType(Control(x, "WinButton1"), Button).PerformClick()
                                         ElseIf x.Modal AndAlso x.GetType() Is GetType(Form) Then
-                                            x.Controls.OfType(Of TextBox)().First().Text = "200"
+                                            x.Controls.OfType(Of TextBox)().First().Text = masa
                                             CType(x.AcceptButton, Button).PerformClick()
                                         End If
                                     Next
                                 End Sub
         reloxo.Start()
         Premer(ficha, "WinLinkLabel1")
+        peche = "Tabique da cociña" : masa = "120"
+        Premer(ficha, "WinLinkLabel1")
         reloxo.Stop()
         Assert.Equal("Muro de ladrillo", CType(Control(ficha, "ListBox1"), ListBox).Items(0))
-        ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA.
+        Assert.Equal("Tabique da cociña", CType(Control(ficha, "ListBox1"), ListBox).Items(1))
+        ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA; m <= 150: 16.6 lg 120 + 2 = 36.5 dBA.
         Assert.Equal(42.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(0)))
+        Assert.Equal(36.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(1)))
+        CType(Control(ficha, "Quavirix_01_asistencia"), RadioButton).Checked = True
 
         CType(Control(ficha, "Btn_grabar_datos"), Button).PerformClick()
         Dim fila As DataRow = BD_temporal.Ler(p, "SELECT * FROM CA_valores_ficha").Rows(0)
         Assert.Equal("Muro de ladrillo", fila("lista1"))
         Assert.Equal(42.5, CDbl(fila("lista3")))
+
+        ' Reopened, its document holds a row per closure under the group's heading and the columns' labels, and the title.
+        ficha = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel18")
+        CType(Control(ficha, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Control(ficha, "Btn_visualizar"), Button).PerformClick()
+        Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "ficha_acustica_esp_gen.rtf"))
+        Assert.Contains("Justificaci\'f3n de la norma NBE-CA-88", documento)
+        Assert.Contains("{\b Particiones interiores entre \'e1reas de igual uso}", documento)
+        Assert.Contains("{\b Aislamiento en dBA}", documento)
+        Assert.Matches("Muro de ladrillo\\cell\\pard\\intbl 200\\cell\\pard\\intbl 42,5\\cell", documento)
+        Assert.Matches("Tabique da coci\\'[fF]1a\\cell\\pard\\intbl 120\\cell\\pard\\intbl 36,5\\cell", documento)
+        Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+        Assert.DoesNotContain("@", documento)
     End Sub
 
     <Fact>
