@@ -130,4 +130,26 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
         Assert.Contains("Acumulador de 150 litros", Documento("Auga_Quente"))
     End Sub
+
+    <Fact>
+    Public Sub A_proteccion_contra_incendios_asistida_non_imprime_a_marca_do_texto_e_en_texto_leva_o_texto_escrito()
+        principal.Novo_proxecto("Obra incendios")
+        ' The useful and built areas as the programme of needs saves them.
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Tab (util, total) VALUES (?, ?)", "146", "183")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel19")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Dim xerado As String = Documento("instal_cpi")
+        Assert.Contains("146", xerado)
+        Assert.Contains("183", xerado)
+        Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
+
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+        Texto(f).Text = "Extintor en cada planta"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        xerado = Documento("instal_cpi")
+        Assert.Contains("Extintor en cada planta", xerado)
+        Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
+    End Sub
 End Class
