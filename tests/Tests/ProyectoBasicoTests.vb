@@ -108,7 +108,8 @@ Public Class ProyectoBasicoTests
 
     ''' <summary>
     ''' The mandatory rules annex: two chapters of the national rules ticked and Finalizar; after each chapter's heading
-    ''' and each rule's line the text goes on in a new paragraph (a fragment ending in a bare \par ran into the next word).
+    ''' and each rule's line the text goes on in a new paragraph (a fragment ending in a bare \par ran into the next word);
+    ''' each chapter prints once.
     ''' </summary>
     <Fact>
     Public Sub O_anexo_de_normativa_separa_cada_capitulo_do_texto_que_o_segue()
@@ -127,6 +128,9 @@ Public Class ProyectoBasicoTests
         ' An RTF control word is lower case: \par followed by a capital is a paragraph mark run into the next word.
         Assert.Matches("\\par[ \r\n]+Real Decreto", documento)
         Assert.DoesNotMatch("\\par[A-Z]", documento)
+        ' Each chapter prints once, under the heading whose mark holds the chapters.
+        Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "ACCIONES EN LA EDIFICACI"))
+        Assert.Matches("(?s)OBLIGADO CUMPLIMIENTO.*ACCIONES EN LA EDIFICACI.*ESTRUCTURAS", documento)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
