@@ -190,6 +190,11 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "comboForj3_dato12"), ComboBox).SelectedIndex = 0
         Programa.Control(f, "tbForj3_dato11").Text = "7"
         CType(Programa.Control(f, "combo_forjado2"), ComboBox).SelectedIndex = 1
+        ' A steel frame as the complementary structure, calculated with TRICALC, S 275 JR.
+        CType(Programa.Control(f, "ck_estructura_secundaria"), CheckBox).Checked = True
+        Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Checked = True
+        CType(Programa.Control(f, "tipo_calculo_ace3"), RadioButton).Checked = True
+        CType(Programa.Control(f, "cb_tipo_aceiro"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -217,6 +222,17 @@ Public Class ProyectoejecucionTests
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
         Assert.Contains("M\'e9todo de c\'e1lculo: La estructura se ha calculado con el programa CYPE, que obtiene las solicitaciones por el m\'e9todo matricial", memoria)
         Assert.Contains("Estados l\'edmite de servicio: Se comprueban los estados l\'edmite de fisuraci\'f3n", memoria)
+        ' The structure's and the materials' texts, the seismic action's, and the complementary steel frame's (CAT's
+        ' Est_Estructura_For_Textos, Est_Caract_Materiales, Est_Caract_Acero, Est_Ace_Sis_Idioma, Est_Est_Res_Com_idioma).
+        Assert.True(Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Checked)
+        Assert.Contains("Descripci\'f3n de la estructura: Estructura de hormig\'f3n armado", memoria)
+        Assert.Contains("Materiales de la estructura: Hormig\'f3n armado", memoria)
+        Assert.Contains("Materiales de la estructura complementaria: Acero laminado", memoria)
+        Assert.Contains("Caracter\'edsticas: Aceros laminados en caliente", memoria)
+        Assert.Contains("Tipo de acero: ACERO S 275 JR\par", memoria)
+        Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
+        Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
+        Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
         ' The typed text's mark belongs to the text mode's template; no mark is left.
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
