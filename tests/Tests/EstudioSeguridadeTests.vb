@@ -28,6 +28,11 @@ Public Class EstudioSeguridadeTests
         Next
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = True
         CType(Programa.Control(f, "CheckBox3"), CheckBox).Checked = True
+        ' Items of the risk panels (CAT's Est_Bas_Seg_Sal_*_idioma): one that always prints, two of a ticked phase.
+        Dim marcas As String()() = {New String() {"Panel_riesgos_evitables", "1"}, New String() {"Panel_movimientos_tierras_riesgos", "1"}, New String() {"Panel_movimientos_tierras_riesgos", "2"}}
+        For Each m As String() In marcas
+            Item(f, m).Checked = True
+        Next
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
@@ -37,6 +42,7 @@ Public Class EstudioSeguridadeTests
         Assert.Equal("143990", Programa.Control(f, "TextBox9").Text)
         Assert.True(CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked)
         Assert.False(CType(Programa.Control(f, "CheckBox1"), CheckBox).Checked)
+        Assert.True(marcas.All(Function(m) Item(f, m).Checked))
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_esp_gen.rtf"))
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
@@ -49,8 +55,17 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Demoliciones\cell\pard\intbl \cell", documento)
         Assert.Contains("Movimiento de tierras\cell\pard\intbl X\cell", documento)
         Assert.Contains("Cimentaci\'f3n y estructuras\cell\pard\intbl X\cell", documento)
+        ' The ticked items, a row each under their panel's heading; the ticked phase's items in its table (Est_Bas_Seg_Sal_fas_tabla).
+        Assert.Contains("{\b Riesgos evitables}\cell\row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
+        Assert.Contains("\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
+        Assert.DoesNotContain("escombros durante la demolici", documento)
         ' The typed text's mark belongs to the text mode's template.
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
-        Assert.DoesNotMatch("@\w+!", documento)
+        Assert.DoesNotMatch("[@#]\w+!", documento)
     End Sub
+
+    ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
+    Private Shared Function Item(ByVal f As Form, ByVal panel_id As String()) As CheckBox
+        Return Programa.Control(f, panel_id(0)).Controls.OfType(Of CheckBox)().First(Function(c) CStr(c.Tag) = panel_id(1))
+    End Function
 End Class
