@@ -126,10 +126,15 @@ Public Class CTE_HETests
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
-        Assert.Contains("12,50", documento)
-        Assert.Contains("Muro en contacto con el aire", documento)
-        Assert.Contains("Muro en contacto con espacios no habitables", documento)
-        Assert.Contains("0,43", documento)
+        ' HE1: each value after its label, each wall a row of its orientation's table, then the table's results.
+        Assert.Contains("Provincia: Lugo\par", documento)
+        Assert.Contains("Humedad relativa exterior en enero: 86 %\par", documento)
+        Assert.Contains("Muro en contacto con el aire\cell\pard\intbl \fs16 12,50\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 7,63\cell", documento)
+        Assert.Contains("Muro en contacto con espacios no habitables\cell\pard\intbl \fs16 7,25\cell\pard\intbl \fs16 0,43\cell", documento)
+        Assert.Contains("UMm = 0,54\cell", documento)
+        Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell", documento)
+        ' HE4 does not apply: its labels are left out with its values.
+        Assert.DoesNotContain("Total demanda", documento)
         ' A row per room in each HE3 table, under the headings: the kitchen's calculation row has its own Em and VEEI.
         Assert.Contains("{\b VEEI l\'edmite}", documento)
         Assert.Contains("{\b Actividad}", documento)
