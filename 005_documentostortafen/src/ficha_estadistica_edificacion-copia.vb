@@ -450,8 +450,15 @@ Partial Public Class ficha_estadistica_edificacion
         ' example, the 5th of the third month gives "5 de " + meses(2) + " do " + year.
         xml = xml + "<fecha>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " do " + DateTimePicker1.Value.Year.ToString + "</fecha>"
 
-        xml = xml + "<ubicacion_proyecto>aqui</ubicacion_proyecto>"
-        xml = xml + "<descripcion_obra>descripción de la obra</descripcion_obra>"
+        ' The work's address and description are the project's own (Datos_Proyecto's first row).
+        oAcceso_datos.conexion = oConexionP
+        Dim proxecto As DataRow = oAcceso_datos.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt).Tables(0).Rows(0)
+        Try
+            oAcceso_datos.cerrar_conexion()
+        Catch ex As Exception
+        End Try
+        xml = xml + "<ubicacion_proyecto>" + FixNull(proxecto("direccion")) + " " + FixNull(proxecto("numero_direccion")) + ", " + FixNull(proxecto("municipio")) + ", " + FixNull(proxecto("provincia")) + "</ubicacion_proyecto>"
+        xml = xml + "<descripcion_obra>" + FixNull(proxecto("descripcion")) + "</descripcion_obra>"
 
 
         xml = xml + xml_checked(radio_23, "protecc_oficial_non")

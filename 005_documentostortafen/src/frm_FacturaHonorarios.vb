@@ -387,8 +387,8 @@ Public Class frm_FacturaHonorarios
             For n = 0 To m - 1
                 xml = xml & "<sociedad_nombre>" & _
                 Me.Control_lista_axentes_sociedad.Elementos(n).axente.nombre & "</sociedad_nombre>"
-                xml = xml & _
-                        "<sociedad_cod>1235</sociedad_cod>"
+                xml = xml & "<sociedad_cod>" & _
+                    Me.Control_lista_axentes_sociedad.Elementos(n).axente.cod_colegiado & "</sociedad_cod>"
                 xml = xml & "<sociedad_cif>" & _
                     Me.Control_lista_axentes_sociedad.Elementos(n).axente.dni_nif & "</sociedad_cif>"
 

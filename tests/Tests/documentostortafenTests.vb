@@ -31,6 +31,12 @@ Public Class documentostortafenTests
         CType(Programa.Control(f, boton), Button).PerformClick()
     End Sub
 
+    ''' <summary>A work's agent, put in a window's list as the list saves the one the user picks.</summary>
+    Private Sub Axente(ByVal documento As String, ByVal lista As String, ByVal nome As String, ByVal apelidos As String, ByVal colexiado As String, ByVal nif As String)
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF, Colegiado_Cod) VALUES (?, ?, ?, ?)", nome, apelidos, nif, colexiado)
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), ?, ? FROM Agentes_LOE", lista, documento)
+    End Sub
+
     Private Function Xerado(ByVal nome As String) As String
         Return Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Otros", nome & "_esp_gen.rtf"))
     End Function
@@ -38,6 +44,10 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub O_contrato_garda_e_volve_cargar_os_seus_datos_e_o_documento_os_leva()
         principal.Novo_proxecto("Obra contratada")
+        Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Uxía", "Castro Rei", "COAG-2211", "33445566K")
+        Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Brais", "Lema Souto", "COAG-3080", "44556677L")
+        Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "COAG-S12", "B15000001")
+        Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Taller Norte", "SCP", "COAG-S13", "J15000002")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
         Escribir(f, "tb_honorarios", "3000 euros")
@@ -51,8 +61,12 @@ Public Class documentostortafenTests
         Assert.True(CType(Programa.Control(f, "ck_proyecto_basico"), CheckBox).Checked)
         Assert.False(CType(Programa.Control(f, "ck_direccion_obra"), CheckBox).Checked)
         Dim documento As String = Xerado("contrato_pres_serv")
-        Assert.Contains("3000 euros", documento)
-        Assert.Contains("Dous prazos", documento)
+        ' A row per architect and per society, each value in its own cell under its label
+        For Each texto As String In {"Arquitecto\cell N\'ba colegiado\cell NIF\cell", "Ux\'eda Castro Rei\cell COAG-2211\cell 33445566K\cell", "Brais Lema Souto\cell COAG-3080\cell 44556677L\cell",
+                                     "En nombre de la sociedad\cell N\'ba colegiado\cell CIF\cell", "Estudio R\'eda SL\cell COAG-S12\cell B15000001\cell", "Taller Norte SCP\cell COAG-S13\cell J15000002\cell",
+                                     "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
+            Assert.Contains(texto, documento)
+        Next
     End Sub
 
     <Fact>
@@ -96,6 +110,11 @@ Public Class documentostortafenTests
             Assert.True(CBool(CObj(Programa.Control(f, nome)).Checked), nome)
         Next
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
+        ' The work's own address and description, not fixed words
+        Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova 3, Lugo, Lugo\par", documento)
+        Assert.Contains("Descripci\'f3n de la obra: Vivenda unifamiliar\par", documento)
+        Assert.DoesNotContain("aqui\par", documento)
+        Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
         For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 "}
@@ -124,10 +143,12 @@ Public Class documentostortafenTests
         Dim p As OleDb.OleDbConnection = principal.P()
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Xoan', 'Castro Rei', '11111111H')")
         BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_cliente', 'frm_FacturaHonorarios')")
-        ' Two architects, each with his own row in the document.
+        ' Two architects, each with his own row in the document; two societies with their college numbers.
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF, Colegiado_Cod) VALUES ('Ana', 'Pena Sar', '22222222J', '1306')")
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF, Colegiado_Cod) VALUES ('Luis', 'Mato Gil', '33333333P', '1307')")
         BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT id, 'Control_lista_axentes_arquitecto', 'frm_FacturaHonorarios' FROM Agentes_LOE WHERE id > 1")
+        Axente("frm_FacturaHonorarios", "Control_lista_axentes_sociedad", "Estudio Ría", "", "S-0042", "B15000001")
+        Axente("frm_FacturaHonorarios", "Control_lista_axentes_sociedad", "Taller Norte", "", "S-0043", "J15000002")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_4")
         Assert.IsType(Of documentos_tortafen.frm_FacturaHonorarios)(f)
         Escribir(f, "tb_num_factura", "F-7")
@@ -154,6 +175,12 @@ Public Class documentostortafenTests
         Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
         Assert.Contains("Proxecto basico\cell 1200\cell", documento)
         Assert.Contains("Direccion de obra\cell 800\cell", documento)
+        Assert.Contains("Sociedad\cell N\'ba colegiado\cell CIF\cell", documento)
+        Assert.Contains("Estudio R\'eda\cell S-0042\cell B15000001\cell", documento)
+        Assert.Contains("Taller Norte\cell S-0043\cell J15000002\cell", documento)
+        Assert.Contains("N\'famero de factura: F-7\par", documento)
+        Assert.Contains("Total honorarios: 2000\par", documento)
+        Assert.DoesNotContain("1235", documento)
     End Sub
 
     <Fact>
