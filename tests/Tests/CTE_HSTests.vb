@@ -84,7 +84,7 @@ Public Class CTE_HSTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
-        Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto do lixo"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12"})}
+        Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto común"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12,5"})}
         For Each caixa_valor As String() In almacen
             Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
         Next
@@ -96,8 +96,12 @@ Public Class CTE_HSTests
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
-        Assert.Contains("Cuarto do lixo", documento)
-        Assert.Contains("Planta baixa", documento)
+        ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
+        Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
+        Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl 12,5\cell", documento)
+        Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
+        Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
+        Assert.Contains("\intbl Envases ligeros\cell", documento)
     End Sub
 
     ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
