@@ -138,6 +138,8 @@ Public Class CTE_HSTests
         ' Each room is a row of its table
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
         Assert.Contains("\intbl Aseo\cell", documento)
+        ' HS2's labels print only in HS2's document
+        Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
     End Sub
 
