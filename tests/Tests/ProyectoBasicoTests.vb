@@ -57,7 +57,7 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_parcelacion").Text = "P-12"
         Premer(f, "btn_grabar_datos")
         f = principal.Abrir("lb_proyecto_basico", "LinkLabel13")
-        Caixa(f, "tb_superficie_parcela").Text = "850"
+        Caixa(f, "tb_superficie_parcela").Text = "850,5"
         Caixa(f, "tb_linde_N").Text = "Camiño real"
         Caixa(f, "tb_linde_O").Text = "Parcela 14"
         CType(Caixa(f, "ck_norte_3"), CheckBox).Checked = True
@@ -69,17 +69,17 @@ Public Class ProyectoBasicoTests
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
-        Assert.Equal("850", Caixa(f, "tb_superficie_parcela").Text)
+        Assert.Equal("850,5", Caixa(f, "tb_superficie_parcela").Text)
         Assert.Equal("Camiño real", Caixa(f, "tb_linde_N").Text)
         Assert.Equal("Parcela 14", Caixa(f, "tb_linde_O").Text)
         Assert.Equal("Catastro", Caixa(f, "tb_norte_otros").Text)
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
-        Assert.Contains("850", documento)
+        Assert.Contains("850,5", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
-        Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
+        Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
     End Sub
 
