@@ -457,6 +457,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
                     ' materials stay consistent. Those copies are marked as not modified.
                     actualizar_materiales(Me._peche.materiais, pos_material - 1)
                     calcula_kc()
+                    Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = Me._peche
 
                 Else
                     Me.mostrar_mensaje(129, True, MsgBoxStyle.Exclamation, "")

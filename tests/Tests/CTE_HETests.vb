@@ -141,8 +141,15 @@ Public Class CTE_HETests
                 Capa(calculo, 1, "Ladrillo perforado", "24", "0,6")
                 Capa(calculo, 2, "Lá mineral", "5", "0,04")
                 u = CType(calculo, CTE.Form_Calculo_Termico_Dos_Peches_CTE).peche.Kc
+                ' The condensation test's data accepted as they are: each layer stays between the outside and inside air.
+                Programa.Clic(Programa.Control(calculo, "Boton_color1"))
+                Dim grafico As Object = Programa.Control(calculo, "pnl_Grafico_Dos_Peches")
+                For Each t As Double In CType(grafico.GetType().GetField("array_temperaturas", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grafico), Double())
+                    Assert.InRange(t, CDbl(grafico.Te), CDbl(grafico.Ti))
+                Next
                 CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
             End Sub,
+            Sub(datos) Programa.Clic(Programa.Control(datos, "Boton_color1")),
             Sub(xestion) xestion.Close())
         Assert.Empty(avisos)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
