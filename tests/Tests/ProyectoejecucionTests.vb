@@ -195,6 +195,10 @@ Public Class ProyectoejecucionTests
         Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Checked = True
         CType(Programa.Control(f, "tipo_calculo_ace3"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_tipo_aceiro"), ComboBox).SelectedIndex = 1
+        ' Items of the dynamic panels (CAT's Est_Exc_Sot_, Est_Niv_Fre_ and Est_Tip_Cal_idioma).
+        Programa.Control(f, "Panel_excavacion_sotano").Controls.OfType(Of CheckBox)().First(Function(c) CStr(c.Tag) = "2").Checked = True
+        Opcion(Programa.Control(f, "Panel_nivel_freatico"), "3").Checked = True
+        Opcion(Programa.Control(f, "Panel_Tipo_Calculo"), "3").Checked = True
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -233,6 +237,10 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
+        Assert.Contains("{\b Excavaci\'f3n del s\'f3tano}\cell\row }{\trowd\cellx8504\pard\intbl Excavaci\'f3n por bataches junto a las medianeras\cell\row }", memoria)
+        Assert.Contains("Nivel fre\'e1tico: El nivel fre\'e1tico queda por encima de la cota de cimentaci\'f3n", memoria)
+        Assert.Contains("Tipo de c\'e1lculo utilizado en cimentaci\'f3n: C\'e1lculo con el programa TRICALC\par", memoria)
+        Assert.Contains("Tipo de c\'e1lculo: C\'e1lculo con el programa TRICALC\par", memoria)
         ' The typed text's mark belongs to the text mode's template; no mark is left.
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
