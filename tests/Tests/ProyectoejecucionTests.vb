@@ -245,4 +245,35 @@ Public Class ProyectoejecucionTests
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
     End Sub
+
+    ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
+    ''' design strength and the timber class's values come from CAT (Est_Fab_Tipo, Est_Fabrica_Datos, Est_Madera_Datos).</summary>
+    <Fact>
+    Public Sub O_sistema_estrutural_de_fabrica_e_madeira_imprime_a_fabrica_e_a_clase_da_madeira_escollidas()
+        principal.Novo_proxecto("Obra fabrica")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radioEstructura_3"), RadioButton).Checked = True
+        ' Brick of 150 kg/cm², mortar M-80, lean-fat ("sograsa"), joints under 1 cm.
+        For Each combo_indice In {"cb_TipoFabrica:0", "cb_resist_matfab:1", "cb_tipo_morterofab:2", "cb_plast_morterofab:1", "cb_espesor_juntas:0"}
+            CType(Programa.Control(f, combo_indice.Split(":"c)(0)), ComboBox).SelectedIndex = CInt(combo_indice.Split(":"c)(1))
+        Next
+        CType(Programa.Control(f, "ck_estructura_secundaria"), CheckBox).Checked = True
+        Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "6").Checked = True
+        CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
+        CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
+        CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.Equal("Fábrica de ladrillo cerámico", Programa.Control(f, "cb_TipoFabrica").Text)
+        Assert.Equal("GL28h", Programa.Control(f, "cb_laminada").Text)
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
+        Assert.Contains("Tipo de f\'e1brica:  F\'e1brica de ladrillo cer\'e1mico\par", memoria)
+        Assert.Contains("Espesor de las juntas: menos de 1 cm\par", memoria)
+        Assert.Contains("de la f\'e1brica \tab 16,2\par", memoria)
+        Assert.Contains("Clase resistente: GL28h\par", memoria)
+        Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
+        Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
+    End Sub
 End Class
