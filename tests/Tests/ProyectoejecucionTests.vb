@@ -195,6 +195,10 @@ Public Class ProyectoejecucionTests
         Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Checked = True
         CType(Programa.Control(f, "tipo_calculo_ace3"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_tipo_aceiro"), ComboBox).SelectedIndex = 1
+        ' Items of the dynamic panels (CAT's Est_Exc_Sot_, Est_Niv_Fre_ and Est_Tip_Cal_idioma).
+        Programa.Control(f, "Panel_excavacion_sotano").Controls.OfType(Of CheckBox)().First(Function(c) CStr(c.Tag) = "2").Checked = True
+        Opcion(Programa.Control(f, "Panel_nivel_freatico"), "3").Checked = True
+        Opcion(Programa.Control(f, "Panel_Tipo_Calculo"), "3").Checked = True
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -233,8 +237,43 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
+        Assert.Contains("{\b Excavaci\'f3n del s\'f3tano}\cell\row }{\trowd\cellx8504\pard\intbl Excavaci\'f3n por bataches junto a las medianeras\cell\row }", memoria)
+        Assert.Contains("Nivel fre\'e1tico: El nivel fre\'e1tico queda por encima de la cota de cimentaci\'f3n", memoria)
+        Assert.Contains("Tipo de c\'e1lculo utilizado en cimentaci\'f3n: C\'e1lculo con el programa TRICALC\par", memoria)
+        Assert.Contains("Tipo de c\'e1lculo: C\'e1lculo con el programa TRICALC\par", memoria)
         ' The typed text's mark belongs to the text mode's template; no mark is left.
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
+    End Sub
+
+    ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
+    ''' design strength and the timber class's values come from CAT (Est_Fab_Tipo, Est_Fabrica_Datos, Est_Madera_Datos).</summary>
+    <Fact>
+    Public Sub O_sistema_estrutural_de_fabrica_e_madeira_imprime_a_fabrica_e_a_clase_da_madeira_escollidas()
+        principal.Novo_proxecto("Obra fabrica")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radioEstructura_3"), RadioButton).Checked = True
+        ' Brick of 150 kg/cm², mortar M-80, lean-fat ("sograsa"), joints under 1 cm.
+        For Each combo_indice In {"cb_TipoFabrica:0", "cb_resist_matfab:1", "cb_tipo_morterofab:2", "cb_plast_morterofab:1", "cb_espesor_juntas:0"}
+            CType(Programa.Control(f, combo_indice.Split(":"c)(0)), ComboBox).SelectedIndex = CInt(combo_indice.Split(":"c)(1))
+        Next
+        CType(Programa.Control(f, "ck_estructura_secundaria"), CheckBox).Checked = True
+        Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "6").Checked = True
+        CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
+        CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
+        CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
+
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.Equal("Fábrica de ladrillo cerámico", Programa.Control(f, "cb_TipoFabrica").Text)
+        Assert.Equal("GL28h", Programa.Control(f, "cb_laminada").Text)
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
+        Assert.Contains("Tipo de f\'e1brica:  F\'e1brica de ladrillo cer\'e1mico\par", memoria)
+        Assert.Contains("Espesor de las juntas: menos de 1 cm\par", memoria)
+        Assert.Contains("de la f\'e1brica \tab 16,2\par", memoria)
+        Assert.Contains("Clase resistente: GL28h\par", memoria)
+        Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
+        Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
     End Sub
 End Class
