@@ -165,6 +165,12 @@ Public Class formscomunesTests
             End Sub)
         Assert.Equal("Muro novo", Buscar(Of ListBox)(ficha, "WinListBox12").Items(0))
         Assert.Equal("0,85470", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0))
+        ' Saved and reopened, the closure's Kc comes back as it was (a decimal, not its digits). The calculation window made
+        ' the executable's folder current, which under the test runner is not the program's.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Buscar(Of Button)(ficha, "Btn_grabar_datos").PerformClick()
+        ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Assert.Equal("0,8547", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0).ToString)
     End Sub
 
     <Fact>
