@@ -115,7 +115,10 @@ Public Class TextControl
     End Sub
 
     Public Sub Save(ByVal ruta As String, ByVal tipo As StreamType)
+        ' Mono's writer ends the last line with a \par even where the text holds no line break after it (an empty
+        ' document too), and its reader would take that \par for one more line break.
         Dim rtf As String = Me.Rtf
+        If Regex.Matches(rtf, "(?<!\\)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
         For i As Integer = 0 To imaxes.Count - 1
             rtf = rtf.Replace("[imaxe_" & i & "]", imaxes(i))
         Next

@@ -73,7 +73,11 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Camiño real", Caixa(f, "tb_linde_N").Text)
         Assert.Equal("Parcela 14", Caixa(f, "tb_linde_O").Text)
         Assert.Equal("Catastro", Caixa(f, "tb_norte_otros").Text)
+        ' The orientation and area editors were left empty: the reopened window prints neither label.
+        Premer(f, "Btn_visualizar")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
+        Assert.DoesNotContain("Orientaci\'F3n:", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.DoesNotContain("Superficie:", documento)
         Assert.Contains("850", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
