@@ -1,7 +1,8 @@
 ' Stand-in for the commercial TX Text Control editor (namespace TXTextControl), which can't be had here: only the
 ' members the program calls, written from its callers. The text work (loading and saving RTF and text, selection,
 ' find, printing) is handed on to Windows Forms' RichTextBox. RTF is also the stand-in's own internal format. Mono's
-' RichTextBox drops pictures, so each {\pict ...} group loaded stands in the text as a marker until the document is saved.
+' RichTextBox drops pictures and tables, so each {\pict ...} group loaded stands in the text as a marker until the document
+' is saved, and so does each table row's definition, cell end and row end, the cells' text staying in place.
 
 Public Enum StreamType
     RichTextFormat
@@ -25,6 +26,9 @@ Public Class TextControl
     Private _editMode As EditMode = EditMode.Edit
     ''' <summary>The picture groups loaded; the text holds [imaxe_N] where the Nth stands.</summary>
     Private ReadOnly imaxes As New List(Of String)
+    ''' <summary>The table rows' definitions (\trowd to the last \cellx) loaded; the text holds [fila_N] where the Nth row
+    ''' starts, [cela] at each cell's end and [/fila] at the row's end, which Mono's RichTextBox reads as a paragraph's end.</summary>
+    Private ReadOnly filas As New List(Of String)
 
     ''' <summary>RTF files are ANSI (Windows-1252); the RTF they hold escapes the rest.</summary>
     Friend Shared Function LeerFichero(ByVal ruta As String) As String
@@ -32,8 +36,9 @@ Public Class TextControl
     End Function
 
     ''' <summary>The RTF as Mono's RichTextBox reads it: each character beyond ASCII escaped (its reader turns a raw one,
-    ''' which RTF in code page 1252 may hold, into "?"), and each picture group put aside with its marker in its place.</summary>
-    Friend Function Apartar_imaxes(ByVal rtf As String) As String
+    ''' which RTF in code page 1252 may hold, into "?"), each picture group and table row definition put aside with its
+    ''' marker in its place, and each cell's and row's end marked.</summary>
+    Friend Function Apartar_imaxes_e_taboas(ByVal rtf As String) As String
         Dim escapado As New StringBuilder()
         For Each c As Char In rtf
             If AscW(c) < 128 Then
@@ -61,7 +66,12 @@ Public Class TextControl
             rtf = rtf.Substring(0, inicio) & "[imaxe_" & (imaxes.Count - 1) & "]" & rtf.Substring(fin)
             inicio = rtf.IndexOf("{\pict", inicio)
         End While
-        Return rtf
+        rtf = Regex.Replace(rtf, "\\trowd(\\[a-z]+-?\d* ?)*\\cellx-?\d+ ?", Function(m)
+                                                                           filas.Add(m.Value.TrimEnd())
+                                                                           Return "[fila_" & (filas.Count - 1) & "]"
+                                                                       End Function)
+        rtf = Regex.Replace(rtf, "\\cell(?![a-z]) ?", "[cela]")
+        Return Regex.Replace(rtf, "\\row(?![a-z]) ?", "[/fila]\par ")
     End Function
 
     Public Property EditMode() As EditMode
@@ -102,13 +112,13 @@ Public Class TextControl
 
     ''' <summary>Replaces the document with a file's content.</summary>
     Public Overloads Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
-        Me.Rtf = Apartar_imaxes(LeerFichero(ruta))
+        Me.Rtf = Apartar_imaxes_e_taboas(LeerFichero(ruta))
     End Sub
 
     ''' <summary>Replaces the document with the given RTF or text.</summary>
     Public Overloads Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
         If tipo = StringStreamType.RichTextFormat Then
-            Me.Rtf = Apartar_imaxes(contenido)
+            Me.Rtf = Apartar_imaxes_e_taboas(contenido)
         Else
             Me.Text = contenido
         End If
@@ -119,6 +129,10 @@ Public Class TextControl
         ' document too), and its reader would take that \par for one more line break.
         Dim rtf As String = Me.Rtf
         If Regex.Matches(rtf, "(?<!\\)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
+        rtf = Regex.Replace(rtf, "\[/fila\](\s*\\par(?![a-z]))?", "\row\pard ").Replace("[cela]", "\cell ")
+        For i As Integer = 0 To filas.Count - 1
+            rtf = rtf.Replace("[fila_" & i & "]", filas(i) & "\intbl ")
+        Next
         For i As Integer = 0 To imaxes.Count - 1
             rtf = rtf.Replace("[imaxe_" & i & "]", imaxes(i))
         Next
@@ -187,13 +201,13 @@ Public Class Selection
 
     ''' <summary>Replaces the selection with a file's content.</summary>
     Public Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
-        _control.SelectedRtf = _control.Apartar_imaxes(TextControl.LeerFichero(ruta))
+        _control.SelectedRtf = _control.Apartar_imaxes_e_taboas(TextControl.LeerFichero(ruta))
     End Sub
 
     ''' <summary>Replaces the selection with the given RTF or text.</summary>
     Public Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
         If tipo = StringStreamType.RichTextFormat Then
-            _control.SelectedRtf = _control.Apartar_imaxes(contenido)
+            _control.SelectedRtf = _control.Apartar_imaxes_e_taboas(contenido)
         Else
             _control.SelectedText = contenido
         End If

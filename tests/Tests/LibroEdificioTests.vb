@@ -200,11 +200,12 @@ Public Class LibroEdificioTests
         principal.Novo_proxecto("Obra dos residuos")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Marcar(f, "Quavirix_Aplicacion_Si", "Quavirix_01_asistencia")
-        ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity.
-        For Each r As String() In {New String() {"ctrl_MAM_NivII_2", "58"}, New String() {"ctrl_MAM_NivII_17", "731"}}
+        ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity and volume.
+        For Each r As String() In {New String() {"ctrl_MAM_NivII_2", "58,5", "4,25"}, New String() {"ctrl_MAM_NivII_17", "731", "12"}}
             Dim residuo As Control = Programa.Control(f, r(0))
             CType(Programa.Control(residuo, "ck"), CheckBox).Checked = True
             Programa.Control(residuo, "tb_Cantidad").Text = r(1)
+            Programa.Control(residuo, "tb_volumen").Text = r(2)
         Next
         Boton(f, "btn_grabar_datos")
 
@@ -212,10 +213,9 @@ Public Class LibroEdificioTests
         Assert.True(CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_2"), "ck"), CheckBox).Checked)
         Assert.Equal("731", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_17"), "tb_Cantidad").Text)
         Dim texto As String = Documento("LE_Xestion_Residuos")
-        Assert.Contains("17 02 01", texto)
-        Assert.Contains("17 01 01", texto)
-        Assert.Contains("731", texto)
-        Assert.Contains("58", texto)
+        ' Each waste is a table row, a cell for its code, description, quantity and volume.
+        Assert.Matches("\\trowd[^ ]* 17 02 01\\cell Madera\.\\cell 58,5\\cell 4,25\\cell ", texto)
+        Assert.Matches("\\trowd[^ ]* 17 01 01\\cell Hormig\\'F3n\.\\cell 731\\cell 12\\cell ", texto)
     End Sub
 
     <Fact>
