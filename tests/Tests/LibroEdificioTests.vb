@@ -216,6 +216,9 @@ Public Class LibroEdificioTests
         ' Each waste is a table row, a cell for its code, description, quantity and volume.
         Assert.Matches("\\trowd[^ ]* 17 02 01\\cell Madera\.\\cell 58,5\\cell 4,25\\cell ", texto)
         Assert.Matches("\\trowd[^ ]* 17 01 01\\cell Hormig\\'F3n\.\\cell 731\\cell 12\\cell ", texto)
+        ' Visualizar shows the rows' cells apart
+        Boton(f, "Btn_visualizar")
+        Assert.Contains("17 01 01" & vbTab & "Hormigón." & vbTab & "731" & vbTab & "12", Visualizado())
     End Sub
 
     <Fact>
