@@ -90,7 +90,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 ' CInt rounds to whole degrees, so "2.5" becomes 2 and "3.5" becomes 4, while the
                 ' LostFocus handlers keep decimals. Text that is not a number throws here.
                 pnl_Grafico_Dos_Peches.Te = CInt(txt_Valor_Exterior_Terreno.Text)
-                pnl_Grafico_Dos_Peches.pintar_borde()
+                pintar_borde()
             End If
         End If
     End Sub
@@ -102,7 +102,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Valor_Exterior_Exterior.ReadOnly = True
                 txt_Valor_Exterior_Terreno.ReadOnly = True
                 pnl_Grafico_Dos_Peches.Te = CInt(txt_Exterior_Local_no_Calefactado.Text)
-                pnl_Grafico_Dos_Peches.pintar_borde()
+                pintar_borde()
             End If
         End If
     End Sub
@@ -114,7 +114,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Valor_Exterior_Terreno.ReadOnly = True
                 txt_Exterior_Local_no_Calefactado.ReadOnly = True
                 pnl_Grafico_Dos_Peches.Te = CInt(txt_Valor_Exterior_Exterior.Text)
-                pnl_Grafico_Dos_Peches.pintar_borde()
+                pintar_borde()
             End If
         End If
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Interior_Local_no_Calefactado.ReadOnly = False
                 txt_Interior_Local_Calefactado.ReadOnly = True
                 pnl_Grafico_Dos_Peches.Ti = CInt(txt_Interior_Local_no_Calefactado.Text)
-                pnl_Grafico_Dos_Peches.pintar_borde()
+                pintar_borde()
             End If
         End If
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Interior_Local_Calefactado.ReadOnly = False
                 txt_Interior_Local_no_Calefactado.ReadOnly = True
                 pnl_Grafico_Dos_Peches.Ti = CInt(txt_Interior_Local_Calefactado.Text)
-                pnl_Grafico_Dos_Peches.pintar_borde()
+                pintar_borde()
             End If
         End If
     End Sub
@@ -219,7 +219,10 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
 
         If conexion_P Is Nothing = False Then
             valores = "SELECT * FROM Datos_Localizacion"
-            tablaValores = acceso_bd.ejecuta_consulta(valores, resultado)
+            ' The temperatures are the work's, whichever database the closures come from.
+            Dim acceso_P As New Acceso_datos.Acceso_datos
+            acceso_P.conexion = conexion_P
+            tablaValores = acceso_P.ejecuta_consulta(valores, resultado)
 
             If resultado = "" Then
                 ' Only the first row of Datos_Localizacion is read.
@@ -256,14 +259,14 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             lbl_Humedad_Interior.Text = "85"
             ' The label and the panel value must change together, e.g. "85" with 0.85.
             pnl_Grafico_Dos_Peches.dHumedad_int = 0.85
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         End If
     End Sub
     Private Sub rbtn_Interior_no_Humedo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Interior_no_Humedo.CheckedChanged
         If rbtn_Interior_no_Humedo.Checked = True Then
             lbl_Humedad_Interior.Text = "75"
             pnl_Grafico_Dos_Peches.dHumedad_int = 0.75
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         End If
     End Sub
     Private Sub cbx_Nome_Peche_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbx_Nome_Peche.SelectedIndexChanged
@@ -320,7 +323,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
 
                         pnl_Grafico_Dos_Peches.pintar_mat()               ' pintamos material  y borde
 
-                        pnl_Grafico_Dos_Peches.pintar_borde()
+                        pintar_borde()
 
                         ' Every box starts read-only after a load. The GotFocus handlers below
                         ' make one editable when the user enters it.
@@ -348,7 +351,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             If rbtn_Interior_Local_no_Calefactado.Checked Then
                 pnl_Grafico_Dos_Peches.Ti = temp_local_no_calefactado
             End If
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         Else
             ' A rejected entry puts back the last accepted value. That value is 0 until an edit is
             ' accepted, because values loaded from the database are not recorded in this field.
@@ -361,7 +364,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             temp_interior_local_calefactado = Double.Parse(txt_Interior_Local_Calefactado.Text)
             pnl_Grafico_Dos_Peches.Ti = temp_interior_local_calefactado
 
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         Else
             txt_Interior_Local_Calefactado.Text = temp_interior_local_calefactado
         End If
@@ -372,7 +375,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             temp_exterior_exterior = Double.Parse(txt_Valor_Exterior_Exterior.Text)
             pnl_Grafico_Dos_Peches.Te = temp_exterior_exterior
 
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         Else
             txt_Valor_Exterior_Exterior.Text = temp_exterior_exterior
         End If
@@ -383,7 +386,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             temp_exterior_terreno = Double.Parse(txt_Valor_Exterior_Terreno.Text)
             pnl_Grafico_Dos_Peches.Te = temp_exterior_terreno
 
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         Else
             txt_Valor_Exterior_Terreno.Text = temp_exterior_terreno
         End If
@@ -398,7 +401,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 pnl_Grafico_Dos_Peches.Te = temp_local_no_calefactado
             End If
 
-            pnl_Grafico_Dos_Peches.pintar_borde()
+            pintar_borde()
         Else
             txt_Exterior_Local_no_Calefactado.Text = temp_local_no_calefactado
             txt_Interior_Local_no_Calefactado.Text = temp_local_no_calefactado
@@ -477,6 +480,22 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' Draws the graph with the temperatures and humidities chosen here: the panel computes from its
+    ''' locality data and its inside temperature and humidity (Ponher_Temperaturas, Hr_int), and sets
+    ''' Te and Ti from them.
+    ''' </summary>
+    Private Sub pintar_borde()
+        Dim localidade As Tipos_de_datos.Estructuras.temperatura_presion_localidad = pnl_Grafico_Dos_Peches.Temperatura_e_Presion
+        localidade.T_localidad = pnl_Grafico_Dos_Peches.Te
+        localidade.Hr_localidad = pnl_Grafico_Dos_Peches.dHumedad_ext * 100
+        localidade.P_Sat_localidad = pasar_Temp_a_presionSat(localidade.T_localidad)
+        pnl_Grafico_Dos_Peches.Temperatura_e_Presion = localidade
+        pnl_Grafico_Dos_Peches.Ponher_Temperaturas(pnl_Grafico_Dos_Peches.Te, pnl_Grafico_Dos_Peches.Ti, localidade.Hr_localidad)
+        pnl_Grafico_Dos_Peches.Hr_int = pnl_Grafico_Dos_Peches.dHumedad_int * 100
+        pnl_Grafico_Dos_Peches.pintar_borde()
+    End Sub
 
     ''' <summary>
     ''' The temperatures belong to the heating installation: the dialog closes and ver_temperaturas
