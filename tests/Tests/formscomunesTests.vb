@@ -194,20 +194,45 @@ Public Class formscomunesTests
 
     <Fact>
     Public Sub A_condensacion_dun_peche_da_obra_garda_a_sua_imaxe()
-        programa.Novo_proxecto("Obra")
+        ' A work placed in Pontevedra on the map, and a closure in it and in the study.
+        MapasTests.Obra_no_mapa(programa, "Obra", 114, 111)
         Dim p As OleDb.OleDbConnection = programa.P()
-        For Each orde As String In {"INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
-                                    "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
-                                    "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')"}
-            BD_temporal.Executar(p, orde)
+        For Each bd As OleDb.OleDbConnection In {p, programa.xeral}
+            For Each orde As String In {"INSERT INTO material (nombre, conductividad) VALUES ('Ladrillo', 0.5)",
+                                        "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')",
+                                        "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Ladrillo', 0, 20, '-16776961')"}
+                BD_temporal.Executar(bd, orde)
+            Next
         Next
-        Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)("MenuItemObraPechesCalculoCondensacion",
-            Sub(f)
-                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
-                Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
-                Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
-                Assert.Equal(DialogResult.OK, f.DialogResult)
-            End Sub)
+        Dim lugar As DataRow = BD_temporal.Ler(p, "SELECT temp_minima, temp_terreno FROM Datos_Localizacion").Rows(0)
+        ' The graph draws with the chosen outside and inside air temperatures, and every layer lies between them.
+        Dim entre = Sub(f As Form, te As Double, ti As Double)
+                        Dim grafico As Object = Buscar(Of Control)(f, "pnl_Grafico_Dos_Peches")
+                        Assert.Equal(te, CDbl(grafico.Te))
+                        Assert.Equal(ti, CDbl(grafico.Ti))
+                        For Each t As Double In CType(grafico.GetType().GetField("array_temperaturas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grafico), Double())
+                            Assert.InRange(t, Math.Min(te, ti), Math.Max(te, ti))
+                        Next
+                    End Sub
+        ' From the work's menu and the study's, the temperatures are the work's: its place's, and inside 20 ºC heated and
+        ' 10 ºC unheated until its heating says otherwise.
+        For Each nome As String In {"MenuItemObraPechesCalculoCondensacion", "MenuItemEstudoPechesCalculoCondensacion"}
+            Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)(nome,
+                Sub(f)
+                    Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
+                    Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
+                    Assert.Equal(CStr(lugar("temp_terreno")), Buscar(Of TextBox)(f, "txt_Valor_Exterior_Terreno").Text)
+                    Assert.Equal(CStr(lugar("temp_minima")), Buscar(Of TextBox)(f, "txt_Valor_Exterior_Exterior").Text)
+                    Assert.Equal("20", Buscar(Of TextBox)(f, "txt_Interior_Local_Calefactado").Text)
+                    Assert.Equal("10", Buscar(Of TextBox)(f, "txt_Interior_Local_no_Calefactado").Text)
+                    entre(f, CDbl(lugar("temp_terreno")), 10)
+                    Buscar(Of RadioButton)(f, "rbtn_Exterior_Exterior").Checked = True
+                    Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
+                    entre(f, CDbl(lugar("temp_minima")), 20)
+                    Buscar(Of Button)(f, "btn_Aceptar").PerformClick()
+                    Assert.Equal(DialogResult.OK, f.DialogResult)
+                End Sub)
+        Next
         Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif", CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
     End Sub
 
