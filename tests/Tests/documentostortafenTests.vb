@@ -114,6 +114,8 @@ Public Class documentostortafenTests
         Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova 3, Lugo, Lugo\par", documento)
         Assert.Contains("Descripci\'f3n de la obra: Vivenda unifamiliar\par", documento)
         Assert.DoesNotContain("aqui\par", documento)
+        ' The template's "<" reaches the document as RTF's character, not as XML's escape
+        Assert.DoesNotContain("&lt;", documento)
         Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
