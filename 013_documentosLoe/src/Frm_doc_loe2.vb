@@ -450,16 +450,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_proyectista.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & "" & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                    linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & "" & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                        linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & "" & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & " y "
                     Else
-                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & "" & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & ", "
+                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & ", "
 
                     End If
                 End If
