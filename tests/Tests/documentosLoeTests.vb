@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The LOE acts (013) opened from the documentation menu on a new work: the works licence typed in each act is saved,
-''' comes back on reopening and stands in the act's document from the shipped template.
+''' comes back on reopening and stands under its label in the act's document, titled, from the shipped template; the second act's projectists print name and surname apart.
 ''' </summary>
 Public Class documentosLoeTests
     Implements IDisposable
@@ -26,6 +26,13 @@ Public Class documentosLoeTests
     <Fact>
     Public Sub Cada_acta_garda_a_sua_licenza_volve_cargala_e_o_seu_documento_a_leva()
         principal.Novo_proxecto("Obra recibida")
+        Dim p As OleDb.OleDbConnection = principal.P()
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Antia', 'Castro Rei', '11111111H'), ('Breixo', 'Lago Pena', '22222222J')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2')")
+        ' Each act's title, as its template prints it.
+        Dim titulos() As String = {"", "", "Acta de recepci\'f3n de edificio terminado}", "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n parcial de obras",
+            "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n de edificio terminado. Para los casos", "Acta de recepci\'f3n para los supuestos", "Certificaci\'f3n liquidaci\'f3n de obra ejecutada}",
+            "Notificaci\'f3n al promotor de la terminaci\'f3n de la obra}"}
         ' Link of the documentation menu -> the act's number (Frm_doc_loeN, doc_loeN_esp).
         Dim actas As New Dictionary(Of String, Integer) From {{"LinkLabel10", 2}, {"LinkLabel9", 3}, {"LinkLabel8", 4}, {"LinkLabel7", 5},
             {"LinkLabel6", 6}, {"LinkLabel5", 7}, {"LinkLabel4", 8}, {"LinkLabel3", 9}}
@@ -38,9 +45,12 @@ Public Class documentosLoeTests
         For Each acta As KeyValuePair(Of String, Integer) In actas
             Assert.Equal("L-" & acta.Value & "/2025", Programa.Control(principal.Volver_abrir("lb_documentacion", acta.Key), "tb_licencia").Text)
             Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & acta.Value & "_esp_gen.rtf"))
-            Assert.Contains("L-" & acta.Value & "/2025", documento)
-            Assert.Contains("Vivenda unifamiliar", documento)
+            Assert.Contains("{\b " & titulos(acta.Value), documento)
+            Assert.Contains("Licencia de obras: L-" & acta.Value & "/2025", documento)
+            Assert.Contains("Edificio: Vivenda unifamiliar", documento)
+            Assert.Contains("Constructor/es: ", documento)
         Next
+        Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_esp_gen.rtf")))
     End Sub
 
     <Fact>
@@ -63,6 +73,9 @@ Public Class documentosLoeTests
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLabel1")
         Assert.IsType(Of documentos_Loe.Frm_doc_loe10)(f)
         CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
-        Assert.Contains("Lameiro", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe10_esp_gen.rtf")))
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe10_esp_gen.rtf"))
+        Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
+        Assert.Contains("Constructores:", documento)
+        Assert.Contains("Lameiro", documento)
     End Sub
 End Class
