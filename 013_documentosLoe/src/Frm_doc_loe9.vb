@@ -362,13 +362,13 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + "" + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
+                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + "" + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
+                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + "" + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + " y "
                 Else
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + "" + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + ", "
+                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + ", "
                 End If
             Next
         End If

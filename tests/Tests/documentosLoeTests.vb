@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The LOE acts (013) opened from the documentation menu on a new work: the works licence typed in each act is saved,
-''' comes back on reopening and stands under its label in the act's document, titled, from the shipped template; the second act's projectists print name and surname apart.
+''' comes back on reopening and stands under its label in the act's document, titled, from the shipped template; the second and ninth acts' projectists print name and surname apart.
 ''' </summary>
 Public Class documentosLoeTests
     Implements IDisposable
@@ -28,7 +28,7 @@ Public Class documentosLoeTests
         principal.Novo_proxecto("Obra recibida")
         Dim p As OleDb.OleDbConnection = principal.P()
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Antia', 'Castro Rei', '11111111H'), ('Breixo', 'Lago Pena', '22222222J')")
-        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9')")
         ' Each act's title, as its template prints it.
         Dim titulos() As String = {"", "", "Acta de recepci\'f3n de edificio terminado}", "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n parcial de obras",
             "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n de edificio terminado. Para los casos", "Acta de recepci\'f3n para los supuestos", "Certificaci\'f3n liquidaci\'f3n de obra ejecutada}",
@@ -50,7 +50,9 @@ Public Class documentosLoeTests
             Assert.Contains("Edificio: Vivenda unifamiliar", documento)
             Assert.Contains("Constructor/es: ", documento)
         Next
-        Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_esp_gen.rtf")))
+        For Each n As Integer In {2, 9}
+            Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
+        Next
     End Sub
 
     <Fact>
