@@ -197,6 +197,13 @@ Public Class ProyectoBasicoTests
         Dim documento As String = Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento")
         Assert.Contains("143990", documento)
         Assert.Contains("SEÑALIZACIÓN Y EQUIPAMIENTO \par Indicadores \tab 4000", documento)
+        ' Each total under its label, the rates beside their amounts, and no empty line after the total.
+        Assert.Contains("(P.E.C.): 143990", documento)
+        Assert.Matches("Gastos generales: 13 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("Beneficio industrial: 6 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("I.V.A.: 21 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("\(P.E.M.\): [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("143990 \\'80\\par\s*}", documento)
     End Sub
 
     <Fact>
@@ -214,7 +221,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("12", Caixa(f, "tb_gg").Text)
         Assert.Equal("5", Caixa(f, "tb_bi").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
-        Assert.Contains("70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
+        Assert.Contains("(P.E.C.): 70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
     End Sub
 
     <Fact>
