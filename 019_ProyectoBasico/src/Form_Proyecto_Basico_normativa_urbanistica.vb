@@ -419,7 +419,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         ' Single quotes in the path are doubled for the quoted SQL literal.
         dataset = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto where ruta_proyecto = '" & Replace(ruta_proyecto, "'", "''") & "'", error_txt)
         If dataset.Tables(0).Rows.Count > 0 Then
-            contenido = contenido & "<concello>" & FixNull(dataset.Tables(0).Rows(0)("municipio")) & "</concello>"
+            contenido = contenido & "<concello>" & mostrar_mensaje("109", False, MsgBoxStyle.Information, "") & " " & FixNull(dataset.Tables(0).Rows(0)("municipio")) & "</concello>"
 
         End If
         If Not Control_lista_normativa_urbanistica._controis Is Nothing Then
@@ -439,15 +439,15 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
             contenido = contenido & "<parametro_urbanistico> </parametro_urbanistico>"
 
         End If
-        contenido = contenido & "<planeamiento>"
+        contenido = contenido & "<planeamiento>" & IIf(tbPlaneamiento.Text = "", "", pasar_texto_a_texto_xml_rtf(lbPlaneamiento.Text) & ": ")
         ' Only CR is replaced, so a CR LF line break becomes " \par " followed by LF. Tabs become
         ' " \tab ".
         contenido = contenido & pasar_texto_a_texto_xml_rtf(Replace(Replace(Me.tbPlaneamiento.Text, Chr(13), " \par "), Chr(9), " \tab "))
         contenido = contenido & "</planeamiento>"
-        contenido = contenido & "<clasificacion_urb>"
+        contenido = contenido & "<clasificacion_urb>" & IIf(tbClasificacionUrb.Text = "", "", pasar_texto_a_texto_xml_rtf(lbClasificacionUrb.Text) & ": ")
         contenido = contenido & pasar_texto_a_texto_xml_rtf(Replace(Replace(tbClasificacionUrb.Text, Chr(13), " \par "), Chr(9), " \tab "))
         contenido = contenido & "</clasificacion_urb>"
-        contenido = contenido & "<volumen_edificado>"
+        contenido = contenido & "<volumen_edificado>" & IIf(Tbx_Volumen.Text = "", "", pasar_texto_a_texto_xml_rtf(Label2.Text) & ": ")
         contenido = contenido & pasar_texto_a_texto_xml_rtf(Replace(Replace(Me.Tbx_Volumen.Text, Chr(13), " \par "), Chr(9), " \tab "))
         contenido = contenido & "</volumen_edificado>"
         Try
