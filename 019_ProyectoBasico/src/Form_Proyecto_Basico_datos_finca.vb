@@ -356,6 +356,13 @@ Public Class Form_Proyecto_Basico_datos_finca
                 linea = linea + "</lindes>"
             End If
         End If
+        ' As in the basic project's plot window, a label goes only with its typed text.
+        If TextControl_desc_topografica.TextControl.Text <> "" Then
+            linea = linea + "<topografia_terreo>" + Idiomas.IdiomasUtilidades.leer_arquivo_resx("Proy_basico_Datos_finca_topografia", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Textos_xml", False) + "</topografia_terreo>"
+        End If
+        If TextControl_desc_orientacion.TextControl.Text <> "" Then
+            linea = linea + "<orientacion_terreo>" + Idiomas.IdiomasUtilidades.leer_arquivo_resx("Proy_basico_Datos_finca_orientacion", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Textos_xml", False) + "</orientacion_terreo>"
+        End If
 
         ' Applied to the whole string, header included, before it is written.
         linea = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(linea)

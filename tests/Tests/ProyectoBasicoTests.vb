@@ -108,6 +108,14 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
         Assert.DoesNotContain("des_orientacion", documento)
+        Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("Superficie: 620 m2", documento)
+        ' With the topography emptied, its label is not printed; the orientation keeps its own.
+        Texto(f, "TextControl_desc_topografica").Text = ""
+        Premer(f, "Button3")
+        documento = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
+        Assert.DoesNotContain("Topograf\'eda:", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
     End Sub
 
     ''' <summary>
