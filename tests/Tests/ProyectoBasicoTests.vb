@@ -121,7 +121,7 @@ Public Class ProyectoBasicoTests
     ''' <summary>
     ''' The mandatory rules annex: two chapters of the national rules ticked and Finalizar; after each chapter's heading
     ''' and each rule's line the text goes on in a new paragraph (a fragment ending in a bare \par ran into the next word);
-    ''' each chapter prints once.
+    ''' each chapter prints once. Then a regional chapter: the region's title prints before the regional chapters.
     ''' </summary>
     <Fact>
     Public Sub O_anexo_de_normativa_separa_cada_capitulo_do_texto_que_o_segue()
@@ -143,6 +143,15 @@ Public Class ProyectoBasicoTests
         ' Each chapter prints once, under the heading whose mark holds the chapters.
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "ACCIONES EN LA EDIFICACI"))
         Assert.Matches("(?s)OBLIGADO CUMPLIMIENTO.*ACCIONES EN LA EDIFICACI.*ESTRUCTURAS", documento)
+
+        ' The regional section: its title goes before its chapters.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
+        CType(Caixa(f, "Ckb_P01_02"), CheckBox).Checked = True
+        Caixa(f, "Panel1_NOC_Autonomico").Controls.OfType(Of CheckBox)().OrderBy(Function(c) c.Top).First().Checked = True
+        Premer(f, "WinButton3")
+        documento = Xerado_na_obra("/01 Memoria/Justificativa", "normativa_oblig_cump")
+        Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "NORMATIVA AUTON\\'[Dd]3MICA DE GALICIA"))
+        Assert.Matches("(?s)DE GALICIA.*OBLIGADO CUMPLIMIENTO.*ACCESIBILIDAD", documento)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
