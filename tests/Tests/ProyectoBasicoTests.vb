@@ -108,12 +108,20 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
         Assert.DoesNotContain("des_orientacion", documento)
+        Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("Superficie: 620 m2", documento)
+        ' With the topography emptied, its label is not printed; the orientation keeps its own.
+        Texto(f, "TextControl_desc_topografica").Text = ""
+        Premer(f, "Button3")
+        documento = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
+        Assert.DoesNotContain("Topograf\'eda:", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
     End Sub
 
     ''' <summary>
     ''' The mandatory rules annex: two chapters of the national rules ticked and Finalizar; after each chapter's heading
     ''' and each rule's line the text goes on in a new paragraph (a fragment ending in a bare \par ran into the next word);
-    ''' each chapter prints once.
+    ''' each chapter prints once. Then a regional chapter: the region's title prints before the regional chapters.
     ''' </summary>
     <Fact>
     Public Sub O_anexo_de_normativa_separa_cada_capitulo_do_texto_que_o_segue()
@@ -135,6 +143,15 @@ Public Class ProyectoBasicoTests
         ' Each chapter prints once, under the heading whose mark holds the chapters.
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "ACCIONES EN LA EDIFICACI"))
         Assert.Matches("(?s)OBLIGADO CUMPLIMIENTO.*ACCIONES EN LA EDIFICACI.*ESTRUCTURAS", documento)
+
+        ' The regional section: its title goes before its chapters.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
+        CType(Caixa(f, "Ckb_P01_02"), CheckBox).Checked = True
+        Caixa(f, "Panel1_NOC_Autonomico").Controls.OfType(Of CheckBox)().OrderBy(Function(c) c.Top).First().Checked = True
+        Premer(f, "WinButton3")
+        documento = Xerado_na_obra("/01 Memoria/Justificativa", "normativa_oblig_cump")
+        Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "NORMATIVA AUTON\\'[Dd]3MICA DE GALICIA"))
+        Assert.Matches("(?s)DE GALICIA.*OBLIGADO CUMPLIMIENTO.*ACCESIBILIDAD", documento)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
@@ -197,6 +214,13 @@ Public Class ProyectoBasicoTests
         Dim documento As String = Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento")
         Assert.Contains("143990", documento)
         Assert.Contains("SEÑALIZACIÓN Y EQUIPAMIENTO \par Indicadores \tab 4000", documento)
+        ' Each total under its label, the rates beside their amounts, and no empty line after the total.
+        Assert.Contains("(P.E.C.): 143990", documento)
+        Assert.Matches("Gastos generales: 13 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("Beneficio industrial: 6 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("I.V.A.: 21 % = [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("\(P.E.M.\): [0-9,.]+ \\'80\\par", documento)
+        Assert.Matches("143990 \\'80\\par\s*}", documento)
     End Sub
 
     <Fact>
@@ -214,7 +238,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("12", Caixa(f, "tb_gg").Text)
         Assert.Equal("5", Caixa(f, "tb_bi").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
-        Assert.Contains("70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
+        Assert.Contains("(P.E.C.): 70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
     End Sub
 
     <Fact>
@@ -236,7 +260,10 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Plan xeral de Lugo", Caixa(f, "tbPlaneamiento").Text)
         Assert.Equal({"Altura", "Ocupación"}, f.Controls.Find("Txt_parametro", True).Select(Function(c) c.Text).OrderBy(Function(t) t).ToArray())
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basi_normativa_urbanistica_valencia")
-        Assert.Contains("Plan xeral de Lugo", documento)
+        Assert.Contains("Planeamiento vigente: Plan xeral de Lugo", documento)
+        Assert.Contains("Municipio: Lugo", documento)
+        Assert.DoesNotContain("Volumen edificado", documento)
+        Assert.Matches("(?s)PAR\\'[Cc]1METRO URBAN\\'[Cc][Dd]STICO.*NORMATIVA.*PROYECTO.*Altura", documento)
         Assert.Contains("6,5 m", documento)
         Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("45 %", documento)
