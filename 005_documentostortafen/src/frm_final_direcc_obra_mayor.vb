@@ -303,6 +303,7 @@ Public Class frm_final_direcc_obra_mayor
                 str_arquitecto = Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & _
                                                         Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos
                 cod_col_arquitecto = Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado
+                col_arquitecto = FixNull(Control_lista_axentes_arquitecto.Elementos(i).axente.colegio)
             Next
         End If
         txt_documento += "<arquitecto>" & str_arquitecto & "</arquitecto>"

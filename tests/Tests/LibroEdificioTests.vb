@@ -173,13 +173,19 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
-        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(Documento("LE_InstalacionTermica"), "\\pict").Count)
+        Dim texto As String = Documento("LE_InstalacionTermica")
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
+        ' Each section under its heading, the picture under the first
+        Assert.Matches("(?s)\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
+        Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
     End Sub
 
     <Fact>
     Public Sub As_certificacions_de_eficiencia_gardan_volume_e_superficie_e_estan_no_documento()
         principal.Novo_proxecto("Libro eficiencia")
-        For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado"}}
+        For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto", "proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado", "edificio terminado"}}
+            BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Uxía', 'Castro Rei')")
+            BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), 'Control_lista_axentes_arquitecto', ? FROM Agentes_LOE", "frm_" & c(1))
             Dim f As Form = principal.Abrir("lb_final_obra", c(0))
             Programa.Control(f, "tb_volumen_compacidad").Text = "450"
             Programa.Control(f, "tb_superficie_compacidad").Text = "300"
@@ -189,8 +195,11 @@ Public Class LibroEdificioTests
             Assert.Equal("450", Programa.Control(f, "tb_volumen_compacidad").Text)
             Assert.Equal("300", Programa.Control(f, "tb_superficie_compacidad").Text)
             Dim texto As String = Documento(c(1))
-            Assert.Contains("450", texto)
-            Assert.Contains("300", texto)
+            ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
+            For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 300",
+                                     "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell"}
+                Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
+            Next
             principal.f.m_frm_actual.Close()
         Next
     End Sub

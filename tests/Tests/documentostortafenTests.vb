@@ -37,6 +37,11 @@ Public Class documentostortafenTests
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), ?, ? FROM Agentes_LOE", lista, documento)
     End Sub
 
+    Private Sub Dous_arquitectos(ByVal documento As String)
+        Axente(documento, "Control_lista_axentes_arquitecto", "Uxía", "Castro Rei", "COAG-2211", "33445566K")
+        Axente(documento, "Control_lista_axentes_arquitecto", "Brais", "Lema Souto", "COAG-3080", "44556677L")
+    End Sub
+
     Private Function Xerado(ByVal nome As String) As String
         Return Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Otros", nome & "_esp_gen.rtf"))
     End Function
@@ -127,6 +132,8 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub O_oficio_de_direccion_garda_a_sua_data_e_o_documento_a_leva()
         principal.Novo_proxecto("Obra dirixida")
+        Dous_arquitectos("ficha_oficio_direccion")
+        Axente("ficha_oficio_direccion", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_5")
         Assert.IsType(Of documentos_tortafen.ficha_oficio_direccion)(f)
         CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2024, 3, 5)
@@ -135,8 +142,10 @@ Public Class documentostortafenTests
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5")
         Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
         Dim documento As String = Xerado("ficha_oficio_direccion")
-        Assert.Contains("5 de Marzo de 2024", documento)
-        Assert.Contains("LUGO", documento)
+        For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
+                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Municipio: LUGO\par"}
+            Assert.Contains(texto, documento)
+        Next
     End Sub
 
     <Fact>
@@ -188,6 +197,9 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub A_solicitude_de_visado_e_o_certificado_de_solidez_gardan_o_escrito_e_o_documento_o_leva()
         principal.Novo_proxecto("Obra visada")
+        Dous_arquitectos("frm_solicitud_visado")
+        Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
+        Dous_arquitectos("frm_certificacion_solidez")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
         Premer(f, "btn_grabar")
@@ -197,19 +209,39 @@ Public Class documentostortafenTests
 
         Assert.Equal("EXP-42", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_11"), "tb_expediente").Text)
         Assert.Equal("oficina", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_9"), "tb_destino_local").Text)
-        Assert.Contains("EXP-42", Xerado("solicitud_visado"))
-        Assert.Contains("oficina", Xerado("certificacion_solidez"))
+        Dim documento As String = Xerado("solicitud_visado")
+        For Each texto As String In {"{\b Solicitud de visado de documentos}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Xoan Pena Sar\cell",
+                                     "Expediente: EXP-42\par", "Situaci\'f3n: ", "Exigencias del ayuntamiento: ", "Lugar y fecha: Lugo, a "}
+            Assert.Contains(texto, documento)
+        Next
+        documento = Xerado("certificacion_solidez")
+        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+            Assert.Contains(texto, documento)
+        Next
     End Sub
 
     <Fact>
     Public Sub Os_demais_escritos_gardan_o_seu_estado_e_o_seu_documento_nomea_a_obra()
         principal.Novo_proxecto("Obra rematada")
+        ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
-            {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18"}}, {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5"}},
-            {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6"}}, {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19"}}}
+            {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a "}},
+            {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
+                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: "}},
+            {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
+                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: "}},
+            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Lugar y fecha: Lugo, a "}}}
+        For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
+            Dous_arquitectos(documento)
+        Next
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
             Premer(principal.Abrir("lb_documentacion", escrito.Key), escrito.Value(0))
-            Assert.Contains("Lugo", Xerado(escrito.Value(1)))
+            Dim documento As String = Xerado(escrito.Value(1))
+            For Each texto As String In escrito.Value.Skip(3)
+                Assert.Contains(texto, documento)
+            Next
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
     End Sub
