@@ -16,7 +16,7 @@ Partial Public Class frm_LE_InstalacionTermica
         stringTemporal = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         stringTemporal = stringTemporal & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
-        stringTemporal += "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_LE_plano_situacion", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
+        stringTemporal += "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_LE_instalacion_termica", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
         ' An empty array, so the Length reads in xmlListaImaxen don't fail on Nothing.
         ReDim ImaxesEscaneados(-1)

@@ -175,8 +175,8 @@ Public Class LibroEdificioTests
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
         Dim texto As String = Documento("LE_InstalacionTermica")
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
-        ' Each section under its heading, the picture under the first
-        Assert.Matches("(?s)\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
+        ' Its own title, then each section under its heading, the picture under the first
+        Assert.Matches("(?s)\{\\b Instalaci\\'f3n t\\'e9rmica\}.*\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
         Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
     End Sub
 
