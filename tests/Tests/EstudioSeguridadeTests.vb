@@ -57,7 +57,9 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Cimentaci\'f3n y estructuras\cell\pard\intbl X\cell", documento)
         ' The ticked items, a row each under their panel's heading; the ticked phase's items in its table (Est_Bas_Seg_Sal_fas_tabla).
         Assert.Contains("{\b Riesgos evitables}\cell\row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
-        Assert.Contains("\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
+        ' Each ticked phase's name heads its items; an unticked phase's name is not there.
+        Assert.Contains("\pard\intbl {\b Movimiento de tierras}\cell\row }{\trowd\cellx8504\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
+        Assert.DoesNotContain("{\b Demoliciones}", documento)
         Assert.DoesNotContain("escombros durante la demolici", documento)
         ' The typed text's mark belongs to the text mode's template.
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
