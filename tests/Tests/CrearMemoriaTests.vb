@@ -47,10 +47,26 @@ Public Class CrearMemoriaTests
             Dim traballo As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel12")
             CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
             CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
+            ' The basic project menu's annex, the waste study, is among the basic project's documents.
+            Dim residuos As Form = programa.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+            CType(Programa.Control(residuos, "Quavirix_Aplicacion_Si"), RadioButton).Checked = True
+            CType(Programa.Control(residuos, "Quavirix_01_asistencia"), RadioButton).Checked = True
+            CType(Programa.Control(residuos, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
             Dim texto As String = Programa.Documento(memoria)
             ' The introduction holds the work's address as the new-work window took it, accent and all.
-            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta", texto)
+            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta.*Cantidad \(Tn\)", texto)
+
+            ' The execution project's report holds the DB-HS summary, which holds HS1's document: HS1's facade once.
+            Dim hs1 As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+            CType(Programa.Control(hs1, "Quavirix_P03_01_Si"), RadioButton).Checked = True
+            CType(Programa.Control(hs1, "Quavirix_01_asistencia"), RadioButton).Checked = True
+            BD_temporal.Premer(Programa.Control(hs1, "control_fachadas"), "Lkl_Engadir")
+            Programa.Control(hs1, "control_fachadas").Controls.Find("Txt_Nome_elemento", True).Last().Text = "Fachada sur"
+            CType(Programa.Control(hs1, "btn_Grabar"), Button).PerformClick()
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
+            texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
+            Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
         End Using
     End Sub
 
