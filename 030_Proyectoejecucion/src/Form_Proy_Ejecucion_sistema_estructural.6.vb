@@ -432,7 +432,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                             Else
                                 Select Case idiomaToInt()
                                     Case 0
-                                        texto_anexo = "Forxado de sótano " & (i - numero_plantas)
+                                        texto_anexo = "Forjado de sótano " & (i - numero_plantas)
                                     Case 1
                                         texto_anexo = "Forxado do soto " & (i - numero_plantas)
                                 End Select

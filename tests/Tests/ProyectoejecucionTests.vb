@@ -222,7 +222,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
         ' The loads annex: a row per level, the basement's too.
         Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
-        Assert.Contains("\pard\intbl Forxado de s\'f3tano 1\cell", memoria)
+        Assert.Contains("\pard\intbl Forjado de s\'f3tano 1\cell", memoria)
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
         Assert.Contains("M\'e9todo de c\'e1lculo: La estructura se ha calculado con el programa CYPE, que obtiene las solicitaciones por el m\'e9todo matricial", memoria)
         Assert.Contains("Estados l\'edmite de servicio: Se comprueban los estados l\'edmite de fisuraci\'f3n", memoria)
