@@ -79,7 +79,7 @@ CREATE TABLE Est_Bas_Seg_Sal_Emp_idioma (id INT, idioma INT, tipo_obra TEXT COLL
 INSERT INTO Est_Bas_Seg_Sal_Emp_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Texto_Doc, Tabla) VALUES (1, 0, 'C', 'Obra en núcleo urbano, con acceso desde la vía pública', 'emplazamiento', 'Obra en núcleo urbano, con acceso desde la vía pública', 'No'), (1, 1, 'C', 'Obra en núcleo urbano, con acceso desde a vía pública', 'emplazamiento', 'Obra en núcleo urbano, con acceso desde a vía pública', 'No'), (2, 0, 'C', 'Tráfico rodado y peatonal en el entorno de la obra', 'emplazamiento', 'Tráfico rodado y peatonal en el entorno de la obra', 'No'), (2, 1, 'C', 'Tráfico rodado e peonil na contorna da obra', 'emplazamiento', 'Tráfico rodado e peonil na contorna da obra', 'No');
 CREATE TABLE Est_Bas_Seg_Sal_Fas_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 CREATE TABLE Est_Bas_Seg_Sal_fas_tabla (ID INT, Texto_Doc TEXT COLLATE NOCASE);
-INSERT INTO Est_Bas_Seg_Sal_fas_tabla (ID, Texto_Doc) VALUES (1, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #demoliciones!@nombre_demoliciones!#demoliciones!\cell\row }'), (2, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #movimiento_tierras!@nombre_movimiento_tierras!#movimiento_tierras!\cell\row }'), (3, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #cimentacion!@nombre_cimentacion!#cimentacion!\cell\row }'), (4, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #cubiertas!@nombre_cubiertas!#cubiertas!\cell\row }'), (5, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #cerramientos!@nombre_cerramientos!#cerramientos!\cell\row }'), (6, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #acabados!@nombre_acabados!#acabados!\cell\row }'), (7, '{\trowd\cellx8504\pard\intbl \cell\row }{\trowd\cellx8504\pard\intbl #instalaciones!@nombre_instalaciones!#instalaciones!\cell\row }');
+INSERT INTO Est_Bas_Seg_Sal_fas_tabla (ID, Texto_Doc) VALUES (1, '{\trowd\cellx8504\pard\intbl #demoliciones!@nombre_demoliciones!#demoliciones!\cell\row }'), (2, '{\trowd\cellx8504\pard\intbl #movimiento_tierras!@nombre_movimiento_tierras!#movimiento_tierras!\cell\row }'), (3, '{\trowd\cellx8504\pard\intbl #cimentacion!@nombre_cimentacion!#cimentacion!\cell\row }'), (4, '{\trowd\cellx8504\pard\intbl #cubiertas!@nombre_cubiertas!#cubiertas!\cell\row }'), (5, '{\trowd\cellx8504\pard\intbl #cerramientos!@nombre_cerramientos!#cerramientos!\cell\row }'), (6, '{\trowd\cellx8504\pard\intbl #acabados!@nombre_acabados!#acabados!\cell\row }'), (7, '{\trowd\cellx8504\pard\intbl #instalaciones!@nombre_instalaciones!#instalaciones!\cell\row }');
 CREATE TABLE Est_Bas_Seg_Sal_Ins_Equ_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
 INSERT INTO Est_Bas_Seg_Sal_Ins_Equ_idioma (id, idioma, Tipo, Texto_Form, Texto_xml, Texto_Doc, Tabla) VALUES (1, 0, 'C', 'Guantes aislantes para trabajos eléctricos', 'instalaciones', 'Guantes aislantes para trabajos eléctricos', 'No'), (1, 1, 'C', 'Luvas illantes para traballos eléctricos', 'instalaciones', 'Luvas illantes para traballos eléctricos', 'No'), (2, 0, 'C', 'Pantalla de soldador', 'instalaciones', 'Pantalla de soldador', 'No'), (2, 1, 'C', 'Pantalla de soldador', 'instalaciones', 'Pantalla de soldador', 'No');
 CREATE TABLE Est_Bas_Seg_Sal_Ins_Med_idioma (id INT, idioma INT, tipo_obra TEXT COLLATE NOCASE, Tipo TEXT(50) COLLATE NOCASE, Texto_Form TEXT COLLATE NOCASE, Texto_xml TEXT COLLATE NOCASE, Texto_Doc MEMO COLLATE NOCASE, Tabla TEXT(255) COLLATE NOCASE);
@@ -555,7 +555,8 @@ INSERT INTO Documentos_proyecto_basico (MENU, ORDEN, orden_memoria, Id_form) VAL
  ('proxecto_basico', 1, 15, 25),
  ('proxecto_basico', 1, 16, 26),
  ('proxecto_basico', 1, 17, 65),
- ('proxecto_basico', 1, 18, 21);
+ ('proxecto_basico', 1, 18, 122),
+ ('proxecto_basico', 1, 19, 21);
 INSERT INTO Documentos_proyecto_ejecucion (MENU, ORDEN, orden_memoria, Id_form) VALUES
  ('proxecto_execucion', 1, 1, 70),
  ('proxecto_execucion', 1, 2, 71),
@@ -570,10 +571,6 @@ INSERT INTO Documentos_proyecto_ejecucion (MENU, ORDEN, orden_memoria, Id_form) 
  ('proxecto_execucion', 1, 11, 35),
  ('proxecto_execucion', 1, 12, 69),
  ('proxecto_execucion', 1, 13, 88),
- ('proxecto_execucion', 1, 14, 100),
- ('proxecto_execucion', 1, 15, 101),
- ('proxecto_execucion', 1, 16, 102),
- ('proxecto_execucion', 1, 17, 103),
  ('proxecto_execucion', 1, 18, 62),
  ('proxecto_execucion', 1, 19, 89),
  ('proxecto_execucion', 1, 20, 126),
@@ -617,21 +614,18 @@ INSERT INTO Documentos_proyecto_basico_ejecucion (MENU, ORDEN, orden_memoria, Id
  ('proxecto_basico_execucion', 1, 29, 35),
  ('proxecto_basico_execucion', 1, 30, 69),
  ('proxecto_basico_execucion', 1, 31, 88),
- ('proxecto_basico_execucion', 1, 32, 100),
- ('proxecto_basico_execucion', 1, 33, 101),
- ('proxecto_basico_execucion', 1, 34, 102),
- ('proxecto_basico_execucion', 1, 35, 103),
  ('proxecto_basico_execucion', 1, 36, 62),
  ('proxecto_basico_execucion', 1, 37, 89),
  ('proxecto_basico_execucion', 1, 38, 126),
  ('proxecto_basico_execucion', 1, 39, 43),
- ('proxecto_basico_execucion', 1, 40, 44),
- ('proxecto_basico_execucion', 1, 41, 45),
- ('proxecto_basico_execucion', 1, 42, 93),
- ('proxecto_basico_execucion', 1, 43, 94),
- ('proxecto_basico_execucion', 1, 44, 125),
- ('proxecto_basico_execucion', 1, 45, 80),
- ('proxecto_basico_execucion', 1, 46, 81);
+ ('proxecto_basico_execucion', 1, 40, 122),
+ ('proxecto_basico_execucion', 1, 41, 44),
+ ('proxecto_basico_execucion', 1, 42, 45),
+ ('proxecto_basico_execucion', 1, 43, 93),
+ ('proxecto_basico_execucion', 1, 44, 94),
+ ('proxecto_basico_execucion', 1, 45, 125),
+ ('proxecto_basico_execucion', 1, 46, 80),
+ ('proxecto_basico_execucion', 1, 47, 81);
 INSERT INTO Documentos_estudio_previo (MENU, ORDEN, orden_memoria, Id_form) VALUES
  ('estudo_previo', 1, 1, 12),
  ('estudo_previo', 1, 2, 13),
