@@ -687,10 +687,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Sub_Rematando_datos()
     End Sub
 
+    Private form_visualizadorRTF As VisualizadorRTF.visualizadorRTF
+
     Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
         F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
         F.Show()
         Sub_Visualizando_datos()
+        If Not form_visualizadorRTF Is Nothing Then form_visualizadorRTF.Close()
+        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        form_visualizadorRTF.fichero = _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf"
+        form_visualizadorRTF.MdiParent = Me.MdiParent
+        form_visualizadorRTF.Show()
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -21,6 +21,13 @@ Public Class CTE_HETests
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
+    ''' <summary>Visualizar opened the viewer, last of the main window's, on the work's document nome (DB_HE, DB_SU, ...).</summary>
+    Friend Shared Sub Visualizado(ByVal p As Programa, ByVal nome As String)
+        Dim visor As VisualizadorRTF.visualizadorRTF = p.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)().LastOrDefault()
+        Assert.NotNull(visor)
+        Assert.Equal(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", nome & "_esp_gen.rtf"), IO.Path.GetFullPath(visor.fichero.Replace("\", "/")))
+    End Sub
+
     ''' <summary>
     ''' Runs accion, during which each CTE window the program opens modally gets the next of pasos (run
     ''' beside it as the user acts on it) and each message is answered (any other window closed); gives the messages' texts.
@@ -125,6 +132,7 @@ Public Class CTE_HETests
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         ' HE1: each value after its label, each wall a row of its orientation's table, then the table's results.
         Assert.Contains("Provincia: Lugo\par", documento)

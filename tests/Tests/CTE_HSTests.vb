@@ -40,6 +40,7 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
         Assert.Equal({"Fachada norte", "Fachada sur"}, Textos(Programa.Control(f, "control_fachadas"), "Txt_Nome_elemento"))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S1")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         Assert.Contains("Fachada sur", documento)
         Assert.Contains("Muro de soto", documento)
@@ -62,6 +63,11 @@ Public Class CTE_HSTests
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon)
         Assert.True(CType(Programa.Control(f, resposta), RadioButton).Checked)
+        ' Visualizar shows the section's document (the DB-HS summary's window, 88, is left out here)
+        If id_form <> 88 Then
+            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+            CTE_HETests.Visualizado(principal, ligazon.Substring(4))
+        End If
     End Sub
 
     <Fact>
@@ -95,6 +101,8 @@ Public Class CTE_HSTests
         For Each caixa_valor As String() In almacen
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
         ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
         Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
@@ -135,6 +143,8 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
         Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S3")
         ' Each room is a row of its table
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
         Assert.Contains("\intbl Aseo\cell", documento)

@@ -80,6 +80,8 @@ Public Class CTE_SITests
         Assert.Equal("93", Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
         Assert.Equal("R 60", Programa.Control(f, "Ccf_P28_03_Resistencia_03").Text)
         Gardar(f)
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
@@ -230,6 +232,8 @@ Public Class CTE_SITests
                              Next
                              Dim valores As String() = {"Txt_P35_Ne", "Txt_P36_01_Na", "Txt_P35_E", "Txt_P35_Nivel_de_proteccion"}.Select(Function(n) Programa.Control(f, n).Text).ToArray()
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+                             CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+                             CTE_HETests.Visualizado(p, "DB_SU")
                              Dim documento As String = Programa.Documento(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", "DB_SU_esp_gen.rtf"))
                              ' Ne and Na, then E and the protection level on the lines that follow each other in the template
                              For Each v As String In {valores(0), valores(1), valores(2) & "\par" & vbLf & valores(3)}
