@@ -200,6 +200,11 @@ Public Class Control_Capacidade_almacenamento
         Me.Control_Capacidade_almacenamento_item_03.V_Pv = eei.dPv
         Me.Control_Capacidade_almacenamento_item_04.V_Pv = eei.dPv
         Me.Control_Capacidade_almacenamento_item_05.V_Pv = eei.dPv
+        ' The items recompute their own copies of the fractions: the space's fractions take them back
+        ' (not while loading, when the items don't hold the space's fractions yet).
+        For Each item As Control_Capacidade_almacenamento_item In New Control_Capacidade_almacenamento_item() {Control_Capacidade_almacenamento_item_01, Control_Capacidade_almacenamento_item_02, Control_Capacidade_almacenamento_item_03, Control_Capacidade_almacenamento_item_04, Control_Capacidade_almacenamento_item_05}
+            If Not _cargando_datos AndAlso eei.vFraccions.Fraccions IsNot Nothing Then eei.vFraccions.Fraccions(item.Posicion) = item.Fraccion
+        Next
 
         Marcar_modificado()
     End Sub

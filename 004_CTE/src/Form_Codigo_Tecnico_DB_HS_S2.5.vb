@@ -502,6 +502,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             For i As Integer = 0 To x.Espacios_de_almacenamiento_inmediato.Length - 1
                 Dim gardadas As Tipos_de_datos.Estructuras.Item_fraccions_e_a_i = Cargar_as_fraccions_dos_espazos_de_a_i_da_BD(x.Espacios_de_almacenamiento_inmediato(i))
                 If gardadas.Fraccions IsNot Nothing Then x.Espacios_de_almacenamiento_inmediato(i).vFraccions = gardadas
+                ' The dwelling's occupants (Pv) are saved with each fraction: the space takes them back.
+                If gardadas.Fraccions IsNot Nothing Then x.Espacios_de_almacenamiento_inmediato(i).dPv = gardadas.Fraccions(0).dPv
             Next
             Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato = x
         End If

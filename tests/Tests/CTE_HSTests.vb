@@ -94,8 +94,11 @@ Public Class CTE_HSTests
         For Each caixa_valor As String() In almacen
             Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
         Next
+        ' Four occupants in the dwelling: the light packaging's required capacity is Pv CA = 4 x 7,8
+        Programa.Control(f, "Txt_Pv").Text = "4"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
+        Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 101 AND ESTADO = 1").Rows.Count)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         For Each caixa_valor As String() In almacen
@@ -110,6 +113,7 @@ Public Class CTE_HSTests
         Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
         Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell", documento)
+        Assert.Contains("\intbl Envases ligeros\cell\pard\intbl 31,2\cell", documento)
     End Sub
 
     ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
