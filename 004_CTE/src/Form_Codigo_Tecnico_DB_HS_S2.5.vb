@@ -502,6 +502,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             For i As Integer = 0 To x.Espacios_de_almacenamiento_inmediato.Length - 1
                 Dim gardadas As Tipos_de_datos.Estructuras.Item_fraccions_e_a_i = Cargar_as_fraccions_dos_espazos_de_a_i_da_BD(x.Espacios_de_almacenamiento_inmediato(i))
                 If gardadas.Fraccions IsNot Nothing Then x.Espacios_de_almacenamiento_inmediato(i).vFraccions = gardadas
+                ' The dwelling's occupants (Pv) are saved with each fraction: the space takes them back.
+                If gardadas.Fraccions IsNot Nothing Then x.Espacios_de_almacenamiento_inmediato(i).dPv = gardadas.Fraccions(0).dPv
             Next
             Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato = x
         End If
@@ -598,6 +600,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         F = New controles.Form_Mensaxe_Estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando)
         F.Show()
         Sub_Visualizando_datos()
+        If Not Form_visualizadorRTF Is Nothing Then Form_visualizadorRTF.Close()
+        Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
+        Form_visualizadorRTF.fichero = _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf"
+        Form_visualizadorRTF.MdiParent = Me.MdiParent
+        Form_visualizadorRTF.Show()
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_S2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
