@@ -63,11 +63,9 @@ Public Class CTE_HSTests
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", id_form).Rows.Count)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon)
         Assert.True(CType(Programa.Control(f, resposta), RadioButton).Checked)
-        ' Visualizar shows the section's document (the DB-HS summary's window, 88, is left out here)
-        If id_form <> 88 Then
-            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
-            CTE_HETests.Visualizado(principal, ligazon.Substring(4))
-        End If
+        ' Visualizar shows the section's document
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, ligazon.Substring(4))
     End Sub
 
     <Fact>
