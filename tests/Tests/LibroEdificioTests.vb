@@ -189,6 +189,9 @@ Public Class LibroEdificioTests
             Dim f As Form = principal.Abrir("lb_final_obra", c(0))
             Programa.Control(f, "tb_volumen_compacidad").Text = "450"
             Programa.Control(f, "tb_superficie_compacidad").Text = "300"
+            ' Option 1 of the window's table, its first heating row ticked with "Otro"
+            Marcar(f, "ck_panel1_viv", "ck_viv_cal_1")
+            Programa.Control(f, "ccf_viv_1").Text = "Otro"
             Boton(f, "btn_Grabar")
 
             f = principal.Volver_abrir("lb_final_obra", c(0))
@@ -200,6 +203,8 @@ Public Class LibroEdificioTests
                                      "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell"}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
+            ' The option's value and the project's choice on one row of the table
+            Assert.Contains(Programa.Control(f, "lb_Panel1_opcion1_2").Text & "\cell Otro\cell", texto)
             principal.f.m_frm_actual.Close()
         Next
     End Sub
