@@ -41,16 +41,7 @@ Public Class TextControl
     Friend Function Apartar_imaxes_e_taboas(ByVal rtf As String) As String
         Dim escapado As New StringBuilder()
         For Each c As Char In rtf
-            If AscW(c) < 128 Then
-                escapado.Append(c)
-                Continue For
-            End If
-            Dim ansi As Byte = Encoding.GetEncoding(1252).GetBytes(c)(0)
-            If ansi <> 63 Then
-                escapado.Append("\'" & Hex(ansi).ToLower())
-            Else
-                escapado.Append("\u" & AscW(c) & "?")
-            End If
+            If AscW(c) < 128 Then escapado.Append(c) Else escapado.Append(Escapar(c))
         Next
         rtf = escapado.ToString()
         Dim inicio As Integer = rtf.IndexOf("{\pict")
@@ -72,6 +63,13 @@ Public Class TextControl
                                                                        End Function)
         rtf = Regex.Replace(rtf, "\\cell(?![a-z]) ?", "[cela]")
         Return Regex.Replace(rtf, "\\row(?![a-z]) ?", "[/fila]\par ")
+    End Function
+
+    ''' <summary>A character beyond ASCII as RTF in code page 1252 holds it: its byte there, else \uN?.</summary>
+    Private Shared Function Escapar(ByVal c As Char) As String
+        Dim ansi As Byte = Encoding.GetEncoding(1252).GetBytes(c)(0)
+        If ansi <> 63 Then Return "\'" & Hex(ansi).ToLower()
+        Return "\u" & AscW(c) & "?"
     End Function
 
     Public Property EditMode() As EditMode
@@ -129,6 +127,18 @@ Public Class TextControl
         ' document too), and its reader would take that \par for one more line break.
         Dim rtf As String = Me.Rtf
         If Regex.Matches(rtf, "(?<!\\)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
+        ' Mono's writer escapes each character beyond ASCII, in the text's order, as \' and its code in hex; one beyond a
+        ' byte (U+2211 as "\'2211") a reader takes for one byte and text: each such is written again as Escapar writes it, the
+        ' rest kept.
+        Dim escrito As New StringBuilder()
+        Dim desde As Integer = 0
+        For Each c As Char In Me.Text
+            If AscW(c) < 128 Then Continue For
+            Dim posicion As Integer = rtf.IndexOf("\'" & Hex(AscW(c)), desde, StringComparison.Ordinal)
+            escrito.Append(rtf, desde, posicion - desde).Append(If(AscW(c) < 256, "\'" & Hex(AscW(c)), Escapar(c)))
+            desde = posicion + 2 + Hex(AscW(c)).Length
+        Next
+        rtf = escrito.Append(rtf, desde, rtf.Length - desde).ToString()
         rtf = Regex.Replace(rtf, "\[/fila\](\s*\\par(?![a-z]))?", "\row\pard ").Replace("[cela]", "\cell ")
         For i As Integer = 0 To filas.Count - 1
             rtf = rtf.Replace("[fila_" & i & "]", filas(i) & "\intbl ")

@@ -261,7 +261,8 @@ Public Class FuncionesTests
     <Fact>
     Public Sub Os_textos_dos_TextControl_entran_no_documento_no_sitio_da_sua_sinal()
         Dim documento As String = IO.Path.Combine(Cartafol(), "memoria")
-        IO.File.WriteAllText(documento & "_gen.rtf", "{\rtf1\ansi Introducion\par @texto_memoria@\par Fin\par}")
+        ' The sum sign, beyond code page 1252 as in DB-HE's results rows, reads back after the editor's save.
+        IO.File.WriteAllText(documento & "_gen.rtf", "{\rtf1\ansi Introducion\par @texto_memoria@\par \u8721?A Fin\par}")
         Dim texto As New controles.TextControl_01
         texto.TextControl.Text = "Memoria descritiva da obra"
         Using temporal As New TXTextControl.TextControl
@@ -269,7 +270,7 @@ Public Class FuncionesTests
         End Using
         Using leido As New RichTextBox
             leido.Rtf = IO.File.ReadAllText(documento & "_gen.rtf")
-            Assert.Equal("Introducion" & vbLf & "Memoria descritiva da obra" & vbLf & "Fin", leido.Text.Trim())
+            Assert.Equal("Introducion" & vbLf & "Memoria descritiva da obra" & vbLf & ChrW(8721) & "A Fin", leido.Text.Trim())
         End Using
     End Sub
 
