@@ -239,6 +239,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemArquivoExportar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemArquivoExportar.Click
         Dim exportar As New ExportarImportar.Form_exportar_proxecto(ruta_proyectos)
+        exportar.add_dir_idiomas(dir_idiomas)
+        exportar.cargar_idioma(idioma())
         exportar.ShowDialog()
     End Sub
 
@@ -247,6 +249,8 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub Importar_Proxecto(ByVal arquivo As String)
         Dim importar As New ExportarImportar.Form_importar_proxecto
+        importar.add_dir_idiomas(dir_idiomas)
+        importar.cargar_idioma(idioma())
         If arquivo <> "" Then importar.Arquivo_mem = arquivo
         importar.ShowDialog()
         If importar.importacion_hecha Then
@@ -752,6 +756,8 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub modificar_proxecto(ByVal tipo As forms_comunes.tipo_datos_proxecto)
         Dim modificar As New forms_comunes.form_modificar_proxecto(oConexion_CAT, oConexion_Proyecto, oConexion_G, tipo)
+        modificar.add_dir_idiomas(dir_idiomas)
+        modificar.cargar_idioma(idioma())
         If modificar.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The open work's name and basements as saved; obtener_ubicacion reads the rest.
             obtener_ubicacion()

@@ -63,10 +63,12 @@ Public Class ExportarImportarTests
             Dim avisos As New List(Of String)
             ' Each window is filled once the user can type in it, then its buttons clicked after this tick, so that the timer answers what follows.
             Dim enchida As Form = Nothing
+            Dim titulos As New List(Of String)
             Dim encher As Action(Of Form, String(), Action(Of Form)) =
                 Sub(x As Form, botons As String(), datos As Action(Of Form))
                     If x Is enchida OrElse Not x.Enabled Then Return
                     enchida = x
+                    titulos.Add(x.Text)
                     datos(x)
                     x.BeginInvoke(New Action(Sub()
                                                  For Each b As String In botons
@@ -103,6 +105,8 @@ Public Class ExportarImportarTests
             Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
             Assert.Equal(importado, GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("ruta_proyectos").GetValue(Nothing))
             Assert.Empty(avisos)
+            ' Both windows speak the program's language, Spanish.
+            Assert.Equal({"Exportar proyecto", "Importar proyecto"}, titulos)
         End Using
     End Sub
 
