@@ -229,6 +229,7 @@ Partial Public Class frmPrincipal
         '
         Me.WinToolbar1.AutoSize = False
         Me.WinToolbar1.BackColor = System.Drawing.Color.FromArgb(CType(90, Byte), CType(125, Byte), CType(148, Byte))
+        Me.WinToolbar1.ButtonSize = New System.Drawing.Size(39, 52)
         Me.WinToolbar1.Controls.Add(Me.Panel_botones)
         Me.WinToolbar1.Controls.Add(Me.Panel_inicio)
         Me.WinToolbar1.DropDownArrows = True

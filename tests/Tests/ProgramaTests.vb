@@ -118,6 +118,8 @@ Public Class ProgramaTests
     <Fact>
     Public Sub Os_botons_da_barra_mostran_o_seu_menu_e_os_links_abren_a_sua_xanela()
         Novo_proxecto("Obra dos menus")
+        ' The toolbar's strip shows its labels whole, with the captions at their bottom.
+        Assert.True(Control(f, "WinToolbar1").Height >= Control(f, "lb_agentes").Bottom)
         Clic(Control(f, "lb_estudio_previo"))
         Assert.Same(f.ofrm_menu_estudio_previo, f.m_frmmenu_actual)
         Assert.Equal(192, f.ofrm_menu_estudio_previo.Width)
