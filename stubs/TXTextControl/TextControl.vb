@@ -135,6 +135,7 @@ Public Class TextControl
         For Each c As Char In Me.Text
             If AscW(c) < 128 Then Continue For
             Dim posicion As Integer = rtf.IndexOf("\'" & Hex(AscW(c)), desde, StringComparison.Ordinal)
+            If posicion < 0 Then Continue For
             escrito.Append(rtf, desde, posicion - desde).Append(If(AscW(c) < 256, "\'" & Hex(AscW(c)), Escapar(c)))
             desde = posicion + 2 + Hex(AscW(c)).Length
         Next
