@@ -143,6 +143,14 @@ Public Class CTE_HETests
         Assert.Equal(3, Text.RegularExpressions.Regex.Matches(documento, "Coci\\'f1a\\cell").Count)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
+        ' HE4 applies: the texts strung together for its general conditions and pumps keep their words apart (no "\parLa").
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_si", "quavirix_componentes_bombas_caudal_nominal_si"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        Assert.Contains("{\b Condiciones generales}", documento)
+        Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
