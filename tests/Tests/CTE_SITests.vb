@@ -84,6 +84,11 @@ Public Class CTE_SITests
         For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
+        ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
+        Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
+        Assert.DoesNotContain("una \'fanica salida", documento)
+        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     ''' <summary>
@@ -214,6 +219,10 @@ Public Class CTE_SITests
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
         ' The second horizontal-spread situation has its own row: title, angle, minimum distance
         Assert.Contains("Fachadas a 135\'ba\line \cell\pard\intbl 45\'ba\cell\pard\intbl 2,75\cell", documento)
+        ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
+        Assert.Contains("tiene continuidad en los espacios ocultos", documento)
+        Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
+        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     <Fact>
