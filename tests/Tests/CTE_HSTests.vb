@@ -131,6 +131,7 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
+        CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
@@ -141,6 +142,8 @@ Public Class CTE_HSTests
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
+        ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
+        Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
     End Sub
 
     <Fact>
