@@ -240,12 +240,16 @@ Public Class CTE_SITests
                              Dim valores As String() = {"Txt_P35_Ne", "Txt_P36_01_Na", "Txt_P35_E", "Txt_P35_Nivel_de_proteccion"}.Select(Function(n) Programa.Control(f, n).Text).ToArray()
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
                              Dim documento As String = Programa.Documento(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", "DB_SU_esp_gen.rtf"))
-                             ' Ne and Na, then E and the protection level on the lines that follow each other in the template
-                             For Each v As String In {valores(0), valores(1), valores(2) & "\par" & vbLf & valores(3)}
-                                 Assert.Contains(vbLf & v & "\par" & vbLf, documento)
+                             ' Ne, Na, E and the protection level each under its label; each section's heading before its text, once; no run of empty lines
+                             For Each v As String In {"Ne: " & valores(0), "Na: " & valores(1), "E: " & valores(2) & "\par Nivel de protecci\'f3n: " & valores(3)}
+                                 Assert.Contains(v & "\par", documento)
                              Next
-                             Assert.Contains(vbLf & "Es necesaria la instalaci\'f3n", documento)
+                             Assert.Contains("\par Es necesaria la instalaci\'f3n", documento)
                              Assert.DoesNotContain("mem_", documento)
+                             Assert.InRange(documento.IndexOf("Secci\'f3n SU 1."), 0, documento.IndexOf("El suelo no presenta"))
+                             Assert.InRange(documento.IndexOf("Secci\'f3n SU 8."), 0, documento.IndexOf("Ng: "))
+                             Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
+                             Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
 End Class
