@@ -86,6 +86,11 @@ Public Class CTE_SITests
         For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
+        ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
+        Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
+        Assert.DoesNotContain("una \'fanica salida", documento)
+        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     ''' <summary>
@@ -216,6 +221,10 @@ Public Class CTE_SITests
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
         ' The second horizontal-spread situation has its own row: title, angle, minimum distance
         Assert.Contains("Fachadas a 135\'ba\line \cell\pard\intbl 45\'ba\cell\pard\intbl 2,75\cell", documento)
+        ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
+        Assert.Contains("tiene continuidad en los espacios ocultos", documento)
+        Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
+        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     <Fact>
@@ -235,12 +244,16 @@ Public Class CTE_SITests
                              CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
                              CTE_HETests.Visualizado(p, "DB_SU")
                              Dim documento As String = Programa.Documento(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", "DB_SU_esp_gen.rtf"))
-                             ' Ne and Na, then E and the protection level on the lines that follow each other in the template
-                             For Each v As String In {valores(0), valores(1), valores(2) & "\par" & vbLf & valores(3)}
-                                 Assert.Contains(vbLf & v & "\par" & vbLf, documento)
+                             ' Ne, Na, E and the protection level each under its label; each section's heading before its text, once; no run of empty lines
+                             For Each v As String In {"Ne: " & valores(0), "Na: " & valores(1), "E: " & valores(2) & "\par Nivel de protecci\'f3n: " & valores(3)}
+                                 Assert.Contains(v & "\par", documento)
                              Next
-                             Assert.Contains(vbLf & "Es necesaria la instalaci\'f3n", documento)
+                             Assert.Contains("\par Es necesaria la instalaci\'f3n", documento)
                              Assert.DoesNotContain("mem_", documento)
+                             Assert.InRange(documento.IndexOf("Secci\'f3n SU 1."), 0, documento.IndexOf("El suelo no presenta"))
+                             Assert.InRange(documento.IndexOf("Secci\'f3n SU 8."), 0, documento.IndexOf("Ng: "))
+                             Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
+                             Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
 End Class
