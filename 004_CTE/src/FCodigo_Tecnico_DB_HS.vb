@@ -688,10 +688,7 @@ Public Class FCodigo_Tecnico_DB_HS
         F.Show()
         Sub_Visualizando_datos()
         If Not Form_visualizadorRTF Is Nothing Then Form_visualizadorRTF.Close()
-        Form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
-        Form_visualizadorRTF.fichero = _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf"
-        Form_visualizadorRTF.MdiParent = Me.MdiParent
-        Form_visualizadorRTF.Show()
+        Form_visualizadorRTF = funciones.clase_xml.visualizar_rtf(Me, _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf")
     End Sub
 
     Private Sub FCodigo_Tecnico_DB_HS_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)

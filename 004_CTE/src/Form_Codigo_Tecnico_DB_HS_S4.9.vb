@@ -242,10 +242,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
         Executar_con_estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando, 0)
         If Not form_visualizador Is Nothing Then form_visualizador.Close()
-        form_visualizador = New VisualizadorRTF.visualizadorRTF
-        form_visualizador.fichero = _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & "_gen.rtf"
-        form_visualizador.MdiParent = Me.MdiParent
-        form_visualizador.Show()
+        form_visualizador = funciones.clase_xml.visualizar_rtf(Me, _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & "_gen.rtf")
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_S4_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

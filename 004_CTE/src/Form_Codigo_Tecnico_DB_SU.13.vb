@@ -379,10 +379,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         F.Show()
         Sub_Xerando_datos()
         If Not form_visualizadorRTF Is Nothing Then form_visualizadorRTF.Close()
-        form_visualizadorRTF = New VisualizadorRTF.visualizadorRTF
-        form_visualizadorRTF.fichero = _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf"
-        form_visualizadorRTF.MdiParent = Me.MdiParent
-        form_visualizadorRTF.Show()
+        form_visualizadorRTF = funciones.clase_xml.visualizar_rtf(Me, _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf")
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_SU_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

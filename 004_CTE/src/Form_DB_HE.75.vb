@@ -1022,10 +1022,7 @@ Partial Public Class Form_DB_HE
     Private Sub btn_Visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Visualizar.Click
         Sub_Xerando_datos()
         If Not form_visualizador Is Nothing Then form_visualizador.Close()
-        form_visualizador = New VisualizadorRTF.visualizadorRTF
-        form_visualizador.fichero = ruta_proyecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oconn_CAT, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, oconn_CAT, "documentos") & "_gen.rtf"
-        form_visualizador.MdiParent = Me.MdiParent
-        form_visualizador.Show()
+        form_visualizador = funciones.clase_xml.visualizar_rtf(Me, ruta_proyecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oconn_CAT, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, oconn_CAT, "documentos") & "_gen.rtf")
     End Sub
 
     Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
