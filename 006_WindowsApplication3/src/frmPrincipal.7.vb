@@ -441,6 +441,7 @@ Partial Public Class frmPrincipal
                 ' The first row decides the project's language; any further rows are ignored.
                 poner_idioma(DS.Tables(0).Rows(0).Item("Idioma"))
                 modificar_menuitem_idioma(idioma)
+                actualizar_idioma_frm_menus()
             End If
         Else
             ' A failed SELECT is taken to mean the table is missing. It is created with the

@@ -163,6 +163,13 @@ Public Class ProgramaTests
         Clic(Control(f, "lb_proyecto_basico"))
         Premer(f.ofrm_menu_Proy_Bas, "Lkl_decreto_accesibilidad")
         Assert.IsType(Of Proyecto_Basico.Form_Proyecto_Basico_accesibilidad_edificios)(f.m_frm_actual)
+        ' Every menu's white links stand on its background panel's picture, in the menus' blue-grey.
+        For Each menu As Form In {f.ofrm_menu_inicio, f.ofrm_menu_vacio, f.ofrm_menu_agentes, f.ofrm_menu_documentacion, f.ofrm_menu_estudio_previo, f.ofrm_menu_anteproyecto,
+                                  f.ofrm_menu_Proy_Bas, f.ofrm_menu_proyecto_ejec, f.ofrm_menu_obra, f.ofrm_menu_libro_edificio, f.ofrm_menu_crear_memoria}
+            Dim fondo As Image = menu.Controls.OfType(Of Menus.PnlFondoMenuDesplegable)().Single().BackgroundImage
+            Assert.True(fondo IsNot Nothing, menu.Name)
+            Assert.Equal(Color.FromArgb(91, 124, 148).ToArgb(), CType(fondo, Bitmap).GetPixel(0, 0).ToArgb())
+        Next
     End Sub
 
     <Fact>
@@ -286,7 +293,25 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub O_idioma_cambia_nos_menus_e_na_xanela_aberta()
-        Novo_proxecto("Obra do idioma")
+        Dim ruta As String = Novo_proxecto("Obra do idioma")
+        ' A Galician project opens in Galician, the main menu and the side menus too.
+        Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
+        BD_temporal.Executar(p, "DELETE FROM Idioma_Proyecto")
+        BD_temporal.Executar(p, "INSERT INTO Idioma_Proyecto (Idioma) VALUES (?)", "galego")
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra do idioma").Selected = True
+        CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        Assert.Equal("&Arquivo", f.Menu.MenuItems(0).Text)
+        Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
+        Dim aviso As String = Nothing
+        principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
+                                                                  If TypeOf x Is forms_comunes.form_modificar_proxecto Then aviso = Control(x, "lbl_info").Text
+                                                                  x.Close()
+                                                              End Sub)
+        Assert.Equal("A provincia e o concello obtivéronse dos datos xerais; para modificalos prema na imaxe", aviso)
+        Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("&Archivo", f.Menu.MenuItems(0).Text)
         Clic(Control(f, "lb_agentes"))
         Premer(f.ofrm_menu_agentes, "Lkl_Agentes")
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
