@@ -2,8 +2,8 @@ Imports Tipos_de_datos
 
 ''' <summary>
 ''' The fire sectors of the building (DB-SI 1): one Control_sector_datos row per sector with its
-''' name and surface, and links to add and delete sectors. Elementos holds the sectors; the
-''' other fields of each sector (use, situations, fire resistance) are kept as they come in.
+''' name and surface, and links to add and delete sectors; beside the rows, the selected sector's
+''' use and situations. Elementos holds the sectors; their other fields are kept as they come in.
 ''' </summary>
 Public Class Control_sectores
     Inherits System.Windows.Forms.UserControl
@@ -15,6 +15,17 @@ Public Class Control_sectores
     Friend WithEvents Lkl_engadir As New LinkLabel
     Friend WithEvents Lkl_eliminar As New LinkLabel
     Friend Pnl_sectores As New Panel
+    Friend Pnl_sector As New Panel
+    Friend WithEvents Ccf_uso As New controles.control_combo_flat
+    Private Ckb_situacions(4) As CheckBox
+    Private Ccf_resistencias(4) As controles.control_combo_flat
+    ' The uses in the order of Enumerados.sector_usos_previstos, as the sectors table reads them
+    ' (Form_Codigo_Tecnico_DB_SI.8.vb); the five situations of Estructuras.Sector, each with the fire
+    ' resistance of the walls and ceilings that bound the sector (DB SI 1, table 1.2).
+    Private Shared ReadOnly Usos() As String = {"Administrativo", "Aparcamiento", "Comercial. Uso general", "Comercial. Uso de establecimiento", "Docente", "Pública concurrencia", "Residencial público", "Residencial vivienda", "Sin uso"}
+    Private Shared ReadOnly Situacions() As String = {"Sótano, altura de evacuación superior a 28 m", "Sótano, altura de evacuación hasta 28 m", "Sobre rasante, altura de evacuación hasta 15 m", _
+                                                      "Sobre rasante, altura de evacuación entre 15 y 28 m", "Sobre rasante, altura de evacuación superior a 28 m"}
+    Private Shared ReadOnly Resistencias() As String = {"EI 60", "EI 90", "EI 120", "EI 180"}
     Private _controis() As Control_sector_datos
     Private _elementos As Estructuras.Sectores
     Private _posicion_seleccionado As Integer = -1
@@ -42,6 +53,25 @@ Public Class Control_sectores
         Lkl_eliminar.SetBounds(160, 396, 150, 20)
         Lkl_eliminar.Text = "Eliminar sector"
         Me.Controls.AddRange(New Control() {Lbl_nome, Lbl_superficie, Pnl_sectores, Lkl_engadir, Lkl_eliminar})
+        Pnl_sector.Name = "Pnl_sector"
+        Pnl_sector.SetBounds(470, 0, 327, 340)
+        Pnl_sector.Visible = False
+        Dim Lbl_uso As New Label With {.Text = "Uso previsto", .Bounds = New Rectangle(0, 0, 320, 20)}
+        Dim Lbl_situacion As New Label With {.Text = "Situación", .Bounds = New Rectangle(0, 52, 320, 20)}
+        Ccf_uso.Name = "Ccf_uso"
+        Ccf_uso.SetBounds(0, 22, 320, 22)
+        Ccf_uso.BorderColor = Color.FromArgb(92, 120, 143)
+        Ccf_uso.Items.AddRange(Usos)
+        Pnl_sector.Controls.AddRange(New Control() {Lbl_uso, Ccf_uso, Lbl_situacion})
+        For i As Integer = 0 To 4
+            Ckb_situacions(i) = New CheckBox With {.Name = "Ckb_situacion_0" & (i + 1), .Text = Situacions(i), .Bounds = New Rectangle(0, 74 + i * 52, 327, 22)}
+            Ccf_resistencias(i) = New controles.control_combo_flat With {.Name = "Ccf_resistencia_0" & (i + 1), .Bounds = New Rectangle(20, 97 + i * 52, 120, 22), .BorderColor = Ccf_uso.BorderColor}
+            Ccf_resistencias(i).Items.AddRange(Resistencias)
+            AddHandler Ckb_situacions(i).CheckedChanged, AddressOf Cambiou_uso_ou_situacion
+            AddHandler Ccf_resistencias(i).SelectedIndexChanged, AddressOf Cambiou_uso_ou_situacion
+            Pnl_sector.Controls.AddRange(New Control() {Ckb_situacions(i), Ccf_resistencias(i)})
+        Next
+        Me.Controls.Add(Pnl_sector)
     End Sub
 
     Public Property Elementos() As Estructuras.Sectores
@@ -112,6 +142,7 @@ Public Class Control_sectores
         End If
         _controis = Nothing
         _posicion_seleccionado = -1
+        Pnl_sector.Visible = False
     End Sub
 
     ' Rows stand one under the other; row i shows sector i.
@@ -143,6 +174,49 @@ Public Class Control_sectores
         For i As Integer = 0 To _controis.Length - 1
             _controis(i).Seleccionado = (i = pos)
         Next
+        ' The editors beside the rows show the selected sector's use and situations.
+        Dim cargando As Boolean = _cargando
+        _cargando = True
+        With _elementos.sectores(pos)
+            Ccf_uso.SelectedIndex = Array.IndexOf(Usos, .sUso_previsto)
+            Dim marcadas() As Boolean = {.bSit_01_Sotano_h_maior_ca_28, .bSit_02_Sotano_h_menor_que_28, .bSit_03_Sobre_rasante_h_menor_ou_igual_15, .bSit_04_Sobre_rasante_h_entre_15_e_28, .bSit_05_Sobre_rasante_h_maior_ca_28}
+            Dim resistencias_sector() As String = {.sResistencia_01, .sResistencia_02, .sResistencia_03, .sResistencia_04, .sResistencia_05}
+            For i As Integer = 0 To 4
+                Ckb_situacions(i).Checked = marcadas(i)
+                Ccf_resistencias(i).SelectedIndex = Array.IndexOf(Resistencias, resistencias_sector(i))
+            Next
+        End With
+        Pnl_sector.Visible = True
+        _cargando = cargando
+    End Sub
+
+    Private Sub Cambiou_uso_ou_situacion(ByVal sender As Object, ByVal e As EventArgs) Handles Ccf_uso.SelectedIndexChanged
+        If _cargando OrElse _posicion_seleccionado < 0 Then Exit Sub
+        With _elementos.sectores(_posicion_seleccionado)
+            .eUso_previsto = CType(Ccf_uso.SelectedIndex, Enumerados.sector_usos_previstos)
+            .sUso_previsto = Ccf_uso.Text
+            .bSit_01_Sotano_h_maior_ca_28 = Ckb_situacions(0).Checked
+            .sSit_01_Sotano_h_maior_ca_28 = Situacions(0)
+            .eResistencia_01 = CType(Ccf_resistencias(0).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
+            .sResistencia_01 = Ccf_resistencias(0).Text
+            .bSit_02_Sotano_h_menor_que_28 = Ckb_situacions(1).Checked
+            .sSit_02_Sotano_h_menor_que_28 = Situacions(1)
+            .eResistencia_02 = CType(Ccf_resistencias(1).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
+            .sResistencia_02 = Ccf_resistencias(1).Text
+            .bSit_03_Sobre_rasante_h_menor_ou_igual_15 = Ckb_situacions(2).Checked
+            .sSit_03_Sobre_rasante_h_menor_ou_igual_15 = Situacions(2)
+            .eResistencia_03 = CType(Ccf_resistencias(2).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
+            .sResistencia_03 = Ccf_resistencias(2).Text
+            .bSit_04_Sobre_rasante_h_entre_15_e_28 = Ckb_situacions(3).Checked
+            .sSit_04_Sobre_rasante_h_entre_15_e_28 = Situacions(3)
+            .eResistencia_04 = CType(Ccf_resistencias(3).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
+            .sResistencia_04 = Ccf_resistencias(3).Text
+            .bSit_05_Sobre_rasante_h_maior_ca_28 = Ckb_situacions(4).Checked
+            .sSit_05_Sobre_rasante_h_maior_ca_28 = Situacions(4)
+            .eResistencia_05 = CType(Ccf_resistencias(4).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
+            .sResistencia_05 = Ccf_resistencias(4).Text
+        End With
+        Houbo_cambios()
     End Sub
 
     Private Sub Fila_seleccionada(ByVal c As Control_sector_datos)
@@ -173,6 +247,8 @@ Public Class Control_sectores
         ReDim Preserve _elementos.sectores(n)
         _elementos.sectores(n) = New Estructuras.Sector
         _elementos.sectores(n).Nome = ""
+        ' No use chosen yet: the sectors table prints no use's conditions.
+        _elementos.sectores(n).eUso_previsto = CType(-1, Enumerados.sector_usos_previstos)
         Engadir_fila(n)
         Seleccionar(n)
         _controis(n).Txt_01.Focus()

@@ -116,7 +116,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
         _cargando_P28 = True
         With s.sectores(pos)
+            Txt_P28_nome_sector.Text = .Nome
             Txt_P28_uso_sector.Text = .sUso_previsto
+            ' Each situation of the sector beside the combo of its structure's fire resistance.
+            Txt_P28_situacion_sector_01.Text = If(.bSit_01_Sotano_h_maior_ca_28, .sSit_01_Sotano_h_maior_ca_28, "")
+            Txt_P28_situacion_sector_02.Text = If(.bSit_02_Sotano_h_menor_que_28, .sSit_02_Sotano_h_menor_que_28, "")
+            Txt_P28_situacion_sector_03.Text = If(.bSit_03_Sobre_rasante_h_menor_ou_igual_15, .sSit_03_Sobre_rasante_h_menor_ou_igual_15, "")
+            Txt_P28_situacion_sector_04.Text = If(.bSit_04_Sobre_rasante_h_entre_15_e_28, .sSit_04_Sobre_rasante_h_entre_15_e_28, "")
+            Txt_P28_situacion_sector_05.Text = If(.bSit_05_Sobre_rasante_h_maior_ca_28, .sSit_05_Sobre_rasante_h_maior_ca_28, "")
             Txt_P28_01_Coe_conversion.Text = CStr(.Coeficiente_de_conversion_Kb)
             Txt_P28_02_Sup_Abe_fachada.Text = CStr(.Superficie_das_aberturas_en_fachada_Av)
             Txt_P28_03_Sup_Abe_Teito.Text = CStr(.Superficie_das_aberturas_en_teito_Ah)

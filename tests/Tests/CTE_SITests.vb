@@ -42,6 +42,10 @@ Public Class CTE_SITests
         Assert.IsType(Of CTE.Form_Codigo_Tecnico_DB_SI)(f)
         CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
+        ' The sector just added: its use, one situation and its walls' fire resistance.
+        Escoller(Programa.Control(f, "Ctrl_sectores"), "Ccf_uso", 7)
+        CType(Programa.Control(Programa.Control(f, "Ctrl_sectores"), "Ckb_situacion_03"), CheckBox).Checked = True
+        Escoller(Programa.Control(f, "Ctrl_sectores"), "Ccf_resistencia_03", 0)
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "80")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón", "Txt_recinto_superficie", "40")
         ' The room added has its evacuation length row at once.
@@ -63,6 +67,9 @@ Public Class CTE_SITests
         Assert.Equal("18", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text)
         Assert.Equal("12", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text)
         Assert.Equal(0, CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).posicion_sector_seleccionado)
+        Assert.Equal("Residencial vivienda", Programa.Control(f, "Txt_P28_uso_sector").Text)
+        Assert.Equal("Sobre rasante, altura de evacuación hasta 15 m", Programa.Control(f, "Txt_P28_situacion_sector_03").Text)
+        CType(Programa.Control(f, "Quavirix_P28_01_Taboa_3_1_e_3_2"), RadioButton).Checked = True
         For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}),
                                               ({"Txt_P28_05_Alt_H", "3"}), ({"Txt_P28_06_Sup_Tot_envolvente", "400"}), ({"Txt_P28_08_Den_Car_lume", "650"})}
             Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
@@ -86,6 +93,14 @@ Public Class CTE_SITests
         For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
+        ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
+        ' other sector has no use chosen, so no use's conditions.
+        For Each texto As String In {"Uso previsto: Residencial vivienda\par Situaci\'f3n: \par \tab - Sobre rasante, altura de evacuaci\'f3n hasta 15 m: resistencia al fuego de paredes y techos EI 60\par",
+                                     "Residencial vivienda: la superficie construida de cada sector de incendio no excede",
+                                     "Sector Vivendas (Residencial vivienda): resistencia al fuego suficiente de los elementos estructurales seg\'fan la tabla 3.1 del DB SI 6.\par \tab - Sobre rasante, altura de evacuaci\'f3n hasta 15 m: resistencia al fuego de la estructura R 60"}
+            Assert.Contains(texto, documento)
+        Next
+        Assert.DoesNotContain("Administrativo: la superficie", documento)
         ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
         Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
