@@ -200,15 +200,16 @@ Public Class ProyectoBasicoTests
         Dim axustar As LinkLabel = CType(Caixa(f, "linkAjustarPEC"), LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(axustar, New Object() {New LinkLabelLinkClickedEventArgs(axustar.Links(0))})
         Caixa(f, "Txt_p_01").Text = "31"
-        Caixa(f, "Txt_p_02").Text = "65"
+        Caixa(f, "Txt_p_02").Text = "63"
         Caixa(f, "Txt_p_43").Text = "4"
+        Caixa(f, "Txt_p_44").Text = "2"
         Assert.Equal("31000", Caixa(f, "tb1").Text)
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
         Assert.True(CType(Caixa(f, "Quavirix_orzamento_porcentaxes"), RadioButton).Checked)
         Assert.Equal("31", Caixa(f, "Txt_p_01").Text)
-        Assert.Equal("65", Caixa(f, "Txt_p_02").Text)
+        Assert.Equal("63", Caixa(f, "Txt_p_02").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
         Assert.Equal("143990", Caixa(f, "lb_Pec").Text)
         Dim documento As String = Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento")
@@ -221,6 +222,11 @@ Public Class ProyectoBasicoTests
         Assert.Matches("I.V.A.: 21 % = [0-9,.]+ \\'80\\par", documento)
         Assert.Matches("\(P.E.M.\): [0-9,.]+ \\'80\\par", documento)
         Assert.Matches("143990 \\'80\\par\s*}", documento)
+        ' The title first; each non-empty block under its window caption, the empty one (quality control) without it; no run of empty lines
+        Assert.InRange(documento.IndexOf("{\b Presupuesto}\par"), 0, documento.IndexOf("{\b Edificaci\'f3n}\par  \par "))
+        Assert.InRange(documento.IndexOf("Indicadores \tab 4000"), 0, documento.IndexOf("{\b Urbanizaci\'f3n}\par  \par ACONDICIONAMIENTO"))
+        Assert.DoesNotContain("Control de calidad y seguridad y salud", documento)
+        Assert.DoesNotMatch("(\\par\s*){3}", documento)
     End Sub
 
     <Fact>
@@ -238,7 +244,12 @@ Public Class ProyectoBasicoTests
         Assert.Equal("12", Caixa(f, "tb_gg").Text)
         Assert.Equal("5", Caixa(f, "tb_bi").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
-        Assert.Contains("(P.E.C.): 70785", Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento"))
+        Dim documento As String = Xerado_na_obra("/01 Memoria/Presupuesto", "Proy_Bas_orzamento")
+        Assert.Contains("(P.E.C.): 70785", documento)
+        ' The title, then the building block under its caption; the empty urbanization block has none
+        Assert.InRange(documento.IndexOf("{\b Presupuesto}\par"), 0, documento.IndexOf("{\b Edificaci\'f3n}\par  \par "))
+        Assert.DoesNotContain("Urbanizaci\'f3n}", documento)
+        Assert.DoesNotMatch("(\\par\s*){3}", documento)
     End Sub
 
     <Fact>
