@@ -69,6 +69,24 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub O_DB_SE_asistido_pon_o_seu_titulo_e_cada_apartado_co_seu_texto()
+        principal.Novo_proxecto("Obra SE")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
+        ' Foundations worked on, with no answer under them: their headings have no text
+        For Each resposta As String In {"Quavirix_01_asistencia", "Quavirix_P01_Si", "Quavirix_P02_01_Si", "Quavirix_P02_01_Si_01_no", "Quavirix_P05_01_si", "Quavirix_P05_01_si_01_si"}
+            CType(Programa.Control(f, resposta), RadioButton).Checked = True
+        Next
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SE_esp_gen.rtf"))
+        ' The title; each heading with its text, the actions' too; no heading without text; no run of empty lines
+        Assert.Contains("{\b DB SE Seguridad estructural}", documento)
+        Assert.Matches("SE-AE\. Acciones en la edificaci\\'f3n}\\par [A-Z]", documento)
+        Assert.Matches("SE-A\. Acero}\\par [A-Z]", documento)
+        Assert.DoesNotContain("Cimientos", documento)
+        Assert.DoesNotMatch("(\\par\s*){3}", documento)
+    End Sub
+
+    <Fact>
     Public Sub Unha_fachada_toma_a_exposicion_ao_vento_e_o_grao_minimo_do_seu_sitio()
         Using c As New CTE.Control_fachadas
             c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
