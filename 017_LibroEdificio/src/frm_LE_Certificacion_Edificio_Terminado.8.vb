@@ -226,26 +226,26 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
                 valor_compacidad = valor_volumen / valor_superficie
                 tb_compacidad.Text = Format(valor_compacidad, "0.###")
 
-                ' Only types 0 and 1 are handled. Any other value leaves _es_compacto as it was
+                ' Only types 0 and 1 are handled. Any other value leaves _compacidad as it was
                 ' from the previous calculation.
-                Select Case Me._tipo_edificio
+                Select Case Me._tipo_edif
                     Case 0           'si es una vivienda
                         If valor_compacidad >= 2 Then
-                            Me._es_compacto = True
+                            Me._compacidad = True
                         Else
-                            Me._es_compacto = False
+                            Me._compacidad = False
                         End If
 
                     Case 1           'si es un Edificio
                         If valor_compacidad >= 2.5 Then
-                            Me._es_compacto = True
+                            Me._compacidad = True
                         Else
-                            Me._es_compacto = False
+                            Me._compacidad = False
                         End If
                 End Select
                 ' This runs only when both volume and surface are positive. It receives the
-                ' properties Tipo_edif and Compacidad, not _tipo_edificio or the ratio just
-                ' computed.
+                ' properties Tipo_edif and Compacidad, which now holds the compactness just
+                ' worked out.
                 cargaValoresTablaLE(Tipo_edif, Num_tabla, Compacidad)
             Else
                 tb_compacidad.Text = "Introduzca superficie."

@@ -183,28 +183,33 @@ Public Class LibroEdificioTests
     <Fact>
     Public Sub As_certificacions_de_eficiencia_gardan_volume_e_superficie_e_estan_no_documento()
         principal.Novo_proxecto("Libro eficiencia")
+        ' Zone C4, as DB-HE's climatic records give it: CAT's table 1 for single-family dwellings
+        BD_temporal.Executar(principal.P(), "INSERT INTO DB_HE_Valores (zona_climatica, registros_climaticos) VALUES ('C4', 'C4')")
         For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto", "proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado", "edificio terminado"}}
             BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Uxía', 'Castro Rei')")
             BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), 'Control_lista_axentes_arquitecto', ? FROM Agentes_LOE", "frm_" & c(1))
             Dim f As Form = principal.Abrir("lb_final_obra", c(0))
             Programa.Control(f, "tb_volumen_compacidad").Text = "450"
-            Programa.Control(f, "tb_superficie_compacidad").Text = "300"
-            ' Option 1 of the window's table, its first heating row ticked with "Otro"
-            Marcar(f, "ck_panel1_viv", "ck_viv_cal_1")
-            Programa.Control(f, "ccf_viv_1").Text = "Otro"
+            Programa.Control(f, "tb_superficie_compacidad").Text = "200"
+            ' Compacity 2,25: the table's three options show; the first heating row ticked with option 1's value F chooses that option, class D
+            Assert.True(Programa.Control(f, "Panel1_opcion3").Visible)
+            Marcar(f, "ck_viv_cal_1")
+            Programa.Control(f, "ccf_viv_1").Text = "F"
+            Assert.Equal("D", Programa.Control(f, "lb_certificacion_etiqueta_simplificada").Text)
             Boton(f, "btn_Grabar")
 
             f = principal.Volver_abrir("lb_final_obra", c(0))
             Assert.Equal("450", Programa.Control(f, "tb_volumen_compacidad").Text)
-            Assert.Equal("300", Programa.Control(f, "tb_superficie_compacidad").Text)
+            Assert.Equal("200", Programa.Control(f, "tb_superficie_compacidad").Text)
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
-            For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 300",
+            For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
                                      "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell"}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
-            ' The option's value and the project's choice on one row of the table
-            Assert.Contains(Programa.Control(f, "lb_Panel1_opcion1_2").Text & "\cell Otro\cell", texto)
+            ' The option's value and the project's choice on one row of the table, and the class
+            Assert.Contains("F\cell F\cell", texto)
+            Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
             principal.f.m_frm_actual.Close()
         Next
     End Sub
