@@ -4,6 +4,9 @@
 ' RichTextBox drops pictures and tables, so each {\pict ...} group loaded stands in the text as a marker until the document
 ' is saved, and so does each table row's definition, cell end and row end, the cells' text staying in place.
 
+' The browser stand-in (stubs/AxSHDocVw) shows documents in this editor and reads them back as Save writes them.
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("AxSHDocVw")>
+
 Public Enum StreamType
     RichTextFormat
     InternalUnicodeFormat
@@ -72,6 +75,23 @@ Public Class TextControl
         Return "\u" & AscW(c) & "?"
     End Function
 
+    ''' <summary>The RTF as Mono's writer gives it, with each character beyond one byte written again so that a reader takes it
+    ''' whole: Mono escapes each character beyond ASCII, in the text's order, as \' and its code in hex, so U+2211 as "\'2211",
+    ''' which a reader takes for one byte and text; each such is written again as Escapar writes it, the rest kept.</summary>
+    Friend Function Rtf_escrito() As String
+        Dim rtf As String = Me.Rtf
+        Dim escrito As New StringBuilder()
+        Dim desde As Integer = 0
+        For Each c As Char In Me.Text
+            If AscW(c) < 128 Then Continue For
+            Dim posicion As Integer = rtf.IndexOf("\'" & Hex(AscW(c)), desde, StringComparison.Ordinal)
+            If posicion < 0 Then Continue For
+            escrito.Append(rtf, desde, posicion - desde).Append(If(AscW(c) < 256, "\'" & Hex(AscW(c)), Escapar(c)))
+            desde = posicion + 2 + Hex(AscW(c)).Length
+        Next
+        Return escrito.Append(rtf, desde, rtf.Length - desde).ToString()
+    End Function
+
     Public Property EditMode() As EditMode
         Get
             Return _editMode
@@ -125,21 +145,8 @@ Public Class TextControl
     Public Sub Save(ByVal ruta As String, ByVal tipo As StreamType)
         ' Mono's writer ends the last line with a \par even where the text holds no line break after it (an empty
         ' document too), and its reader would take that \par for one more line break.
-        Dim rtf As String = Me.Rtf
+        Dim rtf As String = Rtf_escrito()
         If Regex.Matches(rtf, "(?<!\\)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
-        ' Mono's writer escapes each character beyond ASCII, in the text's order, as \' and its code in hex; one beyond a
-        ' byte (U+2211 as "\'2211") a reader takes for one byte and text: each such is written again as Escapar writes it, the
-        ' rest kept.
-        Dim escrito As New StringBuilder()
-        Dim desde As Integer = 0
-        For Each c As Char In Me.Text
-            If AscW(c) < 128 Then Continue For
-            Dim posicion As Integer = rtf.IndexOf("\'" & Hex(AscW(c)), desde, StringComparison.Ordinal)
-            If posicion < 0 Then Continue For
-            escrito.Append(rtf, desde, posicion - desde).Append(If(AscW(c) < 256, "\'" & Hex(AscW(c)), Escapar(c)))
-            desde = posicion + 2 + Hex(AscW(c)).Length
-        Next
-        rtf = escrito.Append(rtf, desde, rtf.Length - desde).ToString()
         rtf = Regex.Replace(rtf, "\[/fila\](\s*\\par(?![a-z]))?", "\row\pard ").Replace("[cela]", "\cell ")
         For i As Integer = 0 To filas.Count - 1
             rtf = rtf.Replace("[fila_" & i & "]", filas(i) & "\intbl ")

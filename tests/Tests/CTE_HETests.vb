@@ -21,12 +21,19 @@ Public Class CTE_HETests
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
-    ''' <summary>Visualizar opened the viewer, last of the main window's, on the work's document nome (DB_HE, DB_SU, ...).</summary>
-    Friend Shared Sub Visualizado(ByVal p As Programa, ByVal nome As String)
+    ''' <summary>Visualizar opened the viewer, last of the main window's, on the work's document nome (DB_HE, DB_SU, ...);
+    ''' gives the text it shows once loaded.</summary>
+    Friend Shared Function Visualizado(ByVal p As Programa, ByVal nome As String) As String
         Dim visor As VisualizadorRTF.visualizadorRTF = p.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)().LastOrDefault()
         Assert.NotNull(visor)
         Assert.Equal(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", nome & "_esp_gen.rtf"), IO.Path.GetFullPath(visor.fichero.Replace("\", "/")))
-    End Sub
+        Dim texto As Control = visor.Controls.OfType(Of AxSHDocVw.AxWebBrowser)().Single().Controls(0)
+        Dim reloxo As Stopwatch = Stopwatch.StartNew()
+        While texto.Text = "" AndAlso reloxo.ElapsedMilliseconds < 10000
+            Application.DoEvents()
+        End While
+        Return texto.Text
+    End Function
 
     ''' <summary>
     ''' Runs accion, during which each CTE window the program opens modally gets the next of pasos (run
@@ -132,7 +139,8 @@ Public Class CTE_HETests
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
-        Visualizado(principal, "DB_HE")
+        ' The viewer shows the results' sum sign, beyond one byte, as it is.
+        Assert.Contains("∑A = 19,75", Visualizado(principal, "DB_HE"))
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         ' HE1: each value after its label, each wall a row of its orientation's table, then the table's results.
         Assert.Contains("Provincia: Lugo\par", documento)
