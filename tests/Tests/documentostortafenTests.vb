@@ -230,14 +230,17 @@ Public Class documentostortafenTests
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
                               "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: "}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: "}},
+                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par"}},
             {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
         Next
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
-            Premer(principal.Abrir("lb_documentacion", escrito.Key), escrito.Value(0))
+            Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
+            ' The minor works' certificate: its delegation chosen from its list.
+            If escrito.Key = "LinkLb_doc_7" Then CType(Programa.Control(f, "cb_delegacion"), ComboBox).SelectedItem = "Lugo"
+            Premer(f, escrito.Value(0))
             Dim documento As String = Xerado(escrito.Value(1))
             For Each texto As String In escrito.Value.Skip(3)
                 Assert.Contains(texto, documento)
