@@ -33,6 +33,7 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "control_fachadas"), "Fachada norte")
         Engadir(Programa.Control(f, "control_fachadas"), "Fachada sur")
         Engadir(Programa.Control(f, "Control_muros"), "Muro de soto")
+        Dim muro As String() = {"ccf_tipo_muro", "Ccf_tipo_impermeabilizacion", "Ccf_presencia_auga", "Ccf_coef_permeabilidade"}.Select(Function(n) Programa.Control(Programa.Control(f, "Control_muros"), n).Text).ToArray()
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
@@ -43,7 +44,11 @@ Public Class CTE_HSTests
         CTE_HETests.Visualizado(principal, "DB_HS_S1")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         Assert.Contains("Fachada sur", documento)
-        Assert.Contains("Muro de soto", documento)
+        ' The wall's values under the captions of its table; each section's heading before its text
+        Assert.Contains("{\b Muro}\cell\pard\intbl {\b Tipo de muro}\cell\pard\intbl {\b Tipo de impermeabilizaci\'f3n}\cell\pard\intbl {\b Presencia del agua}\cell\pard\intbl {\b Coeficiente de permeabilidad del terreno (cm/s)}\cell", documento)
+        Assert.Contains("Muro de soto\cell\pard\intbl " & String.Join("\cell\pard\intbl ", muro).Replace("ó", "\'f3") & "\cell", documento)
+        Assert.InRange(documento.IndexOf("Mantenimiento y conservaci\'f3n"), 0, documento.IndexOf("Se realizar\'e1n las operaciones de mantenimiento"))
+        Assert.InRange(documento.IndexOf("Control de la ejecuci\'f3n"), 0, documento.IndexOf("El control de la ejecuci\'f3n de las obras"))
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
@@ -112,6 +117,8 @@ Public Class CTE_HSTests
         Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell\pard\intbl 31,2\cell", documento)
+        ' What the window doesn't write leaves no line: no run of empty paragraphs before or after HS2's values
+        Assert.DoesNotMatch("(\\par\b\s*){3}", Text.RegularExpressions.Regex.Replace(documento, "\{\\\*[^{}]*\}", ""))
     End Sub
 
     ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
@@ -186,6 +193,8 @@ Public Class CTE_HSTests
         Dim zona As String = Programa.Control(c, "Ccf_zona_pluviometrica_promedios").Text
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
+        ' The facades' table has its column captions
+        Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase del entorno del edificio}\cell\pard\intbl {\b Grado de exposici\'f3n al viento}\cell", documento)
         Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
     End Sub
