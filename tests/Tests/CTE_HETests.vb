@@ -102,6 +102,8 @@ Public Class CTE_HETests
         principal.Novo_proxecto("Obra HE")
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Salón", "32")
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Cociña", "12")
+        ' HE4's climate zone I, as the new work's map gives it.
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Localizacion SET valor_zona_climatica_CTE = ?", 1)
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.IsType(Of CTE.Form_DB_HE)(f)
         Dim ficha As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
@@ -112,6 +114,8 @@ Public Class CTE_HETests
         Programa.Control(f, "tbArea").Text = "7,25"
         Programa.Control(f, "tbTransmitancia").Text = "0,43"
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
+        ' Lugo, a provincial capital: its zone D1 comes from the table.
+        CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
         ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
@@ -140,7 +144,10 @@ Public Class CTE_HETests
         Assert.Contains("Muro en contacto con el aire\cell\pard\intbl \fs16 12,50\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 7,63\cell", documento)
         Assert.Contains("Muro en contacto con espacios no habitables\cell\pard\intbl \fs16 7,25\cell\pard\intbl \fs16 0,43\cell", documento)
         Assert.Contains("UMm = 0,54\cell", documento)
-        Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell", documento)
+        Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
+        ' Zone D1's limits (DB-HE 1, table D.2.9): UMlim beside the north walls' UMm, and UHlim of the north windows, 0 to 10 % of the facade.
+        Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 0,54\cell\pard\intbl \fs16 0,66\cell", documento)
+        Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 \cell\pard\intbl \fs16 3,5\cell", documento)
         ' HE4 does not apply: its labels are left out with its values.
         Assert.DoesNotContain("Total demanda", documento)
         ' A row per room in each HE3 table, under the headings: the kitchen's calculation row has its own Em and VEEI.
@@ -155,9 +162,19 @@ Public Class CTE_HETests
         For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_si", "quavirix_componentes_bombas_caudal_nominal_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
+        CType(Programa.Control(f, "ccf_db_HE4_criterios_demanda"), ComboBox).SelectedIndex = 0
+        Dim criterios As Control = Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1")
+        Premer(criterios, "LinkLabel_Engadir_Criterio_demanda")
+        CType(Programa.Control(criterios, "ccf_DB_HE4_criterio_demanda"), ComboBox).SelectedIndex = 1
+        Programa.Control(criterios, "tb_num_unidades").Text = "4"
+        CType(Programa.Control(f, "quavirix_DB_HE4_fuente_general"), RadioButton).Checked = True
+        ' Four people of a block of flats, 22 l a day each (DB-HE 4, table 3.1): 88 l, under 5000 l in zone I with general back-up, 30 %.
+        Assert.Equal("88", Programa.Control(f, "tb_total_demanda_60_grados").Text)
+        Assert.Equal("30", Programa.Control(f, "tb_contribucion_minima").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("{\b Condiciones generales}", documento)
+        Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
