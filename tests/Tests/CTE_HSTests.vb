@@ -89,6 +89,7 @@ Public Class CTE_HSTests
         Assert.Matches("SE-A\. Acero}\\par [A-Z]", documento)
         Assert.DoesNotContain("Cimientos", documento)
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
+        Assert.DoesNotContain("\trowd", documento)
     End Sub
 
     <Fact>
