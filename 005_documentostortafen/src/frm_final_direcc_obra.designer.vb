@@ -465,7 +465,7 @@ Partial Class frm_final_direcc_obra
         Me.Control_lista_axentes_constructor.Name = "Control_lista_axentes_constructor"
         Me.Control_lista_axentes_constructor.RightToLeft = CType(resources.GetObject("Control_lista_axentes_constructor.RightToLeft"), System.Windows.Forms.RightToLeft)
         Me.Control_lista_axentes_constructor.Size = CType(resources.GetObject("Control_lista_axentes_constructor.Size"), System.Drawing.Size)
-        Me.Control_lista_axentes_constructor.Size_panel = New System.Drawing.Size(528, 24)
+        Me.Control_lista_axentes_constructor.Size_panel = New System.Drawing.Size(528, 26)
         Me.Control_lista_axentes_constructor.TabIndex = CType(resources.GetObject("Control_lista_axentes_constructor.TabIndex"), Integer)
         Me.Control_lista_axentes_constructor.Visible = CType(resources.GetObject("Control_lista_axentes_constructor.Visible"), Boolean)
         '
@@ -491,7 +491,7 @@ Partial Class frm_final_direcc_obra
         Me.Control_lista_axentes_cliente.Name = "Control_lista_axentes_cliente"
         Me.Control_lista_axentes_cliente.RightToLeft = CType(resources.GetObject("Control_lista_axentes_cliente.RightToLeft"), System.Windows.Forms.RightToLeft)
         Me.Control_lista_axentes_cliente.Size = CType(resources.GetObject("Control_lista_axentes_cliente.Size"), System.Drawing.Size)
-        Me.Control_lista_axentes_cliente.Size_panel = New System.Drawing.Size(528, 26)
+        Me.Control_lista_axentes_cliente.Size_panel = New System.Drawing.Size(528, 24)
         Me.Control_lista_axentes_cliente.TabIndex = CType(resources.GetObject("Control_lista_axentes_cliente.TabIndex"), Integer)
         Me.Control_lista_axentes_cliente.Visible = CType(resources.GetObject("Control_lista_axentes_cliente.Visible"), Boolean)
         '

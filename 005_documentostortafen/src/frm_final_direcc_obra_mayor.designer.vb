@@ -394,12 +394,12 @@ Partial Class frm_final_direcc_obra_mayor
         Me.Control_lista_axentes_constructor.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_constructor.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
-        Me.Control_lista_axentes_constructor.Location = New System.Drawing.Point(250, 224)
+        Me.Control_lista_axentes_constructor.Location = New System.Drawing.Point(250, 314)
         Me.Control_lista_axentes_constructor.Modificado = False
         Me.Control_lista_axentes_constructor.Name = "Control_lista_axentes_constructor"
         Me.Control_lista_axentes_constructor.Size = New System.Drawing.Size(528, 42)
-        Me.Control_lista_axentes_constructor.Size_panel = New System.Drawing.Size(528, 24)
-        Me.Control_lista_axentes_constructor.TabIndex = 398
+        Me.Control_lista_axentes_constructor.Size_panel = New System.Drawing.Size(528, 26)
+        Me.Control_lista_axentes_constructor.TabIndex = 399
         '
         'Control_lista_axentes_cliente
         '
@@ -408,12 +408,12 @@ Partial Class frm_final_direcc_obra_mayor
         Me.Control_lista_axentes_cliente.Idioma = Idiomas.IdiomasUtilidades.Idiomas.espanol
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_eliminar = New System.Drawing.Point(440, 26)
         Me.Control_lista_axentes_cliente.Localizacion_Lkl_engadir = New System.Drawing.Point(350, 26)
-        Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 314)
+        Me.Control_lista_axentes_cliente.Location = New System.Drawing.Point(250, 224)
         Me.Control_lista_axentes_cliente.Modificado = False
         Me.Control_lista_axentes_cliente.Name = "Control_lista_axentes_cliente"
         Me.Control_lista_axentes_cliente.Size = New System.Drawing.Size(528, 42)
-        Me.Control_lista_axentes_cliente.Size_panel = New System.Drawing.Size(528, 26)
-        Me.Control_lista_axentes_cliente.TabIndex = 399
+        Me.Control_lista_axentes_cliente.Size_panel = New System.Drawing.Size(528, 24)
+        Me.Control_lista_axentes_cliente.TabIndex = 398
         '
         'Control_lista_axentes_arquitecto_tecnico
         '

@@ -228,9 +228,9 @@ Public Class documentostortafenTests
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
                               "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a "}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: "}},
+                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par"}},
+                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
@@ -240,6 +240,12 @@ Public Class documentostortafenTests
             Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
             ' The minor works' certificate: its delegation chosen from its list.
             If escrito.Key = "LinkLb_doc_7" Then CType(Programa.Control(f, "cb_delegacion"), ComboBox).SelectedItem = "Lugo"
+            ' The certificates: a client put in the list beside "Clientes" is the owner.
+            If escrito.Key = "LinkLb_doc_6" OrElse escrito.Key = "LinkLb_doc_7" Then
+                Dim clientes As Control = Programa.Control(f, "WinLabel6")
+                Assert.Equal("Clientes", clientes.Text)
+                clientes.Parent.Controls.OfType(Of Agentes.Control_lista_axentes)().First(Function(c) c.Top = clientes.Top).Engadir_elemento(New Agentes.Clase_estructuras_axente.Estructura_axente With {.axente = New Agentes.Agente With {.nombre = "Xoan", .apellidos = "Pena Sar"}})
+            End If
             Premer(f, escrito.Value(0))
             Dim documento As String = Xerado(escrito.Value(1))
             For Each texto As String In escrito.Value.Skip(3)
