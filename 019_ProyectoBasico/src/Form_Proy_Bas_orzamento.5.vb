@@ -405,7 +405,7 @@ Partial Public Class Form_Proy_Bas_orzamento
 otro_mas:
         Next
         capitulo_ = ""
-        For i As Integer = 43 To 61
+        For i As Integer = 43 To 60
             'PRIMERO CREAMOS A PARTICIÓN DA CADEA QUE VAI XERANDO CAPITULOS
             If "" = array_textbox(i).textbox.Text Or "0" = array_textbox(i).textbox.Text Then
                 GoTo otro_mas1
@@ -418,7 +418,7 @@ otro_mas:
             End If
 otro_mas1:
         Next
-        For i As Integer = 62 To 63
+        For i As Integer = 61 To 63
             'PRIMERO CREAMOS A PARTICIÓN DA CADEA QUE VAI XERANDO CAPITULOS
             If "" = array_textbox(i).textbox.Text Or "0" = array_textbox(i).textbox.Text Then
                 GoTo otro_mas2

@@ -202,7 +202,8 @@ Public Class ProyectoBasicoTests
         Caixa(f, "Txt_p_01").Text = "31"
         Caixa(f, "Txt_p_02").Text = "63"
         Caixa(f, "Txt_p_43").Text = "4"
-        Caixa(f, "Txt_p_44").Text = "2"
+        Caixa(f, "Txt_p_44").Text = "1"
+        Caixa(f, "Txt_p_61_bis").Text = "1"
         Assert.Equal("31000", Caixa(f, "tb1").Text)
         Premer(f, "btn_grabar_datos")
 
@@ -222,10 +223,10 @@ Public Class ProyectoBasicoTests
         Assert.Matches("I.V.A.: 21 % = [0-9,.]+ \\'80\\par", documento)
         Assert.Matches("\(P.E.M.\): [0-9,.]+ \\'80\\par", documento)
         Assert.Matches("143990 \\'80\\par\s*}", documento)
-        ' The title first; each non-empty block under its window caption, the empty one (quality control) without it; no run of empty lines
+        ' The title first; each non-empty block under its window caption, residues in the quality-control block as the window sums them; no run of empty lines
         Assert.InRange(documento.IndexOf("{\b Presupuesto}\par"), 0, documento.IndexOf("{\b Edificaci\'f3n}\par  \par "))
         Assert.InRange(documento.IndexOf("Indicadores \tab 4000"), 0, documento.IndexOf("{\b Urbanizaci\'f3n}\par  \par ACONDICIONAMIENTO"))
-        Assert.DoesNotContain("Control de calidad y seguridad y salud", documento)
+        Assert.InRange(documento.IndexOf("Contenciones \tab 1000"), 0, documento.IndexOf("{\b Control de calidad y seguridad y salud}\par Gestión de residuos \tab 1000"))
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
     End Sub
 
