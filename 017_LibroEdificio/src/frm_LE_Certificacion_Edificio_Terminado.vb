@@ -88,18 +88,14 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     'Creamos un indicador que nos dice si ha habido modificaciones en el formulario
     Public Event eventoControlCapitulo As eventoControlCapituloEventHandler
 
-    ''' <summary>
-    ''' The seven colours have no initializer, so each starts as Color.Empty, whose alpha is zero
-    ''' and so draws nothing. Painting with one before it is assigned gives no visible colour and
-    ''' raises no error.
-    ''' </summary>
-    Dim _colorA As System.Drawing.Color
-    Dim _colorB As System.Drawing.Color
-    Dim _colorC As System.Drawing.Color
-    Dim _colorD As System.Drawing.Color
-    Dim _colorE As System.Drawing.Color
-    Dim _colorF As System.Drawing.Color
-    Dim _colorG As System.Drawing.Color
+    ' Colores de la escala de la etiqueta energética, de verde (A) a rojo (G)
+    Dim _colorA As System.Drawing.Color = System.Drawing.Color.FromArgb(0, 150, 64)
+    Dim _colorB As System.Drawing.Color = System.Drawing.Color.FromArgb(80, 176, 72)
+    Dim _colorC As System.Drawing.Color = System.Drawing.Color.FromArgb(191, 215, 48)
+    Dim _colorD As System.Drawing.Color = System.Drawing.Color.FromArgb(255, 242, 0)
+    Dim _colorE As System.Drawing.Color = System.Drawing.Color.FromArgb(252, 185, 19)
+    Dim _colorF As System.Drawing.Color = System.Drawing.Color.FromArgb(243, 112, 33)
+    Dim _colorG As System.Drawing.Color = System.Drawing.Color.FromArgb(237, 28, 36)
 
     ''' <summary>
     ''' The three connections are Public fields with no initializer, so each is Nothing until

@@ -185,13 +185,8 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Private checks_edificio(15) As CheckBox
     Private combos_edificio(15) As controles.control_combo_flat
 
-    ''' <summary>
-    ''' All seven names share this As clause, so each is a Color structure starting as Color.Empty.
-    ''' Color.Empty.IsEmpty is True, but Color.FromArgb(0, 0, 0, 0).IsEmpty is False and the two are
-    ''' not Equal. Use IsEmpty to detect an unassigned color, not a comparison with a zero ARGB
-    ''' value.
-    ''' </summary>
-    Private _colorA, _colorB, _colorC, _colorD, _colorE, _colorF, _colorG As Color
+    ' Colores de la escala de la etiqueta energética, de verde (A) a rojo (G)
+    Private _colorA As Color = Color.FromArgb(0, 150, 64), _colorB As Color = Color.FromArgb(80, 176, 72), _colorC As Color = Color.FromArgb(191, 215, 48), _colorD As Color = Color.FromArgb(255, 242, 0), _colorE As Color = Color.FromArgb(252, 185, 19), _colorF As Color = Color.FromArgb(243, 112, 33), _colorG As Color = Color.FromArgb(237, 28, 36)
     ' tipo de edificación
     Private _tipo_edif As Integer
     ' numera de la tabla - fases

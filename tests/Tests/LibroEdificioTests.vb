@@ -196,6 +196,10 @@ Public Class LibroEdificioTests
             Marcar(f, "ck_viv_cal_1")
             Programa.Control(f, "ccf_viv_1").Text = "F"
             Assert.Equal("D", Programa.Control(f, "lb_certificacion_etiqueta_simplificada").Text)
+            ' The class in its colour on the energy label's scale (D yellow), and option 2's cooling "D" on its caption's row (as many rows shown above it as above option 1's)
+            Assert.Equal(Drawing.Color.FromArgb(255, 242, 0), Programa.Control(f, "lb_certificacion_etiqueta_simplificada").BackColor)
+            Dim fila = Function(n As String) Programa.Control(f, n).Parent.Controls.Cast(Of Control)().Count(Function(x) x.Visible AndAlso x.Top < Programa.Control(f, n).Top)
+            Assert.Equal(fila("lb_Panel1_opcion1_9"), fila("lb_Panel1_opcion2_09"))
             Boton(f, "btn_Grabar")
 
             f = principal.Volver_abrir("lb_final_obra", c(0))
