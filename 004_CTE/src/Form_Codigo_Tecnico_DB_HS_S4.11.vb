@@ -338,6 +338,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         End If
 
         If Quavirix_P90_01_Si.Checked Then
+            Texto_xml = Texto_xml & "<db_hs_s4_7_titulo>" & leer_arquivo_resx("db_hs_s4_7_titulo", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_7_titulo>"
             Texto_xml = Texto_xml & "<db_hs_s4_7_01>" & leer_arquivo_resx("db_hs_s4_7_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_7_01>"
         End If
 

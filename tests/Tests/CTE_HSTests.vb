@@ -182,6 +182,24 @@ Public Class CTE_HSTests
         Assert.Contains("\intbl Lavadoiro\cell", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
+        ' The mechanical extraction ducts' paragraphs under their own heading
+        Assert.InRange(documento.IndexOf("{\b Conductos de extracci\'f3n para ventilaci\'f3n mec\'e1nica}"), 0, documento.IndexOf("Cada conducto de extracci\'f3n, salvo"))
+    End Sub
+
+    <Fact>
+    Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
+        principal.Novo_proxecto("Obra HS4")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si"}
+            CType(Programa.Control(f, resposta), RadioButton).Checked = True
+        Next
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S4")
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf"))
+        Assert.Equal(1, documento.Split({"{\b Dise\'f1o}"}, StringSplitOptions.None).Length - 1)
+        Assert.Equal(1, documento.Split({"compuesta de una acometida"}, StringSplitOptions.None).Length - 1)
+        Assert.InRange(documento.IndexOf("{\b Mantenimiento y conservaci\'f3n}"), 0, documento.IndexOf("En cuanto al mantenimiento"))
     End Sub
 
     <Fact>
