@@ -514,7 +514,7 @@ Partial Public Class Control_fachadas
         Dim zona_eolica As Integer = Ccf_zona_eolica.SelectedIndex
         Dim altura As Integer = Ccf_altura_edificio.SelectedIndex
         Dim zona_pluviometrica As Integer = Ccf_zona_pluviometrica_promedios.SelectedIndex
-        If terreo > -1 Then Txt_entorno_edificio.Text = If(terreo <= 2, "E0", "E1")
+        If terreo > -1 Then Txt_entorno_edificio.Text = If(terreo <= 2, "E0", "E1") : _elementos.Fachadas(_posicion_control_actual).sClase_de_entorno = Txt_entorno_edificio.Text
         If terreo > -1 And zona_eolica > -1 And altura > -1 Then
             Dim v As Integer = If(terreo <= 2, Exposicion_E0(altura, zona_eolica), Exposicion_E1(altura, zona_eolica))
             Txt_grado_de_exposicion_ao_vento.Text = "V" & v

@@ -442,6 +442,12 @@ Partial Public Class Control_muros
         End If
     End Sub
 
+    Private Sub Txt_condicions_muro_CTE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_condicions_muro_CTE.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Muros Is Nothing Then
+            _elementos.Muros(_posicion_control_actual).sCondicions_do_muro = Txt_condicions_muro_CTE.Text
+        End If
+    End Sub
+
 #End Region
 
 #Region "Links de axuda"

@@ -482,6 +482,12 @@ Partial Public Class Control_solos
         End If
     End Sub
 
+    Private Sub Txt_condicions_solo_CTE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_condicions_solo_CTE.TextChanged
+        If _posicion_control_actual > -1 And Not _elementos.Solos Is Nothing Then
+            _elementos.Solos(_posicion_control_actual).sCondicions_do_solo = Txt_condicions_solo_CTE.Text
+        End If
+    End Sub
+
 
     ''' <summary>
     ''' Shows the same embedded help text as Lkl_2_2_1, but with a localized title instead of a

@@ -34,12 +34,18 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "control_fachadas"), "Fachada sur")
         Engadir(Programa.Control(f, "Control_muros"), "Muro de soto")
         Dim muro As String() = {"ccf_tipo_muro", "Ccf_tipo_impermeabilizacion", "Ccf_presencia_auga", "Ccf_coef_permeabilidade"}.Select(Function(n) Programa.Control(Programa.Control(f, "Control_muros"), n).Text).ToArray()
+        ' A floor of type II on a sub-base: its conditions C3+D1
+        Engadir(Programa.Control(f, "Control_solos"), "Solera")
+        CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_solo"), ComboBox).SelectedIndex = 1
+        CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
         Assert.Equal("Muro de soto", BD_temporal.Ler(principal.P(), "SELECT Nome_muro FROM DB_HS_Muros").Rows(0)(0))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
         Assert.Equal({"Fachada norte", "Fachada sur"}, Textos(Programa.Control(f, "control_fachadas"), "Txt_Nome_elemento"))
+        Dim condicions As String() = {Programa.Control(f, "Txt_condicions_muro_CTE").Text, Programa.Control(Programa.Control(f, "Control_solos"), "Txt_condicions_solo_CTE").Text}
+        Assert.Equal({"I2+D1+D5", "C3+D1"}, condicions)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S1")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
@@ -47,6 +53,9 @@ Public Class CTE_HSTests
         ' The wall's values under the captions of its table; each section's heading before its text
         Assert.Contains("{\b Muro}\cell\pard\intbl {\b Tipo de muro}\cell\pard\intbl {\b Tipo de impermeabilizaci\'f3n}\cell\pard\intbl {\b Presencia del agua}\cell\pard\intbl {\b Coeficiente de permeabilidad del terreno (cm/s)}\cell", documento)
         Assert.Contains("Muro de soto\cell\pard\intbl " & String.Join("\cell\pard\intbl ", muro).Replace("ó", "\'f3") & "\cell", documento)
+        ' The wall's and the floor's conditions as the window shows them
+        Assert.Contains("\pard\intbl " & condicions(0) & "\cell\row", documento)
+        Assert.Contains("\pard\intbl " & condicions(1) & "\cell\row", documento)
         Assert.InRange(documento.IndexOf("Mantenimiento y conservaci\'f3n"), 0, documento.IndexOf("Se realizar\'e1n las operaciones de mantenimiento"))
         Assert.InRange(documento.IndexOf("Control de la ejecuci\'f3n"), 0, documento.IndexOf("El control de la ejecuci\'f3n de las obras"))
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
@@ -203,8 +212,10 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Dim c As Control = Programa.Control(f, "control_fachadas")
         Engadir(c, "Fachada norte")
+        ' A new facade in the same setting as the one before it
+        Engadir(c, "Fachada este")
         Engadir(c, "Fachada sur")
-        ' The second facade: terrain IV (setting E1), wind zone C, 16-40 m high, rain zone II
+        ' The third facade: terrain IV (setting E1), wind zone C, 16-40 m high, rain zone II
         For Each lista_indice As Object() In {({"Ccf_tipo_terreo", 4}), ({"Ccf_zona_eolica", 2}), ({"Ccf_altura_edificio", 1}), ({"Ccf_zona_pluviometrica_promedios", 1}), ({"Ccf_grao_impermeabilidade", 3})}
             CType(Programa.Control(c, CStr(lista_indice(0))), ComboBox).SelectedIndex = CInt(lista_indice(1))
         Next
@@ -214,6 +225,7 @@ Public Class CTE_HSTests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         ' The facades' table has its column captions
         Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase del entorno del edificio}\cell\pard\intbl {\b Grado de exposici\'f3n al viento}\cell", documento)
+        Assert.Matches("Fachada este\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl E0\\cell", documento)
         Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
     End Sub
