@@ -514,7 +514,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Label17.Name = "Label17"
             Me.Label17.Size = New System.Drawing.Size(54, 20)
             Me.Label17.TabIndex = 165
-            Me.Label17.Text = "Secor:"
+            Me.Label17.Text = "Sector:"
             Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
             '
             'Txt_P28_situacion_sector_05

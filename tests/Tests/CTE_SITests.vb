@@ -70,6 +70,8 @@ Public Class CTE_SITests
         Assert.Equal("Residencial vivienda", Programa.Control(f, "Txt_P28_uso_sector").Text)
         Assert.Equal("Sobre rasante, altura de evacuación hasta 15 m", Programa.Control(f, "Txt_P28_situacion_sector_03").Text)
         CType(Programa.Control(f, "Quavirix_P28_01_Taboa_3_1_e_3_2"), RadioButton).Checked = True
+        ' The tables' method shows the sectors list and the tables' panel.
+        Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Scs").Visible And Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Tab_P29").Visible)
         For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}),
                                               ({"Txt_P28_05_Alt_H", "3"}), ({"Txt_P28_06_Sup_Tot_envolvente", "400"}), ({"Txt_P28_08_Den_Car_lume", "650"})}
             Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
@@ -86,6 +88,7 @@ Public Class CTE_SITests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.Equal("93", Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
         Assert.Equal("R 60", Programa.Control(f, "Ccf_P28_03_Resistencia_03").Text)
+        Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Tab_P29").Visible)
         Gardar(f)
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
@@ -211,6 +214,7 @@ Public Class CTE_SITests
         Gardar(f)
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         CType(Programa.Control(f, "Quavirix_P28_02_tempo_equivalente"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Cal_P29").Visible And Programa.Control(f, "Txt_P28_10_Tem_Equ_Exp_lume_proxecto").Visible)
         Dim tempos As New List(Of String)
         For Each sector_carga_proxecto As String() In {({"0", "650", "90"}), ({"1", "50", "30"})}
             CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).Seleccionar_sector = CInt(sector_carga_proxecto(0))
