@@ -108,6 +108,9 @@ Public Class CTE_SITests
         Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
         Assert.DoesNotContain("una \'fanica salida", documento)
+        ' The occupancy heading before its table; no run of more than two empty lines, ignorable groups aside.
+        Assert.InRange(documento.IndexOf("C\'e1lculo de la ocupaci\'f3n"), 0, documento.IndexOf("{\b Recinto}\cell"))
+        Assert.DoesNotMatch("(\\par(?![a-z])\s*){4}", documento.Replace("{\*\grupo \row }", ""))
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
