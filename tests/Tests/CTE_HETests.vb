@@ -113,6 +113,11 @@ Public Class CTE_HETests
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Localizacion SET valor_zona_climatica_CTE = ?", 1)
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.IsType(Of CTE.Form_DB_HE)(f)
+        ' Nothing answered yet: no HE3 or HE4 heading or caption, and no run of more than two empty lines.
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Dim texto As String = Visualizado(principal, "DB_HE")
+        Assert.DoesNotMatch("HE 3|HE 4|Descripción de los locales", texto)
+        Assert.DoesNotMatch("\n(\s*\n){3}", texto)
         Dim ficha As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
         Fila(ficha, 0, "Muro norte", 0)
         Programa.Control(f, "tbArea").Text = "12,5"
@@ -144,8 +149,12 @@ Public Class CTE_HETests
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         ' The viewer shows the results' sum sign, beyond one byte, as it is.
-        Assert.Contains("∑A = 19,75", Visualizado(principal, "DB_HE"))
+        texto = Visualizado(principal, "DB_HE")
+        Assert.Contains("∑A = 19,75", texto)
+        Assert.DoesNotMatch("HE 4|\n(\s*\n){3}", texto)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        ' The groups' rows are ignorable RTF groups, not thin table rows.
+        Assert.DoesNotContain("\trrh-10", documento)
         ' HE1: each value after its label, each wall a row of its orientation's table, then the table's results.
         Assert.Contains("Provincia: Lugo\par", documento)
         Assert.Contains("Humedad relativa exterior en enero: 86 %\par", documento)
@@ -180,6 +189,7 @@ Public Class CTE_HETests
         Assert.Equal("88", Programa.Control(f, "tb_total_demanda_60_grados").Text)
         Assert.Equal("30", Programa.Control(f, "tb_contribucion_minima").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.DoesNotMatch("\n(\s*\n){3}", Visualizado(principal, "DB_HE"))
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("{\b Condiciones generales}", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
