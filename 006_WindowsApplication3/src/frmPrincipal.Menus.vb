@@ -225,6 +225,10 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub MenuItemArquivoInicio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemArquivoInicio.Click
         cierra_form_actual()
+        oConexion_Proyecto = Nothing
+        ruta_proyectos = ""
+        id_proyecto = 0
+        nombre_proy = ""
         Panel_botones.Visible = False
         Panel_inicio.Visible = True
         MenuItemElementosObra.Visible = False

@@ -304,6 +304,8 @@ Public Class ProgramaTests
         CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
         Assert.Equal("&Arquivo", f.Menu.MenuItems(0).Text)
         Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
+        Assert.Equal("Proxecto", Control(f.ofrm_menu_inicio, "Lbl_titulo").Text)
+        Assert.Equal("XENERALIDADES", Control(Control(f.ofrm_menu_Proy_Bas, "CollapsiblePanel_definicion"), "Lbl_titulo").Text)
         Dim aviso As String = Nothing
         principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
                                                                   If TypeOf x Is forms_comunes.form_modificar_proxecto Then aviso = Control(x, "lbl_info").Text
@@ -320,6 +322,10 @@ Public Class ProgramaTests
         Assert.True(Elemento("MenuItemFerramentasIdiomaGalego").Checked)
         Assert.False(Elemento("MenuItemFerramentasIdiomaEspanol").Checked)
         Assert.Equal(Idiomas.IdiomasUtilidades.Idiomas.galego, CType(Control(f.m_frm_actual, "Control_agentes1"), Agentes.Control_agentes).Idioma)
+        ' Back at the start screen no project is current: a language chosen there leaves the last one's alone.
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("galego", BD_temporal.Ler(p, "SELECT Idioma FROM Idioma_Proyecto").Rows(0)(0))
     End Sub
 
     <Fact>
