@@ -367,6 +367,8 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
     ''' The location on the map (018): its province and municipality fill the work's address.
     ''' </summary>
     Private Sub btn_Situacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Situacion.Click
+        form_mapa.add_dir_idiomas(dir_idiomas)
+        form_mapa.cargar_idioma(idioma())
         If form_mapa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             lbl_provincia.Text = form_mapa.txt_provincia.Text
             lbl_valor_municipio.Text = form_mapa.cbx_municipio.Text

@@ -223,6 +223,8 @@ Partial Public Class form_modificar_proxecto
   ''' </summary>
   Private Sub Control_ir_a_01_Evento_click_co_rato()
     Dim mapa As New Mapas.form_mapa(conexionCat, conexionP, conexionG, True)
+    mapa.add_dir_idiomas(dir_idiomas)
+    mapa.cargar_idioma(idioma())
     If mapa.ShowDialog(Me) = DialogResult.OK Then
       txt_provincia_proxecto.Text = mapa.txt_provincia.Text
       txt_concello_proxecto.Text = mapa.cbx_municipio.Text

@@ -47,7 +47,11 @@ Public Class MapasTests
             Assert.Equal(2, CInt(l("valor_zona_climatica_CTE")))
             Assert.Equal("D", l("zona_temp_grados_dia"))
 
+            ' In Galician the map speaks Galician, its hint too.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             Obra_no_mapa(principal, "Obra na Estrada", 114, 111)
+            Dim tipo As Object = GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f)
+            Assert.Equal("Prema co rato sobre a localización da obra no mapa", Programa.Control(CType(tipo, WindowsApplication3.FormTipoObra).form_mapa, "lbl_info").Text)
             d = BD_temporal.Ler(principal.P(), "SELECT provincia, municipio FROM Datos_Proyecto")
             Assert.Equal("Pontevedra", d.Rows(0)("provincia"))
             Assert.Equal("Pontevedra", d.Rows(0)("municipio"))
