@@ -149,6 +149,15 @@ Public Class documentostortafenTests
     End Sub
 
     <Fact>
+    Public Sub O_certificado_final_da_obra_menor_abre_en_galego()
+        principal.Novo_proxecto("Obra menor")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_7")
+        Assert.Equal("Certificación final da dirección da obra (menor)", Programa.Control(f, "Label187").Text)
+        Assert.Equal("Data de remate da obra:", Programa.Control(f, "lb_fecha_finalizacion").Text)
+    End Sub
+
+    <Fact>
     Public Sub A_factura_de_honorarios_nomea_o_cliente_unha_vez_e_garda_o_seu_numero()
         principal.Novo_proxecto("Obra facturada")
         Dim p As OleDb.OleDbConnection = principal.P()
