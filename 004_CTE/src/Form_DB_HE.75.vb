@@ -1177,6 +1177,8 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Sub Control_ir_a_AlturaLocalidad_Evento_click_co_rato() Handles Control_ir_a_AlturaLocalidad.Evento_click_co_rato
         Dim f As New Mapas.form_mapa(oconn_CAT, oconn_P, oconn_G, True)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If f.ShowDialog(Me) = DialogResult.OK Then tb_altura_localidad.Text = CInt(f.dValorAltura)
         f.Dispose()
     End Sub
@@ -1187,6 +1189,8 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Sub Link_zona_climatica_DB_HE_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_zona_climatica_DB_HE.LinkClicked
         Dim f As New Mapas.form_mapa(oconn_CAT, oconn_P, oconn_G, True)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If f.ShowDialog(Me) = DialogResult.OK Then calcular_zona_climatica()
         f.Dispose()
     End Sub

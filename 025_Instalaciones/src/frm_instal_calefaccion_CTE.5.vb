@@ -450,6 +450,8 @@ Partial Public Class frm_instal_calefaccion_CTE
 
     Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
         Dim mapa As New Mapas.form_mapa(oConn_Cat, oConn_P, oConn_G, True)
+        mapa.add_dir_idiomas(dir_idiomas)
+        mapa.cargar_idioma(idioma())
         If mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             cargar_temperaturas_de_la_bd()
             modificado = True
