@@ -158,6 +158,9 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_SituacionJuridica")
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
+        ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
+        Assert.DoesNotContain("mem_texto_rtf_mem", texto)
+        Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
     End Sub
@@ -235,6 +238,8 @@ Public Class LibroEdificioTests
         ' Each waste is a table row, a cell for its code, description, quantity and volume.
         Assert.Matches("\\trowd[^ ]* 17 02 01\\cell Madera\.\\cell 58,5\\cell 4,25\\cell ", texto)
         Assert.Matches("\\trowd[^ ]* 17 01 01\\cell Hormig\\'F3n\.\\cell 731\\cell 12\\cell ", texto)
+        ' No agents and no typed texts: their marks leave no empty lines around the table.
+        Assert.DoesNotMatch("(\\par\s*){3}", texto)
         ' Visualizar shows the rows' cells apart
         Boton(f, "Btn_visualizar")
         Assert.Contains("17 01 01" & vbTab & "Hormigón." & vbTab & "731" & vbTab & "12", Visualizado())
