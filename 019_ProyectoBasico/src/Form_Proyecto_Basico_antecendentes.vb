@@ -269,6 +269,7 @@ Public Class Form_Proyecto_Basico_antecendentes
 
         cadena_informe = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         cadena_informe = cadena_informe & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?>" & "<informe>"
+        cadena_informe = cadena_informe & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_antecedentes", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
         ' If neither option is checked, no parcelling element is written. The number and the plan
         ' date are written only for "Si".

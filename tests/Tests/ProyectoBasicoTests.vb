@@ -304,6 +304,12 @@ Public Class ProyectoBasicoTests
         Assert.Contains("P-12", documento)
         Assert.Contains("Ana Pena", documento)
         Assert.Contains("Vivenda de 1960", documento)
+        Assert.Matches("\\b Antecedentes\s*\\par", documento)
+        ' With no parcelling and no earlier works their marks stay unwritten and leave no empty lines.
+        CType(Caixa(f, "Quavirix_01_No"), RadioButton).Checked = True
+        CType(Caixa(f, "Quavirix_02_No"), RadioButton).Checked = True
+        Premer(f, "btn_grabar_datos")
+        Assert.DoesNotMatch("(\\par\s*){3}", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes"))
     End Sub
 
     <Fact>
