@@ -155,13 +155,14 @@ Partial Public Class frm_LE_Xestion_Residuos
                 linea += "<medidas>"
                 ' Placeholder only. After the RTF is generated, it is swapped for the contents of
                 ' TextControl_015, so the string must stay identical to buscar(0) below.
-                linea += "mem_texto_rtf_mem1"
+                If TextControl_015.TextControl.Text.Trim() <> "" Then linea += "mem_texto_rtf_mem1"
                 linea += "</medidas>"
 
                 '----------------------------
                 ' "LUGAR"
                 '-----------------------------
-                linea += "<lugares>mem_texto_rtf_mem2"
+                linea += "<lugares>"
+                If TextControl_012.TextControl.Text.Trim() <> "" Then linea += "mem_texto_rtf_mem2"
                 linea += "</lugares>"
 
                 '----------------------------
@@ -178,12 +179,12 @@ Partial Public Class frm_LE_Xestion_Residuos
                 'FINANCIACIÓN
                 '-----------------------------
                 linea += "<financiacion>"
-                linea += "mem_texto_rtf_mem3"
+                If TextControl_013.TextControl.Text.Trim() <> "" Then linea += "mem_texto_rtf_mem3"
                 linea += "</financiacion>"
 
                 ' "PROCEDIMIENTO "
                 linea += "<procedimiento>"
-                linea += "mem_texto_rtf_mem4"
+                If TextControl_014.TextControl.Text.Trim() <> "" Then linea += "mem_texto_rtf_mem4"
                 linea += "</procedimiento>"
                 '-----------------------------
                 linea += "<nome_obra>" & _ProyectoNombre & "</nome_obra>"
