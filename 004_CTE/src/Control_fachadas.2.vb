@@ -509,12 +509,11 @@ Partial Public Class Control_fachadas
     ' of impermeability of the selected facade.
     Private Sub actualizar_control()
         If _elementos.Fachadas Is Nothing Or _posicion_control_actual < 0 Then Exit Sub
-        Dim f As Tipos_de_datos.Estructuras.Item_fachada = _elementos.Fachadas(_posicion_control_actual)
         Dim terreo As Integer = Ccf_tipo_terreo.SelectedIndex
         Dim zona_eolica As Integer = Ccf_zona_eolica.SelectedIndex
         Dim altura As Integer = Ccf_altura_edificio.SelectedIndex
         Dim zona_pluviometrica As Integer = Ccf_zona_pluviometrica_promedios.SelectedIndex
-        If terreo > -1 Then Txt_entorno_edificio.Text = If(terreo <= 2, "E0", "E1") : _elementos.Fachadas(_posicion_control_actual).sClase_de_entorno = Txt_entorno_edificio.Text
+        If terreo > -1 Then Txt_entorno_edificio.Text = If(terreo <= 2, "E0", "E1")
         If terreo > -1 And zona_eolica > -1 And altura > -1 Then
             Dim v As Integer = If(terreo <= 2, Exposicion_E0(altura, zona_eolica), Exposicion_E1(altura, zona_eolica))
             Txt_grado_de_exposicion_ao_vento.Text = "V" & v
@@ -522,6 +521,14 @@ Partial Public Class Control_fachadas
                 Txt_grao_impermeabilidade_CTE.Text = CStr(Grao_minimo(v - 1, zona_pluviometrica))
             End If
         End If
+        ' Kept in the facade even when a box or combo already showed it for the one before, as on loading
+        With _elementos.Fachadas(_posicion_control_actual)
+            .sZona_pluviometrica = CStr(Ccf_zona_pluviometrica_promedios.SelectedItem)
+            .sGrao_de_impermeabilidade = CStr(Ccf_grao_impermeabilidade.SelectedItem)
+            .sClase_de_entorno = Txt_entorno_edificio.Text
+            .sGrao_de_exposicion_ao_vento = Txt_grado_de_exposicion_ao_vento.Text
+            .sGrao_impermeabilidade_CTE = Txt_grao_impermeabilidade_CTE.Text
+        End With
     End Sub
 
     ' Warns when the degree chosen for the facade is below the minimum the site calls for.

@@ -49,7 +49,8 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S1")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
-        Assert.Contains("Fachada sur", documento)
+        ' A facade not selected again after reopening prints its cells
+        Assert.Contains("Fachada sur\cell\pard\intbl Zona I cuando p > 2000 mm\cell\pard\intbl E0\cell\pard\intbl V3\cell\pard\intbl 1\cell", documento)
         ' The wall's values under the captions of its table; each section's heading before its text
         Assert.Contains("{\b Muro}\cell\pard\intbl {\b Tipo de muro}\cell\pard\intbl {\b Tipo de impermeabilizaci\'f3n}\cell\pard\intbl {\b Presencia del agua}\cell\pard\intbl {\b Coeficiente de permeabilidad del terreno (cm/s)}\cell", documento)
         Assert.Contains("Muro de soto\cell\pard\intbl " & String.Join("\cell\pard\intbl ", muro).Replace("ó", "\'f3") & "\cell", documento)
@@ -243,7 +244,8 @@ Public Class CTE_HSTests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
         ' The facades' table has its column captions
         Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase del entorno del edificio}\cell\pard\intbl {\b Grado de exposici\'f3n al viento}\cell", documento)
-        Assert.Matches("Fachada este\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl E0\\cell", documento)
+        Assert.Contains("Fachada este\cell\pard\intbl Zona I cuando p > 2000 mm\cell\pard\intbl E0\cell\pard\intbl V3\cell\pard\intbl 1\cell", documento)
+        Assert.Equal("5", CType(c, CTE.Control_fachadas).Fachadas.Fachadas(1).sGrao_impermeabilidade_CTE)
         Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
     End Sub
