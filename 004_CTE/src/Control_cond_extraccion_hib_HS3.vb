@@ -618,6 +618,8 @@ Public Class Control_cond_extraccion_hib_HS3
     ''' </summary>
     Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
         _f_mapa = New Mapas.form_mapa(_conexionCat, _conexionP, _conexionG, True)
+        _f_mapa.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+        _f_mapa.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma())
         If _f_mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Zona_temica = _f_mapa.sZonaTermicaCTE
             Txt_02.Text = Zona_temica
