@@ -168,11 +168,13 @@ Partial Public Class frm_LE_Xestion_Residuos
                 '----------------------------
                 ' "Estimación del coste de GR del proyecto"
                 '-----------------------------
-                linea += "<estimacion>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("gestion_residuos_texto_presupuesto", idiomaToInt, "Textos_xml_LE", False)
-                ' The estimate is written as the resx lead-in text, then the label text, then "
-                ' euros ".
-                linea += lb_EstimacionCoste.Text & " euros "
-                linea += "</estimacion>"
+                If lb_EstimacionCoste.Text.Trim() <> "" Then
+                    linea += "<estimacion>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("gestion_residuos_texto_presupuesto", idiomaToInt, "Textos_xml_LE", False)
+                    ' The estimate is written as the resx lead-in text, then the label text, then "
+                    ' euros ".
+                    linea += lb_EstimacionCoste.Text & " euros "
+                    linea += "</estimacion>"
+                End If
 
 
                 '-----------------------------

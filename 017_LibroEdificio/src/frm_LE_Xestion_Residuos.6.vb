@@ -30,7 +30,7 @@ Partial Public Class frm_LE_Xestion_Residuos
 
 
         ' The folder depends on the current language, so each language reads its own datos.xml.
-        directorio = get_directorio_rtf(59, idiomaToInt(), Me.oConn_Cat, "documentos")
+        directorio = get_directorio_rtf(21, idiomaToInt(), Me.oConn_Cat, "documentos")
         ds = New DataSet
         If File.Exists(ruta_proxecto & directorio & "\" & nom_xml & ".xml") = True Then
             ds.ReadXml(ruta_proxecto & directorio & "\" & nom_xml & ".xml")

@@ -233,20 +233,35 @@ Public Class LibroEdificioTests
             Programa.Control(residuo, "tb_Cantidad").Text = r(1)
             Programa.Control(residuo, "tb_volumen").Text = r(2)
         Next
+        CType(Programa.Control(f, "TextControl_015"), controles.TextControl_01).TextControl.Text = "Separar en obra."
+        Boton(f, "btn_grabar_datos")
+        Dim texto As String = Documento("LE_Xestion_Residuos")
+        ' A typed text under its window caption; no estimate with no budget.
+        Assert.Matches("Medidas a adoptar para conseguir los objetivos\s*\\par[^.]*Separar en obra", texto)
+        Assert.DoesNotContain("euros", texto)
+        ' The basic project's budget gives the estimate.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
+        Programa.Control(f, "tb61_bis").Text = "1500"
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.True(CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_2"), "ck"), CheckBox).Checked)
         Assert.Equal("731", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_17"), "tb_Cantidad").Text)
-        Dim texto As String = Documento("LE_Xestion_Residuos")
+        Boton(f, "Btn_visualizar")
+        texto = Documento("LE_Xestion_Residuos")
+        Assert.Contains("residuos: 1500 euros", texto)
         ' Each waste is a table row, a cell for its code, description, quantity and volume.
         Assert.Matches("\\trowd[^ ]* 17 02 01\\cell Madera\.\\cell 58,5\\cell 4,25\\cell ", texto)
         Assert.Matches("\\trowd[^ ]* 17 01 01\\cell Hormig\\'F3n\.\\cell 731\\cell 12\\cell ", texto)
-        ' No agents and no typed texts: their marks leave no empty lines around the table.
+        ' No agents and no other texts: their marks leave no empty lines around the table.
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         ' Visualizar shows the rows' cells apart
-        Boton(f, "Btn_visualizar")
         Assert.Contains("17 01 01" & vbTab & "Hormigón." & vbTab & "731" & vbTab & "12", Visualizado())
+        ' Text-only mode lists no wastes: no table header.
+        Marcar(f, "Quavirix_01_texto")
+        Boton(f, "btn_grabar_datos")
+        Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
     End Sub
 
     <Fact>
