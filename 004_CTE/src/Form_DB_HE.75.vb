@@ -985,6 +985,8 @@ Partial Public Class Form_DB_HE
                 c.Text = Format(p.dFactorSolar, "0.00")
             ElseIf c.Name.StartsWith("tbSumFactorSolar") Then
                 c.Text = Format(p.dArea * p.dFactorSolar, "0.00")
+            ElseIf c.Name.StartsWith("lb_nome_peche") Then
+                c.Text = p.sNomePeche
             ElseIf c.HasChildren Then
                 ponher_caixas(c, p)
             End If

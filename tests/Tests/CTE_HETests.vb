@@ -138,11 +138,17 @@ Public Class CTE_HETests
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
+        ' The north wall built of an enclosure, as the calculator leaves it
+        BD_temporal.Executar(principal.P(), "UPDATE DB_HE_Estructuras_Ficha1 SET NomePeche = ? WHERE Nome = ?", "Fábrica norte", "Muro norte")
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         ficha = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
+        ' Each wall shows its own enclosure's name, which its link edits
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Assert.Equal("Fábrica norte", Programa.Control(f, "lb_nome_peche_1_baja").Text)
         Assert.Equal("Muro patio", Caixa(ficha, 1, "TextBox1").Text)
         Assert.Equal("Muro en contacto con espacios no habitables", Caixa(ficha, 1, "Control_combo_flat1").Text)
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 1, "TextBox1"), New Object() {EventArgs.Empty})
+        Assert.Equal("", Programa.Control(f, "lb_nome_peche_1_baja").Text)
         Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
         Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
