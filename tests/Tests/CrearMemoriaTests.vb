@@ -55,7 +55,7 @@ Public Class CrearMemoriaTests
             Assert.Empty(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
             Dim texto As String = Programa.Documento(memoria)
             ' The introduction holds the work's address as the new-work window took it, accent and all.
-            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta.*Cantidad \(Tn\)", texto)
+            Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta.*Gesti\\'F3n de residuos", texto)
 
             ' The execution project's report holds the DB-HS summary, which holds HS1's document: HS1's facade once.
             Dim hs1 As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
