@@ -110,6 +110,10 @@ Partial Public Class Control_lista_planos
 
         '+ asocio os eventos
         AddHandler _controis(_num_elementos).Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+        ' A plan typed or added counts as a change to the list, so closing the window keeps it.
+        AddHandler _controis(_num_elementos).Txt_cod_plano.TextChanged, AddressOf Texto_modificado
+        AddHandler _controis(_num_elementos).Txt_desc_plano.TextChanged, AddressOf Texto_modificado
+        AddHandler _controis(_num_elementos).Txt_enlace_plano.TextChanged, AddressOf Texto_modificado
 
         '+ seleciono o elemento en pantalla
         _controis(_num_elementos).Seleccionado = True
@@ -229,6 +233,11 @@ Partial Public Class Control_lista_planos
 
     Private Sub btn_engadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_engadir.Click
         Engadir_elemento(get_elemento_valeiro, False)
+        Me._modificado = True
+    End Sub
+
+    Private Sub Texto_modificado(ByVal sender As Object, ByVal e As EventArgs)
+        Me._modificado = True
     End Sub
 
     Private Sub Cambiou_o_elemento_seleccionado_seleccionado(ByVal e As Control_item_plano)

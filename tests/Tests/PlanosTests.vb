@@ -21,6 +21,10 @@ Public Class PlanosTests
             Assert.Equal({"Situacion", "Planta baixa"}, lista._controis.Select(Function(c) c.Descripcion_plano).ToArray())
             Dim documento As String = Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf")
             Assert.Matches("(?s)Situacion\\cell\\row .*Planta baixa\\cell\\row", documento)
+            ' A plan added and typed is kept when the window closes without Grabar.
+            Engadir_plano(planos, "Alzado")
+            lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
+            Assert.Equal("Alzado", lista._controis(2).Descripcion_plano)
         End Using
     End Sub
 End Class
