@@ -215,7 +215,7 @@ Partial Class Frm_doc_loe3
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(232, 24)
         Me.Label8.TabIndex = 291
-        Me.Label8.Text = "Fecha de firma del documento"
+        Me.Label8.Text = "Fecha de recepción de la obra"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'DateTimePicker2
@@ -255,7 +255,7 @@ Partial Class Frm_doc_loe3
         Me.lb_fecha_finalizacion.Name = "lb_fecha_finalizacion"
         Me.lb_fecha_finalizacion.Size = New System.Drawing.Size(232, 24)
         Me.lb_fecha_finalizacion.TabIndex = 284
-        Me.lb_fecha_finalizacion.Text = "Fecha de finalización de obra:"
+        Me.lb_fecha_finalizacion.Text = "Fecha de firma del documento"
         Me.lb_fecha_finalizacion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'DateTimePicker1

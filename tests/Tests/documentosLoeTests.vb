@@ -53,6 +53,14 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
+        ' The acts of defects put right print their first date at the signature and the second as the reception's: so say their captions.
+        For Each acta As String In {"LinkLabel9", "LinkLabel7"}
+            Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
+            For Each fecha_texto As String() In {New String() {"DateTimePicker1", "Fecha de firma del documento"}, New String() {"DateTimePicker2", "Fecha de recepción de la obra"}}
+                Dim fecha As Control = Programa.Control(f, fecha_texto(0))
+                Assert.Equal(fecha_texto(1), fecha.Parent.Controls.OfType(Of Label)().Single(Function(l) l.Top = fecha.Top).Text)
+            Next
+        Next
     End Sub
 
     <Fact>
