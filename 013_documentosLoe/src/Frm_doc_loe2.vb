@@ -440,7 +440,7 @@ Public Class Frm_doc_loe2
 
         ' Tables(0) is the "tabla" table that cargar_otros already read, so this needs
         ' cargar_otros to have run.
-        linea_xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + ", a " + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma_lugar>"
+        linea_xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
 
         linea_xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
 

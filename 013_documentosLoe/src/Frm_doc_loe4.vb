@@ -518,7 +518,7 @@ Partial Public Class Frm_doc_loe4
         xml += "<fecha_firma>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma>"
         ' Here municipio is read straight from the dataset, without the PonCominhasNoFormulario
         ' step used for the on-screen address.
-        xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma_lugar>"
+        xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
         xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
         ' Free text is concatenated into the markup as typed. If the finished file is not
         ' well-formed, genera_rtf stops at xmlDoc.Load and shows the message.

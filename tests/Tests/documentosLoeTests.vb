@@ -53,6 +53,13 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
+        ' The reception acts are signed on their signing date.
+        For Each acta As String In {"LinkLabel10", "LinkLabel8"}
+            Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
+            CType(Programa.Control(f, "DateTimePicker2"), DateTimePicker).Value = New Date(2025, 6, 5)
+            CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+            Assert.Contains("Lugar y fecha: Lugo, a 5 de Junio de 2025", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & actas(acta) & "_esp_gen.rtf")))
+        Next
         ' The acts of defects put right print their first date at the signature and the second as the reception's: so say their captions.
         For Each acta As String In {"LinkLabel9", "LinkLabel7"}
             Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
