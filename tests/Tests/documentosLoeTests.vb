@@ -94,5 +94,15 @@ Public Class documentosLoeTests
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
         Assert.Contains("Constructores:", documento)
         Assert.Contains("Lameiro", documento)
+        ' In Galician the acts' titles, headings and hints are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        For Each acta As String In {"LinkLabel9", "LinkLabel8", "LinkLabel7", "LinkLabel6", "LinkLabel5", "LinkLabel1"}
+            Dim g As Form = principal.Volver_abrir("lb_documentacion", acta)
+            For Each nome As String In {"Label187", "Label1", "Label11", "lb_municipio_info"}
+                For Each c As Control In g.Controls.Find(nome, True)
+                    Assert.DoesNotMatch("se ha|de los| de la |otros|terminad|supuestos", c.Text)
+                Next
+            Next
+        Next
     End Sub
 End Class
