@@ -25,6 +25,10 @@ Public Class PlanosTests
             Engadir_plano(planos, "Alzado")
             lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
             Assert.Equal("Alzado", lista._controis(2).Descripcion_plano)
+            ' In Galician the list's captions are Galician.
+            programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            planos = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9")
+            Assert.Equal({"Engadir", "Ligazón"}, {Programa.Control(planos, "btn_engadir").Text, Programa.Control(planos, "Lbl_enlace").Text})
         End Using
     End Sub
 End Class
