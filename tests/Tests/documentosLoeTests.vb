@@ -53,6 +53,21 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
+        ' The reception acts are signed on their signing date.
+        For Each acta As String In {"LinkLabel10", "LinkLabel8"}
+            Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
+            CType(Programa.Control(f, "DateTimePicker2"), DateTimePicker).Value = New Date(2025, 6, 5)
+            CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+            Assert.Contains("Lugar y fecha: Lugo, a 5 de Junio de 2025", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & actas(acta) & "_esp_gen.rtf")))
+        Next
+        ' The acts of defects put right print their first date at the signature and the second as the reception's: so say their captions.
+        For Each acta As String In {"LinkLabel9", "LinkLabel7"}
+            Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
+            For Each fecha_texto As String() In {New String() {"DateTimePicker1", "Fecha de firma del documento"}, New String() {"DateTimePicker2", "Fecha de recepción de la obra"}}
+                Dim fecha As Control = Programa.Control(f, fecha_texto(0))
+                Assert.Equal(fecha_texto(1), fecha.Parent.Controls.OfType(Of Label)().Single(Function(l) l.Top = fecha.Top).Text)
+            Next
+        Next
     End Sub
 
     <Fact>
@@ -79,5 +94,15 @@ Public Class documentosLoeTests
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
         Assert.Contains("Constructores:", documento)
         Assert.Contains("Lameiro", documento)
+        ' In Galician the acts' titles, headings and hints are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        For Each acta As String In {"LinkLabel9", "LinkLabel8", "LinkLabel7", "LinkLabel6", "LinkLabel5", "LinkLabel1"}
+            Dim g As Form = principal.Volver_abrir("lb_documentacion", acta)
+            For Each nome As String In {"Label187", "Label1", "Label11", "lb_municipio_info"}
+                For Each c As Control In g.Controls.Find(nome, True)
+                    Assert.DoesNotMatch("se ha|de los| de la |otros|terminad|supuestos", c.Text)
+                Next
+            Next
+        Next
     End Sub
 End Class
