@@ -41,6 +41,16 @@ Public Class ProyectoejecucionTests
     End Sub
 
     <Fact>
+    Public Sub A_envolvente_e_a_compartimentacion_imprimen_cada_texto_baixo_o_seu_titulo()
+        principal.Novo_proxecto("Obra envolvente")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_envolvinte_compartimentacion")
+        Texto(f).Text = "Fachada de granito"
+        CType(Programa.Control(f, "TextControl_012"), controles.TextControl_01).TextControl.Text = "Tabique de ladrillo"
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.Matches("(?s)envolvente.*Fachada de granito.*compartimentaci.*Tabique de ladrillo", Documento("Proy_Ejecucion_envolvinte_compartimentacion"))
+    End Sub
+
+    <Fact>
     Public Sub O_sistema_estrutural_garda_a_cimentacion_e_a_complementaria_e_o_documento_as_nomea()
         principal.Novo_proxecto("Obra estrutura")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
