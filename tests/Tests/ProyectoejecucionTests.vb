@@ -178,6 +178,7 @@ Public Class ProyectoejecucionTests
             Assert.Contains("Recepcion dos materiais", Texto(f).Text)
             CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
             Assert.Contains("Recepcion dos materiais", Documento("Proyecto_Ejecucion_pliego_CTE"))
+            Assert.Contains("Pliego de Condiciones T", Documento("Proyecto_Ejecucion_pliego_CTE"))
         Finally
             ' The element's text goes to the user's texts in the working folder, shared by every work.
             If texto_elemento IsNot Nothing Then IO.File.Delete(texto_elemento)
