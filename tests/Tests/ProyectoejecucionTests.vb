@@ -82,6 +82,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Recepcion dos produtos en obra", Texto(f).Text)
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("De que xeito desexa describir o Prego Xeral de Condicións Técnicas na Edificación?", Programa.Control(principal.f.m_frm_actual, "Label62").Text)
     End Sub
 
     <Fact>
