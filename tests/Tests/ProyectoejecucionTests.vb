@@ -82,6 +82,10 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Recepcion dos produtos en obra", Texto(f).Text)
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
+        ' The assisted mode's document is the shipped text.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        Assert.DoesNotContain("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Equal("De que xeito desexa describir o Prego Xeral de Condicións Técnicas na Edificación?", Programa.Control(principal.f.m_frm_actual, "Label62").Text)
     End Sub
