@@ -292,5 +292,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
     End Sub
 End Class
