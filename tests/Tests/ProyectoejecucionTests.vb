@@ -41,6 +41,16 @@ Public Class ProyectoejecucionTests
     End Sub
 
     <Fact>
+    Public Sub A_envolvente_e_a_compartimentacion_imprimen_cada_texto_baixo_o_seu_titulo()
+        principal.Novo_proxecto("Obra envolvente")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_envolvinte_compartimentacion")
+        Texto(f).Text = "Fachada de granito"
+        CType(Programa.Control(f, "TextControl_012"), controles.TextControl_01).TextControl.Text = "Tabique de ladrillo"
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.Matches("(?s)envolvente.*Fachada de granito.*compartimentaci.*Tabique de ladrillo", Documento("Proy_Ejecucion_envolvinte_compartimentacion"))
+    End Sub
+
+    <Fact>
     Public Sub O_sistema_estrutural_garda_a_cimentacion_e_a_complementaria_e_o_documento_as_nomea()
         principal.Novo_proxecto("Obra estrutura")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -72,6 +82,12 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Recepcion dos produtos en obra", Texto(f).Text)
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
+        ' The assisted mode's document is the shipped text.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        Assert.DoesNotContain("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("De que xeito desexa describir o Prego Xeral de Condicións Técnicas na Edificación?", Programa.Control(principal.f.m_frm_actual, "Label62").Text)
     End Sub
 
     <Fact>
@@ -168,6 +184,7 @@ Public Class ProyectoejecucionTests
             Assert.Contains("Recepcion dos materiais", Texto(f).Text)
             CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
             Assert.Contains("Recepcion dos materiais", Documento("Proyecto_Ejecucion_pliego_CTE"))
+            Assert.Contains("Pliego de Condiciones T", Documento("Proyecto_Ejecucion_pliego_CTE"))
         Finally
             ' The element's text goes to the user's texts in the working folder, shared by every work.
             If texto_elemento IsNot Nothing Then IO.File.Delete(texto_elemento)
@@ -275,5 +292,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
     End Sub
 End Class
