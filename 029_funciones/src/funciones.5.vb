@@ -455,16 +455,15 @@ Partial Public Class funciones
         ' The table is created if missing before any statement runs, since the DELETE only
         ' executes further down.
         compruebaExisteTabla(nome_taboa, oConn, "(nomeLista text(255) NOT NULL , nomeImaxe text)")
-        ' An empty list runs nothing, the DELETE included, so earlier rows for nome_lista
-        ' remain.
+        ' An empty list runs the DELETE alone, so a list emptied by the user stays empty.
         If lista.Items.Count > 0 Then
             For i = 0 To lista.Items.Count - 1
                 ReDim Preserve SQL(SQL.Length())
                 SQL(i + 1) = "INSERT INTO " & nome_taboa & " (nomeLista, nomeImaxe) "
                 SQL(i + 1) &= " VALUES ('" & VB.Replace(nome_lista, "'", "''") & "','" & VB.Replace(FixNull(lista.Items(i)), "'", "''") & "')"
             Next
-            acceso_P.ejecuta_multiples_actualizaciones(SQL)
         End If
+        acceso_P.ejecuta_multiples_actualizaciones(SQL)
     End Sub
 
     Public Shared Sub carga_listaImaxes(ByRef lista As ListBox, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As OleDb.OleDbConnection)

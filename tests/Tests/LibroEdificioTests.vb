@@ -163,6 +163,14 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
+        ' Both documents taken out of the list: it stays empty after reopening
+        For Each x As Object In lista.Lista.Items.Cast(Of Object).ToArray()
+            lista.Lista.SelectedItem = x
+            Programa.Clic(Programa.Control(lista, "Label1"))
+        Next
+        Boton(f, "btn_grabar_datos")
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items)
     End Sub
 
     <Fact>
