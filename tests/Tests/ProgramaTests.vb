@@ -218,6 +218,8 @@ Public Class ProgramaTests
         Premer(ficha, "WinLinkLabel1")
         peche = "Tabique da cociña" : masa = "120"
         Premer(ficha, "WinLinkLabel1")
+        peche = "Muro de ladrillo" : masa = "300"
+        Premer(ficha, "WinLinkLabel17")
         reloxo.Stop()
         Assert.Equal("Muro de ladrillo", CType(Control(ficha, "ListBox1"), ListBox).Items(0))
         Assert.Equal("Tabique da cociña", CType(Control(ficha, "ListBox1"), ListBox).Items(1))
@@ -241,6 +243,8 @@ Public Class ProgramaTests
         Assert.Contains("{\b Aislamiento en dBA}", documento)
         Assert.Matches("Muro de ladrillo\\cell\\pard\\intbl 200\\cell\\pard\\intbl 42,5\\cell", documento)
         Assert.Matches("Tabique da coci\\'[fF]1a\\cell\\pard\\intbl 120\\cell\\pard\\intbl 36,5\\cell", documento)
+        ' The closure added with the panel's first link prints under its heading there, not under the next one's (roofs).
+        Assert.Matches("(?s)Elementos horizontales de separaci\\'f3n}((?!\\trowd\\cellx8504).)*intbl 300\\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
     End Sub
