@@ -245,6 +245,8 @@ Public Class ProgramaTests
         Assert.Matches("Tabique da coci\\'[fF]1a\\cell\\pard\\intbl 120\\cell\\pard\\intbl 36,5\\cell", documento)
         ' The closure added with the panel's first link prints under its heading there, not under the next one's (roofs).
         Assert.Matches("(?s)Elementos horizontales de separaci\\'f3n}((?!\\trowd\\cellx8504).)*intbl 300\\cell", documento)
+        ' No heading for a group with no closures.
+        Assert.DoesNotContain("{\b Fachadas}", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
     End Sub
