@@ -356,14 +356,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P02_02_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P02_02_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_Si.CheckedChanged
         If Quavirix_P02_02_Si.Checked = True Then
             Me.TPanel_P02_02.mostrar_des()
             Me.TPanel_P02_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P02_02_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P02_02_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_No.CheckedChanged
         ' The Visible test skips ocultar_des when the panel is already hidden.
         If Me.TPanel_P02_02.Visible And Quavirix_P02_02_No.Checked = True Then
             Me.TPanel_P02_02.ocultar_des()

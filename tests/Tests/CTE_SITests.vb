@@ -142,6 +142,10 @@ Public Class CTE_SITests
                              p.Novo_proxecto("Obra SU")
                              Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             ' Yes to the discontinuities in residential common areas shows its follow-up question
+                             CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
+                             CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
+                             Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
                              ' Ne = Ng Ae C1 / 10^6, isolated building (C1 = 2); Ng is the site's (shown, not typed)
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "5000"
