@@ -185,7 +185,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P21_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_Si.CheckedChanged
         If Quavirix_P21_02_Si_01_Si.Checked And Me.TPanel_P21_03.Visible = True Then
             Me.TPanel_P21_05.ocultar_des()
             Me.TPanel_P21_05.Visible = False
@@ -193,7 +193,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             Me.TPanel_P21_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No.CheckedChanged
         If Quavirix_P21_02_Si_01_No.Checked And Me.TPanel_P21_03.Visible = True Then
             Me.TPanel_P21_04.mostrar_des()
             Me.TPanel_P21_04.Visible = True
@@ -203,13 +203,13 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             End If
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_Si.CheckedChanged
         If Quavirix_P21_02_Si_01_No_01_Si.Checked And Me.TPanel_P21_04.Visible = True Then
             Me.TPanel_P21_05.ocultar_des()
             Me.TPanel_P21_05.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No.CheckedChanged
         If Quavirix_P21_02_Si_01_No_01_No.Checked And Me.TPanel_P21_04.Visible = True Then
             Me.TPanel_P21_05.mostrar_des()
             Me.TPanel_P21_05.Visible = True
@@ -217,12 +217,12 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No_01_Si.CheckedChanged
         If Quavirix_P21_02_Si_01_No_01_No_01_Si.Checked Then
             Me.CAdvertencia_P21_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No_01_No.CheckedChanged
         If Quavirix_P21_02_Si_01_No_01_No_01_No.Checked Then
             Me.CAdvertencia_P21_02.Visible = True
         End If

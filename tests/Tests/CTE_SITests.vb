@@ -146,6 +146,11 @@ Public Class CTE_SITests
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
                              CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
+                             ' and no to the follow-up of the second question on imperceptible elements shows the next one
+                             CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_21")
+                             CType(Programa.Control(f, "Quavirix_P21_02_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Quavirix_P21_02_Si_01_No"), RadioButton).Checked = True
+                             Assert.True(Programa.Control(f, "TPanel_P21_04").Visible)
                              ' Ne = Ng Ae C1 / 10^6, isolated building (C1 = 2); Ng is the site's (shown, not typed)
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "5000"
