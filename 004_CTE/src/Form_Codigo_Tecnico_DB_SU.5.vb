@@ -128,7 +128,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Lbl_pecha_DB_SU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Lbl_pecha_DB_SU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_pecha_DB_SU.Click
 
 
         Me.Close()

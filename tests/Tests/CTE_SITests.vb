@@ -158,6 +158,9 @@ Public Class CTE_SITests
                              Assert.Equal(Format(ng * 5000 * 2 / 1000000.0, "#0.0000"), Programa.Control(f, "Txt_P35_Ne").Text)
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
                              Assert.Equal(1, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
+                             ' Its close box closes it
+                             Programa.Clic(Programa.Control(f, "Lbl_pecha_DB_SU"))
+                             Assert.True(f.IsDisposed)
                              f = p.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              Assert.Equal("5000", Programa.Control(f, "Txt_P35_Ae").Text)
                          End Sub)
