@@ -197,7 +197,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Mostrar_informacion("DB_SU_Info_P37_03", "", "Titulo_DB_SU_Info_P37_03", "")
     End Sub
 
-    Private Sub Lkl_P37_04_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P37_04_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Lkl_P37_04.LinkClicked
         Mostrar_informacion("DB_SU_Anexo_SU_A", "", "DB_SU_Anexo_A_terminologia", "")
     End Sub
 

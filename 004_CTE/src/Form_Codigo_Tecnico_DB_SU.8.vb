@@ -254,7 +254,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Opens the terminology text as a modal dialog. The handler does not return until the viewer
     ''' is closed.
     ''' </summary>
-    Private Sub Lkl_P01_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P01_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P01_01.LinkClicked
         Dim visorRTF As Form_Informacion_Rtf
         visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         visorRTF.titulo_formulario = mostrar_mensaje("DB_SU_Terminoloxia", False)
@@ -264,7 +264,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         visorRTF.ShowDialog()
     End Sub
 
-    Private Sub Lkl_P01_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P01_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P01_03.LinkClicked
         Dim visorRTF As Form_Informacion_Rtf
         visorRTF = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         visorRTF.titulo_formulario = mostrar_mensaje("488", False)
@@ -395,12 +395,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         visor.ShowDialog()
     End Sub
 
-    Private Sub Lkl_P02_01_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P02_01_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P02_01.LinkClicked
         ' The arguments are: no RTF, message 489 as the body, message 488 as the title.
         Mostrar_informacion("", "489", "488", "")
     End Sub
 
-    Private Sub Lkl_P02_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P02_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P02_02.LinkClicked
         Mostrar_informacion("", "491", "490", "")
     End Sub
 

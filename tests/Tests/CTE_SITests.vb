@@ -158,6 +158,16 @@ Public Class CTE_SITests
                              Assert.Equal(Format(ng * 5000 * 2 / 1000000.0, "#0.0000"), Programa.Control(f, "Txt_P35_Ne").Text)
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
                              Assert.Equal(1, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
+                             ' The link of the terminology annex question shows the annex
+                             Dim abertas As Integer = 0
+                             Dim reloxo As New Timer With {.Interval = 50}
+                             AddHandler reloxo.Tick, Sub() abertas += Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Count()
+                             CTE_HETests.Avisos(Sub()
+                                                    reloxo.Start()
+                                                    BD_temporal.Premer(f, "Lkl_P37_04")
+                                                End Sub)
+                             reloxo.Stop()
+                             Assert.NotEqual(0, abertas)
                              ' Its close box closes it
                              Programa.Clic(Programa.Control(f, "Lbl_pecha_DB_SU"))
                              Assert.True(f.IsDisposed)
