@@ -142,6 +142,15 @@ Public Class CTE_SITests
                              p.Novo_proxecto("Obra SU")
                              Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             ' Yes to the discontinuities in residential common areas shows its follow-up question
+                             CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
+                             CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
+                             Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
+                             ' and no to the follow-up of the second question on imperceptible elements shows the next one
+                             CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_21")
+                             CType(Programa.Control(f, "Quavirix_P21_02_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Quavirix_P21_02_Si_01_No"), RadioButton).Checked = True
+                             Assert.True(Programa.Control(f, "TPanel_P21_04").Visible)
                              ' Ne = Ng Ae C1 / 10^6, isolated building (C1 = 2); Ng is the site's (shown, not typed)
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "5000"
@@ -149,6 +158,19 @@ Public Class CTE_SITests
                              Assert.Equal(Format(ng * 5000 * 2 / 1000000.0, "#0.0000"), Programa.Control(f, "Txt_P35_Ne").Text)
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
                              Assert.Equal(1, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
+                             ' The link of the terminology annex question shows the annex
+                             Dim abertas As Integer = 0
+                             Dim reloxo As New Timer With {.Interval = 50}
+                             AddHandler reloxo.Tick, Sub() abertas += Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Count()
+                             CTE_HETests.Avisos(Sub()
+                                                    reloxo.Start()
+                                                    BD_temporal.Premer(f, "Lkl_P37_04")
+                                                End Sub)
+                             reloxo.Stop()
+                             Assert.NotEqual(0, abertas)
+                             ' Its close box closes it
+                             Programa.Clic(Programa.Control(f, "Lbl_pecha_DB_SU"))
+                             Assert.True(f.IsDisposed)
                              f = p.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              Assert.Equal("5000", Programa.Control(f, "Txt_P35_Ae").Text)
                          End Sub)
