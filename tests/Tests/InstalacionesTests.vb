@@ -140,8 +140,11 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Dim xerado As String = Documento("instal_cpi")
-        Assert.Contains("146", xerado)
-        Assert.Contains("183", xerado)
+        ' The assisted document has its title and each area its label; no empty line for the unknown situation.
+        Assert.Contains("{\b Protecci\'f3n contra incendios}\par\par", xerado)
+        Assert.Contains("Superficie construida (m\'b2): 183 \par", xerado)
+        Assert.Contains("Superficie \'fatil (m\'b2): 146 \par", xerado)
+        Assert.DoesNotContain("\par" & vbCrLf & "\par", xerado)
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
