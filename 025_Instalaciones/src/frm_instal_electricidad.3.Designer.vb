@@ -743,7 +743,7 @@ Partial Public Class frm_instal_electricidad
         Me.lb_titulo.Name = "lb_titulo"
         Me.lb_titulo.Size = New System.Drawing.Size(825, 24)
         Me.lb_titulo.TabIndex = 337
-        Me.lb_titulo.Text = "Memoria de instalaciones para vivienda unifamiliar.  Calefacción"
+        Me.lb_titulo.Text = "Memoria de instalaciones para vivienda unifamiliar.  Electricidad"
         Me.lb_titulo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lb_cierra_form
@@ -792,7 +792,7 @@ Partial Public Class frm_instal_electricidad
         Me.Lbl_P06_01.Name = "Lbl_P06_01"
         Me.Lbl_P06_01.Size = New System.Drawing.Size(723, 40)
         Me.Lbl_P06_01.TabIndex = 321
-        Me.Lbl_P06_01.Text = "Calefacción"
+        Me.Lbl_P06_01.Text = "Electricidad"
         Me.Lbl_P06_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TPanel

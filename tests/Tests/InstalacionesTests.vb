@@ -85,6 +85,7 @@ Public Class InstalacionesTests
     Public Sub A_electricidade_garda_as_seccions_e_o_texto_e_o_documento_ten_o_texto()
         principal.Novo_proxecto("Obra electricidade")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel11")
+        Assert.Equal("Memoria de instalaciones para vivienda unifamiliar. Electricidad", Programa.Control(f, "lb_titulo").Text)
         Dim acometida As Instalaciones.Ctrl_seccion_item = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         acometida.Tipo_de_conductor = "Cobre"
         acometida.Seccion = "16"
