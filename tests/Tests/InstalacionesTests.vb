@@ -116,6 +116,10 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
+        ' In Galician the window speaks Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
+        Assert.Equal("Memoria de instalacións para vivenda unifamiliar. Telecomunicacións", Programa.Control(f, "lb_titulo").Text)
     End Sub
 
     <Fact>
