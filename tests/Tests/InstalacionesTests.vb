@@ -159,5 +159,9 @@ Public Class InstalacionesTests
         xerado = Documento("instal_cpi")
         Assert.Contains("Extintor en cada planta", xerado)
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        Assert.StartsWith("Mem. de xustif. de cumprimento", Programa.Control(f, "lb_titulo").Text)
+        Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
     End Sub
 End Class
