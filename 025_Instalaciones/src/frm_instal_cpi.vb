@@ -356,7 +356,7 @@ Public Class frm_instal_cpi
             Me.panel_din.salva_paneles(Me.paneles_control(contador).panel, paneles_control(contador).tabla)
         Next
         generar_rtf()
-        modificado = True
+        modificado = False
 
     End Sub
 

@@ -155,10 +155,14 @@ Public Class InstalacionesTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Extintor en cada planta"
-        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        ' Finalizar: the document stays finished after the window is closed.
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         xerado = Documento("instal_cpi")
         Assert.Contains("Extintor en cada planta", xerado)
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
+        Dim id_form As Integer = CType(f, formulario_resx.form_resx).Id_Form
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        Assert.Equal(2, CInt(BD_temporal.Ler(principal.P(), "SELECT estado FROM estados WHERE id_form = ? AND id_idioma = 0", id_form).Rows(0)(0)))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         Assert.StartsWith("Mem. de xustif. de cumprimento", Programa.Control(f, "lb_titulo").Text)
