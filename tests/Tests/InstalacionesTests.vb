@@ -85,6 +85,7 @@ Public Class InstalacionesTests
     Public Sub A_electricidade_garda_as_seccions_e_o_texto_e_o_documento_ten_o_texto()
         principal.Novo_proxecto("Obra electricidade")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel11")
+        Assert.Equal("Memoria de instalaciones para vivienda unifamiliar. Electricidad", Programa.Control(f, "lb_titulo").Text)
         Dim acometida As Instalaciones.Ctrl_seccion_item = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         acometida.Tipo_de_conductor = "Cobre"
         acometida.Seccion = "16"
@@ -115,6 +116,10 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
+        ' In Galician the window speaks Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
+        Assert.Equal("Memoria de instalacións para vivenda unifamiliar. Telecomunicacións", Programa.Control(f, "lb_titulo").Text)
     End Sub
 
     <Fact>
@@ -140,16 +145,27 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Dim xerado As String = Documento("instal_cpi")
-        Assert.Contains("146", xerado)
-        Assert.Contains("183", xerado)
+        ' The assisted document has its title and each area its label; no empty line for the unknown situation.
+        Assert.Contains("{\b Protecci\'f3n contra incendios}\par\par", xerado)
+        Assert.Contains("Superficie construida (m\'b2): 183 \par", xerado)
+        Assert.Contains("Superficie \'fatil (m\'b2): 146 \par", xerado)
+        Assert.DoesNotContain("\par" & vbCrLf & "\par", xerado)
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Extintor en cada planta"
-        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        ' Finalizar: the document stays finished after the window is closed.
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         xerado = Documento("instal_cpi")
         Assert.Contains("Extintor en cada planta", xerado)
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
+        Dim id_form As Integer = CType(f, formulario_resx.form_resx).Id_Form
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        Assert.Equal(2, CInt(BD_temporal.Ler(principal.P(), "SELECT estado FROM estados WHERE id_form = ? AND id_idioma = 0", id_form).Rows(0)(0)))
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        Assert.StartsWith("Mem. de xustif. de cumprimento", Programa.Control(f, "lb_titulo").Text)
+        Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
     End Sub
 End Class
