@@ -410,10 +410,10 @@ Partial Public Class frm_LE_Agentes
         End If
     End Sub
     ''' <summary>
-    ''' This removes from Ctrl_ListaAxente_Proyectista, the list that Lkl_engadir_03 adds to.
+    ''' This removes from Ctrl_ListaAxente_Constructor, the list that Lkl_engadir_02 adds to.
     ''' </summary>
     Private Sub Lkl_eliminar_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_eliminar_02.LinkClicked
-        Ctrl_ListaAxente_Proyectista.Eliminar_elemento()
+        Ctrl_ListaAxente_Constructor.Eliminar_elemento()
     End Sub
 
     Private Sub Lkl_engadir_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_engadir_03.LinkClicked
@@ -439,10 +439,10 @@ Partial Public Class frm_LE_Agentes
         End If
     End Sub
     ''' <summary>
-    ''' This removes from Ctrl_ListaAxente_Constructor, the list that Lkl_engadir_02 adds to.
+    ''' This removes from Ctrl_ListaAxente_Proyectista, the list that Lkl_engadir_03 adds to.
     ''' </summary>
     Private Sub Lkl_elimina_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_elimina_03.LinkClicked
-        Ctrl_ListaAxente_Constructor.Eliminar_elemento()
+        Ctrl_ListaAxente_Proyectista.Eliminar_elemento()
     End Sub
     Private Sub Lkl_engadir_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_engadir_04.LinkClicked
         Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto

@@ -97,6 +97,10 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Agentes")
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
+        ' Eliminar under the constructors takes a constructor out
+        construtor.Lista.SelectedIndex = 0
+        Premer(f, "Lkl_eliminar_02")
+        Assert.Equal(1, construtor.Lista.Items.Count)
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
