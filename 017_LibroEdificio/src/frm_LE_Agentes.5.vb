@@ -221,8 +221,8 @@ Partial Public Class frm_LE_Agentes
                 sql_statments(i + 1) = sql_statments(i + 1) + " VALUES ('" + Replace(nome_lista, "'", "''") + "','" + funciones.funciones.FixNull(lista.AxentesLOE(i).axente.id) + "')"
 
             Next
-            Acceso.ejecuta_multiples_actualizaciones(sql_statments)
         End If
+        Acceso.ejecuta_multiples_actualizaciones(sql_statments)
     End Sub
 
     ''' <summary>

@@ -97,10 +97,15 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Agentes")
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
-        ' Eliminar under the constructors takes a constructor out
+        ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
         Assert.Equal(1, construtor.Lista.Items.Count)
+        construtor.Lista.SelectedIndex = 0
+        Premer(f, "Lkl_eliminar_02")
+        Boton(f, "btn_Grabar")
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente).Lista.Items)
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
