@@ -332,6 +332,7 @@ Partial Public Class frm_LE_Agentes
 
     Private Sub GrabarDatos()
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
+        funciones.funciones.Gardar_TextControis(New controles.TextControl_01() {Me.TextControl_011}, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Name)
 
         garda_listaAxente(Ctrl_ListaAxente1, Ctrl_ListaAxente1.Name, Me.Name & "_listas", _conexionP)
         garda_listaAxente(Ctrl_ListaAxente_Proyectista, Ctrl_ListaAxente_Proyectista.Name, Me.Name & "_listas", _conexionP)

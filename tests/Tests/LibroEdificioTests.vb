@@ -106,6 +106,13 @@ Public Class LibroEdificioTests
         Boton(f, "btn_Grabar")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente).Lista.Items)
+        ' A typed text: kept, back on reopening and in the document
+        Marcar(f, "Quavirix_01_texto")
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Axentes segundo o contrato"
+        Boton(f, "btn_Grabar")
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.Contains("Axentes segundo o contrato", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
+        Assert.Contains("Axentes segundo o contrato", Documento("LE_Agentes"))
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
