@@ -450,7 +450,7 @@ Partial Public Class frm_LE_Agentes
         ' the XML is shown when opened on its own.
         cadea = cadea & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
-        cadea = cadea & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_LE_subcontrata", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
+        cadea = cadea & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(lb_titulo.Text) & "</titulo_rtf>"
         ' The agents block is only written when Quavirix_01_asistencia is ticked. Otherwise the report
         ' holds just the title.
         If Quavirix_01_asistencia.Checked Then

@@ -95,6 +95,7 @@ Public Class LibroEdificioTests
         Dim construtor As Libro_Edificio.ctrl_ListaAxente = CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente)
         Assert.Equal(New String() {"Ana Souto", "Xan Vidal"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
         Dim texto As String = Documento("LE_Agentes")
+        Assert.Contains("{\b Libro del edificio. Agentes}", texto)
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
