@@ -479,8 +479,27 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Function xmlAgente(ByVal lista As ctrl_ListaAxente, ByVal tipo As Enumerado_tipo_axente_LOE) As String
-        ' The heading is the caption of the list's frame, in the window's language.
-        Dim cadea_axentes As String = " {\b " & lista.Parent.Text & "}\par\par "
+        Dim cadea_axentes As String
+        Select Case tipo
+            Case Enumerado_tipo_axente_LOE.Promotor
+                cadea_axentes = " {\b Promotor}\par\par "
+            Case Enumerado_tipo_axente_LOE.Proyectista
+                cadea_axentes = " {\b Proyectista}\par\par "
+            Case Enumerado_tipo_axente_LOE.Constructor
+                cadea_axentes = " {\b Constructor}\par\par "
+            Case Enumerado_tipo_axente_LOE.DirectorObra
+                cadea_axentes = " {\b Director de Obra}\par\par "
+            Case Enumerado_tipo_axente_LOE.DirectorEjecucionObra
+                cadea_axentes = " {\b Director de Ejecución de obra}\par\par "
+            Case Enumerado_tipo_axente_LOE.EntLabControlCalidad
+                cadea_axentes = " {\b Entidades e laboratorios de control de calidade da edificación}\par\par "
+            Case Enumerado_tipo_axente_LOE.Suministradores
+                cadea_axentes = " {\b Suministradores de productos}\par\par "
+            Case Enumerado_tipo_axente_LOE.PropietarioUsuario
+                cadea_axentes = " {\b Propietarios e usuarios}\par\par "
+            Case Enumerado_tipo_axente_LOE.OutrosAxentes
+                cadea_axentes = " {\b Otros agentes}\par\par "
+        End Select
 
         ' An empty list returns "", so its heading is left out of the report. A non-empty list
         ' gives its heading, one "name surnames" line per agent and three paragraph breaks.

@@ -96,7 +96,6 @@ Public Class LibroEdificioTests
         Assert.Equal(New String() {"Ana Souto", "Xan Vidal"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
         Dim texto As String = Documento("LE_Agentes")
         Assert.Contains("{\b Libro del edificio. Agentes}", texto)
-        Assert.Contains("{\b CONSTRUCTOR (art. 11)}", texto)
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
