@@ -492,11 +492,11 @@ Partial Public Class frm_LE_Agentes
             Case Enumerado_tipo_axente_LOE.DirectorEjecucionObra
                 cadea_axentes = " {\b Director de Ejecución de obra}\par\par "
             Case Enumerado_tipo_axente_LOE.EntLabControlCalidad
-                cadea_axentes = " {\b Entidades e laboratorios de control de calidade da edificación}\par\par "
+                cadea_axentes = " {\b Entidades y laboratorios de control de calidad de la edificación}\par\par "
             Case Enumerado_tipo_axente_LOE.Suministradores
                 cadea_axentes = " {\b Suministradores de productos}\par\par "
             Case Enumerado_tipo_axente_LOE.PropietarioUsuario
-                cadea_axentes = " {\b Propietarios e usuarios}\par\par "
+                cadea_axentes = " {\b Propietarios y usuarios}\par\par "
             Case Enumerado_tipo_axente_LOE.OutrosAxentes
                 cadea_axentes = " {\b Otros agentes}\par\par "
         End Select

@@ -98,6 +98,13 @@ Public Class LibroEdificioTests
         Assert.Contains("{\b Libro del edificio. Agentes}", texto)
         Assert.Contains("Ana Souto", texto)
         Assert.Contains("Xan Vidal", texto)
+        ' Each list under its Spanish heading
+        Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
+                                                     d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
+                                                     Boton(d, "Btn_aceptar")
+                                                 End Sub)
+        Boton(f, "btn_Visualizar")
+        Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
