@@ -422,6 +422,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
             contenido = contenido & "<concello>" & mostrar_mensaje("109", False, MsgBoxStyle.Information, "") & " " & FixNull(dataset.Tables(0).Rows(0)("municipio")) & "</concello>"
 
         End If
+        contenido = contenido & "<lbl_parametro>" & pasar_texto_a_texto_xml_rtf(Control_lista_normativa_urbanistica.Lbl_parametro.Text) & "</lbl_parametro><lbl_normativa>" & pasar_texto_a_texto_xml_rtf(Control_lista_normativa_urbanistica.Lbl_normativa.Text) & "</lbl_normativa><lbl_proxecto>" & pasar_texto_a_texto_xml_rtf(Control_lista_normativa_urbanistica.Lbl_proxecto.Text) & "</lbl_proxecto>"
         If Not Control_lista_normativa_urbanistica._controis Is Nothing Then
             Dim contador As Integer = 0
             For Each c As Control_item_normativa_urbanistica In Control_lista_normativa_urbanistica._controis

@@ -279,6 +279,13 @@ Public Class ProyectoBasicoTests
         Assert.Contains("6,5 m", documento)
         Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("45 %", documento)
+        ' In Galician the window's and the document's headings are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
+        Assert.Equal("Engadir", Caixa(f, "btn_engadir").Text)
+        Premer(f, "btn_grabar_datos")
+        documento = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "*valencia_gal_gen.rtf", IO.SearchOption.AllDirectories)(0))
+        Assert.Matches("(?s)Concello: Lugo.*PROXECTO.*6,5 m", documento)
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
