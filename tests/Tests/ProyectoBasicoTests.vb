@@ -143,6 +143,8 @@ Public Class ProyectoBasicoTests
         ' Each chapter prints once, under the heading whose mark holds the chapters.
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "ACCIONES EN LA EDIFICACI"))
         Assert.Matches("(?s)OBLIGADO CUMPLIMIENTO.*ACCIONES EN LA EDIFICACI.*ESTRUCTURAS", documento)
+        ' The region's title and the sections not ticked print nothing: no empty heading and its empty lines.
+        Assert.DoesNotContain("{\b }", documento)
 
         ' The regional section: its title goes before its chapters.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
