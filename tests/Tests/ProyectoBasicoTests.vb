@@ -154,6 +154,10 @@ Public Class ProyectoBasicoTests
         documento = Xerado_na_obra("/01 Memoria/Justificativa", "normativa_oblig_cump")
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "NORMATIVA AUTON\\'[Dd]3MICA DE GALICIA"))
         Assert.Matches("(?s)DE GALICIA.*OBLIGADO CUMPLIMIENTO.*ACCESIBILIDAD", documento)
+        ' In Galician the window's captions are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
+        Assert.Equal({"Normativa de referencia do CTE", "Seleccione as materias utilizadas"}, {Caixa(f, "Ckb_P01_03").Text, Caixa(f, "Label3").Text.Trim()})
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
