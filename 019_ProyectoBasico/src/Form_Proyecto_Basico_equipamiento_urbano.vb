@@ -160,6 +160,7 @@ Public Class Form_Proyecto_Basico_equipamiento_urbano
         ' checked it gives an empty <servicios></servicios>.
         sw_primero = False
 
+        texto += "<titulo_rtf>" & Label1.Text & "</titulo_rtf>"
         texto += "<servicios>"
         If ck_1.Checked = True Then
             If sw_primero = False Then

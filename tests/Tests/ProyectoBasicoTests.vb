@@ -341,6 +341,7 @@ Public Class ProyectoBasicoTests
         Assert.True(CType(Caixa(f, "ck_6"), CheckBox).Checked)
         Assert.Equal("Fosa séptica", Texto(f, "TextControl_011").Text.TrimEnd())
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_equipamiento_urbano")
+        Assert.Matches("(?is)Justificaci\\'f3n de los equipamientos urbanos.*Abastecimiento", documento)
         Assert.Contains(Caixa(f, "ck_1").Text, documento)
         Assert.Contains("Fosa s\'e9ptica", documento, StringComparison.OrdinalIgnoreCase)
     End Sub
