@@ -82,6 +82,8 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
+        ' The south boundary was left empty: its line is not printed.
+        Assert.DoesNotContain("Linda al sur con", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
@@ -143,6 +145,8 @@ Public Class ProyectoBasicoTests
         ' Each chapter prints once, under the heading whose mark holds the chapters.
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "ACCIONES EN LA EDIFICACI"))
         Assert.Matches("(?s)OBLIGADO CUMPLIMIENTO.*ACCIONES EN LA EDIFICACI.*ESTRUCTURAS", documento)
+        ' The region's title and the sections not ticked print nothing: no empty heading and its empty lines.
+        Assert.DoesNotContain("{\b }", documento)
 
         ' The regional section: its title goes before its chapters.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
@@ -152,6 +156,10 @@ Public Class ProyectoBasicoTests
         documento = Xerado_na_obra("/01 Memoria/Justificativa", "normativa_oblig_cump")
         Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "NORMATIVA AUTON\\'[Dd]3MICA DE GALICIA"))
         Assert.Matches("(?s)DE GALICIA.*OBLIGADO CUMPLIMIENTO.*ACCESIBILIDAD", documento)
+        ' In Galician the window's captions are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
+        Assert.Equal({"Normativa de referencia do CTE", "Seleccione as materias utilizadas"}, {Caixa(f, "Ckb_P01_03").Text, Caixa(f, "Label3").Text.Trim()})
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
@@ -279,6 +287,13 @@ Public Class ProyectoBasicoTests
         Assert.Contains("6,5 m", documento)
         Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("45 %", documento)
+        ' In Galician the window's and the document's headings are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
+        Assert.Equal("Engadir", Caixa(f, "btn_engadir").Text)
+        Premer(f, "btn_grabar_datos")
+        documento = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "*valencia_gal_gen.rtf", IO.SearchOption.AllDirectories)(0))
+        Assert.Matches("(?s)Concello: Lugo.*PROXECTO.*6,5 m", documento)
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
@@ -328,6 +343,7 @@ Public Class ProyectoBasicoTests
         Assert.True(CType(Caixa(f, "ck_6"), CheckBox).Checked)
         Assert.Equal("Fosa séptica", Texto(f, "TextControl_011").Text.TrimEnd())
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_equipamiento_urbano")
+        Assert.Matches("(?is)Justificaci\\'f3n de los equipamientos urbanos.*Abastecimiento", documento)
         Assert.Contains(Caixa(f, "ck_1").Text, documento)
         Assert.Contains("Fosa s\'e9ptica", documento, StringComparison.OrdinalIgnoreCase)
     End Sub
