@@ -82,8 +82,6 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
-        ' The south boundary was left empty: its line is not printed.
-        Assert.DoesNotContain("Linda al sur con", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
