@@ -678,11 +678,15 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoPechesXestionPeches_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionPeches.Click
         Dim peches As New forms_comunes.Frm_cargarCerr(oConexion_G, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO, True)
+        peches.add_dir_idiomas(dir_idiomas)
+        peches.cargar_idioma(idioma())
         peches.ShowDialog()
     End Sub
 
     Private Sub MenuItemObraPechesXestionPeches_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesXestionPeches.Click
         Dim peches As New forms_comunes.Frm_cargarCerr(oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.OBRA, True)
+        peches.add_dir_idiomas(dir_idiomas)
+        peches.cargar_idioma(idioma())
         peches.ShowDialog()
     End Sub
 
@@ -693,16 +697,22 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoPechesCalculoTermico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesCalculoTermico.Click
         Dim calculo As New forms_comunes.Form_Calculo_Termico_Dos_Peches(oConexion_G, oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO, Tipos_de_datos.Enumerados.tipo_acceso.acceso_comun)
+        calculo.add_dir_idiomas(dir_idiomas)
+        calculo.cargar_idioma(idioma())
         calculo.ShowDialog()
     End Sub
 
     Private Sub MenuItemEstudoPechesCalculoCondensacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesCalculoCondensacion.Click
         Dim calculo As New forms_comunes.Form_Calculo_Condensacion_Dos_Peches(oConexion_CAT, oConexion_Proyecto, oConexion_G, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        calculo.add_dir_idiomas(dir_idiomas)
+        calculo.cargar_idioma(idioma())
         calculo.ShowDialog()
     End Sub
 
     Private Sub MenuItemObraPechesCalculoCondensacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesCalculoCondensacion.Click
         Dim calculo As New forms_comunes.Form_Calculo_Condensacion_Dos_Peches(oConexion_CAT, oConexion_Proyecto, oConexion_G, Tipos_de_datos.Enumerados.tipo_conexion.OBRA)
+        calculo.add_dir_idiomas(dir_idiomas)
+        calculo.cargar_idioma(idioma())
         calculo.ShowDialog()
     End Sub
 
@@ -720,6 +730,8 @@ Partial Public Class frmPrincipal
         Dim orixe As OleDb.OleDbConnection = proxecto_escollido_conexion()
         If orixe Is Nothing Then Exit Sub
         Dim importar As New forms_comunes.Form_Importar_Peches_o_proxecto(destino, orixe)
+        importar.add_dir_idiomas(dir_idiomas)
+        importar.cargar_idioma(idioma())
         importar.ShowDialog()
     End Sub
 

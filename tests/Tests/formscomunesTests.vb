@@ -215,10 +215,12 @@ Public Class formscomunesTests
                         Next
                     End Sub
         ' From the work's menu and the study's, the temperatures are the work's: its place's, and inside 20 ºC heated and
-        ' 10 ºC unheated until its heating says otherwise.
+        ' 10 ºC unheated until its heating says otherwise. In Galician, in Galician.
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each nome As String In {"MenuItemObraPechesCalculoCondensacion", "MenuItemEstudoPechesCalculoCondensacion"}
             Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)(nome,
                 Sub(f)
+                    Assert.Equal("Cálculo de condensación dos peches", f.Text)
                     Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
                     Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
                     Assert.Equal(CStr(lugar("temp_terreno")), Buscar(Of TextBox)(f, "txt_Valor_Exterior_Terreno").Text)
