@@ -294,5 +294,10 @@ Public Class formscomunesTests
         Assert.Contains("Volumen (m\'b3): 450", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
+        ' In Galician, the result in Galician.
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Buscar(Of Button)(programa.f.m_frm_actual, "Btn_visualizar").PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_gal_gen.rtf"))
+        Assert.Contains("Resultado: NON CUMPRE\par", documento)
     End Sub
 End Class
