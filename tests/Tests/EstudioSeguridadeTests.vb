@@ -61,6 +61,8 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("\pard\intbl {\b Movimiento de tierras}\cell\row }{\trowd\cellx8504\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
         Assert.DoesNotContain("{\b Demoliciones}", documento)
         Assert.DoesNotContain("escombros durante la demolici", documento)
+        ' No thin spacer rows between the phases.
+        Assert.DoesNotContain("\trrh-10", documento)
         ' The typed text's mark belongs to the text mode's template.
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotMatch("[@#]\w+!", documento)
