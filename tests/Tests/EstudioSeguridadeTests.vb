@@ -56,7 +56,9 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Movimiento de tierras\cell\pard\intbl X\cell", documento)
         Assert.Contains("Cimentaci\'f3n y estructuras\cell\pard\intbl X\cell", documento)
         ' The ticked items, a row each under their panel's heading; the ticked phase's items in its table (Est_Bas_Seg_Sal_fas_tabla).
-        Assert.Contains("{\b Riesgos evitables}\cell\row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
+        ' A panel with nothing ticked prints no heading.
+        Assert.Contains("{\b Riesgos evitables}\cell\row }{\*\grupo \row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
+        Assert.DoesNotContain("{\b Maquinaria pesada}", documento)
         ' Each ticked phase's name heads its items; an unticked phase's name is not there.
         Assert.Contains("\pard\intbl {\b Movimiento de tierras}\cell\row }{\trowd\cellx8504\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
         Assert.DoesNotContain("{\b Demoliciones}", documento)
