@@ -48,6 +48,7 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
         Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
+        Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
         Assert.Contains("Gastos generales: 13000 \'80\par", documento)
         Assert.Contains("I.V.A.: 24990 \'80\par", documento)
