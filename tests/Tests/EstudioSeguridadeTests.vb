@@ -48,6 +48,7 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
         Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
+        Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
         Assert.Contains("Gastos generales: 13000 \'80\par", documento)
         Assert.Contains("I.V.A.: 24990 \'80\par", documento)
@@ -56,11 +57,15 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Movimiento de tierras\cell\pard\intbl X\cell", documento)
         Assert.Contains("Cimentaci\'f3n y estructuras\cell\pard\intbl X\cell", documento)
         ' The ticked items, a row each under their panel's heading; the ticked phase's items in its table (Est_Bas_Seg_Sal_fas_tabla).
-        Assert.Contains("{\b Riesgos evitables}\cell\row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
+        ' A panel with nothing ticked prints no heading.
+        Assert.Contains("{\b Riesgos evitables}\cell\row }{\*\grupo \row }{\trowd\cellx8504\pard\intbl Rotura de instalaciones existentes\cell\row }", documento)
+        Assert.DoesNotContain("{\b Maquinaria pesada}", documento)
         ' Each ticked phase's name heads its items; an unticked phase's name is not there.
         Assert.Contains("\pard\intbl {\b Movimiento de tierras}\cell\row }{\trowd\cellx8504\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
         Assert.DoesNotContain("{\b Demoliciones}", documento)
         Assert.DoesNotContain("escombros durante la demolici", documento)
+        ' No thin spacer rows between the phases.
+        Assert.DoesNotContain("\trrh-10", documento)
         ' The typed text's mark belongs to the text mode's template.
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotMatch("[@#]\w+!", documento)
