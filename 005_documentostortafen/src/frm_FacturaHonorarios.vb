@@ -413,7 +413,7 @@ Public Class frm_FacturaHonorarios
                 If Me.array_texbox(o).tb_valor.Text = "" Then
                     precio_float = 0
                 Else
-                    precio_float = CDbl(Me.array_texbox(o).tb_valor.Text)
+                    precio_float = CDbl(Replace(Me.array_texbox(o).tb_valor.Text, ".", ","))
                 End If
                 If Not Me.array_texbox(o).tb_desc.Text = "" And _
                     (Not Me.array_texbox(o).tb_valor.Text = "" Or Not Me.array_texbox(o).tb_valor.Text = "0") Then

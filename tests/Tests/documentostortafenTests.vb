@@ -174,7 +174,7 @@ Public Class documentostortafenTests
         Escribir(f, "tb_num_factura", "F-7")
         ' Two works, each added with its link.
         Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
-        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800"}}
+        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}}
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
             Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
             Programa.Control(fila, "tb_desc").Text = traballo(0)
@@ -186,7 +186,7 @@ Public Class documentostortafenTests
         Assert.Equal("F-7", Programa.Control(f, "tb_num_factura").Text)
         Dim segunda As Control = Programa.Control(f, "Panel3").Controls(1)
         Assert.Equal("Direccion de obra", Programa.Control(segunda, "tb_desc").Text)
-        Assert.Equal("800", Programa.Control(segunda, "tb_valor").Text)
+        Assert.Equal("800,5", Programa.Control(segunda, "tb_valor").Text)
         Dim documento As String = Xerado("FacturaHonorarios")
         Assert.Contains("F-7", documento)
         Assert.Contains("Xoan Castro Rei", documento)
@@ -194,12 +194,12 @@ Public Class documentostortafenTests
         Assert.Contains("Ana Pena Sar\cell 1306\cell 22222222J\cell", documento)
         Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
         Assert.Contains("Proxecto basico\cell 1200\cell", documento)
-        Assert.Contains("Direccion de obra\cell 800\cell", documento)
+        Assert.Contains("Direccion de obra\cell 800,5\cell", documento)
         Assert.Contains("Sociedad\cell N\'ba colegiado\cell CIF\cell", documento)
         Assert.Contains("Estudio R\'eda\cell S-0042\cell B15000001\cell", documento)
         Assert.Contains("Taller Norte\cell S-0043\cell J15000002\cell", documento)
         Assert.Contains("N\'famero de factura: F-7\par", documento)
-        Assert.Contains("Total honorarios: 2000\par", documento)
+        Assert.Contains("Total honorarios: 2000,5\par", documento)
         Assert.DoesNotContain("1235", documento)
     End Sub
 
