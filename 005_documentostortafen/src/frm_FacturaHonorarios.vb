@@ -855,6 +855,7 @@ Public Class frm_FacturaHonorarios
                 Me._num_elementos -= 1
                 Comprobar_LinkLabels()
             End If
+            calcula_total()
         End If
 
     End Sub

@@ -174,12 +174,15 @@ Public Class documentostortafenTests
         Escribir(f, "tb_num_factura", "F-7")
         ' Two works, each added with its link.
         Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
-        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}}
+        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
             Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
             Programa.Control(fila, "tb_desc").Text = traballo(0)
             Programa.Control(fila, "tb_valor").Text = traballo(1)
         Next
+        ' The third, deleted again, is no longer counted.
+        CObj(Programa.Control(f, "Panel3").Controls(2)).Seleccionado = True
+        Programa.Clic(Programa.Control(f, "link_eliminar"))
         Premer(f, "Btn_grabar")
 
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_4")
@@ -200,6 +203,7 @@ Public Class documentostortafenTests
         Assert.Contains("Taller Norte\cell S-0043\cell J15000002\cell", documento)
         Assert.Contains("N\'famero de factura: F-7\par", documento)
         Assert.Contains("Total honorarios: 2000,5\par", documento)
+        Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
     End Sub
 
