@@ -667,6 +667,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoAxentesXestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoAxentesXestion.Click
         Dim axentes As New Agentes.Form_xestion_axentes_estudo
+        axentes.add_dir_idiomas(dir_idiomas)
+        axentes.poner_idioma(idioma())
         axentes.ConexionPrincipal = oConexion_G
         axentes.ConexionSecundaria = oConexion_G
         axentes.ConexionCAT = oConexion_CAT

@@ -56,7 +56,7 @@ Public Class Form_xestion_axentes_estudo
 
     Public Overrides Sub recargar_formulario()
 
-        Me.Control_agentes1.Idioma = CType(idioma, Idiomas.IdiomasUtilidades.Idiomas)
+        Me.Control_agentes1.Idioma = CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas)
 
     End Sub
 

@@ -154,8 +154,22 @@ Public Class AgentesTests
                     End If
                 End Sub, Function() importado)
             Assert.Equal({"Estudio Ares", "Estudio Brea"}, amosados)
+            ' In Galician the window and the agent's card it opens with Crear speak Galician.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim textos As New List(Of String)
             amosados = Axentes_do_estudo(principal, Sub(x As Form)
-                                                    End Sub, Function() True)
+                                                        If TypeOf x Is Agentes.Form_axentes_datos Then
+                                                            textos.Add(Programa.Control(x, "LabelNombre").Text)
+                                                            Premer_boton(x, "Btn_cancelar")
+                                                        ElseIf TypeOf x Is Agentes.Form_xestion_axentes_estudo AndAlso textos.Count = 0 Then
+                                                            x.BeginInvoke(New Action(Sub()
+                                                                                         If textos.Count > 0 Then Return
+                                                                                         textos.Add(x.Text)
+                                                                                         Premer_boton(x, "Btn_crear")
+                                                                                     End Sub))
+                                                        End If
+                                                    End Sub, Function() textos.Count = 2)
+            Assert.Equal("Xestión dos axentes do estudo", textos(0))
             Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
         End Using
