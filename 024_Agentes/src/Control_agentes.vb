@@ -96,6 +96,8 @@ Public Class Control_agentes
     Private Sub Btn_crear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_crear.Click
         Dim f As Form_axentes_datos
         f = New Form_axentes_datos(ConexionCat)
+        f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+        f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma())
         f.Conexion = ConexionPrincipal
         f.Conexion_CAT = ConexionCat
         If (f.ShowDialog = Windows.Forms.DialogResult.OK) Then
@@ -310,6 +312,8 @@ Public Class Control_agentes
         Dim f As Form_axentes_datos
         If (_posicion_control_actual > -1 And _posicion_control_actual <= _num_elementos) Then
             f = New Form_axentes_datos(_elementos(_posicion_control_actual), ConexionCat)
+            f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+            f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma())
             f.Conexion = ConexionPrincipal
             f.Conexion_CAT = ConexionCat
             ' Nothing is reloaded unless the dialog returns OK and also reports a change.

@@ -160,6 +160,7 @@ Public Class AgentesTests
             amosados = Axentes_do_estudo(principal, Sub(x As Form)
                                                         If TypeOf x Is Agentes.Form_axentes_datos Then
                                                             textos.Add(Programa.Control(x, "LabelNombre").Text)
+                                                            textos.Add(Programa.Control(x, "Label4").Text)
                                                             Premer_boton(x, "Btn_cancelar")
                                                         ElseIf TypeOf x Is Agentes.Form_xestion_axentes_estudo AndAlso textos.Count = 0 Then
                                                             x.BeginInvoke(New Action(Sub()
@@ -168,8 +169,10 @@ Public Class AgentesTests
                                                                                          Premer_boton(x, "Btn_crear")
                                                                                      End Sub))
                                                         End If
-                                                    End Sub, Function() textos.Count = 2)
+                                                    End Sub, Function() textos.Count = 3)
             Assert.Equal("Xestión dos axentes do estudo", textos(0))
+            Assert.Equal("Nome (*)", textos(1))
+            Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(2))
             Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
         End Using
