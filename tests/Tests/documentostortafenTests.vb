@@ -72,6 +72,8 @@ Public Class documentostortafenTests
                                      "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Forma de pagamento", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "Label7").Text)
     End Sub
 
     <Fact>
@@ -145,6 +147,11 @@ Public Class documentostortafenTests
         For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
                                      "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
+        Next
+        ' In Galician the hint beside the municipality, as the other college windows have it.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        For Each ligazon As String In {"LinkLb_doc_5", "LinkLb_doc_10", "LinkLb_doc_11"}
+            Assert.StartsWith("Este dato obtívose", Programa.Control(principal.Volver_abrir("lb_documentacion", ligazon), "lb_municipio_info").Text)
         Next
     End Sub
 
