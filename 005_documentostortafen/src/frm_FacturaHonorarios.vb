@@ -413,7 +413,7 @@ Public Class frm_FacturaHonorarios
                 If Me.array_texbox(o).tb_valor.Text = "" Then
                     precio_float = 0
                 Else
-                    precio_float = CDbl(Me.array_texbox(o).tb_valor.Text)
+                    precio_float = CDbl(Replace(Me.array_texbox(o).tb_valor.Text, ".", ","))
                 End If
                 If Not Me.array_texbox(o).tb_desc.Text = "" And _
                     (Not Me.array_texbox(o).tb_valor.Text = "" Or Not Me.array_texbox(o).tb_valor.Text = "0") Then
@@ -855,6 +855,7 @@ Public Class frm_FacturaHonorarios
                 Me._num_elementos -= 1
                 Comprobar_LinkLabels()
             End If
+            calcula_total()
         End If
 
     End Sub

@@ -72,6 +72,8 @@ Public Class documentostortafenTests
                                      "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Forma de pagamento", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "Label7").Text)
     End Sub
 
     <Fact>
@@ -146,6 +148,11 @@ Public Class documentostortafenTests
                                      "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
         Next
+        ' In Galician the hint beside the municipality, as the other college windows have it.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        For Each ligazon As String In {"LinkLb_doc_5", "LinkLb_doc_10", "LinkLb_doc_11"}
+            Assert.StartsWith("Este dato obtívose", Programa.Control(principal.Volver_abrir("lb_documentacion", ligazon), "lb_municipio_info").Text)
+        Next
     End Sub
 
     <Fact>
@@ -174,19 +181,22 @@ Public Class documentostortafenTests
         Escribir(f, "tb_num_factura", "F-7")
         ' Two works, each added with its link.
         Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
-        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800"}}
+        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
             Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
             Programa.Control(fila, "tb_desc").Text = traballo(0)
             Programa.Control(fila, "tb_valor").Text = traballo(1)
         Next
+        ' The third, deleted again, is no longer counted.
+        CObj(Programa.Control(f, "Panel3").Controls(2)).Seleccionado = True
+        Programa.Clic(Programa.Control(f, "link_eliminar"))
         Premer(f, "Btn_grabar")
 
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_4")
         Assert.Equal("F-7", Programa.Control(f, "tb_num_factura").Text)
         Dim segunda As Control = Programa.Control(f, "Panel3").Controls(1)
         Assert.Equal("Direccion de obra", Programa.Control(segunda, "tb_desc").Text)
-        Assert.Equal("800", Programa.Control(segunda, "tb_valor").Text)
+        Assert.Equal("800,5", Programa.Control(segunda, "tb_valor").Text)
         Dim documento As String = Xerado("FacturaHonorarios")
         Assert.Contains("F-7", documento)
         Assert.Contains("Xoan Castro Rei", documento)
@@ -194,12 +204,13 @@ Public Class documentostortafenTests
         Assert.Contains("Ana Pena Sar\cell 1306\cell 22222222J\cell", documento)
         Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
         Assert.Contains("Proxecto basico\cell 1200\cell", documento)
-        Assert.Contains("Direccion de obra\cell 800\cell", documento)
+        Assert.Contains("Direccion de obra\cell 800,5\cell", documento)
         Assert.Contains("Sociedad\cell N\'ba colegiado\cell CIF\cell", documento)
         Assert.Contains("Estudio R\'eda\cell S-0042\cell B15000001\cell", documento)
         Assert.Contains("Taller Norte\cell S-0043\cell J15000002\cell", documento)
         Assert.Contains("N\'famero de factura: F-7\par", documento)
-        Assert.Contains("Total honorarios: 2000\par", documento)
+        Assert.Contains("Total honorarios: 2000,5\par", documento)
+        Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
     End Sub
 
@@ -235,7 +246,7 @@ Public Class documentostortafenTests
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
-                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a "}},
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
                               "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
@@ -245,6 +256,7 @@ Public Class documentostortafenTests
             Dous_arquitectos(documento)
         Next
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
+        Axente("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "", "B15000001")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
             Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
             ' The minor works' certificate: its delegation chosen from its list.
@@ -260,6 +272,7 @@ Public Class documentostortafenTests
             For Each texto As String In escrito.Value.Skip(3)
                 Assert.Contains(texto, documento)
             Next
+            Assert.DoesNotContain("\trrh-10", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
     End Sub
