@@ -495,6 +495,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
                 Ctrl_almacens.Engadir_elemento(almacen)
             Next
         End If
+        ' The reserve space saved, with the useful area of the project typed for it.
+        Dim reservas As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Espazos_reserva", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_Espacio_de_reserva))
+        If reservas IsNot Nothing Then
+            For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In reservas
+                Dim reserva As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva = Ctrl_Espazos_de_reserva.Get_elemento_valeiro(r.sNome_espacio)
+                reserva.dSrP = r.dSrP
+                Ctrl_Espazos_de_reserva.Engadir_elemento(reserva)
+            Next
+            Ctrl_Espazos_de_reserva.Espacios_de_reserva = Ctrl_Espazos_de_reserva.Espacios_de_reserva
+        End If
         Engadir_almacen_obrigatorio()
         Engadir_espacios_de_almacenamento_inmediato()
         Dim x As Tipos_de_datos.Estructuras.Item_Espacios_de_almacenamiento_inmediato = Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato
@@ -561,6 +571,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Gardar_Fraccions_e_a_i_na_BD(Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens", Ctrl_almacens.Almacens.Almacens)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva", Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva)
         modificado = False
     End Sub
 

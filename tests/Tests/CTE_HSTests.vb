@@ -128,6 +128,9 @@ Public Class CTE_HSTests
         Next
         ' Four occupants in the dwelling: the light packaging's required capacity is Pv CA = 4 x 7,8
         Programa.Control(f, "Txt_Pv").Text = "4"
+        ' A reserve space, with the useful area of the project typed for it
+        CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
+        Programa.Control(f, "Txt_Sr_P").Text = "3,5"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
         Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
@@ -136,6 +139,7 @@ Public Class CTE_HSTests
         For Each caixa_valor As String() In almacen
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
+        Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
