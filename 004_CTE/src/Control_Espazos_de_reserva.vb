@@ -311,6 +311,7 @@ Public Class Control_Espazos_de_reserva
     ''' </summary>
     Public Function Get_elemento_valeiro(Optional ByVal nome As String = "") As Estructuras.Item_Espacio_de_reserva
         Dim elemento As Estructuras.Item_Espacio_de_reserva
+        elemento.sNome_espacio = nome
         elemento.vFraccions.Fraccions = New Estructuras.Item_fraccion(4) {}
         elemento.vFraccions.Fraccions(0).sNome_fraccion = "Papel / cartón"
         elemento.vFraccions.Fraccions(0).iPosicion = 0

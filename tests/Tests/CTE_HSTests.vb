@@ -146,6 +146,8 @@ Public Class CTE_HSTests
         ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
         Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
         Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl 12,5\cell", documento)
+        ' The reserve space is a row under its name, with its area
+        Assert.Matches("\\intbl Espacio de reserva \\'fanico\\cell\\pard\\intbl [0-9,]+\\cell\\pard\\intbl 3,5\\cell", documento)
         Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
         Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell", documento)
