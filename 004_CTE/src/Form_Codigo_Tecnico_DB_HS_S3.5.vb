@@ -435,6 +435,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim ventas As New Tipos_de_datos.Estructuras.Tipo_locais_ventas_portas_HS3
         ventas.vLocais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_locais_ventas_portas", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3)), Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3())
         Ctrl_locais_ventas_portas_HS3.Locais = ventas
+        ' The hybrid and mechanical extraction ducts' stretches, as saved.
+        Dim hibridos As New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3
+        hibridos.vConds_extraccion_hib = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_conds_extraccion_hib", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3)), Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3())
+        Ctrl_cond_extraccion_hib_HS3.Elementos = hibridos
+        Dim mecanicos As New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_mec_HS3
+        mecanicos.vConds_extraccion_mec = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_conds_extraccion_mec", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_cond_extraccion_mec_HS3)), Tipos_de_datos.Estructuras.Tipo_cond_extraccion_mec_HS3())
+        Ctrl_cond_extraccion_mec_HS3.Elementos = mecanicos
         Dim aTextcontrols(0) As controles.TextControl_01
         aTextcontrols(0) = TextControl_011
         funciones.funciones.Cargar_TextControis(aTextcontrols, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
@@ -832,6 +839,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Gardar_estruturas_na_BD(_conexionP, "DB_HS3_locais_aberturas_ventiladas", Ctrl_locais_aberturas_ventilacion_HS3.Locais.vLocais)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS3_locais_ventas_portas", Ctrl_locais_ventas_portas_HS3.Locais.vLocais)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS3_conds_extraccion_hib", Ctrl_cond_extraccion_hib_HS3.Elementos.vConds_extraccion_hib)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS3_conds_extraccion_mec", Ctrl_cond_extraccion_mec_HS3.Elementos.vConds_extraccion_mec)
         modificado = False
     End Sub
 

@@ -181,6 +181,9 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
+        ' A mechanical extraction duct's stretch with its project section
+        BD_temporal.Premer(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
+        Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text = "120"
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
         CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
@@ -188,6 +191,7 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
         Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
+        Assert.Equal("120", Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text)
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S3")
         ' Each room is a row of its table
@@ -196,6 +200,7 @@ Public Class CTE_HSTests
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
+        Assert.Matches("\\intbl [0-9,]+\\cell\\pard\\intbl 120\\cell", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
