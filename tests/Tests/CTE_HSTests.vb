@@ -154,6 +154,10 @@ Public Class CTE_HSTests
         Assert.Contains("\intbl Envases ligeros\cell\pard\intbl 31,2\cell", documento)
         ' What the window doesn't write leaves no line: no run of empty paragraphs before or after HS2's values
         Assert.DoesNotMatch("(\\par\b\s*){3}", Text.RegularExpressions.Regex.Replace(documento, "\{\\\*[^{}]*\}", ""))
+        ' With no reserve space in the project, the document has no reserve space's row
+        CType(Programa.Control(f, "Quavirix_P04B_01_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.DoesNotContain("Espacio de reserva", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf")))
     End Sub
 
     ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
