@@ -128,6 +128,9 @@ Public Class CTE_HSTests
         Next
         ' Four occupants in the dwelling: the light packaging's required capacity is Pv CA = 4 x 7,8
         Programa.Control(f, "Txt_Pv").Text = "4"
+        ' A reserve space, with the useful area of the project typed for it
+        CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
+        Programa.Control(f, "Txt_Sr_P").Text = "3,5"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
         Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
@@ -136,18 +139,25 @@ Public Class CTE_HSTests
         For Each caixa_valor As String() In almacen
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
+        Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
         ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
         Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
         Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl 12,5\cell", documento)
+        ' The reserve space is a row under its name, with its area
+        Assert.Matches("\\intbl Espacio de reserva \\'fanico\\cell\\pard\\intbl [0-9,]+\\cell\\pard\\intbl 3,5\\cell", documento)
         Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
         Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell\pard\intbl 31,2\cell", documento)
         ' What the window doesn't write leaves no line: no run of empty paragraphs before or after HS2's values
         Assert.DoesNotMatch("(\\par\b\s*){3}", Text.RegularExpressions.Regex.Replace(documento, "\{\\\*[^{}]*\}", ""))
+        ' With no reserve space in the project, the document has no reserve space's row
+        CType(Programa.Control(f, "Quavirix_P04B_01_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.DoesNotContain("Espacio de reserva", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf")))
     End Sub
 
     ''' <summary>Clicks Siguiente, as the user goes through the questionnaire, until the page holding a control is in front, and gives the control.</summary>
@@ -175,6 +185,9 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
+        ' A mechanical extraction duct's stretch with its project section
+        BD_temporal.Premer(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
+        Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text = "120"
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
         CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
@@ -182,6 +195,7 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
         Assert.Equal({"Trasteiro", "Lavadoiro"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
+        Assert.Equal("120", Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text)
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S3")
         ' Each room is a row of its table
@@ -190,6 +204,7 @@ Public Class CTE_HSTests
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
+        Assert.Matches("\\intbl [0-9,]+\\cell\\pard\\intbl 120\\cell", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
