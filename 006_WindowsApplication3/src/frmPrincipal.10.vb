@@ -224,11 +224,15 @@ Partial Public Class frmPrincipal
         ' A new calculator is created on each click. ShowDialog is modal, so the main window stays
         ' blocked until it closes.
         Dim [of] As New Form_calc_deps_auxi_alim
+        [of].add_dir_idiomas(dir_idiomas)
+        [of].cargar_idioma(idioma())
         [of].ShowDialog()
 
     End Sub
     Private Sub MenuItemUtilidadesCalcGrpPresion_02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUtilidadesCalcGrpPresion_02.Click
         Dim [of] As New Form_calc_deps_pres
+        [of].add_dir_idiomas(dir_idiomas)
+        [of].cargar_idioma(idioma())
         [of].ShowDialog()
 
 

@@ -235,7 +235,7 @@ Partial Class Form_calc_deps_pres
         Me.Name = "Form_calc_deps_pres"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Cálculo del depósito auxiliar de alimentación"
+        Me.Text = "Cálculo del depósito de presión"
         Me.ResumeLayout(False)
 
     End Sub

@@ -34,8 +34,16 @@ Public Class UtilidadesTests
                     Next
                     x.Close()
                 End Sub)
+            ' In Galician the pressure tank calculator speaks Galician under its own title.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            principal.Menu_modal("MenuItemUtilidadesCalcGrpPresion_02",
+                Sub(x As Form)
+                    If Not TypeOf x Is Utilidades.Form_calc_deps_pres Then Return
+                    resultados.Add(x.Text)
+                    x.Close()
+                End Sub)
         End Using
-        Assert.Equal({"200,00", "212,00"}, resultados)
+        Assert.Equal({"200,00", "212,00", "Cálculo do depósito de presión"}, resultados)
     End Sub
 
     <Fact>
