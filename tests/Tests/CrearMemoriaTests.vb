@@ -56,6 +56,9 @@ Public Class CrearMemoriaTests
             Dim texto As String = Programa.Documento(memoria)
             ' The introduction holds the work's address as the new-work window took it, accent and all.
             Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta.*Gesti\\'F3n de residuos", texto)
+            ' Each value of the introduction under its label; the promoter, not given, prints no line.
+            Assert.Matches("Direcci\\'f3n: Rúa Nova\\par", texto)
+            Assert.DoesNotContain("Promotor", texto)
 
             ' The execution project's report holds the DB-HS summary, which holds HS1's document: HS1's facade once.
             Dim hs1 As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
