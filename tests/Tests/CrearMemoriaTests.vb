@@ -70,6 +70,16 @@ Public Class CrearMemoriaTests
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
             Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
+
+            ' In Galician the promoters are joined in Galician, on the cover and in the introduction.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            traballo = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel12")
+            CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
+            CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
+            texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_gal.rtf")
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Ana  Pazos e Xan  Souto").Count)
         End Using
     End Sub
 
