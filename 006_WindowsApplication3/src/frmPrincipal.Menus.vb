@@ -694,6 +694,8 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoPechesXestionMateriais_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionMateriais.Click
         Dim materiais As New forms_comunes.frm_xestion_materiais(oConexion_G, oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        materiais.add_dir_idiomas(dir_idiomas)
+        materiais.cargar_idioma(idioma())
         materiais.ShowDialog()
     End Sub
 

@@ -175,8 +175,11 @@ Public Class formscomunesTests
 
     <Fact>
     Public Sub A_xestion_de_materiais_garda_un_material_novo_e_borra_outro()
+        ' In Galician, in Galician.
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
             Sub(f)
+                Assert.Equal("Xestión dos materiais", f.Text)
                 Dim lista As ListBox = Buscar(Of ListBox)(f, "lst_materiales")
                 For Each m As String() In {New String() {"Corcho", "0,04"}, New String() {"Area", "0,5"}}
                     Buscar(Of Button)(f, "btn_nuevo").PerformClick()
