@@ -747,8 +747,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         Me.Ocultar_controis_panel28()
         ' The checked method's panels show again.
-        Quavirix_P28_01_Taboa_3_1_e_3_2_CheckedChanged(Nothing, Nothing)
-        Quavirix_P28_02_tempo_equivalente_CheckedChanged(Nothing, Nothing)
+        Metodo_P28_CheckedChanged(Nothing, Nothing)
 
         Cargar_datos_do_sector_do_listado(Me.Ctrl_sectores.Elementos, Me.pos_sector_listado_seleccionado)
 

@@ -618,33 +618,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
     End Sub
 
-    Private Sub Quavirix_P28_01_Taboa_3_1_e_3_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Taboa_3_1_e_3_2.CheckedChanged
-        If Quavirix_P28_01_Taboa_3_1_e_3_2.Checked Then
-            Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.ocultar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.Visible = False
-            Lbl_P28_19_tempo_equivalente_DB_SI.Visible = False
-            Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Visible = False
-            Lbl_P28_20_tempo_equivalente_proxecto.Visible = False
-            Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Visible = False
-            Pnl_Jus_Inc_Res_Ele_Met_Scs.mostrar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Scs.Visible = True
-            Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.mostrar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.Visible = True
-        End If
-    End Sub
-    Private Sub Quavirix_P28_02_tempo_equivalente_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_02_tempo_equivalente.CheckedChanged
-        If Quavirix_P28_02_tempo_equivalente.Checked Then
-            Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.ocultar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.Visible = False
-            Pnl_Jus_Inc_Res_Ele_Met_Scs.mostrar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Scs.Visible = True
-            Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.mostrar_des()
-            Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.Visible = True
-            Lbl_P28_19_tempo_equivalente_DB_SI.Visible = True
-            Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Visible = True
-            Lbl_P28_20_tempo_equivalente_proxecto.Visible = True
-            Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Visible = True
-        End If
+    ''' <summary>
+    ''' The method chosen shows the sectors list and its own panel: the tables' panel, or the calculation panel with its
+    ''' two equivalent-time boxes; the other method's is hidden.
+    ''' </summary>
+    Private Sub Metodo_P28_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Taboa_3_1_e_3_2.CheckedChanged, Quavirix_P28_02_tempo_equivalente.CheckedChanged
+        Dim tempo As Boolean = Quavirix_P28_02_tempo_equivalente.Checked
+        If Not tempo And Not Quavirix_P28_01_Taboa_3_1_e_3_2.Checked Then Exit Sub
+        Pnl_Jus_Inc_Res_Ele_Met_Scs.mostrar_des()
+        Pnl_Jus_Inc_Res_Ele_Met_Scs.Visible = True
+        If tempo Then Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.ocultar_des() Else Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.mostrar_des()
+        Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.Visible = Not tempo
+        If tempo Then Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.mostrar_des() Else Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.ocultar_des()
+        Pnl_Jus_Inc_Res_Ele_Met_Cal_P29.Visible = tempo
+        Lbl_P28_19_tempo_equivalente_DB_SI.Visible = tempo
+        Txt_P28_09_Tem_Equ_Exp_lume_DB_SI.Visible = tempo
+        Lbl_P28_20_tempo_equivalente_proxecto.Visible = tempo
+        Txt_P28_10_Tem_Equ_Exp_lume_proxecto.Visible = tempo
     End Sub
 #End Region
 
