@@ -315,8 +315,10 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Ana Pena", Caixa(f, "tb_arq_reforma").Text)
         Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
-        Assert.Contains("P-12", documento)
-        Assert.Contains("Ana Pena", documento)
+        ' Each value under the window's caption.
+        Assert.Contains("Parcelaci\'F3n previa con licencia n\'BA: P-12", documento)
+        Assert.Matches("Plan parcial aprobado con fecha: \d+ de \w+ de \d{4}", documento)
+        Assert.Matches("Arquitecto de la obra inicial: Ana Pena, fecha de la licencia: \d+ de \w+ de \d{4}", documento)
         Assert.Contains("Vivenda de 1960", documento)
         Assert.Matches("\\b Antecedentes\s*\\par", documento)
         ' With no parcelling and no earlier works their marks stay unwritten and leave no empty lines.
