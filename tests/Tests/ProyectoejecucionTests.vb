@@ -47,7 +47,10 @@ Public Class ProyectoejecucionTests
         Texto(f).Text = "Fachada de granito"
         CType(Programa.Control(f, "TextControl_012"), controles.TextControl_01).TextControl.Text = "Tabique de ladrillo"
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
-        Assert.Matches("(?s)envolvente.*Fachada de granito.*compartimentaci.*Tabique de ladrillo", Documento("Proy_Ejecucion_envolvinte_compartimentacion"))
+        Dim memoria As String = Documento("Proy_Ejecucion_envolvinte_compartimentacion")
+        Assert.Matches("(?s)envolvente.*Fachada de granito.*compartimentaci.*Tabique de ladrillo", memoria)
+        ' The title names the whole chapter, not just its first heading.
+        Assert.Contains("\b Sistema envolvente y de compartimentaci\'F3n", memoria)
     End Sub
 
     <Fact>
