@@ -439,14 +439,12 @@ Partial Public Class Form_DB_HE
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
 
-        ' Work types 1, 2 and 3 always get the literal marker text, whatever the lighting options
-        ' are set to.
+        ' Work types 1, 2 and 3 (HE3 answered No) get the mark of the text typed in TextControl_011,
+        ' only when there is some, so no heading stands over nothing.
         Select Case obtener_tipo_obra()
             Case 1, 2, 3
 
-                xml = xml & "<aplica_HE3>"
-                xml = xml & "mem_texto_rtf_mem"
-                xml = xml & "</aplica_HE3>"
+                If TextControl_011.TextControl.Text.Trim() <> "" Then xml = xml & "<aplica_HE3>mem_texto_rtf_mem</aplica_HE3>"
 
             Case Else
 

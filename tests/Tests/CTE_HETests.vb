@@ -198,8 +198,20 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("\n(\s*\n){3}", Visualizado(principal, "DB_HE"))
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("{\b Condiciones generales}", documento)
+        ' Nothing typed in the user's general conditions or components: neither heading.
+        Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+    End Sub
+
+    <Fact>
+    Public Sub Nunha_vivenda_o_HE3_sen_texto_non_leva_titulo()
+        principal.Novo_proxecto("Vivenda HE")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        ' A single-family house: HE3 answered No, justified only by typed text, none here.
+        Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
