@@ -231,10 +231,15 @@ Public Class LibroEdificioTests
             Marcar(f, "ck_viv_cal_1")
             Programa.Control(f, "ccf_viv_1").Text = "F"
             Assert.Equal("D", Programa.Control(f, "lb_certificacion_etiqueta_simplificada").Text)
-            ' The class in its colour on the energy label's scale (D yellow), and option 2's cooling "D" on its caption's row (as many rows shown above it as above option 1's)
+            ' The class in its colour on the energy label's scale (D yellow), and each option's value rows beside their own captions (a row's middle within its caption's height)
             Assert.Equal(Drawing.Color.FromArgb(255, 242, 0), Programa.Control(f, "lb_certificacion_etiqueta_simplificada").BackColor)
-            Dim fila = Function(n As String) Programa.Control(f, n).Parent.Controls.Cast(Of Control)().Count(Function(x) x.Visible AndAlso x.Top < Programa.Control(f, n).Top)
-            Assert.Equal(fila("lb_Panel1_opcion1_9"), fila("lb_Panel1_opcion2_09"))
+            For o As Integer = 1 To 3
+                For i As Integer = 1 To 13
+                    Dim v As Control = Programa.Control(f, "lb_Panel1_opcion" & o & "_" & If(o = 1, CStr(i + 1), (i + 1).ToString("00")))
+                    Dim t As Control = Programa.Control(f, "lb_viv_" & If(i <= 7, "calefaccion" & i, If(i <= 10, "refrigeracion" & i - 7, "acs" & i - 10)))
+                    Assert.InRange(v.Parent.Top + v.Top + v.Height \ 2, t.Top, t.Bottom - 1)
+                Next
+            Next
             Boton(f, "btn_Grabar")
 
             f = principal.Volver_abrir("lb_final_obra", c(0))
