@@ -390,6 +390,8 @@ Partial Public Class frm_ficha
         Dim avisos() As PictureBox = {Pict_1, Pict_2, Pict_3, Pict_4, Pict_5, Pict_6, Pict_7, Pict_8, Pict_9, Pict_10, Pict_11, Pict_12}
         Dim grupo As Integer = Array.IndexOf(engadir, sender)
         Dim escolla As New frm_anadir_cerr
+        escolla.add_dir_idiomas(dir_idiomas)
+        escolla.cargar_idioma(idioma())
         If escolla.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         With Array_listas(grupo)
             .lista.Items.Add(escolla.snombre)

@@ -334,6 +334,8 @@ Partial Public Class frm_ficha_acustica
         Dim avisos() As PictureBox = {Pictb_Vertical1, Pictb_Vertical2, Pictb_Vertical3, Pictb_Vertical4, Pictb_Vertical5, Pictb_Fachada1, Pictb_Horizontal1, Pictb_Horizontal2, Pictb_Horizontal3}
         Dim grupo As Integer = Array.IndexOf(engadir, sender)
         Dim escolla As New frm_anadir_cerr
+        escolla.add_dir_idiomas(dir_idiomas)
+        escolla.cargar_idioma(idioma())
         If escolla.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If grupo <> 5 Then
             Dim masa As Double = obten_doble(InputBox(Label1.Text, escolla.snombre))
@@ -349,6 +351,8 @@ Partial Public Class frm_ficha_acustica
             Dim sup_c As Double = obten_doble(InputBox(Label3.Text & ": " & Label9.Text, escolla.snombre))
             Dim masa_f As Double = obten_doble(InputBox(Label3.Text & ": " & Label6.Text, escolla.snombre))
             Dim ventana As New frm_anadir_cerr
+            ventana.add_dir_idiomas(dir_idiomas)
+            ventana.cargar_idioma(idioma())
             If ventana.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             Dim sup_v As Double = obten_doble(InputBox(Label4.Text & ": " & Label13.Text, ventana.snombre))
             Dim espesor As Double = obten_doble(InputBox(Label4.Text & ": " & Label15.Text, ventana.snombre))

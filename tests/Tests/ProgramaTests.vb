@@ -201,11 +201,12 @@ Public Class ProgramaTests
         Assert.IsType(Of WindowsApplication3.frm_ficha_acustica)(ficha)
 
         ' Each closure is picked in frm_anadir_cerr, and its mass (200, then 120 kg/m²) is typed in the input box.
-        Dim peche As String = "Muro de ladrillo", masa As String = "200"
+        Dim peche As String = "Muro de ladrillo", masa As String = "200", titulo As String = ""
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
+                                            titulo = x.Text
                                             Control(x, "cmb_cerramientos").Text = peche
                                             CType(Control(x, "WinButton1"), Button).PerformClick()
                                         ElseIf x.Modal AndAlso x.GetType() Is GetType(Form) Then
@@ -219,8 +220,12 @@ Public Class ProgramaTests
         peche = "Tabique da cociña" : masa = "120"
         Premer(ficha, "WinLinkLabel1")
         peche = "Muro de ladrillo" : masa = "300"
+        ' In Galician, the dialog in Galician.
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Premer(ficha, "WinLinkLabel17")
+        Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         reloxo.Stop()
+        Assert.Equal("Seleccione ou cree un peche", titulo)
         Assert.Equal("Muro de ladrillo", CType(Control(ficha, "ListBox1"), ListBox).Items(0))
         Assert.Equal("Tabique da cociña", CType(Control(ficha, "ListBox1"), ListBox).Items(1))
         ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA; m <= 150: 16.6 lg 120 + 2 = 36.5 dBA.

@@ -127,11 +127,14 @@ Public Class formscomunesTests
                 Assert.Equal(1 / 2.22, f.peche.Kc, 6)
             End Sub)
 
-        ' The NBE-CT-79 sheet of a work lists it in its add dialog and adds it with its Kc.
+        ' The NBE-CT-79 sheet of a work lists it in its add dialog and adds it with its Kc. In Galician, in Galician.
         programa.Novo_proxecto("Obra CT-79")
         Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Modais(Sub() Premer(ficha, "WinLinkLabel17"),
             Sub(x)
+                Assert.Equal("Seleccione ou cree un peche", x.Text)
+                Assert.Equal("Engadir novo peche", Buscar(Of LinkLabel)(x, "WinLinkLabel1").Text)
                 Dim peches As ComboBox = Buscar(Of ComboBox)(x, "cmb_cerramientos")
                 Assert.Contains("Muro de proba", peches.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
                 peches.Text = "Muro de proba"
