@@ -183,6 +183,8 @@ Public Class formscomunesTests
         Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
             Sub(f)
                 Assert.Equal("Xestión dos materiais", f.Text)
+                Assert.Equal("Coeficiente de resistividade:", Buscar(Of Label)(f, "lbl_coef_resistividad").Text)
+                Assert.Equal("Coeficiente de condutividade:", Buscar(Of Label)(f, "lbl_coef_conductividad").Text)
                 Dim lista As ListBox = Buscar(Of ListBox)(f, "lst_materiales")
                 For Each m As String() In {New String() {"Corcho", "0,04"}, New String() {"Area", "0,5"}}
                     Buscar(Of Button)(f, "btn_nuevo").PerformClick()
