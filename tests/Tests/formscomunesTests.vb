@@ -229,6 +229,7 @@ Public Class formscomunesTests
             Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)(nome,
                 Sub(f)
                     Assert.Equal("Cálculo de condensación dos peches", f.Text)
+                    Assert.Equal("As temperaturas defínense na instalación da calefacción; para modificalas prema na imaxe", Buscar(Of Label)(f, "lbl_info").Text)
                     Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
                     Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
                     Assert.Equal(CStr(lugar("temp_terreno")), Buscar(Of TextBox)(f, "txt_Valor_Exterior_Terreno").Text)
