@@ -258,8 +258,12 @@ Public Class formscomunesTests
         Dim este As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Esta obra', '/obras/a')")
         Using f As New forms_comunes.Form_Importar_Peches_o_proxecto(este, outro)
+            ' In Galician, as the main window's menu gives it.
+            f.add_dir_idiomas(programa.f.dir_idiomas)
+            f.cargar_idioma("galego")
             f.Show()
             Dim lista_outro As ListView = Buscar(Of ListView)(f, "lst_peches_proxecto_out")
+            Assert.Equal("Nome", lista_outro.Columns(0).Text)
             Assert.Equal("Muro", lista_outro.Items(0).Text)
             lista_outro.Items(0).Selected = True
             Buscar(Of Button)(f, "btn_engadir").PerformClick()
