@@ -127,11 +127,14 @@ Public Class formscomunesTests
                 Assert.Equal(1 / 2.22, f.peche.Kc, 6)
             End Sub)
 
-        ' The NBE-CT-79 sheet of a work lists it in its add dialog and adds it with its Kc.
+        ' The NBE-CT-79 sheet of a work lists it in its add dialog and adds it with its Kc. In Galician, in Galician.
         programa.Novo_proxecto("Obra CT-79")
         Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Modais(Sub() Premer(ficha, "WinLinkLabel17"),
             Sub(x)
+                Assert.Equal("Seleccione ou cree un peche", x.Text)
+                Assert.Equal("Engadir novo peche", Buscar(Of LinkLabel)(x, "WinLinkLabel1").Text)
                 Dim peches As ComboBox = Buscar(Of ComboBox)(x, "cmb_cerramientos")
                 Assert.Contains("Muro de proba", peches.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
                 peches.Text = "Muro de proba"
@@ -180,6 +183,8 @@ Public Class formscomunesTests
         Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
             Sub(f)
                 Assert.Equal("Xestión dos materiais", f.Text)
+                Assert.Equal("Coeficiente de resistividade:", Buscar(Of Label)(f, "lbl_coef_resistividad").Text)
+                Assert.Equal("Coeficiente de condutividade:", Buscar(Of Label)(f, "lbl_coef_conductividad").Text)
                 Dim lista As ListBox = Buscar(Of ListBox)(f, "lst_materiales")
                 For Each m As String() In {New String() {"Corcho", "0,04"}, New String() {"Area", "0,5"}}
                     Buscar(Of Button)(f, "btn_nuevo").PerformClick()
@@ -224,6 +229,7 @@ Public Class formscomunesTests
             Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)(nome,
                 Sub(f)
                     Assert.Equal("Cálculo de condensación dos peches", f.Text)
+                    Assert.Equal("As temperaturas defínense na instalación da calefacción; para modificalas prema na imaxe", Buscar(Of Label)(f, "lbl_info").Text)
                     Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
                     Assert.True(Buscar(Of Control)(f, "gbx_Medidas").Controls(0).Enabled)
                     Assert.Equal(CStr(lugar("temp_terreno")), Buscar(Of TextBox)(f, "txt_Valor_Exterior_Terreno").Text)
@@ -252,8 +258,12 @@ Public Class formscomunesTests
         Dim este As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb",
             "INSERT INTO Datos_Proyecto (nombre_proy, ruta_proyecto) VALUES ('Esta obra', '/obras/a')")
         Using f As New forms_comunes.Form_Importar_Peches_o_proxecto(este, outro)
+            ' In Galician, as the main window's menu gives it.
+            f.add_dir_idiomas(programa.f.dir_idiomas)
+            f.cargar_idioma("galego")
             f.Show()
             Dim lista_outro As ListView = Buscar(Of ListView)(f, "lst_peches_proxecto_out")
+            Assert.Equal("Nome", lista_outro.Columns(0).Text)
             Assert.Equal("Muro", lista_outro.Items(0).Text)
             lista_outro.Items(0).Selected = True
             Buscar(Of Button)(f, "btn_engadir").PerformClick()
