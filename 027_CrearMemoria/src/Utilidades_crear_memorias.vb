@@ -14,7 +14,7 @@ Public Module Utilidades_crear_memorias
             portada.oconn_P = oConn_P
             portada.oconn_G = oConn_G
             portada.add_dir_idiomas(formulario.dir_idiomas)
-            portada.add_idioma(formulario.idioma)
+            portada.cargar_idioma(formulario.idioma)
             Return portada.ShowDialog() = DialogResult.OK
         End Using
     End Function

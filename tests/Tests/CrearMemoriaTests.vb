@@ -8,7 +8,7 @@ Public Class CrearMemoriaTests
     ''' Opens a composition link and presses Crear as the user does, finishing the cover window and closing the
     ''' notice of the saved document, the start's splash and any message (kept in mensaxes).
     ''' </summary>
-    Private Shared Function Compor(ByVal programa As Programa, ByVal ligazon As String, Optional ByVal fase As String = Nothing) As List(Of String)
+    Private Shared Function Compor(ByVal programa As Programa, ByVal ligazon As String, Optional ByVal fase As String = Nothing, Optional ByVal portada As List(Of String) = Nothing) As List(Of String)
         Dim mensaxes As New List(Of String)
         ' A closed window may stay among the open forms for another tick: each message is counted once.
         Dim pechadas As New HashSet(Of Form)
@@ -19,6 +19,7 @@ Public Class CrearMemoriaTests
                                                 Continue For
                                             ElseIf TypeOf f Is Crear_Memoria.form_portada Then
                                                 reloxo.Stop()
+                                                portada?.Add(Programa.Control(f, "lb_nombre").Text)
                                                 CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
                                                 reloxo.Start()
                                             ElseIf f.Modal Then
@@ -77,7 +78,10 @@ Public Class CrearMemoriaTests
             traballo = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel12")
             CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
             CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
-            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
+            Dim portada As New List(Of String)
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico", portada)
+            ' The cover window speaks Galician.
+            Assert.Equal("Nome do proxecto:", portada(0))
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_gal.rtf")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Ana  Pazos e Xan  Souto").Count)
         End Using
