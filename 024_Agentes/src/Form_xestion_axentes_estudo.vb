@@ -45,6 +45,8 @@ Public Class Form_xestion_axentes_estudo
 
         'Llamada exixida por el Diseñador de Windows Forms.
         InitializeComponent()
+        ' Set before the language loads its caption over it.
+        Me.Control_agentes1.Btn_importar.Text = "Importar agentes al estudio de la base de datos de un proyecto"
 
     End Sub
 
@@ -216,7 +218,6 @@ Public Class Form_xestion_axentes_estudo
     ''' be assigned before the form is shown.
     ''' </summary>
     Private Sub Form_xestion_axentes_estudo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Control_agentes1.Btn_importar.Text = "Importar agentes al estudio de la base de datos de un proyecto"
         Me.Control_agentes1.ConexionPrincipal = Me._conexionPrincipal
         Me.Control_agentes1.ConexionSecundaria = Me._conexionSecundaria
         Me.Control_agentes1.ConexionCat = Me._conexionCAT

@@ -166,13 +166,16 @@ Public Class AgentesTests
                                                             x.BeginInvoke(New Action(Sub()
                                                                                          If textos.Count > 0 Then Return
                                                                                          textos.Add(x.Text)
+                                                                                         For Each nome As String In {"Lbl_nome_zona_de_risco_especial", "ck_AxenteLOE_3", "Btn_crear", "Btn_importar"}
+                                                                                             textos.Add(Programa.Control(x, nome).Text)
+                                                                                         Next
                                                                                          Premer_boton(x, "Btn_crear")
                                                                                      End Sub))
                                                         End If
-                                                    End Sub, Function() textos.Count = 3)
-            Assert.Equal("Xestión dos axentes do estudo", textos(0))
-            Assert.Equal("Nome (*)", textos(1))
-            Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(2))
+                                                    End Sub, Function() textos.Count = 7)
+            Assert.Equal({"Xestión dos axentes do estudo", "Axente", "Construtor", "Crear axente", "Importar axentes ao estudo da base de datos dun proxecto"}, textos.Take(5))
+            Assert.Equal("Nome (*)", textos(5))
+            Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(6))
             Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
         End Using
