@@ -418,9 +418,8 @@ Public Class Control_agentes
                 Dim f As New Form_carga_proxecto(Ruta_proxectos)
                 Dim dir As String = ""
 
-                ' The numeric value of the language enum is appended to the form's language path.
-                f.dir_idiomas &= CInt(_idioma)
-                f.cargar_idioma(f.idioma, False)
+                f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+                f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' The same version needs no check. Otherwise the project's version must appear
                     ' in Versiones_compatibles. The last branch is reached only when that list has
@@ -441,6 +440,8 @@ Public Class Control_agentes
                         If IO.Directory.Exists(dir) Then
                             Dim f2 As New Form_importar_axentes_proxecto
                             Dim index1 As Integer
+                            f2.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+                            f2.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
                             ' This replaces ConexionSecundaria with a connection to the database
                             ' file inside the chosen project folder.
                             ConexionSecundaria = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & dir & IO.Path.DirectorySeparatorChar & "P_000001.mdb")
@@ -471,6 +472,8 @@ Public Class Control_agentes
             Case Enumerado_tipo_consulta.B_Proxecto
                 Dim f As New Form_importar_axentes_estudo
                 Dim index1 As Integer
+                f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
+                f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
                 ' In this mode ConexionSecundaria is not created here, so the caller must assign
                 ' it before the button is used.
                 f.ConexionPrincipal = ConexionSecundaria

@@ -178,6 +178,21 @@ Public Class AgentesTests
             Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(6))
             Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
+
+            ' The work's agents window, and the study's import dialog it opens, in Galician too.
+            Dim proxecto As Form = principal.Abrir("lb_agentes", "Lkl_Agentes")
+            textos = New List(Of String) From {Programa.Control(proxecto, "Btn_editar").Text}
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.OfType(Of Agentes.Form_importar_axentes_estudo)().ToArray()
+                                                If textos.Count = 1 Then textos.AddRange({"Lbl_titulo", "Groupb1", "Ckb_02"}.Select(Function(n) Programa.Control(x, n).Text))
+                                                x.Close()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                Premer_boton(proxecto, "Btn_importar")
+            End Using
+            Assert.Equal({"Editar axente", "Axentes do estudo", "Tipo de axente", "Proxectista"}, textos)
         End Using
     End Sub
 
