@@ -166,15 +166,33 @@ Public Class AgentesTests
                                                             x.BeginInvoke(New Action(Sub()
                                                                                          If textos.Count > 0 Then Return
                                                                                          textos.Add(x.Text)
+                                                                                         For Each nome As String In {"Lbl_nome_zona_de_risco_especial", "ck_AxenteLOE_3", "Btn_crear", "Btn_importar"}
+                                                                                             textos.Add(Programa.Control(x, nome).Text)
+                                                                                         Next
                                                                                          Premer_boton(x, "Btn_crear")
                                                                                      End Sub))
                                                         End If
-                                                    End Sub, Function() textos.Count = 3)
-            Assert.Equal("Xestión dos axentes do estudo", textos(0))
-            Assert.Equal("Nome (*)", textos(1))
-            Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(2))
+                                                    End Sub, Function() textos.Count = 7)
+            Assert.Equal({"Xestión dos axentes do estudo", "Axente", "Construtor", "Crear axente", "Importar axentes ao estudo da base de datos dun proxecto"}, textos.Take(5))
+            Assert.Equal("Nome (*)", textos(5))
+            Assert.Equal("Nota: Os campos marcados cun asterisco (*) son de cumprimentación obrigatoria", textos(6))
             Assert.Equal({"Estudio Ares", "Estudio Brea", "Obra Castro", "Obra Dopazo"}, amosados)
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
+
+            ' The work's agents window, and the study's import dialog it opens, in Galician too.
+            Dim proxecto As Form = principal.Abrir("lb_agentes", "Lkl_Agentes")
+            textos = New List(Of String) From {Programa.Control(proxecto, "Btn_editar").Text}
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.OfType(Of Agentes.Form_importar_axentes_estudo)().ToArray()
+                                                If textos.Count = 1 Then textos.AddRange({"Lbl_titulo", "Groupb1", "Ckb_02"}.Select(Function(n) Programa.Control(x, n).Text))
+                                                x.Close()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                Premer_boton(proxecto, "Btn_importar")
+            End Using
+            Assert.Equal({"Editar axente", "Axentes do estudo", "Tipo de axente", "Proxectista"}, textos)
         End Using
     End Sub
 
