@@ -26,7 +26,7 @@ Public Module Utilidades_crear_memorias
             aviso.caso = caso
             aviso.ruta = ruta
             aviso.add_dir_idiomas(formulario.dir_idiomas)
-            aviso.add_idioma(formulario.idioma)
+            aviso.cargar_idioma(formulario.idioma)
             If aviso.ShowDialog() = DialogResult.OK Then
                 Try
                     Process.Start(ruta)
@@ -41,7 +41,7 @@ Public Module Utilidades_crear_memorias
     Public Sub amosar_lenda(ByVal formulario As formulario_resx.form_resx)
         Using lenda As New Form_lenda
             lenda.add_dir_idiomas(formulario.dir_idiomas)
-            lenda.add_idioma(formulario.idioma)
+            lenda.cargar_idioma(formulario.idioma)
             lenda.ShowDialog()
         End Using
     End Sub

@@ -82,6 +82,19 @@ Public Class CrearMemoriaTests
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico", portada)
             ' The cover window speaks Galician.
             Assert.Equal("Nome do proxecto:", portada(0))
+            ' So does the colours' legend its information icon opens.
+            Dim lenda As String = Nothing
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.OfType(Of Crear_Memoria.Form_lenda)().ToArray()
+                                                lenda = Programa.Control(x, "Label1").Text
+                                                x.Close()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                Programa.Clic(Programa.Control(programa.Abrir("lb_composicion_memorias", "Lkl_memoria"), "Ctrl_informacion_01"))
+            End Using
+            Assert.Equal("Simboloxía das cores dos documentos:", lenda)
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_gal.rtf")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Ana  Pazos e Xan  Souto").Count)
         End Using
