@@ -907,6 +907,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         Dim str_total As String
         Dim str_computable As String
         Dim str_util As String
+        Dim totais(2) As Double
 
         Dim n_planta As Integer
         For n_planta = 0 To plantas_construidas.Length - 1
@@ -939,6 +940,9 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
             End If
 
             error_txt = acceso_bd.ejecuta_actualizacion(consulta)
+            totais(0) += Val(str_total)
+            totais(1) += Val(str_computable)
+            totais(2) += Val(str_util)
 
         Next
 
@@ -1046,6 +1050,18 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         consulta = "SELECT * FROM Pro_Nec_Niv_Tab"
 
         ds = acceso_bd.ejecuta_consulta(consulta, error_txt)
+        ' The project's totals, a single row read by the installations windows (fire protection,
+        ' heating, water).
+        If ds.Tables(0).Rows.Count > 0 Then
+            consulta = "update Pro_Nec_Niv_Tab set total=?, computable=?, util=?"
+        Else
+            consulta = "insert into Pro_Nec_Niv_Tab (total,computable,util) values (?, ?, ?)"
+        End If
+        Dim comando As New OleDbCommand(consulta, Me.oConn_P)
+        comando.Parameters.AddWithValue("total", totais(0))
+        comando.Parameters.AddWithValue("computable", totais(1))
+        comando.Parameters.AddWithValue("util", totais(2))
+        comando.ExecuteNonQuery()
 
         ' Cleared only after saving and reloading. The report is then rebuilt from the reloaded
         ' values.

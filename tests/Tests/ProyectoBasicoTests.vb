@@ -38,6 +38,10 @@ Public Class ProyectoBasicoTests
                 Locais(f, nivel)(2 * n + 1).Text = (10 + nivel * 2 + n).ToString
             Next
         Next
+        ' The ground floor's built area, typed and left (its box is above the computable one).
+        Dim construida As Control = Caixa(f, "Panel_0").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).First()
+        construida.Text = "30"
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(construida, {EventArgs.Empty})
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
@@ -48,6 +52,10 @@ Public Class ProyectoBasicoTests
         For Each nome As String In {"Coci\'f1a", "Sal\'f3n", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
         Next
+        ' The installations read the programme's totals: fire protection shows them.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
+        Assert.Equal("46", Caixa(f, "lb_sup_util").Text)
+        Assert.Equal("30", Caixa(f, "lb_sup_construida").Text)
     End Sub
 
     <Fact>
