@@ -274,8 +274,8 @@ namespace Tipos_de_datos
 
         public enum mensaxes
         {
-            ERROR_CARGA_CERRAMIENTOS,
-            ERROR_Abrindo_BD
+            ERROR_CARGA_CERRAMIENTOS = 99,
+            ERROR_Abrindo_BD = 10
         }
 
         public enum Orientacion

@@ -263,6 +263,10 @@ Public Class formscomunesTests
         Assert.Equal("Muro", BD_temporal.Ler(este, "SELECT nombre FROM cerramiento").Rows(0)(0))
         Assert.Equal("Ladrillo", BD_temporal.Ler(este, "SELECT nombre_material FROM Cerramientos_Materiales WHERE nombre_cerramiento = 'Muro'").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(este, "SELECT * FROM material WHERE nombre = 'Ladrillo'").Rows.Count)
+        ' From a project without closures, the message says so.
+        Using f As New forms_comunes.Form_Importar_Peches_o_proxecto(este, BD_temporal.Copia("P_000001.mdb"))
+            Assert.Equal({"No hay cerramientos para importar."}, CTE_HETests.Avisos(Sub() f.Show()))
+        End Using
     End Sub
 
     <Fact>
