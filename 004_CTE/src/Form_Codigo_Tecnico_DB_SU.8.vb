@@ -390,7 +390,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         If nome_rtf <> "" Then
             visor.Cargar_rtf(Get_Stream_Recurso_Incrustado(nome_rtf & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
         ElseIf codigo_mensaxe <> "" Then
-            visor.Texto = mostrar_mensaje(codigo_mensaxe)
+            visor.Texto = mostrar_mensaje(codigo_mensaxe, False)
         End If
         visor.ShowDialog()
     End Sub

@@ -146,6 +146,16 @@ Public Class CTE_SITests
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
                              CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
+                             ' Panel 2's terminology link shows its message's text in the information window, and no message box
+                             Dim textos As New List(Of String)
+                             Dim visor As New Timer With {.Interval = 50}
+                             AddHandler visor.Tick, Sub() textos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.Texto))
+                             Assert.Empty(CTE_HETests.Avisos(Sub()
+                                                                 visor.Start()
+                                                                 BD_temporal.Premer(f, "Lkl_P02_01")
+                                                             End Sub))
+                             visor.Stop()
+                             Assert.Contains("Consulte la terminología del documento básico.", textos)
                              ' and no to the follow-up of the second question on imperceptible elements shows the next one
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_21")
                              CType(Programa.Control(f, "Quavirix_P21_02_Si"), RadioButton).Checked = True
