@@ -301,7 +301,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
                     If Me.Quavirix_P04_01_si.Checked = True And Me.Quavirix_P04_01_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_refuerzo_terreno>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_refuerzo_terreno", idiomaToInt, "textos_xml_db_se") & "</texto_refuerzo_terreno>"
                     End If
-                    If Me.Quavirix_P04_02_si.Checked = True And Me.Quavirix_P04_01_si_01_si.Checked = True Then
+                    If Me.Quavirix_P04_02_si.Checked = True And Me.Quavirix_P04_02_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_anclaje_terreno>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_anclaje_terreno", idiomaToInt, "textos_xml_db_se") & "</texto_anclaje_terreno>"
                     End If
                 End If
