@@ -100,13 +100,17 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("Cimientos", documento)
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
         Assert.DoesNotContain("\trowd", documento)
+        ' No heading repeats the title or the heading above it
+        Assert.DoesNotContain("SEGURIDAD ESTRUCTURAL", documento)
+        Assert.DoesNotContain("{\b Acciones en la edificaci\'f3n}", documento)
         ' Anchors met, soil reinforcement not: the anchors' text under the foundations' heading
         For Each resposta As String In {"Quavirix_P04_01_si", "Quavirix_P04_01_si_01_no", "Quavirix_P04_02_si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SE_esp_gen.rtf"))
-        Assert.Contains("DB SE-C. Cimientos}\par Anclajes al terreno", documento)
+        Assert.Contains("{\b DB SE-C. Cimientos}\par Anclajes al terreno", documento)
+        Assert.DoesNotContain("{\b Cimientos}", documento)
     End Sub
 
     <Fact>
