@@ -502,7 +502,7 @@ Partial Public Class frm_LE_Agentes
         End Select
 
         ' An empty list returns "", so its heading is left out of the report. A non-empty list
-        ' gives its heading, one "name surnames" line per agent and three paragraph breaks.
+        ' gives its heading, one "name surnames" line per agent and one empty line.
         If lista.AxentesLOE.Length > 0 Then
 
             For i As Integer = 0 To lista.AxentesLOE.Length - 1
@@ -513,7 +513,7 @@ Partial Public Class frm_LE_Agentes
                 cadea_axentes = cadea_axentes & axen.nombre & " " & axen.apellidos & " \par "
                 axen = Nothing
             Next
-            cadea_axentes += "\par\par\par "
+            cadea_axentes += "\par "
             'devolvemos o texto do contido de axentes enriba
             Return cadea_axentes
         End If

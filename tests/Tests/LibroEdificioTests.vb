@@ -105,6 +105,8 @@ Public Class LibroEdificioTests
                                                  End Sub)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
