@@ -345,7 +345,7 @@ Partial Class frm_LE_SituacionJuridica
     End Sub
 
     Private Sub Quavirix_P00_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_01_No.CheckedChanged
-        If Quavirix_P00_02_No.Checked Then
+        If Quavirix_P00_01_No.Checked Then
             TPanel_P00_01.ocultar_des()
             TPanel_P00_01.Visible = False
         End If

@@ -107,6 +107,8 @@ Public Class LibroEdificioTests
         Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
         ' One empty line between a list and the next heading: no run of more than two
         Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
@@ -166,6 +168,11 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
         Engadir_documento(f, "btn_P00_02", Imaxe("licenza.png"))
