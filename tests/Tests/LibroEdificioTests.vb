@@ -109,6 +109,8 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' One empty line between a list and the next heading: no run of more than two
         Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
@@ -168,6 +170,11 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -284,6 +291,9 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Xestion_Residuos")
         ' A typed text under its window caption; no estimate with no budget.
         Assert.Matches("Medidas a adoptar para conseguir los objetivos\s*\\par[^.]*Separar en obra", texto)
+        ' The work's name and address each after its label
+        Assert.Contains("Obra: Obra dos residuos", texto)
+        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
