@@ -176,13 +176,13 @@ Public Class Form_menu_libro_edificio
         lista_links(11).link = Lkl_acta_recepcion_2
         lista_links(11).valor = 0
         lista_links(11).panel = CollapsiblePanel2
-        lista_links(11).id = 49
+        lista_links(11).id = 51
 
 
         lista_links(12).link = Lkl_acta_recepcion_3
         lista_links(12).valor = 0
         lista_links(12).panel = CollapsiblePanel2
-        lista_links(12).id = 51
+        lista_links(12).id = 49
 
 
         lista_links(13).link = Link_libro_eficiencia_proyecto
@@ -673,11 +673,11 @@ Public Class Form_menu_libro_edificio
     End Sub
 
     Private Sub Lkl_acta_recepcion_2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_acta_recepcion_2.LinkClicked
-        evento(sender, "acta_recepcion_parcial_obras")
+        evento(sender, "acta_edif_terminado_rechazo")
     End Sub
 
     Private Sub Lkl_acta_recepcion_3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_acta_recepcion_3.LinkClicked
-        evento(sender, "acta_edif_terminado_rechazo")
+        evento(sender, "acta_recepcion_parcial_obras")
     End Sub
 
 
