@@ -71,6 +71,12 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
         Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
+        Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
+        ' In Galician the window's question and note are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Assert.StartsWith("Desexa engadir unha separata", Programa.Control(f, "Label_P78_02").Text)
+        Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
     End Sub
 
     <Fact>
@@ -105,6 +111,8 @@ Public Class LibroEdificioTests
                                                  End Sub)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' One empty line between a list and the next heading: no run of more than two
         Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' One empty line between a list and the next heading: no run of more than two
@@ -172,6 +180,11 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -304,6 +317,9 @@ Public Class LibroEdificioTests
         ' The work's name and address each after its label
         Assert.Contains("Obra: Obra dos residuos", texto)
         Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
+        ' The work's name and address each after its label
+        Assert.Contains("Obra: Obra dos residuos", texto)
+        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
@@ -345,6 +361,9 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
+        ' The acts' links open the act each one names: rejection, then partial reception
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
