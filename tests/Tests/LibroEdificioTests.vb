@@ -71,6 +71,12 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
         Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
+        Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
+        ' In Galician the window's question and note are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Assert.StartsWith("Desexa engadir unha separata", Programa.Control(f, "Label_P78_02").Text)
+        Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
     End Sub
 
     <Fact>
@@ -105,6 +111,16 @@ Public Class LibroEdificioTests
                                                  End Sub)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
+        ' One empty line between a list and the next heading: no run of more than two
+        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
@@ -164,6 +180,26 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
+        ' "No" to the protection regime hides the regime's text that "Sí" showed
+        Marcar(f, "Quavirix_P00_01_Si")
+        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
+        Marcar(f, "Quavirix_P00_01_No")
+        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
         Engadir_documento(f, "btn_P00_02", Imaxe("licenza.png"))
@@ -275,6 +311,15 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Xestion_Residuos")
         ' A typed text under its window caption; no estimate with no budget.
         Assert.Matches("Medidas a adoptar para conseguir los objetivos\s*\\par[^.]*Separar en obra", texto)
+        ' The work's name and address each after its label
+        Assert.Contains("Obra: Obra dos residuos", texto)
+        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
+        ' The work's name and address each after its label
+        Assert.Contains("Obra: Obra dos residuos", texto)
+        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
+        ' The work's name and address each after its label
+        Assert.Contains("Obra: Obra dos residuos", texto)
+        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
@@ -316,5 +361,11 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
+        ' The acts' links open the act each one names: rejection, then partial reception
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
+        ' The acts' links open the act each one names: rejection, then partial reception
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
+        Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
     End Sub
 End Class
