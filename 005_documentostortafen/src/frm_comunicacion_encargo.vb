@@ -623,6 +623,7 @@ Public Class frm_comunicacion_encargo
 
         cadena_xml = cadena_xml & "<num_viviendas>" & tb_num_viviendas.Text & "</num_viviendas>"
         cadena_xml = cadena_xml + obj_funciones.xml_radio(rb_obra_ofic_si.Checked, "obra_oficial")
+        cadena_xml = cadena_xml + obj_funciones.xml_radio(Not rb_obra_ofic_si.Checked, "obra_oficial_no")
         ' When the work is not official, vivienda_no is marked and vivienda_si is left out.
         If rb_obra_ofic_si.Checked Then
             cadena_xml = cadena_xml + obj_funciones.xml_radio(rb_vivienda_PO_si.Checked, "vivienda_si")
