@@ -136,6 +136,13 @@ Partial Public Class ficha_estadistica_edificacion
         RaiseEvent evento_estado("otros documentos")
     End Sub
 
+    Private Sub ficha_estadistica_edificacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
+
     Private Sub grabar_estado_finalizar()
         funciones.funciones.grabar_estado(Id_Form, idiomaToInt(), 2, oConexionP)
         RaiseEvent evento_estado("otros documentos")

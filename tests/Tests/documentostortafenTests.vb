@@ -129,6 +129,9 @@ Public Class documentostortafenTests
         For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 "}
             Assert.Contains(texto, documento)
         Next
+        ' A change left unsaved is saved on closing.
+        Escribir(f, "tb_sup_solar", "650")
+        Assert.Equal("650", Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "tb_sup_solar").Text)
         ' In Galician the budget's hint is Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.StartsWith("Os datos do orzamento", Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "lbl_info").Text)
