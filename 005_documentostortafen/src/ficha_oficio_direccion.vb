@@ -71,7 +71,7 @@ Partial Public Class ficha_oficio_direccion
 
             ' Only the first row of Datos_Proyecto is used.
             txt_concello.Text = FixNull(oDataSet.Tables(0).Rows(0).Item("municipio"))
-            ubicacion = FixNull(oDataSet.Tables(0).Rows(0).Item("direccion"))
+            ubicacion = FixNull(oDataSet.Tables(0).Rows(0).Item("direccion")) & " " & FixNull(oDataSet.Tables(0).Rows(0).Item("numero_direccion"))
             descripcion = FixNull(oDataSet.Tables(0).Rows(0).Item("descripcion"))
         End If
         ' A failure to close the connection is ignored, so the form still finishes loading.
@@ -183,7 +183,7 @@ Partial Public Class ficha_oficio_direccion
         If error_txt = "" Then
             If oDataSet.Tables(0).Rows.Count > 0 Then
                 txt_concello.Text = FixNull(oDataSet.Tables(0).Rows(0).Item("municipio"))
-                ubicacion = FixNull(oDataSet.Tables(0).Rows(0).Item("direccion"))
+                ubicacion = FixNull(oDataSet.Tables(0).Rows(0).Item("direccion")) & " " & FixNull(oDataSet.Tables(0).Rows(0).Item("numero_direccion"))
                 descripcion = FixNull(oDataSet.Tables(0).Rows(0).Item("descripcion"))
             End If
         End If

@@ -151,7 +151,7 @@ Public Class documentostortafenTests
         Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
         Dim documento As String = Xerado("ficha_oficio_direccion")
         For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
-                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Municipio: LUGO\par"}
+                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova 3\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the hint beside the municipality, as the other college windows have it.
