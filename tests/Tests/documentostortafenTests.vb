@@ -129,6 +129,12 @@ Public Class documentostortafenTests
         For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 "}
             Assert.Contains(texto, documento)
         Next
+        ' A change left unsaved is saved on closing.
+        Escribir(f, "tb_sup_solar", "650")
+        Assert.Equal("650", Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "tb_sup_solar").Text)
+        ' In Galician the budget's hint is Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.StartsWith("Os datos do orzamento", Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "lbl_info").Text)
     End Sub
 
     <Fact>
@@ -145,7 +151,7 @@ Public Class documentostortafenTests
         Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
         Dim documento As String = Xerado("ficha_oficio_direccion")
         For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
-                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Municipio: LUGO\par"}
+                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova 3\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the hint beside the municipality, as the other college windows have it.
@@ -246,7 +252,7 @@ Public Class documentostortafenTests
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
-                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001"}},
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001", "\'bfEs obra oficial? S\'ed , No X\par"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
                               "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
