@@ -271,6 +271,7 @@ Partial Public Class frm_LE_InstalacionTermica
             ' The list stores the name with its leading separator. Choosing the same file twice
             ' adds a second identical entry.
             Ctrl_ListaImaxen_P00_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP01_new()
@@ -300,6 +301,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_02.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP02_new()
@@ -329,6 +331,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_03.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP03_new()
@@ -358,6 +361,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P03_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP04_new()
@@ -387,6 +391,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P04_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP05_new()
@@ -414,6 +419,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P05_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 #End Region
@@ -460,6 +466,8 @@ Partial Public Class frm_LE_InstalacionTermica
                 Case "system.windows.forms.datetimepicker"
                     Dim ctrl_datetimepicker As DateTimePicker = DirectCast(ctrl, DateTimePicker)
                     AddHandler ctrl_datetimepicker.ValueChanged, AddressOf Me.evento_modificado
+                Case "libro_edificio.ctrl_listaimaxen"
+                    AddHandler DirectCast(ctrl, ctrl_ListaImaxen).Label1.Click, AddressOf Me.evento_modificado
             End Select
         Next
 

@@ -396,6 +396,7 @@ Partial Class frm_LE_SituacionJuridica
             ' adds another list entry.
             System.IO.File.Copy(ruta, DevuelveCarpetaDocumentosLE(ruta_proyecto) & ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_02.Lista.Items.Add(ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 
@@ -438,6 +439,7 @@ Partial Class frm_LE_SituacionJuridica
             ' existing copy is overwritten.
             System.IO.File.Copy(ruta, DevuelveCarpetaDocumentosLE(ruta_proyecto) & ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_03.Lista.Items.Add(ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     ''' <summary>
@@ -488,6 +490,7 @@ Partial Class frm_LE_SituacionJuridica
             ' existing copy is overwritten.
             System.IO.File.Copy(ruta, DevuelveCarpetaDocumentosLE(ruta_proyecto) & ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P03_01.Lista.Items.Add(ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 
@@ -536,6 +539,7 @@ Partial Class frm_LE_SituacionJuridica
             ' existing copy is overwritten.
             System.IO.File.Copy(ruta, DevuelveCarpetaDocumentosLE(ruta_proyecto) & ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P04_01.Lista.Items.Add(ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 
@@ -583,6 +587,7 @@ Partial Class frm_LE_SituacionJuridica
             ' existing copy is overwritten.
             System.IO.File.Copy(ruta, DevuelveCarpetaDocumentosLE(ruta_proyecto) & ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P05_01.Lista.Items.Add(ruta.Substring(ruta.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 
@@ -619,6 +624,8 @@ Partial Class frm_LE_SituacionJuridica
 
                 Case "system.windows.forms.datetimepicker"
                     AddHandler DirectCast(c, DateTimePicker).ValueChanged, AddressOf evento_modificado
+                Case "libro_edificio.ctrl_listaimaxen"
+                    AddHandler DirectCast(c, ctrl_ListaImaxen).Label1.Click, AddressOf evento_modificado
             End Select
 
         Next

@@ -223,12 +223,16 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
-        ' Both documents taken out of the list: it stays empty after reopening
+        ' A document added after reopening is kept when the window closes without Grabar
+        Engadir_documento(f, "btn_P00_02", Imaxe("plano.png"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        lista = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(3, lista.Lista.Items.Count)
+        ' All documents taken out of the list, the window closed without Grabar: it stays empty after reopening
         For Each x As Object In lista.Lista.Items.Cast(Of Object).ToArray()
             lista.Lista.SelectedItem = x
             Programa.Clic(Programa.Control(lista, "Label1"))
         Next
-        Boton(f, "btn_grabar_datos")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items)
     End Sub
@@ -249,6 +253,15 @@ Public Class LibroEdificioTests
         ' Its own title, then each section under its heading, the picture under the first
         Assert.Matches("(?s)\{\\b Instalaci\\'f3n t\\'e9rmica\}.*\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
         Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
+        ' A picture added after reopening is kept when the window closes without Grabar, and so is its removal
+        Engadir_documento(f, "btn_P00_01", Imaxe("bomba.png"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        lista = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(2, lista.Lista.Items.Count)
+        lista.Lista.SelectedIndex = 0
+        Programa.Clic(Programa.Control(lista, "Label1"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "bomba.png"}, CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items.Cast(Of Object).ToArray())
     End Sub
 
     <Fact>
