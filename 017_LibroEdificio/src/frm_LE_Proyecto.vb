@@ -306,4 +306,10 @@ Partial Public Class frm_LE_Proyecto
         form_visualizador.Show()
     End Sub
 
+    Private Sub frm_LE_Proyecto_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_datos()
+            grabar_estado()
+        End If
+    End Sub
 End Class

@@ -71,6 +71,10 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
         Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
+        ' An answer changed and the window closed without Grabar is kept
+        Marcar(f, "Quavirix_P01_01_No")
+        f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
         ' In Galician the window's question and note are Galician
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
