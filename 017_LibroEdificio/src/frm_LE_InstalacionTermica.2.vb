@@ -570,27 +570,27 @@ Partial Public Class frm_LE_InstalacionTermica
 
     End Sub
 
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_01.Click, lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_01.Click, lb_Panel02_01.Click, lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
         Ir_ao_panel(Panel_Titulo_seccion_01.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_02.Click, lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_02.Click, lb_Panel02_02.Click, lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
         Ir_ao_panel(Panel_Titulo_seccion_02.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_03.Click, lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
+    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_03.Click, lb_Panel02_03.Click, lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
         Ir_ao_panel(Panel_Titulo_seccion_03.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_04.Click, lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
+    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_06.Click, lb_Panel02_04.Click, lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
         Ir_ao_panel(Panel_Titulo_seccion_04.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_05.Click, lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
+    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_04.Click, lb_Panel02_05.Click, lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
         Ir_ao_panel(Panel_Titulo_seccion_05.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_06.Click, lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
+    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_05.Click, lb_Panel02_06.Click, lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
         Ir_ao_panel(Panel_Titulo_seccion_06.Name)
     End Sub
 

@@ -56,34 +56,34 @@ Partial Public Class frm_LE_SituacionJuridica
     End Sub
 #Region "Comportamiento botons seccion"
     ''' <summary>
-    ''' Each handler serves the label with the same section number on panels 02 to 06.
+    ''' Each handler serves the label with the same section number on panels 01 to 06.
     ''' </summary>
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_01.Click,  _
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_01.Click, lb_Panel02_01.Click,  _
         lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_01.Name)
     End Sub
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_02.Click,  _
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_02.Click, lb_Panel02_02.Click,  _
         lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_02.Name)
     End Sub
-    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_03.Click,  _
+    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_03.Click, lb_Panel02_03.Click,  _
        lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_03.Name)
     End Sub
-    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_04.Click,  _
+    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_04.Click, lb_Panel02_04.Click,  _
         lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_04.Name)
     End Sub
-    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_05.Click,  _
+    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_05.Click, lb_Panel02_05.Click,  _
        lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_05.Name)
     End Sub
-    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel02_06.Click,  _
+    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles lb_Panel01_06.Click, lb_Panel02_06.Click,  _
        lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
 
         Ir_ao_panel(Me.Panel_Titulo_seccion_06.Name)

@@ -184,6 +184,9 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' The first page's section labels go to their sections
+        Programa.Clic(Programa.Control(f, "lb_Panel01_05"))
+        Assert.Equal(9, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -266,6 +269,9 @@ Public Class LibroEdificioTests
         Programa.Clic(Programa.Control(lista, "Label1"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "bomba.png"}, CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items.Cast(Of Object).ToArray())
+        ' The first page's label "4." goes to section 4
+        Programa.Clic(Programa.Control(f, "lb_Panel01_06"))
+        Assert.Equal(7, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
     End Sub
 
     <Fact>
