@@ -272,6 +272,10 @@ Public Class LibroEdificioTests
         ' The first page's label "4." goes to section 4
         Programa.Clic(Programa.Control(f, "lb_Panel01_06"))
         Assert.Equal(7, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
+        ' In Galician the title pages' sections are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Assert.Equal("2. Relación de materiais e equipos realmente instalados (nas instalacións térmicas)", Programa.Control(f, "lb_Panel01_02").Text)
     End Sub
 
     <Fact>
