@@ -89,6 +89,7 @@ Public Class LibroEdificioTests
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal')")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.Equal("Agentes", Programa.Control(f, "Label251").Text)
         Marcar(f, "Quavirix_01_asistencia")
         Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"),
                     Sub(d)
