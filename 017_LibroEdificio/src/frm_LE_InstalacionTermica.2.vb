@@ -271,6 +271,7 @@ Partial Public Class frm_LE_InstalacionTermica
             ' The list stores the name with its leading separator. Choosing the same file twice
             ' adds a second identical entry.
             Ctrl_ListaImaxen_P00_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP01_new()
@@ -300,6 +301,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_02.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP02_new()
@@ -329,6 +331,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P00_03.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP03_new()
@@ -358,6 +361,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P03_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP04_new()
@@ -387,6 +391,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P04_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
     Private Sub initP05_new()
@@ -414,6 +419,7 @@ Partial Public Class frm_LE_InstalacionTermica
         If archivo_a_copiar <> "" Then
             System.IO.File.Copy(archivo_a_copiar, funciones.funciones.DevuelveCarpetaDocumentosLE(ruta_proyecto) & archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Ctrl_ListaImaxen_P05_01.Lista.Items.Add(archivo_a_copiar.Substring(archivo_a_copiar.LastIndexOf(Path.DirectorySeparatorChar)))
+            modificado = True
         End If
     End Sub
 #End Region
@@ -460,6 +466,8 @@ Partial Public Class frm_LE_InstalacionTermica
                 Case "system.windows.forms.datetimepicker"
                     Dim ctrl_datetimepicker As DateTimePicker = DirectCast(ctrl, DateTimePicker)
                     AddHandler ctrl_datetimepicker.ValueChanged, AddressOf Me.evento_modificado
+                Case "libro_edificio.ctrl_listaimaxen"
+                    AddHandler DirectCast(ctrl, ctrl_ListaImaxen).Label1.Click, AddressOf Me.evento_modificado
             End Select
         Next
 
@@ -562,27 +570,27 @@ Partial Public Class frm_LE_InstalacionTermica
 
     End Sub
 
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_01.Click, lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_01.Click, lb_Panel02_01.Click, lb_Panel03_01.Click, lb_Panel04_01.Click, lb_Panel05_01.Click, lb_Panel06_01.Click
         Ir_ao_panel(Panel_Titulo_seccion_01.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_02.Click, lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_02.Click, lb_Panel02_02.Click, lb_Panel03_02.Click, lb_Panel04_02.Click, lb_Panel05_02.Click, lb_Panel06_02.Click
         Ir_ao_panel(Panel_Titulo_seccion_02.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_03.Click, lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
+    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_03.Click, lb_Panel02_03.Click, lb_Panel03_03.Click, lb_Panel04_03.Click, lb_Panel05_03.Click, lb_Panel06_03.Click
         Ir_ao_panel(Panel_Titulo_seccion_03.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_04.Click, lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
+    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_06.Click, lb_Panel02_04.Click, lb_Panel03_04.Click, lb_Panel04_04.Click, lb_Panel05_04.Click, lb_Panel06_04.Click
         Ir_ao_panel(Panel_Titulo_seccion_04.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_05.Click, lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
+    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_04.Click, lb_Panel02_05.Click, lb_Panel03_05.Click, lb_Panel04_05.Click, lb_Panel05_05.Click, lb_Panel06_05.Click
         Ir_ao_panel(Panel_Titulo_seccion_05.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_06.Click, lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
+    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_05.Click, lb_Panel02_06.Click, lb_Panel03_06.Click, lb_Panel04_06.Click, lb_Panel05_06.Click, lb_Panel06_06.Click
         Ir_ao_panel(Panel_Titulo_seccion_06.Name)
     End Sub
 

@@ -71,6 +71,10 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
         Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
+        ' An answer changed and the window closed without Grabar is kept
+        Marcar(f, "Quavirix_P01_01_No")
+        f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
+        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
         ' In Galician the window's question and note are Galician
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
@@ -85,6 +89,7 @@ Public Class LibroEdificioTests
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal')")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.Equal("Agentes", Programa.Control(f, "Label251").Text)
         Marcar(f, "Quavirix_01_asistencia")
         Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"),
                     Sub(d)
@@ -180,6 +185,9 @@ Public Class LibroEdificioTests
     Public Sub A_situacion_xuridica_garda_dous_documentos_e_o_seu_texto()
         principal.Novo_proxecto("Libro situacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        ' The first page's section labels go to their sections
+        Programa.Clic(Programa.Control(f, "lb_Panel01_05"))
+        Assert.Equal(9, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -223,12 +231,16 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
-        ' Both documents taken out of the list: it stays empty after reopening
+        ' A document added after reopening is kept when the window closes without Grabar
+        Engadir_documento(f, "btn_P00_02", Imaxe("plano.png"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
+        lista = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(3, lista.Lista.Items.Count)
+        ' All documents taken out of the list, the window closed without Grabar: it stays empty after reopening
         For Each x As Object In lista.Lista.Items.Cast(Of Object).ToArray()
             lista.Lista.SelectedItem = x
             Programa.Clic(Programa.Control(lista, "Label1"))
         Next
-        Boton(f, "btn_grabar_datos")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items)
     End Sub
@@ -249,6 +261,22 @@ Public Class LibroEdificioTests
         ' Its own title, then each section under its heading, the picture under the first
         Assert.Matches("(?s)\{\\b Instalaci\\'f3n t\\'e9rmica\}.*\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
         Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
+        ' A picture added after reopening is kept when the window closes without Grabar, and so is its removal
+        Engadir_documento(f, "btn_P00_01", Imaxe("bomba.png"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        lista = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
+        Assert.Equal(2, lista.Lista.Items.Count)
+        lista.Lista.SelectedIndex = 0
+        Programa.Clic(Programa.Control(lista, "Label1"))
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "bomba.png"}, CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen).Lista.Items.Cast(Of Object).ToArray())
+        ' The first page's label "4." goes to section 4
+        Programa.Clic(Programa.Control(f, "lb_Panel01_06"))
+        Assert.Equal(7, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
+        ' In Galician the title pages' sections are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
+        Assert.Equal("2. Relación de materiais e equipos realmente instalados (nas instalacións térmicas)", Programa.Control(f, "lb_Panel01_02").Text)
     End Sub
 
     <Fact>
