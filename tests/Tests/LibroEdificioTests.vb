@@ -118,14 +118,6 @@ Public Class LibroEdificioTests
         Assert.Contains("{\b Propietarios y usuarios}", Documento("LE_Agentes"))
         ' One empty line between a list and the next heading: no run of more than two
         Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
-        ' One empty line between a list and the next heading: no run of more than two
-        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
-        ' One empty line between a list and the next heading: no run of more than two
-        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
-        ' One empty line between a list and the next heading: no run of more than two
-        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
-        ' One empty line between a list and the next heading: no run of more than two
-        Assert.DoesNotMatch("(\\par\s*){4}", Documento("LE_Agentes"))
         ' Eliminar under the constructors takes a constructor out; both out, the list stays empty after reopening
         construtor.Lista.SelectedIndex = 0
         Premer(f, "Lkl_eliminar_02")
@@ -188,21 +180,6 @@ Public Class LibroEdificioTests
         ' The first page's section labels go to their sections
         Programa.Clic(Programa.Control(f, "lb_Panel01_05"))
         Assert.Equal(9, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
-        ' "No" to the protection regime hides the regime's text that "Sí" showed
-        Marcar(f, "Quavirix_P00_01_Si")
-        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
-        Marcar(f, "Quavirix_P00_01_No")
-        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
-        ' "No" to the protection regime hides the regime's text that "Sí" showed
-        Marcar(f, "Quavirix_P00_01_Si")
-        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
-        Marcar(f, "Quavirix_P00_01_No")
-        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
-        ' "No" to the protection regime hides the regime's text that "Sí" showed
-        Marcar(f, "Quavirix_P00_01_Si")
-        Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
-        Marcar(f, "Quavirix_P00_01_No")
-        Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -342,12 +319,6 @@ Public Class LibroEdificioTests
         ' The work's name and address each after its label
         Assert.Contains("Obra: Obra dos residuos", texto)
         Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
-        ' The work's name and address each after its label
-        Assert.Contains("Obra: Obra dos residuos", texto)
-        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
-        ' The work's name and address each after its label
-        Assert.Contains("Obra: Obra dos residuos", texto)
-        Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
@@ -389,9 +360,6 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
-        ' The acts' links open the act each one names: rejection, then partial reception
-        Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
-        Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
