@@ -436,6 +436,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ventas.vLocais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_locais_ventas_portas", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3)), Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3())
         Ctrl_locais_ventas_portas_HS3.Locais = ventas
         ' The hybrid and mechanical extraction ducts' stretches, as saved.
+        Ctrl_cond_extraccion_hib_HS3._conexionP = _conexionP : Ctrl_cond_extraccion_hib_HS3._conexionCat = _conexionCat : Ctrl_cond_extraccion_hib_HS3._conexionG = _conexionG
         Dim hibridos As New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3
         hibridos.vConds_extraccion_hib = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_conds_extraccion_hib", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3)), Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3())
         Ctrl_cond_extraccion_hib_HS3.Elementos = hibridos
@@ -813,7 +814,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             resultado &= "<tramo_extraccion_hibrida><nome>" & pasar_texto_a_texto_xml_rtf(c.sNome) & "</nome>" & _
                 "<zona_termica>" & pasar_texto_a_texto_xml_rtf(c.sZona_Termica) & "</zona_termica><plantas>" & pasar_texto_a_texto_xml_rtf(c.sNumPlantas) & "</plantas>" & _
                 "<clase_tiro>" & pasar_texto_a_texto_xml_rtf(c.sClasesDeTiro) & "</clase_tiro><qvt>" & c.dQvt & "</qvt>" & _
-                "<seccion_db_hs3>" & c.dSeccion_de_conds_extraccion_minima_DBHS3 & "</seccion_db_hs3><seccion_proxecto>" & c.dSeccion_de_conds_extraccion_minima_proyecto & "</seccion_proxecto></tramo_extraccion_hibrida>"
+                "<seccion_db_hs3>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_DBHS3) & "</seccion_db_hs3><seccion_proxecto>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_proyecto) & "</seccion_proxecto></tramo_extraccion_hibrida>"
         Next
         If resultado <> "" Then resultado = "<tramos_extraccion_hibrida>" & resultado & "</tramos_extraccion_hibrida>"
         Return resultado

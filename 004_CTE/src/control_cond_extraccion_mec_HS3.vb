@@ -197,6 +197,8 @@ Public Class Control_cond_extraccion_mec_HS3
         Else
             ccf_03.SelectedIndex = 0
         End If
+        ' The index may be the one shown already, which raises no SelectedIndexChanged: its text is stored here.
+        e.sSituacion = ccf_03.SelectedItem
         Txt_01.Text = Format(e.dQvt, "##########0.##")
         Txt_02.Text = Format(e.dSeccion_de_nominal_minima_DBHS3, "##########0.##")
         Txt_03.Text = Format(e.dSeccion_de_nominal_minima_proyecto, "##########0.##")

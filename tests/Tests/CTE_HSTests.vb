@@ -178,16 +178,36 @@ Public Class CTE_HSTests
     Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_volve_con_eles_e_o_documento_os_ten()
         principal.Novo_proxecto("Obra HS3")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        ' The section applies, justified by the program's assistance; dwellings ventilated mechanically
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si"}
+        ' The section applies, justified by the program's assistance; dwellings ventilated mechanically, waste stores hybrid
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si", "Quavirix_P09_01_Si"}
             CType(Ata(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P09_02"), CheckBox).Checked = True
+        CType(Ata(f, "Quavirix_P11_02_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P11_02_Si_01_Si"), RadioButton).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
-        ' A mechanical extraction duct's stretch with its project section
+        ' A hybrid duct's stretch: its project section typed, its zone picked on the map opened from its page
+        Dim hibrido As Control = Ata(f, "Ctrl_cond_extraccion_hib_HS3")
+        BD_temporal.Premer(hibrido, "Lkl_Engadir")
+        Programa.Control(hibrido, "Txt_05").Text = "250"
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
+                                            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
+                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda"))
+        End Using
+        Dim seccion As String = Programa.Control(hibrido, "Txt_04").Text
+        Assert.NotEqual("", Programa.Control(hibrido, "Txt_02").Text)
+        ' A mechanical extraction duct's stretch with its project section, and another one
         BD_temporal.Premer(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text = "120"
+        BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
         CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
@@ -205,6 +225,9 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
         Assert.Matches("\\intbl [0-9,]+\\cell\\pard\\intbl 120\\cell", documento)
+        ' Each mechanical stretch's situation as the window shows it; the hybrid stretch's two sections
+        Assert.Equal(2, documento.Split({"\intbl Contiguos a un local habitable\cell"}, StringSplitOptions.None).Length - 1)
+        Assert.Contains("\intbl " & seccion & "\cell\pard\intbl 250\cell", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
