@@ -664,6 +664,8 @@ Partial Public Class funciones
                             If System.IO.File.Exists(RTFS(numero_pechadura + 1)) Then
                                 TextControlTemporal.Selection.Load(RTFS(numero_pechadura + 1), StreamType.RichTextFormat)
                             Else
+                                ' A mark alone on its line goes with its line's end, so it leaves no empty line.
+                                If line_temporal.Text.Trim() = sinais(numero_pechadura) Then TextControlTemporal.Select(inici, longitudetag + 1)
                                 TextControlTemporal.Selection.Text = ""
                             End If
                         Catch ex As Exception

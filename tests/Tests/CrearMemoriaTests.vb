@@ -70,6 +70,12 @@ Public Class CrearMemoriaTests
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
             Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
+            ' In both execution projects the DB-HS sections not written leave no run of empty lines after HS1's last line
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico_execucion")
+            For Each proxecto As String In {texto, Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_execucion_esp.rtf")}
+                Assert.Matches("Terminolog\\'EDa\s*\\par\b", proxecto)
+                Assert.DoesNotMatch("Terminolog\\'EDa(\s*\\par\b){4}", proxecto)
+            Next
 
             ' In Galician the promoters are joined in Galician, on the cover and in the introduction.
             BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
