@@ -660,7 +660,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         ' The reserve space prints only when the project provides one (question P04B answered Yes).
         If reserva.Espacios_de_reserva IsNot Nothing And Quavirix_P04B_01_Si.Checked Then
             For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In reserva.Espacios_de_reserva
-                texto &= "<espazo_reserva><nome>" & pasar_texto_a_texto_xml_rtf(r.sNome_espacio) & "</nome><superficie_db_hs>" & r.dSrHS & "</superficie_db_hs><superficie_proxecto>" & r.dSrP & "</superficie_proxecto></espazo_reserva>"
+                texto &= "<espazo_reserva><nome>" & pasar_texto_a_texto_xml_rtf(r.sNome_espacio) & "</nome><superficie_db_hs>" & Format(r.dSrHS, "############0.####") & "</superficie_db_hs><superficie_proxecto>" & r.dSrP & "</superficie_proxecto></espazo_reserva>"
             Next
         End If
         Dim inmediato As Tipos_de_datos.Estructuras.Item_Espacios_de_almacenamiento_inmediato = Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato

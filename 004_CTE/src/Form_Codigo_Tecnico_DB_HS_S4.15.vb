@@ -583,9 +583,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             mostrarxxx1young4 = True
 
-            ' ORDEN 28 and 29 test the same answer and run back to back. A yes always yields
-            ' 3_2_01, then 3_2_02 when Quavirix_P59_01_Si_01_Si is also checked, then 3_2_03. Merging
-            ' the two blocks must keep that order.
+            ' A yes yields 3_2_01, then 3_2_02 when Quavirix_P59_01_Si_01_Si is also checked; ORDEN 29
+            ' (the materials of 5.1.1.3.2.3, question P59_02) follows them.
             resultado = resultado & "<db_hs_s4_5_1_1_3_2_01>" & leer_arquivo_resx("db_hs_s4_5_1_1_3_2_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_1_3_2_01>"
 
             ' The follow-up adds text only and raises no flag, because the enclosing block already
@@ -599,7 +598,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   29-
 
-        If CType(Quavirix_P59_01_Si, RadioButton).Checked Then
+        If CType(Quavirix_P59_02_Si, RadioButton).Checked Then
 
             mostrarSeccion = True
 

@@ -148,8 +148,8 @@ Public Class CTE_HSTests
         ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
         Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
         Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl 12,5\cell", documento)
-        ' The reserve space is a row under its name, with its area
-        Assert.Matches("\\intbl Espacio de reserva \\'fanico\\cell\\pard\\intbl [0-9,]+\\cell\\pard\\intbl 3,5\\cell", documento)
+        ' The reserve space is a row under its name, with its minimum area as the window shows it
+        Assert.Contains("\intbl Espacio de reserva \'fanico\cell\pard\intbl " & Programa.Control(f, "Lbl_Sr_HS").Text & "\cell\pard\intbl 3,5\cell", documento)
         Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
         Assert.Contains("\intbl Materia org\'e1nica\cell", documento)
         Assert.Contains("\intbl Envases ligeros\cell", documento)
@@ -230,6 +230,7 @@ Public Class CTE_HSTests
         ' Each mechanical stretch's situation as the window shows it; the hybrid stretch's two sections
         Assert.Equal(2, documento.Split({"\intbl Contiguos a un local habitable\cell"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("\intbl " & seccion & "\cell\pard\intbl 250\cell", documento)
+        Assert.Equal(1, documento.Split({"existen Almacenes de residuos"}, StringSplitOptions.None).Length - 1)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
@@ -240,7 +241,7 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
@@ -250,6 +251,12 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"{\b Dise\'f1o}"}, StringSplitOptions.None).Length - 1)
         Assert.Equal(1, documento.Split({"compuesta de una acometida"}, StringSplitOptions.None).Length - 1)
         Assert.InRange(documento.IndexOf("{\b Mantenimiento y conservaci\'f3n}"), 0, documento.IndexOf("En cuanto al mantenimiento"))
+        ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
+        Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
+        Assert.DoesNotContain("5.1.1.3.2.3", documento)
+        CType(Programa.Control(f, "Quavirix_P59_02_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Contains("norma UNE 100 171:1989 (apartado 5.1.1.3.2.3 HS4)", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
     End Sub
 
     <Fact>
