@@ -1092,7 +1092,7 @@ Public Class frm_instal_aguacalsan
         End If
     End Sub
 
-    Private Sub Buttonvisualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonvisualizar.Click
+    Private Sub Buttonvisualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         generar_rtf()
         If Not form_visualizadorRTF Is Nothing Then
             form_visualizadorRTF.Close()
@@ -1105,7 +1105,7 @@ Public Class frm_instal_aguacalsan
         form_visualizadorRTF.Show()
     End Sub
 
-    Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_axuda.Click
+    Private Sub Lbl_axuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         form_axuda_caudales.Left = Lbl_axuda.PointToScreen(New Point(0, 0)).X
         form_axuda_caudales.Top = Lbl_axuda.PointToScreen(New Point(0, 0)).Y + 28
         form_axuda_caudales.ShowDialog()

@@ -134,6 +134,12 @@ Public Class InstalacionesTests
         Assert.Contains("Acumulador de 150 litros", Texto(f).Text)
         CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
         Assert.Contains("Acumulador de 150 litros", Documento("Auga_Quente"))
+        ' The flow help opens once a click.
+        Dim axuda As Form = CType(f.GetType().GetField("form_axuda_caudales", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Form)
+        Dim vistas As Integer = 0
+        AddHandler axuda.VisibleChanged, Sub() If axuda.Visible Then vistas += 1
+        CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "Lbl_axuda")))
+        Assert.Equal(1, vistas)
     End Sub
 
     <Fact>
