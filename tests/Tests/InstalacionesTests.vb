@@ -79,6 +79,11 @@ Public Class InstalacionesTests
         Assert.Equal("1100", CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).txt_perdidas.Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Caldeira de gas natural", Documento("instal_calefaccion_CTE"))
+        ' In Galician the hints under the areas and the temperatures speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
+        Assert.StartsWith("A temperatura exterior e a temperatura do terreo", Programa.Control(f, "lbl_info").Text)
     End Sub
 
     <Fact>
