@@ -145,6 +145,26 @@ Public Class InstalacionesTests
         AddHandler axuda.VisibleChanged, Sub() If axuda.Visible Then vistas += 1
         CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "Lbl_axuda")))
         Assert.Equal(1, vistas)
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
+        Assert.StartsWith("Distancias entre soportes de tubaxes", Programa.Control(f, "WinLabel4").Text)
+    End Sub
+
+    <Fact>
+    Public Sub O_saneamento_garda_o_texto_e_visualiza_o_seu_documento()
+        principal.Novo_proxecto("Obra saneamento")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Texto(f).Text = "Rede separativa"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Assert.Contains("Rede separativa", Texto(f).Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Rede separativa", Documento("instal_saneamiento"))
+        ' In Galician the design criteria's headings speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Assert.StartsWith("Na rede de pequena evacuación", Programa.Control(f, "Label_red_pequenha_evacuacion").Text)
+        Assert.StartsWith("Na rede de colectores", Programa.Control(f, "Label1").Text)
     End Sub
 
     <Fact>
