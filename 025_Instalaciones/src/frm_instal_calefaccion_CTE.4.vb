@@ -547,6 +547,8 @@ Partial Public Class frm_instal_calefaccion_CTE
         If i < 0 Then Exit Sub
         If array_locales(i).cerramientos Is Nothing Then ReDim array_locales(i).cerramientos(-1)
         Dim formulario As New frm_calefaccion_perdidas_CTE(oConn_G, oConn_P, oConn_Cat)
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         ReDim formulario.array_cerramientos(array_locales(i).cerramientos.Length - 1)
         For h As Integer = 0 To array_locales(i).cerramientos.Length - 1
             With array_locales(i).cerramientos(h)

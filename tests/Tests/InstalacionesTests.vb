@@ -84,6 +84,15 @@ Public Class InstalacionesTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
         Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
         Assert.StartsWith("A temperatura exterior e a temperatura do terreo", Programa.Control(f, "lbl_info").Text)
+        ' And so does the losses dialog, its caption and its wall's outside list.
+        Dim titulo As String = "", exterior As String = ""
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
+                                                                   titulo = Programa.Control(perdas, "Label1").Text
+                                                                   exterior = CType(Programa.Control(perdas, "cb_temp_ext"), ComboBox).Items(1).ToString()
+                                                               End Sub)
+        CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_perdida.PerformClick()
+        Assert.Equal("Perdas do local", titulo)
+        Assert.Equal("Local non calefactado", exterior)
     End Sub
 
     <Fact>
