@@ -79,6 +79,20 @@ Public Class InstalacionesTests
         Assert.Equal("1100", CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).txt_perdidas.Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Caldeira de gas natural", Documento("instal_calefaccion_CTE"))
+        ' In Galician the hints under the areas and the temperatures speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
+        Assert.StartsWith("A temperatura exterior e a temperatura do terreo", Programa.Control(f, "lbl_info").Text)
+        ' And so does the losses dialog, its caption and its wall's outside list.
+        Dim titulo As String = "", exterior As String = ""
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
+                                                                   titulo = Programa.Control(perdas, "Label1").Text
+                                                                   exterior = CType(Programa.Control(perdas, "cb_temp_ext"), ComboBox).Items(1).ToString()
+                                                               End Sub)
+        CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_perdida.PerformClick()
+        Assert.Equal("Perdas do local", titulo)
+        Assert.Equal("Local non calefactado", exterior)
     End Sub
 
     <Fact>
@@ -134,6 +148,32 @@ Public Class InstalacionesTests
         Assert.Contains("Acumulador de 150 litros", Texto(f).Text)
         CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
         Assert.Contains("Acumulador de 150 litros", Documento("Auga_Quente"))
+        ' The flow help opens once a click.
+        Dim axuda As Form = CType(f.GetType().GetField("form_axuda_caudales", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Form)
+        Dim vistas As Integer = 0
+        AddHandler axuda.VisibleChanged, Sub() If axuda.Visible Then vistas += 1
+        CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "Lbl_axuda")))
+        Assert.Equal(1, vistas)
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
+        Assert.StartsWith("Distancias entre soportes de tubaxes", Programa.Control(f, "WinLabel4").Text)
+    End Sub
+
+    <Fact>
+    Public Sub O_saneamento_garda_o_texto_e_visualiza_o_seu_documento()
+        principal.Novo_proxecto("Obra saneamento")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Texto(f).Text = "Rede separativa"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Assert.Contains("Rede separativa", Texto(f).Text)
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Rede separativa", Documento("instal_saneamiento"))
+        ' In Galician the design criteria's headings speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
+        Assert.StartsWith("Na rede de pequena evacuación", Programa.Control(f, "Label_red_pequenha_evacuacion").Text)
+        Assert.StartsWith("Na rede de colectores", Programa.Control(f, "Label1").Text)
     End Sub
 
     <Fact>
