@@ -78,8 +78,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     Private Sub PonerTextosLabels()
         Select Case TipoDocumento
             Case tipo_documento_arbol.Pliego_cond_tec
-                Label62.Text = "¿De que manera desea describir el Pliego de Condiciones?"
-                Lbl_titulo.Text = "Pliego de Condiciones Técnicas"
+                ' The specifications keep the captions their window's language gives them (its resx).
             Case tipo_documento_arbol.Manual_Uso
                 Label62.Text = "¿De que manera desea describir el Manual de Uso?"
                 Lbl_titulo.Text = "Manual de Uso"
@@ -563,7 +562,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
 
     Private Sub Form_proy_ejecucion_pliego_cte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A title set here is replaced by PonerTextosLabels, called later from load_xml_estruct,
-        ' whenever TipoDocumento is one of its three cases.
+        ' whenever TipoDocumento is one of its two manuals.
         Select Case Id_Form
             Case 114
                 Lbl_titulo.Text = mostrar_mensaje("titulo_le_inst_uso_mant", False, MsgBoxStyle.Information, "")

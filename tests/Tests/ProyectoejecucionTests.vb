@@ -18,8 +18,8 @@ Public Class ProyectoejecucionTests
         Return CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl
     End Function
 
-    Private Function Documento(ByVal nome As String) As String
-        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", nome & "_esp_gen.rtf"))
+    Private Function Documento(ByVal nome As String, Optional ByVal lingua As String = "esp") As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", nome & "_" & lingua & "_gen.rtf"))
     End Function
 
     Private Shared Function Opcion(ByVal panel As Control, ByVal tag As String) As RadioButton
@@ -188,6 +188,12 @@ Public Class ProyectoejecucionTests
             CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
             Assert.Contains("Recepcion dos materiais", Documento("Proyecto_Ejecucion_pliego_CTE"))
             Assert.Contains("Pliego de Condiciones T", Documento("Proyecto_Ejecucion_pliego_CTE"))
+            ' In Galician the window's title and its document's title are Galician.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+            Assert.Equal("Prego de Condicións Técnicas", Programa.Control(f, "Lbl_titulo").Text)
+            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+            Assert.Contains("Prego de Condici", Documento("Proyecto_Ejecucion_pliego_CTE", "gal"))
         Finally
             ' The element's text goes to the user's texts in the working folder, shared by every work.
             If texto_elemento IsNot Nothing Then IO.File.Delete(texto_elemento)
