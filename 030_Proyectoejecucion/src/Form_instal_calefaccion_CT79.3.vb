@@ -555,6 +555,8 @@ Partial Public Class Form_instal_calefaccion_CT79
         If i < 0 Then Exit Sub
         If array_locales(i).cerramientos Is Nothing Then ReDim array_locales(i).cerramientos(-1)
         Dim formulario As New Instalaciones.frm_calefaccion_perdidas(oConn_G, oConn_P)
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         ReDim formulario.array_cerramientos(array_locales(i).cerramientos.Length - 1)
         For h As Integer = 0 To array_locales(i).cerramientos.Length - 1
             With array_locales(i).cerramientos(h)
@@ -594,6 +596,8 @@ Partial Public Class Form_instal_calefaccion_CT79
         Dim i As Integer = indice_local(sender)
         If i < 0 Then Exit Sub
         Dim formulario As New Instalaciones.frm_calefaccion_ganancias
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         formulario.dSuperficie = array_locales(i).dSuperficie
         formulario.num_personas = array_locales(i).iNum_Personas
         formulario.tipo_trabajo = array_locales(i).sTipo_trabajo
@@ -617,6 +621,8 @@ Partial Public Class Form_instal_calefaccion_CT79
         Dim i As Integer = indice_local(sender)
         If i < 0 Then Exit Sub
         Dim formulario As New Instalaciones.frm_calefaccion_emisores(oConn_G, oConn_P)
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         array_locales(i).sNom_Emisor = formulario.nombre_radiador
         array_locales(i).sNom_marca_emisor = formulario.nombre_marca

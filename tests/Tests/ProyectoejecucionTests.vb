@@ -111,6 +111,25 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
+
+        ' In Galician the room's losses, gains and emitters dialogs speak Galician (the start's splash may stand over them a while).
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim botons As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        Dim textos As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToArray()
+                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "Label7", "Label1")).Text)
+                                            x.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            For Each boton As Button In {botons.btn_perdida, botons.btn_ganancia, botons.btn_emisor}
+                boton.PerformClick()
+            Next
+        End Using
+        Assert.Equal({"Perdas do local", "Ganancias do local", "Seleccione a marca"}, textos)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
