@@ -69,6 +69,10 @@ Public Class EstudioSeguridadeTests
         ' The typed text's mark belongs to the text mode's template.
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotMatch("[@#]\w+!", documento)
+        ' In Galician the budget's hint is Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
+        Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
