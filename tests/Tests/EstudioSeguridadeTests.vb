@@ -64,6 +64,9 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("\pard\intbl {\b Movimiento de tierras}\cell\row }{\trowd\cellx8504\pard\intbl Desprendimiento de tierras en la excavaci\'f3n\cell\row }{\trowd\cellx8504\pard\intbl Atropellos por la maquinaria de excavaci\'f3n\cell\row }", documento)
         Assert.DoesNotContain("{\b Demoliciones}", documento)
         Assert.DoesNotContain("escombros durante la demolici", documento)
+        Assert.Contains("protecci\'f3n de las fases marcadas}", documento)
+        ' A ticked phase with none of its items ticked prints no heading.
+        Assert.DoesNotContain("{\b Cimentaci\'f3n y estructuras}", documento)
         ' No thin spacer rows between the phases.
         Assert.DoesNotContain("\trrh-10", documento)
         ' The typed text's mark belongs to the text mode's template.
@@ -73,6 +76,10 @@ Public Class EstudioSeguridadeTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        ' With no phase's item ticked, the phases' risks heading is not printed.
+        CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.DoesNotContain("das fases marcadas", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
