@@ -18,8 +18,8 @@ Public Class ProyectoejecucionTests
         Return CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl
     End Function
 
-    Private Function Documento(ByVal nome As String) As String
-        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", nome & "_esp_gen.rtf"))
+    Private Function Documento(ByVal nome As String, Optional ByVal lingua As String = "esp") As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", nome & "_" & lingua & "_gen.rtf"))
     End Function
 
     Private Shared Function Opcion(ByVal panel As Control, ByVal tag As String) As RadioButton
@@ -111,6 +111,25 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
+
+        ' In Galician the room's losses, gains and emitters dialogs speak Galician (the start's splash may stand over them a while).
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim botons As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        Dim textos As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToArray()
+                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "Label7", "Label1")).Text)
+                                            x.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            For Each boton As Button In {botons.btn_perdida, botons.btn_ganancia, botons.btn_emisor}
+                boton.PerformClick()
+            Next
+        End Using
+        Assert.Equal({"Perdas do local", "Ganancias do local", "Seleccione a marca"}, textos)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
@@ -188,6 +207,12 @@ Public Class ProyectoejecucionTests
             CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
             Assert.Contains("Recepcion dos materiais", Documento("Proyecto_Ejecucion_pliego_CTE"))
             Assert.Contains("Pliego de Condiciones T", Documento("Proyecto_Ejecucion_pliego_CTE"))
+            ' In Galician the window's title and its document's title are Galician.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+            Assert.Equal("Prego de Condicións Técnicas", Programa.Control(f, "Lbl_titulo").Text)
+            CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+            Assert.Contains("Prego de Condici", Documento("Proyecto_Ejecucion_pliego_CTE", "gal"))
         Finally
             ' The element's text goes to the user's texts in the working folder, shared by every work.
             If texto_elemento IsNot Nothing Then IO.File.Delete(texto_elemento)
