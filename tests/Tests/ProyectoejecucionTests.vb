@@ -67,6 +67,8 @@ Public Class ProyectoejecucionTests
         Assert.True(Opcion(Programa.Control(f, "Panel_cimentacion"), "1").Checked)
         Assert.True(CType(Programa.Control(f, "Panel_ciment_complementaria").Controls(0), CheckBox).Checked)
         Assert.True(Opcion(Programa.Control(f, "Panel_ciment_complementaria_Tip"), "4").Checked)
+        ' The gravity loads' heading names them (it read the wind's)
+        Assert.Equal("Acciones gravitatorias", Programa.Control(f, "lb_acciones_gravitatorias").Text)
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
         Assert.Contains("Zapatas aisladas", memoria)
