@@ -293,7 +293,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 
         generar_rtf(fichero, directorio)
-
+        form_visualizador = funciones.clase_xml.visualizar_rtf(Me, ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
     Private Sub montar_xml()

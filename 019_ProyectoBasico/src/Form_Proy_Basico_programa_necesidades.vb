@@ -788,7 +788,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         Me.directorio = funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 
         Me.generar_rtf(Me.fichero, Me.directorio)
-
+        If Not form_visualizador Is Nothing Then form_visualizador.Close()
+        form_visualizador = Global.funciones.clase_xml.visualizar_rtf(Me, ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
     Private Sub montar_xml()

@@ -93,6 +93,8 @@ Partial Public Class Form_Proy_Basico_sustentacion_do_edificio
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, idiomaToInt(), conexion_Cat)
 
         generar_rtf(fichero, directorio)
+        If Not form_visualizador Is Nothing Then form_visualizador.Close()
+        form_visualizador = funciones.clase_xml.visualizar_rtf(Me, ruta_proxecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
     Private func As New funciones.funciones

@@ -242,12 +242,13 @@ Public Class Form_Proyecto_Basico_antecendentes
 
 
     ''' <summary>
-    ''' This regenerates from the stored file names without saving first.
+    ''' This regenerates from the stored file names without saving first, and shows the document in the viewer.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_visualizar.Click
         Me.fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
         Me.directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
         Me.generar_rtf(Me.fichero, Me.directorio)
+        Me.form_visualizador = funciones.clase_xml.visualizar_rtf(Me, Me.ruta_proyecto & Me.directorio & IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
     End Sub
 
     Private Sub montar_xml()

@@ -22,6 +22,14 @@ Public Class ProyectoBasicoTests
         Return Programa.Documento(IO.Directory.GetFiles(principal.ruta & dir, nom & "_*_gen.rtf")(0))
     End Function
 
+    ''' <summary>Visualizar shows the window's document dir\nom_esp_gen.rtf in the viewer.</summary>
+    Private Sub Visualizado(ByVal f As Form, ByVal boton As String, ByVal dir As String, ByVal nom As String)
+        Premer(f, boton)
+        Dim visor As VisualizadorRTF.visualizadorRTF = principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)().LastOrDefault()
+        Assert.NotNull(visor)
+        Assert.Equal(IO.Path.GetFullPath(principal.ruta & dir & "/" & nom & "_esp_gen.rtf"), IO.Path.GetFullPath(visor.fichero.Replace("\", "/")))
+    End Sub
+
     ''' <summary>The name and area boxes of one level's room rows, top to bottom.</summary>
     Private Shared Function Locais(ByVal f As Form, ByVal nivel As Integer) As Control()
         Return Caixa(f, "Panel2_" & nivel).Controls.Cast(Of Control)().OrderBy(Function(c) c.Top * 1000 + c.Left).ToArray()
@@ -48,6 +56,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Dormitorio", Locais(f, 1)(0).Text)
         Assert.Equal("13", Locais(f, 1)(3).Text)
         Assert.Equal("Salón", Locais(f, 0)(2).Text)
+        Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         For Each nome As String In {"Coci\'f1a", "Sal\'f3n", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
@@ -82,7 +91,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Parcela 14", Caixa(f, "tb_linde_O").Text)
         Assert.Equal("Catastro", Caixa(f, "tb_norte_otros").Text)
         ' The orientation and area editors were left empty: the reopened window prints neither label.
-        Premer(f, "Btn_visualizar")
+        Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
         Assert.DoesNotContain("Orientaci\'F3n:", documento, StringComparison.OrdinalIgnoreCase)
         Assert.DoesNotContain("Superficie:", documento)
@@ -322,6 +331,7 @@ Public Class ProyectoBasicoTests
         Assert.True(CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked)
         Assert.Equal("Ana Pena", Caixa(f, "tb_arq_reforma").Text)
         Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
+        Visualizado(f, "Button_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         ' Each value under the window's caption.
         Assert.Contains("Parcelaci\'F3n previa con licencia n\'BA: P-12", documento)
@@ -358,7 +368,7 @@ Public Class ProyectoBasicoTests
 
     ''' <summary>
     ''' A chapter window of one typed text and the general template (plantilla): the text is saved, comes back on reopening
-    ''' and stands in the chapter's document under its title.
+    ''' and stands in the chapter's document under its title, which Visualizar shows.
     ''' </summary>
     Private Sub Capitulo(ByVal ligazon As String, ByVal documento As String)
         principal.Novo_proxecto("Obra do capítulo")
@@ -368,6 +378,7 @@ Public Class ProyectoBasicoTests
 
         f = principal.Volver_abrir("lb_proyecto_basico", ligazon)
         Assert.Equal("Vivenda unifamiliar illada", Texto(f, "TextControl_011").Text.TrimEnd())
+        Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", documento)
         Assert.Contains("Vivenda unifamiliar illada", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", documento))
     End Sub
 
