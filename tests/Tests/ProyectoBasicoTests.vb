@@ -65,6 +65,10 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         Assert.Equal("46", Caixa(f, "lb_sup_util").Text)
         Assert.Equal("30", Caixa(f, "lb_sup_construida").Text)
+        ' In Galician the levels' built total is labelled in Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
+        Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
     End Sub
 
     <Fact>
