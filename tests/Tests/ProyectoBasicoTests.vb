@@ -255,6 +255,10 @@ Public Class ProyectoBasicoTests
         Assert.InRange(documento.IndexOf("Indicadores \tab 4000"), 0, documento.IndexOf("{\b Urbanizaci\'f3n}\par  \par ACONDICIONAMIENTO"))
         Assert.InRange(documento.IndexOf("Contenciones \tab 1000"), 0, documento.IndexOf("{\b Control de calidad y seguridad y salud}\par Gestión de residuos \tab 1000"))
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
+        ' In Galician the lawn line's caption is Galician too.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
