@@ -555,7 +555,7 @@ Public Class Frm_doc_loe2
         End If
         linea_xml += "</titulacion_dir_ejec_obra>"
         linea_xml += "<edificio>" + oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString + "</edificio>"
-        linea_xml += "<emplazamiento>" & oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + "," + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
+        linea_xml += "<emplazamiento>" & oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
 
         linea_xml += "<entidad_promotora>"
         If Not Control_lista_axentes_ent_promotora.Elementos Is Nothing Then

@@ -636,7 +636,7 @@ Partial Public Class Frm_doc_loe4
         xml += "</titulacion_dir_ejec_obra>"
 
         xml += "<edificio>" + oData_set_general.Tables(0).Rows(0)("descripcion").ToString + "</edificio>"
-        xml += "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + "," + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
+        xml += "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
 
         xml += "<entidad_promotora>"
         If Not Control_lista_axentes_ent_promotora.Elementos Is Nothing Then

@@ -447,7 +447,7 @@ Partial Public Class Frm_doc_loe6
         'edificio
         texto = texto & "<edificio>" & Me.oData_set_general.Tables(0).Rows(0)("descripcion").ToString & "</edificio>"
         'emplazamiento
-        texto = texto & "<emplazamiento>" & Me.oData_set_general.Tables(0).Rows(0)("direccion").ToString & " " & Me.oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString & "," & Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString & "</emplazamiento>"
+        texto = texto & "<emplazamiento>" & Me.oData_set_general.Tables(0).Rows(0)("direccion").ToString & " " & Me.oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString & ", " & Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString & "</emplazamiento>"
         'plazo
         texto = texto & "<plazo>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.tb_plazo.Text) & "</plazo>"
         'justiciacion rechazo

@@ -348,8 +348,8 @@ Partial Public Class Frm_doc_loe7
         texto_xml = texto_xml + "</director_ejec_obra>"
 
         texto_xml = texto_xml + "<edificio>" + oData_set_general.Tables(0).Rows(0)("descripcion").ToString + "</edificio>"
-        ' The result is "direccion numero,municipio", with no space after the comma.
-        texto_xml = texto_xml + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + "," + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
+        ' The result is "direccion numero, municipio", as the window shows it.
+        texto_xml = texto_xml + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
 
         ' Degrees come from the same director list as <director_obra>, so they appear in the same
         ' order as the names.

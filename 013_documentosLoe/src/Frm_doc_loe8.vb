@@ -425,7 +425,7 @@ Public Class Frm_doc_loe8
         'edificio
         xml_string = xml_string + "<edificio>" + oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString + "</edificio>"
         'emplazamiento
-        xml_string = xml_string + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + "," + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
+        xml_string = xml_string + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
         'coste
         xml_string = xml_string + "<coste>" + tb_valor_unidades.Text + "</coste>"
 
