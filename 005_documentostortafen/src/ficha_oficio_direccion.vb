@@ -114,8 +114,8 @@ Partial Public Class ficha_oficio_direccion
             numero_de_axentes = Me.Control_lista_axentes_arquitecto.Elementos.Length
             For j = 0 To Me.Control_lista_axentes_arquitecto.Elementos.Length - 1
 
-                ' The first name is written bare, middle names get ", " and the last one gets " y
-                ' ". With three architects the text is "A, B y C", and the codes follow the same
+                ' The first name is written bare, middle names get ", " and the last one the language's
+                ' " y "/" e ". With three architects the text is "A, B y C", and the codes follow the same
                 ' pattern. The counter always equals j.
                 If numero_total_de_axente = 0 Then
                     nom_axente = nom_axente & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.apellidos
@@ -125,8 +125,8 @@ Partial Public Class ficha_oficio_direccion
                         nom_axente = nom_axente & ", " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.apellidos
                         cod_axente = cod_axente & ", " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.cod_colegiado
                     Else
-                        nom_axente = nom_axente & " y " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.apellidos
-                        cod_axente = cod_axente & " y " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.cod_colegiado
+                        nom_axente = nom_axente & mostrar_mensaje("conjuncion_Y", False) & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.apellidos
+                        cod_axente = cod_axente & mostrar_mensaje("conjuncion_Y", False) & Me.Control_lista_axentes_arquitecto.Elementos(j).axente.cod_colegiado
                     End If
                 End If
                 numero_total_de_axente = numero_total_de_axente + 1
@@ -136,9 +136,9 @@ Partial Public Class ficha_oficio_direccion
         ' singular. "\par" is an RTF paragraph break that the text output carries through into the
         ' document.
         If numero_total_de_axente > 1 Then
-            texto_clientes = "D. " & nom_axente & " \par Arquitectos Superiores colegiados nº " & cod_axente & " ponen en conocimiento de V.I. que"
+            texto_clientes = "D. " & nom_axente & " \par " & mostrar_mensaje("texto_oficio_direccion_01", False) & cod_axente & mostrar_mensaje("texto_oficio_direccion_02", False)
         Else
-            texto_clientes = "D. " & nom_axente & " \par Arquitecto Superior colegiado nº " & cod_axente & " pone en conocimiento de V.I. que"
+            texto_clientes = "D. " & nom_axente & " \par " & mostrar_mensaje("texto_oficio_direccion_03", False) & cod_axente & mostrar_mensaje("texto_oficio_direccion_04", False)
         End If
 
         numero_total_de_axente = 0

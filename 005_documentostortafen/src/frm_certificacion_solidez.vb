@@ -169,21 +169,21 @@ Partial Public Class frm_certificacion_solidez
             Dim long_array As Integer = Me.Control_lista_axentes_arquitecto.Elementos.Length
             n_arquitect = 0
             ' Architects are joined as a list: the first is plain, middle ones get ", " and the
-            ' last gets " y ". For A, B and C the result is "A…, B… y C…". n_arquitect always
-            ' equals m here.
+            ' last gets " y " (" e " in Galician). For A, B and C the result is "A…, B… y C…".
+            ' n_arquitect always equals m here.
             For m As Integer = 0 To long_array - 1
                 If n_arquitect = 0 Then
-                    texto_arquitect_cole = texto_arquitect_cole & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & ", arquitecto colegiado Nº " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
-                    texto_arquitect_cole = texto_arquitect_cole & " del " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & " del Ayuntamiento de " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
+                    texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 ElseIf n_arquitect < long_array - 1 Then
-                    texto_arquitect_cole = texto_arquitect_cole & ", " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & ", arquitecto colegiado Nº " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
-                    texto_arquitect_cole = texto_arquitect_cole & " del " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & " del Ayuntamiento de " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & ", " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
+                    texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 Else
-                    texto_arquitect_cole = texto_arquitect_cole & " y " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & ", arquitecto colegiado Nº " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
-                    texto_arquitect_cole = texto_arquitect_cole & " del " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & " del Ayuntamiento de " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("conjuncion_Y", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
+                    texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 End If
                 n_arquitect = n_arquitect + 1
             Next
@@ -211,12 +211,12 @@ Partial Public Class frm_certificacion_solidez
                     representante = Me.Control_lista_axentes_representante.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_representante.Elementos(i).axente.apellidos
                 Next
             End If
-            ' This gives "<representante> en representación de <cliente> vecino de <municipio>".
+            ' This gives "<representante> en representación de <cliente> vecino (veciño) de <municipio>".
             ' If the box is checked but the list is empty, the text starts with " en
             ' representación de".
-            texto_cliente = representante & " en representación de " & cliente & " vecino de " & n_rpr
+            texto_cliente = representante & " en representación de " & cliente & mostrar_mensaje("texto_certificacion_solidez_04", False) & n_rpr
         Else
-            texto_cliente = cliente & " vecino de " & n_rpr
+            texto_cliente = cliente & mostrar_mensaje("texto_certificacion_solidez_04", False) & n_rpr
         End If
 
 

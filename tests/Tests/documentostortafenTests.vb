@@ -163,6 +163,9 @@ Public Class documentostortafenTests
         For Each ligazon As String In {"LinkLb_doc_5", "LinkLb_doc_10", "LinkLb_doc_11"}
             Assert.StartsWith("Este dato obtívose", Programa.Control(principal.Volver_abrir("lb_documentacion", ligazon), "lb_municipio_info").Text)
         Next
+        ' And its architects' notice is Galician.
+        Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5"), "btn_grabar")
+        Assert.Contains("Ux\'eda Castro Rei e Brais Lema Souto \par Arquitectos Superiores colexiados n\'ba COAG-2211 e COAG-3080 po\'f1en en co\'f1ecemento de V.I. que queda ao seu cargo", Xerado("ficha_oficio_direccion", "gal"))
     End Sub
 
     <Fact>
@@ -246,6 +249,13 @@ Public Class documentostortafenTests
         Next
         documento = Xerado("certificacion_solidez")
         For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+            Assert.Contains(texto, documento)
+        Next
+        ' In Galician the architects' and the client's texts are Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_9"), "btn_grabar")
+        documento = Xerado("certificacion_solidez", "gal")
+        For Each texto As String In {"Ux\'eda Castro Rei, arquitecto colexiado N\'ba COAG-2211 do ", " do Concello de  e Brais Lema Souto", "Cliente:  veci\'f1o de "}
             Assert.Contains(texto, documento)
         Next
     End Sub
