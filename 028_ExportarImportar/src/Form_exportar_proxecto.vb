@@ -307,6 +307,8 @@ Partial Public Class Form_exportar_proxecto
             hilos(2).Start()
             form_barra.ProgressBar1.Minimum = 0
             form_barra.formulario_padre = Me
+            form_barra.add_dir_idiomas(dir_idiomas)
+            form_barra.cargar_idioma(idioma)
             ' ShowDialog blocks until a worker thread closes the progress window. Message 144
             ' follows however it was closed.
             form_barra.ShowDialog()

@@ -63,6 +63,7 @@ Public Class ExportarImportarTests
             Dim avisos As New List(Of String)
             ' Each window is filled once the user can type in it, then its buttons clicked after this tick, so that the timer answers what follows.
             Dim enchida As Form = Nothing
+            Dim exportada As Form = Nothing
             Dim titulos As New List(Of String)
             Dim encher As Action(Of Form, String(), Action(Of Form)) =
                 Sub(x As Form, botons As String(), datos As Action(Of Form))
@@ -83,6 +84,7 @@ Public Class ExportarImportarTests
             principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
                                                                  If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
                                                                      encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form)
+                                                                                                   exportada = e
                                                                                                    Control(Of TextBox)(e, "txt_Arquivo").Text = "Casa"
                                                                                                    Control(Of TextBox)(e, "txt_Directorio").Text = saida
                                                                                                End Sub)
@@ -91,6 +93,8 @@ Public Class ExportarImportarTests
                                                                  End If
                                                              End Sub)
             Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
+            ' Its progress window speaks Spanish too.
+            Assert.Equal("Exportando proyecto...", CType(GetType(ExportarImportar.Form_exportar_proxecto).GetField("form_barra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(exportada), Form).Text)
             principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
                                                                  If TypeOf x Is ExportarImportar.Form_importar_proxecto Then
                                                                      encher(x, {"btn_Importar"}, Sub(i As Form)
