@@ -828,7 +828,7 @@ Partial Public Class frmPrincipal
     Private Sub acerca(ByVal opcion As Integer)
         Dim xanela As New controles.frm_acerca
         xanela.add_dir_idiomas(dir_idiomas)
-        xanela.add_idioma(idioma())
+        xanela.cargar_idioma(idioma())
         xanela.opcion = opcion
         xanela.ShowDialog()
     End Sub

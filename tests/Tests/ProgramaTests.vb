@@ -323,6 +323,11 @@ Public Class ProgramaTests
                                                                   x.Close()
                                                               End Sub)
         Assert.Equal("A provincia e o concello obtivéronse dos datos xerais; para modificalos prema na imaxe", aviso)
+        principal.Menu_modal("MenuItemAxudaAcercaMemoriasXuntaGoberno", Sub(x As Form)
+                                                                          aviso = Control(x, "Label2").Text
+                                                                          x.Close()
+                                                                      End Sub)
+        Assert.Equal("-Xunta de Goberno do Colexio Profesional de Exemplo:", aviso)
         Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("&Archivo", f.Menu.MenuItems(0).Text)
         Clic(Control(f, "lb_agentes"))
