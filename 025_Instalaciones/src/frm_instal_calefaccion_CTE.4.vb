@@ -588,6 +588,8 @@ Partial Public Class frm_instal_calefaccion_CTE
         Dim i As Integer = indice_local(sender)
         If i < 0 Then Exit Sub
         Dim formulario As New frm_calefaccion_ganancias
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         formulario.dSuperficie = array_locales(i).dSuperficie
         formulario.num_personas = array_locales(i).iNum_Personas
         formulario.tipo_trabajo = array_locales(i).sTipo_trabajo
@@ -611,6 +613,8 @@ Partial Public Class frm_instal_calefaccion_CTE
         Dim i As Integer = indice_local(sender)
         If i < 0 Then Exit Sub
         Dim formulario As New frm_calefaccion_emisores(oConn_G, oConn_P)
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         array_locales(i).sNom_Emisor = formulario.nombre_radiador
         array_locales(i).sNom_marca_emisor = formulario.nombre_marca

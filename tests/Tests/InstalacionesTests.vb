@@ -93,6 +93,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_perdida.PerformClick()
         Assert.Equal("Perdas do local", titulo)
         Assert.Equal("Local non calefactado", exterior)
+        ' The gains dialog as well.
+        Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias) titulo = Programa.Control(ganancias, "Label1").Text)
+        CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_ganancia.PerformClick()
+        Assert.Equal("Ganancias do local", titulo)
     End Sub
 
     <Fact>

@@ -122,7 +122,7 @@ Public Class ProyectoejecucionTests
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToArray()
-                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "Label7", "Label1")).Text)
+                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "gbx_datos_radiador", "Label1")).Text)
                                             x.Close()
                                         Next
                                     End Sub
@@ -131,7 +131,7 @@ Public Class ProyectoejecucionTests
                 boton.PerformClick()
             Next
         End Using
-        Assert.Equal({"Perdas do local", "Ganancias do local", "Seleccione a marca"}, textos)
+        Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
