@@ -15,6 +15,7 @@ Public Class control_panel_estructuras
     ''' Indexed by row number, with plantas+sotanos+1 entries.
     ''' </summary>
     Public array_controles() As tb_datos 'array de controles que guardan las cargas
+    Public textos_idioma() As String 'nombres de los niveles en el idioma de la ventana
 
 
     Public Structure tb_datos
@@ -109,16 +110,16 @@ Public Class control_panel_estructuras
         Dim arriba As Integer = 4
         Dim lb_base As New Label
         Dim texto As String
-        ' With num_plantas=3, rows 1, 2 and 3 read "Planta 2", "Planta 1" and "Bajo".
+        ' With num_plantas=3, rows 1, 2 and 3 read "Planta 2", "Planta 1" and "Baja".
         If posicion = 0 Then
-            texto = "Cubierta"
+            texto = textos_idioma(0)
         Else
             If posicion < num_plantas Then
-                texto = "Planta " & (num_plantas - posicion).ToString
+                texto = textos_idioma(1) & " " & (num_plantas - posicion).ToString
             ElseIf posicion = num_plantas Then
-                texto = "Bajo"
+                texto = textos_idioma(3)
             Else
-                texto = "Sotano -" & (posicion - num_plantas).ToString
+                texto = textos_idioma(2) & " -" & (posicion - num_plantas).ToString
             End If
 
         End If

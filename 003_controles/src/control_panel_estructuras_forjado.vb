@@ -544,11 +544,11 @@ Public Class control_panel_estructuras_forjado
                 sNombre_forjados_idioma = sNombre_forjados_gal
         End Select
         Dim i As Integer
-        ' The ground-slab row always gets these two fixed items, in any language. Their positions
-        ' are what MostraPanelCar tests.
+        ' The ground-slab row always gets these two items, in the control's language. Their
+        ' positions are what MostraPanelCar tests.
         If posicion = num_sotanos + num_plantas Then
-            combo.Items.Add("Solera")
-            combo.Items.Add("F. autoportante")
+            combo.Items.Add(Idiomas.IdiomasUtilidades.cargar_mensaxe("NombreSolera_Est", idIdioma))
+            combo.Items.Add(Idiomas.IdiomasUtilidades.cargar_mensaxe("NombreForjadoAutoportante_Est", idIdioma))
         Else
             For i = 0 To sNombre_forjados_idioma.Length - 1
                 combo.Items.Add(sNombre_forjados_idioma(i))

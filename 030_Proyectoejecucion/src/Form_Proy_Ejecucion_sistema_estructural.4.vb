@@ -342,6 +342,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
         dibujo_estructuras_forjado.idIdioma = idiomaToInt()
         dibujo_estructuras_forjado.textos_idioma = cargar_textos_idioma_plantas()
+        dibujo_estructura.textos_idioma = dibujo_estructuras_forjado.textos_idioma
 
 
         ' Six slots, one for each TransPanel assigned below.

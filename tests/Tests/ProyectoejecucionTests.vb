@@ -291,6 +291,11 @@ Public Class ProyectoejecucionTests
         ' The typed text's mark belongs to the text mode's template; no mark is left.
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
+        ' In Galician the loads grid names the levels and the ground slab's list its slabs in Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.Equal({"Cuberta", "Planta 1", "Baixa", "Soto -1"}, Programa.Control(f, "dibujo_estructura").Controls.OfType(Of controles.control_panel_color)().Select(Function(p) p.Controls.OfType(Of Label)().First().Text))
+        Assert.Equal({"Soleira", "Forxado autoportante"}, CType(Programa.Control(f, "combo_forjado3"), ComboBox).Items.Cast(Of String)())
     End Sub
 
     ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
