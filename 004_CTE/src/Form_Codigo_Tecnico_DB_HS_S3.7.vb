@@ -319,7 +319,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 #Region "Pregunta 12_01"
 
     ''' <summary>
-    ''' This only toggles visibility; no check is rerun here, unlike P11_02 and P13_02.
+    ''' Its Si alone calls for the hybrid extraction ducts, so that check reruns, as P11_02's does.
     ''' </summary>
     Private Sub Colocar_paneles_Quavirix_P12_01_Si()
         If Quavirix_P12_01_Si.Checked Then
@@ -337,7 +337,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Me.TPanel_P12_01_02.Visible = False
 
         End If
-
+        Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
     Private Sub Quavirix_P12_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si.CheckedChanged

@@ -198,7 +198,9 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
         CType(Programa.Control(f, "Ckb_P09_02"), CheckBox).Checked = True
         CType(Ata(f, "Quavirix_P11_02_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_P11_02_Si_01_Si"), RadioButton).Checked = True
+        ' With P11_02's first follow-up No, the waste stores' Si (P12_01) alone calls for the hybrid ducts' page
+        CType(Programa.Control(f, "Quavirix_P11_02_Si_01_No"), RadioButton).Checked = True
+        CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's stretch: its project section typed, its zone picked on the map opened from its page
