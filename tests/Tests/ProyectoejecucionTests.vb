@@ -122,7 +122,7 @@ Public Class ProyectoejecucionTests
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToArray()
-                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "Label7", "Label1")).Text)
+                                            textos.Add(Programa.Control(x, If(TypeOf x Is Instalaciones.frm_calefaccion_emisores, "gbx_datos_radiador", "Label1")).Text)
                                             x.Close()
                                         Next
                                     End Sub
@@ -131,7 +131,7 @@ Public Class ProyectoejecucionTests
                 boton.PerformClick()
             Next
         End Using
-        Assert.Equal({"Perdas do local", "Ganancias do local", "Seleccione a marca"}, textos)
+        Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
@@ -291,6 +291,11 @@ Public Class ProyectoejecucionTests
         ' The typed text's mark belongs to the text mode's template; no mark is left.
         Assert.DoesNotContain("mem_texto_rtf_mem", memoria)
         Assert.DoesNotMatch("[@#][\w/.*()\[\]',-]+!", memoria)
+        ' In Galician the loads grid names the levels and the ground slab's list its slabs in Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.Equal({"Cuberta", "Planta 1", "Baixa", "Soto -1"}, Programa.Control(f, "dibujo_estructura").Controls.OfType(Of controles.control_panel_color)().Select(Function(p) p.Controls.OfType(Of Label)().First().Text))
+        Assert.Equal({"Soleira", "Forxado autoportante"}, CType(Programa.Control(f, "combo_forjado3"), ComboBox).Items.Cast(Of String)())
     End Sub
 
     ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
