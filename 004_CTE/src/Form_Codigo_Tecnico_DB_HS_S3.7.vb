@@ -438,6 +438,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Me.TPanel_P14_01_02.Visible = False
 
         End If
+        Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
     Private Sub Quavirix_P14_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_Si.CheckedChanged

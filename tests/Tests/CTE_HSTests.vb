@@ -251,6 +251,19 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub No_HS3_os_almacens_de_residuos_con_extraccion_mecanica_piden_os_seus_conductos()
+        principal.Novo_proxecto("Obra HS3 mecanica")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P09_01_Si"}
+            CType(Ata(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P09_03"), CheckBox).Checked = True
+        ' The waste stores' Si (P14_01) alone calls for the mechanical ducts' page
+        CType(Ata(f, "Quavirix_P14_01_Si"), RadioButton).Checked = True
+        Ata(f, "Ctrl_cond_extraccion_mec_HS3")
+    End Sub
+
+    <Fact>
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
