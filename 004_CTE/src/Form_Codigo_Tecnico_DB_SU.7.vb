@@ -401,7 +401,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Dim seccion_rampa_tramos As Boolean = False
         Dim seccion_rampa_mesetas As Boolean = False
         Dim seccion_rampa_pasamanos As Boolean = False
-        Dim seccion_rampa_uso_restringido As Boolean = False
         ' When P10_01 is not Si, no ramp content or placeholder is written here. The only ramp
         ' element left is the DB_SU_rampas placeholder below.
         If CType(Quavirix_P10_01_Si, RadioButton).Checked Then
@@ -527,7 +526,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             If Ckb_P10_02.Checked Then
                 seccion_rampas = True
                 seccion_1 = True
-                seccion_rampa_uso_restringido = True
                 TextoEnXML = TextoEnXML & "<DB_SU_rampas_uso_restringido>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_rampas_uso_restringido", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_rampas_uso_restringido>"
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_rampas_uso_restringido> </DB_SU_rampas_uso_restringido>"
@@ -559,11 +557,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 TextoEnXML = TextoEnXML & "<Titulo_rampas_mesetas> </Titulo_rampas_mesetas>"
                 TextoEnXML = TextoEnXML & "<Titulo_rampas_pasamanos> </Titulo_rampas_pasamanos>"
                 TextoEnXML = TextoEnXML & "<Titulo_rampas_uso_general> </Titulo_rampas_uso_general>"
-            End If
-            If seccion_rampa_uso_restringido Then
-                TextoEnXML = TextoEnXML & "<DB_SU_rampas_uso_restringido>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_rampas_uso_restringido", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_rampas_uso_restringido>"
-            Else
-                TextoEnXML = TextoEnXML & "<DB_SU_rampas_uso_restringido> </DB_SU_rampas_uso_restringido>"
             End If
         Else
             TextoEnXML = TextoEnXML & "<DB_SU_rampas> </DB_SU_rampas>"
