@@ -278,6 +278,8 @@ Public Class CTE_SITests
         ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
         Assert.Contains("tiene continuidad en los espacios ocultos", documento)
         Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
+        ' No doors: no doors' label
+        Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
