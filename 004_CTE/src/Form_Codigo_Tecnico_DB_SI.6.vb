@@ -108,7 +108,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' This follows the same pattern as the section 3.6.1 link, with message 352 and the 3.8.1
     ''' resource.
     ''' </summary>
-    Private Sub Lkl_P17_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P17_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P17_01.LinkClicked
         Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         frm_pos.titulo_formulario = mostrar_mensaje(352, False, MsgBoxStyle.Information, "")
         frm_pos.Titulo = frm_pos.titulo_formulario
@@ -121,7 +121,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' <summary>
     ''' This uses message 353 and the 3.8.2 resource, and is otherwise the same as the 3.8.1 link.
     ''' </summary>
-    Private Sub Lkl_P17_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lkl_P17_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P17_02.LinkClicked
         Dim frm_pos As Form_Informacion_Rtf = New Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_o_rato_saia)
         frm_pos.titulo_formulario = mostrar_mensaje(353, False, MsgBoxStyle.Information, "")
         frm_pos.Titulo = frm_pos.titulo_formulario

@@ -264,6 +264,16 @@ Public Class CTE_SITests
             tempos.Add(Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
         Next
         Assert.Equal({"93", "7"}, tempos.ToArray())
+        ' The car parks' questions' links (panel 17) show their information
+        For Each ligazon As String In {"Lkl_P17_01", "Lkl_P17_02"}
+            Dim abertas As Integer = 0
+            Dim reloxo As New Timer With {.Interval = 10}
+            AddHandler reloxo.Tick, Sub() abertas += Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Count()
+            reloxo.Start()
+            CTE_HETests.Avisos(Sub() BD_temporal.Premer(f, ligazon))
+            reloxo.Stop()
+            Assert.True(abertas > 0, ligazon)
+        Next
         For Each situacion As String In {"Control_riscos_propagacion_horizontal1", "Control_riscos_propagacion_horizontal2"}
             CType(Programa.Control(Programa.Control(f, situacion), "Ckb_existe_situacion"), CheckBox).Checked = True
         Next
