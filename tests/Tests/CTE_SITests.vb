@@ -288,6 +288,8 @@ Public Class CTE_SITests
         ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
         Assert.Contains("tiene continuidad en los espacios ocultos", documento)
         Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
+        ' The signalling's heading (SI 3, 7) comes before its answers
+        Assert.InRange(documento.IndexOf("(apartado 7 de la secci\'f3n SI 3)"), 0, documento.IndexOf("Las salidas de recinto, planta o edificio tienen"))
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
