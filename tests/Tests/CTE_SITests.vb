@@ -264,6 +264,16 @@ Public Class CTE_SITests
             tempos.Add(Programa.Control(f, "Txt_P28_09_Tem_Equ_Exp_lume_DB_SI").Text)
         Next
         Assert.Equal({"93", "7"}, tempos.ToArray())
+        ' The car parks' questions' links (panel 17) show their information
+        For Each ligazon As String In {"Lkl_P17_01", "Lkl_P17_02"}
+            Dim abertas As Integer = 0
+            Dim reloxo As New Timer With {.Interval = 10}
+            AddHandler reloxo.Tick, Sub() abertas += Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Count()
+            reloxo.Start()
+            CTE_HETests.Avisos(Sub() BD_temporal.Premer(f, ligazon))
+            reloxo.Stop()
+            Assert.True(abertas > 0, ligazon)
+        Next
         For Each situacion As String In {"Control_riscos_propagacion_horizontal1", "Control_riscos_propagacion_horizontal2"}
             CType(Programa.Control(Programa.Control(f, situacion), "Ckb_existe_situacion"), CheckBox).Checked = True
         Next
@@ -278,6 +288,10 @@ Public Class CTE_SITests
         ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
         Assert.Contains("tiene continuidad en los espacios ocultos", documento)
         Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
+        ' The signalling's heading (SI 3, 7) comes before its answers
+        Assert.InRange(documento.IndexOf("(apartado 7 de la secci\'f3n SI 3)"), 0, documento.IndexOf("Las salidas de recinto, planta o edificio tienen"))
+        ' No doors: no doors' label
+        Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
@@ -289,6 +303,8 @@ Public Class CTE_SITests
                              CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "20000"
+                             CType(Programa.Control(f, "Quavirix_P10_01_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Ckb_P10_02"), CheckBox).Checked = True
                              ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
                              For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}
                                  Escoller(f, CStr(lista_indice(0)), CInt(lista_indice(1)))
@@ -307,6 +323,7 @@ Public Class CTE_SITests
                              Assert.InRange(documento.IndexOf("Secci\'f3n SU 1."), 0, documento.IndexOf("El suelo no presenta"))
                              Assert.InRange(documento.IndexOf("Secci\'f3n SU 8."), 0, documento.IndexOf("Ng: "))
                              Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
+                             Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
