@@ -112,6 +112,10 @@ Public Class CTE_SITests
         Assert.InRange(documento.IndexOf("C\'e1lculo de la ocupaci\'f3n"), 0, documento.IndexOf("{\b Recinto}\cell"))
         Assert.DoesNotMatch("(\\par(?![a-z])\s*){4}", documento.Replace("{\*\grupo \row }", ""))
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' In Galician its captions are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        Assert.Equal({"Marque se existe esta situación", "Anexo SI A Terminoloxía."}, {Programa.Control(f, "label22").Text, Programa.Control(f, "label79").Text})
     End Sub
 
     ''' <summary>
