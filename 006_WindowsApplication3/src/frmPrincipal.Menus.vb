@@ -749,18 +749,22 @@ Partial Public Class frmPrincipal
 
     Private Sub MenuItemEstudoPechesXestionPeches_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionPeches_CTE.Click
         Dim peches As New CTE.frm_xestion_peches_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
+        peches.add_dir_idiomas(dir_idiomas)
+        peches.cargar_idioma(idioma())
         peches.ShowDialog()
     End Sub
 
     Private Sub MenuItemObraPechesXestionPeches_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesXestionPeches_CTE.Click
         Dim peches As New CTE.frm_xestion_peches_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.OBRA)
+        peches.add_dir_idiomas(dir_idiomas)
+        peches.cargar_idioma(idioma())
         peches.ShowDialog()
     End Sub
 
     Private Sub MenuItemEstudoPechesXestionMateriais_CTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEstudoPechesXestionMateriais_CTE.Click
         Dim materiais As New CTE.frm_xestion_materiais_CTE(oConexion_G, oConexion_Proyecto, oConexion_CAT, Tipos_de_datos.Enumerados.tipo_conexion.ESTUDO)
         materiais.add_dir_idiomas(dir_idiomas)
-        materiais.add_idioma(idioma())
+        materiais.cargar_idioma(idioma())
         materiais.ShowDialog()
     End Sub
 
@@ -768,6 +772,8 @@ Partial Public Class frmPrincipal
         Dim orixe As OleDb.OleDbConnection = proxecto_escollido_conexion()
         If orixe Is Nothing Then Exit Sub
         Dim importar As New CTE.Form_Importar_Peches_o_estudo_CTE(oConexion_G, orixe)
+        importar.add_dir_idiomas(dir_idiomas)
+        importar.cargar_idioma(idioma())
         importar.ShowDialog()
     End Sub
 
