@@ -131,6 +131,8 @@ Public Class formscomunesTests
         programa.Novo_proxecto("Obra CT-79")
         Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Assert.Equal("Estes datos obtivéronse dos datos xerais do proxecto; para modificalos prema na imaxe", Buscar(Of Label)(ficha, "lbl_info").Text)
         Modais(Sub() Premer(ficha, "WinLinkLabel17"),
             Sub(x)
                 Assert.Equal("Seleccione ou cree un peche", x.Text)
