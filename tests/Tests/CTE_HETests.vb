@@ -212,6 +212,12 @@ Public Class CTE_HETests
         Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
+        ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
+        Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
+        Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
