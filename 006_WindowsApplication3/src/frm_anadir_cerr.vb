@@ -77,6 +77,8 @@ Public Class frm_anadir_cerr
 
     Private Sub WinImageButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinImageButton1.Click
         Dim frm_cerr As New forms_comunes.Form_Calculo_Termico_Dos_Peches(var_global.oConexion_G, var_global.oConexion_Proyecto, Tipos_de_datos.Enumerados.tipo_conexion.CONEXION_BASE, Tipos_de_datos.Enumerados.tipo_acceso.acceso_comun, False)
+        frm_cerr.add_dir_idiomas(dir_idiomas)
+        frm_cerr.cargar_idioma(idioma())
         Dim peche As Tipos_de_datos.Estructuras.peche
         If frm_cerr.ShowDialog = Windows.Forms.DialogResult.OK Then
             peche = frm_cerr.peche

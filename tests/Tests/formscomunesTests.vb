@@ -150,11 +150,15 @@ Public Class formscomunesTests
     Public Sub A_ficha_NBE_CT_79_engade_un_peche_novo_co_seu_nome_e_o_seu_K()
         programa.Novo_proxecto("Obra CT-79")
         Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        ' In Galician, the calculation window in Galician.
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim titulo As String = ""
         Modais(Sub() Premer(ficha, "WinLinkLabel17"),
             Sub(x)
                 If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
                     Premer(x, "WinLinkLabel1")
                 ElseIf TypeOf x Is forms_comunes.Form_Calculo_Termico_Dos_Peches Then
+                    titulo = x.Text
                     ' One layer: 10 cm of conductivity 0,1 between Hi 0,11 and He 0,06.
                     Buscar(Of ComboBox)(x, "Control_combo_flat1").SelectedIndex = 0
                     Buscar(Of TextBox)(x, "lbl_nome_peche").Text = "Muro novo"
@@ -168,6 +172,7 @@ Public Class formscomunesTests
                     x.Close()
                 End If
             End Sub)
+        Assert.Equal("Cálculo térmico dos peches", titulo)
         Assert.Equal("Muro novo", Buscar(Of ListBox)(ficha, "WinListBox12").Items(0))
         Assert.Equal("0,85470", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0))
         ' Saved and reopened, the closure's Kc comes back as it was (a decimal, not its digits). The calculation window made
