@@ -218,6 +218,7 @@ Public Class CTE_HETests
         Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
+        Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
