@@ -187,6 +187,21 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         ' cargar_datos fills them. The wizard is one panel per level and then the drawing of
         ' basements and floors (Pnl_02), the extra step crear_paneles leaves room for.
         obtener_niveles()
+        crear_niveis()
+
+        modificado = False
+    End Sub
+
+    ''' <summary>
+    ''' Builds the level panels for the current counts and fills them from the database; the count
+    ''' boxes call it again, so the previous level panels go first and the wizard starts over.
+    ''' </summary>
+    Private Sub crear_niveis()
+        If Not paneles Is Nothing Then
+            For Each p As Panel In paneles
+                If Not p Is Pnl_02 Then Me.Controls.Remove(p)
+            Next
+        End If
         crear_paneles()
         Dim n_paneles As Integer = Me.Numero_plantas + Me.Numero_sotos
         For i As Integer = 0 To n_paneles - 1
@@ -203,11 +218,11 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         For i As Integer = 0 To paneles.Length - 1
             paneles(i).Visible = False
         Next
+        panel_actual = 0
+        Me.progressCaracteristicas.PosicionActual = 1
         paneles(0).Visible = True
         paneles(0).BringToFront()
         comprobar_lb_siguiente_y_anterior()
-
-        modificado = False
     End Sub
 
     Private Sub cargar_datos()
@@ -1426,7 +1441,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         End Try
         Me.Numero_plantas = num_plantas
 
-        Me.Dibuxar_edificio()
+        Me.crear_niveis()
         Me.Colocar_paneis()
     End Sub
 
@@ -1441,7 +1456,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         End Try
         Me.Numero_sotos = num_sotos
 
-        Me.Dibuxar_edificio()
+        Me.crear_niveis()
         Me.Colocar_paneis()
 
     End Sub

@@ -65,6 +65,20 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         Assert.Equal("46", Caixa(f, "lb_sup_util").Text)
         Assert.Equal("30", Caixa(f, "lb_sup_construida").Text)
+        ' Counts typed in the window: a basement and a third floor get their level panels, and their rooms are saved.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
+        Caixa(f, "Txt_num_sotos").Text = "1"
+        Caixa(f, "Txt_num_plantas").Text = "3"
+        Locais(f, 0)(0).Text = "Garaxe"
+        Locais(f, 0)(1).Text = "20"
+        Locais(f, 3)(0).Text = "Faiado"
+        Locais(f, 3)(1).Text = "8"
+        ' The first floor (now level 2) gets a built area above its rooms, so the save's check lets it through.
+        construida = Caixa(f, "Panel_2").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).First()
+        construida.Text = "30"
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(construida, {EventArgs.Empty})
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
+        Assert.Matches("(?s)Garaxe.*Coci\\'f1a.*Dormitorio.*Faiado", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades"))
         ' In Galician the levels' built total is labelled in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
