@@ -163,6 +163,8 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
         fichero = func.get_fichero_rtf(Id_Form, idiomaToInt(), conexion_Cat, "documentos")
         directorio = func.get_directorio_rtf(Id_Form, idiomaToInt(), conexion_Cat, "documentos")
         generar_rtf(fichero, directorio)
+        If Not form_visualizador Is Nothing Then form_visualizador.Close()
+        form_visualizador = Global.funciones.clase_xml.visualizar_rtf(Me, ruta_proxecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

@@ -293,6 +293,8 @@ Public Class Form_Proyecto_Basico_datos_finca
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 
         generar_rtf(fichero, directorio)
+        If Not form_visualizador Is Nothing Then form_visualizador.Close()
+        form_visualizador = Global.funciones.clase_xml.visualizar_rtf(Me, ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
 

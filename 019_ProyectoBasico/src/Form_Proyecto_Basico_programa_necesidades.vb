@@ -867,6 +867,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         fichero = get_fichero_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
         directorio = get_directorio_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
         generar_rtf(fichero, directorio)
+        If Not form_visualizador Is Nothing Then form_visualizador.Close()
+        form_visualizador = Global.funciones.clase_xml.visualizar_rtf(Me, ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
     Private Sub montar_xml()

@@ -145,9 +145,9 @@ Public Class ProyectoBasicoTests
         Assert.DoesNotContain("des_orientacion", documento)
         Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Superficie: 620 m2", documento)
-        ' With the topography emptied, its label is not printed; the orientation keeps its own.
+        ' With the topography emptied, its label is not printed; the orientation keeps its own; Visualizar shows it.
         Texto(f, "TextControl_desc_topografica").Text = ""
-        Premer(f, "Button3")
+        Visualizado(f, "Button3", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
         documento = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
         Assert.DoesNotContain("Topograf\'eda:", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
