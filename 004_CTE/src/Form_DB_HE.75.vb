@@ -491,6 +491,8 @@ Partial Public Class Form_DB_HE
         Dim oPeche As peche = sender.Peche
         If oPeche.nome = "" Then Exit Sub
         Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(oconn_G, oconn_P, oconn_CAT, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         f.sNom_peche = oPeche.nome
         f.graficas_valores = Tipos_de_datos.Enumerados.Grafica_condensacion.con_higrotermia
         f.Higrotermia = sender.Higrotermia

@@ -299,6 +299,8 @@ Partial Public Class frm_xestion_peches_CTE
     ''' </summary>
     Private Sub abrir_calculo_peche(ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso)
         Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(conexionG, conexionP, conexionCAT, tipo_conexion, forma_acceso)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then
             If peche_seleccionado < 0 Then Exit Sub
             f.sNom_peche = peches(peche_seleccionado).nome

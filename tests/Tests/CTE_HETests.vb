@@ -236,12 +236,14 @@ Public Class CTE_HETests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim u As Double
         Dim titulo As String = Nothing
+        Dim calculadora As String = Nothing
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
             Sub(xestion)
                 titulo = xestion.Text
                 CType(Programa.Control(xestion, "btn_nuevo_peche_obra"), Button).PerformClick()
             End Sub,
             Sub(calculo)
+                calculadora = calculo.Text
                 Programa.Control(calculo, "lbl_nome_peche").Text = "Muro de dúas capas"
                 CType(Programa.Control(calculo, "Control_combo_flat1"), ComboBox).SelectedIndex = 1
                 Capa(calculo, 1, "Ladrillo perforado", "24", "0,6")
@@ -260,6 +262,7 @@ Public Class CTE_HETests
         Assert.Empty(avisos)
         ' In Galician, with the works' ending.
         Assert.Equal("Xestión dos cerramentos (obra)", titulo)
+        Assert.Equal("Cálculo Térmico dos cerramentos", calculadora)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
         Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
         Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)
