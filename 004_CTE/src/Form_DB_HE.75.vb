@@ -377,7 +377,7 @@ Partial Public Class Form_DB_HE
 #Region "Edición dos peches da envolvente"
 
     Private Function abrir_peche_proxecto(ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
-        Return form_tipo_cerr.abrir_calculo_peche(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, nome, forma_acceso, 0, 0, False, False)
+        Return form_tipo_cerr.abrir_calculo_peche(Me, oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, nome, forma_acceso, 0, 0, False, False)
     End Function
 
     ''' <summary>
@@ -397,6 +397,8 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Function peche_no_hab(ByVal anterior As peche, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
         Dim f As New form_tipo_cerr_particion_interior(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, forma_acceso)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then f.oPeche = anterior
         Dim resultado As New peche
         If f.ShowDialog(Me) = DialogResult.OK Then resultado = f.oPeche
@@ -422,6 +424,8 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Function peche_solo(ByRef peche_solos As peches_solos, ByVal tipo_peche As Tipos_de_datos.Enumerados.DB_HE_peche_solos, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso) As peche
         Dim f As New form_tipo_cerr(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, forma_acceso)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         f.inicializa_peches(tipo_peche)
         If forma_acceso = Tipos_de_datos.Enumerados.tipo_acceso.modificar Then f.Datos_peche = peche_solos
         Dim resultado As New peche
@@ -472,6 +476,8 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Function editar_cerramiento_huecos(ByRef peches_ocos As peches_ocos, ByRef factor_solar As Double, ByVal lucernario As Boolean) As peche
         Dim f As New form_tipo_cerr_huecos(oconn_CAT, oconn_G, oconn_P, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.modificar)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         f.Datos_peche = peches_ocos
         Dim resultado As New peche
         If f.ShowDialog(Me) = DialogResult.OK Then

@@ -347,10 +347,12 @@ Partial Public Class form_tipo_cerr
     ''' <summary>
     ''' Opens the CTE enclosure calculator on the enclosure named (modificar) or empty to make one
     ''' (nuevo), with the surface resistances given; returns the enclosure accepted, or an empty one
-    ''' (no name) when it is closed without accepting.
+    ''' (no name) when it is closed without accepting. It speaks the language of dono, the window that opens it.
     ''' </summary>
-    Friend Shared Function abrir_calculo_peche(ByVal conexionCat As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP As OleDb.OleDbConnection, ByVal tipo_conexion As Tipos_de_datos.Enumerados.tipo_conexion, ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso, ByVal he As Double, ByVal hi As Double, ByVal Rse_Rsi_definidas As Boolean, ByVal particion_interior As Boolean) As Tipos_de_datos.Estructuras.peche
+    Friend Shared Function abrir_calculo_peche(ByVal dono As formulario_resx.form_resx, ByVal conexionCat As OleDb.OleDbConnection, ByVal conexionG As OleDb.OleDbConnection, ByVal conexionP As OleDb.OleDbConnection, ByVal tipo_conexion As Tipos_de_datos.Enumerados.tipo_conexion, ByVal nome As String, ByVal forma_acceso As Tipos_de_datos.Enumerados.tipo_acceso, ByVal he As Double, ByVal hi As Double, ByVal Rse_Rsi_definidas As Boolean, ByVal particion_interior As Boolean) As Tipos_de_datos.Estructuras.peche
         Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(conexionG, conexionP, conexionCat, tipo_conexion, forma_acceso)
+        f.add_dir_idiomas(dono.dir_idiomas)
+        f.cargar_idioma(dono.idioma())
         f.sNom_peche = nome
         f.he_definido = he
         f.hi_definido = hi
@@ -363,11 +365,11 @@ Partial Public Class form_tipo_cerr
     End Function
 
     Private Function editar_cerramiento_contacto_aire_exterior(ByVal nome As String, Optional ByVal he As Double = 0, Optional ByVal hi As Double = 0, Optional ByVal Rse_Rsi_definidas As Boolean = False, Optional ByVal particion_interior As Boolean = False) As Tipos_de_datos.Estructuras.peche
-        Return abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, he, hi, Rse_Rsi_definidas, particion_interior)
+        Return abrir_calculo_peche(Me, conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, he, hi, Rse_Rsi_definidas, particion_interior)
     End Function
 
     Private Function crear_cerramiento(ByVal he As Double, ByVal hi As Double, ByVal Rse_Rsi_definidas As Boolean, ByVal particion_interior As Boolean) As Tipos_de_datos.Estructuras.peche
-        Return abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, he, hi, Rse_Rsi_definidas, particion_interior)
+        Return abrir_calculo_peche(Me, conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, he, hi, Rse_Rsi_definidas, particion_interior)
     End Function
 
     ''' <summary>

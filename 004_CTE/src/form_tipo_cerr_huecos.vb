@@ -411,7 +411,7 @@ Public Class form_tipo_cerr_huecos
     ''' that part's box, which recalculates the opening.
     ''' </summary>
     Private Sub crear_peches(ByVal indice As Integer)
-        Dim p As Tipos_de_datos.Estructuras.peche = form_tipo_cerr.abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, 0, 0, False, False)
+        Dim p As Tipos_de_datos.Estructuras.peche = form_tipo_cerr.abrir_calculo_peche(Me, conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, 0, 0, False, False)
         If p.nome = "" OrElse p.vacio Then Exit Sub
         If _peche_oco.peches Is Nothing Then ReDim _peche_oco.peches(1)
         _peche_oco.peches(indice) = p
@@ -423,7 +423,7 @@ Public Class form_tipo_cerr_huecos
     End Sub
 
     Private Function editar_cerramiento_contacto_aire_exterior(ByVal nome As String) As Tipos_de_datos.Estructuras.peche
-        Return form_tipo_cerr.abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, 0, 0, False, False)
+        Return form_tipo_cerr.abrir_calculo_peche(Me, conexionCat, conexionG, conexionP, tipo_conexion, nome, Tipos_de_datos.Enumerados.tipo_acceso.modificar, 0, 0, False, False)
     End Function
 
 End Class

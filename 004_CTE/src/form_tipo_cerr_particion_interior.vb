@@ -378,7 +378,7 @@ Public Class form_tipo_cerr_particion_interior
     ''' to the resistance box, which recalculates the transmittance.
     ''' </summary>
     Private Sub link_resistencia_particion_interior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim p As Tipos_de_datos.Estructuras.peche = form_tipo_cerr.abrir_calculo_peche(conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, 0.13, 0.13, True, True)
+        Dim p As Tipos_de_datos.Estructuras.peche = form_tipo_cerr.abrir_calculo_peche(Me, conexionCat, conexionG, conexionP, tipo_conexion, "", Tipos_de_datos.Enumerados.tipo_acceso.nuevo, 0.13, 0.13, True, True)
         If p.nome <> "" AndAlso Not p.vacio AndAlso p.Kc <> 0 Then
             _peche.nome = p.nome
             tb_resistencia_particion_interior.Text = FormatNumber(1 / p.Kc - (p.Hi + p.He), 3)

@@ -74,6 +74,8 @@ Public Class frm_engadir_cerr
     ''' </summary>
     Private Sub WinLinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         Dim f As New Form_Calculo_Termico_Dos_Peches_CTE(oConn_G, oConn_p, oConn_CAT, Tipos_de_datos.Enumerados.tipo_conexion.Proyecto, Tipos_de_datos.Enumerados.tipo_acceso.nuevo)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If f.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK AndAlso f.sNom_peche <> "" Then
             If Not cmb_cerramientos.Items.Contains(f.sNom_peche) Then cmb_cerramientos.Items.Add(f.sNom_peche)
             cmb_cerramientos.Text = f.sNom_peche

@@ -219,6 +219,13 @@ Public Class CTE_HETests
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
+        ' Its closure dialogs too: sheet 2's interior partitions.
+        Dim separa As String = Nothing
+        CTE_HETests.Avisos(Sub() Premer(f, "Link_calcular_particiones_interiores_alta"), Sub(d)
+                                                                                              separa = Programa.Control(d, "Groupb1").Text
+                                                                                              d.Close()
+                                                                                          End Sub)
+        Assert.Equal("Que separa a partición interior?", separa)
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
