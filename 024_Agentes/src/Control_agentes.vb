@@ -93,11 +93,17 @@ Public Class Control_agentes
         End Set
     End Property
 
+    ''' <summary>The window f opened from this list speaks the language of the window that holds the list.</summary>
+    Private Sub Dar_idioma(ByVal f As formulario_resx.form_resx, Optional ByVal modificar_tamaño As Boolean = True)
+        Dim dono As formulario_resx.form_resx = CType(FindForm(), formulario_resx.form_resx)
+        f.add_dir_idiomas(dono.dir_idiomas)
+        f.cargar_idioma(dono.idioma(), modificar_tamaño)
+    End Sub
+
     Private Sub Btn_crear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_crear.Click
         Dim f As Form_axentes_datos
         f = New Form_axentes_datos(ConexionCat)
-        f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
-        f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma())
+        Dar_idioma(f)
         f.Conexion = ConexionPrincipal
         f.Conexion_CAT = ConexionCat
         If (f.ShowDialog = Windows.Forms.DialogResult.OK) Then
@@ -312,8 +318,7 @@ Public Class Control_agentes
         Dim f As Form_axentes_datos
         If (_posicion_control_actual > -1 And _posicion_control_actual <= _num_elementos) Then
             f = New Form_axentes_datos(_elementos(_posicion_control_actual), ConexionCat)
-            f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
-            f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma())
+            Dar_idioma(f)
             f.Conexion = ConexionPrincipal
             f.Conexion_CAT = ConexionCat
             ' Nothing is reloaded unless the dialog returns OK and also reports a change.
@@ -418,8 +423,7 @@ Public Class Control_agentes
                 Dim f As New Form_carga_proxecto(Ruta_proxectos)
                 Dim dir As String = ""
 
-                f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
-                f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
+                Dar_idioma(f, False)
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' The same version needs no check. Otherwise the project's version must appear
                     ' in Versiones_compatibles. The last branch is reached only when that list has
@@ -440,8 +444,7 @@ Public Class Control_agentes
                         If IO.Directory.Exists(dir) Then
                             Dim f2 As New Form_importar_axentes_proxecto
                             Dim index1 As Integer
-                            f2.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
-                            f2.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
+                            Dar_idioma(f2, False)
                             ' This replaces ConexionSecundaria with a connection to the database
                             ' file inside the chosen project folder.
                             ConexionSecundaria = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & dir & IO.Path.DirectorySeparatorChar & "P_000001.mdb")
@@ -472,8 +475,7 @@ Public Class Control_agentes
             Case Enumerado_tipo_consulta.B_Proxecto
                 Dim f As New Form_importar_axentes_estudo
                 Dim index1 As Integer
-                f.add_dir_idiomas(CType(FindForm(), formulario_resx.form_resx).dir_idiomas)
-                f.cargar_idioma(CType(FindForm(), formulario_resx.form_resx).idioma(), False)
+                Dar_idioma(f, False)
                 ' In this mode ConexionSecundaria is not created here, so the caller must assign
                 ' it before the button is used.
                 f.ConexionPrincipal = ConexionSecundaria
