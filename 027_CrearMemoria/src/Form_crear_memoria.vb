@@ -1094,7 +1094,7 @@ Public Class Form_crear_memoria
                         promotor = promotor & ", " & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Nombre")) & "  " & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Apellido"))
                     End If
                     If i > 0 And i = ds_tabla.Tables("tabla").Rows.Count - 1 Then
-                        promotor = promotor & If(idiomaToInt() = 1, " e ", " y ") & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Nombre")) & "  " & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Apellido"))
+                        promotor = promotor & mostrar_mensaje("conjuncion_Y", False) & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Nombre")) & "  " & Global.funciones.funciones.FixNull(ds_tabla.Tables("tabla").Rows(i).Item("Apellido"))
                     End If
                 Next
             End If

@@ -350,7 +350,7 @@ Public Class form_portada
                         cadena = cadena & ", " & FixNull(dataset.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset.Tables("tabla").Rows(i)("Apellido"))
                     End If
                     If i > 0 And i = dataset.Tables("tabla").Rows.Count - 1 Then
-                        cadena = cadena & If(idiomaToInt() = 1, " e ", " y ") & FixNull(dataset.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset.Tables("tabla").Rows(i)("Apellido"))
+                        cadena = cadena & mostrar_mensaje("conjuncion_Y", False) & FixNull(dataset.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset.Tables("tabla").Rows(i)("Apellido"))
                     End If
                 Next i
                 tb_arquitecto.Text = cadena
@@ -367,7 +367,7 @@ Public Class form_portada
                         cadena = cadena & ", " & FixNull(dataset2.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset2.Tables("tabla").Rows(i)("Apellido"))
                     End If
                     If i > 0 And i = dataset2.Tables("tabla").Rows.Count - 1 Then
-                        cadena = cadena & If(idiomaToInt() = 1, " e ", " y ") & FixNull(dataset2.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset2.Tables("tabla").Rows(i)("Apellido"))
+                        cadena = cadena & mostrar_mensaje("conjuncion_Y", False) & FixNull(dataset2.Tables("tabla").Rows(i)("Nombre")) & "  " & FixNull(dataset2.Tables("tabla").Rows(i)("Apellido"))
                     End If
                 Next i
                 tb_promotor.Text = cadena
