@@ -219,6 +219,7 @@ Public Class CTE_HETests
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
+        Assert.Equal("U (W/m²ºK)", Programa.Control(Programa.Control(f, "TPanel_Caracteristicas1"), "Label17").Text)
         ' Its closure dialogs too: sheet 2's interior partitions.
         Dim separa As String = Nothing
         CTE_HETests.Avisos(Sub() Premer(f, "Link_calcular_particiones_interiores_alta"), Sub(d)
@@ -244,6 +245,7 @@ Public Class CTE_HETests
         Dim u As Double
         Dim titulo As String = Nothing
         Dim calculadora As String = Nothing
+        Dim condutividade As String = Nothing
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
             Sub(xestion)
                 titulo = xestion.Text
@@ -251,6 +253,7 @@ Public Class CTE_HETests
             End Sub,
             Sub(calculo)
                 calculadora = calculo.Text
+                condutividade = Programa.Control(calculo, "WinLabel4").Text
                 Programa.Control(calculo, "lbl_nome_peche").Text = "Muro de dúas capas"
                 CType(Programa.Control(calculo, "Control_combo_flat1"), ComboBox).SelectedIndex = 1
                 Capa(calculo, 1, "Ladrillo perforado", "24", "0,6")
@@ -270,6 +273,7 @@ Public Class CTE_HETests
         ' In Galician, with the works' ending.
         Assert.Equal("Xestión dos cerramentos (obra)", titulo)
         Assert.Equal("Cálculo Térmico dos cerramentos", calculadora)
+        Assert.StartsWith("Coef. Condutividade:", condutividade)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
         Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
         Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)
