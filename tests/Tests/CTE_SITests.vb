@@ -284,6 +284,8 @@ Public Class CTE_SITests
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
+        ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
+        CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
@@ -297,6 +299,11 @@ Public Class CTE_SITests
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' once, and each answer prints its own question's sentence: Si to P15_04 its visibility, No to P15_05 its negation
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "Se\\'f1alizaci\\'f3n de los medios de evacuaci\\'f3n").Count)
+        Assert.Contains("Las se\'f1ales son visibles incluso en caso de fallo en el suministro al alumbrado normal.", documento)
+        Assert.Contains("Las se\'f1ales no se disponen de forma coherente con la asignaci\'f3n de ocupantes a cada salida.", documento)
+        Assert.DoesNotContain("inferior a 50 personas", documento)
     End Sub
 
     <Fact>
