@@ -116,6 +116,9 @@ Public Class CTE_SITests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.Equal({"Marque se existe esta situación", "Anexo SI A Terminoloxía."}, {Programa.Control(f, "label22").Text, Programa.Control(f, "label79").Text})
+        ' as are the fire-spread risk panels' check boxes and the party walls' heading
+        Assert.Equal({"Existe a situación", "Medianeiras e fachadas (artigo 1). Sección SI 2 Propagación Exterior"},
+                     {Programa.Control(Programa.Control(f, "Control_riscos_propagacion_vertical1"), "Ckb_existe_situacion").Text, Programa.Control(f, "Label30").Text})
     End Sub
 
     ''' <summary>
@@ -281,11 +284,11 @@ Public Class CTE_SITests
         For Each situacion As String In {"Control_riscos_propagacion_horizontal1", "Control_riscos_propagacion_horizontal2"}
             CType(Programa.Control(Programa.Control(f, situacion), "Ckb_existe_situacion"), CheckBox).Checked = True
         Next
+        ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
+        CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
-        ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
-        CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
@@ -296,14 +299,14 @@ Public Class CTE_SITests
         Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
         ' The signalling's heading (SI 3, 7) comes before its answers
         Assert.InRange(documento.IndexOf("(apartado 7 de la secci\'f3n SI 3)"), 0, documento.IndexOf("Las salidas de recinto, planta o edificio tienen"))
-        ' No doors: no doors' label
-        Assert.DoesNotContain("N\'famero de personas previstas", documento)
-        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
         ' once, and each answer prints its own question's sentence: Si to P15_04 its visibility, No to P15_05 its negation
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "Se\\'f1alizaci\\'f3n de los medios de evacuaci\\'f3n").Count)
         Assert.Contains("Las se\'f1ales son visibles incluso en caso de fallo en el suministro al alumbrado normal.", documento)
         Assert.Contains("Las se\'f1ales no se disponen de forma coherente con la asignaci\'f3n de ocupantes a cada salida.", documento)
         Assert.DoesNotContain("inferior a 50 personas", documento)
+        ' No doors: no doors' label
+        Assert.DoesNotContain("N\'famero de personas previstas", documento)
+        Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
     End Sub
 
     <Fact>
