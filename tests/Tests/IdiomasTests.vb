@@ -8,6 +8,7 @@ Public Class IdiomasTests
         Dim espanol As String = IdiomasUtilidades.cargar_mensaxe("144", IdiomasUtilidades.Idiomas.espanol)
         Assert.NotEqual("", espanol)
         Assert.NotEqual("Proxecto exportado.", espanol)
+        Assert.Equal("Disponse de informe xeotécnico.", IdiomasUtilidades.cargar_mensaxe("proy_basico_finca_e_entorno_02", IdiomasUtilidades.Idiomas.galego))
     End Sub
 
     <Fact>
