@@ -22,8 +22,8 @@ Public Class InstalacionesTests
         Return CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl
     End Function
 
-    Private Function Documento(ByVal nome As String) As String
-        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", nome & "_esp_gen.rtf"))
+    Private Function Documento(ByVal nome As String, Optional ByVal lingua As String = "esp") As String
+        Return Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", nome & "_" & lingua & "_gen.rtf"))
     End Function
 
     ''' <summary>Answers the next modal window of type T that the code opens, then closes it with OK.</summary>
@@ -40,6 +40,25 @@ Public Class InstalacionesTests
                                     Next
                                 End Sub
         reloxo.Start()
+    End Sub
+
+    ''' <summary>A storey and two rooms, as the programme of needs saves them.</summary>
+    Private Sub Locais()
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Tab (util, total) VALUES (?, ?)", "90", "110")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '4')", "Aseo")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (1, ?, '6')", "Baño")
+    End Sub
+
+    ''' <summary>Adds a row per "name:flow:room index" as the window's add link does, and types it in.</summary>
+    Private Shared Sub Aparatos(ByVal f As Form, ByVal ParamArray aparatos As String())
+        Dim lista As Control = Programa.Control(f, "Panel_aparatos")
+        For Each aparato As String In aparatos
+            Premer(f, "LinkLabel_Anhadir_Aparato")
+            Dim n As Integer = lista.Controls.Count - 3
+            lista.Controls(n).Text = aparato.Split(":"c)(0)
+            CType(lista.Controls(n + 1), ComboBox).SelectedIndex = CInt(aparato.Split(":"c)(2))
+            lista.Controls(n + 2).Text = aparato.Split(":"c)(1)
+        Next
     End Sub
 
     <Fact>
@@ -158,9 +177,43 @@ Public Class InstalacionesTests
         AddHandler axuda.VisibleChanged, Sub() If axuda.Visible Then vistas += 1
         CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "Lbl_axuda")))
         Assert.Equal(1, vistas)
+        ' Assisted, on the rooms the programme of needs saves: the title, and each appliance on its own row.
+        Locais()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Aparatos(f, "Lavabo:0,1:0", "Ducha:0,2:1")
+        Programa.Control(f, "TextBoxCaudal_aparato").Text = "0,15"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Dim xerado As String = Documento("Auga_Quente")
+        Assert.Contains("{\b Instalaci\'f3n de agua caliente sanitaria}\par", xerado)
+        Assert.Contains("Lavabo\cell\pard\intbl 0,1\cell\pard\intbl (PB) Aseo\cell\row", xerado)
+        Assert.Contains("Ducha\cell\pard\intbl 0,2\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
+        Assert.Contains("Caudales en aparatos no definidos (l/s): 0,15\par", xerado)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
         Assert.StartsWith("Distancias entre soportes de tubaxes", Programa.Control(f, "WinLabel4").Text)
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        xerado = Documento("Auga_Quente", "gal")
+        Assert.Contains("{\b Instalaci\'f3n de auga quente sanitaria}\par", xerado)
+        Assert.Contains("Ducha\cell\pard\intbl 0,2\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
+    End Sub
+
+    <Fact>
+    Public Sub A_auga_fria_asistida_imprime_o_titulo_e_cada_aparato_na_sua_fila()
+        principal.Novo_proxecto("Obra auga fria")
+        Locais()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel7")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        Dim xerado As String = Documento("instal_aguaf")
+        Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
+        Assert.Contains("Fregadero\cell\pard\intbl 0,2\cell\pard\intbl (PB) Aseo\cell\row", xerado)
+        Assert.Contains("Ducha\cell\pard\intbl 0,1\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
+        ' The supply type and the flows' sum, each after its label.
+        Assert.Contains("Tipo de suministro de la vivienda: A\par", xerado)
+        Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
     End Sub
 
     <Fact>
