@@ -398,7 +398,8 @@ Public Class Control_cond_extraccion_hib_HS3
 
     Private Sub Txt_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_02.TextChanged
         ' Compares the raw text but stores it trimmed. The box is read-only and is filled from the
-        ' map or from the stored element.
+        ' map or from the stored element. Before the first section there is no element to store into.
+        If _elementos.vConds_extraccion_hib Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vConds_extraccion_hib.Length Then Exit Sub
         If Txt_02.Text <> _elementos.vConds_extraccion_hib(_posicion_control_actual).sZona_Termica Then
             _elementos.vConds_extraccion_hib(_posicion_control_actual).sZona_Termica = Txt_02.Text.Trim()
             Calcular_Seccion_cond_extraccion_DB_HS3(_elementos.vConds_extraccion_hib(_posicion_control_actual))

@@ -203,10 +203,8 @@ Public Class CTE_HSTests
         CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
-        ' A hybrid duct's stretch: its project section typed, its zone picked on the map opened from its page
+        ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
         Dim hibrido As Control = Ata(f, "Ctrl_cond_extraccion_hib_HS3")
-        BD_temporal.Premer(hibrido, "Lkl_Engadir")
-        Programa.Control(hibrido, "Txt_05").Text = "250"
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
@@ -217,6 +215,8 @@ Public Class CTE_HSTests
             reloxo.Start()
             Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda"))
         End Using
+        BD_temporal.Premer(hibrido, "Lkl_Engadir")
+        Programa.Control(hibrido, "Txt_05").Text = "250"
         Dim seccion As String = Programa.Control(hibrido, "Txt_04").Text
         Assert.NotEqual("", Programa.Control(hibrido, "Txt_02").Text)
         ' A mechanical extraction duct's stretch with its project section, and another one
