@@ -432,6 +432,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         label_tit_tot_cons.Location = New System.Drawing.Point(16, 72 + 12 * (label_titulo.Height + 2) + 28)
         label_tit_tot_cons.Size = New System.Drawing.Size(204, 23)
         label_tit_tot_cons.TextAlign = ContentAlignment.MiddleRight
+        label_tit_tot_cons.Name = "label_tit_tot_cons"
         label_tit_tot_cons.Text = mostrar_mensaje(34) & " " & mostrar_mensaje(33)
 
         panel.Controls.Add(label_tit_tot_cons)
@@ -1318,6 +1319,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                     Controlp.Text = mostrar_mensaje(29)
                 ElseIf Controlp.Name = "label_tit_tot_comp" Then
                     Controlp.Text = mostrar_mensaje(34)
+                ElseIf Controlp.Name = "label_tit_tot_cons" Then
+                    Controlp.Text = mostrar_mensaje(34) & " " & mostrar_mensaje(33)
                 End If
             Next
         Next

@@ -79,8 +79,9 @@ Public Class ProyectoBasicoTests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(construida, {EventArgs.Empty})
         Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
         Assert.Matches("(?s)Garaxe.*Coci\\'f1a.*Dormitorio.*Faiado", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades"))
-        ' In Galician the levels' built total is labelled in Galician.
+        ' In Galician the levels' built total is labelled in Galician, relabelled in the open window and on reopening.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
     End Sub
