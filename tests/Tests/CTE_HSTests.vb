@@ -283,6 +283,10 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P59_02_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("norma UNE 100 171:1989 (apartado 5.1.1.3.2.3 HS4)", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
+        ' In Galician the appendix heading is Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
+        Assert.Equal("Apéndice Terminoloxía", Programa.Control(f, "groupb477").Text)
     End Sub
 
     <Fact>
