@@ -286,6 +286,7 @@ Public Class CTE_SITests
         Next
         ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
         CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
+        Assert.Equal("Compruebe la coherencia de las señales con la asignación de ocupantes a cada salida.", CType(Programa.Control(f, "Control_advertencia_P15_05"), controles.control_advertencia).mensaxe)
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
