@@ -309,6 +309,9 @@ Public Class CTE_SITests
                              Programa.Control(f, "Txt_P35_Ae").Text = "20000"
                              CType(Programa.Control(f, "Quavirix_P10_01_Si"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_02"), CheckBox).Checked = True
+                             ' Glazing cleaned from inside, easily removable: its own sentence
+                             CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
                              ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
                              For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}
                                  Escoller(f, CStr(lista_indice(0)), CInt(lista_indice(1)))
@@ -328,6 +331,7 @@ Public Class CTE_SITests
                              Assert.InRange(documento.IndexOf("Secci\'f3n SU 8."), 0, documento.IndexOf("Ng: "))
                              Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
                              Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
+                             Assert.Contains("Los acristalamientos son f\'e1cilmente desmontables.", documento)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
