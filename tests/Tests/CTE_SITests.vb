@@ -312,6 +312,11 @@ Public Class CTE_SITests
                              ' Glazing cleaned from inside, easily removable: its own sentence
                              CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
+                             ' General-use ramps: a landing with a change of direction and a firm handrail, each its own sentence
+                             CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
+                             For Each si As String In {"P13_01_Si", "P13_01_Si_02_Si", "P14_01_Si", "P14_01_Si_01_Si", "P14_01_Si_01_Si_03_Si"}
+                                 CType(Programa.Control(f, "Quavirix_" & si), RadioButton).Checked = True
+                             Next
                              ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
                              For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}
                                  Escoller(f, CStr(lista_indice(0)), CInt(lista_indice(1)))
@@ -332,6 +337,7 @@ Public Class CTE_SITests
                              Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
                              Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
                              Assert.Contains("Los acristalamientos son f\'e1cilmente desmontables.", documento)
+                             Assert.Matches("cambio de direcci\\'f3n la anchura de la rampa no se reduce\.[^@]*El pasamanos es firme", documento)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
