@@ -220,7 +220,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_1 = True
-                TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_04>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_escaleras_uso_restringido_02", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_escaleras_uso_restringido_04>"
+                TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_04>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_escaleras_uso_restringido_04", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_escaleras_uso_restringido_04>"
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_04> </DB_SU_escaleras_uso_restringido_04>"
             End If
