@@ -104,6 +104,8 @@ Public Class CTE_SITests
             Assert.Contains(texto, documento)
         Next
         Assert.DoesNotContain("Administrativo: la superficie", documento)
+        ' Fire brigade, answers as at first (evacuation height up to 9 m, no dead-end access roads): their own sentences
+        Assert.Contains("No existen v\'edas de acceso sin salida de m\'e1s de 20 m de largo.", documento)
         ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
         Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
