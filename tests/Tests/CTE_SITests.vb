@@ -104,6 +104,8 @@ Public Class CTE_SITests
             Assert.Contains(texto, documento)
         Next
         Assert.DoesNotContain("Administrativo: la superficie", documento)
+        ' Fire brigade, answers as at first (evacuation height up to 9 m, no dead-end access roads): their own sentences
+        Assert.Contains("No existen v\'edas de acceso sin salida de m\'e1s de 20 m de largo.", documento)
         ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
         Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
@@ -320,6 +322,17 @@ Public Class CTE_SITests
                              Programa.Control(f, "Txt_P35_Ae").Text = "20000"
                              CType(Programa.Control(f, "Quavirix_P10_01_Si"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_02"), CheckBox).Checked = True
+                             ' Glazing cleaned from inside, easily removable: its own sentence
+                             CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
+                             ' General-use ramps: a landing with a change of direction and a firm handrail, each its own sentence
+                             ' Restricted-use stairs' handrails and general-use stairs' risers (Si, as every answer at first) print their own sentences
+                             CType(Programa.Control(f, "Ckb_P06_01"), CheckBox).Checked = True
+                             CType(Programa.Control(f, "Ckb_P07_01"), CheckBox).Checked = True
+                             CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
+                             For Each si As String In {"P13_01_Si", "P13_01_Si_02_Si", "P14_01_Si", "P14_01_Si_01_Si", "P14_01_Si_01_Si_03_Si"}
+                                 CType(Programa.Control(f, "Quavirix_" & si), RadioButton).Checked = True
+                             Next
                              ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
                              For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}
                                  Escoller(f, CStr(lista_indice(0)), CInt(lista_indice(1)))
@@ -339,6 +352,10 @@ Public Class CTE_SITests
                              Assert.InRange(documento.IndexOf("Secci\'f3n SU 8."), 0, documento.IndexOf("Ng: "))
                              Assert.Equal(1, documento.Split({"Limpieza de los acristalamientos exteriores"}, StringSplitOptions.None).Length - 1)
                              Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
+                             Assert.Contains("Los acristalamientos son f\'e1cilmente desmontables.", documento)
+                             Assert.Contains("Se disponen barandillas en los lados abiertos.\par", documento)
+                             Assert.Matches("Tramos}\\par [^{]*no hay pelda\\'f1os sin tabica ni con bocel[^{]*La anchura \\'fatil del tramo", documento)
+                             Assert.Matches("cambio de direcci\\'f3n la anchura de la rampa no se reduce\.[^@]*El pasamanos es firme", documento)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
