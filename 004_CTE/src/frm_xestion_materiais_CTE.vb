@@ -423,11 +423,11 @@ Public Class frm_xestion_materiais_CTE
     End Sub
 
     ''' <summary>
-    ''' Setting index 0 needs the reloaded list to hold at least one material.
+    ''' A type whose materials were all deleted lists none and clears the fields, as Eliminar does.
     ''' </summary>
     Private Sub ccf_tipo_material_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_tipo_material.SelectedIndexChanged
         Me.cargaMaterialesTipo()
-        Me.lst_materiales.SelectedIndex = 0
+        If lst_materiales.Items.Count > 0 Then Me.lst_materiales.SelectedIndex = 0 Else activar_caracteristicas(False)
     End Sub
 
     ''' <summary>

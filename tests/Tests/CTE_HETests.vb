@@ -278,14 +278,25 @@ Public Class CTE_HETests
     End Sub
 
     <Fact>
-    Public Sub Un_material_CTE_sen_nome_non_se_garda_e_dío()
+    Public Sub Un_material_CTE_sen_nome_non_se_garda_e_dío_e_un_tipo_sen_materiais_lístase_baleiro()
         principal.Novo_proxecto("Obra materiais")
+        For Each material As String In {"'Ladrillo proba', 'Fabricas', 0.6", "'Lá proba', 'Illantes', 0.04"}
+            BD_temporal.Executar(principal.xeral, "INSERT INTO Materiales_nuevos (Nombre, Tipo_Material, Conductividad, en_norma, Color, Resistividad) VALUES (" & material & ", 0, -16777216, '10')")
+        Next
+        Dim nomes As New List(Of String)
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemEstudoPechesXestionMateriais_CTE"),
             Sub(materiais)
+                ' The first type's only material deleted, that type chosen again lists none; the other type shows its own.
+                CType(Programa.Control(materiais, "btn_eliminar"), Button).PerformClick()
+                For Each tipo As Integer In {1, 0, 1}
+                    CType(Programa.Control(materiais, "ccf_tipo_material"), ComboBox).SelectedIndex = tipo
+                    nomes.Add(Programa.Control(materiais, "txt_nombre_material").Text)
+                Next
                 CType(Programa.Control(materiais, "btn_nuevo"), Button).PerformClick()
                 CType(Programa.Control(materiais, "btn_guardar"), Button).PerformClick()
             End Sub,
             Sub(materiais) materiais.Close())
+        Assert.Equal({"Lá proba", "", "Lá proba"}, nomes.ToArray())
         Assert.Equal({"Falta el nombre del material"}, avisos.ToArray())
     End Sub
 
