@@ -448,7 +448,7 @@ Partial Public Class ficha_estadistica_edificacion
 
         ' Month runs 1 to 12, so meses must hold twelve names with January at index 0. The Spanish
         ' document takes the Spanish months and " de " the part's other writings use ("5 de Marzo de
-        ' 2024"); the Galician one keeps meses and " do " ("5 de Marzal do 2024").
+        ' 2024"); the Galician one keeps meses and " do " ("5 de Marzo do 2024").
         Dim meses_idioma As String() = If(idiomaToInt() = 0, New String() {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}, meses)
         xml = xml + "<fecha>" + DateTimePicker1.Value.Day.ToString + " de " + meses_idioma(DateTimePicker1.Value.Month - 1) + If(idiomaToInt() = 0, " de ", " do ") + DateTimePicker1.Value.Year.ToString + "</fecha>"
 

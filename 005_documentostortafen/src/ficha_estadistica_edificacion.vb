@@ -123,6 +123,6 @@ Partial Public Class ficha_estadistica_edificacion
         ReDim caracteristicas_viviendas_rehab(9)
         ReDim nueva_tipo_edif(7)
         oAcceso_datos = New Acceso_datos.Acceso_datos
-        meses = New String() {"Xaneiro", "Febreiro", "Marzal", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
     End Sub
 End Class

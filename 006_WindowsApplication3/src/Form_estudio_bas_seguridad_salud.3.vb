@@ -293,7 +293,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             Case 1
                 meses(0) = "Xaneiro"
                 meses(1) = "Febreiro"
-                meses(2) = "Marzal"
+                meses(2) = "Marzo"
                 meses(3) = "Abril"
                 meses(4) = "Maio"
                 meses(5) = "Xuño"

@@ -151,7 +151,7 @@ Public Class Form_Proyecto_Basico_antecendentes
             Case 1
                 meses(0) = "Xaneiro"
                 meses(1) = "Febreiro"
-                meses(2) = "Marzal"
+                meses(2) = "Marzo"
                 meses(3) = "Abril"
                 meses(4) = "Maio"
                 meses(5) = "Xuño"

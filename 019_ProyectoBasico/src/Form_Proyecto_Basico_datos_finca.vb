@@ -173,7 +173,7 @@ Public Class Form_Proyecto_Basico_datos_finca
                 meses = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", _
                                       "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
             Case 1
-                meses = {"Xaneiro", "Febreiro", "Marzal", "Abril", "Maio", "Xuño", "Xullo", _
+                meses = {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", _
                                       "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
 
         End Select

@@ -103,7 +103,7 @@ Public Class documentostortafenTests
         Escribir(f, "Textbox_num27", "4")
         Escribir(f, "TextBox196", "981111111")
         Escribir(f, "TextBox195", "982222222")
-        CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 12, 5)
+        CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 3, 5)
         ' Grabar saves; Finalizar saves again and writes the document.
         Premer(f, "WinButton1")
         Premer(f, "WinButton3")
@@ -127,7 +127,7 @@ Public Class documentostortafenTests
         Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
-        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Diciembre de 2025\par"}
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
             Assert.Contains(texto, documento)
         Next
         ' A change left unsaved is saved on closing.
@@ -138,7 +138,7 @@ Public Class documentostortafenTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
         Premer(f, "WinButton3")
-        Assert.Contains("Data: 5 de Decembro do 2025\par", Xerado("ficha_estadistica_edificacion", "gal"))
+        Assert.Contains("Data: 5 de Marzo do 2025\par", Xerado("ficha_estadistica_edificacion", "gal"))
     End Sub
 
     <Fact>
