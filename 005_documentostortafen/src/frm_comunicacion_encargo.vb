@@ -615,6 +615,7 @@ Public Class frm_comunicacion_encargo
             cadena_xml = cadena_xml & "<municipio_obra>" & funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("municipio")) & "</municipio_obra>"
             cadena_xml = cadena_xml & "<provincia_obra>" & funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("provincia")) & "</provincia_obra>"
 
+            If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
             ' Month names are indexed by Month - 1. Example: day 5 of month 3 in a town T gives
             ' "T, a 5 de Marzo de " followed by the year.
             cadena_xml = cadena_xml & "<lugar_fecha>" & oData_set_general.Tables(0).Rows(0).Item("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString + " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"

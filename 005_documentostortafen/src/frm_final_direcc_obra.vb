@@ -12,8 +12,8 @@ Public Class frm_final_direcc_obra
     Private oData_set_general As DataSet
     Private oData_set_particular As DataSet
     ''' <summary>
-    ''' Indexed by Month - 1, so month 3 gives "Marzo". These Spanish names go into the report
-    ''' whatever the form language is.
+    ''' Indexed by Month - 1, so month 3 gives "Marzo". montar_xml puts the Galician names in
+    ''' their place when the form language is Galician.
     ''' </summary>
     Private meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
 
@@ -281,6 +281,7 @@ Public Class frm_final_direcc_obra
             datos = datos + "<descripcion>" + funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("descripcion")) + "</descripcion>"
             datos = datos + "<situacion>" + situacion + " " + numero_situacion + "</situacion>"
             datos = datos + "<municipio>" + funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("municipio")) + "</municipio>"
+            If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
             ' Day 5 of month 3 in a municipality M gives "M, a 5 de Marzo de " followed by the
             ' year.
             datos &= "<lugar_fecha>" & oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & _

@@ -357,6 +357,7 @@ Public Class frm_final_direcc_obra_mayor
             txt_documento += "<situacion>" & direcc_t & " " & direcc_n & "</situacion>"
             txt_documento += "<municipio>" & FixNull(oData_set_general.Tables(0).Rows(0).Item("municipio")) & "</municipio>"
 
+            If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
             ' The place line uses the issue date, and the fecha tag uses the completion date. Day
             ' 5 of month 3 gives "5 de Marzo"; meses starts at 0, hence Month - 1.
             txt_documento += "<lugar_fecha>" & oData_set_general.Tables(0).Rows(0).Item("municipio") _

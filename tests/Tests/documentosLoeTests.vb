@@ -106,5 +106,8 @@ Public Class documentosLoeTests
                 Next
             Next
         Next
+        ' And an act's date has its Galician month.
+        CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel6"), "btn_grabar"), Button).PerformClick()
+        Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_gal_gen.rtf")))
     End Sub
 End Class

@@ -295,5 +295,9 @@ Public Class documentostortafenTests
             Assert.DoesNotContain("\trrh-10", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
+        ' In Galician the date has its Galician month.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_2"), "Btn_grabar")
+        Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Xerado("comunicacion_encargo", "gal"))
     End Sub
 End Class
