@@ -61,6 +61,14 @@ Public Class CTE_SITests
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text = "12"
         Gardar(f)
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_SI_Saidas_dos_recintos").Rows.Count)
+        ' The equipment panel's link lists the rooms to give equipment to
+        Dim listados As New List(Of String)
+        CTE_HETests.Avisos(Sub() BD_temporal.Premer(Programa.Control(f, "Ctrl_dotacions"), "Lkl_engadir_recintos_locais"),
+                           Sub(d)
+                               listados.AddRange(Programa.Control(d, "Panel_elementos").Controls.OfType(Of CTE.Control_locais_existentes_datos)().Select(Function(c) c.Nome_elemento))
+                               d.Close()
+                           End Sub)
+        Assert.Contains("Salón", listados)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
