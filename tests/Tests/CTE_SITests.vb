@@ -307,6 +307,8 @@ Public Class CTE_SITests
         Assert.Contains("Las se\'f1ales son visibles incluso en caso de fallo en el suministro al alumbrado normal.", documento)
         Assert.Contains("Las se\'f1ales no se disponen de forma coherente con la asignaci\'f3n de ocupantes a cada salida.", documento)
         Assert.DoesNotContain("inferior a 50 personas", documento)
+        ' Smoke control: No to closed car parks (as at first) prints its negation
+        Assert.Contains("No existen zonas de uso aparcamiento que no tengan la consideraci\'f3n de aparcamiento abierto.", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
