@@ -435,7 +435,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Else
                     TextoEnXML = TextoEnXML & "<DB_SU_rampas_tramos_02> </DB_SU_rampas_tramos_02>"
                 End If
-                If CType(Quavirix_P12_01_Si, RadioButton).Checked Then
+                If CType(Quavirix_P12_02_Si, RadioButton).Checked Then
                     seccion_rampas = True
                     seccion_1 = True
                     seccion_rampa_tramos = True

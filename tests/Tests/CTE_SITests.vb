@@ -335,6 +335,8 @@ Public Class CTE_SITests
                              CType(Programa.Control(f, "Ckb_P06_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P07_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
+                             ' No to the ramps' width free of obstacles (P12_02): its sentence is not printed on P12_01's Si
+                             CType(Programa.Control(f, "Quavirix_P12_02_No"), RadioButton).Checked = True
                              For Each si As String In {"P13_01_Si", "P13_01_Si_02_Si", "P14_01_Si", "P14_01_Si_01_Si", "P14_01_Si_01_Si_03_Si"}
                                  CType(Programa.Control(f, "Quavirix_" & si), RadioButton).Checked = True
                              Next
@@ -361,6 +363,7 @@ Public Class CTE_SITests
                              Assert.Contains("Se disponen barandillas en los lados abiertos.\par", documento)
                              Assert.Matches("Tramos}\\par [^{]*no hay pelda\\'f1os sin tabica ni con bocel[^{]*La anchura \\'fatil del tramo", documento)
                              Assert.Matches("cambio de direcci\\'f3n la anchura de la rampa no se reduce\.[^@]*El pasamanos es firme", documento)
+                             Assert.DoesNotContain("La anchura de la rampa est\'e1 libre de obst\'e1culos", documento)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
