@@ -331,7 +331,7 @@ Public Class CTE_SITests
                              CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
                              ' General-use ramps: a landing with a change of direction and a firm handrail, each its own sentence
-                             ' Restricted-use stairs' handrails and general-use stairs' risers (Si, as every answer at first) print their own sentences
+                             ' Restricted-use stairs' handrails and general-use stairs' steps and risers (Si, as every answer at first) print their own sentences
                              CType(Programa.Control(f, "Ckb_P06_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P07_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
@@ -361,6 +361,7 @@ Public Class CTE_SITests
                              Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
                              Assert.Contains("Los acristalamientos son f\'e1cilmente desmontables.", documento)
                              Assert.Contains("Se disponen barandillas en los lados abiertos.\par", documento)
+                             Assert.Contains("{\b Pelda\'f1os}\par En tramos rectos la huella mide 28 cm como m\'ednimo; en tramos rectos o curvos la contrahuella mide 13 cm como m\'ednimo y 18,5 cm", documento)
                              Assert.Matches("Tramos}\\par [^{]*no hay pelda\\'f1os sin tabica ni con bocel[^{]*La anchura \\'fatil del tramo", documento)
                              Assert.Matches("cambio de direcci\\'f3n la anchura de la rampa no se reduce\.[^@]*El pasamanos es firme", documento)
                              Assert.DoesNotContain("La anchura de la rampa est\'e1 libre de obst\'e1culos", documento)
