@@ -297,6 +297,8 @@ Public Class CTE_SITests
         ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
         CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Assert.Equal("Compruebe la coherencia de las señales con la asignación de ocupantes a cada salida.", CType(Programa.Control(f, "Control_advertencia_P15_05"), controles.control_advertencia).mensaxe)
+        ' No to the manual protection installations' signs (P23_01)
+        CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
@@ -315,6 +317,9 @@ Public Class CTE_SITests
         Assert.Contains("Las se\'f1ales son visibles incluso en caso de fallo en el suministro al alumbrado normal.", documento)
         Assert.Contains("Las se\'f1ales no se disponen de forma coherente con la asignaci\'f3n de ocupantes a cada salida.", documento)
         Assert.DoesNotContain("inferior a 50 personas", documento)
+        ' Smoke control: No to closed car parks (as at first) prints its negation, as does No to P23_01
+        Assert.Contains("No existen zonas de uso aparcamiento que no tengan la consideraci\'f3n de aparcamiento abierto.", documento)
+        Assert.Contains("La se\'f1alizaci\'f3n de los medios de protecci\'f3n contra incendios de utilizaci\'f3n manual no cumple", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
@@ -334,10 +339,12 @@ Public Class CTE_SITests
                              CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
                              ' General-use ramps: a landing with a change of direction and a firm handrail, each its own sentence
-                             ' Restricted-use stairs' handrails and general-use stairs' risers (Si, as every answer at first) print their own sentences
+                             ' Restricted-use stairs' handrails and general-use stairs' steps and risers (Si, as every answer at first) print their own sentences
                              CType(Programa.Control(f, "Ckb_P06_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P07_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
+                             ' No to the ramps' width free of obstacles (P12_02): its sentence is not printed on P12_01's Si
+                             CType(Programa.Control(f, "Quavirix_P12_02_No"), RadioButton).Checked = True
                              For Each si As String In {"P13_01_Si", "P13_01_Si_02_Si", "P14_01_Si", "P14_01_Si_01_Si", "P14_01_Si_01_Si_03_Si"}
                                  CType(Programa.Control(f, "Quavirix_" & si), RadioButton).Checked = True
                              Next
@@ -362,8 +369,10 @@ Public Class CTE_SITests
                              Assert.Equal(1, documento.Split({"Las rampas de uso restringido cumplen"}, StringSplitOptions.None).Length - 1)
                              Assert.Contains("Los acristalamientos son f\'e1cilmente desmontables.", documento)
                              Assert.Contains("Se disponen barandillas en los lados abiertos.\par", documento)
+                             Assert.Contains("{\b Pelda\'f1os}\par En tramos rectos la huella mide 28 cm como m\'ednimo; en tramos rectos o curvos la contrahuella mide 13 cm como m\'ednimo y 18,5 cm", documento)
                              Assert.Matches("Tramos}\\par [^{]*no hay pelda\\'f1os sin tabica ni con bocel[^{]*La anchura \\'fatil del tramo", documento)
                              Assert.Matches("cambio de direcci\\'f3n la anchura de la rampa no se reduce\.[^@]*El pasamanos es firme", documento)
+                             Assert.DoesNotContain("La anchura de la rampa est\'e1 libre de obst\'e1culos", documento)
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
