@@ -324,6 +324,7 @@ Public Class contrato_pres_serv
             cad_xml = cad_xml & "<cli_ret_tra_est_arq></cli_ret_tra_est_arq>"
         End If
         cad_xml = cad_xml & "<otras_condiciones>" + tb_otras_condiciones.Text + "</otras_condiciones>"
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month is 1 to 12 and meses is 0-based, hence the -1. For example, day 5 of month 3 gives
         ' "5 de Marzo de " followed by the year.
         cad_xml = cad_xml + "<fecha>" & DateTimePicker1.Value.Day.ToString & " de " & meses(DateTimePicker1.Value.Month - 1) & " de " & DateTimePicker1.Value.Year.ToString & "</fecha>"

@@ -28,7 +28,7 @@ Partial Public Class ficha_oficio_direccion
     Private fichero As String
     Private directorio As String
     ''' <summary>
-    ''' Spanish month names for the notice date, indexed by month minus one.
+    ''' Spanish month names for the notice date, indexed by month minus one; Galician ones in Galician.
     ''' </summary>
     Private meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
     Private form_visualizador As VisualizadorRTF.visualizadorRTF
@@ -154,6 +154,7 @@ Partial Public Class ficha_oficio_direccion
             Next
         End If
 
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month runs from 1 to 12 and meses is indexed from 0. Day 5 of month 3 gives "5 de Marzo
         ' de" followed by the year.
         Codigo_xml = Codigo_xml & "<fecha>" & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</fecha>"

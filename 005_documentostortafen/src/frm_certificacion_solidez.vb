@@ -42,7 +42,7 @@ Partial Public Class frm_certificacion_solidez
     Private oData_set_general As DataSet
     Private oData_set_particular As DataSet
     ''' <summary>
-    ''' Spanish month names, index 0 = January, used for the date line.
+    ''' Spanish month names, index 0 = January, used for the date line (Galician ones in Galician).
     ''' </summary>
     Private meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
     Private form_visualizador As VisualizadorRTF.visualizadorRTF
@@ -233,6 +233,7 @@ Partial Public Class frm_certificacion_solidez
         End If
 
         texto = texto & "<texto_cliente>" & texto_cliente & "</texto_cliente>"
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month runs 1 to 12 and meses is indexed from 0. For month 3 this picks meses(2),
         ' "Marzo", giving "<municipio>, a <day> de Marzo de <year>".
         texto = texto & "<lugar_fecha>" & Me.oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & Me.meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"

@@ -136,6 +136,7 @@ Public Class frm_reconocimiento_compatibilidad
             Next
         End If
 
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Needs Datos_Proyecto loaded into oData_set_general with at least one row, since Rows(0)
         ' is read directly. meses is zero-based, hence Month - 1. For example, municipio "Lugo"
         ' and 5 March 2024 give "Lugo, a 5 de Marzo de 2024".

@@ -297,6 +297,7 @@ Partial Public Class frm_solicitud_visado
             i_mes_visado = fecha_visado.Month
             i_any_visado = fecha_visado.Year
 
+            If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
             ' Month 3 maps to meses(2), "Marzo", giving "<municipio>, a 5 de Marzo de <year>".
             num_reg_entrada_col = oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & i_dia_visado.ToString & " de " & Me.meses(i_mes_visado - 1) & " de " & i_any_visado.ToString
 

@@ -297,7 +297,9 @@ Public Class documentostortafenTests
         Next
         ' In Galician the date has its Galician month.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_2"), "Btn_grabar")
-        Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Xerado("comunicacion_encargo", "gal"))
+        For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_10"}
+            Premer(principal.Volver_abrir("lb_documentacion", ligazon), escritos(ligazon)(0))
+            Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Xerado(escritos(ligazon)(1), "gal"))
+        Next
     End Sub
 End Class
