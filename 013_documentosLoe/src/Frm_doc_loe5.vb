@@ -281,7 +281,7 @@ Public Class Frm_doc_loe5
 
     ''' <summary>
     ''' Builds the whole document in one string and writes it to fichero + ".xml". Dates are written
-    ''' as day, Spanish month name and year. Month 3 maps to meses(2), "Marzo", and the day is not
+    ''' as day, month name and year. Month 3 maps to meses(2), "Marzo", and the day is not
     ''' zero-padded.
     ''' </summary>
     Private Sub montar_xml()
@@ -361,6 +361,7 @@ Public Class Frm_doc_loe5
             Next
         End If
         linha_nodos = linha_nodos + "</promotor>"
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         'fecha_lugar
         linha_nodos = linha_nodos & "<fecha_lugar>" & oData_set_general.Tables(0).Rows(0).Item("municipio").ToString & ", a " & _
                               Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & _

@@ -47,7 +47,7 @@ Partial Public Class Frm_doc_loe7
     Private oData_set_general As DataSet
     Private oData_set_particular As DataSet
     ''' <summary>
-    ''' Index 0 is January. It is used with Month - 1 to write dates in Spanish.
+    ''' Index 0 is January. It is used with Month - 1 to write dates; Galician names replace it in Galician.
     ''' </summary>
     Private meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
     Private form_visualizador As VisualizadorRTF.visualizadorRTF
@@ -276,6 +276,7 @@ Partial Public Class Frm_doc_loe7
         End If
         texto_xml = texto_xml + "</promotor>"
 
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month is 1 to 12 and meses is indexed 0 to 11, hence the - 1. Day 5 of month 3 becomes
         ' "5 de Marzo de " followed by the year.
         texto_xml = texto_xml + "<fecha_final>" + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_final>"

@@ -106,8 +106,10 @@ Public Class documentosLoeTests
                 Next
             Next
         Next
-        ' And an act's date has its Galician month.
-        CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel6"), "btn_grabar"), Button).PerformClick()
-        Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_gal_gen.rtf")))
+        ' And the acts' dates have their Galician month.
+        For Each acta As String() In {New String() {"LinkLabel6", "6"}, New String() {"LinkLabel4", "8"}}
+            CType(Programa.Control(principal.Volver_abrir("lb_documentacion", acta(0)), "btn_grabar"), Button).PerformClick()
+            Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & acta(1) & "_gal_gen.rtf")))
+        Next
     End Sub
 End Class
