@@ -414,6 +414,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
             End If
             tabla = Nothing
         End If
+        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' meses is indexed from zero, so January is meses(0).
         codigo = codigo & "<fecha_firma_lugar>" & odataset_general.Tables(0).Rows(0)("municipio").ToString & ", a " & DateTimePicker2.Value.Day.ToString & " de " & meses(DateTimePicker2.Value.Month - 1) & " de " & DateTimePicker2.Value.Year.ToString & "</fecha_firma_lugar>"
 
