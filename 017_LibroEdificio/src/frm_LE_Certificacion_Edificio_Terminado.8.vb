@@ -348,6 +348,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
                 Dim fecha As Date
                 Dim c As String
 
+                If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
                 ' meses is indexed from zero, so it must hold twelve month names, January at index
                 ' 0. a.Month runs from 1 to 12.
                 c = "En " & _ProyectoMunicipio & ",a " & a.Day.ToString & " de " & meses(a.Month - 1) & " de " & a.Year.ToString

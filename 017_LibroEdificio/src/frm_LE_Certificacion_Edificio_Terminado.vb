@@ -205,9 +205,10 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     Dim _ZonaClimatica As String
 
     ''' <summary>
-    ''' Nothing until the month names are filled in. Indexing it before then throws.
+    ''' Spanish month names, January at index 0; a Galician window takes the Galician ones when the
+    ''' signing date is picked.
     ''' </summary>
-    Dim meses() As String
+    Dim meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
 
     ''' <summary>
     ''' With no initializer this holds Date.MinValue until assigned. A date that was never set can

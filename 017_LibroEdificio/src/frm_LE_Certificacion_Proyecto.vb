@@ -227,10 +227,10 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 #Region " metodos "
 
     ''' <summary>
-    ''' The array is Nothing until filled. VB arrays are zero-based, so an array of n items has
-    ''' indexes 0 to n - 1.
+    ''' Spanish month names, January at index 0; a Galician window takes the Galician ones when the
+    ''' signing date is picked.
     ''' </summary>
-    Private meses As String()
+    Private meses As String() = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
 
 #End Region
 

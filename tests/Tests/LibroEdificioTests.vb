@@ -281,6 +281,9 @@ Public Class LibroEdificioTests
                     Assert.InRange(v.Parent.Top + v.Top + v.Height \ 2, t.Top, t.Bottom - 1)
                 Next
             Next
+            ' The signing date picked from the second calendar icon's calendar
+            Programa.Clic(Programa.Control(f, "lb_img_data2"))
+            GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Programa.Control(f, "MonthCalendar1"), New Object() {New DateRangeEventArgs(Date.Today, Date.Today)})
             Boton(f, "btn_Grabar")
 
             f = principal.Volver_abrir("lb_final_obra", c(0))
@@ -289,7 +292,8 @@ Public Class LibroEdificioTests
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
             For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
-                                     "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell"}
+                                     "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
+                                     "Lugar y fecha: En Lugo,a " & Date.Today.Day & " de " & {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}(Date.Today.Month - 1) & " de " & Date.Today.Year}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
             ' The option's value and the project's choice on one row of the table, and the class
