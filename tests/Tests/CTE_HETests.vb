@@ -198,6 +198,8 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("\n(\s*\n){3}", Visualizado(principal, "DB_HE"))
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("{\b Condiciones generales}", documento)
+        ' Each pump answer prints its own statement
+        Assert.Contains("{\b Bombas.} Los materiales de la bomba del circuito primario son compatibles", documento)
         ' Nothing typed in the user's general conditions or components: neither heading.
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
