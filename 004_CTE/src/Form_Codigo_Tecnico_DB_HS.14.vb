@@ -61,7 +61,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                  "</db_hs_3_2_02>"
             End If
 
-            If Quavirix_P53_01_Si.Checked And Quavirix_P53_01_Si_02_Si.Checked Then
+            If Quavirix_P53_01_Si.Checked And Quavirix_P53_01_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_3 = True
                 xml = xml & _

@@ -38,6 +38,10 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "Control_solos"), "Solera")
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_solo"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
+        ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
@@ -59,6 +63,8 @@ Public Class CTE_HSTests
         Assert.Contains("\pard\intbl " & condicions(1) & "\cell\row", documento)
         Assert.InRange(documento.IndexOf("Mantenimiento y conservaci\'f3n"), 0, documento.IndexOf("Se realizar\'e1n las operaciones de mantenimiento"))
         Assert.InRange(documento.IndexOf("Control de la ejecuci\'f3n"), 0, documento.IndexOf("El control de la ejecuci\'f3n de las obras"))
+        Assert.Contains("Cada una de las bombas de achique de una misma c\'e1mara", documento)
+        Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
