@@ -612,12 +612,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     existe_2_4_4_1_4 = True
 
                     texto &= "<db_hs_2_4_4_1_9_titulo>" & leer_arquivo_resx("db_hs_2_4_4_1_9_titulo", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_9_titulo>"
-                    ' These two passages test Quavirix_P36_01_Si, while the guard's checkbox term tests
-                    ' Quavirix_P36_02_Si. The P37 passage needs only its own pair.
-                    If (Quavirix_P36_01_Si.Checked And Ckb_P36_01.Checked) Then _
+                    If (Quavirix_P36_02_Si.Checked And Ckb_P36_01.Checked) Then _
                     texto &= "<db_hs_2_4_4_1_9_01>" & leer_arquivo_resx("db_hs_2_4_4_1_9_01", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_9_01>"
 
-                    If (Quavirix_P36_01_Si.Checked And Ckb_P36_02.Checked) Then _
+                    If (Quavirix_P36_02_Si.Checked And Ckb_P36_02.Checked) Then _
                     texto &= "<db_hs_2_4_4_1_9_02>" & leer_arquivo_resx("db_hs_2_4_4_1_9_02", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_9_02>"
 
                     If (Quavirix_P37_01_Si.Checked And Quavirix_P37_01_Si_01_Si.Checked) Then _

@@ -39,9 +39,12 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_solo"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No"}
+        ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
+        CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P36_01"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
@@ -65,6 +68,7 @@ Public Class CTE_HSTests
         Assert.InRange(documento.IndexOf("Control de la ejecuci\'f3n"), 0, documento.IndexOf("El control de la ejecuci\'f3n de las obras"))
         Assert.Contains("Cada una de las bombas de achique de una misma c\'e1mara", documento)
         Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
+        Assert.Contains("Disponiendo un desnivel de 20 cm de altura", documento)
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
