@@ -829,7 +829,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
-                    resultado = resultado & "<db_hs_s3_3_2_3_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_05>"
+                    resultado = resultado & "<db_hs_s3_3_2_3_07>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_07", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_07>"
                 End If
             End If
 

@@ -212,6 +212,10 @@ Public Class CTE_HSTests
         ' With P11_02's first follow-up No, the waste stores' Si (P12_01) alone calls for the hybrid ducts' page
         CType(Programa.Control(f, "Quavirix_P11_02_Si_01_No"), RadioButton).Checked = True
         CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
+        ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
+        CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P30_03_Si"), RadioButton).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
@@ -247,6 +251,8 @@ Public Class CTE_HSTests
         ' Each room is a row of its table
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
         Assert.Contains("\intbl Aseo\cell", documento)
+        Assert.Contains("limpieza en la coronaci\'f3n y en el arranque (apartado 3.2.3.6 HS3)", documento)
+        Assert.DoesNotContain("(apartado 3.2.3.4 HS3)", documento)
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
