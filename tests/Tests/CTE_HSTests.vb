@@ -38,6 +38,13 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "Control_solos"), "Solera")
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_solo"), ComboBox).SelectedIndex = 1
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
+        ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
+        ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P36_01"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_fachadas").Rows.Count)
@@ -59,6 +66,10 @@ Public Class CTE_HSTests
         Assert.Contains("\pard\intbl " & condicions(1) & "\cell\row", documento)
         Assert.InRange(documento.IndexOf("Mantenimiento y conservaci\'f3n"), 0, documento.IndexOf("Se realizar\'e1n las operaciones de mantenimiento"))
         Assert.InRange(documento.IndexOf("Control de la ejecuci\'f3n"), 0, documento.IndexOf("El control de la ejecuci\'f3n de las obras"))
+        Assert.Contains("Cada una de las bombas de achique de una misma c\'e1mara", documento)
+        Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
+        Assert.Contains("Disponiendo un desnivel de 20 cm de altura", documento)
+        Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
@@ -201,6 +212,10 @@ Public Class CTE_HSTests
         ' With P11_02's first follow-up No, the waste stores' Si (P12_01) alone calls for the hybrid ducts' page
         CType(Programa.Control(f, "Quavirix_P11_02_Si_01_No"), RadioButton).Checked = True
         CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
+        ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
+        CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P30_03_Si"), RadioButton).Checked = True
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
@@ -236,6 +251,8 @@ Public Class CTE_HSTests
         ' Each room is a row of its table
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
         Assert.Contains("\intbl Aseo\cell", documento)
+        Assert.Contains("limpieza en la coronaci\'f3n y en el arranque (apartado 3.2.3.6 HS3)", documento)
+        Assert.DoesNotContain("(apartado 3.2.3.4 HS3)", documento)
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
