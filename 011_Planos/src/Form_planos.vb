@@ -239,7 +239,7 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
             For n As Integer = 0 To Control_lista_planos._controis.Length - 1
                 texto_xml = texto_xml & "<planos>"
                 texto_xml = texto_xml & "<nombre_plano>"
-                texto_xml = texto_xml & Control_lista_planos._controis(n).Descripcion_plano
+                texto_xml = texto_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_planos._controis(n).Descripcion_plano)
                 texto_xml = texto_xml & "</nombre_plano>"
                 texto_xml = texto_xml & "</planos>"
             Next
@@ -290,6 +290,7 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
                                            Me.fichero & ".xslt")
             xslDoc.Transform(miXMLdoc, Nothing, myXmlTextWriter, Nothing)
             myXmlTextWriter.Close()
+            Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
 
         Catch ex As Exception
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)

@@ -13,14 +13,14 @@ Public Class PlanosTests
             Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
             Dim planos As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel9")
             Engadir_plano(planos, "Situacion")
-            Engadir_plano(planos, "Planta baixa")
+            Engadir_plano(planos, "Planta baixa & cuberta")
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
 
             planos = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9")
             Dim lista As Planos.Control_lista_planos = CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)
-            Assert.Equal({"Situacion", "Planta baixa"}, lista._controis.Select(Function(c) c.Descripcion_plano).ToArray())
+            Assert.Equal({"Situacion", "Planta baixa & cuberta"}, lista._controis.Select(Function(c) c.Descripcion_plano).ToArray())
             Dim documento As String = Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf")
-            Assert.Matches("(?s)Situacion\\cell\\row .*Planta baixa\\cell\\row", documento)
+            Assert.Matches("(?s)Situacion\\cell\\row .*Planta baixa & cuberta\\cell\\row", documento)
             ' A plan added and typed is kept when the window closes without Grabar.
             Engadir_plano(planos, "Alzado")
             lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
