@@ -12,6 +12,9 @@ Public Class PlanosTests
         Using programa As New Programa
             Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
             Dim planos As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel9")
+            ' With no plans the document prints no heading.
+            CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
+            Assert.DoesNotContain("Planos", Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf"))
             Engadir_plano(planos, "Situacion")
             Engadir_plano(planos, "Planta baixa & cuberta")
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
@@ -20,7 +23,7 @@ Public Class PlanosTests
             Dim lista As Planos.Control_lista_planos = CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)
             Assert.Equal({"Situacion", "Planta baixa & cuberta"}, lista._controis.Select(Function(c) c.Descripcion_plano).ToArray())
             Dim documento As String = Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf")
-            Assert.Matches("(?s)Situacion\\cell\\row .*Planta baixa & cuberta\\cell\\row", documento)
+            Assert.Matches("(?s)\\b Planos}\\cell\\row .*Situacion\\cell\\row .*Planta baixa & cuberta\\cell\\row", documento)
             ' A plan added and typed is kept when the window closes without Grabar.
             Engadir_plano(planos, "Alzado")
             lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
