@@ -839,7 +839,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                 If Not Me.plantas(nplanta).array_loc(nlocal).tb_nombre.Text = "" Or _
                    Not Me.plantas(nplanta).array_loc(nlocal).tb_superficie.Text = "" Then
 
-                    planta_rtf = planta_rtf & Me.plantas(nplanta).array_loc(nlocal).tb_nombre.Text
+                    planta_rtf = planta_rtf & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.plantas(nplanta).array_loc(nlocal).tb_nombre.Text)
                     ' The room list is RTF markup (\tab, \par) stored as the text of the locales
                     ' element.
                     planta_rtf = planta_rtf & " \tab " & Me.plantas(nplanta).array_loc(nlocal).tb_superficie.Text & " m² \par "
@@ -910,6 +910,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
             docXSLT.Transform(docXML, Nothing, xhtml, Nothing)
 
             xhtml.Close()
+            funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar.ToString & fichero & "_gen.rtf")
         Catch ex As Exception
             Me.mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try

@@ -891,7 +891,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                 ' A room goes into the report if it has a name or an area, which is wider than the
                 ' rule used when saving.
                 If plantas(i).array_loc(j).tb_nombre.Text <> "" Or plantas(i).array_loc(j).tb_superficie.Text <> "" Then
-                    cadena_aux = cadena_aux & plantas(i).array_loc(j).tb_nombre.Text & " \tab " & plantas(i).array_loc(j).tb_superficie.Text & " m² \par "
+                    cadena_aux = cadena_aux & Global.funciones.clase_xml.pasar_texto_a_texto_xml(plantas(i).array_loc(j).tb_nombre.Text) & " \tab " & plantas(i).array_loc(j).tb_superficie.Text & " m² \par "
                 End If
             Next
             cadena_aux = cadena_aux & "\par Subtotal útil " & plantas(i).nombre_planta & " \tab " & plantas_construidas(i).lb_util.Text & " m² \par "

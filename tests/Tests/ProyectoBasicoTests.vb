@@ -39,7 +39,7 @@ Public Class ProyectoBasicoTests
     Public Sub O_programa_de_necesidades_garda_os_locais_de_cada_planta_e_os_pon_todos_no_documento()
         principal.Novo_proxecto("Obra do programa")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel14")
-        Dim nomes(,) As String = {{"Cociña", "Salón"}, {"Dormitorio", "Baño"}}
+        Dim nomes(,) As String = {{"Cociña", "Salón & comedor"}, {"Dormitorio", "Baño"}}
         For nivel As Integer = 0 To 1
             For n As Integer = 0 To 1
                 Locais(f, nivel)(2 * n).Text = nomes(nivel, n)
@@ -55,10 +55,10 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Equal("Dormitorio", Locais(f, 1)(0).Text)
         Assert.Equal("13", Locais(f, 1)(3).Text)
-        Assert.Equal("Salón", Locais(f, 0)(2).Text)
+        Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
-        For Each nome As String In {"Coci\'f1a", "Sal\'f3n", "Dormitorio", "Ba\'f1o"}
+        For Each nome As String In {"Coci\'f1a", "Sal\'f3n & comedor", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
         Next
         ' The installations read the programme's totals: fire protection shows them.
