@@ -1116,15 +1116,15 @@ Public Class Form_crear_memoria
         linea_xml = linea_xml & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
         linea_xml = linea_xml & "<descripcion>"
-        linea_xml = linea_xml & descripcion
+        linea_xml = linea_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(descripcion)
         linea_xml = linea_xml & "</descripcion>"
 
         linea_xml = linea_xml & "<direccion>"
-        linea_xml = linea_xml & Localizacion
+        linea_xml = linea_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Localizacion)
         linea_xml = linea_xml & "</direccion>"
 
         linea_xml = linea_xml & "<promotor>"
-        linea_xml = linea_xml & promotor
+        linea_xml = linea_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(promotor)
         linea_xml = linea_xml & "</promotor>"
 
         sw.WriteLine(linea_xml)
@@ -1161,6 +1161,7 @@ Public Class Form_crear_memoria
             myXslTrans.Load(ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
             myXslTrans.Transform(xmlDoc, Nothing, writer, Nothing)
             writer.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & Me._extension)
         Catch ex1 As Exception
             MsgBox(ex1.Message)
         End Try

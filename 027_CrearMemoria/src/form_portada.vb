@@ -240,13 +240,13 @@ Public Class form_portada
 
         xml += "<informe>"
         xml += "<nombre_proyecto>"
-        xml += Replace(tb_nombre.Text, Chr(34), Chr(34) & Chr(34))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_nombre.Text, Chr(34), Chr(34) & Chr(34)))
         xml += "</nombre_proyecto>"
         xml += "<arquitecto_proyecto>"
-        xml += Replace(tb_arquitecto.Text, Chr(34), Chr(34) & Chr(34))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_arquitecto.Text, Chr(34), Chr(34) & Chr(34)))
         xml += "</arquitecto_proyecto>"
         xml += "<promotor_proyecto>"
-        xml += Replace(tb_promotor.Text, Chr(34), Chr(34) & Chr(34))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_promotor.Text, Chr(34), Chr(34) & Chr(34)))
         xml += "</promotor_proyecto>"
         xml += "<fecha_proyecto>"
         xml += fecha.Value.Day.ToString & " de " & mes & " de " & fecha.Value.Year.ToString
@@ -286,6 +286,7 @@ Public Class form_portada
             t.Transform(ElementoXML, Nothing, XmlWriter, Nothing)
 
             XmlWriter.Close()
+            Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch e As Exception
             MsgBox(e.Message, MsgBoxStyle.OkOnly)
         End Try

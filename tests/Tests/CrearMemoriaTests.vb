@@ -78,8 +78,8 @@ Public Class CrearMemoriaTests
                 Assert.DoesNotMatch("Terminolog\\'EDa(\s*\\par\b){4}", proxecto)
             Next
 
-            ' In Galician the promoters are joined in Galician, on the cover and in the introduction.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            ' In Galician the promoters are joined in Galician, on the cover and in the introduction, a typed '&' as typed.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             traballo = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel12")
             CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
@@ -102,7 +102,7 @@ Public Class CrearMemoriaTests
             End Using
             Assert.Equal("Simboloxía das cores dos documentos:", lenda)
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_gal.rtf")
-            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Ana  Pazos e Xan  Souto").Count)
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "Ana  Pazos e Xan  Souto & Fillos").Count)
         End Using
     End Sub
 
