@@ -134,6 +134,12 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
+        ' Assisted, the document has its title and the entrance box's size under its label, and no text mark.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("{\b Instalaci\'f3n de telecomunicaciones}\par\par", Documento("instal_teleco"))
+        Assert.Contains("Dimensiones de la arqueta de entrada (mm): 600x600x800\par", Documento("instal_teleco"))
+        Assert.DoesNotContain("mem_texto_rtf_mem", Documento("instal_teleco"))
         ' In Galician the window speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
