@@ -179,6 +179,10 @@ Public Class InstalacionesTests
         Assert.Contains("Rede separativa", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Rede separativa", Documento("instal_saneamiento"))
+        ' Assisted, the document has its title.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("{\b Instalaci\'f3n de saneamiento}\par\par", Documento("instal_saneamiento"))
         ' In Galician the design criteria's headings speak Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
