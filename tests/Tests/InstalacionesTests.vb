@@ -117,6 +117,10 @@ Public Class InstalacionesTests
         Assert.Contains("Cadro xeral na entrada", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Cadro xeral na entrada", Documento("instal_electricidad"))
+        ' Assisted, each conductor's type and section print in its row, under its name.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
