@@ -111,6 +111,7 @@ Public Class AgentesTests
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 11 AND ESTADO = 1").Rows.Count)
             ' The shipped template of form 11 (CAT's Documentos row) names the promoters, in the document's code page.
             Assert.Contains("D. Xoan Argüelles", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
+            Assert.Contains("{\b Promotor del encargo}\par\par", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
         End Using
     End Sub
     <Fact>
