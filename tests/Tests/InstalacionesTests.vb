@@ -107,6 +107,7 @@ Public Class InstalacionesTests
         Dim acometida As Instalaciones.Ctrl_seccion_item = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         acometida.Tipo_de_conductor = "Cobre"
         acometida.Seccion = "16"
+        Programa.Control(f, "Tb_potencia_total").Text = "9,2 kW"
         Texto(f).Text = "Cadro xeral na entrada"
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
@@ -114,6 +115,7 @@ Public Class InstalacionesTests
         acometida = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         Assert.Equal("Cobre", acometida.Tipo_de_conductor)
         Assert.Equal("16", acometida.Seccion)
+        Assert.Equal("9,2 kW", Programa.Control(f, "Tb_potencia_total").Text)
         Assert.Contains("Cadro xeral na entrada", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Cadro xeral na entrada", Documento("instal_electricidad"))
@@ -121,6 +123,7 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
+        Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
