@@ -126,6 +126,7 @@ Public Class InstalacionesTests
         Dim acometida As Instalaciones.Ctrl_seccion_item = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         acometida.Tipo_de_conductor = "Cobre"
         acometida.Seccion = "16"
+        Programa.Control(f, "Tb_potencia_total").Text = "9,2 kW"
         Texto(f).Text = "Cadro xeral na entrada"
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
@@ -133,9 +134,15 @@ Public Class InstalacionesTests
         acometida = CType(Programa.Control(f, "Ctrl_seccion_item_01"), Instalaciones.Ctrl_seccion_item)
         Assert.Equal("Cobre", acometida.Tipo_de_conductor)
         Assert.Equal("16", acometida.Seccion)
+        Assert.Equal("9,2 kW", Programa.Control(f, "Tb_potencia_total").Text)
         Assert.Contains("Cadro xeral na entrada", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Cadro xeral na entrada", Documento("instal_electricidad"))
+        ' Assisted, each conductor's type and section print in its row, under its name.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
+        Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
@@ -153,6 +160,12 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
+        ' Assisted, the document has its title and the entrance box's size under its label, and no text mark.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("{\b Instalaci\'f3n de telecomunicaciones}\par\par", Documento("instal_teleco"))
+        Assert.Contains("Dimensiones de la arqueta de entrada (mm): 600x600x800\par", Documento("instal_teleco"))
+        Assert.DoesNotContain("mem_texto_rtf_mem", Documento("instal_teleco"))
         ' In Galician the window speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
@@ -226,6 +239,10 @@ Public Class InstalacionesTests
         Assert.Contains("Rede separativa", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Rede separativa", Documento("instal_saneamiento"))
+        ' Assisted, the document has its title.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("{\b Instalaci\'f3n de saneamiento}\par\par", Documento("instal_saneamiento"))
         ' In Galician the design criteria's headings speak Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel9")
