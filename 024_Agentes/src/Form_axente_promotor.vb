@@ -108,7 +108,7 @@ Partial Public Class Form_axente_promotor
                 strXML = strXML & Replace("D. " + funciones.funciones.FixNull(miAgente.nombre) + " ", "&", "&simbAmpersand;")
                 strXML = strXML & Replace(funciones.funciones.FixNull(miAgente.apellidos) + " \par ", "&", "&simbAmpersand;")
                 strXML = strXML & "Con N.I.F: " + funciones.funciones.FixNull(miAgente.dni_nif) + ", "
-                strXML = strXML & "y domicilio en :" + funciones.funciones.FixNull(miAgente.direccion)
+                strXML = strXML & mostrar_mensaje(171, False) & " domicilio en :" + funciones.funciones.FixNull(miAgente.direccion)
                 strXML = strXML & ", " + funciones.funciones.FixNull(miAgente.cp)
                 strXML = strXML & ", " + funciones.funciones.FixNull(miAgente.municipio)
                 strXML = strXML & " (" + funciones.funciones.FixNull(miAgente.provincia) + ")"

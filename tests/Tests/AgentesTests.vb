@@ -112,6 +112,11 @@ Public Class AgentesTests
             ' The shipped template of form 11 (CAT's Documentos row) names the promoters, in the document's code page.
             Assert.Contains("D. Xoan Argüelles", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
             Assert.Contains("{\b Promotor del encargo}\par\par", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
+            ' In Galician the promoter's address is joined in Galician.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
+            CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Contains(", e domicilio en :", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_gal_gen.rtf")))
         End Using
     End Sub
     <Fact>
