@@ -57,9 +57,8 @@ Partial Public Class Form_DB_HE
         texto_xml = texto_xml + "<componentes_tuberias>"
 
 
-        ' The same combo drives two Select blocks. Index 0 appends texts 1 and 3, index 1 appends
-        ' texts 2 and 4, and index 2 appends only text 5. A new material index needs a case in
-        ' each block where it applies.
+        ' The primary circuit's material appends text 1 or 2; its unions (threaded, welded,
+        ' flanged) append text 3, 4 or 5.
         Select Case combo_componentes_tuberias_material.SelectedIndex
             Case 0
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_tuberias_1", idiomaToInt(), "textos_xml_DB_HE4", False)
@@ -69,7 +68,7 @@ Partial Public Class Form_DB_HE
 
         End Select
 
-        Select Case combo_componentes_tuberias_material.SelectedIndex
+        Select Case combo_componentes_tuberias_uniones.SelectedIndex
             Case 0
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_tuberias_3", idiomaToInt(), "textos_xml_DB_HE4", False)
 
@@ -249,8 +248,8 @@ Partial Public Class Form_DB_HE
         End If
 
         ' Text 3 depends on frost risk or water-purity risk being present together with alguna_si.
-        ' Only when neither risk is present can the ninguna branch add text 4, followed by text 5
-        ' if manual filling is also chosen.
+        ' Only when neither risk is present can the ninguna branch add text 4, or, with ninguna_no,
+        ' text 5 if manual filling is chosen (its question shows on ninguna_no).
         If quavirix_sistema_llenado_riesgo_heladas_si.Checked = True Or quavirix_sistema_llenado_pureza_agua_si.Checked = True Then
             If quavirix_sistema_llenado_alguna_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_3", idiomaToInt(), "textos_xml_DB_HE4", False)
@@ -258,10 +257,8 @@ Partial Public Class Form_DB_HE
         Else
             If quavirix_sistema_llenado_ninguna_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_4", idiomaToInt(), "textos_xml_DB_HE4", False)
-                If quavirix_sistema_llenado_ninguna_no_manual_si.Checked = True Then
-                    texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_5", idiomaToInt(), "textos_xml_DB_HE4", False)
-                End If
-
+            ElseIf quavirix_sistema_llenado_ninguna_no_manual_si.Checked = True Then
+                texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_5", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
         End If
 
