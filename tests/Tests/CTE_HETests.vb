@@ -182,7 +182,7 @@ Public Class CTE_HETests
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' HE4 applies: the texts strung together for its general conditions and pumps keep their words apart (no "\parLa").
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_si", "quavirix_componentes_bombas_caudal_nominal_si"}
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "ccf_db_HE4_criterios_demanda"), ComboBox).SelectedIndex = 0
@@ -198,8 +198,10 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("\n(\s*\n){3}", Visualizado(principal, "DB_HE"))
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         Assert.Contains("{\b Condiciones generales}", documento)
-        ' Each pump answer prints its own statement
-        Assert.Contains("{\b Bombas.} Los materiales de la bomba del circuito primario son compatibles", documento)
+        ' Each components answer prints its own statement, under its group's heading whatever the first answer: the pump's nominal
+        ' flow with its materials answered No; the filling system's manual filling (its question asked on No to the automatic one).
+        Assert.Contains("{\b Bombas.} El caudal nominal de la bomba es igual", documento)
+        Assert.Contains("{\b Sistema de llenado.} Se instala un sistema de llenado manual que permite llenar el circuito", documento)
         ' Nothing typed in the user's general conditions or components: neither heading.
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
