@@ -118,11 +118,11 @@ Partial Public Class Form_DB_HE
 
         End If
 
-        If quavirix_componentes_valvulas_no.Checked = True Then
+        If quavirix_componentes_valvulas_no.Checked = True And RichTextBox_criterios_eleccion_valvulas.Text <> "" Then
 
             ' When valves answer no, the user's own criteria text from the rich text box is
-            ' converted to XML text and written in place of a resx entry.
-            texto_xml = texto_xml + funciones.funciones.pasar_texto_a_texto_xml_rtf(RichTextBox_criterios_eleccion_valvulas.Text)
+            ' converted to XML text and written in place of a resx entry, ending its line as they do.
+            texto_xml = texto_xml + funciones.funciones.pasar_texto_a_texto_xml_rtf(RichTextBox_criterios_eleccion_valvulas.Text) + "\par "
 
         End If
 

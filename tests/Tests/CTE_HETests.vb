@@ -182,9 +182,10 @@ Public Class CTE_HETests
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' HE4 applies: the texts strung together for its general conditions and pumps keep their words apart (no "\parLa").
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si"}
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si", "quavirix_componentes_valvulas_no", "quavirix_componentes_valvulas_seguridad_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
+        Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text = "Criterios propios."
         CType(Programa.Control(f, "ccf_db_HE4_criterios_demanda"), ComboBox).SelectedIndex = 0
         Dim criterios As Control = Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1")
         Premer(criterios, "LinkLabel_Engadir_Criterio_demanda")
@@ -201,6 +202,8 @@ Public Class CTE_HETests
         ' Each components answer prints its own statement, under its group's heading whatever the first answer: the pump's nominal
         ' flow with its materials answered No; the filling system's manual filling (its question asked on No to the automatic one).
         Assert.Contains("{\b Bombas.} El caudal nominal de la bomba es igual", documento)
+        ' The valves' typed criteria (answered No) end their line, as the statements do.
+        Assert.Contains("{\b V\'e1lvulas.} Criterios propios.\par Las v\'e1lvulas de seguridad", documento)
         Assert.Contains("{\b Sistema de llenado.} Se instala un sistema de llenado manual que permite llenar el circuito", documento)
         ' Nothing typed in the user's general conditions or components: neither heading.
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
