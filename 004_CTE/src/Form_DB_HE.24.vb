@@ -214,6 +214,7 @@ Partial Public Class Form_DB_HE
         obter_radios_dos_paneis(Me.pnl_HE_Seccion4_final2)
         obter_radios_dos_paneis(Me.pnl_HE_Seccion4_final3)
         obter_radios_dos_paneis(Me.pnl_HE_Seccion5_1)
+        obter_radios_dos_paneis(Me.Panel58)
 
         ' Every radio collected above gets radio_check_panel attached. Running this method a
         ' second time appends the same controls again and attaches the handler twice.

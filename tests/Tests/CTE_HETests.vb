@@ -209,6 +209,10 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' Saved and reopened, the window shows the typed criteria.
+        Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        Assert.Equal("Criterios propios.", Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text)
     End Sub
 
     <Fact>
