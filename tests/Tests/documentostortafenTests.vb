@@ -138,7 +138,11 @@ Public Class documentostortafenTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
         Premer(f, "WinButton3")
-        Assert.Contains("Data: 5 de Marzo do 2025\par", Xerado("ficha_estadistica_edificacion", "gal"))
+        Dim galego As String = Xerado("ficha_estadistica_edificacion", "gal")
+        Assert.Contains("Data: 5 de Marzo do 2025\par", galego)
+        ' Its fixed labels too: the joinery rows and the rebuilt foundations.
+        Assert.Contains("Carpintar\'eda exterior, madeira:", galego)
+        Assert.Contains("de: cimentaci\'f3n, vigas ou piares", galego)
     End Sub
 
     <Fact>
