@@ -296,6 +296,9 @@ Public Class ProyectoejecucionTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         Assert.Equal({"Cuberta", "Planta 1", "Baixa", "Soto -1"}, Programa.Control(f, "dibujo_estructura").Controls.OfType(Of controles.control_panel_color)().Select(Function(p) p.Controls.OfType(Of Label)().First().Text))
         Assert.Equal({"Soleira", "Forxado autoportante"}, CType(Programa.Control(f, "combo_forjado3"), ComboBox).Items.Cast(Of String)())
+        ' And the Galician document's loads annex heads its partitions' column in Galician.
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Assert.Contains("{\b Tabicar\'eda (kN/m\'b2)}", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 
     ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
