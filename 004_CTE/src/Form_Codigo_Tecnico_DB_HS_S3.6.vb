@@ -366,7 +366,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
                 If Quavirix_P13_01_Si.Checked And Quavirix_P13_01_Si_01_No.Checked Then
                     bln_db_hs_03_02_02_03_01 = True
-                    resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_01>"
+                    resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_03_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_01>"
                 End If
                 ' The P14_01 answers sit inside the P13_02 Si branch, so they add nothing unless
                 ' P13_02 is answered Si.
@@ -511,7 +511,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 '--- P19_02, P19_02_01
                 If Quavirix_P19_02_Si.Checked And Quavirix_P19_02_Si_01_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
-                    resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_04>"
+                    resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_03_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_04>"
                 End If
                 '--- P20_01
                 If Quavirix_P20_01_Si.Checked Then

@@ -208,10 +208,17 @@ Public Class CTE_HSTests
         Next
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
         CType(Programa.Control(f, "Ckb_P09_02"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P09_03"), CheckBox).Checked = True
         CType(Ata(f, "Quavirix_P11_02_Si"), RadioButton).Checked = True
         ' With P11_02's first follow-up No, the waste stores' Si (P12_01) alone calls for the hybrid ducts' page
         CType(Programa.Control(f, "Quavirix_P11_02_Si_01_No"), RadioButton).Checked = True
         CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
+        ' Waste stores also mechanical, with admission ducts not longer than 10 m (the follow-up's No, as at first); storage rooms
+        ' mechanical, the common zone's admission ducts at most 10 m long (the follow-up's Si, as at first)
+        CType(Ata(f, "Quavirix_P13_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Quavirix_P15_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Ckb_P15_03"), CheckBox).Checked = True
+        CType(Ata(f, "Quavirix_P19_02_Si"), RadioButton).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
@@ -253,6 +260,8 @@ Public Class CTE_HSTests
         Assert.Contains("\intbl Aseo\cell", documento)
         Assert.Contains("limpieza en la coronaci\'f3n y en el arranque (apartado 3.2.3.6 HS3)", documento)
         Assert.DoesNotContain("(apartado 3.2.3.4 HS3)", documento)
+        Assert.Contains("Los conductos de admisi\'f3n no tendr\'e1n una longitud mayor que 10 m (apartado 3.1.2.2.1 del HS3)", documento)
+        Assert.Contains("La longitud de los conductos de admisi\'f3n de la zona com\'fan ser\'e1 como m\'e1ximo 10 m (apartado 3.1.3.2.3 del HS3)", documento)
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
