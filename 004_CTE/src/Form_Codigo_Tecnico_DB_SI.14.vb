@@ -143,7 +143,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         If Quavirix_P23_02_Si.Checked Then
             xml += IdiomasUtilidades.leer_arquivo_resx("4_2_Sinalizacion_das_instalacions_manuais_03", idiomaToInt, "textos_xml", True)
         ElseIf Quavirix_P23_02_No.Checked Then
-            xml += IdiomasUtilidades.leer_arquivo_resx("4_2_Sinalizacion_das_instalacions_manuais_02", idiomaToInt, "textos_xml", True)
+            xml += IdiomasUtilidades.leer_arquivo_resx("4_2_Sinalizacion_das_instalacions_manuais_04", idiomaToInt, "textos_xml", True)
         End If
         xml += "</sinais_existentes_4_2>"
         Return xml

@@ -297,8 +297,9 @@ Public Class CTE_SITests
         ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
         CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Assert.Equal("Compruebe la coherencia de las señales con la asignación de ocupantes a cada salida.", CType(Programa.Control(f, "Control_advertencia_P15_05"), controles.control_advertencia).mensaxe)
-        ' No to the manual protection installations' signs (P23_01)
+        ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
@@ -317,9 +318,10 @@ Public Class CTE_SITests
         Assert.Contains("Las se\'f1ales son visibles incluso en caso de fallo en el suministro al alumbrado normal.", documento)
         Assert.Contains("Las se\'f1ales no se disponen de forma coherente con la asignaci\'f3n de ocupantes a cada salida.", documento)
         Assert.DoesNotContain("inferior a 50 personas", documento)
-        ' Smoke control: No to closed car parks (as at first) prints its negation, as does No to P23_01
+        ' Smoke control: No to closed car parks (as at first) prints its negation, as do No to P23_01 and No to P23_02, each its own
         Assert.Contains("No existen zonas de uso aparcamiento que no tengan la consideraci\'f3n de aparcamiento abierto.", documento)
         Assert.Contains("La se\'f1alizaci\'f3n de los medios de protecci\'f3n contra incendios de utilizaci\'f3n manual no cumple", documento)
+        Assert.Contains("Las se\'f1ales no son visibles en caso de fallo en el suministro al alumbrado normal o, cuando", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
