@@ -530,7 +530,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 End If
 
                 If bln_db_hs_03_03_01_03_01_02_03_05_06 Then
-                    resultado = resultado & "<db_hs_s3_3_1_3_02_03_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01>"
+                    resultado = resultado & "<db_hs_s3_3_1_3_02_03_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_03_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01>"
                 End If
             End If
 

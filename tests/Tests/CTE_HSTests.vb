@@ -262,6 +262,8 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("(apartado 3.2.3.4 HS3)", documento)
         Assert.Contains("Los conductos de admisi\'f3n no tendr\'e1n una longitud mayor que 10 m (apartado 3.1.2.2.1 del HS3)", documento)
         Assert.Contains("La longitud de los conductos de admisi\'f3n de la zona com\'fan ser\'e1 como m\'e1ximo 10 m (apartado 3.1.3.2.3 del HS3)", documento)
+        ' The storage rooms' mechanical answers close with their own system, not the hybrid one
+        Assert.DoesNotContain("H\'edbrida.", documento.Substring(documento.IndexOf("existen trasteros")))
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
