@@ -237,12 +237,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                                             Case 0
                                                 ' The mortar type text is used as a column name of
                                                 ' Est_Fabrica_Datos, so combo items must match those
-                                                ' column names exactly. Both language cases write
-                                                ' the same Spanish label. Any other language value
-                                                ' writes nothing.
+                                                ' column names exactly. Each language case writes
+                                                ' its own label. Any other language value writes
+                                                ' nothing.
                                                 rellenar = rellenar & "<resistencia_calculo_fabrica>Resistencia de cálculo de la fábrica \tab " & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & "</resistencia_calculo_fabrica>"
                                             Case 1
-                                                rellenar = rellenar & "<resistencia_calculo_fabrica>Resistencia de cálculo de la fábrica \tab " & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & "</resistencia_calculo_fabrica>"
+                                                rellenar = rellenar & "<resistencia_calculo_fabrica>Resistencia de cálculo da fábrica \tab " & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & "</resistencia_calculo_fabrica>"
                                         End Select
                                     End If
                                 End If

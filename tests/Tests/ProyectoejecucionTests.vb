@@ -332,5 +332,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
+        ' The Galician document names the brickwork's design strength in Galician.
+        CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "Brn_visualizar"), Button).PerformClick()
+        Assert.Contains("Resistencia de c\'e1lculo da f\'e1brica \tab 16,2\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 End Class
