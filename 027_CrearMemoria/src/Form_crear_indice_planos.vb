@@ -1052,7 +1052,7 @@ Public Class Form_crear_indice_planos
                         "  " & funciones.FixNull(rs_agentes.Tables.Item("tabla").Rows(iContador_2).Item("Apellido"))
                     End If
                     If iContador_2 > 0 And iContador_2 = rs_agentes.Tables.Item("tabla").Rows.Count - 1 Then
-                        cadena_promotor = cadena_promotor & " y " & funciones.FixNull(rs_agentes.Tables.Item("tabla").Rows(iContador_2).Item("Nombre")) & _
+                        cadena_promotor = cadena_promotor & mostrar_mensaje("conjuncion_Y", False) & funciones.FixNull(rs_agentes.Tables.Item("tabla").Rows(iContador_2).Item("Nombre")) & _
                          "  " & funciones.FixNull(rs_agentes.Tables.Item("tabla").Rows(iContador_2).Item("Apellido"))
                     End If
                 Next

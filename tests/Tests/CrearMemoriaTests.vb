@@ -116,6 +116,12 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_planos"))
             Assert.Matches("(?s)Casa Lugo.*Situacion\\cell\\row .*Planta baixa\\cell\\row", Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_esp.rtf"))
+            ' In Galician the cover and the introduction join the promoters in Galician.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
+            Compor(programa, "Lkl_planos")
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
         End Using
     End Sub
 
