@@ -914,7 +914,7 @@ Partial Public Class Form_crear_libro_edificio
 
                     If m_MotCal_inst > 0 And m_MotCal_inst <> rs_agentes.Tables("tabla").Rows.Count - 1 Then nomi = nomi & ", " & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Nombre")) & "  " & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Apellido"))
 
-                    If m_MotCal_inst > 0 And m_MotCal_inst = rs_agentes.Tables("tabla").Rows.Count - 1 Then nomi = nomi & " y " & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Nombre")) & "  " & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Apellido"))
+                    If m_MotCal_inst > 0 And m_MotCal_inst = rs_agentes.Tables("tabla").Rows.Count - 1 Then nomi = nomi & mostrar_mensaje("conjuncion_Y", False) & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Nombre")) & "  " & FixNull(rs_agentes.Tables("tabla").Rows(m_MotCal_inst).Item("Apellido"))
 
                 Next
             End If

@@ -134,6 +134,12 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_libro_edificio"))
             Assert.Matches("(?s)Libro del edificio.*Casa Lugo.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
+            ' In Galician the cover and the introduction join the promoters in Galician.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            CType(Programa.Control(programa.Volver_abrir("lb_final_obra", "Lkl_le_planos"), "btn_grabar_datos"), Button).PerformClick()
+            Compor(programa, "Lkl_libro_edificio")
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
         End Using
     End Sub
 
