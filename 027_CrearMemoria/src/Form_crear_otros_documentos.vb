@@ -782,7 +782,7 @@ Public Class Form_crear_otros_documentos
                     End If
                     ' caso de que sexa o último
                     If i > 0 And i = data_agentes.Tables("tabla").Rows.Count - 1 Then
-                        promotor = promotor & " y " + funciones.FixNull(data_agentes.Tables("tabla").Rows(i).Item("Nombre")) + "  " + funciones.FixNull(data_agentes.Tables("tabla").Rows(i).Item("Apellido"))
+                        promotor = promotor & mostrar_mensaje("conjuncion_Y", False) + funciones.FixNull(data_agentes.Tables("tabla").Rows(i).Item("Nombre")) + "  " + funciones.FixNull(data_agentes.Tables("tabla").Rows(i).Item("Apellido"))
                     End If
 
                 Next

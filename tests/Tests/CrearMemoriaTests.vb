@@ -122,6 +122,14 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_planos")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
+            ' So does the other documents' composition, once a writing is saved (its warning of empty lists accepted).
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub() Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToList().ForEach(Sub(x) x.btn_aceptar.PerformClick())
+                reloxo.Start()
+                CType(Programa.Control(programa.Abrir("lb_documentacion", "LinkLb_doc_7"), "btn_grabar"), Button).PerformClick()
+            End Using
+            Compor(programa, "Lkl_otros_doc")
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
         End Using
     End Sub
 
