@@ -482,23 +482,23 @@ Partial Public Class frm_LE_Agentes
         Dim cadea_axentes As String
         Select Case tipo
             Case Enumerado_tipo_axente_LOE.Promotor
-                cadea_axentes = " {\b Promotor}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_01", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.Proyectista
-                cadea_axentes = " {\b Proyectista}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_02", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.Constructor
-                cadea_axentes = " {\b Constructor}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_03", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.DirectorObra
-                cadea_axentes = " {\b Director de Obra}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_04", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.DirectorEjecucionObra
-                cadea_axentes = " {\b Director de Ejecución de obra}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_05", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.EntLabControlCalidad
-                cadea_axentes = " {\b Entidades y laboratorios de control de calidad de la edificación}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_06", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.Suministradores
-                cadea_axentes = " {\b Suministradores de productos}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_07", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.PropietarioUsuario
-                cadea_axentes = " {\b Propietarios y usuarios}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_08", False) & "}\par\par "
             Case Enumerado_tipo_axente_LOE.OutrosAxentes
-                cadea_axentes = " {\b Otros agentes}\par\par "
+                cadea_axentes = " {\b " & mostrar_mensaje("texto_LE_axentes_09", False) & "}\par\par "
         End Select
 
         ' An empty list returns "", so its heading is left out of the report. A non-empty list

@@ -134,6 +134,16 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Contains("Axentes segundo o contrato", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
         Assert.Contains("Axentes segundo o contrato", Documento("LE_Agentes"))
+        ' In Galician each list is under its Galician heading
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Marcar(f, "Quavirix_01_asistencia")
+        Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
+                                                     d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
+                                                     Boton(d, "Btn_aceptar")
+                                                 End Sub)
+        Boton(f, "btn_Visualizar")
+        Assert.Contains("{\b Propietarios e usuarios}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Agentes_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
