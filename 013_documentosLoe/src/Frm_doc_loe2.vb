@@ -377,7 +377,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
 
@@ -401,7 +401,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & ", "
 
@@ -425,7 +425,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
 
@@ -458,7 +458,7 @@ Public Class Frm_doc_loe2
                         linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & ", "
 
@@ -480,7 +480,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos & ", "
 
@@ -502,7 +502,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion & " y "
+                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion & ", "
 
@@ -524,7 +524,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos & ", "
 
@@ -546,7 +546,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion & " y "
+                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion & ", "
 
@@ -570,7 +570,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos & ", "
 
@@ -592,7 +592,7 @@ Public Class Frm_doc_loe2
                         linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos & " y "
+                        linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos & ", "
 

@@ -355,7 +355,7 @@ Partial Public Class Frm_doc_loe3
                         Control_lista_axentes_constructor.Elementos(i).axente.apellidos
                     ElseIf i = count - 2 Then ' si es el penultimo
                         lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i).axente.apellidos + " y "
+                            Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
                             Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
@@ -379,7 +379,7 @@ Partial Public Class Frm_doc_loe3
                         Control_lista_axentes_constructor.Elementos(i2).axente.apellidos
                     ElseIf i2 = count2 - 2 Then ' si es el penultimo
                         lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i2).axente.apellidos + " y "
+                            Control_lista_axentes_constructor.Elementos(i2).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
                             Control_lista_axentes_constructor.Elementos(i2).axente.apellidos + ", "
@@ -402,7 +402,7 @@ Partial Public Class Frm_doc_loe3
                         Control_lista_axentes_cliente.Elementos(k2).axente.apellidos
                     ElseIf (k2 = k - 2) Then
                         lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
-                        Control_lista_axentes_cliente.Elementos(k2).axente.apellidos + " y "
+                        Control_lista_axentes_cliente.Elementos(k2).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
                         Control_lista_axentes_cliente.Elementos(k2).axente.apellidos + ", "
@@ -438,7 +438,7 @@ Partial Public Class Frm_doc_loe3
                         " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos
                     ElseIf (jx = cx - 2) Then
                         lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
-                             " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos + " y "
+                             " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
                             " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos + ", "
@@ -462,7 +462,7 @@ Partial Public Class Frm_doc_loe3
                         " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos
                     ElseIf (jr = cr - 2) Then
                         lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos + " y "
+                        " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
                         " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos + ", "
@@ -486,7 +486,7 @@ Partial Public Class Frm_doc_loe3
                         " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos
                     ElseIf (jr = cr_1 - 2) Then
                         lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos + " y "
+                        " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
                         " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos + ", "
@@ -512,7 +512,7 @@ Partial Public Class Frm_doc_loe3
                     If (jr = cr_2 - 1) Then
                         lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion
                     ElseIf (jr = cr_2 - 2) Then
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion + " y "
+                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion + ", "
                     End If
@@ -533,7 +533,7 @@ Partial Public Class Frm_doc_loe3
                     If (jr = cr_3 - 1) Then
                         lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion
                     ElseIf (jr = cr_3 - 2) Then
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion + " y "
+                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion + ", "
                     End If
@@ -555,7 +555,7 @@ Partial Public Class Frm_doc_loe3
                         Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos
                     ElseIf (k2r = kr - 2) Then
                         lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
-                        Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos + " y "
+                        Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
                         Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos + ", "
@@ -579,7 +579,7 @@ Partial Public Class Frm_doc_loe3
                         " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos
                     ElseIf (ir = nr - 2) Then
                         lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
-                        " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos + " y "
+                        " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                     Else
                         lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
                         " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos + ", "

@@ -417,7 +417,7 @@ Partial Public Class Frm_doc_loe4
         'CONSTRUCTOR
         xml += "<constructor>"
 
-        ' Names are joined with ", " and the last two with " y ". For example, three agents give
+        ' Names are joined with ", " and the last two with the language's "and" (message conjuncion_Y). For example, three agents give
         ' "A B, C D y E F", two give "A B y C D", and one gives just "A B". If the list is Nothing
         ' or empty, the element is left empty. The same pattern repeats for every single-line
         ' agent element below.
@@ -431,7 +431,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
                         End If
@@ -455,7 +455,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
                         End If
@@ -480,7 +480,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
                         End If
@@ -503,7 +503,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
                         End If
@@ -537,7 +537,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos + ", "
                         End If
@@ -560,7 +560,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + ", "
                         End If
@@ -583,7 +583,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion + " y "
+                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion + ", "
                         End If
@@ -605,7 +605,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + ", "
                         End If
@@ -626,7 +626,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion + " y "
+                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion + ", "
                         End If
@@ -650,7 +650,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos + ", "
                         End If
@@ -671,7 +671,7 @@ Partial Public Class Frm_doc_loe4
                         xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos + " y "
+                            xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos + ", "
                         End If

@@ -311,7 +311,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & ", "
                     End If
@@ -332,7 +332,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & ", "
                     End If
@@ -353,7 +353,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes_perfil - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes_perfil - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos & ", "
                     End If
@@ -387,7 +387,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos & ", "
                     End If
@@ -408,7 +408,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos & ", "
                     End If
@@ -428,7 +428,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos & ", "
                     End If
@@ -453,7 +453,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion & " y "
+                        linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion & ", "
                     End If
@@ -473,7 +473,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion & " y "
+                        linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion & ", "
                     End If
@@ -493,7 +493,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos & ", "
                     End If
@@ -513,7 +513,7 @@ Public Class Frm_doc_loe5
                     If j = numero_agentes - 1 Then
                         linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos & " y "
+                        linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos & ", "
                     End If

@@ -352,7 +352,7 @@ Partial Public Class Frm_doc_loe6
                     If i = i1 - 1 Then
                         texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos
                     ElseIf i = i1 - 2 Then
-                        texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
                     End If
@@ -371,7 +371,7 @@ Partial Public Class Frm_doc_loe6
                     If k = j - 1 Then
                         texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos
                     ElseIf k = j - 2 Then
-                        texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos & ", "
                     End If
@@ -399,7 +399,7 @@ Partial Public Class Frm_doc_loe6
                     If m = l - 1 Then
                         texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos
                     ElseIf m = l - 2 Then
-                        texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos & ", "
                     End If
@@ -418,7 +418,7 @@ Partial Public Class Frm_doc_loe6
                     If o = n - 1 Then
                         texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos
                     ElseIf o = n - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos & ", "
                     End If
@@ -437,7 +437,7 @@ Partial Public Class Frm_doc_loe6
                     If q = p - 1 Then
                         texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos
                     ElseIf q = p - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos & ", "
                     End If
@@ -471,7 +471,7 @@ Partial Public Class Frm_doc_loe6
                     If y = x - 1 Then
                         texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion
                     ElseIf y = x - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion & " y "
+                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion & ", "
                     End If
@@ -491,7 +491,7 @@ Partial Public Class Frm_doc_loe6
                     If v = w - 1 Then
                         texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion
                     ElseIf v = w - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion & " y "
+                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion & ", "
                     End If
@@ -512,7 +512,7 @@ Partial Public Class Frm_doc_loe6
                     If i2 = z - 1 Then
                         texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos
                     ElseIf i2 = z - 2 Then
-                        texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos & ", "
                     End If
@@ -534,7 +534,7 @@ Partial Public Class Frm_doc_loe6
                     If s = r - 1 Then
                         texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos
                     ElseIf s = r - 2 Then
-                        texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos & " y "
+                        texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
                     Else
                         texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos & ", "
                     End If

@@ -233,7 +233,7 @@ Partial Public Class Frm_doc_loe7
         If Not Control_lista_axentes_constructor.Elementos Is Nothing Then
             i = Control_lista_axentes_constructor.Elementos.Length
             For ii = 0 To i - 1
-                ' Names are joined with ", " and the last two with " y ". Three agents A, B, C
+                ' Names are joined with ", " and the last two with the language's "and" (conjuncion_Y). Three agents A, B, C
                 ' give "A, B y C", one gives "A", and a list that is Nothing or empty leaves the
                 ' element empty. The single-item branch writes the same text as the last-item
                 ' branch.
@@ -244,7 +244,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos
                     Else
                         If ii = i - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos + ", "
                         End If
@@ -265,7 +265,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos
                     Else
                         If iii = ii2 - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos + ", "
 
@@ -296,7 +296,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos
                     Else
                         If vi = v - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos + ", "
                         End If
@@ -317,7 +317,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos
                     Else
                         If iv = vii - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos + ", "
                         End If
@@ -338,7 +338,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos
                     Else
                         If viii = iix - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos + ", "
                         End If
@@ -365,7 +365,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion
                     Else
                         If xvi = xv - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion + ", "
                         End If
@@ -386,7 +386,7 @@ Partial Public Class Frm_doc_loe7
                         texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion
                     Else
                         If xv = xvii - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion + " y "
+                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion + ", "
                         End If

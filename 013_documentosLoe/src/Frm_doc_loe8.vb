@@ -326,7 +326,7 @@ Public Class Frm_doc_loe8
         xml_string = xml_string + "<constructor>"
         If Not Control_lista_axentes_constructor.Elementos Is Nothing Then
             num_elementos = Control_lista_axentes_constructor.Elementos.Length
-            ' Each name is "nombre apellidos", joined with ", " and a final " y ": three agents A,
+            ' Each name is "nombre apellidos", joined with ", " and a final "and" (conjuncion_Y): three agents A,
             ' B, C give "A, B y C", two give "A y B", one gives "A". A Nothing list leaves the
             ' element empty. The num_elementos = 1 branch produces the same text as the last-item
             ' branch.
@@ -340,7 +340,7 @@ Public Class Frm_doc_loe8
                         xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + " y "
+                            xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
                         End If
@@ -365,7 +365,7 @@ Public Class Frm_doc_loe8
                         xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + " y "
+                            xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
                         End If
@@ -392,7 +392,7 @@ Public Class Frm_doc_loe8
                         xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + " y "
+                            xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + ", "
                         End If
@@ -414,7 +414,7 @@ Public Class Frm_doc_loe8
                         xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + " y "
+                            xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                         Else
                             xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + ", "
                         End If

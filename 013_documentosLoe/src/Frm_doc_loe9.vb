@@ -310,7 +310,7 @@ Public Class Frm_doc_loe9
                     xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos
 
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
 
                 Else
                     xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos + ", "
@@ -335,7 +335,7 @@ Public Class Frm_doc_loe9
                     xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos
 
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
 
                 Else
                     xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos + ", "
@@ -367,7 +367,7 @@ Public Class Frm_doc_loe9
                 ElseIf con = (longitud - 1) Then
                     xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                 Else
                     xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + ", "
                 End If
@@ -388,7 +388,7 @@ Public Class Frm_doc_loe9
                 ElseIf con = (longitud - 1) Then
                     xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                 Else
                     xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos + ", "
                 End If
@@ -409,7 +409,7 @@ Public Class Frm_doc_loe9
                 ElseIf con = (longitud - 1) Then
                     xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos + " y "
+                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
                 Else
                     xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos + ", "
                 End If

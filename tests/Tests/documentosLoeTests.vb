@@ -70,6 +70,10 @@ Public Class documentosLoeTests
                 Assert.Equal(fecha_texto(1), fecha.Parent.Controls.OfType(Of Label)().Single(Function(l) l.Top = fecha.Top).Text)
             Next
         Next
+        ' In Galician the projectists are joined by "e"
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "btn_grabar"), Button).PerformClick()
+        Assert.Contains("Antia Castro Rei e Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_gal_gen.rtf")))
     End Sub
 
     <Fact>
