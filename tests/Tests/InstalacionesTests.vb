@@ -219,6 +219,7 @@ Public Class InstalacionesTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel7")
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
+        Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo"
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
         Dim xerado As String = Documento("instal_aguaf")
         Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
@@ -227,6 +228,9 @@ Public Class InstalacionesTests
         ' The supply type and the flows' sum, each after its label.
         Assert.Contains("Tipo de suministro de la vivienda: A\par", xerado)
         Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
+        ' Each typed value of the supply network comes back on reopening.
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
+        Assert.Equal("Augas de Lugo", Programa.Control(f, "TextBoxEntidad").Text)
     End Sub
 
     <Fact>
