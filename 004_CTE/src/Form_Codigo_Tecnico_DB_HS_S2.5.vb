@@ -483,15 +483,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Cargar_idioma_Panel_DB_HS2_19(idiomaToInt)
     End Sub
 
-    ' The storage rooms saved (name, situation and useful area), else the one the section always asks
-    ' for; the reserve space, and the immediate storage spaces with the fractions saved for them.
+    ' The storage rooms saved (name, situation, useful area and fractions), else the one the section always
+    ' asks for; the reserve space, and the immediate storage spaces with the fractions saved for them.
     Private Sub Inicio_almacens()
         Dim gardados As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_almacen))
+        Dim fraccions As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens_Fraccions", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_fraccion))
         If gardados IsNot Nothing Then
             For Each a As Tipos_de_datos.Estructuras.Item_almacen In gardados
                 Dim almacen As Tipos_de_datos.Estructuras.Item_almacen = Ctrl_almacens.Get_elemento_valeiro(a.sNome_almacen)
                 almacen.sSituacion = a.sSituacion
                 almacen.dSUt_P = a.dSUt_P
+                If fraccions IsNot Nothing Then
+                    For Each fr As Tipos_de_datos.Estructuras.Item_fraccion In fraccions
+                        If fr.iPosicion_almacen = a.iPosicion Then almacen.vFraccions.Fraccions(fr.iPosicion) = fr
+                    Next
+                End If
                 Ctrl_almacens.Engadir_elemento(almacen)
             Next
         End If
@@ -571,6 +577,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Gardar_Fraccions_e_a_i_na_BD(Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens", Ctrl_almacens.Almacens.Almacens)
+        ' The fractions of every store, each row with its store's position.
+        Dim fraccions As New List(Of Tipos_de_datos.Estructuras.Item_fraccion)
+        If Ctrl_almacens.Almacens.Almacens IsNot Nothing Then
+            For Each a As Tipos_de_datos.Estructuras.Item_almacen In Ctrl_almacens.Almacens.Almacens
+                fraccions.AddRange(a.vFraccions.Fraccions)
+            Next
+        End If
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens_Fraccions", fraccions)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva", Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva)
         modificado = False
     End Sub

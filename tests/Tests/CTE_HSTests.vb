@@ -155,6 +155,8 @@ Public Class CTE_HSTests
         ' A reserve space, with the useful area of the project typed for it
         CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_Sr_P").Text = "3,5"
+        ' The store's light packaging collected every 3 days
+        Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "3"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
         Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
@@ -164,6 +166,7 @@ Public Class CTE_HSTests
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
         Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
+        Assert.Equal("3", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
