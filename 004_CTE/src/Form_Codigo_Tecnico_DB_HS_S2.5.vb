@@ -484,7 +484,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     End Sub
 
     ' The storage rooms saved (name, situation, useful area and fractions), else the one the section always
-    ' asks for; the reserve space, and the immediate storage spaces with the fractions saved for them.
+    ' asks for; the reserve space with its fractions, and the immediate storage spaces with the fractions
+    ' saved for them.
     Private Sub Inicio_almacens()
         Dim gardados As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_almacen))
         Dim fraccions As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens_Fraccions", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_fraccion))
@@ -501,12 +502,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
                 Ctrl_almacens.Engadir_elemento(almacen)
             Next
         End If
-        ' The reserve space saved, with the useful area of the project typed for it.
+        ' The reserve space saved, with the useful area of the project typed for it and its fractions.
         Dim reservas As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Espazos_reserva", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_Espacio_de_reserva))
+        fraccions = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Espazos_reserva_Fraccions", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_fraccion))
         If reservas IsNot Nothing Then
             For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In reservas
                 Dim reserva As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva = Ctrl_Espazos_de_reserva.Get_elemento_valeiro(r.sNome_espacio)
                 reserva.dSrP = r.dSrP
+                If fraccions IsNot Nothing Then
+                    For Each fr As Tipos_de_datos.Estructuras.Item_fraccion In fraccions
+                        If fr.iPosicion_espacio_reserva = r.iPosicion Then reserva.vFraccions.Fraccions(fr.iPosicion) = fr
+                    Next
+                End If
                 Ctrl_Espazos_de_reserva.Engadir_elemento(reserva)
             Next
             Ctrl_Espazos_de_reserva.Espacios_de_reserva = Ctrl_Espazos_de_reserva.Espacios_de_reserva
@@ -586,6 +593,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         End If
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens_Fraccions", fraccions)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva", Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva)
+        fraccions.Clear()
+        If Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva IsNot Nothing Then
+            For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva
+                fraccions.AddRange(r.vFraccions.Fraccions)
+            Next
+        End If
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva_Fraccions", fraccions)
         modificado = False
     End Sub
 

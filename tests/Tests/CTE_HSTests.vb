@@ -155,6 +155,7 @@ Public Class CTE_HSTests
         ' A reserve space, with the useful area of the project typed for it
         CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_Sr_P").Text = "3,5"
+        Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "4"
         ' The store's light packaging collected every 3 days
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "3"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
@@ -166,6 +167,7 @@ Public Class CTE_HSTests
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
         Next
         Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
+        Assert.Equal("4", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
         Assert.Equal("3", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
