@@ -584,24 +584,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Gardar_Fraccions_e_a_i_na_BD(Ctrl_Capacidade_almacenamento.Espacios_de_almacenamiento_inmediato)
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens", Ctrl_almacens.Almacens.Almacens)
-        ' The fractions of every store, each row with its store's position.
-        Dim fraccions As New List(Of Tipos_de_datos.Estructuras.Item_fraccion)
-        If Ctrl_almacens.Almacens.Almacens IsNot Nothing Then
-            For Each a As Tipos_de_datos.Estructuras.Item_almacen In Ctrl_almacens.Almacens.Almacens
-                fraccions.AddRange(a.vFraccions.Fraccions)
-            Next
-        End If
-        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens_Fraccions", fraccions)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Almacens_Fraccions", Fraccions_de(Ctrl_almacens.Almacens.Almacens))
         Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva", Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva)
-        fraccions.Clear()
-        If Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva IsNot Nothing Then
-            For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva
-                fraccions.AddRange(r.vFraccions.Fraccions)
-            Next
-        End If
-        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva_Fraccions", fraccions)
+        Gardar_estruturas_na_BD(_conexionP, "DB_HS_Espazos_reserva_Fraccions", Fraccions_de(Ctrl_Espazos_de_reserva.Espacios_de_reserva.Espacios_de_reserva))
         modificado = False
     End Sub
+
+    ' The fractions of every store or reserve space (each has its vFraccions), each row with its parent's position.
+    Private Shared Function Fraccions_de(ByVal elementos As IEnumerable) As List(Of Tipos_de_datos.Estructuras.Item_fraccion)
+        Dim fraccions As New List(Of Tipos_de_datos.Estructuras.Item_fraccion)
+        If elementos IsNot Nothing Then
+            For Each elemento As Object In elementos
+                fraccions.AddRange(elemento.vFraccions.Fraccions)
+            Next
+        End If
+        Return fraccions
+    End Function
 
     Private Sub grabar_estado()
         funciones.funciones.grabar_estado(Id_Form, Me.idiomaToInt, 1, Me._conexionP)
