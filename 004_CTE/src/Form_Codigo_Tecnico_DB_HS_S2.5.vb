@@ -679,7 +679,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Dim almacens As Tipos_de_datos.Estructuras.Item_almacens = Ctrl_almacens.Almacens
         If almacens.Almacens IsNot Nothing Then
             For Each a As Tipos_de_datos.Estructuras.Item_almacen In almacens.Almacens
-                texto &= "<almacen><nome>" & pasar_texto_a_texto_xml_rtf(a.sNome_almacen) & "</nome><situacion>" & pasar_texto_a_texto_xml_rtf(a.sSituacion) & "</situacion><superficie_util>" & a.dSUt_P & "</superficie_util></almacen>"
+                texto &= "<almacen><nome>" & pasar_texto_a_texto_xml_rtf(a.sNome_almacen) & "</nome><situacion>" & pasar_texto_a_texto_xml_rtf(a.sSituacion) & "</situacion><superficie_db_hs>" & Format(a.dSUt_HS, "############0.####") & "</superficie_db_hs><superficie_util>" & a.dSUt_P & "</superficie_util></almacen>"
             Next
         End If
         Dim reserva As Tipos_de_datos.Estructuras.Item_Espacios_de_reserva = Ctrl_Espazos_de_reserva.Espacios_de_reserva

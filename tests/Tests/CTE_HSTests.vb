@@ -172,9 +172,9 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
-        ' The store is a row with its useful area under the labels; each immediate storage fraction is a row of its own
-        Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
-        Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl 12,5\cell", documento)
+        ' The store is a row with its DB-HS minimum area, as the window shows it, and its useful area under the labels; each immediate storage fraction is a row of its own
+        Assert.Contains("\intbl Almac\'e9n de contenedores\cell\pard\intbl Situaci\'f3n\cell\pard\intbl Superficie m\'ednima seg\'fan DB-HS (m" & ChrW(178) & ")\cell\pard\intbl Superficie \'fatil del almac\'e9n de proyecto (m" & ChrW(178) & ")\cell", documento)
+        Assert.Contains("\intbl Cuarto com\'fan\cell\pard\intbl Planta baixa\cell\pard\intbl " & Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Lbl_SUt_HS").Text & "\cell\pard\intbl 12,5\cell", documento)
         ' The reserve space is a row under its name, with its minimum area as the window shows it
         Assert.Contains("\intbl Espacio de reserva \'fanico\cell\pard\intbl " & Programa.Control(f, "Lbl_Sr_HS").Text & "\cell\pard\intbl 3,5\cell", documento)
         Assert.Contains("ocupantes habituales del edificio (P) 4\par", documento)
