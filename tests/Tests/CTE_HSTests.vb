@@ -277,6 +277,8 @@ Public Class CTE_HSTests
         Assert.Equal(2, documento.Split({"\intbl Contiguos a un local habitable\cell"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("\intbl " & seccion & "\cell\pard\intbl 250\cell", documento)
         Assert.Equal(1, documento.Split({"existen Almacenes de residuos"}, StringSplitOptions.None).Length - 1)
+        ' The mechanical system's name heads the waste stores' sentences and the storage rooms' once each
+        Assert.Equal(2, documento.Substring(documento.IndexOf("existen Almacenes de residuos")).Split({"Mec\'e1nico."}, StringSplitOptions.None).Length - 1)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
