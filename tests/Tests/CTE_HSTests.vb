@@ -70,6 +70,8 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
         Assert.Contains("Disponiendo un desnivel de 20 cm de altura", documento)
         Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
+        ' The constructive solutions' heading, written twice by the window, prints once
+        Assert.Equal(1, documento.Split({"Condiciones de las soluciones constructivas"}, StringSplitOptions.None).Length - 1)
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
