@@ -102,7 +102,9 @@ Public Class ProyectoBasicoTests
         Texto(f, "TextControl_02").Text = "Rectangular"
         Texto(f, "TextControl_05").Text = "Chan"
         CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
-        Premer(f, "btn_grabar_datos")
+        ' A typed "&" in a boundary is text, not XML markup: saving shows no message.
+        Caixa(f, "tb_linde_E").Text = "Horta & muro"
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
         Assert.Equal("850,5", Caixa(f, "tb_superficie_parcela").Text)
@@ -117,6 +119,7 @@ Public Class ProyectoBasicoTests
         Assert.Contains("850,5", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
+        Assert.Contains("Horta & muro", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
