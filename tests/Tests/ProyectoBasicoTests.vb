@@ -134,7 +134,8 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_linde_S").Text = "Rego do Muíño"
         Texto(f, "TextControl_desc_topografica").Text = "Pendente suave cara ao río"
         Texto(f, "TextControl_desc_orientacion").Text = "Fachada principal ao mediodía"
-        Premer(f, "btn_grabar_datos")
+        Caixa(f, "tb_linde_N").Text = "Horta & muro"
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
         Assert.Equal("620", Caixa(f, "tb_superficie_parcela").Text)
@@ -143,6 +144,7 @@ Public Class ProyectoBasicoTests
         Assert.Contains("R\'faa Nova 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("NORTE:Horta & muro", documento)
         ' The typed topography and orientation, each under its label, where the template's marks stood.
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
