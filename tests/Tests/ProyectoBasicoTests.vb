@@ -303,6 +303,10 @@ Public Class ProyectoBasicoTests
         Assert.InRange(documento.IndexOf("{\b Presupuesto}\par"), 0, documento.IndexOf("{\b Edificaci\'f3n}\par  \par "))
         Assert.DoesNotContain("Urbanizaci\'f3n}", documento)
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
+        ' In Galician the lawn line's caption is Galician too.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel7")
+        Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
