@@ -824,6 +824,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         Dim doc_xml As String
         doc_xml = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         doc_xml = doc_xml & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
+        doc_xml = doc_xml & "<titulo_rtf>" & mostrar_mensaje("titulo_programa_necesidades", False) & "</titulo_rtf>"
 
 
         'aqui abriamos a planta

@@ -883,6 +883,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         ' Room lines are built with RTF control words (\tab, \par) as plain element text.
         xml = xml & "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?>"
         xml = xml & "<informe>"
+        xml = xml & "<titulo_rtf>" & mostrar_mensaje("titulo_programa_necesidades", False) & "</titulo_rtf>"
         For i = 0 To plantas_construidas.Length - 1
             xml = xml & "<plantas>"
             xml = xml & "<nombre_planta>" & plantas(i).nombre_planta & "</nombre_planta>"

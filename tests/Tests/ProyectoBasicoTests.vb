@@ -58,6 +58,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
+        Assert.InRange(documento.IndexOf("{\b Programa de necesidades}\par"), 0, documento.IndexOf("Coci\'f1a"))
         For Each nome As String In {"Coci\'f1a", "Sal\'f3n & comedor", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
         Next
