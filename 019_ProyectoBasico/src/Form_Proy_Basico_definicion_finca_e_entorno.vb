@@ -323,6 +323,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
         texto_xml = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         texto_xml = texto_xml & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
+        texto_xml = texto_xml & "<titulo_rtf>" & Label1.Text & "</titulo_rtf>"
 
         ' The XML carries only a fixed localized paragraph per section, and only when its editor
         ' has text. Otherwise it carries an element holding a single space. The editors' own text

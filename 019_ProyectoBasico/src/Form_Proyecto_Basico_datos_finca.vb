@@ -315,6 +315,7 @@ Public Class Form_Proyecto_Basico_datos_finca
         ' genera_rtf does not use this reference; it transforms with the .xslt named after
         ' fichero.
         linea = linea + "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?>" + "<informe>"
+        linea = linea + "<titulo_rtf>" + Label1.Text + "</titulo_rtf>"
 
         'Leemos la tabla de textos para saber como están
         acceso_bd.conexion = Me.oConn_Cat

@@ -125,6 +125,7 @@ Public Class ProyectoBasicoTests
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
+        Assert.InRange(documento.IndexOf("\b Datos de la finca y entorno f\'edsico", StringComparison.OrdinalIgnoreCase), 0, orde(0))
     End Sub
 
     <Fact>
@@ -152,6 +153,7 @@ Public Class ProyectoBasicoTests
         Assert.DoesNotContain("des_orientacion", documento)
         Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Superficie: 620 m2", documento)
+        Assert.InRange(documento.IndexOf("\b Datos de la parcela o solar"), 0, documento.IndexOf("Situaci\'f3n: R", StringComparison.OrdinalIgnoreCase))
         ' With the topography emptied, its label is not printed; the orientation keeps its own; Visualizar shows it.
         Texto(f, "TextControl_desc_topografica").Text = ""
         Visualizado(f, "Button3", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
