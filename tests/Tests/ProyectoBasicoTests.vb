@@ -58,6 +58,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
+        Assert.InRange(documento.IndexOf("{\b Programa de necesidades}\par"), 0, documento.IndexOf("Coci\'f1a"))
         For Each nome As String In {"Coci\'f1a", "Sal\'f3n & comedor", "Dormitorio", "Ba\'f1o"}
             Assert.Contains(nome, documento)
         Next
@@ -102,7 +103,9 @@ Public Class ProyectoBasicoTests
         Texto(f, "TextControl_02").Text = "Rectangular"
         Texto(f, "TextControl_05").Text = "Chan"
         CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
-        Premer(f, "btn_grabar_datos")
+        ' A typed "&" in a boundary is text, not XML markup: saving shows no message.
+        Caixa(f, "tb_linde_E").Text = "Horta & muro"
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
         Assert.Equal("850,5", Caixa(f, "tb_superficie_parcela").Text)
@@ -117,10 +120,12 @@ Public Class ProyectoBasicoTests
         Assert.Contains("850,5", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Parcela 14", documento)
+        Assert.Contains("Horta & muro", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
+        Assert.InRange(documento.IndexOf("\b Datos de la finca y entorno f\'edsico", StringComparison.OrdinalIgnoreCase), 0, orde(0))
     End Sub
 
     <Fact>
@@ -131,7 +136,8 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_linde_S").Text = "Rego do Muíño"
         Texto(f, "TextControl_desc_topografica").Text = "Pendente suave cara ao río"
         Texto(f, "TextControl_desc_orientacion").Text = "Fachada principal ao mediodía"
-        Premer(f, "btn_grabar_datos")
+        Caixa(f, "tb_linde_N").Text = "Horta & muro"
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
         Assert.Equal("620", Caixa(f, "tb_superficie_parcela").Text)
@@ -140,12 +146,14 @@ Public Class ProyectoBasicoTests
         Assert.Contains("R\'faa Nova 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("NORTE:Horta & muro", documento)
         ' The typed topography and orientation, each under its label, where the template's marks stood.
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
         Assert.DoesNotContain("des_orientacion", documento)
         Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Superficie: 620 m2", documento)
+        Assert.InRange(documento.IndexOf("\b Datos de la parcela o solar"), 0, documento.IndexOf("Situaci\'f3n: R", StringComparison.OrdinalIgnoreCase))
         ' With the topography emptied, its label is not printed; the orientation keeps its own; Visualizar shows it.
         Texto(f, "TextControl_desc_topografica").Text = ""
         Visualizado(f, "Button3", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
@@ -298,6 +306,10 @@ Public Class ProyectoBasicoTests
         Assert.InRange(documento.IndexOf("{\b Presupuesto}\par"), 0, documento.IndexOf("{\b Edificaci\'f3n}\par  \par "))
         Assert.DoesNotContain("Urbanizaci\'f3n}", documento)
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
+        ' In Galician the lawn line's caption is Galician too.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel7")
+        Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
