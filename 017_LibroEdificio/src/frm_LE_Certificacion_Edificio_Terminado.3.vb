@@ -248,6 +248,14 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Panel1_opcion3.Visible = False
 
         initLabelsTabla()
+        ' Loading the language gave each table caption the height of its own text's lines; the rows
+        ' below them are stacked by those heights, so each caption takes back its value row's height.
+        For i As Integer = 0 To lbNombreElementos_Viv.Length - 1
+            lbNombreElementos_Viv(i).Height = lbPanel1(i + 1).Height
+        Next
+        For i As Integer = 0 To lbNombreElementos_Edif.Length - 1
+            lbNombreElementos_Edif(i).Height = lbPanel4(i + 1).Height
+        Next
         InicializaValorChecks_vivienda()
         InicializaValorChecks_edificios()
         cargar_datos_proxecto()

@@ -311,6 +311,12 @@ Public Class LibroEdificioTests
             Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
             principal.f.m_frm_actual.Close()
         Next
+        ' In Galician the finished building's window has Galician captions, its table's too, and its document the Galician title
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim g As Form = principal.Abrir("lb_final_obra", "Link_libro_eficiencia_edificio")
+        Assert.Equal({"Gravar", "Rendemento da bomba de calor - aparellos divididos"}, {Programa.Control(g, "btn_Grabar").Text, Programa.Control(g, "lb_viv_calefaccion1").Text})
+        Boton(g, "btn_Grabar")
+        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
     End Sub
 
     <Fact>
