@@ -189,8 +189,8 @@ Partial Public Class frm_LE_Xestion_Residuos
                 If TextControl_014.TextControl.Text.Trim() <> "" Then linea += "mem_texto_rtf_mem4"
                 linea += "</procedimiento>"
                 '-----------------------------
-                linea += "<nome_obra>" & _ProyectoNombre & "</nome_obra>"
-                linea += "<situacion_obra>" & _ProyectoDireccion & ", " & _ProyectoNumDireccion & ", " & _ProyectoMunicipio & ", " & _ProyectoProvincia & "</situacion_obra>"
+                linea += "<nome_obra>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoNombre) & "</nome_obra>"
+                linea += "<situacion_obra>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoDireccion & ", " & _ProyectoNumDireccion & ", " & _ProyectoMunicipio & ", " & _ProyectoProvincia) & "</situacion_obra>"
             Else
 
                 ' In text-only mode, a single placeholder stands for the whole free text.

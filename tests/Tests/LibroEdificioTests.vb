@@ -321,7 +321,7 @@ Public Class LibroEdificioTests
 
     <Fact>
     Public Sub O_estudo_de_residuos_garda_dous_residuos_coas_suas_cantidades_e_estan_no_documento()
-        principal.Novo_proxecto("Obra dos residuos")
+        principal.Novo_proxecto("Obra dos residuos & fillos")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Marcar(f, "Quavirix_Aplicacion_Si", "Quavirix_01_asistencia")
         ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity and volume.
@@ -336,8 +336,8 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Xestion_Residuos")
         ' A typed text under its window caption; no estimate with no budget.
         Assert.Matches("Medidas a adoptar para conseguir los objetivos\s*\\par[^.]*Separar en obra", texto)
-        ' The work's name and address each after its label
-        Assert.Contains("Obra: Obra dos residuos", texto)
+        ' The work's name (an '&' as typed) and address each after its label
+        Assert.Contains("Obra: Obra dos residuos & fillos", texto)
         Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
