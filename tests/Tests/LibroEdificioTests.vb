@@ -311,11 +311,17 @@ Public Class LibroEdificioTests
             Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
             principal.f.m_frm_actual.Close()
         Next
+        ' In Galician the finished building's window has Galician captions, its table's too, and its document the Galician title
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim g As Form = principal.Abrir("lb_final_obra", "Link_libro_eficiencia_edificio")
+        Assert.Equal({"Gravar", "Rendemento da bomba de calor - aparellos divididos"}, {Programa.Control(g, "btn_Grabar").Text, Programa.Control(g, "lb_viv_calefaccion1").Text})
+        Boton(g, "btn_Grabar")
+        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
     End Sub
 
     <Fact>
     Public Sub O_estudo_de_residuos_garda_dous_residuos_coas_suas_cantidades_e_estan_no_documento()
-        principal.Novo_proxecto("Obra dos residuos")
+        principal.Novo_proxecto("Obra dos residuos & fillos")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Marcar(f, "Quavirix_Aplicacion_Si", "Quavirix_01_asistencia")
         ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity and volume.
@@ -330,8 +336,8 @@ Public Class LibroEdificioTests
         Dim texto As String = Documento("LE_Xestion_Residuos")
         ' A typed text under its window caption; no estimate with no budget.
         Assert.Matches("Medidas a adoptar para conseguir los objetivos\s*\\par[^.]*Separar en obra", texto)
-        ' The work's name and address each after its label
-        Assert.Contains("Obra: Obra dos residuos", texto)
+        ' The work's name (an '&' as typed) and address each after its label
+        Assert.Contains("Obra: Obra dos residuos & fillos", texto)
         Assert.Contains("Situaci\'F3n: R\'FAa Nova, 3, Lugo, Lugo", texto)
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
