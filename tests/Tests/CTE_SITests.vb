@@ -297,6 +297,9 @@ Public Class CTE_SITests
         ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
         CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
         Assert.Equal("Compruebe la coherencia de las señales con la asignación de ocupantes a cada salida.", CType(Programa.Control(f, "Control_advertencia_P15_05"), controles.control_advertencia).mensaxe)
+        ' P16_01's warning names its own check (the "Sin salida" signs); P23_01's (as P23_02's and P27_02's) fits its question
+        Assert.Equal({"Compruebe la señal con el rótulo Sin salida junto a las puertas que no son salida.", "Compruebe que se cumplen las condiciones que el DB SI establece en esta pregunta."},
+                     {"Control_advertencia_P16_01", "Control_advertencia_P23_01"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
@@ -311,7 +314,8 @@ Public Class CTE_SITests
         ' The interior-spread answers print the option each radio stands for, not a section's heading; no two words run together.
         Assert.Contains("tiene continuidad en los espacios ocultos", documento)
         Assert.DoesNotContain("Propagaci\'f3n interior\par", documento)
-        ' The signalling's heading (SI 3, 7) comes before its answers
+        ' The sections in the regulation's order: SI 1's sectors before SI 3's signalling (SI 3, 7), whose heading comes before its answers
+        Assert.InRange(documento.IndexOf("{\b Sector Garaxe}"), 0, documento.IndexOf("(apartado 7 de la secci\'f3n SI 3)"))
         Assert.InRange(documento.IndexOf("(apartado 7 de la secci\'f3n SI 3)"), 0, documento.IndexOf("Las salidas de recinto, planta o edificio tienen"))
         ' once, and each answer prints its own question's sentence: Si to P15_04 its visibility, No to P15_05 its negation
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "Se\\'f1alizaci\\'f3n de los medios de evacuaci\\'f3n").Count)
