@@ -129,6 +129,11 @@ Public Class CTE_SITests
         ' as are the fire-spread risk panels' check boxes and the party walls' heading
         Assert.Equal({"Existe a situación", "Medianeiras e fachadas (artigo 1). Sección SI 2 Propagación Exterior"},
                      {Programa.Control(Programa.Control(f, "Control_riscos_propagacion_vertical1"), "Ckb_existe_situacion").Text, Programa.Control(f, "Label30").Text})
+        ' and the facing facades' (06_C, 06_D) and the roof's (09) check boxes
+        Assert.Equal({"Existe a situación", "Cumpre os requisitos", "Cumpre os requisitos"},
+                     {Programa.Control(Programa.Control(f, "Ctrl_riscos_propagacion_horizontal_P06C_01"), "Ckb_existe_situacion").Text,
+                      Programa.Control(Programa.Control(f, "Ctrl_riscos_propagacion_horizontal_P06D_03"), "Ckb_cumpre_requisitos").Text,
+                      Programa.Control(Programa.Control(f, "Ctrl_risco_propagacion_por_cuberta"), "Ckb_cumpre_requisitos").Text})
     End Sub
 
     ''' <summary>
