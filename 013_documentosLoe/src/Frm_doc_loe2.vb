@@ -445,7 +445,7 @@ Public Class Frm_doc_loe2
 
         linea_xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
 
-        linea_xml += "<licencia>" + tb_licencia.Text + "</licencia>"
+        linea_xml += "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
         linea_xml += "<proyectista>"
         If Not Control_lista_axentes_proyectista.Elementos Is Nothing Then
             longitud = Control_lista_axentes_proyectista.Elementos.Length
@@ -646,14 +646,14 @@ Public Class Frm_doc_loe2
 
 
         ' Only Chr(13) is replaced, so "a" CR LF "b" becomes "a \par " LF "b"; the LF stays.
-        linea_xml = linea_xml & "<defectos>" & Replace(tb_defectos.Text, Chr(13), " \par ") & "</defectos>"
+        linea_xml = linea_xml & "<defectos>" & Replace(funciones.clase_xml.pasar_texto_a_texto_xml(tb_defectos.Text), Chr(13), " \par ") & "</defectos>"
 
         linea_xml = linea_xml & f.xml_radio(rb_promotor_declara1.Checked, "declaracion_promotor1")
         linea_xml = linea_xml & f.xml_radio(rb_promotor_declara2.Checked, "declaracion_promotor2")
         linea_xml = linea_xml & f.xml_radio(rb_seguro_constructor1.Checked, "garantia_constructor1")
         linea_xml = linea_xml & f.xml_radio(rb_seguro_constructor2.Checked, "garantia_constructor2")
 
-        linea_xml = linea_xml & "<plazo>" & tb_plazo.Text & "</plazo>"
+        linea_xml = linea_xml & "<plazo>" & funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text) & "</plazo>"
 
         ' The accent conversion runs over the whole string, tags included. It must stay after the
         ' last value is appended, or later values would go unconverted.
@@ -701,6 +701,7 @@ Public Class Frm_doc_loe2
             XSLTd.Load(Me.ruta_proyecto & Me.directorio & IO.Path.DirectorySeparatorChar & Me.fichero & ".xslt")
             XSLTd.Transform(XMLd, Nothing, writer, Nothing)
             writer.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub

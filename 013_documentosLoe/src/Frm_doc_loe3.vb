@@ -423,7 +423,7 @@ Partial Public Class Frm_doc_loe3
         lista += "<fecha_recepcion>" + DateTimePicker2.Value.Day().ToString() + " de " + meses(DateTimePicker2.Value.Month() - 1) + " de " + _
             DateTimePicker2.Value.Year.ToString + "</fecha_recepcion>"
 
-        lista += "<licencia>" + tb_licencia.Text + "</licencia>"
+        lista += "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
 
         lista += "<proyectista>"
         If Not Control_lista_axentes_proyectista.Elementos Is Nothing Then
@@ -630,6 +630,7 @@ Partial Public Class Frm_doc_loe3
             MiXSLT.Load(ruta_proyecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + ".xslt")
             MiXSLT.Transform(XMLD, Nothing, fich_res, Nothing)
             fich_res.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex As Exception
             ' Any stylesheet or transform error is shown and ends generation. The form stays open.
             MsgBox(ex.Message)

@@ -523,7 +523,7 @@ Partial Public Class Frm_doc_loe4
         xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
         ' Free text is concatenated into the markup as typed. If the finished file is not
         ' well-formed, genera_rtf stops at xmlDoc.Load and shows the message.
-        xml += "<licencia>" + tb_licencia.Text + "</licencia>"
+        xml += "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
 
         'proyectista
         xml += "<proyectista>"
@@ -736,14 +736,14 @@ Partial Public Class Frm_doc_loe4
 
         ' Only the carriage return becomes " \par ". The line feed that a multiline TextBox stores
         ' after it stays in the text.
-        xml += "<defectos>" + Replace(tb_defectos.Text, vbCr, " \par ") + "</defectos>"
+        xml += "<defectos>" + Replace(funciones.clase_xml.pasar_texto_a_texto_xml(tb_defectos.Text), vbCr, " \par ") + "</defectos>"
 
         xml += fs.xml_radio(rb_promotor_declara1.Checked, "declaracion_promotor1")
         xml += fs.xml_radio(rb_promotor_declara2.Checked, "declaracion_promotor2")
         xml += fs.xml_radio(rb_seguro_constructor1.Checked, "garantia_constructor1")
         xml += fs.xml_radio(rb_seguro_constructor2.Checked, "garantia_constructor2")
 
-        xml += "<plazo>" + tb_plazo.Text + "</plazo>"
+        xml += "<plazo>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text) + "</plazo>"
 
         '**************************************************************************************
         'CREACION DEL ARCHIVO XML
@@ -798,6 +798,7 @@ Partial Public Class Frm_doc_loe4
             XSLTrans.Load(ruta_proyecto + directorio + Path.DirectorySeparatorChar + fichero + ".xslt")
             XSLTrans.Transform(xmlDoc, Nothing, writer, Nothing)
             writer.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch e1 As Exception
             MsgBox(e1.Message, MsgBoxStyle.Critical)
             Exit Sub

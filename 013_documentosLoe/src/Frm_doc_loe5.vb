@@ -374,7 +374,7 @@ Public Class Frm_doc_loe5
 
 
         '''licencia de obras'''
-        linha_nodos = linha_nodos & "<licencia>" & tb_licencia.Text & "</licencia>"
+        linha_nodos = linha_nodos & "<licencia>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) & "</licencia>"
 
         '''''Proyectista'''''
         linha_nodos = linha_nodos & "<proyectista>"
@@ -557,6 +557,7 @@ Public Class Frm_doc_loe5
             Transformador.Load(ruta_proyecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + ".xslt")
             Transformador.Transform(myXPathDocument, Nothing, writer, Nothing)
             writer.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         End Try

@@ -387,7 +387,7 @@ Partial Public Class Frm_doc_loe6
         ' fecha recepcion
         texto = texto & "<fecha_recepcion>" & Me.DateTimePicker2.Value.Day.ToString & " de " & meses(Me.DateTimePicker2.Value.Month - 1) & " de " & Me.DateTimePicker2.Value.Year.ToString & "</fecha_recepcion>"
         'licencia
-        texto = texto & "<licencia>" & Me.tb_licencia.Text & "</licencia>"
+        texto = texto & "<licencia>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_licencia.Text) & "</licencia>"
         'proyectista
         texto = texto & "<proyectista>"
         If Not Me.Control_lista_axentes_proyectista.Elementos Is Nothing Then
@@ -452,7 +452,7 @@ Partial Public Class Frm_doc_loe6
         'plazo
         texto = texto & "<plazo>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.tb_plazo.Text) & "</plazo>"
         'justiciacion rechazo
-        texto = texto & "<justificacion_rechazo>" & Me.tb_justif_rechazo.Text & "</justificacion_rechazo>"
+        texto = texto & "<justificacion_rechazo>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_justif_rechazo.Text) & "</justificacion_rechazo>"
         ' motivos
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo2.Checked, "obra_no_condiciones")
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo1.Checked, "obra_no_terminada")
@@ -589,6 +589,7 @@ Partial Public Class Frm_doc_loe6
             objeto_xslt.Transform(xml_doc, Nothing, output, Nothing)
 
             output.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex As Exception
             MsgBox(ex.Message)
 

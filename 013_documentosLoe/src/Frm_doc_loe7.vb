@@ -282,7 +282,7 @@ Partial Public Class Frm_doc_loe7
         texto_xml = texto_xml + "<fecha_final>" + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_final>"
         texto_xml = texto_xml + "<fecha_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
 
-        texto_xml = texto_xml + "<licencia>" + Me.tb_licencia.Text + "</licencia>"
+        texto_xml = texto_xml + "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_licencia.Text) + "</licencia>"
 
         'proyectista
         texto_xml = texto_xml + "<proyectista>"
@@ -433,6 +433,7 @@ Partial Public Class Frm_doc_loe7
         xslDoc.Transform(xmlDoc, Nothing, archivo_generado, Nothing)
 
         archivo_generado.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

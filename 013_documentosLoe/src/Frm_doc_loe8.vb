@@ -378,7 +378,7 @@ Public Class Frm_doc_loe8
         'fecha
         xml_string = xml_string + "<fecha_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + ", a " + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
         'licencia
-        xml_string = xml_string + "<licencia>" + tb_licencia.Text + "</licencia>"
+        xml_string = xml_string + "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
         'director de obra
         xml_string = xml_string + "<director_obra>"
         If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
@@ -428,7 +428,7 @@ Public Class Frm_doc_loe8
         'emplazamiento
         xml_string = xml_string + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
         'coste
-        xml_string = xml_string + "<coste>" + tb_valor_unidades.Text + "</coste>"
+        xml_string = xml_string + "<coste>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_valor_unidades.Text) + "</coste>"
 
         ' Runs over the whole string, tags included; "</informe>" is written after it without
         ' conversion.
@@ -479,6 +479,7 @@ Public Class Frm_doc_loe8
         myXslTrans.Transform(dom, Nothing, fic_alegacion, Nothing)
         ' Close flushes the RTF; without it the file can be left incomplete.
         fic_alegacion.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

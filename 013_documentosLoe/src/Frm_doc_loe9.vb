@@ -352,7 +352,7 @@ Public Class Frm_doc_loe9
         xml = xml + "<fecha_final>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_final>"
 
         '-----------LICENCIA------------
-        xml = xml + "<licencia>" + tb_licencia.Text + "</licencia>"
+        xml = xml + "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
 
         '-----------PROYECTISTA------------
         xml = xml + "<proyectista>"
@@ -465,6 +465,7 @@ Public Class Frm_doc_loe9
         t.Load(ruta_proyecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + ".xslt")
         t.Transform(doc, Nothing, file, Nothing)
         file.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
 #End Region

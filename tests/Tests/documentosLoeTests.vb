@@ -55,6 +55,11 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
+        ' A typed "&" or "<" reaches the act's document.
+        Dim rexeitada As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel6")
+        Programa.Control(rexeitada, "tb_licencia").Text = "L-6 & <B>"
+        CType(Programa.Control(rexeitada, "btn_grabar"), Button).PerformClick()
+        Assert.Contains("Licencia de obras: L-6 & <B>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
         ' The reception acts are signed on their signing date.
         For Each acta As String In {"LinkLabel10", "LinkLabel8"}
             Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
