@@ -233,7 +233,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                             valor = ""
                         End If
                     Else
-                        valor = tex_box_no_generados(j).textbox.Text
+                        valor = funciones.clase_xml.pasar_texto_a_texto_xml(tex_box_no_generados(j).textbox.Text)
                     End If
                 Else
                     If tex_box_no_generados(j).checkbox.Checked = True Then
@@ -320,7 +320,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                 texto = texto + "<localidade_obra>" + municipio + ", " + provincia + "</localidade_obra>"
             End If
         End If
-        texto = texto + "<coordinador_ss_obra>" + tb_coordinador.Text + "</coordinador_ss_obra>"
+        texto = texto + "<coordinador_ss_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_coordinador.Text) + "</coordinador_ss_obra>"
         texto = texto + "<PEM_obra>" + TextBox11.Text + "</PEM_obra>"
         texto = texto + "<duracion_obra>" + TextBox8.Text + " días</duracion_obra>"
         texto = texto + "<numero_trabajadores>" + TextBox7.Text + "</numero_trabajadores>"

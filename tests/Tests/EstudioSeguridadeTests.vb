@@ -76,10 +76,13 @@ Public Class EstudioSeguridadeTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotContain("das fases marcadas", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        ' A typed "&" or "<" reaches the document.
+        Assert.Contains("Souto & Pena <SL>\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
