@@ -115,6 +115,7 @@ Public Class AgentesTests
             ' In Galician the promoter's address is joined in Galician.
             principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
+            Assert.Equal("Engadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
             CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
             Assert.Contains(", e domicilio en :", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_gal_gen.rtf")))
         End Using

@@ -115,6 +115,8 @@ Public Class documentosLoeTests
                 Next
             Next
         Next
+        ' The agents lists' add link too.
+        Assert.Equal("Engadir", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "Lkl_Engadir").Text.Trim())
         ' And the acts' dates have their Galician month.
         For Each acta As String() In {New String() {"LinkLabel6", "6"}, New String() {"LinkLabel4", "8"}}
             CType(Programa.Control(principal.Volver_abrir("lb_documentacion", acta(0)), "btn_grabar"), Button).PerformClick()
