@@ -83,11 +83,11 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
     End Sub
 
     Private Sub grabar_tabla(ByVal tabla As String)
+        ' The table is emptied and rebuilt from the whole list, fixed entries included, so
+        ' the stored row order always follows the list order that carga_lista depends on.
+        ' An empty list (_controis Nothing) leaves the table empty.
+        borra_lista_bd(tabla)
         If Not (Control_lista_planos._controis Is Nothing) Then
-            ' The table is emptied and rebuilt from the whole list, fixed entries included, so
-            ' the stored row order always follows the list order that carga_lista depends on.
-            ' When _controis is Nothing, the table is left untouched.
-            borra_lista_bd(tabla)
             For n As Integer = 0 To Control_lista_planos._controis.Length - 1
                 Dim consulta As String
                 ' Values go into SQL string literals, so single quotes are doubled, e.g.

@@ -32,6 +32,14 @@ Public Class PlanosTests
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             planos = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9")
             Assert.Equal({"Engadir", "Ligazón"}, {Programa.Control(planos, "btn_engadir").Text, Programa.Control(planos, "Lbl_enlace").Text})
+            ' Plans all removed stay removed.
+            lista = CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)
+            For n As Integer = 1 To 3
+                lista.Seleccionar_o_elemento(0)
+                CType(Programa.Control(lista, "btn_eliminar"), Button).PerformClick()
+            Next
+            CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Null(CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)._controis)
         End Using
     End Sub
 End Class
