@@ -174,7 +174,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             valor = Control_lista_axentes_arquitecto.Elementos.Length
 
             For iI = 0 To valor - 1
-                texto_xml &= "<arquitecto>" & Control_lista_axentes_arquitecto.Elementos(iI).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(iI).axente.apellidos & "</arquitecto>"
+                texto_xml &= "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(iI).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(iI).axente.apellidos) & "</arquitecto>"
             Next
         End If
 
@@ -184,7 +184,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             valor = Control_lista_axentes_cliente.Elementos.Length
 
             For iI = 0 To valor - 1
-                texto_xml &= "<promotor>" & Control_lista_axentes_cliente.Elementos(iI).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(iI).axente.apellidos & "</promotor>"
+                texto_xml &= "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iI).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(iI).axente.apellidos) & "</promotor>"
             Next
 
         End If
@@ -193,16 +193,16 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         'TABLA DE IDENTIFICACION DATOS DEL PROYECTO
         '----------------------------------------------------
         'Denominación del edificio
-        texto_xml = texto_xml & "<proyecto>" & _ProyectoNombre & "</proyecto>"
+        texto_xml = texto_xml & "<proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoNombre) & "</proyecto>"
 
         'Dirección del edificio
-        texto_xml = texto_xml & "<situacion>" & _ProyectoDireccion & ", " & _ProyectoNumDireccion & ", " & _ProyectoMunicipio & ", " & _
-             _ProyectoProvincia & "</situacion>"
+        texto_xml = texto_xml & "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoDireccion & ", " & _ProyectoNumDireccion & ", " & _ProyectoMunicipio & ", " & _
+             _ProyectoProvincia) & "</situacion>"
 
-        texto_xml = texto_xml & "<poblacion>" & _ProyectoMunicipio & "</poblacion>"
+        texto_xml = texto_xml & "<poblacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoMunicipio) & "</poblacion>"
 
         'Descripcion del edificio
-        texto_xml = texto_xml & "<identificacion>" & _ProyectoDescripcion & "</identificacion>"
+        texto_xml = texto_xml & "<identificacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoDescripcion) & "</identificacion>"
 
         'Zona climatica
         texto_xml = texto_xml & "<zona_climatica>" & _ZonaClimatica & "</zona_climatica>"
@@ -213,7 +213,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
         'Tipo de edificación
         'Localidad, calle y numero
-        texto_xml = texto_xml & "<localidad>" & _ProyectoMunicipio & "</localidad>"
+        texto_xml = texto_xml & "<localidad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoMunicipio) & "</localidad>"
 
         'Tipo de Vivienda
         texto_xml = texto_xml & "<tipo_vivienda>" & NomeTipoVivienda(_ProyectoTipoEdificio) & "</tipo_vivienda>"
@@ -237,11 +237,6 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         ' FIN de tabla de identificacion
         '-------------------------------------------
 
-        '-------------------------------------------
-        ' Cambiamos "&" por "y" para que
-        ' al escribir en el archivo
-        ' no nos cause problemas,
-        '-------------------------------------------
         texto_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_xml)
         ' The whole body goes out as a single line after the accent conversion. Only the closing
         ' tag is written on its own.

@@ -349,9 +349,9 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
 
             For i = 0 To num_caracteristicas - 1
-                xml += "<arquitecto>" & _
+                xml += "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml( _
                 Me.Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & _
-                Me.Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos & "</arquitecto>"
+                Me.Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos) & "</arquitecto>"
 
             Next
         End If
@@ -363,29 +363,29 @@ Partial Public Class frm_LE_Certificacion_Proyecto
             Control_lista_axentes_cliente.Elementos.Length
 
             For i = 0 To num_caracteristicas - 1
-                xml += "<promotor>" & _
+                xml += "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml( _
                 Me.Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & _
-                Me.Control_lista_axentes_cliente.Elementos(i).axente.apellidos & "</promotor>"
+                Me.Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & "</promotor>"
 
             Next
         End If
 
-        xml += "<proyecto>" & _ProyectoNombre & "</proyecto>"
+        xml += "<proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoNombre) & "</proyecto>"
         ' Address, number, municipality and province are joined with ", " even when a part is
         ' empty.
-        xml += "<situacion>" & _ProyectoDireccion & ", " & _
+        xml += "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoDireccion & ", " & _
         _ProyectoNumDireccion & ", " & _
         _ProyectoMunicipio & ", " & _
-        _ProyectoProvincia & "</situacion>"
+        _ProyectoProvincia) & "</situacion>"
 
-        xml += "<poblacion>" & _ProyectoMunicipio & "</poblacion>"
+        xml += "<poblacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoMunicipio) & "</poblacion>"
 
 
-        xml += "<identificacion>" & _ProyectoDescripcion & "</identificacion>"
+        xml += "<identificacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoDescripcion) & "</identificacion>"
 
         xml += "<zona_climatica>" & _ZonaClimatica & "</zona_climatica>"
 
-        xml += "<localidad>" & _ProyectoMunicipio & "</localidad>"
+        xml += "<localidad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(_ProyectoMunicipio) & "</localidad>"
 
         xml += "<tipo_vivienda>" & NomeTipoVivienda(CInt(_ProyectoTipoEdificio)) & "</tipo_vivienda>"
 

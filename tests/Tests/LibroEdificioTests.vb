@@ -268,7 +268,7 @@ Public Class LibroEdificioTests
 
     <Fact>
     Public Sub As_certificacions_de_eficiencia_gardan_volume_e_superficie_e_estan_no_documento()
-        principal.Novo_proxecto("Libro eficiencia")
+        principal.Novo_proxecto("Libro eficiencia & fillos")
         ' Zone C4, as DB-HE's climatic records give it: CAT's table 1 for single-family dwellings
         BD_temporal.Executar(principal.P(), "INSERT INTO DB_HE_Valores (zona_climatica, registros_climaticos) VALUES ('C4', 'C4')")
         For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto", "proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado", "edificio terminado"}}
@@ -302,7 +302,7 @@ Public Class LibroEdificioTests
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
             For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
-                                     "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
+                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
                                      "Lugar y fecha: En Lugo,a " & Date.Today.Day & " de " & {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}(Date.Today.Month - 1) & " de " & Date.Today.Year}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
