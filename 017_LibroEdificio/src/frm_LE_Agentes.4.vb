@@ -510,7 +510,7 @@ Partial Public Class frm_LE_Agentes
                 axen = lista.AxentesLOE(i).axente
                 ' Unlike cargarAxente, name and surnames are always joined with a space, even when
                 ' the surnames are empty.
-                cadea_axentes = cadea_axentes & axen.nombre & " " & axen.apellidos & " \par "
+                cadea_axentes = cadea_axentes & Global.funciones.clase_xml.pasar_texto_a_texto_xml(axen.nombre & " " & axen.apellidos) & " \par "
                 axen = Nothing
             Next
             cadea_axentes += "\par "

@@ -87,7 +87,7 @@ Public Class LibroEdificioTests
     Public Sub Os_axentes_do_libro_gardanse_volven_e_estan_no_documento()
         principal.Novo_proxecto("Libro dos axentes")
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
-        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal & Fillos')")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Equal("Agentes", Programa.Control(f, "Label251").Text)
         Marcar(f, "Quavirix_01_asistencia")
@@ -104,11 +104,11 @@ Public Class LibroEdificioTests
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Dim construtor As Libro_Edificio.ctrl_ListaAxente = CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente)
-        Assert.Equal(New String() {"Ana Souto", "Xan Vidal"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+        Assert.Equal(New String() {"Ana Souto", "Xan Vidal & Fillos"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
         Dim texto As String = Documento("LE_Agentes")
         Assert.Contains("{\b Libro del edificio. Agentes}", texto)
         Assert.Contains("Ana Souto", texto)
-        Assert.Contains("Xan Vidal", texto)
+        Assert.Contains("Xan Vidal & Fillos", texto)
         ' Each list under its Spanish heading
         Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
                                                      d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
