@@ -111,7 +111,7 @@ Partial Public Class frm_LE_SituacionJuridica
         linea = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         linea += "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
-        linea += "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.mostrar_mensaje("titulo_LE_plano_situacion", False, MsgBoxStyle.Information, "")) + "</titulo_rtf>"
+        linea += "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.lb_titulo.Text) + "</titulo_rtf>"
 
         ReDim ImaxesEscaneados(-1)
 

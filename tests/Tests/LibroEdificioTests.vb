@@ -211,6 +211,7 @@ Public Class LibroEdificioTests
         Assert.Contains("escritura.png", datos)
         Assert.Contains("licenza.png", datos)
         Dim texto As String = Documento("LE_SituacionJuridica")
+        Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
