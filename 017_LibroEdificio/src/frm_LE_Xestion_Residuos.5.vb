@@ -50,7 +50,7 @@ Partial Public Class frm_LE_Xestion_Residuos
                     Dim num_axentes_KK As Integer = Control_lista_axentes_arquitecto.Elementos.Length
 
                     For KK = 0 To num_axentes_KK - 1
-                        linea += "<proyectista>" & Control_lista_axentes_arquitecto.Elementos(KK).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(KK).axente.apellidos & "</proyectista>"
+                        linea += "<proyectista>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(KK).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(KK).axente.apellidos) & "</proyectista>"
                     Next
                 End If
                 If Not Control_lista_axentes_cliente.Elementos Is Nothing Then
@@ -58,7 +58,7 @@ Partial Public Class frm_LE_Xestion_Residuos
                     Dim num_axentes_KK As Integer = Control_lista_axentes_cliente.Elementos.Length
 
                     For KK = 0 To num_axentes_KK - 1
-                        linea += "<promotor>" & Control_lista_axentes_cliente.Elementos(KK).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(KK).axente.apellidos & "</promotor>"
+                        linea += "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(KK).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(KK).axente.apellidos) & "</promotor>"
                     Next
                 End If
 

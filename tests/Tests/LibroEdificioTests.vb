@@ -362,6 +362,13 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         ' Visualizar shows the rows' cells apart
         Assert.Contains("17 01 01" & vbTab & "Hormigón." & vbTab & "731" & vbTab & "12", Visualizado())
+        ' An architect named with '&' is in the document
+        principal.f.m_frm_actual.Close()
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Estudio', 'Souto & Rei')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), 'Control_lista_axentes_arquitecto', 'frm_LE_Xestion_Residuos' FROM Agentes_LOE")
+        f = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("Estudio Souto & Rei", Documento("LE_Xestion_Residuos"))
         ' Text-only mode lists no wastes: no table header.
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
