@@ -87,7 +87,7 @@ Public Class LibroEdificioTests
     Public Sub Os_axentes_do_libro_gardanse_volven_e_estan_no_documento()
         principal.Novo_proxecto("Libro dos axentes")
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Ana', 'Souto')")
-        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal & Fillos')")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Equal("Agentes", Programa.Control(f, "Label251").Text)
         Marcar(f, "Quavirix_01_asistencia")
@@ -104,11 +104,11 @@ Public Class LibroEdificioTests
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Dim construtor As Libro_Edificio.ctrl_ListaAxente = CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente)
-        Assert.Equal(New String() {"Ana Souto", "Xan Vidal"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+        Assert.Equal(New String() {"Ana Souto", "Xan Vidal & Fillos"}, construtor.Lista.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
         Dim texto As String = Documento("LE_Agentes")
         Assert.Contains("{\b Libro del edificio. Agentes}", texto)
         Assert.Contains("Ana Souto", texto)
-        Assert.Contains("Xan Vidal", texto)
+        Assert.Contains("Xan Vidal & Fillos", texto)
         ' Each list under its Spanish heading
         Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
                                                      d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
@@ -211,6 +211,7 @@ Public Class LibroEdificioTests
         Assert.Contains("escritura.png", datos)
         Assert.Contains("licenza.png", datos)
         Dim texto As String = Documento("LE_SituacionJuridica")
+        Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
@@ -268,7 +269,7 @@ Public Class LibroEdificioTests
 
     <Fact>
     Public Sub As_certificacions_de_eficiencia_gardan_volume_e_superficie_e_estan_no_documento()
-        principal.Novo_proxecto("Libro eficiencia")
+        principal.Novo_proxecto("Libro eficiencia & fillos")
         ' Zone C4, as DB-HE's climatic records give it: CAT's table 1 for single-family dwellings
         BD_temporal.Executar(principal.P(), "INSERT INTO DB_HE_Valores (zona_climatica, registros_climaticos) VALUES ('C4', 'C4')")
         For Each c As String() In {New String() {"Link_libro_eficiencia_proyecto", "LE_Certificacion_Proyecto", "proyecto"}, New String() {"Link_libro_eficiencia_edificio", "LE_Certificacion_Edificio_Terminado", "edificio terminado"}}
@@ -302,7 +303,7 @@ Public Class LibroEdificioTests
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
             For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
-                                     "Valor de compacidad: ", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
+                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
                                      "Lugar y fecha: En Lugo,a " & Date.Today.Day & " de " & {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}(Date.Today.Month - 1) & " de " & Date.Today.Year}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
@@ -317,6 +318,8 @@ Public Class LibroEdificioTests
         Assert.Equal({"Gravar", "Rendemento da bomba de calor - aparellos divididos"}, {Programa.Control(g, "btn_Grabar").Text, Programa.Control(g, "lb_viv_calefaccion1").Text})
         Boton(g, "btn_Grabar")
         Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
+        ' The project's window too asks its question in Galician
+        Assert.StartsWith("É de aplicación", Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_libro_eficiencia_proyecto"), "Label5").Text)
     End Sub
 
     <Fact>
@@ -359,6 +362,13 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         ' Visualizar shows the rows' cells apart
         Assert.Contains("17 01 01" & vbTab & "Hormigón." & vbTab & "731" & vbTab & "12", Visualizado())
+        ' An architect named with '&' is in the document
+        principal.f.m_frm_actual.Close()
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Estudio', 'Souto & Rei')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) SELECT MAX(id), 'Control_lista_axentes_arquitecto', 'frm_LE_Xestion_Residuos' FROM Agentes_LOE")
+        f = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("Estudio Souto & Rei", Documento("LE_Xestion_Residuos"))
         ' Text-only mode lists no wastes: no table header.
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
