@@ -190,7 +190,7 @@ Partial Public Class Frm_doc_loe10
             For i = 0 To tam_elementos - 1
                 ' Each agent becomes "nombre apellidos \par ", an RTF paragraph break carried
                 ' inside the XML text. An empty or Nothing list leaves the element empty.
-                cadena_texto += Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos + " \par "
+                cadena_texto += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         cadena_texto += "</constructor_relacion>"
@@ -200,7 +200,7 @@ Partial Public Class Frm_doc_loe10
         If Not Control_lista_axentes_otros_subcontratista.Elementos Is Nothing Then
             tam_elementos = Control_lista_axentes_otros_subcontratista.Elementos.Length
             For i = 0 To tam_elementos - 1
-                cadena_texto += Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos + " \par "
+                cadena_texto += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         cadena_texto += "</subcontrata_relacion>"
@@ -209,7 +209,7 @@ Partial Public Class Frm_doc_loe10
         If Not Control_lista_axentes_otros_suministrador.Elementos Is Nothing Then
             tam_elementos = Control_lista_axentes_otros_suministrador.Elementos.Length
             For i = 0 To tam_elementos - 1
-                cadena_texto += Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos + " \par "
+                cadena_texto += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         cadena_texto += "</suministrador_relacion>"
@@ -218,7 +218,7 @@ Partial Public Class Frm_doc_loe10
         If Not Control_lista_axentes_otros_entidad.Elementos Is Nothing Then
             tam_elementos = Control_lista_axentes_otros_entidad.Elementos.Length
             For i = 0 To tam_elementos - 1
-                cadena_texto += Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos + " \par "
+                cadena_texto += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         cadena_texto += "</control_calidad_relacion>"
@@ -227,7 +227,7 @@ Partial Public Class Frm_doc_loe10
         If Not Control_lista_axentes_otros_laboratorio.Elementos Is Nothing Then
             tam_elementos = Control_lista_axentes_otros_laboratorio.Elementos.Length
             For i = 0 To tam_elementos - 1
-                cadena_texto += Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos + " \par "
+                cadena_texto += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         cadena_texto += "</laboratorio_relacion>"
@@ -271,6 +271,7 @@ Partial Public Class Frm_doc_loe10
             xmlt.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
             xmlt.Transform(j_xml, Nothing, json, Nothing)
             json.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -370,16 +370,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_constructor.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -394,16 +394,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_cliente.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -418,16 +418,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_constructor.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -451,16 +451,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_proyectista.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                    linea_xml = linea_xml & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml = linea_xml & Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                        linea_xml = linea_xml & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -473,16 +473,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -495,16 +495,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion) & ", "
 
                     End If
                 End If
@@ -517,16 +517,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -539,16 +539,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion) & ", "
 
                     End If
                 End If
@@ -563,16 +563,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_ent_promotora.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -585,16 +585,16 @@ Public Class Frm_doc_loe2
             longitud = Control_lista_axentes_ent_constructora.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
-                    linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
+                    linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos)
                 Else
 
                     If i = longitud - 1 Then
-                        linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos)
 
                     ElseIf i = longitud - 2 Then
-                        linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linea_xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos & ", "
+                        linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos) & ", "
 
                     End If
                 End If
@@ -607,7 +607,7 @@ Public Class Frm_doc_loe2
             For i = 0 To longitud - 1
                 ' Each agent is followed by an RTF paragraph mark, the last one included, so the
                 ' stylesheet receives one agent per line.
-                linea_xml += Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos & " \par "
+                linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos) & " \par "
             Next
         End If
         linea_xml += "</constructor_relacion>"
@@ -615,7 +615,7 @@ Public Class Frm_doc_loe2
         If Not Control_lista_axentes_otros_subcontratista.Elementos Is Nothing Then
             longitud = Control_lista_axentes_otros_subcontratista.Elementos.Length
             For i = 0 To longitud - 1
-                linea_xml += Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre & " " & Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos & " \par "
+                linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos) & " \par "
             Next
         End If
         linea_xml += "</subcontrata_relacion>"
@@ -623,7 +623,7 @@ Public Class Frm_doc_loe2
         If Not Control_lista_axentes_otros_suministrador.Elementos Is Nothing Then
             longitud = Control_lista_axentes_otros_suministrador.Elementos.Length
             For i = 0 To longitud - 1
-                linea_xml += Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre & " " & Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos & " \par "
+                linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos) & " \par "
             Next
         End If
         linea_xml += "</suministrador_relacion>"
@@ -631,7 +631,7 @@ Public Class Frm_doc_loe2
         If Not Control_lista_axentes_otros_entidad.Elementos Is Nothing Then
             longitud = Control_lista_axentes_otros_entidad.Elementos.Length
             For i = 0 To longitud - 1
-                linea_xml += Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre & " " & Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos & " \par "
+                linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos) & " \par "
             Next
         End If
         linea_xml += "</control_calidad_relacion>"
@@ -639,7 +639,7 @@ Public Class Frm_doc_loe2
         If Not Control_lista_axentes_otros_laboratorio.Elementos Is Nothing Then
             longitud = Control_lista_axentes_otros_laboratorio.Elementos.Length
             For i = 0 To longitud - 1
-                linea_xml += Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre & " " & Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos & " \par "
+                linea_xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos) & " \par "
             Next
         End If
         linea_xml += "</laboratorio_relacion>"

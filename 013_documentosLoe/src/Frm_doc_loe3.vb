@@ -347,18 +347,18 @@ Partial Public Class Frm_doc_loe3
             count = Control_lista_axentes_constructor.Elementos.Length()
             For i = 0 To count - 1
                 If count = 1 Then
-                    lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
-                    Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + _
+                    funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
                     If i = count - 1 Then ' si es el último
-                        lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
-                        Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                     ElseIf i = count - 2 Then ' si es el penultimo
-                        lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + _
+                            funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + _
+                            funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -371,18 +371,18 @@ Partial Public Class Frm_doc_loe3
             count2 = Control_lista_axentes_constructor.Elementos.Length()
             For i2 = 0 To count2 - 1
                 If count2 = 1 Then
-                    lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
-                    Control_lista_axentes_constructor.Elementos(i2).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.nombre) + " " + _
+                    funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.apellidos)
                 Else
                     If i2 = count2 - 1 Then ' si es el último
-                        lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
-                        Control_lista_axentes_constructor.Elementos(i2).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.apellidos)
                     ElseIf i2 = count2 - 2 Then ' si es el penultimo
-                        lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i2).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.nombre) + " " + _
+                            funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_constructor.Elementos(i2).axente.nombre + " " + _
-                            Control_lista_axentes_constructor.Elementos(i2).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.nombre) + " " + _
+                            funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i2).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -394,18 +394,18 @@ Partial Public Class Frm_doc_loe3
             k = Control_lista_axentes_cliente.Elementos.Length()
             For k2 = 0 To k - 1
                 If (k = 1) Then
-                    lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
-                    Control_lista_axentes_cliente.Elementos(k2).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.nombre) + " " + _
+                    funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.apellidos)
                 Else
                     If (k2 = k - 1) Then
-                        lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
-                        Control_lista_axentes_cliente.Elementos(k2).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.apellidos)
                     ElseIf (k2 = k - 2) Then
-                        lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
-                        Control_lista_axentes_cliente.Elementos(k2).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_cliente.Elementos(k2).axente.nombre + " " + _
-                        Control_lista_axentes_cliente.Elementos(k2).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(k2).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -430,18 +430,18 @@ Partial Public Class Frm_doc_loe3
             cx = Control_lista_axentes_proyectista.Elementos.Length()
             For jx = 0 To cx - 1
                 If (cx = 1) Then
-                    lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
-                    " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.nombre) + _
+                    " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos)
                 Else
                     If (jx = cx - 1) Then
-                        lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
-                        " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos)
                     ElseIf (jx = cx - 2) Then
-                        lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
-                             " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.nombre) + _
+                             " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_proyectista.Elementos(jx).axente.nombre + _
-                            " " + Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.nombre) + _
+                            " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(jx).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -454,18 +454,18 @@ Partial Public Class Frm_doc_loe3
             cr = Control_lista_axentes_director_de_obra.Elementos.Length()
             For jr = 0 To cr - 1
                 If (cr = 1) Then
-                    lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
-                    " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre) + _
+                    " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos)
                 Else
                     If (jr = cr - 1) Then
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos)
                     ElseIf (jr = cr - 2) Then
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -478,18 +478,18 @@ Partial Public Class Frm_doc_loe3
             cr_1 = Control_lista_axentes_director_ejec_obra.Elementos.Length()
             For jr = 0 To cr_1 - 1
                 If (cr_1 = 1) Then
-                    lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
-                    " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre) + _
+                    " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos)
                 Else
                     If (jr = cr_1 - 1) Then
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos)
                     ElseIf (jr = cr_1 - 2) Then
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre + _
-                        " " + Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -507,14 +507,14 @@ Partial Public Class Frm_doc_loe3
             cr_2 = Control_lista_axentes_director_de_obra.Elementos.Length()
             For jr = 0 To cr_2 - 1
                 If (cr_2 = 1) Then
-                    lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion)
                 Else
                     If (jr = cr_2 - 1) Then
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion)
                     ElseIf (jr = cr_2 - 2) Then
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(jr).axente.titulacion) + ", "
                     End If
                 End If
             Next
@@ -528,14 +528,14 @@ Partial Public Class Frm_doc_loe3
             cr_3 = Control_lista_axentes_director_ejec_obra.Elementos.Length()
             For jr = 0 To cr_3 - 1
                 If (cr_3 = 1) Then
-                    lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion)
                 Else
                     If (jr = cr_3 - 1) Then
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion)
                     ElseIf (jr = cr_3 - 2) Then
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(jr).axente.titulacion) + ", "
                     End If
                 End If
             Next
@@ -547,18 +547,18 @@ Partial Public Class Frm_doc_loe3
             kr = Control_lista_axentes_ent_promotora.Elementos.Length()
             For k2r = 0 To kr - 1
                 If (kr = 1) Then
-                    lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
-                   Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre) + " " + _
+                   funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos)
                 Else
                     If (k2r = kr - 1) Then
-                        lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
-                        Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos)
                     ElseIf (k2r = kr - 2) Then
-                        lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
-                        Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre + " " + _
-                        Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.nombre) + " " + _
+                        funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(k2r).axente.apellidos) + ", "
                     End If
                 End If
             Next
@@ -571,18 +571,18 @@ Partial Public Class Frm_doc_loe3
             nr = Control_lista_axentes_ent_constructora.Elementos.Length()
             For ir = 0 To nr - 1
                 If (nr = 1) Then
-                    lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
-                    " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos
+                    lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre) + _
+                    " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos)
                 Else
                     If (ir = nr - 1) Then
-                        lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
-                        " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos)
                     ElseIf (ir = nr - 2) Then
-                        lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
-                        " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        lista += Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre + _
-                        " " + Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos + ", "
+                        lista += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.nombre) + _
+                        " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(ir).axente.apellidos) + ", "
                     End If
                 End If
             Next

@@ -425,15 +425,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_constructor.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -449,15 +449,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_cliente.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -474,15 +474,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_constructor.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -497,15 +497,15 @@ Partial Public Class Frm_doc_loe4
 
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -521,8 +521,6 @@ Partial Public Class Frm_doc_loe4
         ' step used for the on-screen address.
         xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
         xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
-        ' Free text is concatenated into the markup as typed. If the finished file is not
-        ' well-formed, genera_rtf stops at xmlDoc.Load and shows the message.
         xml += "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
 
         'proyectista
@@ -531,15 +529,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_proyectista.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_proyectista.Elementos(i).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -554,15 +552,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -577,15 +575,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.titulacion) + ", "
                         End If
                     End If
                 End If
@@ -599,15 +597,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -620,15 +618,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.titulacion) + ", "
                         End If
                     End If
                 End If
@@ -644,15 +642,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_ent_promotora.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -665,15 +663,15 @@ Partial Public Class Frm_doc_loe4
             Dim n_elementos As Integer = Control_lista_axentes_ent_constructora.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
-                    xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
+                    xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos)
                 Else
                     If i = n_elementos - 1 Then
-                        xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos
+                        xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos)
                     Else
                         If i = n_elementos - 2 Then
-                            xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml += Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre + " " + Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos + ", "
+                            xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -689,7 +687,7 @@ Partial Public Class Frm_doc_loe4
             For i = 0 To n_elementos - 1
                 ' Each entry, the last one included, ends with " \par ". This gives one RTF
                 ' paragraph per agent in the generated document.
-                xml += Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos + " \par "
+                xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_constructor.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         xml += "</constructor_relacion>"
@@ -699,7 +697,7 @@ Partial Public Class Frm_doc_loe4
         If Not Control_lista_axentes_otros_subcontratista.Elementos Is Nothing Then
             Dim n_elementos As Integer = Control_lista_axentes_otros_subcontratista.Elementos.Length
             For i = 0 To n_elementos - 1
-                xml += Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos + " \par "
+                xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_subcontratista.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         xml += "</subcontrata_relacion>"
@@ -709,7 +707,7 @@ Partial Public Class Frm_doc_loe4
         If Not Control_lista_axentes_otros_suministrador.Elementos Is Nothing Then
             Dim n_elementos As Integer = Control_lista_axentes_otros_suministrador.Elementos.Length
             For i = 0 To n_elementos - 1
-                xml += Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos + " \par "
+                xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_suministrador.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         xml += "</suministrador_relacion>"
@@ -719,7 +717,7 @@ Partial Public Class Frm_doc_loe4
         If Not Control_lista_axentes_otros_entidad.Elementos Is Nothing Then
             Dim n_elementos As Integer = Control_lista_axentes_otros_entidad.Elementos.Length
             For i = 0 To n_elementos - 1
-                xml += Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos + " \par "
+                xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_entidad.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         xml += "</control_calidad_relacion>"
@@ -729,7 +727,7 @@ Partial Public Class Frm_doc_loe4
         If Not Control_lista_axentes_otros_laboratorio.Elementos Is Nothing Then
             Dim n_elementos As Integer = Control_lista_axentes_otros_laboratorio.Elementos.Length
             For i = 0 To n_elementos - 1
-                xml += Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre + " " + Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos + " \par "
+                xml += funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_otros_laboratorio.Elementos(i).axente.apellidos) + " \par "
             Next
         End If
         xml += "</laboratorio_relacion>"

@@ -306,14 +306,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_constructor.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -327,14 +327,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_constructor.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_constructor.Elementos(j).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -348,14 +348,14 @@ Public Class Frm_doc_loe5
             numero_agentes_perfil = Control_lista_axentes_cliente.Elementos.Length
             For j As Integer = 0 To numero_agentes_perfil - 1
                 If numero_agentes_perfil = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes_perfil - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes_perfil - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -382,14 +382,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_proyectista.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos + Control_lista_axentes_proyectista.Elementos(j).axente.nombre & " " & Control_lista_axentes_proyectista.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -403,14 +403,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_director_de_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -423,14 +423,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre & " " & Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -448,14 +448,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_director_de_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion
+                    linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion & ", "
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(j).axente.titulacion) & ", "
                     End If
                 End If
             Next
@@ -468,14 +468,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion
+                    linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos + Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion & ", "
+                        linha_nodos = linha_nodos + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(j).axente.titulacion) & ", "
                     End If
                 End If
             Next
@@ -488,14 +488,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_ent_promotora.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_promotora.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -508,14 +508,14 @@ Public Class Frm_doc_loe5
             numero_agentes = Control_lista_axentes_ent_constructora.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
-                    linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos
+                    linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos)
                 Else
                     If j = numero_agentes - 1 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos)
                     ElseIf j = numero_agentes - 2 Then
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        linha_nodos = linha_nodos & Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre & " " & Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos & ", "
+                        linha_nodos = linha_nodos & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.nombre) & " " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_ent_constructora.Elementos(j).axente.apellidos) & ", "
                     End If
                 End If
             Next

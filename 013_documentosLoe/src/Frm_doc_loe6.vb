@@ -347,14 +347,14 @@ Partial Public Class Frm_doc_loe6
             i1 = Me.Control_lista_axentes_constructor.Elementos.Length
             For i = 0 To i1 - 1
                 If i1 = 1 Then
-                    texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                 Else
                     If i = i1 - 1 Then
-                        texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                     ElseIf i = i1 - 2 Then
-                        texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_constructor.Elementos(i).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -366,14 +366,14 @@ Partial Public Class Frm_doc_loe6
             j = Me.Control_lista_axentes_cliente.Elementos.Length
             For k = 0 To j - 1
                 If j = 1 Then
-                    texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos)
                 Else
                     If k = j - 1 Then
-                        texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos)
                     ElseIf k = j - 2 Then
-                        texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(k).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -394,14 +394,14 @@ Partial Public Class Frm_doc_loe6
             l = Me.Control_lista_axentes_proyectista.Elementos.Length
             For m = 0 To l - 1
                 If l = 1 Then
-                    texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos)
                 Else
                     If m = l - 1 Then
-                        texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos)
                     ElseIf m = l - 2 Then
-                        texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_proyectista.Elementos(m).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -413,14 +413,14 @@ Partial Public Class Frm_doc_loe6
             n = Me.Control_lista_axentes_director_de_obra.Elementos.Length
             For o = 0 To n - 1
                 If n = 1 Then
-                    texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos)
                 Else
                     If o = n - 1 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos)
                     ElseIf o = n - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre & " " & Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(o).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -432,14 +432,14 @@ Partial Public Class Frm_doc_loe6
             p = Me.Control_lista_axentes_director_ejec_obra.Elementos.Length
             For q = 0 To p - 1
                 If p = 1 Then
-                    texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos)
                 Else
                     If q = p - 1 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos)
                     ElseIf q = p - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre & " " & Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(q).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -466,14 +466,14 @@ Partial Public Class Frm_doc_loe6
             x = Me.Control_lista_axentes_director_de_obra.Elementos.Length
             For y = 0 To x - 1
                 If x = 1 Then
-                    texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion)
                 Else
                     If y = x - 1 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion)
                     ElseIf y = x - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_de_obra.Elementos(y).axente.titulacion) & ", "
                     End If
                 End If
             Next
@@ -486,14 +486,14 @@ Partial Public Class Frm_doc_loe6
             w = Me.Control_lista_axentes_director_ejec_obra.Elementos.Length
             For v = 0 To w - 1
                 If w = 1 Then
-                    texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion)
                 Else
                     If v = w - 1 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion)
                     ElseIf v = w - 2 Then
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_director_ejec_obra.Elementos(v).axente.titulacion) & ", "
                     End If
                 End If
             Next
@@ -507,14 +507,14 @@ Partial Public Class Frm_doc_loe6
             z = Me.Control_lista_axentes_ent_promotora.Elementos.Length
             For i2 = 0 To z - 1
                 If z = 1 Then
-                    texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos)
                 Else
                     If i2 = z - 1 Then
-                        texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos)
                     ElseIf i2 = z - 2 Then
-                        texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre & " " & Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_promotora.Elementos(i2).axente.apellidos) & ", "
                     End If
                 End If
             Next
@@ -529,14 +529,14 @@ Partial Public Class Frm_doc_loe6
             r = Me.Control_lista_axentes_ent_constructora.Elementos.Length
             For s = 0 To r - 1
                 If r = 1 Then
-                    texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos
+                    texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos)
                 Else
                     If s = r - 1 Then
-                        texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos)
                     ElseIf s = r - 2 Then
-                        texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos & mostrar_mensaje("conjuncion_Y", False)
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos) & mostrar_mensaje("conjuncion_Y", False)
                     Else
-                        texto = texto & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre & " " & Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos & ", "
+                        texto = texto & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.nombre) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_ent_constructora.Elementos(s).axente.apellidos) & ", "
                     End If
                 End If
             Next

@@ -238,15 +238,15 @@ Partial Public Class Frm_doc_loe7
                 ' element empty. The single-item branch writes the same text as the last-item
                 ' branch.
                 If i = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.apellidos)
                 Else
                     If ii = i - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.apellidos)
                     Else
                         If ii = i - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_constructor.Elementos(ii).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(ii).axente.apellidos + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(ii).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -259,15 +259,15 @@ Partial Public Class Frm_doc_loe7
             ii2 = Control_lista_axentes_cliente.Elementos.Length
             For iii = 0 To ii2 - 1
                 If ii2 = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.apellidos)
                 Else
                     If iii = ii2 - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.apellidos)
                     Else
                         If iii = ii2 - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_cliente.Elementos(iii).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(iii).axente.apellidos + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(iii).axente.apellidos) + ", "
 
                         End If
                     End If
@@ -290,15 +290,15 @@ Partial Public Class Frm_doc_loe7
             v = Control_lista_axentes_proyectista.Elementos.Length
             For vi = 0 To v - 1
                 If v = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos)
                 Else
                     If vi = v - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos)
                     Else
                         If vi = v - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_proyectista.Elementos(vi).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(vi).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -311,15 +311,15 @@ Partial Public Class Frm_doc_loe7
             vii = Control_lista_axentes_director_de_obra.Elementos.Length
             For iv = 0 To vii - 1
                 If vii = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos)
                 Else
                     If iv = vii - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos)
                     Else
                         If iv = vii - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(iv).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -332,15 +332,15 @@ Partial Public Class Frm_doc_loe7
             iix = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For viii = 0 To iix - 1
                 If iix = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos)
                 Else
                     If viii = iix - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos)
                     Else
                         If viii = iix - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(viii).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -359,15 +359,15 @@ Partial Public Class Frm_doc_loe7
             xv = Control_lista_axentes_director_de_obra.Elementos.Length
             For xvi = 0 To xv - 1
                 If xv = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion)
                 Else
                     If xvi = xv - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion)
                     Else
                         If xvi = xv - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(xvi).axente.titulacion) + ", "
                         End If
                     End If
                 End If
@@ -380,15 +380,15 @@ Partial Public Class Frm_doc_loe7
             xvii = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For xv = 0 To xvii - 1
                 If xvii = 1 Then
-                    texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion
+                    texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion)
                 Else
                     If xv = xvii - 1 Then
-                        texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion
+                        texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion)
                     Else
                         If xv = xvii - 2 Then
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion + mostrar_mensaje("conjuncion_Y", False)
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            texto_xml = texto_xml + Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion + ", "
+                            texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(xv).axente.titulacion) + ", "
                         End If
                     End If
                 End If

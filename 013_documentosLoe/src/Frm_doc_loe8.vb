@@ -333,16 +333,16 @@ Public Class Frm_doc_loe8
             For i = 0 To num_elementos - 1
                 'contruimos la lista
                 If num_elementos = 1 Then
-                    xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                    xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
 
                 Else
                     If i = num_elementos - 1 Then
-                        xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
+                        xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos)
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml_string = xml_string + Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos + ", "
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -359,15 +359,15 @@ Public Class Frm_doc_loe8
             For i = 0 To num_elementos - 1
                 'contruimos la lista
                 If num_elementos = 1 Then
-                    xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                    xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                 Else
                     If i = num_elementos - 1 Then
-                        xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
+                        xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos)
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml_string = xml_string + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + ", "
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -386,15 +386,15 @@ Public Class Frm_doc_loe8
             For i = 0 To num_elementos - 1
                 'contruimos la lista
                 If num_elementos = 1 Then
-                    xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                    xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
                 Else
                     If i = num_elementos - 1 Then
-                        xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos
+                        xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos)
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml_string = xml_string + Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos + ", "
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If
@@ -408,15 +408,15 @@ Public Class Frm_doc_loe8
             For i = 0 To num_elementos - 1
                 'contruimos la lista
                 If num_elementos = 1 Then
-                    xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                    xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
                 Else
                     If i = num_elementos - 1 Then
-                        xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos
+                        xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos)
                     Else
                         If i = num_elementos - 2 Then
-                            xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                         Else
-                            xml_string = xml_string + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos + ", "
+                            xml_string = xml_string + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(i).axente.apellidos) + ", "
                         End If
                     End If
                 End If

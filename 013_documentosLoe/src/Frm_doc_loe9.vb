@@ -304,16 +304,16 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.apellidos)
 
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.apellidos)
 
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
 
                 Else
-                    xml = xml + Control_lista_axentes_constructor.Elementos(con).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(con).axente.apellidos + ", "
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_constructor.Elementos(con).axente.apellidos) + ", "
 
                 End If
             Next
@@ -329,16 +329,16 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.apellidos)
 
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.apellidos)
 
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
 
                 Else
-                    xml = xml + Control_lista_axentes_cliente.Elementos(con).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(con).axente.apellidos + ", "
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(con).axente.apellidos) + ", "
 
                 End If
             Next
@@ -363,13 +363,13 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                 Else
-                    xml = xml + Control_lista_axentes_proyectista.Elementos(con).axente.nombre + " " + Control_lista_axentes_proyectista.Elementos(con).axente.apellidos + ", "
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_proyectista.Elementos(con).axente.apellidos) + ", "
                 End If
             Next
         End If
@@ -384,13 +384,13 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                 Else
-                    xml = xml + Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos + ", "
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_de_obra.Elementos(con).axente.apellidos) + ", "
                 End If
             Next
         End If
@@ -405,13 +405,13 @@ Public Class Frm_doc_loe9
             Dim con As Integer
             For con = 0 To longitud - 1
                 If longitud = 1 Then
-                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 1) Then
-                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos)
                 ElseIf con = (longitud - 2) Then
-                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos + mostrar_mensaje("conjuncion_Y", False)
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos) + mostrar_mensaje("conjuncion_Y", False)
                 Else
-                    xml = xml + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre + " " + Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos + ", "
+                    xml = xml + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.nombre) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_director_ejec_obra.Elementos(con).axente.apellidos) + ", "
                 End If
             Next
         End If

@@ -9,10 +9,11 @@ Public Class documentosLoeTests
     Private ReadOnly reloxo As New Timer With {.Interval = 100}
 
     Public Sub New()
-        ' The acts warn of empty agent lists: the warning is accepted.
+        ' The acts warn of empty agent lists: the warning is accepted. A message box (a document not written) is closed, so the test fails rather than hangs.
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is Idiomas.Form_mensaxe Then CType(x, Idiomas.Form_mensaxe).btn_aceptar.PerformClick()
+                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then x.Close()
                                     Next
                                 End Sub
         reloxo.Start()
@@ -27,8 +28,8 @@ Public Class documentosLoeTests
     Public Sub Cada_acta_garda_a_sua_licenza_volve_cargala_e_o_seu_documento_a_leva()
         principal.Novo_proxecto("Obra recibida")
         Dim p As OleDb.OleDbConnection = principal.P()
-        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Antia', 'Castro Rei', '11111111H'), ('Breixo', 'Lago Pena', '22222222J')")
-        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Antia', 'Castro Rei', '11111111H'), ('Breixo', 'Lago Pena', '22222222J'), ('Pérez & Hijos', '<S.L.>', 'B3333333')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (3, 'Control_lista_axentes_cliente', 'Frm_doc_loe2')")
         ' Each act's title, as its template prints it.
         Dim titulos() As String = {"", "", "Acta de recepci\'f3n de edificio terminado}", "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n parcial de obras",
             "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n de edificio terminado. Para los casos", "Acta de recepci\'f3n para los supuestos", "Certificaci\'f3n liquidaci\'f3n de obra ejecutada}",
@@ -55,6 +56,8 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
+        ' An agent's "&" or "<" reaches the act's document too.
+        Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_esp_gen.rtf")))
         ' A typed "&" or "<" reaches the act's document.
         Dim rexeitada As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Programa.Control(rexeitada, "tb_licencia").Text = "L-6 & <B>"
