@@ -182,7 +182,7 @@ Public Class CTE_HETests
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' HE4 applies: the texts strung together for its general conditions and pumps keep their words apart (no "\parLa").
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_usuario", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si", "quavirix_componentes_valvulas_no", "quavirix_componentes_valvulas_seguridad_si"}
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si", "quavirix_componentes_valvulas_no", "quavirix_componentes_valvulas_seguridad_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text = "Criterios propios."
@@ -198,21 +198,26 @@ Public Class CTE_HETests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotMatch("\n(\s*\n){3}", Visualizado(principal, "DB_HE"))
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
-        Assert.Contains("{\b Condiciones generales}", documento)
         ' Each components answer prints its own statement, under its group's heading whatever the first answer: the pump's nominal
         ' flow with its materials answered No; the filling system's manual filling (its question asked on No to the automatic one).
         Assert.Contains("{\b Bombas.} El caudal nominal de la bomba es igual", documento)
         ' The valves' typed criteria (answered No) end their line, as the statements do.
         Assert.Contains("{\b V\'e1lvulas.} Criterios propios.\par Las v\'e1lvulas de seguridad", documento)
         Assert.Contains("{\b Sistema de llenado.} Se instala un sistema de llenado manual que permite llenar el circuito", documento)
-        ' Nothing typed in the user's general conditions or components: neither heading.
-        Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
         ' Saved and reopened, the window shows the typed criteria.
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.Equal("Criterios propios.", Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text)
+        ' The user's own texts instead: their heading, none of the component groups of the pages they skip, and nothing typed, neither of their headings.
+        CType(Programa.Control(f, "quavirix_DB_HE4_condiciones_componentes_usuario"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        Assert.Contains("{\b Condiciones generales}", documento)
+        Assert.DoesNotMatch("Bombas\.|V\\'e1lvulas\.|Sistema de llenado\.|Sistema el\\'e9ctrico", documento)
+        Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
     End Sub
 
     <Fact>
