@@ -202,11 +202,12 @@ Partial Public Class funciones
             consulta = "UPDATE " & taboa_materiais(cte) & " SET en_norma = " & material.en_norma.ToString _
                     & " ,conductividad= '" & material.conductividade & "'" _
                     & ",resistividad= '" & Replace(material.resistividade, "'", "''") & "', color= " & material.cor.ToArgb _
+                    & ",tipo_material= '" & Replace(material.tipo_material, "'", "''") & "'" _
                     & " WHERE nombre= '" & Replace(material.nome, "'", "''") & "'"
         Else
-            consulta = "INSERT INTO " & taboa_materiais(cte) & " (nombre,en_norma,conductividad,resistividad,color) "
+            consulta = "INSERT INTO " & taboa_materiais(cte) & " (nombre,en_norma,conductividad,resistividad,color,tipo_material) "
             consulta &= " VALUES ('" & Replace(material.nome, "'", "''") & "'," & material.en_norma & ",'" & material.conductividade _
-                      & "','" & Replace(material.resistividade, "'", "''") & "'," & material.cor.ToArgb() & ")"
+                      & "','" & Replace(material.resistividade, "'", "''") & "'," & material.cor.ToArgb() & ",'" & Replace(material.tipo_material, "'", "''") & "')"
         End If
         ' This overwrites any lookup error, so only the write decides the result.
         error_descripcion = acceso.ejecuta_actualizacion(consulta)

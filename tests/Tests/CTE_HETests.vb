@@ -314,10 +314,17 @@ Public Class CTE_HETests
                 Next
                 CType(Programa.Control(materiais, "btn_nuevo"), Button).PerformClick()
                 CType(Programa.Control(materiais, "btn_guardar"), Button).PerformClick()
+                ' A new material typed under the first type, the emptied one.
+                CType(Programa.Control(materiais, "ccf_tipo_material"), ComboBox).SelectedIndex = 0
+                CType(Programa.Control(materiais, "btn_nuevo"), Button).PerformClick()
+                Programa.Control(materiais, "txt_nombre_material").Text = "Bloque proba"
+                CType(Programa.Control(materiais, "btn_guardar"), Button).PerformClick()
             End Sub,
             Sub(materiais) materiais.Close())
         Assert.Equal({"Lá proba", "", "Lá proba"}, nomes.ToArray())
         Assert.Equal({"Falta el nombre del material"}, avisos.ToArray())
+        ' Saved under its type.
+        Assert.Equal("Fabricas", BD_temporal.Ler(principal.xeral, "SELECT Tipo_Material FROM Materiales_nuevos WHERE Nombre = 'Bloque proba'").Rows(0)(0).ToString())
     End Sub
 
     ''' <summary>An enclosure of one layer: 24 cm of a material of conductivity 0.6, in another project.</summary>
