@@ -331,6 +331,8 @@ Partial Public Class frm_xestion_peches_CTE
     ''' </summary>
     Private Sub btn_agregar_peche_obra_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_agregar_peche_obra.Click
         Dim f As New Form_Importar_Peches_o_estudo_CTE(conexionP, conexionG)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         f.ShowDialog(Me)
         f.Dispose()
         cargar_peches_da_bd()

@@ -262,6 +262,9 @@ Public Class CTE_HETests
         Dim titulo As String = Nothing
         Dim calculadora As String = Nothing
         Dim condutividade As String = Nothing
+        Dim engadir As String = Nothing
+        ' A closure of the study, to import.
+        BD_temporal.Executar(principal.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro do estudo', '1.75', 0, '', '0.04', '0.13', 0)")
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
             Sub(xestion)
                 titulo = xestion.Text
@@ -284,12 +287,19 @@ Public Class CTE_HETests
                 CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
             End Sub,
             Sub(datos) Programa.Clic(Programa.Control(datos, "Boton_color1")),
+            Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
+            Sub(importar)
+                engadir = Programa.Control(importar, "btn_engadir").Text
+                importar.Close()
+            End Sub,
             Sub(xestion) xestion.Close())
         Assert.Empty(avisos)
         ' In Galician, with the works' ending.
         Assert.Equal("Xestión dos cerramentos (obra)", titulo)
         Assert.Equal("Cálculo Térmico dos cerramentos", calculadora)
         Assert.StartsWith("Coef. Condutividade:", condutividade)
+        ' Its import from the study too.
+        Assert.Equal("Engadir >>>", engadir)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
         Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
         Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)
