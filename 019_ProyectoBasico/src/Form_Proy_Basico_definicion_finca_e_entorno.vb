@@ -375,11 +375,11 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
         texto_xml = texto_xml & mostrar_mensaje("texto_lindes_14", False, MsgBoxStyle.Information, "") & Me.tb_superficie_parcela.Text & " \par \par "
 
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_02", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_N.Text) _
+        If Me.tb_linde_N.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_02", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_N.Text) _
         & textos_lindes(ck_norte_1.Checked, ck_norte_2.Checked, ck_norte_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_norte_otros.Text)) & " \par"
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_03", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_S.Text) & textos_lindes(ck_sur_1.Checked, ck_sur_2.Checked, ck_sur_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_sur_otros.Text)) & " \par"
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_04", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_E.Text) & textos_lindes(ck_este_1.Checked, ck_este_2.Checked, ck_este_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_este_otros.Text)) & " \par"
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_05", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_O.Text) & textos_lindes(ck_oeste_1.Checked, ck_oeste_2.Checked, ck_oeste_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_oeste_otros.Text)) & " \par"
+        If Me.tb_linde_S.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_03", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_S.Text) & textos_lindes(ck_sur_1.Checked, ck_sur_2.Checked, ck_sur_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_sur_otros.Text)) & " \par"
+        If Me.tb_linde_E.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_04", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_E.Text) & textos_lindes(ck_este_1.Checked, ck_este_2.Checked, ck_este_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_este_otros.Text)) & " \par"
+        If Me.tb_linde_O.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_05", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_O.Text) & textos_lindes(ck_oeste_1.Checked, ck_oeste_2.Checked, ck_oeste_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_oeste_otros.Text)) & " \par"
 
         texto_xml = texto_xml & " </lindes>"
 

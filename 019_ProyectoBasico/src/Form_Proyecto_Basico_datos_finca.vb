@@ -352,10 +352,10 @@ Public Class Form_Proyecto_Basico_datos_finca
                 linea = linea + "<lindes> " + funciones.funciones.FixNull(oDataSetTextos.Tables(0).Rows(0).Item("lindes"))
                 ' \tab and \par are RTF control words carried inside the XML text, giving one line
                 ' per boundary in the order north, south, east, west.
-                linea = linea & "\tab NORTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_N.Text) & textos_lindes(Me.ck_norte_1.Checked, Me.ck_norte_2.Checked, Me.ck_norte_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_norte_otros.Text)) & " \par"
-                linea = linea & "\tab SUR:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_S.Text) & textos_lindes(Me.ck_sur_1.Checked, Me.ck_sur_2.Checked, Me.ck_sur_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_sur_otros.Text)) & " \par"
-                linea = linea & "\tab ESTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_E.Text) & textos_lindes(Me.ck_este_1.Checked, Me.ck_este_2.Checked, Me.ck_este_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_este_otros.Text)) & " \par"
-                linea = linea & "\tab OESTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_O.Text) & textos_lindes(Me.ck_oeste_1.Checked, Me.ck_oeste_2.Checked, Me.ck_oeste_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_oeste_otros.Text)) & " \par"
+                If tb_linde_N.Text <> "" Then linea = linea & "\tab NORTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_N.Text) & textos_lindes(Me.ck_norte_1.Checked, Me.ck_norte_2.Checked, Me.ck_norte_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_norte_otros.Text)) & " \par"
+                If tb_linde_S.Text <> "" Then linea = linea & "\tab SUR:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_S.Text) & textos_lindes(Me.ck_sur_1.Checked, Me.ck_sur_2.Checked, Me.ck_sur_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_sur_otros.Text)) & " \par"
+                If tb_linde_E.Text <> "" Then linea = linea & "\tab ESTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_E.Text) & textos_lindes(Me.ck_este_1.Checked, Me.ck_este_2.Checked, Me.ck_este_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_este_otros.Text)) & " \par"
+                If tb_linde_O.Text <> "" Then linea = linea & "\tab OESTE:" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_linde_O.Text) & textos_lindes(Me.ck_oeste_1.Checked, Me.ck_oeste_2.Checked, Me.ck_oeste_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_oeste_otros.Text)) & " \par"
                 linea = linea + "</lindes>"
             End If
         End If

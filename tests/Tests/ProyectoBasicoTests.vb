@@ -126,6 +126,9 @@ Public Class ProyectoBasicoTests
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
         Assert.InRange(documento.IndexOf("\b Datos de la finca y entorno f\'edsico", StringComparison.OrdinalIgnoreCase), 0, orde(0))
+        ' The south boundary was left blank: no label without its text, and the empty orientation and area leave no empty line.
+        Assert.DoesNotContain("Linda al sur con", documento)
+        Assert.Matches("Rectangular\s*\\par\s*Topograf", documento)
     End Sub
 
     <Fact>
@@ -160,6 +163,8 @@ Public Class ProyectoBasicoTests
         documento = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
         Assert.DoesNotContain("Topograf\'eda:", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
+        ' The east and west boundaries were left blank: their labels are not printed, and the emptied topography leaves no empty line.
+        Assert.Matches("(?i)SUR:Rego do Mu\\'ed\\'f1o\s*\\par\s*\\par\s*Orientaci", documento)
     End Sub
 
     ''' <summary>
