@@ -278,7 +278,7 @@ Public Class Form_Proyecto_Basico_antecendentes
             cadena_informe = cadena_informe & "<parcelacion_previa>" & IdiomasUtilidades.leer_arquivo_resx("Proy_basico_antecedentes_parcelacion_no", idiomaToInt, "textos_xml", False) & "</parcelacion_previa>"
         ElseIf Me.Quavirix_01_Si.Checked = True Then
             cadena_informe = cadena_informe & "<parcelacion_previa>" & IdiomasUtilidades.leer_arquivo_resx("Proy_basico_antecedentes_parcelacion_si", idiomaToInt, "textos_xml", False) & "</parcelacion_previa>"
-            cadena_informe = cadena_informe & "<num_parcelacion>" & Me.tb_parcelacion.Text & "</num_parcelacion>"
+            cadena_informe = cadena_informe & "<num_parcelacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_parcelacion.Text) & "</num_parcelacion>"
             ' The month index is Month - 1 because meses is zero-based. For example, 5 March 2010
             ' in Spanish becomes "5 de Marzo de 2010".
             cadena_informe = cadena_informe & "<fecha_plan>" & Me.Date_aprobacion.Value.Day.ToString _
@@ -305,7 +305,7 @@ Public Class Form_Proyecto_Basico_antecendentes
                         ' @data_reforma! is blanked and the licence date is appended after the
                         ' text. A text ending "…licencia de fecha " becomes "…licencia de fecha 5
                         ' de Marzo de 2010".
-                        texto_rtf_obras_amp = Replace(texto_rtf_obras_amp, "@arquitecto_reforma!", Me.tb_arq_reforma.Text)
+                        texto_rtf_obras_amp = Replace(texto_rtf_obras_amp, "@arquitecto_reforma!", Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_arq_reforma.Text))
                         texto_rtf_obras_amp = Replace(texto_rtf_obras_amp, "@data_reforma!", "")
 
 

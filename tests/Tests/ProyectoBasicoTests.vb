@@ -363,21 +363,22 @@ Public Class ProyectoBasicoTests
         CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
         Caixa(f, "tb_parcelacion").Text = "P-12"
         CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked = True
-        Caixa(f, "tb_arq_reforma").Text = "Ana Pena"
+        Caixa(f, "tb_arq_reforma").Text = "Ana Pena & Souto"
         Texto(f, "TextControl_011").Text = "Vivenda de 1960"
-        Premer(f, "btn_grabar_datos")
+        ' A typed "&" is text, not XML markup: saving shows no message.
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_antecedentes")
         Assert.Equal("P-12", Caixa(f, "tb_parcelacion").Text)
         Assert.True(CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked)
-        Assert.Equal("Ana Pena", Caixa(f, "tb_arq_reforma").Text)
+        Assert.Equal("Ana Pena & Souto", Caixa(f, "tb_arq_reforma").Text)
         Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
         Visualizado(f, "Button_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         ' Each value under the window's caption.
         Assert.Contains("Parcelaci\'F3n previa con licencia n\'BA: P-12", documento)
         Assert.Matches("Plan parcial aprobado con fecha: \d+ de \w+ de \d{4}", documento)
-        Assert.Matches("Arquitecto de la obra inicial: Ana Pena, fecha de la licencia: \d+ de \w+ de \d{4}", documento)
+        Assert.Matches("Arquitecto de la obra inicial: Ana Pena & Souto, fecha de la licencia: \d+ de \w+ de \d{4}", documento)
         Assert.Contains("Vivenda de 1960", documento)
         Assert.Matches("\\b Antecedentes\s*\\par", documento)
         ' With no parcelling and no earlier works their marks stay unwritten and leave no empty lines.
