@@ -165,6 +165,12 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
         ' The east and west boundaries were left blank: their labels are not printed, and the emptied topography leaves no empty line.
         Assert.Matches("(?i)SUR:Rego do Mu\\'ed\\'f1o\s*\\par\s*\\par\s*Orientaci", documento)
+        ' In Galician a typed east boundary prints under the Galician label.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+        Caixa(f, "tb_linde_E").Text = "Camiño vello"
+        Premer(f, "btn_grabar_datos")
+        Assert.Contains("LESTE:Cami", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
     End Sub
 
     ''' <summary>
