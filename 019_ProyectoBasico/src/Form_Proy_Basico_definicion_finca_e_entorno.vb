@@ -371,9 +371,9 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
         texto_xml = texto_xml & "<lindes> "
 
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_15", False, MsgBoxStyle.Information, "")
+        If Me.tb_superficie_parcela.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_15", False, MsgBoxStyle.Information, "")
 
-        texto_xml = texto_xml & mostrar_mensaje("texto_lindes_14", False, MsgBoxStyle.Information, "") & Me.tb_superficie_parcela.Text & " \par \par "
+        If Me.tb_superficie_parcela.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_14", False, MsgBoxStyle.Information, "") & Me.tb_superficie_parcela.Text & " \par \par "
 
         If Me.tb_linde_N.Text <> "" Then texto_xml = texto_xml & mostrar_mensaje("texto_lindes_02", False, MsgBoxStyle.Information, "") & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_linde_N.Text) _
         & textos_lindes(ck_norte_1.Checked, ck_norte_2.Checked, ck_norte_3.Checked, Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_norte_otros.Text)) & " \par"

@@ -348,7 +348,7 @@ Public Class Form_Proyecto_Basico_datos_finca
 
                 End If
 
-                linea = linea + "<superficie_parcela>" + Replace(funciones.funciones.FixNull(oDataSetTextos.Tables(0).Rows(0).Item("superficie_parcela")), "@superficie_parcela!", tb_superficie_parcela.Text) + "</superficie_parcela>"
+                If tb_superficie_parcela.Text <> "" Then linea = linea + "<superficie_parcela>" + Replace(funciones.funciones.FixNull(oDataSetTextos.Tables(0).Rows(0).Item("superficie_parcela")), "@superficie_parcela!", tb_superficie_parcela.Text) + "</superficie_parcela>"
                 linea = linea + "<lindes> " + funciones.funciones.FixNull(oDataSetTextos.Tables(0).Rows(0).Item("lindes"))
                 ' \tab and \par are RTF control words carried inside the XML text, giving one line
                 ' per boundary in the order north, south, east, west.

@@ -129,6 +129,10 @@ Public Class ProyectoBasicoTests
         ' The south boundary was left blank: no label without its text, and the empty orientation and area leave no empty line.
         Assert.DoesNotContain("Linda al sur con", documento)
         Assert.Matches("Rectangular\s*\\par\s*Topograf", documento)
+        ' With the plot's area emptied, its sentence is not printed.
+        Caixa(f, "tb_superficie_parcela").Text = ""
+        Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
+        Assert.DoesNotContain("La superficie de la parcela", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno"))
     End Sub
 
     <Fact>
@@ -169,8 +173,12 @@ Public Class ProyectoBasicoTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
         Caixa(f, "tb_linde_E").Text = "Camiño vello"
+        ' The plot's area emptied: its label is not printed.
+        Caixa(f, "tb_superficie_parcela").Text = ""
         Premer(f, "btn_grabar_datos")
-        Assert.Contains("LESTE:Cami", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
+        documento = Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf")
+        Assert.Contains("LESTE:Cami", documento)
+        Assert.DoesNotContain("Superficie:", documento)
     End Sub
 
     ''' <summary>
