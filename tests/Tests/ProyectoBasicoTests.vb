@@ -126,6 +126,13 @@ Public Class ProyectoBasicoTests
         Dim orde As Integer() = {"Situaci\'f3n:", "Solar en esquina", "Forma:", "Rectangular", "La superficie de la parcela, en metros cuadrados, es de 850,5", "Linda al norte con Cami", "Linda al oeste con Parcela 14"}.Select(Function(t) documento.IndexOf(t, StringComparison.OrdinalIgnoreCase)).ToArray()
         Assert.True(orde(0) > -1 AndAlso orde.SequenceEqual(orde.OrderBy(Function(i) i)), String.Join(",", orde))
         Assert.InRange(documento.IndexOf("\b Datos de la finca y entorno f\'edsico", StringComparison.OrdinalIgnoreCase), 0, orde(0))
+        ' The south boundary was left blank: no label without its text, and the empty orientation and area leave no empty line.
+        Assert.DoesNotContain("Linda al sur con", documento)
+        Assert.Matches("Rectangular\s*\\par\s*Topograf", documento)
+        ' With the plot's area emptied, its sentence is not printed.
+        Caixa(f, "tb_superficie_parcela").Text = ""
+        Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
+        Assert.DoesNotContain("La superficie de la parcela", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno"))
     End Sub
 
     <Fact>
@@ -160,6 +167,18 @@ Public Class ProyectoBasicoTests
         documento = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
         Assert.DoesNotContain("Topograf\'eda:", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Matches("(?is)Orientaci\\'f3n:.*Fachada principal", documento)
+        ' The east and west boundaries were left blank: their labels are not printed, and the emptied topography leaves no empty line.
+        Assert.Matches("(?i)SUR:Rego do Mu\\'ed\\'f1o\s*\\par\s*\\par\s*Orientaci", documento)
+        ' In Galician a typed east boundary prints under the Galician label.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+        Caixa(f, "tb_linde_E").Text = "Camiño vello"
+        ' The plot's area emptied: its label is not printed.
+        Caixa(f, "tb_superficie_parcela").Text = ""
+        Premer(f, "btn_grabar_datos")
+        documento = Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf")
+        Assert.Contains("LESTE:Cami", documento)
+        Assert.DoesNotContain("Superficie:", documento)
     End Sub
 
     ''' <summary>
@@ -358,21 +377,22 @@ Public Class ProyectoBasicoTests
         CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
         Caixa(f, "tb_parcelacion").Text = "P-12"
         CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked = True
-        Caixa(f, "tb_arq_reforma").Text = "Ana Pena"
+        Caixa(f, "tb_arq_reforma").Text = "Ana Pena & Souto"
         Texto(f, "TextControl_011").Text = "Vivenda de 1960"
-        Premer(f, "btn_grabar_datos")
+        ' A typed "&" is text, not XML markup: saving shows no message.
+        Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_antecedentes")
         Assert.Equal("P-12", Caixa(f, "tb_parcelacion").Text)
         Assert.True(CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked)
-        Assert.Equal("Ana Pena", Caixa(f, "tb_arq_reforma").Text)
+        Assert.Equal("Ana Pena & Souto", Caixa(f, "tb_arq_reforma").Text)
         Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
         Visualizado(f, "Button_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
         ' Each value under the window's caption.
         Assert.Contains("Parcelaci\'F3n previa con licencia n\'BA: P-12", documento)
         Assert.Matches("Plan parcial aprobado con fecha: \d+ de \w+ de \d{4}", documento)
-        Assert.Matches("Arquitecto de la obra inicial: Ana Pena, fecha de la licencia: \d+ de \w+ de \d{4}", documento)
+        Assert.Matches("Arquitecto de la obra inicial: Ana Pena & Souto, fecha de la licencia: \d+ de \w+ de \d{4}", documento)
         Assert.Contains("Vivenda de 1960", documento)
         Assert.Matches("\\b Antecedentes\s*\\par", documento)
         ' With no parcelling and no earlier works their marks stay unwritten and leave no empty lines.
