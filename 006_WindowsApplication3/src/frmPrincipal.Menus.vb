@@ -537,7 +537,7 @@ Partial Public Class frmPrincipal
             Case "sustentacion_edificio"
                 abrir_capitulo(New Proyecto_Basico.Form_Proy_Basico_sustentacion_do_edificio, opcion)
             Case "CPI"
-                abrir_capitulo(New Instalaciones.frm_instal_cpi(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_cpi(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "justificativa_DB_SI", "DB_SI_S1", "DB_SI_S2", "DB_SI_S3", "DB_SI_S4", "DB_SI_S5", "DB_SI_S6"
                 If Formulario_DB_SI Is Nothing Then
                     Formulario_DB_SI = New CTE.Form_Codigo_Tecnico_DB_SI
@@ -545,17 +545,17 @@ Partial Public Class frmPrincipal
                 End If
                 abrir_capitulo(Formulario_DB_SI, opcion)
             Case "Agua_fria"
-                abrir_capitulo(New Instalaciones.frm_instal_aguaf(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_aguaf(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Agua_caliente"
-                abrir_capitulo(New Instalaciones.frm_instal_aguacalsan(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_aguacalsan(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Saneamiento"
-                abrir_capitulo(New Instalaciones.frm_instal_saneamiento(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_saneamiento(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Electricidad"
-                abrir_capitulo(New Instalaciones.frm_instal_electricidad(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_electricidad(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Telecomunicaciones"
-                abrir_capitulo(New Instalaciones.frm_instal_teleco(id_proyecto), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_teleco(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Calefaccion_CTE"
-                abrir_capitulo(New Instalaciones.frm_instal_calefaccion_CTE(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT), opcion)
+                abrir_capitulo(New Instalaciones.frm_instal_calefaccion_CTE(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT) With {.ubicacion = ubicacion}, opcion)
             Case "Calefaccion"
                 abrir_capitulo(New Proyecto_ejecucion.Form_instal_calefaccion_CT79(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT), opcion)
             Case "sistema_estructural_cte"
