@@ -554,8 +554,8 @@ Public Class frm_instal_aguacalsan
             Next
             cadena_xml &= xml_aparatos()
             cadena_xml = cadena_xml & "<ubicacion_proyecto>" & _
-                        Me.ubicacion & "</ubicacion_proyecto>" & _
-                        "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+                        Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</ubicacion_proyecto>" & _
+                        "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
         End If
         archivo = New System.IO.StreamWriter(ruta_proyecto & directoriorelativo & "\" & ficherortf_word & ".xml", False, System.Text.Encoding.UTF8)
 
@@ -649,9 +649,9 @@ Public Class frm_instal_aguacalsan
         Dim xml As String = ""
         For n = 0 To ArrayAparatos.Length - 1
             xml &= "<Aparatos>"
-            xml = xml & "<Aparato>" & ArrayAparatos(n).aparato.Text & "</Aparato>"
+            xml = xml & "<Aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ArrayAparatos(n).aparato.Text) & "</Aparato>"
             xml = xml & "<Caudal>" & ArrayAparatos(n).caudal.Text & "</Caudal>"
-            xml = xml & "<Ubicacion>" & ArrayAparatos(n).ubicacion.Text & "</Ubicacion>"
+            xml = xml & "<Ubicacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ArrayAparatos(n).ubicacion.Text) & "</Ubicacion>"
             xml &= "</Aparatos>"
         Next
         Return xml
@@ -693,7 +693,7 @@ Public Class frm_instal_aguacalsan
         If ds.Tables(0).Rows.Count > 0 Then
             valor_dev = ds.Tables(0).Rows(0)("valor")
         End If
-        Dim elemento_xml As String = "<" & nombre & ">" & valor_dev & "</" & nombre & ">"
+        Dim elemento_xml As String = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor_dev) & "</" & nombre & ">"
         Return elemento_xml
     End Function
 

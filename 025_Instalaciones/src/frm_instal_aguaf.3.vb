@@ -209,7 +209,7 @@ Partial Public Class frm_instal_aguaf
 
                 texto_campo = Me.tex_box_estaticos(contador_3).textbox.Text
 
-                str_xml = str_xml & "<" & nombre_campo & ">" & texto_campo & "</" & nombre_campo & ">"
+                str_xml = str_xml & "<" & nombre_campo & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(texto_campo) & "</" & nombre_campo & ">"
 
             Next
 
@@ -239,11 +239,11 @@ Partial Public Class frm_instal_aguaf
 
             str_xml = str_xml & "<suma_caudales_vivienda>" & suma_caudales.ToString & "</suma_caudales_vivienda>"
 
-            str_xml = str_xml & "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto><promotor_proyecto>" & Me.cargar_promotores & "</promotor_proyecto>"
+            str_xml = str_xml & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto><promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.cargar_promotores) & "</promotor_proyecto>"
 
             str_xml = str_xml & "<caudal_aparato>" & Me.TextBoxCaudal_aparato.Text & "</caudal_aparato>"
 
-            str_xml = str_xml & "<nombre_aparato>" & Me.ubicacion & "</nombre_aparato>"
+            str_xml = str_xml & "<nombre_aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</nombre_aparato>"
 
 
         ElseIf (Me.Quavirix_01_texto.Checked) Then
@@ -389,7 +389,7 @@ Partial Public Class frm_instal_aguaf
             cadena_valor = ds.Tables(0).Rows(0).Item("valor")
         End If
 
-        salida = "<" & nombre & ">" & cadena_valor & "</" & nombre & ">"
+        salida = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cadena_valor) & "</" & nombre & ">"
 
         Return salida
 
@@ -840,9 +840,9 @@ Partial Public Class frm_instal_aguaf
             ' and the location label as shown.
             cadena = cadena & "<Aparatos>"
 
-            cadena = cadena & "<Aparato>" & Me.ArrayAparatos(contador).aparato.Text & "</Aparato>"
+            cadena = cadena & "<Aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ArrayAparatos(contador).aparato.Text) & "</Aparato>"
             cadena = cadena & "<Caudal>" & Me.ArrayAparatos(contador).caudal.Text & "</Caudal>"
-            cadena = cadena & "<Ubicacion>" & Me.ArrayAparatos(contador).ubicacion.Text & "</Ubicacion>"
+            cadena = cadena & "<Ubicacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ArrayAparatos(contador).ubicacion.Text) & "</Ubicacion>"
 
             cadena = cadena & "</Aparatos>"
 

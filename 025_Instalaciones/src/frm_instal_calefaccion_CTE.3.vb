@@ -38,7 +38,7 @@ Partial Public Class frm_instal_calefaccion_CTE
             'cerramientos
             cad_xml &= XML_Cerramientos("Ins_Cal_Cer_Tab_CTE", "Cerramientos")
             cad_xml &= XML_Locales2("Ins_Cal_Loc_Tab_CTE", "Locales_emisor")
-            cad_xml &= "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto>" & "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+            cad_xml &= "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto>" & "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
 
             cad_xml &= "<superficie_util>" & lb_sup_util.Text & "</superficie_util>" & "<superficie_construida>" & lb_sup_construida.Text & "</superficie_construida>"
             cad_xml &= xml_desc_peches()

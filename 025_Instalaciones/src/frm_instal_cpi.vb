@@ -387,8 +387,8 @@ Public Class frm_instal_cpi
             For contador = 0 To paneles_control.Length - 1
                 texto_memoria = texto_memoria & clase_xml.xml_panel(paneles_control(contador).panel, paneles_control(contador).tabla)
             Next
-            texto_memoria = texto_memoria & "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto>"
-            texto_memoria = texto_memoria & "<promotor_proyecto>" & Me.cargar_promotores & "</promotor_proyecto>"
+            texto_memoria = texto_memoria & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto>"
+            texto_memoria = texto_memoria & "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.cargar_promotores) & "</promotor_proyecto>"
             texto_memoria = texto_memoria & "<sup_construida>" & lb_sup_construida.Text & " </sup_construida>" & _
             "<sup_util>" & lb_sup_util.Text & " </sup_util>"
 

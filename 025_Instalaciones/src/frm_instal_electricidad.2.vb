@@ -435,8 +435,8 @@ Partial Public Class frm_instal_electricidad
             valor_s = CStr(OData_set.Tables(0).Rows(0).Item("valor"))
         End If
         ' With no value row, valor_s is Nothing, which concatenates as empty and gives
-        ' <nombre></nombre>. The value goes into the element as stored.
-        XML = "<" & nombre & ">" & valor_s & "</" & nombre & ">"
+        ' <nombre></nombre>. The value goes into the element escaped.
+        XML = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor_s) & "</" & nombre & ">"
         xml_valores = XML
     End Function
 

@@ -224,8 +224,8 @@ Partial Public Class frm_instal_electricidad
 
             nombre_xml_documento &= xml_conductores()
 
-            nombre_xml_documento &= "<ubicacion_proyecto>" & Me.ubicacion & "</ubicacion_proyecto>" & _
-                                     "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+            nombre_xml_documento &= "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</ubicacion_proyecto>" & _
+                                     "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
         End If
 
         Dim oWrite As IO.StreamWriter

@@ -327,8 +327,8 @@ Handles Lkl_Anterior.LinkClicked
             For i = 0 To paneles_control.Length - 1
                 info_txt &= clase_xml.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
             Next
-            info_txt &= "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto>" & _
-                        "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+            info_txt &= "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto>" & _
+                        "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
 
         End If
         ' The file is overwritten on each run and refers to a stylesheet with the same base name

@@ -424,15 +424,15 @@ Public Class frm_instal_teleco
         ElseIf Quavirix_01_asistencia.Checked Then
             ' str_datos starts as Nothing, which & treats as an empty string. If neither option is
             ' checked, the file gets an empty informe element.
-            str_datos = str_datos & tablas_numero_viviendas(num_viviendas)
+            str_datos = str_datos & tablas_numero_viviendas(CInt(Val(Tb_num_viviendas.Text)))
             Dim i As Integer
             For i = 0 To paneles_control.Length - 1
                 ' Fragments are written in paneles_control order, after the viviendas tags.
                 str_datos = str_datos & f_xml.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
             Next
 
-            str_datos = str_datos & "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto>" & _
-                                    "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+            str_datos = str_datos & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto>" & _
+                                    "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
 
         End If
 

@@ -160,10 +160,12 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Texto(f).Text)
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
-        ' Assisted, the document has its title and the entrance box's size under its label, and no text mark.
+        ' Assisted, the document has its title, the work's location and the entrance box's size, each under its label,
+        ' and no text mark.
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("{\b Instalaci\'f3n de telecomunicaciones}\par\par", Documento("instal_teleco"))
+        Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_teleco"))
         Assert.Contains("Dimensiones de la arqueta de entrada (mm): 600x600x800\par", Documento("instal_teleco"))
         Assert.DoesNotContain("mem_texto_rtf_mem", Documento("instal_teleco"))
         ' In Galician the window speaks Galician.
@@ -219,9 +221,10 @@ Public Class InstalacionesTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel7")
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
-        Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo"
+        Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
         Dim xerado As String = Documento("instal_aguaf")
+        Assert.Contains("Entidad propietaria de la red urbana: Augas de Lugo & C\'eda\par", xerado)
         Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
         Assert.Contains("Fregadero\cell\pard\intbl 0,2\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,1\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
@@ -230,7 +233,7 @@ Public Class InstalacionesTests
         Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
-        Assert.Equal("Augas de Lugo", Programa.Control(f, "TextBoxEntidad").Text)
+        Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
     End Sub
 
     <Fact>
