@@ -184,6 +184,15 @@ Public Class ProgramaTests
         Assert.IsType(Of CTE.Form_DB_HR)(f.m_frm_actual)
         Premer(f.ofrm_menu_proyecto_ejec, "Lkl_PGCTE")
         Assert.IsType(Of Proyecto_ejecucion.Form_proy_ejec_PGCTE)(f.m_frm_actual)
+        ' Galicia's acoustic justification prints its title, the zone chosen (the others not) and each answer beside its question.
+        Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel29")
+        Dim acustica As Form = f.m_frm_actual
+        CType(Control(acustica, "rbtn_2"), RadioButton).Checked = True
+        CType(Control(acustica, "CheckBox1"), CheckBox).Checked = True
+        CType(Control(acustica, "Button1"), Button).PerformClick()
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "contaminacion_acus_regulacion_esp_gen.rtf"))
+        Assert.Matches("(?s)Justificaci\\'f3n ac\\'fastica Galicia}.*intbl Moderada sensibilidad: viviendas.*\(NBE-CA-88\)\?\\cell\\pard\\intbl CUMPLE\\cell.*intbl NO CUMPLE\\cell", documento)
+        Assert.DoesNotContain("Alta sensibilidad", documento)
     End Sub
 
     <Fact>
