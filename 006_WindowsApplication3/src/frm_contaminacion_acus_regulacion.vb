@@ -58,7 +58,7 @@ Partial Public Class frm_contaminacion_acus_regulacion
         resultado_A3 = poner_valor(Me.rbtn_3.Checked, resultado_A3, Nothing)
         resultado_A4 = poner_valor(Me.rbtn_4.Checked, resultado_A4, Nothing)
 
-        ' Any non-Nothing third argument selects "CUMPLE"/"NO CUMPLE"; its own text is never used.
+        ' Any non-Nothing third argument selects "CUMPLE"/"NO CUMPLE" (in Galician "CUMPRE"/"NON CUMPRE"); its own text is never used.
         resultado1 = poner_valor(Me.CheckBox1.Checked, resultado1, "CUMPLE")
         resultado2 = poner_valor(Me.CheckBox2.Checked, resultado2, "CUMPLE")
         resultado3 = poner_valor(Me.CheckBox3.Checked, resultado3, "CUMPLE")
@@ -106,9 +106,9 @@ Partial Public Class frm_contaminacion_acus_regulacion
             End If
         Else
             If chequeado Then
-                valor = "CUMPLE"
+                valor = If(idiomaToInt() = 1, "CUMPRE", "CUMPLE")
             Else
-                valor = "NO CUMPLE"
+                valor = If(idiomaToInt() = 1, "NON CUMPRE", "NO CUMPLE")
             End If
         End If
         Return valor

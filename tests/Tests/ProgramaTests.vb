@@ -193,6 +193,11 @@ Public Class ProgramaTests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "contaminacion_acus_regulacion_esp_gen.rtf"))
         Assert.Matches("(?s)Justificaci\\'f3n ac\\'fastica Galicia}.*intbl Moderada sensibilidad: viviendas.*\(NBE-CA-88\)\?\\cell\\pard\\intbl CUMPLE\\cell.*intbl NO CUMPLE\\cell", documento)
         Assert.DoesNotContain("Alta sensibilidad", documento)
+        ' In Galician, its questions and answers in Galician.
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.StartsWith("As condicións esixibles", Control(acustica, "CheckBox1").Text)
+        CType(Control(acustica, "Button1"), Button).PerformClick()
+        Assert.Contains("\intbl CUMPRE\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "contaminacion_acus_regulacion_gal_gen.rtf")))
     End Sub
 
     <Fact>
