@@ -441,7 +441,7 @@ Public Class Frm_doc_loe2
 
         ' Tables(0) is the "tabla" table that cargar_otros already read, so this needs
         ' cargar_otros to have run.
-        linea_xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
+        linea_xml += "<fecha_firma_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
 
         linea_xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
 
@@ -555,8 +555,8 @@ Public Class Frm_doc_loe2
             Next
         End If
         linea_xml += "</titulacion_dir_ejec_obra>"
-        linea_xml += "<edificio>" + oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString + "</edificio>"
-        linea_xml += "<emplazamiento>" & oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
+        linea_xml += "<edificio>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString) + "</edificio>"
+        linea_xml += "<emplazamiento>" & funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("direccion").ToString) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString) + ", " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + "</emplazamiento>"
 
         linea_xml += "<entidad_promotora>"
         If Not Control_lista_axentes_ent_promotora.Elementos Is Nothing Then

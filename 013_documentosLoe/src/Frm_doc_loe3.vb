@@ -415,7 +415,7 @@ Partial Public Class Frm_doc_loe3
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' fecha_lugar uses DateTimePicker1. meses is zero-based, so month 3 gives meses(2) =
         ' "Marzo", for example "5 de Marzo de" followed by the year.
-        lista += "<fecha_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + _
+        lista += "<fecha_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + _
             ", a " + DateTimePicker1.Value.Day().ToString() + " de " + meses(DateTimePicker1.Value.Month() - 1) + " de " + _
             DateTimePicker1.Value.Year.ToString() + "</fecha_lugar>"
 
@@ -497,7 +497,7 @@ Partial Public Class Frm_doc_loe3
 
         lista += "</director_ejec_obra>"
 
-        lista += "<edificio>" + oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString + "</edificio>"
+        lista += "<edificio>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString) + "</edificio>"
 
         ' The titles follow the same order and separators as the director names, so the nth title
         ' belongs to the nth director.

@@ -519,7 +519,7 @@ Partial Public Class Frm_doc_loe4
         xml += "<fecha_firma>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma>"
         ' Here municipio is read straight from the dataset, without the PonCominhasNoFormulario
         ' step used for the on-screen address.
-        xml += "<fecha_firma_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
+        xml += "<fecha_firma_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("municipio").ToString) + ", a " + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_firma_lugar>"
         xml += "<fecha_final>" + DateTimePicker2.Value.Day.ToString + " de " + meses(DateTimePicker2.Value.Month - 1) + " de " + DateTimePicker2.Value.Year.ToString + "</fecha_final>"
         xml += "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
 
@@ -634,8 +634,8 @@ Partial Public Class Frm_doc_loe4
         End If
         xml += "</titulacion_dir_ejec_obra>"
 
-        xml += "<edificio>" + oData_set_general.Tables(0).Rows(0)("descripcion").ToString + "</edificio>"
-        xml += "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
+        xml += "<edificio>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("descripcion").ToString) + "</edificio>"
+        xml += "<emplazamiento>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("direccion").ToString) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString) + ", " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("municipio").ToString) + "</emplazamiento>"
 
         xml += "<entidad_promotora>"
         If Not Control_lista_axentes_ent_promotora.Elementos Is Nothing Then

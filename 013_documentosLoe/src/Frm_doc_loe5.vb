@@ -363,7 +363,7 @@ Public Class Frm_doc_loe5
         linha_nodos = linha_nodos + "</promotor>"
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         'fecha_lugar
-        linha_nodos = linha_nodos & "<fecha_lugar>" & oData_set_general.Tables(0).Rows(0).Item("municipio").ToString & ", a " & _
+        linha_nodos = linha_nodos & "<fecha_lugar>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) & ", a " & _
                               Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & _
                            Me.DateTimePicker1.Value.Year.ToString & "</fecha_lugar>"
 
@@ -438,7 +438,7 @@ Public Class Frm_doc_loe5
         linha_nodos = linha_nodos + "</director_ejec_obra>"
 
         '''''Proyecto'''''
-        linha_nodos = linha_nodos + "<edificio>" & oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString & "</edificio>"
+        linha_nodos = linha_nodos + "<edificio>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString) & "</edificio>"
 
         '''''TitulaciˇnDirecciˇnObra'''''
         linha_nodos = linha_nodos + "<titulacion_dir_obra>"

@@ -383,7 +383,7 @@ Partial Public Class Frm_doc_loe6
         'fecha final
         texto = texto & "<fecha_final>" & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</fecha_final>"
         'fecha lugar obra
-        texto = texto & "<fecha_lugar>" & Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</fecha_lugar>"
+        texto = texto & "<fecha_lugar>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString) & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</fecha_lugar>"
         ' fecha recepcion
         texto = texto & "<fecha_recepcion>" & Me.DateTimePicker2.Value.Day.ToString & " de " & meses(Me.DateTimePicker2.Value.Month - 1) & " de " & Me.DateTimePicker2.Value.Year.ToString & "</fecha_recepcion>"
         'licencia
@@ -446,9 +446,9 @@ Partial Public Class Frm_doc_loe6
         End If
         texto = texto & "</director_ejec_obra>"
         'edificio
-        texto = texto & "<edificio>" & Me.oData_set_general.Tables(0).Rows(0)("descripcion").ToString & "</edificio>"
+        texto = texto & "<edificio>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.oData_set_general.Tables(0).Rows(0)("descripcion").ToString) & "</edificio>"
         'emplazamiento
-        texto = texto & "<emplazamiento>" & Me.oData_set_general.Tables(0).Rows(0)("direccion").ToString & " " & Me.oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString & ", " & Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString & "</emplazamiento>"
+        texto = texto & "<emplazamiento>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.oData_set_general.Tables(0).Rows(0)("direccion").ToString) & " " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString) & ", " & funciones.clase_xml.pasar_texto_a_texto_xml(Me.oData_set_general.Tables(0).Rows(0)("municipio").ToString) & "</emplazamiento>"
         'plazo
         texto = texto & "<plazo>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.tb_plazo.Text) & "</plazo>"
         'justiciacion rechazo

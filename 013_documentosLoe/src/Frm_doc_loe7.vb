@@ -280,7 +280,7 @@ Partial Public Class Frm_doc_loe7
         ' Month is 1 to 12 and meses is indexed 0 to 11, hence the - 1. Day 5 of month 3 becomes
         ' "5 de Marzo de " followed by the year.
         texto_xml = texto_xml + "<fecha_final>" + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_final>"
-        texto_xml = texto_xml + "<fecha_lugar>" + oData_set_general.Tables(0).Rows(0)("municipio").ToString + ", a " + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
+        texto_xml = texto_xml + "<fecha_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("municipio").ToString) + ", a " + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
 
         texto_xml = texto_xml + "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_licencia.Text) + "</licencia>"
 
@@ -348,9 +348,9 @@ Partial Public Class Frm_doc_loe7
         End If
         texto_xml = texto_xml + "</director_ejec_obra>"
 
-        texto_xml = texto_xml + "<edificio>" + oData_set_general.Tables(0).Rows(0)("descripcion").ToString + "</edificio>"
+        texto_xml = texto_xml + "<edificio>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("descripcion").ToString) + "</edificio>"
         ' The result is "direccion numero, municipio", as the window shows it.
-        texto_xml = texto_xml + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0)("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0)("municipio").ToString + "</emplazamiento>"
+        texto_xml = texto_xml + "<emplazamiento>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("direccion").ToString) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("numero_direccion").ToString) + ", " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0)("municipio").ToString) + "</emplazamiento>"
 
         ' Degrees come from the same director list as <director_obra>, so they appear in the same
         ' order as the names.

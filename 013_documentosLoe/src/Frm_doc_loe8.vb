@@ -376,7 +376,7 @@ Public Class Frm_doc_loe8
         xml_string = xml_string + "</promotor>"
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         'fecha
-        xml_string = xml_string + "<fecha_lugar>" + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + ", a " + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
+        xml_string = xml_string + "<fecha_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + ", a " + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_lugar>"
         'licencia
         xml_string = xml_string + "<licencia>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_licencia.Text) + "</licencia>"
         'director de obra
@@ -424,9 +424,9 @@ Public Class Frm_doc_loe8
         End If
         xml_string = xml_string + "</director_ejec_obra>"
         'edificio
-        xml_string = xml_string + "<edificio>" + oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString + "</edificio>"
+        xml_string = xml_string + "<edificio>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("descripcion").ToString) + "</edificio>"
         'emplazamiento
-        xml_string = xml_string + "<emplazamiento>" + oData_set_general.Tables(0).Rows(0).Item("direccion").ToString + " " + oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString + ", " + oData_set_general.Tables(0).Rows(0).Item("municipio").ToString + "</emplazamiento>"
+        xml_string = xml_string + "<emplazamiento>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("direccion").ToString) + " " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("numero_direccion").ToString) + ", " + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + "</emplazamiento>"
         'coste
         xml_string = xml_string + "<coste>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_valor_unidades.Text) + "</coste>"
 

@@ -63,6 +63,12 @@ Public Class documentosLoeTests
         Programa.Control(rexeitada, "tb_licencia").Text = "L-6 & <B>"
         CType(Programa.Control(rexeitada, "btn_grabar"), Button).PerformClick()
         Assert.Contains("Licencia de obras: L-6 & <B>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
+        ' The work's description and address holding "&" or "<" reach each act's document.
+        BD_temporal.Executar(p, "UPDATE Datos_Proyecto SET descripcion = 'Vivenda & garaxe <B>', direccion = 'Nova & Sol <2>'")
+        For Each acta As KeyValuePair(Of String, Integer) In actas
+            CType(Programa.Control(principal.Volver_abrir("lb_documentacion", acta.Key), "btn_grabar"), Button).PerformClick()
+            Assert.Contains("Edificio: Vivenda & garaxe <B>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & acta.Value & "_esp_gen.rtf")))
+        Next
         ' The reception acts are signed on their signing date.
         For Each acta As String In {"LinkLabel10", "LinkLabel8"}
             Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
