@@ -105,13 +105,13 @@ Partial Public Class Form_axente_promotor
                     strXML = strXML & " \par "
                 End If
                 miAgente = Control_lista_axentes1.Elementos(i).axente
-                strXML = strXML & Replace("D. " + funciones.funciones.FixNull(miAgente.nombre) + " ", "&", "&simbAmpersand;")
-                strXML = strXML & Replace(funciones.funciones.FixNull(miAgente.apellidos) + " \par ", "&", "&simbAmpersand;")
-                strXML = strXML & "Con N.I.F: " + funciones.funciones.FixNull(miAgente.dni_nif) + ", "
-                strXML = strXML & mostrar_mensaje(171, False) & " domicilio en :" + funciones.funciones.FixNull(miAgente.direccion)
-                strXML = strXML & ", " + funciones.funciones.FixNull(miAgente.cp)
-                strXML = strXML & ", " + funciones.funciones.FixNull(miAgente.municipio)
-                strXML = strXML & " (" + funciones.funciones.FixNull(miAgente.provincia) + ")"
+                strXML = strXML & Replace(Replace("D. " + funciones.funciones.FixNull(miAgente.nombre) + " ", "&", "&simbAmpersand;"), "<", "&lt;")
+                strXML = strXML & Replace(Replace(funciones.funciones.FixNull(miAgente.apellidos) + " \par ", "&", "&simbAmpersand;"), "<", "&lt;")
+                strXML = strXML & "Con N.I.F: " + Replace(Replace(funciones.funciones.FixNull(miAgente.dni_nif), "&", "&simbAmpersand;"), "<", "&lt;") + ", "
+                strXML = strXML & mostrar_mensaje(171, False) & " domicilio en :" + Replace(Replace(funciones.funciones.FixNull(miAgente.direccion), "&", "&simbAmpersand;"), "<", "&lt;")
+                strXML = strXML & ", " + Replace(Replace(funciones.funciones.FixNull(miAgente.cp), "&", "&simbAmpersand;"), "<", "&lt;")
+                strXML = strXML & ", " + Replace(Replace(funciones.funciones.FixNull(miAgente.municipio), "&", "&simbAmpersand;"), "<", "&lt;")
+                strXML = strXML & " (" + Replace(Replace(funciones.funciones.FixNull(miAgente.provincia), "&", "&simbAmpersand;"), "<", "&lt;") + ")"
 
                 miAgente = Nothing
             Next

@@ -105,13 +105,25 @@ Public Class AgentesTests
             promotor.axente.nombre = "Xoan"
             promotor.axente.apellidos = "Argüelles"
             promotor.axente.municipio = "Lugo"
+            promotor.axente.direccion = "Praza & Sol <1>"
             CType(Programa.Control(f, "Control_lista_axentes1"), Agentes.Control_lista_axentes).Engadir_elemento(promotor)
-            CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+            ' A message box (a document not written) is closed, so the test fails rather than hangs.
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToArray()
+                                                x.Close()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+            End Using
             Assert.Equal("Xoan", BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows(0)(0))
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 11 AND ESTADO = 1").Rows.Count)
             ' The shipped template of form 11 (CAT's Documentos row) names the promoters, in the document's code page.
             Assert.Contains("D. Xoan Argüelles", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
             Assert.Contains("{\b Promotor del encargo}\par\par", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
+            ' An address holding "&" or "<" is printed as written.
+            Assert.Contains("domicilio en :Praza & Sol <1>, ", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_esp_gen.rtf")))
             ' In Galician the promoter's address is joined in Galician.
             principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
