@@ -746,7 +746,7 @@ Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_lonxitudes_
                                 ' "nome_recinto_saidas3". Every element name built here must use
                                 ' the same i as the placeholders renamed above, or a template
                                 ' field will not find its data.
-                                recintos_saidas = recintos_saidas & "<nome_recinto_saidas" & i & ">" & Ctrl_recintos.Recintos.Recintos(i).Nome_recinto & "</nome_recinto_saidas" & i & ">" & _
+                                recintos_saidas = recintos_saidas & "<nome_recinto_saidas" & i & ">" & funciones.clase_xml.pasar_texto_a_texto_xml(Ctrl_recintos.Recintos.Recintos(i).Nome_recinto) & "</nome_recinto_saidas" & i & ">" & _
                                 "<num_saidas_recinto_saidas" & i & ">" & Ctrl_recintos.Recintos.Recintos(i).iNumero_de_salidas & "</num_saidas_recinto_saidas" & i & ">"
 
 

@@ -47,7 +47,8 @@ Public Class CTE_SITests
         CType(Programa.Control(Programa.Control(f, "Ctrl_sectores"), "Ckb_situacion_03"), CheckBox).Checked = True
         Escoller(Programa.Control(f, "Ctrl_sectores"), "Ccf_resistencia_03", 0)
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "80")
-        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón", "Txt_recinto_superficie", "40")
+        ' A room named with an "&": its name goes into the XML with its exits' too
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón & estar", "Txt_recinto_superficie", "40")
         ' The room added has its evacuation length row at once.
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text = "18"
         ' Siguiente up to the exits panel; once the room has two exits, Siguiente shows the lengths panel with the two-route box.
@@ -68,7 +69,7 @@ Public Class CTE_SITests
                                listados.AddRange(Programa.Control(d, "Panel_elementos").Controls.OfType(Of CTE.Control_locais_existentes_datos)().Select(Function(c) c.Nome_elemento))
                                d.Close()
                            End Sub)
-        Assert.Contains("Salón", listados)
+        Assert.Contains("Salón & estar", listados)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
