@@ -72,7 +72,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     taboa_dotacions = taboa_dotacions.Replace("@notas_dotacion!", "@notas_dotacion" & iContador & "!")
 
                     'xml con datos reais
-                    xml_dotacions = xml_dotacions & "<nome_recinto_dotacion" & iContador & ">" & dotacionCorrente.sNome_dotacion & "</nome_recinto_dotacion" & iContador & ">"
+                    xml_dotacions = xml_dotacions & "<nome_recinto_dotacion" & iContador & ">" & funciones.clase_xml.pasar_texto_a_texto_xml(dotacionCorrente.sNome_dotacion) & "</nome_recinto_dotacion" & iContador & ">"
                     xml_dotacions = xml_dotacions & "<uso_recinto_dotacion" & iContador & ">" & dotacionCorrente.sUso_previsto & "</uso_recinto_dotacion" & iContador & ">"
                     ' The format gives at least one integer digit and one to three decimals. For
                     ' example, 3 gives 3.0, 12.5 gives 12.5 and 2.34567 gives 2.346. The decimal

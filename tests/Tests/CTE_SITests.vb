@@ -70,6 +70,9 @@ Public Class CTE_SITests
                                d.Close()
                            End Sub)
         Assert.Contains("Salón & estar", listados)
+        ' Equipment typed with an "&" in its name
+        Engadir(Programa.Control(f, "Ctrl_dotacions"), "Lkl_Engadir", "Txt_nombre", "Garaxe & trasteiros")
+        Gardar(f)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
@@ -102,7 +105,7 @@ Public Class CTE_SITests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
         ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
