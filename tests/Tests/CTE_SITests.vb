@@ -172,6 +172,9 @@ Public Class CTE_SITests
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
                              CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
+                             ' The warnings beside No to the floors' minimum class (P01_02) and to the protection barriers' questions (P05) have their text
+                             Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección."},
+                                          {"CAdvertencia_P01_01", "CAdvertencia_P05_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                              ' Panel 2's terminology link shows its message's text in the information window, and no message box
                              Dim textos As New List(Of String)
                              Dim visor As New Timer With {.Interval = 50}
