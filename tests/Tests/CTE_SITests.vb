@@ -47,7 +47,8 @@ Public Class CTE_SITests
         CType(Programa.Control(Programa.Control(f, "Ctrl_sectores"), "Ckb_situacion_03"), CheckBox).Checked = True
         Escoller(Programa.Control(f, "Ctrl_sectores"), "Ccf_resistencia_03", 0)
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "80")
-        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón", "Txt_recinto_superficie", "40")
+        ' A room named with an "&": its name goes into the XML with its exits' too
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón & estar", "Txt_recinto_superficie", "40")
         ' The room added has its evacuation length row at once.
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text = "18"
         ' Siguiente up to the exits panel; once the room has two exits, Siguiente shows the lengths panel with the two-route box.
@@ -68,7 +69,10 @@ Public Class CTE_SITests
                                listados.AddRange(Programa.Control(d, "Panel_elementos").Controls.OfType(Of CTE.Control_locais_existentes_datos)().Select(Function(c) c.Nome_elemento))
                                d.Close()
                            End Sub)
-        Assert.Contains("Salón", listados)
+        Assert.Contains("Salón & estar", listados)
+        ' Equipment typed with an "&" in its name
+        Engadir(Programa.Control(f, "Ctrl_dotacions"), "Lkl_Engadir", "Txt_nombre", "Garaxe & trasteiros")
+        Gardar(f)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
@@ -101,7 +105,7 @@ Public Class CTE_SITests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
             Assert.Contains(texto, documento)
         Next
         ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
@@ -168,6 +172,9 @@ Public Class CTE_SITests
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
                              CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
+                             ' The warnings beside No to the floors' minimum class (P01_02) and to the protection barriers' questions (P05) have their text
+                             Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección."},
+                                          {"CAdvertencia_P01_01", "CAdvertencia_P05_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                              ' Panel 2's terminology link shows its message's text in the information window, and no message box
                              Dim textos As New List(Of String)
                              Dim visor As New Timer With {.Interval = 50}
