@@ -232,18 +232,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                             If error_txt = "" Then
                                 If dt_cat.Tables(0).Rows.Count > 0 Then
                                     If cb_tipo_morterofab.Text <> "" Then
-                                        Select Case idiomaToInt()
-
-                                            Case 0
-                                                ' The mortar type text is used as a column name of
-                                                ' Est_Fabrica_Datos, so combo items must match those
-                                                ' column names exactly. Each language case writes
-                                                ' its own label. Any other language value writes
-                                                ' nothing.
-                                                rellenar = rellenar & "<resistencia_calculo_fabrica>Resistencia de cálculo de la fábrica \tab " & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & "</resistencia_calculo_fabrica>"
-                                            Case 1
-                                                rellenar = rellenar & "<resistencia_calculo_fabrica>Resistencia de cálculo da fábrica \tab " & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & "</resistencia_calculo_fabrica>"
-                                        End Select
+                                        ' The mortar type text is used as a column name of
+                                        ' Est_Fabrica_Datos, so combo items must match those
+                                        ' column names exactly. The template labels the value;
+                                        ' the table's strengths are in kg/cm², as the brick's and
+                                        ' the mortar's are.
+                                        rellenar = rellenar & "<resistencia_calculo_fabrica>" & dt_cat.Tables(0).Rows(0).Item(cb_tipo_morterofab.Text) & " kg/cm²</resistencia_calculo_fabrica>"
                                     End If
                                 End If
                             End If

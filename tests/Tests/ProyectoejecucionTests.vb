@@ -326,14 +326,15 @@ Public Class ProyectoejecucionTests
         Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
         Assert.Contains("Tipo de f\'e1brica:  F\'e1brica de ladrillo cer\'e1mico\par", memoria)
         Assert.Contains("Espesor de las juntas: menos de 1 cm\par", memoria)
-        Assert.Contains("de la f\'e1brica \tab 16,2\par", memoria)
+        ' The design strength once, after its label, with its unit.
+        Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
-        ' The Galician document names the brickwork's design strength in Galician.
+        ' The Galician document prints the brickwork's design strength the same way.
         CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "Brn_visualizar"), Button).PerformClick()
-        Assert.Contains("Resistencia de c\'e1lculo da f\'e1brica \tab 16,2\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 End Class
