@@ -1077,13 +1077,13 @@ Public Class Form_crear_indice_planos
             "<informe>"
 
         str = str & "" & _
-        "<descripcion>" & str_descripcion & "</descripcion>"
+        "<descripcion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_descripcion) & "</descripcion>"
 
         str = str & "" & _
-        "<direccion>" & str_direccion & "</direccion>"
+        "<direccion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_direccion) & "</direccion>"
 
         str = str & "" & _
-        "<promotor>" & str_promotor & "</promotor>"
+        "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_promotor) & "</promotor>"
 
         oStreamWriter.WriteLine(str)
 
@@ -1129,6 +1129,7 @@ Public Class Form_crear_indice_planos
             ' Transform the gotten document with the stylesheet
             miTransformacion.Transform(doc_xml, Nothing, ifile, Nothing)
             ifile.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proxecto + directorio + System.IO.Path.DirectorySeparatorChar + fichero + Me._extension)
         Catch errTr3 As Exception
             MsgBox(errTr3.Message)
         End Try

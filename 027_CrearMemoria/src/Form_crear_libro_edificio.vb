@@ -932,13 +932,13 @@ Partial Public Class Form_crear_libro_edificio
         linea = linea & "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?><informe>"
 
         linea = linea & "<descripcion>"
-        linea = linea & d_p
+        linea = linea & Global.funciones.clase_xml.pasar_texto_a_texto_xml(d_p)
         linea = linea & "</descripcion>"
         linea = linea & "<direccion>"
-        linea = linea & direccion
+        linea = linea & Global.funciones.clase_xml.pasar_texto_a_texto_xml(direccion)
         linea = linea & "</direccion>"
         linea = linea & "<promotor>"
-        linea = linea & nomi
+        linea = linea & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nomi)
         linea = linea & "</promotor>"
         file.WriteLine(linea)
         file.WriteLine("</informe>")
@@ -979,6 +979,7 @@ Partial Public Class Form_crear_libro_edificio
             ' resolved.
             xlstTrans.Transform(xmlDocument, Nothing, writer, Nothing)
             writer.Close()
+            Quitar_marcas_en_RTF(ruta_proxecto & directorio & IO.Path.DirectorySeparatorChar & fichero & _extension)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         End Try

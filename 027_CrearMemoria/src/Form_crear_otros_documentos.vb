@@ -797,13 +797,13 @@ Public Class Form_crear_otros_documentos
         texto = "<?xml version=" & Chr(34) & "1.0" & Chr(34) & " encoding=" & Chr(34) & "UTF-8" & Chr(34) & " ?>"
         texto = texto & "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?>" + "<informe>"
         texto = texto & "<descripcion>"
-        texto = texto & descripcion
+        texto = texto & Global.funciones.clase_xml.pasar_texto_a_texto_xml(descripcion)
         texto = texto & "</descripcion>"
         texto = texto & "<direccion>"
-        texto = texto & direccion
+        texto = texto & Global.funciones.clase_xml.pasar_texto_a_texto_xml(direccion)
         texto = texto & "</direccion>"
         texto = texto & "<promotor>"
-        texto = texto & promotor
+        texto = texto & Global.funciones.clase_xml.pasar_texto_a_texto_xml(promotor)
         texto = texto & "</promotor>"
 
         strmFile.WriteLine(texto)
@@ -835,6 +835,7 @@ Public Class Form_crear_otros_documentos
             XsltStyle.Load(ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar + fichero + ".xslt")
             XsltStyle.Transform(XmlDoc, Nothing, doc, Nothing)
             doc.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proxecto + directorio + IO.Path.DirectorySeparatorChar + fichero + _extension)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -116,12 +116,12 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_planos"))
             Assert.Matches("(?s)Casa Lugo.*Situacion\\cell\\row .*Planta baixa\\cell\\row", Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_esp.rtf"))
-            ' In Galician the cover and the introduction join the promoters in Galician.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_planos")
-            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
             ' So does the other documents' composition, once a writing is saved (its warning of empty lists accepted).
             Using reloxo As New Timer With {.Interval = 100}
                 AddHandler reloxo.Tick, Sub() Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToList().ForEach(Sub(x) x.btn_aceptar.PerformClick())
@@ -129,7 +129,7 @@ Public Class CrearMemoriaTests
                 CType(Programa.Control(programa.Abrir("lb_documentacion", "LinkLb_doc_7"), "btn_grabar"), Button).PerformClick()
             End Using
             Compor(programa, "Lkl_otros_doc")
-            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
         End Using
     End Sub
 
@@ -142,12 +142,12 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
             Assert.Empty(Compor(programa, "Lkl_libro_edificio"))
             Assert.Matches("(?s)Libro del edificio.*Casa Lugo.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
-            ' In Galician the cover and the introduction join the promoters in Galician.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto')")
+            ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
+            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             CType(Programa.Control(programa.Volver_abrir("lb_final_obra", "Lkl_le_planos"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_libro_edificio")
-            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_gal.rtf"), "Ana  Pazos e Xan  Souto").Count)
+            Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
         End Using
     End Sub
 
