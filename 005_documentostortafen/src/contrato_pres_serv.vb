@@ -266,7 +266,7 @@ Public Class contrato_pres_serv
         End If
 
 
-        cad_xml = cad_xml & "<clase_trabajo>" + lb_clase_trabajo.Text + "</clase_trabajo>"
+        cad_xml = cad_xml & "<clase_trabajo>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(lb_clase_trabajo.Text) + "</clase_trabajo>"
 
         ' The order of this array sets the order in which phases appear in the text, regardless of
         ' where the boxes sit on screen.
@@ -371,6 +371,7 @@ Public Class contrato_pres_serv
             xtlTransform.Load(ruta_proyecto + directorio + IO.Path.DirectorySeparatorChar + fichero + ".xslt")
             xtlTransform.Transform(dataDoc, Nothing, xtwXmlWriter, Nothing)
             xtwXmlWriter.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
         Catch ex As Exception
             MsgBox(ex.Message)

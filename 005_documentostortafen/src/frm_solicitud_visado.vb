@@ -306,9 +306,9 @@ Partial Public Class frm_solicitud_visado
 
         End If
 
-        contenido_xml = contenido_xml & "<proyecto>" & Me.txt_proyecto_valor.Text & "</proyecto>"
+        contenido_xml = contenido_xml & "<proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_proyecto_valor.Text) & "</proyecto>"
 
-        contenido_xml = contenido_xml & "<situacion>" & Me.txt_situacion_valor.Text & "</situacion>"
+        contenido_xml = contenido_xml & "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_situacion_valor.Text) & "</situacion>"
 
         contenido_xml = contenido_xml & poner_x("x_exigencias_ayuntamiento", Me.ck_ayuntamiento.Checked)
 
@@ -384,6 +384,7 @@ Partial Public Class frm_solicitud_visado
 
         xr.Transform(doc, Nothing, xw, Nothing)
         xw.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
     End Sub
 
     Private Sub btn_grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar.Click

@@ -237,6 +237,7 @@ Public Class documentostortafenTests
         Dous_arquitectos("frm_solicitud_visado")
         Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dous_arquitectos("frm_certificacion_solidez")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>'")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
         Premer(f, "btn_grabar")
@@ -248,7 +249,7 @@ Public Class documentostortafenTests
         Assert.Equal("oficina", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_9"), "tb_destino_local").Text)
         Dim documento As String = Xerado("solicitud_visado")
         For Each texto As String In {"{\b Solicitud de visado de documentos}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Xoan Pena Sar\cell",
-                                     "Expediente: EXP-42\par", "Situaci\'f3n: ", "Exigencias del ayuntamiento: ", "Lugar y fecha: Lugo, a "}
+                                     "Expediente: EXP-42\par", "Proyecto: Pazo & C\'eda <1>\par", "Situaci\'f3n: ", "Exigencias del ayuntamiento: ", "Lugar y fecha: Lugo, a "}
             Assert.Contains(texto, documento)
         Next
         documento = Xerado("certificacion_solidez")
