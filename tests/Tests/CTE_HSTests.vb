@@ -337,6 +337,10 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked)
         Assert.True(CType(f, CTE.Form_Codigo_Tecnico_DB_HS_S5).Es_de_aplicacion)
+        ' In Galician its question is Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
+        Assert.Equal("É de aplicación a sección HS 5 Evacuación de augas?", Programa.Control(f, "Label_P01_01").Text)
     End Sub
 
     <Fact>
