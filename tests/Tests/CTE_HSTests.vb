@@ -148,6 +148,8 @@ Public Class CTE_HSTests
     Public Sub O_HS2_garda_o_almacen_e_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
         principal.Novo_proxecto("Obra HS2")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
+        ' Its first page's hint names the section Anterior goes to
+        Assert.Equal("Anterior: sección HS 1", Programa.Control(f, "Lbl_info_sig_ant").Text)
         CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto común"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12,5"})}
