@@ -230,6 +230,9 @@ Public Class CTE_HSTests
         CType(Ata(f, "Quavirix_P15_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P15_03"), CheckBox).Checked = True
         CType(Ata(f, "Quavirix_P19_02_Si"), RadioButton).Checked = True
+        ' Garages ventilated mechanically
+        CType(Ata(f, "Quavirix_P21_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Ckb_P21_02"), CheckBox).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
@@ -285,6 +288,8 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"existen Almacenes de residuos"}, StringSplitOptions.None).Length - 1)
         ' The mechanical system's name heads the waste stores' sentences and the storage rooms' once each
         Assert.Equal(2, documento.Substring(documento.IndexOf("existen Almacenes de residuos")).Split({"Mec\'e1nico."}, StringSplitOptions.None).Length - 1)
+        ' The garages' mechanical system's name heads its sentences once, not twice in a row
+        Assert.DoesNotMatch("mec\\'e1nica\.\\par[^.]*Sistema de ventilaci\\'f3n mec\\'e1nica\.", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
