@@ -40,7 +40,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
         ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si"}
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
@@ -72,6 +72,8 @@ Public Class CTE_HSTests
         Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
         ' The constructive solutions' heading, written twice by the window, prints once
         Assert.Equal(1, documento.Split({"Condiciones de las soluciones constructivas"}, StringSplitOptions.None).Length - 1)
+        ' The construction heading, written by the registers' passages and by the works' control, prints once
+        Assert.Equal(1, documento.Split({"{\b Construcci\'f3n}"}, StringSplitOptions.None).Length - 1)
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
@@ -146,6 +148,8 @@ Public Class CTE_HSTests
     Public Sub O_HS2_garda_o_almacen_e_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
         principal.Novo_proxecto("Obra HS2")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
+        ' Its first page's hint names the section Anterior goes to
+        Assert.Equal("Anterior: sección HS 1", Programa.Control(f, "Lbl_info_sig_ant").Text)
         CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto común"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12,5"})}
@@ -226,6 +230,9 @@ Public Class CTE_HSTests
         CType(Ata(f, "Quavirix_P15_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P15_03"), CheckBox).Checked = True
         CType(Ata(f, "Quavirix_P19_02_Si"), RadioButton).Checked = True
+        ' Garages ventilated mechanically
+        CType(Ata(f, "Quavirix_P21_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Ckb_P21_02"), CheckBox).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
@@ -281,6 +288,8 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"existen Almacenes de residuos"}, StringSplitOptions.None).Length - 1)
         ' The mechanical system's name heads the waste stores' sentences and the storage rooms' once each
         Assert.Equal(2, documento.Substring(documento.IndexOf("existen Almacenes de residuos")).Split({"Mec\'e1nico."}, StringSplitOptions.None).Length - 1)
+        ' The garages' mechanical system's name heads its sentences once, not twice in a row
+        Assert.DoesNotMatch("mec\\'e1nica\.\\par[^.]*Sistema de ventilaci\\'f3n mec\\'e1nica\.", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
@@ -304,9 +313,11 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
+        ' Pumps with protection devices, connected straight to the supply pipes
+        CType(Programa.Control(f, "Ckb_P43_01"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S4")
@@ -314,6 +325,7 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"{\b Dise\'f1o}"}, StringSplitOptions.None).Length - 1)
         Assert.Equal(1, documento.Split({"compuesta de una acometida"}, StringSplitOptions.None).Length - 1)
         Assert.InRange(documento.IndexOf("{\b Mantenimiento y conservaci\'f3n}"), 0, documento.IndexOf("En cuanto al mantenimiento"))
+        Assert.Contains("Las bombas se conectan directamente a las tuber\'edas de llegada del agua de suministro", documento)
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
@@ -335,6 +347,10 @@ Public Class CTE_HSTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked)
         Assert.True(CType(f, CTE.Form_Codigo_Tecnico_DB_HS_S5).Es_de_aplicacion)
+        ' In Galician its question is Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
+        Assert.Equal("É de aplicación a sección HS 5 Evacuación de augas?", Programa.Control(f, "Label_P01_01").Text)
     End Sub
 
     <Fact>
