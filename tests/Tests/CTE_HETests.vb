@@ -218,6 +218,8 @@ Public Class CTE_HETests
         Assert.Contains("{\b Condiciones generales}", documento)
         Assert.DoesNotMatch("Bombas\.|V\\'e1lvulas\.|Sistema de llenado\.|Sistema el\\'e9ctrico", documento)
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
+        ' Nor the primary circuit's frost protection of the Memorias pages they skip.
+        Assert.DoesNotContain("temperatura permitida en el sistema", documento)
     End Sub
 
     <Fact>
