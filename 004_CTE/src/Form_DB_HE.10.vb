@@ -275,6 +275,8 @@ Partial Public Class Form_DB_HE
         inicializar_controles_0922()
         inicializar_controles_010208()
         inicializar_controles_180608()
+        ' The calls above give some labels fixed Spanish texts; the window's language is laid over them again, as a language change does.
+        cargar_idioma(idioma(), Name & ".resx")
         cargar_demandas_DB_HE4()
         cargar_infos()
         calcular_zona_climatica()

@@ -238,6 +238,8 @@ Public Class CTE_HETests
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
         Assert.Equal("U (W/m²ºK)", Programa.Control(Programa.Control(f, "TPanel_Caracteristicas1"), "Label17").Text)
+        ' Also the labels its Load gives fixed Spanish texts: the simplified option's sheets' headings.
+        Assert.Equal("Ficha xustificativa da opción simplificada . Zonas de carga interna baixa", Programa.Control(f, "Label10").Text)
         ' Its closure dialogs too: sheet 2's interior partitions.
         Dim separa As String = Nothing
         CTE_HETests.Avisos(Sub() Premer(f, "Link_calcular_particiones_interiores_alta"), Sub(d)
