@@ -207,6 +207,8 @@ Partial Public Class frmPrincipal
                         Elimina_proxecto(id)
                     Case "copiar"
                         Dim copia As New frm_copy_proyecto
+                        copia.add_dir_idiomas(dir_idiomas)
+                        copia.cargar_idioma(idioma())
                         copia.oConn_G = oConexion_G
                         copia.set_id(id)
                         copia.set_nombre(ofrminicio.WinListView1.SelectedItems(0).Text)

@@ -403,10 +403,14 @@ Public Class ProgramaTests
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal").Selected = True
+        ' In Galician, the copy window speaks Galician.
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim orixe As String = Nothing
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is WindowsApplication3.frm_copy_proyecto Then
+                                            orixe = Control(x, "Groupb1").Text
                                             Control(x, "lb_ruta_destino").Text = proxectos
                                             Control(x, "tb_nombre_destino").Text = "Obra copiada"
                                             CType(Control(x, "btn_aceptar"), Button).PerformClick()
@@ -423,6 +427,7 @@ Public Class ProgramaTests
         Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(copia, "P_000001.mdb"))
         Assert.Equal("Obra copiada", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
         Assert.True(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra copiada"))
+        Assert.Equal("Proxecto orixe", orixe)
     End Sub
 
     <Fact>
