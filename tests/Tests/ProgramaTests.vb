@@ -352,6 +352,8 @@ Public Class ProgramaTests
         Assert.True(Elemento("MenuItemFerramentasIdiomaGalego").Checked)
         Assert.False(Elemento("MenuItemFerramentasIdiomaEspanol").Checked)
         Assert.Equal(Idiomas.IdiomasUtilidades.Idiomas.galego, CType(Control(f.m_frm_actual, "Control_agentes1"), Agentes.Control_agentes).Idioma)
+        ' The new-work window's notice of a college the licence leaves out, in Galician too.
+        Assert.Equal("A licenza que posúe non lle permite realizar proxectos para esta estrutura colexial", Control(CType(Campo("ofrmtipo_obra"), Form), "lb_colexio_non_disponhible").Text)
         ' Back at the start screen no project is current: a language chosen there leaves the last one's alone.
         Elemento("MenuItemArquivoInicio").PerformClick()
         Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
