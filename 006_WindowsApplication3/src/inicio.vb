@@ -64,12 +64,12 @@ Public Class inicio
                     If proxectos.Tables(0).Rows(i).Item("nombre_proy") Is System.DBNull.Value Then
                         nombre = ""
                     Else
-                        nombre = proxectos.Tables(0).Rows(i).Item("nombre_proy")
+                        nombre = PonCominhasNoFormulario(proxectos.Tables(0).Rows(i).Item("nombre_proy"))
                     End If
                     If proxectos.Tables(0).Rows(i).Item("descripcion") Is System.DBNull.Value Then
                         descripcion = ""
                     Else
-                        descripcion = proxectos.Tables(0).Rows(i).Item("descripcion")
+                        descripcion = PonCominhasNoFormulario(proxectos.Tables(0).Rows(i).Item("descripcion"))
                     End If
                     If proxectos.Tables(0).Rows(i).Item("fecha") Is System.DBNull.Value Then
                         data = ""

@@ -113,6 +113,10 @@ Public Class ProgramaTests
         Assert.Equal("Obra de proba", Control(f, "lbl_nome_proxecto").Text)
         Assert.Same(f.ofrm_menu_vacio, f.m_frmmenu_actual)
         Assert.True(Control(f, "Panel_botones").Visible)
+        ' A name with an apostrophe is listed as typed.
+        Novo_proxecto("Casa d'Ana")
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
     End Sub
 
     <Fact>
