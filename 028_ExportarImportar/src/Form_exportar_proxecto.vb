@@ -117,9 +117,9 @@ Partial Public Class Form_exportar_proxecto
                 ' Any failure reading the first row returns False before the folder paths and
                 ' checkboxes are set: no rows, a missing column or a null value.
                 Try
-                    proxecto.nome_proxecto = DataSet_proxecto.Tables(0).Rows(0).Item("nombre_proy")
+                    proxecto.nome_proxecto = funciones.funciones.PonCominhasNoFormulario(DataSet_proxecto.Tables(0).Rows(0).Item("nombre_proy"))
                     proxecto.data = DataSet_proxecto.Tables(0).Rows(0).Item("fecha")
-                    proxecto.descripcion = DataSet_proxecto.Tables(0).Rows(0).Item("descripcion")
+                    proxecto.descripcion = funciones.funciones.PonCominhasNoFormulario(DataSet_proxecto.Tables(0).Rows(0).Item("descripcion"))
                     proxecto.direccion = DataSet_proxecto.Tables(0).Rows(0).Item("direccion")
                     proxecto.municipio = DataSet_proxecto.Tables(0).Rows(0).Item("municipio")
                     proxecto.num_plantas = DataSet_proxecto.Tables(0).Rows(0).Item("num_plantas")

@@ -111,6 +111,10 @@ Public Class ExportarImportarTests
             Assert.Empty(avisos)
             ' Both windows speak the program's language, Spanish.
             Assert.Equal({"Exportar proyecto", "Importar proyecto"}, titulos)
+            ' A work named with an apostrophe is proposed under its name as typed, with no escape to break the path.
+            Using e As New ExportarImportar.Form_exportar_proxecto(principal.Novo_proxecto("Casa d'Ana"))
+                Assert.Equal("Casa d'Ana.mem", Control(Of TextBox)(e, "txt_Arquivo").Text)
+            End Using
         End Using
     End Sub
 
