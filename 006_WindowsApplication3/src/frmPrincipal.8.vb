@@ -34,7 +34,7 @@ Partial Public Class frmPrincipal
                 If dtsProyecto.Tables(0).Rows.Count > 0 Then
                     Dim ofunciones As New funciones.funciones
                     id_proyecto = CInt(dtsProyecto.Tables(0).Rows(0).Item("id_proyecto"))
-                    nombre_proy = CStr(dtsProyecto.Tables(0).Rows(0).Item("nombre_proy"))
+                    nombre_proy = funciones.funciones.PonCominhasNoFormulario(CStr(dtsProyecto.Tables(0).Rows(0).Item("nombre_proy")))
                     ubicacion = CStr(dtsProyecto.Tables(0).Rows(0).Item("direccion"))
                     ubicacion = ubicacion & " número " & dtsProyecto.Tables(0).Rows(0).Item("numero_direccion")
                     ubicacion = ubicacion & ", " & dtsProyecto.Tables(0).Rows(0).Item("municipio")

@@ -117,6 +117,9 @@ Public Class ProgramaTests
         Novo_proxecto("Casa d'Ana")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        ' Opened from its folder, the main window names it as typed too.
+        f.Abrir_Proxecto_exterior(IO.Path.Combine(proxectos, "Casa d'Ana"))
+        Assert.Equal("Casa d'Ana", Control(f, "lbl_nome_proxecto").Text)
     End Sub
 
     <Fact>
