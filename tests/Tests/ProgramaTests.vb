@@ -113,6 +113,13 @@ Public Class ProgramaTests
         Assert.Equal("Obra de proba", Control(f, "lbl_nome_proxecto").Text)
         Assert.Same(f.ofrm_menu_vacio, f.m_frmmenu_actual)
         Assert.True(Control(f, "Panel_botones").Visible)
+        ' A name with an apostrophe is listed as typed.
+        Novo_proxecto("Casa d'Ana")
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        ' Opened from its folder, the main window names it as typed too.
+        f.Abrir_Proxecto_exterior(IO.Path.Combine(proxectos, "Casa d'Ana"))
+        Assert.Equal("Casa d'Ana", Control(f, "lbl_nome_proxecto").Text)
     End Sub
 
     <Fact>
@@ -352,6 +359,8 @@ Public Class ProgramaTests
         Assert.True(Elemento("MenuItemFerramentasIdiomaGalego").Checked)
         Assert.False(Elemento("MenuItemFerramentasIdiomaEspanol").Checked)
         Assert.Equal(Idiomas.IdiomasUtilidades.Idiomas.galego, CType(Control(f.m_frm_actual, "Control_agentes1"), Agentes.Control_agentes).Idioma)
+        ' The new-work window's notice of a college the licence leaves out, in Galician too.
+        Assert.Equal("A licenza que posúe non lle permite realizar proxectos para esta estrutura colexial", Control(CType(Campo("ofrmtipo_obra"), Form), "lb_colexio_non_disponhible").Text)
         ' Back at the start screen no project is current: a language chosen there leaves the last one's alone.
         Elemento("MenuItemArquivoInicio").PerformClick()
         Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
@@ -403,10 +412,14 @@ Public Class ProgramaTests
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal").Selected = True
+        ' In Galician, the copy window speaks Galician.
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim orixe As String = Nothing
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is WindowsApplication3.frm_copy_proyecto Then
+                                            orixe = Control(x, "Groupb1").Text
                                             Control(x, "lb_ruta_destino").Text = proxectos
                                             Control(x, "tb_nombre_destino").Text = "Obra copiada"
                                             CType(Control(x, "btn_aceptar"), Button).PerformClick()
@@ -423,6 +436,7 @@ Public Class ProgramaTests
         Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(copia, "P_000001.mdb"))
         Assert.Equal("Obra copiada", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
         Assert.True(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra copiada"))
+        Assert.Equal("Proxecto orixe", orixe)
     End Sub
 
     <Fact>
