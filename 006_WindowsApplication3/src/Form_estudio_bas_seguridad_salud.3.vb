@@ -315,9 +315,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             If M_ds.Tables(0).Rows.Count > 0 Then
                 municipio = funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("municipio"))
                 provincia = funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("provincia"))
-                texto = texto + "<tipo_obra>" + funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("descripcion")) + "</tipo_obra>"
-                texto = texto + "<situacion_obra>" + funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("direccion")) + "</situacion_obra>"
-                texto = texto + "<localidade_obra>" + municipio + ", " + provincia + "</localidade_obra>"
+                texto = texto + "<tipo_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("descripcion"))) + "</tipo_obra>"
+                texto = texto + "<situacion_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(M_ds.Tables(0).Rows(0)("direccion"))) + "</situacion_obra>"
+                texto = texto + "<localidade_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(municipio + ", " + provincia) + "</localidade_obra>"
             End If
         End If
         texto = texto + "<coordinador_ss_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_coordinador.Text) + "</coordinador_ss_obra>"

@@ -16,6 +16,7 @@ Public Class EstudioSeguridadeTests
     <Fact>
     Public Sub O_estudo_garda_cada_caixa_no_seu_sitio_e_as_pon_no_documento()
         Dim ruta As String = principal.Novo_proxecto("Obra segura")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = ?", "Rúa Nova & Sol <2>")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.IsType(Of WindowsApplication3.Form_estudio_bas_seguridad_salud)(f)
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
@@ -47,6 +48,7 @@ Public Class EstudioSeguridadeTests
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
         Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
+        Assert.Contains("Situaci\'f3n: R\'faa Nova & Sol <2>\par", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
         Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
