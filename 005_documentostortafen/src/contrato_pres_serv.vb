@@ -198,7 +198,7 @@ Public Class contrato_pres_serv
             For i = 0 To n - 1
                 ' Each architect gets its own <arquitectos> element, with the name built as
                 ' nombre, a space, then apellidos.
-                cad_xml = cad_xml & "<arquitectos><arquitecto_nombre>" & Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos & "</arquitecto_nombre>"
+                cad_xml = cad_xml & "<arquitectos><arquitecto_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos) & "</arquitecto_nombre>"
                 cad_xml = cad_xml & "<arquitecto_cod>" & Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado & "</arquitecto_cod>"
                 cad_xml = cad_xml & "<arquitecto_nif>" & Control_lista_axentes_arquitecto.Elementos(i).axente.dni_nif & "</arquitecto_nif>"
                 cad_xml = cad_xml & "</arquitectos>"
@@ -210,7 +210,7 @@ Public Class contrato_pres_serv
             For i = 0 To n - 1
                 ' The firm uses the same agent fields as a person. Its dni_nif is emitted as
                 ' sociedad_cif.
-                cad_xml = cad_xml & "<sociedades><sociedad_nombre>" & Control_lista_axentes_sociedad.Elementos(i).axente.nombre & " " & Control_lista_axentes_sociedad.Elementos(i).axente.apellidos & "</sociedad_nombre>"
+                cad_xml = cad_xml & "<sociedades><sociedad_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_sociedad.Elementos(i).axente.nombre & " " & Control_lista_axentes_sociedad.Elementos(i).axente.apellidos) & "</sociedad_nombre>"
                 cad_xml = cad_xml & "<sociedad_cod>" & Control_lista_axentes_sociedad.Elementos(i).axente.cod_colegiado & "</sociedad_cod>"
                 cad_xml = cad_xml & "<sociedad_cif>" & Control_lista_axentes_sociedad.Elementos(i).axente.dni_nif & "</sociedad_cif>"
                 cad_xml = cad_xml & "</sociedades>"
@@ -222,11 +222,11 @@ Public Class contrato_pres_serv
             num_rep = n
             For i = 0 To n - 1
 
-                cad_xml = cad_xml & "<representante_nombre>" & Control_lista_axentes_representante.Elementos(i).axente.nombre & " " & Control_lista_axentes_representante.Elementos(i).axente.apellidos & "</representante_nombre>"
+                cad_xml = cad_xml & "<representante_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.nombre & " " & Control_lista_axentes_representante.Elementos(i).axente.apellidos) & "</representante_nombre>"
                 cad_xml = cad_xml & "<representante_nif>" & Control_lista_axentes_representante.Elementos(i).axente.dni_nif & "</representante_nif>"
-                cad_xml = cad_xml & "<representante_municipio>" & Control_lista_axentes_representante.Elementos(i).axente.municipio & "</representante_municipio>"
+                cad_xml = cad_xml & "<representante_municipio>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.municipio) & "</representante_municipio>"
                 cad_xml = cad_xml & "<representante_cp>" & Control_lista_axentes_representante.Elementos(i).axente.cp & "</representante_cp>"
-                cad_xml = cad_xml & "<representante_direccion>" & Control_lista_axentes_representante.Elementos(i).axente.direccion & "</representante_direccion>"
+                cad_xml = cad_xml & "<representante_direccion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.direccion) & "</representante_direccion>"
                 cad_xml = cad_xml & "<representante_telefono>" & Control_lista_axentes_representante.Elementos(i).axente.tlf & "</representante_telefono>"
 
             Next
@@ -245,11 +245,11 @@ Public Class contrato_pres_serv
         If Not Control_lista_axentes_cliente.Elementos Is Nothing Then
             n = Control_lista_axentes_cliente.Elementos.Length
             For i = 0 To n - 1
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_nombre>" + Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & "</" + cadena_repeticion & "_nombre>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_nombre>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & "</" + cadena_repeticion & "_nombre>"
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_nif>" & Control_lista_axentes_cliente.Elementos(i).axente.dni_nif & "</" + cadena_repeticion & "_nif>"
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_municipio>" + Control_lista_axentes_cliente.Elementos(i).axente.municipio & "</" + cadena_repeticion & "_municipio>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_municipio>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.municipio) & "</" + cadena_repeticion & "_municipio>"
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_cp>" + Control_lista_axentes_cliente.Elementos(i).axente.cp & "</" + cadena_repeticion & "_cp>"
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_direccion>" + Control_lista_axentes_cliente.Elementos(i).axente.direccion & "</" + cadena_repeticion & "_direccion>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_direccion>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.direccion) & "</" + cadena_repeticion & "_direccion>"
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_telefono>" + Control_lista_axentes_cliente.Elementos(i).axente.tlf & "</" + cadena_repeticion & "_telefono>"
                 ' In that case cliente_nombre carries only the words "the same" in the current
                 ' language. This covers language index 0 and 1 only; any other index writes no
@@ -307,11 +307,11 @@ Public Class contrato_pres_serv
         Else
             cad_xml = cad_xml & "<fases>" + texto + "</fases>"
         End If
-        cad_xml = cad_xml & "<documentacion_aportada>" + tb_doc_aportada.Text + "</documentacion_aportada>"
-        cad_xml = cad_xml & "<honorarios>" + tb_honorarios.Text + "</honorarios>"
-        cad_xml = cad_xml & "<forma_pago>" + tb_forma_pago.Text + "</forma_pago>"
-        cad_xml = cad_xml & "<entrega_a_cuenta>" + tb_entrega_a_cuenta.Text + "</entrega_a_cuenta>"
-        cad_xml = cad_xml & "<importe_int_visado>" + tb_importe_int_visado.Text + "</importe_int_visado>"
+        cad_xml = cad_xml & "<documentacion_aportada>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_doc_aportada.Text) + "</documentacion_aportada>"
+        cad_xml = cad_xml & "<honorarios>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_honorarios.Text) + "</honorarios>"
+        cad_xml = cad_xml & "<forma_pago>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_forma_pago.Text) + "</forma_pago>"
+        cad_xml = cad_xml & "<entrega_a_cuenta>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_entrega_a_cuenta.Text) + "</entrega_a_cuenta>"
+        cad_xml = cad_xml & "<importe_int_visado>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_importe_int_visado.Text) + "</importe_int_visado>"
         If r_cli_ret_tra_ofi_col.Checked Then
             cad_xml = cad_xml & "<cli_ret_tra_ofi_col>X</cli_ret_tra_ofi_col>"
         Else
@@ -323,14 +323,14 @@ Public Class contrato_pres_serv
         Else
             cad_xml = cad_xml & "<cli_ret_tra_est_arq></cli_ret_tra_est_arq>"
         End If
-        cad_xml = cad_xml & "<otras_condiciones>" + tb_otras_condiciones.Text + "</otras_condiciones>"
+        cad_xml = cad_xml & "<otras_condiciones>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_otras_condiciones.Text) + "</otras_condiciones>"
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month is 1 to 12 and meses is 0-based, hence the -1. For example, day 5 of month 3 gives
         ' "5 de Marzo de " followed by the year.
         cad_xml = cad_xml + "<fecha>" & DateTimePicker1.Value.Day.ToString & " de " & meses(DateTimePicker1.Value.Month - 1) & " de " & DateTimePicker1.Value.Year.ToString & "</fecha>"
 
 
-        cad_xml = cad_xml & "<lugar>" + txt_concello.Text + "</lugar>"
+        cad_xml = cad_xml & "<lugar>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(txt_concello.Text) + "</lugar>"
         ' The accent conversion runs over the whole assembled string, tags included. The closing
         ' </informe> is written separately and is not passed through it.
         cad_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(cad_xml)

@@ -188,7 +188,7 @@ Partial Public Class frm_certificacion_solidez
                 n_arquitect = n_arquitect + 1
             Next
         End If
-        texto = texto & "<arquitecto>" & texto_arquitect_cole & "</arquitecto>"
+        texto = texto & "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(texto_arquitect_cole) & "</arquitecto>"
 
         '------------------------
         'CLIENTE
@@ -229,15 +229,15 @@ Partial Public Class frm_certificacion_solidez
             direccion = FixNull(Me.oData_set_general.Tables(0).Rows(0)("direccion"))
             numero_direccion = FixNull(Me.oData_set_general.Tables(0).Rows(0)("numero_direccion"))
             ' local_direccion is left out when datos_Proyecto has no rows.
-            texto = texto & "<local_direccion>" & direccion & " " & numero_direccion & "</local_direccion>"
+            texto = texto & "<local_direccion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(direccion & " " & numero_direccion) & "</local_direccion>"
         End If
 
-        texto = texto & "<texto_cliente>" & texto_cliente & "</texto_cliente>"
+        texto = texto & "<texto_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(texto_cliente) & "</texto_cliente>"
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month runs 1 to 12 and meses is indexed from 0. For month 3 this picks meses(2),
         ' "Marzo", giving "<municipio>, a <day> de Marzo de <year>".
         texto = texto & "<lugar_fecha>" & Me.oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & Me.meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
-        texto = texto & "<local_funcion>" & Me.tb_destino_local.Text & "</local_funcion>"
+        texto = texto & "<local_funcion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_destino_local.Text) & "</local_funcion>"
 
 
         ' The conversion runs once over the whole assembled text, tags included.
@@ -269,6 +269,7 @@ Partial Public Class frm_certificacion_solidez
         oXmlTraductor.Load(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & ".xslt")
         oXmlTraductor.Transform(oXmlDoc, Nothing, f_salida, Nothing)
         f_salida.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
     End Sub
     Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click
         Me.Close()

@@ -278,13 +278,13 @@ Partial Public Class frm_solicitud_visado
         If Me.Control_lista_axentes_arquitecto.Elementos IsNot Nothing Then
             total_profesionales = Me.Control_lista_axentes_arquitecto.Elementos.Length
             For i = 0 To total_profesionales - 1
-                contenido_xml = contenido_xml & "<arquitecto>" & Me.Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos & "</arquitecto>"
+                contenido_xml = contenido_xml & "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos) & "</arquitecto>"
             Next
         End If
         If Me.Control_lista_axentes_cliente.Elementos IsNot Nothing Then
             total_profesionales = Me.Control_lista_axentes_cliente.Elementos.Length
             For j = 0 To total_profesionales - 1
-                contenido_xml = contenido_xml & "<promotor>" & Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos & "</promotor>"
+                contenido_xml = contenido_xml & "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos) & "</promotor>"
             Next
         End If
 
@@ -324,16 +324,16 @@ Partial Public Class frm_solicitud_visado
         ' These texts go into the report only when their box is checked. The database keeps
         ' them either way.
         If Me.ck_otros.Checked Then
-            contenido_xml = contenido_xml & "<Otros_motivos>" & Me.tb_otros.Text & "</Otros_motivos>"
+            contenido_xml = contenido_xml & "<Otros_motivos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_otros.Text) & "</Otros_motivos>"
         End If
 
         If Me.ck_organismo.Checked Then
-            contenido_xml = contenido_xml & "<Otros_organismos>" & Me.tb_organismo.Text & "</Otros_organismos>"
+            contenido_xml = contenido_xml & "<Otros_organismos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_organismo.Text) & "</Otros_organismos>"
         End If
 
-        contenido_xml = contenido_xml & "<listado_documentos>" & Me.tb_documentos.Text & "</listado_documentos>"
-        contenido_xml = contenido_xml & "<listado_modificaciones>" & Me.tb_modificaciones.Text & "</listado_modificaciones>"
-        contenido_xml = contenido_xml & "<expediente>" & Me.tb_expediente.Text & "</expediente>"
+        contenido_xml = contenido_xml & "<listado_documentos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_documentos.Text) & "</listado_documentos>"
+        contenido_xml = contenido_xml & "<listado_modificaciones>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_modificaciones.Text) & "</listado_modificaciones>"
+        contenido_xml = contenido_xml & "<expediente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_expediente.Text) & "</expediente>"
         ' Applied to the whole document, tags included, so it runs once after every field has
         ' been appended.
         contenido_xml = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(contenido_xml)

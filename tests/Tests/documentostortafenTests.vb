@@ -13,6 +13,8 @@ Public Class documentostortafenTests
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is Idiomas.Form_mensaxe Then CType(x, Idiomas.Form_mensaxe).btn_aceptar.PerformClick()
+                                        ' A parse error's message box would leave the test waiting: it is closed, and the document's reading fails.
+                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then x.Close()
                                     Next
                                 End Sub
         reloxo.Start()
@@ -57,6 +59,7 @@ Public Class documentostortafenTests
         Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
         Escribir(f, "tb_honorarios", "3000 euros")
         Escribir(f, "tb_forma_pago", "Dous prazos")
+        Escribir(f, "tb_otras_condiciones", "Prazo & multa <10%>")
         CType(Programa.Control(f, "ck_proyecto_basico"), CheckBox).Checked = True
         Premer(f, "btn_grabar")
 
@@ -69,7 +72,7 @@ Public Class documentostortafenTests
         ' A row per architect and per society, each value in its own cell under its label
         For Each texto As String In {"Arquitecto\cell N\'ba colegiado\cell NIF\cell", "Ux\'eda Castro Rei\cell COAG-2211\cell 33445566K\cell", "Brais Lema Souto\cell COAG-3080\cell 44556677L\cell",
                                      "En nombre de la sociedad\cell N\'ba colegiado\cell CIF\cell", "Estudio R\'eda SL\cell COAG-S12\cell B15000001\cell", "Taller Norte SCP\cell COAG-S13\cell J15000002\cell",
-                                     "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
+                                     "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Otras condiciones particulares: Prazo & multa <10%>\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
@@ -237,7 +240,7 @@ Public Class documentostortafenTests
         Dous_arquitectos("frm_solicitud_visado")
         Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dous_arquitectos("frm_certificacion_solidez")
-        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>'")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>', direccion = 'Nova & Sol <2>'")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
         Premer(f, "btn_grabar")
@@ -253,7 +256,7 @@ Public Class documentostortafenTests
             Assert.Contains(texto, documento)
         Next
         documento = Xerado("certificacion_solidez")
-        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the architects' and the client's texts are Galician.
