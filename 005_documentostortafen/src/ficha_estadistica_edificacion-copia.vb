@@ -459,8 +459,8 @@ Partial Public Class ficha_estadistica_edificacion
             oAcceso_datos.cerrar_conexion()
         Catch ex As Exception
         End Try
-        xml = xml + "<ubicacion_proyecto>" + FixNull(proxecto("direccion")) + " " + FixNull(proxecto("numero_direccion")) + ", " + FixNull(proxecto("municipio")) + ", " + FixNull(proxecto("provincia")) + "</ubicacion_proyecto>"
-        xml = xml + "<descripcion_obra>" + FixNull(proxecto("descripcion")) + "</descripcion_obra>"
+        xml = xml + "<ubicacion_proyecto>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(FixNull(proxecto("direccion")) + " " + FixNull(proxecto("numero_direccion")) + ", " + FixNull(proxecto("municipio")) + ", " + FixNull(proxecto("provincia"))) + "</ubicacion_proyecto>"
+        xml = xml + "<descripcion_obra>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(FixNull(proxecto("descripcion"))) + "</descripcion_obra>"
 
 
         xml = xml + xml_checked(radio_23, "protecc_oficial_non")

@@ -182,6 +182,7 @@ Partial Public Class ficha_estadistica_edificacion
         transform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
         transform.Transform(document, Nothing, writer, Nothing)
         writer.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

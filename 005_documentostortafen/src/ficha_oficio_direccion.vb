@@ -166,8 +166,8 @@ Partial Public Class ficha_oficio_direccion
         ' Reloads municipality, address and description just before writing, so changes made in
         ' the project data since the form opened reach the notice.
         CargaDatosProyecto()
-        Codigo_xml = Codigo_xml & "<ubicacion_proyecto>" & Me.ubicacion & "</ubicacion_proyecto>"
-        Codigo_xml = Codigo_xml & "<descripcion_obra>" & Me.descripcion & "</descripcion_obra>"
+        Codigo_xml = Codigo_xml & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</ubicacion_proyecto>"
+        Codigo_xml = Codigo_xml & "<descripcion_obra>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.descripcion) & "</descripcion_obra>"
         Codigo_xml = Codigo_xml & "<concello>" & UCase(txt_concello.Text) & "</concello>"
         ' Runs over the whole text built so far. The closing "</informe>" is written afterwards,
         ' outside the conversion.
@@ -222,6 +222,7 @@ Partial Public Class ficha_oficio_direccion
         xslTransform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
         xslTransform.Transform(Documento, Nothing, oWriter, Nothing)
         oWriter.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

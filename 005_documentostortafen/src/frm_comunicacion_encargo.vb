@@ -610,8 +610,8 @@ Public Class frm_comunicacion_encargo
             lugar_emplazamiento_obra = funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("direccion"))
             num_lugar_obra = funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("numero_direccion"))
 
-            cadena_xml = cadena_xml & "<clase_trabajo>" & funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("descripcion")) & "</clase_trabajo>"
-            cadena_xml = cadena_xml & "<emplazamiento_obra>" & lugar_emplazamiento_obra & " " & num_lugar_obra & "</emplazamiento_obra>"
+            cadena_xml = cadena_xml & "<clase_trabajo>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("descripcion"))) & "</clase_trabajo>"
+            cadena_xml = cadena_xml & "<emplazamiento_obra>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(lugar_emplazamiento_obra & " " & num_lugar_obra) & "</emplazamiento_obra>"
             cadena_xml = cadena_xml & "<municipio_obra>" & funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("municipio")) & "</municipio_obra>"
             cadena_xml = cadena_xml & "<provincia_obra>" & funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0).Item("provincia")) & "</provincia_obra>"
 
@@ -736,6 +736,7 @@ Public Class frm_comunicacion_encargo
             stylesheet.Transform(doc, Nothing, writer2, Nothing)
             ' Clean up.
             writer2.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
         Catch ex2 As Exception
             MsgBox(ex2.Message(), MsgBoxStyle.OkOnly)
         End Try

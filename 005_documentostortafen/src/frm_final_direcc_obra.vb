@@ -278,8 +278,8 @@ Public Class frm_final_direcc_obra
         If oData_set_general.Tables(0).Rows.Count > 0 Then
             Dim situacion As String = funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("direccion"))
             Dim numero_situacion As String = funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("numero_direccion"))
-            datos = datos + "<descripcion>" + funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("descripcion")) + "</descripcion>"
-            datos = datos + "<situacion>" + situacion + " " + numero_situacion + "</situacion>"
+            datos = datos + "<descripcion>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("descripcion"))) + "</descripcion>"
+            datos = datos + "<situacion>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(situacion + " " + numero_situacion) + "</situacion>"
             datos = datos + "<municipio>" + funciones.funciones.FixNull(oData_set_general.Tables(0).Rows(0)("municipio")) + "</municipio>"
             If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
             ' Day 5 of month 3 in a municipality M gives "M, a 5 de Marzo de " followed by the
@@ -340,6 +340,7 @@ Public Class frm_final_direcc_obra
         xsltDoc.Transform(xmlDoc, Nothing, writer, Nothing)
         'cerramos o fich
         writer.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
     End Sub
 
     Private Sub cb_delegacion_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -353,8 +353,8 @@ Public Class frm_final_direcc_obra_mayor
 
             direcc_t = FixNull(oData_set_general.Tables(0).Rows(0).Item("direccion"))
             direcc_n = FixNull(oData_set_general.Tables(0).Rows(0).Item("numero_direccion"))
-            txt_documento += "<descripcion>" & FixNull(oData_set_general.Tables(0).Rows(0).Item("descripcion")) & "</descripcion>"
-            txt_documento += "<situacion>" & direcc_t & " " & direcc_n & "</situacion>"
+            txt_documento += "<descripcion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(FixNull(oData_set_general.Tables(0).Rows(0).Item("descripcion"))) & "</descripcion>"
+            txt_documento += "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(direcc_t & " " & direcc_n) & "</situacion>"
             txt_documento += "<municipio>" & FixNull(oData_set_general.Tables(0).Rows(0).Item("municipio")) & "</municipio>"
 
             If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
@@ -427,6 +427,7 @@ Public Class frm_final_direcc_obra_mayor
         xmlTran.Transform(doc_xml, Nothing, writer, Nothing)
 
         writer.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

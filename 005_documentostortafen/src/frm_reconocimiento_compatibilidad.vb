@@ -141,8 +141,8 @@ Public Class frm_reconocimiento_compatibilidad
         ' is read directly. meses is zero-based, hence Month - 1. For example, municipio "Lugo"
         ' and 5 March 2024 give "Lugo, a 5 de Marzo de 2024".
         cadena_xml = cadena_xml & "<lugar_fecha>" & oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
-        cadena_xml = cadena_xml & "<proyecto>" & Me.txt_proyecto_valor.Text & "</proyecto>"
-        cadena_xml = cadena_xml & "<situacion>" & Me.txt_situacion_valor.Text & "</situacion>"
+        cadena_xml = cadena_xml & "<proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_proyecto_valor.Text) & "</proyecto>"
+        cadena_xml = cadena_xml & "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_situacion_valor.Text) & "</situacion>"
 
         ' The accent conversion runs on everything built so far. The closing tag is written after
         ' it and is left as it is.
@@ -183,6 +183,7 @@ Public Class frm_reconocimiento_compatibilidad
         documento_transformador.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
         documento_transformador.Transform(xmldoc, Nothing, writer, Nothing)
         writer.Close()
+        Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
 

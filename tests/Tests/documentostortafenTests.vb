@@ -82,6 +82,7 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
         principal.Novo_proxecto("Obra estatistica")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
         ' The basic project's budget gives the sheet its PEM.
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
         CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
@@ -122,7 +123,7 @@ Public Class documentostortafenTests
         Next
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
         ' The work's own address and description, not fixed words
-        Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova 3, Lugo, Lugo\par", documento)
+        Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova & Sol 3, Lugo, Lugo\par", documento)
         Assert.Contains("Descripci\'f3n de la obra: Vivenda unifamiliar\par", documento)
         Assert.DoesNotContain("aqui\par", documento)
         ' The template's "<" reaches the document as RTF's character, not as XML's escape
@@ -151,6 +152,7 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub O_oficio_de_direccion_garda_a_sua_data_e_o_documento_a_leva()
         principal.Novo_proxecto("Obra dirixida")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
         Dous_arquitectos("ficha_oficio_direccion")
         Axente("ficha_oficio_direccion", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_5")
@@ -162,7 +164,7 @@ Public Class documentostortafenTests
         Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
         Dim documento As String = Xerado("ficha_oficio_direccion")
         For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
-                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova 3\par", "Municipio: LUGO\par"}
+                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova & Sol 3\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the hint beside the municipality, as the other college windows have it.
@@ -274,16 +276,17 @@ Public Class documentostortafenTests
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
-                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001", "\'bfEs obra oficial? S\'ed , No X\par"}},
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001", "Emplazamiento de la obra: Nova & Sol <2> 3\par", "\'bfEs obra oficial? S\'ed , No X\par"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
+                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
-            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Lugar y fecha: Lugo, a "}}}
+                              "N\'ba colegiado: COAG-2211\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
+            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Situaci\'f3n: Nova & Sol <2> 3, ", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
         Next
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Nova & Sol <2>'")
         Axente("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "", "B15000001")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
             Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
