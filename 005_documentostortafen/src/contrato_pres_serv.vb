@@ -259,7 +259,7 @@ Public Class contrato_pres_serv
                         Case 0
                             cad_xml &= "<cliente_nombre> el mismo </cliente_nombre>"
                         Case 1
-                            cad_xml &= "<cliente_nombre> el mesmo </cliente_nombre>"
+                            cad_xml &= "<cliente_nombre> o mesmo </cliente_nombre>"
                     End Select
                 End If
             Next

@@ -55,6 +55,7 @@ Public Class documentostortafenTests
         Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Brais", "Lema Souto", "COAG-3080", "44556677L")
         Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "COAG-S12", "B15000001")
         Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Taller Norte", "SCP", "COAG-S13", "J15000002")
+        Axente("contrato_pres_serv", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
         Escribir(f, "tb_honorarios", "3000 euros")
@@ -76,7 +77,11 @@ Public Class documentostortafenTests
             Assert.Contains(texto, documento)
         Next
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        Assert.Equal("Forma de pagamento", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "Label7").Text)
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
+        Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
+        ' With no representative the client appears in person: "o mesmo" in Galician.
+        Premer(f, "btn_grabar")
+        Assert.Contains("Cliente:  o mesmo \par", Xerado("contrato_pres_serv", "gal"))
     End Sub
 
     <Fact>
