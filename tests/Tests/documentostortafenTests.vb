@@ -95,6 +95,8 @@ Public Class documentostortafenTests
         Premer(f, "btn_grabar_datos")
         f = principal.Abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.IsType(Of documentos_tortafen.ficha_estadistica_edificacion)(f)
+        ' In Spanish its captions are Spanish.
+        Assert.Equal("Hormigón armado", Programa.Control(f, "Label49").Text)
         ' A new building, with no demolition.
         CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
         CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
