@@ -340,9 +340,9 @@ Public Class frm_FacturaHonorarios
 
         xml = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         xml = xml & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
-        xml = xml & "<num_factura>" & tb_num_factura.Text & "</num_factura>"
-        xml = xml & "<num_minuta>" & tb_minuta.Text & "</num_minuta>"
-        xml = xml & "<num_expediente>" & tb_expediente.Text & "</num_expediente>"
+        xml = xml & "<num_factura>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_num_factura.Text) & "</num_factura>"
+        xml = xml & "<num_minuta>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_minuta.Text) & "</num_minuta>"
+        xml = xml & "<num_expediente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_expediente.Text) & "</num_expediente>"
 
         '   datos do promotor
         If Me.Control_lista_axentes_cliente.Elementos IsNot Nothing Then
@@ -350,13 +350,13 @@ Public Class frm_FacturaHonorarios
             For j = 0 To i - 1
 
                 xml = xml & "<cliente_nombre>" & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos & "</cliente_nombre>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & _
+                    Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos) & "</cliente_nombre>"
                 xml = xml & "<cliente_domicilio>" & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.direccion & "</cliente_domicilio>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.direccion) & "</cliente_domicilio>"
 
                 xml = xml & "<cliente_localidad>" & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.municipio & "</cliente_localidad>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.municipio) & "</cliente_localidad>"
                 xml = xml & "<cliente_cp>" & _
                     Me.Control_lista_axentes_cliente.Elementos(j).axente.cp & "</cliente_cp>"
                 xml = xml & "<cliente_cif_nif>" & _
@@ -369,8 +369,8 @@ Public Class frm_FacturaHonorarios
             k = Me.Control_lista_axentes_arquitecto.Elementos.Length
             For l = 0 To k - 1
                 xml = xml & "<arquitecto_nombre>" & _
-                        Me.Control_lista_axentes_arquitecto.Elementos(l).axente.nombre & " " & _
-                        Me.Control_lista_axentes_arquitecto.Elementos(l).axente.apellidos & "</arquitecto_nombre>"
+                        Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_arquitecto.Elementos(l).axente.nombre & " " & _
+                        Me.Control_lista_axentes_arquitecto.Elementos(l).axente.apellidos) & "</arquitecto_nombre>"
 
                 xml = xml & "<arquitecto_cod>" & _
                     Me.Control_lista_axentes_arquitecto.Elementos(l).axente.cod_colegiado & "</arquitecto_cod>"
@@ -386,16 +386,16 @@ Public Class frm_FacturaHonorarios
 
             For n = 0 To m - 1
                 xml = xml & "<sociedad_nombre>" & _
-                Me.Control_lista_axentes_sociedad.Elementos(n).axente.nombre & "</sociedad_nombre>"
+                Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.nombre) & "</sociedad_nombre>"
                 xml = xml & "<sociedad_cod>" & _
                     Me.Control_lista_axentes_sociedad.Elementos(n).axente.cod_colegiado & "</sociedad_cod>"
                 xml = xml & "<sociedad_cif>" & _
                     Me.Control_lista_axentes_sociedad.Elementos(n).axente.dni_nif & "</sociedad_cif>"
 
                 xml = xml & "<sociedad_calle>" & _
-                   Me.Control_lista_axentes_sociedad.Elementos(n).axente.direccion & "</sociedad_calle>"
+                   Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.direccion) & "</sociedad_calle>"
                 xml = xml & "<sociedad_municipio>" & _
-                  Me.Control_lista_axentes_sociedad.Elementos(n).axente.municipio & "</sociedad_municipio>"
+                  Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.municipio) & "</sociedad_municipio>"
 
                 xml = xml & "<sociedad_cp>" & _
                  Me.Control_lista_axentes_sociedad.Elementos(n).axente.cp & "</sociedad_cp>"
@@ -418,7 +418,7 @@ Public Class frm_FacturaHonorarios
                 If Not Me.array_texbox(o).tb_desc.Text = "" And _
                     (Not Me.array_texbox(o).tb_valor.Text = "" Or Not Me.array_texbox(o).tb_valor.Text = "0") Then
                     xml = xml & "<trabajos>"
-                    xml = xml & "<trabajo_concepto>" & Me.array_texbox(o).tb_desc.Text & "</trabajo_concepto>"
+                    xml = xml & "<trabajo_concepto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.array_texbox(o).tb_desc.Text) & "</trabajo_concepto>"
                     xml = xml & "<trabajo_importe>" & precio_float.ToString & "</trabajo_importe>"
                     xml = xml & "</trabajos>"
                 End If
@@ -511,6 +511,7 @@ Public Class frm_FacturaHonorarios
 
 
             xr.Close()
+            Global.funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
         Catch ex As Exception
             MsgBox(ex.Message)
 

@@ -210,7 +210,7 @@ Public Class documentostortafenTests
         Escribir(f, "tb_num_factura", "F-7")
         ' Two works, each added with its link.
         Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
-        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
+        For Each traballo As String() In {New String() {"Proxecto basico & estudo <1>", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
             Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
             Programa.Control(fila, "tb_desc").Text = traballo(0)
@@ -232,7 +232,7 @@ Public Class documentostortafenTests
         Assert.DoesNotContain("Castro Rei Castro Rei", documento)
         Assert.Contains("Ana Pena Sar\cell 1306\cell 22222222J\cell", documento)
         Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
-        Assert.Contains("Proxecto basico\cell 1200\cell", documento)
+        Assert.Contains("Proxecto basico & estudo <1>\cell 1200\cell", documento)
         Assert.Contains("Direccion de obra\cell 800,5\cell", documento)
         Assert.Contains("Sociedad\cell N\'ba colegiado\cell CIF\cell", documento)
         Assert.Contains("Estudio R\'eda\cell S-0042\cell B15000001\cell", documento)
