@@ -13,6 +13,8 @@ Public Class documentostortafenTests
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is Idiomas.Form_mensaxe Then CType(x, Idiomas.Form_mensaxe).btn_aceptar.PerformClick()
+                                        ' A parse error's message box would leave the test waiting: it is closed, and the document's reading fails.
+                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then x.Close()
                                     Next
                                 End Sub
         reloxo.Start()
@@ -53,10 +55,12 @@ Public Class documentostortafenTests
         Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Brais", "Lema Souto", "COAG-3080", "44556677L")
         Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "COAG-S12", "B15000001")
         Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Taller Norte", "SCP", "COAG-S13", "J15000002")
+        Axente("contrato_pres_serv", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
         Escribir(f, "tb_honorarios", "3000 euros")
         Escribir(f, "tb_forma_pago", "Dous prazos")
+        Escribir(f, "tb_otras_condiciones", "Prazo & multa <10%>")
         CType(Programa.Control(f, "ck_proyecto_basico"), CheckBox).Checked = True
         Premer(f, "btn_grabar")
 
@@ -69,16 +73,21 @@ Public Class documentostortafenTests
         ' A row per architect and per society, each value in its own cell under its label
         For Each texto As String In {"Arquitecto\cell N\'ba colegiado\cell NIF\cell", "Ux\'eda Castro Rei\cell COAG-2211\cell 33445566K\cell", "Brais Lema Souto\cell COAG-3080\cell 44556677L\cell",
                                      "En nombre de la sociedad\cell N\'ba colegiado\cell CIF\cell", "Estudio R\'eda SL\cell COAG-S12\cell B15000001\cell", "Taller Norte SCP\cell COAG-S13\cell J15000002\cell",
-                                     "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
+                                     "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Otras condiciones particulares: Prazo & multa <10%>\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        Assert.Equal("Forma de pagamento", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "Label7").Text)
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
+        Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
+        ' With no representative the client appears in person: "o mesmo" in Galician.
+        Premer(f, "btn_grabar")
+        Assert.Contains("Cliente:  o mesmo \par", Xerado("contrato_pres_serv", "gal"))
     End Sub
 
     <Fact>
     Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
         principal.Novo_proxecto("Obra estatistica")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
         ' The basic project's budget gives the sheet its PEM.
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
         CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
@@ -86,6 +95,8 @@ Public Class documentostortafenTests
         Premer(f, "btn_grabar_datos")
         f = principal.Abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.IsType(Of documentos_tortafen.ficha_estadistica_edificacion)(f)
+        ' In Spanish its captions are Spanish.
+        Assert.Equal("Hormigón armado", Programa.Control(f, "Label49").Text)
         ' A new building, with no demolition.
         CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
         CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
@@ -119,7 +130,7 @@ Public Class documentostortafenTests
         Next
         Dim documento As String = Xerado("ficha_estadistica_edificacion")
         ' The work's own address and description, not fixed words
-        Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova 3, Lugo, Lugo\par", documento)
+        Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova & Sol 3, Lugo, Lugo\par", documento)
         Assert.Contains("Descripci\'f3n de la obra: Vivenda unifamiliar\par", documento)
         Assert.DoesNotContain("aqui\par", documento)
         ' The template's "<" reaches the document as RTF's character, not as XML's escape
@@ -148,6 +159,7 @@ Public Class documentostortafenTests
     <Fact>
     Public Sub O_oficio_de_direccion_garda_a_sua_data_e_o_documento_a_leva()
         principal.Novo_proxecto("Obra dirixida")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
         Dous_arquitectos("ficha_oficio_direccion")
         Axente("ficha_oficio_direccion", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_5")
@@ -159,7 +171,7 @@ Public Class documentostortafenTests
         Assert.Equal(New Date(2024, 3, 5), CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
         Dim documento As String = Xerado("ficha_oficio_direccion")
         For Each texto As String In {"{\b Oficio de direcci\'f3n de obra}", "Cliente\cell Domicilio\cell", "Xoan Pena Sar\cell \cell", "Fecha: 5 de Marzo de 2024\par",
-                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova 3\par", "Municipio: LUGO\par"}
+                                     "Arquitectos: Ux\'eda Castro Rei y Brais Lema Souto\par", "Descripci\'f3n de la obra: Vivenda unifamiliar\par", "Ubicaci\'f3n de la obra: R\'faa Nova & Sol 3\par", "Municipio: LUGO\par"}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the hint beside the municipality, as the other college windows have it.
@@ -198,7 +210,7 @@ Public Class documentostortafenTests
         Escribir(f, "tb_num_factura", "F-7")
         ' Two works, each added with its link.
         Dim anhadir As LinkLabel = CType(Programa.Control(f, "link_anhadir"), LinkLabel)
-        For Each traballo As String() In {New String() {"Proxecto basico", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
+        For Each traballo As String() In {New String() {"Proxecto basico & estudo <1>", "1200"}, New String() {"Direccion de obra", "800.5"}, New String() {"Erro", "50"}}
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(anhadir, New Object() {New LinkLabelLinkClickedEventArgs(anhadir.Links(0))})
             Dim fila As Control = Programa.Control(f, "Panel3").Controls.Cast(Of Control)().Last()
             Programa.Control(fila, "tb_desc").Text = traballo(0)
@@ -220,7 +232,7 @@ Public Class documentostortafenTests
         Assert.DoesNotContain("Castro Rei Castro Rei", documento)
         Assert.Contains("Ana Pena Sar\cell 1306\cell 22222222J\cell", documento)
         Assert.Contains("Luis Mato Gil\cell 1307\cell 33333333P\cell", documento)
-        Assert.Contains("Proxecto basico\cell 1200\cell", documento)
+        Assert.Contains("Proxecto basico & estudo <1>\cell 1200\cell", documento)
         Assert.Contains("Direccion de obra\cell 800,5\cell", documento)
         Assert.Contains("Sociedad\cell N\'ba colegiado\cell CIF\cell", documento)
         Assert.Contains("Estudio R\'eda\cell S-0042\cell B15000001\cell", documento)
@@ -237,7 +249,7 @@ Public Class documentostortafenTests
         Dous_arquitectos("frm_solicitud_visado")
         Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dous_arquitectos("frm_certificacion_solidez")
-        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>'")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>', direccion = 'Nova & Sol <2>'")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
         Premer(f, "btn_grabar")
@@ -253,7 +265,7 @@ Public Class documentostortafenTests
             Assert.Contains(texto, documento)
         Next
         documento = Xerado("certificacion_solidez")
-        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the architects' and the client's texts are Galician.
@@ -271,16 +283,17 @@ Public Class documentostortafenTests
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
-                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001", "\'bfEs obra oficial? S\'ed , No X\par"}},
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Estudio R\'eda SL\line CIF: B15000001", "Emplazamiento de la obra: Nova & Sol <2> 3\par", "\'bfEs obra oficial? S\'ed , No X\par"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
+                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
-            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Lugar y fecha: Lugo, a "}}}
+                              "N\'ba colegiado: COAG-2211\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
+            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Situaci\'f3n: Nova & Sol <2> 3, ", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
         Next
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Nova & Sol <2>'")
         Axente("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "", "B15000001")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
             Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
