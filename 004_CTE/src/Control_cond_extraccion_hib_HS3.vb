@@ -354,6 +354,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub ccf_03_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_03.SelectedIndexChanged
+        If _elementos.vConds_extraccion_hib Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vConds_extraccion_hib.Length Then Exit Sub
         Dim indice As Integer = ccf_03.SelectedIndex
         ' eNumPlantas holds the combo index, not the floor count: item "1" is index 0 and ">8" is
         ' index 8. The item text goes to sNumPlantas.
@@ -368,6 +369,7 @@ Public Class Control_cond_extraccion_hib_HS3
     End Sub
 
     Private Sub Txt_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01.TextChanged
+        If _elementos.vConds_extraccion_hib Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vConds_extraccion_hib.Length Then Exit Sub
         Dim caudal As Double
         Try
             ' Points are turned into commas, so parsing expects a culture whose decimal separator

@@ -576,6 +576,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     End Sub
 
     Private Sub Txt_01_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_01.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
 
         Dim d As Double
 
@@ -586,8 +587,6 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             ' raises TextChanged again, which then parses and finds no difference.
             d = Double.Parse(Txt_01_01.Text.Replace(".", ","))
         Catch ex As Exception
-            ' _posicion_control_actual is used unchecked here, so it must point at a valid row
-            ' whenever this field can change.
             Txt_01_01.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQv_01, "##########0.##")
             Exit Sub
         End Try
@@ -612,6 +611,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback as Txt_01_01, for Qva of intake openings.
     ''' </summary>
     Private Sub Txt_02_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_02_01.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
 
         Dim d As Double
 
@@ -640,6 +640,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' since the minimum does not depend on it.
     ''' </summary>
     Private Sub Txt_04_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_01.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1076,6 +1077,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qv of extraction openings.
     ''' </summary>
     Private Sub Txt_01_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_02.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1102,6 +1104,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qve of extraction openings.
     ''' </summary>
     Private Sub Txt_02_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_02_02.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1130,6 +1133,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the extraction project area.
     ''' </summary>
     Private Sub Txt_04_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_02.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1155,6 +1159,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qvp of transfer openings.
     ''' </summary>
     Private Sub Txt_01_03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_03.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1184,6 +1189,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the transfer project area.
     ''' </summary>
     Private Sub Txt_04_03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_03.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try
@@ -1209,6 +1215,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qv of mixed openings.
     ''' </summary>
     Private Sub Txt_01_04_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_04.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
 
         Dim d As Double
 
@@ -1237,6 +1244,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the mixed project area.
     ''' </summary>
     Private Sub Txt_04_04_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_04.TextChanged
+        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
         Dim d As Double
 
         Try

@@ -306,6 +306,7 @@ Public Class Control_cond_extraccion_mec_HS3
     End Sub
 
     Private Sub ccf_03_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ccf_03.SelectedIndexChanged
+        If _elementos.vConds_extraccion_mec Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vConds_extraccion_mec.Length Then Exit Sub
         Dim s As Integer = ccf_03.SelectedIndex
         If s > -1 Then
             ' The location's display text is stored alongside its index.
@@ -326,6 +327,7 @@ Public Class Control_cond_extraccion_mec_HS3
     End Sub
 
     Private Sub Txt_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01.TextChanged
+        If _elementos.vConds_extraccion_mec Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vConds_extraccion_mec.Length Then Exit Sub
         Dim d As Double
         Try
             ' Dots become commas before parsing, so either separator is read as decimal where the

@@ -237,6 +237,8 @@ Public Class CTE_HSTests
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P30_03_Si"), RadioButton).Checked = True
+        ' A figure typed in each list's box before its first item is added
+        Programa.Control(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01_01").Text = "10"
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
@@ -251,12 +253,14 @@ Public Class CTE_HSTests
             reloxo.Start()
             Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda"))
         End Using
+        Programa.Control(hibrido, "Txt_01").Text = "10"
         BD_temporal.Premer(hibrido, "Lkl_Engadir")
         Programa.Control(hibrido, "Txt_05").Text = "250"
         Dim seccion As String = Programa.Control(hibrido, "Txt_04").Text
         Assert.NotEqual("", Programa.Control(hibrido, "Txt_02").Text)
         ' A mechanical extraction duct's stretch with its project section, and another one
-        BD_temporal.Premer(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
+        Programa.Control(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_01").Text = "10"
+        BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text = "120"
         BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
