@@ -603,11 +603,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 ' ticked, before any sub-answer is checked.
                 resultado = resultado & "<db_hs_s3_3_1_4_02_02_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01>"
 
-                'Se ten inodoros con cisterna ou secantes
-                If Quavirix_P22_01_Si.Checked Then
-                    ' The Si answer to P22_01 comes from the 3.3.1.4.2.1 question. The flush-valve
-                    ' options P23_01/P23_02 therefore count only when that answer is Si,
-                    ' regardless of what is ticked here.
+                ' Ventilation by depression for the car park's own use (3.1.4.2.1); its options
+                ' P23_01/P23_02 show only when that answer is Si.
+                If Quavirix_P23_01_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_4_02_02_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01_01>"
 
                     If Ckb_P23_01.Checked Then
