@@ -321,11 +321,14 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         ' Pumps with protection devices, connected straight to the supply pipes
         CType(Programa.Control(f, "Ckb_P43_01"), CheckBox).Checked = True
+        ' Both kinds of pressure group; collective branches of a single installation not connected straight to the public network
+        CType(Programa.Control(f, "Ckb_P26_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P26_02"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S4")
@@ -334,6 +337,8 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"compuesta de una acometida"}, StringSplitOptions.None).Length - 1)
         Assert.InRange(documento.IndexOf("{\b Mantenimiento y conservaci\'f3n}"), 0, documento.IndexOf("En cuanto al mantenimiento"))
         Assert.Contains("Las bombas se conectan directamente a las tuber\'edas de llegada del agua de suministro", documento)
+        Assert.Contains("Grupo de presi\'f3n convencional y grupo de presi\'f3n de accionamiento regulable.", documento)
+        Assert.Contains("no se conectan directamente a la red p\'fablica de distribuci\'f3n", documento)
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
