@@ -233,10 +233,15 @@ Public Class CTE_HSTests
         ' Garages ventilated mechanically
         CType(Ata(f, "Quavirix_P21_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P21_02"), CheckBox).Checked = True
+        ' ventilated by depression, for the car park's own use, with mechanical extraction
+        CType(Ata(f, "Quavirix_P23_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Ckb_P23_01"), CheckBox).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P30_03_Si"), RadioButton).Checked = True
+        ' A figure typed in each list's box before its first item is added
+        Programa.Control(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01_01").Text = "10"
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
@@ -251,12 +256,14 @@ Public Class CTE_HSTests
             reloxo.Start()
             Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda"))
         End Using
+        Programa.Control(hibrido, "Txt_01").Text = "10"
         BD_temporal.Premer(hibrido, "Lkl_Engadir")
         Programa.Control(hibrido, "Txt_05").Text = "250"
         Dim seccion As String = Programa.Control(hibrido, "Txt_04").Text
         Assert.NotEqual("", Programa.Control(hibrido, "Txt_02").Text)
         ' A mechanical extraction duct's stretch with its project section, and another one
-        BD_temporal.Premer(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
+        Programa.Control(Ata(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_01").Text = "10"
+        BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Txt_03").Text = "120"
         BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
@@ -290,6 +297,7 @@ Public Class CTE_HSTests
         Assert.Equal(2, documento.Substring(documento.IndexOf("existen Almacenes de residuos")).Split({"Mec\'e1nico."}, StringSplitOptions.None).Length - 1)
         ' The garages' mechanical system's name heads its sentences once, not twice in a row
         Assert.DoesNotMatch("mec\\'e1nica\.\\par[^.]*Sistema de ventilaci\\'f3n mec\\'e1nica\.", documento)
+        Assert.Contains("La ventilaci\'f3n se realizar\'e1 por depresi\'f3n y ser\'e1 para uso exclusivo del aparcamiento (apartado 3.1.4.2.1 del HS3).", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
         ' The mechanical extraction ducts' paragraphs under their own heading
@@ -313,11 +321,14 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         ' Pumps with protection devices, connected straight to the supply pipes
         CType(Programa.Control(f, "Ckb_P43_01"), CheckBox).Checked = True
+        ' Both kinds of pressure group; collective branches of a single installation not connected straight to the public network
+        CType(Programa.Control(f, "Ckb_P26_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P26_02"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S4")
@@ -326,6 +337,8 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"compuesta de una acometida"}, StringSplitOptions.None).Length - 1)
         Assert.InRange(documento.IndexOf("{\b Mantenimiento y conservaci\'f3n}"), 0, documento.IndexOf("En cuanto al mantenimiento"))
         Assert.Contains("Las bombas se conectan directamente a las tuber\'edas de llegada del agua de suministro", documento)
+        Assert.Contains("Grupo de presi\'f3n convencional y grupo de presi\'f3n de accionamiento regulable.", documento)
+        Assert.Contains("no se conectan directamente a la red p\'fablica de distribuci\'f3n", documento)
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
