@@ -199,7 +199,7 @@ Public Class clase_xml
                     Else
                         MsgBox(nombre_subpanel)
                     End If
-                    texto_xml &= "</" & texto_txt & ">"
+                    If texto_txt <> "" Then texto_xml &= "</" & texto_txt & ">"
                     ' The sub-panel XML goes after the closing tag, so it is a sibling of the text
                     ' element.
                     texto_xml &= texto_con_tabla
@@ -245,7 +245,7 @@ Public Class clase_xml
                 subpanel_txt = xml_subpanel(pl, tabla_subpanel)
             End If
         End If
-        texto_xml &= "</" & texto_Txt & ">"
+        If texto_Txt <> "" Then texto_xml &= "</" & texto_Txt & ">"
         texto_xml &= subpanel_txt
         Return texto_xml
 
@@ -291,7 +291,7 @@ Public Class clase_xml
             Else
                 MsgBox(tabla_subpanel)
             End If
-            texto_xml &= "</" & nombre_txt & ">"
+            If nombre_txt <> "" Then texto_xml &= "</" & nombre_txt & ">"
             If nombre_subpanel <> "" Then
                 Dim pa As Control = get_subpanel(panel, tabla_subpanel)
                 texto_xml &= Me.xml_subpanel(pa, nombre_subpanel)

@@ -116,6 +116,10 @@ Public Class InstalacionesTests
         Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias) titulo = Programa.Control(ganancias, "Label1").Text)
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_ganancia.PerformClick()
         Assert.Equal("Ganancias do local", titulo)
+        ' Assisted, the document is written though the catalogue names none of the temperatures' boxes.
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
+        Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_calefaccion_CTE", "gal"))
     End Sub
 
     <Fact>
