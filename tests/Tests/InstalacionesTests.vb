@@ -120,6 +120,12 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
         Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_calefaccion_CTE", "gal"))
+        ' It has its title, and each heated room and closure its row under the columns' labels.
+        Dim xerado As String = Documento("instal_calefaccion_CTE", "gal")
+        Assert.Contains("{\b Instalaci\'f3n de calefacci\'f3n}\par", xerado)
+        Assert.Contains("{\b Local}\cell\pard\intbl {\b Superficie (m\'b2)}", xerado)
+        Assert.Contains("Salon\cell\pard\intbl 20\cell\pard\intbl 50\cell\pard\intbl 1100\cell\pard\intbl 1100\cell\pard\intbl 0\cell\row", xerado)
+        Assert.Contains("Muro\cell\pard\intbl 1\cell\row", xerado)
     End Sub
 
     <Fact>
