@@ -521,6 +521,8 @@ Partial Public Class frm_calefaccion_emisores
 
     Private Sub LinkLabel_Anhadir_Aparato_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Dim formulario As New Form_engadir_radiador
+        formulario.add_dir_idiomas(dir_idiomas)
+        formulario.cargar_idioma(idioma())
         If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         oConn_calefaccion.Open()
         Dim comando As New OleDbCommand("INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", oConn_calefaccion)

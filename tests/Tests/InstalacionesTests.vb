@@ -126,6 +126,25 @@ Public Class InstalacionesTests
         Assert.Contains("{\b Local}\cell\pard\intbl {\b Superficie (m\'b2)}", xerado)
         Assert.Contains("Salon\cell\pard\intbl 20\cell\pard\intbl 50\cell\pard\intbl 1100\cell\pard\intbl 1100\cell\pard\intbl 0\cell\row", xerado)
         Assert.Contains("Muro\cell\pard\intbl 1\cell\row", xerado)
+        ' The emitters dialog's new-radiator window speaks the work's language too.
+        Dim radiador As String = ""
+        Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores)
+                                                                 Dim reloxo As New Timer With {.Interval = 50}
+                                                                 AddHandler reloxo.Tick, Sub()
+                                                                                             For Each aberto As Form In Application.OpenForms
+                                                                                                 If TypeOf aberto Is Instalaciones.Form_engadir_radiador Then
+                                                                                                     reloxo.Stop()
+                                                                                                     radiador = aberto.Text
+                                                                                                     aberto.DialogResult = DialogResult.Cancel
+                                                                                                     Exit For
+                                                                                                 End If
+                                                                                             Next
+                                                                                         End Sub
+                                                                 reloxo.Start()
+                                                                 Premer(emisores, "LinkLabel_Anhadir_Aparato")
+                                                             End Sub)
+        CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_emisor.PerformClick()
+        Assert.Equal("Novo radiador", radiador)
     End Sub
 
     <Fact>
