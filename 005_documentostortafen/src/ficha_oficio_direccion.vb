@@ -147,8 +147,8 @@ Partial Public Class ficha_oficio_direccion
             numero_de_axentes = Me.Control_lista_axentes_cliente.Elementos.Length
             For j = 0 To Me.Control_lista_axentes_cliente.Elementos.Length - 1
 
-                Codigo_xml = Codigo_xml & "<nombre_cliente>" & Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos & "</nombre_cliente>"
-                Codigo_xml = Codigo_xml & "<domicilio_cliente>" & Me.Control_lista_axentes_cliente.Elementos(j).axente.direccion & "</domicilio_cliente>"
+                Codigo_xml = Codigo_xml & "<nombre_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.nombre & " " & Me.Control_lista_axentes_cliente.Elementos(j).axente.apellidos) & "</nombre_cliente>"
+                Codigo_xml = Codigo_xml & "<domicilio_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.direccion) & "</domicilio_cliente>"
 
 
             Next
@@ -160,8 +160,8 @@ Partial Public Class ficha_oficio_direccion
         Codigo_xml = Codigo_xml & "<fecha>" & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</fecha>"
 
 
-        Codigo_xml = Codigo_xml & "<texto_arquitecto>" & texto_clientes & "</texto_arquitecto>"
-        Codigo_xml = Codigo_xml & "<nombres_arquitectos>" & nom_axente & "</nombres_arquitectos>"
+        Codigo_xml = Codigo_xml & "<texto_arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(texto_clientes) & "</texto_arquitecto>"
+        Codigo_xml = Codigo_xml & "<nombres_arquitectos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_axente) & "</nombres_arquitectos>"
 
         ' Reloads municipality, address and description just before writing, so changes made in
         ' the project data since the form opened reach the notice.

@@ -521,17 +521,17 @@ Public Class frm_comunicacion_encargo
 
                 nom_cli = aux
 
-                cadena_xml = cadena_xml & "<nombre_cliente>" & nom_cli & "</nombre_cliente>"
+                cadena_xml = cadena_xml & "<nombre_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_cli) & "</nombre_cliente>"
                 cadena_xml = cadena_xml & "<nif_cliente>" & dni_cli & "</nif_cliente>"
                 cadena_xml = cadena_xml & "</cliente>"
 
             Next
         End If
 
-        cadena_xml = cadena_xml & "<domicilio_cliente>" & domicilio_cli & "</domicilio_cliente>"
+        cadena_xml = cadena_xml & "<domicilio_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_cli) & "</domicilio_cliente>"
         cadena_xml = cadena_xml & "<telefono_cliente>" & tlf_cli & "</telefono_cliente>"
         cadena_xml = cadena_xml & "<cp_cliente>" & cp_cli & "</cp_cliente>"
-        cadena_xml = cadena_xml & "<municipio_cliente>" & municipio_cli & "</municipio_cliente>"
+        cadena_xml = cadena_xml & "<municipio_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(municipio_cli) & "</municipio_cliente>"
         cadena_xml = cadena_xml & "<provincia_cliente>" & provincia_cli & "</provincia_cliente>"
 
         Dim var As String
@@ -551,10 +551,10 @@ Public Class frm_comunicacion_encargo
 
                 nom_arq = aux
 
-                cadena_xml = cadena_xml & "<nombre_arq>" & nom_arq & "</nombre_arq>"
+                cadena_xml = cadena_xml & "<nombre_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_arq) & "</nombre_arq>"
                 cadena_xml = cadena_xml & "<dni_arq>" & dni_arq & "</dni_arq>"
                 cadena_xml = cadena_xml & "<num_coleg>" & num_col_arq & "</num_coleg>"
-                cadena_xml = cadena_xml & "<domicilio_arq>" & domicilio_arq & "</domicilio_arq>"
+                cadena_xml = cadena_xml & "<domicilio_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_arq) & "</domicilio_arq>"
                 cadena_xml = cadena_xml & "<cp_arq>" & cp_arq & "</cp_arq>"
                 cadena_xml = cadena_xml & "<telefono_arq>" & tlf_arq & "</telefono_arq>"
                 cadena_xml = cadena_xml & "</arquitecto>"
@@ -573,9 +573,9 @@ Public Class frm_comunicacion_encargo
                     nom_rep = Control_lista_axentes_representante.Elementos(i).axente.nombre + " " + Control_lista_axentes_representante.Elementos(i).axente.apellidos
                 Next
             End If
-            cadena_xml = cadena_xml & "<nombre_representante>" & nom_rep & "</nombre_representante>"
+            cadena_xml = cadena_xml & "<nombre_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_rep) & "</nombre_representante>"
             cadena_xml = cadena_xml & "<dni_representante>" & dni_rep & "</dni_representante>"
-            cadena_xml = cadena_xml & "<domicilio_representante>" & domicilio_rep & "</domicilio_representante>"
+            cadena_xml = cadena_xml & "<domicilio_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_rep) & "</domicilio_representante>"
             cadena_xml = cadena_xml & "<cp_representante>" & cp_rep & "</cp_representante>"
             cadena_xml = cadena_xml & "<telefono_representante>" & tlf_rep & "</telefono_representante>"
         End If
@@ -595,10 +595,10 @@ Public Class frm_comunicacion_encargo
 
         End If
 
-        cadena_xml = cadena_xml & "<nombre_sociedad>" & nombre_sociedad & "</nombre_sociedad>"
+        cadena_xml = cadena_xml & "<nombre_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nombre_sociedad) & "</nombre_sociedad>"
         cadena_xml = cadena_xml & "<cif_sociedad>" & cif_sociedad & "</cif_sociedad>"
         cadena_xml = cadena_xml & "<numero_registro_sociedad>" & numero_colegio_sociedad & "</numero_registro_sociedad>"
-        cadena_xml = cadena_xml & "<domicilio_sociedad>" & domicilio_sociedad & "</domicilio_sociedad>"
+        cadena_xml = cadena_xml & "<domicilio_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_sociedad) & "</domicilio_sociedad>"
         cadena_xml = cadena_xml & "<cp_sociedad>" & cp_sociedad & "</cp_sociedad>"
         cadena_xml = cadena_xml & "<telefono_sociedad>" & telefono_sociedad & "</telefono_sociedad>"
 

@@ -237,7 +237,7 @@ Public Class frm_final_direcc_obra
                 cliente = Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos
             Next
         End If
-        datos = datos + "<propietario>" + cliente + "</propietario>"
+        datos = datos + "<propietario>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(cliente) + "</propietario>"
 
         'Seleccionamos arquitecto autor
         arquitecto_autor = ""
@@ -247,7 +247,7 @@ Public Class frm_final_direcc_obra
                 arquitecto_autor = Control_lista_axentes_arquitecto_autor.Elementos(i).axente.nombre + " " + Control_lista_axentes_arquitecto_autor.Elementos(i).axente.apellidos
             Next
         End If
-        datos = datos + "<arq_autor>" + arquitecto_autor + "</arq_autor>"
+        datos = datos + "<arq_autor>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(arquitecto_autor) + "</arq_autor>"
 
         'Seleccionamos arquitecto
         arquitecto = ""
@@ -260,7 +260,7 @@ Public Class frm_final_direcc_obra
                 NIF_AUTOR = Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado
             Next
         End If
-        datos = datos + "<arquitecto>" + arquitecto + "</arquitecto>"
+        datos = datos + "<arquitecto>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(arquitecto) + "</arquitecto>"
         datos = datos + "<colegiado_cod>" + NIF_AUTOR + "</colegiado_cod>"
 
 
@@ -272,7 +272,7 @@ Public Class frm_final_direcc_obra
                 constructor = Control_lista_axentes_constructor.Elementos(i).axente.nombre + " " + Control_lista_axentes_constructor.Elementos(i).axente.apellidos
             Next
         End If
-        datos = datos + "<contratista>" + constructor + "</contratista>"
+        datos = datos + "<contratista>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(constructor) + "</contratista>"
 
         'Proxecto coa tabla de datos xerais do proyecto --> nomes temos un
         If oData_set_general.Tables(0).Rows.Count > 0 Then

@@ -281,7 +281,7 @@ Public Class frm_final_direcc_obra_mayor
                 str_propietario = Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos
             Next
         End If
-        txt_documento += "<propietario>" & str_propietario & "</propietario>"
+        txt_documento += "<propietario>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_propietario) & "</propietario>"
 
         'obtenemos los datos del arquitecto autor
         Dim str_arq_autor As String = ""
@@ -291,7 +291,7 @@ Public Class frm_final_direcc_obra_mayor
                 str_arq_autor = Control_lista_axentes_arquitecto_autor.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto_autor.Elementos(i).axente.apellidos
             Next
         End If
-        txt_documento += "<arq_autor>" & str_arq_autor & "</arq_autor>"
+        txt_documento += "<arq_autor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_arq_autor) & "</arq_autor>"
 
         'obtenemos los datos del arquitecto
         Dim str_arquitecto As String = ""
@@ -306,7 +306,7 @@ Public Class frm_final_direcc_obra_mayor
                 col_arquitecto = FixNull(Control_lista_axentes_arquitecto.Elementos(i).axente.colegio)
             Next
         End If
-        txt_documento += "<arquitecto>" & str_arquitecto & "</arquitecto>"
+        txt_documento += "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_arquitecto) & "</arquitecto>"
         txt_documento += "<colegiado_cod>" & cod_col_arquitecto & "</colegiado_cod>"
         txt_documento += "<colegio_arq>" & col_arquitecto & "</colegio_arq>"
 
@@ -319,7 +319,7 @@ Public Class frm_final_direcc_obra_mayor
                 str_constructor = Control_lista_axentes_constructor.Elementos(i).axente.nombre & " " & Control_lista_axentes_constructor.Elementos(i).axente.apellidos
             Next
         End If
-        txt_documento += "<contratista>" & str_constructor & "</contratista>"
+        txt_documento += "<contratista>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_constructor) & "</contratista>"
 
         Dim nombre_aparejador As String
         Dim cod_aparejador As String
@@ -339,7 +339,7 @@ Public Class frm_final_direcc_obra_mayor
 
         ' When no technical architect is chosen these variables stay Nothing, and & turns them
         ' into empty tags.
-        txt_documento += "<nombre_aparejador>" & nombre_aparejador & "</nombre_aparejador>"
+        txt_documento += "<nombre_aparejador>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nombre_aparejador) & "</nombre_aparejador>"
         txt_documento += "<cod_aparejador>" & cod_aparejador & "</cod_aparejador>"
         txt_documento += "<colegio_aparejadores>" & colegio_aparejadores & "</colegio_aparejadores>"
 

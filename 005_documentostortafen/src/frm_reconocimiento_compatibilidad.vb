@@ -125,14 +125,14 @@ Public Class frm_reconocimiento_compatibilidad
             tamaño = Control_lista_axentes_arquitecto.Elementos.Length
             For i As Integer = 0 To tamaño - 1
                 ' One arquitecto element per list entry, with name and surnames joined by a space.
-                cadena_xml = cadena_xml & "<arquitecto>" & Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos & "</arquitecto>"
+                cadena_xml = cadena_xml & "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos) & "</arquitecto>"
             Next
         End If
 
         If Not Control_lista_axentes_cliente.Elementos Is Nothing Then
             tamaño = Control_lista_axentes_cliente.Elementos.Length
             For i As Integer = 0 To tamaño - 1
-                cadena_xml = cadena_xml & "<promotor>" & Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos & "</promotor>"
+                cadena_xml = cadena_xml & "<promotor>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & "</promotor>"
             Next
         End If
 
