@@ -874,6 +874,8 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     ''' </summary>
     Private Sub Boton_color1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Boton_color1.Click
         Dim f As New Form_datos_Condensaciones
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
 
         f.Temperatura_e_Presion = Me.Temperatura_e_Presion
         f.pClase_higrometria = Me.Higrotermia

@@ -267,6 +267,7 @@ Public Class CTE_HETests
         Dim calculadora As String = Nothing
         Dim condutividade As String = Nothing
         Dim engadir As String = Nothing
+        Dim humidade As String = Nothing
         ' A closure of the study, to import.
         BD_temporal.Executar(principal.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro do estudo', '1.75', 0, '', '0.04', '0.13', 0)")
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
@@ -290,7 +291,10 @@ Public Class CTE_HETests
                 Next
                 CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
             End Sub,
-            Sub(datos) Programa.Clic(Programa.Control(datos, "Boton_color1")),
+            Sub(datos)
+                humidade = Programa.Control(datos, "Label8").Text
+                Programa.Clic(Programa.Control(datos, "Boton_color1"))
+            End Sub,
             Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
             Sub(importar)
                 engadir = Programa.Control(importar, "btn_engadir").Text
@@ -302,6 +306,8 @@ Public Class CTE_HETests
         Assert.Equal("Xestión dos cerramentos (obra)", titulo)
         Assert.Equal("Cálculo Térmico dos cerramentos", calculadora)
         Assert.StartsWith("Coef. Condutividade:", condutividade)
+        ' Its condensation data dialog too.
+        Assert.Equal("Humidade relativa exterior (%):", humidade)
         ' Its import from the study too.
         Assert.Equal("Engadir >>>", engadir)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
