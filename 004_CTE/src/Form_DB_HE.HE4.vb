@@ -214,9 +214,10 @@ Partial Public Class Form_DB_HE
                 End Select
 
                 ' The resx text for this key carries the placeholder "_____", which is replaced by
-                ' the zone temperature. For zone IV the text ends up containing "150".
+                ' the zone temperature. For zone IV the text ends up containing "150". With no zone
+                ' stored the window leaves the question unanswerable, and no sentence is written.
                 texto_purgador_2 = Replace(Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_purgadores_2", idiomaToInt(), "textos_xml_DB_HE4", False), "_____", temperatura_zona_climatica)
-                texto_xml = texto_xml + texto_purgador_2
+                If zona_climatica <> "" Then texto_xml = texto_xml + texto_purgador_2
             End If
 
             If quavirix_componentes_purgadores_vapor_no_automaticos_no.Checked = True Then

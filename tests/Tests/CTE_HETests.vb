@@ -230,6 +230,16 @@ Public Class CTE_HETests
         Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
+        ' HE4 applies, with a covered pool, and no climate zone stored (the map never used): no "Zona climática:" without its zone, nor the
+        ' purgers' "hasta ... ºC" without its temperature (their question waits for the zone).
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
+        Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
