@@ -421,6 +421,8 @@ Partial Public Class form_tipo_cerr
         ' The material form is opened with both connections and restricted to insulation
         ' materials.
         Dim form_material As New form_cargar_material(conexionG, conexionP, Enumerados.tipo_conexion.ambas)
+        form_material.add_dir_idiomas(dir_idiomas)
+        form_material.cargar_idioma(idioma())
         form_material.aislantes = True
         ' The previously chosen material is preselected only when it has a name.
         If _peche_solo.material_illamento.nome <> "" Then form_material.setMaterialCargado(_peche_solo.material_illamento)

@@ -446,6 +446,8 @@ Partial Public Class form_tipo_cerr
     ''' </summary>
     Private Sub link_solera_enterrada_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_solera_enterrada.LinkClicked, link_editar_solera_enterrada.LinkClicked
         Dim form_material As New form_cargar_material(conexionG, conexionP, Tipos_de_datos.Enumerados.tipo_conexion.ambas)
+        form_material.add_dir_idiomas(dir_idiomas)
+        form_material.cargar_idioma(idioma())
         form_material.aislantes = True
         If _peche_solo.material_illamento.nome <> "" Then form_material.setMaterialCargado(_peche_solo.material_illamento)
         If form_material.ShowDialog = Windows.Forms.DialogResult.OK Then

@@ -278,6 +278,7 @@ Public Class CTE_HETests
         Dim condutividade As String = Nothing
         Dim engadir As String = Nothing
         Dim humidade As String = Nothing
+        Dim cor As String = Nothing
         ' A closure of the study, to import.
         BD_temporal.Executar(principal.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro do estudo', '1.75', 0, '', '0.04', '0.13', 0)")
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
@@ -299,11 +300,17 @@ Public Class CTE_HETests
                 For Each t As Double In CType(grafico.GetType().GetField("array_temperaturas", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grafico), Double())
                     Assert.InRange(t, CDbl(grafico.Te), CDbl(grafico.Ti))
                 Next
+                ' The second layer's material looked up in the stored ones, and left as it is.
+                Programa.Clic(Programa.Control(calculo, "btn_cargar_material"))
                 CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
             End Sub,
             Sub(datos)
                 humidade = Programa.Control(datos, "Label8").Text
                 Programa.Clic(Programa.Control(datos, "Boton_color1"))
+            End Sub,
+            Sub(material)
+                cor = Programa.Control(material, "lbl_color").Text
+                material.Close()
             End Sub,
             Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
             Sub(importar)
@@ -318,6 +325,8 @@ Public Class CTE_HETests
         Assert.StartsWith("Coef. Condutividade:", condutividade)
         ' Its condensation data dialog too.
         Assert.Equal("Humidade relativa exterior (%):", humidade)
+        ' And its stored materials' dialog.
+        Assert.Equal("Cor:", cor)
         ' Its import from the study too.
         Assert.Equal("Engadir >>>", engadir)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
