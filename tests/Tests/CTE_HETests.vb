@@ -279,6 +279,7 @@ Public Class CTE_HETests
         Dim engadir As String = Nothing
         Dim humidade As String = Nothing
         Dim cor As String = Nothing
+        Dim espesor As String = Nothing
         ' A closure of the study, to import.
         BD_temporal.Executar(principal.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro do estudo', '1.75', 0, '', '0.04', '0.13', 0)")
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
@@ -310,6 +311,7 @@ Public Class CTE_HETests
             End Sub,
             Sub(material)
                 cor = Programa.Control(material, "lbl_color").Text
+                espesor = Programa.Control(material, "lb_espesor_aislante").Text
                 material.Close()
             End Sub,
             Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
@@ -327,6 +329,8 @@ Public Class CTE_HETests
         Assert.Equal("Humidade relativa exterior (%):", humidade)
         ' And its stored materials' dialog.
         Assert.Equal("Cor:", cor)
+        ' Its insulation thickness label too, which it shows when opened for an insulation material.
+        Assert.Equal("Espesor do illante (cm)", espesor)
         ' Its import from the study too.
         Assert.Equal("Engadir >>>", engadir)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
