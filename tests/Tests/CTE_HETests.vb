@@ -230,6 +230,16 @@ Public Class CTE_HETests
         Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
+        ' HE4 applies, with a covered pool, and no climate zone stored (the map never used): no "Zona climática:" without its zone, nor the
+        ' purgers' "hasta ... ºC" without its temperature (their question waits for the zone).
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
+        Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
@@ -267,6 +277,9 @@ Public Class CTE_HETests
         Dim calculadora As String = Nothing
         Dim condutividade As String = Nothing
         Dim engadir As String = Nothing
+        Dim humidade As String = Nothing
+        Dim cor As String = Nothing
+        Dim espesor As String = Nothing
         ' A closure of the study, to import.
         BD_temporal.Executar(principal.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro do estudo', '1.75', 0, '', '0.04', '0.13', 0)")
         Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Menu("MenuItemObraPechesXestionPeches_CTE"),
@@ -288,9 +301,19 @@ Public Class CTE_HETests
                 For Each t As Double In CType(grafico.GetType().GetField("array_temperaturas", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grafico), Double())
                     Assert.InRange(t, CDbl(grafico.Te), CDbl(grafico.Ti))
                 Next
+                ' The second layer's material looked up in the stored ones, and left as it is.
+                Programa.Clic(Programa.Control(calculo, "btn_cargar_material"))
                 CType(Programa.Control(calculo, "btn_gardar_peche"), Button).PerformClick()
             End Sub,
-            Sub(datos) Programa.Clic(Programa.Control(datos, "Boton_color1")),
+            Sub(datos)
+                humidade = Programa.Control(datos, "Label8").Text
+                Programa.Clic(Programa.Control(datos, "Boton_color1"))
+            End Sub,
+            Sub(material)
+                cor = Programa.Control(material, "lbl_color").Text
+                espesor = Programa.Control(material, "lb_espesor_aislante").Text
+                material.Close()
+            End Sub,
             Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
             Sub(importar)
                 engadir = Programa.Control(importar, "btn_engadir").Text
@@ -302,6 +325,12 @@ Public Class CTE_HETests
         Assert.Equal("Xestión dos cerramentos (obra)", titulo)
         Assert.Equal("Cálculo Térmico dos cerramentos", calculadora)
         Assert.StartsWith("Coef. Condutividade:", condutividade)
+        ' Its condensation data dialog too.
+        Assert.Equal("Humidade relativa exterior (%):", humidade)
+        ' And its stored materials' dialog.
+        Assert.Equal("Cor:", cor)
+        ' Its insulation thickness label too, which it shows when opened for an insulation material.
+        Assert.Equal("Espesor do illante (cm)", espesor)
         ' Its import from the study too.
         Assert.Equal("Engadir >>>", engadir)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
