@@ -557,7 +557,7 @@ Partial Public Class frmPrincipal
             Case "Calefaccion_CTE"
                 abrir_capitulo(New Instalaciones.frm_instal_calefaccion_CTE(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT) With {.ubicacion = ubicacion}, opcion)
             Case "Calefaccion"
-                abrir_capitulo(New Proyecto_ejecucion.Form_instal_calefaccion_CT79(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT), opcion)
+                abrir_capitulo(New Proyecto_ejecucion.Form_instal_calefaccion_CT79(id_proyecto, oConexion_Proyecto, oConexion_G, oConexion_CAT) With {.ubicacion = ubicacion}, opcion)
             Case "sistema_estructural_cte"
                 abrir_capitulo(New Proyecto_ejecucion.Form_Proy_Ejecucion_sistema_estructural_CTE, opcion)
             Case "Memoria_estructuras"

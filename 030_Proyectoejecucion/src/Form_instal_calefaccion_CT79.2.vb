@@ -612,7 +612,7 @@ Partial Public Class Form_instal_calefaccion_CT79
             codigo_xml = codigo_xml & xml_tabla("Ins_Cal_Cer_Tab", "Cerramientos")
             codigo_xml = codigo_xml & xml_tabla("Ins_Cal_Loc_Tab", "Locales_emisor")
 
-            codigo_xml = codigo_xml & "<ubicacion_proyecto>" & ubicacion & "</ubicacion_proyecto>" & "<promotor_proyecto>" & cargar_promotores() & "</promotor_proyecto>"
+            codigo_xml = codigo_xml & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto>" & "<promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cargar_promotores()) & "</promotor_proyecto>"
 
             codigo_xml = codigo_xml & "<superficie_util>" & lb_sup_util.Text & "</superficie_util>" & "<superficie_construida>" & lb_sup_construida.Text & "</superficie_construida>"
 

@@ -113,6 +113,14 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
+        ' Assisted, the window writes the work's location (the catalogue's heating rows are not shipped: their notices are closed).
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToList().ForEach(Sub(x) x.Close())
+            reloxo.Start()
+            CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        End Using
+        Assert.Contains("<ubicacion_proyecto>Rúa Nova número 3, Lugo</ubicacion_proyecto>", IO.File.ReadAllText(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "instal_calefaccion_CT79_esp.xml")))
 
         ' In Galician the room's losses, gains and emitters dialogs speak Galician (the start's splash may stand over them a while).
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
