@@ -256,6 +256,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             xmlw.Close()
         Catch ex As Exception
         End Try
+        funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
 
     End Sub
 

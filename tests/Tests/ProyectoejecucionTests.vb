@@ -325,6 +325,7 @@ Public Class ProyectoejecucionTests
         Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "6").Checked = True
         CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
+        Programa.Control(f, "tbEspecieArborea_lam").Text = "Pino & abeto <1>"
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -336,6 +337,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Espesor de las juntas: menos de 1 cm\par", memoria)
         ' The design strength once, after its label, with its unit.
         Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", memoria)
+        ' The typed species, "&" and "<" as typed.
+        Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
