@@ -113,6 +113,14 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
+        ' Assisted, the window writes the work's location (the catalogue's heating rows are not shipped: their notices are closed).
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToList().ForEach(Sub(x) x.Close())
+            reloxo.Start()
+            CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        End Using
+        Assert.Contains("<ubicacion_proyecto>Rúa Nova número 3, Lugo</ubicacion_proyecto>", IO.File.ReadAllText(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "instal_calefaccion_CT79_esp.xml")))
 
         ' In Galician the room's losses, gains and emitters dialogs speak Galician (the start's splash may stand over them a while).
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
@@ -317,6 +325,7 @@ Public Class ProyectoejecucionTests
         Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "6").Checked = True
         CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
+        Programa.Control(f, "tbEspecieArborea_lam").Text = "Pino & abeto <1>"
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -328,6 +337,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Espesor de las juntas: menos de 1 cm\par", memoria)
         ' The design strength once, after its label, with its unit.
         Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", memoria)
+        ' The typed species, "&" and "<" as typed.
+        Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
