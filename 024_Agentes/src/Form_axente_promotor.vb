@@ -175,6 +175,7 @@ Partial Public Class Form_axente_promotor
 
         If modificado Then
             grabar_estado()
+            Clase_estructuras_axente.Gardar_datos_axentes(Me.Name + "_Tpromotor", Control_lista_axentes1.Elementos, oConn_P)
 
             fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
             directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
@@ -226,6 +227,9 @@ Partial Public Class Form_axente_promotor
         modificado = True
     End Sub
     Private Sub evento_tbmodificado(ByVal sender As Object, ByVal e As System.EventArgs)
+        modificado = True
+    End Sub
+    Private Sub Control_lista_axentes1_Evento_modificouse(ByVal c As Control_lista_axentes) Handles Control_lista_axentes1.Evento_modificouse
         modificado = True
     End Sub
 

@@ -130,6 +130,14 @@ Public Class AgentesTests
             Assert.Equal("Engadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
             CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
             Assert.Contains(", e domicilio en :", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "axente_promotor_gal_gen.rtf")))
+            ' A promoter added through the list (its Engadir marks it changed) is kept when the window is closed without Grabar.
+            Dim lista As Agentes.Control_lista_axentes = CType(Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11"), "Control_lista_axentes1"), Agentes.Control_lista_axentes)
+            promotor.axente = New Agentes.Agente
+            promotor.axente.nombre = "Breixo"
+            lista.Engadir_elemento(promotor)
+            lista.Modificado = True
+            principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
+            Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows.Count)
         End Using
     End Sub
     <Fact>
