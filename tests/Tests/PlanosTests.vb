@@ -16,6 +16,7 @@ Public Class PlanosTests
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
             Assert.DoesNotContain("Planos", Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf"))
             Engadir_plano(planos, "Situacion")
+            Programa.Control(CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)._controis(0), "Txt_cod_plano").Text = "P-01"
             Engadir_plano(planos, "Planta baixa & cuberta")
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
 
@@ -24,6 +25,8 @@ Public Class PlanosTests
             Assert.Equal({"Situacion", "Planta baixa & cuberta"}, lista._controis.Select(Function(c) c.Descripcion_plano).ToArray())
             Dim documento As String = Programa.Documento(ruta & "/02 Planos/planos_proxecto_basico_esp_gen.rtf")
             Assert.Matches("(?s)\\b Planos}\\cell\\row .*Situacion\\cell\\row .*Planta baixa & cuberta\\cell\\row", documento)
+            ' Each plan prints its number before its description.
+            Assert.Contains("P-01 Situacion\cell\row", documento)
             ' A plan added and typed is kept when the window closes without Grabar.
             Engadir_plano(planos, "Alzado")
             lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
