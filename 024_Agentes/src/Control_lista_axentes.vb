@@ -229,6 +229,10 @@ Public Class Control_lista_axentes
 
     Private Sub Lkl_Engadir_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_Engadir.LinkClicked
         Dim w As New Form_engadir_axentes_proxecto
+        ' The dialog speaks the language of the window that holds the list.
+        Dim dono As formulario_resx.form_resx = CType(FindForm(), formulario_resx.form_resx)
+        w.add_dir_idiomas(dono.dir_idiomas)
+        w.cargar_idioma(dono.idioma())
         w.Numero_de_agentes_a_seleccionar = Numero_maximo_de_elementos
         w.ConexionPrincipal = ConexionPrincipal
         w.Agentes_de_entrada = Me._elementos

@@ -126,6 +126,19 @@ Public Class documentosLoeTests
         Next
         ' The agents lists' add link too.
         Assert.Equal("Engadir", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "Lkl_Engadir").Text.Trim())
+        ' And the project agents' dialog its Engadir opens.
+        Dim titulo As String = Nothing
+        Using r As New Timer With {.Interval = 100}
+            AddHandler r.Tick, Sub()
+                                   For Each x As Form In Application.OpenForms.OfType(Of Agentes.Form_engadir_axentes_proxecto)().ToArray()
+                                       titulo = Programa.Control(x, "Lbl_titulo").Text
+                                       x.Close()
+                                   Next
+                               End Sub
+            r.Start()
+            BD_temporal.Premer(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel1"), "Control_lista_axentes_otros_subcontratista"), "Lkl_Engadir")
+        End Using
+        Assert.Equal("Axentes do proxecto", titulo)
         ' And the acts' dates have their Galician month.
         For Each acta As String() In {New String() {"LinkLabel6", "6"}, New String() {"LinkLabel4", "8"}}
             CType(Programa.Control(principal.Volver_abrir("lb_documentacion", acta(0)), "btn_grabar"), Button).PerformClick()
