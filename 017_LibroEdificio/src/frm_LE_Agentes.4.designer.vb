@@ -4,6 +4,7 @@ Partial Class frm_LE_Agentes
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frm_LE_Agentes))
+        Me.Lb_PanelTitulo2_link3.Name = "Lb_PanelTitulo2_link3"
         Me.Lb_PanelTitulo2_link3.Size = New System.Drawing.Size(540, 32)
         Me.Lb_PanelTitulo2_link3.TabIndex = 11
         Me.Lb_PanelTitulo2_link3.Text = "3. Constructor"

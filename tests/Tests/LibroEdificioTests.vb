@@ -144,6 +144,8 @@ Public Class LibroEdificioTests
                                                  End Sub)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios e usuarios}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Agentes_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
+        ' The section titles' constructor link is Galician too
+        Assert.Equal("3. Construtor", Programa.Control(f, "Lb_PanelTitulo2_link3").Text)
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
