@@ -216,6 +216,8 @@ Public Class LibroEdificioTests
         Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
+        ' The pictures under their section's heading
+        Assert.Matches("(?si)\\b 2\. Copia de escritura de la divisi\\'f3n horizontal.*\\pict.*\\pict", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
         Assert.DoesNotContain("mem_texto_rtf_mem", texto)
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
