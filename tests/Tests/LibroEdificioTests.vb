@@ -377,6 +377,10 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
+        ' In Galician the last section's title page is Galician too
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.Equal("3. Medidas para adoptar para conseguir os obxectivos", Programa.Control(f, "lb_Titulo_parte_06_07").Text)
     End Sub
 
     <Fact>
