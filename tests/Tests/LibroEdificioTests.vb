@@ -307,10 +307,12 @@ Public Class LibroEdificioTests
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
             For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
-                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
+                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell",
                                      "Lugar y fecha: En Lugo,a " & Date.Today.Day & " de " & {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}(Date.Today.Month - 1) & " de " & Date.Today.Year}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
+            ' No promoter: no promoters' heading
+            Assert.DoesNotContain("Promotor\cell", texto)
             ' The option's value and the project's choice on one row of the table, and the class
             Assert.Contains("F\cell F\cell", texto)
             Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
