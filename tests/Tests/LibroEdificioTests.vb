@@ -192,6 +192,8 @@ Public Class LibroEdificioTests
         ' The first page's section labels go to their sections
         Programa.Clic(Programa.Control(f, "lb_Panel01_05"))
         Assert.Equal(9, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
+        ' Section 4 asks about the charges it is titled with
+        Assert.StartsWith("¿Existe descripción de cargas y gravámenes", Programa.Control(f, "Label10").Text)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
