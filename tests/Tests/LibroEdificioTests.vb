@@ -144,6 +144,8 @@ Public Class LibroEdificioTests
                                                  End Sub)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios e usuarios}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Agentes_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
+        ' The section titles' constructor link is Galician too
+        Assert.Equal("3. Construtor", Programa.Control(f, "Lb_PanelTitulo2_link3").Text)
     End Sub
 
     ''' <summary>The text the viewer that Visualizar opened shows, once it has loaded the document.</summary>
@@ -190,6 +192,8 @@ Public Class LibroEdificioTests
         ' The first page's section labels go to their sections
         Programa.Clic(Programa.Control(f, "lb_Panel01_05"))
         Assert.Equal(9, CType(Programa.Control(f, "progressCaracteristicas"), Object).PosicionActual)
+        ' Section 4 asks about the charges it is titled with
+        Assert.StartsWith("¿Existe descripción de cargas y gravámenes", Programa.Control(f, "Label10").Text)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
         Marcar(f, "Quavirix_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
@@ -214,6 +218,8 @@ Public Class LibroEdificioTests
         Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
+        ' The pictures under their section's heading
+        Assert.Matches("(?si)\\b 2\. Copia de escritura de la divisi\\'f3n horizontal.*\\pict.*\\pict", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
         Assert.DoesNotContain("mem_texto_rtf_mem", texto)
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
@@ -303,10 +309,12 @@ Public Class LibroEdificioTests
             Dim texto As String = Documento(c(1))
             ' Its title, each value under its label and the architect in his row (the viewer's control writes the document again: \b, \'F3)
             For Each t As String In {"\b Certificaci\'f3n de eficiencia energ\'e9tica de " & c(2), "Volumen del edificio (m\'b3): 450", "Superficie de la envolvente t\'e9rmica (m\'b2): 200",
-                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell",
+                                     "Valor de compacidad: ", "Proyecto: Libro eficiencia & fillos", "Calificaci\'f3n de eficiencia energ\'e9tica: ", "Zona clim\'e1tica: ", "Arquitecto, proyectista\cell", "Ux\'eda Castro Rei\cell",
                                      "Lugar y fecha: En Lugo,a " & Date.Today.Day & " de " & {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}(Date.Today.Month - 1) & " de " & Date.Today.Year}
                 Assert.Contains(t, texto, StringComparison.OrdinalIgnoreCase)
             Next
+            ' No promoter: no promoters' heading
+            Assert.DoesNotContain("Promotor\cell", texto)
             ' The option's value and the project's choice on one row of the table, and the class
             Assert.Contains("F\cell F\cell", texto)
             Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
@@ -373,6 +381,10 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
+        ' In Galician the last section's title page is Galician too
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.Equal("3. Medidas para adoptar para conseguir os obxectivos", Programa.Control(f, "lb_Titulo_parte_06_07").Text)
     End Sub
 
     <Fact>
