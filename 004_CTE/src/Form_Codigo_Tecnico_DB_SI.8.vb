@@ -142,15 +142,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
                     texto_xml_locais &= "<nome_local" & contador & ">" & pasar_texto_a_texto_xml(Me.Ctrl_locais.Locais.Locais(contador).Nome_local) & "</nome_local" & contador & ">"
                     texto_xml_locais &= "<uso_local" & contador & ">" & pasar_texto_a_texto_xml(Me.Ctrl_locais.Locais.Locais(contador).sUso_local) & "</uso_local" & contador & ">"
+                    ' The size's label is the caption the rooms' window shows over the size for this use
+                    ' (Control_Locais.Cargar_titulo_tamano_local).
                     Select Case Me.Ctrl_locais.Locais.Locais(contador).eUso_local
-                        Case Tipos_de_datos.Enumerados.Usos_dos_locales.Aparcamentos, Tipos_de_datos.Enumerados.Usos_dos_locales.Comercial, Tipos_de_datos.Enumerados.Usos_dos_locales.Sen_uso
+                        Case Tipos_de_datos.Enumerados.Usos_dos_locales._204, Tipos_de_datos.Enumerados.Usos_dos_locales.locais_uso_16, Tipos_de_datos.Enumerados.Usos_dos_locales.locais_uso_22
                             texto_tamano_local = cargar_mensaxe("tamano_local_02", idiomaToInt)
-                        ' Select Case takes the first matching branch. A value listed both here
-                        ' and among the enum members above gets the text of the earlier branch.
-                        Case 1, 2, 6, 7, 9, 10, 11, 14, 15, 17, 18, 19, 20, 21
+                        Case 1, 2, 6, 7, 9, 10, 11, 14, 15, 17
                             texto_tamano_local = cargar_mensaxe(480, idiomaToInt)
-                        Case Tipos_de_datos.Enumerados.Usos_dos_locales.Docente__baixas_ca1_persoa, Tipos_de_datos.Enumerados.Usos_dos_locales.Hospitalario_con_internamiento, Tipos_de_datos.Enumerados.Usos_dos_locales.Motor, Tipos_de_datos.Enumerados.Usos_dos_locales.Pública_con_ca200_persoas, Tipos_de_datos.Enumerados.Usos_dos_locales.Residencial_Público
+                        Case 3, 5, 8, 12, 13
                             texto_tamano_local = cargar_mensaxe("tamano_local_03", idiomaToInt)
+                        Case 18, 19, 20, 21
+                            texto_tamano_local = cargar_mensaxe("tamano_local_04", idiomaToInt)
                     End Select
                     texto_xml_locais &= "<texto_tamano_local" & contador & ">" & texto_tamano_local & "</texto_tamano_local" & contador & ">"
                     texto_xml_locais &= "<tamano_local" & contador & ">" & pasar_texto_a_texto_xml(Me.Ctrl_locais.Locais.Locais(contador).sTamano_local) & "</tamano_local" & contador & ">"

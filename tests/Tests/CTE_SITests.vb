@@ -315,6 +315,11 @@ Public Class CTE_SITests
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
+        ' A special-risk room whose use the window captions its size "Tamaño del local"
+        CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
+        Engadir(Programa.Control(f, "Ctrl_locais"), "Lkl_Engadir", "Txt_Nome_do_local", "Cuarto")
+        Escoller(Programa.Control(f, "Ctrl_locais"), "ccf_01", 18)
+        Assert.Equal("Tamaño del local", Programa.Control(Programa.Control(f, "Ctrl_locais"), "Lkl_02").Text)
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
@@ -338,6 +343,8 @@ Public Class CTE_SITests
         Assert.Contains("No existen zonas de uso aparcamiento que no tengan la consideraci\'f3n de aparcamiento abierto.", documento)
         Assert.Contains("La se\'f1alizaci\'f3n de los medios de protecci\'f3n contra incendios de utilizaci\'f3n manual no cumple", documento)
         Assert.Contains("Las se\'f1ales no son visibles en caso de fallo en el suministro al alumbrado normal o, cuando", documento)
+        ' the room's size under the window's caption
+        Assert.Matches("\{\\b Local Cuarto\}\\par Uso: [^@]*\\par Tama\\'f1o del local: ", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
