@@ -343,8 +343,9 @@ Public Class CTE_SITests
         Assert.Contains("No existen zonas de uso aparcamiento que no tengan la consideraci\'f3n de aparcamiento abierto.", documento)
         Assert.Contains("La se\'f1alizaci\'f3n de los medios de protecci\'f3n contra incendios de utilizaci\'f3n manual no cumple", documento)
         Assert.Contains("Las se\'f1ales no son visibles en caso de fallo en el suministro al alumbrado normal o, cuando", documento)
-        ' the room's size under the window's caption
+        ' the room's size under the window's caption, its m² as RTF writes it
         Assert.Matches("\{\\b Local Cuarto\}\\par Uso: [^@]*\\par Tama\\'f1o del local: ", documento)
+        Assert.Contains("Tama\'f1o del local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
