@@ -389,12 +389,12 @@ Partial Public Class frm_ficha
                 cadea_XML = cadea_XML + "<NOcumpleKG>" & cadea2 & "</NOcumpleKG>"
             End If
 
-            cadea_XML = cadea_XML + "<nome_obra>" & nombre_proy & "</nome_obra>"
-            cadea_XML = cadea_XML + "<tipo_obra>" & desc_obra & "</tipo_obra>"
+            cadea_XML = cadea_XML + "<nome_obra>" & funciones.clase_xml.pasar_texto_a_texto_xml(nombre_proy) & "</nome_obra>"
+            cadea_XML = cadea_XML + "<tipo_obra>" & funciones.clase_xml.pasar_texto_a_texto_xml(desc_obra) & "</tipo_obra>"
 
 
-            cadea_XML = cadea_XML + "<enderezo>" & enderezo & "</enderezo>"
-            cadea_XML = cadea_XML + "<localidade>" & localidade & "</localidade>"
+            cadea_XML = cadea_XML + "<enderezo>" & funciones.clase_xml.pasar_texto_a_texto_xml(enderezo) & "</enderezo>"
+            cadea_XML = cadea_XML + "<localidade>" & funciones.clase_xml.pasar_texto_a_texto_xml(localidade) & "</localidade>"
             cadea_XML = cadea_XML + "<provincia>" & provincia & "</provincia>"
 
 
@@ -621,6 +621,7 @@ Partial Public Class frm_ficha
         xmlTransform2.Transform(xmlDocument, Nothing, xmlWriter, Nothing)
 
         xmlWriter.Close()
+        funciones.funciones.Quitar_marcas_en_RTF(Me.ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero & "_gen.rtf")
 
     End Sub
 

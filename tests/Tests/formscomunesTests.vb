@@ -291,6 +291,7 @@ Public Class formscomunesTests
         BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, Kc) VALUES (?, ?)", "Medianeira da cociña", 0.5)
         BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, Kc) VALUES (?, ?)", "Muro de ladrillo", 1.2)
         programa.Novo_proxecto("Obra CT-79")
+        BD_temporal.Executar(programa.P(), "UPDATE Datos_Proyecto SET direccion = ?", "Rúa do Sol & Lúa <3>")
         Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
         For Each peche As String In {"Medianeira da cociña", "Muro de ladrillo"}
             Modais(Sub() Premer(ficha, "WinLinkLabel17"),
@@ -307,7 +308,7 @@ Public Class formscomunesTests
         Buscar(Of Button)(ficha, "Btn_grabar_datos").PerformClick()
         ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
         Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
-        Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick()
+        Modais(Sub() Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick(), Sub(x) x.Close())
         Dim documento As String = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_esp_gen.rtf"))
         Assert.Contains("Justificaci\'f3n de la norma NBE-CT-79", documento)
         Assert.Contains("{\b Cerramientos verticales de separaci\'f3n con locales no calefactados o medianer\'edas}", documento)
@@ -316,6 +317,8 @@ Public Class formscomunesTests
         Assert.Contains("\intbl 15\cell\pard\intbl 1,20\cell\pard\intbl 18,00\cell", documento)
         Assert.Contains("{\b Suma ponderada}\cell\pard\intbl \cell\pard\intbl 14,00\cell", documento)
         Assert.Contains("Volumen (m\'b3): 450", documento)
+        Assert.Contains("Obra: Obra CT-79\par", documento)
+        Assert.Contains("Direcci\'f3n: R\'faa do Sol & L\'faa <3>\par", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' In Galician, the result in Galician.
