@@ -319,6 +319,8 @@ Public Class formscomunesTests
         Assert.Contains("Volumen (m\'b3): 450", documento)
         Assert.Contains("Obra: Obra CT-79\par", documento)
         Assert.Contains("Direcci\'f3n: R\'faa do Sol & L\'faa <3>\par", documento)
+        ' With no promoter or architect in the work, their labels are not printed.
+        Assert.DoesNotContain("Promotor:", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' In Galician, the result in Galician.
