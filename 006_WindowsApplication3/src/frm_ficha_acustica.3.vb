@@ -68,7 +68,7 @@ Partial Public Class frm_ficha_acustica
                         sum = listas_ficha(k).lista8.Items(j)
                         dba_resta = listas_ficha(k).lista9.Items(j)
                         dba_f = listas_ficha(k).lista10.Items(j)
-                        cadena = "<nombre_f" + CStr(j) + ">" + CStr(nombre_f) + "</nombre_f" + CStr(j) + ">"
+                        cadena = "<nombre_f" + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(CStr(nombre_f)) + "</nombre_f" + CStr(j) + ">"
                         texto = texto + cadena
                         cadena = "<sup_c" + CStr(j) + ">" + CStr(sup_c) + "</sup_c" + CStr(j) + ">"
                         texto = texto + cadena
@@ -92,7 +92,7 @@ Partial Public Class frm_ficha_acustica
                         nombre = listas_ficha(k).lista1.Items(j)
                         masa = listas_ficha(k).lista2.Items(j)
                         dba = listas_ficha(k).lista3.Items(j)
-                        cadena = "<nombre" + CStr(k) + CStr(j) + ">" + CStr(nombre) + "</nombre" + CStr(k) + CStr(j) + ">"
+                        cadena = "<nombre" + CStr(k) + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(CStr(nombre)) + "</nombre" + CStr(k) + CStr(j) + ">"
                         texto = texto + cadena
                         cadena = "<masa" + CStr(k) + CStr(j) + ">" + CStr(masa) + "</masa" + CStr(k) + CStr(j) + ">"
                         texto = texto + cadena
@@ -149,6 +149,7 @@ Partial Public Class frm_ficha_acustica
             xlsTran.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
             xlsTran.Transform(doc, Nothing, objWriter, Nothing)
             objWriter.Close()
+            funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & extension)
         Catch ex As Exception
 
         End Try

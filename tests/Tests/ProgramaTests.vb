@@ -214,7 +214,7 @@ Public Class ProgramaTests
         Dim bd As New Acceso_datos.Acceso_datos
         bd.conexion = xeral
         Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Muro de ladrillo', '1,2')"))
-        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Tabique da cociña', '2,1')"))
+        Assert.Equal("", bd.ejecuta_actualizacion("INSERT INTO cerramiento (nombre, Kc) VALUES ('Tabique da cociña & baño <1>', '2,1')"))
         bd.cerrar_conexion()
         Clic(Control(f, "lb_proyecto_ejecucion"))
         Premer(f.ofrm_menu_proyecto_ejec, "LinkLabel18")
@@ -238,7 +238,7 @@ Public Class ProgramaTests
                                 End Sub
         reloxo.Start()
         Premer(ficha, "WinLinkLabel1")
-        peche = "Tabique da cociña" : masa = "120"
+        peche = "Tabique da cociña & baño <1>" : masa = "120"
         Premer(ficha, "WinLinkLabel1")
         peche = "Muro de ladrillo" : masa = "300"
         ' In Galician, the dialog in Galician.
@@ -248,7 +248,7 @@ Public Class ProgramaTests
         reloxo.Stop()
         Assert.Equal("Seleccione ou cree un peche", titulo)
         Assert.Equal("Muro de ladrillo", CType(Control(ficha, "ListBox1"), ListBox).Items(0))
-        Assert.Equal("Tabique da cociña", CType(Control(ficha, "ListBox1"), ListBox).Items(1))
+        Assert.Equal("Tabique da cociña & baño <1>", CType(Control(ficha, "ListBox1"), ListBox).Items(1))
         ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA; m <= 150: 16.6 lg 120 + 2 = 36.5 dBA.
         Assert.Equal(42.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(0)))
         Assert.Equal(36.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(1)))
@@ -268,7 +268,8 @@ Public Class ProgramaTests
         Assert.Contains("{\b Particiones interiores entre \'e1reas de igual uso}", documento)
         Assert.Contains("{\b Aislamiento en dBA}", documento)
         Assert.Matches("Muro de ladrillo\\cell\\pard\\intbl 200\\cell\\pard\\intbl 42,5\\cell", documento)
-        Assert.Matches("Tabique da coci\\'[fF]1a\\cell\\pard\\intbl 120\\cell\\pard\\intbl 36,5\\cell", documento)
+        ' A name with '&' or '<' prints as typed.
+        Assert.Matches("Tabique da coci\\'[fF]1a & ba\\'[fF]1o <1>\\cell\\pard\\intbl 120\\cell\\pard\\intbl 36,5\\cell", documento)
         ' The closure added with the panel's first link prints under its heading there, not under the next one's (roofs).
         Assert.Matches("(?s)Elementos horizontales de separaci\\'f3n}((?!\\trowd\\cellx8504).)*intbl 300\\cell", documento)
         ' No heading for a group with no closures.
