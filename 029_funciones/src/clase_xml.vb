@@ -177,7 +177,7 @@ Public Class clase_xml
                     If dt.Tables(0).Rows.Count > 0 Then
                         texto_txt = dt.Tables(0).Rows(0).Item("Texto_xml")
                         texto_xml &= "<" & texto_txt & ">"
-                        texto_xml &= tb.Text
+                        texto_xml &= pasar_texto_a_texto_xml(tb.Text)
                         Try
                             tabla_subpanel = dt.Tables(0).Rows(0).Item("Tabla")
                             If tabla_subpanel = "No" Then
@@ -227,7 +227,7 @@ Public Class clase_xml
         If dt.Tables(0).Rows.Count > 0 Then
             texto_Txt = dt.Tables(0).Rows(0).Item("Texto_xml")
             texto_xml &= "<" & texto_Txt & ">"
-            texto_xml &= tb.Text
+            texto_xml &= pasar_texto_a_texto_xml(tb.Text)
             Try
                 tabla_subpanel = dt.Tables(0).Rows(0).Item("Tabla")
                 If tabla_subpanel = "No" Then

@@ -61,6 +61,7 @@ Public Class ProyectoejecucionTests
         Opcion(Programa.Control(f, "Panel_cimentacion"), "1").Checked = True
         CType(Programa.Control(f, "Panel_ciment_complementaria").Controls(0), CheckBox).Checked = True
         Opcion(Programa.Control(f, "Panel_ciment_complementaria_Tip"), "4").Checked = True
+        Programa.Control(f, "Panel_empresa").Controls.OfType(Of TextBox)().Single().Text = "Geo & C<ia"
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -73,6 +74,8 @@ Public Class ProyectoejecucionTests
         Dim memoria As String = Documento("Proy_Ejecucion_sistema_estructural")
         Assert.Contains("Zapatas aisladas", memoria)
         Assert.Contains("complementaria se ha realizado mediante pilotes", memoria)
+        ' The geotechnical company as typed, "&" and "<" too.
+        Assert.Contains("Empresa del estudio geot\'e9cnico: Geo & C<ia\par", memoria)
     End Sub
 
     <Fact>
