@@ -107,11 +107,11 @@ Partial Public Class Form_axente_promotor
                 miAgente = Control_lista_axentes1.Elementos(i).axente
                 strXML = strXML & Replace(Replace("D. " + funciones.funciones.FixNull(miAgente.nombre) + " ", "&", "&simbAmpersand;"), "<", "&lt;")
                 strXML = strXML & Replace(Replace(funciones.funciones.FixNull(miAgente.apellidos) + " \par ", "&", "&simbAmpersand;"), "<", "&lt;")
-                strXML = strXML & "Con N.I.F: " + Replace(Replace(funciones.funciones.FixNull(miAgente.dni_nif), "&", "&simbAmpersand;"), "<", "&lt;") + ", "
-                strXML = strXML & mostrar_mensaje(171, False) & " domicilio en :" + Replace(Replace(funciones.funciones.FixNull(miAgente.direccion), "&", "&simbAmpersand;"), "<", "&lt;")
-                strXML = strXML & ", " + Replace(Replace(funciones.funciones.FixNull(miAgente.cp), "&", "&simbAmpersand;"), "<", "&lt;")
-                strXML = strXML & ", " + Replace(Replace(funciones.funciones.FixNull(miAgente.municipio), "&", "&simbAmpersand;"), "<", "&lt;")
-                strXML = strXML & " (" + Replace(Replace(funciones.funciones.FixNull(miAgente.provincia), "&", "&simbAmpersand;"), "<", "&lt;") + ")"
+                strXML = strXML & "Con N.I.F: " + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(miAgente.dni_nif)) + ", "
+                strXML = strXML & mostrar_mensaje(171, False) & " domicilio en :" + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(miAgente.direccion))
+                strXML = strXML & ", " + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(miAgente.cp))
+                strXML = strXML & ", " + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(miAgente.municipio))
+                strXML = strXML & " (" + funciones.clase_xml.pasar_texto_a_texto_xml(funciones.funciones.FixNull(miAgente.provincia)) + ")"
 
                 miAgente = Nothing
             Next
