@@ -575,8 +575,13 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         f.ShowDialog()
     End Sub
 
+    ''' <summary>A room of the list is selected: the boxes' handlers have a row to write to (none before the first is added).</summary>
+    Private Function Hai_local_actual() As Boolean
+        Return _elementos.vLocais IsNot Nothing AndAlso _posicion_control_actual >= 0 AndAlso _posicion_control_actual < _elementos.vLocais.Length
+    End Function
+
     Private Sub Txt_01_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_01.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
 
         Dim d As Double
 
@@ -611,7 +616,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback as Txt_01_01, for Qva of intake openings.
     ''' </summary>
     Private Sub Txt_02_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_02_01.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
 
         Dim d As Double
 
@@ -640,7 +645,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' since the minimum does not depend on it.
     ''' </summary>
     Private Sub Txt_04_01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_01.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1077,7 +1082,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qv of extraction openings.
     ''' </summary>
     Private Sub Txt_01_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_02.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1104,7 +1109,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qve of extraction openings.
     ''' </summary>
     Private Sub Txt_02_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_02_02.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1133,7 +1138,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the extraction project area.
     ''' </summary>
     Private Sub Txt_04_02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_02.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1159,7 +1164,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qvp of transfer openings.
     ''' </summary>
     Private Sub Txt_01_03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_03.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1189,7 +1194,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the transfer project area.
     ''' </summary>
     Private Sub Txt_04_03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_03.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
@@ -1215,7 +1220,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for Qv of mixed openings.
     ''' </summary>
     Private Sub Txt_01_04_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_01_04.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
 
         Dim d As Double
 
@@ -1244,7 +1249,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     ''' Same parsing and fallback, for the mixed project area.
     ''' </summary>
     Private Sub Txt_04_04_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_04_04.TextChanged
-        If _elementos.vLocais Is Nothing OrElse _posicion_control_actual < 0 OrElse _posicion_control_actual >= _elementos.vLocais.Length Then Exit Sub
+        If Not Hai_local_actual() Then Exit Sub
         Dim d As Double
 
         Try
