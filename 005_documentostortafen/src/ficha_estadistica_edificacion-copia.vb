@@ -434,11 +434,11 @@ Partial Public Class ficha_estadistica_edificacion
         If Not Control_lista_axentes_cliente.Elementos Is Nothing Then
 
             For i As Integer = 0 To Control_lista_axentes_cliente.Elementos.Length - 1
-                xml = xml + "<nombre_cliente>" + Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos + "</nombre_cliente>"
-                xml = xml + "<domicilio_cliente>" + Control_lista_axentes_cliente.Elementos(i).axente.direccion + "</domicilio_cliente>"
-                xml = xml + "<municipio_cliente>" + Control_lista_axentes_cliente.Elementos(i).axente.municipio + "</municipio_cliente>"
-                xml = xml + "<codigo_postal_cliente>" + Control_lista_axentes_cliente.Elementos(i).axente.cp + "</codigo_postal_cliente>"
-                xml = xml + "<provincia_cliente>" + Control_lista_axentes_cliente.Elementos(i).axente.provincia + "</provincia_cliente>"
+                xml = xml + "<nombre_cliente>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre + " " + Control_lista_axentes_cliente.Elementos(i).axente.apellidos) + "</nombre_cliente>"
+                xml = xml + "<domicilio_cliente>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.direccion) + "</domicilio_cliente>"
+                xml = xml + "<municipio_cliente>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.municipio) + "</municipio_cliente>"
+                xml = xml + "<codigo_postal_cliente>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.cp) + "</codigo_postal_cliente>"
+                xml = xml + "<provincia_cliente>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.provincia) + "</provincia_cliente>"
 
 
             Next

@@ -88,6 +88,9 @@ Public Class documentostortafenTests
     Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
         principal.Novo_proxecto("Obra estatistica")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
+        ' A client whose name and address hold XML's "&" and "<".
+        Axente("ficha_estadistica_edificacion", "Control_lista_axentes_cliente", "Pérez & Hijos", "<S.L.>", "", "B15000003")
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Direccion = 'Rúa do Porto & 3 <baixo>'")
         ' The basic project's budget gives the sheet its PEM.
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
         CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
@@ -132,6 +135,8 @@ Public Class documentostortafenTests
         ' The work's own address and description, not fixed words
         Assert.Contains("Ubicaci\'f3n de la obra: R\'faa Nova & Sol 3, Lugo, Lugo\par", documento)
         Assert.Contains("Descripci\'f3n de la obra: Vivenda unifamiliar\par", documento)
+        Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>\par", documento)
+        Assert.Contains("Domicilio: R\'faa do Porto & 3 <baixo>\par", documento)
         Assert.DoesNotContain("aqui\par", documento)
         ' The template's "<" reaches the document as RTF's character, not as XML's escape
         Assert.DoesNotContain("&lt;", documento)
@@ -151,6 +156,7 @@ Public Class documentostortafenTests
         Premer(f, "WinButton3")
         Dim galego As String = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("Data: 5 de Marzo do 2025\par", galego)
+        Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>\par", galego)
         ' Its fixed labels too: the joinery rows and the rebuilt foundations.
         Assert.Contains("Carpintar\'eda exterior, madeira:", galego)
         Assert.Contains("de: cimentaci\'f3n, vigas ou piares", galego)
