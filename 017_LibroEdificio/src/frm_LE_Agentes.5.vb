@@ -361,13 +361,22 @@ Partial Public Class frm_LE_Agentes
 
 
     ''' <summary>
+    ''' The project agents' dialog that each list's add link opens, in this window's language.
+    ''' </summary>
+    Private Function Novo_engadir_axentes() As Form_engadir_axentes_proxecto
+        Novo_engadir_axentes = New Form_engadir_axentes_proxecto
+        Novo_engadir_axentes.add_dir_idiomas(dir_idiomas)
+        Novo_engadir_axentes.cargar_idioma(idioma())
+    End Function
+
+    ''' <summary>
     ''' The dialog receives the list's current members as Agentes_de_entrada. If
     ''' Cargar_os_axentes_da_bd_na_lista returns False, the dialog is never shown. Only an OK result
     ''' adds anything, and a Nothing or empty result adds no one. The other add handlers follow this
     ''' same flow for their own list.
     ''' </summary>
     Private Sub Lkl_Engadir_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_Engadir_01.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         ' Inside this method, the name Agentes refers to this local array and no longer to the
         ' imported namespace.
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
@@ -390,7 +399,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub Lkl_engadir_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_engadir_02.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
         Formulario_engadir_axentes_proxecto.Agentes_de_entrada = Me.Ctrl_ListaAxente_Constructor.AxentesLOE
@@ -417,7 +426,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub Lkl_engadir_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_engadir_03.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -445,7 +454,7 @@ Partial Public Class frm_LE_Agentes
         Ctrl_ListaAxente_Proyectista.Eliminar_elemento()
     End Sub
     Private Sub Lkl_engadir_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_engadir_04.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -474,7 +483,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -504,7 +513,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -533,7 +542,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -563,7 +572,7 @@ Partial Public Class frm_LE_Agentes
 
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP
@@ -591,7 +600,7 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
-        Dim Formulario_engadir_axentes_proxecto As New Form_engadir_axentes_proxecto
+        Dim Formulario_engadir_axentes_proxecto As Form_engadir_axentes_proxecto = Novo_engadir_axentes()
         Dim Agentes() As Clase_estructuras_axente.Estructura_axente
 
         Formulario_engadir_axentes_proxecto.ConexionPrincipal = Me._conexionP

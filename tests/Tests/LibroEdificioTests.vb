@@ -138,10 +138,14 @@ Public Class LibroEdificioTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Marcar(f, "Quavirix_01_asistencia")
+        Dim dialogo As String() = Nothing
         Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
+                                                     dialogo = {d.Text, Programa.Control(d, "Lbl_nome_zona_de_risco_especial").Text, Programa.Control(d, "Label5").Text, Programa.Control(d, "LabelNombre").Text}
                                                      d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
                                                      Boton(d, "Btn_aceptar")
                                                  End Sub)
+        ' The project agents' dialog its add link opens is Galician, its agent panel too
+        Assert.Equal(New String() {"Importar axentes do proxecto", "Axente", "Datos do axente", "Nome"}, dialogo)
         Boton(f, "btn_Visualizar")
         Assert.Contains("{\b Propietarios e usuarios}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Agentes_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
         ' The section titles' constructor link is Galician too
