@@ -341,7 +341,7 @@ Partial Public Class Form_instal_calefaccion_CT79
         For i = 0 To array_locales.Length - 1
             If array_locales(i).control_local.ck.Checked Then
                 Lbox_local.Items.Add(array_locales(i).sNombre_local.ToString)
-                Lbox_modelo.Items.Add(array_locales(i).sNom_Emisor.ToString)
+                Lbox_modelo.Items.Add(funciones.funciones.fixNothing(array_locales(i).sNom_Emisor))
                 Lbox_elementos.Items.Add(array_locales(i).iNum_elementos.ToString)
             End If
         Next i

@@ -106,6 +106,9 @@ Public Class ProyectoejecucionTests
         Dim salon As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
         salon.ck.Checked = True
         salon.tb_volumen.Text = "50"
+        ' With no emitter chosen yet, the emitters' summary lists the ticked room when it paints.
+        Programa.Control(f, "Panel13").Refresh()
+        Assert.Equal(1, CType(Programa.Control(f, "Lbox_modelo"), ListBox).Items.Count)
         Texto(f).Text = "Radiadores de aluminio"
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
 
