@@ -116,9 +116,9 @@ Public Class InstalacionesTests
         Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias) titulo = Programa.Control(ganancias, "Label1").Text)
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_ganancia.PerformClick()
         Assert.Equal("Ganancias do local", titulo)
-        ' Assisted, the document is written though the catalogue names none of the temperatures' boxes.
+        ' Assisted, Grabar shows no message (the catalogue names each temperature's box).
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
-        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
         Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_calefaccion_CTE", "gal"))
         ' It has its title, and each heated room and closure its row under the columns' labels.
         Dim xerado As String = Documento("instal_calefaccion_CTE", "gal")
@@ -126,6 +126,9 @@ Public Class InstalacionesTests
         Assert.Contains("{\b Local}\cell\pard\intbl {\b Superficie (m\'b2)}", xerado)
         Assert.Contains("Salon\cell\pard\intbl 20\cell\pard\intbl 50\cell\pard\intbl 1100\cell\pard\intbl 1100\cell\pard\intbl 0\cell\row", xerado)
         Assert.Contains("Muro\cell\pard\intbl 1\cell\row", xerado)
+        ' And the typed temperatures, each after its label.
+        Assert.Contains("Temperatura exterior (\'b0C): 0\par", xerado)
+        Assert.Contains("Temperatura interior en locais calefactados (\'b0C): 20\par", xerado)
         ' The emitters dialog's new-radiator window speaks the work's language too.
         Dim radiador As String = ""
         Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores)
