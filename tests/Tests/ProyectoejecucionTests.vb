@@ -119,14 +119,17 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Radiadores de aluminio", Documento("instal_calefaccion_CT79"))
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
-        ' Assisted, the window writes the work's location (the catalogue's heating rows are not shipped: their notices are closed).
+        ' Assisted, Grabar shows no message (the catalogue names each temperature's box), and the document has its title,
+        ' the work's location, the typed temperature and the heated room's row, each after its label.
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
-        Using reloxo As New Timer With {.Interval = 100}
-            AddHandler reloxo.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled AndAlso o.GetType().Name <> "frm_inicio_cat").ToList().ForEach(Sub(x) x.Close())
-            reloxo.Start()
-            CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
-        End Using
-        Assert.Contains("<ubicacion_proyecto>Rúa Nova número 3, Lugo</ubicacion_proyecto>", IO.File.ReadAllText(IO.Path.Combine(principal.ruta, "01 Memoria", "Expositiva y descriptiva", "instal_calefaccion_CT79_esp.xml")))
+        CType(f.GetType().GetProperty("txt_interior_local_calefactado", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox).Text = "21"
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
+        Dim xerado As String = Documento("instal_calefaccion_CT79")
+        Assert.Contains("{\b Instalaci\'f3n de calefacci\'f3n}\par", xerado)
+        Assert.Contains("Situaci\'f3n: Rúa Nova número 3, Lugo\par", xerado)
+        Assert.Contains("Temperatura interior en locales calefactados (\'b0C): 21\par", xerado)
+        Assert.Contains("{\b Local}\cell\pard\intbl {\b Superficie (m\'b2)}", xerado)
+        Assert.Contains("Salon\cell\pard\intbl 20\cell\pard\intbl 50\cell", xerado)
 
         ' In Galician the room's losses, gains and emitters dialogs speak Galician (the start's splash may stand over them a while).
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
