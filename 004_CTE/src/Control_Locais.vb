@@ -188,6 +188,7 @@ Public Class Control_Locais
             Return Me._idioma
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = value
             Cargar_idioma(value)
         End Set
     End Property

@@ -315,11 +315,20 @@ Public Class CTE_SITests
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
-        ' A special-risk room whose use the window captions its size "Tamaño del local"
+        ' A special-risk room: each caption over its own box
         CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_locais"), "Lkl_Engadir", "Txt_Nome_do_local", "Cuarto")
-        Escoller(Programa.Control(f, "Ctrl_locais"), "ccf_01", 18)
-        Assert.Equal("Tamaño del local", Programa.Control(Programa.Control(f, "Ctrl_locais"), "Lkl_02").Text)
+        Dim locais As Control = Programa.Control(f, "Ctrl_locais")
+        Assert.Equal({"Uso:", "Clasificación según tabla 3.2 del DB-SI:", "Resistencia al fuego suficiente de los elementos estructurales:", "¿Se cumplen las condiciones de los locales de riesgo especial?"},
+                     {"Lkl_01", "Lkl_03", "Lkl_04", "Lkl_05"}.Select(Function(n) Programa.Control(locais, n).Text).ToArray())
+        ' each use names the use whose sizes it offers, under the caption of their kind; the last, a commercial one, is the window's "Tamaño del local"
+        For Each uso_texto_tamano As String() In {({"8", "Salas de maquinaria frigorífica: refrigerante halogenado", "Potencia", "P = 400 kW"}),
+                                                  ({"16", "Administrativo (imprenta, reprografía y locales anejos", "Volumen construido", "100 < V = 200 m³"}),
+                                                  ({"18", "Comercial. En recintos no situados por debajo de la planta de salida del edificio con instalación automática", "Tamaño del local", "425 < Qs = 850 MJ/m² y S < 2000 m²"})}
+            Escoller(locais, "ccf_01", CInt(uso_texto_tamano(0)))
+            Assert.StartsWith(uso_texto_tamano(1), Programa.Control(locais, "ccf_01").Text)
+            Assert.Equal({uso_texto_tamano(2), uso_texto_tamano(3)}, {Programa.Control(locais, "Lkl_02").Text, Programa.Control(locais, "ccf_02").Text})
+        Next
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
@@ -349,6 +358,14 @@ Public Class CTE_SITests
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' In Galician the room's use, size caption, classification and answer are Galician, in the window and in the document
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        Assert.Equal({"Comercial. En recintos non situados por debaixo da planta de saída do edificio con instalación automática de extinción", "Tamaño do local", "Risco normal", "Si"},
+                     {"ccf_01", "Lkl_02", "Txt_03", "ccf_05"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_locais"), n).Text).ToArray())
+        Gardar(f)
+        Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par",
+                        Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
     End Sub
 
     <Fact>
