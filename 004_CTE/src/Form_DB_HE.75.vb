@@ -797,7 +797,8 @@ Partial Public Class Form_DB_HE
             t_rtf &= xml_texto_apendice_HE3()
         End If
         If quavirix_contribucion_solar_minima_si.Checked Then
-            t_rtf &= xml_texto_HE4_panel4() & xml_texto_HE4_condiciones_generales() & xml_texto_HE4_condiciones_generales_usuario()
+            t_rtf &= xml_texto_HE4_panel4() & xml_texto_HE4_condiciones_generales()
+            If quavirix_DB_HE4_condiciones_componentes_usuario.Checked Then t_rtf &= xml_texto_HE4_condiciones_generales_usuario()
             If quavirix_DB_HE4_condiciones_componentes_memorias.Checked Then
                 t_rtf &= xml_texto_HE4_panel5() & xml_texto_HE4_panel6() & xml_texto_HE4_panel7()
                 t_rtf &= xml_texto_HE4_panel37_bombas() & xml_texto_HE4_panel38_tuberias() & xml_texto_HE4_panel39_valvulas() & xml_texto_HE4_panel40_vasos_expansion()

@@ -220,6 +220,13 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("Condiciones generales de la instalaci|Componentes de la instalaci", documento)
         ' Nor the primary circuit's frost protection of the Memorias pages they skip.
         Assert.DoesNotContain("temperatura permitida en el sistema", documento)
+        ' Texts typed there, then Memorias chosen again: they are left out with the option
+        Programa.Control(f, "RichTextBox_condiciones_generales").Text = "Condiciones propias."
+        Programa.Control(f, "RichTextBox_componentes_instalacion").Text = "Componentes propios."
+        CType(Programa.Control(f, "quavirix_DB_HE4_condiciones_componentes_memorias"), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        Assert.DoesNotMatch("Condiciones propias|Componentes propios", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf")))
     End Sub
 
     <Fact>
