@@ -236,6 +236,8 @@ Public Class CTE_HSTests
         ' ventilated by depression, for the car park's own use, with mechanical extraction
         CType(Ata(f, "Quavirix_P23_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P23_01"), CheckBox).Checked = True
+        ' Hybrid ventilation's exhaust outlets on the roof (3.2.1.6)
+        CType(Ata(f, "Quavirix_P27_01_Si"), RadioButton).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
         CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
@@ -295,8 +297,11 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"existen Almacenes de residuos"}, StringSplitOptions.None).Length - 1)
         ' The mechanical system's name heads the waste stores' sentences and the storage rooms' once each
         Assert.Equal(2, documento.Substring(documento.IndexOf("existen Almacenes de residuos")).Split({"Mec\'e1nico."}, StringSplitOptions.None).Length - 1)
-        ' The garages' mechanical system's name heads its sentences once, not twice in a row
+        ' The garages' mechanical system's name heads its sentences once, not twice in a row nor again after them
         Assert.DoesNotMatch("mec\\'e1nica\.\\par[^.]*Sistema de ventilaci\\'f3n mec\\'e1nica\.", documento)
+        Assert.Equal(1, documento.Split({"Sistema de ventilaci\'f3n mec\'e1nica."}, StringSplitOptions.None).Length - 1)
+        ' The hybrid outlets' sentence keeps its words apart
+        Assert.Contains("En el caso de ventilaci\'f3n h\'edbrida, la boca de expulsi\'f3n", documento)
         Assert.Contains("La ventilaci\'f3n se realizar\'e1 por depresi\'f3n y ser\'e1 para uso exclusivo del aparcamiento (apartado 3.1.4.2.1 del HS3).", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
