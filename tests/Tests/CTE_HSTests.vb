@@ -369,6 +369,7 @@ Public Class CTE_HSTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
         Assert.Equal("É de aplicación a sección HS 5 Evacuación de augas?", Programa.Control(f, "Label_P01_01").Text)
+        Assert.Equal("Non", Programa.Control(f, "Quavirix_P01_01_No").Text)
     End Sub
 
     <Fact>
