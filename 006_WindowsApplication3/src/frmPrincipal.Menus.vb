@@ -630,9 +630,13 @@ Partial Public Class frmPrincipal
                 abrir_capitulo(Formulario_DB_HS2, opcion)
             Case "DB_HS3"
                 Formulario_DB_HS3 = New CTE.Form_Codigo_Tecnico_DB_HS_S3
+                AddHandler Formulario_DB_HS3.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions
+                AddHandler Formulario_DB_HS3.Evento_HS_e_de_aplicacion, AddressOf DB_HS_e_de_aplicacion
                 abrir_capitulo(Formulario_DB_HS3, opcion)
             Case "DB_HS4"
                 Formulario_DB_HS4 = New CTE.Form_Codigo_Tecnico_DB_HS_S4
+                AddHandler Formulario_DB_HS4.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions
+                AddHandler Formulario_DB_HS4.Evento_HS_e_de_aplicacion, AddressOf DB_HS_e_de_aplicacion
                 abrir_capitulo(Formulario_DB_HS4, opcion)
             Case "DB_HS5"
                 Formulario_DB_HS5 = New CTE.Form_Codigo_Tecnico_DB_HS_S5

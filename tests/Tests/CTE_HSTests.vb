@@ -373,6 +373,27 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub O_HS3_e_o_HS4_levan_ás_seccións_veciñas_e_din_ao_DB_HS_que_son_de_aplicacion()
+        principal.Novo_proxecto("Obra HS seccións")
+        ' HS3 applies: the DB-HS summary takes the sections as applying, by the program's assistance
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS")
+        Assert.True(CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+        ' Anterior on the first page and Siguiente past the last go to the section before and after
+        For Each ligazon_boton_seccion As Object() In {({"Lkl_DB_HS_S3", "Lkl_anterior", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S2)}), ({"Lkl_DB_HS_S3", "Lkl_seguinte", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S4)}),
+                                                       ({"Lkl_DB_HS_S4", "Lkl_anterior", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S3)}), ({"Lkl_DB_HS_S4", "Lkl_seguinte", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S5)})}
+            f = principal.Volver_abrir("lb_proyecto_ejecucion", CStr(ligazon_boton_seccion(0)))
+            For i As Integer = 1 To 100
+                If principal.f.m_frm_actual IsNot f Then Exit For
+                BD_temporal.Premer(f, CStr(ligazon_boton_seccion(1)))
+            Next
+            Assert.IsType(CType(ligazon_boton_seccion(2), Type), principal.f.m_frm_actual)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub O_documento_do_HS1_ten_a_zona_a_exposicion_e_o_grao_de_cada_fachada()
         principal.Novo_proxecto("Obra HS fachadas")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
