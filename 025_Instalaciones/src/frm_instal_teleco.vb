@@ -7,7 +7,8 @@ Public Class frm_instal_teleco
     'Variables para el tratamiento y recogida de datos de la bd:
     Dim modificado As Boolean = False
     ''' <summary>
-    ''' Defaults to 1, so the viviendas tags are produced even if the box is never edited.
+    ''' Defaults to 1. The document figures from the box itself, an empty box as one dwelling, so the
+    ''' viviendas tags are produced even if the box is never edited.
     ''' </summary>
     Dim num_viviendas As Integer = 1
     ''' <summary>
@@ -424,7 +425,7 @@ Public Class frm_instal_teleco
         ElseIf Quavirix_01_asistencia.Checked Then
             ' str_datos starts as Nothing, which & treats as an empty string. If neither option is
             ' checked, the file gets an empty informe element.
-            str_datos = str_datos & tablas_numero_viviendas(CInt(Val(Tb_num_viviendas.Text)))
+            str_datos = str_datos & tablas_numero_viviendas(If(Tb_num_viviendas.Text = "", 1, CInt(Val(Tb_num_viviendas.Text))))
             Dim i As Integer
             For i = 0 To paneles_control.Length - 1
                 ' Fragments are written in paneles_control order, after the viviendas tags.

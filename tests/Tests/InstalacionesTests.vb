@@ -197,6 +197,11 @@ Public Class InstalacionesTests
         Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_teleco"))
         Assert.Contains("Dimensiones de la arqueta de entrada (mm): 600x600x800\par", Documento("instal_teleco"))
         Assert.DoesNotContain("mem_texto_rtf_mem", Documento("instal_teleco"))
+        ' With the dwellings box left empty, the one-dwelling box and ducts.
+        Programa.Control(f, "Tb_num_viviendas").Text = ""
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Contains("Dimensiones de la arqueta de entrada (mm): 400x400x600\par", Documento("instal_teleco"))
+        Assert.Contains("N\'famero de conductos de la canalizaci\'f3n externa: 3\par", Documento("instal_teleco"))
         ' In Galician the window speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
