@@ -524,7 +524,7 @@ Partial Public Class frm_calefaccion_emisores
         formulario.add_dir_idiomas(dir_idiomas)
         formulario.cargar_idioma(idioma())
         If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        oConn_calefaccion.Open()
+        If oConn_calefaccion.State = ConnectionState.Closed Then oConn_calefaccion.Open()
         Dim comando As New OleDbCommand("INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", oConn_calefaccion)
         comando.Parameters.AddWithValue("nombre", formulario.nombre_radiador)
         comando.Parameters.AddWithValue("w_h", formulario.w_h_radiador.ToString)

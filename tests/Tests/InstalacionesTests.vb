@@ -126,8 +126,10 @@ Public Class InstalacionesTests
         Assert.Contains("{\b Local}\cell\pard\intbl {\b Superficie (m\'b2)}", xerado)
         Assert.Contains("Salon\cell\pard\intbl 20\cell\pard\intbl 50\cell\pard\intbl 1100\cell\pard\intbl 1100\cell\pard\intbl 0\cell\row", xerado)
         Assert.Contains("Muro\cell\pard\intbl 1\cell\row", xerado)
-        ' The emitters dialog's new-radiator window speaks the work's language too.
-        Dim radiador As String = ""
+        ' The emitters dialog lists the user's own radiators under its brand, and its new-radiator window, which speaks
+        ' the work's language too, adds one there; the room takes it.
+        BD_temporal.Executar(New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb")), "DELETE FROM radiadores_usuario")
+        Dim radiador As String = "", marca As String = ""
         Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores)
                                                                  Dim reloxo As New Timer With {.Interval = 50}
                                                                  AddHandler reloxo.Tick, Sub()
@@ -135,16 +137,30 @@ Public Class InstalacionesTests
                                                                                                  If TypeOf aberto Is Instalaciones.Form_engadir_radiador Then
                                                                                                      reloxo.Stop()
                                                                                                      radiador = aberto.Text
-                                                                                                     aberto.DialogResult = DialogResult.Cancel
+                                                                                                     Programa.Control(aberto, "txt_nombre_radiador").Text = "Panel 600"
+                                                                                                     Programa.Control(aberto, "txt_w_h").Text = "1000"
+                                                                                                     Perder_o_foco(Programa.Control(aberto, "txt_w_h"))
+                                                                                                     CType(Programa.Control(aberto, "btn_Aceptar"), Button).PerformClick()
                                                                                                      Exit For
                                                                                                  End If
                                                                                              Next
                                                                                          End Sub
                                                                  reloxo.Start()
+                                                                 marca = Programa.Control(emisores, "ccf_marcas").Text
                                                                  Premer(emisores, "LinkLabel_Anhadir_Aparato")
                                                              End Sub)
-        CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_emisor.PerformClick()
+        Dim salon_gal As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        salon_gal.btn_emisor.PerformClick()
         Assert.Equal("Novo radiador", radiador)
+        Assert.Equal("Definidos polo usuario", marca)
+        Assert.Equal("Panel 600", salon_gal.txt_emisores.Text)
+        ' Accepted with no radiator left to choose, the room keeps its emitter, in the document too.
+        Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores) Premer(emisores, "LinkLabel_Eliminar_aparato"))
+        salon_gal.btn_emisor.PerformClick()
+        Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores) Assert.Equal(0, CType(Programa.Control(emisores, "ccf_usuario_nome_radiador"), ComboBox).Items.Count))
+        salon_gal.btn_emisor.PerformClick()
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
+        Assert.Contains("Salon\cell\pard\intbl Panel 600\cell\pard\intbl 2\cell\pard\intbl 1000\cell\row", Documento("instal_calefaccion_CTE", "gal"))
     End Sub
 
     <Fact>

@@ -4,3 +4,4 @@
 CREATE TABLE radiadores (marca TEXT COLLATE NOCASE, idioma INT);
 CREATE TABLE radiadores_roca (serie TEXT COLLATE NOCASE, modelo TEXT COLLATE NOCASE, id INTEGER PRIMARY KEY AUTOINCREMENT, cotas_en_mm_A TEXT COLLATE NOCASE, cotas_en_mm_B TEXT COLLATE NOCASE, cotas_en_mm_C TEXT COLLATE NOCASE, cotas_en_mm_D TEXT COLLATE NOCASE, capacidad_agua_l TEXT COLLATE NOCASE, peso_aprox_kg TEXT COLLATE NOCASE, Kcal_por_elemento_50 TEXT COLLATE NOCASE, exponente_n TEXT COLLATE NOCASE, imagen TEXT COLLATE NOCASE);
 CREATE TABLE radiadores_usuario (nombre TEXT COLLATE NOCASE, w_h TEXT COLLATE NOCASE, id INTEGER PRIMARY KEY AUTOINCREMENT);
+INSERT INTO radiadores (marca, idioma) VALUES ('Definidos por el usuario', 0), ('Definidos polo usuario', 1);
