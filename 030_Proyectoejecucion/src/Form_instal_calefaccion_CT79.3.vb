@@ -623,7 +623,7 @@ Partial Public Class Form_instal_calefaccion_CT79
         Dim formulario As New Instalaciones.frm_calefaccion_emisores(oConn_G, oConn_P)
         formulario.add_dir_idiomas(dir_idiomas)
         formulario.cargar_idioma(idioma())
-        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If formulario.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse formulario.dW_emitidos < 0 Then Exit Sub
         array_locales(i).sNom_Emisor = formulario.nombre_radiador
         array_locales(i).sNom_marca_emisor = formulario.nombre_marca
         array_locales(i).iId_marca = formulario.id_marca

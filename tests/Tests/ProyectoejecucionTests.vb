@@ -351,4 +351,31 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "Brn_visualizar"), Button).PerformClick()
         Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
+
+    <Fact>
+    Public Sub A_calefaccion_NBE_CT_79_conserva_o_emisor_do_local_se_o_dialogo_de_emisores_non_trae_ningun()
+        principal.Novo_proxecto("Obra emisores CT-79")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        ' A radiator of the user's own, as the emitters dialog's add link saves it.
+        Dim radiadores As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb"))
+        BD_temporal.Executar(radiadores, "DELETE FROM radiadores_usuario")
+        BD_temporal.Executar(radiadores, "INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", "Panel 600", "1000")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        local.ck.Checked = True
+        local.tb_volumen.Text = "50"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim salon As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub() Application.OpenForms.OfType(Of Instalaciones.frm_calefaccion_emisores)().Where(Function(o) o.Enabled).ToList().ForEach(Sub(x) x.DialogResult = DialogResult.OK)
+            reloxo.Start()
+            salon.btn_emisor.PerformClick()
+            Assert.Equal("Panel 600", salon.txt_emisores.Text)
+            ' Accepted with no radiator left to choose, the room keeps its emitter.
+            BD_temporal.Executar(radiadores, "DELETE FROM radiadores_usuario")
+            salon.btn_emisor.PerformClick()
+        End Using
+        Assert.Equal("Panel 600", salon.txt_emisores.Text)
+    End Sub
 End Class
