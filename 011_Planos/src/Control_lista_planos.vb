@@ -33,6 +33,7 @@ Partial Public Class Control_lista_planos
             Return Me._idioma
         End Get
         Set(ByVal Value As Idiomas.IdiomasUtilidades.Idiomas)
+            Me._idioma = Value
             Me.Cargar_idioma(Value)
         End Set
     End Property

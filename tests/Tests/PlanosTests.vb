@@ -35,8 +35,12 @@ Public Class PlanosTests
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             planos = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9")
             Assert.Equal({"Engadir", "Ligazón"}, {Programa.Control(planos, "btn_engadir").Text, Programa.Control(planos, "Lbl_enlace").Text})
-            ' Plans all removed stay removed.
+            ' So is the message of a plan whose linked file is missing.
             lista = CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)
+            Programa.Control(lista._controis(0), "Txt_enlace_plano").Text = IO.Path.Combine(ruta, "non_existe.dwg")
+            lista.Seleccionar_o_elemento(0)
+            Assert.Equal({"Non se puido abrir o plano."}, CTE_HETests.Avisos(Sub() CType(Programa.Control(lista, "btn_ver_plano"), Button).PerformClick()).ToArray())
+            ' Plans all removed stay removed.
             For n As Integer = 1 To 3
                 lista.Seleccionar_o_elemento(0)
                 CType(Programa.Control(lista, "btn_eliminar"), Button).PerformClick()
