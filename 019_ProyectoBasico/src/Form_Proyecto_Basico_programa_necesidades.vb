@@ -524,7 +524,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         etiquetaTotal_utiles.Location = New System.Drawing.Point(16, 72 + 12 * (etiqueta.Height + 2) + 28)
         etiquetaTotal_utiles.Size = New System.Drawing.Size(204, 23)
         etiquetaTotal_utiles.TextAlign = ContentAlignment.MiddleRight
-        etiquetaTotal_utiles.Text = "Total Construida"
+        etiquetaTotal_utiles.Name = "label_tit_tot_cons"
+        etiquetaTotal_utiles.Text = mostrar_mensaje(34, False, MsgBoxStyle.Information, "") & " " & mostrar_mensaje(33, False, MsgBoxStyle.Information, "")
         panel_planta.Controls.Add(etiquetaTotal_utiles)
 
         'hacer costable total construida
@@ -1379,7 +1380,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
 
     ''' <summary>
     ''' Texts are found again by control name. The names given in crear_paneles and poner_textbox
-    ''' ("link_" &amp; i, "nombre_planta", "label_titulo", "label_titulo2", "label_tit_tot_comp")
+    ''' ("link_" &amp; i, "nombre_planta", "label_titulo", "label_titulo2", "label_tit_tot_comp", "label_tit_tot_cons")
     ''' must stay in step with this method.
     ''' </summary>
     Public Overrides Sub recargar_formulario()
@@ -1424,6 +1425,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                     ctrl.Text = mostrar_mensaje(29, False, MsgBoxStyle.Information, "")
                 ElseIf ctrl.Name = "label_tit_tot_comp" Then
                     ctrl.Text = mostrar_mensaje(34, False, MsgBoxStyle.Information, "")
+                ElseIf ctrl.Name = "label_tit_tot_cons" Then
+                    ctrl.Text = mostrar_mensaje(34, False, MsgBoxStyle.Information, "") & " " & mostrar_mensaje(33, False, MsgBoxStyle.Information, "")
                 End If
 
             Next

@@ -85,6 +85,11 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        ' The prior study's programme labels it alike, on opening and when the language changes with it open.
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel14")
+        Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Contains("Total construida", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
     End Sub
 
     <Fact>
