@@ -37,6 +37,7 @@ Public Class Form_Proyecto_Basico_antecendentes
 
     Public Overrides Sub recargar_formulario()
         recargar_idioma()
+        carga_meses()
     End Sub
     Private Sub recargar_idioma()
         Dim titulo_mensaje_box As String = Me.mostrar_mensaje("titulo_antecedentes", False, MsgBoxStyle.Information, "")

@@ -405,6 +405,12 @@ Public Class ProyectoBasicoTests
         CType(Caixa(f, "Quavirix_02_No"), RadioButton).Checked = True
         Premer(f, "btn_grabar_datos")
         Assert.DoesNotMatch("(\\par\s*){3}", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes"))
+        ' The language changed with the window open: the plan's date takes the Galician month's name.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Date_aprobacion"), DateTimePicker).Value = New Date(2010, 6, 5)
+        Premer(f, "btn_grabar_datos")
+        Assert.Contains("5 de Xu\'f1o de 2010", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_antecendentes_gal_gen.rtf"), StringComparison.OrdinalIgnoreCase)
     End Sub
 
     <Fact>
