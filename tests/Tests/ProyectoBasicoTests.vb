@@ -184,6 +184,13 @@ Public Class ProyectoBasicoTests
         documento = Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf")
         Assert.Contains("LESTE:Cami", documento)
         Assert.DoesNotContain("Superficie:", documento)
+        ' The boundaries' heading goes with them: with every boundary emptied it is not printed.
+        Assert.Contains("Lindes:", documento)
+        For Each linde As String In {"tb_linde_N", "tb_linde_S", "tb_linde_E", "tb_linde_O"}
+            Caixa(f, linde).Text = ""
+        Next
+        Premer(f, "btn_grabar_datos")
+        Assert.DoesNotContain("Lindes:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
     End Sub
 
     ''' <summary>
