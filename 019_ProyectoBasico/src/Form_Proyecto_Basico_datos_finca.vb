@@ -464,8 +464,8 @@ Public Class Form_Proyecto_Basico_datos_finca
     ''' <summary>
     ''' Builds the phrase after each boundary naming who supplied the data; ck1 is the owner, ck2
     ''' the deed, ck3 "other" with its text in sOtros. With no box checked it returns an empty
-    ''' string. With owner and deed checked in language 0 it gives ", datos proporcionados  por el
-    ''' propietario y la escritura de la propiedad ". Language 1 uses Galician connectors; any other
+    ''' string. With owner and deed checked in language 0 it gives ", datos proporcionados por el
+    ''' propietario y la escritura de la propiedad". Language 1 uses Galician connectors; any other
     ''' language value yields an empty string.
     ''' </summary>
     Private Function textos_lindes(ByVal boolProp As Boolean, ByVal boolEsc As Boolean, ByVal boolOtro As Boolean, Optional ByVal sOtros As String = "")
@@ -503,13 +503,13 @@ Public Class Form_Proyecto_Basico_datos_finca
             Case 0
 
                 If vectbool(0) Then
-                    sRetorno += " por el propietario "
+                    sRetorno += "por el propietario"
                     Select Case intCount
                         Case 2
                             If vectbool(1) Then
-                                sRetorno += "y la escritura de la propiedad "
+                                sRetorno += " y la escritura de la propiedad"
                             Else
-                                sRetorno += "y " + sOtros
+                                sRetorno += " y " + sOtros
                             End If
 
                         Case 3
@@ -533,13 +533,13 @@ Public Class Form_Proyecto_Basico_datos_finca
 
             Case 1
                 If vectbool(0) Then
-                    sRetorno += " polo propietario "
+                    sRetorno += "polo propietario"
                     Select Case intCount
                         Case 2
                             If vectbool(1) Then
-                                sRetorno += "e a escritura da propiedade "
+                                sRetorno += " e a escritura da propiedade"
                             Else
-                                sRetorno += "e " + sOtros
+                                sRetorno += " e " + sOtros
                             End If
 
                         Case 3

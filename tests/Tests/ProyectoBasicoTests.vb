@@ -149,6 +149,10 @@ Public Class ProyectoBasicoTests
         Texto(f, "TextControl_desc_topografica").Text = "Pendente suave cara ao río"
         Texto(f, "TextControl_desc_orientacion").Text = "Fachada principal ao mediodía"
         Caixa(f, "tb_linde_N").Text = "Horta & muro"
+        For Each fonte As String In {"ck_norte_1", "ck_norte_2", "ck_norte_3"}
+            CType(Caixa(f, fonte), CheckBox).Checked = True
+        Next
+        Caixa(f, "tb_norte_otros").Text = "Catastro"
         Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
@@ -159,6 +163,8 @@ Public Class ProyectoBasicoTests
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("NORTE:Horta & muro", documento)
+        ' Who gave the boundary's data follows it in one sentence, its words spaced as written.
+        Assert.Contains("NORTE:Horta & muro, datos proporcionados por el propietario, la escritura de la propiedad y Catastro", documento)
         ' The typed topography and orientation, each under its label, where the template's marks stood.
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
