@@ -85,6 +85,11 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        ' The prior study's programme labels it alike, on opening and when the language changes with it open.
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel14")
+        Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Contains("Total construida", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
     End Sub
 
     <Fact>
@@ -144,6 +149,10 @@ Public Class ProyectoBasicoTests
         Texto(f, "TextControl_desc_topografica").Text = "Pendente suave cara ao río"
         Texto(f, "TextControl_desc_orientacion").Text = "Fachada principal ao mediodía"
         Caixa(f, "tb_linde_N").Text = "Horta & muro"
+        For Each fonte As String In {"ck_norte_1", "ck_norte_2", "ck_norte_3"}
+            CType(Caixa(f, fonte), CheckBox).Checked = True
+        Next
+        Caixa(f, "tb_norte_otros").Text = "Catastro"
         Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
@@ -154,6 +163,8 @@ Public Class ProyectoBasicoTests
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("NORTE:Horta & muro", documento)
+        ' Who gave the boundary's data follows it in one sentence, its words spaced as written.
+        Assert.Contains("NORTE:Horta & muro, datos proporcionados por el propietario, la escritura de la propiedad y Catastro", documento)
         ' The typed topography and orientation, each under its label, where the template's marks stood.
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
@@ -179,6 +190,13 @@ Public Class ProyectoBasicoTests
         documento = Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf")
         Assert.Contains("LESTE:Cami", documento)
         Assert.DoesNotContain("Superficie:", documento)
+        ' The boundaries' heading goes with them: with every boundary emptied it is not printed.
+        Assert.Contains("Lindes:", documento)
+        For Each linde As String In {"tb_linde_N", "tb_linde_S", "tb_linde_E", "tb_linde_O"}
+            Caixa(f, linde).Text = ""
+        Next
+        Premer(f, "btn_grabar_datos")
+        Assert.DoesNotContain("Lindes:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
     End Sub
 
     ''' <summary>
@@ -400,6 +418,12 @@ Public Class ProyectoBasicoTests
         CType(Caixa(f, "Quavirix_02_No"), RadioButton).Checked = True
         Premer(f, "btn_grabar_datos")
         Assert.DoesNotMatch("(\\par\s*){3}", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes"))
+        ' The language changed with the window open: the plan's date takes the Galician month's name.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Date_aprobacion"), DateTimePicker).Value = New Date(2010, 6, 5)
+        Premer(f, "btn_grabar_datos")
+        Assert.Contains("5 de Xu\'f1o de 2010", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_antecendentes_gal_gen.rtf"), StringComparison.OrdinalIgnoreCase)
     End Sub
 
     <Fact>
