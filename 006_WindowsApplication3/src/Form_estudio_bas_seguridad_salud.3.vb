@@ -354,7 +354,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                     Else
                         caracter = ""
                     End If
-                    lista &= M_ds.Tables(0).Rows(j).Item("nombre") & " " & M_ds.Tables(0).Rows(j).Item("apellido") & caracter
+                    lista &= funciones.clase_xml.pasar_texto_a_texto_xml(M_ds.Tables(0).Rows(j).Item("nombre") & " " & M_ds.Tables(0).Rows(j).Item("apellido")) & caracter
                 Next
             End If
         End If
@@ -380,7 +380,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                     Else
                         caracter = ""
                     End If
-                    lista &= M_ds.Tables(0).Rows(j).Item("nombre") & " " & M_ds.Tables(0).Rows(j).Item("apellido") & caracter
+                    lista &= funciones.clase_xml.pasar_texto_a_texto_xml(M_ds.Tables(0).Rows(j).Item("nombre") & " " & M_ds.Tables(0).Rows(j).Item("apellido")) & caracter
                 Next
             End If
         End If

@@ -8,8 +8,20 @@ Public Class EstudioSeguridadeTests
     Implements IDisposable
 
     Private ReadOnly principal As New Programa
+    Private ReadOnly reloxo As New Timer With {.Interval = 100}
+
+    Public Sub New()
+        ' A message box (a document not written) is closed, so the test fails rather than hangs.
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then x.Close()
+                                    Next
+                                End Sub
+        reloxo.Start()
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        reloxo.Stop()
         principal.Dispose()
     End Sub
 
@@ -17,6 +29,7 @@ Public Class EstudioSeguridadeTests
     Public Sub O_estudo_garda_cada_caixa_no_seu_sitio_e_as_pon_no_documento()
         Dim ruta As String = principal.Novo_proxecto("Obra segura")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = ?", "Rúa Nova & Sol <2>")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Souto & Fillos <SL>')")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.IsType(Of WindowsApplication3.Form_estudio_bas_seguridad_salud)(f)
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
@@ -49,6 +62,8 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
         Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
         Assert.Contains("Situaci\'f3n: R\'faa Nova & Sol <2>\par", documento)
+        ' A promoter's "&" or "<" reaches the document too.
+        Assert.Contains("Promotor: Ana Souto & Fillos <SL>\par", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
         Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
