@@ -64,6 +64,8 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Situaci\'f3n: R\'faa Nova & Sol <2>\par", documento)
         ' A promoter's "&" or "<" reaches the document too.
         Assert.Contains("Promotor: Ana Souto & Fillos <SL>\par", documento)
+        ' With no architect in the work, the architect's label is not printed.
+        Assert.DoesNotContain("Arquitecto:", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
         Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
