@@ -946,7 +946,7 @@ Partial Class Form_estudio_bas_seguridad_salud
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(392, 24)
         Me.Label53.TabIndex = 48
-        Me.Label53.Text = "Riesgos evitables completamente y medidas adoptadas"
+        Me.Label53.Text = "Trabajos con riesgos especiales"
         '
         'Panel_riesgos_evitables
         '

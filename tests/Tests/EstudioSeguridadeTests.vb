@@ -57,6 +57,7 @@ Public Class EstudioSeguridadeTests
         Assert.True(CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked)
         Assert.False(CType(Programa.Control(f, "CheckBox1"), CheckBox).Checked)
         Assert.True(marcas.All(Function(m) Item(f, m).Checked))
+        Assert.Equal("Trabajos con riesgos especiales", Programa.Control(f, "Label53").Text)
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_esp_gen.rtf"))
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
@@ -95,6 +96,8 @@ Public Class EstudioSeguridadeTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        ' The special-risk works' list is captioned as such, not as the avoidable risks' list above it.
+        Assert.Equal("Traballos con riscos especiais", Programa.Control(f, "Label53").Text)
         Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
