@@ -386,7 +386,7 @@ Public Class form_portada
         accesoBD.conexion = oconn_P
         dataset = accesoBD.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
         If dataset.Tables(0).Rows.Count > 0 Then
-            tb_nombre.Text = FixNull(dataset.Tables(0).Rows(0)("nombre_proy"))
+            tb_nombre.Text = PonCominhasNoFormulario(FixNull(dataset.Tables(0).Rows(0)("nombre_proy")))
         End If
         accesoBD.cerrar_conexion()
     End Sub

@@ -19,7 +19,7 @@ Public Class CrearMemoriaTests
                                                 Continue For
                                             ElseIf TypeOf f Is Crear_Memoria.form_portada Then
                                                 reloxo.Stop()
-                                                portada?.Add(Programa.Control(f, "lb_nombre").Text)
+                                                portada?.AddRange({Programa.Control(f, "lb_nombre").Text, Programa.Control(f, "tb_nombre").Text})
                                                 CType(Programa.Control(f, "btn_finalizar"), Button).PerformClick()
                                                 reloxo.Start()
                                             ElseIf f.Modal Then
@@ -136,12 +136,15 @@ Public Class CrearMemoriaTests
     <Fact>
     Public Sub O_libro_do_edificio_leva_os_seus_documentos_gardados()
         Using programa As New Programa
-            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            Dim ruta As String = programa.Novo_proxecto("Casa d'Ana")
             Dim planos As Form = programa.Abrir("lb_final_obra", "Lkl_le_planos")
             PlanosTests.Engadir_plano(planos, "Fachada principal")
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
-            Assert.Empty(Compor(programa, "Lkl_libro_edificio"))
-            Assert.Matches("(?s)Libro del edificio.*Casa Lugo.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
+            Dim portada As New List(Of String)
+            Assert.Empty(Compor(programa, "Lkl_libro_edificio", portada:=portada))
+            ' The cover window shows the work's name as typed.
+            Assert.Equal("Casa d'Ana", portada(1))
+            Assert.Matches("(?s)Libro del edificio.*Casa d'Ana.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
             ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
             BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
