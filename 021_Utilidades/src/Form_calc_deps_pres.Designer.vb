@@ -110,7 +110,7 @@ Partial Class Form_calc_deps_pres
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(44, 22)
         Me.Label4.TabIndex = 16
-        Me.Label4.Text = "[dm³/s]"
+        Me.Label4.Text = "[bar]"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label5
@@ -183,7 +183,7 @@ Partial Class Form_calc_deps_pres
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(44, 22)
         Me.Label2.TabIndex = 26
-        Me.Label2.Text = "[min]"
+        Me.Label2.Text = "[bar]"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Txt_Pa

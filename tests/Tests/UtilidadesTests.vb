@@ -40,10 +40,12 @@ Public Class UtilidadesTests
                 Sub(x As Form)
                     If Not TypeOf x Is Utilidades.Form_calc_deps_pres Then Return
                     resultados.Add(x.Text)
+                    ' The two absolute pressures are given in bar, not in the auxiliary tank's flow and time units.
+                    resultados.Add(Programa.Control(x, "Label4").Text & Programa.Control(x, "Label2").Text)
                     x.Close()
                 End Sub)
         End Using
-        Assert.Equal({"200,00", "212,00", "Cálculo do depósito de presión"}, resultados)
+        Assert.Equal({"200,00", "212,00", "Cálculo do depósito de presión", "[bar][bar]"}, resultados)
     End Sub
 
     <Fact>
