@@ -62,6 +62,7 @@ Partial Public Class Form_axente_promotor
 
         ' Cleared so that Closing does not generate the document again.
         modificado = False
+        Control_lista_axentes1.Modificado = False
     End Sub
     Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
         Dim ruta_xml As String
@@ -192,6 +193,7 @@ Partial Public Class Form_axente_promotor
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
         generar_rtf(fichero, directorio)
         modificado = False
+        Control_lista_axentes1.Modificado = False
     End Sub
 
 #Region "rutinas para controlar el modificado del formulario"

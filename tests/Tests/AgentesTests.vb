@@ -136,8 +136,18 @@ Public Class AgentesTests
             promotor.axente.nombre = "Breixo"
             lista.Engadir_elemento(promotor)
             lista.Modificado = True
-            principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
+            lista = CType(Programa.Control(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11"), "Control_lista_axentes1"), Agentes.Control_lista_axentes)
             Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows.Count)
+            ' After Grabar, a promoter added and another removed in the same window are kept when it is closed without Grabar.
+            promotor.axente = New Agentes.Agente
+            promotor.axente.nombre = "Uxía"
+            lista.Engadir_elemento(promotor)
+            lista.Modificado = True
+            CType(Programa.Control(principal.f.m_frm_actual, "btn_grabar_datos"), Button).PerformClick()
+            Dim eliminar As LinkLabel = CType(Programa.Control(lista, "Lkl_Eliminar"), LinkLabel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(eliminar, New Object() {New LinkLabelLinkClickedEventArgs(eliminar.Links(0))})
+            principal.Volver_abrir("lb_proyecto_basico", "LinkLabel11")
+            Assert.Equal({"Xoan", "Breixo"}, BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Form_axente_promotor_Tpromotor").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         End Using
     End Sub
     <Fact>
