@@ -486,7 +486,7 @@ Partial Public Class frmPrincipal
                                                     QuitaTextoCominhas(provincia), _
                                                     plantas, _
                                                         sotanos, _
-                                                        QuitaTextoCominhas(ruta), _
+                                                        ruta, _
                                                         tipo_obra, _
                                                         version_proxecto, _
                                                         ofrmtipo_obra.version_colexial)

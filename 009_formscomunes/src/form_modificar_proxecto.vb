@@ -139,8 +139,8 @@ Partial Public Class form_modificar_proxecto
     sqlG &= "num_sotanos = " & QuitaTextoCominhas(txt_numero_sotos_proxecto.Text) & ","
     sqlP &= "descripcion = """ & QuitaTextoCominhas(txt_descripcion_proxecto.Text) & """"
     sqlG &= "descripcion = """ & QuitaTextoCominhas(txt_descripcion_proxecto.Text) & """"
-    sqlP &= " where ruta_proyecto=""" & QuitaTextoCominhas(ruta_proyecto) & """ "
-    sqlG &= " where ruta_proyecto=""" & QuitaTextoCominhas(ruta_proyecto) & """ "
+    sqlP &= " where ruta_proyecto=""" & ruta_proyecto & """ "
+    sqlG &= " where ruta_proyecto=""" & ruta_proyecto & """ "
     control.conexion = conexionP
     mensaje_error = control.ejecuta_actualizacion(sqlP)
     If mensaje_error = "" Then

@@ -115,10 +115,32 @@ Public Class ProgramaTests
         Assert.True(Control(f, "Panel_botones").Visible)
         ' A name with an apostrophe is listed as typed.
         Novo_proxecto("Casa d'Ana")
+        ' Its row keeps the folder as named, so the new work finds its id.
+        Assert.Equal(IO.Path.Combine(proxectos, "Casa d'Ana"), BD_temporal.Ler(xeral, "SELECT ruta_proyecto FROM Proyectos WHERE id_proyecto = ?", Campo("id_proyecto")).Rows(0)(0))
         Elemento("MenuItemArquivoInicio").PerformClick()
         Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-        ' Opened from its folder, the main window names it as typed too.
+        ' Abrir from the list opens it with no message.
+        Dim avisos As New List(Of String)
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToArray()
+                                        avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                        x.Close()
+                                    Next
+                                End Sub
+        reloxo.Start()
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Casa d'Ana").Selected = True
+        CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        reloxo.Stop()
+        Assert.Empty(avisos)
+        Assert.Equal("Casa d'Ana", Control(f, "lbl_nome_proxecto").Text)
+        ' Opened from its folder, it is the work in the list, not a second row, and the main window names it as typed too.
+        Elemento("MenuItemArquivoInicio").PerformClick()
+        reloxo.Start()
         f.Abrir_Proxecto_exterior(IO.Path.Combine(proxectos, "Casa d'Ana"))
+        reloxo.Stop()
+        Assert.Equal({"El proyecto ya está en la lista."}, avisos)
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE ruta_proyecto = ?", IO.Path.Combine(proxectos, "Casa d'Ana")).Rows.Count)
         Assert.Equal("Casa d'Ana", Control(f, "lbl_nome_proxecto").Text)
     End Sub
 
@@ -391,7 +413,8 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub Cambiar_o_nome_da_obra_amosao_sen_avisos()
-        Novo_proxecto("Obra sen renomear")
+        ' A work whose folder has an apostrophe.
+        Novo_proxecto("Casa d'Ana")
         Dim avisos As New List(Of String)
         principal.Menu_modal("MenuItemObraDatosNome", Sub(x As Form)
                                                            If TypeOf x Is forms_comunes.form_modificar_proxecto Then
@@ -404,7 +427,9 @@ Public Class ProgramaTests
                                                        End Sub)
         Assert.Empty(avisos)
         Assert.Equal("Obra renomeada", Control(f, "lbl_nome_proxecto").Text)
+        ' Both the list's row and the work's own data are renamed.
         Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra renomeada'").Rows.Count)
+        Assert.Equal("Obra renomeada", BD_temporal.Ler(principal.P(), "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
     End Sub
 
     <Fact>
