@@ -315,6 +315,7 @@ Partial Public Class frmPrincipal
         Me.lbl_nome_proxecto.Size = New System.Drawing.Size(184, 36)
         Me.lbl_nome_proxecto.TabIndex = 11
         Me.lbl_nome_proxecto.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lbl_nome_proxecto.UseMnemonic = False
         '
         'lb_final_obra
         '

@@ -418,7 +418,7 @@ Public Class ProgramaTests
         Dim avisos As New List(Of String)
         principal.Menu_modal("MenuItemObraDatosNome", Sub(x As Form)
                                                            If TypeOf x Is forms_comunes.form_modificar_proxecto Then
-                                                               Control(x, "txt_nome_proxecto").Text = "Obra renomeada"
+                                                               Control(x, "txt_nome_proxecto").Text = "Casa Souto & Pérez"
                                                                CType(Control(x, "btn_aceptar"), Button).PerformClick()
                                                            ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
                                                                avisos.Add(String.Join(" ", x.Controls.Cast(Of Control).Select(Function(c) c.Text)))
@@ -426,10 +426,12 @@ Public Class ProgramaTests
                                                            End If
                                                        End Sub)
         Assert.Empty(avisos)
-        Assert.Equal("Obra renomeada", Control(f, "lbl_nome_proxecto").Text)
+        ' The label shows the name as typed: its "&" is no mnemonic.
+        Assert.Equal("Casa Souto & Pérez", Control(f, "lbl_nome_proxecto").Text)
+        Assert.False(CType(Control(f, "lbl_nome_proxecto"), Label).UseMnemonic)
         ' Both the list's row and the work's own data are renamed.
-        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra renomeada'").Rows.Count)
-        Assert.Equal("Obra renomeada", BD_temporal.Ler(principal.P(), "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Casa Souto & Pérez'").Rows.Count)
+        Assert.Equal("Casa Souto & Pérez", BD_temporal.Ler(principal.P(), "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
     End Sub
 
     <Fact>
