@@ -319,14 +319,19 @@ Public Class formscomunesTests
         Assert.Contains("Volumen (m\'b3): 450", documento)
         Assert.Contains("Obra: Obra CT-79\par", documento)
         Assert.Contains("Direcci\'f3n: R\'faa do Sol & L\'faa <3>\par", documento)
-        ' With no promoter or architect in the work, their labels are not printed.
+        ' With no promoter, architect or climatic zone in the work, their labels are not printed.
         Assert.DoesNotContain("Promotor:", documento)
+        Assert.DoesNotContain("Zona clim", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
-        ' In Galician, the result in Galician.
+        ' In Galician, the result in Galician; a zone stored in the work is printed under its label.
+        BD_temporal.Executar(programa.P(), "UPDATE Datos_Localizacion SET zona_temp_minima = ?", "Z")
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        Buscar(Of Button)(programa.f.m_frm_actual, "Btn_visualizar").PerformClick()
+        ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Modais(Sub() Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick(), Sub(x) x.Close())
         documento = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_gal_gen.rtf"))
+        Assert.Contains("Zona clim\'e1tica: Z\par", documento)
         Assert.Contains("Resultado: NON CUMPRE\par", documento)
     End Sub
 End Class
