@@ -331,6 +331,7 @@ Partial Public Class frmPrincipal
 
 
             MenuItemUtilidadesSixpac.Text = .GetString("MenuItemUtilidadesSixpac")
+            MenuItemUtilidadesGoolZoom.Text = .GetString("MenuItemUtilidadesGoolZoom")
             MenuItemEstudoPeches_CTE.Text = .GetString("MenuItemEstudoPeches_CTE")
             MenuItemEstudoPechesImportarPeches_CTE.Text = .GetString("MenuItemEstudoPechesImportarPeches_CTE")
 

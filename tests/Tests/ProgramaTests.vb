@@ -358,6 +358,7 @@ Public Class ProgramaTests
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra do idioma").Selected = True
         CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
         Assert.Equal("&Arquivo", f.Menu.MenuItems(0).Text)
+        Assert.Equal("GoolZoom (google maps e catastro)", Elemento("MenuItemUtilidadesGoolZoom").Text)
         Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
         Assert.Equal("Proxecto", Control(f.ofrm_menu_inicio, "Lbl_titulo").Text)
         Assert.Equal("XENERALIDADES", Control(Control(f.ofrm_menu_Proy_Bas, "CollapsiblePanel_definicion"), "Lbl_titulo").Text)
