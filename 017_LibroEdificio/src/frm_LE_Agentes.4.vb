@@ -329,6 +329,12 @@ Partial Public Class frm_LE_Agentes
         grabar_estado()
     End Sub
 
+    Private Sub frm_LE_Agentes_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
+
 
     Private Sub GrabarDatos()
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")

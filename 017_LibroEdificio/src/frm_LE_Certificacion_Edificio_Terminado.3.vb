@@ -544,6 +544,12 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Me.grabar_estado()
     End Sub
 
+    Private Sub frm_LE_Certificacion_Edificio_Terminado_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
+
 
 #End Region
 

@@ -593,6 +593,12 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         grabar_estado()
     End Sub
 
+    Private Sub frm_LE_Certificacion_Proyecto_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If modificado Then
+            grabar_estado()
+        End If
+    End Sub
+
 
 #End Region
 

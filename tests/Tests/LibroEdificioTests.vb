@@ -134,6 +134,10 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Contains("Axentes segundo o contrato", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
         Assert.Contains("Axentes segundo o contrato", Documento("LE_Agentes"))
+        ' Back to assisted mode and closed without Grabar: kept
+        Marcar(f, "Quavirix_01_asistencia")
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
         ' In Galician each list is under its Galician heading
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
@@ -322,6 +326,10 @@ Public Class LibroEdificioTests
             ' The option's value and the project's choice on one row of the table, and the class
             Assert.Contains("F\cell F\cell", texto)
             Assert.Contains("Calificaci\'f3n de eficiencia energ\'e9tica: D", texto, StringComparison.OrdinalIgnoreCase)
+            ' A volume changed and the window closed without Grabar is kept
+            Programa.Control(f, "tb_volumen_compacidad").Text = "460"
+            f = principal.Volver_abrir("lb_final_obra", c(0))
+            Assert.Equal("460", Programa.Control(f, "tb_volumen_compacidad").Text)
             principal.f.m_frm_actual.Close()
         Next
         ' In Galician the finished building's window has Galician captions, its table's too, and its document the Galician title
