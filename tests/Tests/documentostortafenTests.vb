@@ -79,6 +79,11 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
+        ' Each writing's agent lists add in Galician
+        For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_4", "LinkLb_doc_5", "LinkLb_doc_6", "LinkLb_doc_7", "LinkLb_doc_9", "LinkLb_doc_10", "LinkLb_doc_11", "LinkLb_doc_1"}
+            f = principal.Volver_abrir("lb_documentacion", ligazon)
+            Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Engadir", c.Text.Trim()))
+        Next
         ' With no representative the client appears in person: "o mesmo" in Galician.
         Premer(f, "btn_grabar")
         Assert.Contains("Cliente:  o mesmo \par", Xerado("contrato_pres_serv", "gal"))
@@ -153,6 +158,7 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        Assert.Equal("Engadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
         Premer(f, "WinButton3")
         Dim galego As String = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("Data: 5 de Marzo do 2025\par", galego)
