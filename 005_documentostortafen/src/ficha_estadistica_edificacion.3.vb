@@ -145,7 +145,7 @@ Partial Public Class ficha_estadistica_edificacion
     ''' </summary>
     Private Function xml_textbox(ByVal objeto As Object, ByVal nombre_tag As String) As String
         If objeto.text <> "" Then
-            Return "<" & nombre_tag & "> " & objeto.text & " </" & nombre_tag & ">"
+            Return "<" & nombre_tag & "> " & Global.funciones.clase_xml.pasar_texto_a_texto_xml(objeto.text) & " </" & nombre_tag & ">"
         End If
     End Function
 

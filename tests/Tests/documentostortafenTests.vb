@@ -121,7 +121,7 @@ Public Class documentostortafenTests
         ' A building of type H, four storeys above ground.
         Escribir(f, "Textbox_num27", "4")
         Escribir(f, "TextBox196", "981111111")
-        Escribir(f, "TextBox195", "982222222")
+        Escribir(f, "TextBox195", "982222222 & 600111222")
         CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 3, 5)
         ' Grabar saves; Finalizar saves again and writes the document.
         Premer(f, "WinButton1")
@@ -131,7 +131,7 @@ Public Class documentostortafenTests
         Assert.Equal("250", Programa.Control(f, "tb_sup_edif").Text)
         Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
         Assert.Equal("981111111", Programa.Control(f, "TextBox196").Text)
-        Assert.Equal("982222222", Programa.Control(f, "TextBox195").Text)
+        Assert.Equal("982222222 & 600111222", Programa.Control(f, "TextBox195").Text)
         Assert.Equal("4", Programa.Control(f, "Textbox_num27").Text)
         For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
             Assert.True(CBool(CObj(Programa.Control(f, nome)).Checked), nome)
@@ -148,7 +148,7 @@ Public Class documentostortafenTests
         Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
-        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222 & 600111222 ", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
             Assert.Contains(texto, documento)
         Next
         ' A change left unsaved is saved on closing.
