@@ -175,15 +175,15 @@ Partial Public Class frm_certificacion_solidez
                 If n_arquitect = 0 Then
                     texto_arquitect_cole = texto_arquitect_cole & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
                     texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 ElseIf n_arquitect < long_array - 1 Then
                     texto_arquitect_cole = texto_arquitect_cole & ", " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
                     texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 Else
                     texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("conjuncion_Y", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.nombre & " " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.apellidos & mostrar_mensaje("texto_certificacion_solidez_01", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.cod_colegiado
                     texto_arquitect_cole = texto_arquitect_cole & mostrar_mensaje("texto_certificacion_solidez_02", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.colegio
-                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en  " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
+                    texto_arquitect_cole = texto_arquitect_cole & " con residencia profesional en " & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.direccion & mostrar_mensaje("texto_certificacion_solidez_03", False) & Me.Control_lista_axentes_arquitecto.Elementos(m).axente.municipio
                 End If
                 n_arquitect = n_arquitect + 1
             Next

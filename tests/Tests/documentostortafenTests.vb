@@ -261,6 +261,7 @@ Public Class documentostortafenTests
         Dous_arquitectos("frm_solicitud_visado")
         Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dous_arquitectos("frm_certificacion_solidez")
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Direccion = 'Rúa Nova 1', Colegio = 'COAG'")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>', direccion = 'Nova & Sol <2>'")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
@@ -277,7 +278,7 @@ Public Class documentostortafenTests
             Assert.Contains(texto, documento)
         Next
         documento = Xerado("certificacion_solidez")
-        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "arquitecto colegiado N\'ba COAG-2211 del COAG con residencia profesional en R\'faa Nova 1 del Ayuntamiento de ", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the architects' and the client's texts are Galician.
