@@ -241,7 +241,7 @@ Public Class Form_menu_documentacion
         lista_links(7).link = Me.LinkLb_doc_10
         lista_links(7).valor = 0
         lista_links(7).panel = Me.CollapsiblePanel3
-        lista_links(7).id = 8
+        lista_links(7).id = 19
 
         lista_links(8).link = Me.LinkLb_doc_11
         lista_links(8).valor = 0

@@ -326,6 +326,10 @@ Public Class documentostortafenTests
             Assert.DoesNotContain("\trrh-10", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
+        ' The menu's squares show each saved writing once it is opened again
+        principal.Volver_abrir("lb_documentacion", "LinkLb_doc_10")
+        Dim menu As Menus.Form_menu_documentacion = CType(principal.f.m_frmmenu_actual, Menus.Form_menu_documentacion)
+        Assert.Equal({1, 1, 1, 1}, {menu.lista_links(1).valor, menu.lista_links(4).valor, menu.lista_links(5).valor, menu.lista_links(7).valor})
         ' In Galician the date has its Galician month.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_10"}
