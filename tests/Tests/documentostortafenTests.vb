@@ -79,6 +79,11 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
+        ' Each writing's agent lists add in Galician
+        For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_4", "LinkLb_doc_5", "LinkLb_doc_6", "LinkLb_doc_7", "LinkLb_doc_9", "LinkLb_doc_10", "LinkLb_doc_11", "LinkLb_doc_1"}
+            f = principal.Volver_abrir("lb_documentacion", ligazon)
+            Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Engadir", c.Text.Trim()))
+        Next
         ' With no representative the client appears in person: "o mesmo" in Galician.
         Premer(f, "btn_grabar")
         Assert.Contains("Cliente:  o mesmo \par", Xerado("contrato_pres_serv", "gal"))
@@ -116,7 +121,7 @@ Public Class documentostortafenTests
         ' A building of type H, four storeys above ground.
         Escribir(f, "Textbox_num27", "4")
         Escribir(f, "TextBox196", "981111111")
-        Escribir(f, "TextBox195", "982222222")
+        Escribir(f, "TextBox195", "982222222 & 600111222")
         CType(Programa.Control(f, "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 3, 5)
         ' Grabar saves; Finalizar saves again and writes the document.
         Premer(f, "WinButton1")
@@ -126,7 +131,7 @@ Public Class documentostortafenTests
         Assert.Equal("250", Programa.Control(f, "tb_sup_edif").Text)
         Assert.Equal("600", Programa.Control(f, "tb_sup_solar").Text)
         Assert.Equal("981111111", Programa.Control(f, "TextBox196").Text)
-        Assert.Equal("982222222", Programa.Control(f, "TextBox195").Text)
+        Assert.Equal("982222222 & 600111222", Programa.Control(f, "TextBox195").Text)
         Assert.Equal("4", Programa.Control(f, "Textbox_num27").Text)
         For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
             Assert.True(CBool(CObj(Programa.Control(f, nome)).Checked), nome)
@@ -143,7 +148,7 @@ Public Class documentostortafenTests
         Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
-        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222 & 600111222 ", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
             Assert.Contains(texto, documento)
         Next
         ' A change left unsaved is saved on closing.
@@ -153,6 +158,7 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        Assert.Equal("Engadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
         Premer(f, "WinButton3")
         Dim galego As String = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("Data: 5 de Marzo do 2025\par", galego)
@@ -255,6 +261,7 @@ Public Class documentostortafenTests
         Dous_arquitectos("frm_solicitud_visado")
         Axente("frm_solicitud_visado", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dous_arquitectos("frm_certificacion_solidez")
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Direccion = 'Rúa Nova 1', Colegio = 'COAG'")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET nombre_proy = 'Pazo & Cía <1>', direccion = 'Nova & Sol <2>'")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
         Escribir(f, "tb_expediente", "EXP-42")
@@ -271,7 +278,7 @@ Public Class documentostortafenTests
             Assert.Contains(texto, documento)
         Next
         documento = Xerado("certificacion_solidez")
-        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
+        For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "arquitecto colegiado N\'ba COAG-2211 del COAG con residencia profesional en R\'faa Nova 1 del Ayuntamiento de ", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
             Assert.Contains(texto, documento)
         Next
         ' In Galician the architects' and the client's texts are Galician.
@@ -319,6 +326,10 @@ Public Class documentostortafenTests
             Assert.DoesNotContain("\trrh-10", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
+        ' The menu's squares show each saved writing once it is opened again
+        principal.Volver_abrir("lb_documentacion", "LinkLb_doc_10")
+        Dim menu As Menus.Form_menu_documentacion = CType(principal.f.m_frmmenu_actual, Menus.Form_menu_documentacion)
+        Assert.Equal({1, 1, 1, 1}, {menu.lista_links(1).valor, menu.lista_links(4).valor, menu.lista_links(5).valor, menu.lista_links(7).valor})
         ' In Galician the date has its Galician month.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_10"}
