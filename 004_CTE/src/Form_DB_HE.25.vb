@@ -113,8 +113,8 @@ Partial Public Class Form_DB_HE
                 ' The value is compared after LCase, so "General" or "JOULE" also match. Any other
                 ' value leaves fuente_energetica as an empty element.
                 Select Case LCase(.fuente_energetica)
-                    Case "general" : cadena_xml &= "Gasóleo,Propano,gas natural, u otras"
-                    Case "joule" : cadena_xml &= "Electricidad mediante Ejecto Joule"
+                    ' The chosen option's caption, in the window's language.
+                    Case "general", "joule" : cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(.Controls.Find("quavirix_DB_HE4_fuente_" & LCase(.fuente_energetica), True)(0).Text)
 
                 End Select
                 cadena_xml &= "</fuente_energetica>"

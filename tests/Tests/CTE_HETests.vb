@@ -239,12 +239,14 @@ Public Class CTE_HETests
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
         ' HE4 applies, with a covered pool, and no climate zone stored (the map never used): no "Zona climática:" without its zone, nor the
         ' purgers' "hasta ... ºC" without its temperature (their question waits for the zone).
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias"}
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_DB_HE4_fuente_joule"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        ' The back-up energy source as the window names it
+        Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
@@ -264,6 +266,12 @@ Public Class CTE_HETests
                                                                                               d.Close()
                                                                                           End Sub)
         Assert.Equal("Que separa a partición interior?", separa)
+        ' The Galician document names the back-up energy source in Galician.
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.Matches("(?i)Fonte enerx\\'e9tica de apoio:\\cell ?(\\pard\\intbl )?Gas\\'f3leo, propano, gas natural ou outras\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
