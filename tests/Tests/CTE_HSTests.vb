@@ -271,6 +271,8 @@ Public Class CTE_HSTests
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
         CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
+        ' The ducts' passage through the floors built with their trimmers and ties (6.1.2.1)
+        CType(Programa.Control(f, "Quavirix_P44_01_Si"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
@@ -302,6 +304,8 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"Sistema de ventilaci\'f3n mec\'e1nica."}, StringSplitOptions.None).Length - 1)
         ' The hybrid outlets' sentence keeps its words apart
         Assert.Contains("En el caso de ventilaci\'f3n h\'edbrida, la boca de expulsi\'f3n", documento)
+        ' So does the ducts' passage through the floors
+        Assert.Contains("brochales y zunchos (apartado 6.1.2.1 del HS3)", documento)
         Assert.Contains("La ventilaci\'f3n se realizar\'e1 por depresi\'f3n y ser\'e1 para uso exclusivo del aparcamiento (apartado 3.1.4.2.1 del HS3).", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
