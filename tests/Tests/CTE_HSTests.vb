@@ -309,6 +309,8 @@ Public Class CTE_HSTests
         Assert.Contains("La ventilaci\'f3n se realizar\'e1 por depresi\'f3n y ser\'e1 para uso exclusivo del aparcamiento (apartado 3.1.4.2.1 del HS3).", documento)
         ' The kitchen's extractor paragraph prints once (the DB-HS summary holds this document)
         Assert.Equal(1, documento.Split({"Las cocinas deben disponer"}, StringSplitOptions.None).Length - 1)
+        ' and goes on in lower case
+        Assert.Contains("Para ello se dispondr\'e1 un extractor", documento)
         ' The mechanical extraction ducts' paragraphs under their own heading
         Assert.InRange(documento.IndexOf("{\b Conductos de extracci\'f3n para ventilaci\'f3n mec\'e1nica}"), 0, documento.IndexOf("Cada conducto de extracci\'f3n, salvo"))
     End Sub
@@ -330,7 +332,7 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No", "Quavirix_P80_02_Si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         ' Pumps with protection devices, connected straight to the supply pipes
@@ -348,6 +350,8 @@ Public Class CTE_HSTests
         Assert.Contains("Las bombas se conectan directamente a las tuber\'edas de llegada del agua de suministro", documento)
         Assert.Contains("Grupo de presi\'f3n convencional y grupo de presi\'f3n de accionamiento regulable.", documento)
         Assert.Contains("no se conectan directamente a la red p\'fablica de distribuci\'f3n", documento)
+        ' The adjustable pressure groups' alternative circuit, its sentence going on in lower case
+        Assert.Contains("accionamiento regulable se instalar\'e1 alg\'fan tipo de circuito alternativo", documento)
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
