@@ -205,6 +205,7 @@ Public Class CTE_HETests
         Assert.Contains("{\b V\'e1lvulas.} Criterios propios.\par Las v\'e1lvulas de seguridad", documento)
         Assert.Contains("{\b Sistema de llenado.} Se instala un sistema de llenado manual que permite llenar el circuito", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
+        Assert.Matches("Total demanda:\\cell ?(\\pard\\intbl )?88\\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
         ' Saved and reopened, the window shows the typed criteria.
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
@@ -246,6 +247,8 @@ Public Class CTE_HETests
         Visualizado(principal, "DB_HE")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
         ' The back-up energy source as the window names it
+        ' No demand criteria: no "Total demanda:" without its total
+        Assert.DoesNotContain("Total demanda", documento)
         Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
