@@ -205,6 +205,7 @@ Public Class CTE_HETests
         Assert.Contains("{\b V\'e1lvulas.} Criterios propios.\par Las v\'e1lvulas de seguridad", documento)
         Assert.Contains("{\b Sistema de llenado.} Se instala un sistema de llenado manual que permite llenar el circuito", documento)
         Assert.Contains("Viviendas multifamiliares\cell\pard\intbl \fs16 persona\cell\pard\intbl \fs16 4\cell\pard\intbl \fs16 22\cell", documento)
+        Assert.Matches("Total demanda:\\cell ?(\\pard\\intbl )?88\\cell", documento)
         Assert.DoesNotMatch("\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
         ' Saved and reopened, the window shows the typed criteria.
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
@@ -239,12 +240,16 @@ Public Class CTE_HETests
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
         ' HE4 applies, with a covered pool, and no climate zone stored (the map never used): no "Zona climática:" without its zone, nor the
         ' purgers' "hasta ... ºC" without its temperature (their question waits for the zone).
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias"}
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_DB_HE4_fuente_joule"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
+        ' The back-up energy source as the window names it
+        ' No demand criteria: no "Total demanda:" without its total
+        Assert.DoesNotContain("Total demanda", documento)
+        Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
@@ -264,6 +269,12 @@ Public Class CTE_HETests
                                                                                               d.Close()
                                                                                           End Sub)
         Assert.Equal("Que separa a partición interior?", separa)
+        ' The Galician document names the back-up energy source in Galician.
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.Matches("(?i)Fonte enerx\\'e9tica de apoio:\\cell ?(\\pard\\intbl )?Gas\\'f3leo, propano, gas natural ou outras\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
