@@ -764,7 +764,7 @@ Public Class Control_Locais
     End Sub
 
     ''' <summary>
-    ''' Sets the size caption for the use. A use listed in no Case keeps the previous caption.
+    ''' Sets the size caption for the use.
     ''' </summary>
     Private Sub Cargar_titulo_tamano_local(ByVal e As Tipos_de_datos.Estructuras.Tipo_local)
 
@@ -772,7 +772,7 @@ Public Class Control_Locais
         Select Case e.eUso_local
             Case Enumerados.Usos_dos_locales._204, Enumerados.Usos_dos_locales.locais_uso_16, Enumerados.Usos_dos_locales.locais_uso_22
                 Me.Lkl_02.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("tamano_local_02", Me.Idioma)
-            Case Enumerados.Usos_dos_locales._205, Enumerados.Usos_dos_locales._206, Enumerados.Usos_dos_locales._210, Enumerados.Usos_dos_locales._211, Enumerados.Usos_dos_locales._213, Enumerados.Usos_dos_locales._214, Enumerados.Usos_dos_locales._215, Enumerados.Usos_dos_locales._218, Enumerados.Usos_dos_locales._219, Enumerados.Usos_dos_locales.locais_uso_17
+            Case Enumerados.Usos_dos_locales._205, Enumerados.Usos_dos_locales._206, Enumerados.Usos_dos_locales._210, Enumerados.Usos_dos_locales._211, Enumerados.Usos_dos_locales._213, Enumerados.Usos_dos_locales._214, Enumerados.Usos_dos_locales._215, Enumerados.Usos_dos_locales._218, Enumerados.Usos_dos_locales._219, Enumerados.Usos_dos_locales.locais_uso_17, Enumerados.Usos_dos_locales._208, Enumerados.Usos_dos_locales.locais_uso_23
                 Me.Lkl_02.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(480, Me.Idioma)
             Case Enumerados.Usos_dos_locales._207, Enumerados.Usos_dos_locales._209, Enumerados.Usos_dos_locales._212, Enumerados.Usos_dos_locales._216, Enumerados.Usos_dos_locales._217
                 Me.Lkl_02.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("tamano_local_03", Me.Idioma)
@@ -983,7 +983,7 @@ Public Class Control_Locais
                     Me.actualizar_ccf_tamano_local(valores, Me.C_TIPOS_RISCOS, Me._elementos.Locais(_posicion_control_actual), Me.ccf_02)
 
                 Case Enumerados.Usos_dos_locales._208 '"Lavanderías. Vestuarios de personal. Camerinos"
-                    Dim valores() As String = {"20 < S = 100 m²", "100 < S = 200 m³", "S > 200 m³"}
+                    Dim valores() As String = {"20 < S = 100 m²", "100 < S = 200 m²", "S > 200 m²"}
                     Me.actualizar_ccf_tamano_local(valores, Me.C_TIPOS_RISCOS, Me._elementos.Locais(_posicion_control_actual), Me.ccf_02)
 
                 Case Enumerados.Usos_dos_locales._209 '"Salas de calderas con potencia útil nominal P"

@@ -147,7 +147,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     Select Case Me.Ctrl_locais.Locais.Locais(contador).eUso_local
                         Case Tipos_de_datos.Enumerados.Usos_dos_locales._204, Tipos_de_datos.Enumerados.Usos_dos_locales.locais_uso_16, Tipos_de_datos.Enumerados.Usos_dos_locales.locais_uso_22
                             texto_tamano_local = cargar_mensaxe("tamano_local_02", idiomaToInt)
-                        Case 1, 2, 6, 7, 9, 10, 11, 14, 15, 17
+                        Case 1, 2, 4, 6, 7, 9, 10, 11, 14, 15, 17, 23
                             texto_tamano_local = cargar_mensaxe(480, idiomaToInt)
                         Case 3, 5, 8, 12, 13
                             texto_tamano_local = cargar_mensaxe("tamano_local_03", idiomaToInt)

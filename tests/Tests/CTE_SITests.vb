@@ -323,14 +323,21 @@ Public Class CTE_SITests
                      {"Lkl_01", "Lkl_03", "Lkl_04", "Lkl_05"}.Select(Function(n) Programa.Control(locais, n).Text).ToArray())
         ' each use names the use whose sizes it offers, under the caption of their kind; the last, a commercial one, is the window's "Tamaño del local"
         For Each uso_texto_tamano As String() In {({"8", "Salas de maquinaria frigorífica: refrigerante halogenado", "Potencia", "P = 400 kW"}),
+                                                  ({"4", "Lavanderías", "Superficie construida", "20 < S = 100 m²"}),
                                                   ({"16", "Administrativo (imprenta, reprografía y locales anejos", "Volumen construido", "100 < V = 200 m³"}),
+                                                  ({"23", "Sala de grupo electrógeno", "Superficie construida", "En todo caso"}),
                                                   ({"18", "Comercial. En recintos no situados por debajo de la planta de salida del edificio con instalación automática", "Tamaño del local", "425 < Qs = 850 MJ/m² y S < 2000 m²"})}
             Escoller(locais, "ccf_01", CInt(uso_texto_tamano(0)))
             Assert.StartsWith(uso_texto_tamano(1), Programa.Control(locais, "ccf_01").Text)
             Assert.Equal({uso_texto_tamano(2), uso_texto_tamano(3)}, {Programa.Control(locais, "Lkl_02").Text, Programa.Control(locais, "ccf_02").Text})
         Next
+        ' A laundry, its sizes surfaces in m² under their caption, as the document prints them
+        Engadir(locais, "Lkl_Engadir", "Txt_Nome_do_local", "Lavandería")
+        Escoller(locais, "ccf_01", 4)
+        Escoller(locais, "ccf_02", 2)
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
+        Assert.Contains("{\b Local Lavander\'eda}\par Uso: Lavander\'edas, vestuarios de personal, camerinos\par Superficie construida: S > 200 m\'b2\par ", documento)
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
@@ -358,10 +365,10 @@ Public Class CTE_SITests
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
-        ' In Galician the room's use, size caption, classification and answer are Galician, in the window and in the document
+        ' In Galician the rooms' use, size caption, classification and answer are Galician, in the window (the last room) and in the document
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
-        Assert.Equal({"Comercial. En recintos non situados por debaixo da planta de saída do edificio con instalación automática de extinción", "Tamaño do local", "Risco normal", "Si"},
+        Assert.Equal({"Lavandarías, vestiarios de persoal, camerinos", "Superficie construída", "Especial importante", "Si"},
                      {"ccf_01", "Lkl_02", "Txt_03", "ccf_05"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_locais"), n).Text).ToArray())
         Gardar(f)
         Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par",
