@@ -940,7 +940,7 @@ Public Class Control_Locais
 
     Private Sub Lkl_04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_04.LinkClicked
         Dim fvi As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
-        fvi.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(478, Me._idioma) 'Zona de risco especial
+        fvi.titulo_formulario = Idiomas.IdiomasUtilidades.cargar_mensaxe(224, Me._idioma) 'Zona de risco especial
         fvi.Titulo = fvi.titulo_formulario
         fvi.pe_de_paxina = ""
         ' The resource name is the base constant followed by the current language's RTF extension.

@@ -331,6 +331,14 @@ Public Class CTE_SITests
             Assert.StartsWith(uso_texto_tamano(1), Programa.Control(locais, "ccf_01").Text)
             Assert.Equal({uso_texto_tamano(2), uso_texto_tamano(3)}, {Programa.Control(locais, "Lkl_02").Text, Programa.Control(locais, "ccf_02").Text})
         Next
+        ' The link beside the fire resistance shows its table under the special-risk zones' title
+        Dim titulos As New List(Of String)
+        Dim visor As New Timer With {.Interval = 50}
+        AddHandler visor.Tick, Sub() titulos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.titulo_formulario))
+        visor.Start()
+        CTE_HETests.Avisos(Sub() BD_temporal.Premer(locais, "Lkl_04"))
+        visor.Stop()
+        Assert.Contains("Zonas de riesgo especial", titulos)
         ' A laundry, its sizes surfaces in m² under their caption, as the document prints them
         Engadir(locais, "Lkl_Engadir", "Txt_Nome_do_local", "Lavandería")
         Escoller(locais, "ccf_01", 4)
