@@ -181,7 +181,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
 #Region "Ligazóns a seccións do DBHE"
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Lkl_P35_03.LinkClicked
         Mostrar_informacion("DB_SU_seccion_8_taboa_2_1", "", "Titulo_DB_SU_seccion_8_taboa_2_1", "")
     End Sub
 

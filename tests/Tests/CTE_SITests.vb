@@ -207,6 +207,14 @@ Public Class CTE_SITests
                                                 End Sub)
                              reloxo.Stop()
                              Assert.NotEqual(0, abertas)
+                             ' The protection level's link shows table 2.1 of SU 8, whose efficiency sets that level
+                             Dim titulos As New List(Of String)
+                             Dim visor_taboa As New Timer With {.Interval = 50}
+                             AddHandler visor_taboa.Tick, Sub() titulos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.titulo_formulario))
+                             visor_taboa.Start()
+                             CTE_HETests.Avisos(Sub() BD_temporal.Premer(f, "Lkl_P35_03"))
+                             visor_taboa.Stop()
+                             Assert.Contains("Tabla 2.1 Componentes de la instalación", titulos)
                              ' Its close box closes it
                              Programa.Clic(Programa.Control(f, "Lbl_pecha_DB_SU"))
                              Assert.True(f.IsDisposed)
