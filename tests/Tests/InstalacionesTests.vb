@@ -275,7 +275,9 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
-        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
+        CType(f.GetType().GetProperty("quavirix_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         Dim xerado As String = Documento("instal_aguaf")
         Assert.Contains("Entidad propietaria de la red urbana: Augas de Lugo & C\'eda\par", xerado)
         Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
@@ -284,6 +286,8 @@ Public Class InstalacionesTests
         ' The supply type and the flows' sum, each after its label.
         Assert.Contains("Tipo de suministro de la vivienda: A\par", xerado)
         Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
+        Assert.Contains("Caudal de la red: Es insuficiente para abastecer al edificio\par", xerado)
+        Assert.Contains("Presi\'f3n de la red: Es insuficiente; se proyecta un grupo de presi\'f3n\par", xerado)
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
         Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
