@@ -191,6 +191,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
         Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
+        ' A conductor's type with "&" and "<": no message, and it prints as typed.
+        CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
+        Assert.Contains("Circuito C1\cell\pard\intbl H07V-K & <750 V>\cell", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
