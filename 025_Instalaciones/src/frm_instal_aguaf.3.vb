@@ -241,7 +241,7 @@ Partial Public Class frm_instal_aguaf
 
             str_xml = str_xml & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ubicacion) & "</ubicacion_proyecto><promotor_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.cargar_promotores) & "</promotor_proyecto>"
 
-            str_xml = str_xml & "<caudal_aparato>" & Me.TextBoxCaudal_aparato.Text & "</caudal_aparato>"
+            str_xml = str_xml & "<caudal_aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.TextBoxCaudal_aparato.Text) & "</caudal_aparato>"
 
             str_xml = str_xml & "<nombre_aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</nombre_aparato>"
 

@@ -279,11 +279,13 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
+        Programa.Control(f, "TextBoxCaudal_aparato").Text = "< 0,15"
         ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
         CType(f.GetType().GetProperty("quavirix_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         Dim xerado As String = Documento("instal_aguaf")
         Assert.Contains("Entidad propietaria de la red urbana: Augas de Lugo & C\'eda\par", xerado)
+        Assert.Contains("Caudal del aparato no definido (l/s): < 0,15\par", xerado)
         Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
         Assert.Contains("Fregadero\cell\pard\intbl 0,2\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,1\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
