@@ -256,6 +256,9 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "combo_forjado2"), ComboBox).SelectedIndex = 1
         ' A steel frame as the complementary structure, calculated with TRICALC, S 275 JR.
         CType(Programa.Control(f, "ck_estructura_secundaria"), CheckBox).Checked = True
+        ' The complementary structure's options are captioned in the work's language.
+        Assert.Equal("Pórticos de hormigón armado", Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "1").Text)
+        Assert.Equal("Pórticos metálicos", Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Text)
         Opcion(Programa.Control(f, "Panel_estruct_resist_comp_tip"), "4").Checked = True
         CType(Programa.Control(f, "tipo_calculo_ace3"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_tipo_aceiro"), ComboBox).SelectedIndex = 1
