@@ -171,7 +171,7 @@ Partial Public Class frm_instal_aguaf
             panel_din.carga_valores(paneles_estaticos(i).panel, paneles_estaticos(i).tabla)
         Next
         'Cargamos los controles editbox estaticos que almacenan valores numericos
-        For i = 0 To 8
+        For i = 0 To tex_box_estaticos.Length - 1
             Dim nombre As String = tex_box_estaticos(i).nombre
             Dim valor As String = obtener_valor(nombre, tex_box_estaticos(i).tabla)
             tex_box_estaticos(i).textbox.Text = valor
@@ -463,7 +463,7 @@ Partial Public Class frm_instal_aguaf
             panel_din.salva_paneles(paneles_estaticos(i).panel, paneles_estaticos(i).tabla)
         Next
         ' Gardamos os controis de recollida de valores nos cadros
-        For i = 0 To 8
+        For i = 0 To tex_box_estaticos.Length - 1
             Dim nombre As String = tex_box_estaticos(i).nombre
             Dim valor As String = tex_box_estaticos(i).textbox.Text
             grabar_valor(nombre, valor, tex_box_estaticos(i).tabla)

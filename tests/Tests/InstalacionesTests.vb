@@ -280,6 +280,10 @@ Public Class InstalacionesTests
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
         Programa.Control(f, "TextBoxCaudal_aparato").Text = "< 0,15"
+        ' The pressure group's make and model (same table) and its location.
+        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
+            CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text = caixa.Split(":"c)(1)
+        Next
         ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
         CType(f.GetType().GetProperty("quavirix_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
@@ -297,6 +301,9 @@ Public Class InstalacionesTests
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
         Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
+        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
+            Assert.Equal(caixa.Split(":"c)(1), CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
+        Next
     End Sub
 
     <Fact>
