@@ -191,6 +191,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
         Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
+        ' A conductor's type with "&" and "<": no message, and it prints as typed.
+        CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
+        Assert.Contains("Circuito C1\cell\pard\intbl H07V-K & <750 V>\cell", Documento("instal_electricidad"))
     End Sub
 
     <Fact>
@@ -275,18 +279,31 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
-        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        Programa.Control(f, "TextBoxCaudal_aparato").Text = "< 0,15"
+        ' The pressure group's make and model (same table) and its location.
+        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
+            CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text = caixa.Split(":"c)(1)
+        Next
+        ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
+        CType(f.GetType().GetProperty("quavirix_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         Dim xerado As String = Documento("instal_aguaf")
         Assert.Contains("Entidad propietaria de la red urbana: Augas de Lugo & C\'eda\par", xerado)
+        Assert.Contains("Caudal del aparato no definido (l/s): < 0,15\par", xerado)
         Assert.Contains("{\b Instalaci\'f3n de agua fr\'eda}\par", xerado)
         Assert.Contains("Fregadero\cell\pard\intbl 0,2\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,1\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
         ' The supply type and the flows' sum, each after its label.
         Assert.Contains("Tipo de suministro de la vivienda: A\par", xerado)
         Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
+        Assert.Contains("Caudal de la red: Es insuficiente para abastecer al edificio\par", xerado)
+        Assert.Contains("Presi\'f3n de la red: Es insuficiente; se proyecta un grupo de presi\'f3n\par", xerado)
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
         Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
+        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
+            Assert.Equal(caixa.Split(":"c)(1), CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
+        Next
     End Sub
 
     <Fact>
