@@ -40,7 +40,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
         ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si"}
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
@@ -56,6 +56,9 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S1")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
+        ' The products' properties the sentences announce follow them
+        Assert.Contains("siguientes propiedades: a) la absorci\'f3n de agua por capilaridad;", documento)
+        Assert.Contains("k) resistencia a la tracci\'f3n (N/5cm) (apartado 4.1.1.4).", documento)
         ' A facade not selected again after reopening prints its cells
         Assert.Contains("Fachada sur\cell\pard\intbl Zona I cuando p > 2000 mm\cell\pard\intbl E0\cell\pard\intbl V3\cell\pard\intbl 1\cell", documento)
         ' The wall's values under the captions of its table; each section's heading before its text
@@ -332,7 +335,7 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No", "Quavirix_P80_02_Si"}
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No", "Quavirix_P80_02_Si", "Quavirix_P06_01_Si", "Quavirix_P09_01_Si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         ' Pumps with protection devices, connected straight to the supply pipes
@@ -352,6 +355,9 @@ Public Class CTE_HSTests
         Assert.Contains("no se conectan directamente a la red p\'fablica de distribuci\'f3n", documento)
         ' The adjustable pressure groups' alternative circuit, its sentence going on in lower case
         Assert.Contains("accionamiento regulable se instalar\'e1 alg\'fan tipo de circuito alternativo", documento)
+        ' The non-return points and the minimum pressures the sentences announce follow them
+        Assert.Contains("en la base de las ascendentes; antes del equipo de tratamiento de agua;", documento)
+        Assert.Contains("la siguiente: 100 kPa para grifos comunes; 150 kPa para fluxores y calentadores (apartado 2.1.3.2 HS4)", documento)
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
