@@ -124,6 +124,10 @@ Public Class documentosLoeTests
                 Next
             Next
         Next
+        ' So are the documentation menu's links to the acts.
+        For Each ligazon As String In {"LinkLabel1", "LinkLabel3", "LinkLabel5", "LinkLabel6", "LinkLabel7", "LinkLabel8", "LinkLabel9"}
+            Assert.DoesNotMatch(" la |los | otros|terminad|Subsanaci", Programa.Control(principal.f.m_frmmenu_actual, ligazon).Text)
+        Next
         ' The agents lists' add link too.
         Assert.Equal("Engadir", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "Lkl_Engadir").Text.Trim())
         ' And the project agents' dialog its Engadir opens.
