@@ -164,6 +164,12 @@ Public Class CrearMemoriaTests
             Assert.Equal("Libro del edificio", seccions.Items(0).Text)
             seccions.Items(0).Selected = True
             Assert.Equal("Libro del edificio", Programa.Control(composicion, "lbl_titulo_seccion").Text)
+            ' Its LOE acts are listed under their titles, in Galician in Galician.
+            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
+            CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
+            Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
     End Sub
 End Class
