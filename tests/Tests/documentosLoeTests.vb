@@ -114,6 +114,10 @@ Public Class documentosLoeTests
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
         Assert.Contains("Constructores:", documento)
         Assert.Contains("Lameiro", documento)
+        ' The acts' heading of the other agents has its accent.
+        For Each acta As String In {"LinkLabel1", "LinkLabel10", "LinkLabel8"}
+            Assert.StartsWith("Relación identificativa", Programa.Control(principal.Volver_abrir("lb_documentacion", acta), "Label11").Text)
+        Next
         ' In Galician the acts' titles, headings and hints are Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each acta As String In {"LinkLabel9", "LinkLabel8", "LinkLabel7", "LinkLabel6", "LinkLabel5", "LinkLabel1"}
