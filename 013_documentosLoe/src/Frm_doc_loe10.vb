@@ -307,6 +307,7 @@ Partial Public Class Frm_doc_loe10
         ' This is cleared before the report is built, so a report failure does not leave the form
         ' marked modified.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_otros_suministrador, Control_lista_axentes_otros_subcontratista, Control_lista_axentes_otros_constructor, Control_lista_axentes_otros_laboratorio, Control_lista_axentes_otros_entidad} : lista.Modificado = False : Next
         ' The file and template folder are looked up again on every save from Id_Form and the
         ' language.
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")

@@ -321,6 +321,7 @@ Public Class Frm_doc_loe2
         ' Cleared before the files are generated, so a failure while writing the XML or RTF still
         ' leaves the form marked as saved.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_otros_constructor, Control_lista_axentes_cliente, Control_lista_axentes_otros_suministrador, Control_lista_axentes_otros_subcontratista, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra, Control_lista_axentes_proyectista, Control_lista_axentes_ent_constructora, Control_lista_axentes_ent_promotora, Control_lista_axentes_constructor, Control_lista_axentes_otros_laboratorio, Control_lista_axentes_otros_entidad} : lista.Modificado = False : Next
         ' Looked up by Id_Form (47 in the designer) and the current language.
         fichero = get_fichero_rtf(Me.Id_Form, Me.idiomaToInt(), oConn_Cat, "documentos")
         directorio = get_directorio_rtf(Me.Id_Form, Me.idiomaToInt(), oConn_Cat, "documentos")

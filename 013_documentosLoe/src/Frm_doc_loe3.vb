@@ -300,6 +300,7 @@ Partial Public Class Frm_doc_loe3
         ' fichero and directorio are looked up for this form and language before the XML is built,
         ' because both montar_xml and genera_rtf build their paths from them.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_cliente, Control_lista_axentes_ent_promotora, Control_lista_axentes_constructor, Control_lista_axentes_ent_constructora, Control_lista_axentes_proyectista, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra} : lista.Modificado = False : Next
         fichero = funciones.Funciones.get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = funciones.Funciones.get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
 

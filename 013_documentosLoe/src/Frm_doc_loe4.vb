@@ -328,6 +328,7 @@ Partial Public Class Frm_doc_loe4
         ' The flag is cleared once the database write is done, before the XML and RTF files are
         ' generated.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_otros_constructor, Control_lista_axentes_cliente, Control_lista_axentes_otros_suministrador, Control_lista_axentes_otros_subcontratista, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra, Control_lista_axentes_proyectista, Control_lista_axentes_ent_constructora, Control_lista_axentes_ent_promotora, Control_lista_axentes_constructor, Control_lista_axentes_otros_laboratorio, Control_lista_axentes_otros_entidad} : lista.Modificado = False : Next
 
         'IDIOMA
         'obtenemos los nombre de fichero y directorio para el rtf_generado

@@ -254,6 +254,7 @@ Public Class Frm_doc_loe5
         ' modificado is cleared before the XML and RTF are written, so a failure there still
         ' leaves the form marked as saved.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_cliente, Control_lista_axentes_ent_promotora, Control_lista_axentes_constructor, Control_lista_axentes_ent_constructora, Control_lista_axentes_proyectista, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra} : lista.Modificado = False : Next
         ' fichero and directorio must be set before montar_xml and genera_rtf, because both build
         ' every file path from them.
         fichero = get_fichero_rtf(Id_Form, idiomaToInt, Me.oConn_Cat, "documentos")

@@ -290,6 +290,7 @@ Partial Public Class Frm_doc_loe6
 
         ' modificado is cleared once the database write is done, before the files are generated.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_proyectista, Control_lista_axentes_ent_constructora, Control_lista_axentes_constructor, Control_lista_axentes_ent_promotora, Control_lista_axentes_cliente, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra} : lista.Modificado = False : Next
 
         ' fichero and directorio must be set before montar_xml and genera_rtf, which build every
         ' path from them. montar_xml must run first because genera_rtf loads the XML it writes.

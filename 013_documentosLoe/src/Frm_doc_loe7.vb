@@ -188,6 +188,7 @@ Partial Public Class Frm_doc_loe7
         ' both build their paths from them. They come from the catalogue connection for this
         ' form's Id_Form and the current language.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_proyectista, Control_lista_axentes_constructor, Control_lista_axentes_cliente, Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra} : lista.Modificado = False : Next
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 

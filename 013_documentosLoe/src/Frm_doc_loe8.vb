@@ -262,6 +262,7 @@ Public Class Frm_doc_loe8
         ' Cleared once the database rows are written; the XML and RTF steps below do not touch the
         ' flag.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra, Control_lista_axentes_constructor, Control_lista_axentes_cliente} : lista.Modificado = False : Next
         ' fichero and directorio must be set before montar_xml and genera_rtf, which build every
         ' path from them.
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")

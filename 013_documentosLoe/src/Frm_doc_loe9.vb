@@ -247,6 +247,7 @@ Public Class Frm_doc_loe9
         End Try
         ' Cleared only here, after the database writes and before the report files are produced.
         modificado = False
+        For Each lista As Agentes.Control_lista_axentes In {Control_lista_axentes_director_de_obra, Control_lista_axentes_director_ejec_obra, Control_lista_axentes_proyectista, Control_lista_axentes_constructor, Control_lista_axentes_cliente} : lista.Modificado = False : Next
 
         ' fichero and directorio are set only here and in btn_visualizar_Click. montar_xml and
         ' genera_rtf build every path from them, so they must be looked up first. They depend on

@@ -99,6 +99,28 @@ Public Class documentosLoeTests
         principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Assert.Equal("L-3/2025", BD_temporal.Ler(principal.P(), "SELECT licencia_obra FROM doc_loe6").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 51 AND ESTADO = 1").Rows.Count)
+        ' After Grabar, an agent removed from a list in the same window is removed when it is closed without Grabar again.
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Antia', 'Castro')")
+        Dim actas As New Dictionary(Of String, String) From {{"LinkLabel10", "Control_lista_axentes_cliente"}, {"LinkLabel9", "Control_lista_axentes_cliente"}, {"LinkLabel8", "Control_lista_axentes_cliente"},
+            {"LinkLabel7", "Control_lista_axentes_cliente"}, {"LinkLabel6", "Control_lista_axentes_cliente"}, {"LinkLabel5", "Control_lista_axentes_cliente"}, {"LinkLabel4", "Control_lista_axentes_cliente"},
+            {"LinkLabel3", "Control_lista_axentes_cliente"}, {"LinkLabel1", "Control_lista_axentes_otros_constructor"}}
+        Using r As New Timer With {.Interval = 100}
+            AddHandler r.Tick, Sub()
+                                   For Each x As Form In Application.OpenForms.OfType(Of Agentes.Form_engadir_axentes_proxecto)().ToArray()
+                                       CType(Programa.Control(x, "Control_agentes_importar1"), Agentes.Control_agentes_importar).Elementos(0).checkeado = True
+                                       CType(Programa.Control(x, "Btn_aceptar"), Button).PerformClick()
+                                   Next
+                               End Sub
+            r.Start()
+            For Each acta As KeyValuePair(Of String, String) In actas
+                Dim f As Form = principal.Volver_abrir("lb_documentacion", acta.Key)
+                BD_temporal.Premer(Programa.Control(f, acta.Value), "Lkl_Engadir")
+                CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+                BD_temporal.Premer(Programa.Control(f, acta.Value), "Lkl_Eliminar")
+            Next
+        End Using
+        principal.Volver_abrir("lb_documentacion", "LinkLabel10")
+        Assert.Empty(BD_temporal.Ler(principal.P(), "SELECT nom_documento FROM Agentes_Documentos_LOE").Rows.Cast(Of DataRow)().Select(Function(fila) fila(0)))
     End Sub
 
     <Fact>
