@@ -99,6 +99,28 @@ Public Class documentosLoeTests
         principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Assert.Equal("L-3/2025", BD_temporal.Ler(principal.P(), "SELECT licencia_obra FROM doc_loe6").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 51 AND ESTADO = 1").Rows.Count)
+        ' After Grabar, an agent removed from a list in the same window is removed when it is closed without Grabar again.
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Antia', 'Castro')")
+        Dim actas As New Dictionary(Of String, String) From {{"LinkLabel10", "Control_lista_axentes_cliente"}, {"LinkLabel9", "Control_lista_axentes_cliente"}, {"LinkLabel8", "Control_lista_axentes_cliente"},
+            {"LinkLabel7", "Control_lista_axentes_cliente"}, {"LinkLabel6", "Control_lista_axentes_cliente"}, {"LinkLabel5", "Control_lista_axentes_cliente"}, {"LinkLabel4", "Control_lista_axentes_cliente"},
+            {"LinkLabel3", "Control_lista_axentes_cliente"}, {"LinkLabel1", "Control_lista_axentes_otros_constructor"}}
+        Using r As New Timer With {.Interval = 100}
+            AddHandler r.Tick, Sub()
+                                   For Each x As Form In Application.OpenForms.OfType(Of Agentes.Form_engadir_axentes_proxecto)().ToArray()
+                                       CType(Programa.Control(x, "Control_agentes_importar1"), Agentes.Control_agentes_importar).Elementos(0).checkeado = True
+                                       CType(Programa.Control(x, "Btn_aceptar"), Button).PerformClick()
+                                   Next
+                               End Sub
+            r.Start()
+            For Each acta As KeyValuePair(Of String, String) In actas
+                Dim f As Form = principal.Volver_abrir("lb_documentacion", acta.Key)
+                BD_temporal.Premer(Programa.Control(f, acta.Value), "Lkl_Engadir")
+                CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+                BD_temporal.Premer(Programa.Control(f, acta.Value), "Lkl_Eliminar")
+            Next
+        End Using
+        principal.Volver_abrir("lb_documentacion", "LinkLabel10")
+        Assert.Empty(BD_temporal.Ler(principal.P(), "SELECT nom_documento FROM Agentes_Documentos_LOE").Rows.Cast(Of DataRow)().Select(Function(fila) fila(0)))
     End Sub
 
     <Fact>
@@ -114,6 +136,10 @@ Public Class documentosLoeTests
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
         Assert.Contains("Constructores:", documento)
         Assert.Contains("Lameiro", documento)
+        ' The acts' heading of the other agents has its accent.
+        For Each acta As String In {"LinkLabel1", "LinkLabel10", "LinkLabel8"}
+            Assert.StartsWith("Relación identificativa", Programa.Control(principal.Volver_abrir("lb_documentacion", acta), "Label11").Text)
+        Next
         ' In Galician the acts' titles, headings and hints are Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each acta As String In {"LinkLabel9", "LinkLabel8", "LinkLabel7", "LinkLabel6", "LinkLabel5", "LinkLabel1"}
@@ -123,6 +149,10 @@ Public Class documentosLoeTests
                     Assert.DoesNotMatch("se ha|de los| de la |otros|terminad|supuestos", c.Text)
                 Next
             Next
+        Next
+        ' So are the documentation menu's links to the acts.
+        For Each ligazon As String In {"LinkLabel1", "LinkLabel3", "LinkLabel5", "LinkLabel6", "LinkLabel7", "LinkLabel8", "LinkLabel9"}
+            Assert.DoesNotMatch(" la |los | otros|terminad|Subsanaci", Programa.Control(principal.f.m_frmmenu_actual, ligazon).Text)
         Next
         ' The agents lists' add link too.
         Assert.Equal("Engadir", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "Lkl_Engadir").Text.Trim())
