@@ -362,6 +362,9 @@ Public Class ProgramaTests
         Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
         Assert.Equal("Proxecto", Control(f.ofrm_menu_inicio, "Lbl_titulo").Text)
         Assert.Equal("XENERALIDADES", Control(Control(f.ofrm_menu_Proy_Bas, "CollapsiblePanel_definicion"), "Lbl_titulo").Text)
+        ' The LOE acts' links of the works menu and the college documents menu too.
+        Assert.Equal("Notificación pola Dirección Facultativa ao Promotor da Terminación da Obra.", Control(f.ofrm_menu_obra, "Lkl_fo_doc_09").Text)
+        Assert.Equal("Acta de Manifestacións para os supostos en que coincidan na mesma persoa, física ou xurídica, a condición de Promotor e Construtor.", Control(f.ofrm_menu_documentacion, "LinkLabel5").Text)
         Dim aviso As String = Nothing
         principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
                                                                   If TypeOf x Is forms_comunes.form_modificar_proxecto Then aviso = Control(x, "lbl_info").Text
@@ -375,6 +378,7 @@ Public Class ProgramaTests
         Assert.Equal("-Xunta de Goberno do Colexio Profesional de Exemplo:", aviso)
         Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("&Archivo", f.Menu.MenuItems(0).Text)
+        Assert.Equal("Notificación por la Dirección Facultativa al Promotor de la Terminación de la Obra.", Control(f.ofrm_menu_obra, "Lkl_fo_doc_09").Text)
         Clic(Control(f, "lb_agentes"))
         Premer(f.ofrm_menu_agentes, "Lkl_Agentes")
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
