@@ -502,7 +502,7 @@ Public Class Control_agentes
         If (_posicion_control_actual > -1 And _posicion_control_actual < _elementos.Length) Then
             ' DefaultButton2 makes "No" the default answer, so pressing Enter does not delete the
             ' agent.
-            Dim f As New Form_mensaxe("¿Esta seguro de eliminar al agente seleccionado?", "Si", "No", "Advertencia", MsgBoxStyle.DefaultButton2)
+            Dim f As New Form_mensaxe(IdiomasUtilidades.cargar_mensaxe("eliminar_axente", _idioma), IdiomasUtilidades.cargar_mensaxe("22", _idioma), IdiomasUtilidades.cargar_mensaxe("23", _idioma), "Advertencia", MsgBoxStyle.DefaultButton2)
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Eliminar_elemento(_posicion_control_actual)
             End If
