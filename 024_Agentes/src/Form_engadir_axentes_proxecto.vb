@@ -129,7 +129,7 @@ Public Class Form_engadir_axentes_proxecto
                     Next
                     da1.cerrar_conexion()
                     If registros_insertados = 0 Then
-                        IdiomasUtilidades.mostrar_mensaxe("Todos los agentes del proyecto están añadidos en la lista", MsgBoxStyle.Information, False)
+                        mostrar_mensaje("axentes_aviso_01", True, MsgBoxStyle.Information, "")
                         Return False
                     Else
 
@@ -137,19 +137,19 @@ Public Class Form_engadir_axentes_proxecto
                     End If
                 Else
                     da1.cerrar_conexion()
-                    IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Proyecto", MsgBoxStyle.Information, False)
+                    mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
                     Return False
                 End If
             Else
                 da1.cerrar_conexion()
-                IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Proyecto", MsgBoxStyle.Information, False)
+                mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
                 Return False
 
             End If
         End If
 
 
-        IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Proyecto", MsgBoxStyle.Information, False)
+        mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
         Return False
     End Function
 

@@ -137,24 +137,24 @@ Public Class Form_importar_axentes_estudo
                     acceso.cerrar_conexion()
                     'Se o numero de elementos inseridos na nosa lista vale 0 é que todos os axentes do estudo xa están no proxecto, polo que non continuaremos e avisaremos
                     If numero_de_wlementos_listados = 0 Then
-                        Idiomas.IdiomasUtilidades.mostrar_mensaxe("Todos los agentes del estudio ya están incluidos en los agentes del proyecto", MsgBoxStyle.Information, False)
+                        mostrar_mensaje("axentes_aviso_03", True, MsgBoxStyle.Information, "")
                         Return False
                     Else
                         Return True
                     End If
                 Else
                     acceso.cerrar_conexion()
-                    Idiomas.IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Estudio", MsgBoxStyle.Information, False)
+                    mostrar_mensaje("axentes_aviso_04", True, MsgBoxStyle.Information, "")
                     Return False
                 End If
             Else
                 ' A query error reaches the user with the same message as an empty table.
                 acceso.cerrar_conexion()
-                Idiomas.IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Estudio", MsgBoxStyle.Information, False)
+                mostrar_mensaje("axentes_aviso_04", True, MsgBoxStyle.Information, "")
                 Return False
             End If
         Else
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("No hay ningún agente creado en la base de datos del Estudio", MsgBoxStyle.Information, False)
+            mostrar_mensaje("axentes_aviso_04", True, MsgBoxStyle.Information, "")
             Return False
         End If
     End Function

@@ -133,7 +133,7 @@ Public Class Form_importar_axentes_proxecto
                     ' agent, so the caller can avoid showing an empty list.
                     If conta_axentes_non_copiados = 0 Then
                         'mensaje
-                        mostrar_mensaxe("Todos los agentes del proyecto ya están incluidos en los agentes del estudio", MsgBoxStyle.Information, False)
+                        mostrar_mensaje("axentes_aviso_05", True, MsgBoxStyle.Information, "")
                         Return False
                     Else
                         Return True
@@ -141,7 +141,7 @@ Public Class Form_importar_axentes_proxecto
                 Else
                     Acceso_principal.cerrar_conexion()
                     'mensaje
-                    mostrar_mensaxe("No hay ningún agente creado en la base de datos del proyecto", MsgBoxStyle.Information, False)
+                    mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
                     Return False
                 End If
             Else
@@ -150,12 +150,12 @@ Public Class Form_importar_axentes_proxecto
                 Acceso_principal.cerrar_conexion()
                 'No hay ningún experto
                 'mensaje
-                mostrar_mensaxe("No hay ningún agente creado en la base de datos del proyecto", MsgBoxStyle.Information, False)
+                mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
                 Return False
             End If
         Else
             'mensaje
-            mostrar_mensaxe("No hay ningún agente creado en la base de datos del proyecto", MsgBoxStyle.Information, False)
+            mostrar_mensaje("axentes_aviso_02", True, MsgBoxStyle.Information, "")
             Return False
         End If
     End Function

@@ -230,21 +230,24 @@ Public Class AgentesTests
                 Premer_boton(proxecto, "Btn_importar")
             End Using
             Assert.Equal({"Editar axente", "Axentes do estudo", "Tipo de axente", "Proxectista"}, textos)
-            ' Eliminar asks in Galician too; answered Non, the agent stays.
+            ' Eliminar asks in Galician too; answered Non, the agent stays. With no agents in the study, Importar says so in Galician.
             Dim lista As Agentes.Control_agentes = CType(Programa.Control(proxecto, "Control_agentes1"), Agentes.Control_agentes)
             CType(GetType(Agentes.Control_agentes).GetField("_controis", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(lista), Agentes.Control_agentes_item())(0).Seleccionado = True
-            Dim pregunta As String = Nothing
+            Dim avisos As New List(Of String)
             Using reloxo As New Timer With {.Interval = 100}
                 AddHandler reloxo.Tick, Sub()
                                             For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
-                                                pregunta = String.Join(" ", {"lbl_mensaxe", "btn_aceptar", "btn_cancelar"}.Select(Function(n) Programa.Control(x, n).Text))
+                                                avisos.Add(String.Join(" ", {"lbl_mensaxe", "btn_aceptar", "btn_cancelar"}.Select(Function(n) Programa.Control(x, n).Text)))
                                                 x.Close()
                                             Next
                                         End Sub
                 reloxo.Start()
                 Premer_boton(proxecto, "Btn_eliminar")
+                BD_temporal.Executar(principal.xeral, "DELETE FROM Agentes_LOE")
+                Premer_boton(proxecto, "Btn_importar")
             End Using
-            Assert.Equal("Está seguro de eliminar o axente seleccionado? Si Non", pregunta)
+            Assert.Equal("Está seguro de eliminar o axente seleccionado? Si Non", avisos(0))
+            Assert.StartsWith("Non hai ningún axente creado na base de datos do estudo.", avisos(1))
             Assert.Equal(2, lista.Elementos.Length)
         End Using
     End Sub
