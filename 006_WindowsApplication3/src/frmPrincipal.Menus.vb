@@ -197,7 +197,7 @@ Partial Public Class frmPrincipal
             Case "quitar", "eliminar", "copiar"
                 Dim id As Integer = proxecto_escollido()
                 If id = -1 Then
-                    mostrar_mensaje(10, True, MsgBoxStyle.Exclamation, "")
+                    mostrar_mensaje("escoller_proxecto", True, MsgBoxStyle.Exclamation, "")
                     Exit Sub
                 End If
                 Select Case opcion

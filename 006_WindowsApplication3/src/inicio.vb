@@ -101,7 +101,8 @@ Public Class inicio
         Dim Id_int As Integer
         Dim ruta As String
         If WinListView1.SelectedIndices.Count = 0 Then
-            Id = "-1"
+            mostrar_mensaje("escoller_proxecto", True, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "")
+            Exit Sub
         End If
         ' With several rows selected, the last one selected sets both ruta and Id. Id first holds
         ' the row index, then the Tag value.

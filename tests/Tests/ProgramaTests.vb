@@ -305,6 +305,22 @@ Public Class ProgramaTests
         Dim ruta As String = Novo_proxecto("Obra a quitar")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        ' With no work chosen, Eliminar and Abrir ask for one and leave the list as it was.
+        lista.SelectedIndices.Clear()
+        Dim avisos As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
+                                            avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                            x.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
+            CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        End Using
+        Assert.Equal({"Elija un proyecto de la lista.", "Elija un proyecto de la lista."}, avisos)
+        Assert.True(IO.Directory.Exists(ruta))
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
         Premer(f.ofrm_menu_inicio, "LinkLb_quitar")
         Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
