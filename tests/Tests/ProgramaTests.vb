@@ -305,6 +305,22 @@ Public Class ProgramaTests
         Dim ruta As String = Novo_proxecto("Obra a quitar")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        ' With no work chosen, Eliminar and Abrir ask for one and leave the list as it was.
+        lista.SelectedIndices.Clear()
+        Dim avisos As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
+                                            avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                            x.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
+            CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+        End Using
+        Assert.Equal({"Elija un proyecto de la lista.", "Elija un proyecto de la lista."}, avisos)
+        Assert.True(IO.Directory.Exists(ruta))
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
         Premer(f.ofrm_menu_inicio, "LinkLb_quitar")
         Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
@@ -362,6 +378,9 @@ Public Class ProgramaTests
         Assert.Equal("Novo proxecto", Control(f.ofrm_menu_inicio, "LinkLb_nuevo").Text)
         Assert.Equal("Proxecto", Control(f.ofrm_menu_inicio, "Lbl_titulo").Text)
         Assert.Equal("XENERALIDADES", Control(Control(f.ofrm_menu_Proy_Bas, "CollapsiblePanel_definicion"), "Lbl_titulo").Text)
+        ' The LOE acts' links of the works menu and the college documents menu too.
+        Assert.Equal("Notificación pola Dirección Facultativa ao Promotor da Terminación da Obra.", Control(f.ofrm_menu_obra, "Lkl_fo_doc_09").Text)
+        Assert.Equal("Acta de Manifestacións para os supostos en que coincidan na mesma persoa, física ou xurídica, a condición de Promotor e Construtor.", Control(f.ofrm_menu_documentacion, "LinkLabel5").Text)
         Dim aviso As String = Nothing
         principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
                                                                   If TypeOf x Is forms_comunes.form_modificar_proxecto Then aviso = Control(x, "lbl_info").Text
@@ -375,6 +394,7 @@ Public Class ProgramaTests
         Assert.Equal("-Xunta de Goberno do Colexio Profesional de Exemplo:", aviso)
         Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("&Archivo", f.Menu.MenuItems(0).Text)
+        Assert.Equal("Notificación por la Dirección Facultativa al Promotor de la Terminación de la Obra.", Control(f.ofrm_menu_obra, "Lkl_fo_doc_09").Text)
         Clic(Control(f, "lb_agentes"))
         Premer(f.ofrm_menu_agentes, "Lkl_Agentes")
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
