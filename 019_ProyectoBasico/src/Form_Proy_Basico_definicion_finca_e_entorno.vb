@@ -433,7 +433,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
         log_array(0) = boolProp
         log_array(1) = boolEsc
-        log_array(2) = boolOtro
+        log_array(2) = boolOtro AndAlso sOtros.Trim() <> ""
         For i As Integer = 0 To 2
             If log_array(i) = True Then
                 num_elem = num_elem + 1

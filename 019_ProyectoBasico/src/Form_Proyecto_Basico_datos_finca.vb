@@ -478,7 +478,7 @@ Public Class Form_Proyecto_Basico_datos_finca
 
         vectbool(0) = boolProp
         vectbool(1) = boolEsc
-        vectbool(2) = boolOtro
+        vectbool(2) = boolOtro AndAlso sOtros.Trim() <> ""
 
         For i As Integer = 0 To 2
             If vectbool(i) Then

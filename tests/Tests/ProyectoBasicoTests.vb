@@ -104,6 +104,8 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_linde_O").Text = "Parcela 14"
         CType(Caixa(f, "ck_norte_3"), CheckBox).Checked = True
         Caixa(f, "tb_norte_otros").Text = "Catastro"
+        ' "Otros" ticked with its box empty names no one: the boundary ends at its text.
+        CType(Caixa(f, "ck_oeste_3"), CheckBox).Checked = True
         Texto(f, "TextControl_01").Text = "Solar en esquina"
         Texto(f, "TextControl_02").Text = "Rectangular"
         Texto(f, "TextControl_05").Text = "Chan"
@@ -124,7 +126,7 @@ Public Class ProyectoBasicoTests
         Assert.DoesNotContain("Superficie:", documento)
         Assert.Contains("850,5", documento)
         Assert.Contains("Cami\'f1o real", documento, StringComparison.OrdinalIgnoreCase)
-        Assert.Contains("Parcela 14", documento)
+        Assert.Matches("Parcela 14\s*\\par", documento)
         Assert.Contains("Horta & muro", documento)
         Assert.Contains("Se dispone de informe geot\'E9cnico.", documento)
         ' Each label is followed by its own text; the plot's surface makes a sentence and the boundaries follow it whole.
@@ -153,6 +155,8 @@ Public Class ProyectoBasicoTests
             CType(Caixa(f, fonte), CheckBox).Checked = True
         Next
         Caixa(f, "tb_norte_otros").Text = "Catastro"
+        ' "Otros" ticked with its box empty names no one (the south boundary ends at its text below).
+        CType(Caixa(f, "ck_sur_3"), CheckBox).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
 
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
@@ -246,12 +250,14 @@ Public Class ProyectoBasicoTests
     <Fact>
     Public Sub A_ficha_de_habitabilidade_di_que_non_se_abre_para_este_tipo_de_obra()
         principal.Novo_proxecto("Obra sen habitabilidade")
-        Dim mensaxes As New List(Of String)
+        Dim mensaxes As New List(Of String), vistas As New HashSet(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                             If TypeOf x Is Idiomas.Form_mensaxe AndAlso x.Modal Then
-                                                mensaxes.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                ' A box the start's splash still disables drops its Close and is met again: counted once
+                                                If Not vistas.Contains(x) Then mensaxes.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                vistas.Add(x)
                                                 x.Close()
                                             End If
                                         Next
