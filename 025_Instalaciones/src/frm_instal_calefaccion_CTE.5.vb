@@ -170,10 +170,10 @@ Partial Public Class frm_instal_calefaccion_CTE
         If funciones.funciones.validar_temperatura_grados_dia(txt_exterior_temp_grados_dia.Text, zona_grados_dia) Then
             temp_modificadas = True
         Else
-            ' The warning is shown only for a real range. With min 1000 and max 2000 it reads the
-            ' localized prefix, then 1000, the localized conjunction, then 2000. Unlike the
-            ' temperature boxes, rejected text here is left as typed.
-            If max > min Then
+            ' The warning is shown only for a zone's range (an unknown zone gives -1 and 0). With
+            ' min 1000 and max 2000 it reads the localized prefix, then 1000, the localized
+            ' conjunction, then 2000. Unlike the temperature boxes, rejected text here is left as typed.
+            If max > 0 Then
 
                 mostrar_mensaje(mostrar_mensaje("Grados_dia_calefaccion", False, MsgBoxStyle.Information, "") & min.ToString & mostrar_mensaje("conjuncion_Y", False, MsgBoxStyle.Information, "") & max.ToString, MsgBoxStyle.Exclamation)
             End If

@@ -70,10 +70,11 @@ Public Class InstalacionesTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel10")
         Dim locais As Control = Programa.Control(f, "panel_locales")
         Assert.Equal(2, locais.Controls.Count)
-        For Each caixa As String In {"txt_interior_local_calefactado:20", "txt_exterior_temp_exterior:0"}
+        ' The work is not placed on the map: with no climatic zone the degree-days are not warned of.
+        For Each caixa As String In {"txt_interior_local_calefactado:20", "txt_exterior_temp_exterior:0", "txt_exterior_temp_grados_dia:1500"}
             Dim t As Control = CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
             t.Text = caixa.Split(":"c)(1)
-            Perder_o_foco(t)
+            Assert.Empty(CTE_HETests.Avisos(Sub() Perder_o_foco(t)))
         Next
         CType(locais.Controls(0), controles.control_locales_calefaccion).ck.Checked = True
         CType(locais.Controls(0), controles.control_locales_calefaccion).tb_volumen.Text = "50"
@@ -100,8 +101,12 @@ Public Class InstalacionesTests
         Assert.Contains("Caldeira de gas natural", Documento("instal_calefaccion_CTE"))
         ' In Galician the hints under the areas and the temperatures speak Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        BD_temporal.Executar(principal.P(), "UPDATE Datos_Localizacion SET zona_temp_grados_dia = ?", "C")
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
         Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
+        ' In zone C the stored 1500 degree-days are warned of, with the zone's range.
+        Dim graos As Control = CType(f.GetType().GetProperty("txt_exterior_temp_grados_dia", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
+        Assert.Equal({"Os graos-día de calefacción deben estar entre 801 e 1300"}, CTE_HETests.Avisos(Sub() Perder_o_foco(graos)))
         Assert.StartsWith("A temperatura exterior e a temperatura do terreo", Programa.Control(f, "lbl_info").Text)
         ' And so does the losses dialog, its caption and its wall's outside list.
         Dim titulo As String = "", exterior As String = ""
