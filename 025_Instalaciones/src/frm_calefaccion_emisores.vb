@@ -340,6 +340,7 @@ Partial Public Class frm_calefaccion_emisores
         '  nombre de emisor_usuario
         ccf_usuario_nome_radiador.Text = ""
         ccf_usuario_nome_radiador.Items.Clear()
+        nombre_radiador = "" : nombre_marca = "" : id_marca = -1 : dW_emitidos = -1
         limpiar_pnl_usuario()
 
         ' The Visible flags and the stacking order are both set, so the user panel replaces the
@@ -496,7 +497,7 @@ Partial Public Class frm_calefaccion_emisores
             If error_consulta = "" Then
                 ' The reload selects index 0 first and runs its handler; the reselect below then
                 ' runs the handler again for the kept position. With no rows left nothing is
-                ' selected, and the public outputs stay at their reset values.
+                ' selected, and the public outputs stay at the reset values the reload gives them.
                 cargar_marca_definidos_por_el_usuario()
                 If id < ccf_usuario_nome_radiador.Items.Count Then
                     ccf_usuario_nome_radiador.SelectedIndex = id

@@ -136,7 +136,8 @@ Public Class InstalacionesTests
         Assert.Contains("Temperatura interior en locais calefactados (\'b0C): 20\par", xerado)
         ' The emitters dialog lists the user's own radiators under its brand, and its new-radiator window, which speaks
         ' the work's language too, adds one there; the room takes it.
-        BD_temporal.Executar(New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb")), "DELETE FROM radiadores_usuario")
+        Dim radiadores As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb"))
+        BD_temporal.Executar(radiadores, "DELETE FROM radiadores_usuario")
         Dim radiador As String = "", marca As String = ""
         Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores)
                                                                  Dim reloxo As New Timer With {.Interval = 50}
@@ -162,9 +163,14 @@ Public Class InstalacionesTests
         Assert.Equal("Novo radiador", radiador)
         Assert.Equal("Definidos polo usuario", marca)
         Assert.Equal("Panel 600", salon_gal.txt_emisores.Text)
-        ' Accepted with no radiator left to choose, the room keeps its emitter, in the document too.
-        Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores) Premer(emisores, "LinkLabel_Eliminar_aparato"))
+        ' Accepted with every radiator removed, the room keeps its emitter (not the one removed last), in the document too.
+        BD_temporal.Executar(radiadores, "INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", "Toalleiro Lúa 500", "95,5")
+        Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores)
+                                                                 Premer(emisores, "LinkLabel_Eliminar_aparato")
+                                                                 Premer(emisores, "LinkLabel_Eliminar_aparato")
+                                                             End Sub)
         salon_gal.btn_emisor.PerformClick()
+        Assert.Equal("Panel 600", salon_gal.txt_emisores.Text)
         Responder(Of Instalaciones.frm_calefaccion_emisores)(Sub(emisores) Assert.Equal(0, CType(Programa.Control(emisores, "ccf_usuario_nome_radiador"), ComboBox).Items.Count))
         salon_gal.btn_emisor.PerformClick()
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
