@@ -500,9 +500,9 @@ Partial Public Class Form_instal_calefaccion_CT79
         If validar_temperatura_grados_dia(txt_exterior_temp_grados_dia.Text, zona_grados_dia) Then
             temp_modificadas = True
         Else
-            ' The warning is shown only when the zone gives a non-empty range. The message reads
-            ' as the text, liminf, the "and" word, then Limsup.
-            If Limsup > liminf Then
+            ' The warning is shown only for a zone's range (an unknown zone gives -1 and 0). The message
+            ' reads as the text, liminf, the "and" word, then Limsup.
+            If Limsup > 0 Then
                 mostrar_mensaje(mostrar_mensaje("Grados_dia_calefaccion", False) & liminf.ToString & mostrar_mensaje("conjuncion_Y", False) & Limsup.ToString, MsgBoxStyle.Exclamation)
             End If
 

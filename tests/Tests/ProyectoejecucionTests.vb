@@ -123,6 +123,10 @@ Public Class ProyectoejecucionTests
         ' the work's location, the typed temperature and the heated room's row, each after its label.
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         CType(f.GetType().GetProperty("txt_interior_local_calefactado", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox).Text = "21"
+        ' The work is not placed on the map: with no climatic zone the degree-days are not warned of.
+        Dim graos As TextBox = CType(f.GetType().GetProperty("txt_exterior_temp_grados_dia", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox)
+        graos.Text = "1500"
+        Assert.Empty(CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(graos, New Object() {EventArgs.Empty})))
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
         Dim xerado As String = Documento("instal_calefaccion_CT79")
         Assert.Contains("{\b Instalaci\'f3n de calefacci\'f3n}\par", xerado)
