@@ -213,8 +213,9 @@ Public Class Form_axentes_xestion_proxecto
   End Sub
 
   Private Sub Form_axentes_xestion_proxecto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    ' Puts the control in project mode before the form is first shown.
+    ' Puts the control in project mode, in the window's language, before the form is first shown.
     Me.Control_agentes1.Tipo_de_consulta = Control_agentes.Enumerado_tipo_consulta.B_Proxecto
+    recargar_formulario()
   End Sub
 
   ''' <summary>

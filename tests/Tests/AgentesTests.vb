@@ -191,6 +191,10 @@ Public Class AgentesTests
                     End If
                 End Sub, Function() importado)
             Assert.Equal({"Estudio Ares", "Estudio Brea"}, amosados)
+            ' The work's agents window in a Spanish work asks Eliminar in Spanish.
+            Dim proxecto As Form = principal.Abrir("lb_agentes", "Lkl_Agentes")
+            CType(GetType(Agentes.Control_agentes).GetField("_controis", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Programa.Control(proxecto, "Control_agentes1")), Agentes.Control_agentes_item())(0).Seleccionado = True
+            Assert.Equal({"¿Está seguro de eliminar al agente seleccionado?"}, CTE_HETests.Avisos(Sub() Premer_boton(proxecto, "Btn_eliminar")))
             ' In Galician the window and the agent's card it opens with Crear speak Galician.
             principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             Dim textos As New List(Of String)
@@ -217,7 +221,7 @@ Public Class AgentesTests
             Assert.Equal(4, BD_temporal.Ler(principal.xeral, "SELECT Nombre FROM Agentes_LOE").Rows.Count)
 
             ' The work's agents window, and the study's import dialog it opens, in Galician too.
-            Dim proxecto As Form = principal.Abrir("lb_agentes", "Lkl_Agentes")
+            proxecto = principal.Abrir("lb_agentes", "Lkl_Agentes")
             textos = New List(Of String) From {Programa.Control(proxecto, "Btn_editar").Text}
             Using reloxo As New Timer With {.Interval = 100}
                 AddHandler reloxo.Tick, Sub()
