@@ -302,25 +302,29 @@ Partial Public Class frmPrincipal
                 Es_de_aplicacion = True
             End If
 
-        ElseIf Formulario_DB_HS2 IsNot Nothing Then
+        End If
+        If Formulario_DB_HS2 IsNot Nothing Then
 
             If Formulario_DB_HS2.Es_de_aplicacion Then
                 Es_de_aplicacion = True
             End If
 
-        ElseIf Formulario_DB_HS3 IsNot Nothing Then
+        End If
+        If Formulario_DB_HS3 IsNot Nothing Then
 
             If Formulario_DB_HS3.Es_de_aplicacion Then
                 Es_de_aplicacion = True
             End If
 
-        ElseIf Formulario_DB_HS4 IsNot Nothing Then
+        End If
+        If Formulario_DB_HS4 IsNot Nothing Then
 
             If Formulario_DB_HS4.Es_de_aplicacion Then
                 Es_de_aplicacion = True
             End If
 
-        ElseIf Formulario_DB_HS5 IsNot Nothing Then
+        End If
+        If Formulario_DB_HS5 IsNot Nothing Then
 
             If Formulario_DB_HS5.Es_de_aplicacion Then
                 Es_de_aplicacion = True

@@ -389,9 +389,11 @@ Public Class CTE_HSTests
     <Fact>
     Public Sub O_HS3_e_o_HS4_levan_ás_seccións_veciñas_e_din_ao_DB_HS_que_son_de_aplicacion()
         principal.Novo_proxecto("Obra HS seccións")
-        ' HS3 applies: the DB-HS summary takes the sections as applying, by the program's assistance
-        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        ' HS1 opened and closed unanswered, then HS3 applies: the DB-HS summary takes the sections as applying, by the program's assistance
+        principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick())
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked)
         Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
