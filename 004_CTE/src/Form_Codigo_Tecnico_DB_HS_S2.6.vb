@@ -19,6 +19,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     'Identificadores de los formularios padre
 
 
+    ' The answer that the section applies, which the main window reads to mark the DB-HS summary.
+    Private Sub Quavirix_P01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged
+        Es_de_aplicacion = Quavirix_P01_01_Si.Checked
+        RaiseEvent Evento_HS_e_de_aplicacion()
+    End Sub
+
     '#Seccion P_8_1
     Private Sub Quavirix_P08_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si.CheckedChanged
         Sub_Quavirix_P08_01_Si()

@@ -171,6 +171,8 @@ Public Class CTE_HSTests
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
         Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 101 AND ESTADO = 1").Rows.Count)
+        ' HS2 applies: the DB-HS summary takes the sections as applying
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS"), "Quavirix_P01_Si"), RadioButton).Checked)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         For Each caixa_valor As String() In almacen
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
