@@ -752,7 +752,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_impermeabilidade) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(f.sCondicions_da_solucion_da_fachada) & "</condicions></fachada>"
         Next
-        If texto <> "" Then texto = "<db_hs_fachadas>" & texto & "</db_hs_fachadas>"
+        ' The table's captions in the user's language, under the names of the facade's values
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "zona_pluviometrica", "clase_entorno", "grao_exposicion_vento", "grao_impermeabilidade", "condicions"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_fachada_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
+        Next
+        If texto <> "" Then texto = "<db_hs_fachadas><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_fachadas>"
         Return texto
     End Function
 #End Region

@@ -789,7 +789,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<qv_paso>" & l.dQvp_03 & "</qv_paso><area_paso_db_hs3>" & l.dArea_DBHS3_03 & "</area_paso_db_hs3><area_paso_proxecto>" & l.dArea_proyecto_03 & "</area_paso_proxecto>" & _
                 "</local_abertura_ventilacion>"
         Next
-        If resultado <> "" Then resultado = "<locais_aberturas_ventilacion>" & resultado & "</locais_aberturas_ventilacion>"
+        ' The table's captions in the user's language, under the names of the room's values
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "uso", "qv_admision", "area_admision_db_hs3", "area_admision_proxecto", "qv_extraccion", "area_extraccion_db_hs3", "area_extraccion_proxecto", "qv_paso", "area_paso_db_hs3", "area_paso_proxecto"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_local_abertura_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
+        Next
+        If resultado <> "" Then resultado = "<locais_aberturas_ventilacion><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</locais_aberturas_ventilacion>"
         Return resultado
     End Function
 
@@ -802,7 +807,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<superficie_util>" & l.dSupUtil & "</superficie_util><superficie_minima_db_hs3>" & l.dSupMinimaHS3 & "</superficie_minima_db_hs3>" & _
                 "<superficie_minima_proxecto>" & l.dSupMinimaProyecto & "</superficie_minima_proxecto></local_ventas_portas>"
         Next
-        If resultado <> "" Then resultado = "<locais_ventas_portas>" & resultado & "</locais_ventas_portas>"
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "superficie_util", "superficie_minima_db_hs3", "superficie_minima_proxecto"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_local_ventas_portas_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
+        Next
+        If resultado <> "" Then resultado = "<locais_ventas_portas><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</locais_ventas_portas>"
         Return resultado
     End Function
 

@@ -316,6 +316,15 @@ Public Class CTE_HSTests
         Assert.Contains("Para ello se dispondr\'e1 un extractor", documento)
         ' The mechanical extraction ducts' paragraphs under their own heading
         Assert.InRange(documento.IndexOf("{\b Conductos de extracci\'f3n para ventilaci\'f3n mec\'e1nica}"), 0, documento.IndexOf("Cada conducto de extracci\'f3n, salvo"))
+        ' In Galician the rooms' tables have Galician captions
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_gal_gen.rtf"))
+        Assert.Contains("{\b Nome local}\cell\pard\intbl {\b Uso do local}\cell\pard\intbl {\b Admisi\'f3n: Qv (l/s)}\cell\pard\intbl {\b Admisi\'f3n: \'e1rea efectiva total segundo HS3 (cm" & ChrW(178) & ")}\cell", documento)
+        Assert.Contains("{\b Superficie m\'ednima total practicable das xanelas e portas exteriores (segundo HS3 4.4.1) (m" & ChrW(178) & ")}", documento)
+        Assert.DoesNotContain("Nombre local", documento)
+        Assert.DoesNotContain("ventanas y puertas", documento)
     End Sub
 
     <Fact>
@@ -432,5 +441,12 @@ Public Class CTE_HSTests
         Assert.Equal("5", CType(c, CTE.Control_fachadas).Fachadas.Fachadas(1).sGrao_impermeabilidade_CTE)
         Assert.Contains("Fachada sur\cell\pard\intbl " & zona & "\cell\pard\intbl E1\cell\pard\intbl V2\cell\pard\intbl 4\cell", documento)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
+        ' In Galician the facades' table has Galician captions
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_gal_gen.rtf"))
+        Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase do contorno do edificio}\cell\pard\intbl {\b Grao de exposici\'f3n ao vento}\cell\pard\intbl {\b Grao de impermeabilidade no proxecto}\cell\pard\intbl {\b Condici\'f3ns esixidas (segundo a t\'e1boa 2.2)}", documento)
+        Assert.DoesNotContain("Clase del entorno", documento)
     End Sub
 End Class
