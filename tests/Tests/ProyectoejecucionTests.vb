@@ -387,4 +387,21 @@ Public Class ProyectoejecucionTests
         End Using
         Assert.Equal("Panel 600", salon.txt_emisores.Text)
     End Sub
+
+    ''' <summary>The execution project's budget (its link answers Click): the rates typed are the work's, whichever language.</summary>
+    <Fact>
+    Public Sub O_orzamento_garda_as_porcentaxes_tecleadas_ao_cambiar_de_lingua()
+        principal.Novo_proxecto("Obra orzamento")
+        Programa.Clic(Programa.Control(principal.f, "lb_proyecto_ejecucion"))
+        Programa.Clic(Programa.Control(principal.f.m_frmmenu_actual, "Lkl_presupuesto"))
+        Dim f As Form = principal.f.m_frm_actual
+        Programa.Control(f, "tb1").Text = "1000"
+        Programa.Control(f, "tb_iva").Text = "21"
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        ' The window open while the language changes keeps the typed VAT (the captions files held 16).
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("21", Programa.Control(f, "tb_iva").Text)
+        CType(Programa.Control(f, "Button4"), Button).PerformClick()
+        Assert.Contains("I.V.E.: 21 % = ", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Presupuesto", "Proy_Bas_orzamento_gal_gen.rtf")))
+    End Sub
 End Class
