@@ -92,7 +92,7 @@ Public Class Form_Libro_Edificio_Definir_Elemento_Arbol
 
     Private Sub btn_aceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_aceptar.Click
         If TextBox1.Text = "" Then
-            mostrar_mensaje("Defina un nombre al elemento", MsgBoxStyle.Information)
+            mostrar_mensaje("nome_elemento", True)
             Exit Sub
         End If
         ' Setting DialogResult closes the modal dialog; with an empty name it stays open.

@@ -51,7 +51,6 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
 
         'El Diseñador de Windows Forms requiere esta llamada.
         InitializeComponent()
-        InitializeComponent_menu()
         'Agregar cualquier inicialización después de la llamada a InitializeComponent()
         AddHandler MyBase.Closing, AddressOf Form_proy_ejecucion_pliego_cte_Closing
         AddHandler btn_visualizar.Click, AddressOf btn_visualizar_Click
@@ -561,6 +560,8 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     End Sub
 
     Private Sub Form_proy_ejecucion_pliego_cte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The tree's menu is captioned in the window's language, known once it loads.
+        InitializeComponent_menu()
         ' A title set here is replaced by PonerTextosLabels, called later from load_xml_estruct,
         ' whenever TipoDocumento is one of its two manuals.
         Select Case Id_Form
@@ -996,12 +997,12 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
 #Region "TreeView Context Menu"
 
     Private Sub InitializeComponent_menu()
-        Me.oContextMenu.MenuItems.Add("Añadir elemento constructivo", New System.EventHandler(AddressOf Me.engadirClick))
-        Me.oContextMenu.MenuItems.Add("Eliminar elemento constructivo", New System.EventHandler(AddressOf Me.eliminarClick))
-        Me.oContextMenu.MenuItems.Add("Modificar elemento constructivo", New System.EventHandler(AddressOf Me.modificarClick))
+        Me.oContextMenu.MenuItems.Add(mostrar_mensaje("menu_engadir_elemento", False), New System.EventHandler(AddressOf Me.engadirClick))
+        Me.oContextMenu.MenuItems.Add(mostrar_mensaje("menu_eliminar_elemento", False), New System.EventHandler(AddressOf Me.eliminarClick))
+        Me.oContextMenu.MenuItems.Add(mostrar_mensaje("menu_modificar_elemento", False), New System.EventHandler(AddressOf Me.modificarClick))
         Me.oContextMenu.MenuItems.Add("-")
-        Me.oContextMenu.MenuItems.Add("Subir elemento en la lista", New System.EventHandler(AddressOf Me.subirClick))
-        Me.oContextMenu.MenuItems.Add("Bajar elemento en la lista", New System.EventHandler(AddressOf Me.bajarClick))
+        Me.oContextMenu.MenuItems.Add(mostrar_mensaje("menu_subir_elemento", False), New System.EventHandler(AddressOf Me.subirClick))
+        Me.oContextMenu.MenuItems.Add(mostrar_mensaje("menu_baixar_elemento", False), New System.EventHandler(AddressOf Me.bajarClick))
     End Sub
 
     Private Sub engadirClick(ByVal sender As System.Object, ByVal e As System.EventArgs)

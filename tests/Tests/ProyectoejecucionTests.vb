@@ -404,4 +404,38 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "Button4"), Button).PerformClick()
         Assert.Contains("I.V.E.: 21 % = ", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Presupuesto", "Proy_Bas_orzamento_gal_gen.rtf")))
     End Sub
+
+    ''' <summary>The specifications' tree in Galician: its menu and the element dialog's warning on an empty name speak Galician.</summary>
+    <Fact>
+    Public Sub O_prego_de_condicions_en_galego_fala_galego_no_menu_da_arbore_e_no_aviso_do_elemento_sen_nome()
+        principal.Novo_proxecto("Obra prego galego")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Arbore(f).SelectedNode = Arbore(f).Nodes(0)
+        Dim menu As ContextMenu = CType(f.GetType().GetProperty("oContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenu)
+        Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
+        Dim textos As New List(Of String)
+        Dim premido As Boolean = False
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled).ToArray()
+                                            If TypeOf x Is Idiomas.Form_mensaxe Then
+                                                textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                x.Close()
+                                            ElseIf TypeOf x Is Proyecto_ejecucion.Form_Libro_Edificio_Definir_Elemento_Arbol Then
+                                                If premido Then
+                                                    If textos.Count > 0 Then x.Close()
+                                                Else
+                                                    premido = True
+                                                    x.BeginInvoke(Sub() CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick())
+                                                End If
+                                            End If
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            menu.MenuItems(0).PerformClick()
+        End Using
+        Assert.Equal({"Defina un nome para o elemento."}, textos)
+    End Sub
 End Class
