@@ -7,7 +7,6 @@ Imports System.Xml
 Imports System.Xml.Xsl
 Imports VisualizadorRTF
 Imports VisualizadorRTF.RTF_funciones
-Imports System.String
 Partial Public Class Form_Proyecto_Basico_presupuesto
     Inherits formulario_resx.form_resx
     Public Delegate Sub evento_estadoEventHandler(ByVal menu As String)

@@ -402,7 +402,8 @@ Public Class ProyectoejecucionTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Equal("21", Programa.Control(f, "tb_iva").Text)
         CType(Programa.Control(f, "Button4"), Button).PerformClick()
-        Assert.Contains("I.V.E.: 21 % = ", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Presupuesto", "Proy_Bas_orzamento_gal_gen.rtf")))
+        ' The rates' amounts with three decimals, as the window shows them (PEM 1000, 13 % and 6 % on it, VAT on their sum).
+        Assert.Contains("I.V.E.: 21 % = 249,900 \'80\par", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Presupuesto", "Proy_Bas_orzamento_gal_gen.rtf")))
     End Sub
 
     ''' <summary>The specifications' tree in Galician: its menu and the element dialog's warning on an empty name speak Galician.</summary>
