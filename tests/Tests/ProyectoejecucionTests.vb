@@ -391,4 +391,56 @@ Public Class ProyectoejecucionTests
         End Using
         Assert.Equal("Panel 600", salon.txt_emisores.Text)
     End Sub
+
+    ''' <summary>The execution project's budget (its link answers Click): the rates typed are the work's, whichever language.</summary>
+    <Fact>
+    Public Sub O_orzamento_garda_as_porcentaxes_tecleadas_ao_cambiar_de_lingua()
+        principal.Novo_proxecto("Obra orzamento")
+        Programa.Clic(Programa.Control(principal.f, "lb_proyecto_ejecucion"))
+        Programa.Clic(Programa.Control(principal.f.m_frmmenu_actual, "Lkl_presupuesto"))
+        Dim f As Form = principal.f.m_frm_actual
+        Programa.Control(f, "tb1").Text = "1000"
+        Programa.Control(f, "tb_iva").Text = "21"
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        ' The window open while the language changes keeps the typed VAT (the captions files held 16).
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("21", Programa.Control(f, "tb_iva").Text)
+        CType(Programa.Control(f, "Button4"), Button).PerformClick()
+        ' The rates' amounts with three decimals, as the window shows them (PEM 1000, 13 % and 6 % on it, VAT on their sum).
+        Assert.Contains("I.V.E.: 21 % = 249,900 \'80\par", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Presupuesto", "Proy_Bas_orzamento_gal_gen.rtf")))
+    End Sub
+
+    ''' <summary>The specifications' tree in Galician: its menu and the element dialog's warning on an empty name speak Galician.</summary>
+    <Fact>
+    Public Sub O_prego_de_condicions_en_galego_fala_galego_no_menu_da_arbore_e_no_aviso_do_elemento_sen_nome()
+        principal.Novo_proxecto("Obra prego galego")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        Arbore(f).SelectedNode = Arbore(f).Nodes(0)
+        Dim menu As ContextMenu = CType(f.GetType().GetProperty("oContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenu)
+        Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
+        Dim textos As New List(Of String)
+        Dim premido As Boolean = False
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled).ToArray()
+                                            If TypeOf x Is Idiomas.Form_mensaxe Then
+                                                textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                x.Close()
+                                            ElseIf TypeOf x Is Proyecto_ejecucion.Form_Libro_Edificio_Definir_Elemento_Arbol Then
+                                                If premido Then
+                                                    If textos.Count > 0 Then x.Close()
+                                                Else
+                                                    premido = True
+                                                    x.BeginInvoke(Sub() CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick())
+                                                End If
+                                            End If
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            menu.MenuItems(0).PerformClick()
+        End Using
+        Assert.Equal({"Defina un nome para o elemento."}, textos)
+    End Sub
 End Class
