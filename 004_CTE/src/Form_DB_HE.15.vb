@@ -49,8 +49,7 @@ Partial Public Class Form_DB_HE
             Dim iIndice As Integer = iLocal
 
             sRes += "<locales_descripcion>"
-            ' The room name goes through the XML/RTF conversion. Other fields are written as they
-            ' are.
+            ' The room name and its typed activity go through the XML/RTF conversion.
             sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             If estruct_locais(iIndice).boolTipoZona = True Then
                 sRes += "<zona_local> Zona de representación </zona_local>"
@@ -58,7 +57,7 @@ Partial Public Class Form_DB_HE
             Else
                 sRes += "<zona_local> Zona de no representación </zona_local>"
             End If
-            sRes += "<actividad_local>" & estruct_locais(iIndice).sActividade & "</actividad_local>"
+            sRes += "<actividad_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(estruct_locais(iIndice).sActividade) & "</actividad_local>"
             sRes += "<longitud_local>" & estruct_locais(iIndice).dLonxitude & "</longitud_local>"
             ' The value written here is the width field, the same one used as the second side in
             ' the K formula.

@@ -1165,7 +1165,7 @@ Partial Public Class Form_DB_HE
         End With
     End Sub
 
-    Private Sub ccf_local_TipoActividad_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_local_TipoActividad.SelectedIndexChanged
+    Private Sub ccf_local_TipoActividad_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_local_TipoActividad.SelectedIndexChanged, ccf_local_TipoActividad.TextChanged
         If Not hai_local() Then Exit Sub
         estruct_locais(iLocal_actual).sActividade = ccf_local_TipoActividad.Text
         bool_cambio = True

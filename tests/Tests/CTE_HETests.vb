@@ -133,6 +133,8 @@ Public Class CTE_HETests
         ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
         Local(f, "8", "4", "300", "120")
         Assert.Equal("1,25", Programa.Control(f, "lb_VEEI").Text)
+        ' Its activity typed (the list offers none)
+        Programa.Control(f, "ccf_local_TipoActividad").Text = "Estar & comedor"
         Programa.Clic(Programa.Control(Programa.Control(f, "TPanel_locais_iluminacion").Controls.OfType(Of controles.control_DB_HE_3_locales_descripcion)().First(Function(c) c.id = 1), "lb_nome_local"))
         Local(f, "4", "3", "500", "60")
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
@@ -152,6 +154,7 @@ Public Class CTE_HETests
         Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
         Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
+        Assert.Equal("Estar & comedor", Programa.Control(f, "ccf_local_TipoActividad").Text)
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         ' The viewer shows the results' sum sign, beyond one byte, as it is.
@@ -177,6 +180,7 @@ Public Class CTE_HETests
         Assert.Contains("{\b VEEI l\'edmite}", documento)
         Assert.Contains("{\b Actividad}", documento)
         Assert.Contains("Sal\'f3n\cell", documento)
+        Assert.Contains("\intbl Estar & comedor\cell", documento)
         Assert.Matches("Coci\\'f1a\\cell\\pard\\intbl 4\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl 500\\cell.*\\intbl 1\\cell", documento)
         Assert.Equal(3, Text.RegularExpressions.Regex.Matches(documento, "Coci\\'f1a\\cell").Count)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
