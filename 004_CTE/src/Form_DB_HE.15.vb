@@ -49,13 +49,13 @@ Partial Public Class Form_DB_HE
             Dim iIndice As Integer = iLocal
 
             sRes += "<locales_descripcion>"
-            ' The room name and its typed activity go through the XML/RTF conversion.
+            ' The room name and its typed activity go through the XML/RTF conversion; the zone is its radio's caption.
             sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             If estruct_locais(iIndice).boolTipoZona = True Then
-                sRes += "<zona_local> Zona de representación </zona_local>"
+                sRes += "<zona_local>" & quavirix_ZonaRepresentacion.Text & "</zona_local>"
 
             Else
-                sRes += "<zona_local> Zona de no representación </zona_local>"
+                sRes += "<zona_local>" & quavirix_ZonaNoRepresentacion.Text & "</zona_local>"
             End If
             sRes += "<actividad_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(estruct_locais(iIndice).sActividade) & "</actividad_local>"
             sRes += "<longitud_local>" & estruct_locais(iIndice).dLonxitude & "</longitud_local>"

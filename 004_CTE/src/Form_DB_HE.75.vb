@@ -950,6 +950,7 @@ Partial Public Class Form_DB_HE
         tb_FM.Text = l.Fm : tb_Em.Text = l.Em : tb_UGR.Text = l.UGR : tb_Ra.Text = l.Ra : tb_Potencia_total.Text = l.P
         tb_puntos_local.Text = l.iNumeroPuntosProxecto
         ccf_local_TipoActividad.Text = l.sActividade
+        quavirix_ZonaRepresentacion.Checked = l.boolTipoZona : quavirix_ZonaNoRepresentacion.Checked = Not l.boolTipoZona
         ck_SistemaControl_luz_1.Checked = l.bool_SistemaControl1 : ck_SistemaControl_luz_2.Checked = l.bool_SistemaControl2
         ck_SistemaControl_luz_3.Checked = l.bool_SistemaControl3 : ck_SistemaControl_luz_4.Checked = l.bool_SistemaControl4
         iLocal_actual = id
@@ -1171,13 +1172,14 @@ Partial Public Class Form_DB_HE
         bool_cambio = True
     End Sub
 
-    Private Sub ck_SistemaControl_luz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_SistemaControl_luz_1.CheckedChanged, ck_SistemaControl_luz_2.CheckedChanged, ck_SistemaControl_luz_3.CheckedChanged, ck_SistemaControl_luz_4.CheckedChanged
+    Private Sub ck_SistemaControl_luz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_SistemaControl_luz_1.CheckedChanged, ck_SistemaControl_luz_2.CheckedChanged, ck_SistemaControl_luz_3.CheckedChanged, ck_SistemaControl_luz_4.CheckedChanged, quavirix_ZonaRepresentacion.CheckedChanged
         If Not hai_local() Then Exit Sub
         With estruct_locais(iLocal_actual)
             .bool_SistemaControl1 = ck_SistemaControl_luz_1.Checked
             .bool_SistemaControl2 = ck_SistemaControl_luz_2.Checked
             .bool_SistemaControl3 = ck_SistemaControl_luz_3.Checked
             .bool_SistemaControl4 = ck_SistemaControl_luz_4.Checked
+            .boolTipoZona = quavirix_ZonaRepresentacion.Checked
         End With
     End Sub
 

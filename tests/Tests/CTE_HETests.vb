@@ -133,10 +133,11 @@ Public Class CTE_HETests
         ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
         Local(f, "8", "4", "300", "120")
         Assert.Equal("1,25", Programa.Control(f, "lb_VEEI").Text)
-        ' Its activity typed (the list offers none)
+        ' Its activity typed (the list offers none); the kitchen a representation zone
         Programa.Control(f, "ccf_local_TipoActividad").Text = "Estar & comedor"
         Programa.Clic(Programa.Control(Programa.Control(f, "TPanel_locais_iluminacion").Controls.OfType(Of controles.control_DB_HE_3_locales_descripcion)().First(Function(c) c.id = 1), "lb_nome_local"))
         Local(f, "4", "3", "500", "60")
+        CType(Programa.Control(f, "quavirix_ZonaRepresentacion"), RadioButton).Checked = True
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
@@ -179,8 +180,9 @@ Public Class CTE_HETests
         ' A row per room in each HE3 table, under the headings: the kitchen's calculation row has its own Em and VEEI.
         Assert.Contains("{\b VEEI l\'edmite}", documento)
         Assert.Contains("{\b Actividad}", documento)
-        Assert.Contains("Sal\'f3n\cell", documento)
-        Assert.Contains("\intbl Estar & comedor\cell", documento)
+        ' Each room with its own zone
+        Assert.Contains("Sal\'f3n\cell\pard\intbl Zona de no representaci\'f3n\cell\pard\intbl Estar & comedor\cell", documento)
+        Assert.Contains("Coci\'f1a\cell\pard\intbl Zona de representaci\'f3n\cell", documento)
         Assert.Matches("Coci\\'f1a\\cell\\pard\\intbl 4\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl 500\\cell.*\\intbl 1\\cell", documento)
         Assert.Equal(3, Text.RegularExpressions.Regex.Matches(documento, "Coci\\'f1a\\cell").Count)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
