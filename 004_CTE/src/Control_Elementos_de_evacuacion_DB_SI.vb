@@ -330,8 +330,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         elem.sFormula = ""
 
         elem.eTipo_elemento_de_evacuacion = Enumerados.Tipos_elementos_de_evacuacion.Porta
-        ' This literal is not localized, unlike the stair type texts.
-        elem.sTipo_elemento_de_evacuacion = "Puerta"
+        elem.sTipo_elemento_de_evacuacion = cargar_mensaxe("elementos_de_evacuacion_01", Me._idioma)
         Return elem
     End Function
     Public Sub Eliminar_escaleira(ByVal e As Estructuras.Escaleira)

@@ -138,6 +138,10 @@ Public Class CTE_SITests
                      {Programa.Control(Programa.Control(f, "Ctrl_riscos_propagacion_horizontal_P06C_01"), "Ckb_existe_situacion").Text,
                       Programa.Control(Programa.Control(f, "Ctrl_riscos_propagacion_horizontal_P06D_03"), "Ckb_cumpre_requisitos").Text,
                       Programa.Control(Programa.Control(f, "Ctrl_risco_propagacion_por_cuberta"), "Ckb_cumpre_requisitos").Text})
+        ' A door added in Galician is listed among the evacuation elements as a door, in Galician
+        Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Porta & saída")
+        Gardar(f)
+        Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
     End Sub
 
     ''' <summary>
