@@ -265,6 +265,8 @@ Public Class CTE_HETests
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
+        ' and HE3's control systems' (a centralised management system)
+        Assert.Equal("Regulación e control por sistema centralizado de xestión", Programa.Control(f, "ck_SistemaControl_luz_4").Text)
         Assert.Equal("U (W/m²ºK)", Programa.Control(Programa.Control(f, "TPanel_Caracteristicas1"), "Label17").Text)
         ' Also the labels its Load gives fixed Spanish texts: the simplified option's sheets' headings.
         Assert.Equal("Ficha xustificativa da opción simplificada . Zonas de carga interna baixa", Programa.Control(f, "Label10").Text)
