@@ -11,6 +11,7 @@ Partial Public Class Control_dotacions
     ''' controls for that kind. The tab title is left empty.
     ''' </summary>
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        _idioma = idioma
         Dim titulo_RTF As String
         Dim titulo_pestana As String = ""
         Dim encabezado As String

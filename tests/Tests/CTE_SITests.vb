@@ -140,6 +140,8 @@ Public Class CTE_SITests
                       Programa.Control(Programa.Control(f, "Ctrl_risco_propagacion_por_cuberta"), "Ckb_cumpre_requisitos").Text})
         ' A door added in Galician is listed among the evacuation elements as a door, in Galician
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Porta & saída")
+        ' The equipment panel's question mark is Galician
+        Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
         Gardar(f)
         Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
     End Sub
