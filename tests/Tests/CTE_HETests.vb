@@ -133,8 +133,11 @@ Public Class CTE_HETests
         ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
         Local(f, "8", "4", "300", "120")
         Assert.Equal("1,25", Programa.Control(f, "lb_VEEI").Text)
+        ' Its activity typed (the list offers none); the kitchen a representation zone
+        Programa.Control(f, "ccf_local_TipoActividad").Text = "Estar & comedor"
         Programa.Clic(Programa.Control(Programa.Control(f, "TPanel_locais_iluminacion").Controls.OfType(Of controles.control_DB_HE_3_locales_descripcion)().First(Function(c) c.id = 1), "lb_nome_local"))
         Local(f, "4", "3", "500", "60")
+        CType(Programa.Control(f, "quavirix_ZonaRepresentacion"), RadioButton).Checked = True
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
@@ -152,6 +155,7 @@ Public Class CTE_HETests
         Assert.Equal("7,25", Programa.Control(f, "tbArea").Text)
         Assert.Equal("0,43", Programa.Control(f, "tbTransmitancia").Text)
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
+        Assert.Equal("Estar & comedor", Programa.Control(f, "ccf_local_TipoActividad").Text)
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         ' The viewer shows the results' sum sign, beyond one byte, as it is.
@@ -176,7 +180,9 @@ Public Class CTE_HETests
         ' A row per room in each HE3 table, under the headings: the kitchen's calculation row has its own Em and VEEI.
         Assert.Contains("{\b VEEI l\'edmite}", documento)
         Assert.Contains("{\b Actividad}", documento)
-        Assert.Contains("Sal\'f3n\cell", documento)
+        ' Each room with its own zone
+        Assert.Contains("Sal\'f3n\cell\pard\intbl Zona de no representaci\'f3n\cell\pard\intbl Estar & comedor\cell", documento)
+        Assert.Contains("Coci\'f1a\cell\pard\intbl Zona de representaci\'f3n\cell", documento)
         Assert.Matches("Coci\\'f1a\\cell\\pard\\intbl 4\\cell\\pard\\intbl [^\\]*\\cell\\pard\\intbl 500\\cell.*\\intbl 1\\cell", documento)
         Assert.Equal(3, Text.RegularExpressions.Regex.Matches(documento, "Coci\\'f1a\\cell").Count)
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
@@ -259,6 +265,8 @@ Public Class CTE_HETests
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
+        ' and HE3's control systems' (a centralised management system)
+        Assert.Equal("Regulación e control por sistema centralizado de xestión", Programa.Control(f, "ck_SistemaControl_luz_4").Text)
         Assert.Equal("U (W/m²ºK)", Programa.Control(Programa.Control(f, "TPanel_Caracteristicas1"), "Label17").Text)
         ' Also the labels its Load gives fixed Spanish texts: the simplified option's sheets' headings.
         Assert.Equal("Ficha xustificativa da opción simplificada . Zonas de carga interna baixa", Programa.Control(f, "Label10").Text)
