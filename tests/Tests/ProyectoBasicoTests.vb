@@ -324,8 +324,11 @@ Public Class ProyectoBasicoTests
         Assert.DoesNotMatch("(\\par\s*){3}", documento)
         ' In Galician the lawn line's caption is Galician too.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("21", Caixa(principal.f.m_frm_actual, "tb_iva").Text)
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
         Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
+        ' The rates typed stay over the language change (the window was open, and saved on closing).
+        Assert.Equal("21", Caixa(f, "tb_iva").Text)
     End Sub
 
     <Fact>
