@@ -718,7 +718,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(m.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(m.sCondicions_do_muro) & "</condicions></muro>"
         Next
-        If texto <> "" Then texto = "<db_hs_muros>" & texto & "</db_hs_muros>"
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "tipo", "impermeabilizacion", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_muro_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
+        Next
+        If texto <> "" Then texto = "<db_hs_muros><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_muros>"
         Return texto
     End Function
 
@@ -736,7 +740,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(s.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(s.sCondicions_do_solo) & "</condicions></solo>"
         Next
-        If texto <> "" Then texto = "<db_hs_solos>" & texto & "</db_hs_solos>"
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "tipo_muro", "tipo_solo", "intervencion_terreo", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_solo_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
+        Next
+        If texto <> "" Then texto = "<db_hs_solos><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_solos>"
         Return texto
     End Function
 

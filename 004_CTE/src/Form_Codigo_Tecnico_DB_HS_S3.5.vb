@@ -825,7 +825,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<clase_tiro>" & pasar_texto_a_texto_xml_rtf(c.sClasesDeTiro) & "</clase_tiro><qvt>" & c.dQvt & "</qvt>" & _
                 "<seccion_db_hs3>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_DBHS3) & "</seccion_db_hs3><seccion_proxecto>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_proyecto) & "</seccion_proxecto></tramo_extraccion_hibrida>"
         Next
-        If resultado <> "" Then resultado = "<tramos_extraccion_hibrida>" & resultado & "</tramos_extraccion_hibrida>"
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "zona_termica", "plantas", "clase_tiro", "qvt", "seccion_db_hs3", "seccion_proxecto"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_tramo_extraccion_hibrida_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
+        Next
+        If resultado <> "" Then resultado = "<tramos_extraccion_hibrida><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</tramos_extraccion_hibrida>"
         Return resultado
     End Function
 
@@ -838,7 +842,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<situacion>" & pasar_texto_a_texto_xml_rtf(c.sSituacion) & "</situacion><qvt>" & c.dQvt & "</qvt>" & _
                 "<seccion_db_hs3>" & c.dSeccion_de_nominal_minima_DBHS3 & "</seccion_db_hs3><seccion_proxecto>" & c.dSeccion_de_nominal_minima_proyecto & "</seccion_proxecto></tramo_extraccion_mecanica>"
         Next
-        If resultado <> "" Then resultado = "<tramos_extraccion_mecanica>" & resultado & "</tramos_extraccion_mecanica>"
+        Dim etiquetas As String = ""
+        For Each valor As String In {"nome", "situacion", "qvt", "seccion_db_hs3", "seccion_proxecto"}
+            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_tramo_extraccion_mecanica_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
+        Next
+        If resultado <> "" Then resultado = "<tramos_extraccion_mecanica><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</tramos_extraccion_mecanica>"
         Return resultado
     End Function
 

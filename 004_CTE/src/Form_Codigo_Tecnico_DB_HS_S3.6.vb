@@ -666,6 +666,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 ' These three count elements are written whenever P21_02 is ticked, even when the
                 ' text boxes are empty. In that case they come out as empty elements. The values
                 ' go in as typed.
+                ' Their captions in the user's language, printed before each count written
+                resultado &= "<etiquetas_garaxe>"
+                For Each valor As String In {"num_plazas", "num_redes_db_hs3", "num_redes_proxecto"}
+                    resultado &= "<" & valor & ">" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_garaxe_" & valor, idiomaToInt(), "Textos_xml_DB_HS3", True) & "</" & valor & ">"
+                Next
+                resultado &= "</etiquetas_garaxe>"
                 resultado = resultado & "<DB_HS3_num_plazas>" & Txt_plazas_garage.Text & "</DB_HS3_num_plazas>"
                 resultado = resultado & "<DB_HS3_num_redes_DBHS>" & Txt_P24_n_redes_DB_HS3.Text & "</DB_HS3_num_redes_DBHS>"
                 resultado = resultado & "<DB_HS3_num_redes_proyecto>" & Txt_P24_n_redes_proyecto.Text & "</DB_HS3_num_redes_proyecto>"

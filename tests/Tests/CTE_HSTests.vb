@@ -82,6 +82,14 @@ Public Class CTE_HSTests
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
         ' The sections not written (HS2 to HS5) leave no empty line at its end
         Assert.DoesNotMatch("(\\par\s*){3}}\s*$", resumo)
+        ' In Galician the walls' and floors' tables have Galician captions
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_gal_gen.rtf"))
+        Assert.Contains("{\b Muro}\cell\pard\intbl {\b Tipo de muro}\cell\pard\intbl {\b Tipo de impermeabilizaci\'f3n}\cell\pard\intbl {\b Presenza da auga}\cell\pard\intbl {\b Coeficiente de permeabilidade do terreo (cm/s)}\cell\pard\intbl {\b Grao de impermeabilidade do proxecto}\cell", documento)
+        Assert.Contains("{\b Solo}\cell\pard\intbl {\b Tipo de muro}\cell\pard\intbl {\b Tipo de solo}\cell\pard\intbl {\b Tipo de intervenci\'f3n no terreo}\cell", documento)
+        Assert.DoesNotContain("Presencia del agua", documento)
     End Sub
 
     ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
@@ -278,6 +286,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
         ' The ducts' passage through the floors built with their trimmers and ties (6.1.2.1)
         CType(Programa.Control(f, "Quavirix_P44_01_Si"), RadioButton).Checked = True
+        Programa.Control(f, "Txt_plazas_garage").Text = "4"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         Assert.Equal({"Cociña", "Aseo"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
@@ -327,6 +336,11 @@ Public Class CTE_HSTests
         Assert.Contains("{\b Superficie m\'ednima total practicable das xanelas e portas exteriores (segundo HS3 4.4.1) (m" & ChrW(178) & ")}", documento)
         Assert.DoesNotContain("Nombre local", documento)
         Assert.DoesNotContain("ventanas y puertas", documento)
+        ' and so have the ducts' tables and the garage's counts
+        Assert.Contains("{\b Nome do tramo}\cell\pard\intbl {\b Zona t\'e9rmica}\cell\pard\intbl {\b N\'famero de plantas}\cell\pard\intbl {\b Clases de tiro}\cell\pard\intbl {\b Caudal de aire no tramo do conduto en l/s (Qvt)}\cell", documento)
+        Assert.Contains("{\b Nome do tramo}\cell\pard\intbl {\b Situaci\'f3n}\cell\pard\intbl {\b Caudal de aire no tramo do conduto en l/s (Qvt)}\cell\pard\intbl {\b Secci\'f3n nominal m\'ednima segundo HS3 (cm" & ChrW(178) & ")}", documento)
+        Assert.Contains("N\'famero de prazas do garaxe: 4\par", documento)
+        Assert.DoesNotContain("Nombre del tramo", documento)
     End Sub
 
     <Fact>
