@@ -330,7 +330,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         elem.sFormula = ""
 
         elem.eTipo_elemento_de_evacuacion = Enumerados.Tipos_elementos_de_evacuacion.Porta
-        elem.sTipo_elemento_de_evacuacion = cargar_mensaxe("elementos_de_evacuacion_01", Me._idioma)
+        elem.sTipo_elemento_de_evacuacion = cargar_mensaxe("elementos_de_evacuacion_porta", Me._idioma)
         Return elem
     End Function
     Public Sub Eliminar_escaleira(ByVal e As Estructuras.Escaleira)

@@ -142,8 +142,13 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Porta & saída")
         ' The equipment panel's question mark is Galician
         Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
+        ' and a specially protected stair as such
+        Dim escaleira As New Tipos_de_datos.Estructuras.Escaleira With {.Nome_escaleira = "Escaleira B", .eProteccion_minima_proxecto = Tipos_de_datos.Enumerados.Escaleiras_Tipo_de_escaleira.Especialmente_protexida}
+        CType(Programa.Control(f, "Ctrl_Elementos_de_evacuacion"), CTE.Control_Elementos_de_evacuacion_DB_SI).Engadir_escaleira(escaleira)
         Gardar(f)
-        Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf"))
+        Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", documento)
+        Assert.Contains("Escaleira B\cell\pard\intbl Escaleira especialmente protexida\cell", documento)
     End Sub
 
     ''' <summary>
