@@ -216,6 +216,7 @@ Partial Public Class frm_LE_Agentes
         End If
 
         lista.engadirElementoLista(axente_string, axente)
+        modificado = True
     End Sub
     Private Sub cargaRtfsInfos()
 
@@ -321,7 +322,7 @@ Partial Public Class frm_LE_Agentes
         Next
     End Sub
 
-    Private Sub evento_modificado(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub evento_modificado(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lkl_Eliminar_01.LinkClicked, Lkl_eliminar_02.LinkClicked, Lkl_elimina_03.LinkClicked, Lkl_eliminar_04.LinkClicked, LinkLabel2.LinkClicked, LinkLabel4.LinkClicked, LinkLabel6.LinkClicked, LinkLabel8.LinkClicked, LinkLabel10.LinkClicked
         modificado = True
     End Sub
 

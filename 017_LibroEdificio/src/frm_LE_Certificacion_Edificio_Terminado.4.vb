@@ -30,6 +30,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente.Name, Me.Name, Control_lista_axentes_cliente.Elementos, _conexionP)
         CreaRTF(False)
         modificado = False
+        Control_lista_axentes_arquitecto.Modificado = False : Control_lista_axentes_cliente.Modificado = False
     End Sub
     ''' <summary>
     ''' Finishing saves the form and then marks it with status 2.

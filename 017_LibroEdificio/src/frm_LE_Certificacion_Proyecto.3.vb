@@ -588,6 +588,10 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         modificado = True
     End Sub
 
+    Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Agentes.Control_lista_axentes) Handles Control_lista_axentes_arquitecto.Evento_modificouse, Control_lista_axentes_cliente.Evento_modificouse
+        modificado = True
+    End Sub
+
 
     Private Sub btn_Grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Grabar.Click
         grabar_estado()

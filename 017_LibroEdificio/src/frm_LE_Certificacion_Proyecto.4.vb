@@ -30,6 +30,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         Gardar_datos_lista_axentes("Agentes_documentos_LOE", Me.Control_lista_axentes_arquitecto.Name, Me.Name, Me.Control_lista_axentes_arquitecto.Elementos, Me._conexionP)
         Gardar_datos_lista_axentes("Agentes_documentos_LOE", Me.Control_lista_axentes_cliente.Name, Me.Name, Me.Control_lista_axentes_cliente.Elementos, Me._conexionP)
         modificado = False
+        Control_lista_axentes_arquitecto.Modificado = False : Control_lista_axentes_cliente.Modificado = False
     End Sub
 
     ''' <summary>

@@ -138,6 +138,18 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_01_asistencia")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+        ' A constructor added, then removed, each closed without Grabar: kept
+        Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"), Sub(d)
+                                                         d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
+                                                         Boton(d, "Btn_aceptar")
+                                                     End Sub)
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        construtor = CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente)
+        Assert.Equal(1, construtor.Lista.Items.Count)
+        construtor.Lista.SelectedIndex = 0
+        Premer(f, "Lkl_eliminar_02")
+        f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
+        Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente).Lista.Items)
         ' In Galician each list is under its Galician heading
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
@@ -330,6 +342,17 @@ Public Class LibroEdificioTests
             Programa.Control(f, "tb_volumen_compacidad").Text = "460"
             f = principal.Volver_abrir("lb_final_obra", c(0))
             Assert.Equal("460", Programa.Control(f, "tb_volumen_compacidad").Text)
+            ' The architect removed and saved, then one added and closed without Grabar: kept
+            Dim arquitecto As Agentes.Control_lista_axentes = CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes)
+            Premer(arquitecto, "Lkl_Eliminar")
+            Boton(f, "btn_Grabar")
+            Assert.Empty(arquitecto.Elementos)
+            Con_dialogo(Sub() Premer(arquitecto, "Lkl_Engadir"), Sub(d)
+                                                                   d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
+                                                                   Boton(d, "Btn_aceptar")
+                                                               End Sub)
+            f = principal.Volver_abrir("lb_final_obra", c(0))
+            Assert.Single(CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes).Elementos)
             principal.f.m_frm_actual.Close()
         Next
         ' In Galician the finished building's window has Galician captions, its table's too, and its document the Galician title
