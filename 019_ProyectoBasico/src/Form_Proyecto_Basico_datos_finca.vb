@@ -339,10 +339,10 @@ Public Class Form_Proyecto_Basico_datos_finca
                     Dim linea_situacion_parcela As String = funciones.funciones.FixNull(oDataSetTextos.Tables(0).Rows(0).Item("situacion_parcela"))
                     ' Placeholders are written as @name!; each is replaced with the project's
                     ' address data, empty when the column is null.
-                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@direccion_parcela!", ruta_parcela)
-                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@numero_parcela!", numero_parcela)
-                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@municipio_parcela!", municipio_parcela)
-                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@provincia_parcela!", provincia_parcela)
+                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@direccion_parcela!", Global.funciones.clase_xml.pasar_texto_a_texto_xml(ruta_parcela))
+                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@numero_parcela!", Global.funciones.clase_xml.pasar_texto_a_texto_xml(numero_parcela))
+                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@municipio_parcela!", Global.funciones.clase_xml.pasar_texto_a_texto_xml(municipio_parcela))
+                    linea_situacion_parcela = Replace(linea_situacion_parcela, "@provincia_parcela!", Global.funciones.clase_xml.pasar_texto_a_texto_xml(provincia_parcela))
 
                     linea = linea + "<situacion_parcela>" + linea_situacion_parcela + "</situacion_parcela>"
 

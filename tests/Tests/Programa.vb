@@ -60,12 +60,12 @@ Friend Class Programa
     End Sub
 
     ''' <summary>A new work as the new-work window's Aceptar hands it to the main window; it stays open.</summary>
-    Public Function Novo_proxecto(ByVal nome As String, Optional ByVal provincia As String = "Lugo", Optional ByVal municipio As String = "Lugo") As String
+    Public Function Novo_proxecto(ByVal nome As String, Optional ByVal provincia As String = "Lugo", Optional ByVal municipio As String = "Lugo", Optional ByVal direccion As String = "Rúa Nova") As String
         Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
         Dim tipo As Form = CType(GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Form)
         Control(tipo, "txt_nome_proxecto").Text = nome
         Control(tipo, "TextBox2").Text = "Vivenda unifamiliar"
-        Control(tipo, "TextBox3").Text = "Rúa Nova"
+        Control(tipo, "TextBox3").Text = direccion
         Control(tipo, "TextBox4").Text = "3"
         Control(tipo, "lbl_provincia").Text = provincia
         Control(tipo, "lbl_valor_municipio").Text = municipio

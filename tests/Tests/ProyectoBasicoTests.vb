@@ -144,7 +144,7 @@ Public Class ProyectoBasicoTests
 
     <Fact>
     Public Sub Os_datos_da_parcela_do_estudo_previo_van_ao_seu_documento()
-        principal.Novo_proxecto("Obra da parcela")
+        principal.Novo_proxecto("Obra da parcela", direccion:="Rúa do Sol & Lúa <3>")
         Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel13")
         Caixa(f, "tb_superficie_parcela").Text = "620"
         Caixa(f, "tb_linde_S").Text = "Rego do Muíño"
@@ -163,7 +163,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("620", Caixa(f, "tb_superficie_parcela").Text)
         Assert.Equal("Rego do Muíño", Caixa(f, "tb_linde_S").Text)
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_datos_finca")
-        Assert.Contains("R\'faa Nova 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("R\'faa do Sol & L\'faa <3> 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("620 m2", documento)
         Assert.Contains("Rego do Mu\'ed\'f1o", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("NORTE:Horta & muro", documento)
@@ -173,7 +173,7 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?is)Topograf\\'eda:.*Pendente suave cara ao r\\'edo.*Orientaci\\'f3n:.*Fachada principal ao mediod\\'eda", documento)
         Assert.DoesNotContain("des_topografica", documento)
         Assert.DoesNotContain("des_orientacion", documento)
-        Assert.Contains("Situaci\'f3n: R\'faa Nova 3", documento, StringComparison.OrdinalIgnoreCase)
+        Assert.Contains("Situaci\'f3n: R\'faa do Sol", documento, StringComparison.OrdinalIgnoreCase)
         Assert.Contains("Superficie: 620 m2", documento)
         Assert.InRange(documento.IndexOf("\b Datos de la parcela o solar"), 0, documento.IndexOf("Situaci\'f3n: R", StringComparison.OrdinalIgnoreCase))
         ' With the topography emptied, its label is not printed; the orientation keeps its own; Visualizar shows it.
@@ -193,6 +193,7 @@ Public Class ProyectoBasicoTests
         Premer(f, "btn_grabar_datos")
         documento = Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf")
         Assert.Contains("LESTE:Cami", documento)
+        Assert.Contains("R\'faa do Sol & L\'faa <3> 3, Lugo (Lugo)", documento, StringComparison.OrdinalIgnoreCase)
         Assert.DoesNotContain("Superficie:", documento)
         ' The boundaries' heading goes with them: with every boundary emptied it is not printed.
         Assert.Contains("Lindes:", documento)
