@@ -240,13 +240,13 @@ Public Class form_portada
 
         xml += "<informe>"
         xml += "<nombre_proyecto>"
-        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_nombre.Text, Chr(34), Chr(34) & Chr(34)))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_nombre.Text)
         xml += "</nombre_proyecto>"
         xml += "<arquitecto_proyecto>"
-        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_arquitecto.Text, Chr(34), Chr(34) & Chr(34)))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_arquitecto.Text)
         xml += "</arquitecto_proyecto>"
         xml += "<promotor_proyecto>"
-        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(Replace(tb_promotor.Text, Chr(34), Chr(34) & Chr(34)))
+        xml += Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_promotor.Text)
         xml += "</promotor_proyecto>"
         xml += "<fecha_proyecto>"
         xml += fecha.Value.Day.ToString & " de " & mes & " de " & fecha.Value.Year.ToString

@@ -172,4 +172,24 @@ Public Class CrearMemoriaTests
             Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
     End Sub
+    <Fact>
+    Public Sub Os_datos_da_obra_con_comiñas_imprímense_como_se_escribiron()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            ' Name and description typed in the work data window, with quotes and an apostrophe.
+            For Each dato As String() In {New String() {"MenuItemObraDatosNome", "txt_nome_proxecto", "Casa ""Lar"" & <1>"},
+                                          New String() {"MenuItemObraDatosDescripcion", "txt_descripcion_proxecto", "Reforma d'Ana ""xa"""}}
+                programa.Menu_modal(dato(0), Sub(x As Form)
+                                                 Programa.Control(x, dato(1)).Text = dato(2)
+                                                 CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick()
+                                             End Sub)
+            Next
+            CType(Programa.Control(programa.Abrir("lb_proyecto_basico", "LinkLabel12"), "btn_grabar_datos"), Button).PerformClick()
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
+            Dim texto As String = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf")
+            ' The cover prints the name's quotes once.
+            Assert.Contains("\fs28 Casa ""Lar"" & <1>\par", texto)
+            Assert.Contains("Descripci\'f3n: Reforma d\'92Ana \'94xa\'94\par", texto)
+        End Using
+    End Sub
 End Class
