@@ -227,8 +227,8 @@ Partial Public Class funciones
         Dim textoDevuelve As String
         ' Straight quotes become RTF hex escapes; PonCominhasNoFormulario maps the same
         ' escapes back.
-        textoDevuelve = Replace(texto, """", "\'94")
-        textoDevuelve = Replace(textoDevuelve, "'", "\'92")
+        textoDevuelve = Replace(texto, "'", "\'92")
+        textoDevuelve = Replace(textoDevuelve, """", "\'94")
         Return textoDevuelve
     End Function
 

@@ -187,7 +187,7 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(programa.Abrir("lb_proyecto_basico", "LinkLabel12"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
             Dim texto As String = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf")
-            ' The cover prints the name's quotes once.
+            ' The cover prints the name once quoted; the introduction the description's quotes as quotes.
             Assert.Contains("\fs28 Casa ""Lar"" & <1>\par", texto)
             Assert.Contains("Descripci\'f3n: Reforma d\'92Ana \'94xa\'94\par", texto)
         End Using
