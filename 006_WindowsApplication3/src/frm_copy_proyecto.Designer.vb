@@ -91,6 +91,7 @@ Partial Class frm_copy_proyecto
         Me.lb_nombre_origen.Size = New System.Drawing.Size(422, 22)
         Me.lb_nombre_origen.TabIndex = 0
         Me.lb_nombre_origen.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lb_nombre_origen.UseMnemonic = False
         '
         'lb_origen
         '

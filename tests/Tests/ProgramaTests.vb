@@ -457,18 +457,20 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub Un_proxecto_copiase_co_seu_cartafol_e_os_seus_datos()
-        Dim ruta As String = Novo_proxecto("Obra orixinal")
+        Dim ruta As String = Novo_proxecto("Obra orixinal & Cía")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
-        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal").Selected = True
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal & Cía").Selected = True
         ' In Galician, the copy window speaks Galician.
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim orixe As String = Nothing
+        Dim nome_orixe As Label = Nothing
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                         If TypeOf x Is WindowsApplication3.frm_copy_proyecto Then
                                             orixe = Control(x, "Groupb1").Text
+                                            nome_orixe = CType(Control(x, "lb_nombre_origen"), Label)
                                             Control(x, "lb_ruta_destino").Text = proxectos
                                             Control(x, "tb_nombre_destino").Text = "Obra copiada"
                                             CType(Control(x, "btn_aceptar"), Button).PerformClick()
@@ -486,6 +488,9 @@ Public Class ProgramaTests
         Assert.Equal("Obra copiada", BD_temporal.Ler(p, "SELECT nombre_proy FROM Datos_Proyecto").Rows(0)(0))
         Assert.True(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra copiada"))
         Assert.Equal("Proxecto orixe", orixe)
+        ' The source's name shows as typed, its "&" no mnemonic.
+        Assert.Equal("Obra orixinal & Cía", nome_orixe.Text)
+        Assert.False(nome_orixe.UseMnemonic)
     End Sub
 
     <Fact>
