@@ -81,6 +81,11 @@ Public Class Form_crear_memoria
     Private _extension As String = "_gen.rtf"
     Public Overrides Sub recargar_formulario()
         recargar_idioma()
+        ' Open when the language changes, the phases' lists are built again in it.
+        If Proxectos IsNot Nothing Then
+            Inicializar_proxectos()
+            If _proxecto_seleccionado > -1 Then Cargar_proxecto(_proxecto_seleccionado)
+        End If
     End Sub
 
     Private Sub recargar_idioma()

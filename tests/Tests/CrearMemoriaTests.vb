@@ -166,7 +166,17 @@ Public Class CrearMemoriaTests
             Assert.Equal("Libro del edificio", Programa.Control(composicion, "lbl_titulo_seccion").Text)
             ' Its LOE acts are listed under their titles, in Galician in Galician.
             Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            ' The report's composition, open when the language changes, lists the sections as it lists them opened anew.
+            Dim seccions_de As Func(Of Form, String()) = Function(x As Form)
+                                                              CType(Programa.Control(x, "quavirix_proxecto_basico"), RadioButton).Checked = True
+                                                              Return CType(Programa.Control(x, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                                                          End Function
+            Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
+            Dim en_espanol As String() = seccions_de(memoria)
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+            Assert.Equal(seccions_de(programa.Volver_abrir("lb_composicion_memorias", "Lkl_memoria")), tras_cambio)
+            Assert.NotEqual(en_espanol, tras_cambio)
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
             CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
             Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
