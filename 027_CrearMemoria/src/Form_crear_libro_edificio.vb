@@ -51,6 +51,11 @@ Partial Public Class Form_crear_libro_edificio
     Public Overrides Sub recargar_formulario()
         'controlamos el dato Id_Idioma y ponemos los controles en el idioma adecuado
         recargar_idioma()
+        ' Open when the language changes, its lists are built again in it.
+        If Proxectos(0).lista_seccions IsNot Nothing Then
+            Inicializar_proxectos()
+            Cargar_proxecto(0)
+        End If
     End Sub
     Private Sub recargar_idioma()
         'Los mensajes

@@ -180,6 +180,10 @@ Public Class CrearMemoriaTests
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
             CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
             Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            ' Open when the language changes back, it lists them in Spanish again.
+            programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
+            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
     End Sub
     <Fact>
