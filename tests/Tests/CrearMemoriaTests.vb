@@ -166,10 +166,44 @@ Public Class CrearMemoriaTests
             Assert.Equal("Libro del edificio", Programa.Control(composicion, "lbl_titulo_seccion").Text)
             ' Its LOE acts are listed under their titles, in Galician in Galician.
             Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            ' The report's composition, open when the language changes, lists the sections as it lists them opened anew.
+            Dim seccions_de As Func(Of Form, String()) = Function(x As Form)
+                                                              CType(Programa.Control(x, "quavirix_proxecto_basico"), RadioButton).Checked = True
+                                                              Return CType(Programa.Control(x, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                                                          End Function
+            Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
+            Dim en_espanol As String() = seccions_de(memoria)
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+            Assert.Equal(seccions_de(programa.Volver_abrir("lb_composicion_memorias", "Lkl_memoria")), tras_cambio)
+            Assert.NotEqual(en_espanol, tras_cambio)
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
             CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
             Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            ' Open when the language changes back, it lists them in Spanish again.
+            programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
+            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub Os_datos_da_obra_con_comiñas_imprímense_como_se_escribiron()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            ' Name and description typed in the work data window, with quotes and an apostrophe.
+            For Each dato As String() In {New String() {"MenuItemObraDatosNome", "txt_nome_proxecto", "Casa ""Lar"" & <1>"},
+                                          New String() {"MenuItemObraDatosDescripcion", "txt_descripcion_proxecto", "Reforma d'Ana ""xa"""}}
+                programa.Menu_modal(dato(0), Sub(x As Form)
+                                                 Programa.Control(x, dato(1)).Text = dato(2)
+                                                 CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick()
+                                             End Sub)
+            Next
+            CType(Programa.Control(programa.Abrir("lb_proyecto_basico", "LinkLabel12"), "btn_grabar_datos"), Button).PerformClick()
+            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
+            Dim texto As String = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf")
+            ' The cover prints the name once quoted; the introduction the description's quotes as quotes.
+            Assert.Contains("\fs28 Casa ""Lar"" & <1>\par", texto)
+            Assert.Contains("Descripci\'f3n: Reforma d\'92Ana \'94xa\'94\par", texto)
         End Using
     End Sub
 End Class
