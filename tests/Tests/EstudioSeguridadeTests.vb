@@ -99,6 +99,8 @@ Public Class EstudioSeguridadeTests
         ' The special-risk works' list is captioned as such, not as the avoidable risks' list above it.
         Assert.Equal("Traballos con riscos especiais", Programa.Control(f, "Label53").Text)
         Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
+        ' Over 30 days (the 120 typed) and over 20 workers at once: the warning tells it so.
+        Assert.Equal({"Máis de 30 días de traballo e máis de 20 traballadores á vez: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() Programa.Control(f, "TextBox7").Text = "25"))
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
