@@ -471,9 +471,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             num_iva_double = CDbl(TextBox4.Text) / 100
             ' Contract budget = PEM × (1 + TextBox2% + TextBox3%) × (1 + VAT%). With 100000, 13, 6
             ' and 21 this gives 100000 × 1.19 × 1.21 = 143990. The result goes to TextBox9
-            ' unrounded.
+            ' rounded to cents, as the other amounts.
             pec_double = pem_double + (pem_double * num_bi_double) + (pem_double * num_gg_double) + ((pem_double * (1 + num_bi_double + num_gg_double)) * num_iva_double)
-            TextBox9.Text = pec_double.ToString()
+            TextBox9.Text = Math.Round(pec_double, 2).ToString()
             ' The message shows again on every edit while the total stays above this limit. flag1
             ' keeps whether it is exceeded.
             If pec_double > 450759.08 Then

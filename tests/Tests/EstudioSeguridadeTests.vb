@@ -101,12 +101,18 @@ Public Class EstudioSeguridadeTests
         Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
         ' Over 30 days (the 120 typed) and over 20 workers at once: the warning tells it so.
         Assert.Equal({"Máis de 30 días de traballo e máis de 20 traballadores á vez: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() Programa.Control(f, "TextBox7").Text = "25"))
+        ' The contract budget is in euros and cents, as the other amounts.
+        For Each caixa As String() In {New String() {"TextBox1", "123456,78"}, New String() {"TextBox2", "13"}, New String() {"TextBox3", "6"}, New String() {"TextBox4", "21"}}
+            Programa.Control(f, caixa(0)).Text = caixa(1)
+        Next
+        Assert.Equal("177765,42", Programa.Control(f, "TextBox9").Text)
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotContain("das fases marcadas", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         ' A typed "&" or "<" reaches the document.
         Assert.Contains("Souto & Pena <SL>\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        Assert.Contains("(PEC): 177765,42 \'80\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
