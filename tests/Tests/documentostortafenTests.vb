@@ -253,6 +253,10 @@ Public Class documentostortafenTests
         Assert.Contains("Total honorarios: 2000,5\par", documento)
         Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
+        ' A VAT rate typed stays when the language changes with the window open.
+        Escribir(f, "tb_iva", "21")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("21", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_4"), "tb_iva").Text)
     End Sub
 
     <Fact>
