@@ -474,13 +474,14 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             If fases(f) Then contador_total = contador_total + 1
         Next
 
-        ' Slots 0 to 5 are kept, one slot follows for each checked phase in checkbox order, and
-        ' Panel14 goes last. With phases 1 and 3 checked: paneles(6) = fases_paneles(0),
-        ' paneles(7) = fases_paneles(2), paneles(8) = Panel14, and there are 9 progress steps.
+        ' Slots 0 to 5 are kept, one slot follows for each checked phase in checkbox order, then
+        ' the whole work's page (Panel13), and Panel14 goes last. With phases 1 and 3 checked:
+        ' paneles(6) = fases_paneles(0), paneles(7) = fases_paneles(2), paneles(8) = Panel13,
+        ' paneles(9) = Panel14, and there are 10 progress steps.
         ' ReDim Preserve also shrinks the array when phases are unchecked.
-        ReDim Preserve paneles(5 + contador_total + 1)
+        ReDim Preserve paneles(5 + contador_total + 2)
 
-        progressCaracteristicas.PasosTotales = 6 + contador_total + 1
+        progressCaracteristicas.PasosTotales = 6 + contador_total + 2
 
 
         For f = 0 To fases.Length - 1
@@ -491,7 +492,8 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         Next
 
 
-        paneles(5 + contador_total + 1) = Panel14
+        paneles(5 + contador_total + 1) = Panel13
+        paneles(5 + contador_total + 2) = Panel14
 
     End Sub
 

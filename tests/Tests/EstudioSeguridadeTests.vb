@@ -47,6 +47,14 @@ Public Class EstudioSeguridadeTests
         For Each m As String() In marcas
             Item(f, m).Checked = True
         Next
+        ' Walking the pages with "Siguiente" reaches the whole work's page (risks, measures and equipment of all the work).
+        Dim seguinte As LinkLabel = CType(Programa.Control(f, "Lkl_seguinte"), LinkLabel)
+        Dim paxinas As New List(Of String)
+        Do While seguinte.Visible
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
+            paxinas.Add(Enumerable.Range(0, 15).Select(Function(n) Programa.Control(f, "Panel" & n)).Where(Function(c) c.Visible).OrderBy(Function(c) c.Parent.Controls.GetChildIndex(c)).First().Name)
+        Loop
+        Assert.Equal({"Panel1", "Panel2", "Panel3", "Panel4", "Panel5", "Panel7", "Panel8", "Panel13", "Panel14"}, paxinas)
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
