@@ -75,6 +75,8 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Promotor: Ana Souto & Fillos <SL>\par", documento)
         ' With no architect in the work, the architect's label is not printed.
         Assert.DoesNotContain("Arquitecto:", documento)
+        ' Nor is the approximate number of working days, left empty.
+        Assert.DoesNotContain("jornadas:", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
         Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
@@ -116,11 +118,13 @@ Public Class EstudioSeguridadeTests
         Assert.Equal("177765,42", Programa.Control(f, "TextBox9").Text)
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
+        Programa.Control(f, "TextBox12").Text = "400"
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotContain("das fases marcadas", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         ' A typed "&" or "<" reaches the document.
         Assert.Contains("Souto & Pena <SL>\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         Assert.Contains("(PEC): 177765,42 \'80\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        Assert.Contains("N\'famero aproximado de xornadas: 400\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
