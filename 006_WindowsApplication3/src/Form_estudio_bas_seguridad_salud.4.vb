@@ -474,10 +474,10 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             If fases(f) Then contador_total = contador_total + 1
         Next
 
-        ' Slots 0 to 5 are kept, one slot follows for each checked phase in checkbox order, then
-        ' the whole work's page (Panel13), and Panel14 goes last. With phases 1 and 3 checked:
-        ' paneles(6) = fases_paneles(0), paneles(7) = fases_paneles(2), paneles(8) = Panel13,
-        ' paneles(9) = Panel14, and there are 10 progress steps.
+        ' Slots 0 to 5 are kept, the whole work's page (Panel13) follows them as the assisted mode
+        ' chains it, then one slot for each checked phase in checkbox order, and Panel14 goes last.
+        ' With phases 1 and 3 checked: paneles(6) = Panel13, paneles(7) = fases_paneles(0),
+        ' paneles(8) = fases_paneles(2), paneles(9) = Panel14, and there are 10 progress steps.
         ' ReDim Preserve also shrinks the array when phases are unchecked.
         ReDim Preserve paneles(5 + contador_total + 2)
 
@@ -487,12 +487,12 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         For f = 0 To fases.Length - 1
             If fases(f) Then
                 contador = contador + 1
-                paneles(5 + contador) = fases_paneles(f)
+                paneles(6 + contador) = fases_paneles(f)
             End If
         Next
 
 
-        paneles(5 + contador_total + 1) = Panel13
+        paneles(6) = Panel13
         paneles(5 + contador_total + 2) = Panel14
 
     End Sub

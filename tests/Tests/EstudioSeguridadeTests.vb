@@ -54,7 +54,7 @@ Public Class EstudioSeguridadeTests
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
             paxinas.Add(Enumerable.Range(0, 15).Select(Function(n) Programa.Control(f, "Panel" & n)).Where(Function(c) c.Visible).OrderBy(Function(c) c.Parent.Controls.GetChildIndex(c)).First().Name)
         Loop
-        Assert.Equal({"Panel1", "Panel2", "Panel3", "Panel4", "Panel5", "Panel7", "Panel8", "Panel13", "Panel14"}, paxinas)
+        Assert.Equal({"Panel1", "Panel2", "Panel3", "Panel4", "Panel5", "Panel13", "Panel7", "Panel8", "Panel14"}, paxinas)
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
