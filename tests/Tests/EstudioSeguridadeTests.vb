@@ -47,6 +47,14 @@ Public Class EstudioSeguridadeTests
         For Each m As String() In marcas
             Item(f, m).Checked = True
         Next
+        ' Walking the pages with "Siguiente" reaches the whole work's page (risks, measures and equipment of all the work).
+        Dim seguinte As LinkLabel = CType(Programa.Control(f, "Lkl_seguinte"), LinkLabel)
+        Dim paxinas As New List(Of String)
+        Do While seguinte.Visible
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
+            paxinas.Add(Enumerable.Range(0, 15).Select(Function(n) Programa.Control(f, "Panel" & n)).Where(Function(c) c.Visible).OrderBy(Function(c) c.Parent.Controls.GetChildIndex(c)).First().Name)
+        Loop
+        Assert.Equal({"Panel1", "Panel2", "Panel3", "Panel4", "Panel5", "Panel13", "Panel7", "Panel8", "Panel14"}, paxinas)
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
@@ -67,6 +75,8 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Promotor: Ana Souto & Fillos <SL>\par", documento)
         ' With no architect in the work, the architect's label is not printed.
         Assert.DoesNotContain("Arquitecto:", documento)
+        ' Nor is the approximate number of working days, left empty.
+        Assert.DoesNotContain("jornadas:", documento)
         Assert.Contains("Plazo de ejecuci\'f3n previsto: 120 d\'edas\par", documento)
         Assert.Contains("Duraci\'f3n de la obra: 120 d\'edas\par", documento)
         Assert.Contains("simult\'e1neamente: 6\par", documento)
@@ -99,12 +109,22 @@ Public Class EstudioSeguridadeTests
         ' The special-risk works' list is captioned as such, not as the avoidable risks' list above it.
         Assert.Equal("Traballos con riscos especiais", Programa.Control(f, "Label53").Text)
         Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
+        ' Over 30 days (the 120 typed) and over 20 workers at once: the warning tells it so.
+        Assert.Equal({"Máis de 30 días de traballo e máis de 20 traballadores á vez: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() Programa.Control(f, "TextBox7").Text = "25"))
+        ' The contract budget is in euros and cents, as the other amounts.
+        For Each caixa As String() In {New String() {"TextBox1", "123456,78"}, New String() {"TextBox2", "13"}, New String() {"TextBox3", "6"}, New String() {"TextBox4", "21"}}
+            Programa.Control(f, caixa(0)).Text = caixa(1)
+        Next
+        Assert.Equal("177765,42", Programa.Control(f, "TextBox9").Text)
         ' With no phase's item ticked, the phases' risks heading is not printed.
         CType(Programa.Control(f, "CheckBox2"), CheckBox).Checked = False
+        Programa.Control(f, "TextBox12").Text = "400"
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotContain("das fases marcadas", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         ' A typed "&" or "<" reaches the document.
         Assert.Contains("Souto & Pena <SL>\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        Assert.Contains("(PEC): 177765,42 \'80\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        Assert.Contains("N\'famero aproximado de xornadas: 400\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
