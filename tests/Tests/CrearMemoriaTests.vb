@@ -119,6 +119,8 @@ Public Class CrearMemoriaTests
             ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
             BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            ' Open when the language changes, it ticks no plan saved only in Spanish, so Crear merges no Spanish file.
+            Assert.DoesNotContain(CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_indice_planos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)(), Function(i) i.Checked)
             CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_planos")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
