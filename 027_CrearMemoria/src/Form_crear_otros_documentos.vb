@@ -78,6 +78,11 @@ Public Class Form_crear_otros_documentos
 
 
     Public Overrides Sub recargar_formulario()
+        ' Open when the language changes, its list is built again in it.
+        If Proxectos(0).lista_seccions IsNot Nothing Then
+            lst_documentos_seccion.Items.Clear()
+            Form_crear_otros_documentos_Load(Me, EventArgs.Empty)
+        End If
     End Sub
 
 

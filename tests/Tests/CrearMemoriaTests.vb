@@ -132,6 +132,9 @@ Public Class CrearMemoriaTests
             End Using
             Compor(programa, "Lkl_otros_doc")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
+            ' Open when the language changes back, it lists the documents in Spanish again.
+            programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_otros_documentos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
     End Sub
 
