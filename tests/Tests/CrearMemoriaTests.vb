@@ -180,6 +180,8 @@ Public Class CrearMemoriaTests
             Dim en_espanol As String() = seccions_de(memoria)
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+            ' Its phase's title as well.
+            Assert.Equal("Proxecto básico", Programa.Control(memoria, "lb_titulo_proxecto").Text)
             Assert.Equal(seccions_de(programa.Volver_abrir("lb_composicion_memorias", "Lkl_memoria")), tras_cambio)
             Assert.NotEqual(en_espanol, tras_cambio)
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
