@@ -119,6 +119,8 @@ Public Class CrearMemoriaTests
             ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
             BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            ' Open when the language changes, it ticks no plan saved only in Spanish, so Crear merges no Spanish file.
+            Assert.DoesNotContain(CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_indice_planos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)(), Function(i) i.Checked)
             CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_planos")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
@@ -130,6 +132,9 @@ Public Class CrearMemoriaTests
             End Using
             Compor(programa, "Lkl_otros_doc")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
+            ' Open when the language changes back, it lists the documents in Spanish again.
+            programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_otros_documentos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
     End Sub
 
@@ -175,6 +180,8 @@ Public Class CrearMemoriaTests
             Dim en_espanol As String() = seccions_de(memoria)
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+            ' Its phase's title as well.
+            Assert.Equal("Proxecto básico", Programa.Control(memoria, "lb_titulo_proxecto").Text)
             Assert.Equal(seccions_de(programa.Volver_abrir("lb_composicion_memorias", "Lkl_memoria")), tras_cambio)
             Assert.NotEqual(en_espanol, tras_cambio)
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
