@@ -555,7 +555,7 @@ Public Class frm_instal_teleco
             error_txt = ex.Message
             ' An empty box is cleared without a message.
             If Tb_num_viviendas.Text <> "" Then
-                Idiomas.IdiomasUtilidades.mostrar_mensaxe("Numero incorrecto :" & error_txt, MsgBoxStyle.Exclamation, False)
+                mostrar_mensaje(43, True, MsgBoxStyle.Exclamation, "")
             End If
             Tb_num_viviendas.Text = ""
         End Try

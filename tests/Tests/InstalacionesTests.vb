@@ -240,6 +240,10 @@ Public Class InstalacionesTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
         Assert.Equal("Memoria de instalacións para vivenda unifamiliar. Telecomunicacións", Programa.Control(f, "lb_titulo").Text)
+        ' A count that is no number is warned of in Galician, and the box is cleared.
+        Programa.Control(f, "Tb_num_viviendas").Text = "trinta"
+        Assert.Equal({"O valor escrito non é un número válido."}, CTE_HETests.Avisos(Sub() Perder_o_foco(Programa.Control(f, "Tb_num_viviendas"))))
+        Assert.Equal("", Programa.Control(f, "Tb_num_viviendas").Text)
     End Sub
 
     <Fact>
