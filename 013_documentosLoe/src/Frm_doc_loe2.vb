@@ -221,10 +221,9 @@ Public Class Frm_doc_loe2
     End Sub
 
     ''' <summary>
-    ''' Controls are matched by their exact full type name, so derived types are skipped. Only plain
-    ''' Panel is searched recursively, so GroupBox children are not hooked, including the radio
-    ''' buttons and tb_plazo inside panel_acta_subsanacion. The radiobutton case is deliberately
-    ''' empty.
+    ''' Controls are matched by their exact full type name, so derived types are skipped. Plain
+    ''' Panel and GroupBox are searched recursively, so the radio buttons and tb_plazo inside
+    ''' panel_acta_subsanacion are hooked too.
     ''' </summary>
     Private Sub asigna_eventos(ByVal coleccion_controles As Control.ControlCollection)
         Dim c As Integer
@@ -240,10 +239,13 @@ Public Class Frm_doc_loe2
                     oControl = coleccion_controles(c)
                     AddHandler oControl.TextChanged, AddressOf evento_tbmodificado
 
-                Case "system.windows.forms.panel"
+                Case "system.windows.forms.panel", "system.windows.forms.groupbox"
                     asigna_eventos(coleccion_controles(c).Controls)
 
                 Case "system.windows.forms.radiobutton"
+                    AddHandler CType(coleccion_controles(c), RadioButton).CheckedChanged, AddressOf evento_ckmodificado
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles(c), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
 
                 Case "system.windows.forms.checkedlistbox"
                     Dim oControl As CheckedListBox

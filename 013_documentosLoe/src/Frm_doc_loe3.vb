@@ -200,7 +200,7 @@ Partial Public Class Frm_doc_loe3
 
     ''' <summary>
     ''' Walks the control tree and hooks change events. Matching is on the exact type name, so
-    ''' subclasses such as the custom rounded panel, and DateTimePicker or agent-list controls, get
+    ''' subclasses such as the custom rounded panel, and agent-list controls, get
     ''' no handler here. The agent lists report changes through Evento_modificouse instead.
     ''' </summary>
     Private Sub asigna_eventos(ByVal coleccion_controles As Control.ControlCollection)
@@ -216,6 +216,8 @@ Partial Public Class Frm_doc_loe3
                     asigna_eventos(coleccion_controles.Item(k).Controls)
                 ' Radio buttons are matched but get no handler.
                 Case "system.windows.forms.radiobutton"
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles.Item(k), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
                 Case "system.windows.forms.checkedlistbox"
                     AddHandler CType(coleccion_controles.Item(k), CheckedListBox).SelectedValueChanged, AddressOf ck_ListBox_modificado
             End Select

@@ -237,9 +237,8 @@ Partial Public Class Frm_doc_loe4
         Dim nom As String
 
 
-        ' Only Panel is searched recursively, and only by exact type name. Controls inside a
-        ' GroupBox or a derived panel type are not reached, so changes to the radio buttons and
-        ' tb_plazo do not set modificado here. The agent lists report their changes through
+        ' Only Panel and GroupBox are searched recursively, and only by exact type name. Controls
+        ' inside a derived panel type are not reached. The agent lists report their changes through
         ' Evento_modificouse instead.
         For i = 0 To coleccion_controles.Count - 1
             nom = LCase(coleccion_controles.Item(i).GetType.ToString)
@@ -251,11 +250,13 @@ Partial Public Class Frm_doc_loe4
                     txt = coleccion_controles.Item(i)
                     AddHandler txt.TextChanged, AddressOf evento_tbmodificado
                 Else
-                    If nom = "system.windows.forms.panel" Then
+                    If nom = "system.windows.forms.panel" Or nom = "system.windows.forms.groupbox" Then
                         asigna_eventos(coleccion_controles.Item(i).Controls)
                     Else
-                        ' Radio buttons are matched here but get no handler.
                         If nom = "system.windows.forms.radiobutton" Then
+                            AddHandler CType(coleccion_controles.Item(i), RadioButton).CheckedChanged, AddressOf evento_ckmodificado
+                        ElseIf nom = "system.windows.forms.datetimepicker" Then
+                            AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
                         Else
                             If nom = "system.windows.forms.checkedlistbox" Then
                                 cklistbox = coleccion_controles.Item(i)

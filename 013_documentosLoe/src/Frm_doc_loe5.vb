@@ -201,6 +201,8 @@ Public Class Frm_doc_loe5
                 Case "system.windows.forms.panel"
                     asigna_eventos(coleccion_controles.Item(i).Controls)
                 Case "system.windows.forms.radiobutton"
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
                 Case "system.windows.forms.checkedlistbox"
                     Dim lista As CheckedListBox = DirectCast(coleccion_controles.Item(i), CheckedListBox)
                     AddHandler lista.SelectedValueChanged, AddressOf ck_ListBox_modificado

@@ -215,9 +215,10 @@ Partial Public Class Frm_doc_loe6
                     AddHandler tb.TextChanged, AddressOf evento_tbmodificado
                 Case "system.windows.forms.panel"
                     asigna_eventos(coleccion_controles.Item(k).Controls)
-                ' Radio buttons are matched but get no handler, so changing the rejection reason
-                ' alone does not set modificado.
                 Case "gui.forms.winradiobutton", "system.windows.forms.radiobutton"
+                    AddHandler CType(coleccion_controles.Item(k), RadioButton).CheckedChanged, AddressOf evento_ckmodificado
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles.Item(k), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
 
                 Case "system.windows.forms.checkedlistbox"
                     cklb = coleccion_controles.Item(k)

@@ -111,8 +111,7 @@ Partial Public Class Frm_doc_loe7
         'Repetiremos  desde 0 hasta el númer de elementos
         For i = 0 To coleccion_controles.Count - 1
             ' Matching is on the exact lower-cased type name. Subclasses such as
-            ' controles.PanelRedondeado are not recursed into, and DateTimePicker and the agent
-            ' lists are not hooked here, so changing only the date leaves modificado as it was.
+            ' controles.PanelRedondeado are not recursed into, and the agent lists are not hooked here.
             cadena = LCase(coleccion_controles(i).GetType().ToString)
 
             If cadena = "gui.forms.wincheckbox" Or cadena = "system.windows.forms.checkbox" Then
@@ -128,6 +127,8 @@ Partial Public Class Frm_doc_loe7
                 asigna_eventos(coleccion_controles(i).Controls)
             ElseIf cadena = "gui.forms.winradiobutton" Or cadena = "system.windows.forms.radiobutton" Then
                 'Radiobuttons no hay que trat
+            ElseIf cadena = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf Me.evento_ckmodificado
             ElseIf cadena = "system.windows.forms.checkedlistbox" Then
                 CBL = coleccion_controles(i)
                 'Le asignamos su evento al que malda a ck_ListBox_modificado()

@@ -153,6 +153,8 @@ Public Class Frm_doc_loe8
                     asigna_eventos(coleccion_controles.Item(i).Controls)
                 ' Radio buttons are matched but get no handler.
                 Case "gui.forms.winradiobutton", "system.windows.forms.radiobutton"
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf Me.evento_ckmodificado
 
                 Case "system.windows.forms.checkedlistbox"
                     clb = coleccion_controles.Item(i)

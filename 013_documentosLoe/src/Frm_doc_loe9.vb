@@ -182,6 +182,8 @@ Public Class Frm_doc_loe9
                 asigna_eventos(coleccion_controles.Item(contador).Controls)
             ElseIf StrComp(tipo, "gui.forms.winradiobutton") = 0 OrElse _
              StrComp(tipo, "system.windows.forms.radiobutton") = 0 Then
+            ElseIf StrComp(tipo, "system.windows.forms.datetimepicker") = 0 Then
+                AddHandler CType(coleccion_controles.Item(contador), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf StrComp(tipo, "system.windows.forms.checkedlistbox") = 0 Then
                 Dim vble As Windows.Forms.CheckedListBox = CType(coleccion_controles.Item(contador), Windows.Forms.CheckedListBox)
                 AddHandler vble.SelectedValueChanged, AddressOf ck_ListBox_modificado

@@ -99,6 +99,15 @@ Public Class documentosLoeTests
         principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Assert.Equal("L-3/2025", BD_temporal.Ler(principal.P(), "SELECT licencia_obra FROM doc_loe6").Rows(0)(0))
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 51 AND ESTADO = 1").Rows.Count)
+        ' A radio choice, act 2's deadline (in its group box) and a date, each changed alone, are saved on closing too.
+        Dim recepcion As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel10")
+        CType(Programa.Control(recepcion, "rb_promotor_declara2"), RadioButton).Checked = True
+        recepcion = principal.Volver_abrir("lb_documentacion", "LinkLabel10")
+        Assert.True(CType(Programa.Control(recepcion, "rb_promotor_declara2"), RadioButton).Checked)
+        Programa.Control(recepcion, "tb_plazo").Text = "3 meses"
+        Assert.Equal("3 meses", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "tb_plazo").Text)
+        CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel3"), "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 6, 5)
+        Assert.Equal(New Date(2025, 6, 5), CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel3"), "DateTimePicker1"), DateTimePicker).Value.Date)
         ' After Grabar, an agent removed from a list in the same window is removed when it is closed without Grabar again.
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Antia', 'Castro')")
         Dim actas As New Dictionary(Of String, String) From {{"LinkLabel10", "Control_lista_axentes_cliente"}, {"LinkLabel9", "Control_lista_axentes_cliente"}, {"LinkLabel8", "Control_lista_axentes_cliente"},
