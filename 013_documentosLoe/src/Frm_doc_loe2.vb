@@ -437,7 +437,7 @@ Public Class Frm_doc_loe2
             Next
         End If
         linea_xml += "</nombre_constructor>"
-        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        Dim meses() As String = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, Me.meses)
         ' Month - 1 maps months 1..12 onto meses(0..11). For example, day 7 of month 3 gives "7 de
         ' Marzo de" plus the year.
         linea_xml += "<fecha_firma>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma>"

@@ -415,7 +415,7 @@ Partial Public Class Frm_doc_loe3
         End If
         lista += "</promotor>"
 
-        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        Dim meses() As String = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, Me.meses)
         ' fecha_lugar uses DateTimePicker1. meses is zero-based, so month 3 gives meses(2) =
         ' "Marzo", for example "5 de Marzo de" followed by the year.
         lista += "<fecha_lugar>" + funciones.clase_xml.pasar_texto_a_texto_xml(oData_set_general.Tables(0).Rows(0).Item("municipio").ToString) + _

@@ -516,7 +516,7 @@ Partial Public Class Frm_doc_loe4
         xml += "</nombre_promotor>"
 
 
-        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        Dim meses() As String = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, Me.meses)
         'fecha firma,licencia, fecha final,  
         xml += "<fecha_firma>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_firma>"
         ' Here municipio is read straight from the dataset, without the PonCominhasNoFormulario

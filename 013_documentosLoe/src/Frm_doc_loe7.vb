@@ -278,7 +278,7 @@ Partial Public Class Frm_doc_loe7
         End If
         texto_xml = texto_xml + "</promotor>"
 
-        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        Dim meses() As String = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, Me.meses)
         ' Month is 1 to 12 and meses is indexed 0 to 11, hence the - 1. Day 5 of month 3 becomes
         ' "5 de Marzo de " followed by the year.
         texto_xml = texto_xml + "<fecha_final>" + Me.DateTimePicker1.Value.Day.ToString + " de " + meses(Me.DateTimePicker1.Value.Month - 1) + " de " + Me.DateTimePicker1.Value.Year.ToString + "</fecha_final>"

@@ -183,5 +183,11 @@ Public Class documentosLoeTests
             CType(Programa.Control(principal.Volver_abrir("lb_documentacion", acta(0)), "btn_grabar"), Button).PerformClick()
             Assert.Contains("Lugar e data: Lugo, a " & Date.Today.Day & " de " & {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xu\'f1o", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}(Date.Today.Month - 1) & " de " & Date.Today.Year & "\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & acta(1) & "_gal_gen.rtf")))
         Next
+        ' Back in Spanish with the act still open, its Spanish document has Spanish months.
+        Dim liquidacion As Form = principal.f.m_frm_actual
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        CType(Programa.Control(liquidacion, "DateTimePicker1"), DateTimePicker).Value = New Date(2025, 7, 9)
+        CType(Programa.Control(liquidacion, "btn_grabar"), Button).PerformClick()
+        Assert.Contains("Lugar y fecha: Lugo, a 9 de Julio de 2025", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe8_esp_gen.rtf")))
     End Sub
 End Class
