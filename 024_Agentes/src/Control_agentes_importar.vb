@@ -48,6 +48,7 @@ Public Class Control_agentes_importar
             Return _idioma
         End Get
         Set(ByVal valor As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = valor
             Cargar_idioma(valor)
         End Set
     End Property
@@ -168,7 +169,7 @@ Public Class Control_agentes_importar
         ' For example, with a limit of 1, ticking a second agent makes the count 2, which is over
         ' 1, so that box is unticked again.
         If Me._num_axentes_seleccionados > Me.Numero_de_axentes_a_seleccionar Then
-            Dim n As String = "No se puede seleccionar más de " & Me.Numero_de_axentes_a_seleccionar & " agente"
+            Dim n As String = String.Format(Idiomas.IdiomasUtilidades.cargar_mensaxe("axentes_aviso_06", _idioma), Me.Numero_de_axentes_a_seleccionar)
             Idiomas.IdiomasUtilidades.mostrar_mensaxe(n, MsgBoxStyle.Information, False)
 
             l.Ckb_01.Checked = False

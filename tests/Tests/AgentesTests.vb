@@ -273,6 +273,41 @@ Public Class AgentesTests
         Return amosados
     End Function
 
+    <Fact>
+    Public Sub O_dialogo_de_engadir_axentes_avisa_do_limite_en_galego()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra do limite")
+            For Each nome As String In {"Uxía", "Brais"}
+                BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", nome, True)
+            Next
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            ' The certificate's client list takes one agent: ticking a second one in its Engadir dialog warns, in Galician.
+            Dim aviso As String = Nothing
+            Dim marcadas As Boolean = False
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                If TypeOf x Is Idiomas.Form_mensaxe Then
+                                                    aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
+                                                    x.Close()
+                                                ElseIf TypeOf x Is Agentes.Form_engadir_axentes_proxecto AndAlso Not marcadas Then
+                                                    marcadas = True
+                                                    x.BeginInvoke(New Action(Sub()
+                                                                                 For Each c As CheckBox In x.Controls.Find("Ckb_01", True)
+                                                                                     c.Checked = True
+                                                                                 Next
+                                                                                 x.Close()
+                                                                             End Sub))
+                                                End If
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                BD_temporal.Premer(Programa.Control(principal.Abrir("lb_documentacion", "LinkLb_doc_7"), "Control_lista_axentes_cliente"), "Lkl_Engadir")
+            End Using
+            Assert.Equal("Non se pode seleccionar máis de 1 axente", aviso)
+        End Using
+    End Sub
+
     Private Shared Sub Premer_boton(ByVal f As Form, ByVal nome As String)
         CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
     End Sub
