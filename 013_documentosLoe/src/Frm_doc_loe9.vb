@@ -182,6 +182,8 @@ Public Class Frm_doc_loe9
                 asigna_eventos(coleccion_controles.Item(contador).Controls)
             ElseIf StrComp(tipo, "gui.forms.winradiobutton") = 0 OrElse _
              StrComp(tipo, "system.windows.forms.radiobutton") = 0 Then
+            ElseIf StrComp(tipo, "system.windows.forms.datetimepicker") = 0 Then
+                AddHandler CType(coleccion_controles.Item(contador), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf StrComp(tipo, "system.windows.forms.checkedlistbox") = 0 Then
                 Dim vble As Windows.Forms.CheckedListBox = CType(coleccion_controles.Item(contador), Windows.Forms.CheckedListBox)
                 AddHandler vble.SelectedValueChanged, AddressOf ck_ListBox_modificado
@@ -347,7 +349,7 @@ Public Class Frm_doc_loe9
         xml = xml + "</promotor>"
 
 
-        If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
+        Dim meses() As String = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, Me.meses)
         '-----------FECHA FINAL------------
 
         xml = xml + "<fecha_final>" + DateTimePicker1.Value.Day.ToString + " de " + meses(DateTimePicker1.Value.Month - 1) + " de " + DateTimePicker1.Value.Year.ToString + "</fecha_final>"
