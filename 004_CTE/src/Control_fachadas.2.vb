@@ -485,6 +485,7 @@ Partial Public Class Control_fachadas
 
 
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        _idioma = idioma
 
         Lkl_Engadir.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(310, idioma)
         Lkl_Eliminar.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(309, idioma)

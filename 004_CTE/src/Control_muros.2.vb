@@ -504,6 +504,7 @@ Partial Public Class Control_muros
     ''' The combo widths are recalculated after the link texts change.
     ''' </summary>
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        _idioma = idioma
         Lkl_Engadir.Text = cargar_mensaxe(310, idioma)
         Lkl_Eliminar.Text = cargar_mensaxe(309, idioma)
         Calcular_o_ancho_dos_controis_control_combo_flat()

@@ -462,8 +462,13 @@ Public Class CTE_HSTests
         ' In Galician the facades' table has Galician captions
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' and the facades' and floors' lists speak Galician: the add link, a floor's conditions
+        Assert.Equal("Engadir", Programa.Control(Programa.Control(f, "control_fachadas"), "Lkl_Engadir").Text)
+        Engadir(Programa.Control(f, "Control_solos"), "Solo")
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_gal_gen.rtf"))
+        Assert.Contains("Condici\'f3ns da soluci\'f3n construtiva do solo segundo a t\'e1boa 2.4 do DB HS 1.\cell", documento)
         Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase do contorno do edificio}\cell\pard\intbl {\b Grao de exposici\'f3n ao vento}\cell\pard\intbl {\b Grao de impermeabilidade no proxecto}\cell\pard\intbl {\b Condici\'f3ns esixidas (segundo a t\'e1boa 2.2)}", documento)
         Assert.DoesNotContain("Clase del entorno", documento)
     End Sub
