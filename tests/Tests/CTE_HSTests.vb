@@ -305,7 +305,8 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("H\'edbrida.", documento.Substring(documento.IndexOf("existen trasteros")))
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
-        ' The materials' conditions the sentence announces follow it
+        ' The materials' conditions the sentence announces follow it, as do the setbacks' ones
+        Assert.Contains("cumpla las siguientes condiciones: a) sea igual o mayor que 3 m", documento)
         Assert.Contains("cumplir\'e1n las siguientes condiciones: a) lo especificado en los apartados anteriores;", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
         Assert.Matches("\\intbl [0-9,]+\\cell\\pard\\intbl 120\\cell", documento)
