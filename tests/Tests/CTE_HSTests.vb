@@ -392,6 +392,14 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P59_02_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("norma UNE 100 171:1989 (apartado 5.1.1.3.2.3 HS4)", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
+        ' The wells' equipment and the return collector's characteristics the sentences announce follow them
+        For Each resposta As String In {"Quavirix_P15_02_Si", "Quavirix_P15_02_Si_si", "Quavirix_P32_01_Si", "Quavirix_P33_01_Si", "Quavirix_P33_01_Si_02_A"}
+            CType(Programa.Control(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf"))
+        Assert.Contains("ser\'e1n los siguientes: v\'e1lvula de pie, bomba", documento)
+        Assert.Contains("con estas caracter\'edsticas: el colector debe tener canalizaci\'f3n", documento)
         ' In Galician the appendix heading is Galician
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
