@@ -40,7 +40,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
         ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si"}
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si", "Quavirix_P18_01_Si", "Quavirix_P18_01_Si_01_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
@@ -73,6 +73,8 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
         Assert.Contains("Disponiendo un desnivel de 20 cm de altura", documento)
         Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
+        ' The ventilated air chamber's condition follows the sentence announcing it
+        Assert.Contains("cumpla la siguiente condici\'f3n: 30 > Ss/Ac > 3", documento)
         ' The constructive solutions' heading, written twice by the window, prints once
         Assert.Equal(1, documento.Split({"Condiciones de las soluciones constructivas"}, StringSplitOptions.None).Length - 1)
         ' The construction heading, written by the registers' passages and by the works' control, prints once
