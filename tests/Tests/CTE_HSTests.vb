@@ -40,7 +40,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
         ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si"}
+        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si", "Quavirix_P18_01_Si", "Quavirix_P18_01_Si_01_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
@@ -73,6 +73,8 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("El volumen de cada c\'e1mara de bombeo", documento)
         Assert.Contains("Disponiendo un desnivel de 20 cm de altura", documento)
         Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
+        ' The ventilated air chamber's condition follows the sentence announcing it
+        Assert.Contains("cumpla la siguiente condici\'f3n: 30 > Ss/Ac > 3", documento)
         ' The constructive solutions' heading, written twice by the window, prints once
         Assert.Equal(1, documento.Split({"Condiciones de las soluciones constructivas"}, StringSplitOptions.None).Length - 1)
         ' The construction heading, written by the registers' passages and by the works' control, prints once
@@ -305,6 +307,9 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("H\'edbrida.", documento.Substring(documento.IndexOf("existen trasteros")))
         ' HS2's labels print only in HS2's document
         Assert.DoesNotContain("Almac\'e9n de contenedores", documento)
+        ' The materials' conditions the sentence announces follow it, as do the setbacks' ones
+        Assert.Contains("cumpla las siguientes condiciones: a) sea igual o mayor que 3 m", documento)
+        Assert.Contains("cumplir\'e1n las siguientes condiciones: a) lo especificado en los apartados anteriores;", documento)
         Assert.Contains("\intbl Lavadoiro\cell", documento)
         Assert.Matches("\\intbl [0-9,]+\\cell\\pard\\intbl 120\\cell", documento)
         ' Each mechanical stretch's situation as the window shows it; the hybrid stretch's two sections
@@ -389,6 +394,14 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P59_02_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("norma UNE 100 171:1989 (apartado 5.1.1.3.2.3 HS4)", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
+        ' The wells' equipment and the return collector's characteristics the sentences announce follow them
+        For Each resposta As String In {"Quavirix_P15_02_Si", "Quavirix_P15_02_Si_si", "Quavirix_P32_01_Si", "Quavirix_P33_01_Si", "Quavirix_P33_01_Si_02_A"}
+            CType(Programa.Control(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf"))
+        Assert.Contains("ser\'e1n los siguientes: v\'e1lvula de pie, bomba", documento)
+        Assert.Contains("con estas caracter\'edsticas: el colector debe tener canalizaci\'f3n", documento)
         ' In Galician the appendix heading is Galician
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
@@ -462,8 +475,13 @@ Public Class CTE_HSTests
         ' In Galician the facades' table has Galician captions
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' and the facades' and floors' lists speak Galician: the add link, a floor's conditions
+        Assert.Equal("Engadir", Programa.Control(Programa.Control(f, "control_fachadas"), "Lkl_Engadir").Text)
+        Engadir(Programa.Control(f, "Control_solos"), "Solo")
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_gal_gen.rtf"))
+        Assert.Contains("Condici\'f3ns da soluci\'f3n construtiva do solo segundo a t\'e1boa 2.4 do DB HS 1.\cell", documento)
         Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase do contorno do edificio}\cell\pard\intbl {\b Grao de exposici\'f3n ao vento}\cell\pard\intbl {\b Grao de impermeabilidade no proxecto}\cell\pard\intbl {\b Condici\'f3ns esixidas (segundo a t\'e1boa 2.2)}", documento)
         Assert.DoesNotContain("Clase del entorno", documento)
     End Sub
