@@ -89,7 +89,7 @@ Partial Public Class frm_LE_InstalacionTermica
             ' The folder and item name are joined as they are, with no separator added.
             ImaxesEscaneados(ImaxesEscaneados.Length - 1).ruta = ListaImg.RutaDocumentos & ListaImg.Lista.Items(I)
             ' "\par " ends an RTF paragraph, putting each image tag on its own line.
-            stringTemporal += ImaxesEscaneados(ImaxesEscaneados.Length - 1).tag & "\par "
+            stringTemporal += Global.funciones.clase_xml.pasar_texto_a_texto_xml(ImaxesEscaneados(ImaxesEscaneados.Length - 1).tag) & "\par "
         Next
         Return stringTemporal
     End Function

@@ -186,7 +186,7 @@ Partial Public Class frm_LE_SituacionJuridica
 
             ' Each tag is written as its own RTF paragraph, and the same tags are later matched
             ' when the images are placed into the generated RTF.
-            str += ImaxesEscaneados(ImaxesEscaneados.Length - 1).tag + "\par "
+            str += Global.funciones.clase_xml.pasar_texto_a_texto_xml(ImaxesEscaneados(ImaxesEscaneados.Length - 1).tag) + "\par "
         Next
 
         Return str

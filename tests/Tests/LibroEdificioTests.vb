@@ -221,19 +221,19 @@ Public Class LibroEdificioTests
         Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
-        Engadir_documento(f, "btn_P00_02", Imaxe("licenza.png"))
+        Engadir_documento(f, "btn_P00_02", Imaxe("licenza & plano.png"))
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo"
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
-        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
-        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza.png")))
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza & plano.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza & plano.png")))
         Assert.Equal("Inscrito no rexistro da propiedade de Lugo", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text.Trim())
-        ' The document's data names both documents, whose pictures take their places in the document.
+        ' The document's data names both documents (one named with '&'), whose pictures take their places in the document.
         Dim datos As String = IO.File.ReadAllText(IO.Directory.GetFiles(principal.ruta, "LE_SituacionJuridica_*.xml", IO.SearchOption.AllDirectories).Single())
         Assert.Contains("escritura.png", datos)
-        Assert.Contains("licenza.png", datos)
+        Assert.Contains("licenza &amp; plano.png", datos)
         Dim texto As String = Documento("LE_SituacionJuridica")
         Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
@@ -264,12 +264,12 @@ Public Class LibroEdificioTests
         principal.Novo_proxecto("Libro instalacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Marcar(f, "Quavirix_P00_01_escaneado")
-        Engadir_documento(f, "btn_P00_01", Imaxe("caldeira.png"))
+        Engadir_documento(f, "btn_P00_01", Imaxe("caldeira & queimador.png"))
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
-        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira & queimador.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
         Dim texto As String = Documento("LE_InstalacionTermica")
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         ' Its own title, then each section under its heading, the picture under the first
