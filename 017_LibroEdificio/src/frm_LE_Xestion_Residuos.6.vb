@@ -87,6 +87,7 @@ Partial Public Class frm_LE_Xestion_Residuos
     End Sub
 
     Private Sub ctrl_MAM_eventoCambioCheck(ByVal ElementoMAM As Ctrl_Xestion_Residuos_Elemento_MAM)
+        modificado = True
         Select Case ElementoMAM.iNivel
             Case 1
                 ' Assign through the array element. ResiduoNiv is a Structure, so copying an entry
@@ -100,6 +101,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         End Select
     End Sub
     Private Sub ctrl_MAM_eventoCambioCantidad(ByVal ElementoMAM As Ctrl_Xestion_Residuos_Elemento_MAM)
+        modificado = True
         Select Case ElementoMAM.iNivel
             Case 1
                 ' Quantity and volume are only stored. The list is not rebuilt because the set of
@@ -110,6 +112,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         End Select
     End Sub
     Private Sub ctrl_MAM_eventoCambioVolumen(ByVal ElementoMAM As Ctrl_Xestion_Residuos_Elemento_MAM)
+        modificado = True
         Select Case ElementoMAM.iNivel
             Case 1
                 oResiduosI(CInt(ElementoMAM.Tag)).Residuo.Volumen = ElementoMAM.Volumen
@@ -265,6 +268,7 @@ Partial Public Class frm_LE_Xestion_Residuos
 
 
     Private Sub Quavirix_Aplicacion_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_Aplicacion_Si.CheckedChanged
+        modificado = True
         If Quavirix_Aplicacion_Si.Checked Then
 
             ' Without assistance, only Panel_01 is shown and the rest of the plan stays hidden.

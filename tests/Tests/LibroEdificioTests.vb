@@ -395,6 +395,11 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.True(CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_2"), "ck"), CheckBox).Checked)
         Assert.Equal("731", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_17"), "tb_Cantidad").Text)
+        ' A third waste ticked with its quantity and the window closed without Grabar: kept
+        CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "ck"), CheckBox).Checked = True
+        Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "tb_Cantidad").Text = "12"
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.Equal("12", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "tb_Cantidad").Text)
         Boton(f, "Btn_visualizar")
         texto = Documento("LE_Xestion_Residuos")
         Assert.Contains("residuos: 1500 euros", texto)
