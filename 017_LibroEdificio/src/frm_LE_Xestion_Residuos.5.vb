@@ -213,7 +213,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         oSW.Close()
 
         ' By default, one empty placeholder slot is allocated. It is filled only when a mode below
-        ' is selected.
+        ' is selected; left empty (the regulation not applying), nothing is inserted.
         ReDim buscar(0)
         ReDim Lista_controis_textos(0)
         If Quavirix_Aplicacion_Si.Checked Then
@@ -257,7 +257,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         sNomeRTFresultado = ruta_proxecto & directorio & Path.DirectorySeparatorChar & fichero
         ' This must follow gen_rtf, because it replaces the placeholders inside the "_gen.rtf"
         ' file that gen_rtf produced.
-        Insertar_textos_TXTextControl(buscar, Lista_controis_textos, sNomeRTFresultado, TextControl_08_invisible.TextControl, "_gen.rtf")
+        If Lista_controis_textos(0) IsNot Nothing Then Insertar_textos_TXTextControl(buscar, Lista_controis_textos, sNomeRTFresultado, TextControl_08_invisible.TextControl, "_gen.rtf")
         Try
             ' Any failure to move the generated RTF is ignored, and the method still completes.
             System.IO.File.Move(sAntigoFich, sNovoFich)

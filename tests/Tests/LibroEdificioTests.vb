@@ -421,6 +421,11 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
+        ' The regulation not applying, the window closed without Grabar: kept, and its document says so
+        Marcar(f, "Quavirix_Aplicacion_No")
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.True(CType(Programa.Control(f, "Quavirix_Aplicacion_No"), Object).Checked)
+        Assert.Contains("fuera del \'e1mbito de aplicaci\'f3n", Documento("LE_Xestion_Residuos"), StringComparison.OrdinalIgnoreCase)
         ' In Galician the last section's title page is Galician too
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
