@@ -79,11 +79,11 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
             Case tipo_documento_arbol.Pliego_cond_tec
                 ' The specifications keep the captions their window's language gives them (its resx).
             Case tipo_documento_arbol.Manual_Uso
-                Label62.Text = "¿De que manera desea describir el Manual de Uso?"
-                Lbl_titulo.Text = "Manual de Uso"
+                Label62.Text = If(idiomaToInt() = 1, "De que xeito desexa describir o Manual de uso?", "¿De que manera desea describir el Manual de Uso?")
+                Lbl_titulo.Text = If(idiomaToInt() = 1, "Manual de uso", "Manual de Uso")
             Case tipo_documento_arbol.Manual_mantemento
-                Label62.Text = "¿De que manera desea describir el Manual de Mantenimiento?"
-                Lbl_titulo.Text = "Manual de mantemento"
+                Label62.Text = If(idiomaToInt() = 1, "De que xeito desexa describir o Manual de mantemento?", "¿De que manera desea describir el Manual de Mantenimiento?")
+                Lbl_titulo.Text = If(idiomaToInt() = 1, "Manual de mantemento", "Manual de mantenimiento")
         End Select
     End Sub
 

@@ -446,9 +446,13 @@ Public Class LibroEdificioTests
         Assert.Contains("Revisar os canlons cada outono", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
-        Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
+        Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
+        ' In Galician the maintenance manual's title and question are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
+        Assert.Equal({"Manual de mantemento", "De que xeito desexa describir o Manual de mantemento?"}, {Programa.Control(f, "Lbl_titulo").Text, Programa.Control(f, "Label62").Text})
     End Sub
 End Class
