@@ -191,6 +191,7 @@ Partial Public Class frm_LE_Xestion_Residuos
         montar_xml()
         ' Cleared only after every save step has been called.
         modificado = False
+        Control_lista_axentes_arquitecto.Modificado = False : Control_lista_axentes_cliente.Modificado = False
     End Sub
     Private Sub grabar_estado()
         ' State 1 marks the form as saved. Btn_rematar writes state 2 instead.

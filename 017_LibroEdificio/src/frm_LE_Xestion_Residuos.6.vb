@@ -86,6 +86,10 @@ Partial Public Class frm_LE_Xestion_Residuos
         End If
     End Sub
 
+    Private Sub Control_lista_axentes_Evento_modificouse(ByVal c As Agentes.Control_lista_axentes) Handles Control_lista_axentes_arquitecto.Evento_modificouse, Control_lista_axentes_cliente.Evento_modificouse
+        modificado = True
+    End Sub
+
     Private Sub ctrl_MAM_eventoCambioCheck(ByVal ElementoMAM As Ctrl_Xestion_Residuos_Elemento_MAM)
         modificado = True
         Select Case ElementoMAM.iNivel

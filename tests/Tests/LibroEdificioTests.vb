@@ -417,6 +417,10 @@ Public Class LibroEdificioTests
         f = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Boton(f, "btn_grabar_datos")
         Assert.Contains("Estudio Souto & Rei", Documento("LE_Xestion_Residuos"))
+        ' The architect removed and the window closed without Grabar: out of the document
+        Premer(CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes), "Lkl_Eliminar")
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.DoesNotContain("Souto & Rei", Documento("LE_Xestion_Residuos"))
         ' Text-only mode lists no wastes: no table header.
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
