@@ -221,19 +221,19 @@ Public Class LibroEdificioTests
         Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
-        Engadir_documento(f, "btn_P00_02", Imaxe("licenza.png"))
+        Engadir_documento(f, "btn_P00_02", Imaxe("licenza & plano.png"))
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo"
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
-        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
-        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza.png")))
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza & plano.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza & plano.png")))
         Assert.Equal("Inscrito no rexistro da propiedade de Lugo", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text.Trim())
-        ' The document's data names both documents, whose pictures take their places in the document.
+        ' The document's data names both documents (one named with '&'), whose pictures take their places in the document.
         Dim datos As String = IO.File.ReadAllText(IO.Directory.GetFiles(principal.ruta, "LE_SituacionJuridica_*.xml", IO.SearchOption.AllDirectories).Single())
         Assert.Contains("escritura.png", datos)
-        Assert.Contains("licenza.png", datos)
+        Assert.Contains("licenza &amp; plano.png", datos)
         Dim texto As String = Documento("LE_SituacionJuridica")
         Assert.Contains("\b Libro del edificio. Situaci\'f3n jur\'eddica", texto, StringComparison.OrdinalIgnoreCase)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
@@ -264,12 +264,12 @@ Public Class LibroEdificioTests
         principal.Novo_proxecto("Libro instalacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Marcar(f, "Quavirix_P00_01_escaneado")
-        Engadir_documento(f, "btn_P00_01", Imaxe("caldeira.png"))
+        Engadir_documento(f, "btn_P00_01", Imaxe("caldeira & queimador.png"))
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_01"), Libro_Edificio.ctrl_ListaImaxen)
-        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
+        Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "caldeira & queimador.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
         Dim texto As String = Documento("LE_InstalacionTermica")
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(texto, "\\pict").Count)
         ' Its own title, then each section under its heading, the picture under the first
@@ -395,6 +395,11 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.True(CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_2"), "ck"), CheckBox).Checked)
         Assert.Equal("731", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_17"), "tb_Cantidad").Text)
+        ' A third waste ticked with its quantity and the window closed without Grabar: kept
+        CType(Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "ck"), CheckBox).Checked = True
+        Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "tb_Cantidad").Text = "12"
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.Equal("12", Programa.Control(Programa.Control(f, "ctrl_MAM_NivII_3"), "tb_Cantidad").Text)
         Boton(f, "Btn_visualizar")
         texto = Documento("LE_Xestion_Residuos")
         Assert.Contains("residuos: 1500 euros", texto)
@@ -412,10 +417,19 @@ Public Class LibroEdificioTests
         f = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Boton(f, "btn_grabar_datos")
         Assert.Contains("Estudio Souto & Rei", Documento("LE_Xestion_Residuos"))
+        ' The architect removed and the window closed without Grabar: out of the document
+        Premer(CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes), "Lkl_Eliminar")
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.DoesNotContain("Souto & Rei", Documento("LE_Xestion_Residuos"))
         ' Text-only mode lists no wastes: no table header.
         Marcar(f, "Quavirix_01_texto")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
+        ' The regulation not applying, the window closed without Grabar: kept, and its document says so
+        Marcar(f, "Quavirix_Aplicacion_No")
+        f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
+        Assert.True(CType(Programa.Control(f, "Quavirix_Aplicacion_No"), Object).Checked)
+        Assert.Contains("fuera del \'e1mbito de aplicaci\'f3n", Documento("LE_Xestion_Residuos"), StringComparison.OrdinalIgnoreCase)
         ' In Galician the last section's title page is Galician too
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
@@ -436,9 +450,13 @@ Public Class LibroEdificioTests
         Assert.Contains("Revisar os canlons cada outono", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
-        Assert.Equal("Manual de mantemento", Programa.Control(f, "Lbl_titulo").Text)
+        Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
+        ' In Galician the maintenance manual's title and question are Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
+        Assert.Equal({"Manual de mantemento", "De que xeito desexa describir o Manual de mantemento?"}, {Programa.Control(f, "Lbl_titulo").Text, Programa.Control(f, "Label62").Text})
     End Sub
 End Class
