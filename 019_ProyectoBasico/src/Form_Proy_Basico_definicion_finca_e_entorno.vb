@@ -124,11 +124,11 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
 
         consulta = "SELECT * FROM Pro_Nec_Dat_Fin"
         dt_pro_nec_dat_fin = acceso_bd2.ejecuta_consulta(consulta, error_txt)
-        Dim superficie_parcela As Double
-        ' An empty area is saved as 0. The comma is swapped for a dot because the SQL needs a dot
-        ' decimal, so 1250,5 becomes 1250.5.
+        Dim superficie_parcela As String
+        ' An empty area is saved as Null, so it comes back empty. The comma is swapped for a dot
+        ' because the SQL needs a dot decimal, so 1250,5 becomes 1250.5.
         If Me.tb_superficie_parcela.Text = "" Then
-            superficie_parcela = 0
+            superficie_parcela = "Null"
         Else
             superficie_parcela = funciones.funciones.obten_doble(Me.tb_superficie_parcela.Text)
         End If

@@ -100,7 +100,7 @@ Public Class Form_Proyecto_Basico_datos_finca
         Dim acceso As Acceso_datos.Acceso_datos
         Dim consulta As String
         Dim oDatSet As System.Data.DataSet
-        Dim superficie_parcela As Double
+        Dim superficie_parcela As String
 
         acceso = New Acceso_datos.Acceso_datos
         acceso.conexion = oConn_P
@@ -108,9 +108,9 @@ Public Class Form_Proyecto_Basico_datos_finca
 
         consulta = "SELECT * FROM Pro_Nec_Dat_Fin"
         oDatSet = acceso.ejecuta_consulta(consulta, error_txt)
-        ' An empty box is stored as 0.
+        ' An empty box is stored as Null, so it comes back empty.
         If tb_superficie_parcela.Text = "" Then
-            superficie_parcela = 0
+            superficie_parcela = "Null"
         Else
             superficie_parcela = funciones.funciones.obten_doble(tb_superficie_parcela.Text)
         End If

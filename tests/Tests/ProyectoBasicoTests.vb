@@ -202,6 +202,11 @@ Public Class ProyectoBasicoTests
         Next
         Premer(f, "btn_grabar_datos")
         Assert.DoesNotContain("Lindes:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
+        ' The emptied area stays empty when the window is reopened, and its label is still not printed.
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+        Assert.Equal("", Caixa(f, "tb_superficie_parcela").Text)
+        Premer(f, "btn_grabar_datos")
+        Assert.DoesNotContain("Superficie:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
     End Sub
 
     ''' <summary>
