@@ -482,6 +482,13 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
     Private Sub Control_lista_normativa_urbanistica_Evento_elemento_modificado(ByVal control As controles.Control_lista_normativa_urbanistica) Handles Control_lista_normativa_urbanistica.Evento_elemento_modificado
         Me.modificado = True
     End Sub
+    ' The planning boxes, the mode and the typed text count as changes too, so closing saves them.
+    Private Sub Valor_modificado(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbPlaneamiento.TextChanged, tbClasificacionUrb.TextChanged, Tbx_Volumen.TextChanged, Quavirix_01_asistencia.CheckedChanged, Quavirix_01_texto.CheckedChanged
+        Me.modificado = True
+    End Sub
+    Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
+        Me.modificado = True
+    End Sub
     ''' <summary>
     ''' Both radio handlers run when the choice changes, and each one reads the current Checked
     ''' state rather than the sender.

@@ -397,6 +397,11 @@ Public Class ProyectoBasicoTests
         Premer(f, "btn_grabar_datos")
         documento = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "*valencia_gal_gen.rtf", IO.SearchOption.AllDirectories)(0))
         Assert.Matches("(?s)Concello: Lugo.*PROXECTO.*6,5 m", documento)
+        ' The planning boxes typed and the window closed without Grabar, as the other windows save on closing.
+        Caixa(f, "tbPlaneamiento").Text = "Normas subsidiarias"
+        Caixa(f, "tbClasificacionUrb").Text = "Solo urbano"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
+        Assert.Equal({"Normas subsidiarias", "Solo urbano"}, {Caixa(f, "tbPlaneamiento").Text, Caixa(f, "tbClasificacionUrb").Text})
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
