@@ -240,10 +240,9 @@ Partial Public Class Form_Proy_Bas_orzamento
                     Dim objeto As controles.Textbox_num
                     objeto = coleccion_controles(i)
                     AddHandler objeto.TextChanged, AddressOf evento_modificado
-                ' Only these container types are walked recursively. Controls inside any other
-                ' container never get the modification handler. Listing
-                ' "system.windows.forms.panel" twice has no effect.
-                Case "system.windows.forms.panel", "system.windows.forms.panel", "system.windows.forms.groupbox", "controles.panelredondeado", "documentos_tortafen.checks"
+                ' Only these container types are walked recursively (the chapters' boxes sit in
+                ' controles.Groupb). Listing "system.windows.forms.panel" twice has no effect.
+                Case "system.windows.forms.panel", "system.windows.forms.panel", "system.windows.forms.groupbox", "controles.panelredondeado", "documentos_tortafen.checks", "controles.groupb"
                     asigna_eventos(coleccion_controles(i).Controls)
                 Case "system.windows.forms.radiobutton"
                     Dim objeto As RadioButton

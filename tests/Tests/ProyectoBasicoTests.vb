@@ -335,6 +335,11 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
         ' The rates typed stay over the language change (the window was open, and saved on closing).
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
+        ' Shares typed in the chapters' boxes and the window closed without Grabar: closing saves them too.
+        Caixa(f, "Txt_p_01").Text = "30"
+        Caixa(f, "Txt_p_43").Text = "5"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        Assert.Equal({"30", "5"}, {Caixa(f, "Txt_p_01").Text, Caixa(f, "Txt_p_43").Text})
     End Sub
 
     <Fact>
