@@ -391,6 +391,8 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Planeamiento vigente: Plan xeral de Lugo", documento)
         Assert.Contains("Municipio: Lugo", documento)
         Assert.DoesNotContain("Volumen edificado", documento)
+        ' The classification and volume left empty leave no empty lines before the table.
+        Assert.Matches("Plan xeral de Lugo\\par\s*(\{\\\*\\grupo \\row \}\s*)*\\trowd", documento)
         Assert.Matches("(?s)PAR\\'[Cc]1METRO URBAN\\'[Cc][Dd]STICO.*NORMATIVA.*PROYECTO.*Altura", documento)
         Assert.Contains("6,5 m", documento)
         Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
