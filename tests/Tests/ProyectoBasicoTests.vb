@@ -202,6 +202,11 @@ Public Class ProyectoBasicoTests
         Next
         Premer(f, "btn_grabar_datos")
         Assert.DoesNotContain("Lindes:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
+        ' The emptied area stays empty when the window is reopened, and its label is still not printed.
+        f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+        Assert.Equal("", Caixa(f, "tb_superficie_parcela").Text)
+        Premer(f, "btn_grabar_datos")
+        Assert.DoesNotContain("Superficie:", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_gal_gen.rtf"))
     End Sub
 
     ''' <summary>
@@ -330,6 +335,11 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
         ' The rates typed stay over the language change (the window was open, and saved on closing).
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
+        ' Shares typed in the chapters' boxes and the window closed without Grabar: closing saves them too.
+        Caixa(f, "Txt_p_01").Text = "30"
+        Caixa(f, "Txt_p_43").Text = "5"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        Assert.Equal({"30", "5"}, {Caixa(f, "Txt_p_01").Text, Caixa(f, "Txt_p_43").Text})
     End Sub
 
     <Fact>
@@ -381,6 +391,8 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Planeamiento vigente: Plan xeral de Lugo", documento)
         Assert.Contains("Municipio: Lugo", documento)
         Assert.DoesNotContain("Volumen edificado", documento)
+        ' The classification and volume left empty leave no empty lines before the table.
+        Assert.Matches("Plan xeral de Lugo\\par\s*(\{\\\*\\grupo \\row \}\s*)*\\trowd", documento)
         Assert.Matches("(?s)PAR\\'[Cc]1METRO URBAN\\'[Cc][Dd]STICO.*NORMATIVA.*PROYECTO.*Altura", documento)
         Assert.Contains("6,5 m", documento)
         Assert.Contains("Ocupaci\'f3n", documento, StringComparison.OrdinalIgnoreCase)
@@ -392,6 +404,11 @@ Public Class ProyectoBasicoTests
         Premer(f, "btn_grabar_datos")
         documento = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "*valencia_gal_gen.rtf", IO.SearchOption.AllDirectories)(0))
         Assert.Matches("(?s)Concello: Lugo.*PROXECTO.*6,5 m", documento)
+        ' The planning boxes typed and the window closed without Grabar, as the other windows save on closing.
+        Caixa(f, "tbPlaneamiento").Text = "Normas subsidiarias"
+        Caixa(f, "tbClasificacionUrb").Text = "Solo urbano"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
+        Assert.Equal({"Normas subsidiarias", "Solo urbano"}, {Caixa(f, "tbPlaneamiento").Text, Caixa(f, "tbClasificacionUrb").Text})
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
