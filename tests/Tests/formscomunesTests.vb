@@ -187,6 +187,10 @@ Public Class formscomunesTests
     Public Sub A_xestion_de_materiais_garda_un_material_novo_e_borra_outro()
         ' In Galician, in Galician.
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        ' A closure of the study built of the cork about to be typed.
+        BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 1, '1,5', '0,06', '0,11')")
+        BD_temporal.Executar(programa.xeral, "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Corcho', 0, 20, '-16776961')")
+        Dim avisos As New List(Of String)
         Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
             Sub(f)
                 Assert.Equal("Xestión dos materiais", f.Text)
@@ -200,9 +204,21 @@ Public Class formscomunesTests
                     Buscar(Of Button)(f, "btn_guardar").PerformClick()
                     Assert.Equal(m(0), lista.Text)
                 Next
+                ' The cork: a conductivity that is no number is warned of as such.
+                lista.SelectedItem = "Corcho"
+                Dim ler = Sub(x As Form)
+                              avisos.Add(If(TypeOf x Is Idiomas.Form_mensaxe, CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text, x.Text))
+                              x.Close()
+                          End Sub
+                Modais(Sub()
+                           Buscar(Of TextBox)(f, "txt_coef_conductividad").Text = "abc"
+                           Buscar(Of TextBox)(f, "txt_coef_conductividad").Focus()
+                           lista.Focus()
+                       End Sub, ler)
                 lista.SelectedItem = "Area"
                 Buscar(Of Button)(f, "btn_eliminar").PerformClick()
             End Sub)
+        Assert.Equal({"A condutividade escrita non é válida."}, avisos)
         Assert.Equal(0.04, CDbl(BD_temporal.Ler(programa.xeral, "SELECT conductividad FROM material WHERE nombre = 'Corcho'").Rows(0)(0)), 6)
         Assert.Equal(0, BD_temporal.Ler(programa.xeral, "SELECT * FROM material WHERE nombre = 'Area'").Rows.Count)
     End Sub
