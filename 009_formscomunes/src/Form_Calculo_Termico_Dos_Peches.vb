@@ -774,6 +774,8 @@ Public Class Form_Calculo_Termico_Dos_Peches
         Dim i As Integer = Me.pnl_Grafico_Dos_Peches.materialSeleccionado
         If i < 1 Then Exit Sub
         Dim f As New form_cargar_material(conexionG, conexionP, tipo_conexion)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If f.ShowDialog(Me) = DialogResult.OK Then
             Dim m As Tipos_de_datos.Estructuras.material = f.getMaterialCargado()
             m.grosor = _peche.materiais(i - 1).grosor
@@ -793,6 +795,8 @@ Public Class Form_Calculo_Termico_Dos_Peches
     ''' </summary>
     Private Sub btn_cargar_peche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim f As New frm_cargarCerr(conexion_do_peche(), tipo_conexion, False)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         If f.ShowDialog(Me) = DialogResult.OK Then
             cargar_cerr(f.peche.nome, conexion_do_peche())
             Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche

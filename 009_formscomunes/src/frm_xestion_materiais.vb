@@ -548,6 +548,8 @@ Public Class frm_xestion_materiais
     Private Sub cargar_cerramiento()
         If lst_cerramientos.Text = "" Then Exit Sub
         Dim f As New Form_Calculo_Termico_Dos_Peches(conexionG, conexionP, tipo_conexion, Enumerados.tipo_acceso.modificar)
+        f.add_dir_idiomas(dir_idiomas)
+        f.cargar_idioma(idioma())
         f.sNom_peche = lst_cerramientos.Text
         f.nome_material = txt_nombre_material.Text
         f.ShowDialog(Me)

@@ -153,14 +153,21 @@ Public Class formscomunesTests
         ' In Galician, the calculation window in Galician.
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim titulo As String = ""
+        Dim dialogos As New List(Of String)
         Modais(Sub() Premer(ficha, "WinLinkLabel17"),
             Sub(x)
                 If TypeOf x Is WindowsApplication3.frm_anadir_cerr Then
                     Premer(x, "WinLinkLabel1")
+                ElseIf TypeOf x Is forms_comunes.form_cargar_material OrElse TypeOf x Is forms_comunes.frm_cargarCerr Then
+                    dialogos.Add(x.Text)
+                    x.Close()
                 ElseIf TypeOf x Is forms_comunes.Form_Calculo_Termico_Dos_Peches Then
                     titulo = x.Text
                     ' One layer: 10 cm of conductivity 0,1 between Hi 0,11 and He 0,06.
                     Buscar(Of ComboBox)(x, "Control_combo_flat1").SelectedIndex = 0
+                    ' Its stored materials' and closures' dialogs, looked at and left.
+                    Buscar(Of Button)(x, "btn_cargar_material").PerformClick()
+                    Buscar(Of Button)(x, "btn_cargar_peche").PerformClick()
                     Buscar(Of TextBox)(x, "lbl_nome_peche").Text = "Muro novo"
                     Dim capa As TextBox = Buscar(Of TextBox)(x, "txt_nom_mat")
                     capa.Text = "Ladrillo"
@@ -173,6 +180,7 @@ Public Class formscomunesTests
                 End If
             End Sub)
         Assert.Equal("Cálculo térmico dos peches", titulo)
+        Assert.Equal({"Cargar material", "Peches almacenados (estudo)"}, dialogos)
         Assert.Equal("Muro novo", Buscar(Of ListBox)(ficha, "WinListBox12").Items(0))
         Assert.Equal("0,85470", Buscar(Of ListBox)(ficha, "WinListBox9").Items(0))
         ' Saved and reopened, the closure's Kc comes back as it was (a decimal, not its digits). The calculation window made
@@ -204,7 +212,7 @@ Public Class formscomunesTests
                     Buscar(Of Button)(f, "btn_guardar").PerformClick()
                     Assert.Equal(m(0), lista.Text)
                 Next
-                ' The cork: a conductivity that is no number is warned of as such.
+                ' The cork: a conductivity that is no number is warned of as such, and its closure opens in Galician.
                 lista.SelectedItem = "Corcho"
                 Dim ler = Sub(x As Form)
                               avisos.Add(If(TypeOf x Is Idiomas.Form_mensaxe, CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text, x.Text))
@@ -215,10 +223,11 @@ Public Class formscomunesTests
                            Buscar(Of TextBox)(f, "txt_coef_conductividad").Focus()
                            lista.Focus()
                        End Sub, ler)
+                Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(), ler)
                 lista.SelectedItem = "Area"
                 Buscar(Of Button)(f, "btn_eliminar").PerformClick()
             End Sub)
-        Assert.Equal({"A condutividade escrita non é válida."}, avisos)
+        Assert.Equal({"A condutividade escrita non é válida.", "Cálculo térmico dos peches"}, avisos)
         Assert.Equal(0.04, CDbl(BD_temporal.Ler(programa.xeral, "SELECT conductividad FROM material WHERE nombre = 'Corcho'").Rows(0)(0)), 6)
         Assert.Equal(0, BD_temporal.Ler(programa.xeral, "SELECT * FROM material WHERE nombre = 'Area'").Rows.Count)
     End Sub
