@@ -217,6 +217,16 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
     Pnl_01.BringToFront()
 
     Timer1.Enabled = True
+    ' The lists' headings are no controls, so the captions miss them: they take the messages' texts in the window's language.
+    For Each cabeceira As ColumnHeader In New ColumnHeader() {clm_Nome, ColumnHeader23, ColumnHeader21, ColumnHeader24}
+      cabeceira.Text = mostrar_mensaje(311)
+    Next
+    For Each cabeceira As ColumnHeader In New ColumnHeader() {ColumnHeader31, ColumnHeader35}
+      cabeceira.Text = mostrar_mensaje("peches_condutividade", False)
+    Next
+    For Each cabeceira As ColumnHeader In New ColumnHeader() {ColumnHeader32, ColumnHeader36}
+      cabeceira.Text = mostrar_mensaje("peches_resistividade", False)
+    Next
 
     If Not oConexion_G Is Nothing And Not oConexion_P_out Is Nothing Then
       Dim I_datos As New Acceso_datos.Acceso_datos

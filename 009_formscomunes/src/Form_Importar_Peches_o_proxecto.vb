@@ -182,9 +182,15 @@ Public Class Form_Importar_Peches_o_proxecto
         Me.Size = New System.Drawing.Size(Me.Size.Width, 304)
         WinRoundPanel2.BringToFront()
         Timer1.Enabled = True
-        ' The lists' headings are no controls, so the captions miss them: they take the message's text in the window's language.
+        ' The lists' headings are no controls, so the captions miss them: they take the messages' texts in the window's language.
         For Each cabeceira As ColumnHeader In New ColumnHeader() {clm_Nome, ColumnHeader23, ColumnHeader21, ColumnHeader24}
             cabeceira.Text = mostrar_mensaje(311)
+        Next
+        For Each cabeceira As ColumnHeader In New ColumnHeader() {ColumnHeader31, ColumnHeader35}
+            cabeceira.Text = mostrar_mensaje("peches_condutividade", False)
+        Next
+        For Each cabeceira As ColumnHeader In New ColumnHeader() {ColumnHeader32, ColumnHeader36}
+            cabeceira.Text = mostrar_mensaje("peches_resistividade", False)
         Next
 
         If Not Me.oConexion_P_in Is Nothing And Not Me.oConexion_P_out Is Nothing Then

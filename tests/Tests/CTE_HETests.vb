@@ -303,6 +303,7 @@ Public Class CTE_HETests
         Dim calculadora As String = Nothing
         Dim condutividade As String = Nothing
         Dim engadir As String = Nothing
+        Dim cabeceiras As String() = Nothing
         Dim humidade As String = Nothing
         Dim cor As String = Nothing
         Dim espesor As String = Nothing
@@ -343,6 +344,7 @@ Public Class CTE_HETests
             Sub(xestion) CType(Programa.Control(xestion, "btn_agregar_peche_obra"), Button).PerformClick(),
             Sub(importar)
                 engadir = Programa.Control(importar, "btn_engadir").Text
+                cabeceiras = CType(Programa.Control(importar, "lst_materiais_peche_proxecto_out"), ListView).Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text).ToArray()
                 importar.Close()
             End Sub,
             Sub(xestion) xestion.Close())
@@ -359,6 +361,7 @@ Public Class CTE_HETests
         Assert.Equal("Espesor do illante (cm)", espesor)
         ' Its import from the study too.
         Assert.Equal("Engadir >>>", engadir)
+        Assert.Equal({"Nome", "Grosor", "Tipo Material", "Condutividade", "Resistividade"}, cabeceiras)
         ' U = 1 / (Rsi + e1 / lambda1 + e2 / lambda2 + Rse), a wall: Rsi 0,13 and Rse 0,04
         Assert.Equal(1 / (0.13 + 0.24 / 0.6 + 0.05 / 0.04 + 0.04), u, 3)
         Assert.Equal(u, CDbl(BD_temporal.Ler(principal.P(), "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro de dúas capas'").Rows(0)(0)), 3)

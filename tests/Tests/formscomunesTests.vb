@@ -296,6 +296,8 @@ Public Class formscomunesTests
             f.Show()
             Dim lista_outro As ListView = Buscar(Of ListView)(f, "lst_peches_proxecto_out")
             Assert.Equal("Nome", lista_outro.Columns(0).Text)
+            ' and the selected closure's materials' headings.
+            Assert.Equal({"Nome", "Grosor", "Tipo Material", "Condutividade", "Resistividade"}, Buscar(Of ListView)(f, "lst_materiais_peche_proxecto_out").Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text))
             Assert.Equal("Muro", lista_outro.Items(0).Text)
             lista_outro.Items(0).Selected = True
             Buscar(Of Button)(f, "btn_engadir").PerformClick()
