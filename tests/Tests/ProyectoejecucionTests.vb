@@ -361,8 +361,14 @@ Public Class ProyectoejecucionTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
         ' The Galician document prints the brickwork's design strength the same way.
-        CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "Brn_visualizar"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        ' Another masonry (Outros): the document names the type typed for it.
+        CType(Programa.Control(f, "cb_TipoFabrica"), ComboBox).SelectedIndex = 5
+        Programa.Control(f, "tb_otros_fabrica").Text = "Perpiaño & <cal>"
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Assert.Contains("Tipo de f\'e1brica:  Perpia\'f1o & <cal>\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 
     <Fact>
