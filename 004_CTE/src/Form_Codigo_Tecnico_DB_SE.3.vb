@@ -213,6 +213,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Cargar_idioma_Panel_DB_SE_03(idiomaToInt)
         Cargar_idioma_Panel_DB_SE_04(idiomaToInt)
         Cargar_idioma_Panel_DB_SE_05(idiomaToInt)
+        For Each aviso As controles.control_advertencia In {CAdvertencia_P01_01, CAdvertencia_P01_02, CAdvertencia_P01_03, CAdvertencia_P01_04, CAdvertencia_P02_01, CAdvertencia_P02_03, CAdvertencia_P02_04, CAdvertencia_P03_01, CAdvertencia_P03_02, CAdvertencia_P04_01, CAdvertencia_P04_02, CAdvertencia_P05_01, CAdvertencia_P05_02, CAdvertencia_P05_03}
+            aviso.mensaxe = mostrar_mensaje("aviso_DB_SE_criterios", False)
+        Next
 
     End Sub
 

@@ -244,6 +244,15 @@ Public Class CTE_SITests
         Assert.Contains("Illamento acustico", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HR_esp_gen.rtf")))
     End Sub
 
+    ''' <summary>DB-SE in Galician: the warning beside a criterion answered No speaks Galician.</summary>
+    <Fact>
+    Public Sub O_aviso_do_DB_SE_fala_galego()
+        principal.Novo_proxecto("Obra SE galego")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
+        Assert.Equal("ADVERTENCIA: ""Débense cumprir os criterios"".", CType(Programa.Control(f, "CAdvertencia_P05_03"), controles.control_advertencia).mensaxe)
+    End Sub
+
     <Fact>
     Public Sub Unha_porta_para_mais_de_50_persoas_cumpre_so_abatible_e_abrindo_cara_a_evacuacion()
         Dim rs As New Tipos_de_datos.Estructuras.Recintos_novos
