@@ -130,9 +130,8 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
 
         If Me.texto_tipo_calculo_comp2 <> "" Then
-            str_resultado &= "<textos_estructura_comp>" & Me.mostrar_mensaje("Estructura_resistente_complementaria_RTF", False, MsgBoxStyle.Information, "")
             ' Section numbers "2.2." in the complementary text are rewritten to "2.3.".
-            str_resultado &= Replace(Me.texto_tipo_calculo_comp2, "2.2.", "2.3.") & " \par @comprobar! \par </textos_estructura_comp>"
+            str_resultado &= "<textos_estructura_comp>" & Replace(Me.texto_tipo_calculo_comp2, "2.2.", "2.3.") & "</textos_estructura_comp>"
         End If
 
         ' Same renumbering for this text, with "3.2.2" becoming "3.2.3".

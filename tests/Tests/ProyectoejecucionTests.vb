@@ -308,6 +308,9 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
+        ' The complementary structure's calculation text after its label, alone and on its line.
+        Assert.Contains("C\'e1lculo de la estructura complementaria: La estructura se ha calculado con el programa TRICALC", memoria)
+        Assert.Matches("de barras\.\\par\s*Hip\\'f3tesis de c\\'e1lculo \(complementaria\)", memoria)
         Assert.Contains("{\b Excavaci\'f3n del s\'f3tano}\cell\row }{\trowd\cellx8504\pard\intbl Excavaci\'f3n por bataches junto a las medianeras\cell\row }", memoria)
         Assert.Contains("Nivel fre\'e1tico: El nivel fre\'e1tico queda por encima de la cota de cimentaci\'f3n", memoria)
         Assert.Contains("Tipo de c\'e1lculo utilizado en cimentaci\'f3n: C\'e1lculo con el programa TRICALC\par", memoria)
