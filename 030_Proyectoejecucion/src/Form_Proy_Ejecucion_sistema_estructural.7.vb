@@ -303,10 +303,10 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                                 ' checked, the laminated values are used.
                                 If radio_MaderaEsc.Checked = True Then
                                     rellenar &= "<especie>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tbEspecieArborea_esc.Text) & "</especie>"
-                                    rellenar &= "<tipo_madera> 3.1.2" & radio_MaderaEsc.Text & "</tipo_madera>"
+                                    rellenar &= "<tipo_madera>" & radio_MaderaEsc.Text & "</tipo_madera>"
                                 Else
                                     rellenar &= "<especie>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tbEspecieArborea_lam.Text) & "</especie>"
-                                    rellenar &= "<tipo_madera> 3.1.2" & radio_MaderaLam.Text & "</tipo_madera>"
+                                    rellenar &= "<tipo_madera>" & radio_MaderaLam.Text & "</tipo_madera>"
                                 End If
                                 rellenar &= "<clase>" & FixNull(dt_cat.Tables(0).Rows(0).Item("Clase_resist")) & "</clase>" _
                                     & "<flexion>" & FixNull(dt_cat.Tables(0).Rows(0).Item("Flexion")) & "</flexion>" _

@@ -359,6 +359,7 @@ Public Class ProyectoejecucionTests
         ' The typed species, "&" and "<" as typed.
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
+        Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
