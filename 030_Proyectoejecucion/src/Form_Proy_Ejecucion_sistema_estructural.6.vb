@@ -405,9 +405,9 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                     If i = 0 Then
                         Select Case idiomaToInt()
                             Case 0
-                                texto_xml = texto_xml & " Forjado de cubierta: "
+                                texto_xml = texto_xml & "Forjado de cubierta"
                             Case 1
-                                texto_xml = texto_xml & " Forxado de cuberta : "
+                                texto_xml = texto_xml & "Forxado de cuberta"
                         End Select
 
 

@@ -292,6 +292,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains(String.Format(fila, CType(Programa.Control(f, "combo_forjado2"), ComboBox).Text, " con un canto total de 0cm. (desglose 0+0 cm.)"), memoria)
         Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
         ' The loads annex: a row per level, the basement's too.
+        Assert.Contains("\pard\intbl Forjado de cubierta\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de s\'f3tano 1\cell", memoria)
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
