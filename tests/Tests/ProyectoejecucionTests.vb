@@ -292,6 +292,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains(String.Format(fila, CType(Programa.Control(f, "combo_forjado2"), ComboBox).Text, " con un canto total de 0cm. (desglose 0+0 cm.)"), memoria)
         Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
         ' The loads annex: a row per level, the basement's too.
+        Assert.Contains("\pard\intbl Forjado de cubierta\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de s\'f3tano 1\cell", memoria)
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
@@ -308,6 +309,9 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
+        ' The complementary structure's calculation text after its label, alone and on its line.
+        Assert.Contains("C\'e1lculo de la estructura complementaria: La estructura se ha calculado con el programa TRICALC", memoria)
+        Assert.Matches("de barras\.\\par\s*Hip\\'f3tesis de c\\'e1lculo \(complementaria\)", memoria)
         Assert.Contains("{\b Excavaci\'f3n del s\'f3tano}\cell\row }{\trowd\cellx8504\pard\intbl Excavaci\'f3n por bataches junto a las medianeras\cell\row }", memoria)
         Assert.Contains("Nivel fre\'e1tico: El nivel fre\'e1tico queda por encima de la cota de cimentaci\'f3n", memoria)
         Assert.Contains("Tipo de c\'e1lculo utilizado en cimentaci\'f3n: C\'e1lculo con el programa TRICALC\par", memoria)
@@ -356,13 +360,20 @@ Public Class ProyectoejecucionTests
         ' The typed species, "&" and "<" as typed.
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
+        Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.StartsWith("AVISO:  Actualmente a única norma", Programa.Control(principal.f.m_frm_actual, "lb_aviso_fab").Text)
         ' The Galician document prints the brickwork's design strength the same way.
-        CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "Brn_visualizar"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Contains("Resistencia de c\'e1lculo: 16,2 kg/cm²\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        ' Another masonry (Outros): the document names the type typed for it.
+        CType(Programa.Control(f, "cb_TipoFabrica"), ComboBox).SelectedIndex = 5
+        Programa.Control(f, "tb_otros_fabrica").Text = "Perpiaño & <cal>"
+        CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
+        Assert.Contains("Tipo de f\'e1brica:  Perpia\'f1o & <cal>\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 
     <Fact>
