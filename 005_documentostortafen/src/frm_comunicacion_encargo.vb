@@ -522,17 +522,17 @@ Public Class frm_comunicacion_encargo
                 nom_cli = aux
 
                 cadena_xml = cadena_xml & "<nombre_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_cli) & "</nombre_cliente>"
-                cadena_xml = cadena_xml & "<nif_cliente>" & dni_cli & "</nif_cliente>"
+                cadena_xml = cadena_xml & "<nif_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(dni_cli) & "</nif_cliente>"
                 cadena_xml = cadena_xml & "</cliente>"
 
             Next
         End If
 
         cadena_xml = cadena_xml & "<domicilio_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_cli) & "</domicilio_cliente>"
-        cadena_xml = cadena_xml & "<telefono_cliente>" & tlf_cli & "</telefono_cliente>"
-        cadena_xml = cadena_xml & "<cp_cliente>" & cp_cli & "</cp_cliente>"
+        cadena_xml = cadena_xml & "<telefono_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tlf_cli) & "</telefono_cliente>"
+        cadena_xml = cadena_xml & "<cp_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cp_cli) & "</cp_cliente>"
         cadena_xml = cadena_xml & "<municipio_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(municipio_cli) & "</municipio_cliente>"
-        cadena_xml = cadena_xml & "<provincia_cliente>" & provincia_cli & "</provincia_cliente>"
+        cadena_xml = cadena_xml & "<provincia_cliente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(provincia_cli) & "</provincia_cliente>"
 
         Dim var As String
 
@@ -552,11 +552,11 @@ Public Class frm_comunicacion_encargo
                 nom_arq = aux
 
                 cadena_xml = cadena_xml & "<nombre_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_arq) & "</nombre_arq>"
-                cadena_xml = cadena_xml & "<dni_arq>" & dni_arq & "</dni_arq>"
-                cadena_xml = cadena_xml & "<num_coleg>" & num_col_arq & "</num_coleg>"
+                cadena_xml = cadena_xml & "<dni_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(dni_arq) & "</dni_arq>"
+                cadena_xml = cadena_xml & "<num_coleg>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(num_col_arq) & "</num_coleg>"
                 cadena_xml = cadena_xml & "<domicilio_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_arq) & "</domicilio_arq>"
-                cadena_xml = cadena_xml & "<cp_arq>" & cp_arq & "</cp_arq>"
-                cadena_xml = cadena_xml & "<telefono_arq>" & tlf_arq & "</telefono_arq>"
+                cadena_xml = cadena_xml & "<cp_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cp_arq) & "</cp_arq>"
+                cadena_xml = cadena_xml & "<telefono_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tlf_arq) & "</telefono_arq>"
                 cadena_xml = cadena_xml & "</arquitecto>"
             Next
         End If
@@ -574,10 +574,10 @@ Public Class frm_comunicacion_encargo
                 Next
             End If
             cadena_xml = cadena_xml & "<nombre_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_rep) & "</nombre_representante>"
-            cadena_xml = cadena_xml & "<dni_representante>" & dni_rep & "</dni_representante>"
+            cadena_xml = cadena_xml & "<dni_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(dni_rep) & "</dni_representante>"
             cadena_xml = cadena_xml & "<domicilio_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_rep) & "</domicilio_representante>"
-            cadena_xml = cadena_xml & "<cp_representante>" & cp_rep & "</cp_representante>"
-            cadena_xml = cadena_xml & "<telefono_representante>" & tlf_rep & "</telefono_representante>"
+            cadena_xml = cadena_xml & "<cp_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cp_rep) & "</cp_representante>"
+            cadena_xml = cadena_xml & "<telefono_representante>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(tlf_rep) & "</telefono_representante>"
         End If
 
         If Not Control_lista_axentes_sociedad.Elementos Is Nothing Then
@@ -596,11 +596,11 @@ Public Class frm_comunicacion_encargo
         End If
 
         cadena_xml = cadena_xml & "<nombre_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nombre_sociedad) & "</nombre_sociedad>"
-        cadena_xml = cadena_xml & "<cif_sociedad>" & cif_sociedad & "</cif_sociedad>"
-        cadena_xml = cadena_xml & "<numero_registro_sociedad>" & numero_colegio_sociedad & "</numero_registro_sociedad>"
+        cadena_xml = cadena_xml & "<cif_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cif_sociedad) & "</cif_sociedad>"
+        cadena_xml = cadena_xml & "<numero_registro_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(numero_colegio_sociedad) & "</numero_registro_sociedad>"
         cadena_xml = cadena_xml & "<domicilio_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(domicilio_sociedad) & "</domicilio_sociedad>"
-        cadena_xml = cadena_xml & "<cp_sociedad>" & cp_sociedad & "</cp_sociedad>"
-        cadena_xml = cadena_xml & "<telefono_sociedad>" & telefono_sociedad & "</telefono_sociedad>"
+        cadena_xml = cadena_xml & "<cp_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cp_sociedad) & "</cp_sociedad>"
+        cadena_xml = cadena_xml & "<telefono_sociedad>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(telefono_sociedad) & "</telefono_sociedad>"
 
 
         If oData_set_general.Tables(0).Rows.Count > 0 Then

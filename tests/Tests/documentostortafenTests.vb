@@ -300,7 +300,7 @@ Public Class documentostortafenTests
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
         Dim escritos As New Dictionary(Of String, String()) From {
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
-                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Souto & Fillos <SL>\line CIF: B15000001", "Emplazamiento de la obra: Nova & Sol <2> 3\par", "\'bfEs obra oficial? S\'ed , No X\par"}},
+                              "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Souto & Fillos <SL>\line CIF: B15000001", "Tel\'e9fono: 986 & 600 <2>", "Emplazamiento de la obra: Nova & Sol <2> 3\par", "\'bfEs obra oficial? S\'ed , No X\par"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
                               "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
@@ -312,6 +312,7 @@ Public Class documentostortafenTests
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Nova & Sol <2>'")
         Axente("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Souto & Fillos", "<SL>", "", "B15000001")
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Telefono = '986 & 600 <2>' WHERE Nombre = 'Souto & Fillos'")
         For Each escrito As KeyValuePair(Of String, String()) In escritos
             Dim f As Form = principal.Abrir("lb_documentacion", escrito.Key)
             ' The minor works' certificate: its delegation chosen from its list.
