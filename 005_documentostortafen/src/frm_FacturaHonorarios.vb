@@ -358,9 +358,9 @@ Public Class frm_FacturaHonorarios
                 xml = xml & "<cliente_localidad>" & _
                     Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.municipio) & "</cliente_localidad>"
                 xml = xml & "<cliente_cp>" & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.cp & "</cliente_cp>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.cp) & "</cliente_cp>"
                 xml = xml & "<cliente_cif_nif>" & _
-                    Me.Control_lista_axentes_cliente.Elementos(j).axente.dni_nif & "</cliente_cif_nif>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_cliente.Elementos(j).axente.dni_nif) & "</cliente_cif_nif>"
 
             Next
         End If
@@ -373,10 +373,10 @@ Public Class frm_FacturaHonorarios
                         Me.Control_lista_axentes_arquitecto.Elementos(l).axente.apellidos) & "</arquitecto_nombre>"
 
                 xml = xml & "<arquitecto_cod>" & _
-                    Me.Control_lista_axentes_arquitecto.Elementos(l).axente.cod_colegiado & "</arquitecto_cod>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_arquitecto.Elementos(l).axente.cod_colegiado) & "</arquitecto_cod>"
 
                 xml = xml & "<arquitecto_nif>" & _
-                   Me.Control_lista_axentes_arquitecto.Elementos(l).axente.dni_nif & "</arquitecto_nif>"
+                   Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_arquitecto.Elementos(l).axente.dni_nif) & "</arquitecto_nif>"
             Next
         End If
 
@@ -388,9 +388,9 @@ Public Class frm_FacturaHonorarios
                 xml = xml & "<sociedad_nombre>" & _
                 Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.nombre) & "</sociedad_nombre>"
                 xml = xml & "<sociedad_cod>" & _
-                    Me.Control_lista_axentes_sociedad.Elementos(n).axente.cod_colegiado & "</sociedad_cod>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.cod_colegiado) & "</sociedad_cod>"
                 xml = xml & "<sociedad_cif>" & _
-                    Me.Control_lista_axentes_sociedad.Elementos(n).axente.dni_nif & "</sociedad_cif>"
+                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.dni_nif) & "</sociedad_cif>"
 
                 xml = xml & "<sociedad_calle>" & _
                    Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.direccion) & "</sociedad_calle>"
@@ -398,7 +398,7 @@ Public Class frm_FacturaHonorarios
                   Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.municipio) & "</sociedad_municipio>"
 
                 xml = xml & "<sociedad_cp>" & _
-                 Me.Control_lista_axentes_sociedad.Elementos(n).axente.cp & "</sociedad_cp>"
+                 Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.Control_lista_axentes_sociedad.Elementos(n).axente.cp) & "</sociedad_cp>"
 
             Next
         End If
