@@ -199,8 +199,8 @@ Public Class contrato_pres_serv
                 ' Each architect gets its own <arquitectos> element, with the name built as
                 ' nombre, a space, then apellidos.
                 cad_xml = cad_xml & "<arquitectos><arquitecto_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(i).axente.nombre & " " & Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos) & "</arquitecto_nombre>"
-                cad_xml = cad_xml & "<arquitecto_cod>" & Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado & "</arquitecto_cod>"
-                cad_xml = cad_xml & "<arquitecto_nif>" & Control_lista_axentes_arquitecto.Elementos(i).axente.dni_nif & "</arquitecto_nif>"
+                cad_xml = cad_xml & "<arquitecto_cod>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado) & "</arquitecto_cod>"
+                cad_xml = cad_xml & "<arquitecto_nif>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_arquitecto.Elementos(i).axente.dni_nif) & "</arquitecto_nif>"
                 cad_xml = cad_xml & "</arquitectos>"
             Next
         End If
@@ -211,8 +211,8 @@ Public Class contrato_pres_serv
                 ' The firm uses the same agent fields as a person. Its dni_nif is emitted as
                 ' sociedad_cif.
                 cad_xml = cad_xml & "<sociedades><sociedad_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_sociedad.Elementos(i).axente.nombre & " " & Control_lista_axentes_sociedad.Elementos(i).axente.apellidos) & "</sociedad_nombre>"
-                cad_xml = cad_xml & "<sociedad_cod>" & Control_lista_axentes_sociedad.Elementos(i).axente.cod_colegiado & "</sociedad_cod>"
-                cad_xml = cad_xml & "<sociedad_cif>" & Control_lista_axentes_sociedad.Elementos(i).axente.dni_nif & "</sociedad_cif>"
+                cad_xml = cad_xml & "<sociedad_cod>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_sociedad.Elementos(i).axente.cod_colegiado) & "</sociedad_cod>"
+                cad_xml = cad_xml & "<sociedad_cif>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_sociedad.Elementos(i).axente.dni_nif) & "</sociedad_cif>"
                 cad_xml = cad_xml & "</sociedades>"
             Next
         End If
@@ -223,11 +223,11 @@ Public Class contrato_pres_serv
             For i = 0 To n - 1
 
                 cad_xml = cad_xml & "<representante_nombre>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.nombre & " " & Control_lista_axentes_representante.Elementos(i).axente.apellidos) & "</representante_nombre>"
-                cad_xml = cad_xml & "<representante_nif>" & Control_lista_axentes_representante.Elementos(i).axente.dni_nif & "</representante_nif>"
+                cad_xml = cad_xml & "<representante_nif>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.dni_nif) & "</representante_nif>"
                 cad_xml = cad_xml & "<representante_municipio>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.municipio) & "</representante_municipio>"
-                cad_xml = cad_xml & "<representante_cp>" & Control_lista_axentes_representante.Elementos(i).axente.cp & "</representante_cp>"
+                cad_xml = cad_xml & "<representante_cp>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.cp) & "</representante_cp>"
                 cad_xml = cad_xml & "<representante_direccion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.direccion) & "</representante_direccion>"
-                cad_xml = cad_xml & "<representante_telefono>" & Control_lista_axentes_representante.Elementos(i).axente.tlf & "</representante_telefono>"
+                cad_xml = cad_xml & "<representante_telefono>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_representante.Elementos(i).axente.tlf) & "</representante_telefono>"
 
             Next
 
@@ -246,11 +246,11 @@ Public Class contrato_pres_serv
             n = Control_lista_axentes_cliente.Elementos.Length
             For i = 0 To n - 1
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_nombre>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.nombre & " " & Control_lista_axentes_cliente.Elementos(i).axente.apellidos) & "</" + cadena_repeticion & "_nombre>"
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_nif>" & Control_lista_axentes_cliente.Elementos(i).axente.dni_nif & "</" + cadena_repeticion & "_nif>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_nif>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.dni_nif) & "</" + cadena_repeticion & "_nif>"
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_municipio>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.municipio) & "</" + cadena_repeticion & "_municipio>"
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_cp>" + Control_lista_axentes_cliente.Elementos(i).axente.cp & "</" + cadena_repeticion & "_cp>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_cp>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.cp) & "</" + cadena_repeticion & "_cp>"
                 cad_xml = cad_xml & "<" + cadena_repeticion & "_direccion>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.direccion) & "</" + cadena_repeticion & "_direccion>"
-                cad_xml = cad_xml & "<" + cadena_repeticion & "_telefono>" + Control_lista_axentes_cliente.Elementos(i).axente.tlf & "</" + cadena_repeticion & "_telefono>"
+                cad_xml = cad_xml & "<" + cadena_repeticion & "_telefono>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_axentes_cliente.Elementos(i).axente.tlf) & "</" + cadena_repeticion & "_telefono>"
                 ' In that case cliente_nombre carries only the words "the same" in the current
                 ' language. This covers language index 0 and 1 only; any other index writes no
                 ' cliente_nombre element at all.

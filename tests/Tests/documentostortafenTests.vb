@@ -54,7 +54,7 @@ Public Class documentostortafenTests
         Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Uxía", "Castro Rei", "COAG-2211", "33445566K")
         Axente("contrato_pres_serv", "Control_lista_axentes_arquitecto", "Brais", "Lema Souto", "COAG-3080", "44556677L")
         Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Estudio Ría", "SL", "COAG-S12", "B15000001")
-        Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Taller Norte", "SCP", "COAG-S13", "J15000002")
+        Axente("contrato_pres_serv", "Control_lista_axentes_sociedad", "Taller Norte", "SCP", "COAG-S13", "J15000002 & <2>")
         Axente("contrato_pres_serv", "Control_lista_axentes_cliente", "Xoan", "Pena Sar", "", "11111111H")
         Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.IsType(Of documentos_tortafen.contrato_pres_serv)(f)
@@ -72,7 +72,7 @@ Public Class documentostortafenTests
         Dim documento As String = Xerado("contrato_pres_serv")
         ' A row per architect and per society, each value in its own cell under its label
         For Each texto As String In {"Arquitecto\cell N\'ba colegiado\cell NIF\cell", "Ux\'eda Castro Rei\cell COAG-2211\cell 33445566K\cell", "Brais Lema Souto\cell COAG-3080\cell 44556677L\cell",
-                                     "En nombre de la sociedad\cell N\'ba colegiado\cell CIF\cell", "Estudio R\'eda SL\cell COAG-S12\cell B15000001\cell", "Taller Norte SCP\cell COAG-S13\cell J15000002\cell",
+                                     "En nombre de la sociedad\cell N\'ba colegiado\cell CIF\cell", "Estudio R\'eda SL\cell COAG-S12\cell B15000001\cell", "Taller Norte SCP\cell COAG-S13\cell J15000002 & <2>\cell",
                                      "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Otras condiciones particulares: Prazo & multa <10%>\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
