@@ -261,7 +261,7 @@ Public Class frm_final_direcc_obra
             Next
         End If
         datos = datos + "<arquitecto>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(arquitecto) + "</arquitecto>"
-        datos = datos + "<colegiado_cod>" + NIF_AUTOR + "</colegiado_cod>"
+        datos = datos + "<colegiado_cod>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(NIF_AUTOR) + "</colegiado_cod>"
 
 
         'Seleccionamos constructor

@@ -307,8 +307,8 @@ Public Class frm_final_direcc_obra_mayor
             Next
         End If
         txt_documento += "<arquitecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(str_arquitecto) & "</arquitecto>"
-        txt_documento += "<colegiado_cod>" & cod_col_arquitecto & "</colegiado_cod>"
-        txt_documento += "<colegio_arq>" & col_arquitecto & "</colegio_arq>"
+        txt_documento += "<colegiado_cod>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cod_col_arquitecto) & "</colegiado_cod>"
+        txt_documento += "<colegio_arq>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(col_arquitecto) & "</colegio_arq>"
 
         'contratista
         Dim str_constructor As String = ""
@@ -340,8 +340,8 @@ Public Class frm_final_direcc_obra_mayor
         ' When no technical architect is chosen these variables stay Nothing, and & turns them
         ' into empty tags.
         txt_documento += "<nombre_aparejador>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nombre_aparejador) & "</nombre_aparejador>"
-        txt_documento += "<cod_aparejador>" & cod_aparejador & "</cod_aparejador>"
-        txt_documento += "<colegio_aparejadores>" & colegio_aparejadores & "</colegio_aparejadores>"
+        txt_documento += "<cod_aparejador>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(cod_aparejador) & "</cod_aparejador>"
+        txt_documento += "<colegio_aparejadores>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(colegio_aparejadores) & "</colegio_aparejadores>"
 
 
         ' The place, description and date tags are written only when Datos_Proyecto has a row.

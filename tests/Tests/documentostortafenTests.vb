@@ -302,14 +302,16 @@ Public Class documentostortafenTests
             {"LinkLb_doc_2", {"Btn_grabar", "comunicacion_encargo", "18", "{\b Comunicaci\'f3n de encargo profesional}", "Arquitecto\cell NIF\cell N\'ba colegiado\cell",
                               "Ux\'eda Castro Rei\cell 33445566K\cell COAG-2211\cell", "Brais Lema Souto\cell 44556677L\cell COAG-3080\cell", "Municipio: Lugo\par", "Lugar y fecha: Lugo, a ", "Sociedad: Souto & Fillos <SL>\line CIF: B15000001", "Tel\'e9fono: 986 & 600 <2>", "Emplazamiento de la obra: Nova & Sol <2> 3\par", "\'bfEs obra oficial? S\'ed , No X\par"}},
             {"LinkLb_doc_6", {"btn_grabar", "final_direcc_obra_mayor", "5", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (mayor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
+                              "N\'ba colegiado: COAG-2211\par", "Colegio: COAG & <G>\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
-                              "N\'ba colegiado: COAG-2211\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
+                              "N\'ba colegiado: COAG-2211 & <1>\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Situaci\'f3n: Nova & Sol <2> 3, ", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
         Next
-        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG'")
+        ' The college and the minor works' author's number typed with '&' and '<'.
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegio = 'COAG & <G>'")
+        BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Colegiado_Cod = 'COAG-2211 & <1>' WHERE Colegiado_Cod = 'COAG-2211' AND id IN (SELECT id_agente FROM Agentes_Documentos_LOE WHERE nom_documento = 'frm_final_direcc_obra')")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Nova & Sol <2>'")
         Axente("frm_comunicacion_encargo", "Control_lista_axentes_sociedad", "Souto & Fillos", "<SL>", "", "B15000001")
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Telefono = '986 & 600 <2>' WHERE Nombre = 'Souto & Fillos'")
