@@ -115,6 +115,20 @@ Public Class ExportarImportarTests
             Using e As New ExportarImportar.Form_exportar_proxecto(principal.Novo_proxecto("Casa d'Ana"))
                 Assert.Equal("Casa d'Ana.mem", Control(Of TextBox)(e, "txt_Arquivo").Text)
             End Using
+            ' The town and province the work data window saves (quotes stored escaped) show in its data box as typed.
+            principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
+                                                                      If TypeOf x Is forms_comunes.form_modificar_proxecto Then
+                                                                          Control(Of TextBox)(x, "txt_concello_proxecto").Text = "Vila d'Ana"
+                                                                          Control(Of TextBox)(x, "txt_provincia_proxecto").Text = "A ""Coruña"""
+                                                                          Control(Of Button)(x, "btn_aceptar").PerformClick()
+                                                                      End If
+                                                                  End Sub)
+            Using e As New ExportarImportar.Form_exportar_proxecto(principal.ruta)
+                e.Show()
+                Dim liñas As String() = Control(Of TextBox)(e, "txt_datos_proxecto").Lines
+                Assert.EndsWith(" A ""Coruña""", liñas(3))
+                Assert.EndsWith(" Vila d'Ana", liñas(4))
+            End Using
         End Using
     End Sub
 
