@@ -154,6 +154,7 @@ Partial Public Class Form_importar_proxecto
 
         abortar = False
         form_barra = New Form_Barra_de_Progreso
+        form_barra.Text = mostrar_mensaje("importando_proxecto", False, MsgBoxStyle.Information, "")
         hilos(0) = New Thread(AddressOf descomprimir)
         hilos(1) = New Thread(AddressOf formularioZip)
         hilos(2) = New Thread(AddressOf cancelar)

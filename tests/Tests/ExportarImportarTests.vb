@@ -64,6 +64,7 @@ Public Class ExportarImportarTests
             ' Each window is filled once the user can type in it, then its buttons clicked after this tick, so that the timer answers what follows.
             Dim enchida As Form = Nothing
             Dim exportada As Form = Nothing
+            Dim importada As Form = Nothing
             Dim titulos As New List(Of String)
             Dim encher As Action(Of Form, String(), Action(Of Form)) =
                 Sub(x As Form, botons As String(), datos As Action(Of Form))
@@ -98,6 +99,7 @@ Public Class ExportarImportarTests
             principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
                                                                  If TypeOf x Is ExportarImportar.Form_importar_proxecto Then
                                                                      encher(x, {"btn_Importar"}, Sub(i As Form)
+                                                                                                   importada = i
                                                                                                    CType(i, ExportarImportar.Form_importar_proxecto).Arquivo_mem = IO.Path.Combine(saida, "Casa.mem")
                                                                                                    Control(Of TextBox)(i, "txt_Directorio").Text = destino
                                                                                                End Sub)
@@ -106,6 +108,8 @@ Public Class ExportarImportarTests
                                                                  End If
                                                              End Sub)
             Dim importado As String = IO.Path.Combine(destino, "Casa")
+            ' The import's progress window names the import, in the program's language.
+            Assert.Equal("Importando proyecto...", CType(GetType(ExportarImportar.Form_importar_proxecto).GetField("form_barra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(importada), Form).Text)
             Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
             Assert.Equal(importado, GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("ruta_proyectos").GetValue(Nothing))
             Assert.Empty(avisos)
