@@ -64,6 +64,7 @@ Public Class ExportarImportarTests
             ' Each window is filled once the user can type in it, then its buttons clicked after this tick, so that the timer answers what follows.
             Dim enchida As Form = Nothing
             Dim exportada As Form = Nothing
+            Dim importada As Form = Nothing
             Dim titulos As New List(Of String)
             Dim encher As Action(Of Form, String(), Action(Of Form)) =
                 Sub(x As Form, botons As String(), datos As Action(Of Form))
@@ -98,6 +99,7 @@ Public Class ExportarImportarTests
             principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
                                                                  If TypeOf x Is ExportarImportar.Form_importar_proxecto Then
                                                                      encher(x, {"btn_Importar"}, Sub(i As Form)
+                                                                                                   importada = i
                                                                                                    CType(i, ExportarImportar.Form_importar_proxecto).Arquivo_mem = IO.Path.Combine(saida, "Casa.mem")
                                                                                                    Control(Of TextBox)(i, "txt_Directorio").Text = destino
                                                                                                End Sub)
@@ -106,6 +108,8 @@ Public Class ExportarImportarTests
                                                                  End If
                                                              End Sub)
             Dim importado As String = IO.Path.Combine(destino, "Casa")
+            ' The import's progress window names the import, in the program's language.
+            Assert.Equal("Importando proyecto...", CType(GetType(ExportarImportar.Form_importar_proxecto).GetField("form_barra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(importada), Form).Text)
             Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
             Assert.Equal(importado, GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("ruta_proyectos").GetValue(Nothing))
             Assert.Empty(avisos)
@@ -114,6 +118,20 @@ Public Class ExportarImportarTests
             ' A work named with an apostrophe is proposed under its name as typed, with no escape to break the path.
             Using e As New ExportarImportar.Form_exportar_proxecto(principal.Novo_proxecto("Casa d'Ana"))
                 Assert.Equal("Casa d'Ana.mem", Control(Of TextBox)(e, "txt_Arquivo").Text)
+            End Using
+            ' The town and province the work data window saves (quotes stored escaped) show in its data box as typed.
+            principal.Menu_modal("MenuItemObraDatosLocalizacion", Sub(x As Form)
+                                                                      If TypeOf x Is forms_comunes.form_modificar_proxecto Then
+                                                                          Control(Of TextBox)(x, "txt_concello_proxecto").Text = "Vila d'Ana"
+                                                                          Control(Of TextBox)(x, "txt_provincia_proxecto").Text = "A ""Coruña"""
+                                                                          Control(Of Button)(x, "btn_aceptar").PerformClick()
+                                                                      End If
+                                                                  End Sub)
+            Using e As New ExportarImportar.Form_exportar_proxecto(principal.ruta)
+                e.Show()
+                Dim liñas As String() = Control(Of TextBox)(e, "txt_datos_proxecto").Lines
+                Assert.EndsWith(" A ""Coruña""", liñas(3))
+                Assert.EndsWith(" Vila d'Ana", liñas(4))
             End Using
         End Using
     End Sub
