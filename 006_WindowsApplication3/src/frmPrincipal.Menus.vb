@@ -377,7 +377,8 @@ Partial Public Class frmPrincipal
 
     Private Sub abrir_capitulo(ByVal formulario As formulario_resx.form_resx, ByVal nombre As String)
         pasar_datos_proxecto(formulario)
-        poner_subformulario(formulario, nombre, True)
+        ' nombre is the link's key, not a title for the label under the work's name.
+        poner_subformulario(formulario, "", True)
     End Sub
 
     ''' <summary>

@@ -192,6 +192,8 @@ Public Class ProgramaTests
         Clic(Control(f, "lb_proyecto_basico"))
         Premer(f.ofrm_menu_Proy_Bas, "Lkl_decreto_accesibilidad")
         Assert.IsType(Of Proyecto_Basico.Form_Proyecto_Basico_accesibilidad_edificios)(f.m_frm_actual)
+        ' The label under the work's name shows no link's internal key.
+        Assert.Equal("", Control(f, "Label_pantalla").Text)
         ' Every menu's white links stand on its background panel's picture, in the menus' blue-grey.
         For Each menu As Form In {f.ofrm_menu_inicio, f.ofrm_menu_vacio, f.ofrm_menu_agentes, f.ofrm_menu_documentacion, f.ofrm_menu_estudio_previo, f.ofrm_menu_anteproyecto,
                                   f.ofrm_menu_Proy_Bas, f.ofrm_menu_proyecto_ejec, f.ofrm_menu_obra, f.ofrm_menu_libro_edificio, f.ofrm_menu_crear_memoria}
