@@ -718,11 +718,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(m.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(m.sCondicions_do_muro) & "</condicions></muro>"
         Next
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "tipo", "impermeabilizacion", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_muro_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
-        Next
-        If texto <> "" Then texto = "<db_hs_muros><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_muros>"
+        If texto <> "" Then texto = "<db_hs_muros><etiquetas>" & etiquetas_xml("db_hs_muro_", idiomaToInt, "textos_xml_db_hs", "nome", "tipo", "impermeabilizacion", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions") & "</etiquetas>" & texto & "</db_hs_muros>"
         Return texto
     End Function
 
@@ -740,11 +736,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(s.sGrado_impermeabilidade_muro) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(s.sCondicions_do_solo) & "</condicions></solo>"
         Next
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "tipo_muro", "tipo_solo", "intervencion_terreo", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_solo_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
-        Next
-        If texto <> "" Then texto = "<db_hs_solos><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_solos>"
+        If texto <> "" Then texto = "<db_hs_solos><etiquetas>" & etiquetas_xml("db_hs_solo_", idiomaToInt, "textos_xml_db_hs", "nome", "tipo_muro", "tipo_solo", "intervencion_terreo", "presencia_auga", "coeficiente_permeabilidade", "grao_impermeabilidade", "condicions") & "</etiquetas>" & texto & "</db_hs_solos>"
         Return texto
     End Function
 
@@ -760,12 +752,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 "<grao_impermeabilidade>" & pasar_texto_a_texto_xml_rtf(f.sGrao_de_impermeabilidade) & "</grao_impermeabilidade>" & _
                 "<condicions>" & pasar_texto_a_texto_xml_rtf(f.sCondicions_da_solucion_da_fachada) & "</condicions></fachada>"
         Next
-        ' The table's captions in the user's language, under the names of the facade's values
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "zona_pluviometrica", "clase_entorno", "grao_exposicion_vento", "grao_impermeabilidade", "condicions"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_fachada_" & valor, idiomaToInt, "textos_xml_db_hs", True) & "</" & valor & ">"
-        Next
-        If texto <> "" Then texto = "<db_hs_fachadas><etiquetas>" & etiquetas & "</etiquetas>" & texto & "</db_hs_fachadas>"
+        If texto <> "" Then texto = "<db_hs_fachadas><etiquetas>" & etiquetas_xml("db_hs_fachada_", idiomaToInt, "textos_xml_db_hs", "nome", "zona_pluviometrica", "clase_entorno", "grao_exposicion_vento", "grao_impermeabilidade", "condicions") & "</etiquetas>" & texto & "</db_hs_fachadas>"
         Return texto
     End Function
 #End Region

@@ -671,10 +671,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ' Storage rooms, reserve spaces and immediate storage with their fractions, as the controls hold them,
     ' after the labels the document prints them under (etiquetas_hs2, in the user's language).
     Private Function Xerar_XML_HS2() As String
-        Dim texto As String = "<etiquetas_hs2>"
-        For Each etiqueta As String In {"ocupacion", "almacen", "situacion", "superficie_util", "espazo_reserva", "superficie_db_hs", "superficie_proxecto", "almacenamento_inmediato", "fraccion", "capacidade_db_hs", "capacidade_proxecto"}
-            texto &= "<" & etiqueta & ">" & leer_arquivo_resx("db_hs2_" & etiqueta, idiomaToInt, "Textos_xml_DB_HS2", True) & "</" & etiqueta & ">"
-        Next
+        Dim texto As String = "<etiquetas_hs2>" & etiquetas_xml("db_hs2_", idiomaToInt, "Textos_xml_DB_HS2", "ocupacion", "almacen", "situacion", "superficie_util", "espazo_reserva", "superficie_db_hs", "superficie_proxecto", "almacenamento_inmediato", "fraccion", "capacidade_db_hs", "capacidade_proxecto")
         texto &= "</etiquetas_hs2><ocupacion>" & pasar_texto_a_texto_xml_rtf(Txt_ocupacion.Text) & "</ocupacion>"
         Dim almacens As Tipos_de_datos.Estructuras.Item_almacens = Ctrl_almacens.Almacens
         If almacens.Almacens IsNot Nothing Then

@@ -789,12 +789,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<qv_paso>" & l.dQvp_03 & "</qv_paso><area_paso_db_hs3>" & l.dArea_DBHS3_03 & "</area_paso_db_hs3><area_paso_proxecto>" & l.dArea_proyecto_03 & "</area_paso_proxecto>" & _
                 "</local_abertura_ventilacion>"
         Next
-        ' The table's captions in the user's language, under the names of the room's values
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "uso", "qv_admision", "area_admision_db_hs3", "area_admision_proxecto", "qv_extraccion", "area_extraccion_db_hs3", "area_extraccion_proxecto", "qv_paso", "area_paso_db_hs3", "area_paso_proxecto"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_local_abertura_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
-        Next
-        If resultado <> "" Then resultado = "<locais_aberturas_ventilacion><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</locais_aberturas_ventilacion>"
+        If resultado <> "" Then resultado = "<locais_aberturas_ventilacion><etiquetas>" & etiquetas_xml("db_hs_s3_local_abertura_", idiomaToInt, "Textos_xml_DB_HS3", "nome", "uso", "qv_admision", "area_admision_db_hs3", "area_admision_proxecto", "qv_extraccion", "area_extraccion_db_hs3", "area_extraccion_proxecto", "qv_paso", "area_paso_db_hs3", "area_paso_proxecto") & "</etiquetas>" & resultado & "</locais_aberturas_ventilacion>"
         Return resultado
     End Function
 
@@ -807,11 +802,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<superficie_util>" & l.dSupUtil & "</superficie_util><superficie_minima_db_hs3>" & l.dSupMinimaHS3 & "</superficie_minima_db_hs3>" & _
                 "<superficie_minima_proxecto>" & l.dSupMinimaProyecto & "</superficie_minima_proxecto></local_ventas_portas>"
         Next
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "superficie_util", "superficie_minima_db_hs3", "superficie_minima_proxecto"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_local_ventas_portas_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
-        Next
-        If resultado <> "" Then resultado = "<locais_ventas_portas><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</locais_ventas_portas>"
+        If resultado <> "" Then resultado = "<locais_ventas_portas><etiquetas>" & etiquetas_xml("db_hs_s3_local_ventas_portas_", idiomaToInt, "Textos_xml_DB_HS3", "nome", "superficie_util", "superficie_minima_db_hs3", "superficie_minima_proxecto") & "</etiquetas>" & resultado & "</locais_ventas_portas>"
         Return resultado
     End Function
 
@@ -825,11 +816,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<clase_tiro>" & pasar_texto_a_texto_xml_rtf(c.sClasesDeTiro) & "</clase_tiro><qvt>" & c.dQvt & "</qvt>" & _
                 "<seccion_db_hs3>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_DBHS3) & "</seccion_db_hs3><seccion_proxecto>" & pasar_texto_a_texto_xml_rtf(c.sSeccion_de_conds_extraccion_minima_proyecto) & "</seccion_proxecto></tramo_extraccion_hibrida>"
         Next
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "zona_termica", "plantas", "clase_tiro", "qvt", "seccion_db_hs3", "seccion_proxecto"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_tramo_extraccion_hibrida_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
-        Next
-        If resultado <> "" Then resultado = "<tramos_extraccion_hibrida><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</tramos_extraccion_hibrida>"
+        If resultado <> "" Then resultado = "<tramos_extraccion_hibrida><etiquetas>" & etiquetas_xml("db_hs_s3_tramo_extraccion_hibrida_", idiomaToInt, "Textos_xml_DB_HS3", "nome", "zona_termica", "plantas", "clase_tiro", "qvt", "seccion_db_hs3", "seccion_proxecto") & "</etiquetas>" & resultado & "</tramos_extraccion_hibrida>"
         Return resultado
     End Function
 
@@ -842,11 +829,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 "<situacion>" & pasar_texto_a_texto_xml_rtf(c.sSituacion) & "</situacion><qvt>" & c.dQvt & "</qvt>" & _
                 "<seccion_db_hs3>" & c.dSeccion_de_nominal_minima_DBHS3 & "</seccion_db_hs3><seccion_proxecto>" & c.dSeccion_de_nominal_minima_proyecto & "</seccion_proxecto></tramo_extraccion_mecanica>"
         Next
-        Dim etiquetas As String = ""
-        For Each valor As String In {"nome", "situacion", "qvt", "seccion_db_hs3", "seccion_proxecto"}
-            etiquetas &= "<" & valor & ">" & leer_arquivo_resx("db_hs_s3_tramo_extraccion_mecanica_" & valor, idiomaToInt, "Textos_xml_DB_HS3", True) & "</" & valor & ">"
-        Next
-        If resultado <> "" Then resultado = "<tramos_extraccion_mecanica><etiquetas>" & etiquetas & "</etiquetas>" & resultado & "</tramos_extraccion_mecanica>"
+        If resultado <> "" Then resultado = "<tramos_extraccion_mecanica><etiquetas>" & etiquetas_xml("db_hs_s3_tramo_extraccion_mecanica_", idiomaToInt, "Textos_xml_DB_HS3", "nome", "situacion", "qvt", "seccion_db_hs3", "seccion_proxecto") & "</etiquetas>" & resultado & "</tramos_extraccion_mecanica>"
         Return resultado
     End Function
 

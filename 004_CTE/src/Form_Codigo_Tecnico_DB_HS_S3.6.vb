@@ -667,11 +667,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 ' text boxes are empty. In that case they come out as empty elements. The values
                 ' go in as typed.
                 ' Their captions in the user's language, printed before each count written
-                resultado &= "<etiquetas_garaxe>"
-                For Each valor As String In {"num_plazas", "num_redes_db_hs3", "num_redes_proxecto"}
-                    resultado &= "<" & valor & ">" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_garaxe_" & valor, idiomaToInt(), "Textos_xml_DB_HS3", True) & "</" & valor & ">"
-                Next
-                resultado &= "</etiquetas_garaxe>"
+                resultado &= "<etiquetas_garaxe>" & IdiomasUtilidades.etiquetas_xml("db_hs_s3_garaxe_", idiomaToInt(), "Textos_xml_DB_HS3", "num_plazas", "num_redes_db_hs3", "num_redes_proxecto") & "</etiquetas_garaxe>"
                 resultado = resultado & "<DB_HS3_num_plazas>" & Txt_plazas_garage.Text & "</DB_HS3_num_plazas>"
                 resultado = resultado & "<DB_HS3_num_redes_DBHS>" & Txt_P24_n_redes_DB_HS3.Text & "</DB_HS3_num_redes_DBHS>"
                 resultado = resultado & "<DB_HS3_num_redes_proyecto>" & Txt_P24_n_redes_proyecto.Text & "</DB_HS3_num_redes_proyecto>"

@@ -386,6 +386,18 @@ Public Class IdiomasUtilidades
         End If
 
     End Function
+
+    ''' <summary>
+    ''' A document's captions: for each name in valores, an element of that name holding the text prefixo &amp; name of
+    ''' arquivo in the language, as RTF. "db_hs_muro_" and "nome" give &lt;nome&gt;(db_hs_muro_nome)&lt;/nome&gt;.
+    ''' </summary>
+    Public Shared Function etiquetas_xml(ByVal prefixo As String, ByVal idioma As Idiomas, ByVal arquivo As String, ByVal ParamArray valores() As String) As String
+        Dim texto As String = ""
+        For Each valor As String In valores
+            texto &= "<" & valor & ">" & leer_arquivo_resx(prefixo & valor, idioma, arquivo, True) & "</" & valor & ">"
+        Next
+        Return texto
+    End Function
     ''' <summary>
     ''' Devolve o texto pasado aos caracteres de control rtf equivalentes para poder ser usados en mensaxes RTF
     ''' </summary>
