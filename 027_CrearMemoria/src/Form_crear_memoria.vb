@@ -84,8 +84,10 @@ Public Class Form_crear_memoria
         ' Open when the language changes, the phases' lists are built again in it.
         If Proxectos IsNot Nothing Then
             Inicializar_proxectos()
-            If _proxecto_seleccionado > -1 Then Cargar_proxecto(_proxecto_seleccionado)
-            If _proxecto_seleccionado > -1 Then lb_titulo_proxecto.Text = {Quavirix_estudo_previo, Quavirix_anteproxecto, quavirix_proxecto_basico, quavirix_proxecto_execucion, quavirix_proxecto_basico_execucion}(_proxecto_seleccionado).Text
+            If _proxecto_seleccionado > -1 Then
+                Cargar_proxecto(_proxecto_seleccionado)
+                lb_titulo_proxecto.Text = {Quavirix_estudo_previo, Quavirix_anteproxecto, quavirix_proxecto_basico, quavirix_proxecto_execucion, quavirix_proxecto_basico_execucion}(_proxecto_seleccionado).Text
+            End If
         End If
     End Sub
 
