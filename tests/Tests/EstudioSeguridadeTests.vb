@@ -70,6 +70,7 @@ Public Class EstudioSeguridadeTests
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
         Assert.Contains("Coordinador de seguridad y salud: \'c1nxela Souto\par", documento)
+        Assert.Equal(documento.IndexOf("Coordinador de seguridad"), documento.LastIndexOf("Coordinador de seguridad"))
         Assert.Contains("Situaci\'f3n: R\'faa Nova & Sol <2>\par", documento)
         ' A promoter's "&" or "<" reaches the document too.
         Assert.Contains("Promotor: Ana Souto & Fillos <SL>\par", documento)
