@@ -93,6 +93,9 @@ Partial Public Class Form_DB_HE
     Private Sub quavirix_comprobacion_simplificada_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_comprobacion_simplificada_si.CheckedChanged
         coloca_paneles()
     End Sub
+    Private Sub quavirix_aplicacion_limitacion_eficiencia_iluminacion_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.CheckedChanged
+        coloca_paneles()
+    End Sub
     ''' <summary>
     ''' Finds the facade from the sender's name and passes the chosen glazing percentage to that
     ''' facade's element control. It then recalculates that orientation with the Calor load type

@@ -130,6 +130,12 @@ Public Class CTE_HETests
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
+        ' Siguiente walks on to the rooms' page.
+        Dim seguinte As LinkLabel = CType(Programa.Control(f, "link_siguiente"), LinkLabel)
+        Do While seguinte.Visible AndAlso Not Programa.Control(f, "pnl_HE_Seccion3_2").Visible
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
+        Loop
+        Assert.True(Programa.Control(f, "pnl_HE_Seccion3_2").Visible)
         ' Salón 8 x 4 m, 300 lx, 120 W: VEEI = 120 * 100 / (32 * 300); Cociña, chosen by its card, 4 x 3 m, 500 lx, 60 W.
         Local(f, "8", "4", "300", "120")
         Assert.Equal("1,25", Programa.Control(f, "lb_VEEI").Text)
