@@ -515,6 +515,9 @@ Partial Public Class Form_crear_libro_edificio
         Dim x As Integer
 
         lst_seccions.Items.Clear()
+        ' Mono's Clear raises no SelectedIndexChanged, whose handler hides the section's panel.
+        TransPanel2.ocultar_des()
+        TransPanel2.Visible = False
         lst_documentos_seccion.Items.Clear()
 
         For x = 0 To Proxectos(pos).lista_seccions.Length - 1

@@ -610,6 +610,9 @@ Public Class Form_crear_memoria
         ' borramos items dos listview
 
         Me.lst_seccions.Items.Clear()
+        ' Mono's Clear raises no SelectedIndexChanged, whose handler hides the section's panel.
+        TransPanel2.ocultar_des()
+        TransPanel2.Visible = False
         ' Clearing both lists first frees the stored ListViewItems so they can be added again.
         ' Adding an item still owned by a list throws.
         Me.lst_documentos_seccion.Items.Clear()

@@ -178,7 +178,10 @@ Public Class CrearMemoriaTests
                                                           End Function
             Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
             Dim en_espanol As String() = seccions_de(memoria)
+            CType(Programa.Control(memoria, "lst_seccions"), ListView).Items(0).Selected = True
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            ' The chosen section's documents panel closes, as in a window opened anew.
+            Assert.False(Programa.Control(memoria, "TransPanel2").Visible)
             Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
             ' Its phase's title as well.
             Assert.Equal("Proxecto básico", Programa.Control(memoria, "lb_titulo_proxecto").Text)
@@ -189,6 +192,7 @@ Public Class CrearMemoriaTests
             Assert.Contains("Acta de Recepción Parcial de Obras de Edificación, correspondente a fases rematadas", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             ' Open when the language changes back, it lists them in Spanish again.
             programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.False(Programa.Control(composicion, "TransPanel2").Visible)
             CType(Programa.Control(composicion, "lst_seccions"), ListView).Items(0).Selected = True
             Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         End Using
