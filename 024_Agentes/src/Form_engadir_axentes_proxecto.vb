@@ -40,8 +40,9 @@ Public Class Form_engadir_axentes_proxecto
     ''' </summary>
     Public Function Cargar_os_axentes_da_bd_na_lista() As Boolean
 
-        ' The limit is copied to the control only here, so it must be set before loading.
+        ' The limit and the dialog's language are copied to the control only here, so they must be set before loading.
         Me.Control_agentes_importar1.Numero_de_axentes_a_seleccionar = Numero_de_agentes_a_seleccionar
+        recargar_formulario()
 
 
         If (Not _conexionPrincipal Is Nothing) Then

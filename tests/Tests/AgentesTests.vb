@@ -274,14 +274,13 @@ Public Class AgentesTests
     End Function
 
     <Fact>
-    Public Sub O_dialogo_de_engadir_axentes_avisa_do_limite_en_galego()
+    Public Sub O_dialogo_de_engadir_axentes_avisa_do_limite_na_sua_lingua()
         Using principal As New Programa
             principal.Novo_proxecto("Obra do limite")
             For Each nome As String In {"Uxía", "Brais"}
                 BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, AgenteLOE_2) VALUES (?, ?)", nome, True)
             Next
-            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-            ' The certificate's client list takes one agent: ticking a second one in its Engadir dialog warns, in Galician.
+            ' The certificate's client list takes one agent: ticking a second one in its Engadir dialog warns, in the dialog's language.
             Dim aviso As String = Nothing
             Dim marcadas As Boolean = False
             Using reloxo As New Timer With {.Interval = 100}
@@ -302,9 +301,13 @@ Public Class AgentesTests
                                             Next
                                         End Sub
                 reloxo.Start()
-                BD_temporal.Premer(Programa.Control(principal.Abrir("lb_documentacion", "LinkLb_doc_7"), "Control_lista_axentes_cliente"), "Lkl_Engadir")
+                For Each lingua As String In {"Espanol", "Galego"}
+                    principal.Elemento("MenuItemFerramentasIdioma" & lingua).PerformClick()
+                    marcadas = False
+                    BD_temporal.Premer(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_7"), "Control_lista_axentes_cliente"), "Lkl_Engadir")
+                    Assert.Equal(If(lingua = "Espanol", "No se puede seleccionar más de 1 agente", "Non se pode seleccionar máis de 1 axente"), aviso)
+                Next
             End Using
-            Assert.Equal("Non se pode seleccionar máis de 1 axente", aviso)
         End Using
     End Sub
 
