@@ -87,6 +87,11 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         End Select
     End Sub
 
+    ' A language change reloads the specifications' captions file; the manuals take their own titles back.
+    Public Overrides Sub recargar_formulario()
+        PonerTextosLabels()
+    End Sub
+
     Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked
         If panel_actual > 0 Then
             panel_actual -= 1

@@ -458,5 +458,8 @@ Public Class LibroEdificioTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal({"Manual de mantemento", "De que xeito desexa describir o Manual de mantemento?"}, {Programa.Control(f, "Lbl_titulo").Text, Programa.Control(f, "Label62").Text})
+        ' Switched to Spanish with it open, it keeps the manual's title, not the specifications'
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
     End Sub
 End Class
