@@ -39,7 +39,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     ''' <summary>
-    ''' Re-applies the current language to the panels and the three editors after a language change.
+    ''' Applies the current language to the panels and the three editors, on loading and after a language change.
     ''' </summary>
     Public Overrides Sub recargar_formulario()
         Cargar_idiomas_nos_paneis()
@@ -245,7 +245,7 @@ salta:
 
         progressCaracteristicas.PasosTotales = 2
 
-        Cargar_idiomas_nos_paneis()
+        recargar_formulario()
 
         paneles(0).BringToFront()
         ' Navigation starts on the first panel, which is brought to the front just above.

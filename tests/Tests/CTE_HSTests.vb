@@ -454,6 +454,8 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Dim c As Control = Programa.Control(f, "control_fachadas")
+        ' In a Spanish work the facades', walls' and floors' lists speak Spanish from the start
+        Assert.Equal({"Añadir", "Añadir", "Añadir"}, {c, Programa.Control(f, "Control_muros"), Programa.Control(f, "Control_solos")}.Select(Function(l) Programa.Control(l, "Lkl_Engadir").Text))
         Engadir(c, "Fachada norte")
         ' A new facade in the same setting as the one before it
         Engadir(c, "Fachada este")
