@@ -413,7 +413,7 @@ Partial Public Class frmPrincipal
                 Dim arquivos As New Direccion_de_obra.Form_visor
                 pasar_datos_proxecto(arquivos)
                 arquivos.ruta_proyecto = ruta_proyectos & Path.DirectorySeparatorChar & "03 Direccion de obra"
-                poner_subformulario(arquivos, opcion, True)
+                poner_subformulario(arquivos, "", True)
             Case "planos", "le_planos"
                 ' One plans window serves every stage: the menu showing names its table, and its link's id the
                 ' state and the document.

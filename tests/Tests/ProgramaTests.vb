@@ -189,6 +189,7 @@ Public Class ProgramaTests
         Premer(f.ofrm_menu_obra, "Lkl_doc_archivos")
         Assert.Equal("Form_visor", f.m_frm_actual.GetType().Name)
         Assert.Equal(IO.Path.Combine(proxectos, "Obra dos menus", "03 Direccion de obra"), f.m_frm_actual.GetType().GetField("ruta_proyecto").GetValue(f.m_frm_actual))
+        Assert.Equal("", Control(f, "Label_pantalla").Text)
         Clic(Control(f, "lb_proyecto_basico"))
         Premer(f.ofrm_menu_Proy_Bas, "Lkl_decreto_accesibilidad")
         Assert.IsType(Of Proyecto_Basico.Form_Proyecto_Basico_accesibilidad_edificios)(f.m_frm_actual)
