@@ -116,8 +116,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         sw1.WriteLine("      <?xml-stylesheet href=""" & nome_plantilla_dcu & ".xslt"" type=""text/xsl""?>")
         sw1.WriteLine(" <informe> ")
         ' Accent conversion runs on the text from either branch, after all the elements are
-        ' joined; the rooms' sizes' m² and m³ too, which it leaves as they are.
-        texto_rtf = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_rtf).Replace("²", "\'b2").Replace("³", "\'b3")
+        ' joined; the rooms' sizes' m² and m³ too, which it leaves as they are, and the stairs' heights' ≤, beyond code page 1252.
+        texto_rtf = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_rtf).Replace("²", "\'b2").Replace("³", "\'b3").Replace("≤", "\u8804?")
         sw1.WriteLine(texto_rtf)
         sw1.WriteLine(" </informe> ")
         ' The writer is closed before gen_rtf so the XML is fully on disk when it is read.

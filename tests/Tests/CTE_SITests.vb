@@ -371,6 +371,12 @@ Public Class CTE_SITests
         Engadir(locais, "Lkl_Engadir", "Txt_Nome_do_local", "Lavandería")
         Escoller(locais, "ccf_01", 4)
         Escoller(locais, "ccf_02", 2)
+        ' A dwelling's descending stair, 10 m < h ≤ 20 m high
+        CType(Programa.Control(f, "Control_radio_flat45"), RadioButton).Checked = True
+        Engadir(Programa.Control(f, "Ctrl_escaleiras"), "LinkLabel_Engadir_escaleira", "Txt_Nome_escaleira", "Escaleira A")
+        For Each lista_indice As Object() In {({"Ccf_Uso_previsto_de_escaleira", 0}), ({"Ccf_tipo_de_evacuacion", 1}), ({"Ccf_altura_de_evacuacion", 1})}
+            Escoller(Programa.Control(f, "Ctrl_escaleiras"), CStr(lista_indice(0)), CInt(lista_indice(1)))
+        Next
         Gardar(f)
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Local Lavander\'eda}\par Uso: Lavander\'edas, vestuarios de personal, camerinos\par Superficie construida: S > 200 m\'b2\par ", documento)
@@ -398,6 +404,8 @@ Public Class CTE_SITests
         ' the room's size under the window's caption, its m² as RTF writes it
         Assert.Matches("\{\\b Local Cuarto\}\\par Uso: [^@]*\\par Tama\\'f1o del local: ", documento)
         Assert.Contains("Tama\'f1o del local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par", documento)
+        ' the stair's height, its ≤ as RTF writes it
+        Assert.Contains("10 m < h \u8804? 20 m\cell", documento)
         ' No doors: no doors' label
         Assert.DoesNotContain("N\'famero de personas previstas", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
