@@ -45,23 +45,18 @@ Public Class Control_portas_de_evacuacion
         Pnl_portas.SetBounds(0, 0, 300, 310)
         Pnl_portas.AutoScroll = True
         Lkl_engadir.SetBounds(0, 318, 140, 20)
-        Lkl_engadir.Text = "Engadir porta"
         Lkl_eliminar.SetBounds(150, 318, 140, 20)
-        Lkl_eliminar.Text = "Eliminar porta"
         Cbx_recinto.SetBounds(310, 0, 300, 22)
         Cbx_recinto.DropDownStyle = ComboBoxStyle.DropDownList
         Lbl_ocupacion.SetBounds(310, 30, 300, 20)
         Cbx_tipo_de_porta.SetBounds(310, 56, 300, 22)
         Cbx_tipo_de_porta.DropDownStyle = ComboBoxStyle.DropDownList
-        Cbx_tipo_de_porta.Items.AddRange(New Object() {"Abatible con eje de giro vertical", "Corredera"})
         Cbx_manobra.SetBounds(310, 86, 300, 22)
         Cbx_manobra.DropDownStyle = ComboBoxStyle.DropDownList
-        Cbx_manobra.Items.AddRange([Enum].GetNames(GetType(Enumerados.Portas_de_evacuacion_tipo_de_manobra)))
         Ckb_abre_no_sentido.SetBounds(310, 116, 300, 22)
-        Ckb_abre_no_sentido.Text = "Abre en el sentido de la evacuación"
         Lbl_cumpre.SetBounds(310, 146, 300, 20)
         Me.Controls.AddRange(New Control() {Pnl_portas, Lkl_engadir, Lkl_eliminar, Cbx_recinto, Lbl_ocupacion, Cbx_tipo_de_porta, Cbx_manobra, Ckb_abre_no_sentido, Lbl_cumpre})
-        Mostrar_detalle()
+        Idioma = _idioma
     End Sub
 
     Public Property Portas_de_evacuacion() As Estructuras.Portas_de_evacuacion
@@ -120,8 +115,29 @@ Public Class Control_portas_de_evacuacion
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
             _idioma = value
+            ' The captions and the lists' words in the language; the selected door is shown again in them.
+            Lkl_engadir.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("310", value)
+            Lkl_eliminar.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("309", value)
+            Ckb_abre_no_sentido.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("porta_abre_no_sentido", value)
+            _cargando = True
+            Cbx_tipo_de_porta.Items.Clear()
+            Cbx_tipo_de_porta.Items.AddRange({Idiomas.IdiomasUtilidades.cargar_mensaxe("porta_abatible", value), Idiomas.IdiomasUtilidades.cargar_mensaxe("porta_corredeira", value)})
+            Cbx_manobra.Items.Clear()
+            For Each m As Enumerados.Portas_de_evacuacion_tipo_de_manobra In [Enum].GetValues(GetType(Enumerados.Portas_de_evacuacion_tipo_de_manobra))
+                Cbx_manobra.Items.Add(Texto_manobra(m, value))
+            Next
+            _cargando = False
+            Mostrar_detalle()
         End Set
     End Property
+
+    ''' <summary>
+    ''' A manoeuvre's words in a language, as the document prints them: the emergency push button's are message 354.
+    ''' </summary>
+    Public Shared Function Texto_manobra(ByVal m As Enumerados.Portas_de_evacuacion_tipo_de_manobra, ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas) As String
+        If m = Enumerados.Portas_de_evacuacion_tipo_de_manobra.Pole_de_emerxencia Then Return Idiomas.IdiomasUtilidades.cargar_mensaxe("354", idioma)
+        Return Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_" & Choose(m + 1, "09", "12", "14", "16", "18", "20"), idioma, "textos_xml")
+    End Function
 
     Public Property Tipo_de_obra() As Enumerados.Tipo_de_obras
         Get
@@ -265,8 +281,8 @@ Public Class Control_portas_de_evacuacion
             Cbx_tipo_de_porta.SelectedIndex = CInt(.eTipo_porta_de_evacuacion)
             Cbx_manobra.SelectedIndex = CInt(.eTipo_de_manobra_porta_de_evacuacion)
             Ckb_abre_no_sentido.Checked = .bAbre_no_sentido_da_evacuacion
-            Lbl_ocupacion.Text = "Ocupación: " & .iOcupacion
-            Lbl_cumpre.Text = IIf(.bCumpre_requisitos, "Cumple", "No cumple").ToString
+            Lbl_ocupacion.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("421_01", _idioma) & ": " & .iOcupacion
+            Lbl_cumpre.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(If(.bCumpre_requisitos, "315", "non_cumpre"), _idioma)
         End With
         _cargando = cargando
     End Sub

@@ -245,34 +245,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     XML_datos_portas_de_evacuacion = XML_datos_portas_de_evacuacion & "<abre_no_sentido_da_evacuacion_porta_de_evacuacion" & indice_portas_de_evacuacion & ">" & clase_xml.pasar_texto_a_texto_xml(textos_resultado) & "</abre_no_sentido_da_evacuacion_porta_de_evacuacion" & indice_portas_de_evacuacion & ">"
 
                     'manoria
-                    textos_resultado = ""
+                    textos_resultado = Control_portas_de_evacuacion.Texto_manobra(porta_de_evacuacion.eTipo_de_manobra_porta_de_evacuacion, idiomaToInt)
                     ' Reset so that a manobra matching no case adds no compliance text below.
                     codigo_idioma_manobra = ""
 
                     Select Case porta_de_evacuacion.eTipo_de_manobra_porta_de_evacuacion
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.persoa_
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_09", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_10"
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.incorporados_elevadores
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_12", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_13"
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.proteccion_electrica
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_14", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_15"
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.proteccion_neumatica
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_16", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_17"
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.proteccion_hidraulica
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_18", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_19"
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.Proteccion_mecanica
-                            textos_resultado = Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_20", idiomaToInt, "textos_xml", True)
                             codigo_idioma_manobra = "texto_porta_de_evacuacion_21"
-                        ' Pole_de_emerxencia leaves the manobra element empty and puts message 354
+                        ' Pole_de_emerxencia leaves the manobra element empty and puts its words (message 354)
                         ' into the free text instead.
                         Case Tipos_de_datos.Enumerados.Portas_de_evacuacion_tipo_de_manobra.Pole_de_emerxencia
-                            texto_resultado_xml_manoria = texto_resultado_xml_manoria & Idiomas.IdiomasUtilidades.cargar_mensaxe("354", idiomaToInt)
-                            codigo_idioma_manobra = ""
+                            texto_resultado_xml_manoria = texto_resultado_xml_manoria & textos_resultado
+                            textos_resultado = ""
                     End Select
                     XML_datos_portas_de_evacuacion = XML_datos_portas_de_evacuacion & "<manobra_porta_de_evacuacion" & indice_portas_de_evacuacion & ">" & clase_xml.pasar_texto_a_texto_xml(textos_resultado) & "</manobra_porta_de_evacuacion" & indice_portas_de_evacuacion & ">"
 

@@ -140,6 +140,9 @@ Public Class CTE_SITests
                       Programa.Control(Programa.Control(f, "Ctrl_risco_propagacion_por_cuberta"), "Ckb_cumpre_requisitos").Text})
         ' A door added in Galician is listed among the evacuation elements as a door, in Galician
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Porta & saída")
+        ' and the doors' panel speaks Galician, its manoeuvre in the document's words
+        Assert.Equal({"Engadir", "Abatible con eixe de xiro vertical", "Dispositivo de apertura", "Abre no sentido da evacuación", "Cumpre"},
+                     {"Lkl_engadir", "Cbx_tipo_de_porta", "Cbx_manobra", "Ckb_abre_no_sentido", "Lbl_cumpre"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), n).Text).ToArray())
         ' The equipment panel's question mark is Galician
         Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
         ' and a specially protected stair as such
