@@ -72,6 +72,10 @@ Public Class CTE_SITests
         Assert.Contains("Salón & estar", listados)
         ' Equipment typed with an "&" in its name
         Engadir(Programa.Control(f, "Ctrl_dotacions"), "Lkl_Engadir", "Txt_nombre", "Garaxe & trasteiros")
+        ' A door in the evacuation routes, opening in the evacuation direction, manual: it meets the requirements
+        CType(Programa.Control(f, "Control_radio_flat63"), RadioButton).Checked = True
+        Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Puerta del patio")
+        CType(Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Ckb_abre_no_sentido"), CheckBox).Checked = True
         Gardar(f)
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
@@ -118,6 +122,8 @@ Public Class CTE_SITests
         Assert.DoesNotContain("Administrativo: la superficie", documento)
         ' Fire brigade, answers as at first (evacuation height up to 9 m, no dead-end access roads): their own sentences
         Assert.Contains("No existen v\'edas de acceso sin salida de m\'e1s de 20 m de largo.", documento)
+        ' The door's manoeuvre and its compliance text
+        Assert.Contains("Maniobra: Manual\par Cumple: dispositivo de f\'e1cil y r\'e1pida apertura desde el lado de la evacuaci\'f3n", documento)
         ' Its title; the room's exits print the options its answers chose, once each; no two words run together.
         Assert.Contains("{\b DB SI Seguridad en caso de incendio}", documento)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(documento, "La altura de evacuaci\\'f3n de la planta").Count)
@@ -141,7 +147,7 @@ Public Class CTE_SITests
         ' A door added in Galician is listed among the evacuation elements as a door, in Galician
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Porta & saída")
         ' and the doors' panel speaks Galician, its manoeuvre in the document's words
-        Assert.Equal({"Engadir", "Abatible con eixe de xiro vertical", "Dispositivo de apertura", "Abre no sentido da evacuación", "Cumpre"},
+        Assert.Equal({"Engadir", "Abatible con eixe de xiro vertical", "Manual", "Abre no sentido da evacuación", "Cumpre"},
                      {"Lkl_engadir", "Cbx_tipo_de_porta", "Cbx_manobra", "Ckb_abre_no_sentido", "Lbl_cumpre"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), n).Text).ToArray())
         ' The equipment panel's question mark is Galician
         Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
