@@ -289,6 +289,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     indice_portas_de_evacuacion = indice_portas_de_evacuacion + 1
                 End If
             Next
+        Else
+            ' When there is no list, or radio 63 is not checked, the section holds only the _22
+            ' text and no data tags follow.
+            XML_texto_portas_de_evacuacion = XML_texto_portas_de_evacuacion & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_porta_de_evacuacion_22", idiomaToInt, "textos_xml", True)
         End If
 
         XML_texto_portas_de_evacuacion = XML_texto_portas_de_evacuacion & "</portas_de_evacuacion>"

@@ -415,8 +415,8 @@ Public Class CTE_SITests
         Assert.Contains("Tama\'f1o del local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par", documento)
         ' the stair's height, its ≤ as RTF writes it
         Assert.Contains("10 m < h \u8804? 20 m\cell", documento)
-        ' No doors: no doors' label
-        Assert.DoesNotContain("N\'famero de personas previstas", documento)
+        ' No doors: the doors' section says so.
+        Assert.Contains("No existen puertas situadas en recorridos de evacuaci\'f3n.", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
         ' In Galician the rooms' use, size caption, classification and answer are Galician, in the window (the last room) and in the document
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
