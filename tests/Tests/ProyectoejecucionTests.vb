@@ -309,6 +309,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         ' Lugo's acceleration is below 0,06, which the window doesn't write: no label for it.
         Assert.DoesNotContain("Aceleraci\'f3n s\'edsmica de c\'e1lculo:", memoria)
+        ' No complementary foundation: no label for it.
+        Assert.DoesNotContain("Cimentaci\'f3n complementaria:", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
         ' The complementary structure's calculation text after its label, alone and on its line.
