@@ -76,6 +76,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("complementaria se ha realizado mediante pilotes", memoria)
         ' The geotechnical company as typed, "&" and "<" too.
         Assert.Contains("Empresa del estudio geot\'e9cnico: Geo & C<ia\par", memoria)
+        ' No complementary structure ticked: none of its labels, with nothing after them.
+        Assert.DoesNotMatch("complementaria\)?: \\par", memoria)
     End Sub
 
     <Fact>
