@@ -308,6 +308,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Materiales de la estructura complementaria: Acero laminado", memoria)
         Assert.Contains("Caracter\'edsticas: Aceros laminados en caliente", memoria)
         Assert.Contains("Tipo de acero: ACERO S 275 JR\par", memoria)
+        ' Neither masonry nor timber in this work: neither's section.
+        Assert.DoesNotMatch("\{\\b (F\\'e1brica|Madera)\}", memoria)
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
         ' Lugo's acceleration is below 0,06, which the window doesn't write: no label for it.
         Assert.DoesNotContain("Aceleraci\'f3n s\'edsmica de c\'e1lculo:", memoria)
