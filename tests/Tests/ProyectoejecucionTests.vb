@@ -369,6 +369,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
+        ' No concrete structure: neither its concrete's nor its rebars' section.
+        Assert.DoesNotContain("{\b Hormig\'f3n de la estructura}", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
