@@ -76,6 +76,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("complementaria se ha realizado mediante pilotes", memoria)
         ' The geotechnical company as typed, "&" and "<" too.
         Assert.Contains("Empresa del estudio geot\'e9cnico: Geo & C<ia\par", memoria)
+        ' No complementary structure ticked: none of its labels, with nothing after them.
+        Assert.DoesNotMatch("complementaria\)?: \\par", memoria)
     End Sub
 
     <Fact>
@@ -306,7 +308,13 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Materiales de la estructura complementaria: Acero laminado", memoria)
         Assert.Contains("Caracter\'edsticas: Aceros laminados en caliente", memoria)
         Assert.Contains("Tipo de acero: ACERO S 275 JR\par", memoria)
+        ' Neither masonry nor timber in this work: neither's section.
+        Assert.DoesNotMatch("\{\\b (F\\'e1brica|Madera)\}", memoria)
         Assert.Contains("Acci\'f3n s\'edsmica: De acuerdo con la norma NCSE-02", memoria)
+        ' Lugo's acceleration is below 0,06, which the window doesn't write: no label for it.
+        Assert.DoesNotContain("Aceleraci\'f3n s\'edsmica de c\'e1lculo:", memoria)
+        ' No complementary foundation: no label for it.
+        Assert.DoesNotContain("Cimentaci\'f3n complementaria:", memoria)
         Assert.Contains("Estructura resistente complementaria: Adem\'e1s de la estructura principal", memoria)
         Assert.Contains("Estados l\'edmite \'faltimos (complementaria): Se comprueban la resistencia de las secciones, el pandeo", memoria)
         ' The complementary structure's calculation text after its label, alone and on its line.
@@ -361,6 +369,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
+        ' No concrete structure: neither its concrete's nor its rebars' section.
+        Assert.DoesNotContain("{\b Hormig\'f3n de la estructura}", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
         Assert.Contains("M\'f3dulo de elasticidad perpendicular medio: 0,42 kN/mm\'b2\par", memoria)
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
