@@ -301,14 +301,11 @@ Partial Public Class frm_instal_aguaf
         tex_box_estaticos(13).nombre = "otros_presion_acometida"
 
         'Asignamos valor "name" nuevo a los elementos que no lo tenian
+        ' The labels keep their own names: the language files find their captions by them.
         tex_box_estaticos(9).textbox.Name = "ubicacion_caudal"
-        lbl_cau_ins_marca.Name = "ubicacion_caudal"
         tex_box_estaticos(10).textbox.Name = "capacidad_pres_acometida"
-        lbl_pre_capacidade.Name = "capacidad_pres_acometida"
         tex_box_estaticos(11).textbox.Name = "marca_pres_acometida"
-        lbl_pre_marca.Name = "marca_pres_acometida"
         tex_box_estaticos(12).textbox.Name = "modelo_pres_acometida"
-        lbl_pre_modelo.Name = "modelo_pres_acometida"
         tex_box_estaticos(13).textbox.Name = "otros_presion_acometida"
 
 

@@ -319,6 +319,9 @@ Public Class InstalacionesTests
         For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
             Assert.Equal(caixa.Split(":"c)(1), CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
         Next
+        ' Switched to Galician with the window open, the pressure group's location speaks Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Situación do grupo de presión", CType(f.GetType().GetProperty("lbl_cau_ins_marca", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
     End Sub
 
     <Fact>
