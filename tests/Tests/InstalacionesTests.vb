@@ -206,6 +206,9 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
         Assert.Contains("Circuito C1\cell\pard\intbl H07V-K & <750 V>\cell", Documento("instal_electricidad"))
+        ' Switched to Galician with the window open, the conductors' names speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Derivación individual empotrada baixo tubo", CType(Programa.Control(f, "Ctrl_seccion_item_02"), Instalaciones.Ctrl_seccion_item).Denominacion)
     End Sub
 
     <Fact>
