@@ -331,6 +331,10 @@ Partial Public Class frm_instal_calefaccion_CTE
                                                paneles_estaticos(i).tabla, _
                                                True)
         Next i
+        ' The hint shown when the programme of needs has no rooms.
+        For Each lb As Control In panel_locales.Controls.Find("lb_defina_locais", False)
+            lb.Text = mostrar_mensaje("defina_locais_programa_necesidades", False)
+        Next
     End Sub
 
 #End Region

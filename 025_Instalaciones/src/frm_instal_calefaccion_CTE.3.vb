@@ -475,7 +475,8 @@ Partial Public Class frm_instal_calefaccion_CTE
             lb.Location = New System.Drawing.Point(200, 50)
             lb.Width = 300
             lb.Width = 300
-            lb.Text = "Defina los locales en Programa de necesidades"
+            lb.Name = "lb_defina_locais"
+            lb.Text = mostrar_mensaje("defina_locais_programa_necesidades", False)
         Else
             coloca_controles_perdidas()
         End If

@@ -178,6 +178,16 @@ Public Class InstalacionesTests
     End Sub
 
     <Fact>
+    Public Sub A_calefaccion_sen_locais_pide_definilos_na_lingua_da_obra()
+        principal.Novo_proxecto("Obra sen locais")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.Equal("Defina os locais no Programa de necesidades", Programa.Control(f, "panel_locales").Controls(0).Text)
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Defina los locales en Programa de necesidades", Programa.Control(f, "panel_locales").Controls(0).Text)
+    End Sub
+
+    <Fact>
     Public Sub A_electricidade_garda_as_seccions_e_o_texto_e_o_documento_ten_o_texto()
         principal.Novo_proxecto("Obra electricidade")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel11")
