@@ -178,6 +178,16 @@ Public Class InstalacionesTests
     End Sub
 
     <Fact>
+    Public Sub A_calefaccion_sen_locais_pide_definilos_na_lingua_da_obra()
+        principal.Novo_proxecto("Obra sen locais")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.Equal("Defina os locais no Programa de necesidades", Programa.Control(f, "panel_locales").Controls(0).Text)
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Defina los locales en Programa de necesidades", Programa.Control(f, "panel_locales").Controls(0).Text)
+    End Sub
+
+    <Fact>
     Public Sub A_electricidade_garda_as_seccions_e_o_texto_e_o_documento_ten_o_texto()
         principal.Novo_proxecto("Obra electricidade")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel11")
@@ -206,6 +216,9 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
         Assert.Contains("Circuito C1\cell\pard\intbl H07V-K & <750 V>\cell", Documento("instal_electricidad"))
+        ' Switched to Galician with the window open, the conductors' names speak Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Derivación individual empotrada baixo tubo", CType(Programa.Control(f, "Ctrl_seccion_item_02"), Instalaciones.Ctrl_seccion_item).Denominacion)
     End Sub
 
     <Fact>
@@ -319,6 +332,9 @@ Public Class InstalacionesTests
         For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
             Assert.Equal(caixa.Split(":"c)(1), CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
         Next
+        ' Switched to Galician with the window open, the pressure group's location speaks Galician.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Situación do grupo de presión", CType(f.GetType().GetProperty("lbl_cau_ins_marca", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
     End Sub
 
     <Fact>
