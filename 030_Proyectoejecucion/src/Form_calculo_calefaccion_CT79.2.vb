@@ -222,7 +222,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             lb_nom_local.Location = New Point(200, 50)
             lb_nom_local.Width = 300
             lb_nom_local.Width = 300
-            lb_nom_local.Text = "Defina los locales en Programa de necesidades"
+            lb_nom_local.Text = mostrar_mensaje("defina_locais_programa_necesidades", False)
         Else
             coloca_controles_perdidas()
         End If
