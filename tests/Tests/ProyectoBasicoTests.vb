@@ -409,6 +409,10 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tbClasificacionUrb").Text = "Solo urbano"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
         Assert.Equal({"Normas subsidiarias", "Solo urbano"}, {Caixa(f, "tbPlaneamiento").Text, Caixa(f, "tbClasificacionUrb").Text})
+        ' Back in Spanish with the window open, the list's heading and the Spanish document's are Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Premer(f, "btn_grabar_datos")
+        Assert.Matches("(?s)Municipio: Lugo.*PROYECTO.*6,5 m", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proy_Basi_normativa_urbanistica_valencia_esp_gen.rtf"))
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
