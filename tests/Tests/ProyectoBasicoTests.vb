@@ -250,6 +250,9 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
         Assert.Equal({"Normativa de referencia do CTE", "Seleccione as materias utilizadas"}, {Caixa(f, "Ckb_P01_03").Text, Caixa(f, "Label3").Text.Trim()})
         Assert.Equal("Normas incluídas no DB-SE-ACEIRO", Caixa(f, "Label8").Text)
+        ' Back in Spanish with the window open, its captions are Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Normas incluídas en el DB-SE-ACERO", Caixa(f, "Label8").Text)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
