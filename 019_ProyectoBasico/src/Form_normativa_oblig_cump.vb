@@ -91,6 +91,13 @@ Public Class Form_normativa_oblig_cump
         asigna_eventos(Controls)
     End Sub
 
+    ''' <summary>
+    ''' A language change relabels the window from its captions file: the regional tick takes its region's name again.
+    ''' </summary>
+    Public Overrides Sub recargar_formulario()
+        Me.ComprobaNOCAutonomica(iColexio)
+    End Sub
+
 
 #Region "Control de modificado"
     ''' <summary>

@@ -253,6 +253,8 @@ Public Class ProyectoBasicoTests
         ' Back in Spanish with the window open, its captions are Spanish again.
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Normas incluídas en el DB-SE-ACERO", Caixa(f, "Label8").Text)
+        ' The regional tick keeps naming the work's region over the switch.
+        Assert.Equal("Normativa autonómica de Galicia", Caixa(f, "Ckb_P01_02").Text)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
