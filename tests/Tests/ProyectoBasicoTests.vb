@@ -345,6 +345,9 @@ Public Class ProyectoBasicoTests
         Caixa(f, "Txt_p_43").Text = "5"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
         Assert.Equal({"30", "5"}, {Caixa(f, "Txt_p_01").Text, Caixa(f, "Txt_p_43").Text})
+        ' Back in Spanish with the window open, the lawn line is Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
@@ -372,6 +375,8 @@ Public Class ProyectoBasicoTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel7")
         Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
