@@ -250,6 +250,11 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel29")
         Assert.Equal({"Normativa de referencia do CTE", "Seleccione as materias utilizadas"}, {Caixa(f, "Ckb_P01_03").Text, Caixa(f, "Label3").Text.Trim()})
         Assert.Equal("Normas incluídas no DB-SE-ACEIRO", Caixa(f, "Label8").Text)
+        ' Back in Spanish with the window open, its captions are Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Normas incluídas en el DB-SE-ACERO", Caixa(f, "Label8").Text)
+        ' The regional tick keeps naming the work's region over the switch.
+        Assert.Equal("Normativa autonómica de Galicia", Caixa(f, "Ckb_P01_02").Text)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
@@ -340,6 +345,9 @@ Public Class ProyectoBasicoTests
         Caixa(f, "Txt_p_43").Text = "5"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
         Assert.Equal({"30", "5"}, {Caixa(f, "Txt_p_01").Text, Caixa(f, "Txt_p_43").Text})
+        ' Back in Spanish with the window open, the lawn line is Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
@@ -367,6 +375,8 @@ Public Class ProyectoBasicoTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel7")
         Assert.Equal("Formación do céspede", Caixa(f, "Label103").Text)
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
     End Sub
 
     <Fact>
@@ -409,6 +419,10 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tbClasificacionUrb").Text = "Solo urbano"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel20")
         Assert.Equal({"Normas subsidiarias", "Solo urbano"}, {Caixa(f, "tbPlaneamiento").Text, Caixa(f, "tbClasificacionUrb").Text})
+        ' Back in Spanish with the window open, the list's heading and the Spanish document's are Spanish again.
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Premer(f, "btn_grabar_datos")
+        Assert.Matches("(?s)Municipio: Lugo.*PROYECTO.*6,5 m", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proy_Basi_normativa_urbanistica_valencia_esp_gen.rtf"))
     End Sub
 
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
