@@ -273,8 +273,6 @@ Public Class Frm_doc_loe9
     Private Sub btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_visualizar.Click
         fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt(), oConn_Cat, "documentos")
-        ' This does not call montar_xml, so edits made since the last save are not written to the
-        ' XML before viewing.
         generar_rtf(fichero, directorio)
     End Sub
 
@@ -527,6 +525,7 @@ Public Class Frm_doc_loe9
     Private Sub generar_rtf(ByVal fich As String, ByVal dir As String)
         fichero = fich
         directorio = dir
+        montar_xml()
         genera_rtf()
         If Not form_visualizador Is Nothing Then
             form_visualizador.Close()

@@ -145,6 +145,11 @@ Public Class documentosLoeTests
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
         Assert.Contains("Constructores:", documento)
         Assert.Contains("Lameiro", documento)
+        ' Visualizar shows the notice to the developer with the licence just typed, before any Grabar.
+        Dim notificacion As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel3")
+        Programa.Control(notificacion, "tb_licencia").Text = "L-9 & <N>"
+        CType(Programa.Control(notificacion, "btn_visualizar"), Button).PerformClick()
+        Assert.Contains("Licencia de obras: L-9 & <N>\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe9_esp_gen.rtf")))
         ' The acts' heading of the other agents has its accent.
         For Each acta As String In {"LinkLabel1", "LinkLabel10", "LinkLabel8"}
             Assert.StartsWith("Relación identificativa", Programa.Control(principal.Volver_abrir("lb_documentacion", acta), "Label11").Text)
