@@ -191,6 +191,14 @@ Public Class documentostortafenTests
         For Each ligazon As String In {"LinkLb_doc_5", "LinkLb_doc_10", "LinkLb_doc_11"}
             Assert.StartsWith("Este dato obtívose", Programa.Control(principal.Volver_abrir("lb_documentacion", ligazon), "lb_municipio_info").Text)
         Next
+        ' Back in Spanish with the window open, its hint is Spanish again; so is the contract's payment label.
+        Dim pista As String = "Este dato se ha obtenido de los datos generales del proyecto, para modificarlo pulse en la imagen"
+        For Each ligazon As String() In {New String() {"LinkLb_doc_5", "lb_municipio_info", pista}, New String() {"LinkLb_doc_10", "lb_municipio_info", pista}, New String() {"LinkLb_doc_11", "lb_municipio_info", pista}, New String() {"LinkLb_doc_1", "Label7", "Forma de pago"}}
+            Dim g As Form = principal.Volver_abrir("lb_documentacion", ligazon(0))
+            principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.Equal(ligazon(2), Programa.Control(g, ligazon(1)).Text)
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Next
         ' And its architects' notice is Galician.
         Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5"), "btn_grabar")
         Assert.Contains("Ux\'eda Castro Rei e Brais Lema Souto \par Arquitectos Superiores colexiados n\'ba COAG-2211 e COAG-3080 po\'f1en en co\'f1ecemento de V.I. que queda ao seu cargo", Xerado("ficha_oficio_direccion", "gal"))
