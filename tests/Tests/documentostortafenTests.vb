@@ -83,6 +83,10 @@ Public Class documentostortafenTests
         For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_4", "LinkLb_doc_5", "LinkLb_doc_6", "LinkLb_doc_7", "LinkLb_doc_9", "LinkLb_doc_10", "LinkLb_doc_11", "LinkLb_doc_1"}
             f = principal.Volver_abrir("lb_documentacion", ligazon)
             Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Engadir", c.Text.Trim()))
+            ' and in Spanish again once the language is switched with the window open.
+            principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Añadir", c.Text.Trim()))
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Next
         ' With no representative the client appears in person: "o mesmo" in Galician.
         Premer(f, "btn_grabar")
@@ -166,6 +170,11 @@ Public Class documentostortafenTests
         ' Its fixed labels too: the joinery rows and the rebuilt foundations.
         Assert.Contains("Carpintar\'eda exterior, madeira:", galego)
         Assert.Contains("de: cimentaci\'f3n, vigas ou piares", galego)
+        ' Back in Spanish with the sheet open, the hint and the list are Spanish again.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.StartsWith("Los datos del presupuesto", Programa.Control(f, "lbl_info").Text)
+        Assert.Equal("Añadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
     End Sub
 
     <Fact>
