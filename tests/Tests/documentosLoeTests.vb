@@ -168,6 +168,8 @@ Public Class documentosLoeTests
         For Each ligazon As String In {"LinkLabel1", "LinkLabel3", "LinkLabel5", "LinkLabel6", "LinkLabel7", "LinkLabel8", "LinkLabel9"}
             Assert.DoesNotMatch(" la |los | otros|terminad|Subsanaci", Programa.Control(principal.f.m_frmmenu_actual, ligazon).Text)
         Next
+        ' So are the final work's warnings in the site-direction stage.
+        Assert.StartsWith("Por quintuplicado, dilixenciado", Programa.Control(principal.Volver_abrir("lb_direccion_obra", "LinkAdvertenciasFinalObra"), "lb_advertencia_memoria").Text)
         ' The agents lists' add link too.
         Assert.Equal("Engadir", Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLabel10"), "Lkl_Engadir").Text.Trim())
         ' And the project agents' dialog its Engadir opens.
