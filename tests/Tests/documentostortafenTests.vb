@@ -83,6 +83,10 @@ Public Class documentostortafenTests
         For Each ligazon As String In {"LinkLb_doc_2", "LinkLb_doc_4", "LinkLb_doc_5", "LinkLb_doc_6", "LinkLb_doc_7", "LinkLb_doc_9", "LinkLb_doc_10", "LinkLb_doc_11", "LinkLb_doc_1"}
             f = principal.Volver_abrir("lb_documentacion", ligazon)
             Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Engadir", c.Text.Trim()))
+            ' and in Spanish again once the language is switched with the window open.
+            principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.All(f.Controls.Find("Lkl_Engadir", True), Sub(c) Assert.Equal("Añadir", c.Text.Trim()))
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Next
         ' With no representative the client appears in person: "o mesmo" in Galician.
         Premer(f, "btn_grabar")
@@ -166,6 +170,11 @@ Public Class documentostortafenTests
         ' Its fixed labels too: the joinery rows and the rebuilt foundations.
         Assert.Contains("Carpintar\'eda exterior, madeira:", galego)
         Assert.Contains("de: cimentaci\'f3n, vigas ou piares", galego)
+        ' Back in Spanish with the sheet open, the hint and the list are Spanish again.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.StartsWith("Los datos del presupuesto", Programa.Control(f, "lbl_info").Text)
+        Assert.Equal("Añadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
     End Sub
 
     <Fact>
@@ -190,6 +199,14 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         For Each ligazon As String In {"LinkLb_doc_5", "LinkLb_doc_10", "LinkLb_doc_11"}
             Assert.StartsWith("Este dato obtívose", Programa.Control(principal.Volver_abrir("lb_documentacion", ligazon), "lb_municipio_info").Text)
+        Next
+        ' Back in Spanish with the window open, its hint is Spanish again; so is the contract's payment label.
+        Dim pista As String = "Este dato se ha obtenido de los datos generales del proyecto, para modificarlo pulse en la imagen"
+        For Each ligazon As String() In {New String() {"LinkLb_doc_5", "lb_municipio_info", pista}, New String() {"LinkLb_doc_10", "lb_municipio_info", pista}, New String() {"LinkLb_doc_11", "lb_municipio_info", pista}, New String() {"LinkLb_doc_1", "Label7", "Forma de pago"}}
+            Dim g As Form = principal.Volver_abrir("lb_documentacion", ligazon(0))
+            principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Assert.Equal(ligazon(2), Programa.Control(g, ligazon(1)).Text)
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Next
         ' And its architects' notice is Galician.
         Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5"), "btn_grabar")
