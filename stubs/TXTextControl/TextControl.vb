@@ -77,17 +77,38 @@ Public Class TextControl
 
     ''' <summary>The RTF as Mono's writer gives it, with each character beyond one byte written again so that a reader takes it
     ''' whole: Mono escapes each character beyond ASCII, in the text's order, as \' and its code in hex, so U+2211 as "\'2211",
-    ''' which a reader takes for one byte and text; each such is written again as Escapar writes it, the rest kept.</summary>
+    ''' which a reader takes for one byte and text; each such is written again as Escapar writes it, the rest kept. Mono escapes
+    ''' "\", "{" and "}" in a piece of text only over as many characters as the piece holds, counted after its \' escapes (so it
+    ''' doubles their backslashes and leaves later ones bare): while it writes, each stands in the document's lines as U+E000 plus
+    ''' its code, which Mono escapes as \'E05C, \'E07B or \'E07D, and is written again as \\, \{ or \}.</summary>
     Friend Function Rtf_escrito() As String
-        Dim rtf As String = Me.Rtf
+        Dim privado As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim documento As Object = GetType(TextBoxBase).GetField("document", privado).GetValue(Me)
+        Dim lineas As New List(Of StringBuilder)
+        For n As Integer = 1 To CInt(documento.GetType().GetProperty("Lines", privado).GetValue(documento, Nothing))
+            Dim linea As Object = documento.GetType().GetMethod("GetLine", privado).Invoke(documento, New Object() {n})
+            lineas.Add(CType(linea.GetType().GetField("text", privado).GetValue(linea), StringBuilder))
+        Next
+        Dim rtf As String
+        For Each linea As StringBuilder In lineas
+            linea.Replace("\"c, ChrW(&HE05C)).Replace("{"c, ChrW(&HE07B)).Replace("}"c, ChrW(&HE07D))
+        Next
+        Try
+            rtf = Me.Rtf
+        Finally
+            For Each linea As StringBuilder In lineas
+                linea.Replace(ChrW(&HE05C), "\"c).Replace(ChrW(&HE07B), "{"c).Replace(ChrW(&HE07D), "}"c)
+            Next
+        End Try
         Dim escrito As New StringBuilder()
         Dim desde As Integer = 0
         For Each c As Char In Me.Text
-            If AscW(c) < 128 Then Continue For
-            Dim posicion As Integer = rtf.IndexOf("\'" & Hex(AscW(c)), desde, StringComparison.Ordinal)
+            Dim codigo As Integer = If("\{}".IndexOf(c) > -1, &HE000 + AscW(c), AscW(c))
+            If codigo < 128 Then Continue For
+            Dim posicion As Integer = rtf.IndexOf("\'" & Hex(codigo), desde, StringComparison.Ordinal)
             If posicion < 0 Then Continue For
-            escrito.Append(rtf, desde, posicion - desde).Append(If(AscW(c) < 256, "\'" & Hex(AscW(c)), Escapar(c)))
-            desde = posicion + 2 + Hex(AscW(c)).Length
+            escrito.Append(rtf, desde, posicion - desde).Append(If(codigo > &HE000, "\" & c, If(codigo < 256, "\'" & Hex(codigo), Escapar(c))))
+            desde = posicion + 2 + Hex(codigo).Length
         Next
         Return escrito.Append(rtf, desde, rtf.Length - desde).ToString()
     End Function
@@ -146,7 +167,7 @@ Public Class TextControl
         ' Mono's writer ends the last line with a \par even where the text holds no line break after it (an empty
         ' document too), and its reader would take that \par for one more line break.
         Dim rtf As String = Rtf_escrito()
-        If Regex.Matches(rtf, "(?<!\\)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
+        If Regex.Matches(rtf, "(?<=(?<!\\)(\\\\)*)\\par(?![a-z])").Count > Me.Text.Split(ControlChars.Lf).Length - 1 Then rtf = Regex.Replace(rtf, "\\par(?=\s*}\s*$)", "")
         rtf = Regex.Replace(rtf, "\[/fila\](\s*\\par(?![a-z]))?", "\row\pard ").Replace("[cela]", "\cell ")
         For i As Integer = 0 To filas.Count - 1
             rtf = rtf.Replace("[fila_" & i & "]", filas(i) & "\intbl ")

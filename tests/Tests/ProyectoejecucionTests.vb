@@ -38,6 +38,13 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Formigon armado HA-25", Texto(f).Text)
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.Contains("Formigon armado HA-25", Documento("Proy_Ejecucion_sistema_estructural_CTE"))
+        ' Braces and backslashes typed among accents come back as typed, in the editor and the document.
+        Texto(f).Text = "Ñandú & Cía {1} \par"
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_xustificacion_estructura")
+        Assert.Equal("Ñandú & Cía {1} \par", Texto(f).Text.Trim())
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.Contains("\'d1and\'fa & C\'eda \{1\} \\par", Documento("Proy_Ejecucion_sistema_estructural_CTE"), StringComparison.OrdinalIgnoreCase)
     End Sub
 
     <Fact>
