@@ -104,6 +104,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Ctrl_recintos.Idioma = Me.idiomaToInt
         Ctrl_saidas_recintos.Idioma = Me.idiomaToInt
         Ctrl_sectores.Idioma = Me.idiomaToInt
+        Ctrl_dotacions.Idioma = Me.idiomaToInt
 
         Cargar_idioma_Panel01(Me.idiomaToInt)
         Cargar_idioma_Panel02(Me.idiomaToInt)

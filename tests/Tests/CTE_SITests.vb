@@ -158,6 +158,9 @@ Public Class CTE_SITests
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf"))
         Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", documento)
         Assert.Contains("Escaleira B\cell\pard\intbl Escaleira especialmente protexida\cell", documento)
+        ' Switched to Spanish with the window open, the equipment panel speaks Spanish
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Assert.Equal("Consulte las condiciones de la instalación en el documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
     End Sub
 
     ''' <summary>
