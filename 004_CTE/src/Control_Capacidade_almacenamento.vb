@@ -52,6 +52,7 @@ Public Class Control_Capacidade_almacenamento
             Return _idioma
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = value
         End Set
     End Property
 

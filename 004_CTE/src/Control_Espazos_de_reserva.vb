@@ -82,6 +82,7 @@ Public Class Control_Espazos_de_reserva
             Return _idioma
         End Get
         Set(ByVal Value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = Value
         End Set
     End Property
     Public Property Tipo_de_obra() As Enumerados.Tipo_de_obras

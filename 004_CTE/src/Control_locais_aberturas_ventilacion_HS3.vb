@@ -143,6 +143,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
             Return _idioma
         End Get
         Set(ByVal value As IdiomasUtilidades.Idiomas)
+            _idioma = value
             Me.Cargar_idioma(value)
         End Set
     End Property

@@ -93,6 +93,7 @@ Public Class Control_locais_ventas_portas_HS3
             Return _idioma
         End Get
         Set(ByVal value As IdiomasUtilidades.Idiomas)
+            _idioma = value
             Cargar_idioma(value)
         End Set
     End Property

@@ -105,6 +105,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     End Sub
     Public Overrides Sub recargar_formulario()
         Cargar_idiomas_nos_paneis()
+        Ctrl_almacens.Idioma = idiomaToInt
+        Ctrl_Capacidade_almacenamento.Idioma = idiomaToInt
+        Ctrl_Espazos_de_reserva.Idioma = idiomaToInt
 
     End Sub
 #Region "funcions do formulario"
@@ -293,7 +296,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         ' This must equal the number of entries in paneles. The mouse-down handler uses it as the
         ' upper bound for the panel index.
         progressCaracteristicas.PasosTotales = 2
-        Cargar_idiomas_nos_paneis()
+        recargar_formulario()
         asigna_eventos(Me.Controls)
 
         ' Loading saved values fires the change handlers attached just above. That is why

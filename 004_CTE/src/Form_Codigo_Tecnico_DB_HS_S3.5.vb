@@ -462,6 +462,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Cargar_idioma_Panel_DB_HS3_22(idiomaToInt)
         Cargar_idioma_Panel_DB_HS3_24(idiomaToInt)
         Cargar_idioma_Panel_DB_HS3_25(idiomaToInt)
+        Ctrl_cond_extraccion_hib_HS3.Idioma = idiomaToInt
+        Ctrl_cond_extraccion_mec_HS3.Idioma = idiomaToInt
+        Ctrl_locais_aberturas_ventilacion_HS3.Idioma = idiomaToInt
+        Ctrl_locais_ventas_portas_HS3.Idioma = idiomaToInt
     End Sub
 
     Private Sub Quavirix_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged

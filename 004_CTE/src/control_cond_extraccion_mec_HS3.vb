@@ -53,6 +53,7 @@ Public Class Control_cond_extraccion_mec_HS3
             Return _idioma
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = value
             Cargar_idioma(value)
         End Set
     End Property

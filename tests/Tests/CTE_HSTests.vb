@@ -362,6 +362,21 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub As_informacions_do_HS2_e_do_HS3_falan_a_lingua_da_obra()
+        principal.Novo_proxecto("Obra HS linguas")
+        ' The stores' and the rooms' and ducts' lists give their information windows the work's language
+        Dim listas As New Dictionary(Of String, String()) From {{"Lkl_DB_HS_S2", {"Ctrl_almacens", "Ctrl_Capacidade_almacenamento", "Ctrl_Espazos_de_reserva"}},
+            {"Lkl_DB_HS_S3", {"Ctrl_cond_extraccion_hib_HS3", "Ctrl_cond_extraccion_mec_HS3", "Ctrl_locais_aberturas_ventilacion_HS3", "Ctrl_locais_ventas_portas_HS3"}}}
+        For Each lingua As String In {"Espanol", "Galego"}
+            principal.Elemento("MenuItemFerramentasIdioma" & lingua).PerformClick()
+            For Each ligazon_listas As KeyValuePair(Of String, String()) In listas
+                Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon_listas.Key)
+                Assert.Equal(ligazon_listas.Value.Select(Function(n) n & " " & lingua.ToLower()), ligazon_listas.Value.Select(Function(n) n & " " & CallByName(Programa.Control(f, n), "Idioma", CallType.Get).ToString()))
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
