@@ -167,6 +167,9 @@ Partial Public Class frm_LE_Proyecto
         modificado = True
     End Sub
     Public Sub montar_xml()
+        ' The file and folder of the window's language at this moment, so a language changed with the window open writes that language's document.
+        fichero = get_fichero_rtf(Id_Form, idiomaToInt(), Me.conexion_Cat, "documentos")
+        directorio = get_directorio_rtf(Id_Form, idiomaToInt(), Me.conexion_Cat, "documentos")
         Dim ficheiro_octava, ficheiro_novena As String
         ' Keep the screen's own file name, because fichero is switched to the template name below
         ' and restored at the end.
@@ -272,11 +275,6 @@ Partial Public Class frm_LE_Proyecto
     ''' </summary>
     Private Sub frm_LE_Proyecto_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Cargar_valores_da_taboa_dun_formulario(Me, Me.conexion_P, Me.Name & "_controis")
-        ' fichero and directorio must be set here before montar_xml can build its paths.
-        fichero = get_fichero_rtf(Id_Form, idiomaToInt(), Me.conexion_Cat, "documentos")
-
-        directorio = get_directorio_rtf(Id_Form, idiomaToInt(), Me.conexion_Cat, "documentos")
-
         asigna_eventos(Me.Controls)
 
     End Sub

@@ -76,8 +76,12 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
-        ' In Galician the window's question and note are Galician
+        ' Switched to Galician with the window open, Grabar writes the Galician document
+        Marcar(f, "Quavirix_P01_01_Si")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("{\b Proxecto}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
+        ' In Galician the window's question and note are Galician
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.StartsWith("Desexa engadir unha separata", Programa.Control(f, "Label_P78_02").Text)
         Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
