@@ -348,10 +348,10 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
                 Dim fecha As Date
                 Dim c As String
 
-                If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
-                ' meses is indexed from zero, so it must hold twelve month names, January at index
+                Dim nomes_meses As String() = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, meses)
+                ' nomes_meses is indexed from zero, so it must hold twelve month names, January at index
                 ' 0. a.Month runs from 1 to 12.
-                c = "En " & _ProyectoMunicipio & ",a " & a.Day.ToString & " de " & meses(a.Month - 1) & " de " & a.Year.ToString
+                c = "En " & _ProyectoMunicipio & ",a " & a.Day.ToString & " de " & nomes_meses(a.Month - 1) & " de " & a.Year.ToString
                 lb_etiqueta_eficiencia_lugar_fecha.Text = c
                 _fechaFirma = a
 

@@ -376,9 +376,9 @@ Partial Public Class frm_LE_Certificacion_Proyecto
             Case "lb_img_data2"
                 fecha = "En " + _ProyectoMunicipio + ",a "
                 fecha += data.Day.ToString()
-                If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
-                ' meses is indexed from zero, so it needs twelve entries with January first.
-                fecha += " de " + meses(data.Month - 1)
+                Dim nomes_meses As String() = If(idiomaToInt() = 1, New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}, meses)
+                ' nomes_meses is indexed from zero, so it needs twelve entries with January first.
+                fecha += " de " + nomes_meses(data.Month - 1)
                 fecha += " de " + data.Year.ToString()
                 ' Setting this text fires its TextChanged handler, which hides the missing-date
                 ' warning.

@@ -367,6 +367,16 @@ Public Class LibroEdificioTests
         Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
         ' The project's window too asks its question in Galician
         Assert.StartsWith("É de aplicación", Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_libro_eficiencia_proyecto"), "Label5").Text)
+        ' Its signing date picked in Galician, then again after switching back to Spanish with it open: the Spanish month
+        g = principal.f.m_frm_actual
+        For Each idioma As String In {"MenuItemFerramentasIdiomaGalego", "MenuItemFerramentasIdiomaEspanol"}
+            principal.Elemento(idioma).PerformClick()
+            Programa.Clic(Programa.Control(g, "lb_img_data2"))
+            Dim calendario As MonthCalendar = CType(Programa.Control(g, "MonthCalendar1"), MonthCalendar)
+            calendario.SetDate(#1/15/2026#)
+            GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(calendario, New Object() {New DateRangeEventArgs(#1/15/2026#, #1/15/2026#)})
+        Next
+        Assert.Equal("En Lugo,a 15 de Enero de 2026", Programa.Control(g, "lb_etiqueta_eficiencia_lugar_fecha").Text)
     End Sub
 
     <Fact>
