@@ -448,6 +448,8 @@ Public Class LibroEdificioTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.Equal("3. Medidas para adoptar para conseguir os obxectivos", Programa.Control(f, "lb_Titulo_parte_06_07").Text)
+        ' and its agent lists' add links
+        Assert.Equal({"Engadir", "Engadir"}, {"arquitecto", "cliente"}.Select(Function(c) Programa.Control(Programa.Control(f, "Control_lista_axentes_" & c), "Lkl_Engadir").Text).ToArray())
     End Sub
 
     <Fact>
