@@ -345,7 +345,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         texto_a_introducir(0) = ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & get_fichero_rtf(Id_Form, idiomaToInt(), _conexionCat, "documentos") & "_gen.rtf"
         ' This path is resolved from the process's current directory, not from ruta_proyecto, so
         ' it depends on where the program was started.
-        texto_a_introducir(1) = IO.Directory.GetCurrentDirectory().ToString & directorio & IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g.rtf"
+        texto_a_introducir(1) = IO.Directory.GetCurrentDirectory().ToString & directorio & IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g" & If(idiomaToInt() = 1, "_gal", "") & ".rtf"
 
         funciones.funciones.Insertar_textos_TXTextControl(id_nombre, texto_a_introducir, texto_a_introducir(0), TextControl_08_invisible.TextControl, "_gen.rtf")
 

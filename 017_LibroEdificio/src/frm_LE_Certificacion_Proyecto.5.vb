@@ -487,7 +487,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
         ' Built from the process working directory rather than ruta_proyecto, and always uses the
         ' housing "_g" table file.
-        textos_rtf(1) = System.IO.Directory.GetCurrentDirectory.ToString & directorio & System.IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g.rtf"
+        textos_rtf(1) = System.IO.Directory.GetCurrentDirectory.ToString & directorio & System.IO.Path.DirectorySeparatorChar & "EE_tabla_viv_g" & If(idiomaToInt() = 1, "_gal", "") & ".rtf"
 
         nome_marcadores_texto(0) = "mem_EE_tabla_certificacion_mem"
         funciones.funciones.Insertar_textos_TXTextControl(nome_marcadores_texto, textos_rtf, textos_rtf(0), TextControl_08_invisible.TextControl, "_gen.rtf")

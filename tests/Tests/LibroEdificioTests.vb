@@ -364,7 +364,10 @@ Public Class LibroEdificioTests
         Dim g As Form = principal.Abrir("lb_final_obra", "Link_libro_eficiencia_edificio")
         Assert.Equal({"Gravar", "Rendemento da bomba de calor - aparellos divididos"}, {Programa.Control(g, "btn_Grabar").Text, Programa.Control(g, "lb_viv_calefaccion1").Text})
         Boton(g, "btn_Grabar")
-        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
+        Dim galego As String = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single())
+        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", galego, StringComparison.OrdinalIgnoreCase)
+        ' and its energy table's heading
+        Assert.Contains("\b Cualificaci\'f3n de eficiencia enerx\'e9tica", galego, StringComparison.OrdinalIgnoreCase)
         ' The project's window too asks its question in Galician
         Assert.StartsWith("É de aplicación", Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_libro_eficiencia_proyecto"), "Label5").Text)
         ' Its signing date picked in Galician, then again after switching back to Spanish with it open: the Spanish month
