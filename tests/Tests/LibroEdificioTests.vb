@@ -76,8 +76,12 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
-        ' In Galician the window's question and note are Galician
+        ' Switched to Galician with the window open, Grabar writes the Galician document
+        Marcar(f, "Quavirix_P01_01_Si")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("{\b Proxecto}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
+        ' In Galician the window's question and note are Galician
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.StartsWith("Desexa engadir unha separata", Programa.Control(f, "Label_P78_02").Text)
         Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
@@ -360,9 +364,22 @@ Public Class LibroEdificioTests
         Dim g As Form = principal.Abrir("lb_final_obra", "Link_libro_eficiencia_edificio")
         Assert.Equal({"Gravar", "Rendemento da bomba de calor - aparellos divididos"}, {Programa.Control(g, "btn_Grabar").Text, Programa.Control(g, "lb_viv_calefaccion1").Text})
         Boton(g, "btn_Grabar")
-        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()), StringComparison.OrdinalIgnoreCase)
+        Dim galego As String = Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Certificacion_Edificio_Terminado_gal_gen.rtf", IO.SearchOption.AllDirectories).Single())
+        Assert.Contains("\b Certificaci\'f3n de eficiencia enerx\'e9tica de edificio rematado", galego, StringComparison.OrdinalIgnoreCase)
+        ' and its energy table's heading
+        Assert.Contains("\b Cualificaci\'f3n de eficiencia enerx\'e9tica", galego, StringComparison.OrdinalIgnoreCase)
         ' The project's window too asks its question in Galician
         Assert.StartsWith("É de aplicación", Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_libro_eficiencia_proyecto"), "Label5").Text)
+        ' Its signing date picked in Galician, then again after switching back to Spanish with it open: the Spanish month
+        g = principal.f.m_frm_actual
+        For Each idioma As String In {"MenuItemFerramentasIdiomaGalego", "MenuItemFerramentasIdiomaEspanol"}
+            principal.Elemento(idioma).PerformClick()
+            Programa.Clic(Programa.Control(g, "lb_img_data2"))
+            Dim calendario As MonthCalendar = CType(Programa.Control(g, "MonthCalendar1"), MonthCalendar)
+            calendario.SetDate(#1/15/2026#)
+            GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(calendario, New Object() {New DateRangeEventArgs(#1/15/2026#, #1/15/2026#)})
+        Next
+        Assert.Equal("En Lugo,a 15 de Enero de 2026", Programa.Control(g, "lb_etiqueta_eficiencia_lugar_fecha").Text)
     End Sub
 
     <Fact>
@@ -434,6 +451,8 @@ Public Class LibroEdificioTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.Equal("3. Medidas para adoptar para conseguir os obxectivos", Programa.Control(f, "lb_Titulo_parte_06_07").Text)
+        ' and its agent lists' add links
+        Assert.Equal({"Engadir", "Engadir"}, {"arquitecto", "cliente"}.Select(Function(c) Programa.Control(Programa.Control(f, "Control_lista_axentes_" & c), "Lkl_Engadir").Text).ToArray())
     End Sub
 
     <Fact>
