@@ -52,7 +52,8 @@ Partial Public Class Form_documentacion_necesaria
         cargar_titulo_label()
     End Sub
     Private Sub cargar_titulo_label()
-        lb_titulo.Text = _str_titulo
+        ' With no title given the label keeps its caption in the window's language.
+        If _str_titulo IsNot Nothing Then lb_titulo.Text = _str_titulo
     End Sub
 
     Private Sub Actualizar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
