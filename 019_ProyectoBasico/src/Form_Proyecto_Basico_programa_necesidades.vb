@@ -389,6 +389,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         puntos_lb = New Point(puntos_tit.X, puntos_tit.Y + 24 * (i + 1) + 24)
         lb.location = puntos_lb
         lb.text = plantas(i).nombre_planta
+        lb.Name = "nombre_planta_" & i.ToString
         lb.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
 
         'enmarcar el label de superficies útiles
@@ -1413,6 +1414,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
 
         For i = 0 To plantas_total - 1
 
+            Panel_cons.Controls("nombre_planta_" & i.ToString).Text = plantas(i).nombre_planta
             'busco componen el panel los valores
             For Each ctrl In paneles(i).Controls
                 If ctrl.Name = ("link_" & i.ToString) Then

@@ -14,4 +14,24 @@ Public Class EstudioPrevioTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_documentacion_necesaria_garda_o_seu_titulo()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra da documentacion")
+            ' No one gives the window another title: it keeps its own.
+            Assert.Equal("Documentación necesaria", Programa.Control(principal.Abrir("lb_estudio_previo", "Lkl_documentacion_necesaria"), "lb_titulo").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub O_resumo_do_programa_nomea_as_plantas_na_nova_lingua()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra do programa")
+            Dim f As Form = principal.Abrir("lb_anteproyecto", "LinkLabel14")
+            ' The language changed with the window open: the summary's floors are named in Galician.
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Assert.Contains("Planta baixa", Programa.Control(f, "Panel_cons").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        End Using
+    End Sub
 End Class
