@@ -348,7 +348,7 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
         Dim menu As String = titulo_ventana
         Dim imagen As String = ""
 
-        Control_informacion.Cargar_RTF(Recurso, RichTextBoxStreamType.RichText, nombre_ventana, imagen, menu, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion.Cargar_RTF(Recurso, RichTextBoxStreamType.RichText, titulo_ventana, imagen, menu, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 

@@ -49,4 +49,25 @@ Public Class PlanosTests
             Assert.Null(CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)._controis)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_axuda_dos_planos_do_estudo_previo_leva_o_seu_titulo()
+        Using programa As New Programa
+            programa.Novo_proxecto("Casa Lugo")
+            Dim planos As Form = programa.Abrir("lb_estudio_previo", "LinkLabel10")
+            Dim titulo As String = Nothing
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Form In Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().ToArray()
+                                                titulo = Programa.Control(x, "lbl_titulo").Text
+                                                x.Close()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                ' The information icon's window is titled with the window's title, not its message key.
+                Programa.Clic(Programa.Control(planos, "Lbl_axuda"))
+            End Using
+            Assert.Equal("Planos del estudio previo", titulo)
+        End Using
+    End Sub
 End Class
