@@ -173,7 +173,8 @@ Public Class frm_conversion_unidades
         ' Repaints the typed text before the database queries run.
         TextBox1.Update()
 
-        If medida = "" Then
+        ' A lone sign, the start of a negative value, converts as zero like an empty box.
+        If medida = "" Or medida = "-" Then
             medida = 0
         End If
 

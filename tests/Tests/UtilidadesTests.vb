@@ -32,6 +32,9 @@ Public Class UtilidadesTests
                         Programa.Control(x, "TextBox1").Text = conversion(3)
                         resultados.Add(Programa.Control(x, "Label5").Text)
                     Next
+                    ' A negative temperature is typed from its sign: the sign alone stays in the box.
+                    Programa.Control(x, "TextBox1").Text = "-"
+                    resultados.Add(Programa.Control(x, "TextBox1").Text)
                     x.Close()
                 End Sub)
             ' In Galician the pressure tank calculator speaks Galician under its own title.
@@ -45,7 +48,7 @@ Public Class UtilidadesTests
                     x.Close()
                 End Sub)
         End Using
-        Assert.Equal({"200,00", "212,00", "Cálculo do depósito de presión", "[bar][bar]"}, resultados)
+        Assert.Equal({"200,00", "212,00", "-", "Cálculo do depósito de presión", "[bar][bar]"}, resultados)
     End Sub
 
     <Fact>
