@@ -307,7 +307,7 @@ Partial Public Class form_mapa
             'comprobamos si nos quedamos con el punto
             If (comprobar_datos()) Then
                 'COORDENADAS X,Y
-                Me.punto_visible = False
+                Me.punto_visible = True
                 'visualizo el marcador
                 Me.txt_minimas_media.Text = funciones.funciones.calcular_temperatura_minima_media(sZonaTempMinMedia)
                 Me.txt_valor_temp_terreno.Text = funciones.funciones.calcular_temperatura_terreo(sZonaTempMinMedia)

@@ -61,4 +61,26 @@ Public Class MapasTests
             Assert.Equal("C", l("zona_temp_grados_dia"))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The map as the work's windows open it on the work: typing the UTM coordinates of a site takes its data, and the
+    ''' marker turns green as for a click on the site (red is for a point without data).
+    ''' </summary>
+    <Fact>
+    Public Sub As_coordenadas_UTM_escritas_marcan_o_punto_coma_un_clic()
+        Using principal As New Programa
+            Obra_no_mapa(principal, "Obra en Lugo", 151, 93)
+            Dim cat As Object = GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("oConexion_CAT").GetValue(Nothing)
+            Using m As New Mapas.form_mapa(CType(cat, OleDb.OleDbConnection), principal.P(), principal.xeral, True)
+                m.add_dir_idiomas(principal.f.dir_idiomas)
+                m.cargar_idioma(principal.f.idioma())
+                m.Show()
+                Programa.Control(m, "txt_X_UTM").Text = "50537,41"
+                Programa.Control(m, "txt_Y_UTM").Text = "4727925"
+                GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
+                Assert.Equal("Pontevedra", Programa.Control(m, "txt_provincia").Text)
+                Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
+            End Using
+        End Using
+    End Sub
 End Class
