@@ -274,7 +274,7 @@ Public Class frm_conversion_unidades
             Case "Rankine"
                 Select Case conv2
                     Case "Celsius"
-                        conversion = (medida - 459.67) / 1.8
+                        conversion = (medida - 491.67) / 1.8
                     Case "Fahrenheit"
                         conversion = medida - 459.67
                     Case "Kelvin"

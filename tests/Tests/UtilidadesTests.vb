@@ -25,7 +25,7 @@ Public Class UtilidadesTests
             principal.Menu_modal("MenuItemUtilidadesConversionUnidades",
                 Sub(x As Form)
                     If Not TypeOf x Is WindowsApplication3.frm_conversion_unidades Then Return
-                    For Each conversion As String() In {New String() {"Longitud", "m", "cm", "2"}, New String() {"Temperatura", "Celsius", "Fahrenheit", "100"}}
+                    For Each conversion As String() In {New String() {"Longitud", "m", "cm", "2"}, New String() {"Temperatura", "Celsius", "Fahrenheit", "100"}, New String() {"Temperatura", "Rankine", "Celsius", "491,67"}}
                         CType(Programa.Control(x, "Control_combo_flat1"), ComboBox).SelectedItem = conversion(0)
                         CType(Programa.Control(x, "Control_combo_flat2"), ComboBox).SelectedItem = conversion(1)
                         CType(Programa.Control(x, "Control_combo_flat3"), ComboBox).SelectedItem = conversion(2)
@@ -48,7 +48,7 @@ Public Class UtilidadesTests
                     x.Close()
                 End Sub)
         End Using
-        Assert.Equal({"200,00", "212,00", "-", "Cálculo do depósito de presión", "[bar][bar]"}, resultados)
+        Assert.Equal({"200,00", "212,00", "0,00", "-", "Cálculo do depósito de presión", "[bar][bar]"}, resultados)
     End Sub
 
     <Fact>
