@@ -23,13 +23,13 @@ Partial Public Class Form_DB_HE
         funciones.funciones.compruebaExisteTabla("DB_HE4_valores_criterios", oconn_P, "(Nome_criterio text(255) NULL,Unidade_medida text(50) NULL,Numero_unidades double,Litros double,Demanda double,posicion int,Temperatura_agua_fria double,Temperatura_referencia double)")
         funciones.funciones.compruebaExisteTabla("DB_HE4_valores_contribucion_solar", oconn_P, "(temperatura_referencia text(50) NULL , gasoleo bit,electricidad bit,contribucion_solar double,si_piscina bit,no_piscina bit,contribucion_solar_piscina double,texto_justificacion_no_cumplimiento text NULL)")
         sSentencia(0) = "delete from DB_HE4_valores_criterios"
-        ' When there is no criteria array nothing is written at all, not even the solar
-        ' contribution row or the justification text.
-        If Control_DH_HE4_criterios_demanda_60_grados1.Criterios Is Nothing Then Exit Sub
+        ' With no criteria the solar contribution row and the justification text are still written.
+        Dim n_criterios As Integer = 0
+        If Control_DH_HE4_criterios_demanda_60_grados1.Criterios IsNot Nothing Then n_criterios = Control_DH_HE4_criterios_demanda_60_grados1.Criterios.Length
         ' The array holds Criterios.Length + 3 statements. Slot 0 deletes the old criteria, slots
         ' 1 to Length insert one row each, and the last two replace the solar contribution row.
         ' With 3 criteria the upper bound becomes 5: 0 delete, 1-3 inserts, 4 delete, 5 insert.
-        ReDim Preserve sSentencia(Control_DH_HE4_criterios_demanda_60_grados1.Criterios.Length + 2)
+        ReDim Preserve sSentencia(n_criterios + 2)
         Dim sCriterio As String
         Dim sMedida As String
         Dim dunidad As Double
@@ -40,7 +40,7 @@ Partial Public Class Form_DB_HE
         Dim d_temp_agua_fria As Double = 0
         ' Ctr_criterios is indexed with the bounds of Criterios, so it must have at least as many
         ' entries.
-        For i As Integer = 0 To UBound(Control_DH_HE4_criterios_demanda_60_grados1.Criterios)
+        For i As Integer = 0 To n_criterios - 1
             Dim ctr As controles.control_DH_HE4_criterio_demanda_60 = Control_DH_HE4_criterios_demanda_60_grados1.Ctr_criterios(i)
             sCriterio = ctr.criterio
             sMedida = ctr.medida

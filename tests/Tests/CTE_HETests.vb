@@ -264,9 +264,13 @@ Public Class CTE_HETests
         Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
+        ' The project's solar contribution typed, with no demand criteria: saved, it comes back on reopening.
+        Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text = "45,5"
+        Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        Assert.Equal("45,5", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text)
         Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
@@ -430,4 +434,5 @@ Public Class CTE_HETests
         Assert.Equal("Ladrillo proba", capas.Rows(0)(0).ToString())
         Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Ladrillo proba'").Rows.Count)
     End Sub
+
 End Class
