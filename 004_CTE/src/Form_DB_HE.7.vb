@@ -125,6 +125,7 @@ Partial Public Class Form_DB_HE
             .Visible = False
         End With
         With Me.Groupb_enerxia_convencional_auxiliar1
+            .Name = "Groupb_enerxia_convencional_auxiliar1"
             .Location = New System.Drawing.Point(2, 8)
             ' 78 high holds both options: the lower one starts at y 54 and is 17 high, ending at
             ' 71.

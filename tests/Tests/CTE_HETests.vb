@@ -269,6 +269,9 @@ Public Class CTE_HETests
         Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        ' The open window's HE4 auxiliary energy questions, moved into their scrolling panel, in Galician too, with their thermostat's answers.
+        Assert.StartsWith("O sistema de achegue", Programa.Control(f, "Label655").Text)
+        Assert.Equal("Non", Programa.Control(f, "quavirix_sistema_energia_convencional_acumulacion_si_termostato_no").Text)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.Equal("45,5", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text)
         Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
@@ -434,5 +437,4 @@ Public Class CTE_HETests
         Assert.Equal("Ladrillo proba", capas.Rows(0)(0).ToString())
         Assert.Equal(1, BD_temporal.Ler(estudo, "SELECT * FROM Materiales_nuevos WHERE Nombre = 'Ladrillo proba'").Rows.Count)
     End Sub
-
 End Class
