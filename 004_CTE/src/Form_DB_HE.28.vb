@@ -202,10 +202,11 @@ Partial Public Class Form_DB_HE
 
 
     ''' <summary>
-    ''' On reload, only the language-dependent help file is re-pointed.
+    ''' On reload, the language-dependent help file and document name are re-pointed.
     ''' </summary>
     Public Overrides Sub recargar_formulario()
         recargar_idioma()
+        Iniciar_Ficheiro_RTF()
     End Sub
 
     Private Sub recargar_idioma()

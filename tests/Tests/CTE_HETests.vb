@@ -272,6 +272,9 @@ Public Class CTE_HETests
         ' The open window's HE4 auxiliary energy questions, moved into their scrolling panel, in Galician too, with their thermostat's answers.
         Assert.StartsWith("O sistema de achegue", Programa.Control(f, "Label655").Text)
         Assert.Equal("Non", Programa.Control(f, "quavirix_sistema_energia_convencional_acumulacion_si_termostato_no").Text)
+        ' Its document, generated then, is the Galician one.
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.Equal("45,5", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text)
         Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
