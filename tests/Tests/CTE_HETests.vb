@@ -264,6 +264,11 @@ Public Class CTE_HETests
         Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
+        ' No back-up source chosen: no "Fuente energética de apoyo:" without its source.
+        CType(Programa.Control(f, "quavirix_DB_HE4_fuente_joule"), RadioButton).Checked = False
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        Assert.DoesNotMatch("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf")))
         ' The project's solar contribution typed, with no demand criteria: saved, it comes back on reopening.
         Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text = "45,5"
         Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
