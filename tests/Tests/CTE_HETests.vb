@@ -264,9 +264,24 @@ Public Class CTE_HETests
         Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
+        ' No back-up source chosen: no "Fuente energética de apoyo:" without its source.
+        CType(Programa.Control(f, "quavirix_DB_HE4_fuente_joule"), RadioButton).Checked = False
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Visualizado(principal, "DB_HE")
+        Assert.DoesNotMatch("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf")))
+        ' The project's solar contribution typed, with no demand criteria: saved, it comes back on reopening.
+        Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text = "45,5"
+        Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         ' In Galician, HE1's answers and HE4's solar contribution and demand captions in Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        ' The open window's HE4 auxiliary energy questions, moved into their scrolling panel, in Galician too, with their thermostat's answers.
+        Assert.StartsWith("O sistema de achegue", Programa.Control(f, "Label655").Text)
+        Assert.Equal("Non", Programa.Control(f, "quavirix_sistema_energia_convencional_acumulacion_si_termostato_no").Text)
+        ' Its document, generated then, is the Galician one.
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        Assert.Equal("45,5", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text)
         Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
