@@ -420,7 +420,7 @@ Partial Public Class Control_dotacions
         ' The dialog is opened only when at least one of the two lists exists. The message points
         ' the user to the sections where they are defined.
         If _recintos.Recintos Is Nothing And _locais.Locais Is Nothing Then
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("No se ha creado ningún local, ni recinto. Sitúese en la Seccion 1.2 para definir locales y en la Sección 3.2 para definir recintos", MsgBoxStyle.Information, False)
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("dotacion_sen_recintos_locais", _idioma, MsgBoxStyle.Information)
             Exit Sub
         End If
         F = New Form_mostrar_recintos_locais

@@ -256,13 +256,16 @@ Public Class CTE_SITests
         Assert.Contains("Illamento acustico", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HR_esp_gen.rtf")))
     End Sub
 
-    ''' <summary>DB-SE in Galician: the warning beside a criterion answered No speaks Galician.</summary>
+    ''' <summary>DB-SE in Galician: the warning beside a criterion answered No speaks Galician; so does DB-SI's equipment notice.</summary>
     <Fact>
     Public Sub O_aviso_do_DB_SE_fala_galego()
         principal.Novo_proxecto("Obra SE galego")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
         Assert.Equal("ADVERTENCIA: ""Débense cumprir os criterios"".", CType(Programa.Control(f, "CAdvertencia_P05_03"), controles.control_advertencia).mensaxe)
+        ' In DB-SI, equipment from rooms with no rooms nor premises: the notice speaks Galician
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        Assert.StartsWith("Non se creou ningún local", CTE_HETests.Avisos(Sub() BD_temporal.Premer(Programa.Control(f, "Ctrl_dotacions"), "Lkl_engadir_recintos_locais")).Single())
     End Sub
 
     <Fact>
