@@ -635,6 +635,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
         CAdvertencia_P19_01.mensaxe = sColectivoNoInspeccionado
         CAdvertencia_P19_03.mensaxe = sColectivoNoInspeccionado
+        CAdvertencia_P19_02.mensaxe = mostrar_mensaje("CAdvertencia_P19_02", False)
     End Sub
 
     Private Sub Quavirix_P19_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_01_Si.CheckedChanged

@@ -473,6 +473,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '*** Advertencias del panel DB_SU_25 ****
         Me.CAdvertencia_P25_01.mensaxe = Me.mostrar_mensaje("CAdvertencia_P25_01", False, MsgBoxStyle.Information, "")
         Me.CAdvertencia_P25_02.mensaxe = Me.mostrar_mensaje("465", False, MsgBoxStyle.Information, "")
+        Me.CAdvertencia_P25_03.mensaxe = Me.mostrar_mensaje("CAdvertencia_P25_03", False, MsgBoxStyle.Information, "")
+        Me.CAdvertencia_P25_04.mensaxe = Me.CAdvertencia_P25_03.mensaxe
     End Sub
 
 
