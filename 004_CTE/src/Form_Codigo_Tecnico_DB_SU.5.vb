@@ -97,6 +97,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         sNomeArquivo = "Aviso_DB_SI_y_SU" & get_extenxion_rtf_del_idioma(_idioma)
         Rtb_P00_01.LoadFile(Get_Stream_Recurso_Incrustado(sNomeArquivo), RichTextBoxStreamType.RichText)
         Cargar_idiomas_nos_paneis()
+        Cargar_tipos_de_cubertas()
+        Cargar_tipos_de_estructuras()
+        Cargar_usos_do_edificio()
+        Cargar_actividades_no_edificio()
+        Cargar_contidos_do_edificio()
 
     End Sub
     ''' <summary>

@@ -243,8 +243,9 @@ Public Class CTE_SITests
                              Assert.True(f.IsDisposed)
                              f = p.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              Assert.Equal("5000", Programa.Control(f, "Txt_P35_Ae").Text)
-                             ' Switched to Galician with the window open, the installations' and conditions' warnings speak Galician
+                             ' Switched to Galician with the window open, the lightning risk's lists and the installations' and conditions' warnings speak Galician
                              p.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+                             Assert.Equal("Cuberta metálica", Programa.Control(f, "Ccf_P36_01_cuberta").Text)
                              Assert.Equal({"ADVERTENCIA: ""Débense cumprir as características da instalación"".", "ADVERTENCIA: ""Débense cumprir as condicións""."},
                                           {"CAdvertencia_P25_04", "CAdvertencia_P19_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                          End Sub)
