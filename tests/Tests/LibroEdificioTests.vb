@@ -453,6 +453,9 @@ Public Class LibroEdificioTests
         Assert.Equal("3. Medidas para adoptar para conseguir os obxectivos", Programa.Control(f, "lb_Titulo_parte_06_07").Text)
         ' and its agent lists' add links
         Assert.Equal({"Engadir", "Engadir"}, {"arquitecto", "cliente"}.Select(Function(c) Programa.Control(Programa.Control(f, "Control_lista_axentes_" & c), "Lkl_Engadir").Text).ToArray())
+        ' and its captions, the wastes' management controls' among them
+        Dim residuos As Control = Programa.Control(f, "Control_XestionResiduos_I")
+        Assert.Equal({"Nome do residuo", "Operacións de valorización e eliminación de residuos", "Estimación do custo previsto da xestión correcta dos residuos de construción e demolición", "Poderá ler en Utilidades>Normativa os documentos completos para máis información."}, {Programa.Control(residuos, "Label1").Text, Programa.Control(residuos, "Label2").Text, Programa.Control(f, "Groupb6").Text, Programa.Control(f, "Label35").Text})
     End Sub
 
     <Fact>
