@@ -322,7 +322,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         End If
         texto = texto + "<coordinador_ss_obra>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_coordinador.Text) + "</coordinador_ss_obra>"
         texto = texto + "<PEM_obra>" + TextBox11.Text + "</PEM_obra>"
-        texto = texto + "<duracion_obra>" + TextBox8.Text + " días</duracion_obra>"
+        texto = texto + "<duracion_obra>" + If(TextBox8.Text = "", "", TextBox8.Text + " días") + "</duracion_obra>"
         texto = texto + "<numero_trabajadores>" + TextBox7.Text + "</numero_trabajadores>"
         ' Month is 1-based and the array 0-based. Example: March gives meses(2).
         texto = texto + "<fecha_lugar>" + municipio + ", a " + Date.Now.Day.ToString + " de " + meses(Date.Now.Month - 1) + " de " + Date.Now.Year.ToString + "</fecha_lugar>"

@@ -126,11 +126,11 @@ Public Class EstudioSeguridadeTests
         Assert.Contains("Souto & Pena <SL>\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         Assert.Contains("(PEC): 177765,42 \'80\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
         Assert.Contains("N\'famero aproximado de xornadas: 400\par", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
-        ' With no term and no workers typed, their labels are not printed.
+        ' With no term and no workers typed, their labels (and the duration's) are not printed.
         Programa.Control(f, "TextBox8").Text = ""
         Programa.Control(f, "TextBox7").Text = ""
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
-        Assert.DoesNotMatch("previsto:|simultaneamente:", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        Assert.DoesNotMatch("Duraci|previsto:|simultaneamente:", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
