@@ -46,6 +46,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_muros.Idioma = idiomaToInt()
         control_fachadas.Idioma = idiomaToInt()
         Control_solos.Idioma = idiomaToInt()
+        Comprobar_lbl_siguiente_y_anterior()
 
 
     End Sub

@@ -108,6 +108,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Ctrl_almacens.Idioma = idiomaToInt
         Ctrl_Capacidade_almacenamento.Idioma = idiomaToInt
         Ctrl_Espazos_de_reserva.Idioma = idiomaToInt
+        Comprobar_lbl_siguiente_y_anterior()
 
     End Sub
 #Region "funcions do formulario"

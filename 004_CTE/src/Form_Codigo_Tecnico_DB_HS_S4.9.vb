@@ -20,6 +20,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
     Public Overrides Sub recargar_formulario()
         Cargar_idiomas_paneles()
+        Comprobar_lbl_siguiente_y_anterior()
 
     End Sub
 

@@ -502,4 +502,17 @@ Public Class CTE_HSTests
         Assert.Contains("{\b Fachada}\cell\pard\intbl {\b \'cdndice pluviom\'e9trico anual}\cell\pard\intbl {\b Clase do contorno do edificio}\cell\pard\intbl {\b Grao de exposici\'f3n ao vento}\cell\pard\intbl {\b Grao de impermeabilidade no proxecto}\cell\pard\intbl {\b Condici\'f3ns esixidas (segundo a t\'e1boa 2.2)}", documento)
         Assert.DoesNotContain("Clase del entorno", documento)
     End Sub
+
+    <Fact>
+    Public Sub O_aviso_de_seccion_anterior_e_seguinte_segue_a_lingua_coa_xanela_aberta()
+        principal.Novo_proxecto("Obra HS aviso")
+        ' Each section's hint on its first page, after switching to Galician with the window open, as the window opened in Galician shows it
+        For Each ligazon As String In {"Lkl_DB_HS_S1", "Lkl_DB_HS_S2", "Lkl_DB_HS_S3", "Lkl_DB_HS_S4"}
+            principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+            Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon)
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim aviso As String = ligazon & " " & Programa.Control(f, "Lbl_info_sig_ant").Text
+            Assert.Equal(ligazon & " " & Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), "Lbl_info_sig_ant").Text, aviso)
+        Next
+    End Sub
 End Class
