@@ -555,7 +555,7 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.Lbl_HS2.Name = "Lbl_HS2"
         Me.Lbl_HS2.Size = New System.Drawing.Size(540, 30)
         Me.Lbl_HS2.TabIndex = 1
-        Me.Lbl_HS2.Text = "HS 2 Recogida y evaluación de residuos"
+        Me.Lbl_HS2.Text = "HS 2 Recogida y evacuación de residuos"
         '
         'Lbl_HS1
         '

@@ -288,7 +288,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label244.Name = "Label244"
         Me.Label244.Size = New System.Drawing.Size(540, 30)
         Me.Label244.TabIndex = 1
-        Me.Label244.Text = "HS 2 Recogida y evaluación de residuos"
+        Me.Label244.Text = "HS 2 Recogida y evacuación de residuos"
         '
         'Label246
         '

@@ -515,4 +515,14 @@ Public Class CTE_HSTests
             Assert.Equal(ligazon & " " & Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), "Lbl_info_sig_ant").Text, aviso)
         Next
     End Sub
+
+    <Fact>
+    Public Sub Os_indices_do_DB_HS_e_do_HS1_nomean_o_HS2_coma_a_sua_xanela()
+        principal.Novo_proxecto("Obra HS índice")
+        For Each lingua As String In {"Espanol", "Galego"}
+            principal.Elemento("MenuItemFerramentasIdioma" & lingua).PerformClick()
+            Dim hs2 As String = Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2"), "Lbl_P77_08").Text
+            Assert.Equal({hs2, hs2}, {Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS"), "Lbl_HS2").Text, Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1"), "Label244").Text})
+        Next
+    End Sub
 End Class
