@@ -87,9 +87,8 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Valor_Exterior_Terreno.ReadOnly = False
                 txt_Valor_Exterior_Exterior.ReadOnly = True
                 txt_Exterior_Local_no_Calefactado.ReadOnly = True
-                ' CInt rounds to whole degrees, so "2.5" becomes 2 and "3.5" becomes 4, while the
-                ' LostFocus handlers keep decimals. Text that is not a number throws here.
-                pnl_Grafico_Dos_Peches.Te = CInt(txt_Valor_Exterior_Terreno.Text)
+                ' Decimals are kept, as the LostFocus handlers keep them. Text that is not a number throws here.
+                pnl_Grafico_Dos_Peches.Te = Double.Parse(txt_Valor_Exterior_Terreno.Text)
                 pintar_borde()
             End If
         End If
@@ -101,7 +100,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Exterior_Local_no_Calefactado.ReadOnly = False
                 txt_Valor_Exterior_Exterior.ReadOnly = True
                 txt_Valor_Exterior_Terreno.ReadOnly = True
-                pnl_Grafico_Dos_Peches.Te = CInt(txt_Exterior_Local_no_Calefactado.Text)
+                pnl_Grafico_Dos_Peches.Te = Double.Parse(txt_Exterior_Local_no_Calefactado.Text)
                 pintar_borde()
             End If
         End If
@@ -113,7 +112,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                 txt_Valor_Exterior_Exterior.ReadOnly = False
                 txt_Valor_Exterior_Terreno.ReadOnly = True
                 txt_Exterior_Local_no_Calefactado.ReadOnly = True
-                pnl_Grafico_Dos_Peches.Te = CInt(txt_Valor_Exterior_Exterior.Text)
+                pnl_Grafico_Dos_Peches.Te = Double.Parse(txt_Valor_Exterior_Exterior.Text)
                 pintar_borde()
             End If
         End If
@@ -124,7 +123,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             If rbtn_Interior_Local_no_Calefactado.Checked = True Then
                 txt_Interior_Local_no_Calefactado.ReadOnly = False
                 txt_Interior_Local_Calefactado.ReadOnly = True
-                pnl_Grafico_Dos_Peches.Ti = CInt(txt_Interior_Local_no_Calefactado.Text)
+                pnl_Grafico_Dos_Peches.Ti = Double.Parse(txt_Interior_Local_no_Calefactado.Text)
                 pintar_borde()
             End If
         End If
@@ -135,7 +134,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             If rbtn_Interior_local_Calefactado.Checked = True Then
                 txt_Interior_Local_Calefactado.ReadOnly = False
                 txt_Interior_Local_no_Calefactado.ReadOnly = True
-                pnl_Grafico_Dos_Peches.Ti = CInt(txt_Interior_Local_Calefactado.Text)
+                pnl_Grafico_Dos_Peches.Ti = Double.Parse(txt_Interior_Local_Calefactado.Text)
                 pintar_borde()
             End If
         End If

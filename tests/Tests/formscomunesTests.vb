@@ -277,6 +277,15 @@ Public Class formscomunesTests
                 End Sub)
         Next
         Assert.EndsWith("peches" & IO.Path.DirectorySeparatorChar & "Muro.Gif", CStr(BD_temporal.Ler(p, "SELECT srutaimaxe FROM cerramiento").Rows(0)(0)))
+        ' An unheated room at 7,5 ºC: chosen again, it draws with 7,5, as the box shows, not a rounded 8.
+        BD_temporal.Executar(p, "UPDATE Datos_Localizacion SET temp_local_no_calefactado = '7,5'")
+        Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)("MenuItemObraPechesCalculoCondensacion",
+            Sub(f)
+                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
+                Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
+                Buscar(Of RadioButton)(f, "rbtn_Interior_Local_no_Calefactado").Checked = True
+                entre(f, CDbl(lugar("temp_terreno")), 7.5)
+            End Sub)
     End Sub
 
     <Fact>
