@@ -1103,8 +1103,7 @@ Public Class PanelGraficoPeches
                 dx = System.Math.Abs(_peche_a_dibuxar.materiais(i).boton.Width + _peche_a_dibuxar.materiais(i).boton.Left - px)
                 If dy < 5 And dx < 5 And comproba_condensacions(NumPres, array_presions_sat(i)) Then
                     mensaxis_msgbox = New Idiomas.Form_mensaxe( _
-                                    "Hay riego de condensación (P > Psat)" & vbCrLf & "Presion de vapor interior: " & Format(NumPres, "0.00") & " Pa" & vbCrLf & _
-                                    "Presion de saturación: " & Format(array_presions_sat(i), "0.00") & " Pa", _
+                                    String.Format(CType(Me.FindForm(), formulario_resx.form_resx).mostrar_mensaje("aviso_condensacion", False), Format(NumPres, "0.00"), Format(array_presions_sat(i), "0.00")), _
                                     "&Aceptar", "&Cancelar", "Mensaxe", _
                                      MsgBoxStyle.Information)
                     mensaxis_msgbox.ShowDialog()

@@ -370,4 +370,38 @@ Public Class formscomunesTests
         Assert.Contains("Zona clim\'e1tica: Z\par", documento)
         Assert.Contains("Resultado: NON CUMPRE\par", documento)
     End Sub
+    <Fact>
+    Public Sub O_risco_de_condensacion_avisa_na_lingua_da_obra()
+        ' A wall with a vapour-tight sheet outside its insulation, -5 ºC outside and a damp heated room inside.
+        programa.Novo_proxecto("Obra")
+        Dim p As OleDb.OleDbConnection = programa.P()
+        For Each orde As String In {"INSERT INTO material (nombre, conductividad, resistividad) VALUES ('Chapa', 50, '1000')",
+                                    "INSERT INTO material (nombre, conductividad, resistividad) VALUES ('Lá', 0.04, '1')",
+                                    "INSERT INTO cerramiento (nombre, num_materiales, Kc, he, hi) VALUES ('Muro', 2, '0,4', '0,06', '0,11')",
+                                    "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Chapa', 0, 1, '-16776961')",
+                                    "INSERT INTO Cerramientos_Materiales (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro', 'Lá', 1, 10, '-16776961')",
+                                    "UPDATE Datos_Localizacion SET temp_terreno = '-5', temp_minima = '-5', temp_interior = '20', temp_local_no_calefactado = '10'"}
+            BD_temporal.Executar(p, orde)
+        Next
+        programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim avisos As New List(Of String)
+        Menu(Of forms_comunes.Form_Calculo_Condensacion_Dos_Peches)("MenuItemObraPechesCalculoCondensacion",
+            Sub(f)
+                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
+                Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
+                Dim grafico As Control = Buscar(Of Control)(f, "pnl_Grafico_Dos_Peches")
+                Dim campo = Function(nome As String) CType(grafico.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grafico), Double())
+                Dim pres As Double() = campo("array_presions"), sat As Double() = campo("array_presions_sat")
+                ' A click on the point where the vapour pressure reaches saturation.
+                Dim i As Integer = Enumerable.Range(0, pres.Length).First(Function(j) pres(j) >= sat(j))
+                Dim boton As Control = CType(grafico, Object).peche_a_dibuxar.materiais(i).boton
+                Dim punto As New MouseEventArgs(MouseButtons.Left, 1, boton.Width + boton.Left, CInt(291 - Math.Round(pres(i) * 0.05975)), 0)
+                Modais(Sub() grafico.GetType().GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grafico, {punto}),
+                       Sub(x)
+                           avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                           x.Close()
+                       End Sub)
+            End Sub)
+        Assert.StartsWith("Hai risco de condensación (P > Psat)", avisos.Single())
+    End Sub
 End Class
