@@ -211,8 +211,8 @@ Public Class frm_xestion_materiais
     ''' <param name="activar"></param>
     ''' <remarks></remarks>
     Private Sub activar_caracteristicas(ByVal activar As Boolean)
-        ' Every field and the enclosure list are cleared whatever the value of activar. The
-        ' standard-material checkbox and the colour are left unchanged.
+        ' Every field and the enclosure list are cleared whatever the value of activar. The colour
+        ' is left unchanged; Nuevo clears the standard-material checkbox.
         lbl_cerramientos.Enabled = activar
         lbl_coef_conductividad.Enabled = activar
         lbl_coef_resistividad.Enabled = activar
@@ -240,6 +240,12 @@ Public Class frm_xestion_materiais
     Private Sub btn_nuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_nuevo.Click
         material_modificado = False
         activar_caracteristicas(True)
+        ' A new material is not a standard one, whatever the one shown before was.
+        cbx_norma_material.Checked = False
+        For Each caixa As TextBox In New TextBox() {txt_nombre_material, txt_coef_conductividad, txt_tipo_material}
+            caixa.ReadOnly = False
+            caixa.BackColor = Color.White
+        Next
 
     End Sub
 

@@ -228,6 +228,16 @@ Public Class formscomunesTests
                 Buscar(Of Button)(f, "btn_eliminar").PerformClick()
             End Sub)
         Assert.Equal({"A condutividade escrita non é válida.", "Cálculo térmico dos peches"}, avisos)
+        ' After a standard material (the update's library), a new one is typed freely and is not standard.
+        BD_temporal.Executar(programa.xeral, "INSERT INTO material (nombre, en_norma, conductividad) VALUES ('Aceiro', -1, 50)")
+        Menu(Of forms_comunes.frm_xestion_materiais)("MenuItemEstudoPechesXestionMateriais",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Aceiro"
+                Buscar(Of Button)(f, "btn_nuevo").PerformClick()
+                Assert.False(Buscar(Of TextBox)(f, "txt_nombre_material").ReadOnly)
+                Assert.False(Buscar(Of TextBox)(f, "txt_coef_conductividad").ReadOnly)
+                Assert.False(Buscar(Of CheckBox)(f, "cbx_norma_material").Checked)
+            End Sub)
         Assert.Equal(0.04, CDbl(BD_temporal.Ler(programa.xeral, "SELECT conductividad FROM material WHERE nombre = 'Corcho'").Rows(0)(0)), 6)
         Assert.Equal(0, BD_temporal.Ler(programa.xeral, "SELECT * FROM material WHERE nombre = 'Area'").Rows.Count)
     End Sub
