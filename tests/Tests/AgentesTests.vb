@@ -282,28 +282,36 @@ Public Class AgentesTests
             Next
             ' The certificate's client list takes one agent: ticking a second one in its Engadir dialog warns, in the dialog's language.
             Dim aviso As String = Nothing
-            Dim marcadas As Boolean = False
+            ' Each dialog shown is ticked once; a Close Mono dropped (the dialog not yet ready) is tried again on a later tick.
+            Dim marcada As Form = Nothing
+            Dim marcou As Boolean = False
             Using reloxo As New Timer With {.Interval = 100}
                 AddHandler reloxo.Tick, Sub()
                                             For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                                 If TypeOf x Is Idiomas.Form_mensaxe Then
                                                     aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
                                                     x.Close()
-                                                ElseIf TypeOf x Is Agentes.Form_engadir_axentes_proxecto AndAlso Not marcadas Then
-                                                    marcadas = True
-                                                    x.BeginInvoke(New Action(Sub()
-                                                                                 For Each c As CheckBox In x.Controls.Find("Ckb_01", True)
-                                                                                     c.Checked = True
-                                                                                 Next
-                                                                                 x.Close()
-                                                                             End Sub))
+                                                ElseIf TypeOf x Is Agentes.Form_engadir_axentes_proxecto AndAlso x.Visible AndAlso x.Enabled Then
+                                                    If x IsNot marcada Then
+                                                        marcada = x
+                                                        marcou = False
+                                                        x.BeginInvoke(New Action(Sub()
+                                                                                     For Each c As CheckBox In x.Controls.Find("Ckb_01", True)
+                                                                                         c.Checked = True
+                                                                                     Next
+                                                                                     marcou = True
+                                                                                     x.Close()
+                                                                                 End Sub))
+                                                    ElseIf marcou Then
+                                                        x.Close()
+                                                    End If
                                                 End If
                                             Next
                                         End Sub
                 reloxo.Start()
                 For Each lingua As String In {"Espanol", "Galego"}
                     principal.Elemento("MenuItemFerramentasIdioma" & lingua).PerformClick()
-                    marcadas = False
+                    aviso = Nothing
                     BD_temporal.Premer(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_7"), "Control_lista_axentes_cliente"), "Lkl_Engadir")
                     Assert.Equal(If(lingua = "Espanol", "No se puede seleccionar más de 1 agente", "Non se pode seleccionar máis de 1 axente"), aviso)
                 Next
