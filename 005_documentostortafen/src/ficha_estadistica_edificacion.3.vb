@@ -214,7 +214,7 @@ Partial Public Class ficha_estadistica_edificacion
         grabar_primeros_paneles()
         ' Panel2 is always saved. The panels after it depend on the type of work: new build
         ' (radio_27) saves 3 to 7, refurbishment (radio_28) saves 8 and 9, and each adds Panel10
-        ' when its own "with demolition" option is chosen. Demolition only saves just Panel2.
+        ' when its own "with demolition" option is chosen. Demolition alone saves Panel10 too.
         grabar_panel(1, "Panel2")
         If radio_27.Checked Then
             grabar_panel(3, "Panel3")
@@ -235,6 +235,8 @@ Partial Public Class ficha_estadistica_edificacion
                     grabar_panel(10, "Panel10")
                 End If
 
+            ElseIf radio_29.Checked Then
+                grabar_panel(10, "Panel10")
             End If
         End If
 

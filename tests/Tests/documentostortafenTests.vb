@@ -175,6 +175,14 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.StartsWith("Los datos del presupuesto", Programa.Control(f, "lbl_info").Text)
         Assert.Equal("Añadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
+        ' Demolition alone: its one panel, the buildings to demolish, is saved and comes back in the sheet.
+        CType(Programa.Control(f, "radio_29"), RadioButton).Checked = True
+        Escribir(f, "Textbox_num189", "2")
+        Premer(f, "WinButton1")
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        Assert.Equal("2", Programa.Control(f, "Textbox_num189").Text)
+        Premer(f, "WinButton3")
+        Assert.Contains("edificios que se van a demoler 2,", Xerado("ficha_estadistica_edificacion"))
     End Sub
 
     <Fact>
