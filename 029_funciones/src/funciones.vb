@@ -694,7 +694,7 @@ Partial Public Class funciones
         ReplaceAll(Txt, "Veinte Tres", "Veintitres")
         ReplaceAll(Txt, "Veinte Cuatro", "Veinticuatro")
         ReplaceAll(Txt, "Veinte Cinco", "Veinticinco")
-        ReplaceAll(Txt, "Veinte Seis", "Veintiseís")
+        ReplaceAll(Txt, "Veinte Seis", "Veintiséis")
         ReplaceAll(Txt, "Veinte Siete", "Veintisiete")
         ReplaceAll(Txt, "Veinte Ocho", "Veintiocho")
         ReplaceAll(Txt, "Veinte Nueve", "Veintinueve")

@@ -278,6 +278,13 @@ Public Class documentostortafenTests
         Assert.Contains("Total honorarios: 2000,5\par", documento)
         Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
+        ' The amount in words: 26 euros are "Veintiséis".
+        Escribir(f, "tb_iva", "0")
+        Escribir(f, "tb_retencion", "0")
+        Programa.Control(Programa.Control(f, "Panel3").Controls(0), "tb_valor").Text = "26"
+        Programa.Control(segunda, "tb_valor").Text = "0"
+        Premer(f, "Btn_grabar")
+        Assert.Contains("Son: Veintis\'e9is euros con Cero Centimos", Xerado("FacturaHonorarios"))
         ' A VAT rate typed stays when the language changes with the window open.
         Escribir(f, "tb_iva", "21")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
