@@ -175,6 +175,14 @@ Public Class documentostortafenTests
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.StartsWith("Los datos del presupuesto", Programa.Control(f, "lbl_info").Text)
         Assert.Equal("Añadir", Programa.Control(f, "Lkl_Engadir").Text.Trim())
+        ' Demolition alone: its one panel, the buildings to demolish, is saved and comes back in the sheet.
+        CType(Programa.Control(f, "radio_29"), RadioButton).Checked = True
+        Escribir(f, "Textbox_num189", "2")
+        Premer(f, "WinButton1")
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        Assert.Equal("2", Programa.Control(f, "Textbox_num189").Text)
+        Premer(f, "WinButton3")
+        Assert.Contains("edificios que se van a demoler 2,", Xerado("ficha_estadistica_edificacion"))
     End Sub
 
     <Fact>
@@ -270,6 +278,13 @@ Public Class documentostortafenTests
         Assert.Contains("Total honorarios: 2000,5\par", documento)
         Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
+        ' The amount in words: 26 euros are "Veintiséis".
+        Escribir(f, "tb_iva", "0")
+        Escribir(f, "tb_retencion", "0")
+        Programa.Control(Programa.Control(f, "Panel3").Controls(0), "tb_valor").Text = "26"
+        Programa.Control(segunda, "tb_valor").Text = "0"
+        Premer(f, "Btn_grabar")
+        Assert.Contains("Son: Veintis\'e9is euros con Cero Centimos", Xerado("FacturaHonorarios"))
         ' A VAT rate typed stays when the language changes with the window open.
         Escribir(f, "tb_iva", "21")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
