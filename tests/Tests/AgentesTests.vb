@@ -238,10 +238,13 @@ Public Class AgentesTests
             Dim lista As Agentes.Control_agentes = CType(Programa.Control(proxecto, "Control_agentes1"), Agentes.Control_agentes)
             CType(GetType(Agentes.Control_agentes).GetField("_controis", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(lista), Agentes.Control_agentes_item())(0).Seleccionado = True
             Dim avisos As New List(Of String)
+            ' Each message read once: one still closing is met again on the next tick.
+            Dim lidas As New List(Of Form)
             Using reloxo As New Timer With {.Interval = 100}
                 AddHandler reloxo.Tick, Sub()
                                             For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
-                                                avisos.Add(String.Join(" ", {"lbl_mensaxe", "btn_aceptar", "btn_cancelar"}.Select(Function(n) Programa.Control(x, n).Text)))
+                                                If Not lidas.Contains(x) Then avisos.Add(String.Join(" ", {"lbl_mensaxe", "btn_aceptar", "btn_cancelar"}.Select(Function(n) Programa.Control(x, n).Text)))
+                                                lidas.Add(x)
                                                 x.Close()
                                             Next
                                         End Sub

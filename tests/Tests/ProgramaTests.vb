@@ -121,10 +121,13 @@ Public Class ProgramaTests
         Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         ' Abrir from the list opens it with no message.
         Dim avisos As New List(Of String)
+        ' Each message read once: one still closing is met again on the next tick.
+        Dim lidas As New List(Of Form)
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToArray()
-                                        avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                        If Not lidas.Contains(x) Then avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                        lidas.Add(x)
                                         x.Close()
                                     Next
                                 End Sub
@@ -311,10 +314,12 @@ Public Class ProgramaTests
         ' With no work chosen, Eliminar and Abrir ask for one and leave the list as it was.
         lista.SelectedIndices.Clear()
         Dim avisos As New List(Of String)
+        Dim lidas As New List(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
-                                            avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                            If Not lidas.Contains(x) Then avisos.Add(Control(x, "lbl_mensaxe").Text)
+                                            lidas.Add(x)
                                             x.Close()
                                         Next
                                     End Sub

@@ -450,11 +450,14 @@ Public Class ProyectoejecucionTests
         Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
         Dim textos As New List(Of String)
         Dim premido As Boolean = False
+        ' Each message read once: one still closing is met again on the next tick.
+        Dim lidas As New List(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
             AddHandler reloxo.Tick, Sub()
                                         For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Enabled).ToArray()
                                             If TypeOf x Is Idiomas.Form_mensaxe Then
-                                                textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                If Not lidas.Contains(x) Then textos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                lidas.Add(x)
                                                 x.Close()
                                             ElseIf TypeOf x Is Proyecto_ejecucion.Form_Libro_Edificio_Definir_Elemento_Arbol Then
                                                 If premido Then
