@@ -87,7 +87,7 @@ Public Class control_locales_calefaccion
             ' An empty box warns and takes the focus back, so the user cannot leave it until
             ' something is typed.
             If Me.tb_volumen.Text = "" Then
-                mostrar_mensaxe("Introduzca valor de Volumen", MsgBoxStyle.Exclamation, False)
+                CType(Me.FindForm(), formulario_resx.form_resx).mostrar_mensaje("38", True, MsgBoxStyle.Exclamation)
                 Me.tb_volumen.Focus()
             End If
         End If

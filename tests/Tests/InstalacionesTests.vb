@@ -104,6 +104,12 @@ Public Class InstalacionesTests
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Localizacion SET zona_temp_grados_dia = ?", "C")
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
         Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
+        ' A heated room's volume left empty is warned of in Galician.
+        Dim volume As TextBox = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).tb_volumen
+        volume.Text = ""
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Perder_o_foco(volume))
+        volume.Text = "50"
+        Assert.Equal({"Escriba o volume."}, avisos)
         ' In zone C the stored 1500 degree-days are warned of, with the zone's range.
         Dim graos As Control = CType(f.GetType().GetProperty("txt_exterior_temp_grados_dia", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
         Assert.Equal({"Os graos-día de calefacción deben estar entre 801 e 1300"}, CTE_HETests.Avisos(Sub() Perder_o_foco(graos)))
