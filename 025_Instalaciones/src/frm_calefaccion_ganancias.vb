@@ -179,6 +179,11 @@ Public Class frm_calefaccion_ganancias
         Me.AcceptButton = Button1
 
         tb_num_personas.Text = num_personas.ToString
+        ' The lighting and use lists are matched by index, so their items speak the window's language.
+        For i As Integer = 0 To 1
+            ComboBox3.Items(i) = mostrar_mensaje("ganancias_iluminacion_" & i, False)
+            ComboBox4.Items(i) = mostrar_mensaje("ganancias_uso_" & i, False)
+        Next
         ' In VB, comparing a string with Nothing treats it as "", so an empty value also skips the
         ' restore.
         If tipo_trabajo <> Nothing Then

@@ -123,14 +123,17 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_perdida.PerformClick()
         Assert.Equal("Perdas do local", titulo)
         Assert.Equal("Local non calefactado", exterior)
-        ' The gains dialog as well.
+        ' The gains dialog as well, its use list too.
+        Dim uso As String = ""
         Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias)
                                                                   titulo = Programa.Control(ganancias, "Label1").Text
                                                                   exterior = Programa.Control(ganancias, "Label9").Text
+                                                                  uso = CType(Programa.Control(ganancias, "ComboBox4"), ComboBox).Items(0).ToString()
                                                               End Sub)
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_ganancia.PerformClick()
         Assert.Equal("Ganancias do local", titulo)
         Assert.Equal("Total ganancias por ocupación", exterior)
+        Assert.Equal("Vivendas", uso)
         ' Assisted, Grabar shows no message (the catalogue names each temperature's box).
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
