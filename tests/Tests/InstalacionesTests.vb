@@ -104,6 +104,12 @@ Public Class InstalacionesTests
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Localizacion SET zona_temp_grados_dia = ?", "C")
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
         Assert.StartsWith("Estas superficies obtéñense", Programa.Control(f, "lb_sup_info").Text)
+        ' A heated room's volume left empty is warned of in Galician.
+        Dim volume As TextBox = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).tb_volumen
+        volume.Text = ""
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() Perder_o_foco(volume))
+        volume.Text = "50"
+        Assert.Equal({"Escriba o volume."}, avisos)
         ' In zone C the stored 1500 degree-days are warned of, with the zone's range.
         Dim graos As Control = CType(f.GetType().GetProperty("txt_exterior_temp_grados_dia", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
         Assert.Equal({"Os graos-día de calefacción deben estar entre 801 e 1300"}, CTE_HETests.Avisos(Sub() Perder_o_foco(graos)))
@@ -117,10 +123,17 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_perdida.PerformClick()
         Assert.Equal("Perdas do local", titulo)
         Assert.Equal("Local non calefactado", exterior)
-        ' The gains dialog as well.
-        Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias) titulo = Programa.Control(ganancias, "Label1").Text)
+        ' The gains dialog as well, its use list too.
+        Dim uso As String = ""
+        Responder(Of Instalaciones.frm_calefaccion_ganancias)(Sub(ganancias)
+                                                                  titulo = Programa.Control(ganancias, "Label1").Text
+                                                                  exterior = Programa.Control(ganancias, "Label9").Text
+                                                                  uso = CType(Programa.Control(ganancias, "ComboBox4"), ComboBox).Items(0).ToString()
+                                                              End Sub)
         CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local).btn_ganancia.PerformClick()
         Assert.Equal("Ganancias do local", titulo)
+        Assert.Equal("Total ganancias por ocupación", exterior)
+        Assert.Equal("Vivendas", uso)
         ' Assisted, Grabar shows no message (the catalogue names each temperature's box).
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
