@@ -85,6 +85,9 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        ' The floors' list beside them speaks Galician too.
+        Assert.Equal("Engadir", Caixa(Caixa(f, "Ctrl_plantas"), "Lkl_Engadir").Text)
+        Assert.Equal("Superficie total construída", Caixa(Caixa(f, "Ctrl_plantas"), "Label4").Text)
         ' The prior study's programme labels it alike, on opening and when the language changes with it open.
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
