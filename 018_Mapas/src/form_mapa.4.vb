@@ -644,12 +644,12 @@ Partial Public Class form_mapa
         Dim im As New System.Drawing.Bitmap(fich_mapa_provincias)
 
         'Control que verifica que el punto pertenezca a un punto incluído dentro de la imagen
-        If (punto_actualizar.X >= 0 And punto_actualizar.X <= im.Width And punto_actualizar.Y >= 0 And punto_actualizar.Y <= im.Height) Then
+        If (punto_actualizar.X >= 0 And punto_actualizar.X < im.Width And punto_actualizar.Y >= 0 And punto_actualizar.Y < im.Height) Then
 
             'Es necesario actualizar los datos del formulario y forzar su visualización.
             calcular_datos(punto_actualizar.X, punto_actualizar.Y, tipo_coordenada.xy)
-            ' The bounds test uses the size of the provinces map and includes Width and Height
-            ' themselves. The stored pixel and UTM values are committed only for an in-range
+            ' The bounds test uses the size of the provinces map, whose last pixel is Width - 1,
+            ' Height - 1. The stored pixel and UTM values are committed only for an in-range
             ' point, and only after calcular_datos has run.
             x_mapa = punto_actualizar.X
             y_mapa = punto_actualizar.Y

@@ -80,6 +80,13 @@ Public Class MapasTests
                 GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
                 Assert.Equal("Pontevedra", Programa.Control(m, "txt_provincia").Text)
                 Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
+                ' Coordinates on the row just below the map's last one are outside it: the user is told, and the point stays.
+                Programa.Control(m, "txt_huso_UTM").Text = "29"
+                Programa.Control(m, "txt_X_UTM").Text = "641378"
+                Programa.Control(m, "txt_Y_UTM").Text = "3862683"
+                Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty}))
+                Assert.Equal(1, avisos.Count)
+                Assert.Equal("4727925", Programa.Control(m, "txt_Y_UTM").Text)
             End Using
         End Using
     End Sub
