@@ -41,8 +41,9 @@ Friend Class Programa
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
                                     For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        ' A window the start's splash disables takes no click, and Mono drops its Close: it waits.
-                                        If x.Modal AndAlso x.Enabled Then con(x)
+                                        ' A window the start's splash disables takes no click, and Mono drops its Close: it waits,
+                                        ' and the splash, still up on a slow machine, closes by itself.
+                                        If x.Modal AndAlso x.Enabled AndAlso x.GetType().Name <> "frm_inicio_cat" Then con(x)
                                     Next
                                 End Sub
         reloxo.Start()

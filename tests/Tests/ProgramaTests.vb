@@ -125,7 +125,7 @@ Public Class ProgramaTests
         Dim lidas As New List(Of Form)
         Dim reloxo As New Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
-                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToArray()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal AndAlso m.GetType().Name <> "frm_inicio_cat").ToArray()
                                         If Not lidas.Contains(x) Then avisos.Add(Control(x, "lbl_mensaxe").Text)
                                         lidas.Add(x)
                                         x.Close()
