@@ -164,6 +164,31 @@ Public Class CTE_SITests
     End Sub
 
     ''' <summary>
+    ''' Runs accion and gives the title and text of each information window it opened, and the message boxes met, each read
+    ''' and then closed by one timer (two timers raced on a slow machine: the one closing every window came first).
+    ''' </summary>
+    Private Shared Function Informacions(ByVal accion As Action, Optional ByVal mensaxes As List(Of Form) = Nothing) As List(Of String())
+        Dim vistas As New List(Of Form)
+        Dim lidas As New List(Of String())
+        Using reloxo As New Timer With {.Interval = 50}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.GetType().Name <> "frm_inicio_cat").ToArray()
+                                            If TypeOf x Is controles.Form_Informacion_Rtf Then
+                                                If Not vistas.Contains(x) Then lidas.Add({x.Text, CType(x, controles.Form_Informacion_Rtf).Texto})
+                                            ElseIf mensaxes IsNot Nothing AndAlso Not vistas.Contains(x) Then
+                                                mensaxes.Add(x)
+                                            End If
+                                            vistas.Add(x)
+                                            x.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            accion()
+        End Using
+        Return lidas
+    End Function
+
+    ''' <summary>
     ''' The DB-SU window's designer code is one very large method: as in the program, where it runs on the main thread,
     ''' the main window and its windows are built on a thread with the main thread's 8 MB stack, not on the runner's smaller one.
     ''' </summary>
@@ -199,14 +224,9 @@ Public Class CTE_SITests
                              Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección."},
                                           {"CAdvertencia_P01_01", "CAdvertencia_P05_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                              ' Panel 2's terminology link shows its message's text in the information window, and no message box
-                             Dim textos As New List(Of String)
-                             Dim visor As New Timer With {.Interval = 50}
-                             AddHandler visor.Tick, Sub() textos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.Texto))
-                             Assert.Empty(CTE_HETests.Avisos(Sub()
-                                                                 visor.Start()
-                                                                 BD_temporal.Premer(f, "Lkl_P02_01")
-                                                             End Sub))
-                             visor.Stop()
+                             Dim mensaxes As New List(Of Form)
+                             Dim textos As List(Of String) = Informacions(Sub() BD_temporal.Premer(f, "Lkl_P02_01"), mensaxes).Select(Function(v) v(1)).ToList()
+                             Assert.Empty(mensaxes)
                              Assert.Contains("Consulte la terminología del documento básico.", textos)
                              ' and no to the follow-up of the second question on imperceptible elements shows the next one
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_21")
@@ -221,23 +241,9 @@ Public Class CTE_SITests
                              Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
                              Assert.Equal(1, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
                              ' The link of the terminology annex question shows the annex
-                             Dim abertas As Integer = 0
-                             Dim reloxo As New Timer With {.Interval = 50}
-                             AddHandler reloxo.Tick, Sub() abertas += Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Count()
-                             CTE_HETests.Avisos(Sub()
-                                                    reloxo.Start()
-                                                    BD_temporal.Premer(f, "Lkl_P37_04")
-                                                End Sub)
-                             reloxo.Stop()
-                             Assert.NotEqual(0, abertas)
+                             Assert.NotEmpty(Informacions(Sub() BD_temporal.Premer(f, "Lkl_P37_04")))
                              ' The protection level's link shows table 2.1 of SU 8, whose efficiency sets that level
-                             Dim titulos As New List(Of String)
-                             Dim visor_taboa As New Timer With {.Interval = 50}
-                             AddHandler visor_taboa.Tick, Sub() titulos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.titulo_formulario))
-                             visor_taboa.Start()
-                             CTE_HETests.Avisos(Sub() BD_temporal.Premer(f, "Lkl_P35_03"))
-                             visor_taboa.Stop()
-                             Assert.Contains("Tabla 2.1 Componentes de la instalación", titulos)
+                             Assert.Contains("Tabla 2.1 Componentes de la instalación", Informacions(Sub() BD_temporal.Premer(f, "Lkl_P35_03")).Select(Function(v) v(0)))
                              ' Its close box closes it
                              Programa.Clic(Programa.Control(f, "Lbl_pecha_DB_SU"))
                              Assert.True(f.IsDisposed)
@@ -380,13 +386,7 @@ Public Class CTE_SITests
             Assert.Equal({uso_texto_tamano(2), uso_texto_tamano(3)}, {Programa.Control(locais, "Lkl_02").Text, Programa.Control(locais, "ccf_02").Text})
         Next
         ' The link beside the fire resistance shows its table under the special-risk zones' title
-        Dim titulos As New List(Of String)
-        Dim visor As New Timer With {.Interval = 50}
-        AddHandler visor.Tick, Sub() titulos.AddRange(Application.OpenForms.OfType(Of controles.Form_Informacion_Rtf)().Select(Function(v) v.titulo_formulario))
-        visor.Start()
-        CTE_HETests.Avisos(Sub() BD_temporal.Premer(locais, "Lkl_04"))
-        visor.Stop()
-        Assert.Contains("Zonas de riesgo especial", titulos)
+        Assert.Contains("Zonas de riesgo especial", Informacions(Sub() BD_temporal.Premer(locais, "Lkl_04")).Select(Function(v) v(0)))
         ' A laundry, its sizes surfaces in m² under their caption, as the document prints them
         Engadir(locais, "Lkl_Engadir", "Txt_Nome_do_local", "Lavandería")
         Escoller(locais, "ccf_01", 4)
