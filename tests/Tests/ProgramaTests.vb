@@ -313,20 +313,10 @@ Public Class ProgramaTests
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
         ' With no work chosen, Eliminar and Abrir ask for one and leave the list as it was.
         lista.SelectedIndices.Clear()
-        Dim avisos As New List(Of String)
-        Dim lidas As New List(Of Form)
-        Using reloxo As New Timer With {.Interval = 100}
-            AddHandler reloxo.Tick, Sub()
-                                        For Each x As Form In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
-                                            If Not lidas.Contains(x) Then avisos.Add(Control(x, "lbl_mensaxe").Text)
-                                            lidas.Add(x)
-                                            x.Close()
-                                        Next
-                                    End Sub
-            reloxo.Start()
-            Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
-            CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
-        End Using
+        Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub()
+                                                               Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
+                                                               CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
+                                                           End Sub)
         Assert.Equal({"Elija un proyecto de la lista.", "Elija un proyecto de la lista."}, avisos)
         Assert.True(IO.Directory.Exists(ruta))
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
