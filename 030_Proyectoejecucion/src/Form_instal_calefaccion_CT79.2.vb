@@ -346,6 +346,10 @@ Partial Public Class Form_instal_calefaccion_CT79
         For objeto As Integer = 0 To paneles_estaticos.Length - 1
             panel_din.cargar_idioma_en_paneles(paneles_estaticos(objeto).panel, paneles_estaticos(objeto).tabla, True)
         Next
+        ' The hint shown when the programme of needs has no rooms.
+        For Each lb As Control In panel_locales.Controls.Find("lb_defina_locais", False)
+            lb.Text = mostrar_mensaje("defina_locais_programa_necesidades", False)
+        Next
     End Sub
 
 #End Region

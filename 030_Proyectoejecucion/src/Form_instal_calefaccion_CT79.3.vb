@@ -328,6 +328,7 @@ Partial Public Class Form_instal_calefaccion_CT79
             lb_informativo.Location = New System.Drawing.Point(200, 50)
             lb_informativo.Width = 300
             lb_informativo.Width = 300
+            lb_informativo.Name = "lb_defina_locais"
             lb_informativo.Text = mostrar_mensaje("defina_locais_programa_necesidades", False)
 
         Else

@@ -396,12 +396,17 @@ Public Class ProyectoejecucionTests
     <Fact>
     Public Sub A_calefaccion_NBE_CT_79_conserva_o_emisor_do_local_se_o_dialogo_de_emisores_non_trae_ningun()
         principal.Novo_proxecto("Obra emisores CT-79")
+        ' With no rooms yet, the hint to define them follows a language switch with the window open.
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal("Defina os locais no Programa de necesidades", Programa.Control(f, "panel_locales").Controls(0).Text)
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
         ' A radiator of the user's own, as the emitters dialog's add link saves it.
         Dim radiadores As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb"))
         BD_temporal.Executar(radiadores, "DELETE FROM radiadores_usuario")
         BD_temporal.Executar(radiadores, "INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", "Panel 600", "1000")
-        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
         Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
         local.ck.Checked = True
         local.tb_volumen.Text = "50"
