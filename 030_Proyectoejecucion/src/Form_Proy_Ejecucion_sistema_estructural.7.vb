@@ -244,9 +244,9 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                         Else
                             ' Masonry types other than the first are typed in by hand, with no
                             ' catalogue lookup and no design strength.
-                            rellenar &= "<resistencia_mat_base>" & tb_resist_matfab.Text & " kg/cm²</resistencia_mat_base>"
-                            rellenar &= "<resistencia_mortero>" & LCase(tb_resist_morfab.Text).Replace("m", "").Replace("-", "") & " kg/cm²</resistencia_mortero>"
-                            rellenar &= "<espesor_juntas>" & tb_espesor_juntas.Text & " cm</espesor_juntas>"
+                            rellenar &= "<resistencia_mat_base>" & If(tb_resist_matfab.Text = "", "", tb_resist_matfab.Text & " kg/cm²") & "</resistencia_mat_base>"
+                            rellenar &= "<resistencia_mortero>" & If(tb_resist_morfab.Text = "", "", LCase(tb_resist_morfab.Text).Replace("m", "").Replace("-", "") & " kg/cm²") & "</resistencia_mortero>"
+                            rellenar &= "<espesor_juntas>" & If(tb_espesor_juntas.Text = "", "", tb_espesor_juntas.Text & " cm") & "</espesor_juntas>"
                         End If
 
                     Case 3
