@@ -391,8 +391,8 @@ Public Class ProyectoejecucionTests
         Programa.Control(f, "tb_otros_fabrica").Text = "Perpiaño & <cal>"
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Contains("Tipo de f\'e1brica:  Perpia\'f1o & <cal>\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
-        ' Its strengths and joints left empty, no unit stands alone after their labels.
-        Assert.DoesNotMatch(":  (kg/cm²|cm)\\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        ' Its strengths and joints left empty, their labels are not printed.
+        Assert.DoesNotMatch("Resistencia do|Espesor das", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 
     <Fact>
