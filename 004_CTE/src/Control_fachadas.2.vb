@@ -489,6 +489,13 @@ Partial Public Class Control_fachadas
 
         Lkl_Engadir.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(310, idioma)
         Lkl_Eliminar.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(309, idioma)
+        ' The degree's warning, and the facades' entries in the list that show it, in the new language
+        Control_advertencia_grao_impermeabilidade.mensaxe = Idiomas.IdiomasUtilidades.cargar_mensaxe("DB_HS_fachadas_advertencia_01", idioma)
+        If Not _controis_nomes Is Nothing Then
+            For Each c As Control_item_fachada In _controis_nomes
+                If c.Mensaxe_de_advertencia <> "" Then c.Mensaxe_de_advertencia = Control_advertencia_grao_impermeabilidade.mensaxe
+            Next
+        End If
 
         ' Runs after the link texts are set.
         Calcular_o_ancho_dos_controis_control_combo_flat()

@@ -480,6 +480,9 @@ Public Class CTE_HSTests
             CType(Programa.Control(c, CStr(lista_indice(0))), ComboBox).SelectedIndex = CInt(lista_indice(1))
         Next
         Assert.Equal("V2", Programa.Control(c, "Txt_grado_de_exposicion_ao_vento").Text)
+        ' The list warns of the degree below the site's minimum (5) of the first two, in the window's language
+        Dim aviso As String = "Compruebe el grado de impermeabilidad de la fachada."
+        Assert.Equal({aviso, aviso, ""}, c.Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
         Dim zona As String = Programa.Control(c, "Ccf_zona_pluviometrica_promedios").Text
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf"))
@@ -491,9 +494,12 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         ' In Galician the facades' table has Galician captions
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        aviso = "Comprobe o grao de impermeabilidade da fachada."
+        Assert.Equal({aviso, aviso, ""}, c.Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-        ' and the facades' and floors' lists speak Galician: the add link, a floor's conditions
+        ' and the facades' and floors' lists speak Galician: the add link, a floor's conditions, the facades' warnings
         Assert.Equal("Engadir", Programa.Control(Programa.Control(f, "control_fachadas"), "Lkl_Engadir").Text)
+        Assert.Equal({aviso, aviso, ""}, Programa.Control(f, "control_fachadas").Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
         Engadir(Programa.Control(f, "Control_solos"), "Solo")
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
