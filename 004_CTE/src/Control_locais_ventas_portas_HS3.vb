@@ -333,6 +333,8 @@ Public Class Control_locais_ventas_portas_HS3
 #Region "Idiomas"
 
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Lkl_Engadir.Text = cargar_mensaxe("310", idioma)
+        Lkl_Eliminar.Text = cargar_mensaxe("309", idioma)
     End Sub
 
 #End Region

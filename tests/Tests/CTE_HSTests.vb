@@ -372,6 +372,8 @@ Public Class CTE_HSTests
             For Each ligazon_listas As KeyValuePair(Of String, String()) In listas
                 Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", ligazon_listas.Key)
                 Assert.Equal(ligazon_listas.Value.Select(Function(n) n & " " & lingua.ToLower()), ligazon_listas.Value.Select(Function(n) n & " " & CallByName(Programa.Control(f, n), "Idioma", CallType.Get).ToString()))
+                ' and the HS3 lists' add links read its word
+                If ligazon_listas.Key = "Lkl_DB_HS_S3" Then Assert.Equal(ligazon_listas.Value.Select(Function(n) n & If(lingua = "Galego", " Engadir", " Añadir")), ligazon_listas.Value.Select(Function(n) n & " " & Programa.Control(Programa.Control(f, n), "Lkl_Engadir").Text))
             Next
         Next
     End Sub
