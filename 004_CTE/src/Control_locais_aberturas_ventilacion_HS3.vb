@@ -563,6 +563,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
     Private Sub Cargar_idioma(ByVal idioma As IdiomasUtilidades.Idiomas)
         Lkl_Engadir.Text = IdiomasUtilidades.cargar_mensaxe("310", idioma)
         Lkl_Eliminar.Text = IdiomasUtilidades.cargar_mensaxe("309", idioma)
+        Lkl_engadir_locais_existentes.Text = IdiomasUtilidades.cargar_mensaxe("engadir_locais_existentes", idioma)
     End Sub
 
     Private Sub Lkl_04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

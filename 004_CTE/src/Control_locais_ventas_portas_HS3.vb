@@ -335,6 +335,7 @@ Public Class Control_locais_ventas_portas_HS3
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Lkl_Engadir.Text = cargar_mensaxe("310", idioma)
         Lkl_Eliminar.Text = cargar_mensaxe("309", idioma)
+        Lkl_engadir_locais_existentes.Text = cargar_mensaxe("engadir_locais_existentes", idioma)
     End Sub
 
 #End Region

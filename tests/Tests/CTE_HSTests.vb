@@ -374,6 +374,7 @@ Public Class CTE_HSTests
                 Assert.Equal(ligazon_listas.Value.Select(Function(n) n & " " & lingua.ToLower()), ligazon_listas.Value.Select(Function(n) n & " " & CallByName(Programa.Control(f, n), "Idioma", CallType.Get).ToString()))
                 ' and the HS3 lists' add links read its word
                 If ligazon_listas.Key = "Lkl_DB_HS_S3" Then Assert.Equal(ligazon_listas.Value.Select(Function(n) n & If(lingua = "Galego", " Engadir", " Añadir")), ligazon_listas.Value.Select(Function(n) n & " " & Programa.Control(Programa.Control(f, n), "Lkl_Engadir").Text))
+                If lingua = "Galego" AndAlso ligazon_listas.Key = "Lkl_DB_HS_S3" Then Assert.Equal("Engadir locais existentes", Programa.Control(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lkl_engadir_locais_existentes").Text)
             Next
         Next
     End Sub
