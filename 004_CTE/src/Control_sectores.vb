@@ -12,6 +12,8 @@ Public Class Control_sectores
 
     Friend Lbl_nome As New Label
     Friend Lbl_superficie As New Label
+    Friend Lbl_uso As New Label
+    Friend Lbl_situacion As New Label
     Friend WithEvents Lkl_engadir As New LinkLabel
     Friend WithEvents Lkl_eliminar As New LinkLabel
     Friend Pnl_sectores As New Panel
@@ -41,23 +43,21 @@ Public Class Control_sectores
         Lkl_engadir.Name = "Lkl_engadir"
         Lkl_eliminar.Name = "Lkl_eliminar"
         Pnl_sectores.Name = "Pnl_sectores"
+        Lbl_uso.Name = "Lbl_uso"
+        Lbl_situacion.Name = "Lbl_situacion"
         Me.Size = New Size(797, 422)
         Lbl_nome.SetBounds(0, 0, 300, 20)
-        Lbl_nome.Text = "Sector"
         Lbl_superficie.SetBounds(300, 0, 120, 20)
-        Lbl_superficie.Text = "Superficie (m2)"
         Pnl_sectores.SetBounds(0, 22, 460, 370)
         Pnl_sectores.AutoScroll = True
         Lkl_engadir.SetBounds(0, 396, 150, 20)
-        Lkl_engadir.Text = "Engadir sector"
         Lkl_eliminar.SetBounds(160, 396, 150, 20)
-        Lkl_eliminar.Text = "Eliminar sector"
         Me.Controls.AddRange(New Control() {Lbl_nome, Lbl_superficie, Pnl_sectores, Lkl_engadir, Lkl_eliminar})
         Pnl_sector.Name = "Pnl_sector"
         Pnl_sector.SetBounds(470, 0, 327, 340)
         Pnl_sector.Visible = False
-        Dim Lbl_uso As New Label With {.Text = "Uso previsto", .Bounds = New Rectangle(0, 0, 320, 20)}
-        Dim Lbl_situacion As New Label With {.Text = "Situación", .Bounds = New Rectangle(0, 52, 320, 20)}
+        Lbl_uso.SetBounds(0, 0, 320, 20)
+        Lbl_situacion.SetBounds(0, 52, 320, 20)
         Ccf_uso.Name = "Ccf_uso"
         Ccf_uso.SetBounds(0, 22, 320, 22)
         Ccf_uso.BorderColor = Color.FromArgb(92, 120, 143)
@@ -72,6 +72,7 @@ Public Class Control_sectores
             Pnl_sector.Controls.AddRange(New Control() {Ckb_situacions(i), Ccf_resistencias(i)})
         Next
         Me.Controls.Add(Pnl_sector)
+        Idioma = _idioma
     End Sub
 
     Public Property Elementos() As Estructuras.Sectores
@@ -113,6 +114,13 @@ Public Class Control_sectores
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
             _idioma = value
+            ' The captions in the language.
+            Lbl_nome.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("414", value)
+            Lbl_superficie.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("420", value)
+            Lkl_engadir.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("310", value)
+            Lkl_eliminar.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("309", value)
+            Lbl_uso.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("sector_uso_previsto", value)
+            Lbl_situacion.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("sector_situacion", value)
         End Set
     End Property
 

@@ -149,6 +149,9 @@ Public Class CTE_SITests
         ' and the doors' panel speaks Galician, its manoeuvre in the document's words
         Assert.Equal({"Engadir", "Abatible con eixe de xiro vertical", "Manual", "Abre no sentido da evacuación", "Cumpre"},
                      {"Lkl_engadir", "Cbx_tipo_de_porta", "Cbx_manobra", "Ckb_abre_no_sentido", "Lbl_cumpre"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), n).Text).ToArray())
+        ' and the sectors' list speaks Galician
+        Dim sectores() As String = {"Lkl_engadir", "Lkl_eliminar", "Lbl_nome", "Lbl_superficie", "Lbl_uso", "Lbl_situacion"}
+        Assert.Equal({"Engadir", "Eliminar", "Nome do sector", "Superficie (m²)", "Uso previsto", "Situación"}, sectores.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_sectores"), n).Text).ToArray())
         ' The equipment panel's question mark is Galician
         Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
         ' and a specially protected stair as such
@@ -161,6 +164,8 @@ Public Class CTE_SITests
         ' Switched to Spanish with the window open, the equipment panel speaks Spanish
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Consulte las condiciones de la instalación en el documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
+        ' as does the sectors' list
+        Assert.Equal({"Añadir", "Eliminar", "Nombre del sector", "Superficie (m²)", "Uso previsto", "Situación"}, sectores.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_sectores"), n).Text).ToArray())
     End Sub
 
     ''' <summary>
