@@ -29,7 +29,10 @@ Public Class Groupb
             Return _text
         End Get
         Set(ByVal Value As String)
+            ' A new text raises TextChanged, as the base Text does, so the handler below repaints it.
+            If _text = If(Value, "") Then Exit Property
             _text = If(Value, "")
+            OnTextChanged(EventArgs.Empty)
         End Set
     End Property
 
@@ -125,7 +128,10 @@ Public Class label_borde
             Return _text
         End Get
         Set(ByVal Value As String)
+            ' A new text raises TextChanged, as the base Text does, so the handler below repaints it.
+            If _text = If(Value, "") Then Exit Property
             _text = If(Value, "")
+            OnTextChanged(EventArgs.Empty)
         End Set
     End Property
 
@@ -210,7 +216,10 @@ Public Class label_color
             Return _text
         End Get
         Set(ByVal Value As String)
+            ' A new text raises TextChanged, as the base Text does, so the handler below repaints it.
+            If _text = If(Value, "") Then Exit Property
             _text = If(Value, "")
+            OnTextChanged(EventArgs.Empty)
         End Set
     End Property
 

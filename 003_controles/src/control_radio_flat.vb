@@ -158,6 +158,8 @@ Public Class control_radio_flat
         Me.Height = (Me.Font.Height * num_lineas) + 4
         _text = texto
         Me.TextAlign = ContentAlignment.MiddleLeft
+        ' The base draws the new text only when the control is painted again.
+        Me.Invalidate()
 
     End Sub
     ''' <summary>

@@ -348,9 +348,19 @@ Public Class ProyectoBasicoTests
         Caixa(f, "Txt_p_43").Text = "5"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
         Assert.Equal({"30", "5"}, {Caixa(f, "Txt_p_01").Text, Caixa(f, "Txt_p_43").Text})
-        ' Back in Spanish with the window open, the lawn line is Spanish again.
+        ' Back in Spanish with the window open, the lawn line is Spanish again; the budget's option and the last chapter's
+        ' frame, on show, are invalidated once they hold their Spanish captions, so they are drawn again (the screen had
+        ' kept the Galician ones).
+        For i As Integer = 1 To 3
+            BD_temporal.Premer(f, "LinkLabelSig")
+        Next
+        Dim redebuxados As New List(Of String)
+        For Each c As Control In {Caixa(f, "Quavirix_orzamento_valores"), Caixa(f, "Gb_04")}
+            AddHandler c.Invalidated, Sub(s, e) redebuxados.Add(CType(s, Control).Text)
+        Next
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
+        Assert.Equal({"Control de calidad y seguridad y salud", "Presupuesto mediante importes"}, redebuxados.Distinct().OrderBy(Function(t) t).ToArray())
     End Sub
 
     <Fact>
