@@ -258,10 +258,12 @@ Public Class CTE_HETests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
-        ' The back-up energy source as the window names it
         ' No demand criteria: no "Total demanda:" without its total
         Assert.DoesNotContain("Total demanda", documento)
-        Assert.Matches("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell", documento)
+        ' The back-up energy source as the window names it, once, beside the solar contribution's heading and the building's demand total
+        Assert.Single(Text.RegularExpressions.Regex.Matches(documento, "(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?Electricidad mediante efecto Joule\\cell"))
+        Assert.Matches("(?i)\\b Contribuci\\'f3n solar", documento)
+        Assert.Contains("Demanda total de ACS del edificio (l/d):", documento)
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' No back-up source chosen: no "Fuente energética de apoyo:" without its source.
