@@ -243,6 +243,8 @@ Partial Public Class form_mapa
                 ' calcular_provincia.
                 Call cargar_municipio(Me.cbx_municipio, Me.txt_provincia.Text)
                 Me.dValorZonaSismica = Calcular_valor_zona_sismica()
+                Me.Txt_valor_zona_climatica_radiacion.Text = funciones.funciones.IntToRoman(Me.iValorZonaClimaticaCTE)
+                Me.Txt_valor_zona_climatica.Text = Me.CalcularZonaClimaticaCTE()
 
 
                 'comprobamos si nos quedamos con el punto
@@ -274,8 +276,6 @@ Partial Public Class form_mapa
 
             ' These run once after the search, using whatever values the last evaluated point
             ' produced.
-            Me.Txt_valor_zona_climatica_radiacion.Text = funciones.funciones.IntToRoman(Me.iValorZonaClimaticaCTE)
-            Me.Txt_valor_zona_climatica.Text = Me.CalcularZonaClimaticaCTE()
             Me.Txt_valor_zona_pluviometrica_CTE.Text = funciones.funciones.IntToRoman(iValorZonaPluviometricaCTE)
             Me.txt_valor_zona_eolica_CTE.Text = sZonaEolicaCTE
 
@@ -303,6 +303,8 @@ Partial Public Class form_mapa
             Me.txt_provincia.Text = calcular_provincia(x, y)
 
             Call cargar_municipio(Me.cbx_municipio, Me.txt_provincia.Text)
+            Me.Txt_valor_zona_climatica_radiacion.Text = funciones.funciones.IntToRoman(Me.iValorZonaClimaticaCTE)
+            Me.Txt_valor_zona_climatica.Text = Me.CalcularZonaClimaticaCTE()
 
             'comprobamos si nos quedamos con el punto
             If (comprobar_datos()) Then
@@ -322,8 +324,6 @@ Partial Public Class form_mapa
                 Me.y_mapa = y
             End If
 
-            Me.Txt_valor_zona_climatica_radiacion.Text = funciones.funciones.IntToRoman(Me.iValorZonaClimaticaCTE)
-            Me.Txt_valor_zona_climatica.Text = Me.CalcularZonaClimaticaCTE()
             Me.Txt_valor_zona_pluviometrica_CTE.Text = funciones.funciones.IntToRoman(iValorZonaPluviometricaCTE)
             Me.txt_valor_zona_eolica_CTE.Text = sZonaEolicaCTE
 

@@ -87,6 +87,23 @@ Public Class MapasTests
                 Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty}))
                 Assert.Equal(1, avisos.Count)
                 Assert.Equal("4727925", Programa.Control(m, "txt_Y_UTM").Text)
+                ' A click off Galicia has no data (a red marker); a click in Ourense next has its data, the minimum temperature, the
+                ' ground's and the lightning too; so has the typed site after another click off Galicia.
+                Dim clic = Sub(x As Integer, y As Integer) GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+                Dim valores = Function() {"txt_minimas_media", "txt_valor_temp_terreno", "Txt_valor_zona_raios"}.Select(Function(c) Programa.Control(m, c).Text)
+                Dim huso As String = Programa.Control(m, "txt_huso_UTM").Text
+                clic(300, 300)
+                Assert.Equal(Color.Red, Programa.Control(m, "pnl_punto").BackColor)
+                clic(155, 140)
+                Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
+                Assert.DoesNotContain("", valores())
+                clic(300, 300)
+                Programa.Control(m, "txt_huso_UTM").Text = huso
+                Programa.Control(m, "txt_X_UTM").Text = "50537,41"
+                Programa.Control(m, "txt_Y_UTM").Text = "4727925"
+                GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
+                Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
+                Assert.DoesNotContain("", valores())
             End Using
         End Using
     End Sub
