@@ -74,6 +74,9 @@ Friend Class Programa
         Control(tipo, "tb_num_sotanos").Text = "0"
         f.nueva_obra("aceptar")
         ruta = Control(tipo, "txt_ruta").Text
+        ' The new-work window's map saves the zones of its default point (A Coruña), which a user moves to the site; this work's site is typed,
+        ' so its degree-day and minimum-temperature zones stay unknown, as in a work not placed on the map
+        BD_temporal.Executar(P(), "UPDATE Datos_Localizacion SET zona_temp_grados_dia = '', zona_temp_minima = ''")
         Return ruta
     End Function
 
