@@ -112,6 +112,8 @@ Partial Public Class frm_LE_SituacionJuridica
         linea += "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
         linea += "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.lb_titulo.Text) + "</titulo_rtf>"
+        ' Section 1 (its heading and the typed text) only for a work under a protection regime.
+        If Quavirix_P00_01_Si.Checked Then linea += "<regimen>1</regimen>"
 
         ReDim ImaxesEscaneados(-1)
 

@@ -223,6 +223,8 @@ Public Class LibroEdificioTests
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
         Marcar(f, "Quavirix_P00_01_No")
         Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
+        ' Under a protection regime, its text typed
+        Marcar(f, "Quavirix_P00_01_Si")
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
         Engadir_documento(f, "btn_P00_02", Imaxe("licenza & plano.png"))
@@ -244,11 +246,17 @@ Public Class LibroEdificioTests
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
         ' The pictures under their section's heading
         Assert.Matches("(?si)\\b 2\. Copia de escritura de la divisi\\'f3n horizontal.*\\pict.*\\pict", texto)
+        ' The regime's text under section 1's heading, before section 2
+        Assert.Matches("(?si)\\b 1\. R\\'e9gimen jur\\'eddico de protecci\\'f3n.*Inscrito no rexistro da propiedade de Lugo.*\\b 2\. Copia", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
         Assert.DoesNotContain("mem_texto_rtf_mem", texto)
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
+        ' No regime: no regime's heading nor text
+        Marcar(f, "Quavirix_P00_01_No")
+        Boton(f, "btn_grabar_datos")
+        Assert.DoesNotContain("Inscrito no rexistro", Documento("LE_SituacionJuridica"))
         ' A document added after reopening is kept when the window closes without Grabar
         Engadir_documento(f, "btn_P00_02", Imaxe("plano.png"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
