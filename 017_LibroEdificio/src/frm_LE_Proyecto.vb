@@ -196,8 +196,9 @@ Partial Public Class frm_LE_Proyecto
             comand_txt &= "<texto_rtf> </texto_rtf>"
 
         Else
-            ' With "No" chosen, nothing is written. Any earlier _gen.rtf from a "Si" run is left
-            ' untouched, and fichero keeps its value.
+            ' With "No" chosen there is no separata: a document an earlier "Si" wrote is removed, so
+            ' the book leaves it out; fichero keeps its value.
+            IO.File.Delete(Me.ruta_proxecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
             Exit Sub
         End If
         ' The accent conversion runs on the whole opening text before writing. The closing

@@ -75,6 +75,8 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_P01_01_No")
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
+        ' No separata: the earlier answer's document is gone, so the book leaves it out
+        Assert.Empty(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_esp_gen.rtf", IO.SearchOption.AllDirectories))
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
         ' Switched to Galician with the window open, Grabar writes the Galician document
         Marcar(f, "Quavirix_P01_01_Si")
