@@ -118,28 +118,28 @@ Partial Public Class frm_LE_SituacionJuridica
         ReDim ImaxesEscaneados(-1)
 
         linea += "<escaneados1>"
-        ' Empty lists still produce their opening and closing tags, leaving an empty element.
-        If Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
+        ' A list prints only under its section's Si and scanned answers; otherwise its element is left empty.
+        If Quavirix_P00_02_Si.Checked And Quavirix_P00_02_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P00_02, ImaxesEscaneados)
         End If
         linea += "</escaneados1>"
         linea += "<escaneados2>"
-        If Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
+        If Quavirix_P00_03_si.Checked And Quavirix_P00_03_si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P00_03, ImaxesEscaneados)
         End If
         linea += "</escaneados2>"
         linea += "<escaneados3>"
-        If Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
+        If Quavirix_P03_01_Si.Checked And Quavirix_P03_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P03_01, ImaxesEscaneados)
         End If
         linea += "</escaneados3>"
         linea += "<escaneados4>"
-        If Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
+        If Quavirix_P04_01_Si.Checked And Quavirix_P04_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P04_01, ImaxesEscaneados)
         End If
         linea += "</escaneados4>"
         linea += "<escaneados5>"
-        If Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
+        If Quavirix_P05_01_Si.Checked And Quavirix_P05_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P05_01, ImaxesEscaneados)
         End If
         linea += "</escaneados5>"

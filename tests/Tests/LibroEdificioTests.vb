@@ -255,10 +255,12 @@ Public Class LibroEdificioTests
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
-        ' No regime: no regime's heading nor text
-        Marcar(f, "Quavirix_P00_01_No")
+        ' No regime: no regime's heading nor text; no title deeds' copy: none of its pictures
+        Marcar(f, "Quavirix_P00_01_No", "Quavirix_P00_02_No")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("Inscrito no rexistro", Documento("LE_SituacionJuridica"))
+        Assert.DoesNotContain("\pict", Documento("LE_SituacionJuridica"))
+        Marcar(f, "Quavirix_P00_02_Si")
         ' A document added after reopening is kept when the window closes without Grabar
         Engadir_documento(f, "btn_P00_02", Imaxe("plano.png"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
