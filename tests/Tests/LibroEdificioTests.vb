@@ -291,6 +291,11 @@ Public Class LibroEdificioTests
         ' Its own title, then each section under its heading, the picture under the first
         Assert.Matches("(?s)\{\\b Instalaci\\'f3n t\\'e9rmica\}.*\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
         Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
+        ' Handed in as a separate document: its scanned pictures are not printed
+        Marcar(f, "Quavirix_P00_01_separata")
+        Boton(f, "btn_grabar_datos")
+        Assert.DoesNotContain("\pict", Documento("LE_InstalacionTermica"))
+        Marcar(f, "Quavirix_P00_01_escaneado")
         ' A picture added after reopening is kept when the window closes without Grabar, and so is its removal
         Engadir_documento(f, "btn_P00_01", Imaxe("bomba.png"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
