@@ -454,7 +454,7 @@ Partial Public Class Frm_doc_loe6
         'plazo
         texto = texto & "<plazo>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.tb_plazo.Text) & "</plazo>"
         'justiciacion rechazo
-        texto = texto & "<justificacion_rechazo>" & funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_justif_rechazo.Text) & "</justificacion_rechazo>"
+        texto = texto & "<justificacion_rechazo>" & Replace(funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_justif_rechazo.Text), Chr(13), " \par ") & "</justificacion_rechazo>"
         ' motivos
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo2.Checked, "obra_no_condiciones")
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo1.Checked, "obra_no_terminada")

@@ -63,8 +63,12 @@ Public Class documentosLoeTests
         ' A typed "&" or "<" reaches the act's document.
         Dim rexeitada As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Programa.Control(rexeitada, "tb_licencia").Text = "L-6 & <B>"
+        ' A justification typed in two lines prints in two.
+        CType(Programa.Control(rexeitada, "rb_motivo2"), RadioButton).Checked = True
+        Programa.Control(rexeitada, "tb_justif_rechazo").Text = "Falta a cuberta" & vbCrLf & "Falta a fachada"
         CType(Programa.Control(rexeitada, "btn_grabar"), Button).PerformClick()
         Assert.Contains("Licencia de obras: L-6 & <B>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
+        Assert.Matches("expuesta: Falta a cuberta \\par\s*Falta a fachada\\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
         ' The work's description and address holding "&" or "<" reach each act's document.
         BD_temporal.Executar(p, "UPDATE Datos_Proyecto SET descripcion = 'Vivenda & garaxe <B>', direccion = 'Nova & Sol <2>'")
         For Each acta As KeyValuePair(Of String, Integer) In actas
