@@ -21,12 +21,11 @@ Public Class Control_sectores
     Friend WithEvents Ccf_uso As New controles.control_combo_flat
     Private Ckb_situacions(4) As CheckBox
     Private Ccf_resistencias(4) As controles.control_combo_flat
-    ' The uses in the order of Enumerados.sector_usos_previstos, as the sectors table reads them
-    ' (Form_Codigo_Tecnico_DB_SI.8.vb); the five situations of Estructuras.Sector, each with the fire
-    ' resistance of the walls and ceilings that bound the sector (DB SI 1, table 1.2).
-    Private Shared ReadOnly Usos() As String = {"Administrativo", "Aparcamiento", "Comercial. Uso general", "Comercial. Uso de establecimiento", "Docente", "Pública concurrencia", "Residencial público", "Residencial vivienda", "Sin uso"}
-    Private Shared ReadOnly Situacions() As String = {"Sótano, altura de evacuación superior a 28 m", "Sótano, altura de evacuación hasta 28 m", "Sobre rasante, altura de evacuación hasta 15 m", _
-                                                      "Sobre rasante, altura de evacuación entre 15 y 28 m", "Sobre rasante, altura de evacuación superior a 28 m"}
+    ' The messages of the uses in the order of Enumerados.sector_usos_previstos, as the sectors table
+    ' reads them (Form_Codigo_Tecnico_DB_SI.8.vb); those of the five situations of Estructuras.Sector,
+    ' each with the fire resistance of the walls and ceilings that bound the sector (DB SI 1, table 1.2).
+    Private Shared ReadOnly Usos() As String = {"recinto_uso_5", "recinto_uso_4", "sector_uso_comercial_xeral", "sector_uso_comercial_establecemento", "recinto_uso_6", "recinto_uso_8", "recinto_uso_3", "recinto_uso_2", "sector_uso_sen_uso"}
+    Private Shared ReadOnly Situacions() As String = {"sector_situacion_01", "sector_situacion_02", "sector_situacion_03", "sector_situacion_04", "sector_situacion_05"}
     Private Shared ReadOnly Resistencias() As String = {"EI 60", "EI 90", "EI 120", "EI 180"}
     Private _controis() As Control_sector_datos
     Private _elementos As Estructuras.Sectores
@@ -61,10 +60,9 @@ Public Class Control_sectores
         Ccf_uso.Name = "Ccf_uso"
         Ccf_uso.SetBounds(0, 22, 320, 22)
         Ccf_uso.BorderColor = Color.FromArgb(92, 120, 143)
-        Ccf_uso.Items.AddRange(Usos)
         Pnl_sector.Controls.AddRange(New Control() {Lbl_uso, Ccf_uso, Lbl_situacion})
         For i As Integer = 0 To 4
-            Ckb_situacions(i) = New CheckBox With {.Name = "Ckb_situacion_0" & (i + 1), .Text = Situacions(i), .Bounds = New Rectangle(0, 74 + i * 52, 327, 22)}
+            Ckb_situacions(i) = New CheckBox With {.Name = "Ckb_situacion_0" & (i + 1), .Bounds = New Rectangle(0, 74 + i * 52, 327, 22)}
             Ccf_resistencias(i) = New controles.control_combo_flat With {.Name = "Ccf_resistencia_0" & (i + 1), .Bounds = New Rectangle(20, 97 + i * 52, 120, 22), .BorderColor = Ccf_uso.BorderColor}
             Ccf_resistencias(i).Items.AddRange(Resistencias)
             AddHandler Ckb_situacions(i).CheckedChanged, AddressOf Cambiou_uso_ou_situacion
@@ -83,6 +81,7 @@ Public Class Control_sectores
             _cargando = True
             Valeirar()
             _elementos = value
+            Textos_no_idioma()
             If _elementos.sectores IsNot Nothing Then
                 For i As Integer = 0 To _elementos.sectores.Length - 1
                     Engadir_fila(i)
@@ -121,6 +120,20 @@ Public Class Control_sectores
             Lkl_eliminar.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("309", value)
             Lbl_uso.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("sector_uso_previsto", value)
             Lbl_situacion.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe("sector_situacion", value)
+            ' The uses and situations too; clearing the list drops the selection, which the selected
+            ' sector gets back, and each sector's texts are put in the language.
+            Dim cargando As Boolean = _cargando
+            _cargando = True
+            Ccf_uso.Items.Clear()
+            For i As Integer = 0 To Usos.Length - 1
+                Ccf_uso.Items.Add(Idiomas.IdiomasUtilidades.cargar_mensaxe(Usos(i), value))
+            Next
+            For i As Integer = 0 To 4
+                Ckb_situacions(i).Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(Situacions(i), value)
+            Next
+            Textos_no_idioma()
+            If _posicion_seleccionado > -1 Then Seleccionar(_posicion_seleccionado)
+            _cargando = cargando
         End Set
     End Property
 
@@ -186,7 +199,7 @@ Public Class Control_sectores
         Dim cargando As Boolean = _cargando
         _cargando = True
         With _elementos.sectores(pos)
-            Ccf_uso.SelectedIndex = Array.IndexOf(Usos, .sUso_previsto)
+            Ccf_uso.SelectedIndex = If(.eUso_previsto >= 0 And .eUso_previsto < Usos.Length, CInt(.eUso_previsto), -1)
             Dim marcadas() As Boolean = {.bSit_01_Sotano_h_maior_ca_28, .bSit_02_Sotano_h_menor_que_28, .bSit_03_Sobre_rasante_h_menor_ou_igual_15, .bSit_04_Sobre_rasante_h_entre_15_e_28, .bSit_05_Sobre_rasante_h_maior_ca_28}
             Dim resistencias_sector() As String = {.sResistencia_01, .sResistencia_02, .sResistencia_03, .sResistencia_04, .sResistencia_05}
             For i As Integer = 0 To 4
@@ -204,27 +217,43 @@ Public Class Control_sectores
             .eUso_previsto = CType(Ccf_uso.SelectedIndex, Enumerados.sector_usos_previstos)
             .sUso_previsto = Ccf_uso.Text
             .bSit_01_Sotano_h_maior_ca_28 = Ckb_situacions(0).Checked
-            .sSit_01_Sotano_h_maior_ca_28 = Situacions(0)
+            .sSit_01_Sotano_h_maior_ca_28 = Ckb_situacions(0).Text
             .eResistencia_01 = CType(Ccf_resistencias(0).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
             .sResistencia_01 = Ccf_resistencias(0).Text
             .bSit_02_Sotano_h_menor_que_28 = Ckb_situacions(1).Checked
-            .sSit_02_Sotano_h_menor_que_28 = Situacions(1)
+            .sSit_02_Sotano_h_menor_que_28 = Ckb_situacions(1).Text
             .eResistencia_02 = CType(Ccf_resistencias(1).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
             .sResistencia_02 = Ccf_resistencias(1).Text
             .bSit_03_Sobre_rasante_h_menor_ou_igual_15 = Ckb_situacions(2).Checked
-            .sSit_03_Sobre_rasante_h_menor_ou_igual_15 = Situacions(2)
+            .sSit_03_Sobre_rasante_h_menor_ou_igual_15 = Ckb_situacions(2).Text
             .eResistencia_03 = CType(Ccf_resistencias(2).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
             .sResistencia_03 = Ccf_resistencias(2).Text
             .bSit_04_Sobre_rasante_h_entre_15_e_28 = Ckb_situacions(3).Checked
-            .sSit_04_Sobre_rasante_h_entre_15_e_28 = Situacions(3)
+            .sSit_04_Sobre_rasante_h_entre_15_e_28 = Ckb_situacions(3).Text
             .eResistencia_04 = CType(Ccf_resistencias(3).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
             .sResistencia_04 = Ccf_resistencias(3).Text
             .bSit_05_Sobre_rasante_h_maior_ca_28 = Ckb_situacions(4).Checked
-            .sSit_05_Sobre_rasante_h_maior_ca_28 = Situacions(4)
+            .sSit_05_Sobre_rasante_h_maior_ca_28 = Ckb_situacions(4).Text
             .eResistencia_05 = CType(Ccf_resistencias(4).SelectedIndex, Enumerados.resistencia_o_fogo_de_paredes_e_teitos)
             .sResistencia_05 = Ccf_resistencias(4).Text
         End With
         Houbo_cambios()
+    End Sub
+
+    ' A sector's use and situations are kept by their numbers; their texts, which the documents print,
+    ' are those of the list and the boxes.
+    Private Sub Textos_no_idioma()
+        If _elementos.sectores Is Nothing Then Exit Sub
+        For i As Integer = 0 To _elementos.sectores.Length - 1
+            With _elementos.sectores(i)
+                .sUso_previsto = If(.eUso_previsto >= 0 And .eUso_previsto < Usos.Length, CStr(Ccf_uso.Items(.eUso_previsto)), "")
+                .sSit_01_Sotano_h_maior_ca_28 = Ckb_situacions(0).Text
+                .sSit_02_Sotano_h_menor_que_28 = Ckb_situacions(1).Text
+                .sSit_03_Sobre_rasante_h_menor_ou_igual_15 = Ckb_situacions(2).Text
+                .sSit_04_Sobre_rasante_h_entre_15_e_28 = Ckb_situacions(3).Text
+                .sSit_05_Sobre_rasante_h_maior_ca_28 = Ckb_situacions(4).Text
+            End With
+        Next
     End Sub
 
     Private Sub Fila_seleccionada(ByVal c As Control_sector_datos)

@@ -152,6 +152,13 @@ Public Class CTE_SITests
         ' and the sectors' list speaks Galician
         Dim sectores() As String = {"Lkl_engadir", "Lkl_eliminar", "Lbl_nome", "Lbl_superficie", "Lbl_uso", "Lbl_situacion"}
         Assert.Equal({"Engadir", "Eliminar", "Nome do sector", "Superficie (m²)", "Uso previsto", "Situación"}, sectores.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_sectores"), n).Text).ToArray())
+        ' with the saved sector's use chosen again and its situation, in Galician; a sector added takes a use and a situation
+        Dim ctrl_sectores As Control = Programa.Control(f, "Ctrl_sectores")
+        Assert.Equal({"Residencial vivenda", "Sobre rasante, altura de evacuación ata 15 m"}, {Programa.Control(ctrl_sectores, "Ccf_uso").Text, Programa.Control(ctrl_sectores, "Ckb_situacion_03").Text})
+        Engadir(ctrl_sectores, "Lkl_engadir", "Txt_01", "Soto", "Txt_02", "300")
+        Escoller(ctrl_sectores, "Ccf_uso", 1)
+        CType(Programa.Control(ctrl_sectores, "Ckb_situacion_02"), CheckBox).Checked = True
+        Escoller(ctrl_sectores, "Ccf_resistencia_02", 1)
         ' The equipment panel's question mark is Galician
         Assert.Equal("Consulte as condicións da instalación no documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
         ' and a specially protected stair as such
@@ -161,11 +168,14 @@ Public Class CTE_SITests
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf"))
         Assert.Contains("Porta & sa\'edda\cell\pard\intbl Porta\cell", documento)
         Assert.Contains("Escaleira B\cell\pard\intbl Escaleira especialmente protexida\cell", documento)
+        Assert.Contains("Uso previsto: Residencial vivenda\par Situaci\'f3n: \par \tab - Sobre rasante, altura de evacuaci\'f3n ata 15 m: resistencia ao lume de paredes e teitos EI 60\par", documento)
+        Assert.Contains("Uso previsto: Aparcadoiro\par Situaci\'f3n: \par \tab - Soto, altura de evacuaci\'f3n ata 28 m: resistencia ao lume de paredes e teitos EI 90\par", documento)
         ' Switched to Spanish with the window open, the equipment panel speaks Spanish
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Consulte las condiciones de la instalación en el documento básico.", CType(Programa.Control(Programa.Control(f, "Ctrl_dotacions"), "Ctrl_interrogacion_P01_01"), controles.Control_interrogacion).mensaxe)
-        ' as does the sectors' list
+        ' as does the sectors' list, the sector keeping its use and situation
         Assert.Equal({"Añadir", "Eliminar", "Nombre del sector", "Superficie (m²)", "Uso previsto", "Situación"}, sectores.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_sectores"), n).Text).ToArray())
+        Assert.Equal({"Aparcamiento", "Sótano, altura de evacuación hasta 28 m", "True"}, {Programa.Control(ctrl_sectores, "Ccf_uso").Text, Programa.Control(ctrl_sectores, "Ckb_situacion_02").Text, CType(Programa.Control(ctrl_sectores, "Ckb_situacion_02"), CheckBox).Checked.ToString()})
     End Sub
 
     ''' <summary>
