@@ -240,16 +240,26 @@ Public Class Selection
 
     ''' <summary>Replaces the selection with a file's content.</summary>
     Public Sub Load(ByVal ruta As String, ByVal tipo As StreamType)
-        _control.SelectedRtf = _control.Apartar_imaxes_e_taboas(TextControl.LeerFichero(ruta))
+        Poner_rtf(_control.Apartar_imaxes_e_taboas(TextControl.LeerFichero(ruta)))
     End Sub
 
     ''' <summary>Replaces the selection with the given RTF or text.</summary>
     Public Sub Load(ByVal contenido As String, ByVal tipo As StringStreamType)
         If tipo = StringStreamType.RichTextFormat Then
-            _control.SelectedRtf = _control.Apartar_imaxes_e_taboas(contenido)
+            Poner_rtf(_control.Apartar_imaxes_e_taboas(contenido))
         Else
             _control.SelectedText = contenido
         End If
+    End Sub
+
+    ''' <summary>Puts the RTF in the selection's place. Mono's RichTextBox drops the line break that follows the selection
+    ''' when the RTF holds a line break of its own (so the RTF's last line runs into the next), and keeps it when the RTF
+    ''' ends with one more.</summary>
+    Private Sub Poner_rtf(ByVal rtf As String)
+        Dim texto As String = _control.Text
+        Dim fin As Integer = _control.SelectionStart + _control.SelectionLength
+        If fin < texto.Length AndAlso texto(fin) = ControlChars.Lf AndAlso Regex.IsMatch(rtf, "(?<=(?<!\\)(\\\\)*)\\(par|line)(?![a-z])") Then rtf = Regex.Replace(rtf, "}(?=\s*$)", "\par }")
+        _control.SelectedRtf = rtf
     End Sub
 End Class
 

@@ -230,14 +230,14 @@ Public Class LibroEdificioTests
         Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
         Engadir_documento(f, "btn_P00_02", Imaxe("licenza & plano.png"))
-        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo"
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo" & vbLf & "Protexido pola Consellaria de Cultura"
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
         Dim lista As Libro_Edificio.ctrl_ListaImaxen = CType(Programa.Control(f, "Ctrl_ListaImaxen_P00_02"), Libro_Edificio.ctrl_ListaImaxen)
         Assert.Equal(New Object() {IO.Path.DirectorySeparatorChar & "escritura.png", IO.Path.DirectorySeparatorChar & "licenza & plano.png"}, lista.Lista.Items.Cast(Of Object).ToArray())
         Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "00 Documentos", "Libro Edificio", "Docs", "licenza & plano.png")))
-        Assert.Equal("Inscrito no rexistro da propiedade de Lugo", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text.Trim())
+        Assert.Equal("Inscrito no rexistro da propiedade de Lugo" & vbLf & "Protexido pola Consellaria de Cultura", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text.Trim())
         ' The document's data names both documents (one named with '&'), whose pictures take their places in the document.
         Dim datos As String = IO.File.ReadAllText(IO.Directory.GetFiles(principal.ruta, "LE_SituacionJuridica_*.xml", IO.SearchOption.AllDirectories).Single())
         Assert.Contains("escritura.png", datos)
@@ -248,8 +248,8 @@ Public Class LibroEdificioTests
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", texto)
         ' The pictures under their section's heading
         Assert.Matches("(?si)\\b 2\. Copia de escritura de la divisi\\'f3n horizontal.*\\pict.*\\pict", texto)
-        ' The regime's text under section 1's heading, before section 2
-        Assert.Matches("(?si)\\b 1\. R\\'e9gimen jur\\'eddico de protecci\\'f3n.*Inscrito no rexistro da propiedade de Lugo.*\\b 2\. Copia", texto)
+        ' The regime's text under section 1's heading, in its two lines, the last ended before section 2
+        Assert.Matches("(?si)\\b 1\. R\\'e9gimen jur\\'eddico de protecci\\'f3n.*Inscrito no rexistro da propiedade de Lugo\s*\\par\s*Protexido pola Consellaria de Cultura\s*\\par(?![a-z]).*\\b 2\. Copia", texto)
         ' The typed text takes its mark's place, and the lists left empty leave no empty lines.
         Assert.DoesNotContain("mem_texto_rtf_mem", texto)
         Assert.DoesNotMatch("(\\par\s*){3}", texto)
