@@ -196,9 +196,11 @@ Partial Public Class frm_LE_Proyecto
             comand_txt &= "<texto_rtf> </texto_rtf>"
 
         Else
-            ' With "No" chosen there is no separata: a document an earlier "Si" wrote is removed, so
-            ' the book leaves it out; fichero keeps its value.
-            IO.File.Delete(Me.ruta_proxecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
+            ' With "No" chosen there is no separata: the documents an earlier "Si" wrote, in either
+            ' language (0 Spanish, 1 Galician), are removed, so the book leaves them out; fichero keeps its value.
+            For id_idioma As Integer = 0 To 1
+                IO.File.Delete(Me.ruta_proxecto & get_directorio_rtf(Id_Form, id_idioma, Me.conexion_Cat, "documentos") & System.IO.Path.DirectorySeparatorChar & get_fichero_rtf(Id_Form, id_idioma, Me.conexion_Cat, "documentos") & "_gen.rtf")
+            Next
             Exit Sub
         End If
         ' The accent conversion runs on the whole opening text before writing. The closing

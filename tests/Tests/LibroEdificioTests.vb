@@ -87,6 +87,11 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
         Assert.StartsWith("Desexa engadir unha separata", Programa.Control(f, "Label_P78_02").Text)
         Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
+        ' Switched back to Spanish with the window open, No and Grabar: the Galician document is gone too
+        principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+        Marcar(f, "Quavirix_P01_01_No")
+        Boton(f, "btn_grabar_datos")
+        Assert.Empty(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_*_gen.rtf", IO.SearchOption.AllDirectories))
     End Sub
 
     <Fact>
