@@ -435,6 +435,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim ventas As New Tipos_de_datos.Estructuras.Tipo_locais_ventas_portas_HS3
         ventas.vLocais = CType(Cargar_estruturas_da_BD(_conexionP, "DB_HS3_locais_ventas_portas", "iposicion", GetType(Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3)), Tipos_de_datos.Estructuras.Tipo_local_ventas_portas_HS3())
         Ctrl_locais_ventas_portas_HS3.Locais = ventas
+        ' The rooms of the programme of needs, which both lists' "add existing rooms" dialogs offer; handed on after their
+        ' rooms, as the setter relinks the saved ones to them.
+        acceso_bd.conexion = _conexionP
+        Dim error_txt As String = ""
+        Dim ds_locais As DataSet = acceso_bd.ejecuta_consulta("select id, id_nivel, nombre_local, superficie_local from Pro_Nec_Niv_Loc_Tab order by id_nivel, id", error_txt)
+        If error_txt = "" AndAlso ds_locais.Tables(0).Rows.Count > 0 Then
+            ReDim _locais(ds_locais.Tables(0).Rows.Count - 1)
+            For i As Integer = 0 To ds_locais.Tables(0).Rows.Count - 1
+                With ds_locais.Tables(0).Rows(i)
+                    _locais(i).iId = .Item("id")
+                    _locais(i).iId_nivel = .Item("id_nivel")
+                    _locais(i).sNombre_local = funciones.funciones.FixNull(.Item("nombre_local"))
+                    _locais(i).dSuperficie_local = .Item("superficie_local")
+                End With
+            Next
+        End If
+        Ctrl_locais_aberturas_ventilacion_HS3.Locais_programa_de_necesidades = _locais
+        Ctrl_locais_ventas_portas_HS3.Locais_programa_de_necesidades = _locais
         ' The hybrid and mechanical extraction ducts' stretches, as saved.
         Ctrl_cond_extraccion_hib_HS3._conexionP = _conexionP : Ctrl_cond_extraccion_hib_HS3._conexionCat = _conexionCat : Ctrl_cond_extraccion_hib_HS3._conexionG = _conexionG
         Dim hibridos As New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3

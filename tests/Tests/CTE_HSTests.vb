@@ -349,6 +349,43 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub As_listas_de_locais_do_HS3_engaden_os_do_programa_de_necesidades_e_o_documento_os_ten()
+        principal.Novo_proxecto("Obra HS3 programa")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel14")
+        Dim locais As Control() = ProyectoBasicoTests.Locais(f, 0)
+        For i As Integer = 0 To 3
+            locais(i).Text = {"Cociña", "12", "Baño", "5"}(i)
+        Next
+        Assert.Empty(CTE_HETests.Avisos(Sub() ProyectoBasicoTests.Premer(f, "btn_grabar_datos")))
+        ' The section applies by the program's assistance, dwellings ventilated mechanically: both rooms' lists are asked
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si"}
+            CType(Ata(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
+        ' Each list's link offers the programme's rooms in its dialog, where both are chosen
+        For Each nome As String In {"Ctrl_locais_aberturas_ventilacion_HS3", "Ctrl_locais_ventas_portas_HS3"}
+            Dim lista As Control = Ata(f, nome)
+            Assert.Empty(CTE_HETests.Avisos(Sub() BD_temporal.Premer(lista, "Lkl_engadir_locais_existentes"), Sub(d)
+                                                                                                             For Each c As CheckBox In d.Controls.Find("Ckb_01", True)
+                                                                                                                 c.Checked = True
+                                                                                                             Next
+                                                                                                             CType(Programa.Control(d, "Btn_aceptar"), Button).PerformClick()
+                                                                                                         End Sub))
+        Next
+        Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        Assert.Equal({"Cociña", "Baño"}, Textos(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01"))
+        Assert.Equal({"Cociña", "Baño"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S3")
+        ' Each room is a row of both tables; the windows' one with the room's area
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
+        Assert.Equal(2, documento.Split({"\intbl Coci\'f1a\cell"}, StringSplitOptions.None).Length - 1)
+        Assert.Contains("\intbl Ba\'f1o\cell\pard\intbl 5\cell", documento)
+    End Sub
+
+    <Fact>
     Public Sub No_HS3_os_almacens_de_residuos_con_extraccion_mecanica_piden_os_seus_conductos()
         principal.Novo_proxecto("Obra HS3 mecanica")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")

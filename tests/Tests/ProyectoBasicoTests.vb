@@ -31,7 +31,7 @@ Public Class ProyectoBasicoTests
     End Sub
 
     ''' <summary>The name and area boxes of one level's room rows, top to bottom.</summary>
-    Private Shared Function Locais(ByVal f As Form, ByVal nivel As Integer) As Control()
+    Friend Shared Function Locais(ByVal f As Form, ByVal nivel As Integer) As Control()
         Return Caixa(f, "Panel2_" & nivel).Controls.Cast(Of Control)().OrderBy(Function(c) c.Top * 1000 + c.Left).ToArray()
     End Function
 
