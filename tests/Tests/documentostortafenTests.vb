@@ -116,6 +116,8 @@ Public Class documentostortafenTests
         For Each nome As String In {"radio_21", "radio_24", "radio_25", "CheckBox1"}
             CObj(Programa.Control(f, nome)).Checked = True
         Next
+        ' Wooden exterior joinery in the H building.
+        CType(Programa.Control(Programa.Control(f, "Checks16"), "ck_h"), CheckBox).Checked = True
         Escribir(f, "tb_sup_edif", "250")
         Escribir(f, "tb_sup_solar", "600")
         Escribir(f, "tb61", "2")
@@ -152,7 +154,7 @@ Public Class documentostortafenTests
         Assert.Contains("(m\'b2): 250\par", documento)
         Assert.Contains("250", documento)
         Assert.Contains("600", documento)
-        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222 & 600111222 ", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "Fecha: 5 de Marzo de 2025\par"}
+        For Each texto As String In {"promotor:  981111111", "t\'e9cnico:  982222222 & 600111222 ", "adosados  5 ", "(meses):  2 ", "(meses):  14 ", "(euros):  48000 ", "urbano , urbanizable  X , no urbanizable \par", "S\'ed  X , No \par", "(VPO)  X , n\'ba de viviendas  3 ", "edificios  X ;", "sobre rasante: G 0 H 4 I 0 ", "exterior, madera: G  H X I  J  K \par", "Fecha: 5 de Marzo de 2025\par"}
             Assert.Contains(texto, documento)
         Next
         ' A change left unsaved is saved on closing.
@@ -167,9 +169,8 @@ Public Class documentostortafenTests
         Dim galego As String = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("Data: 5 de Marzo do 2025\par", galego)
         Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>\par", galego)
-        ' Its fixed labels too: the joinery rows and the rebuilt foundations.
+        ' Its fixed labels too: the joinery rows.
         Assert.Contains("Carpintar\'eda exterior, madeira:", galego)
-        Assert.Contains("de: cimentaci\'f3n, vigas ou piares", galego)
         ' Back in Spanish with the sheet open, the hint and the list are Spanish again.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
@@ -183,6 +184,33 @@ Public Class documentostortafenTests
         Assert.Equal("2", Programa.Control(f, "Textbox_num189").Text)
         Premer(f, "WinButton3")
         Assert.Contains("edificios que se van a demoler 2,", Xerado("ficha_estadistica_edificacion"))
+        ' A refurbishment with no demolition, not emptying the building nor changing its use, its foundations rebuilt and
+        ' one type of dwelling: its answers print under their labels, and no row of the new build's, of the demolition's
+        ' or of the refurbishment's other answers.
+        For Each nome As String In {"radio_28", "radio_33", "radio_18", "CheckBox22"}
+            CObj(Programa.Control(f, nome)).Checked = True
+        Next
+        Escribir(f, "Textbox_num145", "1")
+        For Each tipo As String() In {New String() {"Textbox_num179", "90"}, New String() {"Textbox_num169", "3"}, New String() {"Textbox_num159", "2"}, New String() {"Textbox_num149", "1"}}
+            Escribir(f, tipo(0), tipo(1))
+        Next
+        Premer(f, "WinButton1")
+        Premer(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "WinButton3")
+        documento = Xerado("ficha_estadistica_edificacion")
+        For Each texto As String In {"Sin vaciado del edificio, que suponga cambio de destino principal , que no lo suponga  X \par", "sin vaciado o acondicionamiento de locales: edificios afectados  1 , viviendas creadas  0 , viviendas suprimidas  0 \par",
+                                     "Reforma o restauraci\'f3n de: cimentaci\'f3n, vigas o pilares  X , cubierta , ", "(rehabilitaci\'f3n):\par", "Tipo 1: m\'b2 de superficie \'fatil 90, habitaciones 3, ba\'f1os y aseos 2, viviendas iguales 1\par"}
+            Assert.Contains(texto, documento)
+        Next
+        For Each etiqueta As String In {"Superficie sobre el terreno", "Superficie del terreno", "N\'ba de edificios", "Plantas sobre rasante", "Estructura vertical", "Carpinter\'eda", "Energ\'eda", "Caracter\'edsticas de las viviendas:",
+                                        "Tipo 11:", "; G ", "Tipo de piso", "falso techo", "persianas", "Ampliaci\'f3n:", "Vaciado del edificio", "Reforma o acondicionamiento de locales", "Obras de ampliaci\'f3n", "Demolici\'f3n"}
+            Assert.DoesNotContain(etiqueta, documento)
+        Next
+        ' In Galician too, with the rebuilt foundations' label.
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Premer(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26"), "WinButton3")
+        galego = Xerado("ficha_estadistica_edificacion", "gal")
+        Assert.Contains("de: cimentaci\'f3n, vigas ou piares  X ", galego)
+        Assert.DoesNotContain("Estrutura vertical", galego)
     End Sub
 
     <Fact>
