@@ -49,11 +49,10 @@ Public Class documentosLoeTests
             Assert.Contains("{\b " & titulos(acta.Value), documento)
             Assert.Contains("Licencia de obras: L-" & acta.Value & "/2025", documento)
             Assert.Contains("Edificio: Vivenda unifamiliar", documento)
-            Assert.Contains("Constructor/es: ", documento)
             ' The location as the window shows it
             If Not {3, 5}.Contains(acta.Value) Then Assert.Contains("Emplazamiento: R\'faa Nova 3, Lugo\par", documento)
-            ' Deadlines, defects and justification left empty print no label.
-            Assert.DoesNotMatch("plazo de:|defectos observados:|expuesta:|motivos del rechazo:", documento)
+            ' Deadlines, defects, justification, executed value and agents left empty print no label.
+            Assert.DoesNotMatch("plazo de:|defectos observados:|expuesta:|motivos del rechazo:|ejecutadas:|Constructor/es:|entidad (promotora|constructora):|El constructor:", documento)
         Next
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
