@@ -494,7 +494,7 @@ Public Class Frm_doc_loe2
         linea_xml += "</director_obra>"
 
         linea_xml += "<titulacion_dir_obra>"
-        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             longitud = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then
@@ -538,7 +538,7 @@ Public Class Frm_doc_loe2
         linea_xml += "</director_ejec_obra>"
 
         linea_xml += "<titulacion_dir_ejec_obra>"
-        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             longitud = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To longitud - 1
                 If longitud = 1 Then

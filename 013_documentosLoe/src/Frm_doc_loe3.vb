@@ -506,7 +506,7 @@ Partial Public Class Frm_doc_loe3
         ' belongs to the nth director.
         lista += "<titulacion_dir_obra>"
 
-        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             cr_2 = Control_lista_axentes_director_de_obra.Elementos.Length()
             For jr = 0 To cr_2 - 1
                 If (cr_2 = 1) Then
@@ -527,7 +527,7 @@ Partial Public Class Frm_doc_loe3
 
         lista += "<titulacion_dir_ejec_obra>"
 
-        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             cr_3 = Control_lista_axentes_director_ejec_obra.Elementos.Length()
             For jr = 0 To cr_3 - 1
                 If (cr_3 = 1) Then

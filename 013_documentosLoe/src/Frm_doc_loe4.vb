@@ -573,7 +573,7 @@ Partial Public Class Frm_doc_loe4
         ' Qualifications are joined in the same order and with the same separators as
         ' director_obra, so the nth qualification belongs to the nth director.
         xml += "<titulacion_dir_obra>"
-        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             Dim n_elementos As Integer = Control_lista_axentes_director_de_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then
@@ -616,7 +616,7 @@ Partial Public Class Frm_doc_loe4
         xml += "</director_ejec_obra>"
 
         xml += "<titulacion_dir_ejec_obra>"
-        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             Dim n_elementos As Integer = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For i = 0 To n_elementos - 1
                 If n_elementos = 1 Then

@@ -447,7 +447,7 @@ Public Class Frm_doc_loe5
         linha_nodos = linha_nodos + "<titulacion_dir_obra>"
         ' Titles are joined in the same order and with the same separators as the director_obra
         ' names, so the nth title sits beside the nth director.
-        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             numero_agentes = Control_lista_axentes_director_de_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then
@@ -467,7 +467,7 @@ Public Class Frm_doc_loe5
 
         '''''TitulaciˇnDirecciˇnEjecuciˇnObra'''''
         linha_nodos = linha_nodos + "<titulacion_dir_ejec_obra>"
-        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             numero_agentes = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For j As Integer = 0 To numero_agentes - 1
                 If numero_agentes = 1 Then

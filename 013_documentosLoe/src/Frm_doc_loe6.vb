@@ -463,7 +463,7 @@ Partial Public Class Frm_doc_loe6
         texto = texto & "<titulacion_dir_obra>"
 
         ' Same joining as for names, using titulacion instead of nombre and apellidos.
-        If Not Me.Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Me.Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Me.Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
 
             x = Me.Control_lista_axentes_director_de_obra.Elementos.Length
             For y = 0 To x - 1
@@ -484,7 +484,7 @@ Partial Public Class Frm_doc_loe6
         'titulacion_dir ejec
         texto = texto & "<titulacion_dir_ejec_obra>"
 
-        If Not Me.Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Me.Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Me.Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             w = Me.Control_lista_axentes_director_ejec_obra.Elementos.Length
             For v = 0 To w - 1
                 If w = 1 Then

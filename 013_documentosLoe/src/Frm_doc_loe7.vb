@@ -357,7 +357,7 @@ Partial Public Class Frm_doc_loe7
         ' Degrees come from the same director list as <director_obra>, so they appear in the same
         ' order as the names.
         texto_xml = texto_xml + "<titulacion_dir_obra>"
-        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_de_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_de_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             xv = Control_lista_axentes_director_de_obra.Elementos.Length
             For xvi = 0 To xv - 1
                 If xv = 1 Then
@@ -378,7 +378,7 @@ Partial Public Class Frm_doc_loe7
         texto_xml = texto_xml + "</titulacion_dir_obra>"
 
         texto_xml = texto_xml + "<titulacion_dir_ejec_obra>"
-        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing Then
+        If Not Control_lista_axentes_director_ejec_obra.Elementos Is Nothing AndAlso Array.Exists(Control_lista_axentes_director_ejec_obra.Elementos, Function(elemento) elemento.axente.titulacion <> "") Then
             xvii = Control_lista_axentes_director_ejec_obra.Elementos.Length
             For xv = 0 To xvii - 1
                 If xvii = 1 Then

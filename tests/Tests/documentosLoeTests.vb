@@ -29,7 +29,9 @@ Public Class documentosLoeTests
         principal.Novo_proxecto("Obra recibida")
         Dim p As OleDb.OleDbConnection = principal.P()
         BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, NIF) VALUES ('Antia', 'Castro Rei', '11111111H'), ('Breixo', 'Lago Pena', '22222222J'), ('Pérez & Hijos', '<S.L.>', 'B3333333')")
-        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (3, 'Control_lista_axentes_cliente', 'Frm_doc_loe2')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_LOE (Nombre, Apellido, titulacion) VALUES ('Uxía', 'Rey Sur', 'Arquitecta técnica')")
+        BD_temporal.Executar(p, "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (2, 'Control_lista_axentes_proyectista', 'Frm_doc_loe9'), (3, 'Control_lista_axentes_cliente', 'Frm_doc_loe2'), " &
+            "(1, 'Control_lista_axentes_director_de_obra', 'Frm_doc_loe2'), (2, 'Control_lista_axentes_director_de_obra', 'Frm_doc_loe2'), (1, 'Control_lista_axentes_director_ejec_obra', 'Frm_doc_loe2'), (4, 'Control_lista_axentes_director_ejec_obra', 'Frm_doc_loe2')")
         ' Each act's title, as its template prints it.
         Dim titulos() As String = {"", "", "Acta de recepci\'f3n de edificio terminado}", "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n parcial de obras",
             "Acta de subsanaci\'f3n de defectos}", "Acta de recepci\'f3n de edificio terminado. Para los casos", "Acta de recepci\'f3n para los supuestos", "Certificaci\'f3n liquidaci\'f3n de obra ejecutada}",
@@ -57,8 +59,11 @@ Public Class documentosLoeTests
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
         Next
-        ' An agent's "&" or "<" reaches the act's document too.
-        Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_esp_gen.rtf")))
+        ' An agent's "&" or "<" reaches the act's document too; two directors with no qualification print no qualification line.
+        Dim acta2 As String = Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe2_esp_gen.rtf"))
+        Assert.Contains("Promotor: P\'e9rez & Hijos <S.L.>", acta2)
+        Assert.DoesNotContain("Titulaci\'f3n del director de la obra:", acta2)
+        Assert.Matches("Titulaci\\'f3n del director de la ejecuci\\'f3n de la obra: .*Arquitecta t\\'e9cnica\\par", acta2)
         ' A typed "&" or "<" reaches the act's document.
         Dim rexeitada As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel6")
         Programa.Control(rexeitada, "tb_licencia").Text = "L-6 & <B>"
