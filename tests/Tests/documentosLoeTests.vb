@@ -54,7 +54,7 @@ Public Class documentosLoeTests
             ' The location as the window shows it
             If Not {3, 5}.Contains(acta.Value) Then Assert.Contains("Emplazamiento: R\'faa Nova 3, Lugo\par", documento)
             ' Deadlines, defects, justification, executed value and agents left empty print no label.
-            Assert.DoesNotMatch("plazo de:|defectos observados:|expuesta:|motivos del rechazo:|ejecutadas:|Constructor/es:|entidad (promotora|constructora):|El constructor:", documento)
+            Assert.DoesNotMatch("plazo de:|defectos observados:|expuesta:|motivos del rechazo:|ejecutadas:|Constructor/es:|entidad (promotora|constructora):|El constructor:|Constructores:|Subcontratistas:", documento)
         Next
         For Each n As Integer In {2, 9}
             Assert.Contains("Proyectista/s: Antia Castro Rei y Breixo Lago Pena", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & n & "_esp_gen.rtf")))
@@ -153,8 +153,9 @@ Public Class documentosLoeTests
         CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe10_esp_gen.rtf"))
         Assert.Contains("{\b Relaci\'f3n identificativa de otros agentes", documento)
-        Assert.Contains("Constructores:", documento)
-        Assert.Contains("Lameiro", documento)
+        Assert.Contains("Constructores:\par" & vbCrLf & "Construci\'f3ns Lameiro \par", documento)
+        ' The other lists, left empty, print no heading.
+        Assert.DoesNotMatch("Subcontratistas:|Suministradores:|Entidad de control|Laboratorio de control", documento)
         ' Visualizar shows the notice to the developer with the licence just typed, before any Grabar.
         Dim notificacion As Form = principal.Volver_abrir("lb_documentacion", "LinkLabel3")
         Programa.Control(notificacion, "tb_licencia").Text = "L-9 & <N>"
