@@ -504,9 +504,20 @@ Partial Public Class Control_muros
     ''' The combo widths are recalculated after the link texts change.
     ''' </summary>
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
+        Dim idioma_anterior As Idiomas.IdiomasUtilidades.Idiomas = _idioma
         _idioma = idioma
         Lkl_Engadir.Text = cargar_mensaxe(310, idioma)
         Lkl_Eliminar.Text = cargar_mensaxe(309, idioma)
+        ' The walls' warnings in the list, worded again in the new language. The warning routine
+        ' reads the panel's boxes, so it is run again only for the wall the panel shows.
+        If Not _controis_nomes Is Nothing Then
+            For Each c As Control_item_muro In _controis_nomes
+                For Each clave As String In New String() {"DB_HS_muros_advertencia_03", "DB_HS_muros_advertencia_04", "DB_HS_muros_mensaxe_01", "DB_HS_muros_mensaxe_02", "DB_HS_muros_mensaxe_03", "DB_HS_muros_mensaxe_05"}
+                    If c.Mensaxe_de_advertencia <> "" Then c.Mensaxe_de_advertencia = c.Mensaxe_de_advertencia.Replace(cargar_mensaxe(clave, idioma_anterior), cargar_mensaxe(clave, idioma))
+                Next
+            Next
+            If _posicion_control_actual > -1 Then Cargar_o_mensaxe_da_advertencia(_elementos.Muros(_posicion_control_actual), _posicion_control_actual)
+        End If
         Calcular_o_ancho_dos_controis_control_combo_flat()
     End Sub
 

@@ -520,6 +520,11 @@ Public Class CTE_HSTests
             CType(Programa.Control(c, CStr(lista_indice(0))), ComboBox).SelectedIndex = CInt(lista_indice(1))
         Next
         Assert.Equal("V2", Programa.Control(c, "Txt_grado_de_exposicion_ao_vento").Text)
+        ' Two walls below their site's grade (5): one of grade 4, which rejects its rigid wall with I2, and one left as added (grade 1, its I2+D1+D5 not ticked)
+        Dim m As Control = Programa.Control(f, "Control_muros")
+        Engadir(m, "Muro sur")
+        CType(Programa.Control(m, "Ccf_grado_impermeabilidade"), ComboBox).SelectedIndex = 3
+        Engadir(m, "Muro norte")
         ' The list warns of the degree below the site's minimum (5) of the first two, in the window's language
         Dim aviso As String = "Compruebe el grado de impermeabilidad de la fachada."
         Assert.Equal({aviso, aviso, ""}, c.Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
@@ -536,6 +541,9 @@ Public Class CTE_HSTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         aviso = "Comprobe o grao de impermeabilidade da fachada."
         Assert.Equal({aviso, aviso, ""}, c.Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
+        ' and so do the walls' warnings in their list and the shown wall's in its panel
+        Assert.Equal({"Faltan datos do muro." & Environment.NewLine & "Escolla o tipo de muro.", "Faltan datos do muro." & Environment.NewLine & "Encha todos os datos."}, m.Controls.Find("Control_advertencia", True).Select(Function(a) CType(a, controles.control_advertencia).mensaxe))
+        Assert.Equal({"Comprobe o grao de impermeabilidade do muro.", "Comprobe as condicións da solución construtiva. I2 "}, {"Control_advertencia_grao_impermeabilidade", "Control_advertencia_I"}.Select(Function(n) CType(Programa.Control(m, n), controles.control_advertencia).mensaxe))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
         ' and the facades' and floors' lists speak Galician: the add link, a floor's conditions, the facades' warnings
         Assert.Equal("Engadir", Programa.Control(Programa.Control(f, "control_fachadas"), "Lkl_Engadir").Text)
