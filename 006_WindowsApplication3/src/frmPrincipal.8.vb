@@ -187,6 +187,8 @@ Partial Public Class frmPrincipal
 
         Select Case funciones.funciones.Verificar_ruta_Proxecto(ruta)
             Case funciones.funciones.Estado_ruta_proxecto.AA_CORRECTO
+                ' The open work's window closes, saving what it holds, before another work takes its place.
+                cierra_form_actual()
                 Dim ConexionMDB1 As Object
                 ConexionMDB1 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & ruta & Path.DirectorySeparatorChar & "P_000001.mdb")
                 Dim oAcceso2 As New Acceso_datos.Acceso_datos

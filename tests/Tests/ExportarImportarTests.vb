@@ -96,6 +96,8 @@ Public Class ExportarImportarTests
             Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
             ' Its progress window speaks Spanish too.
             Assert.Equal("Exportando proyecto...", CType(GetType(ExportarImportar.Form_exportar_proxecto).GetField("form_barra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(exportada), Form).Text)
+            ' A plan typed in the window open on the work and not yet saved.
+            PlanosTests.Engadir_plano(principal.Abrir("lb_proyecto_basico", "LinkLabel9"), "Situacion")
             principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
                                                                  If TypeOf x Is ExportarImportar.Form_importar_proxecto Then
                                                                      encher(x, {"btn_Importar"}, Sub(i As Form)
@@ -111,6 +113,8 @@ Public Class ExportarImportarTests
             ' The import's progress window names the import, in the program's language.
             Assert.Equal("Importando proyecto...", CType(GetType(ExportarImportar.Form_importar_proxecto).GetField("form_barra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(importada), Form).Text)
             Assert.Equal("{\rtf1 memoria\par}", IO.File.ReadAllText(IO.Path.Combine(importado, "01 Memoria", "memoria.rtf")))
+            ' The window closes as the imported work opens, and so keeps the plan in its own work.
+            Assert.Equal("Situacion", BD_temporal.Ler(principal.P(), "SELECT Descripcion FROM Planos_Basico").Rows(0)(0))
             Assert.Equal(importado, GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("ruta_proyectos").GetValue(Nothing))
             Assert.Empty(avisos)
             ' Both windows speak the program's language, Spanish.
