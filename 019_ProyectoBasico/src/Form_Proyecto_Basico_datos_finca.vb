@@ -226,6 +226,13 @@ Public Class Form_Proyecto_Basico_datos_finca
             AddHandler tb_linde_S.TextChanged, AddressOf tb_Textchanged
 
             AddHandler tb_superficie_parcela.TextChanged, AddressOf tb_Textchanged
+            ' Who gave each boundary's data counts as a change too, so closing the window saves it.
+            For i = 0 To lindes.Length - 1
+                AddHandler lindes(i).ck1.CheckedChanged, AddressOf tb_Textchanged
+                AddHandler lindes(i).ck2.CheckedChanged, AddressOf tb_Textchanged
+                AddHandler lindes(i).ck3.CheckedChanged, AddressOf tb_Textchanged
+                AddHandler lindes(i).tbOtros.TextChanged, AddressOf tb_Textchanged
+            Next
             Dim coleGroupBox(1) As controles.TextControl_01
 
             coleGroupBox(0) = TextControl_desc_topografica

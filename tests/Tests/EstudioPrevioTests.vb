@@ -34,4 +34,23 @@ Public Class EstudioPrevioTests
             Assert.Contains("Planta baixa", Programa.Control(f, "Panel_cons").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_orixe_dos_lindes_da_parcela_gardase_ao_pechar()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra dos lindes")
+            Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel13")
+            Programa.Control(f, "tb_linde_N").Text = "Camiño real"
+            ProyectoBasicoTests.Premer(f, "btn_grabar_datos")
+            ' Who gave the boundary's data, ticked and typed after saving: the window's close box saves it too.
+            CType(Programa.Control(f, "ck_norte_1"), CheckBox).Checked = True
+            CType(Programa.Control(f, "ck_norte_3"), CheckBox).Checked = True
+            Programa.Control(f, "tb_norte_otros").Text = "Catastro"
+            f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel13")
+            Assert.True(CType(Programa.Control(f, "ck_norte_1"), CheckBox).Checked)
+            Assert.Equal("Catastro", Programa.Control(f, "tb_norte_otros").Text)
+            Assert.Contains("NORTE:Cami\'f1o real, datos proporcionados por el propietario y Catastro",
+                            Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_datos_finca_esp_gen.rtf"), StringComparison.OrdinalIgnoreCase)
+        End Using
+    End Sub
 End Class
