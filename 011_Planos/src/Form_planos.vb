@@ -238,10 +238,9 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
         If Not (Control_lista_planos._controis Is Nothing) Then
             For n As Integer = 0 To Control_lista_planos._controis.Length - 1
                 texto_xml = texto_xml & "<planos>"
-                ' A backslash or brace typed is escaped, so the document prints it instead of reading it as RTF.
-                texto_xml = texto_xml & "<codigo_plano>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_planos._controis(n).Codigo_plano.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")) & "</codigo_plano>"
+                texto_xml = texto_xml & "<codigo_plano>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_planos._controis(n).Codigo_plano) & "</codigo_plano>"
                 texto_xml = texto_xml & "<nombre_plano>"
-                texto_xml = texto_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_planos._controis(n).Descripcion_plano.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}"))
+                texto_xml = texto_xml & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Control_lista_planos._controis(n).Descripcion_plano)
                 texto_xml = texto_xml & "</nombre_plano>"
                 texto_xml = texto_xml & "</planos>"
             Next

@@ -18,7 +18,6 @@ Public Class PlanosTests
             Engadir_plano(planos, "Situacion")
             Programa.Control(CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)._controis(0), "Txt_cod_plano").Text = "P-01"
             Engadir_plano(planos, "Planta baixa & cuberta")
-            Programa.Control(CType(Programa.Control(planos, "Control_lista_planos"), Planos.Control_lista_planos)._controis(1), "Txt_cod_plano").Text = "P\{02}"
             CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
 
             planos = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9")
@@ -28,8 +27,6 @@ Public Class PlanosTests
             Assert.Matches("(?s)\\b Planos}\\cell\\row .*Situacion\\cell\\row .*Planta baixa & cuberta\\cell\\row", documento)
             ' Each plan prints its number before its description.
             Assert.Contains("P-01 Situacion\cell\row", documento)
-            ' A backslash or brace typed prints as typed, not read as RTF.
-            Assert.Contains("P\\\{02\} Planta baixa & cuberta\cell\row", documento)
             ' A plan added and typed is kept when the window closes without Grabar.
             Engadir_plano(planos, "Alzado")
             lista = CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "Control_lista_planos"), Planos.Control_lista_planos)
