@@ -179,12 +179,16 @@ Public Class CrearMemoriaTests
             Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
             Dim en_espanol As String() = seccions_de(memoria)
             CType(Programa.Control(memoria, "lst_seccions"), ListView).Items(0).Selected = True
+            ' Its documents are listed under the names the stage menus give them.
+            Assert.Contains("Definición, finalidad del trabajo y usos", CType(Programa.Control(memoria, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             ' The chosen section's documents panel closes, as in a window opened anew.
             Assert.False(Programa.Control(memoria, "TransPanel2").Visible)
             Dim tras_cambio As String() = CType(Programa.Control(memoria, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
             ' Its phase's title as well.
             Assert.Equal("Proxecto básico", Programa.Control(memoria, "lb_titulo_proxecto").Text)
+            CType(Programa.Control(memoria, "lst_seccions"), ListView).Items(0).Selected = True
+            Assert.Contains("Definición, finalidade do traballo e usos", CType(Programa.Control(memoria, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             Assert.Equal(seccions_de(programa.Volver_abrir("lb_composicion_memorias", "Lkl_memoria")), tras_cambio)
             Assert.NotEqual(en_espanol, tras_cambio)
             composicion = programa.Volver_abrir("lb_composicion_memorias", "Lkl_libro_edificio")
