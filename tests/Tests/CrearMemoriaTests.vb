@@ -121,6 +121,8 @@ Public Class CrearMemoriaTests
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             ' Open when the language changes, it ticks no plan saved only in Spanish, so Crear merges no Spanish file.
             Assert.DoesNotContain(CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_indice_planos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)(), Function(i) i.Checked)
+            ' Each stage's plans are listed under the plans window's title, in Galician.
+            Assert.Contains("Planos do proxecto básico", CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_indice_planos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             CType(Programa.Control(programa.Volver_abrir("lb_proyecto_basico", "LinkLabel9"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_planos")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
@@ -132,9 +134,11 @@ Public Class CrearMemoriaTests
             End Using
             Compor(programa, "Lkl_otros_doc")
             Assert.Equal(2, Text.RegularExpressions.Regex.Matches(Programa.Documento(ruta & "/01 Memoria/Doc_otros_documentos_gal.rtf"), "Ana  Pazos e Xan  Souto & Fillos").Count)
-            ' Open when the language changes back, it lists the documents in Spanish again.
+            ' Open when the language changes back, it lists the documents in Spanish again, each under its menu's name.
             programa.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
-            Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_otros_documentos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            Dim outros As IEnumerable(Of String) = CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_otros_documentos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text)
+            Assert.Contains("Acta de recepción de edificio terminado", outros)
+            Assert.Contains("Final de obra (menor)", outros)
         End Using
     End Sub
 
@@ -169,8 +173,9 @@ Public Class CrearMemoriaTests
             Assert.Equal("Libro del edificio", seccions.Items(0).Text)
             seccions.Items(0).Selected = True
             Assert.Equal("Libro del edificio", Programa.Control(composicion, "lbl_titulo_seccion").Text)
-            ' Its LOE acts are listed under their titles, in Galician in Galician.
+            ' Its LOE acts are listed under their titles, in Galician in Galician, its other documents under their menu's names.
             Assert.Contains("Acta de recepción de edificio terminado", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            Assert.Contains("Instrucciones de uso y mantenimiento", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             ' The report's composition, open when the language changes, lists the sections as it lists them opened anew.
             Dim seccions_de As Func(Of Form, String()) = Function(x As Form)
                                                               CType(Programa.Control(x, "quavirix_proxecto_basico"), RadioButton).Checked = True
