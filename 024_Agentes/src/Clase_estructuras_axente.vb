@@ -131,8 +131,8 @@ Public Class Clase_estructuras_axente
                     id_axente = funciones.funciones.obten_entero(Ds.Tables(0).Rows(indice).Item("id_agente"))
                     ds2 = acces.ejecuta_consulta("SELECT * FROM Agentes_LOE WHERE id = " & id_axente, strerror)
                     If strerror = "" Then
-                        ' If an agent id has no row in Agentes_LOE, that entry keeps axente as
-                        ' Nothing and is still passed to the list.
+                        ' An agent id with no row in Agentes_LOE (removed from the work's agents)
+                        ' keeps axente as Nothing and is left out below.
                         If ds2.Tables(0).Rows.Count > 0 Then
                             axs(indice).axente = New Agente
                             axs(indice).axente.cargar_dataset(ds2, 0, 0)
@@ -140,7 +140,8 @@ Public Class Clase_estructuras_axente
                     End If
                 Next
 
-                If elementos > 0 Then ctrl.Cargar_os_elementos_na_lista(axs)
+                axs = Array.FindAll(axs, Function(a) Not (a.axente Is Nothing))
+                If axs.Length > 0 Then ctrl.Cargar_os_elementos_na_lista(axs)
             End If
             Try
                 acces.cerrar_conexion()

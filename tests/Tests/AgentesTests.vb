@@ -319,6 +319,22 @@ Public Class AgentesTests
                     Assert.Equal(If(lingua = "Espanol", "No se puede seleccionar más de 1 agente", "Non se pode seleccionar máis de 1 axente"), aviso)
                 Next
             End Using
+            ' Uxía, the certificate's client, removed in the work's agents window (Eliminar answered Si): the certificate still opens, its client list empty.
+            BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_Documentos_LOE (id_agente, nom_control, nom_documento) VALUES (1, 'Control_lista_axentes_cliente', 'frm_final_direcc_obra')")
+            Dim proxecto As Form = principal.Volver_abrir("lb_agentes", "Lkl_Agentes")
+            CType(GetType(Agentes.Control_agentes).GetField("_controis", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Programa.Control(proxecto, "Control_agentes1")), Agentes.Control_agentes_item())(0).Seleccionado = True
+            Using reloxo As New Timer With {.Interval = 100}
+                AddHandler reloxo.Tick, Sub()
+                                            For Each x As Idiomas.Form_mensaxe In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
+                                                x.btn_aceptar.PerformClick()
+                                            Next
+                                        End Sub
+                reloxo.Start()
+                Premer_boton(proxecto, "Btn_eliminar")
+            End Using
+            Dim cliente As Agentes.Control_lista_axentes = CType(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_7").Controls.Find("Control_lista_axentes_cliente", True).Single(), Agentes.Control_lista_axentes)
+            Assert.Empty(cliente.Elementos)
+            Assert.Equal({"Brais"}, BD_temporal.Ler(principal.P(), "SELECT Nombre FROM Agentes_LOE").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         End Using
     End Sub
 
