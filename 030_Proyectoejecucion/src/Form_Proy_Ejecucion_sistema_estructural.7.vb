@@ -210,7 +210,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                         rellenar &= valores_armaduras()
                         rellenar &= valores_ejecucion()
                     Case 2
-                        rellenar &= "<tipo_fabrica> " & If(cb_TipoFabrica.SelectedIndex = 5 AndAlso tb_otros_fabrica.Text <> "", Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_otros_fabrica.Text), cb_TipoFabrica.Text) & "</tipo_fabrica> "
+                        rellenar &= "<tipo_fabrica> " & If(cb_TipoFabrica.SelectedIndex = 5 AndAlso tb_otros_fabrica.Text.Trim() <> "", Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_otros_fabrica.Text), cb_TipoFabrica.Text) & "</tipo_fabrica> "
                         If cb_TipoFabrica.SelectedIndex = 0 Then
                             rellenar &= "<resistencia_mat_base>" & cb_resist_matfab.Text & " kg/cm²</resistencia_mat_base>"
                             ' The mortar name is lower-cased, then every "m" and "-" is removed to

@@ -393,11 +393,14 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Tipo de f\'e1brica:  Perpia\'f1o & <cal>\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
         ' Its strengths and joints left empty, their labels are not printed.
         Assert.DoesNotMatch("Resistencia do|Espesor das", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
-        ' Its name box left empty and its values typed: the list's Outros under the masonry heading, the values after it
+        ' Its name box left empty and its values typed, saved and the window reopened (the empty name is saved as a space):
+        ' the list's Outros under the masonry heading, the values after it
         Programa.Control(f, "tb_otros_fabrica").Text = ""
         Programa.Control(f, "tb_resist_matfab").Text = "40"
         Programa.Control(f, "tb_resist_morfab").Text = "5"
         Programa.Control(f, "tb_espesor_juntas").Text = "1"
+        CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Matches("(?s)\{\\b F\\'e1brica}\\par\s*Tipo de f\\'e1brica:  Outros\\par.*Resistencia do material base: 40 kg/cm²\\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
