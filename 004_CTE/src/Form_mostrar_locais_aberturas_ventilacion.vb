@@ -91,8 +91,8 @@ Public Class Form_mostrar_locais_aberturas_ventilacion
         Me._controis_elementos(Me._num_elementos).Posicion = Me._num_elementos
         Me._controis_elementos(Me._num_elementos).Chequeado = False
         Me._locais_out.vLocais(Me._num_elementos).sNome_local = e.sNombre_local
-        ' Every room gets this same fixed usage text; nothing in this dialog changes it.
-        Me._locais_out.vLocais(Me._num_elementos).sUso_local = "Talleres de mantenimiento, almacenes de elementos combustibles (p. e.: mobiliario, lencería, limpieza, etc.) archivos de documentos, depósitos de libros, etc."
+        ' Each room comes in with the use its row shows (eUso_local 0, dormitorio) and that use's text, as one added with Añadir.
+        Me._locais_out.vLocais(Me._num_elementos).sUso_local = "Dormitorios"
         Me._locais_out.vLocais(Me._num_elementos).ID_local = e.iId
         AddHandler Me._controis_elementos(Me._num_elementos).Evento_chequeado, AddressOf Handler_evento_chequeado
 

@@ -379,9 +379,10 @@ Public Class CTE_HSTests
         Assert.Equal({"Cociña", "Baño"}, Textos(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Txt_01"))
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S3")
-        ' Each room is a row of both tables; the windows' one with the room's area
+        ' Each room is a row of both tables; the openings' one with the use its row shows, the windows' one with the room's area
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
         Assert.Equal(2, documento.Split({"\intbl Coci\'f1a\cell"}, StringSplitOptions.None).Length - 1)
+        Assert.Contains("\intbl Coci\'f1a\cell\pard\intbl Dormitorios\cell", documento)
         Assert.Contains("\intbl Ba\'f1o\cell\pard\intbl 5\cell", documento)
     End Sub
 
