@@ -730,7 +730,7 @@ Partial Public Class Form_menu_proyecto_basico
         lista_links(x).link = Me.LinkLabel16
         lista_links(x).valor = 0
         lista_links(x).panel = CollapsiblePanel_otros_documentos
-        lista_links(x).id = 3
+        lista_links(x).id = 17
         x = x + 1
 
         'links RED MAIL

@@ -106,4 +106,19 @@ Public Class MenusTests
         ' Finished in Spanish only: nothing yet in Galician.
         Assert.Equal(0, links(1).valor)
     End Sub
+
+    <Fact>
+    Public Sub A_minuta_gardada_no_proxecto_basico_marca_o_seu_link()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra da minuta")
+            Dim minuta As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel16")
+            Assert.Equal("frm_FacturaHonorarios", minuta.GetType().Name)
+            CTE_HETests.Avisos(Sub() CType(minuta.Controls.Find("Btn_grabar", True)(0), Button).PerformClick())
+            ' The invoice saved from the basic project's Minuta link shows as begun beside that link, as from the other stages.
+            Dim menu As Menus.Form_menu_proyecto_basico = CType(principal.f.m_frmmenu_actual, Menus.Form_menu_proyecto_basico)
+            ' The menu reads the states when it paints.
+            menu.Refresh()
+            Assert.Equal(1, menu.lista_links.Single(Function(l) l.link Is Programa.Control(menu, "LinkLabel16")).valor)
+        End Using
+    End Sub
 End Class
