@@ -145,6 +145,8 @@ Public Class CTE_HETests
         Local(f, "4", "3", "500", "60")
         CType(Programa.Control(f, "quavirix_ZonaRepresentacion"), RadioButton).Checked = True
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
+        ' A floor of the high-load zones, over the outside air, named and typed on its card.
+        Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga8"), 0, "Forxado do soportal", 2)
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         ' The north wall built of an enclosure, as the calculator leaves it
@@ -163,6 +165,9 @@ Public Class CTE_HETests
         Assert.Equal("8", Programa.Control(f, "tb_Lonxitude").Text)
         Assert.Equal("Estar & comedor", Programa.Control(f, "ccf_local_TipoActividad").Text)
         Assert.Equal("Salón", BD_temporal.Ler(principal.P(), "SELECT sNome FROM DB_HE_Estructuras_locales").Rows(0)(0))
+        ficha = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga8")
+        Assert.Equal("Forxado do soportal", Caixa(ficha, 0, "TextBox1").Text)
+        Assert.Equal("En contacto con el espacio exterior", Caixa(ficha, 0, "Control_combo_flat1").Text)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         ' The viewer shows the results' sum sign, beyond one byte, as it is.
         texto = Visualizado(principal, "DB_HE")
@@ -178,6 +183,8 @@ Public Class CTE_HETests
         Assert.Contains("Muro en contacto con espacios no habitables\cell\pard\intbl \fs16 7,25\cell\pard\intbl \fs16 0,43\cell", documento)
         Assert.Contains("UMm = 0,54\cell", documento)
         Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
+        ' The high-load floor's row of its type.
+        Assert.Contains("En contacto con el espacio exterior\cell", documento)
         ' Zone D1's limits (DB-HE 1, table D.2.9): UMlim beside the north walls' UMm, and UHlim of the north windows, 0 to 10 % of the facade.
         Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 0,54\cell\pard\intbl \fs16 0,66\cell", documento)
         Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 \cell\pard\intbl \fs16 3,5\cell", documento)
