@@ -105,6 +105,11 @@ Inherits formulario_resx.form_resx
                 End If
                 ocondensacioControl.Frsi = VB.Val(FixNull(ods.Tables(0).Rows(i).Item("dFrsi")))
 
+                ' The row's element and hygrometry reach the sheet (fRsmin, the document's rows) as when they are chosen.
+                If ocondensacioControl.Tipo <> "" Then
+                    Control_DB_HE_ficha_condensaciones_paramentos_baixa_CambiaTipo(ocondensacioControl.Tipo, ocondensacioControl)
+                    Control_DB_HE_ficha_condensaciones_paramentos_baixa_CambiaHigrometria(ocondensacioControl.Higrotermia, ocondensacioControl)
+                End If
                 array_controles_condensaciones_baixa(i) = ocondensacioControl
             Next
 
@@ -148,6 +153,11 @@ Inherits formulario_resx.form_resx
                     ocondensacioControl.Pn_5 = VB.Val(FixNull(ods.Tables(0).Rows(i).Item("Pn_5")))
                     ocondensacioControl.Pn_6 = VB.Val(FixNull(ods.Tables(0).Rows(i).Item("Pn_6")))
                     ocondensacioControl.Pn_7 = VB.Val(FixNull(ods.Tables(0).Rows(i).Item("Pn_7")))
+                End If
+                ' The row's element and hygrometry reach the sheet (fRsmin, the document's rows) as when they are chosen.
+                If ocondensacioControl.Tipo <> "" Then
+                    Control_DB_HE_ficha_condensaciones_paramentos_alta_CambiaTipo(ocondensacioControl.Tipo, ocondensacioControl)
+                    Control_DB_HE_ficha_condensaciones_paramentos_alta_CambiaHigrometria(ocondensacioControl.Higrotermia, ocondensacioControl)
                 End If
                 array_controles_condensaciones_alta(i) = ocondensacioControl
             Next

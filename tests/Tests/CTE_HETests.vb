@@ -147,6 +147,16 @@ Public Class CTE_HETests
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         ' A floor of the high-load zones, over the outside air, named and typed on its card.
         Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga8"), 0, "Forxado do soportal", 2)
+        ' The simplified option's condensation sheet: the north wall, in a building of hygrometry class 4.
+        For Each opcion As String In {"quavirix_comprobacion_simplificada", "quavirix_comprobacion_simplificada_si"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        For Each opcion As String In {"ck_espacio_habitable_baja_carga", "ck_espacio_higrometria4"}
+            CType(Programa.Control(f, opcion), CheckBox).Checked = True
+        Next
+        Dim condensacions As Object = Programa.Control(f, "Control_DB_HE_ficha_condensaciones_paramentos_baixa1")
+        CType(condensacions.ccf_tipos, ComboBox).SelectedItem = "Muro norte"
+        CType(condensacions.ccf_higrometria, ComboBox).SelectedIndex = 0
         Assert.Empty(Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
 
         ' The north wall built of an enclosure, as the calculator leaves it
@@ -183,8 +193,9 @@ Public Class CTE_HETests
         Assert.Contains("Muro en contacto con espacios no habitables\cell\pard\intbl \fs16 7,25\cell\pard\intbl \fs16 0,43\cell", documento)
         Assert.Contains("UMm = 0,54\cell", documento)
         Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
-        ' The high-load floor's row of its type.
+        ' The high-load floor's row of its type; the condensation sheet's row of the north wall, with its fRsmin (zone D, class 4).
         Assert.Contains("En contacto con el espacio exterior\cell", documento)
+        Assert.Matches("Muro norte\\cell\\pard\\intbl \\fs14 [^\\]*\\cell\\pard\\intbl \\fs14 0,75\\cell", documento)
         ' Zone D1's limits (DB-HE 1, table D.2.9): UMlim beside the north walls' UMm, and UHlim of the north windows, 0 to 10 % of the facade.
         Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 0,54\cell\pard\intbl \fs16 0,66\cell", documento)
         Assert.Contains("Orientaci\'f3n N\cell\pard\intbl \fs16 \cell\pard\intbl \fs16 3,5\cell", documento)
