@@ -169,9 +169,9 @@ Partial Public Class Form_DB_HE
         Else
             Select Case tipo_aire_exterior
                 Case Enumerados.DB_HE_peche_aire_exterior.muro
-                    mostrar_mensaje("Seleccione el tipo de muro", MsgBoxStyle.Information)
+                    mostrar_mensaje("DB_HE_tipo_muro", True, MsgBoxStyle.Information)
                 Case Enumerados.DB_HE_peche_aire_exterior.cuberta
-                    mostrar_mensaje("Seleccione el tipo de cubierta", MsgBoxStyle.Information)
+                    mostrar_mensaje("DB_HE_tipo_cubierta", True, MsgBoxStyle.Information)
                 ' A floor gets no prompt here either, and the function returns the default peche.
                 Case Enumerados.DB_HE_peche_aire_exterior.solo
             End Select
@@ -199,7 +199,7 @@ Partial Public Class Form_DB_HE
             End If
             cerramiento = edicion_cerramiento_muro_contacto_terreno(oParamento.peche_contacto_terreo, tipo_peche)
         Else
-            mostrar_mensaje("Seleccion el tipo de muro en contacto con el terreno", MsgBoxStyle.Information)
+            mostrar_mensaje("DB_HE_tipo_muro_terreno", True, MsgBoxStyle.Information)
             Exit Function
         End If
         Return cerramiento
@@ -246,7 +246,7 @@ Partial Public Class Form_DB_HE
             End If
 
         Else
-            mostrar_mensaje("Seleccione el tipo de suelo en contacto con el terreno", MsgBoxStyle.Information)
+            mostrar_mensaje("DB_HE_tipo_suelo_terreno", True, MsgBoxStyle.Information)
             Exit Function
         End If
         ' A type that matches no keyword returns the default peche.

@@ -318,6 +318,9 @@ Public Class CTE_HETests
                                                                                               d.Close()
                                                                                           End Sub)
         Assert.Equal("Que separa a partición interior?", separa)
+        ' And the message asking for a wall's type when its enclosure is wanted first.
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1"), 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Assert.Equal({"Seleccione o tipo de muro"}, CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "lb_nome_peche_1_baja"))).ToArray())
         ' The Galician document names the back-up energy source in Galician.
         For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
