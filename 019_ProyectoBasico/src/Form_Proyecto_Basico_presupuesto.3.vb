@@ -255,9 +255,10 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
 
         ' Values are read back by column position, so element order in grabar_xml_campos must
         ' follow array order. If the file is missing, Tables(0) throws and every box is cleared.
+        ' The basic project's window saves one more box (residues, column 61) before the last two.
         For i = 0 To 62
             Try
-                Me.array_textbox(i).textbox.Text = myDataSet.Tables(0).Rows(0)(i).ToString
+                Me.array_textbox(i).textbox.Text = myDataSet.Tables(0).Rows(0)(If(i > 60 And myDataSet.Tables(0).Columns.Count = 67, i + 1, i)).ToString
             Catch ex As Exception
                 array_textbox(i).textbox.Text = ""
             End Try

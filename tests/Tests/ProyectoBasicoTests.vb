@@ -361,6 +361,13 @@ Public Class ProyectoBasicoTests
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
         Assert.Equal({"Control de calidad y seguridad y salud", "Presupuesto mediante importes"}, redebuxados.Distinct().OrderBy(Function(t) t).ToArray())
+        ' The execution project's budget (no residues box) shows the quality-control and safety amounts saved here in their own boxes.
+        Caixa(f, "tb63").Text = "2000"
+        f.Close()
+        Programa.Clic(Caixa(principal.f, "lb_proyecto_ejecucion"))
+        Programa.Clic(Caixa(principal.f.m_frmmenu_actual, "Lkl_presupuesto"))
+        ' (Before: the residues' 1000 stood as quality control, and the 2000 was lost.)
+        Assert.Equal({"", "2000"}, {Caixa(principal.f.m_frm_actual, "tb62").Text, Caixa(principal.f.m_frm_actual, "tb63").Text})
     End Sub
 
     <Fact>
