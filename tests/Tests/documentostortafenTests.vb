@@ -306,6 +306,8 @@ Public Class documentostortafenTests
         Assert.Contains("Total honorarios: 2000,5\par", documento)
         Assert.Contains("Total factura: 2320,58\par", documento)
         Assert.DoesNotContain("1235", documento)
+        ' A label with nothing after it (the client's address, town and postcode, the minute and file numbers) is not printed.
+        Assert.DoesNotContain(": \par", documento)
         ' The amount in words: 26 euros are "Veintiséis".
         Escribir(f, "tb_iva", "0")
         Escribir(f, "tb_retencion", "0")
