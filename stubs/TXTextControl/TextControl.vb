@@ -252,14 +252,16 @@ Public Class Selection
         End If
     End Sub
 
-    ''' <summary>Puts the RTF in the selection's place. Mono's RichTextBox drops the line break that follows the selection
-    ''' when the RTF holds a line break of its own (so the RTF's last line runs into the next), and keeps it when the RTF
-    ''' ends with one more.</summary>
+    ''' <summary>Puts the RTF in the selection's place. Mono's RichTextBox joins the RTF's last line, when it holds text after a
+    ''' line break of the RTF's own, to the line after the selection, so the line break that followed the selection is gone
+    ''' from the text (it stays when the RTF ends with a line break); the line break is then put back.</summary>
     Private Sub Poner_rtf(ByVal rtf As String)
-        Dim texto As String = _control.Text
-        Dim fin As Integer = _control.SelectionStart + _control.SelectionLength
-        If fin < texto.Length AndAlso texto(fin) = ControlChars.Lf AndAlso Regex.IsMatch(rtf, "(?<=(?<!\\)(\\\\)*)\\(par|line)(?![a-z])") Then rtf = Regex.Replace(rtf, "}(?=\s*$)", "\par }")
+        Dim resto As String = _control.Text.Substring(_control.SelectionStart + _control.SelectionLength)
         _control.SelectedRtf = rtf
+        If resto.StartsWith(ControlChars.Lf) AndAlso Not _control.Text.EndsWith(resto) Then
+            _control.Select(_control.TextLength - resto.Length + 1, 0)
+            _control.SelectedText = ControlChars.Lf
+        End If
     End Sub
 End Class
 

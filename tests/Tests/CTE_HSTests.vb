@@ -82,8 +82,8 @@ Public Class CTE_HSTests
         ' Saving HS1 rebuilds the DB-HS summary under its own name, holding the section's document once
         Dim resumo As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_esp_gen.rtf"))
         Assert.Equal(1, resumo.Split({"Fachada sur"}, StringSplitOptions.None).Length - 1)
-        ' The sections not written (HS2 to HS5) leave no empty line at its end
-        Assert.DoesNotMatch("(\\par\s*){3}}\s*$", resumo)
+        ' The section loaded and the sections not written (HS2 to HS5) leave no empty line at its end
+        Assert.DoesNotMatch("(\\par\s*){2}}\s*$", resumo)
         ' In Galician the walls' and floors' tables have Galician captions
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
