@@ -109,6 +109,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Ctrl_Capacidade_almacenamento.Idioma = idiomaToInt
         Ctrl_Espazos_de_reserva.Idioma = idiomaToInt
         Comprobar_lbl_siguiente_y_anterior()
+        Iniciar_Ficheiro_RTF()
 
     End Sub
 #Region "funcions do formulario"

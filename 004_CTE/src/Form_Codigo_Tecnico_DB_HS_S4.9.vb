@@ -21,6 +21,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Public Overrides Sub recargar_formulario()
         Cargar_idiomas_paneles()
         Comprobar_lbl_siguiente_y_anterior()
+        fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos")
 
     End Sub
 

@@ -59,4 +59,35 @@ Public Class IdiomasTests
         Assert.Equal("a\'f1o cami\'f3n", IdiomasUtilidades.pasar_texto_a_texto_rtf("año camión"))
         Assert.Equal("", IdiomasUtilidades.pasar_texto_a_texto_rtf(Nothing))
     End Sub
+
+    ''' <summary>The text the viewer Visualizar opened last shows, once it has loaded the document.</summary>
+    Private Shared Function Visor(ByVal principal As Programa) As String
+        Dim texto As Control = principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)().Last().Controls.OfType(Of AxSHDocVw.AxWebBrowser)().Single().Controls(0)
+        Dim reloxo As Stopwatch = Stopwatch.StartNew()
+        While texto.Text = "" AndAlso reloxo.ElapsedMilliseconds < 10000
+            Application.DoEvents()
+        End While
+        Return texto.Text
+    End Function
+
+    <Fact>
+    Public Sub Coa_seccion_aberta_o_cambio_de_idioma_leva_o_seu_documento_ao_novo_idioma()
+        ' DB-HS 2 and 4 opened in Spanish and shown; after the switch to Galician, Visualizar writes and shows the Galician
+        ' document, and the Spanish one keeps its Spanish text.
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra do cambio de idioma")
+            For Each seccion As String() In {({"Lkl_DB_HS_S2", "btn_Visualizar", "DB_HS_S2", "HS 2. Recogida y", "HS 2. Recollida e"}), ({"Lkl_DB_HS_S4", "Btn_visualizar", "DB_HS_S4", "HS 4. Suministro de agua", "HS 4. Subministración de auga"})}
+                principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
+                Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", seccion(0))
+                CType(Programa.Control(f, seccion(1)), Button).PerformClick()
+                Assert.Contains(seccion(3), Visor(principal))
+                principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+                CType(Programa.Control(f, seccion(1)), Button).PerformClick()
+                Assert.Contains(seccion(4), Visor(principal))
+                Dim documento As String = Path.Combine(principal.ruta, "01 Memoria", "Justificativa", seccion(2) & "_{0}_gen.rtf")
+                Assert.Contains(IdiomasUtilidades.pasar_texto_a_texto_rtf(seccion(4)), Programa.Documento(String.Format(documento, "gal")))
+                Assert.Contains(seccion(3), Programa.Documento(String.Format(documento, "esp")))
+            Next
+        End Using
+    End Sub
 End Class
