@@ -90,6 +90,8 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     ' A language change reloads the specifications' captions file; the manuals take their own titles back.
     Public Overrides Sub recargar_formulario()
         PonerTextosLabels()
+        oContextMenu.MenuItems.Clear()
+        InitializeComponent_menu()
     End Sub
 
     Private Sub LinkLabel_anterior_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_anterior.LinkClicked

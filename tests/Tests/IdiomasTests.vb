@@ -90,4 +90,16 @@ Public Class IdiomasTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub O_menu_da_arbore_do_prego_segue_o_cambio_de_idioma()
+        ' The specifications' tree window opened in Spanish: after the switch to Galician its tree's menu reads in Galician.
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra do prego")
+            Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim menu As ContextMenu = CType(f.GetType().GetProperty("oContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenu)
+            Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
+        End Using
+    End Sub
 End Class
