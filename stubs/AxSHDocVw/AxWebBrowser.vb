@@ -62,9 +62,9 @@ Namespace AxSHDocVw
                 Dim contido As String = System.IO.File.ReadAllText(ruta, System.Text.Encoding.GetEncoding(1252))
                 If contido.StartsWith("{\rtf") Then
                     documento.Load(contido, TXTextControl.StringStreamType.RichTextFormat)
-                    ' Only shown, never saved: a table's cells stand apart by a tab, without the editor's row and cell markers; read
+                    ' Only shown, never saved: a table's cells stand apart by a tab, without the editor's row, cell and picture markers; read
                     ' back as the editor writes it, so that a character beyond one byte (the sum sign) stays whole.
-                    documento.Rtf = Regex.Replace(documento.Rtf_escrito(), "\[fila_\d+\]|\[/fila\]", "").Replace("[cela]", "\tab ")
+                    documento.Rtf = Regex.Replace(documento.Rtf_escrito(), "\[fila_\d+\]|\[/fila\]|\[imaxe_\d+\]", "").Replace("[cela]", "\tab ")
                 Else
                     documento.Text = contido
                 End If

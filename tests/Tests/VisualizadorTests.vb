@@ -60,4 +60,27 @@ Public Class VisualizadorTests
             Assert.Contains("Memoria corrixida", gardado)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub O_visor_mostra_o_documento_sen_as_marcas_das_suas_imaxes()
+        ' A building book's document with a scanned page put in its mark's place, as the legal situation window does, shown by
+        ' Visualizar's viewer: its text around the picture, and no placeholder of the picture.
+        Dim ruta As String = Documento_xerado("Escritura:\par @escritura! \par Fin do documento")
+        Dim imaxe As String = Path.Combine(Path.GetDirectoryName(ruta), "escritura.png")
+        Using b As New Bitmap(60, 80)
+            b.Save(imaxe, ImageFormat.Png)
+        End Using
+        Dim etiquetas(0) As Tipos_de_datos.Estructuras.imaxes_peches
+        etiquetas(0).tag = "@escritura!"
+        etiquetas(0).ruta = imaxe
+        funciones.funciones.insertar_imagenes_en_etiquetas(ruta, etiquetas)
+        Using visor As New VisualizadorRTF.visualizadorRTF
+            visor.fichero = ruta
+            visor.Show()
+            Dim texto As Control = visor.Controls.OfType(Of AxSHDocVw.AxWebBrowser)().Single().Controls(0)
+            Assert.True(Agardar(Function() texto.Text.Contains("Fin do documento")))
+            Assert.StartsWith("Escritura:", texto.Text)
+            Assert.DoesNotContain("[imaxe_", texto.Text)
+        End Using
+    End Sub
 End Class
