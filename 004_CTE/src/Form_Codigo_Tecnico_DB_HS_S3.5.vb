@@ -485,6 +485,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Ctrl_locais_aberturas_ventilacion_HS3.Idioma = idiomaToInt
         Ctrl_locais_ventas_portas_HS3.Idioma = idiomaToInt
         Comprobar_lbl_siguiente_y_anterior()
+        fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
+        directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
     End Sub
 
     Private Sub Quavirix_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged

@@ -72,11 +72,11 @@ Public Class IdiomasTests
 
     <Fact>
     Public Sub Coa_seccion_aberta_o_cambio_de_idioma_leva_o_seu_documento_ao_novo_idioma()
-        ' DB-HS 2 and 4 opened in Spanish and shown; after the switch to Galician, Visualizar writes and shows the Galician
+        ' DB-HS 2, 3 and 4 opened in Spanish and shown; after the switch to Galician, Visualizar writes and shows the Galician
         ' document, and the Spanish one keeps its Spanish text.
         Using principal As New Programa
             principal.Novo_proxecto("Obra do cambio de idioma")
-            For Each seccion As String() In {({"Lkl_DB_HS_S2", "btn_Visualizar", "DB_HS_S2", "HS 2. Recogida y", "HS 2. Recollida e"}), ({"Lkl_DB_HS_S4", "Btn_visualizar", "DB_HS_S4", "HS 4. Suministro de agua", "HS 4. Subministración de auga"})}
+            For Each seccion As String() In {({"Lkl_DB_HS_S2", "btn_Visualizar", "DB_HS_S2", "HS 2. Recogida y", "HS 2. Recollida e"}), ({"Lkl_DB_HS_S3", "Btn_visualizar", "DB_HS_S3", "HS 3. Calidad del aire", "HS 3. Calidade do aire"}), ({"Lkl_DB_HS_S4", "Btn_visualizar", "DB_HS_S4", "HS 4. Suministro de agua", "HS 4. Subministración de auga"})}
                 principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
                 Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", seccion(0))
                 CType(Programa.Control(f, seccion(1)), Button).PerformClick()
