@@ -367,7 +367,7 @@ Public Class documentostortafenTests
                               "N\'ba colegiado: COAG-2211\par", "Colegio: COAG & <G>\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Delegaci\'f3n: ", "Propietario: Xoan Pena Sar\par"}},
             {"LinkLb_doc_7", {"btn_grabar", "final_direcc_obra", "6", "{\b Certificaci\'f3n final de la direcci\'f3n de la obra (menor)}", "Arquitecto que firma el certificado: Ux\'eda Castro Rei\par",
                               "N\'ba colegiado: COAG-2211 & <1>\par", "Situaci\'f3n: Nova & Sol <2> 3\par", "Municipio: Lugo\par", "Fecha de finalizaci\'f3n de obra: ", "Delegaci\'f3n: Lugo\par", "Propietario: Xoan Pena Sar\par"}},
-            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Promotor\cell", "Situaci\'f3n: Nova & Sol <2> 3, ", "Lugar y fecha: Lugo, a "}}}
+            {"LinkLb_doc_10", {"btn_grabar", "reconocimiento_compatibilidad", "19", "{\b Reconocimiento de compatibilidad}", "Arquitectos\cell", "Ux\'eda Castro Rei\cell", "Situaci\'f3n: Nova & Sol <2> 3, ", "Lugar y fecha: Lugo, a "}}}
         For Each documento As String In {"frm_comunicacion_encargo", "frm_final_direcc_obra_mayor", "frm_final_direcc_obra", "frm_reconocimiento_compatibilidad"}
             Dous_arquitectos(documento)
         Next
@@ -393,6 +393,8 @@ Public Class documentostortafenTests
                 Assert.Contains(texto, documento)
             Next
             Assert.DoesNotContain("\trrh-10", documento)
+            ' The compatibility's headings print only over their lists' agents: it names no promoter.
+            If escrito.Key = "LinkLb_doc_10" Then Assert.DoesNotContain("Promotor\cell", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
         ' The menu's squares show each saved writing once it is opened again
