@@ -410,6 +410,7 @@ Public Class frm_instal_aguacalsan
             ' The handler is attached before items are added, so selecting index 0 below already
             ' sets the row's id_local to the first local.
             AddHandler text_ubicacion.SelectedIndexChanged, AddressOf cambio_local
+            AddHandler text_ubicacion.SelectedIndexChanged, AddressOf cambia_algo
             AddHandler text_ubicacion.Enter, AddressOf ActualizaAparatoActual
             Panel_aparatos.Controls.Add(text_ubicacion)
             ArrayAparatos(n + antes).ubicacion = text_ubicacion
@@ -444,6 +445,7 @@ Public Class frm_instal_aguacalsan
             ArrayAparatos(n + antes).caudal = text_caudal
             text_caudal.Tag = n + antes
             AddHandler text_caudal.Enter, AddressOf ActualizaAparatoActual
+            AddHandler text_caudal.TextChanged, AddressOf cambia_algo
 
             posy = ArrayAparatos(n + antes).aparato.Location.Y + ArrayAparatos(antes + n).aparato.Height + 2
         Next

@@ -565,6 +565,7 @@ Partial Public Class frm_instal_aguaf
             ' This handler is attached before SelectedIndex is set below, so selecting the first
             ' local already fills id_local.
             AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambio_local
+            AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambia_algo
             AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.Enter, AddressOf ActualizaAparatoActual
             Me.Panel_aparatos.Controls.Add(Me.ArrayAparatos(contador + puntuacio).ubicacion)
 
@@ -620,6 +621,7 @@ Partial Public Class frm_instal_aguaf
             Me.ArrayAparatos(contador + puntuacio).caudal = aux_caudal
             Me.ArrayAparatos(contador + puntuacio).caudal.Tag = contador + puntuacio
             AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.Enter, AddressOf ActualizaAparatoActual
+            AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.TextChanged, AddressOf cambia_algo
 
             ' The next row starts 2 pixels below this row's appliance box.
             posicion_y = Me.ArrayAparatos(contador + puntuacio).aparato.Location.Y + Me.ArrayAparatos(puntuacio + contador).aparato.Height + 2

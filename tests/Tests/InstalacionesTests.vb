@@ -61,6 +61,16 @@ Public Class InstalacionesTests
         Next
     End Sub
 
+    ''' <summary>Reopens the window, moves its first appliance to the second room with a flow of 0,15, closes it
+    ''' without saving and reopens it: the first appliance's name, room and flow.</summary>
+    Private Function Aparato_cambiado_ao_pechar(ByVal ligazon As String) As String()
+        Dim lista As Control = Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), "Panel_aparatos")
+        CType(lista.Controls(1), ComboBox).SelectedIndex = 1
+        lista.Controls(2).Text = "0,15"
+        lista = Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), "Panel_aparatos")
+        Return lista.Controls.Cast(Of Control)().Take(3).Select(Function(c) c.Text).ToArray()
+    End Function
+
     <Fact>
     Public Sub A_calefaccion_lista_os_locais_do_programa_de_necesidades_e_garda_as_suas_perdas()
         principal.Novo_proxecto("Obra calefaccion")
@@ -302,6 +312,8 @@ Public Class InstalacionesTests
         Assert.Contains("Lavabo\cell\pard\intbl 0,1\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,2\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
         Assert.Contains("Caudales en aparatos no definidos (l/s): 0,15\par", xerado)
+        ' An appliance's room and flow changed after reopening are kept when the window is closed.
+        Assert.Equal({"Lavabo", "(P 1) Baño", "0,15"}, Aparato_cambiado_ao_pechar("LinkLabel8"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
         Assert.StartsWith("Distancias entre soportes de tubaxes", Programa.Control(f, "WinLabel4").Text)
@@ -345,6 +357,9 @@ Public Class InstalacionesTests
         For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
             Assert.Equal(caixa.Split(":"c)(1), CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
         Next
+        ' So do an appliance's room and flow changed then, when the window is closed.
+        Assert.Equal({"Fregadero", "(P 1) Baño", "0,15"}, Aparato_cambiado_ao_pechar("LinkLabel7"))
+        f = principal.f.m_frm_actual
         ' Switched to Galician with the window open, the pressure group's location speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Equal("Situación do grupo de presión", CType(f.GetType().GetProperty("lbl_cau_ins_marca", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text)
