@@ -23,6 +23,7 @@ Partial Public Class frm_instal_calefaccion_CTE
         ' matter that calefactado is updated afterwards.
         coloca_controles_perdidas()
         array_locales(sender.parent.id).calefactado = sender.checked
+        modificado = True
     End Sub
     Private Sub coloca_controles_perdidas()
         ' Clear only detaches the loss controls. The same instances stay in array_locales and are

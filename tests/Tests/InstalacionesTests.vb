@@ -198,6 +198,10 @@ Public Class InstalacionesTests
         salon_gal.btn_emisor.PerformClick()
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick())
         Assert.Contains("Salon\cell\pard\intbl Panel 600\cell\pard\intbl 2\cell\pard\intbl 1000\cell\row", Documento("instal_calefaccion_CTE", "gal"))
+        ' A room no longer heated stays so when the window is closed without Grabar.
+        CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Assert.False(CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked)
     End Sub
 
     <Fact>
