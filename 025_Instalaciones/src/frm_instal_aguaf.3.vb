@@ -201,9 +201,7 @@ Partial Public Class frm_instal_aguaf
             Next
 
 
-            ' Reads exactly nine fixed text boxes, so tex_box_estaticos must hold at least nine
-            ' entries or this throws.
-            For contador_3 = 0 To 8
+            For contador_3 = 0 To Me.tex_box_estaticos.Length - 1
 
                 nombre_campo = Me.tex_box_estaticos(contador_3).nombre
 

@@ -355,6 +355,10 @@ Public Class InstalacionesTests
         Assert.Contains("Suma de caudales de la vivienda (l/s): 0,3\par", xerado)
         Assert.Contains("Caudal de la red: Es insuficiente para abastecer al edificio\par", xerado)
         Assert.Contains("Presi\'f3n de la red: Es insuficiente; se proyecta un grupo de presi\'f3n\par", xerado)
+        ' The pressure group's make, model and location, each after its label.
+        Assert.Contains("Marca del grupo de presi\'f3n: Grundfos\par", xerado)
+        Assert.Contains("Modelo del grupo de presi\'f3n: MQ 3-35\par", xerado)
+        Assert.Contains("Situaci\'f3n del grupo de presi\'f3n: Soto\par", xerado)
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
         Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
