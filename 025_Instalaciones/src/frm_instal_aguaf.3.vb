@@ -201,9 +201,7 @@ Partial Public Class frm_instal_aguaf
             Next
 
 
-            ' Reads exactly nine fixed text boxes, so tex_box_estaticos must hold at least nine
-            ' entries or this throws.
-            For contador_3 = 0 To 8
+            For contador_3 = 0 To Me.tex_box_estaticos.Length - 1
 
                 nombre_campo = Me.tex_box_estaticos(contador_3).nombre
 
@@ -565,6 +563,7 @@ Partial Public Class frm_instal_aguaf
             ' This handler is attached before SelectedIndex is set below, so selecting the first
             ' local already fills id_local.
             AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambio_local
+            AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambia_algo
             AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.Enter, AddressOf ActualizaAparatoActual
             Me.Panel_aparatos.Controls.Add(Me.ArrayAparatos(contador + puntuacio).ubicacion)
 
@@ -620,6 +619,7 @@ Partial Public Class frm_instal_aguaf
             Me.ArrayAparatos(contador + puntuacio).caudal = aux_caudal
             Me.ArrayAparatos(contador + puntuacio).caudal.Tag = contador + puntuacio
             AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.Enter, AddressOf ActualizaAparatoActual
+            AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.TextChanged, AddressOf cambia_algo
 
             ' The next row starts 2 pixels below this row's appliance box.
             posicion_y = Me.ArrayAparatos(contador + puntuacio).aparato.Location.Y + Me.ArrayAparatos(puntuacio + contador).aparato.Height + 2
