@@ -58,6 +58,10 @@ Public Class ProyectoejecucionTests
         Assert.Matches("(?s)envolvente.*Fachada de granito.*compartimentaci.*Tabique de ladrillo", memoria)
         ' The title names the whole chapter, not just its first heading.
         Assert.Contains("\b Sistema envolvente y de compartimentaci\'F3n", memoria)
+        ' The envelope's text left empty: neither its heading nor an empty line for it.
+        Texto(f).Text = ""
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        Assert.DoesNotMatch("\\par\s*\\par\s*Sistema de compartimentaci", Documento("Proy_Ejecucion_envolvinte_compartimentacion"))
     End Sub
 
     <Fact>
