@@ -323,7 +323,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
         Inicio_almacens()
 
-        Iniciar_Ficheiro_RTF()
         Comprobar_lbl_siguiente_y_anterior()
 
         ' This must stay after every load step, so that a freshly opened form does not count as

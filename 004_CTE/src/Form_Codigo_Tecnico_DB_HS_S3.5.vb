@@ -465,8 +465,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         aTextcontrols(0) = TextControl_011
         funciones.funciones.Cargar_TextControis(aTextcontrols, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
         Sub_Quavirix_P01_01_Si()
-        If String.IsNullOrEmpty(fichero) Then fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
-        If String.IsNullOrEmpty(directorio) Then directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
         Comprobar_lbl_siguiente_y_anterior()
         modificado = False
     End Sub
