@@ -348,6 +348,7 @@ Partial Public Class Form_instal_calefaccion_CT79
 
         coloca_controles_perdidas()
         array_locales(sender.parent.id).calefactado = sender.checked
+        modificado = True
 
 
     End Sub

@@ -166,6 +166,10 @@ Public Class ProyectoejecucionTests
             Next
         End Using
         Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
+        ' A room no longer heated stays so when the window is closed without Grabar.
+        CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Assert.False(CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
