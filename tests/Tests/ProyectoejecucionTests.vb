@@ -191,6 +191,9 @@ Public Class ProyectoejecucionTests
     Public Sub O_prego_de_condicions_engade_un_elemento_co_seu_texto_e_o_documento_o_ten()
         principal.Novo_proxecto("Obra prego de condicions")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        ' With neither way chosen no document is written, and no viewer opens on a missing file.
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Arbore(f).SelectedNode = Arbore(f).Nodes(0)
         Dim texto_elemento As String = Nothing
