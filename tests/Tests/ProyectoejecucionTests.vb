@@ -166,6 +166,10 @@ Public Class ProyectoejecucionTests
             Next
         End Using
         Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
+        ' A room no longer heated stays so when the window is closed without Grabar.
+        CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Assert.False(CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked)
     End Sub
 
     Private Shared Function Arbore(ByVal f As Form) As controles.TriStateTreeView
@@ -187,6 +191,9 @@ Public Class ProyectoejecucionTests
     Public Sub O_prego_de_condicions_engade_un_elemento_co_seu_texto_e_o_documento_o_ten()
         principal.Novo_proxecto("Obra prego de condicions")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        ' With neither way chosen no document is written, and no viewer opens on a missing file.
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Arbore(f).SelectedNode = Arbore(f).Nodes(0)
         Dim texto_elemento As String = Nothing
