@@ -206,6 +206,8 @@ Partial Public Class frm_instal_aguaf
                 nombre_campo = Me.tex_box_estaticos(contador_3).nombre
 
                 texto_campo = Me.tex_box_estaticos(contador_3).textbox.Text
+                ' A box its answer hides (the handlers disable it too) prints nothing; its text stays saved.
+                If Not Me.tex_box_estaticos(contador_3).textbox.Enabled Then texto_campo = ""
 
                 str_xml = str_xml & "<" & nombre_campo & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(texto_campo) & "</" & nombre_campo & ">"
 

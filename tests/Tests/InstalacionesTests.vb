@@ -337,8 +337,8 @@ Public Class InstalacionesTests
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
         Programa.Control(f, "TextBoxCaudal_aparato").Text = "< 0,15"
-        ' The pressure group's make and model (same table) and its location.
-        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto"}
+        ' The pressure group's make and model (same table), its location and the 'Otros' text.
+        For Each caixa As String In {"txt_pre_marca:Grundfos", "txt_pre_modelo:MQ 3-35", "txt_cau_ins_stuacion:Soto", "txt_red_otro:Bomba"}
             CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text = caixa.Split(":"c)(1)
         Next
         ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
@@ -359,6 +359,13 @@ Public Class InstalacionesTests
         Assert.Contains("Marca del grupo de presi\'f3n: Grundfos\par", xerado)
         Assert.Contains("Modelo del grupo de presi\'f3n: MQ 3-35\par", xerado)
         Assert.Contains("Situaci\'f3n del grupo de presi\'f3n: Soto\par", xerado)
+        Assert.DoesNotContain("Otros:", xerado)
+        ' Answered sufficient, the boxes it hides print nothing (before: 'Marca del grupo de presión: Grundfos' under it).
+        CType(f.GetType().GetProperty("quavirix_pre_suf", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        xerado = Documento("instal_aguaf")
+        Assert.Contains("Presi\'f3n de la red: Es suficiente", xerado)
+        Assert.DoesNotContain("grupo de presi\'f3n:", xerado)
         ' Each typed value of the supply network comes back on reopening.
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel7")
         Assert.Equal("Augas de Lugo & Cía", Programa.Control(f, "TextBoxEntidad").Text)
