@@ -228,6 +228,8 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
             campo_actual = Microsoft.VisualBasic.Strings.Replace(array_textbox(i).descripcion + array_textbox(i).capitulo + "urb", " ", "_")
             datos = datos + "<" + campo_actual + ">" + array_textbox(i).textbox.Text.ToString + "</" + campo_actual + ">" + vbCr
         Next
+        'GESTIÓN DE RESIDUOS del proyecto básico, si el fichero leído la tenía
+        datos = datos + residuos
 
         'trasladables de 61 a 62
         For i = 61 To 62
@@ -255,9 +257,11 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
 
         ' Values are read back by column position, so element order in grabar_xml_campos must
         ' follow array order. If the file is missing, Tables(0) throws and every box is cleared.
-        ' The basic project's window saves one more box (residues, column 61) before the last two.
+        ' The basic project's window saves one more box (residues, column 61) before the last two;
+        ' it is kept for grabar_xml_campos to write back.
         For i = 0 To 62
             Try
+                If i = 61 And myDataSet.Tables(0).Columns.Count = 67 Then residuos = "<" + myDataSet.Tables(0).Columns(61).ColumnName + ">" + myDataSet.Tables(0).Rows(0)(61).ToString + "</" + myDataSet.Tables(0).Columns(61).ColumnName + ">" + vbCr
                 Me.array_textbox(i).textbox.Text = myDataSet.Tables(0).Rows(0)(If(i > 60 And myDataSet.Tables(0).Columns.Count = 67, i + 1, i)).ToString
             Catch ex As Exception
                 array_textbox(i).textbox.Text = ""

@@ -25,6 +25,8 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
 
     ' Array de textbox
     Dim array_textbox(62) As ctrls
+    ' The basic project's residues element (its column 61), kept from the file read to be saved back in its place.
+    Dim residuos As String = ""
 
 
     ' Ruta del fichero si se pulsa el botón de impresión

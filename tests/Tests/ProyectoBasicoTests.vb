@@ -362,12 +362,19 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
         Assert.Equal({"Control de calidad y seguridad y salud", "Presupuesto mediante importes"}, redebuxados.Distinct().OrderBy(Function(t) t).ToArray())
         ' The execution project's budget (no residues box) shows the quality-control and safety amounts saved here in their own boxes.
+        CType(Caixa(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
         Caixa(f, "tb63").Text = "2000"
+        Dim pem As String = Caixa(f, "lb_pem").Text
         f.Close()
         Programa.Clic(Caixa(principal.f, "lb_proyecto_ejecucion"))
         Programa.Clic(Caixa(principal.f.m_frmmenu_actual, "Lkl_presupuesto"))
         ' (Before: the residues' 1000 stood as quality control, and the 2000 was lost.)
         Assert.Equal({"", "2000"}, {Caixa(principal.f.m_frm_actual, "tb62").Text, Caixa(principal.f.m_frm_actual, "tb63").Text})
+        ' Grabar there keeps the basic project's residues in the file both windows save: reopened (amounts mode, chosen above), its box and PEM are as saved.
+        Premer(principal.f.m_frm_actual, "btn_grabar_datos")
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
+        ' (Before: the residues box empty, and the PEM short of its 1000.)
+        Assert.Equal({"1000", pem}, {Caixa(f, "tb61_bis").Text, Caixa(f, "lb_pem").Text})
     End Sub
 
     <Fact>
