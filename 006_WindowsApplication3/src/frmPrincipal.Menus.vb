@@ -320,7 +320,8 @@ Partial Public Class frmPrincipal
     ''' Puts a chapter window beside the side menu as the current one, in this window's language.
     ''' </summary>
     Private Sub poner_subformulario(ByVal formulario As formulario_resx.form_resx, ByVal nombre As String, ByVal mostrar As Boolean)
-        cierra_form_actual()
+        ' A kept window (DB-SI, DB-HE, DB-SU, ...) whose link is clicked again while it is open is not closed, only shown again.
+        If formulario IsNot m_frm_actual Then cierra_form_actual()
         formulario.add_dir_idiomas(dir_idiomas)
         formulario.cargar_idioma(idioma())
         formulario.MdiParent = Me

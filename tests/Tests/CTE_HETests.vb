@@ -264,6 +264,12 @@ Public Class CTE_HETests
     Public Sub Nunha_vivenda_o_HE3_sen_texto_non_leva_titulo()
         principal.Novo_proxecto("Vivenda HE")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        ' Its link, or another HE section's, clicked with it open shows that same window.
+        For Each ligazon As String In {"Lkl_DB_HE", "Lkl_DB_HE_S3"}
+            Premer(principal.f.m_frmmenu_actual, ligazon)
+            Assert.Same(f, principal.f.m_frm_actual)
+            Assert.True(f.Visible)
+        Next
         ' A single-family house: HE3 answered No, justified only by typed text, none here.
         Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
