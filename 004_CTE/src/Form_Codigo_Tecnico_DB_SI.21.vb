@@ -355,6 +355,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Ctrl_dotacions_Evento_modificaronse_os_recintos_ou_os_locis(ByVal c As Control_dotacions) Handles Ctrl_dotacions.Evento_modificaronse_os_recintos_ou_os_locis
         Modificado = True
     End Sub
+
+    Private Sub Ctrl_sectores_Evento_houbo_cambios(ByVal c As Control_sectores) Handles Ctrl_sectores.Evento_houbo_cambios
+        Modificado = True
+    End Sub
 #End Region
 
 #Region "Dotacions"

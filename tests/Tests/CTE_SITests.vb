@@ -341,10 +341,12 @@ Public Class CTE_SITests
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
         CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
-        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "613")
+        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "600")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Cociña", "Txt_recinto_superficie", "27")
         Gardar(f)
+        ' The sector's surface typed after saving is kept by the window's close
+        Programa.Control(f, "Ctrl_sectores").Controls.Find("Txt_02", True).Last().Text = "613"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         CType(Programa.Control(f, "Quavirix_P28_02_tempo_equivalente"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Cal_P29").Visible And Programa.Control(f, "Txt_P28_10_Tem_Equ_Exp_lume_proxecto").Visible)
