@@ -310,6 +310,7 @@ Partial Public Class Control_dotacions
         _elementos(d.Posicion).dSuperficie = d.Dotacion.dSuperficie
 
         Cargar_os_datos_dun_elemento(Me._elementos(d.Posicion), d.Posicion)
+        RaiseEvent Evento_modificouse_o_control(Me)
     End Sub
 
     ''' <summary>

@@ -352,7 +352,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Modificado = True
     End Sub
 
-    Private Sub Ctrl_dotacions_Evento_modificaronse_os_recintos_ou_os_locis(ByVal c As Control_dotacions) Handles Ctrl_dotacions.Evento_modificaronse_os_recintos_ou_os_locis
+    Private Sub Ctrl_dotacions_Evento_modificaronse_os_recintos_ou_os_locis(ByVal c As Control_dotacions) Handles Ctrl_dotacions.Evento_modificaronse_os_recintos_ou_os_locis, Ctrl_dotacions.Evento_modificouse_o_control, Ctrl_dotacions.Evento_eliminouse_elemento
         Modificado = True
     End Sub
 

@@ -77,6 +77,8 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Puerta del patio")
         CType(Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Ckb_abre_no_sentido"), CheckBox).Checked = True
         Gardar(f)
+        ' The installation's surface typed after saving is kept by the window's close
+        Programa.Control(Programa.Control(f, "Ctrl_dotacions").Controls.Find("Txt_nombre", True).First(Function(c) c.Text = "Garaxe & trasteiros").Parent, "Txt_superficie").Text = "45"
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
@@ -109,7 +111,7 @@ Public Class CTE_SITests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell", "Superficie (m\'b2): 45,0\par"}
             Assert.Contains(texto, documento)
         Next
         ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
