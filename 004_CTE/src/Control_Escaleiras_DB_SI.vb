@@ -176,6 +176,7 @@ Public Class Control_escaleiras_DB_SI
         ' rows.
         _escaleiras.Escaleiras(c_d_e.Posicion) = c_d_e.Escaleira
         If (Not _cargando_datos) Then
+            Modificado = True
             RaiseEvent Evento_houbo_trocos_nunha_escaleira(Me, c_d_e.Escaleira)
         End If
     End Sub

@@ -448,14 +448,18 @@ Public Class CTE_SITests
         ' No doors: the doors' section says so.
         Assert.Contains("No existen puertas situadas en recorridos de evacuaci\'f3n.", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' The stair renamed after saving is kept by the window's close
+        Programa.Control(f, "Ctrl_escaleiras").Controls.Find("Txt_Nome_escaleira", True).Last().Text = "Escaleira C"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         ' In Galician the rooms' use, size caption, classification and answer are Galician, in the window (the last room) and in the document
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.Equal({"Lavandarías, vestiarios de persoal, camerinos", "Superficie construída", "Especial importante", "Si"},
                      {"ccf_01", "Lkl_02", "Txt_03", "ccf_05"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_locais"), n).Text).ToArray())
         Gardar(f)
-        Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par",
-                        Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf"))
+        Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par", documento)
+        Assert.Contains("Escaleira C\cell", documento)
     End Sub
 
     <Fact>
