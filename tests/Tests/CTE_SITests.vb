@@ -77,6 +77,8 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Puerta del patio")
         CType(Programa.Control(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Ckb_abre_no_sentido"), CheckBox).Checked = True
         Gardar(f)
+        ' The installation's surface typed after saving is kept by the window's close
+        Programa.Control(Programa.Control(f, "Ctrl_dotacions").Controls.Find("Txt_nombre", True).First(Function(c) c.Text = "Garaxe & trasteiros").Parent, "Txt_superficie").Text = "45"
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
@@ -109,7 +111,7 @@ Public Class CTE_SITests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell", "Superficie (m\'b2): 45,0\par"}
             Assert.Contains(texto, documento)
         Next
         ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
@@ -341,10 +343,12 @@ Public Class CTE_SITests
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
         CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
-        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "613")
+        Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "600")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Cociña", "Txt_recinto_superficie", "27")
         Gardar(f)
+        ' The sector's surface typed after saving is kept by the window's close
+        Programa.Control(f, "Ctrl_sectores").Controls.Find("Txt_02", True).Last().Text = "613"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         CType(Programa.Control(f, "Quavirix_P28_02_tempo_equivalente"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Cal_P29").Visible And Programa.Control(f, "Txt_P28_10_Tem_Equ_Exp_lume_proxecto").Visible)
@@ -444,14 +448,18 @@ Public Class CTE_SITests
         ' No doors: the doors' section says so.
         Assert.Contains("No existen puertas situadas en recorridos de evacuaci\'f3n.", documento)
         Assert.DoesNotMatch("[a-z]\.?[A-Z][a-z]|\\par(?!d[^a-zA-Z])[a-zA-Z]", documento)
+        ' The stair renamed after saving is kept by the window's close
+        Programa.Control(f, "Ctrl_escaleiras").Controls.Find("Txt_Nome_escaleira", True).Last().Text = "Escaleira C"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         ' In Galician the rooms' use, size caption, classification and answer are Galician, in the window (the last room) and in the document
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.Equal({"Lavandarías, vestiarios de persoal, camerinos", "Superficie construída", "Especial importante", "Si"},
                      {"ccf_01", "Lkl_02", "Txt_03", "ccf_05"}.Select(Function(n) Programa.Control(Programa.Control(f, "Ctrl_locais"), n).Text).ToArray())
         Gardar(f)
-        Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par",
-                        Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf")))
+        documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_gal_gen.rtf"))
+        Assert.Contains("Uso: Comercial. En recintos non situados por debaixo da planta de sa\'edda do edificio con instalaci\'f3n autom\'e1tica de extinci\'f3n\par Tama\'f1o do local: 425 < Qs = 850 MJ/m\'b2 y S < 2000 m\'b2\par Clasificaci\'f3n: Risco normal\par Cumpre as condici\'f3ns: Si\par", documento)
+        Assert.Contains("Escaleira C\cell", documento)
     End Sub
 
     <Fact>
