@@ -575,6 +575,8 @@ Partial Public Class ficha_oficio_direccion
                 asigna_eventos(coleccion_controles(i).Controls)
             ElseIf tipo = "system.windows.forms.radiobutton" Then
 
+            ElseIf tipo = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf Me.evento_ckmodificado
             ElseIf tipo = "system.windows.forms.checkedlistbox" Then
                 cb_ckeks = CType(coleccion_controles(i), CheckedListBox)
                 AddHandler cb_ckeks.SelectedValueChanged, AddressOf Me.ck_ListBox_modificado

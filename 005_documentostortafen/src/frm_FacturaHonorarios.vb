@@ -712,6 +712,8 @@ Public Class frm_FacturaHonorarios
                 AddHandler tb.TextChanged, AddressOf evento_tbmodificado
             ElseIf str = "system.windows.forms.panel" Then
                 asigna_eventos(coleccion_controles(i).Controls)
+            ElseIf str = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf str = "system.windows.forms.checkedlistbox" Then
                 lbx = CType(coleccion_controles(i), CheckedListBox)
                 AddHandler lbx.SelectedValueChanged, AddressOf ck_ListBox_modificado

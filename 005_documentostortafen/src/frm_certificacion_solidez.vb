@@ -297,6 +297,8 @@ Partial Public Class frm_certificacion_solidez
                 AddHandler v_tb.TextChanged, AddressOf evento_tbmodificado
             ElseIf nombre_control = "system.windows.forms.panel" Then
                 asigna_eventos(coleccion_controles.Item(i).Controls)
+            ElseIf nombre_control = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf nombre_control = "system.windows.forms.checkedlistbox" Then
                 v_ListBox = coleccion_controles.Item(i)
                 AddHandler v_ListBox.SelectedValueChanged, AddressOf ck_ListBox_modificado

@@ -416,6 +416,8 @@ Public Class frm_comunicacion_encargo
                 ' Only Panel containers are descended into. Controls inside other containers, such
                 ' as GroupBox1 and the Panel_vivienda_PO it holds, get no handler here.
                 asigna_eventos(coleccion_controles.Item(i).Controls)
+            ElseIf tipo_control = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf tipo_control = "system.windows.forms.checkedlistbox" Then
                 Dim c As System.Windows.Forms.CheckedListBox
 

@@ -127,6 +127,8 @@ Public Class frm_final_direcc_obra
                     AddHandler tb.TextChanged, AddressOf Me.evento_tbmodificado
                 Case "system.windows.forms.panel"
                     asigna_eventos(coleccion_controles.Item(i).Controls)
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf Me.evento_ckmodificado
                 Case "system.windows.forms.checkedlistbox"
                     Dim ck As CheckedListBox = coleccion_controles(i)
                     AddHandler ck.SelectedValueChanged, AddressOf Me.ck_ListBox_modificado

@@ -134,9 +134,9 @@ Public Class frm_final_direcc_obra_mayor
 
         paneles(0).Visible = True
         paneles(1).Visible = False
-        ' Only exact CheckBox and TextBox types get change handlers, and only Panel children are
-        ' walked. Date pickers, the delegation combo and the agent lists set modificado through
-        ' their own handlers, or not at all.
+        ' Only exact CheckBox, TextBox and DateTimePicker types get change handlers, and only Panel
+        ' children are walked. The delegation combo and the agent lists set modificado through
+        ' their own handlers.
         asigna_eventos(Me.Controls)
         ' This is hooked after cargar_otros, so putting the saved delegation into the combo does
         ' not count as a change.
@@ -183,6 +183,8 @@ Public Class frm_final_direcc_obra_mayor
                 AddHandler t.TextChanged, AddressOf evento_tbmodificado
             ElseIf clase = "system.windows.forms.panel" Then
                 asigna_eventos(coleccion_controles(i).Controls)
+            ElseIf clase = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf clase = "system.windows.forms.radiobutton" Then
 
             End If

@@ -266,6 +266,8 @@ Public Class frm_reconocimiento_compatibilidad
             ' skipped.
             If tipo = "system.windows.forms.panel" Then
                 asigna_eventos(coleccion_controles.Item(i).Controls)
+            ElseIf tipo = "system.windows.forms.datetimepicker" Then
+                AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf ck_ListBox_modificado
             ElseIf tipo = "system.windows.forms.checkedlistbox" Then
                 control = CType(coleccion_controles.Item(i), System.Windows.Forms.CheckedListBox)
                 AddHandler control.SelectedValueChanged, AddressOf ck_ListBox_modificado

@@ -165,6 +165,8 @@ Partial Public Class frm_solicitud_visado
                     asigna_eventos(coleccion_controles(i).Controls)
                 Case "system.windows.forms.radiobutton"
 
+                Case "system.windows.forms.datetimepicker"
+                    AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
                 Case "system.windows.forms.checkedlistbox"
                     ted_ck_lb = coleccion_controles(i)
                     AddHandler ted_ck_lb.SelectedValueChanged, AddressOf ck_ListBox_modificado

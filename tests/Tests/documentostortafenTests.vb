@@ -247,6 +247,12 @@ Public Class documentostortafenTests
         ' And its architects' notice is Galician.
         Premer(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_5"), "btn_grabar")
         Assert.Contains("Ux\'eda Castro Rei e Brais Lema Souto \par Arquitectos Superiores colexiados n\'ba COAG-2211 e COAG-3080 po\'f1en en co\'f1ecemento de V.I. que queda ao seu cargo", Xerado("ficha_oficio_direccion", "gal"))
+        ' A date changed alone, with nothing else, is saved on closing, in each writing that has one.
+        For Each fecha As String() In {New String() {"LinkLb_doc_5", "DateTimePicker1"}, New String() {"LinkLb_doc_10", "DateTimePicker1"}, New String() {"LinkLb_doc_1", "DateTimePicker1"}, New String() {"LinkLb_doc_2", "DateTimePicker1"}, New String() {"LinkLb_doc_4", "DateTimePicker"},
+                                          New String() {"LinkLb_doc_6", "DateTimePicker2"}, New String() {"LinkLb_doc_7", "DateTimePicker2"}, New String() {"LinkLb_doc_9", "DateTimePicker1"}, New String() {"LinkLb_doc_11", "DateTimePicker1"}}
+            CType(Programa.Control(principal.Volver_abrir("lb_documentacion", fecha(0)), fecha(1)), DateTimePicker).Value = New Date(2023, 9, 12)
+            Assert.Equal(fecha(0) & " 12/09/2023", fecha(0) & " " & CType(Programa.Control(principal.Volver_abrir("lb_documentacion", fecha(0)), fecha(1)), DateTimePicker).Value.ToShortDateString)
+        Next
     End Sub
 
     <Fact>
