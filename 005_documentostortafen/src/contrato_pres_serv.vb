@@ -470,6 +470,7 @@ Public Class contrato_pres_serv
 
                 asigna_eventos(coleccion_controles(i).Controls)
             ElseIf cad_tipo = "system.windows.forms.radiobutton" Then
+                AddHandler CType(coleccion_controles(i), RadioButton).CheckedChanged, AddressOf evento_ckmodificado
             ElseIf cad_tipo = "system.windows.forms.datetimepicker" Then
                 AddHandler CType(coleccion_controles(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado
             ElseIf cad_tipo = "system.windows.forms.checkedlistbox" Then

@@ -76,6 +76,10 @@ Public Class documentostortafenTests
                                      "Honorarios: 3000 euros\par", "Forma de pago: Dous prazos\par", "Otras condiciones particulares: Prazo & multa <10%>\par", "Fases: Proyecto b\'e1sico\par", "Clase de trabajo: Vivenda unifamiliar\par"}
             Assert.Contains(texto, documento)
         Next
+        ' Where the client collects the work, chosen alone, is saved on closing and printed.
+        CType(Programa.Control(f, "r_cli_ret_tra_est_arq"), RadioButton).Checked = True
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "r_cli_ret_tra_est_arq"), RadioButton).Checked)
+        Assert.Contains("profesional: en las oficinas colegiales , en el estudio del arquitecto X\par", Xerado("contrato_pres_serv"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
