@@ -656,7 +656,7 @@ Public Class Frm_doc_loe2
         linea_xml = linea_xml & f.xml_radio(rb_seguro_constructor1.Checked, "garantia_constructor1")
         linea_xml = linea_xml & f.xml_radio(rb_seguro_constructor2.Checked, "garantia_constructor2")
 
-        linea_xml = linea_xml & "<plazo>" & funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text) & "</plazo>"
+        linea_xml = linea_xml & "<plazo>" & If(rb_promotor_declara2.Checked, funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text), "") & "</plazo>"
 
         ' The accent conversion runs over the whole string, tags included. It must stay after the
         ' last value is appended, or later values would go unconverted.
@@ -714,7 +714,7 @@ Public Class Frm_doc_loe2
 
     ''' <summary>
     ''' The deadline box is shown only while the second declaration is chosen. tb_plazo is saved
-    ''' whatever its visibility.
+    ''' whatever its visibility, and printed only under that declaration.
     ''' </summary>
     Private Sub rb_promotor_declara2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_promotor_declara2.CheckedChanged
         If sender.checked Then

@@ -743,7 +743,7 @@ Partial Public Class Frm_doc_loe4
         xml += fs.xml_radio(rb_seguro_constructor1.Checked, "garantia_constructor1")
         xml += fs.xml_radio(rb_seguro_constructor2.Checked, "garantia_constructor2")
 
-        xml += "<plazo>" + funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text) + "</plazo>"
+        xml += "<plazo>" + If(rb_promotor_declara2.Checked, funciones.clase_xml.pasar_texto_a_texto_xml(tb_plazo.Text), "") + "</plazo>"
 
         '**************************************************************************************
         'CREACION DEL ARCHIVO XML

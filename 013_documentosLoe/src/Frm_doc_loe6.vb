@@ -454,7 +454,7 @@ Partial Public Class Frm_doc_loe6
         'plazo
         texto = texto & "<plazo>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.tb_plazo.Text) & "</plazo>"
         'justiciacion rechazo
-        texto = texto & "<justificacion_rechazo>" & Replace(funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_justif_rechazo.Text), Chr(13), " \par ") & "</justificacion_rechazo>"
+        texto = texto & "<justificacion_rechazo>" & If(Me.rb_motivo2.Checked, Replace(funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_justif_rechazo.Text), Chr(13), " \par "), "") & "</justificacion_rechazo>"
         ' motivos
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo2.Checked, "obra_no_condiciones")
         texto = texto & objeto_funciones.xml_radio(Me.rb_motivo1.Checked, "obra_no_terminada")
@@ -601,7 +601,7 @@ Partial Public Class Frm_doc_loe6
 
     ''' <summary>
     ''' The justification panel is shown only for the contract-conditions reason. tb_justif_rechazo
-    ''' is saved and exported whichever reason is chosen.
+    ''' is saved whichever reason is chosen, and printed only under that reason.
     ''' </summary>
     Private Sub rb_motivo2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_motivo2.CheckedChanged
         If Me.rb_motivo2.Checked Then

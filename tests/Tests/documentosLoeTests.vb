@@ -73,6 +73,21 @@ Public Class documentosLoeTests
         CType(Programa.Control(rexeitada, "btn_grabar"), Button).PerformClick()
         Assert.Contains("Licencia de obras: L-6 & <B>", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
         Assert.Matches("expuesta: Falta a cuberta \\par\s*Falta a fachada\\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
+        ' Under the first reason, whose box is hidden, the justification typed before is not printed.
+        CType(Programa.Control(rexeitada, "rb_motivo1"), RadioButton).Checked = True
+        CType(Programa.Control(rexeitada, "btn_grabar"), Button).PerformClick()
+        Assert.DoesNotContain("Falta a cuberta", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe6_esp_gen.rtf")))
+        ' Nor, in acts 2 and 4, the deadline typed under the second declaration once the first is chosen.
+        For Each acta As String In {"LinkLabel10", "LinkLabel8"}
+            Dim f As Form = principal.Volver_abrir("lb_documentacion", acta)
+            CType(Programa.Control(f, "rb_promotor_declara2"), RadioButton).Checked = True
+            Programa.Control(f, "tb_plazo").Text = "3 meses"
+            CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+            Assert.Contains("en el plazo de: 3 meses\par", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & actas(acta) & "_esp_gen.rtf")))
+            CType(Programa.Control(f, "rb_promotor_declara1"), RadioButton).Checked = True
+            CType(Programa.Control(f, "btn_grabar"), Button).PerformClick()
+            Assert.DoesNotContain("3 meses", Programa.Documento(IO.Path.Combine(principal.ruta, "00 Documentos", "Documentos LOE", "doc_loe" & actas(acta) & "_esp_gen.rtf")))
+        Next
         ' The work's description and address holding "&" or "<" reach each act's document.
         BD_temporal.Executar(p, "UPDATE Datos_Proyecto SET descripcion = 'Vivenda & garaxe <B>', direccion = 'Nova & Sol <2>'")
         For Each acta As KeyValuePair(Of String, Integer) In actas
