@@ -448,6 +448,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         Me.plantas(num_planta).tb_cons = tb_tot_cons
         ' Leaving a total box validates every level, not just its own.
         AddHandler tb_tot_cons.Leave, AddressOf construida_leave
+        AddHandler tb_tot_cons.TextChanged, AddressOf construida_TextChanged
         panel.Controls.Add(tb_tot_cons)
 
 
@@ -471,6 +472,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
 
             .Text = ""
             AddHandler .Leave, AddressOf computable_leave
+            AddHandler .TextChanged, AddressOf manejador_modificado
         End With
         Me.plantas(num_planta).tb_comp = tb_tot_comp
         panel.Controls.Add(tb_tot_comp)

@@ -66,6 +66,15 @@ Public Class ProyectoBasicoTests
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
         Assert.Equal("46", Caixa(f, "lb_sup_util").Text)
         Assert.Equal("30", Caixa(f, "lb_sup_construida").Text)
+        ' The first floor's built and computable totals typed and left, and the window closed without Grabar: closing saves them.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
+        Dim totais As Control() = Caixa(f, "Panel_1").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).ToArray()
+        For n As Integer = 0 To 1
+            totais(n).Text = (40 - 20 * n).ToString
+            GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(totais(n), {EventArgs.Empty})
+        Next
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
+        Assert.Equal({"40", "20"}, Caixa(f, "Panel_1").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).Select(Function(c) c.Text))
         ' Counts typed in the window: a basement and a third floor get their level panels, and their rooms are saved.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Caixa(f, "Txt_num_sotos").Text = "1"
