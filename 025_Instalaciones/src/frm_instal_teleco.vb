@@ -614,8 +614,8 @@ Public Class frm_instal_teleco
     Private Sub eventos_paneles(ByVal panel As Control)
         For Each c As Control In panel.Controls
             Dim tipo As String
-            ' Matching is by exact type name. Derived controls such as controles.TextBox_Int get
-            ' no handler unless their own name is listed.
+            ' Matching is by exact type name. Derived controls get no handler unless their own
+            ' name is listed, as controles.TextBox_Int (the dwellings box) is.
             tipo = (LCase(c.GetType.ToString))
             Select Case tipo
                 Case "system.windows.forms.groupbox"
@@ -625,7 +625,7 @@ Public Class frm_instal_teleco
                 Case "controles.groupb"
                     eventos_paneles(c)
 
-                Case "system.windows.forms.textbox"
+                Case "system.windows.forms.textbox", "controles.textbox_int"
                     AddHandler c.TextChanged, AddressOf cambia_algo
                 Case "system.windows.forms.radiobutton", "controles.control_radio_flat"
                     Dim c2 As RadioButton

@@ -276,6 +276,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Dimensiones de la arqueta de entrada (mm): 400x400x600\par", Documento("instal_teleco"))
         Assert.Contains("N\'famero de conductos de la canalizaci\'f3n externa: 3\par", Documento("instal_teleco"))
+        ' A count typed after Grabar is kept when the window is closed.
+        Programa.Control(f, "Tb_num_viviendas").Text = "12"
+        Perder_o_foco(Programa.Control(f, "Tb_num_viviendas"))
+        Assert.Equal("12", Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12"), "Tb_num_viviendas").Text)
         ' In Galician the window speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
