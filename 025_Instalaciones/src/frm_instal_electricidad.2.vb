@@ -434,9 +434,9 @@ Partial Public Class frm_instal_electricidad
         If rs.Count > 0 Then
             valor_s = CStr(OData_set.Tables(0).Rows(0).Item("valor"))
         End If
-        ' With no value row, valor_s is Nothing, which concatenates as empty and gives
-        ' <nombre></nombre>. The value goes into the element escaped.
-        XML = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor_s) & "</" & nombre & ">"
+        ' The box's text as it stands (unsaved on Visualizar), as the panels and conductors print
+        ' theirs. The value goes into the element escaped.
+        XML = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"
         xml_valores = XML
     End Function
 

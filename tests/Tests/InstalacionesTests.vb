@@ -239,6 +239,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
         Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
+        ' A power typed and not yet saved prints on Visualizar, as the conductors do.
+        Programa.Control(f, "Tb_potencia_total").Text = "11,5 kW"
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Potencia activa total del edificio: 11,5 kW\par", Documento("instal_electricidad"))
         ' A conductor's type with "&" and "<": no message, and it prints as typed.
         CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
