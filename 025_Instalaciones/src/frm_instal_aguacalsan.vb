@@ -675,9 +675,8 @@ Public Class frm_instal_aguacalsan
         Return xml
     End Function
     ''' <summary>
-    ''' Looks the key up without a language filter, unlike obtener_valor. The element content is the
-    ''' stored value, not valor, so the value must be saved first; with no stored row the element is
-    ''' empty.
+    ''' Looks the key up without a language filter, unlike obtener_valor. The element content is
+    ''' valor, the box's text as it stands (unsaved on Visualizar), as the appliances print theirs.
     ''' </summary>
     Private Function xml_valores(ByVal nombre As String, ByVal valor As String, ByVal tabla As String) As String
         acceso_bd.conexion = oConn_Cat
@@ -695,7 +694,7 @@ Public Class frm_instal_aguacalsan
         If ds.Tables(0).Rows.Count > 0 Then
             valor_dev = ds.Tables(0).Rows(0)("valor")
         End If
-        Dim elemento_xml As String = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor_dev) & "</" & nombre & ">"
+        Dim elemento_xml As String = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"
         Return elemento_xml
     End Function
 

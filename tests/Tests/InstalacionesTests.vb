@@ -324,6 +324,10 @@ Public Class InstalacionesTests
         Assert.Contains("Lavabo\cell\pard\intbl 0,1\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,2\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
         Assert.Contains("Caudales en aparatos no definidos (l/s): 0,15\par", xerado)
+        ' A flow typed and not yet saved prints on Visualizar, as the appliances do.
+        Programa.Control(f, "TextBoxCaudal_aparato").Text = "0,25"
+        CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
+        Assert.Contains("Caudales en aparatos no definidos (l/s): 0,25\par", Documento("Auga_Quente"))
         ' An appliance's room and flow changed after reopening are kept when the window is closed.
         Assert.Equal({"Lavabo", "(P 1) Baño", "0,15"}, Aparato_cambiado_ao_pechar("LinkLabel8"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
