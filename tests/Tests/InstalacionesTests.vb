@@ -239,6 +239,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
         Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
+        ' A power typed and not yet saved prints on Visualizar, as the conductors do.
+        Programa.Control(f, "Tb_potencia_total").Text = "11,5 kW"
+        CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
+        Assert.Contains("Potencia activa total del edificio: 11,5 kW\par", Documento("instal_electricidad"))
         ' A conductor's type with "&" and "<": no message, and it prints as typed.
         CType(Programa.Control(f, "Ctrl_seccion_item_04"), Instalaciones.Ctrl_seccion_item).Tipo_de_conductor = "H07V-K & <750 V>"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
@@ -276,6 +280,10 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Dimensiones de la arqueta de entrada (mm): 400x400x600\par", Documento("instal_teleco"))
         Assert.Contains("N\'famero de conductos de la canalizaci\'f3n externa: 3\par", Documento("instal_teleco"))
+        ' A count typed after Grabar is kept when the window is closed.
+        Programa.Control(f, "Tb_num_viviendas").Text = "12"
+        Perder_o_foco(Programa.Control(f, "Tb_num_viviendas"))
+        Assert.Equal("12", Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12"), "Tb_num_viviendas").Text)
         ' In Galician the window speaks Galician.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel12")
@@ -316,6 +324,10 @@ Public Class InstalacionesTests
         Assert.Contains("Lavabo\cell\pard\intbl 0,1\cell\pard\intbl (PB) Aseo\cell\row", xerado)
         Assert.Contains("Ducha\cell\pard\intbl 0,2\cell\pard\intbl (P 1) Ba\'f1o\cell\row", xerado)
         Assert.Contains("Caudales en aparatos no definidos (l/s): 0,15\par", xerado)
+        ' A flow typed and not yet saved prints on Visualizar, as the appliances do.
+        Programa.Control(f, "TextBoxCaudal_aparato").Text = "0,25"
+        CType(Programa.Control(f, "Buttonvisualizar"), Button).PerformClick()
+        Assert.Contains("Caudales en aparatos no definidos (l/s): 0,25\par", Documento("Auga_Quente"))
         ' An appliance's room and flow changed after reopening are kept when the window is closed.
         Assert.Equal({"Lavabo", "(P 1) Baño", "0,15"}, Aparato_cambiado_ao_pechar("LinkLabel8"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
