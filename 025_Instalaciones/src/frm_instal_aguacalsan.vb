@@ -494,8 +494,7 @@ Public Class frm_instal_aguacalsan
     End Sub
     ''' <summary>
     ''' Save order: custom text file, static values, the eight dynamic panels, the separate text
-    ''' boxes, the fixture list, then the report. generar_rtf reads the separate values back from
-    ''' the database through xml_valores, so it must stay after grabar_valor.
+    ''' boxes, the fixture list, then the report.
     ''' </summary>
     Private Sub grabar_datos()
         Dim text_controles(0) As controles.TextControl_01
