@@ -454,6 +454,28 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub A_xanela_de_obra_nova_rexeita_un_numero_de_plantas_non_valido_coa_sua_mensaxe()
+        Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
+        Dim tipo As Form = CType(Campo("ofrmtipo_obra"), Form)
+        Control(tipo, "txt_nome_proxecto").Text = "Obra sen plantas"
+        Control(tipo, "TextBox2").Text = "Vivenda unifamiliar"
+        Control(tipo, "TextBox3").Text = "Rúa Nova"
+        Control(tipo, "TextBox4").Text = "3"
+        Control(tipo, "lbl_provincia").Text = "Lugo"
+        Control(tipo, "lbl_valor_municipio").Text = "Lugo"
+        Dim aceptar As Action = Sub() Clic(Control(tipo, "WinButton1"))
+        ' Each count the window refuses is named in the message, not the work's name, folder or place, which are filled.
+        Control(tipo, "tb_num_plantas").Text = "dúas"
+        Assert.Equal({"El número de plantas sobre rasante no es válido."}, CTE_HETests.Avisos(aceptar).ToArray())
+        Control(tipo, "tb_num_plantas").Text = "0"
+        Control(tipo, "tb_num_sotanos").Text = "-1"
+        Assert.Equal({"El número de plantas bajo rasante no es válido."}, CTE_HETests.Avisos(aceptar).ToArray())
+        Control(tipo, "tb_num_sotanos").Text = "0"
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Assert.Equal({"A obra debe ter polo menos unha planta."}, CTE_HETests.Avisos(aceptar).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Un_proxecto_copiase_co_seu_cartafol_e_os_seus_datos()
         Dim ruta As String = Novo_proxecto("Obra orixinal & Cía")
         Elemento("MenuItemArquivoInicio").PerformClick()
