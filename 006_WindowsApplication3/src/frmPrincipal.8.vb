@@ -154,6 +154,8 @@ Partial Public Class frmPrincipal
                         oAcceso2.cerrar_conexion()
 
                     Else
+                        ' A listed folder a .mem is unpacked into again holds the path the work was exported from: it takes its folder's, as a work new to the list does, so that its data is found by it.
+                        ejecuta_actualizacion_parametros(New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path_proxecto & Path.DirectorySeparatorChar & "P_000001.mdb"), "UPDATE Datos_Proyecto SET ruta_proyecto = ?", path_proxecto)
                         mostrar_mensaje(98, True, MsgBoxStyle.Information, "")
                         Return True
                     End If

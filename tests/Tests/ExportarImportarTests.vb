@@ -141,6 +141,39 @@ Public Class ExportarImportarTests
     End Sub
 
     <Fact>
+    Public Sub Unha_obra_importada_de_novo_no_cartafol_que_ten_na_lista_abrese()
+        Using principal As New Programa
+            Dim mem As String = Exportar(principal.Novo_proxecto("Casa"), IO.Path.Combine(principal.proxectos, "exportados"))
+            Dim destino As String = IO.Path.Combine(principal.proxectos, "importados")
+            IO.Directory.CreateDirectory(destino)
+            Dim importar = Function() As List(Of String)
+                               Dim avisos As New List(Of String)
+                               Dim enchida As Boolean = False
+                               principal.Menu_modal("MenuItemArquivoImportar", Sub(x As Form)
+                                                                                    If TypeOf x Is ExportarImportar.Form_importar_proxecto AndAlso Not enchida Then
+                                                                                        enchida = True
+                                                                                        CType(x, ExportarImportar.Form_importar_proxecto).Arquivo_mem = mem
+                                                                                        Control(Of TextBox)(x, "txt_Directorio").Text = destino
+                                                                                        x.BeginInvoke(New Action(Sub() Control(Of Button)(x, "btn_Importar").PerformClick()))
+                                                                                    ElseIf TypeOf x Is Idiomas.Form_mensaxe AndAlso x.Visible Then
+                                                                                        avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                                                                                        x.Hide()
+                                                                                        x.Close()
+                                                                                    End If
+                                                                                End Sub)
+                               Return avisos
+                           End Function
+            Assert.Empty(importar())
+            ' The imported folder is deleted outside the program, so the work stays on the list, and the .mem is unpacked there again.
+            principal.Elemento("MenuItemArquivoInicio").PerformClick()
+            IO.Directory.Delete(IO.Path.Combine(destino, "Casa"), True)
+            ' It opens, as the work on the list (before: no permission for its college, and it stayed closed).
+            Assert.Equal({"El proyecto ya está en la lista."}, importar())
+            Assert.Equal("Casa", Programa.Control(principal.f, "lbl_nome_proxecto").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Exportar_avisa_sen_cartafol_e_pregunta_antes_de_sobrescribir()
         Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim dir As String = Proxecto(raiz)
