@@ -68,9 +68,14 @@ Public Class CrearMemoriaTests
             BD_temporal.Premer(Programa.Control(hs1, "control_fachadas"), "Lkl_Engadir")
             Programa.Control(hs1, "control_fachadas").Controls.Find("Txt_Nome_elemento", True).Last().Text = "Fachada sur"
             CType(Programa.Control(hs1, "btn_Grabar"), Button).PerformClick()
+            ' The structural system (CTE) typed and saved is composed in its place, before the DB-HS summary.
+            Dim estrutura As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_xustificacion_estructura")
+            CType(Programa.Control(estrutura, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Formigon armado HA-25"
+            CType(Programa.Control(estrutura, "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
             Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
+            Assert.Matches("(?s)Formigon armado HA-25.*Fachada sur", texto)
             ' In both execution projects the DB-HS sections not written leave no run of empty lines after HS1's last line
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico_execucion")
             For Each proxecto As String In {texto, Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_execucion_esp.rtf")}
