@@ -350,8 +350,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         dset = acceso_bd.ejecuta_consulta("SELECT * FROM Est_Niv_Tab where tipo_planta=" & Chr(34) & "p" & Chr(34) & " order by id_nivel", error_txt)
         ' Floors fill from index numero_sotanos upward, and rows past numero_plantas are ignored.
         For i = 0 To funciones.MIN(dset.Tables(0).Rows.Count - 1, numero_plantas - 1)
-            plantas_construidas(i + numero_sotanos).lb_comp.Text = dset.Tables(0).Rows(i).Item("computable")
-            plantas_construidas(i + numero_sotanos).lb_construida.Text = dset.Tables(0).Rows(i).Item("total")
+            plantas_construidas(i + numero_sotanos).lb_comp.Text = FixNull(dset.Tables(0).Rows(i).Item("computable"))
+            plantas_construidas(i + numero_sotanos).lb_construida.Text = FixNull(dset.Tables(0).Rows(i).Item("total"))
             'poner los locales
             dset_locales = acceso_bd.ejecuta_consulta("SELECT * FROM Pro_Nec_Niv_Loc_Tab where id_nivel=" & dset.Tables(0).Rows(i).Item("id_nivel").ToString(), error_txt)
             Do While dset_locales.Tables(0).Rows.Count > plantas(i + numero_sotanos).array_loc.Length
@@ -366,8 +366,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                 End If
                 plantas(i + numero_sotanos).array_loc(j).id_local = CInt(dset_locales.Tables(0).Rows(j).Item("id").ToString)
             Next
-            plantas(i + numero_sotanos).tb_cons.Text = dset.Tables(0).Rows(i).Item("total")
-            plantas(i + numero_sotanos).tb_comp.Text = dset.Tables(0).Rows(i).Item("computable")
+            plantas(i + numero_sotanos).tb_cons.Text = FixNull(dset.Tables(0).Rows(i).Item("total"))
+            plantas(i + numero_sotanos).tb_comp.Text = FixNull(dset.Tables(0).Rows(i).Item("computable"))
         Next
         acceso_bd.cerrar_conexion()
 

@@ -28,10 +28,14 @@ Public Class EstudioPrevioTests
     Public Sub O_resumo_do_programa_nomea_as_plantas_na_nova_lingua()
         Using principal As New Programa
             principal.Novo_proxecto("Obra do programa")
+            ' The structural system saved first leaves its levels without areas.
+            CType(Programa.Control(principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "btn_grabar_datos"), Button).PerformClick()
             Dim f As Form = principal.Abrir("lb_anteproyecto", "LinkLabel14")
             ' The language changed with the window open: the summary's floors are named in Galician.
             principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             Assert.Contains("Planta baixa", Programa.Control(f, "Panel_cons").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+            ' And the previous study's link opens it again.
+            Assert.Contains("Planta baixa", Programa.Control(principal.Volver_abrir("lb_estudio_previo", "LinkLabel14"), "Panel_cons").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         End Using
     End Sub
 
