@@ -259,8 +259,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                 desenfasamento = ds.Tables(0).Rows.Count - Me.Numero_sotos
             End If
 
-            Me.plantas_construidas(planta + desenfasament_inicio).lb_comp.Text = ds.Tables(0).Rows(planta + desenfasamento)("computable")
-            Me.plantas_construidas(planta + desenfasament_inicio).lb_construida.Text = ds.Tables(0).Rows(planta + desenfasamento)("total")
+            Me.plantas_construidas(planta + desenfasament_inicio).lb_comp.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta + desenfasamento)("computable"))
+            Me.plantas_construidas(planta + desenfasament_inicio).lb_construida.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta + desenfasamento)("total"))
 
             'cargamos los locals nesa planta
             sSQL_local = "SELECT * FROM Pro_Nec_Niv_Loc_Tab where id_nivel=" & ds.Tables(0).Rows(planta + desenfasamento)("id_nivel").ToString
@@ -281,8 +281,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                 plantas(planta + desenfasament_inicio).array_loc(n_loc).id_local = CInt(ds_local.Tables(0).Rows(n_loc)("id").ToString)
             Next
 
-            plantas(planta + desenfasament_inicio).tb_cons.Text = ds.Tables(0).Rows(planta + desenfasamento)("total")
-            plantas(planta + desenfasament_inicio).tb_comp.Text = ds.Tables(0).Rows(planta + desenfasamento)("computable")
+            plantas(planta + desenfasament_inicio).tb_cons.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta + desenfasamento)("total"))
+            plantas(planta + desenfasament_inicio).tb_comp.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta + desenfasamento)("computable"))
 
 
         Next
@@ -294,8 +294,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         For planta = 0 To Me.funciones.MIN(ds.Tables(0).Rows.Count - 1, Me.Numero_plantas - 1)
             ' Upper levels sit after the basements in the arrays, so upper level k is at index k +
             ' Numero_sotos.
-            Me.plantas_construidas(planta + Me.Numero_sotos).lb_comp.Text = ds.Tables(0).Rows(planta)("computable")
-            Me.plantas_construidas(planta + Me.Numero_sotos).lb_construida.Text = ds.Tables(0).Rows(planta)("total")
+            Me.plantas_construidas(planta + Me.Numero_sotos).lb_comp.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta)("computable"))
+            Me.plantas_construidas(planta + Me.Numero_sotos).lb_construida.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta)("total"))
 
             'cargamos os locais dessa planta
             sSQL_local = "SELECT * FROM Pro_Nec_Niv_Loc_Tab where id_nivel=" & ds.Tables(0).Rows(planta)("id_nivel").ToString
@@ -314,8 +314,8 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
             Next
 
 
-            plantas(planta + Me.Numero_sotos).tb_cons.Text = ds.Tables(0).Rows(planta)("total")
-            plantas(planta + Me.Numero_sotos).tb_comp.Text = ds.Tables(0).Rows(planta)("computable")
+            plantas(planta + Me.Numero_sotos).tb_cons.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta)("total"))
+            plantas(planta + Me.Numero_sotos).tb_comp.Text = Global.funciones.funciones.FixNull(ds.Tables(0).Rows(planta)("computable"))
 
         Next
 

@@ -319,8 +319,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                 planta_consultada = dset.Tables(0).Rows.Count - numero_sotanos
             End If
 
-            plantas_construidas(i + offset_sotano).lb_comp.Text = dset.Tables(0).Rows(i + planta_consultada).Item("computable")
-            plantas_construidas(i + offset_sotano).lb_construida.Text = dset.Tables(0).Rows(i + planta_consultada).Item("total")
+            plantas_construidas(i + offset_sotano).lb_comp.Text = FixNull(dset.Tables(0).Rows(i + planta_consultada).Item("computable"))
+            plantas_construidas(i + offset_sotano).lb_construida.Text = FixNull(dset.Tables(0).Rows(i + planta_consultada).Item("total"))
             'poner los locales
             dset_locales = acceso_bd.ejecuta_consulta("SELECT * FROM Pro_Nec_Niv_Loc_Tab where id_nivel=" & dset.Tables(0).Rows(i + planta_consultada).Item("id_nivel").ToString(), error_txt)
             ' Adds room rows until there is one for every stored room. The array never shrinks
@@ -341,8 +341,8 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                 ' inserting it.
                 plantas(i + offset_sotano).array_loc(k).id_local = CInt(dset_locales.Tables(0).Rows(k).Item("id").ToString)
             Next
-            plantas(i + offset_sotano).tb_cons.Text = dset.Tables(0).Rows(i + planta_consultada).Item("total")
-            plantas(i + offset_sotano).tb_comp.Text = dset.Tables(0).Rows(i + planta_consultada).Item("computable")
+            plantas(i + offset_sotano).tb_cons.Text = FixNull(dset.Tables(0).Rows(i + planta_consultada).Item("total"))
+            plantas(i + offset_sotano).tb_comp.Text = FixNull(dset.Tables(0).Rows(i + planta_consultada).Item("computable"))
         Next
 
 

@@ -38,6 +38,8 @@ Public Class ProyectoBasicoTests
     <Fact>
     Public Sub O_programa_de_necesidades_garda_os_locais_de_cada_planta_e_os_pon_todos_no_documento()
         principal.Novo_proxecto("Obra do programa")
+        ' The structural system saved first leaves its levels without areas.
+        Premer(principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "btn_grabar_datos")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel14")
         Dim nomes(,) As String = {{"Cociña", "Salón & comedor"}, {"Dormitorio", "Baño"}}
         For nivel As Integer = 0 To 1
