@@ -551,7 +551,7 @@ Public Class frm_instal_aguacalsan
             For n1 = 0 To tex_box_no_generados.Length - 1
                 nombre = tex_box_no_generados(n1).nombre
                 valor = tex_box_no_generados(n1).textbox.Text
-                cadena_xml &= xml_valores(nombre, valor, tex_box_no_generados(n1).tabla)
+                cadena_xml &= xml_valores(nombre, valor)
             Next
             cadena_xml &= xml_aparatos()
             cadena_xml = cadena_xml & "<ubicacion_proyecto>" & _
@@ -674,25 +674,10 @@ Public Class frm_instal_aguacalsan
         Return xml
     End Function
     ''' <summary>
-    ''' Looks the key up without a language filter, unlike obtener_valor. The element content is
-    ''' valor, the box's text as it stands (unsaved on Visualizar), as the appliances print theirs.
+    ''' The element content is valor, the box's text as it stands (unsaved on Visualizar), as the
+    ''' appliances print theirs.
     ''' </summary>
-    Private Function xml_valores(ByVal nombre As String, ByVal valor As String, ByVal tabla As String) As String
-        acceso_bd.conexion = oConn_Cat
-        Dim consulta As String = " Select id from " & tabla & "idioma where Texto_xml=""" & nombre & _
-        """"
-        Dim ds As DataSet = acceso_bd.ejecuta_consulta(consulta, error_txt)
-        Dim id As Integer
-        If ds.Tables(0).Rows.Count > 0 Then
-            id = ds.Tables(0).Rows(0)("id")
-        End If
-        acceso_bd.conexion = oConn_P
-        consulta = " Select * from " & tabla & "Val where Id_Relacionado=" & id.ToString
-        ds = acceso_bd.ejecuta_consulta(consulta, error_txt)
-        Dim valor_dev As String
-        If ds.Tables(0).Rows.Count > 0 Then
-            valor_dev = ds.Tables(0).Rows(0)("valor")
-        End If
+    Private Function xml_valores(ByVal nombre As String, ByVal valor As String) As String
         Dim elemento_xml As String = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"
         Return elemento_xml
     End Function

@@ -412,28 +412,8 @@ Partial Public Class frm_instal_electricidad
             error_txt = acceso_bd.ejecuta_actualizacion(cadena)
         End If
     End Sub
-    Private Function xml_valores(ByVal nombre As String, ByVal valor As String, ByVal tabla As String) As String
-        acceso_bd.conexion = oConn_Cat
-        Dim cadena As String
-
-        cadena = " Select id from " & tabla & "idioma where Texto_xml=""" & nombre & """ and idioma = " & idiomaToInt()
-        Dim OData_set As System.Data.DataSet
-
-        OData_set = acceso_bd.ejecuta_consulta(cadena, error_txt)
-        Dim id As Integer
-        Dim XML, valor_s As String
-        Dim rs As System.Data.DataRowCollection = OData_set.Tables(0).Rows
-        If rs.Count > 0 Then
-            id = CInt(OData_set.Tables(0).Rows(0).Item("id"))
-        End If
-        acceso_bd.conexion = oConn_P
-        cadena = " Select * from " & tabla & "Val where Id_Relacionado=" & id.ToString
-        OData_set = acceso_bd.ejecuta_consulta(cadena, error_txt)
-
-        rs = OData_set.Tables(0).Rows
-        If rs.Count > 0 Then
-            valor_s = CStr(OData_set.Tables(0).Rows(0).Item("valor"))
-        End If
+    Private Function xml_valores(ByVal nombre As String, ByVal valor As String) As String
+        Dim XML As String
         ' The box's text as it stands (unsaved on Visualizar), as the panels and conductors print
         ' theirs. The value goes into the element escaped.
         XML = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"

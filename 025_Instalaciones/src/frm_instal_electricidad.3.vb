@@ -218,7 +218,7 @@ Partial Public Class frm_instal_electricidad
             For i As Integer = 0 To tex_box_no_generados.Length - 1
                 Dim nombre_control As String = tex_box_no_generados(i).nombre
                 Dim valor As String = tex_box_no_generados(i).textbox.Text
-                nombre_xml_documento &= xml_valores(nombre_control, valor, tex_box_no_generados(i).tabla)
+                nombre_xml_documento &= xml_valores(nombre_control, valor)
             Next i
 
 
