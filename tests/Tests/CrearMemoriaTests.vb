@@ -72,13 +72,16 @@ Public Class CrearMemoriaTests
             Dim estrutura As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_xustificacion_estructura")
             CType(Programa.Control(estrutura, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Formigon armado HA-25"
             CType(Programa.Control(estrutura, "btn_grabar_datos"), Button).PerformClick()
+            ' With the old regulation's structural chapter saved too, the CTE chapter follows it under its own title.
+            CType(Programa.Control(programa.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
             Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
             Assert.Matches("(?s)Formigon armado HA-25.*Fachada sur", texto)
-            ' In both execution projects the DB-HS sections not written leave no run of empty lines after HS1's last line
+            ' In both execution projects the CTE chapter stands under its title after the old one, and the DB-HS sections not written leave no run of empty lines after HS1's last line
             Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico_execucion")
             For Each proxecto As String In {texto, Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_execucion_esp.rtf")}
+                Assert.Matches("(?s)\{\\b SISTEMA ESTRUCTURAL\}.*\\b Sistema estructural CTE\b.*Formigon armado HA-25", proxecto)
                 Assert.Matches("Terminolog\\'EDa\s*\\par\b", proxecto)
                 Assert.DoesNotMatch("Terminolog\\'EDa(\s*\\par\b){4}", proxecto)
             Next
