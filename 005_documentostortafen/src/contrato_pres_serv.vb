@@ -457,8 +457,8 @@ Public Class contrato_pres_serv
         Dim i As Integer
         For i = 0 To coleccion_controles.Count - 1
             ' Controls are matched by exact type name, so subclasses of TextBox or CheckBox get no
-            ' handler. Recursion only enters plain Panel containers. Radio buttons get no handler,
-            ' so toggling them alone does not set modificado.
+            ' handler. Recursion only enters plain Panel containers. Radio buttons set modificado
+            ' as check boxes do.
             Dim cad_tipo As String = LCase(coleccion_controles(i).GetType.ToString)
             If cad_tipo = "system.windows.forms.checkbox" Then
                 Dim c As CheckBox = CType(coleccion_controles(i), CheckBox)

@@ -412,9 +412,9 @@ Public Class frm_comunicacion_encargo
 
                 c = coleccion_controles.Item(i)
                 AddHandler c.TextChanged, AddressOf evento_tbmodificado
-            ElseIf tipo_control = "system.windows.forms.panel" Then
-                ' Only Panel containers are descended into. Controls inside other containers, such
-                ' as GroupBox1 and the Panel_vivienda_PO it holds, get no handler here.
+            ElseIf tipo_control = "system.windows.forms.panel" OrElse tipo_control = "system.windows.forms.groupbox" Then
+                ' Panel and GroupBox containers are descended into, so GroupBox1's radios and the
+                ' Panel_vivienda_PO it holds mark the window changed. Other containers are not.
                 asigna_eventos(coleccion_controles.Item(i).Controls)
             ElseIf tipo_control = "system.windows.forms.datetimepicker" Then
                 AddHandler CType(coleccion_controles.Item(i), DateTimePicker).ValueChanged, AddressOf evento_ckmodificado

@@ -407,6 +407,9 @@ Public Class documentostortafenTests
             If escrito.Key = "LinkLb_doc_10" Then Assert.DoesNotContain("Promotor\cell", documento)
             Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ? AND ESTADO = 1", CInt(escrito.Value(2))).Rows.Count)
         Next
+        ' The commission's official-work answer, changed alone after Grabar, is saved on closing.
+        CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_2"), "rb_obra_ofic_si"), RadioButton).Checked = True
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_2"), "rb_obra_ofic_si"), RadioButton).Checked)
         ' The menu's squares show each saved writing once it is opened again
         principal.Volver_abrir("lb_documentacion", "LinkLb_doc_10")
         Dim menu As Menus.Form_menu_documentacion = CType(principal.f.m_frmmenu_actual, Menus.Form_menu_documentacion)
