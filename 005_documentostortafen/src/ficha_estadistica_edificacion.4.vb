@@ -197,10 +197,10 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     ''' <summary>
-    ''' Any one of radio_14, radio_15 or radio_16 controls Panel8_1; radio_17 to radio_19 do the
-    ''' same for Panel8_2.
+    ''' Any one of radio_13 to radio_16 (an extension, horizontal or vertical, or an emptying) controls Panel8_1;
+    ''' radio_17 to radio_19 do the same for Panel8_2.
     ''' </summary>
-    Private Sub Control_radio_flat2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_14.CheckedChanged, radio_16.CheckedChanged, radio_15.CheckedChanged
+    Private Sub Control_radio_flat2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_13.CheckedChanged, radio_14.CheckedChanged, radio_16.CheckedChanged, radio_15.CheckedChanged
         If sender.checked Then
             Panel8_1.Visible = True
         Else

@@ -215,6 +215,18 @@ Public Class documentostortafenTests
         galego = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("de: cimentaci\'f3n, vigas ou piares  X ", galego)
         Assert.DoesNotContain("Estrutura vertical", galego)
+        ' A horizontal extension, on its page, shows the extension's figures as a vertical one does; typed there, they print.
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        For i As Integer = 1 To 3
+            BD_temporal.Premer(f, "LinkLabel_siguiente")
+        Next
+        CType(Programa.Control(f, "radio_13"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "Panel8_1").Visible)
+        Escribir(f, "Textbox_num142", "40")
+        Premer(f, "WinButton3")
+        galego = Xerado("ficha_estadistica_edificacion", "gal")
+        Assert.Contains("Ampliaci\'f3n: en horizontal  X , en altura \par", galego)
+        Assert.Contains("(m\'b2)  40 , vivendas creadas", galego)
     End Sub
 
     <Fact>
