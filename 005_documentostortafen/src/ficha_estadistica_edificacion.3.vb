@@ -547,22 +547,28 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     ''' <summary>
-    ''' Panel3_1 is shown only while new build is selected.
+    ''' Panel3_1 is shown only while new build is selected; chosen again after another type, its pages
+    ''' follow the demolition answer it kept.
     ''' </summary>
     Private Sub radio_27_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_27.CheckedChanged
         If radio_27.Checked = True Then
             Panel3_1.Visible = True
+            If radio_30.Checked Then coloca_paneles(1)
+            If radio_31.Checked Then coloca_paneles(2)
         Else
             Panel3_1.Visible = False
         End If
     End Sub
 
     ''' <summary>
-    ''' Panel3_2 is shown only while refurbishment is selected.
+    ''' Panel3_2 is shown only while refurbishment is selected; its pages follow its kept demolition answer
+    ''' in the same way.
     ''' </summary>
     Private Sub radio_28_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_28.CheckedChanged
         If radio_28.Checked = True Then
             Panel3_2.Visible = True
+            If radio_32.Checked Then coloca_paneles(3)
+            If radio_33.Checked Then coloca_paneles(4)
         Else
             Panel3_2.Visible = False
         End If

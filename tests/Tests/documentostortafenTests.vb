@@ -215,11 +215,15 @@ Public Class documentostortafenTests
         galego = Xerado("ficha_estadistica_edificacion", "gal")
         Assert.Contains("de: cimentaci\'f3n, vigas ou piares  X ", galego)
         Assert.DoesNotContain("Estrutura vertical", galego)
-        ' A horizontal extension, on its page, shows the extension's figures as a vertical one does; typed there, they print.
+        ' Demolition alone tried, then refurbishment again: its pages come back with the answer it kept (without demolition).
+        ' On its page a horizontal extension shows the extension's figures as a vertical one does; typed there, they print.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel26")
+        CType(Programa.Control(f, "radio_29"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_28"), RadioButton).Checked = True
         For i As Integer = 1 To 3
             BD_temporal.Premer(f, "LinkLabel_siguiente")
         Next
+        Assert.True(Programa.Control(f, "Panel8").Visible)
         CType(Programa.Control(f, "radio_13"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Panel8_1").Visible)
         Escribir(f, "Textbox_num142", "40")
