@@ -476,52 +476,66 @@ Partial Public Class Control_dotacions
     End Sub
 #End Region
     ''' <summary>
-    ''' Shows the equipment of the selected element in every combo that stands for it, holding back
-    ''' the change handlers, and tells the host that the control changed.
+    ''' Shows the equipment of the selected element in every combo that stands for it (no answer
+    ''' where it is none of the combo's), holding back the change handlers, shows the panel of its
+    ''' use's questions in place of the one shown before, and tells the host that the control changed.
     ''' </summary>
     Private Sub Actualizar_datos_dotacion()
         If _elementos Is Nothing OrElse _posicion_elemento_seleccionado < 0 OrElse _posicion_elemento_seleccionado > _num_elementos Then Exit Sub
         Dim cargando As Boolean = _se_estan_cargando_elementos
         _se_estan_cargando_elementos = True
         With _elementos(_posicion_elemento_seleccionado)
-            If .eExtintor_portatil < Ccf_P01_01.Items.Count Then Ccf_P01_01.SelectedIndex = .eExtintor_portatil
-            If .eAscensor_de_emergencia < Ccf_P01_02.Items.Count Then Ccf_P01_02.SelectedIndex = .eAscensor_de_emergencia
-            If .eHidrantes_exteriores < Ccf_P01_03.Items.Count Then Ccf_P01_03.SelectedIndex = .eHidrantes_exteriores
-            If .eInstalacion_automatica_extincion < Ccf_P01_04.Items.Count Then Ccf_P01_04.SelectedIndex = .eInstalacion_automatica_extincion
-            If .eExtintor_portatil < Ccf_P02_01.Items.Count Then Ccf_P02_01.SelectedIndex = .eExtintor_portatil
-            If .eBocas_de_incendio < Ccf_P03_01.Items.Count Then Ccf_P03_01.SelectedIndex = .eBocas_de_incendio
-            If .eColumna_seca < Ccf_P04_01.Items.Count Then Ccf_P04_01.SelectedIndex = .eColumna_seca
-            If .eSistema_deteccion_y_alarma < Ccf_P04_02.Items.Count Then Ccf_P04_02.SelectedIndex = .eSistema_deteccion_y_alarma
-            If .eAscensor_de_emergencia < Ccf_P04_03.Items.Count Then Ccf_P04_03.SelectedIndex = .eAscensor_de_emergencia
-            If .eHidrantes_exteriores < Ccf_P04_04.Items.Count Then Ccf_P04_04.SelectedIndex = .eHidrantes_exteriores
-            If .eBocas_de_incendio < Ccf_P05_01.Items.Count Then Ccf_P05_01.SelectedIndex = .eBocas_de_incendio
-            If .eColumna_seca < Ccf_P05_02.Items.Count Then Ccf_P05_02.SelectedIndex = .eColumna_seca
-            If .eSistema_alarma < Ccf_P05_03.Items.Count Then Ccf_P05_03.SelectedIndex = .eSistema_alarma
-            If .eSistema_deteccion < Ccf_P05_04.Items.Count Then Ccf_P05_04.SelectedIndex = .eSistema_deteccion
-            If .eHidrantes_exteriores < Ccf_P05_05.Items.Count Then Ccf_P05_05.SelectedIndex = .eHidrantes_exteriores
-            If .eExtintor_portatil < Ccf_P07_01.Items.Count Then Ccf_P07_01.SelectedIndex = .eExtintor_portatil
-            If .eColumna_seca < Ccf_P07_02.Items.Count Then Ccf_P07_02.SelectedIndex = .eColumna_seca
-            If .eBocas_de_incendio < Ccf_P07_03.Items.Count Then Ccf_P07_03.SelectedIndex = .eBocas_de_incendio
-            If .eSistema_deteccion_y_alarma < Ccf_P07_04.Items.Count Then Ccf_P07_04.SelectedIndex = .eSistema_deteccion_y_alarma
-            If .eAscensor_de_emergencia < Ccf_P07_05.Items.Count Then Ccf_P07_05.SelectedIndex = .eAscensor_de_emergencia
-            If .eHidrantes_exteriores < Ccf_P07_06.Items.Count Then Ccf_P07_06.SelectedIndex = .eHidrantes_exteriores
-            If .eBocas_de_incendio < Ccf_P08_01.Items.Count Then Ccf_P08_01.SelectedIndex = .eBocas_de_incendio
-            If .eColumna_seca < Ccf_P08_02.Items.Count Then Ccf_P08_02.SelectedIndex = .eColumna_seca
-            If .eSistema_deteccion_y_alarma < Ccf_P08_03.Items.Count Then Ccf_P08_03.SelectedIndex = .eSistema_deteccion_y_alarma
-            If .eHidrantes_exteriores < Ccf_P08_04.Items.Count Then Ccf_P08_04.SelectedIndex = .eHidrantes_exteriores
-            If .eInstalacion_automatica_extincion < Ccf_P08_05.Items.Count Then Ccf_P08_05.SelectedIndex = .eInstalacion_automatica_extincion
-            If .eExtintor_portatil < Ccf_P09_01.Items.Count Then Ccf_P09_01.SelectedIndex = .eExtintor_portatil
-            If .eBocas_de_incendio < Ccf_P09_02.Items.Count Then Ccf_P09_02.SelectedIndex = .eBocas_de_incendio
-            If .eColumna_seca < Ccf_P09_03.Items.Count Then Ccf_P09_03.SelectedIndex = .eColumna_seca
-            If .eSistema_alarma < Ccf_P09_04.Items.Count Then Ccf_P09_04.SelectedIndex = .eSistema_alarma
-            If .eSistema_deteccion < Ccf_P09_05.Items.Count Then Ccf_P09_05.SelectedIndex = .eSistema_deteccion
-            If .eInstalacion_automatica_extincion < Ccf_P09_06.Items.Count Then Ccf_P09_06.SelectedIndex = .eInstalacion_automatica_extincion
-            If .eHidrantes_exteriores < Ccf_P09_07.Items.Count Then Ccf_P09_07.SelectedIndex = .eHidrantes_exteriores
-            If .eBocas_de_incendio < Ccf_P10_01.Items.Count Then Ccf_P10_01.SelectedIndex = .eBocas_de_incendio
-            If .eColumna_seca < Ccf_P10_02.Items.Count Then Ccf_P10_02.SelectedIndex = .eColumna_seca
-            If .eSistema_deteccion < Ccf_P10_03.Items.Count Then Ccf_P10_03.SelectedIndex = .eSistema_deteccion
-            If .eHidrantes_exteriores < Ccf_P10_04.Items.Count Then Ccf_P10_04.SelectedIndex = .eHidrantes_exteriores
-            If .eInstalacion_automatica_extincion < Ccf_P10_05.Items.Count Then Ccf_P10_05.SelectedIndex = .eInstalacion_automatica_extincion
+            Ccf_P01_01.SelectedIndex = If(.eExtintor_portatil < Ccf_P01_01.Items.Count, .eExtintor_portatil, -1)
+            Ccf_P01_02.SelectedIndex = If(.eAscensor_de_emergencia < Ccf_P01_02.Items.Count, .eAscensor_de_emergencia, -1)
+            Ccf_P01_03.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P01_03.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P01_04.SelectedIndex = If(.eInstalacion_automatica_extincion < Ccf_P01_04.Items.Count, .eInstalacion_automatica_extincion, -1)
+            Ccf_P02_01.SelectedIndex = If(.eExtintor_portatil < Ccf_P02_01.Items.Count, .eExtintor_portatil, -1)
+            Ccf_P03_01.SelectedIndex = If(.eBocas_de_incendio < Ccf_P03_01.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P04_01.SelectedIndex = If(.eColumna_seca < Ccf_P04_01.Items.Count, .eColumna_seca, -1)
+            Ccf_P04_02.SelectedIndex = If(.eSistema_deteccion_y_alarma < Ccf_P04_02.Items.Count, .eSistema_deteccion_y_alarma, -1)
+            Ccf_P04_03.SelectedIndex = If(.eAscensor_de_emergencia < Ccf_P04_03.Items.Count, .eAscensor_de_emergencia, -1)
+            Ccf_P04_04.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P04_04.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P05_01.SelectedIndex = If(.eBocas_de_incendio < Ccf_P05_01.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P05_02.SelectedIndex = If(.eColumna_seca < Ccf_P05_02.Items.Count, .eColumna_seca, -1)
+            Ccf_P05_03.SelectedIndex = If(.eSistema_alarma < Ccf_P05_03.Items.Count, .eSistema_alarma, -1)
+            Ccf_P05_04.SelectedIndex = If(.eSistema_deteccion < Ccf_P05_04.Items.Count, .eSistema_deteccion, -1)
+            Ccf_P05_05.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P05_05.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P07_01.SelectedIndex = If(.eExtintor_portatil < Ccf_P07_01.Items.Count, .eExtintor_portatil, -1)
+            Ccf_P07_02.SelectedIndex = If(.eColumna_seca < Ccf_P07_02.Items.Count, .eColumna_seca, -1)
+            Ccf_P07_03.SelectedIndex = If(.eBocas_de_incendio < Ccf_P07_03.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P07_04.SelectedIndex = If(.eSistema_deteccion_y_alarma < Ccf_P07_04.Items.Count, .eSistema_deteccion_y_alarma, -1)
+            Ccf_P07_05.SelectedIndex = If(.eAscensor_de_emergencia < Ccf_P07_05.Items.Count, .eAscensor_de_emergencia, -1)
+            Ccf_P07_06.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P07_06.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P08_01.SelectedIndex = If(.eBocas_de_incendio < Ccf_P08_01.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P08_02.SelectedIndex = If(.eColumna_seca < Ccf_P08_02.Items.Count, .eColumna_seca, -1)
+            Ccf_P08_03.SelectedIndex = If(.eSistema_deteccion_y_alarma < Ccf_P08_03.Items.Count, .eSistema_deteccion_y_alarma, -1)
+            Ccf_P08_04.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P08_04.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P08_05.SelectedIndex = If(.eInstalacion_automatica_extincion < Ccf_P08_05.Items.Count, .eInstalacion_automatica_extincion, -1)
+            Ccf_P09_01.SelectedIndex = If(.eExtintor_portatil < Ccf_P09_01.Items.Count, .eExtintor_portatil, -1)
+            Ccf_P09_02.SelectedIndex = If(.eBocas_de_incendio < Ccf_P09_02.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P09_03.SelectedIndex = If(.eColumna_seca < Ccf_P09_03.Items.Count, .eColumna_seca, -1)
+            Ccf_P09_04.SelectedIndex = If(.eSistema_alarma < Ccf_P09_04.Items.Count, .eSistema_alarma, -1)
+            Ccf_P09_05.SelectedIndex = If(.eSistema_deteccion < Ccf_P09_05.Items.Count, .eSistema_deteccion, -1)
+            Ccf_P09_06.SelectedIndex = If(.eInstalacion_automatica_extincion < Ccf_P09_06.Items.Count, .eInstalacion_automatica_extincion, -1)
+            Ccf_P09_07.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P09_07.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P10_01.SelectedIndex = If(.eBocas_de_incendio < Ccf_P10_01.Items.Count, .eBocas_de_incendio, -1)
+            Ccf_P10_02.SelectedIndex = If(.eColumna_seca < Ccf_P10_02.Items.Count, .eColumna_seca, -1)
+            Ccf_P10_03.SelectedIndex = If(.eSistema_deteccion < Ccf_P10_03.Items.Count, .eSistema_deteccion, -1)
+            Ccf_P10_04.SelectedIndex = If(.eHidrantes_exteriores < Ccf_P10_04.Items.Count, .eHidrantes_exteriores, -1)
+            Ccf_P10_05.SelectedIndex = If(.eInstalacion_automatica_extincion < Ccf_P10_05.Items.Count, .eInstalacion_automatica_extincion, -1)
+            _panel_actual.Visible = False
+            Select Case .eUso_previsto
+                Case Usos_previstos_dotacion.General : _panel_actual = Pnl_01_Xeral
+                Case Usos_previstos_dotacion.LOC_CRE_RIE_ESP_ALT : _panel_actual = Pnl_02_LocaisRiscoBaixoMedio
+                Case Usos_previstos_dotacion.LRE : _panel_actual = Pnl_03_LocaisRiscoAlto
+                Case Usos_previstos_dotacion.Residencial_vivienda : _panel_actual = Pnl_04_ResidencialVivenda
+                Case Usos_previstos_dotacion.Administrativo, Usos_previstos_dotacion.Docente, Usos_previstos_dotacion.Publica_concurrencia : _panel_actual = Pnl_05_Administrativo_Docente_PublicaConcurrencia
+                Case Usos_previstos_dotacion.hospitalario : _panel_actual = Pnl_07_Hospitalario
+                Case Usos_previstos_dotacion.Residencial_publico : _panel_actual = Pnl_08_ResidencialPublico
+                Case Usos_previstos_dotacion.Comercial : _panel_actual = Pnl_09_Comercial
+                Case Usos_previstos_dotacion.Aparcamiento : _panel_actual = Pnl_P10_aparcamiento
+            End Select
+            _panel_actual.Visible = True
         End With
         _se_estan_cargando_elementos = cargando
         If Not cargando Then RaiseEvent Evento_modificouse_o_control(Me)

@@ -72,6 +72,15 @@ Public Class CTE_SITests
         Assert.Contains("Salón & estar", listados)
         ' Equipment typed with an "&" in its name
         Engadir(Programa.Control(f, "Ctrl_dotacions"), "Lkl_Engadir", "Txt_nombre", "Garaxe & trasteiros")
+        ' Selected, a row shows its use's questions (a dwelling's) and no other use's; Yes to its detection and alarm
+        Dim dotacions As Control = Programa.Control(f, "Ctrl_dotacions")
+        Dim paneis() As String = {"Pnl_01_Xeral", "Pnl_02_LocaisRiscoBaixoMedio", "Pnl_03_LocaisRiscoAlto", "Pnl_04_ResidencialVivenda", "Pnl_05_Administrativo_Docente_PublicaConcurrencia",
+                                  "Pnl_07_Hospitalario", "Pnl_08_ResidencialPublico", "Pnl_09_Comercial", "Pnl_P10_aparcamiento"}
+        Assert.Equal({"Pnl_04_ResidencialVivenda"}, paneis.Where(Function(n) Programa.Control(dotacions, n).Visible).ToArray())
+        Escoller(dotacions, "Ccf_P04_02", 0)
+        ' Another dwelling's equipment, not answered there yet, shows no answer
+        Engadir(dotacions, "Lkl_Engadir", "Txt_nombre", "Trasteiro")
+        Assert.Equal(-1, CType(Programa.Control(dotacions, "Ccf_P04_02"), ComboBox).SelectedIndex)
         ' A door in the evacuation routes, opening in the evacuation direction, manual: it meets the requirements
         CType(Programa.Control(f, "Control_radio_flat63"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Puerta del patio")
@@ -122,6 +131,8 @@ Public Class CTE_SITests
             Assert.Contains(texto, documento)
         Next
         Assert.DoesNotContain("Administrativo: la superficie", documento)
+        ' The dwelling's equipment prints its Yes with a dwelling's conditions
+        Assert.Contains("Sistema de detecci\'f3n y de alarma de incendio\cell\pard\intbl En residencial vivienda, si la altura de evacuaci\'f3n excede de 50 m.", documento)
         ' Fire brigade, answers as at first (evacuation height up to 9 m, no dead-end access roads): their own sentences
         Assert.Contains("No existen v\'edas de acceso sin salida de m\'e1s de 20 m de largo.", documento)
         ' The door's manoeuvre and its compliance text
