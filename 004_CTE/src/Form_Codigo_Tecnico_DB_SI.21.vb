@@ -372,7 +372,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         d.eTipo_dotacion = Enumerados.Tipo_dotacion.O_XERAL
         d.sNome_dotacion = cargar_mensaxe("dotacion_xeral", idiomaToInt)
         d.sTipo_dotacion = ""
-        d.sUso_previsto = ""
+        d.eUso_previsto = Enumerados.Usos_previstos_dotacion.General
+        d.sUso_previsto = "General"
+        d.eAscensor_de_emergencia = Enumerados.Tipo_estado_dotacion.Non
+        d.eBocas_de_incendio = Enumerados.Tipo_estado_dotacion.Sen_datos
+        d.eColumna_seca = Enumerados.Tipo_estado_dotacion.Sen_datos
+        d.eExtintor_portatil = Enumerados.Tipo_estado_dotacion.Non
+        d.eHidrantes_exteriores = Enumerados.Tipo_estado_dotacion.Non
+        d.eInstalacion_automatica_extincion = Enumerados.Tipo_estado_dotacion.Non
+        d.eSistema_alarma = Enumerados.Tipo_estado_dotacion.Sen_datos
+        d.eSistema_deteccion = Enumerados.Tipo_estado_dotacion.Sen_datos
+        d.eSistema_deteccion_y_alarma = Enumerados.Tipo_estado_dotacion.Sen_datos
         Return d
     End Function
 #End Region

@@ -139,7 +139,7 @@ CREATE TABLE estados (ID_FORM INT, ID_IDIOMA INT, ESTADO INT);
 CREATE TABLE factura_honorarios (num_factura TEXT COLLATE NOCASE, num_minuta TEXT COLLATE NOCASE, num_expediente TEXT COLLATE NOCASE, iva TEXT COLLATE NOCASE, retencion TEXT COLLATE NOCASE, data DATE);
 CREATE TABLE factura_honorarios_obras (concepto TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
 CREATE TABLE FCodigo_Tecnico_DB_HS_controis (NOME_CONTROL TEXT COLLATE NOCASE, TAG TEXT COLLATE NOCASE, VALOR TEXT COLLATE NOCASE);
-CREATE TABLE Form_Codigo_Tecnico_DB_SI_datos (Hai_dotacion_xeral BIT);
+CREATE TABLE Form_Codigo_Tecnico_DB_SI_datos (Numero_total_persoas_sectores INT, Pos_sector_seleccionado INT, Pos_sector_listado_seleccionado INT, Posicion_porta_seleccionada INT, Posicion_local_seleccionado INT, Posicion_porta_de_evacuacion_seleccionada INT, Posicion_escaleira_seleccionada INT, Posicion_recinto_seleccionado INT, Posicion_recinto_seleccionado2 INT, Hai_dotacion_xeral BIT, PRIMARY KEY (Numero_total_persoas_sectores));
 CREATE TABLE habitabilidad (numero_dorm TEXT COLLATE NOCASE, fecha TEXT COLLATE NOCASE);
 CREATE TABLE habitabilidad_radio (tag TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);
 CREATE TABLE habitabilidad_textbox (tag TEXT COLLATE NOCASE, valor TEXT COLLATE NOCASE);

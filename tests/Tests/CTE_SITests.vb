@@ -81,6 +81,12 @@ Public Class CTE_SITests
         ' Another dwelling's equipment, not answered there yet, shows no answer
         Engadir(dotacions, "Lkl_Engadir", "Txt_nombre", "Trasteiro")
         Assert.Equal(-1, CType(Programa.Control(dotacions, "Ccf_P04_02"), ComboBox).SelectedIndex)
+        ' The general installation is the building's: selected as a click in it does, the general questions; Yes to portable extinguishers, and its ascending height
+        Dim xeral As CTE.Control_dotacions_datos = CType(dotacions.Controls.Find("Txt_nombre", True).First(Function(c) c.Text = "Edificio o establecimiento").Parent, CTE.Control_dotacions_datos)
+        xeral.Seleccionado = True
+        Assert.Equal({"Pnl_01_Xeral"}, paneis.Where(Function(n) Programa.Control(dotacions, n).Visible).ToArray())
+        Escoller(dotacions, "Ccf_P01_01", 0)
+        Programa.Control(xeral, "Txt_altura_ascendente").Text = "12,5"
         ' A door in the evacuation routes, opening in the evacuation direction, manual: it meets the requirements
         CType(Programa.Control(f, "Control_radio_flat63"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_portas_de_evacuacion"), "Lkl_engadir", "Txt_Nome_porta_de_evacuacion", "Puerta del patio")
@@ -91,6 +97,10 @@ Public Class CTE_SITests
 
         ' Reopened, the first sector is the one panel 28 edits: its fire data give the equivalent exposure time.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        ' The general installation comes back in its place, once, with its height and answer
+        Dim elementos() As Tipos_de_datos.Estructuras.Dotacion = CType(Programa.Control(f, "Ctrl_dotacions"), CTE.Control_dotacions).Elementos
+        Assert.Equal({"Edificio o establecimiento", "Garaxe & trasteiros", "Trasteiro"}, elementos.Select(Function(d) d.sNome_dotacion).ToArray())
+        Assert.Equal({"12,5", "si"}, {elementos(0).dAltura_de_evacuacion_ascendente.ToString(), elementos(0).eExtintor_portatil.ToString()})
         Assert.Equal("18", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text)
         Assert.Equal("12", Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text)
         Assert.Equal(0, CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).posicion_sector_seleccionado)
@@ -131,6 +141,12 @@ Public Class CTE_SITests
             Assert.Contains(texto, documento)
         Next
         Assert.DoesNotContain("Administrativo: la superficie", documento)
+        ' The building's installation: its general use and height, and its one Yes with the general conditions
+        Dim dotacion_xeral As String = documento.Substring(documento.IndexOf("{\b Edificio o establecimiento}"))
+        dotacion_xeral = dotacion_xeral.Substring(0, dotacion_xeral.IndexOf("{\b Garaxe & trasteiros}"))
+        Assert.StartsWith("{\b Edificio o establecimiento}\par Uso previsto: General\par Altura de evacuaci\'f3n ascendente (m): 12,5\par", dotacion_xeral)
+        Assert.Contains("Extintores port\'e1tiles\cell\pard\intbl Uno de eficacia 21A-113B a 15 m de recorrido en cada planta", dotacion_xeral)
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(dotacion_xeral, "\\row ").Count)
         ' The dwelling's equipment prints its Yes with a dwelling's conditions
         Assert.Contains("Sistema de detecci\'f3n y de alarma de incendio\cell\pard\intbl En residencial vivienda, si la altura de evacuaci\'f3n excede de 50 m.", documento)
         ' Fire brigade, answers as at first (evacuation height up to 9 m, no dead-end access roads): their own sentences
@@ -295,7 +311,7 @@ Public Class CTE_SITests
         Assert.Contains("Illamento acustico", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HR_esp_gen.rtf")))
     End Sub
 
-    ''' <summary>DB-SE in Galician: the warning beside a criterion answered No speaks Galician; so does DB-SI's equipment notice.</summary>
+    ''' <summary>DB-SE in Galician: the warning beside a criterion answered No speaks Galician; so do DB-SI's equipment notice and its general installation's name.</summary>
     <Fact>
     Public Sub O_aviso_do_DB_SE_fala_galego()
         principal.Novo_proxecto("Obra SE galego")
@@ -305,6 +321,8 @@ Public Class CTE_SITests
         ' In DB-SI, equipment from rooms with no rooms nor premises: the notice speaks Galician
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.StartsWith("Non se creou ningún local", CTE_HETests.Avisos(Sub() BD_temporal.Premer(Programa.Control(f, "Ctrl_dotacions"), "Lkl_engadir_recintos_locais")).Single())
+        ' and the building's general installation is named in Galician
+        Assert.Equal("Edificio ou establecemento", CType(Programa.Control(f, "Ctrl_dotacions"), CTE.Control_dotacions).Elementos(0).sNome_dotacion)
     End Sub
 
     <Fact>
