@@ -47,10 +47,14 @@ Partial Public Class Form_DB_HE
         Return filas
     End Function
 
-    ''' <summary>A card's row takes the focus: it is selected and its values go to its group's characteristics panel (1 to 6).</summary>
+    ''' <summary>Whether the selected element is of the high-load sheets, whose characteristics panels end in _AltaCarga.</summary>
+    Private carga_alta As Boolean
+
+    ''' <summary>A card's row takes the focus: it is selected and its values go to its group's characteristics panel (1 to 6) of its load.</summary>
     Private Sub peche_seleccionado(ByVal tipo As Tipo_Paramento_Peche, ByVal id As Integer, ByVal sender As Object)
         Dim grupo As Tipo_Paramento_Peche = sender.TipoEnvolvente
-        Dim array() As paramentos_peches = array_do_grupo(grupo, sender.Name.Contains("alta"))
+        carga_alta = sender.Name.Contains("alta")
+        Dim array() As paramentos_peches = array_do_grupo(grupo, carga_alta)
         If array Is Nothing OrElse id > array.Length - 1 Then Exit Sub
         Dim panel As Integer
         Select Case grupo
@@ -973,14 +977,14 @@ Partial Public Class Form_DB_HE
 
     ''' <summary>
     ''' Writes an element's area, U and A x U (and solar factor where the panel has it) into the
-    ''' boxes of characteristics panel numero (1 to 6; 32, 41 and 42 are panels 3 and 4).
+    ''' boxes of characteristics panel numero (1 to 6; 32, 41 and 42 are panels 3 and 4) of the selected element's load.
     ''' </summary>
     Private Sub cargarTextboxCaracteristicas(ByVal numero As Integer, ByVal p As paramentos_peches)
         Select Case numero
             Case 32 : numero = 3
             Case 41, 42 : numero = 4
         End Select
-        Dim panel As Control = Me.Controls.Find("TPanel_Caracteristicas" & numero, True).FirstOrDefault()
+        Dim panel As Control = Me.Controls.Find("TPanel_Caracteristicas" & numero & IIf(carga_alta, "_AltaCarga", ""), True).FirstOrDefault()
         If panel Is Nothing Then Exit Sub
         ponher_caixas(panel, p)
     End Sub

@@ -125,6 +125,12 @@ Public Class CTE_HETests
         Fila(ficha, 1, "Muro patio", 1)
         Programa.Control(f, "tbArea").Text = "7,25"
         Programa.Control(f, "tbTransmitancia").Text = "0,43"
+        ' A north wall of the high-load zones too, typed in its own panel: the low-load north wall keeps its area and U.
+        Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga1"), 0, "Muro alto", 0)
+        Programa.Control(f, "tbArea1_alta").Text = "5"
+        Programa.Control(f, "tbTransmitancia1_alta").Text = "0,5"
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Assert.Equal({"12,50", "0,61"}, {Programa.Control(f, "tbArea").Text, Programa.Control(f, "tbTransmitancia").Text})
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
