@@ -1068,7 +1068,9 @@ Partial Public Class Form_DB_HE
     tbFactorSolar3_alta.TextChanged, tbFactorSolarHuecosOtros.TextChanged, tbFactorSolarHuecosOtros_alta.TextChanged, tbFactorSolarHuecosS.TextChanged, tbFactorSolarHuecosSO_alta.TextChanged, _
     tbTransmitancia.TextChanged, tbTransmitancia1_alta.TextChanged, tbTransmitancia2.TextChanged, tbTransmitancia2_alta.TextChanged, tbTransmitancia3.TextChanged, _
     tbTransmitancia3_lucernarios.TextChanged, tbTransmitanciaHuecosN.TextChanged, tbTransmitanciaHuecosOtros.TextChanged, tbTransmitanciaHuecosS.TextChanged, _
-    tbTransmitanciaHuecosSO_alta.TextChanged, tbTransmitancias3_alta.TextChanged
+    tbTransmitanciaHuecosSO_alta.TextChanged, tbTransmitancias3_alta.TextChanged, tbAreaHuecosSO.TextChanged, tbTransmitanciaHuecosSO.TextChanged, tbFactorSolarHuecosSO.TextChanged, _
+    tbAreaHuecosN_alta.TextChanged, tbTransmitanciaHuecosN_alta.TextChanged, tbAreaHuecosOtros_alta.TextChanged, tbTransmitanciasHuecosOtros_alta.TextChanged, _
+    tbAreaHuecosS_alta.TextChanged, tbTransmitanciaHuecosS_alta.TextChanged, tbFactorSolarHuecosS_alta.TextChanged
         Dim nome As String = sender.Name
         If sender.Text = "" Then Exit Sub
         Dim alta As Boolean = nome.EndsWith("_alta")

@@ -131,6 +131,12 @@ Public Class CTE_HETests
         Programa.Control(f, "tbTransmitancia1_alta").Text = "0,5"
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ficha, 0, "TextBox1"), New Object() {EventArgs.Empty})
         Assert.Equal({"12,50", "0,61"}, {Programa.Control(f, "tbArea").Text, Programa.Control(f, "tbTransmitancia").Text})
+        ' A south-west window, its area and U typed in its panel.
+        Dim ventas As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_5elem_baja_carga5")
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Caixa(ventas, 0, "TextBox1").Text = "Ventá SO"
+        Programa.Control(f, "tbAreaHuecosSO").Text = "3,5"
+        Programa.Control(f, "tbTransmitanciaHuecosSO").Text = "2,1"
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
@@ -198,6 +204,8 @@ Public Class CTE_HETests
         Assert.Contains("Muro en contacto con el aire\cell\pard\intbl \fs16 12,50\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 7,63\cell", documento)
         Assert.Contains("Muro en contacto con espacios no habitables\cell\pard\intbl \fs16 7,25\cell\pard\intbl \fs16 0,43\cell", documento)
         Assert.Contains("UMm = 0,54\cell", documento)
+        ' The south-west window's results, saved with its area and U.
+        Assert.Contains("A = 3,50\cell\pard\intbl \fs16 \u8721?A\'b7U = 7,35\cell", documento)
         Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
         ' The high-load floor's row of its type; the condensation sheet's row of the north wall, with its fRsmin (zone D, class 4).
         Assert.Contains("En contacto con el espacio exterior\cell", documento)
