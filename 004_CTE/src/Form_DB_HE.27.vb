@@ -263,7 +263,7 @@ Partial Public Class Form_DB_HE
     lb_nome_peche_4_baja.Click, lb_nome_peche_4b_baja.Click, _
     lb_nome_peche_5_baja.Click, lb_nome_peche_1_alta.Click, lb_nome_peche_2_alta.Click, _
     lb_nome_peche_3_alta.Click, lb_nome_peche_3b_alta.Click, lb_nome_peche_4b_alta.Click, _
-    lb_nome_peche_6_alta.Click
+    lb_nome_peche_6_alta.Click, lb_nome_peche_6_baja.Click, lb_nome_peche_4_alta.Click, lb_nome_peche_5_alta.Click
 
         ' The dispatch first uses the current creation type, and then uses the clicked label's
         ' name to choose between the low-load data and the high-load data.

@@ -1053,7 +1053,8 @@ Partial Public Class Form_DB_HE
     Private Sub link_nome_peche_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
     Handles link_nome_peche_1_alta.LinkClicked, link_nome_peche_1_baja.LinkClicked, link_nome_peche_2_alta.LinkClicked, link_nome_peche_2_baja.LinkClicked, _
     link_nome_peche_3_alta.LinkClicked, link_nome_peche_3_baja.LinkClicked, link_nome_peche_3b_alta.LinkClicked, link_nome_peche_3b_baja.LinkClicked, _
-    link_nome_peche_4_baja.LinkClicked, link_nome_peche_4b_baja.LinkClicked, link_nome_peche_5_baja.LinkClicked, link_nome_peche_6_alta.LinkClicked
+    link_nome_peche_4_baja.LinkClicked, link_nome_peche_4b_baja.LinkClicked, link_nome_peche_5_baja.LinkClicked, link_nome_peche_6_alta.LinkClicked, _
+    link_nome_peche_6_baja.LinkClicked, link_nome_peche_4_alta.LinkClicked, link_nome_peche_4b_alta.LinkClicked, link_nome_peche_5_alta.LinkClicked
         Dim etiqueta As Control = Me.Controls.Find(Replace(sender.Name, "link_", "lb_"), True).FirstOrDefault()
         If Not etiqueta Is Nothing Then lb_nome_peche_Click(etiqueta, e)
     End Sub

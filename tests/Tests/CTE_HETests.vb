@@ -137,6 +137,17 @@ Public Class CTE_HETests
         Caixa(ventas, 0, "TextBox1").Text = "Ventá SO"
         Programa.Control(f, "tbAreaHuecosSO").Text = "3,5"
         Programa.Control(f, "tbTransmitanciaHuecosSO").Text = "2,1"
+        ' A high-load north window: its link opens the opening dialog, whose U (a 20 % frame: 0,8 x 2,8 + 0,2 x 4) it takes.
+        Dim ventas_norte As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga11")
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas_norte, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Caixa(ventas_norte, 0, "TextBox1").Text = "Ventá norte"
+        Avisos(Sub() Premer(f, "link_nome_peche_4_alta"), Sub(oco)
+                                                              For Each caixa_valor As String() In {({"Tb_nome_peche", "Ventá de aluminio"}), ({"tb_U_semitransparente", "2,8"}), ({"tb_Fraccion_Marco", "20"}), ({"tb_U_marco", "4"})}
+                                                                  Programa.Control(oco, caixa_valor(0)).Text = caixa_valor(1)
+                                                              Next
+                                                              CType(Programa.Control(oco, "btnAceptar"), Button).PerformClick()
+                                                          End Sub)
+        Assert.Equal("3,04", Programa.Control(f, "tbTransmitanciaHuecosN_alta").Text)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
