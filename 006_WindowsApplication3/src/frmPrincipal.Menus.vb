@@ -719,6 +719,8 @@ Partial Public Class frmPrincipal
         calculo.add_dir_idiomas(dir_idiomas)
         calculo.cargar_idioma(idioma())
         calculo.ShowDialog()
+        ' Its hint's image asks for the temperatures' window: the open work's heating (CT-79).
+        If calculo.ver_temperaturas AndAlso oConexion_Proyecto IsNot Nothing Then menu_capitulo("Calefaccion")
     End Sub
 
     Private Sub MenuItemObraPechesCalculoCondensacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemObraPechesCalculoCondensacion.Click
@@ -726,6 +728,7 @@ Partial Public Class frmPrincipal
         calculo.add_dir_idiomas(dir_idiomas)
         calculo.cargar_idioma(idioma())
         calculo.ShowDialog()
+        If calculo.ver_temperaturas Then menu_capitulo("Calefaccion")
     End Sub
 
     ''' <summary>

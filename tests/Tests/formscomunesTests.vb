@@ -295,7 +295,10 @@ Public Class formscomunesTests
                 Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
                 Buscar(Of RadioButton)(f, "rbtn_Interior_Local_no_Calefactado").Checked = True
                 entre(f, CDbl(lugar("temp_terreno")), 7.5)
+                ' The hint's image: the temperatures are the work's heating's (CT-79), whose window it opens.
+                Programa.Clic(Buscar(Of Control)(f, "lb_imagen_info"))
             End Sub)
+        Assert.IsType(Of Proyecto_ejecucion.Form_instal_calefaccion_CT79)(programa.f.m_frm_actual)
     End Sub
 
     <Fact>
