@@ -437,7 +437,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     End Sub
 
     ''' <summary>
-    ''' The same 1-based index and early exit as the thickness handler apply here.
+    ''' The same 1-based index, early exit and change mark as the thickness handler apply here.
     ''' </summary>
     Private Sub txt_conductividad_material_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_conductividad_material.TextChanged
         Dim valor As String = Replace(Me.txt_conductividad_material.Text, ".", ",")
@@ -451,6 +451,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
 
                     Me._peche.materiais(pos_material - 1).conductividade = Double.Parse(valor)
                     Me._peche.materiais(pos_material - 1).modificado = True
+                    Me.peche_modificado = True
                     Me._peche.materiais(pos_material - 1).vacio = False
                     Me.valor_anterior_conductividad_material = Double.Parse(valor)
                     ' Every other layer with the same name takes this conductivity, so equal
@@ -490,6 +491,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
                     If Me._peche.materiais(pos_material - 1).resistividade = valor Then Exit Sub
                     Me._peche.materiais(pos_material - 1).resistividade = valor
                     Me._peche.materiais(pos_material - 1).modificado = True
+                    Me.peche_modificado = True
                     Me._peche.materiais(pos_material - 1).vacio = False
                     Me.valor_anterior_resistividad_material = valor
 
@@ -507,6 +509,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
 
                 Me._peche.materiais(pos_material - 1).resistividade = valor
                 Me._peche.materiais(pos_material - 1).modificado = True
+                Me.peche_modificado = True
                 Me._peche.materiais(pos_material - 1).vacio = False
                 Me.valor_anterior_resistividad_material = valor
 

@@ -240,6 +240,25 @@ Public Class formscomunesTests
             End Sub)
         Assert.Equal(0.04, CDbl(BD_temporal.Ler(programa.xeral, "SELECT conductividad FROM material WHERE nombre = 'Corcho'").Rows(0)(0)), 6)
         Assert.Equal(0, BD_temporal.Ler(programa.xeral, "SELECT * FROM material WHERE nombre = 'Area'").Rows.Count)
+        ' The CTE materials' closure, opened from its material, saves the conductivity changed in the calculator
+        ' with its U: 1 / (0,13 + 0,24 / 1,2 + 0,04).
+        BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento_CTE (nombre, kc, num_materiales, srutaimaxe, he, hi, creacionK) VALUES ('Muro CTE', '1.75', 1, '', '0.04', '0.13', 0)")
+        BD_temporal.Executar(programa.xeral, "INSERT INTO Cerramientos_Materiales_CTE (nombre_cerramiento, nombre_material, posicion, espesor, color) VALUES ('Muro CTE', 'Ladrillo CTE', 1, 24, -16777216)")
+        BD_temporal.Executar(programa.xeral, "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, Color, Resistividad) VALUES ('Ladrillo CTE', 0, 'Fabricas', 0.6, -16777216, '10')")
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
+                    Sub(x)
+                        Buscar(Of TextBox)(x, "txt_conductividad_material").Text = "1,2"
+                        Buscar(Of TextBox)(x, "txt_resistividad_material").Text = "12"
+                        Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
+                    End Sub)
+            End Sub)
+        Dim ladrillo As DataRow = BD_temporal.Ler(programa.xeral, "SELECT Conductividad, Resistividad FROM Materiales_nuevos WHERE Nombre = 'Ladrillo CTE'").Rows(0)
+        Assert.Equal(1.2, CDbl(ladrillo("Conductividad")), 6)
+        Assert.Equal("12", CStr(ladrillo("Resistividad")))
+        Assert.Equal(1 / 0.37, CDbl(BD_temporal.Ler(programa.xeral, "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro CTE'").Rows(0)(0)), 3)
     End Sub
 
     <Fact>
