@@ -316,7 +316,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                     i_planta_aux = numero_sotano_aux + i_planta_df
                     Me.array_plantas(i_planta_aux).TB_sobrecarga_uso.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_sotano_aux + i_sotano_df).Item("sobrecarga").ToString)
                     Me.array_plantas(i_planta_aux).TB_peso_propio.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_sotano_aux + i_sotano_df).Item("peso_propio").ToString)
-                    Me.array_plantas(i_planta_aux).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_sotano_aux + i_sotano_df).Item("concarga").ToString)
+                    Me.array_plantas(i_planta_aux).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_sotano_aux + i_sotano_df).Item("cargas_muertas").ToString)
                     Me.array_plantas(i_planta_aux).TB_tabiqueria.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_sotano_aux + i_sotano_df).Item("tabiqueria").ToString)
 
                     With Me.dibujo_estructuras_forjado
@@ -342,7 +342,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                     Dim numero_planta As Integer = Me.numero_plantas - i_planta_aux
                     Me.array_plantas(numero_planta).TB_sobrecarga_uso.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("sobrecarga").ToString)
                     Me.array_plantas(numero_planta).TB_peso_propio.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("peso_propio").ToString)
-                    Me.array_plantas(numero_planta).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("concarga").ToString)
+                    Me.array_plantas(numero_planta).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("cargas_muertas").ToString)
                     Me.array_plantas(numero_planta).TB_tabiqueria.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("tabiqueria").ToString)
                     With Me.dibujo_estructuras_forjado
                         .array_controles(numero_planta).sNom_forjado = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("forjado").ToString)
@@ -365,7 +365,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                     Dim numero_planta As Integer = 0
                     Me.array_plantas(numero_planta).TB_sobrecarga_uso.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("sobrecarga").ToString)
                     Me.array_plantas(numero_planta).TB_peso_propio.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("peso_propio").ToString)
-                    Me.array_plantas(numero_planta).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("concarga").ToString)
+                    Me.array_plantas(numero_planta).TB_concarga.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("cargas_muertas").ToString)
                     Me.array_plantas(numero_planta).TB_tabiqueria.Text = FixNull(ds_est_nevel.Tables(0).Rows(i_planta_aux).Item("tabiqueria").ToString)
                     With Me.dibujo_estructuras_forjado
                         Dim i As Integer = 0

@@ -290,6 +290,8 @@ Public Class ProyectoejecucionTests
         Programa.Control(f, "Panel_excavacion_sotano").Controls.OfType(Of CheckBox)().First(Function(c) CStr(c.Tag) = "2").Checked = True
         Opcion(Programa.Control(f, "Panel_nivel_freatico"), "3").Checked = True
         Opcion(Programa.Control(f, "Panel_Tipo_Calculo"), "3").Checked = True
+        ' The roof's dead load, typed in the loads grid.
+        CType(Programa.Control(f, "dibujo_estructura"), controles.control_panel_estructuras).array_controles(0).carga2.Text = "2,5"
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -313,6 +315,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
         ' The loads annex: a row per level, the basement's too.
         Assert.Contains("\pard\intbl Forjado de cubierta\cell", memoria)
+        ' The roof's dead load comes back from the first Grabar and is printed in its column, after the self-weight.
+        Assert.Matches("Forjado de cubierta\\cell\\pard\\intbl [^\r\n]*?\\cell\\pard\\intbl 0\\cell\\pard\\intbl 2,5\\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de s\'f3tano 1\cell", memoria)
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
