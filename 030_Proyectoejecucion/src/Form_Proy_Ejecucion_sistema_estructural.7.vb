@@ -357,8 +357,8 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
     ''' <summary>
     ''' Returns the slump and compaction tags for the chosen consistency, using the foundation tag
-    ''' names when cimentacion is True. The whole result is empty while the structure consistency
-    ''' combo has no selection. If the lookup fails, the tags are still written with empty content.
+    ''' names when cimentacion is True. The whole result is empty while its own consistency combo has
+    ''' no selection. If the lookup fails, the tags are still written with empty content.
     ''' </summary>
     Private Function valores_compactacion(Optional ByVal cimentacion As Boolean = False) As String
         Dim resultado As String = ""
@@ -368,7 +368,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         Dim dts_asiento As DataSet
         Dim sConsulta As String
 
-        If cb_consistencia.SelectedIndex >= 0 Then
+        If If(cimentacion, cb_consistencia_cim, cb_consistencia).SelectedIndex >= 0 Then
             acceso_bd.conexion = oConn_Cat
             If cimentacion Then
                 ' Combo indexes start at 0 and catalogue ids at 1, so the first item maps to Id 1.

@@ -376,6 +376,8 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
         Programa.Control(f, "tbEspecieArborea_lam").Text = "Pino & abeto <1>"
+        ' The foundation's concrete, soft, with no concrete in the structure.
+        CType(Programa.Control(f, "cb_consistencia_cim"), ComboBox).SelectedIndex = 2
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -391,6 +393,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
+        ' The foundation concrete's slump, from its own consistency.
+        Assert.Contains("Asiento en cono de Abrams: 6 - 9 cm\par", memoria)
         ' No concrete structure: neither its concrete's nor its rebars' section.
         Assert.DoesNotContain("{\b Hormig\'f3n de la estructura}", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
