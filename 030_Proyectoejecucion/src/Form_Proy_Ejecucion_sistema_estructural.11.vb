@@ -170,10 +170,12 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
                 Case "controles.textbox_num"
                     Dim txt As Textbox_num = c
                     AddHandler txt.TextChanged, AddressOf evento_modificado
-                ' Plain panels are deliberately not recursed into, so controls placed directly
-                ' inside them do not mark the page as changed.
                 Case "system.windows.forms.panel", "system.windows.forms.panel"
                     'se supone que con el que no estoy evaluando los transparent en datos que no son comunes no provoca problemas
+                    asigna_eventos(c.Controls)
+                Case "controles.control_combo_flat"
+                    Dim cb As control_combo_flat = c
+                    AddHandler cb.SelectedIndexChanged, AddressOf ComboBox_SelectedIndexChanged
                 Case "system.windows.forms.groupbox", "controles.panelredondeado", "documentos_tortafen.checks", "controles.groupb", "controles.transpanel"
                     ''IMPORTANTE UDAR CONTROLES.TRANSPARENT EN VEZ DE TRANSPANEL
                     asigna_eventos(c.Controls)

@@ -422,6 +422,12 @@ Public Class ProyectoejecucionTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Matches("(?s)\{\\b F\\'e1brica}\\par\s*Tipo de f\\'e1brica:  Outros\\par.*Resistencia do material base: 40 kg/cm²\\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        ' The foundation and its concrete changed after Grabar and the window closed without it: both are kept.
+        Opcion(Programa.Control(f, "Panel_cimentacion"), "2").Checked = True
+        CType(Programa.Control(f, "cb_consistencia_cim"), ComboBox).SelectedIndex = 3
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.True(Opcion(Programa.Control(f, "Panel_cimentacion"), "2").Checked)
+        Assert.Equal("Fluída", Programa.Control(f, "cb_consistencia_cim").Text)
     End Sub
 
     <Fact>
