@@ -290,6 +290,8 @@ Public Class ProyectoejecucionTests
         Programa.Control(f, "Panel_excavacion_sotano").Controls.OfType(Of CheckBox)().First(Function(c) CStr(c.Tag) = "2").Checked = True
         Opcion(Programa.Control(f, "Panel_nivel_freatico"), "3").Checked = True
         Opcion(Programa.Control(f, "Panel_Tipo_Calculo"), "3").Checked = True
+        ' The roof's dead load, typed in the loads grid.
+        CType(Programa.Control(f, "dibujo_estructura"), controles.control_panel_estructuras).array_controles(0).carga2.Text = "2,5"
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -313,6 +315,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains(String.Format(fila, "bidirec. de HA (F. reticulares)", "Espesor de la losa superior: 7cm. "), memoria)
         ' The loads annex: a row per level, the basement's too.
         Assert.Contains("\pard\intbl Forjado de cubierta\cell", memoria)
+        ' The roof's dead load comes back from the first Grabar and is printed in its column, after the self-weight.
+        Assert.Matches("Forjado de cubierta\\cell\\pard\\intbl [^\r\n]*?\\cell\\pard\\intbl 0\\cell\\pard\\intbl 2,5\\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de planta baja\cell", memoria)
         Assert.Contains("\pard\intbl Forjado de s\'f3tano 1\cell", memoria)
         ' The calculation type's texts (Est_Tip_Cal_Hor_Textos, the CYPE radio) under their labels.
@@ -372,6 +376,8 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "radio_MaderaLam"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_laminada"), ComboBox).SelectedIndex = 1
         Programa.Control(f, "tbEspecieArborea_lam").Text = "Pino & abeto <1>"
+        ' The foundation's concrete, soft, with no concrete in the structure.
+        CType(Programa.Control(f, "cb_consistencia_cim"), ComboBox).SelectedIndex = 2
         CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()
 
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
@@ -387,6 +393,8 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Especie arb\'f3rea: Pino & abeto <1>\par", memoria)
         Assert.Contains("Clase resistente: GL28h\par", memoria)
         Assert.Contains("Tipo de madera: Madera laminada\par", memoria)
+        ' The foundation concrete's slump, from its own consistency.
+        Assert.Contains("Asiento en cono de Abrams: 6 - 9 cm\par", memoria)
         ' No concrete structure: neither its concrete's nor its rebars' section.
         Assert.DoesNotContain("{\b Hormig\'f3n de la estructura}", memoria)
         Assert.Contains("Flexi\'f3n: 28 N/mm\'b2\par", memoria)
@@ -414,6 +422,12 @@ Public Class ProyectoejecucionTests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
         CType(Programa.Control(f, "Brn_visualizar"), Button).PerformClick()
         Assert.Matches("(?s)\{\\b F\\'e1brica}\\par\s*Tipo de f\\'e1brica:  Outros\\par.*Resistencia do material base: 40 kg/cm²\\par", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
+        ' The foundation and its concrete changed after Grabar and the window closed without it: both are kept.
+        Opcion(Programa.Control(f, "Panel_cimentacion"), "2").Checked = True
+        CType(Programa.Control(f, "cb_consistencia_cim"), ComboBox).SelectedIndex = 3
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        Assert.True(Opcion(Programa.Control(f, "Panel_cimentacion"), "2").Checked)
+        Assert.Equal("Fluída", Programa.Control(f, "cb_consistencia_cim").Text)
     End Sub
 
     <Fact>
