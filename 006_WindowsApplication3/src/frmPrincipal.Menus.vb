@@ -135,13 +135,14 @@ Partial Public Class frmPrincipal
 
     ''' <summary>
     ''' Runs the database migration when the updater left OldVersion.xml behind (actualizando, on a
-    ''' thread, while the progress window shows).
+    ''' thread, while the progress window shows); the steps migrate General_bak.mdb where the old
+    ''' program left it, and comprobar_BD then takes it as General.mdb.
     ''' </summary>
     Private Sub comprobar_Actualizacion()
         If File.Exists("OldVersion.xml") Then
             Dim fio As New Threading.Thread(AddressOf actualizando)
             fio.Start()
-            If mensaxe_actualizando.ShowDialog() <> Windows.Forms.DialogResult.OK Then ErroNaActualizacion = True
+            If mensaxe_actualizando.ShowDialog() <> Windows.Forms.DialogResult.OK Then ErroNaActualizacion = True Else comprobar_BD()
         End If
     End Sub
 

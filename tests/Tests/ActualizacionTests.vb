@@ -222,14 +222,13 @@ Public Class ActualizacionTests
 
     <Fact>
     Public Sub Tras_actualizar_o_programa_as_bases_de_datos_pasan_de_2_0_31_a_2_0_41()
-        ' The program folder after the updater: its databases, with General.mdb as 2.0.31 had it.
+        ' The program folder after the updater, with General.mdb as 2.0.31 had it, and the copy of it
+        ' (General_bak.mdb) that the old program left on closing, the one the steps migrate.
         Dim programa As String = AppDomain.CurrentDomain.BaseDirectory
-        Directory.CreateDirectory(raiz)
-        For Each bd As String In {"General.mdb", "P_000001.mdb", "General materiales.mdb"}
-            File.Copy(Path.Combine(programa, bd), Path.Combine(raiz, bd))
-        Next
+        My.Computer.FileSystem.CopyDirectory(programa, raiz)
         For Each orde As String() In {New String() {"General.mdb", "DROP TABLE Agentes_LOE"},
                                       New String() {"General.mdb", "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (2, 'Brais')"},
+                                      New String() {"General.mdb", "UPDATE Datos_Programa_Memorias SET ruta_proxectos = '" & raiz & "'"},
                                       New String() {"General materiales.mdb", "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, densidad, cp) VALUES ('Bloque de proba', 1, 'Fábricas', 0.5, '1200', '1000')"}}
             Dim conexion As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & Path.Combine(raiz, orde(0)))
             conexion.Open()
@@ -237,18 +236,28 @@ Public Class ActualizacionTests
             comando.ExecuteNonQuery()
             conexion.Close()
         Next
+        File.Copy(Path.Combine(raiz, "General.mdb"), Path.Combine(raiz, "General_bak.mdb"))
+        File.WriteAllText(Path.Combine(raiz, "OldVersion.xml"), "<Version_Antigua>2.0.31</Version_Antigua>")
         Environment.CurrentDirectory = raiz
+        ' The program's own connection to General.mdb in its folder, as it starts.
+        GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("oConexion_G").SetValue(Nothing, New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb"))
         Try
-            Assert.True(New Actualizaciones.Actualizar_Memorias("2.0.31", "2.0.41").iniciar_actualizacion())
+            ' The program starts there, as the launcher starts it after an update.
+            Using principal As New WindowsApplication3.frmPrincipal
+                principal.Show()
+                Application.DoEvents()
+                Assert.False(principal.ErroNaActualizacion)
+            End Using
             Dim datos As New DataSet
             Dim xeral As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=General.mdb")
             Call New OleDb.OleDbDataAdapter("SELECT Nombre, AgenteLOE_9 FROM Agentes_LOE WHERE Nombre = 'Brais'", xeral).Fill(datos, "axentes")
             Call New OleDb.OleDbDataAdapter("SELECT cp FROM Materiales_nuevos WHERE Nombre = 'Bloque de proba'", xeral).Fill(datos, "materiais")
             Assert.True(CBool(datos.Tables("axentes").Rows(0)("AgenteLOE_9")))
             Assert.Equal("1000", CStr(datos.Tables("materiais").Rows(0)("cp")))
-            ' The merged source and the log go.
+            ' The merged source, the log and the old version's mark go.
             Assert.False(File.Exists("General materiales.mdb"))
             Assert.False(File.Exists("IncidenciasNaActualizacionMemorias.log"))
+            Assert.False(File.Exists("OldVersion.xml"))
         Finally
             Environment.CurrentDirectory = programa
             Directory.Delete(raiz, True)
