@@ -433,6 +433,9 @@ Partial Public Class frmPrincipal
                   ofrmtipo_obra.form_mapa.iValorZonaClimaticaCTE, _
                   ofrmtipo_obra.form_mapa.iValorZonaPluviometricaCTE)
 
+            ' The new work keeps the language it is made in; Escoller idioma updates that row.
+            error_txt = ejecuta_actualizacion_parametros(oConexion_Proyecto, "INSERT INTO Idioma_Proyecto (idioma) VALUES (?)", CStr(idioma))
+
             acceso_datos2.cerrar_conexion()
 
         End If

@@ -363,11 +363,12 @@ Public Class ProgramaTests
     <Fact>
     Public Sub O_idioma_cambia_nos_menus_e_na_xanela_aberta()
         Dim ruta As String = Novo_proxecto("Obra do idioma")
-        ' A Galician project opens in Galician, the main menu and the side menus too.
+        ' A Galician project opens in Galician, the main menu and the side menus too: Galician chosen while the new work is open
+        ' stays the work's when Spanish is chosen back at the start screen.
         Dim p As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(ruta, "P_000001.mdb"))
-        BD_temporal.Executar(p, "DELETE FROM Idioma_Proyecto")
-        BD_temporal.Executar(p, "INSERT INTO Idioma_Proyecto (Idioma) VALUES (?)", "galego")
+        Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Elemento("MenuItemArquivoInicio").PerformClick()
+        Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra do idioma").Selected = True
         CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
