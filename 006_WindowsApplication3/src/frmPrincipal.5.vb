@@ -96,8 +96,8 @@ Partial Public Class frmPrincipal
         If indice <> "-1" Then
             Me.id_proyecto = CInt(indice)
             ' Requires at least one selected item in the list, otherwise this throws. The name is
-            ' taken from the first selected item.
-            nombre_proy = ofrminicio.WinListView1.Items.Item(ofrminicio.WinListView1.Items.IndexOf(ofrminicio.WinListView1.SelectedItems.Item(0))).Text
+            ' taken from the last selected item, the one whose id the list hands on.
+            nombre_proy = ofrminicio.WinListView1.Items.Item(ofrminicio.WinListView1.Items.IndexOf(ofrminicio.WinListView1.SelectedItems.Item(ofrminicio.WinListView1.SelectedItems.Count - 1))).Text
 
             sruta_proyecto = obten_ruta_proyecto(id_proyecto)
 

@@ -119,7 +119,7 @@ Public Class ProgramaTests
         Assert.Equal(IO.Path.Combine(proxectos, "Casa d'Ana"), BD_temporal.Ler(xeral, "SELECT ruta_proyecto FROM Proyectos WHERE id_proyecto = ?", Campo("id_proyecto")).Rows(0)(0))
         Elemento("MenuItemArquivoInicio").PerformClick()
         Assert.Contains("Casa d'Ana", lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-        ' Abrir from the list opens it with no message.
+        ' Abrir from the list opens it with no message; with two works chosen, the last one, under its own name.
         Dim avisos As New List(Of String)
         ' Each message read once: one still closing is met again on the next tick.
         Dim lidas As New List(Of Form)
@@ -132,6 +132,7 @@ Public Class ProgramaTests
                                     Next
                                 End Sub
         reloxo.Start()
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra de proba").Selected = True
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Casa d'Ana").Selected = True
         CType(Control(f.ofrminicio, "WinButton1"), Button).PerformClick()
         reloxo.Stop()
