@@ -96,8 +96,8 @@ Partial Public Class frmPrincipal
         If indice <> "-1" Then
             Me.id_proyecto = CInt(indice)
             ' Requires at least one selected item in the list, otherwise this throws. The name is
-            ' taken from the first selected item.
-            nombre_proy = ofrminicio.WinListView1.Items.Item(ofrminicio.WinListView1.Items.IndexOf(ofrminicio.WinListView1.SelectedItems.Item(0))).Text
+            ' taken from the last selected item, the one whose id the list hands on.
+            nombre_proy = ofrminicio.WinListView1.Items.Item(ofrminicio.WinListView1.Items.IndexOf(ofrminicio.WinListView1.SelectedItems.Item(ofrminicio.WinListView1.SelectedItems.Count - 1))).Text
 
             sruta_proyecto = obten_ruta_proyecto(id_proyecto)
 
@@ -432,6 +432,9 @@ Partial Public Class frmPrincipal
                   CStr(calcular_temperatura_terreo(ofrmtipo_obra.form_mapa.sZonaTempMinMedia)), _
                   ofrmtipo_obra.form_mapa.iValorZonaClimaticaCTE, _
                   ofrmtipo_obra.form_mapa.iValorZonaPluviometricaCTE)
+
+            ' The new work keeps the language it is made in; Escoller idioma updates that row.
+            error_txt = ejecuta_actualizacion_parametros(oConexion_Proyecto, "INSERT INTO Idioma_Proyecto (idioma) VALUES (?)", CStr(idioma))
 
             acceso_datos2.cerrar_conexion()
 
