@@ -513,7 +513,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
         modificado = True
     End Sub
 
-    Private Sub tb_linde_N_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_linde_N.TextChanged
+    Private Sub tb_linde_N_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_linde_N.TextChanged, tb_linde_S.TextChanged, tb_linde_E.TextChanged, tb_linde_O.TextChanged, tb_norte_otros.TextChanged, tb_sur_otros.TextChanged, tb_este_otros.TextChanged, tb_oeste_otros.TextChanged
         modificado = True
     End Sub
 

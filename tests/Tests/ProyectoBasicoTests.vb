@@ -154,6 +154,12 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_superficie_parcela").Text = ""
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
         Assert.DoesNotContain("La superficie de la parcela", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno"))
+        ' After Grabar, the south boundary and the west one's other source typed and the window closed without Grabar: closing saves them.
+        Premer(f, "btn_grabar_datos")
+        Caixa(f, "tb_linde_S").Text = "Rego"
+        Caixa(f, "tb_oeste_otros").Text = "Rexistro"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
+        Assert.Equal({"Rego", "Rexistro"}, {Caixa(f, "tb_linde_S").Text, Caixa(f, "tb_oeste_otros").Text})
     End Sub
 
     <Fact>
