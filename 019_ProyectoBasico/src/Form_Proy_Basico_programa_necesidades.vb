@@ -1328,6 +1328,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                 End If
             Next
         Next
+        Dibuxar_edificio()
     End Sub
 
     Private Sub Ctrl_plantas_Evento_modificouse_o_control(ByVal c As Control_plantas) Handles Ctrl_plantas.Evento_modificouse_o_control
@@ -1427,7 +1428,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                     .Cursor = System.Windows.Forms.Cursors.Hand
                     .Size = New Size(Me._ancho_boton, Me._alto_boton)
                     .FlatStyle = FlatStyle.Flat
-                    .Text = "Sótano -" & (j + 1)
+                    .Text = mostrar_mensaje(27) & " -" & (j + 1)
                     .Location = New Point(12, y_init)
                     y_init = y_init + Me._alto_boton + 2
                 End With

@@ -94,6 +94,8 @@ Public Class ProyectoBasicoTests
         ' In Galician the levels' built total is labelled in Galician, relabelled in the open window and on reopening.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        ' The building's drawing names the basement typed above in Galician too.
+        Assert.Contains("Soto -1", Caixa(f, "Pnl_grafico").Controls.OfType(Of Button)().Select(Function(c) c.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         ' The floors' list beside them speaks Galician too.
