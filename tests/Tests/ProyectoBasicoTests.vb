@@ -101,6 +101,11 @@ Public Class ProyectoBasicoTests
         ' The floors' list beside them speaks Galician too.
         Assert.Equal("Engadir", Caixa(Caixa(f, "Ctrl_plantas"), "Lkl_Engadir").Text)
         Assert.Equal("Superficie total construída", Caixa(Caixa(f, "Ctrl_plantas"), "Label4").Text)
+        ' The fire protection sheet's link to the programme opens it in Galician too.
+        Programa.Clic(Caixa(Caixa(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19"), "Control_ir_a_01"), "Lbl_axuda"))
+        Dim desde_incendios As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
+        Assert.Equal("Seguinte", Caixa(desde_incendios, "LinkLabel_siguiente").Text)
+        desde_incendios.Close()
         ' The prior study's programme labels it alike, on opening and when the language changes with it open.
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
