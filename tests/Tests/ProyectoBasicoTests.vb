@@ -94,11 +94,18 @@ Public Class ProyectoBasicoTests
         ' In Galician the levels' built total is labelled in Galician, relabelled in the open window and on reopening.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        ' The building's drawing names the basement typed above in Galician too.
+        Assert.Contains("Soto -1", Caixa(f, "Pnl_grafico").Controls.OfType(Of Button)().Select(Function(c) c.Text))
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
         ' The floors' list beside them speaks Galician too.
         Assert.Equal("Engadir", Caixa(Caixa(f, "Ctrl_plantas"), "Lkl_Engadir").Text)
         Assert.Equal("Superficie total construída", Caixa(Caixa(f, "Ctrl_plantas"), "Label4").Text)
+        ' The fire protection sheet's link to the programme opens it in Galician too.
+        Programa.Clic(Caixa(Caixa(principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19"), "Control_ir_a_01"), "Lbl_axuda"))
+        Dim desde_incendios As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
+        Assert.Equal("Seguinte", Caixa(desde_incendios, "LinkLabel_siguiente").Text)
+        desde_incendios.Close()
         ' The prior study's programme labels it alike, on opening and when the language changes with it open.
         f = principal.Volver_abrir("lb_estudio_previo", "LinkLabel14")
         Assert.Contains("Total construída", Caixa(f, "Panel_0").Controls.OfType(Of Label)().Select(Function(l) l.Text))
@@ -154,6 +161,12 @@ Public Class ProyectoBasicoTests
         Caixa(f, "tb_superficie_parcela").Text = ""
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno")
         Assert.DoesNotContain("La superficie de la parcela", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_definicion_finca_e_entorno"))
+        ' After Grabar, the south boundary and the west one's other source typed and the window closed without Grabar: closing saves them.
+        Premer(f, "btn_grabar_datos")
+        Caixa(f, "tb_linde_S").Text = "Rego"
+        Caixa(f, "tb_oeste_otros").Text = "Rexistro"
+        f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel13")
+        Assert.Equal({"Rego", "Rexistro"}, {Caixa(f, "tb_linde_S").Text, Caixa(f, "tb_oeste_otros").Text})
     End Sub
 
     <Fact>
