@@ -462,6 +462,8 @@ Partial Public Class frm_instal_calefaccion_CTE
         prog_necesidades = New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(oConn_G, oConn_P, oConn_Cat)
         prog_necesidades.id_proyecto = id_proyecto
         prog_necesidades.ruta_proyecto = ruta_proyecto
+        prog_necesidades.add_dir_idiomas(dir_idiomas)
+        prog_necesidades.cargar_idioma(idioma())
         prog_necesidades.MdiParent = Me.MdiParent
         AddHandler prog_necesidades.Closed, AddressOf valores_prog_nec
         prog_necesidades.Show()

@@ -144,6 +144,11 @@ Public Class InstalacionesTests
         Assert.Equal("Ganancias do local", titulo)
         Assert.Equal("Total ganancias por ocupación", exterior)
         Assert.Equal("Vivendas", uso)
+        ' Its link to the programme of needs opens it in Galician too.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_02"), "Lbl_axuda"))
+        Dim programa_necesidades As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
+        Assert.Equal("Seguinte", Programa.Control(programa_necesidades, "LinkLabel_siguiente").Text)
+        programa_necesidades.Close()
         ' Assisted, Grabar shows no message (the catalogue names each temperature's box).
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
