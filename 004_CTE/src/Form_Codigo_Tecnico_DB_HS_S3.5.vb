@@ -427,6 +427,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         panel_actual = 0
         progressCaracteristicas.PasosTotales = 2
         recargar_formulario()
+        asigna_eventos(Controls)
         funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         ' The rooms ventilated through openings and those through windows and doors, as saved.
         Dim aberturas As New Tipos_de_datos.Estructuras.Tipo_locais_aberturas_ventilacion_HS3
@@ -896,6 +897,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Sub_Xerando_datos()
         If Not form_visualizador Is Nothing Then form_visualizador.Close()
         form_visualizador = funciones.clase_xml.visualizar_rtf(Me, _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos") & "_gen.rtf")
+    End Sub
+
+    ' Each answer, tick and box the user changes marks the window changed, so its close saves them, as the other
+    ' sections' windows do.
+    Private Sub asigna_eventos(ByVal coleccion_controles As Control.ControlCollection)
+        For Each c As Control In coleccion_controles
+            If TypeOf c Is RadioButton Then AddHandler CType(c, RadioButton).CheckedChanged, AddressOf evento_modificado
+            If TypeOf c Is CheckBox Then AddHandler CType(c, CheckBox).CheckedChanged, AddressOf evento_modificado
+            If TypeOf c Is TextBox Then AddHandler c.TextChanged, AddressOf evento_modificado
+            asigna_eventos(c.Controls)
+        Next
+    End Sub
+
+    Private Sub evento_modificado(ByVal sender As Object, ByVal e As EventArgs)
+        modificado = True
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_S3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -126,6 +126,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         panel_actual = 0
         progressCaracteristicas.PasosTotales = 2
         Cargar_idiomas_paneles()
+        asigna_eventos(Controls)
         funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         Dim aTextcontrols(0) As controles.TextControl_01
         aTextcontrols(0) = TextControl_011
@@ -246,6 +247,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Executar_con_estado(controles.Form_Mensaxe_Estado.Tipo_mensaxe.A1_Visualizando, 0)
         If Not form_visualizador Is Nothing Then form_visualizador.Close()
         form_visualizador = funciones.clase_xml.visualizar_rtf(Me, _ruta_proxecto & funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & IO.Path.DirectorySeparatorChar & funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, _conexionCAT, "documentos") & "_gen.rtf")
+    End Sub
+
+    ' Each answer, tick and box the user changes marks the window changed, so its close saves them, as the other
+    ' sections' windows do.
+    Private Sub asigna_eventos(ByVal coleccion_controles As Control.ControlCollection)
+        For Each c As Control In coleccion_controles
+            If TypeOf c Is RadioButton Then AddHandler CType(c, RadioButton).CheckedChanged, AddressOf evento_modificado
+            If TypeOf c Is CheckBox Then AddHandler CType(c, CheckBox).CheckedChanged, AddressOf evento_modificado
+            If TypeOf c Is TextBox Then AddHandler c.TextChanged, AddressOf evento_modificado
+            asigna_eventos(c.Controls)
+        Next
+    End Sub
+
+    Private Sub evento_modificado(ByVal sender As Object, ByVal e As EventArgs)
+        modificado = True
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_S4_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -111,6 +111,10 @@ Public Class CTE_HSTests
         ' Visualizar shows the section's document
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, ligazon.Substring(4))
+        ' The other answer, closed without saving, comes back: the close saves it
+        Dim outra As String = resposta.Substring(0, resposta.LastIndexOf("_") + 1) & If(resposta.EndsWith("Si"), "No", "Si")
+        CType(Programa.Control(f, outra), RadioButton).Checked = True
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), outra), RadioButton).Checked)
     End Sub
 
     <Fact>
