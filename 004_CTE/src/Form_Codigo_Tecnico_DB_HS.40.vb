@@ -366,21 +366,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Lbl_P77_03_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Lbl_P77_03_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label244.Click
         ' From this handler on, each P77 label sends its own index: 2, 3, 4 and 5.
         RaiseEvent Evento_ir_a_seccion(2)
     End Sub
 
 
-    Private Sub Lbl_P77_09_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Lbl_P77_09_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label93.Click
         RaiseEvent Evento_ir_a_seccion(3)
     End Sub
 
-    Private Sub Lbl_P77_10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Lbl_P77_10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label87.Click
         RaiseEvent Evento_ir_a_seccion(4)
     End Sub
 
-    Private Sub Lbl_P77_11_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Lbl_P77_11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label82.Click
         RaiseEvent Evento_ir_a_seccion(5)
     End Sub
 

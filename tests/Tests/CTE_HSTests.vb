@@ -505,6 +505,12 @@ Public Class CTE_HSTests
             Next
             Assert.IsType(CType(ligazon_boton_seccion(2), Type), principal.f.m_frm_actual)
         Next
+        ' HS1's index takes to each other section
+        For Each etiqueta_seccion As Object() In {({"Label244", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S2)}), ({"Label93", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S3)}),
+                                                  ({"Label87", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S4)}), ({"Label82", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S5)})}
+            Programa.Clic(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1"), CStr(etiqueta_seccion(0))))
+            Assert.IsType(CType(etiqueta_seccion(1), Type), principal.f.m_frm_actual)
+        Next
     End Sub
 
     <Fact>
