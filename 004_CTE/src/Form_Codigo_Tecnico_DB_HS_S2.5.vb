@@ -487,7 +487,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Cargar_idioma_Panel_DB_HS2_19(idiomaToInt)
     End Sub
 
-    ' The storage rooms saved (name, situation, useful area and fractions), else the one the section always
+    ' The storage rooms saved (name, situation, useful area, answers and fractions), else the one the section always
     ' asks for; the reserve space with its fractions, and the immediate storage spaces with the fractions
     ' saved for them.
     Private Sub Inicio_almacens()
@@ -495,9 +495,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Dim fraccions As Array = Cargar_estruturas_da_BD(_conexionP, "DB_HS_Almacens_Fraccions", "iPosicion", GetType(Tipos_de_datos.Estructuras.Item_fraccion))
         If gardados IsNot Nothing Then
             For Each a As Tipos_de_datos.Estructuras.Item_almacen In gardados
-                Dim almacen As Tipos_de_datos.Estructuras.Item_almacen = Ctrl_almacens.Get_elemento_valeiro(a.sNome_almacen)
-                almacen.sSituacion = a.sSituacion
-                almacen.dSUt_P = a.dSUt_P
+                Dim almacen As Tipos_de_datos.Estructuras.Item_almacen = a
+                almacen.vFraccions = Ctrl_almacens.Get_elemento_valeiro(a.sNome_almacen).vFraccions
                 If fraccions IsNot Nothing Then
                     For Each fr As Tipos_de_datos.Estructuras.Item_fraccion In fraccions
                         If fr.iPosicion_almacen = a.iPosicion Then almacen.vFraccions.Fraccions(fr.iPosicion) = fr

@@ -179,7 +179,8 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_Sr_P").Text = "3,5"
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "4"
-        ' The store's light packaging collected every 3 days
+        ' The store's light packaging collected every 3 days; the store outside the building (No at first)
+        CType(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Ccf_P_01"), ComboBox).SelectedIndex = 0
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "3"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
@@ -194,6 +195,7 @@ Public Class CTE_HSTests
         Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
         Assert.Equal("4", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
         Assert.Equal("3", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
+        Assert.Equal(0, CType(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Ccf_P_01"), ComboBox).SelectedIndex)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
