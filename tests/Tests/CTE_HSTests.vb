@@ -111,6 +111,10 @@ Public Class CTE_HSTests
         ' Visualizar shows the section's document
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, ligazon.Substring(4))
+        ' The other answer, closed without saving, comes back: the close saves it
+        Dim outra As String = resposta.Substring(0, resposta.LastIndexOf("_") + 1) & If(resposta.EndsWith("Si"), "No", "Si")
+        CType(Programa.Control(f, outra), RadioButton).Checked = True
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", ligazon), outra), RadioButton).Checked)
     End Sub
 
     <Fact>
@@ -175,7 +179,8 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_Sr_P").Text = "3,5"
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "4"
-        ' The store's light packaging collected every 3 days
+        ' The store's light packaging collected every 3 days; the store outside the building (No at first)
+        CType(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Ccf_P_01"), ComboBox).SelectedIndex = 0
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "3"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
         Assert.Equal(5, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_HS_Fraccions_E_A_I").Rows.Count)
@@ -190,6 +195,7 @@ Public Class CTE_HSTests
         Assert.Equal("3,5", Programa.Control(f, "Txt_Sr_P").Text)
         Assert.Equal("4", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
         Assert.Equal("3", Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text)
+        Assert.Equal(0, CType(Programa.Control(Programa.Control(f, "Ctrl_almacens"), "Ccf_P_01"), ComboBox).SelectedIndex)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S2")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf"))
@@ -500,6 +506,12 @@ Public Class CTE_HSTests
                 BD_temporal.Premer(f, CStr(ligazon_boton_seccion(1)))
             Next
             Assert.IsType(CType(ligazon_boton_seccion(2), Type), principal.f.m_frm_actual)
+        Next
+        ' HS1's index takes to each other section
+        For Each etiqueta_seccion As Object() In {({"Label244", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S2)}), ({"Label93", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S3)}),
+                                                  ({"Label87", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S4)}), ({"Label82", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S5)})}
+            Programa.Clic(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1"), CStr(etiqueta_seccion(0))))
+            Assert.IsType(CType(etiqueta_seccion(1), Type), principal.f.m_frm_actual)
         Next
     End Sub
 
