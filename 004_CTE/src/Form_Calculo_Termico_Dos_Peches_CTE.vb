@@ -414,6 +414,9 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
         Me.txt_espesor.Text = _peche.materiais(iactual - 1).grosor
         Me.txt_conductividad_material.Text = _peche.materiais(iactual - 1).conductividade
         Me.txt_resistividad_material.Text = _peche.materiais(iactual - 1).resistividade
+        Me.valor_anterior_espesor_material = _peche.materiais(iactual - 1).grosor
+        Me.valor_anterior_conductividad_material = _peche.materiais(iactual - 1).conductividade
+        Me.valor_anterior_resistividad_material = _peche.materiais(iactual - 1).resistividade
 
         ' Materials marked as from the standard are read-only apart from thickness and colour.
         If _peche.materiais(iactual - 1).en_norma = True Then

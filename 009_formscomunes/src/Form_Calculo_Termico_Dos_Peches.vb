@@ -224,8 +224,7 @@ Public Class Form_Calculo_Termico_Dos_Peches
                     Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = _peche
                 Else
                     mostrar_mensaje(131, True, MsgBoxStyle.Exclamation, "")
-                    ' Restores the last accepted thickness, which is 0 until a valid value has
-                    ' been entered.
+                    ' Restores the layer's thickness as it was before this entry.
                     Me.txt_espesor.Text = valor_anterior_espesor_material
 
                     repintar_o_panel()
@@ -326,6 +325,9 @@ Public Class Form_Calculo_Termico_Dos_Peches
         Me.txt_espesor.Text = _peche.materiais(iactual - 1).grosor
         Me.txt_conductividad_material.Text = _peche.materiais(iactual - 1).conductividade
         Me.txt_resistividad_material.Text = _peche.materiais(iactual - 1).resistividade
+        valor_anterior_espesor_material = _peche.materiais(iactual - 1).grosor
+        valor_anterior_conductividad_material = _peche.materiais(iactual - 1).conductividade
+        valor_anterior_resistividad_material = _peche.materiais(iactual - 1).resistividade
         ' Layers taken from the standard keep their name and conductivity read-only.
         If _peche.materiais(iactual - 1).en_norma = True Then
             Me.txt_conductividad_material.ReadOnly = True

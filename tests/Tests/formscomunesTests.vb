@@ -259,6 +259,29 @@ Public Class formscomunesTests
         Assert.Equal(1.2, CDbl(ladrillo("Conductividad")), 6)
         Assert.Equal("12", CStr(ladrillo("Resistividad")))
         Assert.Equal(1 / 0.37, CDbl(BD_temporal.Ler(programa.xeral, "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro CTE'").Rows(0)(0)), 3)
+        ' Opened again, "abc" in its layer's conductivity: after the message the box shows the layer's 1,2 again and the
+        ' layer and its U are as they were.
+        Dim caixa As String = Nothing
+        avisos.Clear()
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
+                    Sub(x)
+                        If TypeOf x Is Idiomas.Form_mensaxe Then
+                            avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
+                        Else
+                            Dim calculo As CTE.Form_Calculo_Termico_Dos_Peches_CTE = CType(x, CTE.Form_Calculo_Termico_Dos_Peches_CTE)
+                            Buscar(Of TextBox)(x, "txt_conductividad_material").Text = "abc"
+                            caixa = Buscar(Of TextBox)(x, "txt_conductividad_material").Text
+                            Assert.Equal(1.2, calculo.peche.materiais(0).conductividade, 6)
+                            Assert.Equal(1 / 0.37, calculo.Kc, 3)
+                        End If
+                        x.Close()
+                    End Sub)
+            End Sub)
+        Assert.Equal({"A condutividade escrita non é válida."}, avisos)
+        Assert.Equal("1,2", caixa)
     End Sub
 
     <Fact>
