@@ -471,6 +471,7 @@ Partial Public Class ficha_estadistica_edificacion
                 fases(6) = True
             Case 5 'con y sin dem
                 fases(7) = True
+            Case 6 ' a type with no demolition answer yet: only the fixed panels
             ' Any other option leaves every phase False and paneles and PasosTotales as they were.
             Case Else
                 Exit Sub
@@ -548,13 +549,14 @@ Partial Public Class ficha_estadistica_edificacion
 
     ''' <summary>
     ''' Panel3_1 is shown only while new build is selected; chosen again after another type, its pages
-    ''' follow the demolition answer it kept.
+    ''' follow the demolition answer it kept, and with none yet only the fixed pages.
     ''' </summary>
     Private Sub radio_27_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_27.CheckedChanged
         If radio_27.Checked = True Then
             Panel3_1.Visible = True
             If radio_30.Checked Then coloca_paneles(1)
             If radio_31.Checked Then coloca_paneles(2)
+            If Not radio_30.Checked And Not radio_31.Checked Then coloca_paneles(6)
         Else
             Panel3_1.Visible = False
         End If
@@ -569,6 +571,7 @@ Partial Public Class ficha_estadistica_edificacion
             Panel3_2.Visible = True
             If radio_32.Checked Then coloca_paneles(3)
             If radio_33.Checked Then coloca_paneles(4)
+            If Not radio_32.Checked And Not radio_33.Checked Then coloca_paneles(6)
         Else
             Panel3_2.Visible = False
         End If

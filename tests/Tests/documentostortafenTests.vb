@@ -113,6 +113,14 @@ Public Class documentostortafenTests
         Assert.IsType(Of documentos_tortafen.ficha_estadistica_edificacion)(f)
         ' In Spanish its captions are Spanish.
         Assert.Equal("Hormigón armado", Programa.Control(f, "Label49").Text)
+        ' Demolition alone, then refurbishment before its demolition answer: Siguiente keeps to the pages every type has.
+        CType(Programa.Control(f, "radio_29"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_28"), RadioButton).Checked = True
+        For i As Integer = 1 To 3
+            BD_temporal.Premer(f, "LinkLabel_siguiente")
+        Next
+        Assert.True(Programa.Control(f, "Panel2bis").Visible)
+        Assert.False(Programa.Control(f, "Panel10").Visible)
         ' A new building, with no demolition.
         CType(Programa.Control(f, "radio_27"), RadioButton).Checked = True
         CType(Programa.Control(f, "radio_31"), RadioButton).Checked = True
