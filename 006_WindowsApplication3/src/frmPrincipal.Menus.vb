@@ -178,7 +178,7 @@ Partial Public Class frmPrincipal
 
     Private Function proxecto_escollido() As Integer
         If ofrminicio.WinListView1.SelectedItems.Count = 0 Then Return -1
-        Return CInt(ofrminicio.WinListView1.SelectedItems(0).Tag)
+        Return CInt(ofrminicio.WinListView1.SelectedItems(ofrminicio.WinListView1.SelectedItems.Count - 1).Tag)
     End Function
 
     ''' <summary>
@@ -212,7 +212,7 @@ Partial Public Class frmPrincipal
                         copia.cargar_idioma(idioma())
                         copia.oConn_G = oConexion_G
                         copia.set_id(id)
-                        copia.set_nombre(ofrminicio.WinListView1.SelectedItems(0).Text)
+                        copia.set_nombre(ofrminicio.WinListView1.SelectedItems(ofrminicio.WinListView1.SelectedItems.Count - 1).Text)
                         copia.ShowDialog()
                 End Select
         End Select

@@ -309,6 +309,7 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub Un_proxecto_quitase_da_lista_engadese_de_novo_e_eliminase()
+        Dim outra As String = Novo_proxecto("Obra a conservar")
         Dim ruta As String = Novo_proxecto("Obra a quitar")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
@@ -320,9 +321,12 @@ Public Class ProgramaTests
                                                            End Sub)
         Assert.Equal({"Elija un proyecto de la lista.", "Elija un proyecto de la lista."}, avisos)
         Assert.True(IO.Directory.Exists(ruta))
+        ' With two works chosen, Quitar and Eliminar act on the one Abrir opens, the last chosen.
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a conservar").Selected = True
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
         Premer(f.ofrm_menu_inicio, "LinkLb_quitar")
         Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
+        Assert.Equal(1, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a conservar'").Rows.Count)
         Assert.True(IO.Directory.Exists(ruta))
 
         ' Its folder, added again, goes back on the list and opens.
@@ -331,10 +335,12 @@ Public Class ProgramaTests
         Assert.Equal("Obra a quitar", Control(f, "lbl_nome_proxecto").Text)
 
         Elemento("MenuItemArquivoInicio").PerformClick()
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a conservar").Selected = True
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra a quitar").Selected = True
         Premer(f.ofrm_menu_inicio, "LinkLb_eliminar")
         Assert.Equal(0, BD_temporal.Ler(xeral, "SELECT * FROM Proyectos WHERE nombre_proy = 'Obra a quitar'").Rows.Count)
         Assert.False(IO.Directory.Exists(ruta))
+        Assert.True(IO.Directory.Exists(outra))
         Assert.False(lista.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Obra a quitar"))
     End Sub
 
@@ -479,9 +485,12 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub Un_proxecto_copiase_co_seu_cartafol_e_os_seus_datos()
+        Novo_proxecto("Outra obra")
         Dim ruta As String = Novo_proxecto("Obra orixinal & Cía")
         Elemento("MenuItemArquivoInicio").PerformClick()
         Dim lista As ListView = CType(Control(f.ofrminicio, "WinListView1"), ListView)
+        ' With two works chosen, the last one, the one Abrir opens, is copied.
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Outra obra").Selected = True
         lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Obra orixinal & Cía").Selected = True
         ' In Galician, the copy window speaks Galician.
         Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
