@@ -354,8 +354,10 @@ Partial Public Class Form_DB_HE
         End Select
         ' Arrays are reference types and indexing an array element changes it in place, so this
         ' writes into the form's own array. The refresh must come after this write so it sees the
-        ' new name.
+        ' new name. A card of a single kind (windows, skylights) shows no type list: its kind is the
+        ' element's type, which the document's row needs.
         arrayPeches(id).sNome = nome
+        If sender.arrayTiposPeches.Length = 1 Then arrayPeches(id).sTipo = sender.arrayTiposPeches(0)
         actualizaNomePeches_alta()
     End Sub
 

@@ -106,6 +106,9 @@ Partial Public Class Form_DB_HE
         ' array refers to the form's own field, so this assignment changes the stored element. The
         ' list rebuild that follows then sees the new name.
         array(id).sNome = nome
+        ' A card of a single kind (windows, skylights) shows no type list: its kind is the element's
+        ' type, which the document's row needs.
+        If sender.arrayTiposPeches.Length = 1 Then array(id).sTipo = sender.arrayTiposPeches(0)
         ' Every rename rebuilds the whole low-load name list and all eight low-load combos from
         ' scratch.
         actualizaNomePeches_baixa()

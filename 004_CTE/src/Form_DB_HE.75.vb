@@ -998,7 +998,7 @@ Partial Public Class Form_DB_HE
             ElseIf c.Name.StartsWith("tbSumTransmitancia") Then
                 c.Text = Format(p.dArea * p.dTransmitancia, "0.00")
             ElseIf c.Name.StartsWith("tbFactorSolar") Then
-                c.Text = Format(p.dFactorSolar, "0.00")
+                c.Text = Format(p.dFactorSolar, "0.00##")
             ElseIf c.Name.StartsWith("tbSumFactorSolar") Then
                 c.Text = Format(p.dArea * p.dFactorSolar, "0.00")
             ElseIf c.Name.StartsWith("lb_nome_peche") Then

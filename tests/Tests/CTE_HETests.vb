@@ -137,6 +137,9 @@ Public Class CTE_HETests
         Caixa(ventas, 0, "TextBox1").Text = "Ventá SO"
         Programa.Control(f, "tbAreaHuecosSO").Text = "3,5"
         Programa.Control(f, "tbTransmitanciaHuecosSO").Text = "2,1"
+        ' Its solar factor typed to four decimals, then the window chosen again: the row keeps them.
+        Programa.Control(f, "tbFactorSolarHuecosSO").Text = "0,3344"
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas, 0, "TextBox1"), New Object() {EventArgs.Empty})
         ' A high-load north window: its link opens the opening dialog, whose U (a 20 % frame: 0,8 x 2,8 + 0,2 x 4) it takes.
         Dim ventas_norte As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga11")
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas_norte, 0, "TextBox1"), New Object() {EventArgs.Empty})
@@ -148,6 +151,7 @@ Public Class CTE_HETests
                                                               CType(Programa.Control(oco, "btnAceptar"), Button).PerformClick()
                                                           End Sub)
         Assert.Equal("3,04", Programa.Control(f, "tbTransmitanciaHuecosN_alta").Text)
+        Programa.Control(f, "tbAreaHuecosN_alta").Text = "2"
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
@@ -217,6 +221,11 @@ Public Class CTE_HETests
         Assert.Contains("UMm = 0,54\cell", documento)
         ' The south-west window's results, saved with its area and U.
         Assert.Contains("A = 3,50\cell\pard\intbl \fs16 \u8721?A\'b7U = 7,35\cell", documento)
+        ' Each window a row of its orientation's table, of its card's kind, with its area, U and A·U, in both loads.
+        Assert.Contains("Huecos\cell\pard\intbl \fs16 3,50\cell\pard\intbl \fs16 2,10\cell\pard\intbl \fs16 7,35\cell", documento)
+        Assert.Contains("Huecos\cell\pard\intbl \fs16 2,00\cell\pard\intbl \fs16 3,04\cell\pard\intbl \fs16 6,08\cell", documento)
+        ' The south-west window's factor kept to four decimals: ∑A·F = 3,5 x 0,3344.
+        Assert.Contains("\u8721?A\'b7U = 7,35\cell\pard\intbl \fs16 \u8721?A\'b7F = 1,17\cell", documento)
         Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
         ' The high-load floor's row of its type; the condensation sheet's row of the north wall, with its fRsmin (zone D, class 4).
         Assert.Contains("En contacto con el espacio exterior\cell", documento)
