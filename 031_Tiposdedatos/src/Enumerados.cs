@@ -17,19 +17,19 @@ namespace Tipos_de_datos
         }
 
         /// <summary>
-        /// Index into Control_Locais.C_TIPOS_RISCOS (220 normal, 221 and 222 special risk); the two
-        /// special ones make a local a low or medium risk facility wherever a facility is built
-        /// from it.
+        /// Index into Control_Locais.C_TIPOS_RISCOS (220 normal, 221 special of little importance,
+        /// 222 special important); the normal and the little important make a local a low or medium
+        /// risk facility wherever a facility is built from it, the important one a high risk one.
         /// </summary>
         public enum Clasificacion_local
         {
             _220 = 0,
             _221,
             _222,
-            clasif_especial_alto_1 = 1,
-            clasif_especial_bajo_2 = 2,
-            Local_de_publica_concurrencia = 1,
-            O_outros = 2
+            clasif_especial_alto_1 = 0,
+            clasif_especial_bajo_2 = 1,
+            Local_de_publica_concurrencia = 0,
+            O_outros = 1
         }
 
         /// <summary>

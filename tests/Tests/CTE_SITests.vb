@@ -480,6 +480,20 @@ Public Class CTE_SITests
         ' The stair renamed after saving is kept by the window's close
         Programa.Control(f, "Ctrl_escaleiras").Controls.Find("Txt_Nome_escaleira", True).Last().Text = "Escaleira C"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
+        ' Reopened, both locals brought in by "Añadir recintos o locales existentes": the laundry, "Especial importante", is a
+        ' high-risk row with the high-risk panel; the room, "Riesgo normal", a low or medium one
+        Dim dotacions As Control = Programa.Control(f, "Ctrl_dotacions")
+        CTE_HETests.Avisos(Sub() BD_temporal.Premer(dotacions, "Lkl_engadir_recintos_locais"),
+                           Sub(d)
+                               For Each c As CTE.Control_locais_existentes_datos In Programa.Control(d, "Panel_elementos").Controls.OfType(Of CTE.Control_locais_existentes_datos)().Where(Function(x) x.Tipo_elemento = 1)
+                                   CType(Programa.Control(c, "Ckb_01"), CheckBox).Checked = True
+                               Next
+                               CType(Programa.Control(d, "Btn_aceptar"), Button).PerformClick()
+                           End Sub)
+        Dim filas() As Tipos_de_datos.Estructuras.Dotacion = CType(dotacions, CTE.Control_dotacions).Elementos
+        Assert.Equal({"Locales de riesgo especial alto", "Locales de riesgo especial bajo o medio"}, {"Lavandería", "Cuarto"}.Select(Function(n) filas.Single(Function(d) d.sNome_dotacion = n).sUso_previsto).ToArray())
+        CType(dotacions.Controls.Find("Txt_nombre", True).First(Function(c) c.Text = "Lavandería").Parent, CTE.Control_dotacions_datos).Seleccionado = True
+        Assert.Equal({True, False}, {Programa.Control(dotacions, "Pnl_03_LocaisRiscoAlto").Visible, Programa.Control(dotacions, "Pnl_02_LocaisRiscoBaixoMedio").Visible})
         ' In Galician the rooms' use, size caption, classification and answer are Galician, in the window (the last room) and in the document
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
