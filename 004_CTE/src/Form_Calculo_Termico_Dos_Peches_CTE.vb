@@ -575,16 +575,19 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     Private Sub Control_radio_flat1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_radio_flat1.CheckedChanged
         Me.calcula_coef_superficiales()
         Me.calcula_kc()
+        Me.peche_modificado = True
     End Sub
 
     Private Sub Control_radio_flat2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_radio_flat2.CheckedChanged
         Me.calcula_coef_superficiales()
         Me.calcula_kc()
+        Me.peche_modificado = True
     End Sub
 
     Private Sub Control_radio_flat3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_radio_flat3.CheckedChanged
         Me.calcula_coef_superficiales()
         Me.calcula_kc()
+        Me.peche_modificado = True
     End Sub
 
     Private Sub Control_radio_flat4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

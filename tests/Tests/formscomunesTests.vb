@@ -282,6 +282,17 @@ Public Class formscomunesTests
             End Sub)
         Assert.Equal({"A condutividade escrita non é válida."}, avisos)
         Assert.Equal("1,2", caixa)
+        ' Opened again, the heat flowing upwards (Rsi 0,10): saved, its U is 1 / (0,10 + 0,24 / 1,2 + 0,04).
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
+                    Sub(x)
+                        Buscar(Of RadioButton)(x, "Control_radio_flat2").Checked = True
+                        Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
+                    End Sub)
+            End Sub)
+        Assert.Equal(1 / 0.34, CDbl(BD_temporal.Ler(programa.xeral, "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro CTE'").Rows(0)(0)), 3)
     End Sub
 
     <Fact>
