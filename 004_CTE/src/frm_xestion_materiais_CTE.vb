@@ -445,6 +445,12 @@ Public Class frm_xestion_materiais_CTE
     Private Sub btn_nuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         material_modificado = False
         activar_caracteristicas(True)
+        ' A new material is not a standard one, whatever the one shown before was.
+        cbx_norma_material.Checked = False
+        For Each caixa As TextBox In New TextBox() {txt_nombre_material, txt_coef_conductividad, txt_coef_resistividad}
+            caixa.ReadOnly = False
+            caixa.BackColor = Drawing.Color.White
+        Next
     End Sub
 
     ''' <summary>

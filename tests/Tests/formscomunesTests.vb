@@ -293,6 +293,19 @@ Public Class formscomunesTests
                     End Sub)
             End Sub)
         Assert.Equal(1 / 0.34, CDbl(BD_temporal.Ler(programa.xeral, "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro CTE'").Rows(0)(0)), 3)
+        ' After a standard CTE material, Novo gives a material typed freely and saved as not standard.
+        BD_temporal.Executar(programa.xeral, "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, Color, Resistividad) VALUES ('Aceiro CTE', -1, 'Fabricas', 50, -16777216, '')")
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Aceiro CTE"
+                Buscar(Of Button)(f, "btn_nuevo").PerformClick()
+                Assert.False(Buscar(Of TextBox)(f, "txt_nombre_material").ReadOnly)
+                Assert.False(Buscar(Of TextBox)(f, "txt_coef_conductividad").ReadOnly)
+                Buscar(Of TextBox)(f, "txt_nombre_material").Text = "Bloque CTE"
+                Buscar(Of TextBox)(f, "txt_coef_conductividad").Text = "0,8"
+                Buscar(Of Button)(f, "btn_guardar").PerformClick()
+            End Sub)
+        Assert.False(CBool(BD_temporal.Ler(programa.xeral, "SELECT en_norma FROM Materiales_nuevos WHERE Nombre = 'Bloque CTE'").Rows(0)(0)))
     End Sub
 
     <Fact>
