@@ -235,6 +235,10 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
                         ' Exterior and interior unheated-space temperatures start equal and are
                         ' kept equal by the LostFocus handlers.
                         txt_Exterior_Local_no_Calefactado.Text = txt_Interior_Local_no_Calefactado.Text
+                        temp_exterior_terreno = Double.Parse(txt_Valor_Exterior_Terreno.Text)
+                        temp_exterior_exterior = Double.Parse(txt_Valor_Exterior_Exterior.Text)
+                        temp_interior_local_calefactado = Double.Parse(txt_Interior_Local_Calefactado.Text)
+                        temp_local_no_calefactado = Double.Parse(txt_Interior_Local_no_Calefactado.Text)
 
                         Return True
                     Catch ex
@@ -352,8 +356,7 @@ Partial Public Class Form_Calculo_Condensacion_Dos_Peches
             End If
             pintar_borde()
         Else
-            ' A rejected entry puts back the last accepted value. That value is 0 until an edit is
-            ' accepted, because values loaded from the database are not recorded in this field.
+            ' A rejected entry puts back the last accepted value, at first the work's own.
             txt_Exterior_Local_no_Calefactado.Text = temp_local_no_calefactado
             txt_Interior_Local_no_Calefactado.Text = temp_local_no_calefactado
         End If

@@ -361,6 +361,11 @@ Public Class formscomunesTests
                 Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
                 Buscar(Of RadioButton)(f, "rbtn_Interior_Local_no_Calefactado").Checked = True
                 entre(f, CDbl(lugar("temp_terreno")), 7.5)
+                ' Its box clicked into and left, refused (a whole number is asked for): it keeps 7,5, as the graph does.
+                Buscar(Of TextBox)(f, "txt_Interior_Local_no_Calefactado").Focus()
+                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Focus()
+                Assert.Equal("7,5", Buscar(Of TextBox)(f, "txt_Interior_Local_no_Calefactado").Text)
+                entre(f, CDbl(lugar("temp_terreno")), 7.5)
                 ' The hint's image: the temperatures are the work's heating's (CT-79), whose window it opens.
                 Programa.Clic(Buscar(Of Control)(f, "lb_imagen_info"))
             End Sub)
