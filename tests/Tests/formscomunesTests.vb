@@ -248,8 +248,10 @@ Public Class formscomunesTests
         Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
             Sub(f)
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                ' The calculator is worked, not the materials window (seen modal before the calculator disables it).
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         Buscar(Of TextBox)(x, "txt_conductividad_material").Text = "1,2"
                         Buscar(Of TextBox)(x, "txt_resistividad_material").Text = "12"
                         Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
@@ -268,6 +270,7 @@ Public Class formscomunesTests
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         If TypeOf x Is Idiomas.Form_mensaxe Then
                             avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
                         Else
@@ -288,6 +291,7 @@ Public Class formscomunesTests
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         Buscar(Of RadioButton)(x, "Control_radio_flat2").Checked = True
                         Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
                     End Sub)
