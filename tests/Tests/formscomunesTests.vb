@@ -248,8 +248,10 @@ Public Class formscomunesTests
         Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
             Sub(f)
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                ' The calculator is worked, not the materials window (seen modal before the calculator disables it).
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         Buscar(Of TextBox)(x, "txt_conductividad_material").Text = "1,2"
                         Buscar(Of TextBox)(x, "txt_resistividad_material").Text = "12"
                         Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
@@ -268,6 +270,7 @@ Public Class formscomunesTests
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         If TypeOf x Is Idiomas.Form_mensaxe Then
                             avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
                         Else
@@ -282,6 +285,31 @@ Public Class formscomunesTests
             End Sub)
         Assert.Equal({"A condutividade escrita non é válida."}, avisos)
         Assert.Equal("1,2", caixa)
+        ' Opened again, the heat flowing upwards (Rsi 0,10): saved, its U is 1 / (0,10 + 0,24 / 1,2 + 0,04).
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
+                Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
+                    Sub(x)
+                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
+                        Buscar(Of RadioButton)(x, "Control_radio_flat2").Checked = True
+                        Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
+                    End Sub)
+            End Sub)
+        Assert.Equal(1 / 0.34, CDbl(BD_temporal.Ler(programa.xeral, "SELECT kc FROM cerramiento_CTE WHERE nombre = 'Muro CTE'").Rows(0)(0)), 3)
+        ' After a standard CTE material, Novo gives a material typed freely and saved as not standard.
+        BD_temporal.Executar(programa.xeral, "INSERT INTO Materiales_nuevos (Nombre, en_norma, Tipo_Material, Conductividad, Color, Resistividad) VALUES ('Aceiro CTE', -1, 'Fabricas', 50, -16777216, '')")
+        Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
+            Sub(f)
+                Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Aceiro CTE"
+                Buscar(Of Button)(f, "btn_nuevo").PerformClick()
+                Assert.False(Buscar(Of TextBox)(f, "txt_nombre_material").ReadOnly)
+                Assert.False(Buscar(Of TextBox)(f, "txt_coef_conductividad").ReadOnly)
+                Buscar(Of TextBox)(f, "txt_nombre_material").Text = "Bloque CTE"
+                Buscar(Of TextBox)(f, "txt_coef_conductividad").Text = "0,8"
+                Buscar(Of Button)(f, "btn_guardar").PerformClick()
+            End Sub)
+        Assert.False(CBool(BD_temporal.Ler(programa.xeral, "SELECT en_norma FROM Materiales_nuevos WHERE Nombre = 'Bloque CTE'").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -336,6 +364,11 @@ Public Class formscomunesTests
                 Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Text = "Muro"
                 Buscar(Of RadioButton)(f, "rbtn_Interior_local_Calefactado").Checked = True
                 Buscar(Of RadioButton)(f, "rbtn_Interior_Local_no_Calefactado").Checked = True
+                entre(f, CDbl(lugar("temp_terreno")), 7.5)
+                ' Its box clicked into and left, refused (a whole number is asked for): it keeps 7,5, as the graph does.
+                Buscar(Of TextBox)(f, "txt_Interior_Local_no_Calefactado").Focus()
+                Buscar(Of ComboBox)(f, "cbx_Nome_Peche").Focus()
+                Assert.Equal("7,5", Buscar(Of TextBox)(f, "txt_Interior_Local_no_Calefactado").Text)
                 entre(f, CDbl(lugar("temp_terreno")), 7.5)
                 ' The hint's image: the temperatures are the work's heating's (CT-79), whose window it opens.
                 Programa.Clic(Buscar(Of Control)(f, "lb_imagen_info"))
