@@ -307,7 +307,7 @@ Public Class contrato_pres_serv
         Else
             cad_xml = cad_xml & "<fases>" + texto + "</fases>"
         End If
-        cad_xml = cad_xml & "<documentacion_aportada>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_doc_aportada.Text) + "</documentacion_aportada>"
+        cad_xml = cad_xml & "<documentacion_aportada>" + Replace(Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_doc_aportada.Text), Chr(13), " \par ") + "</documentacion_aportada>"
         cad_xml = cad_xml & "<honorarios>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_honorarios.Text) + "</honorarios>"
         cad_xml = cad_xml & "<forma_pago>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_forma_pago.Text) + "</forma_pago>"
         cad_xml = cad_xml & "<entrega_a_cuenta>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_entrega_a_cuenta.Text) + "</entrega_a_cuenta>"
@@ -323,7 +323,7 @@ Public Class contrato_pres_serv
         Else
             cad_xml = cad_xml & "<cli_ret_tra_est_arq></cli_ret_tra_est_arq>"
         End If
-        cad_xml = cad_xml & "<otras_condiciones>" + Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_otras_condiciones.Text) + "</otras_condiciones>"
+        cad_xml = cad_xml & "<otras_condiciones>" + Replace(Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_otras_condiciones.Text), Chr(13), " \par ") + "</otras_condiciones>"
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month is 1 to 12 and meses is 0-based, hence the -1. For example, day 5 of month 3 gives
         ' "5 de Marzo de " followed by the year.

@@ -333,8 +333,8 @@ Partial Public Class frm_solicitud_visado
             contenido_xml = contenido_xml & "<Otros_organismos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_organismo.Text) & "</Otros_organismos>"
         End If
 
-        contenido_xml = contenido_xml & "<listado_documentos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_documentos.Text) & "</listado_documentos>"
-        contenido_xml = contenido_xml & "<listado_modificaciones>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_modificaciones.Text) & "</listado_modificaciones>"
+        contenido_xml = contenido_xml & "<listado_documentos>" & Replace(Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_documentos.Text), Chr(13), " \par ") & "</listado_documentos>"
+        contenido_xml = contenido_xml & "<listado_modificaciones>" & Replace(Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_modificaciones.Text), Chr(13), " \par ") & "</listado_modificaciones>"
         contenido_xml = contenido_xml & "<expediente>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_expediente.Text) & "</expediente>"
         ' Applied to the whole document, tags included, so it runs once after every field has
         ' been appended.

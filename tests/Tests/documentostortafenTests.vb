@@ -80,6 +80,11 @@ Public Class documentostortafenTests
         CType(Programa.Control(f, "r_cli_ret_tra_est_arq"), RadioButton).Checked = True
         Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1"), "r_cli_ret_tra_est_arq"), RadioButton).Checked)
         Assert.Contains("profesional: en las oficinas colegiales , en el estudio del arquitecto X\par", Xerado("contrato_pres_serv"))
+        ' Other conditions typed in two lines print in two.
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
+        Escribir(f, "tb_otras_condiciones", "Prazo & multa <10%>" & vbCrLf & "Entrega en maio")
+        Premer(f, "btn_grabar")
+        Assert.Matches("particulares: Prazo & multa <10%> \\par\s*Entrega en maio\\par", Xerado("contrato_pres_serv"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_1")
         Assert.Equal("Forma de pagamento", Programa.Control(f, "Label7").Text)
@@ -377,6 +382,13 @@ Public Class documentostortafenTests
                                      "Expediente: EXP-42\par", "Proyecto: Pazo & C\'eda <1>\par", "Situaci\'f3n: ", "Exigencias del ayuntamiento: ", "Lugar y fecha: Lugo, a "}
             Assert.Contains(texto, documento)
         Next
+        ' The documents and the changes typed in two lines print in two.
+        f = principal.Volver_abrir("lb_documentacion", "LinkLb_doc_11")
+        Escribir(f, "tb_documentos", "Planos" & vbCrLf & "Memoria")
+        Escribir(f, "tb_modificaciones", "Cuberta" & vbCrLf & "Fachada")
+        Premer(f, "btn_grabar")
+        Assert.Matches("acompa\\'f1an: Planos \\par\s*Memoria\\par", Xerado("solicitud_visado"))
+        Assert.Matches("visados: Cuberta \\par\s*Fachada\\par", Xerado("solicitud_visado"))
         documento = Xerado("certificacion_solidez")
         For Each texto As String In {"{\b Certificaci\'f3n t\'e9cnica de solidez y seguridad}", "Local destinado a: oficina\par", "Situaci\'f3n del local: Nova & Sol <2> 3\par", "arquitecto colegiado N\'ba COAG-2211 del COAG con residencia profesional en R\'faa Nova 1 del Ayuntamiento de ", "Arquitectos: Ux\'eda Castro Rei, arquitecto", " y Brais Lema Souto, arquitecto", "Cliente: "}
             Assert.Contains(texto, documento)
