@@ -102,7 +102,7 @@ Partial Public Class Form_DB_HE
     ''' used by every low-load facade. The north facade uses a different control type from the other
     ''' orientations.
     ''' </summary>
-    Private Sub ccf_PorcentaxeOcos_baixa_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_PorcentaxeOcos_baixa_O.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_E.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_N.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_SE.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_S.SelectedIndexChanged
+    Private Sub ccf_PorcentaxeOcos_baixa_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccf_PorcentaxeOcos_baixa_O.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_E.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_N.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_SE.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_S.SelectedIndexChanged, ccf_PorcentaxeOcos_baixa_SO.SelectedIndexChanged
         Dim nome_control = sender.name
         ' sender is typed Object, so name and text are resolved at run time. A sender whose name
         ' matches no Case does nothing.

@@ -155,6 +155,9 @@ Public Class CTE_HETests
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
+        ' South-west windows of 40 to 50 % of the low-load facade: their UHlim is zone D1's for SE/SO at that share, as the high-load ones'.
+        CType(Programa.Control(f, "ccf_PorcentaxeOcos_baixa_SO"), ComboBox).SelectedIndex = 4
+        Assert.Equal("3,2", Programa.Control(f, "lb_Ulimite_OcosSO_baja_carga").Text)
         Assert.True(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
         ' Siguiente walks on to the rooms' page.
