@@ -235,8 +235,9 @@ Partial Public Class Form_DB_HE
 
     ''' <summary>
     ''' Mean transmittance of a group, weighted by area: Um = sum(A U) / sum(A), shown on the group's
-    ''' label of sheet 2; for openings also the mean solar factor F = sum(A F) / sum(A) (E, O, S, SE, SO
-    ''' into arrayFm). por_tipo says whether tipo names the group; otherwise the array itself tells.
+    ''' label of sheet 2 (the skylights' label their mean solar factor FLm = sum(A F) / sum(A)); for
+    ''' openings also the mean solar factor F = sum(A F) / sum(A) (E, O, S, SE, SO into arrayFm).
+    ''' por_tipo says whether tipo names the group; otherwise the array itself tells.
     ''' </summary>
     Private Sub calcula_valores(ByVal array() As paramentos_peches, ByVal por_tipo As Boolean, ByVal tipo As Tipo_Paramento_Peche, ByVal alta As Boolean)
         If array Is Nothing Then Exit Sub
@@ -252,7 +253,7 @@ Partial Public Class Form_DB_HE
         Dim etiqueta As Control
         If alta Then etiqueta = Advertencias_Um_alta(indice).valor Else etiqueta = Advertencias_Um_baja(indice).valor
         If etiqueta Is Nothing Then Exit Sub
-        If suma_A > 0 Then etiqueta.Text = Format(suma_AU / suma_A, "0.00") Else etiqueta.Text = ""
+        If suma_A > 0 Then etiqueta.Text = Format(IIf(indice = 9, suma_AF, suma_AU) / suma_A, "0.00") Else etiqueta.Text = ""
         If indice >= 11 Then
             If alta Then
                 If arrayFm_alta Is Nothing Then ReDim arrayFm_alta(4)
@@ -994,9 +995,9 @@ Partial Public Class Form_DB_HE
             If c.Name.StartsWith("tbArea") Then
                 c.Text = Format(p.dArea, "0.00")
             ElseIf c.Name.StartsWith("tbTransmitancia") Then
-                c.Text = Format(p.dTransmitancia, "0.00##")
+                c.Text = Format(IIf(c.Name.EndsWith("_lucernarios"), p.dFactorSolar, p.dTransmitancia), "0.00##")
             ElseIf c.Name.StartsWith("tbSumTransmitancia") Then
-                c.Text = Format(p.dArea * p.dTransmitancia, "0.00")
+                c.Text = Format(p.dArea * IIf(c.Name.EndsWith("_lucernarios"), p.dFactorSolar, p.dTransmitancia), "0.00")
             ElseIf c.Name.StartsWith("tbFactorSolar") Then
                 c.Text = Format(p.dFactorSolar, "0.00##")
             ElseIf c.Name.StartsWith("tbSumFactorSolar") Then
@@ -1061,7 +1062,8 @@ Partial Public Class Form_DB_HE
 
     ''' <summary>
     ''' Area, U or solar factor typed in a characteristics panel goes to the selected element of
-    ''' its load set, and the group's mean and maximum values and warnings follow.
+    ''' its load set (the low-load skylights' F box is tbTransmitancia3_lucernarios), and the group's
+    ''' mean and maximum values and warnings follow.
     ''' </summary>
     Private Sub caracteristicas_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles tbArea.TextChanged, tbArea1_alta.TextChanged, tbArea2.TextChanged, tbArea2_alta.TextChanged, tbArea3.TextChanged, tbArea3_alta.TextChanged, _
@@ -1080,11 +1082,11 @@ Partial Public Class Form_DB_HE
         Dim i As Integer = ParamentoActual.iParamentoSeleccionado
         If array Is Nothing OrElse i < 0 OrElse i > array.Length - 1 Then Exit Sub
         Dim valor As Double = funciones.funciones.obten_doble(sender.Text)
-        If nome.StartsWith("tbTransmitancia") Then
+        If nome.StartsWith("tbTransmitancia") And Not nome.EndsWith("_lucernarios") Then
             array(i).dTransmitancia = valor
         ElseIf nome.StartsWith("tbArea") Then
             array(i).dArea = valor
-        ElseIf nome.StartsWith("tbFactorSolar") Then
+        ElseIf nome.StartsWith("tbFactorSolar") Or nome.EndsWith("_lucernarios") Then
             array(i).dFactorSolar = valor
         End If
         calcula_valores(array, True, ParamentoActual.sNombreGrupoParamentos, alta)

@@ -140,6 +140,12 @@ Public Class CTE_HETests
         ' Its solar factor typed to four decimals, then the window chosen again: the row keeps them.
         Programa.Control(f, "tbFactorSolarHuecosSO").Text = "0,3344"
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        ' A low-load skylight, 4 m² of solar factor 0,2 typed in its panel's F box.
+        Dim lucernarios As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga10")
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(lucernarios, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Caixa(lucernarios, 0, "TextBox1").Text = "Lucernario baixo"
+        Programa.Control(f, "tbArea3_lucernarios").Text = "4"
+        Programa.Control(f, "tbTransmitancia3_lucernarios").Text = "0,2"
         ' A high-load north window: its link opens the opening dialog, whose U (a 20 % frame: 0,8 x 2,8 + 0,2 x 4) it takes.
         Dim ventas_norte As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga11")
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(ventas_norte, 0, "TextBox1"), New Object() {EventArgs.Empty})
@@ -152,6 +158,13 @@ Public Class CTE_HETests
                                                           End Sub)
         Assert.Equal("3,04", Programa.Control(f, "tbTransmitanciaHuecosN_alta").Text)
         Programa.Control(f, "tbAreaHuecosN_alta").Text = "2"
+        ' A high-load skylight, 2 m² of solar factor 0,3: its FLm is their mean solar factor.
+        lucernarios = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga10")
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(lucernarios, 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Caixa(lucernarios, 0, "TextBox1").Text = "Lucernario alto"
+        Programa.Control(f, "tbArea3_otros_alta").Text = "2"
+        Programa.Control(f, "tbFactorSolar3_alta").Text = "0,3"
+        Assert.Equal("0,30", Programa.Control(f, "lb_Umedia_Lucernario_alta_carga").Text)
         CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
         CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
@@ -229,6 +242,9 @@ Public Class CTE_HETests
         Assert.Contains("Huecos\cell\pard\intbl \fs16 2,00\cell\pard\intbl \fs16 3,04\cell\pard\intbl \fs16 6,08\cell", documento)
         ' The south-west window's factor kept to four decimals: ∑A·F = 3,5 x 0,3344.
         Assert.Contains("\u8721?A\'b7U = 7,35\cell\pard\intbl \fs16 \u8721?A\'b7F = 1,17\cell", documento)
+        ' The low-load skylight's F in its column: ∑A·F = 4 x 0,2; the high-load one's FLm on sheet 2 beside its FLlim.
+        Assert.Contains("\u8721?A\'b7F = 0,80\cell", documento)
+        Assert.Contains("FLm = 0,30\cell\pard\intbl \fs16 FLlim", documento)
         Assert.Contains("Muros de fachada\cell\pard\intbl \fs16 0,61\cell\pard\intbl \fs16 0,86\cell", documento)
         ' The high-load floor's row of its type; the condensation sheet's row of the north wall, with its fRsmin (zone D, class 4).
         Assert.Contains("En contacto con el espacio exterior\cell", documento)
