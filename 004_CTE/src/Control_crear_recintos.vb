@@ -232,7 +232,7 @@ Public Class Control_crear_recintos
 
     ''' <summary>
     ''' Builds a blank entry whose use and zone text depend on Tipo_de_obra; every branch uses zone
-    ''' index 0, and types not listed get Aparcamento.
+    ''' index 0, and types not listed get the first use (Cualquiera).
     ''' </summary>
     Private Function Get_recinto_valeiro(ByVal superficie As Double) As Tipos_de_datos.Estructuras.Recinto_novo
 
@@ -281,7 +281,7 @@ Public Class Control_crear_recintos
                 r.eRecinto_zona_de_actividade = 0
                 r.sRecinto_zona_de_actividade = Idiomas.IdiomasUtilidades.cargar_mensaxe("recinto_zona_6", _idioma)
             Case Else
-                r.eRecinto_uso = Tipos_de_datos.Enumerados.recinto_tipo_de_uso.Aparcamento
+                r.eRecinto_uso = Tipos_de_datos.Enumerados.recinto_tipo_de_uso.General
                 r.sRecinto_uso = Idiomas.IdiomasUtilidades.cargar_mensaxe("recinto_uso_1", _idioma)
                 r.eRecinto_zona_de_actividade = 0
                 r.sRecinto_zona_de_actividade = Idiomas.IdiomasUtilidades.cargar_mensaxe("recinto_zona_1", _idioma)

@@ -49,6 +49,8 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "80")
         ' A room named with an "&": its name goes into the XML with its exits' too
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salón & estar", "Txt_recinto_superficie", "40")
+        ' A new room of a dwelling takes the first use, the one its row shows and the document prints
+        Assert.Equal({"Cualquiera", "Cualquiera"}, {Programa.Control(Programa.Control(f, "Ctrl_recintos"), "ccf_tipo_uso").Text, CType(Programa.Control(f, "Ctrl_recintos"), CTE.Control_crear_recintos).Recintos.Recintos(0).sRecinto_uso})
         ' The room added has its evacuation length row at once.
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_lonx_max_proxecto", True).Single().Text = "18"
         ' Siguiente up to the exits panel; once the room has two exits, Siguiente shows the lengths panel with the two-route box.
@@ -130,7 +132,7 @@ Public Class CTE_SITests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_SI")
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
-        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 35,0\cell\pard\intbl 12,0\cell", "Superficie (m\'b2): 45,0\par"}
+        For Each texto As String In {"Vivendas", "Garaxe", "Porta principal", "Porta do patio", "Garaxe & trasteiros", "18,0\cell\pard\intbl 25,0\cell\pard\intbl 12,0\cell", "Superficie (m\'b2): 45,0\par"}
             Assert.Contains(texto, documento)
         Next
         ' The sector's use, its conditions and its situation with the walls' EI and, by table 3.1, the structure's R; the
@@ -449,7 +451,7 @@ Public Class CTE_SITests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Local Lavander\'eda}\par Uso: Lavander\'edas, vestuarios de personal, camerinos\par Superficie construida: S > 200 m\'b2\par ", documento)
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
-        Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl E.1\cell\pard\intbl 27,0\cell", documento)
+        Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl \cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
         ' The second horizontal-spread situation has its own row: title, angle, minimum distance
