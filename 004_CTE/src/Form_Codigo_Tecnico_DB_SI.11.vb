@@ -75,6 +75,7 @@ Inherits formulario_resx.form_resx
 
                         For i As Integer = 0 To Ctrl_recintos.Recintos.Recintos.Length - 1
                             If Ctrl_recintos.Recintos.Recintos(i).Nome_recinto <> "" Then
+                                eRecinto_zone_str = ""
                                 With Ctrl_recintos.Recintos
                                     If .Recintos(i).bCalculo_por_asiento Then
                                         ' The explanatory text is chosen per room: "421_02" when
@@ -499,6 +500,7 @@ Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_lonxitudes_
 
                         For i As Integer = 0 To Ctrl_recintos.Recintos.Recintos.Length - 1
                             If Ctrl_recintos.Recintos.Recintos(i).Nome_recinto <> "" Then
+                                eRecinto_zone_str = ""
 
 
                                 ' The text is reassigned for every named room, as in the other

@@ -376,6 +376,8 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "600")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
+        ' A car park (zone E.1) before the kitchen of the first use, which has no zone of its own
+        CType(Programa.Control(f, "Ctrl_recintos").Controls.Find("ccf_tipo_uso", True).Last(), ComboBox).SelectedIndex = 3
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Cociña", "Txt_recinto_superficie", "27")
         Gardar(f)
         ' The sector's surface typed after saving is kept by the window's close
@@ -451,6 +453,7 @@ Public Class CTE_SITests
         Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf"))
         Assert.Contains("{\b Local Lavander\'eda}\par Uso: Lavander\'edas, vestuarios de personal, camerinos\par Superficie construida: S > 200 m\'b2\par ", documento)
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
+        Assert.Contains("Salon\cell\pard\intbl Aparcamiento\cell\pard\intbl E.1\cell", documento)
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl \cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
