@@ -65,7 +65,8 @@ Public Class formscomunesTests
     ''' splash no longer disables it; a window con fails on is closed.
     ''' </summary>
     Private Shared Sub Modais(ByVal abrir As Action, ByVal con As Action(Of Form))
-        Dim feitos As New List(Of Form)
+        ' Only the windows abrir opens are worked: the window it is called from may still be seen modal and enabled at first.
+        Dim feitos As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim erro As Exception = Nothing
         Dim reloxo As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler reloxo.Tick, Sub()
@@ -248,10 +249,8 @@ Public Class formscomunesTests
         Menu(Of CTE.frm_xestion_materiais_CTE)("MenuItemEstudoPechesXestionMateriais_CTE",
             Sub(f)
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
-                ' The calculator is worked, not the materials window (seen modal before the calculator disables it).
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
-                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         Buscar(Of TextBox)(x, "txt_conductividad_material").Text = "1,2"
                         Buscar(Of TextBox)(x, "txt_resistividad_material").Text = "12"
                         Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
@@ -270,7 +269,6 @@ Public Class formscomunesTests
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
-                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         If TypeOf x Is Idiomas.Form_mensaxe Then
                             avisos.Add(CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text)
                         Else
@@ -291,7 +289,6 @@ Public Class formscomunesTests
                 Buscar(Of ListBox)(f, "lst_materiales").SelectedItem = "Ladrillo CTE"
                 Modais(Sub() Buscar(Of Button)(f, "btn_editar_cerramiento").PerformClick(),
                     Sub(x)
-                        If TypeOf x Is CTE.frm_xestion_materiais_CTE Then Return
                         Buscar(Of RadioButton)(x, "Control_radio_flat2").Checked = True
                         Buscar(Of Button)(x, "btn_gardar_peche").PerformClick()
                     End Sub)
