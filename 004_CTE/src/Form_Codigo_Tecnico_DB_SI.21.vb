@@ -331,6 +331,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         If rs.Recintos IsNot Nothing AndAlso pos_r > -1 AndAlso pos_r < rs.Recintos.Length Then
             rs.Recintos(pos_r).Saidas = c.Recintos.Recintos(pos_r).Saidas
             rs.Recintos(pos_r).iNumero_de_salidas = c.Recintos.Recintos(pos_r).iNumero_de_salidas
+            ' The limits follow the number of exits, as choosing the room's use sets them
+            Ctrl_recintos.Calcular_mini_uso(rs.Recintos(pos_r))
             Me.Ctrl_loxitudes_evacuacion.Actualizar_datos_dun_recinto(rs.Recintos(pos_r))
             Me.Actualizar_controis()
         End If

@@ -60,10 +60,13 @@ Public Class CTE_SITests
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta principal")
         Engadir(Programa.Control(f, "Ctrl_saidas_recintos"), "Lkl_engadir", "Txt_nome_saida", "Porta do patio")
         BD_temporal.Premer(f, "LinkLabel_siguiente")
+        ' Two exits give the room its use's two-exit limits (Cualquiera: 50 and 25 m), in the lengths' panel and the stored room
+        Assert.Equal({"50", "25"}, {"Txt_lonx_max_DBSI", "Txt_l_recorridos_DBSI"}.Select(Function(n) Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find(n, True).Single().Text).ToArray())
         Assert.Equal(0, f.Controls.GetChildIndex(Programa.Control(f, "Panel11_B")))
         Programa.Control(f, "Ctrl_loxitudes_evacuacion").Controls.Find("Txt_l_recorridos_proxecto", True).Single().Text = "12"
         Gardar(f)
         Assert.Equal(2, BD_temporal.Ler(principal.P(), "SELECT * FROM DB_SI_Saidas_dos_recintos").Rows.Count)
+        Assert.Equal(50.0, CDbl(BD_temporal.Ler(principal.P(), "SELECT dRecinto_lonxitude_max_DBSI FROM DB_SI_Recintos").Rows(0)(0)))
         ' The equipment panel's link lists the rooms to give equipment to
         Dim listados As New List(Of String)
         CTE_HETests.Avisos(Sub() BD_temporal.Premer(Programa.Control(f, "Ctrl_dotacions"), "Lkl_engadir_recintos_locais"),
@@ -454,6 +457,8 @@ Public Class CTE_SITests
         Assert.Contains("{\b Local Lavander\'eda}\par Uso: Lavander\'edas, vestuarios de personal, camerinos\par Superficie construida: S > 200 m\'b2\par ", documento)
         Assert.Contains("{\b Sector Garaxe}\par Uso previsto: \par Situaci\'f3n: \par Superficie construida (m\'b2): 613\par", documento)
         Assert.Contains("Salon\cell\pard\intbl Aparcamiento\cell\pard\intbl E.1\cell", documento)
+        ' Under the table, the note of the zone its rooms use names that zone
+        Assert.Contains("\par E.1: Aparcamiento. Aparcamiento vinculado a una actividad sujeta a horarios.", documento)
         Assert.Contains("Coci\'f1a\cell\pard\intbl Cualquiera\cell\pard\intbl \cell\pard\intbl 27,0\cell", documento)
         Assert.Contains("Sector Vivendas: tiempo equivalente de exposici\'f3n al fuego calculado 93 min, de proyecto 90 min.", documento)
         Assert.Contains("Sector Garaxe: tiempo equivalente de exposici\'f3n al fuego calculado 7 min, de proyecto 30 min.", documento)
