@@ -651,6 +651,24 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         calculaPecBD()
     End Sub
 
+    ''' <summary>
+    ''' The image beside the budget's hint opens the budget window; its values come back here when it closes.
+    ''' </summary>
+    Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
+        presupuesto = New Proyecto_Basico.Form_Proyecto_Basico_presupuesto
+        presupuesto.conexion_p = oConn_P
+        presupuesto.conexion_g = oConn_G
+        presupuesto.oConn_Cat = oConn_CAT
+        presupuesto.ruta_proyecto = ruta_proyecto
+        presupuesto.add_dir_idiomas(get_dir_idiomas())
+        presupuesto.cargar_idioma(idioma())
+        presupuesto.StartPosition = FormStartPosition.Manual
+        presupuesto.Location = Me.Location
+        presupuesto.MdiParent = Me.MdiParent
+        AddHandler presupuesto.Closed, AddressOf valor_presupuesto
+        presupuesto.Show()
+    End Sub
+
     Private Sub calculaPecBD()
 
         '//Cargamos los presupustos

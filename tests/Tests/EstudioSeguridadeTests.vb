@@ -107,6 +107,13 @@ Public Class EstudioSeguridadeTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.StartsWith("Os datos do orzamento", Programa.Control(f, "lbl_info").Text)
+        ' Its image opens the work's budget, whose amounts come back when it closes.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
+        Dim orzamento As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_presupuesto)().Single()
+        Programa.Control(orzamento, "tb1").Text = "2000"
+        CType(Programa.Control(orzamento, "btn_grabar_datos"), Button).PerformClick()
+        orzamento.Close()
+        Assert.Equal("2000", Programa.Control(f, "TextBox11").Text)
         ' The special-risk works' list is captioned as such, not as the avoidable risks' list above it.
         Assert.Equal("Traballos con riscos especiais", Programa.Control(f, "Label53").Text)
         Programa.Control(f, "tb_coordinador").Text = "Souto & Pena <SL>"
