@@ -378,6 +378,8 @@ Public Class Form_proy_ejec_PGCTE
    End Sub
    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
        grabar_datos()
+       ' With neither mode chosen grabar_datos writes no document, so there is none to show.
+       If Not (Quavirix_01_asistencia.Checked Or Quavirix_01_texto.Checked) Then Exit Sub
        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
        If Not form_visualizador Is Nothing Then

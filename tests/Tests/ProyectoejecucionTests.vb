@@ -95,6 +95,9 @@ Public Class ProyectoejecucionTests
     Public Sub O_prego_do_CTE_garda_o_texto_volve_con_el_e_o_documento_o_ten()
         principal.Novo_proxecto("Obra prego")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PGCTE")
+        ' With neither way chosen no document is written, and no viewer opens on a missing file.
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
         CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Recepcion dos produtos en obra"
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
