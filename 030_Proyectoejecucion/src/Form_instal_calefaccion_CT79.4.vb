@@ -365,6 +365,17 @@ Partial Public Class Form_instal_calefaccion_CT79
         carga_superficie()
     End Sub
 
+    Private Sub Control_ir_a_02_Evento_click_co_rato() Handles Control_ir_a_02.Evento_click_co_rato
+        prog_necesidades = New Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades(oConn_G, oConn_P, oConn_Cat)
+        prog_necesidades.id_proyecto = id_proyecto
+        prog_necesidades.ruta_proyecto = ruta_proyecto
+        prog_necesidades.add_dir_idiomas(dir_idiomas)
+        prog_necesidades.cargar_idioma(idioma())
+        prog_necesidades.MdiParent = Me.MdiParent
+        AddHandler prog_necesidades.Closed, AddressOf valores_prog_nec
+        prog_necesidades.Show()
+    End Sub
+
     Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Control_ir_a_02.MouseHover
 
         ToolTip1.SetToolTip(Control_ir_a_02, "Estas superficies se obtienen del programa de necesidades,pulse en la admiración para modificar datos")

@@ -169,6 +169,11 @@ Public Class ProyectoejecucionTests
             Next
         End Using
         Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
+        ' The image beside the surfaces opens the programme of needs they come from, in Galician too.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_02"), "Lbl_axuda"))
+        Dim programa_necesidades As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
+        Assert.Equal("Seguinte", Programa.Control(programa_necesidades, "LinkLabel_siguiente").Text)
+        programa_necesidades.Close()
         ' A room no longer heated stays so when the window is closed without Grabar.
         CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
