@@ -95,6 +95,9 @@ Public Class ProyectoejecucionTests
     Public Sub O_prego_do_CTE_garda_o_texto_volve_con_el_e_o_documento_o_ten()
         principal.Novo_proxecto("Obra prego")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PGCTE")
+        ' With neither way chosen no document is written, and no viewer opens on a missing file.
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
         CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Recepcion dos produtos en obra"
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
@@ -166,6 +169,11 @@ Public Class ProyectoejecucionTests
             Next
         End Using
         Assert.Equal({"Perdas do local", "Ganancias do local", "Datos do radiador"}, textos)
+        ' The image beside the surfaces opens the programme of needs they come from, in Galician too.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_02"), "Lbl_axuda"))
+        Dim programa_necesidades As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
+        Assert.Equal("Seguinte", Programa.Control(programa_necesidades, "LinkLabel_siguiente").Text)
+        programa_necesidades.Close()
         ' A room no longer heated stays so when the window is closed without Grabar.
         CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
