@@ -617,6 +617,8 @@ Partial Public Class frmPrincipal
                     AddHandler Formulario_DB_SU.Closed, AddressOf DBS_Closed
                 End If
                 abrir_capitulo(Formulario_DB_SU, opcion)
+                ' A section's link goes on to that section's title page (section 5 has none).
+                If opcion.StartsWith("DB_SU_S") Then Formulario_DB_SU.Ir_ao_panel("Panel_Titulo_seccion_0" & opcion.Substring(7))
             Case "DB_HS"
                 Formulario_DB_HS = New CTE.FCodigo_Tecnico_DB_HS
                 AddHandler Formulario_DB_HS.Evento_ir_a_seccion, AddressOf DB_HS_Ir_as_seccions

@@ -519,7 +519,10 @@ Public Class CTE_SITests
     Public Sub O_documento_do_DB_SU_ten_Ne_Na_E_e_o_nivel_de_proteccion()
         No_fio_principal(Sub(p)
                              MapasTests.Obra_no_mapa(p, "Obra SU documento", 151, 93)
-                             Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
+                             ' The menu's "SU 8" link opens the window at section 8's title page
+                             Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU_S8")
+                             Dim seccion_8 As Control = Programa.Control(f, "Panel_Titulo_seccion_08")
+                             Assert.Equal(0, seccion_8.Parent.Controls.GetChildIndex(seccion_8))
                              CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "20000"
