@@ -431,7 +431,7 @@ Public Class Control_agentes
                     If Version = f.version Then
                     ElseIf Not (Versiones_compatibles Is Nothing) Then
                         If Array.IndexOf(Versiones_compatibles, f.version) = -1 Then
-                            IdiomasUtilidades.mostrar_mensaxe("La versión " & f.version & " del proyecto es inferior a la versión " & Me.Version & " del programa Memorias, para poder importar agentes de este proyecto debe actualizarlo", MsgBoxStyle.Information, False)
+                            IdiomasUtilidades.mostrar_mensaxe(String.Format(IdiomasUtilidades.cargar_mensaxe("axentes_aviso_07", _idioma), f.version, Me.Version), MsgBoxStyle.Information, False)
                             ' Exit Select abandons the import without opening any database.
                             Exit Select
                         End If

@@ -165,6 +165,13 @@ Public Class AgentesTests
             Dim empezados As New HashSet(Of Form)
             Dim unha_vez As Action(Of Form, Action) = Sub(x As Form, paso As Action) x.BeginInvoke(New Action(Sub() If empezados.Add(x) Then paso()))
             Dim importado As Boolean = False
+            ' Mono's folder dialog: a form whose owner is the FolderBrowserDialog the window made.
+            Dim escoller_obra As Action(Of Form) = Sub(x As Form)
+                                                       Dim dialogo As FolderBrowserDialog = TryCast(x.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(x), FolderBrowserDialog)
+                                                       If dialogo Is Nothing Then Return
+                                                       dialogo.SelectedPath = obra
+                                                       CType(GetType(FolderBrowserDialog).GetField("okButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
+                                                   End Sub
             Dim amosados As List(Of String) = Axentes_do_estudo(principal,
                 Sub(x As Form)
                     If TypeOf x Is Agentes.Form_xestion_axentes_estudo Then
@@ -183,11 +190,7 @@ Public Class AgentesTests
                         Next
                         Premer_boton(x, "Btn_aceptar")
                     Else
-                        ' Mono's folder dialog: a form whose owner is the FolderBrowserDialog the window made.
-                        Dim dialogo As FolderBrowserDialog = TryCast(x.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(x), FolderBrowserDialog)
-                        If dialogo Is Nothing Then Return
-                        dialogo.SelectedPath = obra
-                        CType(GetType(FolderBrowserDialog).GetField("okButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
+                        escoller_obra(x)
                     End If
                 End Sub, Function() importado)
             Assert.Equal({"Estudio Ares", "Estudio Brea"}, amosados)
@@ -256,6 +259,25 @@ Public Class AgentesTests
             Assert.Equal("Está seguro de eliminar o axente seleccionado? Si Non", avisos(0))
             Assert.StartsWith("Non hai ningún axente creado na base de datos do estudo.", avisos(1))
             Assert.Equal(2, lista.Elementos.Length)
+            ' A work of an older version chosen in the study's Importar: the notice that it must be updated is in Galician too.
+            BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET version = '2.0.40'")
+            Dim aviso As String = Nothing
+            Axentes_do_estudo(principal, Sub(x As Form)
+                                             If TypeOf x Is Agentes.Form_xestion_axentes_estudo Then
+                                                 unha_vez(x, Sub() Premer_boton(x, "Btn_importar"))
+                                             ElseIf TypeOf x Is Agentes.Form_carga_proxecto Then
+                                                 unha_vez(x, Sub()
+                                                                 Premer_boton(x, "btn_buscar")
+                                                                 Premer_boton(x, "Button1")
+                                                             End Sub)
+                                             ElseIf TypeOf x Is Idiomas.Form_mensaxe Then
+                                                 aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
+                                                 x.Close()
+                                             Else
+                                                 escoller_obra(x)
+                                             End If
+                                         End Sub, Function() aviso IsNot Nothing)
+            Assert.Equal("A versión 2.0.40 do proxecto é inferior á versión 2.0.41 do programa, para poder importar axentes deste proxecto debe actualizalo", aviso)
         End Using
     End Sub
 
