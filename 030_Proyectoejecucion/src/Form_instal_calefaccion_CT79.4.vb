@@ -376,6 +376,16 @@ Partial Public Class Form_instal_calefaccion_CT79
         prog_necesidades.Show()
     End Sub
 
+    Private Sub Control_ir_a_01_Evento_click_co_rato() Handles Control_ir_a_01.Evento_click_co_rato
+        Dim mapa As New Mapas.form_mapa(oConn_Cat, oConn_P, oConn_G, True)
+        mapa.add_dir_idiomas(dir_idiomas)
+        mapa.cargar_idioma(idioma())
+        If mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            cargar_temperaturas_de_la_bd()
+            modificado = True
+        End If
+    End Sub
+
     Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Control_ir_a_02.MouseHover
 
         ToolTip1.SetToolTip(Control_ir_a_02, "Estas superficies se obtienen del programa de necesidades,pulse en la admiración para modificar datos")

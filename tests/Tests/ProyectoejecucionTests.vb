@@ -174,6 +174,21 @@ Public Class ProyectoejecucionTests
         Dim programa_necesidades As Form = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)().Single()
         Assert.Equal("Seguinte", Programa.Control(programa_necesidades, "LinkLabel_siguiente").Text)
         programa_necesidades.Close()
+        ' The image beside the outdoor and ground temperatures opens the map, and the place picked there gives them back (Lugo's ground: 6).
+        Dim terreo As String = Nothing
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
+                                            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
+                                            terreo = Programa.Control(m, "txt_valor_temp_terreno").Text
+                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
+        End Using
+        Assert.Equal("6", terreo)
+        Assert.Equal(terreo, CType(f.GetType().GetProperty("txt_exterior_temp_terreno", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox).Text)
         ' A room no longer heated stays so when the window is closed without Grabar.
         CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked = False
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
