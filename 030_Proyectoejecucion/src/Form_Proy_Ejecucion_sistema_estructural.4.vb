@@ -455,6 +455,16 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             End If
         End If
     End Sub
+
+    Private Sub Control_ir_a_Evento_click_co_rato() Handles Control_ir_a.Evento_click_co_rato, Control_ir_a1.Evento_click_co_rato
+        Dim mapa As New Mapas.form_mapa(oConn_Cat, oConn_P, oConn_G, True)
+        mapa.add_dir_idiomas(dir_idiomas)
+        mapa.cargar_idioma(idioma())
+        If mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            cargar_valores_mapa()
+            modificado = True
+        End If
+    End Sub
 #End Region
 
 #Region "Cargar datos no dinamicos"

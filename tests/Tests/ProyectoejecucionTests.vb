@@ -89,6 +89,22 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Empresa del estudio geot\'e9cnico: Geo & C<ia\par", memoria)
         ' No complementary structure ticked: none of its labels, with nothing after them.
         Assert.DoesNotMatch("complementaria\)?: \\par", memoria)
+        ' The images beside the wind and seismic data (actions' page and steel's) open the map, and the place picked there gives them back (Lugo's wind zone: Y).
+        Dim mapas As Integer = 0
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
+                                            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
+                                            mapas += 1
+                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a"), "Lbl_axuda"))
+            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a1"), "Lbl_axuda"))
+        End Using
+        Assert.Equal(2, mapas)
+        Assert.Equal("Y", Programa.Control(f, "lb_zona_eolica").Text)
     End Sub
 
     <Fact>
