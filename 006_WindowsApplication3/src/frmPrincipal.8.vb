@@ -222,7 +222,7 @@ Partial Public Class frmPrincipal
                         If abrir_proxecto(ruta_proyectos) Then
                             abrir = False
                         Else
-                            mostrar_mensaje(99, True, MsgBoxStyle.Information, "")
+                            mostrar_mensaje(10, True, MsgBoxStyle.Information, "")
                         End If
                     End If
                 End If

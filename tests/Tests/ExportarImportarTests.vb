@@ -170,6 +170,12 @@ Public Class ExportarImportarTests
             ' It opens, as the work on the list (before: no permission for its college, and it stayed closed).
             Assert.Equal({"El proyecto ya está en la lista."}, importar())
             Assert.Equal("Casa", Programa.Control(principal.f, "lbl_nome_proxecto").Text)
+            ' A work of a college the program has no permission for stays closed; the notice after the permission's tells so.
+            BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET colexio = 99")
+            mem = Exportar(principal.ruta, IO.Path.Combine(principal.proxectos, "exportados2"))
+            destino = IO.Path.Combine(principal.proxectos, "importados2")
+            IO.Directory.CreateDirectory(destino)
+            Assert.Equal("No se ha podido abrir el proyecto.", importar().Last())
         End Using
     End Sub
 
