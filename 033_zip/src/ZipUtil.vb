@@ -176,6 +176,7 @@ Public Class ZipUtil
 
         Dim ficheiros() As String = Nothing
         Dim tam As Integer = 0
+        Dim lingua As IdiomasUtilidades.Idiomas = If(LCase(idioma) = "galego", IdiomasUtilidades.Idiomas.galego, IdiomasUtilidades.Idiomas.espanol)
 
         getDirectoryFiles(dir, ficheiros)
         ficheiros = filtrar_ficheros(ficheiros, filtro)
@@ -195,7 +196,7 @@ Public Class ZipUtil
                     ' CInt throws OverflowException once the sum passes Integer.MaxValue.
                     tam = CInt(tam + (fs.Length - 1))
                 Catch excepcion As Exception
-                    Dim f As New Idiomas.Form_mensaxe(IdiomasUtilidades.cargar_mensaxe(123, CType(0, IdiomasUtilidades.Idiomas)) & " " & ficheiros(i) & IdiomasUtilidades.cargar_mensaxe(124, CType(0, IdiomasUtilidades.Idiomas)), "&Aceptar", "&Cancelar", "", MsgBoxStyle.DefaultButton2)
+                    Dim f As New Idiomas.Form_mensaxe(IdiomasUtilidades.cargar_mensaxe(123, lingua) & " " & ficheiros(i) & IdiomasUtilidades.cargar_mensaxe(124, lingua), "&Aceptar", "&Cancelar", "", MsgBoxStyle.DefaultButton2)
                     If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         ' OK retries the same file by stepping the index back. Cancel sets parar,
                         ' but the remaining files are still counted.

@@ -137,6 +137,21 @@ Public Class ExportarImportarTests
                 Assert.EndsWith(" A ""Coruña""", liñas(3))
                 Assert.EndsWith(" Vila d'Ana", liñas(4))
             End Using
+            ' In Galician, a file of the work another program holds open is named by a notice in Galician (before: in Spanish).
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim aviso As String = Nothing
+            Using aberta As New IO.FileStream(IO.Path.Combine(principal.ruta, "01 Memoria", "aberta.rtf"), IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                enchida = Nothing
+                principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
+                                                                     If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
+                                                                         encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
+                                                                     ElseIf TypeOf x Is Idiomas.Form_mensaxe AndAlso aviso Is Nothing Then
+                                                                         aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
+                                                                         x.Close()
+                                                                     End If
+                                                                 End Sub)
+            End Using
+            Assert.StartsWith("Non se pode ler o arquivo", aviso)
         End Using
     End Sub
 
