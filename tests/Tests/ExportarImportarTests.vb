@@ -137,6 +137,21 @@ Public Class ExportarImportarTests
                 Assert.EndsWith(" A ""Coruña""", liñas(3))
                 Assert.EndsWith(" Vila d'Ana", liñas(4))
             End Using
+            ' In Galician, a file of the work another program holds open is named by a notice in Galician (before: in Spanish).
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Dim aviso As String = Nothing
+            Using aberta As New IO.FileStream(IO.Path.Combine(principal.ruta, "01 Memoria", "aberta.rtf"), IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                enchida = Nothing
+                principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
+                                                                     If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
+                                                                         encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
+                                                                     ElseIf TypeOf x Is Idiomas.Form_mensaxe AndAlso aviso Is Nothing Then
+                                                                         aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
+                                                                         x.Close()
+                                                                     End If
+                                                                 End Sub)
+            End Using
+            Assert.StartsWith("Non se pode ler o arquivo", aviso)
         End Using
     End Sub
 
@@ -170,6 +185,12 @@ Public Class ExportarImportarTests
             ' It opens, as the work on the list (before: no permission for its college, and it stayed closed).
             Assert.Equal({"El proyecto ya está en la lista."}, importar())
             Assert.Equal("Casa", Programa.Control(principal.f, "lbl_nome_proxecto").Text)
+            ' A work of a college the program has no permission for stays closed; the notice after the permission's tells so.
+            BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET colexio = 99")
+            mem = Exportar(principal.ruta, IO.Path.Combine(principal.proxectos, "exportados2"))
+            destino = IO.Path.Combine(principal.proxectos, "importados2")
+            IO.Directory.CreateDirectory(destino)
+            Assert.Equal("No se ha podido abrir el proyecto.", importar().Last())
         End Using
     End Sub
 
