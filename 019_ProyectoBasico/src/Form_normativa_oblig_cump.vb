@@ -171,6 +171,7 @@ Public Class Form_normativa_oblig_cump
     Private Sub grabar_datos()
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Name & "_controis")
         modificado = False
+        generar_rtf()
     End Sub
     ''' <summary>
     ''' Procedimento que visualiza o documento RTF
@@ -288,10 +289,8 @@ Public Class Form_normativa_oblig_cump
 
     Private Sub WinButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinButton3.Click
 
-        ' Unlike Grabar, Finalizar also rebuilds the annex.
         Me.grabar_estado_finalizar()
         Me.grabar_datos()
-        Me.generar_rtf()
 
     End Sub
 

@@ -282,6 +282,10 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Normas incluídas en el DB-SE-ACERO", Caixa(f, "Label8").Text)
         ' The regional tick keeps naming the work's region over the switch.
         Assert.Equal("Normativa autonómica de Galicia", Caixa(f, "Ckb_P01_02").Text)
+        ' Gravar writes the annex too: the regional section unticked and saved is gone from the document (before: the old one stood).
+        CType(Caixa(f, "Ckb_P01_02"), CheckBox).Checked = False
+        Premer(f, "WinButton1")
+        Assert.DoesNotContain("DE GALICIA", Programa.Documento(principal.ruta & "/01 Memoria/Justificativa/normativa_oblig_cump_esp_gen.rtf"))
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
