@@ -1020,7 +1020,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                         ' and the area goes out with a point.
                         sqlArray(n_loc) = "update Pro_Nec_Niv_Loc_Tab set id_nivel=" & (n_planta - Numero_sotos).ToString _
                         & ",nombre_local=""" & Replace(Me.plantas(n_planta).array_loc(n_loc).tb_nombre.Text, """", """""") _
-                        & """,superficie_local=" & Replace(Me.plantas(n_planta).array_loc(n_loc).tb_superficie.Text, ",", ".") _
+                        & """,superficie_local=" & replace_pto(Me.plantas(n_planta).array_loc(n_loc).tb_superficie.Text) _
                         & " where id=" & id_local_temp.ToString
                     Else
 
@@ -1029,7 +1029,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
 
                         sqlArray(n_loc) = sqlArray(n_loc) & " (" & (n_planta - Numero_sotos).ToString _
                         & ",""" & Replace(Me.plantas(n_planta).array_loc(n_loc).tb_nombre.Text, """", """""") _
-                        & """," & Replace(Me.plantas(n_planta).array_loc(n_loc).tb_superficie.Text, ",", ".") _
+                        & """," & replace_pto(Me.plantas(n_planta).array_loc(n_loc).tb_superficie.Text) _
                         & ")"
 
                         'temos que cambiar o seguinte, para que queden ben as lineas

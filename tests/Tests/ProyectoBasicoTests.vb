@@ -48,6 +48,8 @@ Public Class ProyectoBasicoTests
                 Locais(f, nivel)(2 * n + 1).Text = (10 + nivel * 2 + n).ToString
             Next
         Next
+        ' A room named without its area is saved too (before: Grabar lost every room of its level).
+        Locais(f, 0)(4).Text = "Trasteiro"
         ' The ground floor's built area, typed and left (its box is above the computable one).
         Dim construida As Control = Caixa(f, "Panel_0").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).First()
         construida.Text = "30"
@@ -58,6 +60,7 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Dormitorio", Locais(f, 1)(0).Text)
         Assert.Equal("13", Locais(f, 1)(3).Text)
         Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
+        Assert.Equal("Trasteiro", Locais(f, 0)(4).Text)
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Assert.InRange(documento.IndexOf("{\b Programa de necesidades}\par"), 0, documento.IndexOf("Coci\'f1a"))
