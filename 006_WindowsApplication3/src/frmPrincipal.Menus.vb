@@ -611,6 +611,8 @@ Partial Public Class frmPrincipal
                     AddHandler Formulario_DB_HE.Closed, AddressOf DBS_Closed
                 End If
                 abrir_capitulo(Formulario_DB_HE, opcion)
+                ' A section's link goes on to that section's title page.
+                If opcion.StartsWith("DB_HE_S") Then Formulario_DB_HE.Ir_ao_panel("pnl_HE_Titulo_seccion" & opcion.Substring(7))
             Case "justificativa_DB_SU", "DB_SU_S1", "DB_SU_S2", "DB_SU_S3", "DB_SU_S4", "DB_SU_S5", "DB_SU_S6", "DB_SU_S7", "DB_SU_S8"
                 If Formulario_DB_SU Is Nothing Then
                     Formulario_DB_SU = New CTE.Form_Codigo_Tecnico_DB_SU

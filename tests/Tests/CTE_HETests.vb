@@ -316,7 +316,10 @@ Public Class CTE_HETests
     <Fact>
     Public Sub Nunha_vivenda_o_HE3_sen_texto_non_leva_titulo()
         principal.Novo_proxecto("Vivenda HE")
-        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        ' The menu's "HE 4" link opens the window at section 4's title page
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE_S4")
+        Dim seccion_4 As Control = Programa.Control(f, "pnl_HE_Titulo_seccion4")
+        Assert.Equal(0, seccion_4.Parent.Controls.GetChildIndex(seccion_4))
         ' Its link, or another HE section's, clicked with it open shows that same window.
         For Each ligazon As String In {"Lkl_DB_HE", "Lkl_DB_HE_S3"}
             Premer(principal.f.m_frmmenu_actual, ligazon)
