@@ -269,9 +269,9 @@ Public Class CTE_SITests
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
                              CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
-                             ' The warnings beside No to the floors' minimum class (P01_02) and to the protection barriers' questions (P05), and the general-use stairs' tread's (P07_02), have their text
-                             Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección.", "Compruebe la medida de la huella."},
-                                          {"CAdvertencia_P01_01", "CAdvertencia_P05_02", "CAdvertencia_P07_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
+                             ' The warnings beside No to the floors' minimum class (P01_02) and to the protection barriers' questions (P05), the general-use stairs' tread's (P07_02) and the ramps' handrails' (P14_01), have their text
+                             Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección.", "Compruebe la medida de la huella.", "Compruebe los pasamanos de las rampas."},
+                                          {"CAdvertencia_P01_01", "CAdvertencia_P05_02", "CAdvertencia_P07_02", "CAdvertencia_P14_01"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                              ' Panel 2's terminology link shows its message's text in the information window, and no message box
                              Dim mensaxes As New List(Of Form)
                              Dim textos As List(Of String) = Informacions(Sub() BD_temporal.Premer(f, "Lkl_P02_01"), mensaxes).Select(Function(v) v(1)).ToList()
@@ -298,11 +298,11 @@ Public Class CTE_SITests
                              Assert.True(f.IsDisposed)
                              f = p.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
                              Assert.Equal("5000", Programa.Control(f, "Txt_P35_Ae").Text)
-                             ' Switched to Galician with the window open, the lightning risk's lists and the installations' and conditions' warnings speak Galician
+                             ' Switched to Galician with the window open, the lightning risk's lists and the installations', conditions' and circulation barriers' height's warnings speak Galician
                              p.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
                              Assert.Equal("Cuberta metálica", Programa.Control(f, "Ccf_P36_01_cuberta").Text)
-                             Assert.Equal({"ADVERTENCIA: ""Débense cumprir as características da instalación"".", "ADVERTENCIA: ""Débense cumprir as condicións"".", "Comprobe a medida da pegada."},
-                                          {"CAdvertencia_P25_04", "CAdvertencia_P19_02", "CAdvertencia_P07_02"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
+                             Assert.Equal({"ADVERTENCIA: ""Débense cumprir as características da instalación"".", "ADVERTENCIA: ""Débense cumprir as condicións"".", "Comprobe a medida da pegada.", "Comprobe a altura das barreiras que delimitan zonas de circulación."},
+                                          {"CAdvertencia_P25_04", "CAdvertencia_P19_02", "CAdvertencia_P07_02", "CAdvertencia_P02_01"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
                          End Sub)
     End Sub
 
