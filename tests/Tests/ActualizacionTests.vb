@@ -180,7 +180,8 @@ Public Class ActualizacionTests
 
     <Fact>
     Public Sub Proxecto_2_0_31_pasa_a_2_0_41_coas_taboas_novas()
-        Proxecto_vello("DROP TABLE Agentes_LOE", "DROP TABLE Agentes_Documentos_LOE", "DROP TABLE planos_libro_edificio", "DROP TABLE Datos_Norm_Urb_valencia",
+        ' A work of then keeps its agents in a table of its own.
+        Proxecto_vello("DROP VIEW Datos_Agentes", "CREATE TABLE Datos_Agentes (id COUNTER, id_tipo INT, Nombre TEXT(255), sexo TEXT(50), Delegacion TEXT(255), Representante TEXT(255))", "DROP TABLE Agentes_LOE", "DROP TABLE Agentes_Documentos_LOE", "DROP TABLE planos_libro_edificio", "DROP TABLE Datos_Norm_Urb_valencia",
                        "INSERT INTO Datos_Proyecto (id_proyecto, version) VALUES (1, '2.0.31')",
                        "INSERT INTO Datos_Agentes (id_tipo, Nombre) VALUES (1, 'Ana')",
                        "INSERT INTO Agentes_Documentos (id_agente, nom_documento) VALUES (1, 'final_obra_mayor_autor')")

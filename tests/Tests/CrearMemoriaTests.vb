@@ -86,8 +86,12 @@ Public Class CrearMemoriaTests
                 Assert.DoesNotMatch("Terminolog\\'EDa(\s*\\par\b){4}", proxecto)
             Next
 
-            ' In Galician the promoters are joined in Galician, on the cover and in the introduction, a typed '&' as typed.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
+            ' In Galician the promoters, entered in the work's agents window, are joined in Galician, on the cover and in the introduction, a typed '&' as typed.
+            Dim axentes As Form = programa.Abrir("lb_agentes", "Lkl_Agentes")
+            For Each nome As String() In {({"Ana", "Pazos"}), ({"Xan", "Souto & Fillos"})}
+                CType(Programa.Control(axentes, "Control_agentes1"), Agentes.Control_agentes).Engadir_elemento(New Agentes.Clase_estructuras_axente.Estructura_axente With {.axente = New Agentes.Agente With {.nombre = nome(0), .apellidos = nome(1), .AgenteLOE_1 = True}})
+            Next
+            axentes.Close()
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             traballo = programa.Volver_abrir("lb_proyecto_basico", "LinkLabel12")
             CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
@@ -125,7 +129,7 @@ Public Class CrearMemoriaTests
             Assert.Empty(Compor(programa, "Lkl_planos"))
             Assert.Matches("(?s)Casa Lugo.*Situacion\\cell\\row .*Planta baixa\\cell\\row", Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_esp.rtf"))
             ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
+            BD_temporal.Executar(programa.P(), "INSERT INTO Agentes_LOE (AgenteLOE_1, Nombre, Apellido) VALUES (True, 'Ana', 'Pazos'), (True, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             ' Open when the language changes, it ticks no plan saved only in Spanish, so Crear merges no Spanish file.
             Assert.DoesNotContain(CType(Programa.Control(Application.OpenForms.OfType(Of Crear_Memoria.Form_crear_indice_planos)().Single(), "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)(), Function(i) i.Checked)
@@ -163,7 +167,7 @@ Public Class CrearMemoriaTests
             Assert.Equal("Casa d'Ana", portada(1))
             Assert.Matches("(?s)Libro del edificio.*Casa d'Ana.*Fachada principal", Programa.Documento(ruta & "/01 Memoria/memoria_libro_del_edificio_esp.rtf"))
             ' In Galician the cover and the introduction join the promoters in Galician, a typed '&' as typed.
-            BD_temporal.Executar(programa.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Pazos'), (4, 'Xan', 'Souto & Fillos')")
+            BD_temporal.Executar(programa.P(), "INSERT INTO Agentes_LOE (AgenteLOE_1, Nombre, Apellido) VALUES (True, 'Ana', 'Pazos'), (True, 'Xan', 'Souto & Fillos')")
             programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
             CType(Programa.Control(programa.Volver_abrir("lb_final_obra", "Lkl_le_planos"), "btn_grabar_datos"), Button).PerformClick()
             Compor(programa, "Lkl_libro_edificio")

@@ -29,7 +29,7 @@ Public Class EstudioSeguridadeTests
     Public Sub O_estudo_garda_cada_caixa_no_seu_sitio_e_as_pon_no_documento()
         Dim ruta As String = principal.Novo_proxecto("Obra segura")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = ?", "Rúa Nova & Sol <2>")
-        BD_temporal.Executar(principal.P(), "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Ana', 'Souto & Fillos <SL>')")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (AgenteLOE_1, Nombre, Apellido) VALUES (True, 'Ana', 'Souto & Fillos <SL>')")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.IsType(Of WindowsApplication3.Form_estudio_bas_seguridad_salud)(f)
         CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True

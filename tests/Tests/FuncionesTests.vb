@@ -281,8 +281,8 @@ Public Class FuncionesTests
         Dim conexion As New OleDbConnection(Jet & ruta)
         Dim acceso As New Acceso_datos.Acceso_datos
         acceso.conexion = conexion
-        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (1, 'Ana', 'Pazos')",
-            "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (1, 'Xan', 'Lema')", "INSERT INTO Datos_Agentes (id_tipo, Nombre, Apellido) VALUES (4, 'Promotora', 'SL')"}))
+        Assert.Equal("", acceso.ejecuta_multiples_actualizaciones(New String() {"INSERT INTO Agentes_LOE (AgenteLOE_2, Nombre, Apellido) VALUES (True, 'Ana', 'Pazos')",
+            "INSERT INTO Agentes_LOE (AgenteLOE_2, Nombre, Apellido) VALUES (True, 'Xan', 'Lema')", "INSERT INTO Agentes_LOE (AgenteLOE_1, Nombre, Apellido) VALUES (True, 'Promotora', 'SL')"}))
         acceso.cerrar_conexion()
 
         Dim lista As New CheckedListBox
