@@ -269,16 +269,7 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Aseo", "Txt_01")
         ' A hybrid duct's zone picked on the map opened from its page before its first stretch (the default for new ones); the stretch's project section typed
         Dim hibrido As Control = Ata(f, "Ctrl_cond_extraccion_hib_HS3")
-        Using reloxo As New Timer With {.Interval = 100}
-            AddHandler reloxo.Tick, Sub()
-                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
-                                            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
-                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
-                                        Next
-                                    End Sub
-            reloxo.Start()
-            Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda"))
-        End Using
+        MapasTests.Lugo_no_mapa(Sub() Programa.Clic(Programa.Control(Programa.Control(hibrido, "Control_ir_a_01"), "Lbl_axuda")))
         Programa.Control(hibrido, "Txt_01").Text = "10"
         BD_temporal.Premer(hibrido, "Lkl_Engadir")
         Programa.Control(hibrido, "Txt_05").Text = "250"

@@ -6,6 +6,21 @@ Imports Xunit
 ''' </summary>
 Public Class MapasTests
 
+    ''' <summary>Runs the action, picking Lugo (pixel 151, 93) on each map it opens, read by ler before Aceptar.</summary>
+    Friend Shared Sub Lugo_no_mapa(ByVal accion As Action, Optional ByVal ler As Action(Of Mapas.form_mapa) = Nothing)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
+                                            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
+                                            If ler IsNot Nothing Then ler(m)
+                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            accion()
+        End Using
+    End Sub
+
     ''' <summary>A new work made in the new-work window, whose place the user picks by clicking the map at pixel (x, y).</summary>
     Friend Shared Sub Obra_no_mapa(ByVal principal As Programa, ByVal nome As String, ByVal x As Integer, ByVal y As Integer)
         Premer(principal.f.ofrm_menu_inicio, "Linklb_nuevo")

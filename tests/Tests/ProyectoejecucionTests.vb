@@ -91,18 +91,10 @@ Public Class ProyectoejecucionTests
         Assert.DoesNotMatch("complementaria\)?: \\par", memoria)
         ' The images beside the wind and seismic data (actions' page and steel's) open the map, and the place picked there gives them back (Lugo's wind zone: Y).
         Dim mapas As Integer = 0
-        Using reloxo As New Timer With {.Interval = 100}
-            AddHandler reloxo.Tick, Sub()
-                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
-                                            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
-                                            mapas += 1
-                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
-                                        Next
-                                    End Sub
-            reloxo.Start()
-            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a"), "Lbl_axuda"))
-            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a1"), "Lbl_axuda"))
-        End Using
+        MapasTests.Lugo_no_mapa(Sub()
+                                    Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a"), "Lbl_axuda"))
+                                    Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a1"), "Lbl_axuda"))
+                                End Sub, Sub(m) mapas += 1)
         Assert.Equal(2, mapas)
         Assert.Equal("Y", Programa.Control(f, "lb_zona_eolica").Text)
     End Sub
@@ -192,17 +184,8 @@ Public Class ProyectoejecucionTests
         programa_necesidades.Close()
         ' The image beside the outdoor and ground temperatures opens the map, and the place picked there gives them back (Lugo's ground: 6).
         Dim terreo As String = Nothing
-        Using reloxo As New Timer With {.Interval = 100}
-            AddHandler reloxo.Tick, Sub()
-                                        For Each m As Mapas.form_mapa In Application.OpenForms.OfType(Of Mapas.form_mapa)().Where(Function(x) x.Visible).ToArray()
-                                            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 151, 93, 0)})
-                                            terreo = Programa.Control(m, "txt_valor_temp_terreno").Text
-                                            CType(Programa.Control(m, "btn_Aceptar"), Button).PerformClick()
-                                        Next
-                                    End Sub
-            reloxo.Start()
-            Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
-        End Using
+        MapasTests.Lugo_no_mapa(Sub() Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda")),
+                                Sub(m) terreo = Programa.Control(m, "txt_valor_temp_terreno").Text)
         Assert.Equal("6", terreo)
         Assert.Equal(terreo, CType(f.GetType().GetProperty("txt_exterior_temp_terreno", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox).Text)
         ' A room no longer heated stays so when the window is closed without Grabar.
