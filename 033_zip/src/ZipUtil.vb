@@ -59,6 +59,7 @@ Public Class ZipUtil
         Dim n As Integer
         Dim ficheros() As String = Nothing
 
+        Me.parar = False : Me.parado = False
         comprimindo = True
         arquivo_zip = dir_destino & System.IO.Path.DirectorySeparatorChar & zipFic
 

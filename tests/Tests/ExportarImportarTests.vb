@@ -144,14 +144,17 @@ Public Class ExportarImportarTests
                 enchida = Nothing
                 principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
                                                                      If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
-                                                                         encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
+                                                                         encher(x, {"btn_Exportar", "btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
                                                                      ElseIf TypeOf x Is Idiomas.Form_mensaxe AndAlso aviso Is Nothing Then
                                                                          aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
                                                                          x.Close()
+                                                                         aberta.Dispose()
                                                                      End If
                                                                  End Sub)
             End Using
             Assert.StartsWith("Non se pode ler o arquivo", aviso)
+            ' Cancelar abandons that export; the file let go, Exportar again in the same window writes the work (before: nothing).
+            Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa d'Ana.mem")))
         End Using
     End Sub
 
