@@ -223,6 +223,7 @@ Partial Public Class frmPrincipal
                             abrir = False
                         Else
                             mostrar_mensaje(10, True, MsgBoxStyle.Information, "")
+                            MenuItemArquivoInicio_Click(Nothing, Nothing)
                         End If
                     End If
                 End If

@@ -194,6 +194,9 @@ Public Class ExportarImportarTests
             destino = IO.Path.Combine(principal.proxectos, "importados2")
             IO.Directory.CreateDirectory(destino)
             Assert.Equal("No se ha podido abrir el proyecto.", importar().Last())
+            ' The main window is left at the start, as Archivo > Inicio leaves it (before: the earlier work's name and stage buttons, with no work behind them).
+            Assert.Equal("", Programa.Control(principal.f, "lbl_nome_proxecto").Text)
+            Assert.False(Programa.Control(principal.f, "Panel_botones").Visible)
         End Using
     End Sub
 
