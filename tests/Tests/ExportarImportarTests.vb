@@ -144,14 +144,17 @@ Public Class ExportarImportarTests
                 enchida = Nothing
                 principal.Menu_modal("MenuItemArquivoExportar", Sub(x As Form)
                                                                      If TypeOf x Is ExportarImportar.Form_exportar_proxecto Then
-                                                                         encher(x, {"btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
+                                                                         encher(x, {"btn_Exportar", "btn_Exportar", "btn_Cancelar"}, Sub(e As Form) Control(Of TextBox)(e, "txt_Directorio").Text = saida)
                                                                      ElseIf TypeOf x Is Idiomas.Form_mensaxe AndAlso aviso Is Nothing Then
                                                                          aviso = CType(x, Idiomas.Form_mensaxe).lbl_mensaxe.Text
                                                                          x.Close()
+                                                                         aberta.Dispose()
                                                                      End If
                                                                  End Sub)
             End Using
             Assert.StartsWith("Non se pode ler o arquivo", aviso)
+            ' Cancelar abandons that export; the file let go, Exportar again in the same window writes the work (before: nothing).
+            Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa d'Ana.mem")))
         End Using
     End Sub
 
@@ -191,6 +194,9 @@ Public Class ExportarImportarTests
             destino = IO.Path.Combine(principal.proxectos, "importados2")
             IO.Directory.CreateDirectory(destino)
             Assert.Equal("No se ha podido abrir el proyecto.", importar().Last())
+            ' The main window is left at the start, as Archivo > Inicio leaves it (before: the earlier work's name and stage buttons, with no work behind them).
+            Assert.Equal("", Programa.Control(principal.f, "lbl_nome_proxecto").Text)
+            Assert.False(Programa.Control(principal.f, "Panel_botones").Visible)
         End Using
     End Sub
 
