@@ -61,6 +61,8 @@ Public Class ProyectoBasicoTests
         Assert.Equal("13", Locais(f, 1)(3).Text)
         Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
         Assert.Equal("Trasteiro", Locais(f, 0)(4).Text)
+        ' The columns' headings name them: the rooms and their useful areas.
+        Assert.Equal({"Locales", "Superficie útil"}, {Caixa(f, "label_titulo").Text, Caixa(f, "label_titulo2").Text})
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Assert.InRange(documento.IndexOf("{\b Programa de necesidades}\par"), 0, documento.IndexOf("Coci\'f1a"))
