@@ -289,8 +289,12 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Normativa autonómica de Galicia", Caixa(f, "Ckb_P01_02").Text)
         ' Gravar writes the annex too: the regional section unticked and saved is gone from the document (before: the old one stood).
         CType(Caixa(f, "Ckb_P01_02"), CheckBox).Checked = False
+        CType(Caixa(f, "Ckb_P01_03"), CheckBox).Checked = True
         Premer(f, "WinButton1")
-        Assert.DoesNotContain("DE GALICIA", Programa.Documento(principal.ruta & "/01 Memoria/Justificativa/normativa_oblig_cump_esp_gen.rtf"))
+        documento = Programa.Documento(principal.ruta & "/01 Memoria/Justificativa/normativa_oblig_cump_esp_gen.rtf")
+        Assert.DoesNotContain("DE GALICIA", documento)
+        ' The CTE section, ticked too, opens as the other sections do, with no paragraph mark of its own before its heading.
+        Assert.Matches("(?<!\\par)\{\\b C\\'d3DIGO", documento)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
