@@ -61,6 +61,8 @@ Public Class ProyectoBasicoTests
         Assert.Equal("13", Locais(f, 1)(3).Text)
         Assert.Equal("Salón & comedor", Locais(f, 0)(2).Text)
         Assert.Equal("Trasteiro", Locais(f, 0)(4).Text)
+        ' The columns' headings name them: the rooms and their useful areas.
+        Assert.Equal({"Locales", "Superficie útil"}, {Caixa(f, "label_titulo").Text, Caixa(f, "label_titulo2").Text})
         Visualizado(f, "Btn_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Dim documento As String = Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proy_Basico_programa_necesidades")
         Assert.InRange(documento.IndexOf("{\b Programa de necesidades}\par"), 0, documento.IndexOf("Coci\'f1a"))
@@ -287,8 +289,12 @@ Public Class ProyectoBasicoTests
         Assert.Equal("Normativa autonómica de Galicia", Caixa(f, "Ckb_P01_02").Text)
         ' Gravar writes the annex too: the regional section unticked and saved is gone from the document (before: the old one stood).
         CType(Caixa(f, "Ckb_P01_02"), CheckBox).Checked = False
+        CType(Caixa(f, "Ckb_P01_03"), CheckBox).Checked = True
         Premer(f, "WinButton1")
-        Assert.DoesNotContain("DE GALICIA", Programa.Documento(principal.ruta & "/01 Memoria/Justificativa/normativa_oblig_cump_esp_gen.rtf"))
+        documento = Programa.Documento(principal.ruta & "/01 Memoria/Justificativa/normativa_oblig_cump_esp_gen.rtf")
+        Assert.DoesNotContain("DE GALICIA", documento)
+        ' The CTE section, ticked too, opens as the other sections do, with no paragraph mark of its own before its heading.
+        Assert.Matches("(?<!\\par)\{\\b C\\'d3DIGO", documento)
     End Sub
 
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
