@@ -467,12 +467,15 @@ Partial Public Class frmPrincipal
                     AddHandler form_LE_Eficiencia_Proy.Closed, AddressOf LE_Closed
                 End If
                 abrir_capitulo(form_LE_Eficiencia_Proy, opcion)
+                ' A section's link goes on to that section's title page: certification 1, certificate 2, label 3.
+                If Not opcion.StartsWith("LE_eficiencia") Then form_LE_Eficiencia_Proy.Ir_ao_panel("Panel_Titulo_seccion_0" & (Array.IndexOf(New String() {"certificacion", "certificado", "etiqueta"}, opcion.Split("_"c)(1)) + 1))
             Case "LE_eficiencia_edificio_terminado", "LE_certificacion_edificio_terminado", "LE_certificado_edificio_terminado", "LE_etiqueta_EE_edificio_terminado"
                 If form_LE_Eficiencia_Edif_Terminado Is Nothing Then
                     form_LE_Eficiencia_Edif_Terminado = New Libro_Edificio.frm_LE_Certificacion_Edificio_Terminado
                     AddHandler form_LE_Eficiencia_Edif_Terminado.Closed, AddressOf LE_Closed
                 End If
                 abrir_capitulo(form_LE_Eficiencia_Edif_Terminado, opcion)
+                If Not opcion.StartsWith("LE_eficiencia") Then form_LE_Eficiencia_Edif_Terminado.Ir_ao_panel("Panel_Titulo_seccion_0" & (Array.IndexOf(New String() {"certificacion", "certificado", "etiqueta"}, opcion.Split("_"c)(1)) + 1))
             Case "contrato_pres"
                 abrir_capitulo(New documentos_tortafen.contrato_pres_serv, opcion)
             Case "comunicacion_encargo"

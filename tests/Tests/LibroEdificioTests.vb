@@ -379,6 +379,10 @@ Public Class LibroEdificioTests
                                                                End Sub)
             f = principal.Volver_abrir("lb_final_obra", c(0))
             Assert.Single(CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes).Elementos)
+            ' The menu's energy label link shows the window at its section 3's title page
+            Premer(principal.f.m_frmmenu_actual, If(c(2) = "proyecto", "Lkl_EE_etiqueta_proyecto", "Lkl_EE_etiqueta_edificio_terminado"))
+            Dim seccion_3 As Control = Programa.Control(principal.f.m_frm_actual, "Panel_Titulo_seccion_03")
+            Assert.Equal(0, seccion_3.Parent.Controls.GetChildIndex(seccion_3))
             principal.f.m_frm_actual.Close()
         Next
         ' In Galician the finished building's window has Galician captions, its table's too, and its document the Galician title
