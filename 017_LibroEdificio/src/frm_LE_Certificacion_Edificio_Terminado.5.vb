@@ -446,11 +446,11 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
     End Sub
 
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_01.Click, lb_Panel03_01.Click
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_01.Click, lb_Panel02_01.Click, lb_Panel03_01.Click
         Ir_ao_panel(Panel_Titulo_seccion_01.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel02_02.Click, lb_Panel03_02.Click
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_Panel01_02.Click, lb_Panel02_02.Click, lb_Panel03_02.Click
         Ir_ao_panel(Panel_Titulo_seccion_02.Name)
     End Sub
 
