@@ -271,7 +271,7 @@ Public Class Control_locais_aberturas_ventilacion_HS3
                 Me.Modificado = True
 
             Else
-                mostrar_mensaxe("El local que desea eliminar ha sido definido en el programa de necesidades, por lo que si desea elimiinarlo tendrá que hacerlo en dicho documento", MsgBoxStyle.Information, True)
+                mostrar_mensaxe("eliminar_local_programa_necesidades", _idioma, MsgBoxStyle.Information, "", True)
 
             End If
 

@@ -173,7 +173,7 @@ Public Class Control_locais_ventas_portas_HS3
                 Eliminar_elemento(_posicion_control_actual)
                 Modificado = True
             Else
-                mostrar_mensaxe("El local que desea eliminar ha sido definido en el programa de necesidades, por lo que si desea eliminarlo tendrá que hacerlo en dicho documento", MsgBoxStyle.Information, True)
+                mostrar_mensaxe("eliminar_local_programa_necesidades", _idioma, MsgBoxStyle.Information, "", True)
             End If
         End If
     End Sub

@@ -381,6 +381,10 @@ Public Class CTE_HSTests
         Assert.Equal(2, documento.Split({"\intbl Coci\'f1a\cell"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("\intbl Coci\'f1a\cell\pard\intbl Dormitorios\cell", documento)
         Assert.Contains("\intbl Ba\'f1o\cell\pard\intbl 5\cell", documento)
+        ' In Galician, removing a room of the programme of needs from either list is refused in Galician
+        principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+        Dim aviso As String = "O local que desexa eliminar foi definido no programa de necesidades, polo que se desexa eliminalo terá que facelo no devandito documento."
+        Assert.Equal({aviso, aviso}, {"Ctrl_locais_aberturas_ventilacion_HS3", "Ctrl_locais_ventas_portas_HS3"}.SelectMany(Function(n) CTE_HETests.Avisos(Sub() BD_temporal.Premer(Programa.Control(f, n), "Lkl_Eliminar"))))
     End Sub
 
     <Fact>
