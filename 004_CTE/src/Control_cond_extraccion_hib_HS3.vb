@@ -384,10 +384,10 @@ Public Class Control_cond_extraccion_hib_HS3
         ' Accepted range is 0 to 1000 l/s inclusive. Out-of-range values are reported and the
         ' stored value is restored.
         If caudal < 0 Then
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("El caudal tiene que ser un número positivo", MsgBoxStyle.Exclamation, False)
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("caudal_positivo", _idioma, MsgBoxStyle.Exclamation, "", False)
             Txt_01.Text = Format(_elementos.vConds_extraccion_hib(_posicion_control_actual).dQvt, "##########0.##")
         ElseIf caudal > 1000 Then
-            Idiomas.IdiomasUtilidades.mostrar_mensaxe("El caudal no puede ser nayor de 1000 l/s", MsgBoxStyle.Exclamation, False)
+            Idiomas.IdiomasUtilidades.mostrar_mensaxe("caudal_maximo_1000", _idioma, MsgBoxStyle.Exclamation, "", False)
             Txt_01.Text = Format(_elementos.vConds_extraccion_hib(_posicion_control_actual).dQvt, "##########0.##")
         Else
             If caudal <> _elementos.vConds_extraccion_hib(_posicion_control_actual).dQvt Then

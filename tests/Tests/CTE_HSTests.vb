@@ -338,6 +338,8 @@ Public Class CTE_HSTests
         Assert.Contains("{\b Superficie m\'ednima total practicable das xanelas e portas exteriores (segundo HS3 4.4.1) (m" & ChrW(178) & ")}", documento)
         Assert.DoesNotContain("Nombre local", documento)
         Assert.DoesNotContain("ventanas y puertas", documento)
+        ' and a hybrid stretch's flow above 1000 l/s is warned of in Galician
+        Assert.Equal({"O caudal non pode ser maior de 1000 l/s."}, CTE_HETests.Avisos(Sub() Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_cond_extraccion_hib_HS3"), "TransPanel_02"), "Txt_01").Text = "2000"))
         ' and so have the ducts' tables and the garage's counts
         Assert.Contains("{\b Nome do tramo}\cell\pard\intbl {\b Zona t\'e9rmica}\cell\pard\intbl {\b N\'famero de plantas}\cell\pard\intbl {\b Clases de tiro}\cell\pard\intbl {\b Caudal de aire no tramo do conduto en l/s (Qvt)}\cell", documento)
         Assert.Contains("{\b Nome do tramo}\cell\pard\intbl {\b Situaci\'f3n}\cell\pard\intbl {\b Caudal de aire no tramo do conduto en l/s (Qvt)}\cell\pard\intbl {\b Secci\'f3n nominal m\'ednima segundo HS3 (cm" & ChrW(178) & ")}", documento)
