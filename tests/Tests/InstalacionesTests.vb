@@ -317,6 +317,8 @@ Public Class InstalacionesTests
         AddHandler axuda.VisibleChanged, Sub() If axuda.Visible Then vistas += 1
         CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "Lbl_axuda")))
         Assert.Equal(1, vistas)
+        ' With no rooms in the programme of needs, adding an appliance asks for them there.
+        Assert.Equal({"Defina los locales en el Programa de necesidades."}, CTE_HETests.Avisos(Sub() Premer(f, "LinkLabel_Anhadir_Aparato")))
         ' Assisted, on the rooms the programme of needs saves: the title, and each appliance on its own row.
         Locais()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
