@@ -345,6 +345,7 @@ Partial Public Class frmPrincipal
         ofrm_menu_Proy_Bas.Refresh()
         ofrm_menu_proyecto_ejec.Refresh()
         ofrm_menu_libro_edificio.Refresh()
+        ofrm_menu_obra.Refresh()
 
     End Sub
 

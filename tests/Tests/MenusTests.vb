@@ -121,4 +121,18 @@ Public Class MenusTests
             Assert.Equal(1, menu.lista_links.Single(Function(l) l.link Is Programa.Control(menu, "LinkLabel16")).valor)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_acta_gardada_ao_pechala_marca_o_seu_link_no_menu_da_obra()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra da acta")
+            Dim acta As Form = principal.Abrir("lb_direccion_obra", "Lkl_fo_doc_09")
+            Programa.Control(acta, "tb_licencia").Text = "L-1/2026"
+            ' Closed as its close box does, the act is saved and the works menu beside it repaints its square as begun.
+            acta.Close()
+            Application.DoEvents()
+            Dim menu As Menus.Form_menu_obra = principal.f.ofrm_menu_obra
+            Assert.Equal(1, menu.lista_links.Single(Function(l) l.link Is Programa.Control(menu, "Lkl_fo_doc_09")).valor)
+        End Using
+    End Sub
 End Class
