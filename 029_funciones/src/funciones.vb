@@ -701,7 +701,7 @@ Partial Public Class funciones
         ' 1000 arrives here as "Mil " and 1000000 as "Millón ". "Un " is added to both, then
         ' taken back off "Un Mil", so 1000 reads "Mil" and 1000000 reads "Un Millón".
         If (Left(Txt, 1) = "M") Then Txt = "Un " & Txt
-        If (Left(Txt, 6) = "Un Mil") Then Txt = Mid(Txt, 4)
+        If (Left(Txt, 7) = "Un Mil ") Then Txt = Mid(Txt, 4)
         ' A tens word ending in "a" followed by a capitalised word gets "y" between them, e.g.
         ' "Cuarenta Cinco" -> "Cuarenta y Cinco". M is skipped so "Treinta Mil" gets no "y".
         ' The asterisk stands in for that "a" until the pass ends.

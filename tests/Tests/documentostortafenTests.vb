@@ -354,6 +354,10 @@ Public Class documentostortafenTests
         Programa.Control(segunda, "tb_valor").Text = "0"
         Premer(f, "Btn_grabar")
         Assert.Contains("Son: Veintis\'e9is euros con Cero Centimos", Xerado("FacturaHonorarios"))
+        ' A million reads "Un Millón".
+        Programa.Control(Programa.Control(f, "Panel3").Controls(0), "tb_valor").Text = "1000000"
+        Premer(f, "Btn_grabar")
+        Assert.Contains("Son: Un Mill\'f3n de euros con Cero Centimos", Xerado("FacturaHonorarios"))
         ' A VAT rate typed stays when the language changes with the window open.
         Escribir(f, "tb_iva", "21")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
