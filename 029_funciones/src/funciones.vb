@@ -633,7 +633,7 @@ Partial Public Class funciones
         aux = aux & " "
 
         ' Cents always appear; zero cents give "con Cero Centimos".
-        If (Val(NumDec) <> 0) Then NumDec = "con " & IntNumToSpanish(Val(NumDec)) & " Centimos" Else NumDec = "con Cero Centimos"
+        If (Val(NumDec) <> 0) Then NumDec = "con " & IntNumToSpanish(Val(NumDec)) & "Centimos" Else NumDec = "con Cero Centimos"
         NumerosEnPalabras = Trim(aux & NumDec)
 
     End Function

@@ -358,6 +358,10 @@ Public Class documentostortafenTests
         Programa.Control(Programa.Control(f, "Panel3").Controls(0), "tb_valor").Text = "1000000"
         Premer(f, "Btn_grabar")
         Assert.Contains("Son: Un Mill\'f3n de euros con Cero Centimos", Xerado("FacturaHonorarios"))
+        ' Cents read with one space before "Centimos".
+        Programa.Control(Programa.Control(f, "Panel3").Controls(0), "tb_valor").Text = "0,5"
+        Premer(f, "Btn_grabar")
+        Assert.Contains("Son: Cero euros con Cincuenta Centimos", Xerado("FacturaHonorarios"))
         ' A VAT rate typed stays when the language changes with the window open.
         Escribir(f, "tb_iva", "21")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
