@@ -315,7 +315,7 @@ Partial Public Class Form_DB_HE
                     If cont = 0 Then
                         cont = cont + 1
                     Else
-                        MsgBox("Ya existe un cerramiento con esa definición. Por favor cambie el nombre ")
+                        mostrar_mensaje(473, True, MsgBoxStyle.Exclamation)
                         sender.peches(id).TextBox1.Focus()
                         Exit For
                     End If

@@ -383,6 +383,14 @@ Public Class CTE_HETests
         ' And the message asking for a wall's type when its enclosure is wanted first.
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1"), 0, "TextBox1"), New Object() {EventArgs.Empty})
         Assert.Equal({"Seleccione o tipo de muro"}, CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "lb_nome_peche_1_baja"))).ToArray())
+        ' A second low-load north wall named as the first, with the simplified option: the notice is in Galician.
+        For Each opcion As String In {"quavirix_comprobacion_simplificada", "quavirix_comprobacion_simplificada_si", "ck_espacio_habitable_baja_carga"}
+            CObj(Programa.Control(f, opcion)).Checked = True
+        Next
+        Dim muros As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
+        Caixa(muros, 0, "TextBox1").Text = "Muro norte"
+        Caixa(muros, 1, "TextBox1").Text = "Muro norte"
+        Assert.Equal({"Xa existe un elemento con ese nome. Escriba outro nome."}, CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(muros, 1, "TextBox1"), New Object() {EventArgs.Empty})).ToArray())
         ' The Galician document names the back-up energy source in Galician.
         For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
