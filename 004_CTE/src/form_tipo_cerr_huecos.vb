@@ -214,7 +214,7 @@ Public Class form_tipo_cerr_huecos
         ' Only an exactly empty name is rejected; the dialog then stays open with focus on the
         ' name box.
         If Tb_nome_peche.Text = "" Then
-            mostrar_mensaje("El nombre del cerramiento no puede ser vacío", MsgBoxStyle.Information)
+            mostrar_mensaje(147, True, MsgBoxStyle.Information)
             Tb_nome_peche.Focus()
         Else
             Me.DialogResult = DialogResult.OK

@@ -391,6 +391,13 @@ Public Class CTE_HETests
         Caixa(muros, 0, "TextBox1").Text = "Muro norte"
         Caixa(muros, 1, "TextBox1").Text = "Muro norte"
         Assert.Equal({"Xa existe un elemento con ese nome. Escriba outro nome."}, CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(muros, 1, "TextBox1"), New Object() {EventArgs.Empty})).ToArray())
+        ' A high-load north window's opening dialog accepted with no name: its notice in Galician too.
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga11"), 0, "TextBox1"), New Object() {EventArgs.Empty})
+        Assert.Equal({"Falta o nome do peche."}, CTE_HETests.Avisos(Sub() Premer(f, "link_nome_peche_4_alta"), Sub(oco)
+                                                                                                                   Programa.Control(oco, "Tb_nome_peche").Text = ""
+                                                                                                                   CType(Programa.Control(oco, "btnAceptar"), Button).PerformClick()
+                                                                                                                   oco.Close()
+                                                                                                               End Sub).ToArray())
         ' The Galician document names the back-up energy source in Galician.
         For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
