@@ -342,7 +342,7 @@ Partial Public Class form_tipo_cerr
         ' Acceptance is refused only when a ventilated chamber is chosen and neither condition is
         ' ticked. Either condition on its own is enough.
         If quavirix_suelo_cto_espacio_nohabitables.Checked And quavirix_camara_sanitaria_si.Checked And Not ck_condiciones_1.Checked And Not ck_condiciones_2.Checked Then
-            mostrar_mensaje("Seleccione alguna de las condiciones que debe cumplir la cámara de aire ventilada ", MsgBoxStyle.Information)
+            mostrar_mensaje("DB_HE_camara_condiciones", True, MsgBoxStyle.Information)
         Else Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
 

@@ -398,6 +398,14 @@ Public Class CTE_HETests
                                                                                                                    CType(Programa.Control(oco, "btnAceptar"), Button).PerformClick()
                                                                                                                    oco.Close()
                                                                                                                End Sub).ToArray())
+        ' A low-load floor over an unheated space: its dialog accepted with a ventilated chamber and neither of its conditions ticked.
+        Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga8"), 0, "Chan", 1)
+        Assert.Equal({"Seleccione algunha das condicións que debe cumprir a cámara de aire ventilada."}, CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "lb_nome_peche_3_baja")), Sub(chan)
+                                                                                                                                                                                      CObj(Programa.Control(chan, "quavirix_suelo_cto_espacio_nohabitables")).Checked = True
+                                                                                                                                                                                      CObj(Programa.Control(chan, "quavirix_camara_sanitaria_si")).Checked = True
+                                                                                                                                                                                      CType(Programa.Control(chan, "btnAceptar"), Button).PerformClick()
+                                                                                                                                                                                      chan.Close()
+                                                                                                                                                                                  End Sub).ToArray())
         ' The Galician document names the back-up energy source in Galician.
         For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
