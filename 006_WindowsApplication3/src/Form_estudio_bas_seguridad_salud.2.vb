@@ -153,10 +153,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         AddHandler Me.TextBox7.TextChanged, AddressOf TextBox7_TextChanged
         AddHandler Me.TextBox8.TextChanged, AddressOf TextBox8_TextChanged
         AddHandler Me.TextBox12.TextChanged, AddressOf TextBox12_TextChanged
-        ' Work out the totals from what was just loaded. The warning messages can appear during
-        ' form load.
+        ' Work out the totals from what was just loaded: filling the budget's boxes runs their handlers, which
+        ' work out the PEC, so its warning can appear once during form load.
         calculaPecBD()
-        calcula_PEC()
 
         'Evento que se lanza cuando un valor es modificado.
         asigna_eventos(Me.Controls)

@@ -138,6 +138,13 @@ Public Class EstudioSeguridadeTests
         Programa.Control(f, "TextBox7").Text = ""
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotMatch("Duraci|previsto:|simultaneamente:", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        ' A contract budget over 450.759,08 euros is told once on opening the study, not again after its boxes are filled.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
+        orzamento = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_presupuesto)().Single()
+        Programa.Control(orzamento, "tb1").Text = "500000"
+        CType(Programa.Control(orzamento, "btn_grabar_datos"), Button).PerformClick()
+        CTE_HETests.Avisos(Sub() orzamento.Close())
+        Assert.Equal({"O orzamento de execución por contrata supera 450.759,08 euros: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
