@@ -423,7 +423,7 @@ Partial Class Form_estudio_bas_seguridad_salud
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(360, 16)
         Me.Label3.TabIndex = 36
-        Me.Label3.Text = "% Gastos generados"
+        Me.Label3.Text = "% Gastos generales"
         '
         'TextBox1_
         '

@@ -66,6 +66,8 @@ Public Class EstudioSeguridadeTests
         Assert.False(CType(Programa.Control(f, "CheckBox1"), CheckBox).Checked)
         Assert.True(marcas.All(Function(m) Item(f, m).Checked))
         Assert.Equal("Trabajos con riesgos especiales", Programa.Control(f, "Label53").Text)
+        ' The overheads' percentage is captioned as the budget window and the document name it.
+        Assert.Equal("% Gastos generales", Programa.Control(f, "Label3").Text)
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_esp_gen.rtf"))
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
