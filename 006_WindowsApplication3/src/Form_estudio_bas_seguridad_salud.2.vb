@@ -473,6 +473,8 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             ' rounded to cents, as the other amounts.
             pec_double = pem_double + (pem_double * num_bi_double) + (pem_double * num_gg_double) + ((pem_double * (1 + num_bi_double + num_gg_double)) * num_iva_double)
             TextBox9.Text = Math.Round(pec_double, 2).ToString()
+            ' The VAT's amount (its last term) follows too, as the overheads' and profit's boxes do not work it out.
+            TextBox5.Text = Math.Round((pem_double * (1 + num_bi_double + num_gg_double)) * num_iva_double, 2).ToString()
             ' The message shows again on every edit while the total stays above this limit. flag1
             ' keeps whether it is exceeded.
             If pec_double > 450759.08 Then

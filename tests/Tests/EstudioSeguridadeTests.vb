@@ -144,8 +144,12 @@ Public Class EstudioSeguridadeTests
         Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
         orzamento = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_presupuesto)().Single()
         Programa.Control(orzamento, "tb1").Text = "500000"
+        Programa.Control(orzamento, "tb_gg").Text = "17"
+        Programa.Control(orzamento, "tb_iva").Text = "21"
         CType(Programa.Control(orzamento, "btn_grabar_datos"), Button).PerformClick()
         CTE_HETests.Avisos(Sub() orzamento.Close())
+        ' The VAT's amount follows the overheads' new percentage: 21 % of 500000 + 85000 + 30000.
+        Assert.Equal("129150", Programa.Control(f, "TextBox5").Text)
         Assert.Equal({"O orzamento de execución por contrata supera 450.759,08 euros: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")))
     End Sub
 
