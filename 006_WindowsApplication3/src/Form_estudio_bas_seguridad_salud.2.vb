@@ -153,10 +153,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         AddHandler Me.TextBox7.TextChanged, AddressOf TextBox7_TextChanged
         AddHandler Me.TextBox8.TextChanged, AddressOf TextBox8_TextChanged
         AddHandler Me.TextBox12.TextChanged, AddressOf TextBox12_TextChanged
-        ' Work out the totals from what was just loaded. The warning messages can appear during
-        ' form load.
+        ' Work out the totals from what was just loaded: filling the budget's boxes runs their handlers, which
+        ' work out the PEC, so its warning can appear once during form load.
         calculaPecBD()
-        calcula_PEC()
 
         'Evento que se lanza cuando un valor es modificado.
         asigna_eventos(Me.Controls)
@@ -474,6 +473,8 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             ' rounded to cents, as the other amounts.
             pec_double = pem_double + (pem_double * num_bi_double) + (pem_double * num_gg_double) + ((pem_double * (1 + num_bi_double + num_gg_double)) * num_iva_double)
             TextBox9.Text = Math.Round(pec_double, 2).ToString()
+            ' The VAT's amount (its last term) follows too, as the overheads' and profit's boxes do not work it out.
+            TextBox5.Text = Math.Round((pem_double * (1 + num_bi_double + num_gg_double)) * num_iva_double, 2).ToString()
             ' The message shows again on every edit while the total stays above this limit. flag1
             ' keeps whether it is exceeded.
             If pec_double > 450759.08 Then

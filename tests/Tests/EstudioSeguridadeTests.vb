@@ -66,6 +66,8 @@ Public Class EstudioSeguridadeTests
         Assert.False(CType(Programa.Control(f, "CheckBox1"), CheckBox).Checked)
         Assert.True(marcas.All(Function(m) Item(f, m).Checked))
         Assert.Equal("Trabajos con riesgos especiales", Programa.Control(f, "Label53").Text)
+        ' The overheads' percentage is captioned as the budget window and the document name it.
+        Assert.Equal("% Gastos generales", Programa.Control(f, "Label3").Text)
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_esp_gen.rtf"))
         ' Each value under its label, the title, and the two phases marked in the phases' rows.
         Assert.Contains("{\b ESTUDIO B\'c1SICO DE SEGURIDAD Y SALUD}", documento)
@@ -138,6 +140,17 @@ Public Class EstudioSeguridadeTests
         Programa.Control(f, "TextBox7").Text = ""
         CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
         Assert.DoesNotMatch("Duraci|previsto:|simultaneamente:", Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "estudio_bas_seguridad_salud_gal_gen.rtf")))
+        ' A contract budget over 450.759,08 euros is told once on opening the study, not again after its boxes are filled.
+        Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a_01"), "Lbl_axuda"))
+        orzamento = principal.f.MdiChildren.OfType(Of Proyecto_Basico.Form_Proyecto_Basico_presupuesto)().Single()
+        Programa.Control(orzamento, "tb1").Text = "500000"
+        Programa.Control(orzamento, "tb_gg").Text = "17"
+        Programa.Control(orzamento, "tb_iva").Text = "21"
+        CType(Programa.Control(orzamento, "btn_grabar_datos"), Button).PerformClick()
+        CTE_HETests.Avisos(Sub() orzamento.Close())
+        ' The VAT's amount follows the overheads' new percentage: 21 % of 500000 + 85000 + 30000.
+        Assert.Equal("129150", Programa.Control(f, "TextBox5").Text)
+        Assert.Equal({"O orzamento de execución por contrata supera 450.759,08 euros: é necesario un estudo de seguridade e saúde."}, CTE_HETests.Avisos(Sub() principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel16")))
     End Sub
 
     ''' <summary>A dynamic panel's item by its catalogue id (Tag).</summary>
