@@ -552,6 +552,8 @@ Partial Public Class frmPrincipal
                     AddHandler Formulario_DB_SI.Closed, AddressOf DBS_Closed
                 End If
                 abrir_capitulo(Formulario_DB_SI, opcion)
+                ' A section's link goes on to that section's title page.
+                If opcion.StartsWith("DB_SI_S") Then Formulario_DB_SI.Ir_ao_panel("Panel_Titulo_seccion_0" & opcion.Substring(7))
             Case "Agua_fria"
                 abrir_capitulo(New Instalaciones.frm_instal_aguaf(id_proyecto) With {.ubicacion = ubicacion}, opcion)
             Case "Agua_caliente"
