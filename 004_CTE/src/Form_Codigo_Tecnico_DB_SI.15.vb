@@ -388,29 +388,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     End Sub
 
     ''' <summary>
-    ''' Each section has one or two labels that jump to its title panel by name.
+    ''' Each title page lists the six sections; each label jumps to its section's title panel by name.
     ''' </summary>
-    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label128.Click, Label139.Click
+    Private Sub Ir_a_seccion_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label246.Click, Label93.Click, Label106.Click, Label117.Click, Label128.Click, Label139.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_01.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label127.Click, Label138.Click
+    Private Sub Ir_a_seccion_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label244.Click, Label92.Click, Label105.Click, Label116.Click, Label127.Click, Label138.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_02.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label137.Click
+    Private Sub Ir_a_seccion_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label236.Click, Label91.Click, Label104.Click, Label115.Click, Label126.Click, Label137.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_03.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label136.Click
+    Private Sub Ir_a_seccion_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label224.Click, Label89.Click, Label103.Click, Label114.Click, Label125.Click, Label136.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_04.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label135.Click
+    Private Sub Ir_a_seccion_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label46.Click, Label88.Click, Label102.Click, Label113.Click, Label124.Click, Label135.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_05.Name)
     End Sub
 
-    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label134.Click
+    Private Sub Ir_a_seccion_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label69.Click, Label83.Click, Label101.Click, Label112.Click, Label123.Click, Label134.Click
         Me.Ir_ao_panel(Me.Panel_Titulo_seccion_06.Name)
     End Sub
 

@@ -374,9 +374,12 @@ Public Class CTE_SITests
     <Fact>
     Public Sub O_documento_do_DB_SI_ten_o_segundo_sector_o_segundo_recinto_e_os_tempos_do_panel_28()
         principal.Novo_proxecto("Obra SI tempos")
-        ' The menu's "SI 5" link opens the window at section 5's title page
+        ' The menu's "SI 5" link opens the window at section 5's title page, whose "SI 4" label goes to section 4's
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_DB_SI_S5")
         Dim seccion As Control = Programa.Control(f, "Panel_Titulo_seccion_05")
+        Assert.Equal(0, seccion.Parent.Controls.GetChildIndex(seccion))
+        Programa.Clic(Programa.Control(seccion, "Label125"))
+        seccion = Programa.Control(f, "Panel_Titulo_seccion_04")
         Assert.Equal(0, seccion.Parent.Controls.GetChildIndex(seccion))
         CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
