@@ -430,6 +430,9 @@ Public Class CTE_SITests
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
+        ' No to the protected stairs' structure being R 30 (P30_02) shows the warning beside it
+        CType(Programa.Control(f, "Quavirix_P30_02_No"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "Control_advertencia_P30_01").Visible)
         ' A special-risk room: each caption over its own box
         CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_locais"), "Lkl_Engadir", "Txt_Nome_do_local", "Cuarto")
