@@ -374,7 +374,13 @@ Public Class CTE_SITests
     <Fact>
     Public Sub O_documento_do_DB_SI_ten_o_segundo_sector_o_segundo_recinto_e_os_tempos_do_panel_28()
         principal.Novo_proxecto("Obra SI tempos")
-        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
+        ' The menu's "SI 5" link opens the window at section 5's title page, whose "SI 4" label goes to section 4's
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_DB_SI_S5")
+        Dim seccion As Control = Programa.Control(f, "Panel_Titulo_seccion_05")
+        Assert.Equal(0, seccion.Parent.Controls.GetChildIndex(seccion))
+        Programa.Clic(Programa.Control(seccion, "Label125"))
+        seccion = Programa.Control(f, "Panel_Titulo_seccion_04")
+        Assert.Equal(0, seccion.Parent.Controls.GetChildIndex(seccion))
         CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "600")
@@ -424,6 +430,9 @@ Public Class CTE_SITests
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
         CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
+        ' No to the protected stairs' structure being R 30 (P30_02) shows the warning beside it
+        CType(Programa.Control(f, "Quavirix_P30_02_No"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "Control_advertencia_P30_01").Visible)
         ' A special-risk room: each caption over its own box
         CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_locais"), "Lkl_Engadir", "Txt_Nome_do_local", "Cuarto")
