@@ -72,6 +72,7 @@ Public Class Form_Proy_Basico_requisitos_basicos
         funciones.funciones.Gardar_TextControis(listatextcontris, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
         generar_rtf()
+        modificado = False
     End Sub
     Private Sub grabar_estado()
 

@@ -577,6 +577,20 @@ Public Class ProyectoBasicoTests
         Capitulo("Lkl_memoria_constructiva", "Proy_Basico_sustentacion_do_edificio")
     End Sub
 
+    <Fact>
+    Public Sub Os_requisitos_basicos_rematados_seguen_rematados_ao_pechar_a_xanela()
+        principal.Novo_proxecto("Obra dos requisitos")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_requisitos_basicos")
+        ' Typed as a user types: a key pressed in the editor marks the window changed.
+        Dim editor As Control = Texto(f, "TextControl_011")
+        editor.Text = "Seguridade estrutural"
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.A)})
+        Premer(f, "Btn_rematar")
+        f.Close()
+        ' Closing after Rematar keeps the section finished (state 2).
+        Assert.Equal(2, CInt(BD_temporal.Ler(principal.P(), "SELECT estado FROM estados WHERE id_form = 82").Rows(0)(0)))
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
