@@ -119,6 +119,9 @@ Public Class MapasTests
                 GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
                 Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
                 Assert.DoesNotContain("", valores())
+                ' A click on another map than the provinces' marks nothing, and the user is told which map takes it.
+                CType(Programa.Control(m, "cbx_tipo_mapa"), ComboBox).SelectedIndex = 1
+                Assert.Equal({"Para marcar la localización de la obra elija el mapa de provincias."}, CTE_HETests.Avisos(Sub() clic(155, 140)))
             End Using
         End Using
     End Sub
