@@ -375,8 +375,8 @@ Partial Public Class form_mapa
     'Esta función permite calcular las coordenadas XY a partir del sistema UTM de conversión.
     Private Function calcular_coordenadas_XY(ByVal x As Double, ByVal y As Double, ByVal huso As Integer) As Point
 
-        ' Only husos 28 to 31 are mapped. For any other huso the message is shown and the function
-        ' returns the default Point (0,0).
+        ' Only husos 28 to 31 are mapped. For any other huso the point is outside the map, which the
+        ' caller refuses with its message.
         If huso >= 28 And huso <= 31 Then
             Dim y_huso31 As Double
             Dim x_dat As Double
@@ -411,7 +411,7 @@ Partial Public Class form_mapa
                 calcular_coordenadas_XY = punto
             End If
         Else
-            mostrar_mensaje(112, True, MsgBoxStyle.Information, "")
+            calcular_coordenadas_XY = New Point(-1, -1)
         End If
     End Function
 

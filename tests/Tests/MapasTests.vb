@@ -102,6 +102,11 @@ Public Class MapasTests
                 Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty}))
                 Assert.Equal(1, avisos.Count)
                 Assert.Equal("4727925", Programa.Control(m, "txt_Y_UTM").Text)
+                ' So is a zone the map has not (28 to 31): one message, and the site stays.
+                Programa.Control(m, "txt_huso_UTM").Text = "27"
+                avisos = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_huso_UTM"), New Object() {EventArgs.Empty}))
+                Assert.Equal(1, avisos.Count)
+                Assert.Equal("Pontevedra", Programa.Control(m, "txt_provincia").Text)
                 ' A click off Galicia has no data (a red marker); a click in Ourense next has its data, the minimum temperature, the
                 ' ground's and the lightning too; so has the typed site after another click off Galicia.
                 Dim clic = Sub(x As Integer, y As Integer) GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
