@@ -445,6 +445,30 @@ Partial Public Class frm_ficha
         modificado = True
     End Sub
 
+    ''' <summary>
+    ''' The image beside the province, locality and zones opens the map; the site accepted there is shown
+    ''' and its minimum-temperature zone sets the coefficients, as on loading.
+    ''' </summary>
+    Private Sub Control_ir_a1_Evento_click_co_rato() Handles Control_ir_a1.Evento_click_co_rato
+        Dim mapa As New Mapas.form_mapa(oConn_cat, oConn_P, oConn_G, True)
+        mapa.add_dir_idiomas(dir_idiomas)
+        mapa.cargar_idioma(idioma())
+        If mapa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            txt_Provincia.Text = mapa.txt_provincia.Text
+            txt_Localidad.Text = mapa.cbx_municipio.Text
+            provincia = txt_Provincia.Text
+            localidade = txt_Localidad.Text
+            lbl_dato_zona1.Text = mapa.sZonaGradoDiaAnual
+            lbl_dato_zona2.Text = mapa.sZonaTempMinMedia
+            sTemperatura_grados_ext = lbl_dato_zona2.Text
+            sTemperatura_ext = lbl_dato_zona1.Text
+            zona_climatica = lbl_dato_zona2.Text
+            cambia_coef(sTemperatura_grados_ext)
+            modificado = True
+        End If
+        mapa.Dispose()
+    End Sub
+
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
         modificado = True
     End Sub

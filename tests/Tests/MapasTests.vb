@@ -77,6 +77,17 @@ Public Class MapasTests
         End Using
     End Sub
 
+    ''' <summary>The NBE-CT-79 sheet's image beside the site's data opens the map, and the zones picked there show.</summary>
+    <Fact>
+    Public Sub A_imaxe_da_ficha_CT79_abre_o_mapa()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra da ficha")
+            Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+            Lugo_no_mapa(Sub() Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a1"), "Lbl_axuda")))
+            Assert.Equal("D", Programa.Control(f, "lbl_dato_zona1").Text)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The map as the work's windows open it on the work: typing the UTM coordinates of a site takes its data, and the
     ''' marker turns green as for a click on the site (red is for a point without data).
