@@ -77,6 +77,17 @@ Public Class MapasTests
         End Using
     End Sub
 
+    ''' <summary>The NBE-CT-79 sheet's image beside the site's data opens the map, and the zones picked there show.</summary>
+    <Fact>
+    Public Sub A_imaxe_da_ficha_CT79_abre_o_mapa()
+        Using principal As New Programa
+            principal.Novo_proxecto("Obra da ficha")
+            Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+            Lugo_no_mapa(Sub() Programa.Clic(Programa.Control(Programa.Control(f, "Control_ir_a1"), "Lbl_axuda")))
+            Assert.Equal("D", Programa.Control(f, "lbl_dato_zona1").Text)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The map as the work's windows open it on the work: typing the UTM coordinates of a site takes its data, and the
     ''' marker turns green as for a click on the site (red is for a point without data).
@@ -102,6 +113,11 @@ Public Class MapasTests
                 Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty}))
                 Assert.Equal(1, avisos.Count)
                 Assert.Equal("4727925", Programa.Control(m, "txt_Y_UTM").Text)
+                ' So is a zone the map has not (28 to 31): one message, and the site stays.
+                Programa.Control(m, "txt_huso_UTM").Text = "27"
+                avisos = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_huso_UTM"), New Object() {EventArgs.Empty}))
+                Assert.Equal(1, avisos.Count)
+                Assert.Equal("Pontevedra", Programa.Control(m, "txt_provincia").Text)
                 ' A click off Galicia has no data (a red marker); a click in Ourense next has its data, the minimum temperature, the
                 ' ground's and the lightning too; so has the typed site after another click off Galicia.
                 Dim clic = Sub(x As Integer, y As Integer) GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.pbx_dibujo_mapa, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
@@ -119,6 +135,9 @@ Public Class MapasTests
                 GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
                 Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
                 Assert.DoesNotContain("", valores())
+                ' A click on another map than the provinces' marks nothing, and the user is told which map takes it.
+                CType(Programa.Control(m, "cbx_tipo_mapa"), ComboBox).SelectedIndex = 1
+                Assert.Equal({"Para marcar la localización de la obra elija el mapa de provincias."}, CTE_HETests.Avisos(Sub() clic(155, 140)))
             End Using
         End Using
     End Sub
