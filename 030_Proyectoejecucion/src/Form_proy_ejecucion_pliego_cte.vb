@@ -1016,6 +1016,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         Dim oForm_Libro_Edificio_Definir_Elemento_Arbol As New Form_Libro_Edificio_Definir_Elemento_Arbol
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
         arrayNodos = m_ctlTriStateTreeView.ArrayNodos
+        oForm_Libro_Edificio_Definir_Elemento_Arbol.add_dir_idiomas(dir_idiomas)
         oForm_Libro_Edificio_Definir_Elemento_Arbol.cargar_idioma(idioma, True)
         oForm_Libro_Edificio_Definir_Elemento_Arbol.id = m_ctlTriStateTreeView.DevueleveIdNodo(getPosArrayNodoxId(CStr(m_ctlTriStateTreeView.SelectedNode.Tag)), m_ctlTriStateTreeView.SelectedNode)
         oForm_Libro_Edificio_Definir_Elemento_Arbol.Directorio = directorio
@@ -1051,6 +1052,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         Dim oForm_Libro_Edificio_Definir_Elemento_Arbol As New Form_Libro_Edificio_Definir_Elemento_Arbol
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, Me.idiomaToInt, oConn_CAT, "documentos")
         arrayNodos = m_ctlTriStateTreeView.ArrayNodos
+        oForm_Libro_Edificio_Definir_Elemento_Arbol.add_dir_idiomas(dir_idiomas)
         oForm_Libro_Edificio_Definir_Elemento_Arbol.cargar_idioma(idioma, True)
         oForm_Libro_Edificio_Definir_Elemento_Arbol.id = m_ctlTriStateTreeView.idMenu
         oForm_Libro_Edificio_Definir_Elemento_Arbol.titulo = m_ctlTriStateTreeView.SelectedNode.Text

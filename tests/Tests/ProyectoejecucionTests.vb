@@ -514,6 +514,7 @@ Public Class ProyectoejecucionTests
         Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
         Dim textos As New List(Of String)
         Dim premido As Boolean = False
+        Dim dialogo As String = Nothing
         ' Each message read once: one still closing is met again on the next tick.
         Dim lidas As New List(Of Form)
         Using reloxo As New Timer With {.Interval = 100}
@@ -528,6 +529,7 @@ Public Class ProyectoejecucionTests
                                                     If textos.Count > 0 Then x.Close()
                                                 Else
                                                     premido = True
+                                                    dialogo = Programa.Control(x, "Groupb1").Text
                                                     x.BeginInvoke(Sub() CType(Programa.Control(x, "btn_aceptar"), Button).PerformClick())
                                                 End If
                                             End If
@@ -537,5 +539,7 @@ Public Class ProyectoejecucionTests
             menu.MenuItems(0).PerformClick()
         End Using
         Assert.Equal({"Defina un nome para o elemento."}, textos)
+        ' The element dialog's own captions are Galician too.
+        Assert.Equal("Datos do elemento", dialogo)
     End Sub
 End Class
