@@ -241,8 +241,9 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
 
     Private Sub grabar_datos()
         ' Control values go to a table named after the form plus _controis, here
-        ' Form_proy_ejecucion_pliego_cte_controis. This happens in both modes.
-        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
+        ' Form_proy_ejecucion_pliego_cte_controis, for a manual with its Id_Form before _controis, so each
+        ' document keeps its own way. This happens in both modes.
+        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & If(TipoDocumento = tipo_documento_arbol.Pliego_cond_tec, "", CStr(Id_Form)) & "_controis")
         ' If neither mode radio is checked, only the control values are saved and no document is
         ' generated.
         If Quavirix_01_asistencia.Checked Then
@@ -307,7 +308,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         ' Text is saved under the project's 07 BD\Textos folder in a place named by fichero, the
         ' same one Load reads from.
         funciones.funciones.Gardar_TextControis(textos, ruta_proyecto & Path.DirectorySeparatorChar & "07 BD" & Path.DirectorySeparatorChar & "Textos" & Path.DirectorySeparatorChar & fichero)
-        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
+        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & If(TipoDocumento = tipo_documento_arbol.Pliego_cond_tec, "", CStr(Id_Form)) & "_controis")
     End Sub
 
     Private Sub grabar_datos_xerais()
@@ -592,7 +593,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         TextControl_011.TextControl.AcceptsTab = True
         ReDim textos(0)
         textos(0) = TextControl_011
-        funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
+        funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, oConn_P, Me.Name & If(TipoDocumento = tipo_documento_arbol.Pliego_cond_tec, "", CStr(Id_Form)) & "_controis")
         ' TPanel is made visible for the load, and its previous visibility is put back afterwards.
         visible_ant = TPanel.Visible
         TPanel.Visible = True

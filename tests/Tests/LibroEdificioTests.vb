@@ -501,6 +501,10 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
+        ' Assisted and saved, it leaves the use manual its typed text's way
+        Marcar(f, "Quavirix_01_asistencia")
+        Boton(f, "btn_grabar_datos")
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_uso"), "Quavirix_01_texto"), Object).Checked)
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
