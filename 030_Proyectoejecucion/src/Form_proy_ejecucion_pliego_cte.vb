@@ -251,8 +251,10 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
             grabar_datos_estructuras()
             Xerar_rtf_asistencia()
         ElseIf Quavirix_01_texto.Checked Then
-            grabar_datos_textcontrol()
+            ' The document's name is taken first in the window's language, also after a language change
+            ' with the window open, so the text is kept under the name the window reads it from.
             Xerar_rtf_texto()
+            grabar_datos_textcontrol()
         End If
         modificado = False
     End Sub

@@ -515,5 +515,10 @@ Public Class LibroEdificioTests
         ' Switched to Spanish with it open, it keeps the manual's title, not the specifications'
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
+        ' A text typed and saved then is back on reopening in Spanish
+        Marcar(f, "Quavirix_01_texto")
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Engrasar as bisagras"
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("Engrasar as bisagras", CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento"), "TextControl_011"), controles.TextControl_01).TextControl.Text)
     End Sub
 End Class
