@@ -501,6 +501,10 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)Manual de Uso.*Revisar os canlons cada outono", Documento("LE_Manual_Uso"))
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
+        ' Assisted and saved, it leaves the use manual its typed text's way
+        Marcar(f, "Quavirix_01_asistencia")
+        Boton(f, "btn_grabar_datos")
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_uso"), "Quavirix_01_texto"), Object).Checked)
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
@@ -511,5 +515,10 @@ Public Class LibroEdificioTests
         ' Switched to Spanish with it open, it keeps the manual's title, not the specifications'
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
+        ' A text typed and saved then is back on reopening in Spanish
+        Marcar(f, "Quavirix_01_texto")
+        CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Engrasar as bisagras"
+        Boton(f, "btn_grabar_datos")
+        Assert.Contains("Engrasar as bisagras", CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento"), "TextControl_011"), controles.TextControl_01).TextControl.Text)
     End Sub
 End Class
