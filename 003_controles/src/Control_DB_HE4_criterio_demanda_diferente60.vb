@@ -67,6 +67,7 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
         End Get
         Set(ByVal value As String)
             _criterio_demanda = value
+            ccf_DB_HE4_criterio_demanda.Text = value
         End Set
     End Property
     Public Property litros() As Double
@@ -87,6 +88,7 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
             ' The parsed Double is stored in an Integer field, so fractional counts are rounded:
             ' 2.5 becomes 2 and 3.5 becomes 4.
             _numero_unidades = obten_doble(value)
+            tb_num_unidades.Text = value
             calcula_demanda()
         End Set
     End Property

@@ -97,6 +97,15 @@ Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
         AddHandler Ctr_criterios(_num_criterios).cambia_temp_agua_fria, AddressOf cambia_T_agua_fria
         AddHandler Ctr_criterios(_num_criterios).cambia_temp_referencia, AddressOf cambia_T_referencia
         AddHandler Ctr_criterios(_num_criterios).cambia_demanda, AddressOf cambia_demanda
+        ' A stored row shows its values, as in the list at 60 degrees.
+        With Ctr_criterios(_num_criterios)
+            .criterio = criterio.sCriterio_demanda
+            .medida = criterio.sUnidad_medida
+            .numero_unidades = criterio.dnumero_unidades
+            .litros = criterio.dLitros
+            .TemperaturaAguaFria = criterio.dTemp_Agua_Fria
+            .TemperaturaReferencia = criterio.dTemp_Referencia
+        End With
         ' Cold-water and reference temperatures are shared by all rows, so a new row takes them
         ' from row 0.
         If _num_criterios > 0 Then

@@ -24,8 +24,11 @@ Partial Public Class Form_DB_HE
         funciones.funciones.compruebaExisteTabla("DB_HE4_valores_contribucion_solar", oconn_P, "(temperatura_referencia text(50) NULL , gasoleo bit,electricidad bit,contribucion_solar double,si_piscina bit,no_piscina bit,contribucion_solar_piscina double,texto_justificacion_no_cumplimiento text NULL)")
         sSentencia(0) = "delete from DB_HE4_valores_criterios"
         ' With no criteria the solar contribution row and the justification text are still written.
+        ' The criteria of the list chosen: at 60 ºC, or at another temperature with their temperatures.
+        Dim lista As Object = Control_DH_HE4_criterios_demanda_60_grados1
+        If ccf_db_HE4_criterios_demanda.SelectedIndex = 1 Then lista = Control_DB_HE4_criterios_demanda_diferente60_grados1
         Dim n_criterios As Integer = 0
-        If Control_DH_HE4_criterios_demanda_60_grados1.Criterios IsNot Nothing Then n_criterios = Control_DH_HE4_criterios_demanda_60_grados1.Criterios.Length
+        If lista.Criterios IsNot Nothing Then n_criterios = lista.Criterios.Length
         ' The array holds Criterios.Length + 3 statements. Slot 0 deletes the old criteria, slots
         ' 1 to Length insert one row each, and the last two replace the solar contribution row.
         ' With 3 criteria the upper bound becomes 5: 0 delete, 1-3 inserts, 4 delete, 5 insert.
@@ -38,22 +41,19 @@ Partial Public Class Form_DB_HE
         Dim iposicion As Integer
         Dim d_temp_referencia As Double = 0
         Dim d_temp_agua_fria As Double = 0
-        ' Ctr_criterios is indexed with the bounds of Criterios, so it must have at least as many
-        ' entries.
         For i As Integer = 0 To n_criterios - 1
-            Dim ctr As controles.control_DH_HE4_criterio_demanda_60 = Control_DH_HE4_criterios_demanda_60_grados1.Ctr_criterios(i)
-            sCriterio = ctr.criterio
-            sMedida = ctr.medida
-            dunidad = ctr.numero_unidades
-            dLitros = ctr.litros
-            dDemanda = ctr.demanda
+            Dim ctr As Tipos_de_datos.Estructuras.DB_HE4_criterio_demanda = lista.Criterios(i)
+            sCriterio = ctr.sCriterio_demanda
+            sMedida = ctr.sUnidad_medida
+            dunidad = ctr.dnumero_unidades
+            dLitros = ctr.dLitros
+            dDemanda = ctr.dDemanda
             ' The loop index is stored as posicion, so the saved order follows the order of the
             ' criteria controls.
             iposicion = i
-            ' Both temperatures are written as 0 for every criterion row.
-            d_temp_referencia = 0
-            d_temp_agua_fria = 0
-            ctr = Nothing
+            ' Both temperatures are 0 in the rows at 60 ºC.
+            d_temp_referencia = ctr.dTemp_Referencia
+            d_temp_agua_fria = ctr.dTemp_Agua_Fria
 
             sSentencia(i + 1) = " insert into DB_HE4_valores_criterios (Nome_criterio,Unidade_medida,Numero_unidades,Litros,Demanda,posicion,Temperatura_agua_fria,Temperatura_referencia) values ("
             sSentencia(i + 1) = sSentencia(i + 1) & "'" & Replace(sCriterio, "'", "''") & "','" & Replace(sMedida, "'", "''") & "','" & CStr(dunidad) & "',"
@@ -116,7 +116,7 @@ Partial Public Class Form_DB_HE
                     criterios_demanda(i).dTemp_Agua_Fria = oDs.Tables(0).Rows(i)("Temperatura_agua_fria")
                     criterios_demanda(i).dTemp_Referencia = oDs.Tables(0).Rows(i)("Temperatura_referencia")
                 End With
-                Control_DH_HE4_criterios_demanda_60_grados1.engadir_criterio_demanda(criterios_demanda(i))
+                If criterios_demanda(i).dTemp_Referencia <> 0 Then Control_DB_HE4_criterios_demanda_diferente60_grados1.engadir_criterio_demanda(criterios_demanda(i)) Else Control_DH_HE4_criterios_demanda_60_grados1.engadir_criterio_demanda(criterios_demanda(i))
             Next
         End If
 

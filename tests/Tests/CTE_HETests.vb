@@ -412,6 +412,20 @@ Public Class CTE_HETests
         Next
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.Matches("(?i)Fonte enerx\\'e9tica de apoio:\\cell ?(\\pard\\intbl )?Gas\\'f3leo, propano, gas natural ou outras\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
+        ' Demand criteria at another temperature than 60 ºC, four people at 35 ºC with water at 10 ºC (4 x 22 x 50 / 25 = 176 l),
+        ' saved with Gravar, come back on reopening.
+        CType(Programa.Control(f, "ccf_db_HE4_criterios_demanda"), ComboBox).SelectedIndex = 1
+        Dim criterios As Control = Programa.Control(f, "Control_DB_HE4_criterios_demanda_diferente60_grados1")
+        Premer(criterios, "LinkLabel_Engadir_Criterio_demanda")
+        CType(Programa.Control(criterios, "ccf_DB_HE4_criterio_demanda"), ComboBox).SelectedIndex = 1
+        For Each caixa_valor As String() In {({"tb_num_unidades", "4"}), ({"tb_Temp_agua_fria", "10"}), ({"tb_Temp_referencia", "35"})}
+            Programa.Control(criterios, caixa_valor(0)).Text = caixa_valor(1)
+        Next
+        Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
+        criterios = Programa.Control(f, "Control_DB_HE4_criterios_demanda_diferente60_grados1")
+        Assert.Equal("176", Programa.Control(f, "tb_total_demanda_60_grados").Text)
+        Assert.Equal({"Viviendas multifamiliares", "4"}, {Programa.Control(criterios, "ccf_DB_HE4_criterio_demanda").Text, Programa.Control(criterios, "tb_num_unidades").Text})
     End Sub
 
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
