@@ -555,7 +555,7 @@ Partial Public Class form_mapa
         End Try
 
         'Es igual al que se conoce y por tanto no tiene sentido hacer nada que implique un cambio.
-        If double_dato = y_UTM Then
+        If double_dato = y_UTM OrElse txt_Y_UTM.Text = Format(y_UTM, "###0.00") Then
             Exit Sub
         End If
 
@@ -601,7 +601,7 @@ Partial Public Class form_mapa
         End Try
 
         'Es igual al que se conoce y por tanto no tiene sentido hacer nada que implique un cambio.
-        If double_dato = x_UTM Then
+        If double_dato = x_UTM OrElse txt_X_UTM.Text = Format(x_UTM, "###0.00") Then
             Exit Sub
         End If
 
@@ -659,12 +659,12 @@ Partial Public Class form_mapa
 
         Else
             'Si no pertenece a la imagen se avisa al usuario esta situación mediante un mensaje.
-            mostrar_mensaje(112, True, MsgBoxStyle.Information, "")
-
-            ' Out-of-range input reverts all three boxes to the last accepted point.
-            txt_X_UTM.Text = x_UTM
-            txt_Y_UTM.Text = y_UTM
+            ' Out-of-range input reverts all three boxes to the last accepted point, as a click writes it.
+            txt_X_UTM.Text = Format(x_UTM, "###0.00")
+            txt_Y_UTM.Text = Format(y_UTM, "###0.00")
             txt_huso_UTM.Text = h_UTM
+
+            mostrar_mensaje(112, True, MsgBoxStyle.Information, "")
 
         End If
 

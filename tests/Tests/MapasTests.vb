@@ -112,7 +112,7 @@ Public Class MapasTests
                 Programa.Control(m, "txt_Y_UTM").Text = "3862683"
                 Dim avisos As List(Of String) = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty}))
                 Assert.Equal(1, avisos.Count)
-                Assert.Equal("4727925", Programa.Control(m, "txt_Y_UTM").Text)
+                Assert.Equal("4727925,00", Programa.Control(m, "txt_Y_UTM").Text)
                 ' So is a zone the map has not (28 to 31): one message, and the site stays.
                 Programa.Control(m, "txt_huso_UTM").Text = "27"
                 avisos = CTE_HETests.Avisos(Sub() GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_huso_UTM"), New Object() {EventArgs.Empty}))
@@ -135,6 +135,18 @@ Public Class MapasTests
                 GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, "txt_Y_UTM"), New Object() {EventArgs.Empty})
                 Assert.Equal(Color.Green, Programa.Control(m, "pnl_punto").BackColor)
                 Assert.DoesNotContain("", valores())
+                ' A clicked site in Vigo stays when its X box is left unchanged; from that box, a zone the map has not is told once, and
+                ' the boxes show the site as the click wrote them (before: the list's first municipality; three messages, unrounded)
+                Dim perder = Sub(c As String) GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(m, c), New Object() {EventArgs.Empty})
+                clic(114, 111)
+                Dim x_clic As String = Programa.Control(m, "txt_X_UTM").Text
+                CType(Programa.Control(m, "cbx_municipio"), ComboBox).SelectedItem = "Vigo"
+                perder("txt_X_UTM")
+                Assert.Equal("Vigo", Programa.Control(m, "cbx_municipio").Text)
+                Programa.Control(m, "txt_X_UTM").Focus()
+                Programa.Control(m, "txt_huso_UTM").Text = "27"
+                Assert.Equal(1, CTE_HETests.Avisos(Sub() perder("txt_huso_UTM")).Count)
+                Assert.Equal(x_clic, Programa.Control(m, "txt_X_UTM").Text)
                 ' A click on another map than the provinces' marks nothing, and the user is told which map takes it.
                 CType(Programa.Control(m, "cbx_tipo_mapa"), ComboBox).SelectedIndex = 1
                 Assert.Equal({"Para marcar la localización de la obra elija el mapa de provincias."}, CTE_HETests.Avisos(Sub() clic(155, 140)))
