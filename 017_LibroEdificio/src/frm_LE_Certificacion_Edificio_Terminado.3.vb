@@ -238,6 +238,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Poner_Panel(Panel_Titulo_seccion_03, Panel_Titulo_seccion_02)
         Poner_Panel(Panel2, Panel_Titulo_seccion_03)
         panel_actual = 0
+        paneles(0).BringToFront()
 
         cargaInfos()
         carga_texto_general()

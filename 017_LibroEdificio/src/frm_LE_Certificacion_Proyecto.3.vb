@@ -293,6 +293,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         Poner_Panel(Panel2, Panel_Titulo_seccion_03)
         'ponemos el panel_actual a 0
         panel_actual = 0
+        paneles(0).BringToFront()
         cargaInfos()
         carga_texto_general()
         'comprobamos que exista la carpeta proyecto\documentos_proyecto

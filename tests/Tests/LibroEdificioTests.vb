@@ -379,7 +379,9 @@ Public Class LibroEdificioTests
                                                                End Sub)
             f = principal.Volver_abrir("lb_final_obra", c(0))
             Assert.Single(CType(Programa.Control(f, "Control_lista_axentes_arquitecto"), Agentes.Control_lista_axentes).Elementos)
-            ' Its first page's "2." label shows section 2's title page; the menu's energy label link section 3's
+            ' Opened from the main link it shows its first page (before: the options table); its "2." label shows section 2's title
+            ' page; the menu's energy label link section 3's
+            Assert.Equal(0, Programa.Control(f, "Panel_Titulo_seccion_01").Parent.Controls.GetChildIndex(Programa.Control(f, "Panel_Titulo_seccion_01")))
             Programa.Clic(Programa.Control(f, "lb_Panel01_02"))
             Assert.Equal(0, Programa.Control(f, "Panel_Titulo_seccion_02").Parent.Controls.GetChildIndex(Programa.Control(f, "Panel_Titulo_seccion_02")))
             Premer(principal.f.m_frmmenu_actual, If(c(2) = "proyecto", "Lkl_EE_etiqueta_proyecto", "Lkl_EE_etiqueta_edificio_terminado"))
