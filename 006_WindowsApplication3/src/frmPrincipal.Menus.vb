@@ -48,6 +48,7 @@ Partial Public Class frmPrincipal
         poner_idioma(lingua)
         actualizar_idioma_frm_menus()
         actualizar_idioma_del_proyecto()
+        Actualizar_menus()
     End Sub
 
     Private Sub MenuItemFerramentasIdiomaEspanol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemFerramentasIdiomaEspanol.Click

@@ -133,6 +133,9 @@ Public Class MenusTests
             Application.DoEvents()
             Dim menu As Menus.Form_menu_obra = principal.f.ofrm_menu_obra
             Assert.Equal(1, menu.lista_links.Single(Function(l) l.link Is Programa.Control(menu, "Lkl_fo_doc_09")).valor)
+            ' Each language keeps its own acts: after a switch to Galician the square shows Galician's (none begun)
+            principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
+            Assert.Equal(0, menu.lista_links.Single(Function(l) l.link Is Programa.Control(menu, "Lkl_fo_doc_09")).valor)
         End Using
     End Sub
 End Class
