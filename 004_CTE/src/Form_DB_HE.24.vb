@@ -51,7 +51,7 @@ Partial Public Class Form_DB_HE
             ' The loop index is stored as posicion, so the saved order follows the order of the
             ' criteria controls.
             iposicion = i
-            ' Both temperatures are 0 in the rows at 60 ºC.
+            ' Each row's own temperatures: 0 in the rows at 60 ºC.
             d_temp_referencia = ctr.dTemp_Referencia
             d_temp_agua_fria = ctr.dTemp_Agua_Fria
 
