@@ -165,9 +165,9 @@ Module Actualizacion_main
                 ' With no version found, "1" is used. It compares lower than the new version, so
                 ' the update proceeds.
                 If version_old = "" Then version_old = "1"
-                ' This is a character-by-character string comparison. For example, "2.0.40" is
-                ' lower than "2.0.41" because of the last character.
-                If version_old <= C_VERSION_NEW Then     ' Versión anterior igual ou inferior á nova
+                ' Versions are compared number by number. For example, "2.0.40" is lower than
+                ' "2.0.41" because of the last number.
+                If comparar_versions(version_old, C_VERSION_NEW) <= 0 Then     ' Versión anterior igual ou inferior á nova
                     'Iniciar o estado da actualizacion
                     ruta_estado_actualizacion = directorio_raiz_memorias & Path.DirectorySeparatorChar & C_ARQUIVO_ESTADO_ACTUALIZACION
                     ' The same version is accepted only when a state file exists, meaning an
@@ -240,6 +240,10 @@ Module Actualizacion_main
     ''' </summary>
     Private Sub actualizacion()
         Dim string_nome_temporal As String = ""
+        ' Waits until the progress dialog is shown, so that DialogResult is set after ShowDialog starts.
+        Do While Not form_mensaxe_actualizando.Visible
+            Thread.Sleep(10)
+        Loop
         ' Only the last path segment is kept, because AppFolderName is relative to the root. For
         ' example, C:\App\MemoriasTemp0 gives MemoriasTemp0.
         string_nome_temporal = directorio_temporal.Substring(directorio_temporal.LastIndexOf(Path.DirectorySeparatorChar) + 1)
@@ -782,7 +786,12 @@ Module Actualizacion_main
         ' Escribindo o arquivo
         If Directory.Exists(destino) Then
             Dim nome As String = destino & Path.DirectorySeparatorChar & nome_recurso
-            stream = New IO.FileStream(nome, IO.FileMode.Create)
+            Try
+                stream = New IO.FileStream(nome, IO.FileMode.Create)
+            Catch ex As Exception
+                If Not memoria Is Nothing Then memoria.Close()
+                Return False
+            End Try
             ' The upper bound is 2048, so the buffer holds 2049 bytes.
             array = New Byte(2048) {}
             Do
@@ -967,6 +976,19 @@ Module Actualizacion_main
 
         End Try
         Return ""
+    End Function
+    Private Function comparar_versions(ByVal v1 As String, ByVal v2 As String) As Integer
+        Dim p1() As String = v1.Split("."c)
+        Dim p2() As String = v2.Split("."c)
+        Dim n1, n2 As Integer
+        For i As Integer = 0 To Math.Max(p1.Length, p2.Length) - 1
+            n1 = 0
+            n2 = 0
+            If i < p1.Length AndAlso Not Integer.TryParse(p1(i).Trim, n1) Then Return String.Compare(v1, v2, StringComparison.Ordinal)
+            If i < p2.Length AndAlso Not Integer.TryParse(p2(i).Trim, n2) Then Return String.Compare(v1, v2, StringComparison.Ordinal)
+            If n1 <> n2 Then Return n1.CompareTo(n2)
+        Next
+        Return 0
     End Function
     ''' <summary>
     ''' Replaces any existing file with a single root element, Version_Antigua, holding the old
