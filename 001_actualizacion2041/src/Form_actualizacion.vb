@@ -43,7 +43,7 @@ Public Class Form_actualizacion
     Private log_actualizacion As New Log
     Private proceso As Process
     Private estado_actual As Estado_Actualizacion = Estado_Actualizacion.A_SEN_ESTADO
-    Private var_int_busqueda As String = "0"
+    Private var_int_busqueda As String = ""
     Private _mensaxe As String = ""
 #End Region
 
@@ -101,10 +101,10 @@ Public Class Form_actualizacion
                 ' A version folder without version.xml or AvailableVersion is treated as version
                 ' "1".
                 If Me.version_old = "" Then Me.version_old = "1"
-                ' The versions are compared as strings. "" was already mapped to "1", which
+                ' The versions are compared part by part as numbers. "" was already mapped to "1", which
                 ' compares below "2.0.41". An equal version also continues, so that an interrupted
                 ' update can be resumed.
-                If Me.version_old <= Me.C_VERSION_NEW Then
+                If Me.comparar_versions(Me.version_old, Me.C_VERSION_NEW) <= 0 Then
 
                     '6 comprobar que non existe o arquivo co estado de la actualizacion
                     Me.ruta_estado_actualizacion = Me.directorio_raiz_memorias & DirectorySeparatorChar & Me.c_arquivo_estado_actualizacion
@@ -161,7 +161,7 @@ Public Class Form_actualizacion
 
                     ' The update runs on a worker thread while the modal progress dialog blocks
                     ' here. The worker closes the dialog by setting its DialogResult.
-                    Dim thread_actualizacion As New Thread(AddressOf Me.actualizacion)
+                    Dim thread_actualizacion As New Thread(AddressOf Me.actualizacion_tras_mostrar)
                     thread_actualizacion.Start()
                     Me.form_actualizando.ShowDialog()
 
@@ -648,6 +648,27 @@ Public Class Form_actualizacion
 
     End Function
 
+    Private Function comparar_versions(ByVal v1 As String, ByVal v2 As String) As Integer
+        Dim p1() As String = v1.Split("."c)
+        Dim p2() As String = v2.Split("."c)
+        For i As Integer = 0 To Math.Max(p1.Length, p2.Length) - 1
+            Dim n1 As Integer = 0
+            Dim n2 As Integer = 0
+            If i < p1.Length Then Integer.TryParse(p1(i).Trim, n1)
+            If i < p2.Length Then Integer.TryParse(p2(i).Trim, n2)
+            If n1 <> n2 Then Return n1.CompareTo(n2)
+        Next
+        Return 0
+    End Function
+
+    ' Waits until the progress dialog is open, so that ShowDialog does not reset the result.
+    Private Sub actualizacion_tras_mostrar()
+        Do While Not Me.form_actualizando.Visible
+            Thread.Sleep(50)
+        Loop
+        Me.actualizacion()
+    End Sub
+
     Private Sub btn_Cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cancelar.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
@@ -1029,24 +1050,33 @@ Public Class Form_actualizacion
             Dim bytes_temp As Byte() = New Byte(2048) {}
             Dim num_bytes_lidos As Integer
 
-            'lemos ata o final 
-            Do
+            Try
+                'lemos ata o final 
+                Do
+                    Try
+                        num_bytes_lidos = stream_arquivo.Read(bytes_temp, 0, bytes_temp.Length)
+                    Catch ex As Exception
+                        num_bytes_lidos = 0
+                    End Try
+
+                    If num_bytes_lidos > 0 Then
+                        fs_destino.Write(bytes_temp, 0, num_bytes_lidos)
+                    Else
+                        Exit Do
+                    End If
+                Loop
+
+                'barramolle de escritura
+                fs_destino.Flush()
+                fs_destino.Close()
+            Catch ex As Exception
                 Try
-                    num_bytes_lidos = stream_arquivo.Read(bytes_temp, 0, bytes_temp.Length)
-                Catch ex As Exception
-                    num_bytes_lidos = 0
+                    fs_destino.Close()
+                Catch ex2 As Exception
                 End Try
-
-                If num_bytes_lidos > 0 Then
-                    fs_destino.Write(bytes_temp, 0, num_bytes_lidos)
-                Else
-                    Exit Do
-                End If
-            Loop
-
-            'barramolle de escritura
-            fs_destino.Flush()
-            fs_destino.Close()
+                stream_arquivo.Close()
+                Return False
+            End Try
 
             'pechamos o stream de entrada
         End If
@@ -1270,11 +1300,12 @@ Public Class Form_actualizacion
     'Buscar directorio memorias
 
     Private Sub Btn_busqueda_automatica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_busqueda_automatica.Click
-        Dim thread_busqueda As New Thread(AddressOf Me.Buscar_Directorio_Memorias)
-        thread_busqueda.Start()
-
         Me.form_mensaxe = New Form_mensaxe_idioma("17", cargar_mensaxe("18", idiomas.windows_default), idiomas.windows_default, False, MsgBoxStyle.OkCancel)
         Me._mensaxe = cargar_mensaxe("17", idiomas.windows_default)
+        Me.var_int_busqueda = ""
+
+        Dim thread_busqueda As New Thread(AddressOf Me.Buscar_Directorio_Memorias)
+        thread_busqueda.Start()
 
         If Me.form_mensaxe.ShowDialog = DialogResult.Cancel Then
 
@@ -1300,7 +1331,7 @@ Public Class Form_actualizacion
 
         Loop While thread_busqueda.IsAlive
 
-        Me.txt_destino.Text = dir_atopado
+        If dir_atopado <> "" Then Me.txt_destino.Text = dir_atopado
 
     End Sub
 
