@@ -2,6 +2,7 @@ Imports actualizacion_2_0_41.IdiomasUtilidades
 Public Class Form_mensaxe_idioma
 
     Private _tipo_de_mensaxe As MsgBoxStyle
+    Private _idioma As idiomas = idiomas.windows_default
 
     Public Property mensaxe() As String
         Set(ByVal value As String)
@@ -19,32 +20,32 @@ Public Class Form_mensaxe_idioma
     Public Property Tipo_de_mensaxe() As MsgBoxStyle
         Set(ByVal value As MsgBoxStyle)
             _tipo_de_mensaxe = value
-            ' Texts set here are loaded with the default language, replacing those the constructor
-            ' loaded for its idioma argument.
+            ' Texts set here are loaded with the language the constructor received in its idioma
+            ' argument.
             Select Case _tipo_de_mensaxe
                 Case MsgBoxStyle.OKOnly
                     Btn_Cancelar.Visible = False
                     btn_Aceptar.Visible = True
-                    btn_Aceptar.Text = cargar_mensaxe("btn_aceptar")
+                    btn_Aceptar.Text = cargar_mensaxe("btn_aceptar", _idioma)
                     ' At x = 120, a 100-wide button is centred in the 340-wide panel: 120 + 50 =
                     ' 170 = 340 / 2.
                     btn_Aceptar.Location = New Point(120, 85)
                 Case MsgBoxStyle.YesNo
-                    Btn_Cancelar.Text = cargar_mensaxe("No")
-                    btn_Aceptar.Text = cargar_mensaxe("Si")
+                    Btn_Cancelar.Text = cargar_mensaxe("No", _idioma)
+                    btn_Aceptar.Text = cargar_mensaxe("Si", _idioma)
                     Btn_Cancelar.Visible = True
                     btn_Aceptar.Visible = True
                     Btn_Cancelar.Location = New Point(190, 85)
                     btn_Aceptar.Location = New Point(50, 85)
                 Case MsgBoxStyle.DefaultButton2
-                    Btn_Cancelar.Text = cargar_mensaxe("btn_cancelar")
-                    btn_Aceptar.Text = cargar_mensaxe("btn_aceptar")
+                    Btn_Cancelar.Text = cargar_mensaxe("btn_cancelar", _idioma)
+                    btn_Aceptar.Text = cargar_mensaxe("btn_aceptar", _idioma)
                     Btn_Cancelar.Visible = True
                     btn_Aceptar.Visible = True
                     Btn_Cancelar.Location = New Point(190, 85)
                     btn_Aceptar.Location = New Point(50, 85)
                 Case MsgBoxStyle.OKCancel
-                    Btn_Cancelar.Text = cargar_mensaxe("btn_cancelar")
+                    Btn_Cancelar.Text = cargar_mensaxe("btn_cancelar", _idioma)
                     Btn_Cancelar.Visible = True
                     btn_Aceptar.Visible = False
                     Btn_Cancelar.Location = New Point(120, 85)
@@ -79,6 +80,7 @@ Public Class Form_mensaxe_idioma
         Btn_Cancelar.Text = cargar_mensaxe("btn_Cancelar", idioma)
         Me.ShowInTaskbar = MostrarEnBarraDeTareas
         ' Must run after the button texts above, since setting the type reloads some of them.
+        _idioma = idioma
         Me.Tipo_de_mensaxe = tipo_mensaxe
     End Sub
 
