@@ -95,6 +95,7 @@ Public Class Actualizar_Memorias
         Dim req As HttpWebRequest = CType(WebRequest.Create(uriCheck), HttpWebRequest)
 
         Dim resp As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
+        resp.Close()
 
     End Sub
 
@@ -1426,13 +1427,13 @@ Public Class Actualizar_Memorias
                         sql = sql & " VALUES ('" & texto_sql(consulta.Tables(0).Rows(i).Item("nombre")) & "',"
                         ' Kc may come out with a decimal comma under the current culture.
                         ' Replacing it gives the dot Jet SQL expects, so 0,65 becomes 0.65. He and
-                        ' hi are concatenated as they stand.
+                        ' hi get the same replacement.
                         sql = sql & Replace(consulta.Tables(0).Rows(i).Item("kc"), ",", ".") & "," & consulta.Tables(0).Rows(i).Item("num_materiales") _
                                          & ",'"
                         ' This closes the quote opened on the line above, so srutaimaxe is stored
                         ' as a single space.
                         sql = sql & " ',"
-                        sql = sql & consulta.Tables(0).Rows(i).Item("he") & "," & consulta.Tables(0).Rows(i).Item("hi") & ","
+                        sql = sql & Replace(consulta.Tables(0).Rows(i).Item("he"), ",", ".") & "," & Replace(consulta.Tables(0).Rows(i).Item("hi"), ",", ".") & ","
                         sql = sql & consulta.Tables(0).Rows(i).Item("creacionK") & ")"
 
                         error_consulta = acceso_datosXerais.ejecuta_actualizacion(sql)
