@@ -53,6 +53,8 @@ Partial Public Class Actualizar_Proxecto
                 error_consulta = ex
             End Try
 
+            meuAD.cerrar_conexion()
+
         Else
             Log.gardar_log("2.0.41 -> 1.0.10 - Non hai conexion coa base de datos do proxecto")
             Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
@@ -174,6 +176,8 @@ Partial Public Class Actualizar_Proxecto
                 error_consulta = ex
             End Try
 
+            meuAD.cerrar_conexion()
+
         Else
             Log.gardar_log("2.0.41 -> 2.0.04 - Non hai conexion coa base de datos do proxecto")
             Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
@@ -285,6 +289,8 @@ Partial Public Class Actualizar_Proxecto
 
         End If
 
+        meuAD.cerrar_conexion()
+
         If actualizar_version_do_proxecto("2.0.06") = mensaxe_actualizar_proxecto.fallo_na_actualizacion Then
             Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
         End If
@@ -329,6 +335,8 @@ Partial Public Class Actualizar_Proxecto
             Else
                 error_sql = ""
             End If
+
+            meuAD.cerrar_conexion()
 
         Else
             Log.gardar_log("2.0.41 -> 2.0.07 - Non hai conexion coa base de datos do proxecto")
@@ -410,17 +418,20 @@ Partial Public Class Actualizar_Proxecto
 
                 If error_sql <> "" Then
                     Log.gardar_log("2.0.41 -> 2.0.10 - Non se puido definir a resistividade dos materiais para que admita valores valeiros na base de datos do proxecto")
+                    meuAD.cerrar_conexion()
                     Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 End If
 
             Else
                 Log.gardar_log("2.0.41 -> 2.0.10 - Non se puido acceder a táboa dos materiais da base de datos do proxecto")
+                meuAD.cerrar_conexion()
                 Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
 
             ' The version is recorded while the connection is still open, and it is closed only
             ' after that.
             If actualizar_version_do_proxecto("2.0.10") = mensaxe_actualizar_proxecto.fallo_na_actualizacion Then
+                meuAD.cerrar_conexion()
                 Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
 
@@ -491,12 +502,14 @@ Partial Public Class Actualizar_Proxecto
 
                 Else
                     Log.gardar_log("2.0.41 -> 2.0.11 - Non se puido acceder a táboa materiales_nuevos da base de datos general")
+                    meuAD_proxecto.cerrar_conexion()
                     Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 End If
 
             End If
 
             If actualizar_version_do_proxecto("2.0.11") = mensaxe_actualizar_proxecto.fallo_na_actualizacion Then
+                meuAD_proxecto.cerrar_conexion()
                 Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
 
@@ -611,6 +624,9 @@ Partial Public Class Actualizar_Proxecto
 
             meuAD.cerrar_conexion()
             meuAD_proxecto.cerrar_conexion()
+        Else
+            Log.gardar_log("2.0.41 -> 2.0.22 - Non hai conexion coa base de datos do catalogo ou do proxecto")
+            Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
         End If
         Return mensaxe_actualizar_proxecto.actualizacion_exitosa
 
