@@ -189,6 +189,9 @@ Partial Public Class Actualizar_Proxecto
                     ' New ID_recinto is the row position in the old table, not the old id. With
                     ' three old rooms read in order, the new ids are 0, 1 and 2.
                     texto_erro = acceso_bd.ejecuta_actualizacion(consulta)
+                    If texto_erro <> "" Then
+                        Log.gardar_log("2.0.41 -> No se pudo guardar el recinto (" & nome & ") en la tabla DB_SI_Recintos da base de datos P_0000001")
+                    End If
 
                     'Buscamos la salida asociada a este recinto
                     consulta = "SELECT * FROM DB_SI_Saidas_dos_recintos WHERE Nome_recinto = '" & Replace(nome, "'", "''") & "'"
@@ -220,6 +223,9 @@ Partial Public Class Actualizar_Proxecto
                                                 & Replace(Salidas_rec(x)("sSaida_tipo").ToString(), "'", "''") & "')"
 
                             texto_erro_sai = acceso_bd.ejecuta_actualizacion(consulta)
+                            If texto_erro_sai <> "" Then
+                                Log.gardar_log("2.0.41 -> No se pudo guardar la salida (" & Salidas_rec(x)("sSaida_nome").ToString() & ") en la tabla DB_SI_Saidas_dos_recintos da base de datos P_0000001")
+                            End If
 
                         Next
 
@@ -303,6 +309,9 @@ Partial Public Class Actualizar_Proxecto
 
 
                     texto_erro_loc = acceso_bd.ejecuta_actualizacion(consulta)
+                    If texto_erro_loc <> "" Then
+                        Log.gardar_log("2.0.41 -> No se pudo guardar el local (" & Drw_loc("Nome_local").ToString() & ") en la tabla DB_SI_Locais da base de datos P_0000001")
+                    End If
 
                 Next
 
