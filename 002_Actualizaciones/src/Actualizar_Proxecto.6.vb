@@ -159,12 +159,13 @@ Partial Public Class Actualizar_Proxecto
                         "', '" & texto_sql(row_0302("dQve_02")) & "', '" & texto_sql(row_0302("dQvp_03")) & "', '" & texto_sql(row_0302("sTipo_abertura_01")) & "', '" & texto_sql(row_0302("sTipo_abertura_02")) & _
                         "', '" & texto_sql(row_0302("sTipo_abertura_03")) & "', '" & texto_sql(row_0302("sTipo_abertura_04")) & "', " & IUso_local_0202 & _
                         ", " & row_0302("ID_local") & ", " & row_0302("ID_local_HS3") & ", '" & texto_sql(StrUso_local_0202) & "')"
-                        ' An exception here is ignored and the loop goes on. Since the table
+                        ' An exception here is logged and the loop goes on. Since the table
                         ' was already emptied, a row that fails to insert is not restored.
                         Try
                             respostaConsulta = Acceso.ejecuta_actualizacion(instruccionSQL)
 
                         Catch ex As Exception
+                            Me.Log.gardar_log("2.0.30 -> No se pudo insertar un registro en DB_HS3_locais_aberturas_ventiladas: " & ex.Message)
                         End Try
                     Next
                 End If
@@ -213,7 +214,7 @@ Partial Public Class Actualizar_Proxecto
 
                 actualizacion_2_0_30 = mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
-            If n_elem_esc_antigo > 0 Then
+            If nova_consulta = "" AndAlso n_elem_esc_antigo > 0 Then
 
                 For item_esc = 0 To n_elem_esc_antigo - 1
 
@@ -282,7 +283,7 @@ Partial Public Class Actualizar_Proxecto
                 actualizacion_2_0_30 = mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
 
-            If n_port_antigo > 0 Then
+            If nova_consulta_port = "" AndAlso n_port_antigo > 0 Then
 
                 For item_porta = 0 To n_port_antigo - 1
                     row_port = db_port1.Tables(0).Rows(item_porta)
