@@ -42,6 +42,7 @@ Partial Public Class Actualizar_Proxecto
         bd.conexion = conBd_0_0_01
 
 
+        Try
         'Comprobamos si existe o non a nivel de proxecto
         sql = "SELECT * FROM DB_SI_Sectores"
 
@@ -88,7 +89,7 @@ Partial Public Class Actualizar_Proxecto
 
                         ' Rows with an empty Nome are not copied and take no position, so they are
                         ' absent from the rebuilt table.
-                        If dt_sectores.Tables(0).Rows(i_sql)("Nome") <> "" Then
+                        If funciones.funciones.FixNull(dt_sectores.Tables(0).Rows(i_sql)("Nome")) <> "" Then
                             ' lista_sql grows by one slot per copied row; Preserve keeps the
                             ' statements already built.
                             ReDim Preserve lista_sql(ind)
@@ -184,6 +185,9 @@ Partial Public Class Actualizar_Proxecto
                     ' reading a row stops the loop above before any insert is sent.
                     For j_sql = 0 To lista_sql.Length - 1
                         respostaBD = bd.ejecuta_actualizacion(lista_sql(j_sql))
+                        If respostaBD <> "" Then
+                            Me.Log.gardar_log("2.0.41 -> No se pudo insertar un registro en la tabla DB_SI_Sectores en la base de datos P_0000001" & respostaBD)
+                        End If
                     Next
 
                 Else
@@ -201,12 +205,14 @@ Partial Public Class Actualizar_Proxecto
 
         End If
 
+        Finally
         ' Any exception from closing is swallowed, so it cannot change the result already decided
         ' above.
         Try
             bd.cerrar_conexion()
 
         Catch errorr2
+        End Try
         End Try
 
 
