@@ -153,8 +153,7 @@ Partial Public Class Actualizar_Proxecto
     ''' <summary>
     ''' Builds Agentes_Documentos_LOE from a copy of Agentes_Documentos. It then records, for each
     ''' link, which agent list control shows it, chosen by the agent's id_tipo in Datos_agentes.
-    ''' valor_retorno is never changed, so this step always reports success, even when the agent
-    ''' query or any update fails.
+    ''' The step reports failure when the agent query or any update fails.
     ''' </summary>
     Private Function Func_2_0_40_Crear_taboa_Agentes_Documentos_LOE() As mensaxe_actualizar_proxecto
 
@@ -226,13 +225,18 @@ Partial Public Class Actualizar_Proxecto
                                 'Actualizar os rexistros de axentes cuxo id_tipo = 6
                                 modificado = acceso.ejecuta_actualizacion("UPDATE Agentes_Documentos_LOE SET nom_control = 'Control_lista_axentes_constructor' WHERE id_agente = " & intIDAgente)
                         End Select
+                        If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                     Next
                 End If
+            Else
+                valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
 
             ' arreglar nome='final_obra_menor_autor' e 'final_obra_mayor_autor' para que  visualice no control_lista de axentes --> 'frm_final_direcc_obra'
             modificado = acceso.ejecuta_actualizacion("UPDATE Agentes_Documentos_LOE SET nom_documento = 'frm_final_direcc_obra_mayor', nom_control = 'Control_lista_axentes_arquitecto_autor' WHERE nom_documento = 'final_obra_mayor_autor'")
+            If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
             modificado = acceso.ejecuta_actualizacion("UPDATE Agentes_Documentos_LOE SET nom_documento = 'frm_final_direcc_obra', nom_control = 'Control_lista_axentes_arquitecto_autor' WHERE nom_documento = 'final_obra_menor_autor'")
+            If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
 
             Try
                 ' Errors when closing are swallowed so that a close failure never turns a
@@ -320,8 +324,8 @@ Partial Public Class Actualizar_Proxecto
 
     ''' <summary>
     ''' Planos_libro_edificio takes its columns from Planos_ejecucion, then is emptied and refilled
-    ''' with six default plan descriptions. Only the DELETE decides success; a failed INSERT is
-    ''' overwritten by the next one and not reported.
+    ''' with six default plan descriptions. A failed DELETE or any failed INSERT makes the step
+    ''' report failure.
     ''' </summary>
     Private Function Func_2_0_40_Crear_taboa_Planos_libro_edificio() As mensaxe_actualizar_proxecto
 
@@ -353,16 +357,22 @@ Partial Public Class Actualizar_Proxecto
                 ' left to its default.
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Red eléctrica')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Red de auga')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Red de calefacción')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Red de climatización')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Red de telecomunicaciones')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
                 consulta = "INSERT INTO planos_libro_edificio (descripcion) VALUES ('Sistema de seguridad')"
                 modificado = acceso.ejecuta_actualizacion(consulta)
+                If modificado <> "" Then valor_retorno = mensaxe_actualizar_proxecto.fallo_na_actualizacion
             Else
                 ' When the DELETE fails no defaults are inserted, so the table keeps whatever rows
                 ' the copy brought.
