@@ -579,7 +579,7 @@ Partial Public Class Actualizar_Proxecto
 
                                     ' Conductividad is written as a quoted text literal with
                                     ' quotes doubled, whatever its type in the study.
-                                    consulta = "UPDATE Material SET Conductividad = '" & Convert.ToString(datset_consulta_local.Tables(0).Rows(contador).Item("Conductividad")).Replace("'", "''") & "' WHERE Nome = '" & Replace(nome_material, "'", "''") & "'"
+                                    consulta = "UPDATE Material SET Conductividad = '" & Convert.ToString(datset_consulta_local.Tables(0).Rows(contador).Item("Conductividad")).Replace("'", "''") & "' WHERE nombre = '" & Replace(nome_material, "'", "''") & "'"
                                     error_da_consulta = acceso_datos_proxecto_xeral.ejecuta_actualizacion(consulta)
                                     If error_da_consulta <> "" Then
                                         Log.gardar_log("2.0.41 -> 1.0.08 - Non se puido actualizar o elemento " & datset_consulta_local.Tables(0).Rows(contador).Item("Nome") & " na táboa Material da base de datos do proxecto")
