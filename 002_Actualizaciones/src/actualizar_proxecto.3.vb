@@ -154,6 +154,8 @@ Partial Public Class Actualizar_Proxecto
             ' The version is recorded whether or not any control or file was copied. Only a
             ' failure here makes the update fail.
             If Me.actualizar_version_do_proxecto("2.0.25") = mensaxe_actualizar_proxecto.fallo_na_actualizacion Then
+                obxAcceso_datos.cerrar_conexion()
+                obxAux.cerrar_conexion()
                 Return mensaxe_actualizar_proxecto.fallo_na_actualizacion
             End If
             obxAcceso_datos.cerrar_conexion()
