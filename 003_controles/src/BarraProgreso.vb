@@ -76,7 +76,7 @@ Public Class BarraProgreso
             ' A total below the current position is rejected without notice. To shrink the bar,
             ' set PosicionActual first: going from position 5 of 8 to 3 steps needs the position
             ' at 3 or less before the total changes.
-            If value > 0 And _posicion_actual <= value Then
+            If value > 0 And value <= Byte.MaxValue And _posicion_actual <= value Then
                 _pasos_totales = value
                 Me.Refresh()
             End If
@@ -150,11 +150,15 @@ Public Class BarraProgreso
 
         g.FillPath(brushFondo, myPath)
         g.DrawPath(penBorde, myPath)
+        brushFondo.Dispose()
+        penBorde.Dispose()
+        myPath.Dispose()
 
         ' The clipping region uses the full size, so the border drawn above stays visible and the
         ' area outside the curved corners is cut from the control.
         myPath = Me.GetRoundedRectPath(rectFondo, _radioBorde, True, True, True, True)
         Me.Region = New Region(myPath)
+        myPath.Dispose()
 
         'VARIABLES QUE SON USADAS PARA LA PROGRESION
         Dim x0 As Integer = 2 'Margen x0
@@ -178,11 +182,13 @@ Public Class BarraProgreso
                         brushFondo = New SolidBrush(_cor_primer_paso)
                         myPath = Me.GetRoundedRectPath(rectBorde, 4, True, True, True, True)
                         g.FillPath(brushFondo, myPath)
+                        brushFondo.Dispose()
+                        myPath.Dispose()
                     Else
                         Me.Refresh()
                     End If
                 Else
-                    Me.Refresh()
+                    ' Too small for any step: only the background is shown.
                 End If
                 Return
             End If
@@ -212,6 +218,7 @@ Public Class BarraProgreso
                         ' this step meets the next with a square edge.
                         myPath = Me.GetRoundedRectPath(rectBorde, 4, True, False, False, True)
                         g.FillPath(brushFondo, myPath)
+                        brushFondo.Dispose()
 
                         'Pintar segun los apsos totales
                         If (_pasos_totales > 2) Then
@@ -302,12 +309,14 @@ Public Class BarraProgreso
                                 brushFondo = New SolidBrush(Color.FromArgb(Int(Ro_act), Int(Go_act), Int(Bo_act)))
                                 myPath.AddRectangle(rectBorde)
                                 g.FillRectangle(brushFondo, rectBorde)
+                                brushFondo.Dispose()
                             Next
                         End If
+                        myPath.Dispose()
 
                         If (_posicion_actual = _pasos_totales) Then
                             'Si estamos en el ultimo paso, hacemos avanzar un paso antes de pintar el ultimo
-                            x0 += (paso_inc + 2)
+                            x0 += (paso_inc + 2 + pixelpercent)
 
                             'Pintar el ultimo tramo
                             rectBorde = New Rectangle(x0, y0, paso_inc, h)
@@ -317,10 +326,12 @@ Public Class BarraProgreso
                             brushFondo = New SolidBrush(_cor_ultimo_paso)
                             myPath = Me.GetRoundedRectPath(rectBorde, 4, False, True, True, False)
                             g.FillPath(brushFondo, myPath)
+                            brushFondo.Dispose()
+                            myPath.Dispose()
                         End If
                     End If
                 Else
-                    Me.Refresh()
+                    ' Too small for any step: only the background is shown.
                 End If
             End If
         Else
