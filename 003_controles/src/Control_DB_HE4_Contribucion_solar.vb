@@ -57,7 +57,7 @@ Public Class Control_DB_HE4_Contribucion_solar
                         quavirix_DB_HE4_fuente_Joule.Checked = True
                 End Select
             End If
-
+            RaiseEvent cambia_fuente_energetica(Me)
         End Set
     End Property
 
@@ -69,9 +69,12 @@ Public Class Control_DB_HE4_Contribucion_solar
         End Get
         Set(ByVal Value As Double)
             _demanda = Value
-            ' Writing the text raises TextChanged, which sets demanda again from the same text.
-            ' The chain stops there because assigning an unchanged Text raises no further event.
-            tb_demanda_edificio.Text = obten_doble(Value)
+            ' The text is written only when it does not already hold this value, so a partly
+            ' typed number keeps its separator. Writing it raises TextChanged, which sets demanda
+            ' again from the same text and stops there.
+            If obten_doble(tb_demanda_edificio.Text) <> Value Then
+                tb_demanda_edificio.Text = obten_doble(Value)
+            End If
 
             RaiseEvent cambia_demanda(Me)
         End Set
@@ -100,6 +103,7 @@ Public Class Control_DB_HE4_Contribucion_solar
         Set(ByVal Value As Double)
             _contribucion_solar_minima = Value
             tb_contribucion_minima.Text = _contribucion_solar_minima
+            RaiseEvent cambia_contribucion_minima(Me)
         End Set
     End Property
 
@@ -160,7 +164,7 @@ Public Class Control_DB_HE4_Contribucion_solar
                 If ds_zona_climatica.Tables(0).Rows.Count > 0 Then
                     ' Codes outside 1 to 5 leave zona empty. The TextChanged handler ignores empty
                     ' text, so no recalculation follows.
-                    Select Case FixNull(ds_zona_climatica.Tables(0).Rows(0)("valor_zona_climatica_CTE"))
+                    Select Case obten_doble(ds_zona_climatica.Tables(0).Rows(0)("valor_zona_climatica_CTE"))
                         Case 1
                             zona = "I"
                         Case 2
@@ -187,7 +191,7 @@ Public Class Control_DB_HE4_Contribucion_solar
     End Sub
     Private Sub tb_contribucion_proyecto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_contribucion_proyecto.TextChanged
         If Not sender.Text = "" Then
-            Contribucion_proyecto = sender.Text
+            Contribucion_proyecto = obten_doble(sender.Text)
             comproba_contribucion()
         End If
     End Sub
@@ -233,17 +237,27 @@ Public Class Control_DB_HE4_Contribucion_solar
                 & " and zona_climatica='" & Replace(ZonaClimatica, "'", "''") & "'"
                 ds_contribucion_solar = acceso_bd.ejecuta_consulta(consulta, error_Txt)
                 If error_Txt = "" Then
-                    If ds_contribucion_solar.Tables(0).Rows.Count > 0 Then
-                        ' Only the first matching row is used. If no row matches, the previous
-                        ' minimum stays in place. Setting this also updates
+                    If demanda_stagin > 0 And ds_contribucion_solar.Tables(0).Rows.Count > 0 Then
+                        ' Only the first matching row is used. If no row matches, the minimum
+                        ' and the warning are cleared. Setting this also updates
                         ' tb_contribucion_minima, whose TextChanged handler runs
                         ' comproba_contribucion.
                         ContribucionMinima = FixNull(ds_contribucion_solar.Tables(0).Rows(0)("valor"))
+                    Else
+                        limpia_contribucion_minima()
                     End If
                 End If
             End If
+        Else
+            limpia_contribucion_minima()
         End If
 
+    End Sub
+    Private Sub limpia_contribucion_minima()
+        If ContribucionMinima <> 0 Or advertencia_contribucion Then
+            ContribucionMinima = 0
+            advertencia_contribucion = False
+        End If
     End Sub
     ''' <summary>
     ''' Maps the demand to the lower bound of its bracket, which is the key stored in the catalogue
