@@ -158,6 +158,7 @@ Public Class Control_DB_HE4_contribucion_piscina
         If sender.Text <> "" Then
             ZonaClimatica = sender.Text
             calculaContribucionSolarMinima()
+            comproba_contribucion()
         End If
 
     End Sub
