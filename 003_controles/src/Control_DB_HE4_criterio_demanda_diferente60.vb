@@ -101,9 +101,10 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
             ' A zero temperature is treated as not entered: it is stored, but the box and the
             ' demand are left unchanged.
             If _temp_agua_fria <> 0 Then
-                ' Writing the box fires its TextChanged, which calls this setter again with the
-                ' same number and raises cambia_temp_agua_fria.
-                tb_Temp_agua_fria.Text = _temp_agua_fria
+                ' The box is written only when its text holds a different number. Writing it fires
+                ' its TextChanged, which calls this setter again with the same number and raises
+                ' cambia_temp_agua_fria.
+                If obten_doble(tb_Temp_agua_fria.Text) <> _temp_agua_fria Then tb_Temp_agua_fria.Text = _temp_agua_fria
                 calcula_demanda()
             End If
         End Set
@@ -115,7 +116,7 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
         Set(ByVal value As Double)
             _temp_referencia = obten_doble(value)
             If _temp_referencia <> 0 Then
-                tb_Temp_referencia.Text = _temp_referencia
+                If obten_doble(tb_Temp_referencia.Text) <> _temp_referencia Then tb_Temp_referencia.Text = _temp_referencia
                 calcula_demanda()
             End If
         End Set
@@ -292,7 +293,7 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
     End Sub
     Private Sub tb_numero_unidades_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_num_unidades.TextChanged
         ' Empty text keeps the previous count, but cambia_numero_unidades is still raised.
-        If sender.text <> "" Then Me.numero_unidades = sender.text
+        If sender.text <> "" Then Me.numero_unidades = obten_doble(sender.text)
         RaiseEvent cambia_numero_unidades(Me)
     End Sub
     ''' <summary>
@@ -354,14 +355,14 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
 
     Private Sub tb_Temp_agua_fria_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_Temp_agua_fria.TextChanged
         If sender.text <> "" Then
-            Me.TemperaturaAguaFria = sender.text
+            Me.TemperaturaAguaFria = obten_doble(sender.text)
             RaiseEvent cambia_temp_agua_fria(Me)
         End If
     End Sub
 
     Private Sub tb_Temp_referencia_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_Temp_referencia.TextChanged
         If sender.text <> "" Then
-            Me.TemperaturaReferencia = sender.text
+            Me.TemperaturaReferencia = obten_doble(sender.text)
             RaiseEvent cambia_temp_referencia(Me)
         End If
     End Sub
