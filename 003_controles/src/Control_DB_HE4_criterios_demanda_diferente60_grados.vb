@@ -133,14 +133,15 @@ Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
     End Sub
 
     ''' <summary>
-    ''' Only the sender's record is written, but the value is pushed to every row control so all
-    ''' rows show one temperature.
+    ''' The value is written to every record and pushed to every row control so all rows show
+    ''' one temperature.
     ''' </summary>
     Private Sub cambia_T_agua_fria(ByVal sender As Control_DB_HE4_criterio_demanda_diferente60)
         Dim temperatura As Double = sender.TemperaturaAguaFria
         _criterios_demandas(sender.Posicion).dTemp_Agua_Fria = temperatura
         For i As Integer = 0 To Ctr_criterios.Length - 1
             Ctr_criterios(i).TemperaturaAguaFria = temperatura
+            _criterios_demandas(i).dTemp_Agua_Fria = temperatura
         Next
     End Sub
 
@@ -149,6 +150,7 @@ Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
         _criterios_demandas(sender.Posicion).dTemp_Referencia = temperatura
         For i As Integer = 0 To Ctr_criterios.Length - 1
             Ctr_criterios(i).TemperaturaReferencia = temperatura
+            _criterios_demandas(i).dTemp_Referencia = temperatura
         Next
     End Sub
 
@@ -179,7 +181,17 @@ Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
         ' moves it into the slot of the row before it, starting at the removed row's location.
         If _num_criterios >= 0 And _posicion_criterio_seleccionado > -1 Then
             Dim posicion As Point = Ctr_criterios(_posicion_criterio_seleccionado).Location
-            Panel_criterio_demanda.Controls.Remove(Ctr_criterios(_posicion_criterio_seleccionado))
+            Dim ctr_eliminado As Control_DB_HE4_criterio_demanda_diferente60 = Ctr_criterios(_posicion_criterio_seleccionado)
+            Panel_criterio_demanda.Controls.Remove(ctr_eliminado)
+            RemoveHandler ctr_eliminado.got_focus, AddressOf criterio_focus
+            RemoveHandler ctr_eliminado.cambia_criterio, AddressOf cambia_criterio
+            RemoveHandler ctr_eliminado.cambia_unidades_medida, AddressOf cambia_unidad
+            RemoveHandler ctr_eliminado.cambia_numero_unidades, AddressOf cambia_numero_unidades
+            RemoveHandler ctr_eliminado.cambia_litros, AddressOf cambia_litros
+            RemoveHandler ctr_eliminado.cambia_temp_agua_fria, AddressOf cambia_T_agua_fria
+            RemoveHandler ctr_eliminado.cambia_temp_referencia, AddressOf cambia_T_referencia
+            RemoveHandler ctr_eliminado.cambia_demanda, AddressOf cambia_demanda
+            ctr_eliminado.Dispose()
             _num_criterios -= 1
             If _num_criterios = -1 Then _vacio = True
             If _num_criterios >= 0 Then
@@ -207,6 +219,7 @@ Public Class Control_DB_HE4_criterios_demanda_diferente60_grados
             ' removed, it moves to the new last row. With no rows left, the selection is cleared.
             If _posicion_criterio_seleccionado <= _num_criterios Then
                 Ctr_criterios(_posicion_criterio_seleccionado).Focus()
+                seleccionar_criterio(_posicion_criterio_seleccionado)
             ElseIf _num_criterios >= 0 Then
                 Ctr_criterios(_num_criterios).Focus()
             Else
