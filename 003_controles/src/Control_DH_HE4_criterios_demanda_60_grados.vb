@@ -149,7 +149,15 @@ Public Class Control_DH_HE4_criterios_demanda_60_grados
     Private Sub LinkLabel_Eliminar_Criterio_demanda_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Eliminar_Criterio_demanda.LinkClicked
         If _num_criterios >= 0 And _posicion_criterio_seleccionado > -1 Then
             Dim new_loc As Point = Ctr_criterios(_posicion_criterio_seleccionado).Location
-            Panel_criterio_demanda.Controls.Remove(Ctr_criterios(_posicion_criterio_seleccionado))
+            Dim ctr_eliminado As control_DH_HE4_criterio_demanda_60 = Ctr_criterios(_posicion_criterio_seleccionado)
+            Panel_criterio_demanda.Controls.Remove(ctr_eliminado)
+            RemoveHandler ctr_eliminado.got_focus, AddressOf criterio_focus
+            RemoveHandler ctr_eliminado.cambia_criterio, AddressOf cambia_criterio
+            RemoveHandler ctr_eliminado.cambia_unidades_medida, AddressOf cambia_unidad
+            RemoveHandler ctr_eliminado.cambia_numero_unidades, AddressOf cambia_numero_unidades
+            RemoveHandler ctr_eliminado.cambia_litros, AddressOf cambia_litros
+            RemoveHandler ctr_eliminado.cambia_demanda, AddressOf cambia_demanda
+            ctr_eliminado.Dispose()
             _num_criterios -= 1
             If _num_criterios = -1 Then _vacio = True
             If _num_criterios >= 0 Then
@@ -167,15 +175,19 @@ Public Class Control_DH_HE4_criterios_demanda_60_grados
                 Next
                 ReDim Preserve Ctr_criterios(_num_criterios)
                 ReDim Preserve _criterios_demandas(_num_criterios)
+                calcula_total_demandas()
             Else
                 Ctr_criterios = Nothing
                 _criterios_demandas = Nothing
                 _criterio_seleccionado = Nothing
+                TotalDemanda = 0
+                RaiseEvent cambia_total_demanda(Me)
             End If
             ' After the shift the same index holds the row that followed the deleted one. If the
             ' last row was deleted, the new last row is focused instead. With no rows left, the
             ' selection is cleared.
             If _posicion_criterio_seleccionado <= _num_criterios Then
+                seleccionar_criterio(_posicion_criterio_seleccionado)
                 Ctr_criterios(_posicion_criterio_seleccionado).Focus()
             Else
                 If _num_criterios >= 0 Then
