@@ -67,6 +67,9 @@ Public Class Control_Label_Subrayada
     ''' the whole text. It has no border and uses the control's colour and font.
     ''' </summary>
     Private Sub construir_label_subliñada()
+        While Me.Panel.Controls.Count > 0
+            Me.Panel.Controls(0).Dispose()
+        End While
         Me.Panel.Controls.Clear()
         If (Not (_textos_a_subliñar Is Nothing) And Not _texto = "") Then
             Dim i As Integer
@@ -82,6 +85,7 @@ Public Class Control_Label_Subrayada
             For Each texto_buscar In _textos_a_subliñar
                 ' IndexOf returns -1 when the text does not occur in _texto.
                 posicion(i) = _texto.IndexOf(texto_buscar)
+                i += 1
             Next
 
             If Not (posicion Is Nothing) Then
