@@ -173,10 +173,18 @@ Public Class Control_XestionResiduos_Xestion
 
         ' Limpio panel
         pnl_elementos.Controls.Clear()
+        For Each ctrl As Ctrl_XestionResiduos_XestionElemento In ArrayControlNombreResiduo
+            If ctrl IsNot Nothing Then
+                RemoveHandler ctrl.Evento_Control_seleccionado, AddressOf Manejador_cambiou_o_elemento_seleccionado
+                ctrl.Dispose()
+            End If
+        Next
         'Pongo o número de elementos a 0
         numElementos = 0
+        _posicion_elemento_seleccionado = -1
         'Reinicio os arrays
         ReDim ArrayResiduos(-1)
+        ReDim ArrayControlNombreResiduo(-1)
 
     End Sub
 
@@ -335,6 +343,7 @@ Public Class Control_XestionResiduos_Xestion
         ' expanded.
         If estadoPanel1 = estadoPaneles.cerrado Then
             comprimePanel(2)
+            estadoPanel2 = estadoPaneles.cerrado
             expandePanel(1)
             estadoPanel1 = estadoPaneles.abierto
             Lb_botonPanel1.Text = "-"
@@ -348,6 +357,7 @@ Public Class Control_XestionResiduos_Xestion
     Private Sub Lb_botonPanel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lb_botonPanel2.Click
         If estadoPanel2 = estadoPaneles.cerrado Then
             comprimePanel(1)
+            estadoPanel1 = estadoPaneles.cerrado
             expandePanel(2)
             estadoPanel2 = estadoPaneles.abierto
             Lb_botonPanel2.Text = "-"
