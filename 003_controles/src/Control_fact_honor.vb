@@ -25,9 +25,11 @@ Public Class Control_fact_honor
             ' the unselected colour.
             If value And Not _seleccionado Then
                 Me.BackColor = _color_seleccionado
+                _seleccionado = value
                 RaiseEvent Evento_foi_seleccionado(Me)
-            Else
+            ElseIf Not value Then
                 Me.BackColor = _color_no_seleccionado
+                _seleccionado = value
             End If
 
         End Set
