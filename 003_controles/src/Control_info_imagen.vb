@@ -129,6 +129,7 @@ Public Class Control_info_imagen
     Private Sub Lbl_axuda_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lbl_axuda.Click
         Try
             ' Rebuilt on every click so the display mode from the latest Cargar_* call applies.
+            If Form_info_rtf IsNot Nothing Then Form_info_rtf.Dispose()
             Form_info_rtf = New Form_Informacion_Rtf(_tipo_de_visualizacion)
             Form_info_rtf.titulo_formulario = _titulo_form
 
