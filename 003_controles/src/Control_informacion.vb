@@ -79,6 +79,7 @@ Public Class Control_informacion
     Private Sub Lbl_axuda_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lbl_axuda.Click
         Try
             ' Rebuilt per click so the latest display mode and content apply.
+            If Form_info_rtf IsNot Nothing Then Form_info_rtf.Dispose()
             Form_info_rtf = New Form_Informacion_Rtf(_tipo_de_visualizacion)
             Form_info_rtf.titulo_formulario = _titulo_form
 
