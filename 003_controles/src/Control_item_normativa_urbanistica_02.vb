@@ -116,10 +116,10 @@ Public Class Control_item_normativa_urbanistica_02
 
     Public Property color_no_seleccionado() As System.Drawing.Color
         Get
-            Return _color_seleccionado
+            Return _color_de_fondo
         End Get
         Set(ByVal value As System.Drawing.Color)
-            _color_seleccionado = value
+            _color_de_fondo = value
         End Set
     End Property
 #End Region
