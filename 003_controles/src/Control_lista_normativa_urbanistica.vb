@@ -154,6 +154,7 @@ Public Class Control_lista_normativa_urbanistica
         'Valeira o control de elementos
         For i As Integer = 0 To _num_elementos
             Pnl_lista_parametros.Controls.Remove(_controis(i))
+            _controis(i).Dispose()
         Next
         _num_elementos = -1
         _controis = Nothing
@@ -183,6 +184,7 @@ Public Class Control_lista_normativa_urbanistica
             'Partido do elemento actual
             Punto_partida0 = _controis(_posicion_elemento_seleccionado).Location
             Pnl_lista_parametros.Controls.Remove(_controis(_posicion_elemento_seleccionado))
+            _controis(_posicion_elemento_seleccionado).Dispose()
             _num_elementos = _num_elementos - 1
             If _num_elementos = -1 Then _vacio = True
             If _num_elementos >= 0 Then
