@@ -187,6 +187,7 @@ Public Class Control_lista_normativa_urbanistica_02
         Dim i As Integer
         For i = 0 To _num_elementos
             Me.Pnl_lista_parametros.Controls.Remove(_controis(i))
+            _controis(i).Dispose()
         Next
         _num_elementos = -1
         _controis = Nothing
@@ -207,6 +208,9 @@ Public Class Control_lista_normativa_urbanistica_02
             Dim posicion_control As Point = Me._controis(_posicion_elemento_seleccionado).Location
             'eliminamos do panel de controis un control
             Me.Pnl_lista_parametros.Controls.Remove(Me._controis(_posicion_elemento_seleccionado))
+            RemoveHandler Me._controis(_posicion_elemento_seleccionado).Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+            RemoveHandler Me._controis(_posicion_elemento_seleccionado).Evento_elemento_modificado, AddressOf Manejar_Elemento_modificado
+            Me._controis(_posicion_elemento_seleccionado).Dispose()
             'diminuimos o numero de elementos na lista
             _num_elementos -= 1
             ' From here _num_elementos is the new last index, while the arrays still have the old
