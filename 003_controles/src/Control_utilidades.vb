@@ -102,7 +102,7 @@ Public Class Control_utilidades
             ' Se posición X + ancho do form maior que o ancho da pantalla e posición y menos que zero
         ElseIf pos_x + ancho > ancho_pantalla And pos_y < 0 Then
             ' Formulario visível no eixo y
-            ponto_pantalla = New Point(CInt(pos_x + ancho / 2 + 30), 0)
+            ponto_pantalla = New Point(punto_rato.X - ancho - 30, 0)
 
             ' Se posición X + ancho do form maior que o ancho da pantalla e posición y + alto do form menos que alto de la pantalla
         ElseIf pos_x + ancho > ancho_pantalla And pos_y < alto_pantalla Then
@@ -124,5 +124,10 @@ Public Class Control_utilidades
     Private Sub PctBox_01_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PctBox_01.MouseLeave
         ' Hidden rather than closed, so the same form can be shown again.
         panel_mensaxe.Visible = False
+    End Sub
+
+    Private Sub Control_utilidades_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        panel_mensaxe.Close()
+        panel_mensaxe.Dispose()
     End Sub
 End Class
