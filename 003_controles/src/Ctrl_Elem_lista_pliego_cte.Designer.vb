@@ -102,9 +102,7 @@ Partial Class Ctrl_Elem_lista_pliego_cte
         '
         'PictBox11
         '
-        Me.PictBox11.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-                    Or System.Windows.Forms.AnchorStyles.Left) _
-                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PictBox11.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PictBox11.Image = CType(resources.GetObject("PictBox11.Image"), System.Drawing.Image)
         Me.PictBox11.Location = New System.Drawing.Point(466, 24)
         Me.PictBox11.Name = "PictBox11"
