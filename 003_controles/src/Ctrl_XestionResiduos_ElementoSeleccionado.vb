@@ -105,7 +105,7 @@ Public Class Ctrl_XestionResiduos_ElementoSeleccionado
     ''' example, an item measuring 412.6 wide rounds to 413.
     ''' </summary>
     Private Sub TamanhoListas(ByVal combo As control_combo_flat)
-        Dim grafico As Graphics = combo.CreateGraphics
+        Using grafico As Graphics = combo.CreateGraphics
         Dim tamAnhoItem As Integer
         For Each item As String In combo.Items
             Dim medida As SizeF = grafico.MeasureString(item, combo.Font)
@@ -114,6 +114,7 @@ Public Class Ctrl_XestionResiduos_ElementoSeleccionado
                 combo.DropDownWidth = tamAnhoItem
             End If
         Next
+        End Using
     End Sub
 
     Private Sub ccf1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ccf1.MouseHover, ccf2.MouseHover, ccf3.MouseHover, ccf4.MouseHover
