@@ -78,10 +78,10 @@ Partial Public Class Form_Mensaxe_Estado
 #Region "Private Sub Btn_Cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Cancelar.Click"
 
   ''' <summary>
-  ''' Runs after the button applies its own Cancel result, so ShowDialog returns OK.
+  ''' Runs after the button applies its own Cancel result, so ShowDialog returns Cancel.
   ''' </summary>
   Private Sub Btn_Cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Cancelar.Click
-    Me.DialogResult = DialogResult.OK
+    Me.DialogResult = DialogResult.Cancel
   End Sub
 #End Region
 
