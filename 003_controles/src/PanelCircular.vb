@@ -33,8 +33,10 @@ Public Class PanelCircular
             If Not Me.Parent.BackgroundImage Is Nothing Then
                 e.Graphics.DrawImage(Me.Parent.BackgroundImage, New Rectangle(0, 0, Me.Width, Me.Height), Me.Left, Me.Top, Me.Width, Me.Height, GraphicsUnit.Pixel)
             Else
-                e.Graphics.FillRectangle(New SolidBrush(Me.Parent.BackColor), New Rectangle(0, 0, Me.Width, Me.Height))
-                e.Graphics.FillPath(New SolidBrush(Me.Parent.BackColor), path)
+                Using fondo As New SolidBrush(Me.Parent.BackColor)
+                    e.Graphics.FillRectangle(fondo, New Rectangle(0, 0, Me.Width, Me.Height))
+                    e.Graphics.FillPath(fondo, path)
+                End Using
 
             End If
         End If
@@ -49,6 +51,10 @@ Public Class PanelCircular
         color = New SolidBrush(Me.BackColor)
         FillRoundRect(g, color, 0, 0, Me.Width, Me.Height, 90)
         e.Graphics.DrawImage(bmp, New Rectangle(0, 0, Me.Width, Me.Height), 0, 0, Me.Width, Me.Height, GraphicsUnit.Pixel, imageAttributes)
+        color.Dispose()
+        g.Dispose()
+        bmp.Dispose()
+        imageAttributes.Dispose()
         ' The Region limits both drawing and mouse hits to the ellipse.
         Me.Region = New Region(path)
 
@@ -93,7 +99,7 @@ Public Class PanelCircular
     End Sub
 
     Public Sub parpadear(ByVal aumento As Single, ByVal tam_inicial As Size, ByVal posicion As Point, ByVal parpadear As Boolean)
-        _parpadeo = True
+        _parpadeo = parpadear
         Me.aumento = aumento
         Me.size_inicial = tam_inicial
         ' With aumento 0.5, a 40 x 40 panel at (100,100) becomes 60 x 60 at (90,90), keeping the
