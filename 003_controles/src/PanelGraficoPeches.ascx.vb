@@ -359,9 +359,9 @@ Public Class PanelGraficoPeches
 
                     gg.DrawLine(color_cota_material, 35, 52 + pos_y, 40, 52 + pos_y)
                 Next
-                ' In this branch pos_y is Round(2.9875) = 3, so the middle labels sit 6, 12 and 18
-                ' px below the top one.
-                pos_y = System.Math.Round(pixels_Pa * 50)
+                ' In this branch pos_y is Round(29.875) = 30, so the labels step by 60 px, that is
+                ' 10 ºC each, matching every second tick.
+                pos_y = System.Math.Round(pixels_Pa * 500)
                 gg.DrawString(" 30 ºC", New System.Drawing.Font("arial", 8, FontStyle.Regular), New SolidBrush(Color.DarkBlue), 5, 47)
                 gg.DrawString(" 20 ºC", New System.Drawing.Font("arial", 8, FontStyle.Regular), New SolidBrush(Color.DarkBlue), 5, 47 + pos_y * 2)
                 gg.DrawString(" 10 ºC", New System.Drawing.Font("arial", 8, FontStyle.Regular), New SolidBrush(Color.DarkBlue), 5, 47 + pos_y * 4)
@@ -518,6 +518,13 @@ Public Class PanelGraficoPeches
                     gg.DrawLine(color_cota_peche, 550, 291 - py, 590, 291 - py)
                 End If
             End If
+            color_bord.Dispose()
+            color_cota_material.Dispose()
+            color_cota_peche.Dispose()
+            color_grafica_volumen.Dispose()
+            color_grafica_presion.Dispose()
+            color_grafica_presion_Sat.Dispose()
+            gg.Dispose()
         End If
     End Sub
 
@@ -538,18 +545,17 @@ Public Class PanelGraficoPeches
     End Function
 
     ''' <summary>
-    ''' Returns True only when some slot's resistividade reads as 0, and stops there. The remaining
+    ''' Returns True only when some layer's resistividade reads as 0, and stops there. The remaining
     ''' vapour pressures stay 0, and pintar_borde then skips every curve and marker. A False result
-    ''' means all slots were filled.
+    ''' means all layers in use were filled.
     ''' </summary>
     Private Function valores_graficas()
         Dim incurre_en_condensacion As Boolean
 
         Dim num_materiales As Integer
-        ' Sizes come from the array length, which is 10 after the constructor's ReDim, not from
-        ' num_materiais. Every slot, used or not, takes part in the temperatures, the resistance
-        ' sum and the pressures.
-        num_materiales = peche_a_dibuxar.materiais.Length
+        ' Sizes come from num_materiais, so only the layers in use take part in the temperatures,
+        ' the resistance sum and the pressures.
+        num_materiales = peche_a_dibuxar.num_materiais
 
         ReDim array_temperaturas(num_materiales - 1)
         ReDim array_presions(num_materiales - 1)
@@ -618,7 +624,7 @@ Public Class PanelGraficoPeches
             Else
                 If i = 0 Then
                     ' Each layer takes a share of the total pressure drop in proportion to its
-                    ' grosor/100 * resistividade over the sum of all slots. With every slot
+                    ' grosor/100 * resistividade over the sum of all layers in use. With every layer
                     ' counted, the last entry reaches P_Interior. Two layers of equal product each
                     ' take half the drop.
                     array_presions(i) = _Temp_e_Pres_e_Altura.P_localidad + (((grosor / 100) * resistividad) / sumatoria_resi_por_grosor) * (P_Interior - _Temp_e_Pres_e_Altura.P_localidad)
@@ -1051,7 +1057,7 @@ Public Class PanelGraficoPeches
     Private Sub PanelGraficoPeches_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' Funcion que detecta con inclinación cando se sitúan enriba de algún punto
         ' (Pa saber que se x on condensacions)
-        If Me._peche_a_dibuxar.num_materiais > 0 Then
+        If Me._peche_a_dibuxar.num_materiais > 0 And Not array_presions Is Nothing Then
             Dim dx As Integer
             Dim dy As Integer
             Dim NumPres As Double
