@@ -126,12 +126,19 @@ Public Class PanelRedondeado
 
         g.FillPath(brocha, ruta)
         g.DrawPath(pluma, ruta)
+        ruta.Dispose()
+        pluma.Dispose()
+        brocha.Dispose()
+        formatoString.Dispose()
 
         ' The clip region uses the full size, one pixel larger than the drawn outline, so the
         ' border stroke is not cut away.
         ruta = GetRoundedRectPath(rectTexto, _radioOO, _radioOY, RadioXY, _radioXO)
         ' Region is rebuilt on every paint, so it follows changes in size and radius.
         Region = New Drawing.Region(ruta)
+        ruta.Dispose()
+
+        MyBase.OnPaint(e)
     End Sub
 
     ''' <summary>
@@ -153,22 +160,22 @@ Public Class PanelRedondeado
         ' Each arc sits in a square of twice the radius at its corner; radius 4 gives an 8 by 8
         ' square, swept from 180 to 270 degrees.
         newRect = New Rectangle(rect.Location, New Size(diametro, diametro))
-        camino.AddArc(newRect, 180, 90)
+        If diametro = 0 Then camino.AddLine(newRect.Location, newRect.Location) Else camino.AddArc(newRect, 180, 90)
 
         ' superior derecho
         diametro = 2 * rOY
         newRect = New Rectangle(New Point(rect.Right - diametro, rect.Y), New Size(diametro, diametro))
-        camino.AddArc(newRect, 270, 90)
+        If diametro = 0 Then camino.AddLine(newRect.Location, newRect.Location) Else camino.AddArc(newRect, 270, 90)
 
         ' inferior derecho
         diametro = 2 * rXY
         newRect = New Rectangle(New Point(rect.Right - diametro, rect.Bottom - diametro), New Size(diametro, diametro))
-        camino.AddArc(newRect, 0, 90)
+        If diametro = 0 Then camino.AddLine(newRect.Location, newRect.Location) Else camino.AddArc(newRect, 0, 90)
 
         ' inferior izquierdo
         diametro = 2 * rXO
         newRect = New Rectangle(New Point(rect.X, rect.Bottom - diametro), New Size(diametro, diametro))
-        camino.AddArc(newRect, 90, 90)
+        If diametro = 0 Then camino.AddLine(newRect.Location, newRect.Location) Else camino.AddArc(newRect, 90, 90)
 
         ' Closing joins the bottom left arc back to the top left one, which draws the left side.
         camino.CloseFigure()
