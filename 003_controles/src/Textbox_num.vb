@@ -17,8 +17,8 @@ Public Class Textbox_num
     End Sub
 
     ''' <summary>
-    ''' Zero or less means no limit; when positive, the check counts the whole text, separator
-    ''' included.
+    ''' Zero or less means no limit; when positive, a text without separator takes that many
+    ''' digits and one with a separator one character more, separator included.
     ''' </summary>
     Public numero_digitos As Integer = 0 ' digitos enteros que admite solo es mayor de 0 + la parte decimal
 
@@ -48,7 +48,7 @@ Public Class Textbox_num
         Else
             ' comprobar que no sobrepone el número de digitos
             If numero_digitos > 0 Then
-                If Me.Text.Length > Me.numero_digitos Then
+                If Me.Text.Length - Me.SelectionLength > Me.numero_digitos Or (Me.Text.Length - Me.SelectionLength = Me.numero_digitos And Me.Text.IndexOf(",") < 0 And Me.Text.IndexOf(".") < 0) Then
                     e.Handled = True
                 Else
 
