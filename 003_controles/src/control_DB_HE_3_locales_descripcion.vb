@@ -97,7 +97,7 @@ Public Class control_DB_HE_3_locales_descripcion
         PecheObterFoco(id)
     End Sub
 
-    Private Sub lb_nome_local_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lb_nome_local_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lb_nome_local.TextChanged
         ' Late-bound access to Text requires Option Strict Off. Empty text raises nothing.
         If sender.text <> "" Then
             CambiaNomeLocal(sender.text, id)
