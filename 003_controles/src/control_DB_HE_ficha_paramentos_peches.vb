@@ -81,6 +81,7 @@ Public Class control_DB_HE_ficha_paramentos_peches
                 Me.Control_combo_flat1.Visible = False
             Else
                 Me.Control_combo_flat1.Items.Clear()
+                Me.Control_combo_flat1.Visible = True
                 Dim g As Graphics = Me.Control_combo_flat1.CreateGraphics()
                 ' The drop-down is widened only for items wider than the list minus 24 px. For
                 ' example, with the 298 px list the limit is 274, so a 310 px item makes
@@ -95,6 +96,7 @@ Public Class control_DB_HE_ficha_paramentos_peches
                         Me.Control_combo_flat1.DropDownWidth = maxAncho
                     End If
                 Next
+                g.Dispose()
             End If
         End If
     End Sub
