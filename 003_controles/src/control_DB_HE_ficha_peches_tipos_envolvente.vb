@@ -23,6 +23,19 @@ Public Class control_DB_HE_ficha_peches_tipos_envolvente
     ''' Rows made here get no types or label_izda until those properties are set again.
     ''' </summary>
     Public Sub nuevo(ByVal num_peches As Integer)
+        'retirada de los elementos anteriores
+        If Me.peches IsNot Nothing Then
+            For Each viejo As control_DB_HE_ficha_paramentos_peches In Me.peches
+                If viejo IsNot Nothing Then
+                    RemoveHandler viejo.focus_peche, AddressOf PecheObterFoco
+                    RemoveHandler viejo.CambioNomepeche, AddressOf CambiaNomePeche
+                    RemoveHandler viejo.CambioTipo, AddressOf CambiaTipo
+                    RemoveHandler viejo.perde_focus, AddressOf perde_foco
+                    Me.Controls.Remove(viejo)
+                    viejo.Dispose()
+                End If
+            Next
+        End If
         'redimensionado de la matriz mas el nuevo elemento
         Me._numPeches = num_peches
         ReDim Preserve Me.peches(num_peches - 1)
