@@ -14,8 +14,19 @@ Public Class control_DB_HE_ficha_peches_tipos_envolvente_5elem
 
     Public Sub nuevo(num_peches As Integer)
         _numPeches = num_peches
-        ' ReDim Preserve keeps rows already stored. A count of 0 gives an empty array, which the
-        ' selection methods check for.
+        If peches IsNot Nothing Then
+            For Each viejo As Control_DB_HE_ficha_paramentos_peches In peches
+                If viejo IsNot Nothing Then
+                    RemoveHandler viejo.focus_peche, AddressOf PecheObterFoco
+                    RemoveHandler viejo.CambioNomepeche, AddressOf CambiaNomePeche
+                    RemoveHandler viejo.CambioTipo, AddressOf CambiaTipo
+                    Me.Controls.Remove(viejo)
+                    viejo.Dispose()
+                End If
+            Next
+        End If
+        ' Rows from an earlier call are removed above before the new ones are made. A count of 0
+        ' gives an empty array, which the selection methods check for.
         ReDim Preserve peches(num_peches - 1)
         Dim p As Control_DB_HE_ficha_paramentos_peches
         For i As Integer = 0 To num_peches - 1
