@@ -226,6 +226,8 @@ Public Class control_DH_HE4_criterio_demanda_60
                 If barrio.Item("litros") Is DBNull.Value Then
                     tb_litros.ReadOnly = False
                     tb_litros.BackColor = Me._color_de_fondo
+                    tb_litros.Visible = True
+                    ccf_litros.Visible = False
                 Else
                     tb_litros.ReadOnly = True
                     tb_litros.BackColor = Me._color_readonly_claro
@@ -312,7 +314,7 @@ Public Class control_DH_HE4_criterio_demanda_60
         If sender.text <> "" Then
             ' Empty text leaves numero_unidades unchanged, but cambia_numero_unidades is still
             ' raised.
-            numero_unidades = sender.text
+            numero_unidades = obten_doble(sender.text)
         End If
 
 
