@@ -32,6 +32,7 @@ Public Class control_TabControlColor
         End Get
         Set(ByVal Value As Color)
             _BorderColor = Value
+            BorderBrush.Dispose()
             BorderBrush = New SolidBrush(_BorderColor)
             Me.Invalidate()
         End Set
@@ -42,6 +43,7 @@ Public Class control_TabControlColor
         End Get
         Set(ByVal Value As Color)
             _TabColor = Value
+            TabBrush.Dispose()
             TabBrush = New SolidBrush(_TabColor)
             Me.Invalidate()
         End Set
@@ -55,7 +57,7 @@ Public Class control_TabControlColor
             Dim g As Graphics = Me.CreateGraphics
             Dim SubRect As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
 
-            Me.CreateGraphics.FillRectangle(BorderBrush, SubRect)
+            g.FillRectangle(BorderBrush, SubRect)
             ' Keeps BackColor matched to BorderColor on every paint.
             Me.BackColor = Me.BorderColor
 
@@ -65,10 +67,14 @@ Public Class control_TabControlColor
                 ' Each header is filled with TabColor and outlined in a fixed blue, not in
                 ' BorderColor.
                 g.FillRectangle(TabBrush, Rect2)
-                g.DrawRectangle(New Pen(Color.FromArgb(46, 94, 124)), Rect2)
+                Using TabPen As New Pen(Color.FromArgb(46, 94, 124))
+                    g.DrawRectangle(TabPen, Rect2)
+                End Using
                 ' Text sits 2 pixels in from the tab's left edge, at a fixed top of 2.
-                g.DrawString(Me.TabPages(i).Text, Me.TabPages(i).Font, New SolidBrush(Color.Black), 2 + Me.GetTabRect(i).Left, 2)
+                g.DrawString(Me.TabPages(i).Text, Me.TabPages(i).Font, Brushes.Black, 2 + Me.GetTabRect(i).Left, 2)
+                g2.Dispose()
             Next
+            g.Dispose()
 
         End If
 
