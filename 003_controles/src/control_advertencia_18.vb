@@ -62,6 +62,10 @@ Public Class control_advertencia_18
         panel_mensaxe.Visible = False
     End Sub
 
+    Private Sub control_advertencia_18_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        panel_mensaxe.Dispose()
+    End Sub
+
 #End Region
 
 #Region "Auxiliares"
@@ -90,7 +94,7 @@ Public Class control_advertencia_18
             Return punto
         ElseIf (pos_x + ancho > ancho_monitor) And (pos_y < 0) Then
             'Si queda pola dereita e pasa por arriba.
-            punto = New Point(pos_x + (ancho / 2) + 30, 0)
+            punto = New Point(pos_x - (ancho / 2) - 30, 0)
             Return punto
         ElseIf (pos_x + ancho > ancho_monitor) And (pos_y < alto_monitor) Then
             'Si queda pola dereita e pasa debajo.
