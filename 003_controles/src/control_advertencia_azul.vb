@@ -84,7 +84,7 @@ Public Class control_advertencia_azul
         ElseIf pos_x < 0 And (pos_y + alto) < altura_pantalla Then
             punto = New System.Drawing.Point(0, pos_y)
         ElseIf (pos_x + ancho) > lonxitude_pantalla And pos_y < 0 Then
-            punto = New System.Drawing.Point(pos_x + ancho / 2 + 30, 0)
+            punto = New System.Drawing.Point(punto_rato.X - ancho - 30, 0)
         ElseIf (pos_x + ancho) > lonxitude_pantalla And pos_y < altura_pantalla Then
             punto = New System.Drawing.Point(lonxitude_pantalla - ancho - 30, pos_y)
         ElseIf pos_y < 0 Then
