@@ -19,12 +19,13 @@ Public Class control_ck_memorias
 
         Select Case opcion
             Case 0
-                grafico.DrawRectangle(New Pen(Color.Black), 8, 8, 8, 8)
+                grafico.DrawRectangle(Pens.Black, 8, 8, 8, 8)
             Case 1
-                grafico.DrawRectangle(New Pen(Color.Orange), 8, 8, 8, 8)
+                grafico.DrawRectangle(Pens.Orange, 8, 8, 8, 8)
             Case 2
-                grafico.DrawRectangle(New Pen(Color.SeaGreen), 8, 8, 8, 8)
+                grafico.DrawRectangle(Pens.SeaGreen, 8, 8, 8, 8)
         End Select
+        grafico.Dispose()
 
 
     End Sub
@@ -32,16 +33,16 @@ Public Class control_ck_memorias
     Private Sub control_ck_memorias_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim grafico As Drawing.Graphics
 
-        grafico = Me.CreateGraphics
+        grafico = e.Graphics
 
         ' On repaint options 1 and 2 are filled, while 0 stays an outline.
         Select Case opcion_cuadrado
             Case 0
-                grafico.DrawRectangle(New Pen(Color.Black), 8, 8, 8, 8)
+                grafico.DrawRectangle(Pens.Black, 8, 8, 8, 8)
             Case 1
-                grafico.FillRectangle(New SolidBrush(Color.Orange), 8, 8, 8, 8)
+                grafico.FillRectangle(Brushes.Orange, 8, 8, 8, 8)
             Case 2
-                grafico.FillRectangle(New SolidBrush(Color.SeaGreen), 8, 8, 8, 8)
+                grafico.FillRectangle(Brushes.SeaGreen, 8, 8, 8, 8)
         End Select
 
     End Sub
