@@ -61,7 +61,7 @@ Public Class control_combo_flat
                 ClientRectangler.Y += 1
                 ClientRectangler.Height -= 2
                 ClientRectangler.Width -= 2
-                G.FillRectangle(New SolidBrush(Color.White), Me.ClientRectangle)
+                G.FillRectangle(Brushes.White, Me.ClientRectangle)
                 G.FillRectangle(BorderBrush, ClientRectangler)
 
 
@@ -72,7 +72,9 @@ Public Class control_combo_flat
                 Dim ButtonRect As New Rectangle(Me.Width - 15, 3, 12, Me.Height - 6)
                 Dim ButtonRectr As Rectangle = ButtonRect
                 G.FillRectangle(DropButtonBrush, ButtonRect)
-                G.DrawRectangle(New Pen(Color.FromArgb(46, 94, 124)), ButtonRect)
+                Using ButtonPen As New Pen(Color.FromArgb(46, 94, 124))
+                    G.DrawRectangle(ButtonPen, ButtonRect)
+                End Using
 
 
                 Dim Arrow As New Drawing2D.GraphicsPath
@@ -94,6 +96,7 @@ Public Class control_combo_flat
                 G.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
 
                 ' The arrow is orange while the list is open.
+                ArrowBrush.Dispose()
                 If Me.DroppedDown Then
                     ArrowBrush = New SolidBrush(Color.Orange)
                 Else
@@ -101,6 +104,9 @@ Public Class control_combo_flat
                 End If
 
                 G.FillPath(ArrowBrush, Arrow)
+                Arrow.Dispose()
+                Pen.Dispose()
+                G.Dispose()
             Case Else
         End Select
     End Sub
