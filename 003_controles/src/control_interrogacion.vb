@@ -108,15 +108,21 @@ Public Class Control_interrogacion
         ElseIf pos_x < 0 And pos_y + alto < alto_pantalla Then
             punto_devolver = New Point(0, pos_y)
         ElseIf pos_x + ancho > ancho_pantalla And pos_y < 0 Then
-            punto_devolver = New Point(pos_x + ancho / 2 + 30, 0)
+            punto_devolver = New Point(punto_rato.X - ancho - 30, 0)
         ElseIf pos_x + ancho > ancho_pantalla And pos_y < alto_pantalla Then
             ' Off the right edge, the panel is pulled back so its right side sits 30 px inside the
             ' screen.
             punto_devolver = New Point(ancho_pantalla - ancho - 30, pos_y)
+        ElseIf pos_y < 0 Then
+            punto_devolver = New Point(pos_x, punto_rato.Y + 30)
         End If
         Return punto_devolver
     End Function
     Private Sub Lbl_axuda_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lbl_axuda.Click
         RaiseEvent Click_co_rato(sender, e)
+    End Sub
+
+    Private Sub Control_interrogacion_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Me.panel_mensaxe.Dispose()
     End Sub
 End Class
