@@ -41,11 +41,15 @@ Public Class control_panel_color
 
 
     Private Sub control_panel_color_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim myGraphics As Graphics = Me.CreateGraphics()
-        myGraphics.FillRectangle(New SolidBrush(Me.c_fondo), 0, 0, Me.Width - 1, Me.Height - 1)
+        Dim myGraphics As Graphics = e.Graphics
+        Using brocha As New SolidBrush(Me.c_fondo)
+            myGraphics.FillRectangle(brocha, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
         ' The border is inset by its width. With width 3 on a 728-wide panel it starts at x=2 and
         ' spans 725, so it ends at x=727 (Width-1).
-        myGraphics.DrawRectangle(New Pen(Me.c_borde, grosor_borde), Me.grosor_borde - 1, Me.grosor_borde - 1, Me.Width - grosor_borde, Me.Height - grosor_borde)
+        Using lapiz As New Pen(Me.c_borde, grosor_borde)
+            myGraphics.DrawRectangle(lapiz, Me.grosor_borde - 1, Me.grosor_borde - 1, Me.Width - grosor_borde, Me.Height - grosor_borde)
+        End Using
 
     End Sub
 End Class
