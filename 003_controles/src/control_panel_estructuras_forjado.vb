@@ -113,7 +113,7 @@ Public Class control_panel_estructuras_forjado
         Else
             Me.lb_copiar_plantas.Visible = False
         End If
-        If num_sotanos > 1 Then
+        If num_sotanos > 2 Then
             With Me.lb_copiar_sotanos
                 .Top = 20 + (num_plantas + 1) * (separacion + 4) + desplazamiento
                 .Left = desplazamiento_izda + ancho + 4
@@ -234,7 +234,7 @@ Public Class control_panel_estructuras_forjado
     ''' <summary>
     ''' Loading text into the boxes raises their TextChanged handlers, which write back into
     ''' array_controles(panel_resaltado.Tag). For this reason panel_resaltado must already be the
-    ''' row being loaded. DATO8, DATO9 and DATO12 are left as they are when the row has no value.
+    ''' row being loaded. Boxes are cleared when the row has no value.
     ''' </summary>
     Private Sub CargaValoresPanel(ByVal planta As Integer)
         Dim i As Integer = planta
@@ -246,11 +246,15 @@ Public Class control_panel_estructuras_forjado
 
         If Not array_controles(i).sBloque_alig Is Nothing Then
             If Not isNothing(panel_car_actual.DATO8) Then panel_car_actual.DATO8.Text = array_controles(planta).sBloque_alig
+        Else
+            If Not isNothing(panel_car_actual.DATO8) Then panel_car_actual.DATO8.Text = ""
         End If
 
 
         If Not array_controles(i).sAncho_vigueta Is Nothing Then
             If Not isNothing(panel_car_actual.DATO9) Then panel_car_actual.DATO9.Text = array_controles(planta).sAncho_vigueta
+        Else
+            If Not isNothing(panel_car_actual.DATO9) Then panel_car_actual.DATO9.Text = ""
         End If
 
         If Not array_controles(i).sIntereje_vigueta Is Nothing Then
@@ -274,6 +278,8 @@ Public Class control_panel_estructuras_forjado
 
         If Not array_controles(i).sBloque_alig_ret Is Nothing Then
             If Not isNothing(panel_car_actual.DATO12) Then panel_car_actual.DATO12.Text = array_controles(planta).sBloque_alig_ret
+        Else
+            If Not isNothing(panel_car_actual.DATO12) Then panel_car_actual.DATO12.Text = ""
         End If
 
     End Sub
