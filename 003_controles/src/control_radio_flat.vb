@@ -83,9 +83,10 @@ Public Class control_radio_flat
         ' &HF is WM_PAINT. Drawing happens after the base painting, so the custom circle is
         ' laid over the native glyph.
         If m.Msg = &HF Then
-            Dim g As Graphics = Me.CreateGraphics
+            Using g As Graphics = Me.CreateGraphics
             Dim bordrect As RectangleF
             Dim fillrect As RectangleF
+            Dim outlineColor As Color = Me.ForeColor
             ' Only MiddleLeft and MiddleRight get a custom circle. Any other CheckAlign exits
             ' and leaves the base rendering. The 10 pixel circle is centred vertically, so a
             ' height of 20 puts its top at 5.
@@ -100,10 +101,14 @@ Public Class control_radio_flat
             'if control is disabled
             If Not Me.Enabled Then
                 fillrect = New RectangleF(0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height)
-                Me.ForeColor = Color.FromArgb(224, 224, 224)
+                outlineColor = Color.FromArgb(224, 224, 224)
 
-                g.FillRectangle(New SolidBrush(Me.BackColor), fillrect)
-                g.DrawString(_text, Me.Font, New SolidBrush(Me.ForeColor), 12, 2)
+                Using backFill As New SolidBrush(Me.BackColor)
+                    g.FillRectangle(backFill, fillrect)
+                End Using
+                Using textBrush As New SolidBrush(outlineColor)
+                    g.DrawString(_text, Me.Font, textBrush, 12, 2)
+                End Using
 
             Else
                 Select Case CheckAlign
@@ -118,7 +123,9 @@ Public Class control_radio_flat
                         Exit Sub
 
                 End Select
-                g.FillRectangle(New SolidBrush(Me.BackColor), fillrect)
+                Using backFill As New SolidBrush(Me.BackColor)
+                    g.FillRectangle(backFill, fillrect)
+                End Using
 
             End If
 
@@ -142,7 +149,12 @@ Public Class control_radio_flat
             ' look jagged.
             g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
             g.FillEllipse(ButtonBrush2, bordrect)
-            g.DrawEllipse(New Pen(Me.ForeColor, 1), bordrect)
+            ButtonBrush2.Dispose()
+            Using outlinePen As New Pen(outlineColor, 1)
+                g.DrawEllipse(outlinePen, bordrect)
+            End Using
+            If Not Checked Then BackBrush.Dispose()
+            End Using
 
         End If
 
@@ -193,6 +205,7 @@ Public Class control_radio_flat
                 buf_texto = buf_texto & " "
             End If
         Next
+        g.Dispose()
         Return lineas
 
     End Function
@@ -203,6 +216,7 @@ Public Class control_radio_flat
     ''' </summary>
     Protected Overrides Sub OnMouseEnter(ByVal e As System.EventArgs)
         MyBase.OnMouseEnter(e)
+        BorderBrush.Dispose()
         BorderBrush = New SolidBrush(_BorderColor)
         Invalidate()
     End Sub
@@ -212,6 +226,7 @@ Public Class control_radio_flat
         ' While the control has focus, leaving with the mouse does not repaint.
         If Focused = True Then
         Else
+            BorderBrush.Dispose()
             BorderBrush = New SolidBrush(_BorderColor)
             Invalidate()
         End If
@@ -219,17 +234,20 @@ Public Class control_radio_flat
 
     Protected Overrides Sub OnLostFocus(ByVal e As System.EventArgs)
         MyBase.OnLostFocus(e)
+        BorderBrush.Dispose()
         BorderBrush = New SolidBrush(_BorderColor)
         Invalidate()
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
         MyBase.OnGotFocus(e)
+        BorderBrush.Dispose()
         BorderBrush = New SolidBrush(_BorderColor)
         Invalidate()
     End Sub
     Protected Overrides Sub OnMouseHover(ByVal e As EventArgs)
         MyBase.OnMouseHover(e)
+        BorderBrush.Dispose()
         BorderBrush = New SolidBrush(_BorderColor)
         Invalidate()
     End Sub
