@@ -49,6 +49,7 @@ Public Class ctrl_Elem_estructura_menu
 
         Dim backgrap As Graphics = Me.CreateGraphics
         longitud = backgrap.MeasureString(Me.LinkLabel1.Text, Me.LinkLabel1.Font).Width
+        backgrap.Dispose()
         ' Width is the measured text width plus a 12-pixel margin, so text measuring 100 pixels
         ' gives a width of 112.
         Me.Width = longitud + 12
