@@ -51,7 +51,7 @@ Public Class form_informacion_grados_anuais
                 Inferior = 1301
             Case "E"
                 Superior = 20000
-                Inferior = 1800
+                Inferior = 1801
             Case Else
                 Superior = 0
                 Inferior = -1
