@@ -67,6 +67,7 @@ Partial Public Class polgarinho
                     iIncrementoLongitud = Me.Width
                 End If
                 Me.Controls.Remove(lblTemp)
+                lblTemp.Dispose()
                 Return bReturn
             End If
         Next
@@ -112,7 +113,12 @@ Partial Public Class polgarinho
 
     End Function
     Public Sub LimpaControl()
+        Dim controlesVellos(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(controlesVellos, 0)
         Me.Controls.Clear()
+        For Each ctrlVello As Control In controlesVellos
+            ctrlVello.Dispose()
+        Next
         iIncrementoLongitud = 0
         fila = 0
     End Sub
