@@ -66,6 +66,7 @@ Public Class TransPanel
         End Set
     End Property
     Protected Overrides Sub OnMove(e As EventArgs)
+        MyBase.OnMove(e)
         Me.Invalidate()
     End Sub
 
@@ -264,8 +265,9 @@ Public Class TransPanel
             Me.Timer1.Enabled = False
             Me.Timer2.Enabled = False
             RaiseEvent cerrado()
+        Else
+            Me.Opacity = 1
         End If
-        Me.Opacity = 1
         Me.Invalidate()
     End Sub
     Private _dato3 As Windows.Forms.Control
