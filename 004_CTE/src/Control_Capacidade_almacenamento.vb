@@ -123,11 +123,15 @@ Public Class Control_Capacidade_almacenamento
         ' Image resources are opened by their full embedded name, with no language suffix.
         If (e_Imaxe = True) Then
             form_info_img = New controles.Form_mostrar_imaxe
-            imaxe = New System.Drawing.Bitmap(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo))
+            Dim fluxo_imaxe As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo)
+            imaxe = New System.Drawing.Bitmap(fluxo_imaxe)
             form_info_img.Imaxe = imaxe
             form_info_img.TituloFormulario = ""
             form_info_img.TituloImaxe = sTexto_imaxe
             form_info_img.ShowDialog()
+            form_info_img.Dispose()
+            imaxe.Dispose()
+            fluxo_imaxe.Dispose()
         Else
             'cargamos o ficheiro
             form_info = New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
