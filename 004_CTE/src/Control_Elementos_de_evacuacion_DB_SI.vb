@@ -87,6 +87,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         If Me._num_elementos_de_evacuacion >= pos And pos > -1 Then
             Dim p As Point = Me._controis_Elementos_de_evacuacion_DB_SI(pos).Location
             Me.Pnl_datos_elementos_de_evacuacion.Controls.Remove(Me._controis_Elementos_de_evacuacion_DB_SI(pos))
+            Me._controis_Elementos_de_evacuacion_DB_SI(pos).Dispose()
             Me._num_elementos_de_evacuacion = Me._num_elementos_de_evacuacion - 1
             'redimensionar o array E mover
             If Me._num_elementos_de_evacuacion >= 0 Then
@@ -115,11 +116,11 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
             ' followed the removed one. If that index is past the new end, the last row takes the
             ' selection instead.
             If _posicion_elemento_seleccionado <= _num_elementos_de_evacuacion And _posicion_elemento_seleccionado > -1 Then
-                ' Only focus moves here. The Seleccionado flags change only if the row control
-                ' raises Evento_seleccionouse_o_control.
+                ' The row now at this index is marked selected before it takes focus.
+                Me.Seleccionar_o_elemento_de_evacuacion(_posicion_elemento_seleccionado)
                 Me._controis_Elementos_de_evacuacion_DB_SI(_posicion_elemento_seleccionado).Txt_nome_elemento_de_evacuacion.Focus()
             ElseIf Me._num_elementos_de_evacuacion >= 0 Then
-                Me._posicion_elemento_seleccionado = Me._num_elementos_de_evacuacion
+                Me.Seleccionar_o_elemento_de_evacuacion(Me._num_elementos_de_evacuacion)
                 Me._controis_Elementos_de_evacuacion_DB_SI(Me._num_elementos_de_evacuacion).Txt_nome_elemento_de_evacuacion.Focus()
             Else
                 ' With _num_elementos_de_evacuacion at -1 the selection loop does not run. This
@@ -184,9 +185,11 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
     End Sub
     Private Sub Cargar_elementos_de_evacuacion_na_lista(ByVal elems As Tipos_de_datos.Estructuras.Elementos_de_evacuacion)
         Me._num_elementos_de_evacuacion = -1
+        Me.Seleccionar_o_elemento_de_evacuacion(-1)
         If Not Me._controis_Elementos_de_evacuacion_DB_SI Is Nothing Then
             For Each x As Control_elemento_de_evacuacion_datos_DB_SI In Me._controis_Elementos_de_evacuacion_DB_SI
                 Pnl_datos_elementos_de_evacuacion.Controls.Remove(x)
+                x.Dispose()
             Next
         End If
         If Not elems.Elementos_de_evacuacion Is Nothing Then
@@ -273,6 +276,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         ' language needs its own resource.
         f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_INFORMACION_1 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Private Sub Lbl_Pregunta_elemento_de_evacuacion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lbl_Pregunta_elemento_de_evacuacion.LinkClicked
         Dim f As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -281,6 +285,7 @@ Public Class Control_Elementos_de_evacuacion_DB_SI
         f.pe_de_paxina = ""
         f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.RTF_INFORMACION_2 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Function Get_elemento_de_escaleira(ByVal e As Estructuras.Escaleira) As Estructuras.Elemento_de_evacuacion
