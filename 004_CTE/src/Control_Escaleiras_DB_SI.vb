@@ -92,11 +92,12 @@ Public Class Control_escaleiras_DB_SI
         If (num_escaleiras >= 0 And _posicion_escaleira_seleccionada > -1) Then
             Dim pt = Controis_escaleiras(_posicion_escaleira_seleccionada).Location
             Me.pnl_datos_escaleiras.Controls.Remove(Controis_escaleiras(_posicion_escaleira_seleccionada))
+            Controis_escaleiras(_posicion_escaleira_seleccionada).Dispose()
             ' The count drops before the shift, so the loop below runs up to the new last index.
             ' The arrays still have their old length until the ReDim Preserve, so i + 1 stays in
             ' range.
             num_escaleiras = num_escaleiras - 1
-            Dim esc As Tipos_de_datos.Estructuras.Escaleira
+            Dim esc As Tipos_de_datos.Estructuras.Escaleira = _escaleiras.Escaleiras(_posicion_escaleira_seleccionada)
             Dim ei_pt As Point
             If (num_escaleiras >= 0) Then
                 ' Taken before the shift so the removal event carries the deleted staircase, not
@@ -267,6 +268,7 @@ Public Class Control_escaleiras_DB_SI
         ' Uses num_escaleiras as the last index, so it must run before the count is reset below.
         For i = 0 To num_escaleiras
             Me.pnl_datos_escaleiras.Controls.Remove(Controis_escaleiras(i))
+            Controis_escaleiras(i).Dispose()
         Next
         num_escaleiras = -1
         Controis_escaleiras = Nothing
@@ -316,5 +318,6 @@ Public Class Control_escaleiras_DB_SI
         tmp.pe_de_paxina = ""
         tmp.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_usos_previstos" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         tmp.ShowDialog()
+        tmp.Dispose()
     End Sub
 End Class
