@@ -226,7 +226,7 @@ Public Class Control_almacen_fraccion_item
         ' again with text that parses, so dTf keeps its previous value. Modificado is still set.
         If Double.IsNaN(v) Then
             Txt_F_Tf_01.Text = Format(_fraccion.dTf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dTf = v
             Calcular_SU()
 
@@ -238,7 +238,7 @@ Public Class Control_almacen_fraccion_item
         Dim v As Double = obten_doble_NaN(Txt_F_Cf_01.Text)
         If Double.IsNaN(v) Then
             Txt_F_Cf_01.Text = Format(_fraccion.dCf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dCf = v
             Calcular_SU()
 
@@ -250,7 +250,7 @@ Public Class Control_almacen_fraccion_item
         Dim v As Double = obten_doble_NaN(Txt_F_Gf_01.Text)
         If Double.IsNaN(v) Then
             Txt_F_Gf_01.Text = Format(_fraccion.dGf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dGf = v
             Calcular_SU()
 
