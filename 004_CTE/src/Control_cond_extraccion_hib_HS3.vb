@@ -175,6 +175,9 @@ Public Class Control_cond_extraccion_hib_HS3
         If _num_elementos >= 0 And pos > -1 And pos <= _num_elementos Then
             Dim posicion As System.Drawing.Point = _controis(pos).Location
             pnl_principal.Controls.Remove(_controis(pos))
+            RemoveHandler _controis(pos).Evento_cambiou_Txt_01, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler _controis(pos).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            _controis(pos).Dispose()
             _num_elementos -= 1
             If _num_elementos >= 0 Then
                 For i As Integer = pos To _num_elementos
@@ -248,6 +251,7 @@ Public Class Control_cond_extraccion_hib_HS3
         Else
             Quavirix_01_Si_01_No.Checked = True
         End If
+        Comprobar_advertencia()
         ' Recomputes class and section from the current inputs, replacing the stored ones. This is
         ' where elements whose zone was changed by Actualizar_zona_termica get their new class.
         Calcular_Seccion_cond_extraccion_DB_HS3(e)
@@ -329,6 +333,9 @@ Public Class Control_cond_extraccion_hib_HS3
     Public Sub Valeirar_control()
         For i As Integer = 0 To _num_elementos
             pnl_principal.Controls.Remove(_controis(i))
+            RemoveHandler _controis(i).Evento_cambiou_Txt_01, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler _controis(i).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            _controis(i).Dispose()
         Next
         TransPanel_02.ocultar_des()
         TransPanel_02.Visible = False
@@ -629,6 +636,7 @@ Public Class Control_cond_extraccion_hib_HS3
             Actualizar_zona_termica()
             If Not _cargando_datos Then Modificado = True
         End If
+        _f_mapa.Dispose()
     End Sub
 
     ''' <summary>
@@ -659,6 +667,7 @@ Public Class Control_cond_extraccion_hib_HS3
         f_informacion.pe_de_paxina = ""
         f_informacion.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         f_informacion.ShowDialog()
+        f_informacion.Dispose()
     End Sub
 
     Private Sub Lkl_02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_02.LinkClicked
@@ -668,6 +677,7 @@ Public Class Control_cond_extraccion_hib_HS3
         f_informacion.pe_de_paxina = ""
         f_informacion.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_02 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         f_informacion.ShowDialog()
+        f_informacion.Dispose()
     End Sub
 
     Private Sub Lkl_04_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_04.LinkClicked
@@ -677,6 +687,7 @@ Public Class Control_cond_extraccion_hib_HS3
         f_informacion.pe_de_paxina = ""
         f_informacion.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_03 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         f_informacion.ShowDialog()
+        f_informacion.Dispose()
     End Sub
 
     Private Sub Lkl_05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_05.LinkClicked
@@ -686,6 +697,7 @@ Public Class Control_cond_extraccion_hib_HS3
         f_informacion.pe_de_paxina = ""
         f_informacion.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_04 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         f_informacion.ShowDialog()
+        f_informacion.Dispose()
     End Sub
 
     Private Sub Lkl_07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_07.LinkClicked
@@ -695,6 +707,7 @@ Public Class Control_cond_extraccion_hib_HS3
         f_informacion.pe_de_paxina = ""
         f_informacion.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_INFORMACION_05 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), System.Windows.Forms.RichTextBoxStreamType.RichText)
         f_informacion.ShowDialog()
+        f_informacion.Dispose()
     End Sub
 
 End Class
