@@ -128,7 +128,7 @@ Public Class Control_crear_recintos
     ''' </summary>
     Public Sub Cargar_recintos(ByVal rs As Tipos_de_datos.Estructuras.Recintos_novos)
         Valeirar_control()
-        Lkl_engadir_recinto.Enabled = True
+        Lkl_engadir_recinto.Enabled = _estado_control
         Lkl_eliminar_recinto.Enabled = False
         Try
             If Not rs.Recintos Is Nothing Then
@@ -137,8 +137,9 @@ Public Class Control_crear_recintos
                 Next
             End If
         Catch ex As Exception
-            ' If any entry fails to load, the row array and the selection are cleared and deletion
-            ' is disabled.
+            ' If any entry fails to load, all rows, entries and the selection are cleared and
+            ' deletion is disabled.
+            Valeirar_control()
             _posicion_recinto_seleccionado = -1
             _controles_recintos = Nothing
             Lkl_eliminar_recinto.Enabled = False
@@ -206,7 +207,7 @@ Public Class Control_crear_recintos
         ' entry itself.
         Calcular_mini_uso(_recintos.Recintos(_numero_de_recintos))
         _controles_recintos(_numero_de_recintos).Seleccionado = True
-        Lkl_eliminar_recinto.Enabled = True
+        Lkl_eliminar_recinto.Enabled = _estado_control
     End Sub
 
     Private Sub Control_recinto_got_focus(ByVal c_d As Control_datos_crear_recinto)
@@ -345,6 +346,7 @@ Public Class Control_crear_recintos
         If _numero_de_recintos > -1 And pos > -1 And pos <= _numero_de_recintos Then
             p1 = _controles_recintos(pos).Location
             Pnl_datos_recintos.Controls.Remove(_controles_recintos(pos))
+            _controles_recintos(pos).Dispose()
             _numero_de_recintos = _numero_de_recintos - 1
             If _numero_de_recintos > -1 Then
                 ' Shifts every later row and entry one slot down. Each moved row takes the screen
@@ -517,6 +519,7 @@ Public Class Control_crear_recintos
         If Not _controles_recintos Is Nothing Then
             For i As Integer = 0 To _controles_recintos.Length - 1
                 Pnl_datos_recintos.Controls.Remove(_controles_recintos(i))
+                If Not _controles_recintos(i) Is Nothing Then _controles_recintos(i).Dispose()
             Next
         End If
 
@@ -525,7 +528,7 @@ Public Class Control_crear_recintos
         _controles_recintos = Nothing
         _recintos.Recintos = Nothing
         _posicion_recinto_seleccionado = -1
-        Txt_Total_recinto.Text = "0"
+        Calcular_Numero_Personas_dos_Recintos()
     End Sub
     ''' <summary>
     ''' Sets the short use label and the DBSI length limits from the use, the activity zone and the
@@ -612,6 +615,7 @@ Public Class Control_crear_recintos
         v.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_usos_previstos" & _
         Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         v.ShowDialog()
+        v.Dispose()
 
     End Sub
 End Class
