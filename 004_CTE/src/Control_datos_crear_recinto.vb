@@ -201,6 +201,7 @@ Public Class Control_datos_crear_recinto
                 Me.ccf_tipo_uso.DropDownWidth = ancho
             End If
         Next i
+        g.Dispose()
     End Sub
 
     Private Sub Calcular_Numero_de_personas()
