@@ -44,7 +44,7 @@ Public Class Control_densidades_de_ocupacion_SI
                 Dim numero_de_densidades As Integer = _densidades_de_ocupacion.Densidades_de_ocupacion.Length
                 Valeirar_control()
                 For Sup As Integer = 0 To numero_de_densidades - 1
-                    Engadir_densidade(_densidades_de_ocupacion.Densidades_de_ocupacion(Sup))
+                    Engadir_densidade(valor.Densidades_de_ocupacion(Sup))
                 Next
             End If
         End Set
@@ -150,6 +150,12 @@ Public Class Control_densidades_de_ocupacion_SI
     Private Sub Engadir_densidade(ByVal densidade As Estructuras.Densidade_de_ocupacion)
         Cargar_densidade(densidade)
     End Sub
+    Private Sub Liberar_control_densidade(ByVal c As control_datos_densidade)
+        RemoveHandler c.Densidade_got_focus, AddressOf Control_densidade_got_focus
+        RemoveHandler c.Cambiou_Numero_de_persoas, AddressOf Handler_Cambiou_Numero_de_persoas
+        RemoveHandler c.Cambiou_a_superficie, AddressOf Handler_Cambiou_a_Superficie_dunha_densidade
+        c.Dispose()
+    End Sub
     Private Sub Control_densidade_got_focus(ByVal c_d As control_datos_densidade)
         ' Only one row stays marked as selected: every other row is cleared and the focused one
         ' becomes the selection.
@@ -190,6 +196,7 @@ Public Class Control_densidades_de_ocupacion_SI
             ' The removed row's slot is kept so the rows below move up into it.
             Dim posicion_anterior As Point = _controles_densidades_de_ocupacion(_posicion_densidade_seleccionada).Location
             Pnl_datos_densidades.Controls.Remove(_controles_densidades_de_ocupacion(_posicion_densidade_seleccionada))
+            Liberar_control_densidade(_controles_densidades_de_ocupacion(_posicion_densidade_seleccionada))
             _numero_de_densidades = _numero_de_densidades - 1
             If _numero_de_densidades = 0 Then _vacio = True
             If _numero_de_densidades > 0 Then
@@ -227,6 +234,7 @@ Public Class Control_densidades_de_ocupacion_SI
                 LinkLabel_Eliminar_Densidade.Enabled = True
             End If
 
+            Calcular_Numero_Personas()
             RaiseEvent Pulsou_Eliminar_Uso(Me)
         End If
     End Sub
@@ -286,6 +294,7 @@ Public Class Control_densidades_de_ocupacion_SI
     Public Sub Valeirar_control()
         For sup As Integer = 0 To _numero_de_densidades - 1
             Pnl_datos_densidades.Controls.Remove(_controles_densidades_de_ocupacion(sup))
+            Liberar_control_densidade(_controles_densidades_de_ocupacion(sup))
         Next
         _numero_de_densidades = 0
         _controles_densidades_de_ocupacion = Nothing
