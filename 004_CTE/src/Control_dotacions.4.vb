@@ -424,6 +424,7 @@ Partial Public Class Control_dotacions
             Exit Sub
         End If
         F = New Form_mostrar_recintos_locais
+        Try
 
         F.Recintos = _recintos
         F.Locais = _locais
@@ -513,6 +514,9 @@ Partial Public Class Control_dotacions
             _recintos = F.Recintos
             RaiseEvent Evento_modificaronse_os_recintos_ou_os_locis(Me)
         End If
+        Finally
+            F.Dispose()
+        End Try
     End Sub
 
     Private Sub Ccf_P01_01_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ccf_P01_01.SelectedIndexChanged
