@@ -266,9 +266,9 @@ Public Class Control_dotacions_datos
     Private Sub Txt_altura_ascendente_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_altura_ascendente.TextChanged
         Dim altura As Double
         Try
-            ' Dots are turned into commas, so "2.5" and "2,5" both parse as 2.5. This only holds
-            ' while the current culture uses a comma as its decimal separator.
-            altura = Double.Parse(Txt_altura_ascendente.Text.Replace(".", ","))
+            ' Dots and commas are both turned into the current culture's decimal separator, so
+            ' "2.5" and "2,5" both parse as 2.5.
+            altura = Double.Parse(Txt_altura_ascendente.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             ' Text that does not parse, including an empty box, is replaced by the stored value
             ' with at most two decimals, so 12.5 shows as "12,5". Setting Text fires this handler
@@ -293,7 +293,7 @@ Public Class Control_dotacions_datos
     Private Sub Txt_altura_descendente_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_altura_descendente.TextChanged
         Dim altura As Double
         Try
-            altura = Double.Parse(Txt_altura_descendente.Text.Replace(".", ","))
+            altura = Double.Parse(Txt_altura_descendente.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             Txt_altura_descendente.Text = Format(_elemento.dAltura_de_evacuacion_descendente, "#########0.##")
             Exit Sub
@@ -313,7 +313,7 @@ Public Class Control_dotacions_datos
     Private Sub Txt_superficie_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_superficie.TextChanged
         Dim Superficie As Double
         Try
-            Superficie = Double.Parse(Txt_superficie.Text.Replace(".", ","))
+            Superficie = Double.Parse(Txt_superficie.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             Txt_superficie.Text = Format(_elemento.dSuperficie, "#########0.##")
             Exit Sub
