@@ -173,7 +173,7 @@ Public Class Control_espazo_reserva_fraccion_item
             Return _modificado
         End Get
         Set(ByVal value As Boolean)
-            _modificado = value
+            If value = False Or _cargando_fraccion = False Then _modificado = value
             If value = True And _cargando_fraccion = False Then
                 RaiseEvent Evento_modificouse(Me)
             End If
