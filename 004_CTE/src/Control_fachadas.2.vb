@@ -20,6 +20,7 @@ Partial Public Class Control_fachadas
             p = _controis_nomes(_posicion_control_actual).Location
 
             Me.pnl_datos.Controls.Remove(_controis_nomes(_posicion_control_actual))
+            Liberar_control(_controis_nomes(_posicion_control_actual))
 
             _num_elementos -= 1
 
@@ -189,10 +190,11 @@ Partial Public Class Control_fachadas
     Private Sub Cambiou_o_nome_do_elemento_seleccionado2(ByVal ctrl As Control_item_fachada)
         If Not _controis_nomes Is Nothing Then
             If _posicion_control_actual = ctrl.Posicion Then
-                ' This handler stores the name without the duplicate check. Only
-                ' Cambiou_o_nome_do_elemento_seleccionado runs
-                ' Hai_mais_dun_elemento_co_mesmo_nome.
-                _elementos.Fachadas(ctrl.Posicion).Nome_fachada = ctrl.Nome_do_elemento
+                ' This handler stores the name only when no other item uses it. The message for a
+                ' duplicate is shown by Cambiou_o_nome_do_elemento_seleccionado.
+                If Hai_mais_dun_elemento_co_mesmo_nome(_controis_nomes(ctrl.Posicion), ctrl.Posicion) = False Then
+                    _elementos.Fachadas(ctrl.Posicion).Nome_fachada = ctrl.Nome_do_elemento
+                End If
 
 
                 If _cargando_datos = False Then
@@ -467,6 +469,7 @@ Partial Public Class Control_fachadas
         ' emptied again.
         For yy As Integer = 0 To _num_elementos
             Me.pnl_datos.Controls.Remove(_controis_nomes(yy))
+            Liberar_control(_controis_nomes(yy))
         Next
         Me.TransPanel_01.ocultar_des()
         Me.TransPanel_01.Visible = False
@@ -483,6 +486,13 @@ Partial Public Class Control_fachadas
         _vacio = True
     End Sub
 
+
+    Private Sub Liberar_control(ByVal c As Control_item_fachada)
+        RemoveHandler c.Perdeu_o_foco_o_nome_da_porta_de_evacuacion, AddressOf Cambiou_o_nome_do_elemento_seleccionado
+        RemoveHandler c.Evento_cambiou_o_nome_da_porta_de_evacuacion, AddressOf Cambiou_o_nome_do_elemento_seleccionado2
+        RemoveHandler c.Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+        c.Dispose()
+    End Sub
 
     Private Sub Cargar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         _idioma = idioma
