@@ -151,7 +151,7 @@ Partial Public Class Control_fachadas
             ' With no selection (-1), callers get a fresh default Item_fachada rather than
             ' Nothing, so they must not treat the result as an existing façade.
             If _posicion_elemento_seleccionado > -1 Then
-                Return (_elementos.Fachadas(_posicion_control_actual))
+                Return (_elementos.Fachadas(_posicion_elemento_seleccionado))
             Else
                 Dim resultado As New Estructuras.Item_fachada
                 Return (resultado)
