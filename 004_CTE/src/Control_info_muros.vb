@@ -83,6 +83,7 @@ Public Class Control_info_muros
             For i As Integer = 0 To _controis.Length - 1
 
                 Me.pnl_datos.Controls.Remove(_controis(i))
+                _controis(i).Dispose()
             Next
 
         End If
@@ -101,6 +102,7 @@ Public Class Control_info_muros
             Return Me._idioma
         End Get
         Set(ByVal Value As Idiomas.IdiomasUtilidades.Idiomas)
+            Me._idioma = Value
             Cargar_idioma(Value)
         End Set
     End Property
