@@ -81,6 +81,7 @@ Public Class Control_info_solos
             For i As Integer = 0 To _controis.Length - 1
 
                 Me.pnl_datos.Controls.Remove(_controis(i))
+                _controis(i).Dispose()
             Next
 
         End If
@@ -99,6 +100,7 @@ Public Class Control_info_solos
             Return Me._idioma
         End Get
         Set(ByVal Value As Idiomas.IdiomasUtilidades.Idiomas)
+            Me._idioma = Value
             Cargar_idioma(Value)
         End Set
     End Property
