@@ -290,6 +290,9 @@ Public Class Control_locais_aberturas_ventilacion_HS3
 
             Dim punto As System.Drawing.Point = Me._controis(pos).Location
             Me.Pnl_controis.Controls.Remove(Me._controis(pos))
+            RemoveHandler Me._controis(pos).Evento_modificouse, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler Me._controis(pos).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            Me._controis(pos).Dispose()
 
             ' From here _num_elementos is the new last index.
             _num_elementos -= 1
@@ -549,6 +552,9 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         ' starts at index 0 and y = 1.
         For i = 0 To _num_elementos
             Me.Pnl_controis.Controls.Remove(Me._controis(i))
+            RemoveHandler Me._controis(i).Evento_modificouse, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler Me._controis(i).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            Me._controis(i).Dispose()
         Next
         Me.TransPanel_02.ocultar_des()
         Me.TransPanel_02.Visible = False
@@ -588,11 +594,11 @@ Public Class Control_locais_aberturas_ventilacion_HS3
         Dim d As Double
 
         Try
-            ' The dot is turned into a comma before parsing. Under a culture whose decimal
+            ' The dot is turned into the culture's decimal separator before parsing. Under a culture whose decimal
             ' separator is the comma, "12.5" and "12,5" both read as 12.5. Empty or non-numeric
             ' text throws, and the field is rewritten with the stored value. That assignment
             ' raises TextChanged again, which then parses and finds no difference.
-            d = Double.Parse(Txt_01_01.Text.Replace(".", ","))
+            d = Double.Parse(Txt_01_01.Text.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             Txt_01_01.Text = Strings.Format(_elementos.vLocais(_posicion_control_actual).dQv_01, "##########0.##")
             Exit Sub
