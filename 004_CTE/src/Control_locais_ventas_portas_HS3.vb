@@ -188,6 +188,9 @@ Public Class Control_locais_ventas_portas_HS3
 
             pt = _controis(pos).Location
             Me.Pnl_controis.Controls.Remove(_controis(pos))
+            RemoveHandler _controis(pos).Evento_modificouse, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler _controis(pos).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            _controis(pos).Dispose()
             Me._num_elementos = Me._num_elementos - 1
 
             If Me._num_elementos >= 0 Then
@@ -320,6 +323,9 @@ Public Class Control_locais_ventas_portas_HS3
     Public Sub Valeirar_control()
         For i = 0 To Me._num_elementos
             Me.Pnl_controis.Controls.Remove(_controis(i))
+            RemoveHandler _controis(i).Evento_modificouse, AddressOf Handles_Cambiou_o_control_seleccionado
+            RemoveHandler _controis(i).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            _controis(i).Dispose()
         Next
         Me._num_elementos = -1
         Me._controis = Nothing
@@ -420,6 +426,7 @@ Public Class Control_locais_ventas_portas_HS3
                 Modificado = True
             End If
         End If
+        frm_locais_existenetes.Dispose()
     End Sub
     ''' <summary>
     ''' Re-checks linked rooms against the needs list. A room whose ID is gone, or every linked room
