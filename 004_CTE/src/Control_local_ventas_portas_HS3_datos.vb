@@ -181,10 +181,11 @@ Public Class Control_local_ventas_portas_HS3_datos
         ' raise no Evento_modificouse. Loading an element is therefore not reported as an edit.
         Cargando_datos = True
         Texto_01 = _elemento.sNome
-        ' Txt_03 is not loaded here. It is filled by the Txt_02 handler, through
-        ' Calcular_minimo_HS3, when this text actually changes.
+        ' Txt_03 is not loaded here. It is filled through Calcular_minimo_HS3, which runs
+        ' after the boxes are loaded.
         Texto_02 = _elemento.dSupUtil
         Texto_04 = _elemento.dSupMinimaProyecto
+        Calcular_minimo_HS3()
         Cargando_datos = False
     End Sub
     Private Sub Txt_01_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_01.TextChanged
@@ -196,9 +197,9 @@ Public Class Control_local_ventas_portas_HS3_datos
     Private Sub Txt_02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_02.TextChanged
         Dim valor As Double
         Try
-            ' Dots are turned into commas so that a dot typed as the decimal point still parses
-            ' under a culture whose decimal separator is a comma.
-            valor = Double.Parse(Txt_02.Text.Replace(".", ","))
+            ' Dots are turned into the culture's decimal separator so that a dot typed as the
+            ' decimal point still parses under a culture whose decimal separator is a comma.
+            valor = Double.Parse(Txt_02.Text.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             ' Text that does not parse, including an empty box, is replaced by the stored area, so
             ' the box cannot be left blank.
@@ -221,7 +222,7 @@ Public Class Control_local_ventas_portas_HS3_datos
     Private Sub Txt_04_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_04.TextChanged
         Dim valor As Double
         Try
-            valor = Double.Parse(Txt_04.Text.Replace(".", ","))
+            valor = Double.Parse(Txt_04.Text.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
             Txt_04.Text = Format(_elemento.dSupMinimaProyecto, "#########0.##")
             Exit Sub
