@@ -149,14 +149,14 @@ Public Class Control_lonxitude_evacuacion_datos
         If _recinto.iNumero_de_salidas > 1 Then
             Dim longitude_recorridos As Double
             Try
-                ' Dots become commas before parsing, so "12.5" is read as "12,5"; how that parses
-                ' depends on the current culture's decimal separator.
-                longitude_recorridos = Double.Parse(Txt_l_recorridos_proxecto.Text.Replace(".", ","))
+                ' Dots and commas both become the current culture's decimal separator before
+                ' parsing, so "12.5" and "12,5" are read as the same number.
+                longitude_recorridos = Double.Parse(Txt_l_recorridos_proxecto.Text.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator).Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
             Catch ex As Exception
                 ' Empty or unparsable text is replaced by the stored value, e.g. 25.456 is shown
-                ' as "25,46" or "25.46" by culture. This assignment fires TextChanged again, and
+                ' as "25,456" or "25.456" by culture. This assignment fires TextChanged again, and
                 ' that pass parses the stored value.
-                Txt_l_recorridos_proxecto.Text = Format(_recinto.dRecinto_lonxitude_max_dos_recorridos_proxecto, "#########0.##")
+                Txt_l_recorridos_proxecto.Text = _recinto.dRecinto_lonxitude_max_dos_recorridos_proxecto.ToString("R")
                 Exit Sub
             End Try
 
@@ -177,9 +177,9 @@ Public Class Control_lonxitude_evacuacion_datos
         Try
             ' Parsed the same way as Txt_l_recorridos_proxecto, and reset to the stored value on
             ' failure.
-            l0 = Double.Parse(Txt_lonx_max_proxecto.Text.Replace(".", ","))
+            l0 = Double.Parse(Txt_lonx_max_proxecto.Text.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator).Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
         Catch ex As Exception
-            Txt_lonx_max_proxecto.Text = Format(_recinto.dRecinto_lonxitude_max_proxecto, "#########0.##")
+            Txt_lonx_max_proxecto.Text = _recinto.dRecinto_lonxitude_max_proxecto.ToString("R")
             Exit Sub
         End Try
         ' The event is raised only when the value really changes, so re-entering the same number
