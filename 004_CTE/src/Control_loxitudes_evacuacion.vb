@@ -180,6 +180,7 @@ Public Class Control_loxitudes_evacuacion
         If _controles_recintos IsNot Nothing Then
             For i As Integer = 0 To _controles_recintos.Length - 1
                 Pnl_datos_recintos.Controls.Remove(_controles_recintos(i))
+                Liberar_control_recinto(_controles_recintos(i))
             Next
         End If
 
@@ -188,6 +189,13 @@ Public Class Control_loxitudes_evacuacion
         _recintos.Recintos = Nothing
         _posicion_control_seleccionado = -1
 
+    End Sub
+
+    Private Sub Liberar_control_recinto(ByVal c As Control_lonxitude_evacuacion_datos)
+        RemoveHandler c.Evento_Control_seleccionado, AddressOf Control_recinto_got_focus
+        RemoveHandler c.Evento_Cambiou_a_lonxitude, AddressOf Handler_Cambiou_a_lonxitude
+        RemoveHandler c.Evento_cambiou_a_lonxitude_dos_percorridos, AddressOf Handler_Cambiou_a_lonxitude_dos_percorridos
+        c.Dispose()
     End Sub
 
 
@@ -224,6 +232,7 @@ Public Class Control_loxitudes_evacuacion
         Dim ptn As Point = _controles_recintos(pos).Location
 
         Pnl_datos_recintos.Controls.Remove(_controles_recintos(pos))
+        Liberar_control_recinto(_controles_recintos(pos))
 
         _numero_de_recintos -= 1
 
