@@ -31,6 +31,7 @@ Partial Public Class Control_muros
 
 
             pnl_datos.Controls.Remove(_controis_nomes(_posicion_control_actual))
+            _controis_nomes(_posicion_control_actual).Dispose()
 
             ' Example: with four walls (indices 0 to 3), deleting index 1 leaves _num_elementos at
             ' 2.
@@ -193,13 +194,15 @@ Partial Public Class Control_muros
     End Sub
 
     ''' <summary>
-    ''' This runs for every name change and stores the text without the duplicate check. That check
-    ''' is done only when focus is lost.
+    ''' This runs for every name change and stores the text only when no other row has the same
+    ''' name. The message for a repeated name is shown only when focus is lost.
     ''' </summary>
     Private Sub Cambiou_o_nome_do_elemento_seleccionado2(ByVal ctrl As Control_item_muro)
         If Not _controis_nomes Is Nothing Then
             If _posicion_control_actual = ctrl.Posicion Then
-                _elementos.Muros(ctrl.Posicion).Nome_muro = ctrl.Nome_do_elemento
+                If Not Hai_mais_dun_elemento_co_mesmo_nome(ctrl, ctrl.Posicion) Then
+                    _elementos.Muros(ctrl.Posicion).Nome_muro = ctrl.Nome_do_elemento
+                End If
                 If Not _cargando_datos Then
                     Me.Modificado = True
                     RaiseEvent Evento_cambiou_os_datos_do_elemento_seleccionado(Me)
@@ -263,7 +266,7 @@ Partial Public Class Control_muros
         If e.eCoeficiente_permeabilidade > -1 Then
             Ccf_coef_permeabilidade.SelectedIndex = e.eCoeficiente_permeabilidade
         Else
-            If Ccf_presencia_auga.SelectedIndex = 0 Then
+            If Ccf_coef_permeabilidade.SelectedIndex = 0 Then
                 e.eCoeficiente_permeabilidade = CType(0, Tipo_de_dato_Coeficiente_de_permeabilidade)
                 e.sCoeficiente_permeabilidade = Ccf_coef_permeabilidade.SelectedItem
             Else
@@ -276,7 +279,7 @@ Partial Public Class Control_muros
         If e.eGrado_impermeabilidade_muro > -1 Then
             Ccf_grado_impermeabilidade.SelectedIndex = e.eGrado_impermeabilidade_muro
         Else
-            If Ccf_presencia_auga.SelectedIndex = 0 Then
+            If Ccf_grado_impermeabilidade.SelectedIndex = 0 Then
                 e.eGrado_impermeabilidade_muro = CType(0, Tipo_de_dato_Grado_impermeabilidade)
                 e.sGrado_impermeabilidade_muro = Ccf_grado_impermeabilidade.SelectedItem
             Else
@@ -482,6 +485,7 @@ Partial Public Class Control_muros
         ' _controis_nomes is not read.
         For index As Integer = 0 To _num_elementos
             pnl_datos.Controls.Remove(_controis_nomes(index))
+            _controis_nomes(index).Dispose()
         Next
 
         TransPanel_01.ocultar_des()
