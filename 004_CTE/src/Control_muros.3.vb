@@ -759,6 +759,7 @@ Partial Public Class Control_muros
         ' loaded as rich text, not plain text.
         rtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(Me.C_RTF_MUROS_PRESENCIA_AUGA & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)), RichTextBoxStreamType.RichText)
         rtf.ShowDialog()
+        rtf.Dispose()
 
     End Sub
 
