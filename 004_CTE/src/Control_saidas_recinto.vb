@@ -293,6 +293,14 @@ Public Class Control_saidas_recinto
             Else
                 Valeirar_control_recintos()
             End If
+            If pos_recinto = _posicion_recinto_seleccionado Or _numero_de_recintos = -1 Then
+                Valeirar_control_saidas()
+                TransPanel.ocultar_des()
+                TransPanel.Visible = False
+                _posicion_recinto_seleccionado = -1
+            ElseIf pos_recinto < _posicion_recinto_seleccionado Then
+                _posicion_recinto_seleccionado -= 1
+            End If
             ' Focus goes to the room now in the removed slot, or to the last room if the removed
             ' one was at the end.
             If pos_recinto < _numero_de_recintos Then
@@ -892,6 +900,7 @@ Public Class Control_saidas_recinto
             For i = 0 To Me._controles_saidas.Length - 1
                 'eliminar o control ao que se lle pide
                 If Me.Pnl_datos_saidas.Contains(Me._controles_saidas(i)) Then Pnl_datos_saidas.Controls.Remove(Me._controles_saidas(i))
+                Me._controles_saidas(i).Dispose()
             Next
         End If
         ' -1 means no rows and no selected exit; the total is shown as "0".
