@@ -21,7 +21,12 @@ Partial Public Class Control_solos
             ' The removed control's position is saved first so the next control can take its
             ' place.
             Dim pos_ant_ctrl As Point = _controis_nomes(_posicion_control_actual).Location
-            Me.pnl_datos.Controls.Remove(_controis_nomes(_posicion_control_actual))
+            Dim ctrl_eliminado As Control_item_solo = _controis_nomes(_posicion_control_actual)
+            Me.pnl_datos.Controls.Remove(ctrl_eliminado)
+            RemoveHandler ctrl_eliminado.Perdeu_o_foco_o_nome_da_porta_de_evacuacion, AddressOf Cambiou_o_nome_do_elemento_seleccionado
+            RemoveHandler ctrl_eliminado.Evento_cambiou_o_nome_da_porta_de_evacuacion, AddressOf Cambiou_o_nome_do_elemento_seleccionado2
+            RemoveHandler ctrl_eliminado.Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+            ctrl_eliminado.Dispose()
             _num_elementos -= 1
             If _num_elementos = -1 Then
                 _vacio = True
@@ -143,13 +148,13 @@ Partial Public Class Control_solos
         End If
     End Sub
     ''' <summary>
-    ''' Stores every name change without the duplicate check, which is done only in
-    ''' Cambiou_o_nome_do_elemento_seleccionado.
+    ''' Stores every name change that no other entry uses; the message for a repeated name is
+    ''' shown only in Cambiou_o_nome_do_elemento_seleccionado.
     ''' </summary>
     Private Sub Cambiou_o_nome_do_elemento_seleccionado2(ByVal ctrl As Control_item_solo)
         If _controis_nomes IsNot Nothing Then
             If _posicion_control_actual = ctrl.Posicion Then
-                _elementos.Solos(ctrl.Posicion).Nome_solo = ctrl.Nome_do_elemento
+                If Not Hai_mais_dun_elemento_co_mesmo_nome(ctrl, ctrl.Posicion) Then _elementos.Solos(ctrl.Posicion).Nome_solo = ctrl.Nome_do_elemento
                 If _cargando_datos = False Then
                     Modificado = True
                     RaiseEvent Evento_cambiou_os_datos_do_elemento_seleccionado(Me)
@@ -209,7 +214,7 @@ Partial Public Class Control_solos
         If e.eCoeficiente_permeabilidade > -1 Then
             Ccf_coef_permeabilidade.SelectedIndex = e.eCoeficiente_permeabilidade
         Else
-            If Ccf_presencia_auga.SelectedIndex = 0 Then
+            If Ccf_coef_permeabilidade.SelectedIndex = 0 Then
                 e.eCoeficiente_permeabilidade = 0
                 e.sCoeficiente_permeabilidade = Ccf_coef_permeabilidade.SelectedItem
             Else
@@ -220,7 +225,7 @@ Partial Public Class Control_solos
         If e.eGrado_impermeabilidade_muro > -1 Then
             Ccf_grado_impermeabilidade.SelectedIndex = e.eGrado_impermeabilidade_muro
         Else
-            If Ccf_presencia_auga.SelectedIndex = 0 Then
+            If Ccf_grado_impermeabilidade.SelectedIndex = 0 Then
                 e.eGrado_impermeabilidade_muro = 0
                 e.sGrado_impermeabilidade_muro = Ccf_grado_impermeabilidade.SelectedItem
             Else
