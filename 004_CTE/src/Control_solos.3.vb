@@ -494,6 +494,7 @@ Partial Public Class Control_solos
                                                 Me.Txt_condicions_solo_CTE.Text = "C3+I2+D1+D2+S1+S2+S3"
                                             End If
                                         Case Tipos_de_datos.Enumerados.Tipo_de_dato_Intervencion_no_terreo.ION_III
+                                            bAdv_muro_C3 = True
                                             bAdv_muro_I2 = True
                                             bAdv_muro_D1 = True
                                             bAdv_muro_D2 = True
@@ -503,9 +504,9 @@ Partial Public Class Control_solos
                                             If e.bE_in_situ Then
                                                 bAdv_muro_C1 = True
                                                 bAdv_muro_C2 = True
-                                                Me.Txt_condicions_solo_CTE.Text = "C1+C2+I2+D1+D2+S1+S2+S3"
+                                                Me.Txt_condicions_solo_CTE.Text = "C1+C2+C3+I2+D1+D2+S1+S2+S3"
                                             Else
-                                                Me.Txt_condicions_solo_CTE.Text = "I2+D1+D2+ S1+S2+S3"
+                                                Me.Txt_condicions_solo_CTE.Text = "C3+I2+D1+D2+ S1+S2+S3"
                                             End If
                                     End Select
                             End Select
