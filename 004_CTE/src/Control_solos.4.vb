@@ -18,6 +18,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_PRESENCIA_AUGA & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
 
@@ -500,6 +501,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_2_2_1 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
     ''' <summary>
@@ -513,6 +515,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_2_2_2 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
     Private Sub Lkl_2_2_1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_2_1.LinkClicked
@@ -524,6 +527,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_2_2_1 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
     Private Sub Lkl_2_2_2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_2_2_2.LinkClicked
         Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -532,6 +536,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_2_2_2 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
     ''' <summary>
     ''' Each solution-family link (C, D, I, P, S, V) opens the matching embedded help text in the
@@ -544,6 +549,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_C & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
     Private Sub Lkl_D_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_D.LinkClicked
         Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -552,6 +558,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_D & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
     Private Sub Lkl_I_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_I.LinkClicked
@@ -561,6 +568,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_I & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
     Private Sub Lkl_P_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P.LinkClicked
@@ -570,6 +578,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_P & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
     Private Sub Lkl_S_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_S.LinkClicked
         Dim formulario As New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -578,6 +587,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_S & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
     Private Sub Lkl_V_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_V.LinkClicked
@@ -587,6 +597,7 @@ Partial Public Class Control_solos
         formulario.pe_de_paxina = ""
         formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(C_RTF_SOLOS_V & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me._idioma)), RichTextBoxStreamType.RichText)
         formulario.ShowDialog()
+        formulario.Dispose()
     End Sub
 
 
