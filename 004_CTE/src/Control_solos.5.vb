@@ -17,6 +17,7 @@ Partial Public Class Control_solos
         Dim archivo As String = C_RTF_SOLOS_GRAO_IMPERMEABILIDADE & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)
         o_formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(archivo), RichTextBoxStreamType.RichText)
         o_formulario.ShowDialog()
+        o_formulario.Dispose()
     End Sub
     Private Sub Lkl_tipo_muro_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_tipo_muro.LinkClicked
         Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -26,6 +27,7 @@ Partial Public Class Control_solos
         Dim archivo As String = C_RTF_SOLOS_TIPO_MURO & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)
         o_formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(archivo), RichTextBoxStreamType.RichText)
         o_formulario.ShowDialog()
+        o_formulario.Dispose()
     End Sub
     Private Sub Lkl_tipo_solo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_tipo_solo.LinkClicked
         Dim o_formulario As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
@@ -35,6 +37,7 @@ Partial Public Class Control_solos
         Dim archivo As String = C_RTF_SOLOS_TIPO_SOLO & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(_idioma)
         o_formulario.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(archivo), RichTextBoxStreamType.RichText)
         o_formulario.ShowDialog()
+        o_formulario.Dispose()
     End Sub
     Private Sub control_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_grao_impermeabilidade_CTE.MouseHover, Txt_condicions_solo_CTE.MouseHover
         ' Matches the exact runtime type by full name, so only plain TextBox instances get a
