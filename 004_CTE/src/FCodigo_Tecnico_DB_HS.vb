@@ -11,6 +11,7 @@ Public Class FCodigo_Tecnico_DB_HS
     Private Const RTF_P01_01 As String = "DB_HS_RTF_S5_info_01"
 
     Private modificado As Boolean = False
+    Private eventos_asignados As Boolean = False
     Private _tipo_de_obra As Tipo_de_obras = Tipo_de_obras.Nova_construcion
 
     Public _ruta_proxecto As String
@@ -167,6 +168,8 @@ Public Class FCodigo_Tecnico_DB_HS
             FormInformacion_P03_RES.TituloFormulario = ""
             FormInformacion_P03_RES.TituloImaxe = sTexto_imaxe
             FormInformacion_P03_RES.ShowDialog()
+            FormInformacion_P03_RES.Dispose()
+            btmRecurso.Dispose()
         Else
             Dim F_info As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             F_info.Cargar_rtf(Get_Stream_Recurso_Incrustado(sArquivo & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))), RichTextBoxStreamType.RichText)
@@ -208,7 +211,7 @@ Public Class FCodigo_Tecnico_DB_HS
                 AddHandler txt.TextChanged, AddressOf evento_modificado
             ElseIf control_string = "system.windows.forms.panel" OrElse _
                                 control_string = "system.windows.forms.groupbox" OrElse _
-                                control_string = "controles.panelredondeado " OrElse _
+                                control_string = "controles.panelredondeado" OrElse _
                                 control_string = "documentos_tortafen.checks" OrElse _
                                 control_string = "controles.groupb" OrElse _
                                 control_string = "controles.transpanel" Then
@@ -355,7 +358,10 @@ Public Class FCodigo_Tecnico_DB_HS
         Fichero = func.get_fichero_rtf(Id_Form, Me.idiomaToInt, _conexionCat, "documentos")
         Directorio = func.get_directorio_rtf(Id_Form, Me.idiomaToInt, _conexionCat, "documentos")
 
-        asigna_eventos(Me.Controls)
+        If Not eventos_asignados Then
+            asigna_eventos(Me.Controls)
+            eventos_asignados = True
+        End If
         funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
     End Sub
 
@@ -383,6 +389,7 @@ Public Class FCodigo_Tecnico_DB_HS
             xerar_rtf()
             grabar_estado_finalizar()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
         If Not F Is Nothing Then F.Close()
@@ -402,6 +409,7 @@ Public Class FCodigo_Tecnico_DB_HS
             funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_HS", False, MsgBoxStyle.Information, "")) _
             & "</titulo_rtf>"
 
+        Try
         If Quavirix_P01_Si.Checked = True Then
             If Quavirix_01_asistencia.Checked = True Then
                 Fichero = "plantilla_DB_SI"
@@ -460,6 +468,7 @@ Public Class FCodigo_Tecnico_DB_HS
             Try
                 System.IO.File.Delete(fich_resultado)
             Catch ex As Exception
+                Throw
 
             End Try
         End If
@@ -467,12 +476,15 @@ Public Class FCodigo_Tecnico_DB_HS
         Try
             System.IO.File.Move(fich_resultado_acentos, fich_resultado)
         Catch ex As Exception
+            Throw
 
         End Try
 
-        ' Later steps build paths from Fichero, so it must be back to the form's own name before
-        ' the sections are merged and the marks are removed.
-        Fichero = fich_resultado_original
+        Finally
+            ' Later steps build paths from Fichero, so it must be back to the form's own name before
+            ' the sections are merged and the marks are removed.
+            Fichero = fich_resultado_original
+        End Try
 
         ' Section reports are merged only for guided answers. Free text and "No" produce a single
         ' file.
@@ -530,6 +542,7 @@ Public Class FCodigo_Tecnico_DB_HS
             xerar_rtf()
             grabar_estado()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
         If Not F Is Nothing Then F.Close()
