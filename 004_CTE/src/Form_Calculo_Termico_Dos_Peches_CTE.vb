@@ -457,7 +457,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
                     Me.peche_modificado = True
                     Me._peche.materiais(pos_material - 1).vacio = False
                     Me.valor_anterior_conductividad_material = Double.Parse(valor)
-                    ' Every other layer with the same name takes this conductivity, so equal
+                    ' Every other layer with the same non-empty name takes this conductivity, so equal
                     ' materials stay consistent. Those copies are marked as not modified.
                     actualizar_materiales(Me._peche.materiais, pos_material - 1)
                     calcula_kc()
@@ -751,7 +751,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     Private Sub actualizar_materiales(ByRef mat() As Estructuras.material, ByVal indice As Integer)
         Dim n As Integer
         For n = 0 To _peche.num_materiais - 1
-            If (mat(n).nome = mat(indice).nome And indice <> n) Then
+            If (mat(indice).nome <> "" And mat(n).nome = mat(indice).nome And indice <> n) Then
                 mat(n).conductividade = mat(indice).conductividade
                 mat(n).modificado = False
             End If
@@ -762,6 +762,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     ''' layer as modified.
     ''' </summary>
     Private Sub txt_nom_mat_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nom_mat.LostFocus
+        If Me._peche.materiais(Me.pnl_Grafico_Dos_Peches.materialSeleccionado - 1).nome <> txt_nom_mat.Text Then Me.peche_modificado = True
         Me._peche.materiais(Me.pnl_Grafico_Dos_Peches.materialSeleccionado - 1).nome = txt_nom_mat.Text
         Me.pnl_Grafico_Dos_Peches.peche_a_dibuxar = Me._peche
 
@@ -800,7 +801,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
         Dim Lista() As String
         Dim i As Integer
         Dim e As Exception
-        If IO.File.Exists(IO.Directory.GetCurrentDirectory & IO.Path.DirectorySeparatorChar & "peches" & IO.Path.DirectorySeparatorChar & "temp") Then
+        If IO.Directory.Exists(IO.Directory.GetCurrentDirectory & IO.Path.DirectorySeparatorChar & "peches" & IO.Path.DirectorySeparatorChar & "temp") Then
             Lista = IO.Directory.GetFiles(IO.Directory.GetCurrentDirectory & IO.Path.DirectorySeparatorChar & "peches" & IO.Path.DirectorySeparatorChar & "temp")
             If Not Lista Is Nothing Then
                 For i = 0 To Lista.Length - 1
@@ -900,6 +901,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
                 Me.pnl_Grafico_Dos_Peches.pintar_borde()
             End With
         End If
+        f.Dispose()
     End Sub
 
 
