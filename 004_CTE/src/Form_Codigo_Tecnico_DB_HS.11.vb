@@ -337,6 +337,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_50)
+        Me.Panel_DB_HS_50.ResumeLayout(False)
+        Me.Groupb_P50_01.ResumeLayout(False)
+        Me.Groupb_P50_01_01.ResumeLayout(False)
+        Me.TPanel_P50_01.ResumeLayout(False)
+        Me.Groupb_P50_01_02.ResumeLayout(False)
+        Me.TPanel_P50_02.ResumeLayout(False)
+        Me.TPanel_P50_03.ResumeLayout(False)
+        Me.TPanel_P50_04.ResumeLayout(False)
+        Me.ResumeLayout(False)
     End Sub
 
     Private Sub Inicio()
