@@ -333,6 +333,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     Else
 
+                        TPanel_P47_01_01.ocultar_des()
+                        TPanel_P47_01_01.Visible = False
+                        TPanel_P47_01_02.ocultar_des()
+                        TPanel_P47_01_02.Visible = False
+                        TPanel_P47_01_03.ocultar_des()
+                        TPanel_P47_01_03.Visible = False
+                        TPanel_P47_01_04.ocultar_des()
+                        TPanel_P47_01_04.Visible = False
+
                         Quitar_Panel(Panel_DB_HS_48)
 
                     End If
@@ -584,6 +593,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     End If
 
                 Else
+
+                    TPanel_P19_01_01.ocultar_des()
+                    TPanel_P19_01_01.Visible = False
+
+                    TPanel_P19_01_02.ocultar_des()
+                    TPanel_P19_01_02.Visible = False
 
                     Quitar_Panel(Panel_DB_HS_20)
                     Quitar_Panel(Panel_DB_HS_21)
