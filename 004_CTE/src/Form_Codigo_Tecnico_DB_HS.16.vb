@@ -24,6 +24,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim sSql As String
         Dim Ds As DataSet
         Dim sError As String
+        Dim sErrores As String = ""
         sSql = "SELECT * FROM DB_HS_Muros"
         sError = ""
         acceso.conexion = Me._conexionP
@@ -150,15 +151,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                             Replace(m.sTipo_de_muro, "'", "''") & "', '" & _
                             Replace(m.sTipo_impermeabilizacion_muro, "'", "''") & "', '" & _
                             Replace(m.sVentilacion_camara_do_muro_V1, "'", "''") & "')"
-                    ' A failing insert only loses that one wall. Exceptions are swallowed and
-                    ' returned errors are not checked, so the loop goes on with the next wall
-                    ' and the caller is never told.
+                    ' A failing insert only loses that one wall. The loop goes on with the next
+                    ' wall, and the collected errors are shown to the user once all walls are tried.
                     Try
                         sError = acceso.ejecuta_actualizacion(sSql)
                     Catch ex As Exception
+                        sError = ex.Message
                     End Try
+                    If sError <> "" Then sErrores = sErrores & m.Nome_muro & ": " & sError & vbCrLf
                 End If
             Next
+            If sErrores <> "" Then MsgBox(sErrores, MsgBoxStyle.Critical)
         End If
     End Sub
     ''' <summary>
