@@ -49,6 +49,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Nothing is inserted when fs.Fachadas is Nothing or the delete reported a status. In the
         ' first case the table is left empty.
         If Not fs.Fachadas Is Nothing And estado = "" Then
+            Dim Erros_insercion As String = ""
             For Each f As Tipos_de_datos.Estructuras.Item_fachada In fs.Fachadas
                 ' Facades with an empty name are skipped, since the name is the key.
                 If f.Nome_fachada <> "" Then
@@ -82,11 +83,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     ' from being written.
                     Try
                         estado = objDatos.ejecuta_actualizacion(Sql_insercion)
+                        If estado <> "" Then Erros_insercion &= f.Nome_fachada & ": " & estado & vbCrLf
                     Catch ex As Exception
-
+                        Erros_insercion &= f.Nome_fachada & ": " & ex.Message & vbCrLf
                     End Try
                 End If
             Next
+            If Erros_insercion <> "" Then MsgBox(Erros_insercion, MsgBoxStyle.Critical)
         End If
     End Sub
     ''' <summary>
