@@ -140,6 +140,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Panel_DB_HS_04_inicial)
+        Groupb_P04_inicial_02.ResumeLayout(False)
+        Groupb_P04_inicial_01.ResumeLayout(False)
+        Panel_DB_HS_04_inicial.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
     End Sub
 
