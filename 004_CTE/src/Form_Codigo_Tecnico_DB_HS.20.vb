@@ -145,6 +145,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' floor panel chain.
         Me.Controls.Add(Me.Panel_DB_HS_05_inicial)
 
+        Me.Groupb_P05_inicial_02.ResumeLayout(False)
+        Me.Groupb_P05_inicial_01.ResumeLayout(False)
+        Me.Panel_DB_HS_05_inicial.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
 #End Region
 
     End Sub
@@ -438,6 +443,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Quavirix_P06_inicial_01_Si.Text = "Si"
 
         Me.Controls.Add(Me.Panel_DB_HS_06_inicial)
+
+        Me.Groupb_P06_inicial_02.ResumeLayout(False)
+        Me.Groupb_P06_inicial_01.ResumeLayout(False)
+        Me.Panel_DB_HS_06_inicial.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
 #End Region
 
