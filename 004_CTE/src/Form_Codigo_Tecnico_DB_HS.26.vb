@@ -209,6 +209,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_51)
+        Me.Groupb_P51_01_02.ResumeLayout(False)
+        Me.TPanel_P51_01.ResumeLayout(False)
+        Me.TPanel_P51_02.ResumeLayout(False)
+        Me.Groupb_P51_01.ResumeLayout(False)
+        Me.Panel_DB_HS_51.ResumeLayout(False)
+        Me.ResumeLayout(False)
        
     End Sub
 #End Region
