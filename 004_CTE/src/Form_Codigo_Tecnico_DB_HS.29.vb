@@ -407,7 +407,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P54_25.Name = "Label_P54_25"
         Me.Label_P54_25.Size = New System.Drawing.Size(300, 16)
         Me.Label_P54_25.TabIndex = 111
-        Me.Label_P54_25.Text = "Resistencia a la carga dinámica (mm);Resistencia a la penetración de raices;"
+        Me.Label_P54_25.Text = "Resistencia a la carga dinámica (mm);"
         '
         'Label_P54_24
         '
@@ -784,6 +784,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_54)
+        Me.Groupb_P54_01_02.ResumeLayout(False)
+        Me.Groupb_P54_01_04.ResumeLayout(False)
+        Me.Groupb_P54_01_01.ResumeLayout(False)
+        Me.Groupb_P54_01_03.ResumeLayout(False)
+        Me.Groupb_P54_02.ResumeLayout(False)
+        Me.Groupb_P54_01.ResumeLayout(False)
+        Me.Panel_DB_HS_54.ResumeLayout(False)
 
     End Sub
 #End Region
