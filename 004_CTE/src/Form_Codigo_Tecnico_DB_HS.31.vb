@@ -351,6 +351,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_57)
+        Panel_DB_HS_57.ResumeLayout(False)
+        Groupb_P57_01.ResumeLayout(False)
+        Groupb_P57_02.ResumeLayout(False)
+        TPanel_P57_01_01.ResumeLayout(False)
+        Groupb_P57_01_03.ResumeLayout(False)
+        Groupb_P57_01_01.ResumeLayout(False)
+        TPanel_P57_01.ResumeLayout(False)
+        Groupb_P57_01_02.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
     End Sub
 
