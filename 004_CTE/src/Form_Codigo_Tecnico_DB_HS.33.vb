@@ -553,7 +553,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label_P64_03.Name = "Label_P64_03"
         Label_P64_03.Size = New System.Drawing.Size(342, 16)
         Label_P64_03.TabIndex = 73
-        Label_P64_03.Text = "¿Existen Masillas a base de poliuretano? "
+        Label_P64_03.Text = "¿Existen Masillas a base de siliconas? "
         '
         'TPanel_P64_01
         '
@@ -631,6 +631,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Panel_DB_HS_64)
+        Groupb_P64_01_01.ResumeLayout(False)
+        TPanel_P64_01.ResumeLayout(False)
+        Groupb_P64_01_03.ResumeLayout(False)
+        TPanel_P64_01_01_01.ResumeLayout(False)
+        Groupb_P64_01_02.ResumeLayout(False)
+        TPanel_P64_01_01.ResumeLayout(False)
+        Groupb_P64_01_07.ResumeLayout(False)
+        TPanel_P64_01_02_01.ResumeLayout(False)
+        Groupb_P64_01_06.ResumeLayout(False)
+        TPanel_P64_01_02.ResumeLayout(False)
+        Groupb_P64_03.ResumeLayout(False)
+        Groupb_P64_02.ResumeLayout(False)
+        Groupb_P64_01.ResumeLayout(False)
+        Panel_DB_HS_64.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
 End Sub
 
