@@ -370,6 +370,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_66)
+        Me.Panel_DB_HS_66.ResumeLayout(False)
+        Me.Groupb_P66_01.ResumeLayout(False)
+        Me.Groupb_P66_02.ResumeLayout(False)
+        Me.Groupb_P66_03.ResumeLayout(False)
+        Me.TPanel_P66_01_01.ResumeLayout(False)
+        Me.Groupb_P66_01_02.ResumeLayout(False)
+        Me.TPanel_P66_01.ResumeLayout(False)
+        Me.Groupb_P66_01_01.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
     End Sub
 #End Region
