@@ -414,6 +414,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_69)
+        Me.Panel_DB_HS_69.ResumeLayout(False)
+        Me.Groupb_P69_01.ResumeLayout(False)
+        Me.Groupb_P69_02.ResumeLayout(False)
+        Me.Groupb_P69_03.ResumeLayout(False)
+        Me.TPanel_P69_01.ResumeLayout(False)
+        Me.Groupb_P69_01_01.ResumeLayout(False)
+        Me.TPanel_P69_01_01.ResumeLayout(False)
+        Me.Groupb_P69_01_02.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
     End Sub
 #End Region
