@@ -505,7 +505,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         'TPanel_P72_02
         '
-        Me.TPanel_P72_02.Alto_fijo = 77
+        Me.TPanel_P72_02.Alto_fijo = 137
         Me.TPanel_P72_02.Ancho_fijo = 379
         Me.TPanel_P72_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.TPanel_P72_02.Controls.Add(Me.Groupb_P72_05_01)
@@ -782,6 +782,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         'Form_Codigo_Tecnico_DB_HS
         '
         Me.Controls.Add(Me.Panel_DB_HS_72)
+        Me.Panel_DB_HS_72.ResumeLayout(False)
+        Me.Groupb_P72_01.ResumeLayout(False)
+        Me.Groupb_P72_02.ResumeLayout(False)
+        Me.Groupb_P72_04.ResumeLayout(False)
+        Me.TPanel_P72_03_01.ResumeLayout(False)
+        Me.Groupb_P72_04_02.ResumeLayout(False)
+        Me.TPanel_P72_03.ResumeLayout(False)
+        Me.Groupb_P72_04_01.ResumeLayout(False)
+        Me.Groupb_P72_05.ResumeLayout(False)
+        Me.TPanel_P72_02_01.ResumeLayout(False)
+        Me.Groupb_P72_05_02.ResumeLayout(False)
+        Me.TPanel_P72_02.ResumeLayout(False)
+        Me.Groupb_P72_05_01.ResumeLayout(False)
+        Me.Groupb_P72_03.ResumeLayout(False)
+        Me.TPanel_P72_01_01.ResumeLayout(False)
+        Me.Groupb_P72_01_02.ResumeLayout(False)
+        Me.TPanel_P72_01.ResumeLayout(False)
+        Me.Groupb_P72_01_01.ResumeLayout(False)
+        Me.ResumeLayout(False)
 
     End Sub
 
