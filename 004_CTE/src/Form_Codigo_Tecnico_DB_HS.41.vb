@@ -157,7 +157,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Try
             System.IO.File.Move(nome_final_gen, nome_orixinal_gen) 'movemos ficheiro final a ficheiro orixinal
         Catch ex As Exception
-
+            error_txt = ex.Message
+            acceso.cerrar_conexion()
+            Exit Sub
         End Try
 
         ' From here on, the variable holds the form's final file name, not the template name.
