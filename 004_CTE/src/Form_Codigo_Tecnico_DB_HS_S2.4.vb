@@ -299,7 +299,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Quavirix_P11_06_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P11_06_No.Location = New System.Drawing.Point(16, 106)
         Me.Quavirix_P11_06_No.Name = "Quavirix_P11_06_No"
-        Me.Quavirix_P11_06_No.sAdvertencia = "Control_advertencia_P10_01"
+        Me.Quavirix_P11_06_No.sAdvertencia = "Control_advertencia_P11_06"
         Me.Quavirix_P11_06_No.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P11_06_No.TabIndex = 1
         Me.Quavirix_P11_06_No.Tag = "2"
