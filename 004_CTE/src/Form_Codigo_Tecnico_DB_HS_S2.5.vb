@@ -122,18 +122,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         If e_Imaxe Then
             Formulario_para_imaxe = New controles.Form_mostrar_imaxe
             Dim bmp As Bitmap
-            bmp = New Bitmap(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo))
+            Dim st_imaxe As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo)
+            bmp = New Bitmap(st_imaxe)
             Formulario_para_imaxe.Imaxe = CType(bmp, System.Drawing.Image)
             Formulario_para_imaxe.TituloFormulario = ""
             Formulario_para_imaxe.TituloImaxe = sTexto_imaxe
             Formulario_para_imaxe.ShowDialog()
+            Formulario_para_imaxe.Dispose()
+            bmp.Dispose()
+            st_imaxe.Dispose()
 
 
         Else
             F1 = New Form_Informacion_Rtf(Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             ' The language-specific RTF extension is appended to the resource name. Image
             ' resources are opened by their name as given.
-            F1.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(idiomaToInt())), RichTextBoxStreamType.RichText)
+            Dim st_rtf As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(idiomaToInt()))
+            F1.Cargar_rtf(st_rtf, RichTextBoxStreamType.RichText)
             F1.StartPosition = FormStartPosition.CenterScreen
             ' An empty id leaves both titles blank.
             If Not id_titulo = "" Then sTitulo = cargar_mensaxe(id_titulo, idiomaToInt)
@@ -141,6 +146,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             F1.Titulo = sTitulo
             F1.titulo_formulario = sTitulo
             F1.ShowDialog()
+            F1.Dispose()
+            st_rtf.Dispose()
         End If
     End Sub
 
@@ -349,6 +356,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Try
             xerar_rtf()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' The status form is closed whether or not generation threw.
         If Not F Is Nothing Then
@@ -372,6 +380,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             xerar_rtf()
             grabar_estado_finalizar()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         If Not F Is Nothing Then
             F.Close()
@@ -460,11 +469,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
 
         ' The old base-named output is deleted first because File.Move throws when the destination
-        ' exists. Failures in either step are ignored.
+        ' exists. A failed delete is raised to the caller; a failed move is ignored.
         If System.IO.File.Exists(str_ondecorreasbase) Then
             Try
                 System.IO.File.Delete(str_ondecorreasbase)
             Catch ex As Exception
+                Throw
             End Try
         End If
         Try
