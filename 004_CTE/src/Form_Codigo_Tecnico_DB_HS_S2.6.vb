@@ -259,8 +259,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
                         Try
                             err = acceso.ejecuta_actualizacion(sql)
                         Catch ex As Exception
-
+                            err = ex.Message
                         End Try
+                        If err <> "" Then
+                            MsgBox(err, MsgBoxStyle.Critical)
+                        End If
                     Next
                 End If
             Next
