@@ -109,7 +109,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
         ' The XML file and its xml-stylesheet reference share the template name, so the file name
         ' and the .xslt name must stay in step.
+        Try
         fich_xml = New IO.StreamWriter(_ruta_proxecto & Directorio & System.IO.Path.DirectorySeparatorChar & plantilla & ".xml", False, System.Text.Encoding.UTF8)
+        Try
         fich_xml.WriteLine("<?xml version=""1.0"" encoding=""UTF-8"" ?>")
         fich_xml.WriteLine("      <?xml-stylesheet href=""" & plantilla & ".xslt"" type=""text/xsl""?>")
         fich_xml.WriteLine(" <informe> ")
@@ -118,7 +120,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         texto_rtf = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_rtf)
         fich_xml.WriteLine(texto_rtf)
         fich_xml.WriteLine(" </informe> ")
-        fich_xml.Close()
+        Finally
+            fich_xml.Close()
+        End Try
 
         xml.gen_rtf(plantilla, Directorio, True, True, True, True, True, True, "", True)
 
@@ -144,20 +148,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         End If
 
         ' The old output is deleted first because File.Move fails when the destination exists.
-        ' Both errors are swallowed. If the delete fails, the move also fails and the previous
-        ' document stays in place.
+        ' Both errors are shown to the user and stop the generation, so the previous document is
+        ' not processed as if it were new.
         If IO.File.Exists(nome_fich_rtf_modelo) Then
             Try
                 System.IO.File.Delete(nome_fich_rtf_modelo)
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
             End Try
         End If
 
         Try
             System.IO.File.Move(nome_fich_rtf_xerado, nome_fich_rtf_modelo)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
         End Try
 
         ' From here on plantilla is the final file name, so the mark removal below works on the
@@ -174,7 +180,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         funciones.funciones.Quitar_marcas_en_RTF(_ruta_proxecto & Directorio & System.IO.Path.DirectorySeparatorChar & plantilla & "_gen.rtf")
 
 
-        TC_c1.cerrar_conexion()
+        Finally
+            TC_c1.cerrar_conexion()
+        End Try
 
     End Sub
 #End Region
