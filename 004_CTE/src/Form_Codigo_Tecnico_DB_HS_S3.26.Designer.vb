@@ -112,7 +112,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Quavirix_P21_01_Si.Location = New System.Drawing.Point(16, 46)
         Me.Quavirix_P21_01_Si.Name = "Quavirix_P21_01_Si"
         Me.Quavirix_P21_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si.sPanel = "TPanel_P14_01"
+        Me.Quavirix_P21_01_Si.sPanel = "TPanel_P21_01"
         Me.Quavirix_P21_01_Si.TabIndex = 0
         Me.Quavirix_P21_01_Si.Tag = "1"
         Me.Quavirix_P21_01_Si.Text = "Si"
@@ -127,7 +127,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Quavirix_P21_01_No.Location = New System.Drawing.Point(16, 62)
         Me.Quavirix_P21_01_No.Name = "Quavirix_P21_01_No"
         Me.Quavirix_P21_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_No.sPanel = "TPanel_P14_02"
+        Me.Quavirix_P21_01_No.sPanel = Nothing
         Me.Quavirix_P21_01_No.TabIndex = 1
         Me.Quavirix_P21_01_No.TabStop = True
         Me.Quavirix_P21_01_No.Tag = "2"
