@@ -205,7 +205,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Quavirix_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P23_02_No.Location = New System.Drawing.Point(16, 76)
         Me.Quavirix_P23_02_No.Name = "Quavirix_P23_02_No"
-        Me.Quavirix_P23_02_No.sAdvertencia = "Control_advertencia_P19_02"
+        Me.Quavirix_P23_02_No.sAdvertencia = "Control_advertencia_P23_03"
         Me.Quavirix_P23_02_No.Size = New System.Drawing.Size(312, 19)
         Me.Quavirix_P23_02_No.TabIndex = 1
         Me.Quavirix_P23_02_No.Tag = "2"
