@@ -316,7 +316,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Quavirix_P49_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P49_01_No.Location = New System.Drawing.Point(16, 48)
         Me.Quavirix_P49_01_No.Name = "Quavirix_P49_01_No"
-        Me.Quavirix_P49_01_No.sAdvertencia = "Control_advertencia_P48_01"
+        Me.Quavirix_P49_01_No.sAdvertencia = Nothing
         Me.Quavirix_P49_01_No.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P49_01_No.TabIndex = 75
         Me.Quavirix_P49_01_No.Tag = "2"
