@@ -91,13 +91,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub Sub_Grabando_datos()
 
         ' grabar_datos runs first. If it throws, neither the RTF nor the state is written. Errors
-        ' are swallowed so that the status form is always closed.
+        ' are shown to the user, and the status form is always closed.
         Try
             Me.grabar_datos()
             xerar_rtf()
             grabar_estado()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         If Not F Is Nothing Then
