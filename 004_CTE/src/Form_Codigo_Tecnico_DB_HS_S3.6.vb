@@ -279,7 +279,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             bln_db_hs_03_01_01 = True
 
             resultado = resultado & "<db_hs_s3_3_1_1_26>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_26", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_26>"
-            If Quavirix_P08_02_Si.Checked Then resultado = resultado & "<db_hs_s3_3_1_1_27>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_27", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_27>"
+            If Quavirix_P08_02_Si_01_Si.Checked Then resultado = resultado & "<db_hs_s3_3_1_1_27>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_27", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_27>"
         End If
 
         ' 3.3.1.2.- Provisión de auga acumulada
