@@ -218,7 +218,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_informacion_P24_02.Cargar_RTF(seleccionRtfStream, RichTextBoxStreamType.RichText, Font_RTF, texto_seleccionado, color_RTF, Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     ''' <summary>
-    ''' Minimum networks from _n_plazas: 1 up to 15, 2 up to 80, above that 1 + plazas/40, rounded.
+    ''' Minimum networks from _n_plazas: 1 up to 15, 2 up to 80, above that 1 + plazas/40, truncated.
     ''' The result is written to Txt_P24_n_redes_DB_HS3 and compared with the project count.
     ''' </summary>
     Private Sub Calcular_numero_de_redes_DB_HS3()
@@ -233,10 +233,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ElseIf _n_plazas <= 80 Then
             _n_redes_DB_HS3 = 2
         Else
-            ' Integer division is not used here: "/" gives a Double and CInt rounds to nearest,
-            ' ties to even. 81 places gives 1 + 2.025 = 3.025, so 3 networks. 100 gives 3.5, so 4.
-            ' 140 gives 4.5, so 4, not 5.
-            _n_redes_DB_HS3 = CInt(1 + _n_plazas / 40)
+            ' Integer division is used here: "\" drops the fractional part of plazas/40.
+            ' 81 places gives 1 + 2 = 3 networks. 100 gives 1 + 2 = 3.
+            ' 140 gives 1 + 3 = 4.
+            _n_redes_DB_HS3 = 1 + _n_plazas \ 40
         End If
 
         ' The Integer is written to Text by implicit conversion.
