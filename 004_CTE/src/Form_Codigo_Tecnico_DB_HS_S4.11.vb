@@ -163,21 +163,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         End If
 
 
-        ' File.Move does not overwrite an existing file, so the old output is deleted first. Both
-        ' steps swallow errors, and the method carries on with whatever file is then at
-        ' ficheiro_final.
+        ' File.Move does not overwrite an existing file, so the old output is deleted first. If
+        ' either step fails, the connection is closed and the error is passed to the caller.
         If System.IO.File.Exists(ficheiro_final) Then
             Try
                 File.Delete(ficheiro_final)
             Catch ex As Exception
-                'bueno pues no hacemos nada
+                meuAccesoDatos.cerrar_conexion()
+                Throw
             End Try
 
         End If
         Try
             File.Move(ficheiro_temporal, ficheiro_final)
         Catch ex As Exception
-            'bueno pues no hacemos nada
+            meuAccesoDatos.cerrar_conexion()
+            Throw
         End Try
 
 
@@ -267,14 +268,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             Try
                 File.Delete(ficheiro_final)
             Catch ex As Exception
-
+                fichero = fich_tem_final
+                Throw
             End Try
 
         End If
         Try
             File.Move(ficheiro_temporal, ficheiro_final)
         Catch ex As Exception
-
+            fichero = fich_tem_final
+            Throw
         End Try
 
 
