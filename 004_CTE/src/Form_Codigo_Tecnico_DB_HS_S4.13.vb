@@ -509,7 +509,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             mostrarSeccion_3_3_2_Titulo = True
             txt = txt & "<db_hs_s4_3_3_2_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_3_2_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_3_2_01>"
         End If
-        If Quavirix_P39_01_Si.Checked = True And Quavirix_P39_02_Si_01_Si.Checked = True Then
+        If Quavirix_P39_02_Si.Checked = True And Quavirix_P39_02_Si_01_Si.Checked = True Then
             mostrarSeccion_3_3_Titulo = True
             mostrarSeccion_3_3_2_Titulo = True
             txt = txt & "<db_hs_s4_3_3_2_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_3_2_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_3_2_02>"
