@@ -678,6 +678,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         ' ShowDialog blocks this form until the enlarged picture is closed.
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 #End Region
