@@ -409,6 +409,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P06_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P06_02_Si.Location = New System.Drawing.Point(16, 46)
         Me.Quavirix_P06_02_Si.Name = "Quavirix_P06_02_Si"
+        Me.Quavirix_P06_02_Si.sAdvertencia = "Control_advertencia_P06_02"
         Me.Quavirix_P06_02_Si.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P06_02_Si.TabIndex = 0
         Me.Quavirix_P06_02_Si.TabStop = True
@@ -421,7 +422,6 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P06_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P06_02_No.Location = New System.Drawing.Point(16, 62)
         Me.Quavirix_P06_02_No.Name = "Quavirix_P06_02_No"
-        Me.Quavirix_P06_02_No.sAdvertencia = "Control_advertencia_P06_02"
         Me.Quavirix_P06_02_No.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P06_02_No.TabIndex = 1
         Me.Quavirix_P06_02_No.Tag = "2"
