@@ -117,7 +117,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P13_01_Unica_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P13_01_Unica_01_No.Location = New System.Drawing.Point(16, 76)
         Me.Quavirix_P13_01_Unica_01_No.Name = "Quavirix_P13_01_Unica_01_No"
-        Me.Quavirix_P13_01_Unica_01_No.sAdvertencia = "Control_advertencia_P13_01"
+        Me.Quavirix_P13_01_Unica_01_No.sAdvertencia = "Control_advertencia_P13_02"
         Me.Quavirix_P13_01_Unica_01_No.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P13_01_Unica_01_No.TabIndex = 1
         Me.Quavirix_P13_01_Unica_01_No.Tag = "2"
