@@ -424,7 +424,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(16, 16)
         Me.Label24.TabIndex = 185
-        Me.Label24.Text = "c)"
+        Me.Label24.Text = "d)"
         '
         'Lbl_P24_01c
         '
@@ -442,7 +442,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(16, 16)
         Me.Label32.TabIndex = 183
-        Me.Label32.Text = "d)"
+        Me.Label32.Text = "c)"
         '
         'Lbl_P24_01b
         '
