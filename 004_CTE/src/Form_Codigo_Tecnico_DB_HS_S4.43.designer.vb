@@ -258,7 +258,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P43_03_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P43_03_Si_02_No.Location = New System.Drawing.Point(16, 106)
         Me.Quavirix_P43_03_Si_02_No.Name = "Quavirix_P43_03_Si_02_No"
-        Me.Quavirix_P43_03_Si_02_No.sAdvertencia = "Control_advertencia_P43_03"
+        Me.Quavirix_P43_03_Si_02_No.sAdvertencia = "Control_advertencia_P43_04"
         Me.Quavirix_P43_03_Si_02_No.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P43_03_Si_02_No.TabIndex = 1
         Me.Quavirix_P43_03_Si_02_No.Tag = "2"
