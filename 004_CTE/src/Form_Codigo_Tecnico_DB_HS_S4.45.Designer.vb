@@ -672,7 +672,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P50_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P50_02_Si_01_Si.Location = New System.Drawing.Point(16, 148)
         Me.Quavirix_P50_02_Si_01_Si.Name = "Quavirix_P50_02_Si_01_Si"
-        Me.Quavirix_P50_02_Si_01_Si.sAdvertencia = "Control_advertencia_P41_02"
+        Me.Quavirix_P50_02_Si_01_Si.sAdvertencia = Nothing
         Me.Quavirix_P50_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P50_02_Si_01_Si.TabIndex = 0
         Me.Quavirix_P50_02_Si_01_Si.TabStop = True
