@@ -373,7 +373,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P61_01_Si.Location = New System.Drawing.Point(16, 46)
         Me.Quavirix_P61_01_Si.Name = "Quavirix_P61_01_Si"
         Me.Quavirix_P61_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P61_01_Si.sPanel = "TPanel_P60_01"
+        Me.Quavirix_P61_01_Si.sPanel = Nothing
         Me.Quavirix_P61_01_Si.TabIndex = 0
         Me.Quavirix_P61_01_Si.Tag = "1"
         Me.Quavirix_P61_01_Si.Text = "Si"
