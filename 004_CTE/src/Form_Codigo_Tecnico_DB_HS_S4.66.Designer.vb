@@ -247,7 +247,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P86_01_Si_02_C.sPanel = "TPanel_P86_02_02"
         Me.Quavirix_P86_01_Si_02_C.TabIndex = 179
         Me.Quavirix_P86_01_Si_02_C.Tag = "2"
-        Me.Quavirix_P86_01_Si_02_C.Text = "Toda el agua potable dentro de la instalación"
+        Me.Quavirix_P86_01_Si_02_C.Text = "Sólo el agua para la producción de ACS"
         '
         'Quavirix_P86_01_Si_02_A
         '
