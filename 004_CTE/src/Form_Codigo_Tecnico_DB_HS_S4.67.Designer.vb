@@ -214,8 +214,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P87_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P87_02.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Control_advertencia_P87_02.Location = New System.Drawing.Point(352, 58)
-        Me.Control_advertencia_P87_02.mensaxe = "ADVERTENCIA: ""Cuando sea pertinente, se mezclará el agua descalcificada con agua " & _
-            "dura para obtener la adecuada dureza de la misma. (apartado 5.1.4.2.5  HS4)""."
+        Me.Control_advertencia_P87_02.mensaxe = "ADVERTENCIA: ""Se instalará en el último acumulador de ACS de la serie, como especifica la norma " & _
+            "UNE 100 050:2000. (apartado 5.1.4.2.5  HS4)""."
         Me.Control_advertencia_P87_02.Name = "Control_advertencia_P87_02"
         Me.Control_advertencia_P87_02.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P87_02.TabIndex = 76
