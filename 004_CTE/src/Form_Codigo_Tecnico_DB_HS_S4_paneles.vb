@@ -602,9 +602,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
     Private Sub Lbl_axuda_P29_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_axuda_P29_01.Click
         Try
-            ' The path is built from the process's current directory, not from the executable's
-            ' folder, so it only resolves while the working directory is the install folder.
-            System.Diagnostics.Process.Start(System.IO.Directory.GetCurrentDirectory & "\00 Documentos\Otros\Codigo tecnico\R.D. 13712007 db-hr.pdf")
+            ' The path is built from the executable's folder, so it does not depend on the
+            ' working directory.
+            System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\00 Documentos\Otros\Codigo tecnico\R.D. 13712007 db-hr.pdf")
         Catch ex As Exception
             ' Any failure to open the document, such as a missing file or no program associated
             ' with PDF files, ends here with message 203 instead of an exception.
