@@ -1043,7 +1043,7 @@ Public Class Form_actualizacion
             Dim ar_destino As String = destino & DirectorySeparatorChar & nome_recurso
 
             'creamos o stream de escritura
-            Dim fs_destino As New FileStream(ar_destino, System.IO.FileMode.Create)
+            Dim fs_destino As FileStream
 
             ' A VB array bound of 2048 gives 2049 bytes. Read may return fewer bytes, so only
             ' num_bytes_lidos bytes are written.
@@ -1051,6 +1051,7 @@ Public Class Form_actualizacion
             Dim num_bytes_lidos As Integer
 
             Try
+                fs_destino = New FileStream(ar_destino, System.IO.FileMode.Create)
                 'lemos ata o final 
                 Do
                     Try
