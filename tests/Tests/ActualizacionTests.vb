@@ -149,6 +149,20 @@ Public Class ActualizacionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Actualizador_compara_as_versions_por_numeros()
+        ' 2.0.9 is older than 2.0.41, though it sorts after it as text.
+        Instalacion_vella("")
+        Try
+            File.WriteAllText(Path.Combine(raiz, "2.0.40", "version.xml"), "<Version><AvailableVersion>2.0.9</AvailableVersion><TipoChave></TipoChave></Version>")
+            Assert.Equal({"¿Desea iniciar el programa ahora?"}, Actualizar(True).ToArray)
+            Assert.Contains("<AvailableVersion>2.0.41</AvailableVersion>", File.ReadAllText(Path.Combine(raiz, "memorias", "version.xml")))
+            Assert.Contains("2.0.9", File.ReadAllText(Path.Combine(raiz, "memorias", "OldVersion.xml")))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A project folder holding a copy of the working folder's project database, run through the
     ''' given SQL to make it look as an older project had it.
@@ -216,6 +230,20 @@ Public Class ActualizacionTests
         Try
             Assert.Equal(Actualizaciones.mensaxe_actualizar_proxecto.fallo_na_actualizacion, Actualizar_proxecto("2.0.40"))
             Assert.Contains("2.0.41", File.ReadAllText(Path.Combine(raiz, "LogActualizacionProxecto.log")))
+        Finally
+            Directory.Delete(raiz, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Proxecto_2_0_30_cun_sector_sen_nome_pasa_a_2_0_41()
+        ' A sector left without a name is not copied into the rebuilt table.
+        Proxecto_vello("DROP TABLE DB_SI_Sectores", "CREATE TABLE DB_SI_Sectores (Nome TEXT(255))", "INSERT INTO DB_SI_Sectores (Nome) VALUES (NULL)",
+                       "INSERT INTO Datos_Proyecto (id_proyecto, version) VALUES (1, '2.0.30')")
+        Try
+            Assert.Equal(Actualizaciones.mensaxe_actualizar_proxecto.actualizacion_exitosa, Actualizar_proxecto("2.0.30"))
+            Assert.Equal("2.0.41", Consulta("SELECT version FROM Datos_Proyecto").Rows(0)("version"))
+            Assert.Equal(0, Consulta("SELECT iPosicion_sector FROM DB_SI_Sectores").Rows.Count)
         Finally
             Directory.Delete(raiz, True)
         End Try
