@@ -280,7 +280,7 @@ Partial Public Class Actualizar_Proxecto
 
             ' New ID_local is also the row position, starting at 0. Equipment is re-linked later
             ' by name against these same rows.
-            If numero_rexistros_loc > 0 Then
+            If texto_erro_loc = "" AndAlso numero_rexistros_loc > 0 Then
 
                 'Inserción de locais
                 For i = 0 To numero_rexistros_loc - 1
