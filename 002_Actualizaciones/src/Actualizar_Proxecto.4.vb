@@ -162,7 +162,7 @@ Partial Public Class Actualizar_Proxecto
                     Drw_rec = DS_rec.Tables(0).Rows(i)
 
                     'Guardamos o recinto de referencia
-                    nome = Drw_rec("Nome_recinto")
+                    nome = funciones.funciones.FixNull(Drw_rec("Nome_recinto"))
 
                     'insercion a nova táboa de recintos
                     consulta = "INSERT INTO DB_SI_Recintos (Nome_recinto, bAltura_de_evacuacion, bSalvar_altura_de_2_m, dRecinto_lonxitude_max_DBSI, dRecinto_lonxitude_max_dos_recorridos_DBSI, dRecinto_lonxitude_max_dos_recorridos_proxecto, dRecinto_lonxitude_max_proxecto, dRecinto_m2_persoas, dRecinto_superficie, eRecinto_uso, eRecinto_zona_de_actividade, iNumero_de_salidas, iRecinto_mini_uso, iRecinto_num_persoas, sRecinto_mini_uso, sRecinto_uso, sRecinto_zona_de_actividade, ID_recinto, bChequeado) VALUES ('" & Replace(nome, "'", "''") & "', " _
