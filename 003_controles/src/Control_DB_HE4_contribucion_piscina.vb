@@ -190,7 +190,7 @@ Public Class Control_DB_HE4_contribucion_piscina
         If sender.Text <> "" Then
             ' The setter writes the value back into this box. If the text changes, this handler
             ' runs once more.
-            Contribucion_proyecto = sender.Text
+            Contribucion_proyecto = obten_doble(sender.Text)
             comproba_contribucion()
         End If
     End Sub
