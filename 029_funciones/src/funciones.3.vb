@@ -26,7 +26,7 @@ Partial Public Class funciones
                 Inferior = 1301
             Case "E"
                 Superior = 20000
-                Inferior = 1800
+                Inferior = 1801
             ' Any other letter, or an empty zone, gives Inferior -1 and Superior 0.
             Case Else
                 Superior = 0
