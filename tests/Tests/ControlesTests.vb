@@ -189,4 +189,86 @@ Public Class ControlesTests
         End Using
     End Sub
 
+
+    <Fact>
+    Public Sub A_contribucion_solar_minima_retirase_ao_baixar_a_demanda_e_as_caixas_len_o_que_se_teclea()
+        Dim cat As OleDb.OleDbConnection = BD_temporal.Copia("CAT.mdb")
+        Using formulario As New Form
+            Dim contribucion As New controles.Control_DB_HE4_Contribucion_solar With {.conexionCAT = cat}
+            formulario.Controls.Add(contribucion)
+            formulario.Show()
+            contribucion.ZonaClimatica = "III"
+            contribucion.fuente_energetica = "general"
+            contribucion.demanda = 7300
+            contribucion.Contribucion_proyecto = 55
+            Assert.True(contribucion.advertencia_contribucion)
+            ' HE4 asks for no solar share at 50 l/day or less: the minimum and the warning go.
+            contribucion.demanda = 40
+            Assert.Equal(0, contribucion.ContribucionMinima)
+            Assert.False(contribucion.advertencia_contribucion)
+            ' A decimal demand keeps its separator while it is typed, and a letter in the project's share is read as 0.
+            Programa.Control(contribucion, "tb_demanda_edificio").Text = "7300,"
+            Assert.Equal("7300,", Programa.Control(contribucion, "tb_demanda_edificio").Text)
+            Assert.Equal(63, contribucion.ContribucionMinima)
+            Programa.Control(contribucion, "tb_contribucion_proyecto").Text = "5a"
+            Assert.Equal(0, contribucion.Contribucion_proyecto)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Borrar_un_criterio_de_demanda_a_60_graos_descontao_do_total_e_selecciona_a_fila_seguinte()
+        Using formulario As New Form
+            Dim lista As New controles.Control_DH_HE4_criterios_demanda_60_grados
+            formulario.Controls.Add(lista)
+            formulario.Show()
+            For Each unidades As Double In {4, 2}
+                lista.engadir_criterio_demanda(New Tipos_de_datos.Estructuras.DB_HE4_criterio_demanda With {.sCriterio_demanda = "Viviendas multifamiliares", .sUnidad_medida = "persona", .dnumero_unidades = unidades, .dLitros = 22, .dDemanda = 22 * unidades})
+            Next
+            Assert.Equal(132, lista.TotalDemanda)
+            lista.seleccionar_criterio(0)
+            Premer(lista, "LinkLabel_Eliminar_Criterio_demanda")
+            Assert.Equal(44, lista.TotalDemanda)
+            Assert.True(lista.Ctr_criterios(0).Seleccion)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub As_temperaturas_dunha_fila_a_outra_temperatura_admiten_decimais_e_letras_e_valen_para_todas()
+        Using formulario As New Form
+            Dim lista As New controles.Control_DB_HE4_criterios_demanda_diferente60_grados
+            formulario.Controls.Add(lista)
+            formulario.Show()
+            For i As Integer = 0 To 1
+                lista.engadir_criterio_demanda(New Tipos_de_datos.Estructuras.DB_HE4_criterio_demanda With {.dTemp_Agua_Fria = 10, .dTemp_Referencia = 45})
+            Next
+            Dim filas = Programa.Control(lista, "Panel_criterio_demanda").Controls.OfType(Of controles.Control_DB_HE4_criterio_demanda_diferente60)().ToArray()
+            ' Cold water typed in the second row: every row and every record hold it, decimals included.
+            Programa.Control(filas(1), "tb_Temp_agua_fria").Text = "12,5"
+            Assert.Equal("12,5", Programa.Control(filas(0), "tb_Temp_agua_fria").Text)
+            Assert.All(lista.Criterios, Sub(c) Assert.Equal(12.5, c.dTemp_Agua_Fria))
+            ' A separator typed last stays for the decimals, and a letter does not throw.
+            Programa.Control(filas(1), "tb_Temp_referencia").Text = "40,"
+            Assert.Equal("40,", Programa.Control(filas(1), "tb_Temp_referencia").Text)
+            Programa.Control(filas(1), "tb_Temp_referencia").Text = "4a"
+            Programa.Control(filas(1), "tb_num_unidades").Text = "-"
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Marcar_unha_xestion_tras_baleirar_a_lista_de_residuos_non_escribe_no_residuo_borrado()
+        Using formulario As New Form
+            Dim xestion As New controles.Control_XestionResiduos_Xestion
+            formulario.Controls.Add(xestion)
+            formulario.Show()
+            For Each nome As String In {"Terras", "Formigon"}
+                xestion.engadeResiduo(New Tipos_de_datos.Estructuras.XR_elemento With {.nombre = nome, .codigo = "17", .arrayChecks = New Boolean(27) {}})
+            Next
+            xestion.Seleccionar_o_elemento(1)
+            xestion.limpiarResiduos()
+            CType(Programa.Control(xestion, "ck_eliminacion_01"), CheckBox).Checked = True
+            xestion.engadeResiduo(New Tipos_de_datos.Estructuras.XR_elemento With {.nombre = "Madeira", .codigo = "17", .arrayChecks = New Boolean(27) {}})
+            Assert.False(xestion.obtenResiduos()(0).arrayChecks(0))
+        End Using
+    End Sub
+
 End Class
