@@ -237,6 +237,8 @@ Public Class Control_DB_HE4_criterio_demanda_diferente60
                     If .Item("litros") Is DBNull.Value Then
                         tb_litros.ReadOnly = False
                         tb_litros.BackColor = _color_de_fondo
+                        tb_litros.Visible = True
+                        ccf_litros.Visible = False
                     Else
                         tb_litros.ReadOnly = True
                         tb_litros.BackColor = _color_readonly_claro
