@@ -107,9 +107,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
     Private Sub Lbl_Axuda_P49_01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_Axuda_P49_01.Click
         Try
-            ' The path is built from the process's current directory, not the executable's folder,
-            ' so the PDF opens only when the working directory holds the 00 Documentos folder.
-            System.Diagnostics.Process.Start(System.IO.Directory.GetCurrentDirectory() & "\00 Documentos\Otros\Codigo tecnico\R.D. 13712007 db-hr.pdf")
+            ' The path is built from the executable's folder, so it does not depend on the
+            ' working directory.
+            System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\00 Documentos\Otros\Codigo tecnico\R.D. 13712007 db-hr.pdf")
         Catch ex As Exception
             ' Any failure to start the document, such as a missing file or no program for PDFs,
             ' ends here as message 203 instead of propagating.
