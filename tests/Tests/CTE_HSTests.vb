@@ -589,4 +589,40 @@ Public Class CTE_HSTests
             Assert.Equal({hs2, hs2}, {Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS"), "Lbl_HS2").Text, Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1"), "Label244").Text})
         Next
     End Sub
+
+    <Fact>
+    Public Sub O_HS3_conta_as_redes_do_garaxe_por_parte_enteira_e_o_conducto_compartido_so_se_o_é()
+        principal.Novo_proxecto("Obra HS3 garaxe")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
+        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia"}
+            CType(Ata(f, resposta), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
+        ' 100 places need 1 + the whole part of 100/40 = 3 networks (3.1.4.2.2)
+        Programa.Control(f, "Txt_plazas_garage").Text = "100"
+        Assert.Equal("3", Programa.Control(f, "Txt_P24_n_redes_DB_HS3").Text)
+        ' The kitchen's extractor duct, not shared (the follow-up's No, as at first): no valve paragraph for shared ducts
+        CType(Programa.Control(f, "Btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S3")
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S3_esp_gen.rtf"))
+        Assert.Contains("Para ello se dispondr\'e1 un extractor", documento)
+        Assert.DoesNotContain("sea compartido por varios extractores", documento)
+    End Sub
+
+    <Fact>
+    Public Sub O_HS4_escribe_o_antirretorno_das_duchas_so_se_as_hai_e_as_opcions_din_o_seu_texto()
+        principal.Novo_proxecto("Obra HS4 duchas")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
+        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        ' No hand showers (P39_02's No, as at first): no non-return paragraph for them
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S4")
+        Assert.DoesNotContain("rociadores de ducha manual", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
+        ' The items of a private installation in order, and the water to treat's three options each with its own text
+        Assert.Equal({"a)", "b)", "c)", "d)"}, {"Label36", "Label34", "Label32", "Label24"}.Select(Function(n) Programa.Control(f, n).Text))
+        For Each pregunta As String In {"Quavirix_P85_01_Si_02_", "Quavirix_P86_01_Si_02_"}
+            Assert.Equal(3, {"A", "B", "C"}.Select(Function(o) Programa.Control(f, pregunta & o).Text).Distinct().Count())
+        Next
+    End Sub
 End Class
