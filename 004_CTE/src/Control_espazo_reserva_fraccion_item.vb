@@ -152,8 +152,8 @@ Public Class Control_espazo_reserva_fraccion_item
         End Set
     End Property
     ''' <summary>
-    ''' Each text assignment fires its TextChanged handler, which writes the parsed value back into
-    ''' _fraccion.
+    ''' Each text assignment fires its TextChanged handler, which leaves _fraccion unchanged while
+    ''' loading.
     ''' </summary>
     Public Sub Cargar_fraccion(ByVal a As Tipos_de_datos.Estructuras.Item_fraccion)
         Ckb_F_01.Checked = a.bCheckeado
@@ -207,11 +207,11 @@ Public Class Control_espazo_reserva_fraccion_item
 
     Private Sub Txt_F_Tf_01_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_F_Tf_01.TextChanged
         ' Unparseable text is put back to the last stored value. That assignment raises this
-        ' handler once more, and the reparsed value then goes through the Else branch.
+        ' handler once more, and the reparsed value then goes through the ElseIf branch.
         Dim valor As Double = obten_doble_NaN(Txt_F_Tf_01.Text)
         If Double.IsNaN(valor) Then
             Txt_F_Tf_01.Text = Format(_fraccion.dTf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dTf = valor
             Calcular_Ff()
         End If
@@ -223,7 +223,7 @@ Public Class Control_espazo_reserva_fraccion_item
         Dim valor As Double = obten_doble_NaN(Txt_F_Cf_01.Text)
         If Double.IsNaN(valor) Then
             Txt_F_Cf_01.Text = Format(_fraccion.dCf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dCf = valor
             Calcular_Ff()
         End If
@@ -234,7 +234,7 @@ Public Class Control_espazo_reserva_fraccion_item
         Dim valor As Double = obten_doble_NaN(Txt_F_Gf_01.Text)
         If Double.IsNaN(valor) Then
             Txt_F_Gf_01.Text = Format(_fraccion.dGf, "############0.####")
-        Else
+        ElseIf Not _cargando_fraccion Then
             _fraccion.dGf = valor
             Calcular_Ff()
         End If
