@@ -162,6 +162,25 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub Unha_fachada_non_garda_o_nome_doutra()
+        Using c As New CTE.Control_fachadas
+            c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
+            Engadir(c, "Fachada norte")
+            Engadir(c, "Fachada norte")
+            Assert.Equal("Fachada norte", c.Fachadas.Fachadas(0).Nome_fachada)
+            Assert.NotEqual("Fachada norte", c.Fachadas.Fachadas(1).Nome_fachada)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Unha_fraccion_cargada_conserva_os_seus_decimais()
+        Using c As New CTE.Control_almacen_fraccion_item
+            c.Fraccion = New Tipos_de_datos.Estructuras.Item_fraccion With {.sNome_fraccion = "Vidrio", .bCheckeado = True, .dTf = 1.23456, .dCf = 1, .dGf = 1.55, .dMf = 1}
+            Assert.Equal(1.23456, c.Fraccion.dTf)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub O_HS2_garda_o_almacen_e_as_fraccions_do_almacenamento_inmediato_da_ocupacion()
         principal.Novo_proxecto("Obra HS2")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
@@ -229,6 +248,17 @@ Public Class CTE_HSTests
         Next
         Throw New Xunit.Sdk.XunitException(paxina.Name & " never comes")
     End Function
+
+    <Fact>
+    Public Sub Dous_conductos_hibridos_cargados_co_No_levan_os_dous_a_advertencia()
+        Using formulario As New Form, c As New CTE.Control_cond_extraccion_hib_HS3
+            formulario.Controls.Add(c)
+            formulario.Show()
+            Dim conducto As New Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3 With {.sNome = "Conducto", .sZona_Termica = "W", .sNumPlantas = "1", .sClasesDeTiro = "", .sSeccion_de_conds_extraccion_minima_DBHS3 = "", .sSeccion_de_conds_extraccion_minima_proyecto = "", .bQuavirix_01 = True, .bQuavirix_01_01 = False}
+            c.Elementos = New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3 With {.vConds_extraccion_hib = {conducto, conducto}}
+            Assert.Equal({True, True}, Programa.Control(c, "pnl_principal").Controls.OfType(Of CTE.Control_cond_extraccion_hib_HS3_datos)().Select(Function(r) r.Mostrar_advertencia).ToArray())
+        End Using
+    End Sub
 
     <Fact>
     Public Sub O_HS3_garda_os_locais_de_aberturas_e_os_de_ventas_volve_con_eles_e_o_documento_os_ten()
