@@ -331,6 +331,20 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
+    Public Sub Tras_borrar_o_elemento_de_evacuacion_escollido_queda_escollido_o_que_colle_o_seu_sitio()
+        Using c As New CTE.Control_Elementos_de_evacuacion_DB_SI
+            For i As Integer = 1 To 3
+                BD_temporal.Premer(c, "LinkLabel_Engadir_elemento_de_evacuacion")
+            Next
+            Dim filas As CTE.Control_elemento_de_evacuacion_datos_DB_SI() = Programa.Control(c, "Pnl_datos_elementos_de_evacuacion").Controls.OfType(Of CTE.Control_elemento_de_evacuacion_datos_DB_SI)().ToArray()
+            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programa.Control(filas(0), "Txt_nome_elemento_de_evacuacion"), New Object() {EventArgs.Empty})
+            BD_temporal.Premer(c, "LinkLabel_Eliminar_Elemento_de_evacuacion")
+            Assert.Equal(0, c.Posicion_elemento_seleccionado)
+            Assert.True(filas(1).Seleccionado)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Unha_porta_para_mais_de_50_persoas_cumpre_so_abatible_e_abrindo_cara_a_evacuacion()
         Dim rs As New Tipos_de_datos.Estructuras.Recintos_novos
         ReDim rs.Recintos(0)
