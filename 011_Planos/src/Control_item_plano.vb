@@ -160,19 +160,17 @@ Public Class Control_item_plano
     End Property
 
     ''' <summary>
-    ''' Propiedad que equivale a color_seleccionado: el color de fondo del control
-    ''' cuando esté seleccionado
+    ''' Propiedad que equivale a color_de_fondo: el color de fondo del control
+    ''' mientras no esté seleccionado
     ''' </summary>
     ''' <value></value>
     ''' <remarks></remarks>
     Public Property color_no_seleccionado() As Color
         Set(ByVal Value As Color)
-            ' This writes the same field as color_seleccionado, so the two properties always read
-            ' back the same colour.
-            _color_seleccionado = Value
+            _color_de_fondo = Value
         End Set
         Get
-            Return _color_seleccionado
+            Return _color_de_fondo
         End Get
     End Property
 
