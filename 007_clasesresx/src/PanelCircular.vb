@@ -45,8 +45,10 @@ Public Class PanelCircular
             If Not Me.Parent.BackgroundImage Is Nothing Then
                 e.Graphics.DrawImage(Me.Parent.BackgroundImage, New Rectangle(0, 0, Me.Width, Me.Height), Me.Left, Me.Top, Me.Width, Me.Height, GraphicsUnit.Pixel)
             Else
-                e.Graphics.FillRectangle(New SolidBrush(Me.Parent.BackColor), New Rectangle(0, 0, Me.Width, Me.Height))
-                e.Graphics.FillPath(New SolidBrush(Me.Parent.BackColor), path)
+                Using fondo As New SolidBrush(Me.Parent.BackColor)
+                    e.Graphics.FillRectangle(fondo, New Rectangle(0, 0, Me.Width, Me.Height))
+                    e.Graphics.FillPath(fondo, path)
+                End Using
             End If
         End If
         'Creamos el imageAttributes
@@ -61,6 +63,10 @@ Public Class PanelCircular
         FillRoundRect(g, bgBrush, 0, 0, Me.Width, Me.Height, 90)
         'Rellenamos el graphics actual de la imagen
         e.Graphics.DrawImage(finalImage, New Rectangle(0, 0, Me.Width, Me.Height), 0, 0, Me.Width, Me.Height, GraphicsUnit.Pixel, imageAttributes)
+        bgBrush.Dispose()
+        g.Dispose()
+        finalImage.Dispose()
+        imageAttributes.Dispose()
         'Le pasamos el región al control para que solo se vea lo que lleva el path
         Me.Region = New System.Drawing.Region(path)
     End Sub
@@ -122,7 +128,7 @@ Public Class PanelCircular
     'y que ya me indique cuanto hay que ensanchar el componente.
     Public Sub parpadear(ByVal aumento As Single, ByVal tam_inicial As Size, ByVal posicion As Point, ByVal parpadear As Boolean)
         'asignamos la variable para que empiece a parpadear.
-        Me._parpadeo = True
+        Me._parpadeo = parpadear
         'Asignamos al aumento el pasado por parámetro
         Me.aumento = aumento
         'Asignamos al primer tamaño el pasado por parámetro
@@ -133,8 +139,7 @@ Public Class PanelCircular
         Me.localizacion_inicial = posicion
         'Creamos la localizacion final
         Me.localizacion_final = New Point(CInt(posicion.X - (size_inicial.Width * Me.aumento) / 2), CInt(posicion.Y - (size_inicial.Height * Me.aumento) / 2))
-        ' _parpadeo was just set True, so this always starts the timer. The first change comes one
-        ' Interval later.
+        ' The first change comes one Interval later.
         If Me._parpadeo Then
             Me.timer_parpadeo.Enabled = True
         Else
