@@ -271,4 +271,18 @@ Public Class ControlesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Un_radio_desactivado_e_activado_de_novo_recupera_a_cor_do_texto()
+        Using formulario As New Form
+            Dim radio As New controles.control_radio_flat With {.ForeColor = Color.Black, .Width = 150, .Text = "Si"}
+            formulario.Controls.Add(radio)
+            formulario.Show()
+            ' Painted while disabled, the text and circle are greyed; enabled again, they must not stay grey.
+            radio.Enabled = False
+            radio.Refresh()
+            radio.Enabled = True
+            Assert.Equal(Color.Black.ToArgb(), radio.ForeColor.ToArgb())
+        End Using
+    End Sub
+
 End Class
