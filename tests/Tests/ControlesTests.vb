@@ -285,4 +285,22 @@ Public Class ControlesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub O_aviso_dunha_advertencia_na_esquina_superior_dereita_queda_na_pantalla_sen_tapar_o_punteiro()
+        Using formulario As New Form
+            Dim aviso As New controles.control_advertencia With {.mensaxe = "Comprobe os datos."}
+            formulario.Controls.Add(aviso)
+            formulario.Show()
+            ' The pointer near the top-right corner: the panel centred above it would cross both edges.
+            Dim pantalla As Rectangle = Screen.PrimaryScreen.Bounds
+            Cursor.Position = New Point(pantalla.Right - 100, 10)
+            Dim icona As Control = aviso.Controls.OfType(Of PictureBox)().First()
+            GetType(Control).GetMethod("OnMouseHover", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icona, New Object() {EventArgs.Empty})
+            Dim panel As Form = CType(GetType(controles.control_advertencia).GetField("panel_mensaxe", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(aviso), Form)
+            Assert.True(pantalla.Contains(panel.Bounds), panel.Bounds.ToString())
+            Assert.False(panel.Bounds.Contains(Control.MousePosition), panel.Bounds.ToString())
+            panel.Hide()
+        End Using
+    End Sub
+
 End Class
