@@ -645,10 +645,9 @@ Public Class Form_Calculo_Termico_Dos_Peches
     Private Sub actualizar_materiales(ByRef mat() As material, ByVal indice As Integer)
         Dim i As Integer
         For i = 0 To (_peche.num_materiais - 1)
-            ' Names are compared exactly, empty ones included, so every unnamed layer also
-            ' receives the conductivity. The copies have modificado cleared, while the edited
-            ' layer keeps it set.
-            If (mat(i).nome = mat(indice).nome) And (indice <> i) Then
+            ' Names are compared exactly, and unnamed layers are not the same material. The
+            ' copies have modificado cleared, while the edited layer keeps it set.
+            If (mat(indice).nome <> "") And (mat(i).nome = mat(indice).nome) And (indice <> i) Then
                 mat(i).conductividade = mat(indice).conductividade
                 mat(i).modificado = False
             End If
