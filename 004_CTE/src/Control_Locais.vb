@@ -447,11 +447,11 @@ Public Class Control_Locais
 
     Private Sub Cambiou_o_nome_do_elemento_seleccionado2(ByVal ctrl As Control_datos_local)
         If Not Me._controis_nomes Is Nothing Then
-            ' Stores the name on every change, without the duplicate check. That check runs only
-            ' in the focus-loss handler, and only while the stored name still differs.
+            ' Stores the name on every change that no other row uses. The message for a repeated
+            ' name is shown only by the focus-loss handler, while the stored name still differs.
             If Me._posicion_control_actual = ctrl.Posicion Then
                 ''cambialle o nome a ese elemenmto de trabajo
-                Me._elementos.Locais(ctrl.Posicion).Nome_local = ctrl.Nome_do_local
+                If Not Me.Hai_mais_dun_elemento_co_mesmo_nome(ctrl, ctrl.Posicion) Then Me._elementos.Locais(ctrl.Posicion).Nome_local = ctrl.Nome_do_local
                 If Not _cargando_datos Then
                     'cambiouse a informacion de relevancia que ven pasar cambiada 
                     ' e o controi que a cargue a cambiara pola que consiramos oportuna
