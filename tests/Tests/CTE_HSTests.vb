@@ -655,4 +655,31 @@ Public Class CTE_HSTests
             Assert.Equal(3, {"A", "B", "C"}.Select(Function(o) Programa.Control(f, pregunta & o).Text).Distinct().Count())
         Next
     End Sub
+
+    <Fact>
+    Public Sub Un_muro_novo_non_garda_un_nome_repetido()
+        principal.Novo_proxecto("Obra HS muros")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        Dim m As CTE.Control_muros = CType(Programa.Control(f, "Control_muros"), CTE.Control_muros)
+        Engadir(m, "Muro")
+        Engadir(m, "Muro")
+        Assert.NotEqual("Muro", m.Muros.Muros(1).Nome_muro)
+        m.Controls.Find("Txt_Nome_elemento", True).Last().Text = "Muro 2"
+    End Sub
+
+    <Fact>
+    Public Sub Un_solo_non_garda_un_nome_repetido_e_unha_placa_sen_intervencion_de_grao_3_pide_C3()
+        principal.Novo_proxecto("Obra HS solos")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        Dim s As CTE.Control_solos = CType(Programa.Control(f, "Control_solos"), CTE.Control_solos)
+        Engadir(s, "Solo")
+        Engadir(s, "Solo")
+        Assert.NotEqual("Solo", s.solos.Solos(1).Nome_solo)
+        s.Controls.Find("Txt_Nome_elemento", True).Last().Text = "Solo 2"
+        ' Grade 3, wall type I, slab (soil type III), no intervention (III)
+        For Each combo_indice As Object() In {({"Ccf_grado_impermeabilidade", 2}), ({"Ccf_tipo_muro", 0}), ({"Ccf_tipo_solo", 2}), ({"Ccf_tipo_de_intervencion", 2})}
+            CType(Programa.Control(s, CStr(combo_indice(0))), ComboBox).SelectedIndex = CInt(combo_indice(1))
+        Next
+        Assert.Contains("C3+", Programa.Control(s, "Txt_condicions_solo_CTE").Text)
+    End Sub
 End Class
