@@ -94,6 +94,16 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("Presencia del agua", documento)
     End Sub
 
+    <Fact>
+    Public Sub As_preguntas_do_HS1_nomean_o_que_abren_e_non_repiten_propiedades()
+        principal.Novo_proxecto("Obra HS1 textos")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' The joints' question whose conditions are the silicone sealants' (5.1.1.5.2) asks about them
+        Assert.Equal("¿Existen Masillas a base de siliconas?", Programa.Control(f, "Label_P64_03").Text.Trim())
+        ' Item i) of the waterproofing products' properties is the dynamic load alone: b) is the roots'
+        Assert.Equal("Resistencia a la carga dinámica (mm);", Programa.Control(f, "Label_P54_25").Text)
+    End Sub
+
     ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
     <Theory>
     <InlineData("Lkl_DB_HS", "Quavirix_P01_No", "btn_Grabar", 88)>
