@@ -465,20 +465,10 @@ Public Class FCodigo_Tecnico_DB_HS
 
         ' File.Move throws if the destination exists, so any previous result is deleted first.
         If System.IO.File.Exists(fich_resultado) Then
-            Try
-                System.IO.File.Delete(fich_resultado)
-            Catch ex As Exception
-                Throw
-
-            End Try
+            System.IO.File.Delete(fich_resultado)
         End If
 
-        Try
-            System.IO.File.Move(fich_resultado_acentos, fich_resultado)
-        Catch ex As Exception
-            Throw
-
-        End Try
+        System.IO.File.Move(fich_resultado_acentos, fich_resultado)
 
         Finally
             ' Later steps build paths from Fichero, so it must be back to the form's own name before

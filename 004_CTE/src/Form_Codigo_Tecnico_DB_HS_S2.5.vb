@@ -471,11 +471,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         ' The old base-named output is deleted first because File.Move throws when the destination
         ' exists. A failed delete is raised to the caller; a failed move is ignored.
         If System.IO.File.Exists(str_ondecorreasbase) Then
-            Try
-                System.IO.File.Delete(str_ondecorreasbase)
-            Catch ex As Exception
-                Throw
-            End Try
+            System.IO.File.Delete(str_ondecorreasbase)
         End If
         Try
             System.IO.File.Move(str_ondecorreces, str_ondecorreasbase)
