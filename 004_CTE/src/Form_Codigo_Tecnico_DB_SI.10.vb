@@ -24,7 +24,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 ' The explanatory text comes from an embedded resource whose name is the base name
                 ' plus the extension for the current language.
                 Dim reader As System.IO.StreamReader = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_encontro_cuberta_fachada" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas))))
-                Dim str_texto As String = reader.ReadToEnd
+                Dim str_texto As String
+                Try
+                    str_texto = reader.ReadToEnd
+                Finally
+                    reader.Close()
+                End Try
                 resultado &= "<risco_propagacion_exterior>" & clase_xml.pasar_texto_a_texto_xml(str_texto) & "</risco_propagacion_exterior>"
                 ' Each 0.50 m rise in height lowers the distance by 0.25 m; for example, option 3
                 ' gives 2.00 and 1.50. Option 8 jumps to 5.00 and 0. Values are written as literal
