@@ -309,8 +309,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '
         'Control_riscos_propagacion_vertical1
         '
-        Me.Control_riscos_propagacion_vertical1.Condicions = "La fachada debe ser al menos EI 60 en una franja de 1 m de altura menos la dimens" & _
-            "ión del saliente, como mínimo, medida sobre el plano de la fachada."
+        Me.Control_riscos_propagacion_vertical1.Condicions = "La fachada debe ser al menos EI 60 en una franja de 1 m de altura, como mínimo, " & _
+            "medida sobre el plano de la fachada."
         Me.Control_riscos_propagacion_vertical1.CumpleRequisistos = True
         Me.Control_riscos_propagacion_vertical1.ExisteSituacion = False
         Me.Control_riscos_propagacion_vertical1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
