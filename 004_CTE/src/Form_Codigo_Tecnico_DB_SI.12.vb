@@ -75,6 +75,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
         ' In the Else branch the result was reassigned rather than appended, so it holds only the
         ' no-stairs text, without the db_si_3_5 text.
+        reader_taboa_escaleira_de_evacuacion.Close()
         Return XML_resultado
     End Function
 
@@ -92,6 +93,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         ' The intro is built first, so it can still be replaced below when no named element is
         ' found.
         elementos_de_evacuacion = elementos_de_evacuacion & "<db_si_3_4>" & clase_xml.pasar_texto_a_texto_xml(reader_elemntos_de_evacuacion.ReadToEnd) & "</db_si_3_4>"
+        reader_elemntos_de_evacuacion.Close()
 
         If Not Ctrl_Elementos_de_evacuacion.Elementos_de_evacuacion.Elementos_de_evacuacion Is Nothing Then
             'abre taboa dos elementos de evacuación
@@ -126,6 +128,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             elementos_de_evacuacion = "<db_si_3_4>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_seccion_3_4", idiomaToInt, "textos_xml", True) & Idiomas.IdiomasUtilidades.leer_arquivo_resx("3_4_unifamiliar", idiomaToInt, "textos_xml", True) & "</db_si_3_4>"
         End If
 
+        reader_elemntos_de_evacuacion.Close()
         XML_resultado = elementos_de_evacuacion
 
         Return XML_resultado
@@ -297,6 +300,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         XML_texto_portas_de_evacuacion = XML_texto_portas_de_evacuacion & "</portas_de_evacuacion>"
 
+        reader_portas_de_evacuacion.Close()
         XML_resultado = XML_texto_portas_de_evacuacion
 
         ' The data tags are appended after </portas_de_evacuacion>, so the returned string is a
