@@ -347,6 +347,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
             ' The whole file is escaped as text before it goes inside <anexo>.
             texto_xml_auxiliar += clase_xml.pasar_texto_a_texto_xml(sReader.ReadToEnd)
+            sReader.Close()
 
         End If
 
