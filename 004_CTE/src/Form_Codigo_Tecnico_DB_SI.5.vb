@@ -281,6 +281,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         ' Modal: the caller waits until the dialog is closed.
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
 
