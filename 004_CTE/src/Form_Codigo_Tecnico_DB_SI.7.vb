@@ -124,11 +124,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         If Not actualizacion Is Nothing Then
             Dim i As Integer
+            Dim sResultado As String
             ' Each statement runs on its own. A failing statement does not stop the loop, and
-            ' sError keeps only the last result.
+            ' sError keeps the first error, which is shown once the loop ends.
             For i = 0 To UBound(actualizacion)
-                sError = acceso.ejecuta_actualizacion(actualizacion(i))
+                sResultado = acceso.ejecuta_actualizacion(actualizacion(i))
+                If sError = "" Then sError = sResultado
             Next
+            If sError <> "" Then MsgBox(sError)
         End If
 
     End Sub
@@ -325,9 +328,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         If Not actualizacion Is Nothing Then
             Dim i As Integer
+            Dim sResultado As String
             For i = 0 To UBound(actualizacion)
-                sError = acceso.ejecuta_actualizacion(actualizacion(i))
+                sResultado = acceso.ejecuta_actualizacion(actualizacion(i))
+                If sError = "" Then sError = sResultado
             Next
+            If sError <> "" Then MsgBox(sError)
         End If
 
     End Sub
@@ -497,9 +503,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         If Not actualizacion Is Nothing Then
             Dim i As Integer
+            Dim sResultado As String
             For i = 0 To UBound(actualizacion)
-                sError = acceso.ejecuta_actualizacion(actualizacion(i))
+                sResultado = acceso.ejecuta_actualizacion(actualizacion(i))
+                If sError = "" Then sError = sResultado
             Next
+            If sError <> "" Then MsgBox(sError)
         End If
 
     End Sub
