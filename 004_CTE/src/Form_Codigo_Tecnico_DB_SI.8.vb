@@ -29,6 +29,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim tabla_xml_sectores As String = ""
         Dim sr = New StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_taboa_sectores" & get_extension_del_idioma(idiomaToInt)))
         Dim sTexto_sectores_DB_SI As String = sr.ReadToEnd()
+        sr.Dispose()
 
         'Tabela local
         sArquivo_RTF &= "<taboa_sectores>"
@@ -121,6 +122,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim texto_xml_locais As String = ""
         Dim sr = New StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_taboa_locais" & get_extension_del_idioma(idiomaToInt)))
         Dim sTexto_locais_DB_SI As String = sr.ReadToEnd()
+        sr.Dispose()
         Dim texto_tamano_local As String = ""
 
         'Tabela local
