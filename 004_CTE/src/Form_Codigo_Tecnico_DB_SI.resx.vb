@@ -45,10 +45,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             _numero_de_persoas & ", " & _
             _posicion_recinto_seleccionado & ", " & Ctrl_dotacions.Hai_xeral & ")"
 
-        ' Both statements run in order whatever the first one returns, and each returned message
-        ' replaces the previous one.
+        ' Both statements run in order; a returned message is shown and stops the ones after it.
         For Each con As String In consulta
             mensaxe_error = adatos.ejecuta_actualizacion(con)
+            If mensaxe_error <> "" Then
+                MsgBox(mensaxe_error, MsgBoxStyle.Exclamation)
+                Exit For
+            End If
 
         Next
 
@@ -136,18 +139,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             archivo_de_destino = _ruta_proxecto & ruta_plantilla_dcu & System.IO.Path.DirectorySeparatorChar & nome_plantilla_orixinal & "_gen.rtf"
             archivo_de_escritura = _ruta_proxecto & ruta_plantilla_dcu & System.IO.Path.DirectorySeparatorChar & nome_plantilla_dcu & "_gen.rtf"
             ' An existing destination is deleted first because File.Move throws when the target
-            ' exists. If the delete fails quietly, the move also fails quietly and the old RTF
-            ' stays.
+            ' exists. If the delete fails, the move also fails and the old RTF stays; each failure
+            ' is shown to the user.
             If System.IO.File.Exists(archivo_de_destino) Then
                 Try
                     System.IO.File.Delete(archivo_de_destino)
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
 
             Try
                 System.IO.File.Move(archivo_de_escritura, archivo_de_destino)
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             nome_plantilla_dcu = nome_plantilla_orixinal
