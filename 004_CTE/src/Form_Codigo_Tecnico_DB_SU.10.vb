@@ -377,6 +377,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             TPanel_P17_04.mostrar_des() 'Respuesta incorrecta del padre 
             TPanel_P17_04.Visible = True
 
+            TPanel_P17_02.ocultar_des()
+            TPanel_P17_02.Visible = False
+
             ' Replays the remembered sub-answer of the No branch and must match the two sub-answer
             ' handlers. With neither sub-answer checked, TPanel_P17_01 and TPanel_P17_03 keep the
             ' state they had.
