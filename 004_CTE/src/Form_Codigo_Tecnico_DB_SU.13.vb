@@ -390,12 +390,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
     Private Sub Sub_Xerando_datos()
-        ' A failure while building the RTF is discarded. The progress window below is still
-        ' closed.
+        ' A failure while building the RTF is shown to the user. The progress window below is
+        ' still closed.
         Try
             xerar_rtf()
         Catch ex As Exception
-
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Critical)
         End Try
         If Not F Is Nothing Then
             F.Close()
@@ -404,7 +404,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
     ''' <summary>
     ''' The steps run in this order: data is saved before the RTF is built, and the state is saved
-    ''' last. An exception in any step skips the steps after it and is discarded.
+    ''' last. An exception in any step skips the steps after it and is shown to the user.
     ''' </summary>
     Private Sub Sub_Grabando_datos()
         Try
@@ -412,7 +412,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             xerar_rtf()
             grabar_estado()
         Catch ex As Exception
-
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' The progress window is closed whether or not the steps succeeded, so it never stays open
         ' after a failure.
@@ -428,7 +428,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             xerar_rtf()
             grabar_estado_finalizar()
         Catch ex As Exception
-
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         If Not F Is Nothing Then
