@@ -113,14 +113,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         If e_Imaxe Then
             Dim f As New controles.Form_mostrar_imaxe
             Dim bmp As Bitmap
-            bmp = New Bitmap(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo))
+            Dim st_imaxe As Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo)
+            bmp = New Bitmap(st_imaxe)
             f.Imaxe = bmp
             f.TituloFormulario = ""
             f.TituloImaxe = sTexto_imaxe
             f.ShowDialog()
+            f.Dispose()
+            bmp.Dispose()
+            st_imaxe.Dispose()
         Else
             Dim f As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
-            f.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas))), RichTextBoxStreamType.RichText)
+            Dim st_rtf As Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo & get_extenxion_rtf_del_idioma(CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas)))
+            f.Cargar_rtf(st_rtf, RichTextBoxStreamType.RichText)
 
             f.StartPosition = FormStartPosition.CenterScreen
             If id_titulo <> "" Then
@@ -130,6 +135,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             f.Titulo = stitulo_informacion
             f.titulo_formulario = stitulo_informacion
             f.ShowDialog()
+            f.Dispose()
+            st_rtf.Dispose()
         End If
     End Sub
 
@@ -176,6 +183,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                     Dim e_modificado As CheckedListBox
                     e_modificado = CType(c, CheckedListBox)
                     AddHandler e_modificado.SelectedValueChanged, AddressOf evento_modificado
+                    AddHandler e_modificado.ItemCheck, AddressOf evento_modificado
                 Case "system.windows.forms.datetimepicker"
                     Dim e_modificado As DateTimePicker
                     e_modificado = CType(c, DateTimePicker)
