@@ -34,6 +34,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                         _Na & "')"
 
         mensaxe_error = acceso_datos_cte.ejecuta_multiples_actualizaciones(consultas)
+        If mensaxe_error <> "" Then MessageBox.Show(mensaxe_error)
 
     End Sub
 
@@ -117,6 +118,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 If ccf.DropDownWidth < max_length Then ccf.DropDownWidth = max_length
             Next
         End If
+        gra.Dispose()
     End Sub
 
 End Class
