@@ -333,6 +333,9 @@ Partial Public Class Form_DB_HE
         sqlstr(1) = sqlstr(1) + " values ('" + n_alta + "','" + s_alta + "','" + e_alta + "','" + o_alta + "','" + se_alta + "','" + so_alta + "','"
         sqlstr(1) = sqlstr(1) + n_baja + "','" + s_baja + "','" + e_baja + "','" + o_baja + "','" + se_baja + "','" + so_baja + "')"
         error_txt = acceso_bd.ejecuta_multiples_actualizaciones(sqlstr)
+        If error_txt <> "" Then
+            Throw New Exception(error_txt)
+        End If
     End Sub
     ''' <summary>
     ''' Each grabar_* routine runs in turn. bool_cambio is cleared only after all of them have
