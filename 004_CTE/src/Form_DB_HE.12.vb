@@ -61,11 +61,13 @@ Partial Public Class Form_DB_HE
 			Dim mystreamreader_baja As IO.StreamReader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_ficha1_alta" & get_extension_del_idioma(idiomaToInt)))
 			estructura_informe = estructura_informe & "<ficha1_alta>"
 			estructura_informe = estructura_informe & clase_xml.pasar_texto_a_texto_xml(mystreamreader_baja.ReadToEnd)
+			mystreamreader_baja.Close()
 			estructura_informe = estructura_informe & "</ficha1_alta>"
 		ElseIf carga = "baja" Then
 			Dim mystreamreader_alta As IO.StreamReader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_ficha1_baja" & get_extension_del_idioma(idiomaToInt)))
 			estructura_informe = estructura_informe & "<ficha1_baja>"
 			estructura_informe = estructura_informe & clase_xml.pasar_texto_a_texto_xml(mystreamreader_alta.ReadToEnd)
+			mystreamreader_alta.Close()
 			estructura_informe = estructura_informe & "</ficha1_baja>"
 		End If
 		
