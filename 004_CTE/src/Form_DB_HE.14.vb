@@ -208,12 +208,14 @@ Partial Public Class Form_DB_HE
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_condensaciones" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             ' Resource text goes through pasar_texto_a_texto_xml before it is wrapped in its tag.
             strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             strXML = strXML & "</condensaciones>"
 
             If CType(quavirix_condensaciones_superficiales_si, RadioButton).Checked Then
                 strXML = strXML & "<limitacion_condensaciones_superficiales>"
                 objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_condensaciones_superficiales" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+                objReader.Close()
                 strXML = strXML & "</limitacion_condensaciones_superficiales>"
             End If
 
@@ -221,6 +223,7 @@ Partial Public Class Form_DB_HE
                 strXML = strXML & "<limitacion_condensaciones_intersticiales>"
                 objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_condensaciones_intersticiales" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+                objReader.Close()
                 strXML = strXML & "</limitacion_condensaciones_intersticiales>"
             End If
 
@@ -244,6 +247,7 @@ Partial Public Class Form_DB_HE
             strXML = strXML & "<permeabilidad_carpinterias>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_permeabilidad" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             strXML = strXML & "</permeabilidad_carpinterias>"
         End If
 
@@ -291,6 +295,7 @@ Partial Public Class Form_DB_HE
             xml = xml & "<aplicacion_HE1>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE1_si" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</aplicacion_HE1>"
 
             Dim str_cat_permeabilidad As String
@@ -306,6 +311,7 @@ Partial Public Class Form_DB_HE
             xml = xml & "<aplicacion_HE1>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE1" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</aplicacion_HE1>"
         End If
 
@@ -313,6 +319,7 @@ Partial Public Class Form_DB_HE
         xml = xml & "<transmitancia_edificios>"
         objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_transmitancia_edificios" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
         xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+        objReader.Close()
         xml = xml & "</transmitancia_edificios>"
 
         ' Province and municipality are concatenated directly, without pasar_texto_a_texto_xml.
@@ -353,12 +360,14 @@ Partial Public Class Form_DB_HE
             xml = xml & "<procedimiento_comprobacion>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_opcion_simplificada" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</procedimiento_comprobacion>"
 
         ElseIf CType(quavirix_comprobacion_general, RadioButton).Checked Then
             xml = xml & "<procedimiento_comprobacion>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_opcion_general" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</procedimiento_comprobacion>"
         End If
 
@@ -381,6 +390,7 @@ Partial Public Class Form_DB_HE
             xml = xml & "<apendice_terminologia>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_apendice_terminologia" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</apendice_terminologia>"
         End If
         Return xml
@@ -401,6 +411,7 @@ Partial Public Class Form_DB_HE
             xml = xml & "<caracteristicas_productos>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_caracteristicas_productos" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</caracteristicas_productos>"
         End If
 
@@ -423,6 +434,7 @@ Partial Public Class Form_DB_HE
             xml = xml & "<apartado5>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_articulo5" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+            objReader.Close()
             xml = xml & "</apartado5>"
         End If
 
@@ -453,11 +465,13 @@ Partial Public Class Form_DB_HE
                     xml = xml & "<aplica_HE3>"
                     objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE3_si" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                     xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+                    objReader.Close()
                     xml = xml & "</aplica_HE3>"
                 ElseIf CType(quavirix_aplicacion_limitacion_eficiencia_iluminacion_no, RadioButton).Checked Then
                     xml = xml & "<aplica_HE3>"
                     objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE3_no" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                     xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
+                    objReader.Close()
                     xml = xml & "</aplica_HE3>"
                 End If
         End Select
