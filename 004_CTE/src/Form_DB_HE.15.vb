@@ -153,9 +153,10 @@ Partial Public Class Form_DB_HE
             sRes += "<productos_construccion>"
             ' The embedded resource name is the base name plus the extension for the current
             ' language, so each language needs its own resource.
-            Dim sr As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_productos_construccion_HE3" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
-            ' The resource text is converted before being placed inside the XML element.
-            sRes += clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd())
+            Using sr As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_productos_construccion_HE3" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
+                ' The resource text is converted before being placed inside the XML element.
+                sRes += clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd())
+            End Using
             sRes += "</productos_construccion>"
         End If
 
@@ -168,8 +169,9 @@ Partial Public Class Form_DB_HE
 
         If quavirix_apendice_terminologia_HE3_si.Checked Then
             sRes += "<apendice_he3>"
-            Dim sr As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_apendice_terminologia_HE3" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
-            sRes += clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd())
+            Using sr As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_apendice_terminologia_HE3" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
+                sRes += clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd())
+            End Using
             sRes += "</apendice_he3>"
         End If
 
@@ -205,17 +207,21 @@ Partial Public Class Form_DB_HE
         If ck_espacio_habitable_baja_carga.Checked Or ck_espacio_habitable_alta_carga.Checked Or ck_espacio_no_habitable.Checked Then
             Dim oStreamReader As StreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_clasificacion_calor_disipada" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
             sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)
+            oStreamReader.Close()
             If ck_espacio_habitable_baja_carga.Checked Then
                 oStreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_espacios_habitables_baja_carga" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)
+                oStreamReader.Close()
             End If
             If ck_espacio_habitable_alta_carga.Checked Then
                 oStreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_espacios_habitables_alta_carga" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)
+                oStreamReader.Close()
             End If
             If ck_espacio_no_habitable.Checked Then
                 oStreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_espacios_no_habitables" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)
+                oStreamReader.Close()
             End If
             sRes += "</clasificacion_calor_disipada>"
             Return sRes
