@@ -30,8 +30,8 @@ Partial Public Class Form_DB_HE
         db_carga_peches = acceso_bd.ejecuta_consulta(tabla, error_txt)
         Dim indice_bd, indice_parametro, i As Integer
         ' error_txt is a shared field that each query overwrites. If the carga=1 query fails, its
-        ' rows are skipped and the carga=2 query still runs, so after return error_txt reports
-        ' only the second query.
+        ' rows are skipped and the carga=2 query still runs; after return error_txt keeps the
+        ' carga=1 error when the second query reports none.
         If error_txt = "" Then
             For i = 0 To db_carga_peches.Tables(0).Rows.Count - 1
                 ' The stored indice is used unchanged as the array slot. A value outside the array
@@ -65,6 +65,7 @@ Partial Public Class Form_DB_HE
             Next
         End If
 
+        Dim error_carga1 As String = error_txt
         tabla = " select * from DB_HE_Datos_Peches_Contacto_Terreo where carga=" & 2
         db_carga_peches = acceso_bd.ejecuta_consulta(tabla, error_txt)
 
@@ -93,6 +94,7 @@ Partial Public Class Form_DB_HE
                 Me.arrayMurosC_Ter_baja(indice_parametro).peche_contacto_terreo.creado = db_carga_peches.Tables(0).Rows(i).Item("creado")
             Next
         End If
+        If error_txt = "" Then error_txt = error_carga1
     End Sub
     ''' <summary>
     ''' Same two-pass layout as the ground-contact loader: carga=1 fills arraySuelos_alta and
