@@ -483,7 +483,6 @@ Partial Public Class Form_DB_HE
 
             Me.Control_DB_HE4_contribucion_piscina.Visible = False
             Me.Gb_piscina_cubierta.Height = 72
-            Me.TPanel_imposibilidad_contribucion_solar.ocultar_des()
             Me.TPanel_imposibilidad_contribucion_solar.Location = New System.Drawing.Point(Me.TPanel_imposibilidad_contribucion_solar.Location.X, 280)
             lb_Piscinas_enerxia_auxiliar.Visible = False
             Gb_Piscinas_enerxia_auxiliar.Visible = False
