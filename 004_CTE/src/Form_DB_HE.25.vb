@@ -449,9 +449,9 @@ Partial Public Class Form_DB_HE
         End If
         cadena &= "</proteccion_heladas>"
         ' temperatura_sistema is written on every call, whatever the choices above. The textbox
-        ' text is appended as it stands, without pasar_texto_a_texto_xml.
+        ' text is appended through pasar_texto_a_texto_xml.
         cadena &= "<temperatura_sistema>"
-        cadena &= tb_proteccion_heladas_temperatura_sistema.Text
+        cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(tb_proteccion_heladas_temperatura_sistema.Text)
 
         cadena &= "</temperatura_sistema>"
         Return cadena
