@@ -328,12 +328,12 @@ Partial Public Class Form_DB_HE
                         datos_paramento = ObtenDatosParamentos()
                         peche_i_cerramento = editar_cerramiento_huecos(datos_paramento(ParamentoActual.iParamentoSeleccionado).peches_ocos, multiplicador, True)
 
-                    Case "lb_nome_peche_4_alta", "lb_nome_peche_4b_alta", "lb_nome_peche_5_alta", "lb_nome_peche_6_alta", "lb_nome_peche_3_alta"
+                    Case "lb_nome_peche_4_alta", "lb_nome_peche_5_alta", "lb_nome_peche_6_alta", "lb_nome_peche_3_alta"
                         datos_paramento = ObtenDatosParamentos_AltaCarga()
                         peche_i_cerramento = editar_cerramiento_huecos(datos_paramento(ParamentoActual.iParamentoSeleccionado).peches_ocos, multiplicador, False)
 
                     Case "lb_nome_peche_4b_alta"
-                        datos_paramento = ObtenDatosParamentos()
+                        datos_paramento = ObtenDatosParamentos_AltaCarga()
                         peche_i_cerramento = editar_cerramiento_huecos(datos_paramento(ParamentoActual.iParamentoSeleccionado).peches_ocos, multiplicador, True)
                 End Select
         End Select
