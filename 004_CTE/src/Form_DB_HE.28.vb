@@ -213,10 +213,10 @@ Partial Public Class Form_DB_HE
 
         Dim texto As String = mostrar_mensaje("titulo_HE3_vivienda", False, MsgBoxStyle.Information, "")
         ' The file name depends on the language. A three-character code "abc" gives
-        ' "DB_HE3_info_vivienda_abc.rtf". The title stays fixed in Spanish.
+        ' "DB_HE3_info_vivienda_abc.rtf". The title is the localised text.
         Por_informacions(Control_informacion_vivienda, _
                   "DB_HE3_info_vivienda_" + Get_idioma_en_tres_caracteres() + ".rtf", _
-                  "Justificación HE3 en viviendas unifamiliares", "", "")
+                  texto, "", "")
 
     End Sub
 
