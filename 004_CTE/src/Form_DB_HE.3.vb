@@ -251,7 +251,7 @@ Partial Public Class Form_DB_HE
         Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.Name = "quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela"
         Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.Size = New System.Drawing.Size(336, 36)
         Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.TabIndex = 54
-        Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.Tag = "1"
+        Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.Tag = "3"
         Me.quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.Text = "Otros métodos de tratamiento antilegionela permitidos por la legislación vigente." & _
             ""
         Me.Label549.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
