@@ -242,6 +242,7 @@ Partial Public Class Form_DB_HE
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Location = New System.Drawing.Point(16, 98)
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"
+        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sAdvertencia = "Control_advertencia96"
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Size = New System.Drawing.Size(216, 17)
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sPanel = "TransPanel132"
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.TabIndex = 0
@@ -254,7 +255,6 @@ Partial Public Class Form_DB_HE
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Location = New System.Drawing.Point(16, 82)
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.sAdvertencia = "Control_advertencia96"
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Size = New System.Drawing.Size(216, 17)
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.TabIndex = 1
         Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Tag = "1"
