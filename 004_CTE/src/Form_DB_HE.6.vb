@@ -465,6 +465,8 @@ Partial Public Class Form_DB_HE
             oFormularioInfo.TituloFormulario = ""
             oFormularioInfo.TituloImaxe = sTexto_imaxe
             oFormularioInfo.ShowDialog()
+            oFormularioInfo.Dispose()
+            imaxe.Dispose()
         Else
             Dim oFormularioInfoRtf As New controles.Form_Informacion_Rtf(controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
             oFormularioInfoRtf.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo), RichTextBoxStreamType.RichText)
@@ -474,6 +476,7 @@ Partial Public Class Form_DB_HE
             oFormularioInfoRtf.Titulo = sTexto_imaxe
             oFormularioInfoRtf.titulo_formulario = ""
             oFormularioInfoRtf.ShowDialog()
+            oFormularioInfoRtf.Dispose()
         End If
     End Sub
 
