@@ -160,7 +160,7 @@ Partial Class Form_DB_HE
         'Label234
         '
         Me.Label234.BackColor = System.Drawing.Color.Transparent
-        Me.Label234.Font = New System.Drawing.Font("Tahoma", 9.75!, CType((System.Drawing.FontStyle.Strikeout Or System.Drawing.FontStyle.Bold), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label234.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label234.Location = New System.Drawing.Point(264, 60)
         Me.Label234.Name = "Label234"
         Me.Label234.Size = New System.Drawing.Size(96, 20)
