@@ -458,6 +458,7 @@ Partial Public Class Form_DB_HE
         ' The whole plan text is converted to XML text before it is wrapped, so it is written as
         ' element content.
         texto_xml = texto_xml + funciones.clase_xml.pasar_texto_a_texto_xml(plan_general.ReadToEnd)
+        plan_general.Close()
         texto_xml = texto_xml + "</plan_mantenimiento>"
 
 
