@@ -366,6 +366,7 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
         If IO.File.Exists((ruta_imaxe)) Then
           img_file = System.Drawing.Image.FromFile((ruta_imaxe))
           Me.pct_imaxe_proxecto_out.Image = CType(funciones.funciones.redimensionar_imagen(img_file, tam_imaxe), System.Drawing.Image)
+          If Not Me.pct_imaxe_proxecto_out.Image Is img_file Then img_file.Dispose()
 
         Else
 
@@ -455,6 +456,7 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
           If IO.File.Exists((ruta_imaxe)) Then
             img_file = System.Drawing.Image.FromFile((ruta_imaxe))
             Me.pct_imaxe_estudo.Image = CType(funciones.funciones.redimensionar_imagen(img_file, tam_imaxe), System.Drawing.Image)
+            If Not Me.pct_imaxe_estudo.Image Is img_file Then img_file.Dispose()
 
           Else
 
@@ -474,6 +476,7 @@ Partial Public Class Form_Importar_Peches_o_estudo_CTE
           If IO.File.Exists((ruta_imaxe)) Then
             img_file = System.Drawing.Image.FromFile((ruta_imaxe))
             Me.pct_imaxe_estudo.Image = CType(funciones.funciones.redimensionar_imagen(img_file, tam_imaxe), System.Drawing.Image)
+            If Not Me.pct_imaxe_estudo.Image Is img_file Then img_file.Dispose()
 
           Else
 
