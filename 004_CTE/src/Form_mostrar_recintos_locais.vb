@@ -249,6 +249,8 @@ Public Class Form_mostrar_recintos_locais
         If _controis_elementos IsNot Nothing Then
             For i = 0 To _num_elementos
                 Panel_elementos.Controls.Remove(_controis_elementos(i))
+                RemoveHandler _controis_elementos(i).Evento_chequeado, AddressOf Handler_evento_chequeado
+                _controis_elementos(i).Dispose()
             Next i
             ' -1 means there are no elements, so the next Engadir_elemento starts again at index
             ' 0.
@@ -263,6 +265,9 @@ Public Class Form_mostrar_recintos_locais
         Dim z As Integer = 0
 
         Dim dotacion As New Dotacion
+
+        _dotacions_chequeadas = Nothing
+        _dotacions_non_chequeadas = Nothing
 
         ' Recintos
         If _recintos.Recintos IsNot Nothing Then
