@@ -193,7 +193,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Quavirix_P44_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quavirix_P44_04_Si.Location = New System.Drawing.Point(16, 46)
         Me.Quavirix_P44_04_Si.Name = "Quavirix_P44_04_Si"
-        Me.Quavirix_P44_04_Si.sAdvertencia = "Control_advertencia_P38_03"
         Me.Quavirix_P44_04_Si.Size = New System.Drawing.Size(305, 19)
         Me.Quavirix_P44_04_Si.TabIndex = 0
         Me.Quavirix_P44_04_Si.TabStop = True
