@@ -102,8 +102,9 @@ Public Class form_cerr_conocido
             If Not incluir_cerramientos_sin_materiales Then _
             n_materiales = datos_cerramiento_DS.Tables(0).Rows(n).Item("num_materiales")
             If n_materiales > 0 Then
-                If cmb_cerramientos.Text.Length < nombre_cerramiento.Length Then
-                    cmb_cerramientos.DropDownWidth = nombre_cerramiento.Length
+                Dim ancho_nombre As Integer = System.Windows.Forms.TextRenderer.MeasureText(nombre_cerramiento, cmb_cerramientos.Font).Width
+                If cmb_cerramientos.DropDownWidth < ancho_nombre Then
+                    cmb_cerramientos.DropDownWidth = ancho_nombre
                 End If
                 cmb_cerramientos.Items.Add(nombre_cerramiento)
             End If
