@@ -174,6 +174,11 @@ Public Class form_cerramientoK
     Private Sub MarchaRatodeEnriba(ByVal sender As System.Object, ByVal e As System.EventArgs)
         panel_mensaxe.Visible = False
     End Sub
+
+    Private Sub form_cerramientoK_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        panel_mensaxe.Dispose()
+        panel_mensaxe = New Form_informacion
+    End Sub
     ''' <summary>
     ''' The known-U enclosure (no layers, creado = 1) goes into Cerramiento_CTE of each database given.
     ''' </summary>
