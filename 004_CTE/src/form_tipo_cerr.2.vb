@@ -304,6 +304,7 @@ Partial Public Class form_tipo_cerr
             ' Choosing under 0.5 m always resets the position to horizontal. The image is set
             ' directly on the next line.
             quavirix_caso1_horizontal.Checked = True
+            _peche_solo.posicion_illamento = DB_HE_peche_solos_illamento.horizontal
             Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
         Else
             TransPanel1.ocultar_des()
@@ -629,7 +630,7 @@ Partial Public Class form_tipo_cerr
             End Select
             ' With a width of ">=1,5" every characteristic length up to 5 is looked up on the B =
             ' 5 row instead of its own bracket.
-            If Ancho = ">=1,5" And longitud_caracteristica <= 5 Then longitud_caracteristica_inferior = 5 : longitud_caracteristica_superior = 5
+            If opcion_ancho = ">=1,5" And longitud_caracteristica <= 5 Then longitud_caracteristica_inferior = 5 : longitud_caracteristica_superior = 5
 
             ' The width goes into the filter as D through Replace, because converting a Double to
             ' text under a comma-decimal culture gives "0,5" and the SQL literal needs "0.5". The
