@@ -119,9 +119,9 @@ Partial Public Class form_tipo_cerr
                     _peche_solo.peche = peche_sol 'incluyo o peche
                     Dim Kcentrante As Double = _peche_solo.peche.Kc
                     sNombre = _peche_solo.peche.nome
-                    tb_transmitancia_peche_contacto_aire.Text = FormatNumber(Kcentrante, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-                    tb_nome_peche_contacto_aire.Text = sNombre
-                    link_editar_peche_contacto_aire.Visible = True
+                    tb_transmitancia_peche_camara_san_E11.Text = FormatNumber(Kcentrante, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                    tb_nome_peche_camara_san_E11.Text = sNombre
+                    link_editar_peche_camara_san_E11.Visible = True
                 End If
             End If
 
