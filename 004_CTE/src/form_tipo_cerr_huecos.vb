@@ -174,6 +174,7 @@ Public Class form_tipo_cerr_huecos
     Private Sub tb_Fraccion_Marco_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_Fraccion_Marco.TextChanged
         If sender.text <> "" Then
             calcula_U()
+            calcula_F()
             ' FM is stored as the percentage typed, not the 0-1 fraction used in calcula_U.
             _peche_oco.FM = funciones.obten_doble(sender.text)
 
@@ -184,6 +185,7 @@ Public Class form_tipo_cerr_huecos
     Private Sub tb_U_marco_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_U_marco.TextChanged
         If sender.text <> "" Then
             calcula_U()
+            calcula_F()
         End If
     End Sub
 
@@ -330,6 +332,7 @@ Public Class form_tipo_cerr_huecos
             ' tb_factor_sombra is read-only, so this picker is the only way the user changes it.
             tb_factor_sombra.Text = CStr(form_tabString.valor)
         End If
+        form_tabString.Dispose()
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
@@ -338,6 +341,7 @@ Public Class form_tipo_cerr_huecos
             ' tb_alfa is read-only, so this picker is the only way the user changes it.
             tb_alfa.Text = CStr(form_tabString.valor)
         End If
+        form_tabString.Dispose()
     End Sub
     Private Sub link_editar_peche_semitransparente_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_editar_peche_semitransparente.LinkClicked
         ' The slot is replaced only when the editor returns a named, non-empty element; otherwise
