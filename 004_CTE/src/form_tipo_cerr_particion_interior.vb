@@ -363,9 +363,9 @@ Public Class form_tipo_cerr_particion_interior
         Dim g As Graphics = e.Graphics
         Dim tabRect = Me.Control_TabControlColor1.GetTabRect(0)
 
-        g.FillRectangle(New SolidBrush(Color.White), tabRect)
+        g.FillRectangle(Brushes.White, tabRect)
 
-        g.DrawRectangle(New Pen(Color.White), tabRect)
+        g.DrawRectangle(Pens.White, tabRect)
     End Sub
 
 #End Region
