@@ -63,8 +63,8 @@ Public Class frm_cargarCerr
                 contador = ds.Tables(0).Rows(i).Item("num_materiales")
             End If
             If contador > 0 Then
-                If Me.cmb_cerramientos.Text.Length < sTexto.Length Then
-                    Me.cmb_cerramientos.DropDownWidth = sTexto.Length
+                If Me.cmb_cerramientos.DropDownWidth < Windows.Forms.TextRenderer.MeasureText(sTexto, Me.cmb_cerramientos.Font).Width Then
+                    Me.cmb_cerramientos.DropDownWidth = Windows.Forms.TextRenderer.MeasureText(sTexto, Me.cmb_cerramientos.Font).Width
                 End If
                 Me.cmb_cerramientos.Items.Add(sTexto)
             End If
