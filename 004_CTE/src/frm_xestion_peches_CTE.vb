@@ -47,7 +47,7 @@ Partial Public Class frm_xestion_peches_CTE
         ToolTip_peches.SetToolTip(Me.ListPeches, ListPeches.SelectedItem)
         ' List positions match peches positions only while every element has a non-empty name,
         ' because carga_peches_na_lista skips empty names.
-        If peche_seleccionado <> ListPeches.SelectedIndex Then
+        If peche_seleccionado <> ListPeches.SelectedIndex AndAlso ListPeches.SelectedIndex > -1 Then
             peche_seleccionado = ListPeches.SelectedIndex
             mostrar_datos_peche(peches(peche_seleccionado))
             If peches(peche_seleccionado).creado = 1 Then
