@@ -179,9 +179,12 @@ Partial Public Class ficha_estadistica_edificacion
         transform = New XslTransform
         ' Encoding.Default is the system ANSI code page.
         writer = New XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
-        transform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
-        transform.Transform(document, Nothing, writer, Nothing)
-        writer.Close()
+        Try
+            transform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
+            transform.Transform(document, Nothing, writer, Nothing)
+        Finally
+            writer.Close()
+        End Try
         Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
@@ -527,17 +530,16 @@ Partial Public Class ficha_estadistica_edificacion
         Dim x_inicio As Integer = CInt(sender.location.x)
         Dim width_prog As Integer = CInt(sender.size.width)
         Dim pasos_totales As Integer = progressCaracteristicas.PasosTotales
-        ' Step width is rounded to whole pixels. Example: width 400, X 20, 9 steps gives 380 / 9 =
-        ' 42.2, so 42 pixels; a click at e.X 130 gives 3.095, which selects panel index 3. A zero
+        ' Step width is rounded to whole pixels. Example: width 400, 9 steps gives 400 / 9 =
+        ' 44.4, so 44 pixels; a click at e.X 130 gives 2.95, which selects panel index 2. A zero
         ' width gives Infinity or NaN, which fails the range check below, so the shown panel
         ' stays.
-        Dim num_pixeles_por_paso As Double = Math.Round((width_prog - x_inicio) / pasos_totales)
+        Dim num_pixeles_por_paso As Double = Math.Round(width_prog / pasos_totales)
         Dim numero_paso_pulsado As Double = e.X / CLng(num_pixeles_por_paso)
 
         If numero_paso_pulsado < progressCaracteristicas.PasosTotales And numero_paso_pulsado >= 0 Then
-            ' CInt rounds to the nearest integer, with halves going to even, so a click past the
-            ' middle of a step selects the next one.
-            panel_actual = CInt(numero_paso_pulsado)
+            ' The step number is truncated, so a click anywhere within a step selects that step.
+            panel_actual = CInt(Math.Floor(numero_paso_pulsado))
             For i As Integer = 0 To paneles.Length - 1
                 paneles(i).Visible = False
             Next
