@@ -164,8 +164,11 @@ Partial Public Class ficha_oficio_direccion
         Codigo_xml = Codigo_xml & "<nombres_arquitectos>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(nom_axente) & "</nombres_arquitectos>"
 
         ' Reloads municipality, address and description just before writing, so changes made in
-        ' the project data since the form opened reach the notice.
+        ' the project data since the form opened reach the notice; the reload does not mark the
+        ' form modified.
+        Dim estaba_modificado As Boolean = modificado
         CargaDatosProyecto()
+        modificado = estaba_modificado
         Codigo_xml = Codigo_xml & "<ubicacion_proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</ubicacion_proyecto>"
         Codigo_xml = Codigo_xml & "<descripcion_obra>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.descripcion) & "</descripcion_obra>"
         Codigo_xml = Codigo_xml & "<concello>" & UCase(txt_concello.Text) & "</concello>"
@@ -219,9 +222,12 @@ Partial Public Class ficha_oficio_direccion
         ' Output goes to fichero & "_gen.rtf", so the template fichero.rtf read by gen_xslt is not
         ' overwritten. Encoding.Default is the system ANSI code page.
         Dim oWriter As New System.Xml.XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
-        xslTransform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
-        xslTransform.Transform(Documento, Nothing, oWriter, Nothing)
-        oWriter.Close()
+        Try
+            xslTransform.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
+            xslTransform.Transform(Documento, Nothing, oWriter, Nothing)
+        Finally
+            oWriter.Close()
+        End Try
         Global.funciones.funciones.Quitar_marcas_en_RTF(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
 
     End Sub
@@ -500,8 +506,9 @@ Partial Public Class ficha_oficio_direccion
 
     Private Sub WinButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar.Click
         comprobar_as_listas_de_axentes()
-        grabar_datos()
-        grabar_estado()
+        If CBool(grabar_datos()) Then
+            grabar_estado()
+        End If
     End Sub
 
     Private Function grabar_datos()
@@ -519,6 +526,10 @@ Partial Public Class ficha_oficio_direccion
         Catch ex As Exception
 
         End Try
+        If Me.error_txt <> "" Then
+            MsgBox(Me.error_txt, MsgBoxStyle.Critical)
+            Return False
+        End If
         ' Cleared after saving; any later edit marks the form modified again.
         Me.modificado = False
 
@@ -531,6 +542,7 @@ Partial Public Class ficha_oficio_direccion
 
         genera_rtf()
 
+        Return True
     End Function
 
 
@@ -609,8 +621,9 @@ Partial Public Class ficha_oficio_direccion
     End Sub
     Private Sub btn_finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_finalizar.Click
         comprobar_as_listas_de_axentes()
-        grabar_datos()
-        grabar_estado_finalizar()
+        If CBool(grabar_datos()) Then
+            grabar_estado_finalizar()
+        End If
 
     End Sub
 
