@@ -83,12 +83,11 @@ Public Class frm_final_direcc_obra_mayor
         Dim tam_zona As Integer = progressCaracteristicas.PasosTotales
         Dim prop_progress As Double
         Dim val As Double
-        val = (ptam - ppos) / tam_zona
+        val = ptam / tam_zona
         val = Math.Round(val)
-        ' The bar's width minus its own Left, divided by the step count and rounded, gives the
-        ' width of one step, and e.X divided by that gives the zero-based step. With width 809,
-        ' Left 12 and two steps, (809 - 12) / 2 = 398.5 rounds to 398, so a click at X = 500 gives
-        ' step 1, the second panel.
+        ' The bar's width divided by the step count and rounded gives the width of one step, and
+        ' e.X divided by that gives the zero-based step. With width 809 and two steps,
+        ' 809 / 2 = 404.5 rounds to 404, so a click at X = 500 gives step 1, the second panel.
         prop_progress = e.X \ val
         ' Only steps 0 to PasosTotales - 1 switch panels. PasosTotales (2) must match the length
         ' of paneles, or a step would index past the array.
@@ -241,6 +240,10 @@ Public Class frm_final_direcc_obra_mayor
             acceso_bd.cerrar_conexion()
         Catch ex As Exception
         End Try
+        If error_txt <> "" Then
+            MsgBox(error_txt, MsgBoxStyle.Critical, Nothing)
+            Exit Sub
+        End If
 
         ' The flag is cleared once the data is stored, before the document is generated.
         modificado = False
