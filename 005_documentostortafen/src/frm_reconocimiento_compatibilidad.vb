@@ -114,6 +114,7 @@ Public Class frm_reconocimiento_compatibilidad
     ''' </summary>
     Private Sub montar_xml()
         Dim constructor As StreamWriter = New StreamWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml", False, System.Text.Encoding.UTF8)
+        Try
 
         Dim cadena_xml As String = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
 
@@ -137,10 +138,12 @@ Public Class frm_reconocimiento_compatibilidad
         End If
 
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
-        ' Needs Datos_Proyecto loaded into oData_set_general with at least one row, since Rows(0)
-        ' is read directly. meses is zero-based, hence Month - 1. For example, municipio "Lugo"
+        ' Needs Datos_Proyecto loaded into oData_set_general. With no rows, municipio stays
+        ' empty. meses is zero-based, hence Month - 1. For example, municipio "Lugo"
         ' and 5 March 2024 give "Lugo, a 5 de Marzo de 2024".
-        cadena_xml = cadena_xml & "<lugar_fecha>" & oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
+        Dim municipio As String = ""
+        If oData_set_general.Tables(0).Rows.Count > 0 Then municipio = fixNull(oData_set_general.Tables(0).Rows(0)("municipio"))
+        cadena_xml = cadena_xml & "<lugar_fecha>" & municipio & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
         cadena_xml = cadena_xml & "<proyecto>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_proyecto_valor.Text) & "</proyecto>"
         cadena_xml = cadena_xml & "<situacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.txt_situacion_valor.Text) & "</situacion>"
 
@@ -151,7 +154,9 @@ Public Class frm_reconocimiento_compatibilidad
         constructor.WriteLine(cadena_xml)
         constructor.WriteLine("</informe>")
 
-        constructor.Close()
+        Finally
+            constructor.Close()
+        End Try
     End Sub
 
     Private Sub genera_rtf()
@@ -170,6 +175,7 @@ Public Class frm_reconocimiento_compatibilidad
             xmldoc.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml")
         Catch ex As Exception
             MsgBox(ex.Message, 16)
+            Exit Sub
         End Try
 
         'constructor del archivo rtf
