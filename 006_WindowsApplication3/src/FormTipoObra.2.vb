@@ -63,7 +63,7 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
         numero_pasos = progressCaracteristicas.PasosTotales 'Se obtiene el número de pasos de la barra
         ' Each step owns an equal slice of the bar width. For example, with a width of 300 and 3
         ' steps each slice is 100, so an offset of 150 gives Floor(1.5) = 1, the second panel.
-        botonActual = CInt(Math.Floor((e.X - sender.location.x) / (w_panel / numero_pasos)))
+        botonActual = CInt(Math.Floor(e.X / (w_panel / numero_pasos)))
         ' Clicks that map outside 0..PasosTotales-1, or onto the panel already shown, leave the
         ' panels as they are. The position and links below are refreshed either way.
         If botonActual < progressCaracteristicas.PasosTotales And botonActual >= 0 And botonActual <> panel_actual Then
@@ -386,7 +386,7 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
 
         Dim Path As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\Prueba_memorias\"
 
-        Dim FolderBrowser1 As New FolderBrowserDialog
+        Using FolderBrowser1 As New FolderBrowserDialog
 
         ' The dialog opens at the base folder. Choosing that same folder is rejected, and txt_ruta
         ' is replaced only when validation returns something other than the two rejected cases.
@@ -409,6 +409,7 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
                 End Select
             End If
         End If
+        End Using
 
     End Sub
 
