@@ -407,6 +407,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                 calcula_PEC()
                 If TextBox1.Text <> "" Then
                     TextBox10.Text = Math.Round((funciones.funciones.obten_doble(TextBox2.Text) * funciones.funciones.obten_doble(TextBox1.Text)) / 100, 2).ToString()
+                    If TextBox4.Text <> "" Then
+                        recalcula_iva()
+                    End If
                 End If
             Catch ex As Exception
                 TextBox2.Text = ""
@@ -425,6 +428,9 @@ Partial Public Class Form_estudio_bas_seguridad_salud
                     ' The amount is TextBox3's percentage of PEM, rounded to 2 decimals. 6% of
                     ' 100000 gives 6000.
                     TextBox6.Text = Math.Round((PIM_double * PEM_double) / 100, 2).ToString()
+                    If TextBox4.Text <> "" Then
+                        recalcula_iva()
+                    End If
                 End If
 
             Catch ex As Exception
@@ -453,6 +459,14 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         modificado = True
     End Sub
 #End Region
+
+    ' VAT amount on PEM plus both percentage amounts, as in the TextBox4 handler.
+    Private Sub recalcula_iva()
+        Dim double_feb, double_pim As Double
+        double_feb = (funciones.funciones.obten_doble(TextBox2.Text) * funciones.funciones.obten_doble(TextBox1.Text)) / 100
+        double_pim = (funciones.funciones.obten_doble(TextBox3.Text) * funciones.funciones.obten_doble(TextBox1.Text)) / 100
+        TextBox5.Text = Math.Round((funciones.funciones.obten_doble(TextBox4.Text) * (funciones.funciones.obten_doble(TextBox1.Text) + double_feb + double_pim)) / 100, 2).ToString()
+    End Sub
 
     Private Sub calcula_PEC()
 
