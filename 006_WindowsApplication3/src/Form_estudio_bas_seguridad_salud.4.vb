@@ -56,7 +56,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         End If
 
 
-        resultado = "<" & nombre & ">" & valor_txt & "</" & nombre & ">"
+        resultado = "<" & nombre & ">" & System.Security.SecurityElement.Escape(valor_txt) & "</" & nombre & ">"
 
 
         Return resultado
@@ -85,7 +85,11 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         End Try
 
 
-        cadena = fichero_entrada.ReadToEnd
+        Try
+            cadena = fichero_entrada.ReadToEnd
+        Finally
+            fichero_entrada.Close()
+        End Try
 
         Dim inicio, fin, inicio_tabla, fin_tabla, prueba, ultimo_inicio_tabla As Integer
         ' cogemos el codigo del primer nivel
@@ -211,7 +215,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             fin = cadena.IndexOf("!", inicio_cadena + 1)
             While inicio_cadena < cadena.Length
                 cadena_aux = cadena.Substring(inicio_cadena + 1, fin - inicio_cadena - 1)
-                mostrar_mensaje(cadena_aux, MsgBoxStyle.Exclamation)
+                System.Diagnostics.Debug.WriteLine(cadena_aux)
                 cadena = reemplazar_if(cadena, cadena_aux)
 
                 inicio_cadena = cadena.IndexOf("$", inicio_cadena + 1)
@@ -290,7 +294,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         ' Writes X only when the element's value attribute equals '1'.
         campo = "]]><xsl:if test=""" & valor & "/@value='1'""><xsl:text>X</xsl:text></xsl:if>"
         campo = campo & "<![CDATA["
-        mostrar_mensaje(campo, MsgBoxStyle.Exclamation)
+        System.Diagnostics.Debug.WriteLine(campo)
         rtf = Replace(rtf, "$" & valor & "!", campo)
 
         Return rtf
@@ -327,6 +331,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             inicio_tabla2 = codigo.IndexOf("+" & campo, inicio2 + 1)
             fin_tabla2 = codigo.IndexOf("~", fin2 + 1)
             ultimo_inicio_tabla2 = codigo.IndexOf("\row", 0)
+            prueba2 = ultimo_inicio_tabla2
             pos_final = codigo.IndexOf("\row", ultimo_inicio_tabla2 + 1)
 
 
@@ -334,16 +339,16 @@ Partial Public Class Form_estudio_bas_seguridad_salud
 
             While inicio2 > 0 And inicio_tabla2 > 0
                 campo = codigo.Substring(inicio2 + 1, fin2 - inicio2 - 1)
-                mostrar_mensaje(campo, MsgBoxStyle.Exclamation)
+                System.Diagnostics.Debug.WriteLine(campo)
 
 
                 While pos_final <= inicio_tabla2
 
-                    ultimo_inicio_tabla2 = pos_final
-                    pos_final = codigo.IndexOf("\row", ultimo_inicio_tabla2 + 1)
                     If pos_final < inicio2 And ultimo_inicio_tabla2 < inicio2 Then
                         prueba2 = pos_final ' se conserva el ultimo corte justo antes de la marca del texto dentro de tabla
                     End If
+                    ultimo_inicio_tabla2 = pos_final
+                    pos_final = codigo.IndexOf("\row", ultimo_inicio_tabla2 + 1)
                 End While
                 ultimo_inicio_tabla2 = prueba2
 
