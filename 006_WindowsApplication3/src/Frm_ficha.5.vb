@@ -33,6 +33,7 @@ Partial Public Class frm_ficha
     ''' </summary>
     Private Sub calcula_totales()
         superficie_total = 0
+        suma = 0
         Dim cerramiento As Double
         Dim lista As ListBox
         ' Lists come in groups of three that share one factor. For example, coefficient 0.6 with
@@ -163,8 +164,10 @@ Partial Public Class frm_ficha
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         grabar_datos()
-        grabar_estado()
-        modificado = False
+        If Not modificado Then
+            grabar_estado()
+            modificado = False
+        End If
     End Sub
 
     Private Function sql_texto(ByVal valor As String) As String
@@ -256,6 +259,12 @@ Partial Public Class frm_ficha
 
 
         mens = oData.ejecuta_multiples_actualizaciones(seleccionar)
+        If mens <> "" Then
+            MsgBox(mens, MsgBoxStyle.Exclamation)
+            modificado = True
+            Exit Sub
+        End If
+        modificado = False
 
         ' Runs after the save, so the report is built from the values just written.
         generar_rtf()
@@ -314,8 +323,8 @@ Partial Public Class frm_ficha
         datos = oData.ejecuta_consulta("SELECT * FROM Datos_Proyecto", error_txt)
         If error_txt = "" Then
             If datos.Tables(0).Rows.Count > 0 Then
-                txt_Provincia.Text = CType(datos.Tables(0).Rows(0).Item("provincia"), String)
-                txt_Localidad.Text = CType(datos.Tables(0).Rows(0).Item("municipio"), String)
+                txt_Provincia.Text = FixNull(datos.Tables(0).Rows(0).Item("provincia"))
+                txt_Localidad.Text = FixNull(datos.Tables(0).Rows(0).Item("municipio"))
                 nombre_proy = FixNull(datos.Tables(0).Rows(0).Item("nombre_proy"))
                 desc_obra = FixNull(datos.Tables(0).Rows(0).Item("descripcion"))
                 enderezo = FixNull(datos.Tables(0).Rows(0).Item("direccion"))
@@ -370,8 +379,10 @@ Partial Public Class frm_ficha
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
         ' Data is saved before the state is set to finished.
         grabar_datos()
-        grabar_estado_finalizar()
-        modificado = False
+        If Not modificado Then
+            grabar_estado_finalizar()
+            modificado = False
+        End If
     End Sub
 
 
