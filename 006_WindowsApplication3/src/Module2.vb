@@ -19,7 +19,7 @@ Module Module2
 
         'Open the Word document.
         StartDoc = ShellExecute(Scr_hDC, "Open", DocName$, _
-                                "", "", 0)
+                                "", "", 1)
     End Function
     ''' <summary>
     ''' Same as StartDoc, but the launched program gets c:\ as working directory.
@@ -30,7 +30,7 @@ Module Module2
         Scr_hDC = GetDesktopWindow()
         'Open the Word document.
         StartDocLocal = ShellExecute(Scr_hDC, "Open", DocName$, _
-                                "", "c:\", 0)
+                                "", "c:\", 1)
     End Function
 
 End Module
