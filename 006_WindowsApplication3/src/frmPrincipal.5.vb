@@ -212,7 +212,7 @@ Partial Public Class frmPrincipal
                     If sFullPath.EndsWith(".prox") Then bFichero = True
                 Next
             End If
-            If bFichero = False Then File.Create(ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "inicio.prox")
+            If bFichero = False Then File.Create(ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "inicio.prox").Close()
         End If
 
         If File.Exists(ruta_proyectos & System.IO.Path.DirectorySeparatorChar & "P_000001.mdb") Then
