@@ -66,7 +66,7 @@ Partial Public Class frmPrincipal
                 Next
             End If
             If Not existe_fproxect Then
-                File.Create(ruta_proyectos & Path.DirectorySeparatorChar & "inicio.prox")
+                File.Create(ruta_proyectos & Path.DirectorySeparatorChar & "inicio.prox").Close()
             End If
         End If
 
@@ -189,7 +189,7 @@ Partial Public Class frmPrincipal
                 End If
             End If
             If SR_R.Tables(0).Rows.Count > 0 Then
-                ruta = SR_R.Tables(0).Rows(0)("ruta_proyecto")
+                ruta = FixNull(SR_R.Tables(0).Rows(0)("ruta_proyecto"))
             End If
             If System.IO.Directory.Exists(ruta) Then
                 Try
