@@ -85,13 +85,18 @@ Partial Public Class frmPrincipal
         ' The frame is inset from the panel edges: with a 400x300 panel it runs from (8,12) with
         ' size 366x276, leaving 26 pixels on the right and 12 at the bottom.
         formGraphics.DrawRectangle(myPen, 8, 12, Panel_inicio.Width - 34, Panel_inicio.Height - 24)
+        myPen.Dispose()
+        formGraphics.Dispose()
 
     End Sub
 
     Private Sub WinToolbar1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles WinToolbar1.Paint
 
         Dim formGraphics As System.Drawing.Graphics = WinToolbar1.CreateGraphics
-        formGraphics.FillRectangle(New System.Drawing.SolidBrush(Color.Red), WinToolbar1.Location.X, WinToolbar1.Location.Y, WinToolbar1.Size.Width, WinToolbar1.Size.Height)
+        Dim brush As New System.Drawing.SolidBrush(Color.Red)
+        formGraphics.FillRectangle(brush, 0, 0, WinToolbar1.Size.Width, WinToolbar1.Size.Height)
+        brush.Dispose()
+        formGraphics.Dispose()
 
     End Sub
 
@@ -438,7 +443,7 @@ Partial Public Class frmPrincipal
                 error_txt = acc_P.ejecuta_actualizacion("INSERT INTO Idioma_Proyecto (idioma) VALUES (""" & Replace(idioma, """", """""") & """)")
             End If
             DS = acc_P.ejecuta_consulta("SELECT * FROM Idioma_Proyecto", error_txt)
-            If error_txt = "" Then
+            If error_txt = "" AndAlso DS.Tables(0).Rows.Count > 0 Then
                 ' The first row decides the project's language; any further rows are ignored.
                 poner_idioma(DS.Tables(0).Rows(0).Item("Idioma"))
                 modificar_menuitem_idioma(idioma)
