@@ -199,7 +199,7 @@ Partial Public Class frmPrincipal
                 If txt_error = "" Then
                     If drC.Tables(0).Rows.Count > 0 Then
                         VersionPrograma = CStr(drC.Tables(0).Rows(0).Item("version"))
-                        VersionPrograma.Trim()
+                        VersionPrograma = VersionPrograma.Trim()
 
                         If Version <> VersionPrograma Then 'Comprobamos se se fixo unha actualizacion ao programa neste espacio de tempo
                             If Not versiones_compatibles Is Nothing Then
@@ -335,6 +335,7 @@ Partial Public Class frmPrincipal
             Catch ex As Exception
                 esperar_a_que_se_vexa_o_mensaxe()
                 mensaxe_actualizando.DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
         End If
         esperar_a_que_se_vexa_o_mensaxe()
