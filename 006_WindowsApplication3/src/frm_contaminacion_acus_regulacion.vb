@@ -138,10 +138,12 @@ Partial Public Class frm_contaminacion_acus_regulacion
 
         ' The RTF is written in the system's default ANSI code page, not UTF-8.
         escritor = New System.Xml.XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
-        xslt.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
-        xslt.Transform(xml, Nothing, escritor, Nothing)
-
-        escritor.Close()
+        Try
+            xslt.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
+            xslt.Transform(xml, Nothing, escritor, Nothing)
+        Finally
+            escritor.Close()
+        End Try
     End Sub
 
     Private Sub gen_xslt(ByVal rtf As String, ByVal dir As String, ByVal nombre_xslt As String)
@@ -357,7 +359,7 @@ Partial Public Class frm_contaminacion_acus_regulacion
 
         While inicio_tabla > 0 And fin_tabla > 0
             Dim valor_tag As String = codigo.Substring(inicio_tabla + 1, no_repetir - inicio_tabla - 1)
-            Dim margen As Integer
+            Dim margen As Integer = comienzo_tabla
             mostrar_mensaje(valor_tag, MsgBoxStyle.Exclamation)
             While True
                 If fin_tabla_margen > fin_tabla Then
