@@ -104,7 +104,7 @@ Public Class frm_copy_proyecto
             sql_update = sql_update & "'" & id_colexio & "')"
 
             ' The central row is committed before the folder copy, and later steps that delete the
-            ' copied folder leave this row in place.
+            ' copied folder also remove this row.
             error_txt = acceso_bd.ejecuta_actualizacion(sql_insert_merige & sql_update)
             acceso_bd.cerrar_conexion()
             If error_txt = "" Then
@@ -134,17 +134,37 @@ Public Class frm_copy_proyecto
                             mostrar_mensaje("AB_NON_EXISTE_A_RUTA", True, MsgBoxStyle.Information, "")
                             ' Each rejected path removes the whole copied folder recursively.
                             System.IO.Directory.Delete(ruta_destino, True)
+                            borra_proyecto_central()
+                            error_txt = "AB_NON_EXISTE_A_RUTA"
                         Case Estado_ruta_proxecto.AC_RUTA_DE_REDE
                             mostrar_mensaje("AC_RUTA_DE_REDE", True, MsgBoxStyle.Information, "")
                             System.IO.Directory.Delete(ruta_destino, True)
+                            borra_proyecto_central()
+                            error_txt = "AC_RUTA_DE_REDE"
                         Case Estado_ruta_proxecto.AD_RUTA_NON_VALIDA
                             mostrar_mensaje("AD_RUTA_NON_VALIDA", True, MsgBoxStyle.Information, "")
                             System.IO.Directory.Delete(ruta_destino, True)
+                            borra_proyecto_central()
+                            error_txt = "AD_RUTA_NON_VALIDA"
                     End Select
+                Else
+                    error_txt = "Copia_directorio"
                 End If
             End If
         End If
 
+    End Sub
+    Private Sub borra_proyecto_central()
+        Dim comando As New OleDbCommand("DELETE * FROM Proyectos WHERE ruta_proyecto = ? AND nombre_proy = ?", oConn_G)
+        comando.Parameters.AddWithValue("?", ruta_destino)
+        comando.Parameters.AddWithValue("?", tb_nombre_destino.Text)
+        Try
+            If oConn_G.State = ConnectionState.Closed Then oConn_G.Open()
+            comando.ExecuteNonQuery()
+        Catch ex As Exception
+        End Try
+        acceso_bd.conexion = oConn_G
+        acceso_bd.cerrar_conexion()
     End Sub
     ''' <summary>
     ''' Call this before the form is used, because grabar_proyecto selects by oProyecto.id.
