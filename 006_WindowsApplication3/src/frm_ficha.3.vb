@@ -183,9 +183,13 @@ Partial Public Class frm_ficha
     '################   FUNCIONES DE CARGA      ##########
     '#####################################################
     Public Overrides Sub recargar_formulario()
-        ' Indexes valores_texto by panel_actual itself, without the one-step offset used in
+        ' Indexes valores_texto with the same one-step offset used in
         ' comprobar_lb_siguiente_y_anterior.
-        WinLabel30.Text = valores_texto(panel_actual)
+        If panel_actual > 0 Then
+            WinLabel30.Text = valores_texto(panel_actual - 1)
+        Else
+            WinLabel30.Text = ""
+        End If
     End Sub
 
     Private Sub frm_ficha_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -427,11 +431,13 @@ Partial Public Class frm_ficha
 
     Private Sub frm_ficha_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Draws a 2-pixel blue rule across the form at y = 550, from x = 40 to x = 720.
-        Dim myPen As New Pen(Drawing.Color.Blue, 2)
-        Dim formGraphics As Graphics
-        formGraphics = Me.CreateGraphics()
+        Using myPen As New Pen(Drawing.Color.Blue, 2)
+            Dim formGraphics As Graphics
+            formGraphics = Me.CreateGraphics()
 
-        formGraphics.DrawLine(myPen, 40, 550, 720, 550)
+            formGraphics.DrawLine(myPen, 40, 550, 720, 550)
+            formGraphics.Dispose()
+        End Using
     End Sub
 
     ''' <summary>
