@@ -565,12 +565,12 @@ Partial Public Class frm_ficha_acustica
 
                 End Try
             End If
-            ' Errors from Delete and Move are swallowed. The method gives no sign when the rename
-            ' did not happen.
+            ' Errors from Delete are swallowed. A failed Move is shown to the user in a message,
+            ' since the rename did not happen.
             Try
                 File.Move(path_fichero, path_completo)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             fichero = fichero_bueno
