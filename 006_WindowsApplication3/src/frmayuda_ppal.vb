@@ -102,11 +102,13 @@ Public Class frmayuda_ppal
         End Select
         ' An enum value not listed in the Select leaves the name as Nothing, and VB compares
         ' Nothing as equal to "", so the logo is cleared rather than the previous one kept.
+        Dim imaxe_anterior As Drawing.Image = Me.PictureBox1.Image
         If nome_recurso_ca <> "" Then
             Me.PictureBox1.Image = Cargar_Imaxe_Dun_Recurso_Incrustado(nome_recurso_ca)
         Else
             Me.PictureBox1.Image = Nothing
         End If
+        If imaxe_anterior IsNot Nothing Then imaxe_anterior.Dispose()
     End Sub
     ''' <summary>
     ''' Any failure in the lookup or the decode returns Nothing instead of throwing.
