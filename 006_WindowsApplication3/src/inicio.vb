@@ -55,12 +55,13 @@ Public Class inicio
         If error_txt = "" Then
             Dim num_proxectos As Integer = proxectos.Tables(0).Rows.Count()
             Dim ruta, nombre, descripcion, data As String
+            Dim desplazamento As Integer = WinListView1.Items.Count
             If num_proxectos > 0 Then
-                ' Resized to exactly one slot per returned row, so row i of the table fills slot
-                ' i.
-                ReDim _rutas_proxectos(num_proxectos - 1)
+                ' Grown by one slot per returned row after the rows already shown, so row i of the
+                ' table fills slot desplazamento + i.
+                ReDim Preserve _rutas_proxectos(desplazamento + num_proxectos - 1)
                 For i As Integer = 0 To num_proxectos - 1
-                    _rutas_proxectos(i) = proxectos.Tables(0).Rows(i).Item("ruta_proyecto")
+                    _rutas_proxectos(desplazamento + i) = proxectos.Tables(0).Rows(i).Item("ruta_proyecto")
                     If proxectos.Tables(0).Rows(i).Item("nombre_proy") Is System.DBNull.Value Then
                         nombre = ""
                     Else
@@ -164,6 +165,8 @@ Public Class inicio
         Dim myPen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(92, 120, 143), 2)
         formGraphics = Me.CreateGraphics()
         formGraphics.DrawRectangle(myPen, 16, 2, 792, 368)
+        myPen.Dispose()
+        formGraphics.Dispose()
     End Sub
 
     ''' <summary>
