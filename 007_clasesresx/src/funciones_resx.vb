@@ -84,18 +84,21 @@ Public Class funciones_resx
             Dim i As Integer
             Dim cadena As String
             Dim vaux As String() = string_resx.Split(Chr(167))
+            Try
             For i = 0 To vaux.Length - 1
                 cadena = vaux(i)
                 ' Skips the empty element left after the trailing "§".
                 If Not cadena = "" Then
-                    ' Key is the text before the last " texto" and value the text after the first
+                    ' Key is the text before the first " texto = " and value the text after the first
                     ' "texto =", keeping the leading space. For example, "frm.pnl.lbl texto =
                     ' Hola" gives key "frm.pnl.lbl" and value " Hola". Readers trim the value.
-                    reader_resx.AddResource(cadena.Substring(0, cadena.LastIndexOf(" texto")), cadena.Substring(cadena.IndexOf("texto =") + 7))
+                    reader_resx.AddResource(cadena.Substring(0, cadena.IndexOf(" texto = ")), cadena.Substring(cadena.IndexOf("texto =") + 7))
                 End If
             Next i
+            Finally
             ' The resources are written to the file on Close.
             reader_resx.Close()
+            End Try
         End If
     End Sub
 
@@ -212,15 +215,16 @@ Public Class funciones_resx
                 ' GetString gives Nothing for a key absent from the second file, and Nothing = ""
                 ' is True in VB. Both missing and empty keys take this branch.
                 If reader_resx_2.GetString(enum_resx_1.Key) = "" Then
-                    texto_crear = enum_resx_1.Key & " texto = " & enum_resx_1.Value & Chr(167)
+                    texto_crear &= enum_resx_1.Key & " texto = " & enum_resx_1.Value & Chr(167)
                     existe_control_form2 = True
                 End If
             End While
             While enum_resx_2.MoveNext
-                texto_crear = enum_resx_2.Key & " texto = " & enum_resx_2.Value & Chr(167)
+                texto_crear &= enum_resx_2.Key & " texto = " & enum_resx_2.Value & Chr(167)
             End While
             reader_resx_2.Close()
             If existe_control_form2 Then 'Existen controles en el formulario 2 que no se encuentra en el 1
+                File.Delete(nom_fich2)
                 crear_plantilla_resx(nom_fich2, texto_crear)
             End If
         End If
@@ -396,6 +400,7 @@ Public Class funciones_resx
                 linea &= " "
             End If
         Next
+        graf.Dispose()
         Return lineas
     End Function
 #End Region
