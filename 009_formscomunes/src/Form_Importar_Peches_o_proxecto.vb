@@ -85,6 +85,7 @@ Public Class Form_Importar_Peches_o_proxecto
                     For Each peche_in In peches_do_proxecto_in
                         ' The destination image path comes from the target closure with the same
                         ' name.
+                        dir_nova_imaxe = ""
                         For Each peche_out In peches_do_proxecto_out
                             If peche_out.nome = peche_in.nome Then
                                 dir_nova_imaxe = ruta_proxecto_out & peche_out.ruta_imaxe
@@ -93,7 +94,7 @@ Public Class Form_Importar_Peches_o_proxecto
                         Next
                         ' Only closures flagged modificado that have an image path get their image
                         ' written. Images are written before the closures and materials are saved.
-                        If peche_in.modificado And peche_in.ruta_imaxe <> "" Then
+                        If peche_in.modificado And peche_in.ruta_imaxe <> "" And dir_nova_imaxe <> "" Then
 
                             funciones.funciones.gardar_imaxe_do_peche(peche_in, dir_nova_imaxe, ruta_proxecto_in & funciones.funciones.ruta_dinamica_das_imaxes_do_proxecto)
                         End If
@@ -280,9 +281,10 @@ Public Class Form_Importar_Peches_o_proxecto
             Me.Close()
             Exit Sub
         End If
-        ' The target image folder is loaded after the lists are filled. It stays "" if loading
+        ' The image folders are loaded after the lists are filled. They stay "" if loading
         ' ends early above.
         const_dir_imaxes_peches_proxecto_out = funciones.funciones.cargar_dir_imaxes_peches_obra(Me.oConexion_P_out)
+        const_dir_imaxes_peches_proxecto_in = funciones.funciones.cargar_dir_imaxes_peches_obra(Me.oConexion_P_in)
     End Sub
 
     ''' <summary>
@@ -341,6 +343,7 @@ Public Class Form_Importar_Peches_o_proxecto
                     Dim imaxe_prel = Image.FromFile(imaxe_out)
                     ' Scaled to tam_imaxe, 360x200, which fits the 370x200 picture box.
                     Me.pct_imaxe_proxecto_out.Image = funciones.funciones.redimensionar_imagen(imaxe_prel, tam_imaxe)
+                    If Not Me.pct_imaxe_proxecto_out.Image Is imaxe_prel Then imaxe_prel.Dispose()
                 Else
                     pct_imaxe_proxecto_out.Image = Nothing
                 End If
@@ -414,6 +417,7 @@ Public Class Form_Importar_Peches_o_proxecto
                 If System.IO.File.Exists(imaxe_out) Then
                     Dim imaxe_prel = Image.FromFile(imaxe_out)
                     Me.pct_imaxe_proxecto_in.Image = funciones.funciones.redimensionar_imagen(imaxe_prel, tam_imaxe)
+                    If Not Me.pct_imaxe_proxecto_in.Image Is imaxe_prel Then imaxe_prel.Dispose()
                 Else
                     pct_imaxe_proxecto_in.Image = Nothing
                 End If
