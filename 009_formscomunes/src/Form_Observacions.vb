@@ -29,9 +29,10 @@ Public Class Form_Observacions
     ''' </summary>
     Private Sub Actualizar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Try
-            Dim flujo As Stream = Get_Stream_Recurso_Incrustado(My.Settings.RTF_Observaciones_obras _
+            Using flujo As Stream = Get_Stream_Recurso_Incrustado(My.Settings.RTF_Observaciones_obras _
                                                                 & get_extenxion_rtf_del_idioma(idioma))
-            Rtb_observacions.LoadFile(flujo, RichTextBoxStreamType.RichText)
+                Rtb_observacions.LoadFile(flujo, RichTextBoxStreamType.RichText)
+            End Using
             Rtb_observacions.Refresh()
         Catch ex As Exception
         End Try
