@@ -59,8 +59,9 @@ Partial Public Class Form_documentacion_necesaria
     Private Sub Actualizar_idioma(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
         Try
             ' Any failure finding or loading the resource is ignored, and no error is shown.
-            Dim ficero_rtf As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(_fich_rtf & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
-            Me.Rtb_documentacion_necesaria.LoadFile(ficero_rtf, RichTextBoxStreamType.RichText)
+            Using ficero_rtf As IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(_fich_rtf & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
+                Me.Rtb_documentacion_necesaria.LoadFile(ficero_rtf, RichTextBoxStreamType.RichText)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
