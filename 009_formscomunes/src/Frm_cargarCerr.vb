@@ -94,8 +94,8 @@ Public Class frm_cargarCerr
                 num_materiales = ds.Tables(0).Rows(i).Item("num_materiales")
             End If
             If num_materiales > 0 Then
-                If Me.cmb_cerramientos.Text.Length < nombre_cerramiento.Length Then
-                    Me.cmb_cerramientos.DropDownWidth = nombre_cerramiento.Length
+                If Me.cmb_cerramientos.DropDownWidth < System.Windows.Forms.TextRenderer.MeasureText(nombre_cerramiento, Me.cmb_cerramientos.Font).Width Then
+                    Me.cmb_cerramientos.DropDownWidth = System.Windows.Forms.TextRenderer.MeasureText(nombre_cerramiento, Me.cmb_cerramientos.Font).Width
                 End If
                 Me.cmb_cerramientos.Items.Add(nombre_cerramiento)
             End If
