@@ -35,8 +35,9 @@ Public Class form_cargar_material
                 ds_datos = acceso_bd.ejecuta_consulta(str_sql, Me.error_txt)
                 For i = 0 To ds_datos.Tables(0).Rows.Count - 1
                     str_nombre_elemento = ds_datos.Tables(0).Rows(i).Item("nombre")
-                    If combo_materiales.Text.Length < (str_nombre_elemento.Length) Then
-                        combo_materiales.DropDownWidth = (str_nombre_elemento.Length)
+                    Dim ancho_nombre As Integer = Windows.Forms.TextRenderer.MeasureText(str_nombre_elemento, combo_materiales.Font).Width
+                    If combo_materiales.DropDownWidth < ancho_nombre Then
+                        combo_materiales.DropDownWidth = ancho_nombre
                     End If
                     combo_materiales.Items.Add(str_nombre_elemento)
                 Next
@@ -66,7 +67,7 @@ Public Class form_cargar_material
 
             ' Apostrophes are doubled so a name like ab'c is sent as ab''c and stays inside the
             ' SQL string literal.
-            str_sql = "SELECT * FROM material WHERE nombre LIKE '" & nome_material.Replace("'", "''") & "'"
+            str_sql = "SELECT * FROM material WHERE nombre = '" & nome_material.Replace("'", "''") & "'"
             Select Case tipo_conexion
                 Case 0, 1, 3
                     acceso_bd.conexion = conexionG
