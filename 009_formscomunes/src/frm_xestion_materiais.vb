@@ -176,15 +176,17 @@ Public Class frm_xestion_materiais
                 ' SQL literal.
                 SQL = "DELETE  FROM  Material where nombre = """ & Replace(lst_materiales.Text, """", """""") & """ "
                 error_txt = acceso_bd.ejecuta_actualizacion(SQL)
+                Dim error_eliminar As String = error_txt
 
                 ' Actualizamos la lista
                 cargar_materiales()
+                error_txt = error_eliminar
 
                 If error_txt = "" Then
 
                     If lst_materiales.Items.Count < 1 Then
-                        material_modificado = False
                         activar_caracteristicas(False)
+                        material_modificado = False
                     Else
 
                         ' Selection moves to the item above the deleted one. When index 0 was
