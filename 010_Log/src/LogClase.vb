@@ -32,15 +32,15 @@ Public Class LogClase
 
         Try
             If File.Exists(_arquivo_log) Then
-                Dim elog As New StreamWriter(_arquivo_log, True)
-                ' The timestamp follows the message with no separator, in the current culture's
-                ' DateTime format, so log lines differ between machines.
-                elog.WriteLine(mensaxe & DateTime.Now.ToString)
-                elog.Close()
+                Using elog As New StreamWriter(_arquivo_log, True)
+                    ' The timestamp follows the message with no separator, in the current culture's
+                    ' DateTime format, so log lines differ between machines.
+                    elog.WriteLine(mensaxe & DateTime.Now.ToString)
+                End Using
             Else
-                Dim elog As New StreamWriter(File.Create(_arquivo_log))
-                elog.WriteLine(mensaxe & DateTime.Now.ToString)
-                elog.Close()
+                Using elog As New StreamWriter(File.Create(_arquivo_log))
+                    elog.WriteLine(mensaxe & DateTime.Now.ToString)
+                End Using
             End If
         Catch ex As Exception
             ' Only the message text and file path survive; the original exception is not kept as
