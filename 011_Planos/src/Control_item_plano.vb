@@ -247,6 +247,7 @@ Public Class Control_item_plano
         ' The open dialog can change the process's current directory, so the directory captured
         ' before showing it is put back here whether or not a file was chosen.
         Directory.SetCurrentDirectory(dirActual)
+        OFD.Dispose()
     End Sub
 
 End Class
