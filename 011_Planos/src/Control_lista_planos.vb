@@ -151,6 +151,8 @@ Partial Public Class Control_lista_planos
         ' With _num_elementos = -1 this loop runs zero times.
         For i As Integer = 0 To _num_elementos
             Me.Pnl_lista_planos.Controls.Remove(_controis(i))
+            RemoveHandler _controis(i).Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+            _controis(i).Dispose()
         Next
         _num_elementos = -1
         _controis = Nothing
@@ -179,6 +181,8 @@ Partial Public Class Control_lista_planos
                 point_Renamed = _controis(_posicion_elemento_seleccionado).Location
                 '+ elimino o control visual
                 Me.Pnl_lista_planos.Controls.Remove(_controis(_posicion_elemento_seleccionado))
+                RemoveHandler _controis(_posicion_elemento_seleccionado).Evento_elemento_seleccionado, AddressOf Cambiou_o_elemento_seleccionado_seleccionado
+                _controis(_posicion_elemento_seleccionado).Dispose()
                 _num_elementos -= 1
                 If _num_elementos = -1 Then
                     _vacio = True
