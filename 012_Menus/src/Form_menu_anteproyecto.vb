@@ -250,11 +250,17 @@ Public Class Form_menu_anteproyecto
         ' nothing.
         Select Case lista_links(indice).valor
             Case 0 'codigo branco
-                grf.DrawRectangle(New Pen(Color.White), poX - 12, poY + 2, 8, 8)
+                Using p As New Pen(Color.White)
+                    grf.DrawRectangle(p, poX - 12, poY + 2, 8, 8)
+                End Using
             Case 1 'codigo laranxa
-                grf.FillRectangle(New SolidBrush(Color.Orange), poX - 12, poY + 2, 8, 8)
+                Using b As New SolidBrush(Color.Orange)
+                    grf.FillRectangle(b, poX - 12, poY + 2, 8, 8)
+                End Using
             Case 2 'codigo verde
-                grf.FillRectangle(New SolidBrush(Color.Green), poX - 12, poY + 2, 8, 8)
+                Using b As New SolidBrush(Color.Green)
+                    grf.FillRectangle(b, poX - 12, poY + 2, 8, 8)
+                End Using
         End Select
     End Sub
     ''' <summary>
@@ -278,7 +284,7 @@ Public Class Form_menu_anteproyecto
                             pinta_cuadrado(ctr, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_memoria"
                 If CollapsiblePanel_memoria.Collapsed Then
@@ -288,7 +294,7 @@ Public Class Form_menu_anteproyecto
                             pinta_cuadrado(ctr, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_presupuesto"
                 If CollapsiblePanel_presupuesto.Collapsed Then
@@ -298,7 +304,7 @@ Public Class Form_menu_anteproyecto
                             pinta_cuadrado(ctr, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_otros_documentos"
                 If CollapsiblePanel_otros_documentos.Collapsed Then
@@ -308,7 +314,7 @@ Public Class Form_menu_anteproyecto
                             pinta_cuadrado(ctr, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_planos"
                 If CollapsiblePanel_planos.Collapsed Then
@@ -318,7 +324,7 @@ Public Class Form_menu_anteproyecto
                             pinta_cuadrado(ctr, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
         End Select
     End Sub
