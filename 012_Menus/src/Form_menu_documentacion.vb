@@ -319,11 +319,11 @@ Public Class Form_menu_documentacion
 
         Select Case lista_links(indice).valor
             Case 0
-                grf.DrawRectangle(New Pen(Color.White), x - 12, y + 2, 8, 8)
+                grf.DrawRectangle(Pens.White, x - 12, y + 2, 8, 8)
             Case 1
-                grf.FillRectangle(New SolidBrush(Color.Orange), x - 12, y + 2, 8, 8)
+                grf.FillRectangle(Brushes.Orange, x - 12, y + 2, 8, 8)
             Case 2
-                grf.FillRectangle(New SolidBrush(Color.Green), x - 12, y + 2, 8, 8)
+                grf.FillRectangle(Brushes.Green, x - 12, y + 2, 8, 8)
         End Select
     End Sub
     ''' <summary>
@@ -347,6 +347,7 @@ Public Class Form_menu_documentacion
 
                     Next
 
+                    grf.Dispose()
                     grf = Nothing
                 End If
             Case "CollapsiblePanel3"
@@ -360,6 +361,7 @@ Public Class Form_menu_documentacion
                         End If
                     Next
 
+                    grf1.Dispose()
                     grf1 = Nothing
                 End If
 
