@@ -356,11 +356,11 @@ Public Class Form_menu_estudio_previo
 
         Select Case lista_links(indice).valor
             Case 0
-                grf.DrawRectangle(New Pen(System.Drawing.Color.White), pt_X - 12, pt_Y + 2, 8, 8)
+                grf.DrawRectangle(System.Drawing.Pens.White, pt_X - 12, pt_Y + 2, 8, 8)
             Case 1
-                grf.FillRectangle(New SolidBrush(System.Drawing.Color.Orange), pt_X - 12, pt_Y + 2, 8, 8)
+                grf.FillRectangle(System.Drawing.Brushes.Orange, pt_X - 12, pt_Y + 2, 8, 8)
             Case 2
-                grf.FillRectangle(New SolidBrush(System.Drawing.Color.Green), pt_X - 12, pt_Y + 2, 8, 8)
+                grf.FillRectangle(System.Drawing.Brushes.Green, pt_X - 12, pt_Y + 2, 8, 8)
         End Select
 
     End Sub
@@ -382,7 +382,7 @@ Public Class Form_menu_estudio_previo
                             pinta_cuadrado(i, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_memoria"
                 If CollapsiblePanel_memoria.Collapsed Then
@@ -393,7 +393,7 @@ Public Class Form_menu_estudio_previo
                             pinta_cuadrado(i, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_presupuesto"
                 If CollapsiblePanel_presupuesto.Collapsed Then
@@ -404,7 +404,7 @@ Public Class Form_menu_estudio_previo
                             pinta_cuadrado(i, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_otros_documentos"
                 If CollapsiblePanel_otros_documentos.Collapsed Then
@@ -415,7 +415,7 @@ Public Class Form_menu_estudio_previo
                             pinta_cuadrado(i, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
             Case "CollapsiblePanel_planos"
                 If CollapsiblePanel_planos.Collapsed Then
@@ -426,7 +426,7 @@ Public Class Form_menu_estudio_previo
                             pinta_cuadrado(i, grf)
                         End If
                     Next
-                    grf = Nothing
+                    grf.Dispose()
                 End If
         End Select
     End Sub
