@@ -230,6 +230,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
 
                 End If
@@ -243,6 +244,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
 
 
@@ -259,6 +261,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
 
                 End If
@@ -273,6 +276,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
                 End If
 
@@ -286,6 +290,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
                 End If
 
@@ -300,6 +305,7 @@ Public Class Form_menu_libro_edificio
                             pinta_cuadrado(i, grf)
                         End If
                     Next
+                    grf.Dispose()
                     grf = Nothing
                 End If
 
@@ -327,11 +333,11 @@ Public Class Form_menu_libro_edificio
                 ' panel's own coordinates. For example, a link at Left 20 and Top 28 gets a square
                 ' from (8, 30) to (16, 38), inside the 20 px left margin. A link placed with Left
                 ' below 12 would have its square cut off at the panel edge.
-                grf.DrawRectangle(New Pen(Color.White), x - 12, y + 2, 8, 8)
+                grf.DrawRectangle(Pens.White, x - 12, y + 2, 8, 8)
             Case 1
-                grf.FillRectangle(New SolidBrush(Color.Orange), x - 12, y + 2, 8, 8)
+                grf.FillRectangle(Brushes.Orange, x - 12, y + 2, 8, 8)
             Case 2
-                grf.FillRectangle(New SolidBrush(Color.Green), x - 12, y + 2, 8, 8)
+                grf.FillRectangle(Brushes.Green, x - 12, y + 2, 8, 8)
         End Select
 
     End Sub
