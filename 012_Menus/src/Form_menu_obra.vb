@@ -249,11 +249,11 @@ Public Class Form_menu_obra
                 ' The square is 8x8, placed 12 px left of the link and 4 px below its top. A link
                 ' at (20, 142) gives a square at (8, 146). Left and Top are relative to the link's
                 ' parent, so grf must belong to that panel.
-                grf.DrawRectangle(New Pen(Color.White), posicion_x - 12, posicion_y + 4, 8, 8)
+                grf.DrawRectangle(Pens.White, posicion_x - 12, posicion_y + 4, 8, 8)
             Case 1
-                grf.FillRectangle(New SolidBrush(Color.Orange), posicion_x - 12, posicion_y + 4, 8, 8)
+                grf.FillRectangle(Brushes.Orange, posicion_x - 12, posicion_y + 4, 8, 8)
             Case 2
-                grf.FillRectangle(New SolidBrush(Color.Green), posicion_x - 12, posicion_y + 4, 8, 8)
+                grf.FillRectangle(Brushes.Green, posicion_x - 12, posicion_y + 4, 8, 8)
         End Select
     End Sub
     Public Sub refresh_menu(ByVal menu As String)
@@ -294,6 +294,7 @@ Public Class Form_menu_obra
                             pinta_cuadrado(i, App)
                         End If
                     Next
+                    App.Dispose()
                     App = Nothing
                 End If
         End Select
