@@ -795,16 +795,16 @@ Partial Public Class Form_menu_proyecto_basico
                 Case 0
                     ' The 8 by 8 square sits 12 px left of the link and 2 px below its top. For a
                     ' link at Left 40 and Top 100, it spans 28 to 36 across and 102 to 110 down.
-                    grf.DrawRectangle(New Pen(Color.White),
+                    grf.DrawRectangle(Pens.White,
                     Pos_x - 12, pos_y + 2, 8, 8)
                 Case 1
                     ' Fill is used for 1 and 2 and an outline for 0, so a section left at 0 stays
                     ' visibly hollow against the panel.
-                    grf.FillRectangle(New SolidBrush(Color.Orange), Pos_x - 12,
+                    grf.FillRectangle(Brushes.Orange, Pos_x - 12,
                     pos_y + 2, 8, 8)
                 Case 2
                     'cuando pase a tercer estado debe escoller atención pero pajomenos
-                    grf.FillRectangle(New SolidBrush(Color.Green), Pos_x - 12,
+                    grf.FillRectangle(Brushes.Green, Pos_x - 12,
                     pos_y + 2, 8, 8)
 
             End Select
