@@ -23,7 +23,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Memoria_descriptiva"
                 If CollapsiblePanel_Memoria_descriptiva.Collapsed Then
@@ -33,7 +33,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
 
             Case "CollapsiblePanel_presupuesto"
@@ -44,7 +44,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
 
             Case "CollapsiblePanel_otros_documentos"
@@ -55,7 +55,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Anexos_a_memoria"
                 If CollapsiblePanel_Anexos_a_memoria.Collapsed Then
@@ -65,7 +65,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
 
             Case "CollapsiblePanel_planos"
@@ -76,7 +76,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Normas_derogadas"
                 If CollapsiblePanel_Normas_derogadas.Collapsed Then
@@ -86,7 +86,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Outros_regulamentos"
                 If CollapsiblePanel_Outros_regulamentos.Collapsed Then
@@ -96,7 +96,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Cumprimento_CTE"
                 If CollapsiblePanel_Cumprimento_CTE.Collapsed Then
@@ -106,7 +106,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
             Case "CollapsiblePanel_Memoria_constructiva"
                 If CollapsiblePanel_Memoria_constructiva.Collapsed Then
@@ -116,7 +116,7 @@ Partial Public Class Form_menu_proyecto_basico
                             Call pinta_cuadrado(i1, e_g)
                         End If
                     Next
-                    e_g = Nothing
+                    e_g.Dispose()
                 End If
         End Select
 
