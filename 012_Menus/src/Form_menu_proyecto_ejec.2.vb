@@ -468,31 +468,31 @@ Partial Public Class Form_menu_proyecto_ejec
                             ' DrawRectangle outlines one pixel past the given width and height.
                             ' This outline spans 9 by 9 pixels, while the filled squares below
                             ' span 8 by 8.
-                            grf.DrawRectangle(New Pen(System.Drawing.Color.White), posx - 12, posy + 2, 8, 8)
+                            grf.DrawRectangle(System.Drawing.Pens.White, posx - 12, posy + 2, 8, 8)
 
                         Case 1
-                            grf.DrawRectangle(New Pen(System.Drawing.Color.White), posx - 12, posy + 2, 6, 6)
+                            grf.DrawRectangle(System.Drawing.Pens.White, posx - 12, posy + 2, 6, 6)
 
                         Case Else
-                            grf.DrawRectangle(New Pen(System.Drawing.Color.White), posx - 12, posy + 2, 8, 8)
+                            grf.DrawRectangle(System.Drawing.Pens.White, posx - 12, posy + 2, 8, 8)
                     End Select
                 Case 1
                     Select Case Me.lista_links(indice).nivel
                         Case 0
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Orange), posx - 12, posy + 2, 8, 8)
+                            grf.FillRectangle(System.Drawing.Brushes.Orange, posx - 12, posy + 2, 8, 8)
                         Case 1
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Orange), posx - 12, posy + 2, 6, 6)
+                            grf.FillRectangle(System.Drawing.Brushes.Orange, posx - 12, posy + 2, 6, 6)
                         Case Else
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Orange), posx - 12, posy + 2, 8, 8)
+                            grf.FillRectangle(System.Drawing.Brushes.Orange, posx - 12, posy + 2, 8, 8)
                     End Select
                 Case 2
                     Select Case Me.lista_links(indice).nivel
                         Case 0
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Green), posx - 12, posy + 2, 8, 8)
+                            grf.FillRectangle(System.Drawing.Brushes.Green, posx - 12, posy + 2, 8, 8)
                         Case 1
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Green), posx - 12, posy + 2, 6, 6)
+                            grf.FillRectangle(System.Drawing.Brushes.Green, posx - 12, posy + 2, 6, 6)
                         Case Else
-                            grf.FillRectangle(New SolidBrush(System.Drawing.Color.Green), posx - 12, posy + 2, 8, 8)
+                            grf.FillRectangle(System.Drawing.Brushes.Green, posx - 12, posy + 2, 8, 8)
                     End Select
             End Select
         End If
