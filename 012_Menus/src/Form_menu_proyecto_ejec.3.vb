@@ -32,6 +32,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_memoria_constructiva"
@@ -43,6 +44,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_presupuesto"
@@ -54,6 +56,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_outros_documentos"
@@ -65,6 +68,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_planos"
@@ -76,6 +80,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_normas_derogadas"
@@ -87,6 +92,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_anexos_a_memoria"
@@ -98,6 +104,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_cumprimento_do_cte"
@@ -109,6 +116,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_cumprimento_doutros_regulamentos"
@@ -120,6 +128,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
             Case "collapsiblepanel_prego_de_condicions"
@@ -131,6 +140,7 @@ Partial Public Class Form_menu_proyecto_ejec
                             Call pinta_cuadrado(i, grafico)
                         End If
                     Next
+                    grafico.Dispose()
                     grafico = Nothing
                 End If
         End Select
