@@ -127,13 +127,19 @@ Public Class PnlMenuDesplegable
     ''' Each call loads a new title image from the embedded resource.
     ''' </summary>
     Private Sub Actualizar_estado_panel()
+        Dim imagen_anterior As System.Drawing.Image = Lbl_titulo.Image
+        Dim stream_anterior As System.IO.Stream = _stream_imagen
         If _abierto Then
             Me.Size = _tam_abierto
-            Lbl_titulo.Image = System.Drawing.Image.FromStream(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Pnl_abrir_galberel.png"))
+            _stream_imagen = IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Pnl_abrir_galberel.png")
+            Lbl_titulo.Image = System.Drawing.Image.FromStream(_stream_imagen)
         Else
             Me.Size = _tam_cerrado
-            Lbl_titulo.Image = System.Drawing.Image.FromStream(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Pnl_pechar_galberel.png"))
+            _stream_imagen = IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Pnl_pechar_galberel.png")
+            Lbl_titulo.Image = System.Drawing.Image.FromStream(_stream_imagen)
         End If
+        If imagen_anterior IsNot Nothing Then imagen_anterior.Dispose()
+        If stream_anterior IsNot Nothing Then stream_anterior.Dispose()
     End Sub
 
     Private Sub Lbl_titulo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lbl_titulo.Click
@@ -146,6 +152,9 @@ Public Class PnlMenuDesplegable
 #Region "Declaración de variables privadas"
     ' Estado del panel (abierto o cerrado)
     Private _abierto As Boolean = True
+
+    ' Stream de la imagen actual del título (debe seguir abierto mientras se usa la imagen)
+    Private _stream_imagen As System.IO.Stream = Nothing
 
     ' Tamaño del panel cuando es abierto
     Private _tam_abierto As New System.Drawing.Size(100, 100)
