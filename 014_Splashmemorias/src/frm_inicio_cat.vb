@@ -21,6 +21,7 @@ Public Class frm_inicio_cat
         InitializeComponent()
         ' Seconds become milliseconds, so 3 gives 3000; values below 1 make the Timer throw.
         Timer1.Interval = segundos * 1000
+        Me._intervalo = segundos * 1000
         Me._subProceso = t
         'Agregue cualquier constructor de inicialización después de la llamada a InitializeComponent()
         If Timer1.Enabled = False Then
@@ -34,6 +35,7 @@ Public Class frm_inicio_cat
     End Sub
 
     Private _subProceso As Thread
+    Private _intervalo As Integer = 5000
     Public contador As Integer = 0
 
     Private Sub Timer1_Tick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -44,8 +46,8 @@ Public Class frm_inicio_cat
 
 
     Private Sub frm_inicio_cat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Load runs after either constructor, so this 5000 ms replaces any interval set there.
-        Me.Timer1.Interval = 5000
+        ' Load runs after either constructor; 5000 ms unless a duration was given there.
+        Me.Timer1.Interval = Me._intervalo
         Me.Timer1.Enabled = True
         Me.Timer1.Start()
 
