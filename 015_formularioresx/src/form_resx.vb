@@ -343,6 +343,7 @@ Public Class form_resx
                                             "&Cancelar", _
                                             "Mensaxe", tipo_msj)
         msj.ShowDialog()
+        msj.Dispose()
         ' Returns the text it was given, after the modal dialog closes.
         Return mensaje
     End Function
