@@ -42,6 +42,7 @@ Public Class IdiomasUtilidades
                 End If
             Loop
             r.Close()
+            fluxo.Close()
             ' A missing key returns an empty string, while a missing file returns the literal text
             ' below instead of Nothing, so callers cannot tell a missing file from a message with
             ' that text.
@@ -242,8 +243,9 @@ Public Class IdiomasUtilidades
             ' Any failure, including a resource that was not found, returns an empty string
             ' instead of throwing. StreamReader decodes as UTF-8 unless a byte order mark says
             ' otherwise.
-            Dim s As New IO.StreamReader(ensamblado.GetManifestResourceStream(nome_manifest))
-            resultado = s.ReadToEnd
+            Using s As New IO.StreamReader(ensamblado.GetManifestResourceStream(nome_manifest))
+                resultado = s.ReadToEnd
+            End Using
         Catch ex As Exception
             resultado = ""
         End Try
@@ -323,6 +325,7 @@ Public Class IdiomasUtilidades
                 End If
             Loop
             r.Close()
+            fluxo.Close()
             leer_arquivo_resx = key
 
         Else
