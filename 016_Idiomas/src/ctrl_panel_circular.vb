@@ -37,8 +37,10 @@ Public Class ctrl_panel_circular
                 e.Graphics.DrawImage(Me.Parent.BackgroundImage, New Rectangle(0, 0, Me.Width, Me.Height), Me.Left, _
                 Me.Top, Me.Width, Me.Height, GraphicsUnit.Pixel)
             Else
-                e.Graphics.FillRectangle(New SolidBrush(Me.Parent.BackColor), New Rectangle(0, 0, Me.Width, Me.Height))
-                e.Graphics.FillPath(New SolidBrush(Me.Parent.BackColor), gpath)
+                Using fondo_padre As New SolidBrush(Me.Parent.BackColor)
+                    e.Graphics.FillRectangle(fondo_padre, New Rectangle(0, 0, Me.Width, Me.Height))
+                    e.Graphics.FillPath(fondo_padre, gpath)
+                End Using
 
             End If
         End If
@@ -56,11 +58,16 @@ Public Class ctrl_panel_circular
 
         'YA ESTA LA BMP CON NUESTRA REGION, CARGAMOS LA BMP EN LA IMAGE
         e.Graphics.DrawImage(tempImage, New Rectangle(0, 0, Me.Width, Me.Height), 0, 0, Me.Width, Me.Height, GraphicsUnit.Pixel, imageAtt)
+        graf.Dispose()
+        colorfondo.Dispose()
+        tempImage.Dispose()
+        imageAtt.Dispose()
 
 
         ' Setting the Region on each paint keeps the clip matched to the current size, so the
         ' shape follows every resize.
         Me.Region = New System.Drawing.Region(gpath)
+        gpath.Dispose()
     End Sub
 
     'NUESTRO SUPER UTIL PROCEDIMIENTO PARA REGION (NOTA: LE INICIALIZAMOS EL RADIO POR SI SE REUTILIZA)
@@ -125,7 +132,7 @@ Public Class ctrl_panel_circular
     End Sub
 
     Public Sub parpadear(ByVal aumento As Single, ByVal tam_inicial As Size, ByVal posicion As Point, ByVal parpadear As Boolean)
-        _parpadeo = True
+        _parpadeo = parpadear
         Me.aumento = aumento
         size_inicial = tam_inicial
         Me.size_final = New Size(CInt(tam_inicial.Width + tam_inicial.Width * aumento), CInt(tam_inicial.Height + tam_inicial.Height * Me.aumento))
@@ -139,6 +146,11 @@ Public Class ctrl_panel_circular
             timer_parpadeo.Enabled = False
 
         End If
+    End Sub
+
+    Private Sub ctrl_panel_circular_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        timer_parpadeo.Stop()
+        timer_parpadeo.Dispose()
     End Sub
 
 End Class
