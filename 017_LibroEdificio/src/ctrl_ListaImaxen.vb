@@ -50,10 +50,16 @@ Partial Public Class ctrl_ListaImaxen
             ' The name is appended as is, so RutaDocumentos must end with a path separator.
             Dim StrRutaFich As String = Me._rutaDocumentos & sImagen
             img = System.Drawing.Image.FromFile(StrRutaFich)
+            Dim imgAnterior As Image = Me.PictureBox1.Image
             Me.PictureBox1.Image = redimensionar_imagen(img, Me.PictureBox1.Size, True)
+            img.Dispose()
+            If imgAnterior IsNot Nothing Then imgAnterior.Dispose()
             Me.PictureBox1.Tag = StrRutaFich
         Else
+            Dim imgAnterior As Image = Me.PictureBox1.Image
             Me.PictureBox1.Image = Nothing
+            If imgAnterior IsNot Nothing Then imgAnterior.Dispose()
+            Me.PictureBox1.Tag = ""
         End If
 
         Me.Groupb2.Refresh()
@@ -68,8 +74,11 @@ Partial Public Class ctrl_ListaImaxen
         Dim strRuta As String = Me.PictureBox1.Tag
         If strRuta <> "" Then
             img = System.Drawing.Image.FromFile(strRuta)
+            Dim imgAnterior As Image = Me.PictureBox1.Image
             ' Without escalado, the image is stretched to fill the whole box both ways.
             Me.PictureBox1.Image = redimensionar_imagen(img, Me.PictureBox1.Size, False)
+            img.Dispose()
+            If imgAnterior IsNot Nothing Then imgAnterior.Dispose()
             Me.PictureBox1.Top = 4
         End If
 
@@ -94,6 +103,8 @@ Partial Public Class ctrl_ListaImaxen
             imagenRedimensionada = New Bitmap(CInt(imagenOrig.Width * razon_h), CInt(imagenOrig.Height * razon_v))
             imagen_redimensionado = Graphics.FromImage(imagenRedimensionada)
             imagen_redimensionado.DrawImage(imagenOrig, 0, 0, imagenRedimensionada.Width + 1, imagenRedimensionada.Height + 1)
+            imagen_redimensionado.Dispose()
+            imagenOrig.Dispose()
 
         End If
         Return imagenRedimensionada
