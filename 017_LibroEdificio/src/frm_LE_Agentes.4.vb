@@ -137,8 +137,19 @@ Partial Public Class frm_LE_Agentes
             ' Upper bound lon-2 drops one element. Removing the only panel gives ReDim to -1,
             ' which is an empty array.
             ReDim Preserve paneles(lon - 2)
+            If panel_actual > 0 And (Pos_panel < panel_actual Or panel_actual > paneles.Length - 1) Then
+                panel_actual = panel_actual - 1
+            End If
+            If paneles.Length > 0 Then
+                For i As Integer = 0 To paneles.Length - 1
+                    paneles(i).Visible = False
+                Next
+                paneles(panel_actual).Visible = True
+                paneles(panel_actual).BringToFront()
+            End If
             '2º actualizamos o progressbar
             progressCaracteristicas.PasosTotales = paneles.Length
+            progressCaracteristicas.PosicionActual = panel_actual + 1
             comprobar_lb_siguiente_y_anterior()
         End If
     End Sub
@@ -424,18 +435,18 @@ Partial Public Class frm_LE_Agentes
             ' just generated from the template.
             funciones.funciones.Insertar_textos_TXTextControl(nombres_textcontrols_a_meter_o_texto, textcontrols_a_meter_o_texto, ruta_proyecto_mais_ruta_rtf, TextControl_08_invisible.TextControl, "_gen.rtf")
             ' File.Move throws if the destination already exists, so any earlier output is deleted
-            ' first. A failed delete or move is ignored and leaves the old file in place.
+            ' first. A failed delete or move is reported to the user and leaves the old file in place.
             If IO.File.Exists(ruta_fich_rtf_completa) Then
                 Try
                     IO.File.Delete(ruta_fich_rtf_completa)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
             Try
                 IO.File.Move(ruta_rtf_texto_deste_doc_comoxeralretf, ruta_fich_rtf_completa)
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             ' Restores the file name that was swapped for the template above, so later calls again
             ' use the form's own name.
