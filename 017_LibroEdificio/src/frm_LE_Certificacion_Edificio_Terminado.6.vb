@@ -245,6 +245,25 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     End Sub
 
     ''' <summary>
+    ''' Fonts built for the rows, one entry per label that uses them.
+    ''' </summary>
+    Private _fuentesFilas As New System.Collections.Generic.List(Of Font)
+
+    Private Sub AsignaFuente(ByVal etiqueta As Control, ByVal fuente As Font)
+        Dim anterior As Font = etiqueta.Font
+        etiqueta.Font = fuente
+        ' Fonts are compared by reference: Font.Equals matches any font of the same name, size
+        ' and style, such as the ambient font the form and its combos still use.
+        If etiqueta.Font IsNot fuente Then Return
+        _fuentesFilas.Add(fuente)
+        Dim i As Integer = _fuentesFilas.FindIndex(Function(x) x Is anterior)
+        If i > -1 Then
+            _fuentesFilas.RemoveAt(i)
+            If Not _fuentesFilas.Exists(Function(x) x Is anterior) Then anterior.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' indice is the zero-based row of checks, combos and name labels. The option columns are read
     ''' at indice + 1, so every column array needs at least indice + 2 entries.
     ''' </summary>
@@ -266,10 +285,11 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             Me.lbPanel5(indice + 1).ForeColor = Color.Black
             Me.lbPanel6(indice + 1).ForeColor = Color.Black
             Me.lbNombreElementos_Edif(indice).ForeColor = Color.Black
-            Me.lbPanel4(indice + 1).Font = New Font(lbFont, FontStyle.Bold)
-            Me.lbPanel5(indice + 1).Font = New Font(lbFont, FontStyle.Bold)
-            Me.lbPanel6(indice + 1).Font = New Font(lbFont, FontStyle.Bold)
-            Me.lbNombreElementos_Edif(indice).Font = New Font(lbFont, FontStyle.Bold)
+            Dim fuenteFila As New Font(lbFont, FontStyle.Bold)
+            AsignaFuente(Me.lbPanel4(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbPanel5(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbPanel6(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbNombreElementos_Edif(indice), fuenteFila)
         Else
             Me.lbPanel4(indice + 1).Enabled = False
             Me.lbPanel5(indice + 1).Enabled = False
@@ -281,10 +301,11 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             Me.lbPanel5(indice + 1).ForeColor = Color.FromArgb(240, 240, 240)
             Me.lbPanel6(indice + 1).ForeColor = Color.FromArgb(240, 240, 240)
             Me.lbNombreElementos_Edif(indice).ForeColor = Color.FromArgb(240, 240, 240)
-            Me.lbPanel4(indice + 1).Font = New Font(lbFont, FontStyle.Regular)
-            Me.lbPanel5(indice + 1).Font = New Font(lbFont, FontStyle.Regular)
-            Me.lbPanel6(indice + 1).Font = New Font(lbFont, FontStyle.Regular)
-            Me.lbNombreElementos_Edif(indice).Font = New Font(lbFont, FontStyle.Regular)
+            Dim fuenteFila As New Font(lbFont, FontStyle.Regular)
+            AsignaFuente(Me.lbPanel4(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbPanel5(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbPanel6(indice + 1), fuenteFila)
+            AsignaFuente(Me.lbNombreElementos_Edif(indice), fuenteFila)
         End If
     End Sub
     ''' <summary>
