@@ -536,6 +536,11 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         g.FillPath(bkgrnd, path)
 
         g.DrawPath(myPen, path)
+
+        myPen.Dispose()
+        bkgrnd.Dispose()
+        path.Dispose()
+        g.Dispose()
     End Sub
 
 #End Region
