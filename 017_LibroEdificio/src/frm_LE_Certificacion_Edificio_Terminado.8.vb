@@ -86,8 +86,12 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
             ' Draw path to screen. 
             formGraphics.DrawPath(blackPen, myPath)
+            blackPen.Dispose()
+            brush.Dispose()
 
         End With
+        myPath.Dispose()
+        formGraphics.Dispose()
 
     End Sub
 
@@ -185,6 +189,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             formu.Texto = mostrar_mensaje(codigo_mensaxe, False, MsgBoxStyle.Information, "")
         End If
         formu.ShowDialog()
+        formu.Dispose()
 
     End Sub
 
