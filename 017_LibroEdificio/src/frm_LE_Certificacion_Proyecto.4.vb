@@ -73,12 +73,12 @@ Partial Public Class frm_LE_Certificacion_Proyecto
                 Dim j As Integer
                 For j = 0 To sentencias_formulario.Length - 1
 
-                    ' Each INSERT runs on its own. One that throws is skipped and the rest
-                    ' still run, so a failure leaves only that row missing.
+                    ' Each INSERT runs on its own. One that throws stops the save and the
+                    ' error is passed on to the caller.
                     Try
                         resultado = acceso_bd.ejecuta_actualizacion(sentencias_formulario(j))
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 Next
@@ -126,8 +126,8 @@ Partial Public Class frm_LE_Certificacion_Proyecto
                 Select Case tipo
                     Case "system.windows.forms.textbox", "controles.textbox_int", "controles.textbox_num"
 
-                        ReDim sentencias_sql(0)
                         If tag_control <> "" Then
+                            ReDim sentencias_sql(0)
                             ' Single quotes in the text are doubled so the value stays inside
                             ' the SQL literal.
                             sentencias_sql(0) = "INSERT INTO " & nome_taboa & " (NOME_CONTROL, TAG, VALOR) VALUES ('" & nome_control_pai & c.Name & "', '" & c.Tag & "', '" & Replace(c.Text, "'", "''") & "')"
