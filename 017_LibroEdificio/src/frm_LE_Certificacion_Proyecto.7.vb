@@ -795,7 +795,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     ''' </summary>
     ''' <param name="sender">El checkbutton que ha lanzado el evento</param>
     ''' <param name="e">El evento lanzado</param>
-    Private Sub ck_panel1_edif_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ck_panel1_edif.CheckedChanged
+    Private Sub ck_panel1_edif_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ck_panel1_edif.CheckedChanged, ck_panel2_edif.CheckedChanged, ck_panel3_edif.CheckedChanged
         ' Only changes made while the building panel is visible select an option. Anything else
         ' resets to option 0 and rating E.
         If sender.Checked And Panel1_edificio.Visible Then
