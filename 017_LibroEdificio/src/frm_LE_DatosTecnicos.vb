@@ -23,6 +23,8 @@ Public Class frm_LE_DatosTecnicos
             Me.RichTb_texto.LoadFile(_Stream, RichTextBoxStreamType.RichText)
         Catch ex As Exception
             Me.RichTb_texto.Text = ""
+        Finally
+            If _Stream IsNot Nothing Then _Stream.Dispose()
         End Try
 
     End Sub
