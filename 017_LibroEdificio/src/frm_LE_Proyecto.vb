@@ -94,7 +94,7 @@ Partial Public Class frm_LE_Proyecto
             grabar_datos()
             grabar_estado()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' ocultar o formulario de espera
@@ -109,7 +109,7 @@ Partial Public Class frm_LE_Proyecto
             grabar_estado_finalizar()
             
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' ocultar o formulario de espera
@@ -185,6 +185,7 @@ Partial Public Class frm_LE_Proyecto
         comand_txt &= "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?>" & "<informe>"
 
         'creamos xml para el informe de la separata proyecto
+        Try
         If Quavirix_P01_01_Si.Checked = True Then
 
             ' From here on, fichero names the template that the XML and the generated RTF are
@@ -231,10 +232,12 @@ Partial Public Class frm_LE_Proyecto
         cartafol_orixe = Me.ruta_proxecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & fichero
 
 
-        ' File.Move throws if the destination already exists, so the old file is removed first.
+        ' File.Move throws if the destination already exists, so the new file is copied over the
+        ' old one first; if that copy fails, the old file is kept.
         If System.IO.File.Exists(ficheiro_octava) Then
             Try
-                System.IO.File.Delete(ficheiro_octava)
+                System.IO.File.Copy(ficheiro_novena, ficheiro_octava, True)
+                System.IO.File.Delete(ficheiro_novena)
             Catch ex As Exception
 
             End Try
@@ -252,6 +255,9 @@ Partial Public Class frm_LE_Proyecto
         fichero = fich_orixe
 
         quitar_marcas_en_RTF(Me.ruta_proxecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf")
+        Finally
+            fichero = fich_orixe
+        End Try
 
 
     End Sub
