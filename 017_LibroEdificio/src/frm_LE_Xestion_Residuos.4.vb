@@ -55,10 +55,10 @@ Partial Public Class frm_LE_Xestion_Residuos
         x = sender.location.x
         ancho = sender.size.width
         Dim pasos_total As Integer = progressCaracteristicas.PasosTotales
-        ' Step width is the bar's pixel width, less the bar's left offset in its parent, shared
-        ' among the steps. For example, width 400, left 20 and 4 steps give round(380 / 4) = 95 px
-        ' per step. This width must be at least 1 for the integer division below.
-        Dim cada_paso As Double = Math.Round((ancho - x) / pasos_total)
+        ' Step width is the bar's pixel width shared among the steps. For example, width 380 and
+        ' 4 steps give round(380 / 4) = 95 px per step. This width must be at least 1 for the
+        ' integer division below.
+        Dim cada_paso As Double = Math.Round(ancho / pasos_total)
         Dim aux As Double
         ' Integer division turns the click position into a 0-based step. With 95 px per step, a
         ' click at X = 200 gives 200 \ 95 = 2, the third panel. A click past the last step gives
@@ -169,7 +169,7 @@ Partial Public Class frm_LE_Xestion_Residuos
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         grabar_datos()
-        grabar_estado()
+        If Not modificado Then grabar_estado()
     End Sub
     Private Sub cambia_algo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         modificado = True
@@ -185,12 +185,13 @@ Partial Public Class frm_LE_Xestion_Residuos
 
 
         grabarDatosValoresChecksXestion()
+        Dim checks_grabados As Boolean = (error_txt = "")
 
         Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto.Name, Me.Name, Control_lista_axentes_arquitecto.Elementos, oConn_P)
         Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente.Name, Me.Name, Control_lista_axentes_cliente.Elementos, oConn_P)
         montar_xml()
-        ' Cleared only after every save step has been called.
-        modificado = False
+        ' Cleared only when the check batch was saved.
+        modificado = Not checks_grabados
         Control_lista_axentes_arquitecto.Modificado = False : Control_lista_axentes_cliente.Modificado = False
     End Sub
     Private Sub grabar_estado()
@@ -364,7 +365,7 @@ Partial Public Class frm_LE_Xestion_Residuos
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
 
         grabar_datos()
-        grabar_estado_finalizar()
+        If Not modificado Then grabar_estado_finalizar()
     End Sub
 
     Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
