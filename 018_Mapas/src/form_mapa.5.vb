@@ -151,6 +151,7 @@ Partial Public Class form_mapa
                 End If
                 ' The same accessor is pointed at the project-list database for the Proyectos
                 ' update.
+                If Not String.IsNullOrEmpty(ruta_consulta) Then
                 a.conexion = conexion_G
                 consulta = "SELECT * " & _
                        "FROM Proyectos where ruta_proyecto = """ & escapar_sql(ruta_consulta) & """"
@@ -169,6 +170,7 @@ Partial Public Class form_mapa
 
                     a.cerrar_conexion()
                 End If
+                End If
             End If
         End If
     End Sub
@@ -181,7 +183,7 @@ Partial Public Class form_mapa
     ''' </summary>
     Private Sub visualizar_puntos(ByVal visible As Boolean, Optional ByVal coor_X As Integer = 0, Optional ByVal coor_Y As Integer = 0)
 
-        Dim TmpMapa As New Bitmap(fich_mapa_provincias)
+        Using fs As New System.IO.FileStream(fich_mapa_provincias, System.IO.FileMode.Open, System.IO.FileAccess.Read), TmpMapa As Image = Image.FromStream(fs, False, False)
 
         If visible Then
             pnl_punto.BackColor = Color.Green
@@ -196,6 +198,7 @@ Partial Public Class form_mapa
             pnl_punto.parpadear(0.5, New Size(8, 8), pnl_punto.Location, True)
             pnl_punto.Visible = True
         End If
+        End Using
 
     End Sub
 
@@ -203,6 +206,7 @@ Partial Public Class form_mapa
 
         ' These indexes follow the order of the items added in inicializar_cbx_tipo_mapa. Adding
         ' or reordering a map means changing both places.
+        Dim anterior As Image = pbx_dibujo_mapa.Image
         Select Case cbx_tipo_mapa.SelectedIndex
             Case 0
                 pbx_dibujo_mapa.Image = New Bitmap(fich_mapa_provincias)
@@ -234,6 +238,7 @@ Partial Public Class form_mapa
                 lbl_info.Visible = False
 
         End Select
+        If anterior IsNot Nothing AndAlso anterior IsNot pbx_dibujo_mapa.Image Then anterior.Dispose()
 
     End Sub
 
@@ -327,6 +332,7 @@ Partial Public Class form_mapa
         cargaItemComboTipoMapa(g, "mapas_grados_dia", ancho)
         cargaItemComboTipoMapa(g, "mapas_zona_eolica", ancho)
         cargaItemComboTipoMapa(g, "mapas_zona_sismica", ancho)
+        g.Dispose()
 
         cbx_tipo_mapa.SelectedIndex = 0
     End Sub
