@@ -41,7 +41,10 @@ Public Class Control_locais
             _se_estan_cargando_elementos = True
             Valeirar_control()
             Cargar_os_elementos_na_lista(es)
+            es.vLocais = _elementos.vLocais
+            _elementos = es
             _se_estan_cargando_elementos = False
+            Comprobar_LinkLabels()
         End Set
     End Property
 
@@ -172,7 +175,7 @@ Public Class Control_locais
     Private Sub LinkLabel_Eliminar_elemento_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_Eliminar.LinkClicked
         If _num_elementos >= 0 And _posicion_elemento_seleccionado > -1 Then
             Dim p As Point = _controis_elementos(_posicion_elemento_seleccionado).Location
-            pnl_elementos.Controls.Remove(_controis_elementos(_posicion_elemento_seleccionado))
+            Liberar_control_elemento(_controis_elementos(_posicion_elemento_seleccionado))
             _num_elementos -= 1
             ' The deleted row is always removed before any shifting. The rows after it then move
             ' up one slot into the freed position.
@@ -211,6 +214,7 @@ Public Class Control_locais
                 _elementos = New Item_locais
                 _posicion_elemento_seleccionado = -1
             End If
+            Recalcular_superficie_util()
             Modificado = True
         End If
     End Sub
@@ -289,9 +293,9 @@ Public Class Control_locais
                 ld = _elementos.vLocais(ctrl.Posicion).dSuperficie
 
                 Try
-                    ' Dots are turned into commas before parsing with the current culture, so
-                    ' where the comma is the decimal separator, "12.5" reads as 12,5.
-                    lda = Double.Parse(ctrl.Valor_Txt_02.Replace(".", ","))
+                    ' Commas are turned into dots before parsing with the invariant culture, so
+                    ' "12,5" and "12.5" both read as 12.5.
+                    lda = Double.Parse(ctrl.Valor_Txt_02.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                 Catch ex As Exception
                     ' Unparsable or empty text restores the previous surface. The stored value and
                     ' the total are left unchanged.
@@ -352,11 +356,28 @@ Public Class Control_locais
         Return e
     End Function
 
+    Private Sub Recalcular_superficie_util()
+        _elementos.dSupUtil = 0
+        If _elementos.vLocais IsNot Nothing Then
+            For Each l As Item_local In _elementos.vLocais
+                _elementos.dSupUtil += l.dSuperficie
+            Next
+        End If
+    End Sub
+
+    Private Sub Liberar_control_elemento(ByVal c As Control_local_item)
+        pnl_elementos.Controls.Remove(c)
+        RemoveHandler c.Evento_cambiou_o_valor_do_campo_01, AddressOf Cambiou_de_valor_o_campo_1
+        RemoveHandler c.Evento_cambiou_o_valor_do_campo_02, AddressOf Cambiou_de_valor_o_campo_2
+        RemoveHandler c.Evento_Control_seleccionado, AddressOf Manejador_cambiou_o_elemento_seleccionado
+        c.Dispose()
+    End Sub
+
     Public Sub Valeirar_control()
         Dim i As Integer
         ' With _num_elementos at -1 this loop does not run.
         For i = 0 To _num_elementos
-            pnl_elementos.Controls.Remove(_controis_elementos(i))
+            Liberar_control_elemento(_controis_elementos(i))
         Next
         _num_elementos = -1
         _controis_elementos = Nothing
@@ -373,9 +394,10 @@ Public Class Control_locais
 
     Private Sub Lkl_copiar_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_copiar.LinkClicked
         _se_estan_cargando_elementos = False
-        ' Copying acts only when there are at least two rows and one is selected.
-        If _num_elementos > 0 And _posicion_elemento_seleccionado > -1 Then
+        ' Copying acts only when there is at least one row and one is selected.
+        If _num_elementos >= 0 And _posicion_elemento_seleccionado > -1 Then
             Engadir_elemento(_elementos.vLocais(_posicion_elemento_seleccionado))
+            Recalcular_superficie_util()
         End If
     End Sub
 
