@@ -250,6 +250,14 @@ Public Class Control_plantas_item
         ' clear the highlight.
         If Not _focos(1) And Not _focos(2) And Not _focos(3) And Not _focos(4) And Not _focos(5) Then
             ' se ningunha parte ten o foco, deseleccionar
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
+        End If
+    End Sub
+
+    ' LostFocus runs before the next part's GotFocus, so the slots are checked again once
+    ' pending messages have been handled.
+    Private Sub Deseleccionar_se_sen_foco()
+        If Not (_focos(0) Or _focos(1) Or _focos(2) Or _focos(3) Or _focos(4) Or _focos(5)) Then
             Me.Seleccionado = False
         End If
     End Sub
@@ -266,7 +274,7 @@ Public Class Control_plantas_item
             ' Deselection raises no event, so a parent hears only about selections. The setter
             ' also copies the row colour into the warning icon's CorDeFondo, so the icon always
             ' matches the row.
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
     End Sub
 #End Region
@@ -282,7 +290,7 @@ Public Class Control_plantas_item
         ' marcarlo como perdido
         _focos(2) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(3) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -298,7 +306,7 @@ Public Class Control_plantas_item
         ' marcarlo como perdido
         _focos(3) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -315,7 +323,7 @@ Public Class Control_plantas_item
         _focos(4) = False
         ' se ningunha outra parte ten o foco, deseleccionar
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(3) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -332,7 +340,7 @@ Public Class Control_plantas_item
         _focos(5) = False
         ' se ningunha outra parte ten o foco, deseleccionar
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(4) And Not _focos(3) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
