@@ -53,6 +53,7 @@ Public Class Control_vivendas
             pt = _controis_elementos(_posicion_elemento_seleccionado).Location
             'Eliminamolo do pannel
             pnl_elementos.Controls.Remove(_controis_elementos(_posicion_elemento_seleccionado))
+            _controis_elementos(_posicion_elemento_seleccionado).Dispose()
             _num_elementos -= 1
             If _num_elementos = -1 Then _vacio = True
             'Entonces só quedaba un elemento, polo que baleira a estrutura e o cjto de controis
@@ -314,6 +315,7 @@ Public Class Control_vivendas
         For i = 0 To _num_elementos
 
             Me.pnl_elementos.Controls.Remove(_controis_elementos(i))
+            _controis_elementos(i).Dispose()
 
         Next i
 
