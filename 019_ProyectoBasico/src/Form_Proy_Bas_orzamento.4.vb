@@ -82,7 +82,7 @@ Partial Public Class Form_Proy_Bas_orzamento
         Dim pasosTotales As Integer = progressCaracteristicas.PasosTotales
         ' Width of one chapter segment in pixels. For example, a width of 400 with location 0 and
         ' 4 steps gives 100.
-        Dim anchoCapitulo As Double = Math.Round(((ancho - locx) / pasosTotales))
+        Dim anchoCapitulo As Double = Math.Round((ancho / pasosTotales))
         ' "\" is integer division. With a segment width of 100, a click at X = 250 gives 2, which
         ' selects the third panel.
         Dim resultado As Double = e.X \ anchoCapitulo
