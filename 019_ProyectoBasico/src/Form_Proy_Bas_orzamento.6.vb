@@ -207,7 +207,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     End Sub
     Private Sub deshabilita_todo()
         For i As Integer = 0 To arrayTxtPorcentaxe.Length - 1
-            arrayTxtPorcentaxe(i).textbox.ReadOnly = False
+            arrayTxtPorcentaxe(i).textbox.ReadOnly = True
             arrayTxtPorcentaxe(i).textbox.BackColor = Color.FromArgb(226, 236, 242)
         Next
         For i As Integer = 0 To array_textbox.Length - 1
