@@ -77,14 +77,12 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         inicio = sender.location.x
         fin = sender.size.width
         pasos = progressCaracteristicas.PasosTotales
-        ' Width of one step in pixels, measured from the bar's left offset. With the designer bar
-        ' (x 12, width 809) and 4 steps: 797 / 4 = 199.25, rounded to 199. A click at e.X = 450
-        ' gives 450 \ 199 = 2, the third panel. A click at e.X = 800 gives 4 and is rejected by
-        ' the range check.
-        aux = (fin - inicio) / pasos
-        aux = Math.Round(aux)
-        ' \ on a Double converts both operands to Long before dividing.
-        pos_pasos = (e.X) \ aux
+        ' Width of one step in pixels, measured across the bar's own width, as e.X is. With the
+        ' designer bar (width 809) and 4 steps: 809 / 4 = 202.25. A click at e.X = 450 gives
+        ' Floor(450 / 202.25) = 2, the third panel. A click at e.X = 808 gives 3, the last panel.
+        aux = fin / pasos
+        ' The step index is the floor of the click position over the unrounded step width.
+        pos_pasos = Math.Floor(e.X / aux)
         If pos_pasos < progressCaracteristicas.PasosTotales And pos_pasos >= 0 Then
             panel_actual = pos_pasos
             Dim i As Integer
@@ -326,11 +324,16 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
                         ' Single quotes are doubled to keep each value inside its SQL literal.
                         sql = "INSERT INTO " & "Datos_Norm_Urb_valencia" & " (Parametro,Normativa,proxecto) VALUES ('" & Replace(par.Parametro, "'", "''") & "', '" & Replace(par.Normativa, "'", "''") & "', '" & Replace(par.Proxecto, "'", "''") & "')"
                         resultado_bd = acceso_bd.ejecuta_actualizacion(sql)
+                        If resultado_bd <> "" Then Exit For
                     End If
                 Next
             End If
         End If
-        modificado = False
+        If resultado_bd = "" Then
+            modificado = False
+        Else
+            MsgBox(resultado_bd)
+        End If
 
         Xerar_rtf()
 
@@ -397,17 +400,19 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
 
         End If
         ' File.Move throws when the destination exists, so the previous report is deleted first.
-        ' Both steps swallow their errors.
+        ' Both steps show their errors to the user.
         If IO.File.Exists(fic_notas_pinga_gen) Then
             Try
                 IO.File.Delete(fic_notas_pinga_gen)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
 
         Try
             IO.File.Move(fic_notas_pinga_ppal, fic_notas_pinga_gen)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Restores the catalog name, which btn_visualizar then uses to open the renamed report.
         fichero = fic_aux
@@ -427,17 +432,17 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         texto &= "<promotora>"
         If Not Control_lista_axentes_Promotor.Elementos Is Nothing Then
             For i = 0 To Control_lista_axentes_Promotor.Elementos.Length - 1
-                ' Texto_01 is appended without pasar_texto_a_texto_xml_rtf, and " \par " is an RTF
+                ' Texto_01 is escaped with pasar_texto_a_texto_xml_rtf, and " \par " is an RTF
                 ' paragraph break between agents. The loop counts Elementos but indexes Controis,
                 ' so Controis needs at least as many entries.
-                texto &= Control_lista_axentes_Promotor.Controis(i).Texto_01 & " \par "
+                texto &= funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_lista_axentes_Promotor.Controis(i).Texto_01) & " \par "
             Next
         End If
         texto &= "</promotora>"
         texto &= "<arquitecto>"
         If Not Control_lista_axentesArquitectos.Elementos Is Nothing Then
             For j = 0 To Control_lista_axentesArquitectos.Elementos.Length - 1
-                texto &= Control_lista_axentesArquitectos.Controis(j).Texto_01 & " \par "
+                texto &= funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_lista_axentesArquitectos.Controis(j).Texto_01) & " \par "
             Next
         End If
         texto &= "</arquitecto>"
