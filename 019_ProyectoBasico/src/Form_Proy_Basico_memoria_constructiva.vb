@@ -65,7 +65,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         ' Saving marks the section as started; Btn_rematar saves and marks it finished.
         grabar_datos()
-        grabar_estado()
+        If error_txt = "" Then grabar_estado()
     End Sub
 
 
@@ -83,11 +83,19 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
         ' Cargar_datos reads only the first row.
         sql = "DELETE FROM Proy_Basico_memoria_constructiva"
         error_txt = datos.ejecuta_actualizacion(sql)
+        If error_txt <> "" Then
+            mostrar_mensaje(error_txt, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
         ' Single quotes are doubled so the text stays inside the SQL literal.
         sql = "INSERT INTO Proy_Basico_memoria_constructiva (Texto) " & _
               "VALUES ('" & Replace(Txt_01.Text, "'", "''") & "')"
         error_txt = datos.ejecuta_actualizacion(sql)
+        If error_txt <> "" Then
+            mostrar_mensaje(error_txt, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         datos = Nothing
 
         '*************************************************************
@@ -136,6 +144,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
         sql = "SELECT * FROM Proy_Basico_memoria_constructiva"
         Dim datos As Acceso_datos.Acceso_datos
         datos = New Acceso_datos.Acceso_datos
+        datos.conexion = conexion_P
 
         'comproba se existe a taboa
         funciones.funciones.compruebaExisteTabla("Proy_Basico_memoria_constructiva", conexion_P, " (id COUNTER, Texto TEXT)")
@@ -155,7 +164,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
 
     Private Sub Btn_rematar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
         grabar_datos()
-        grabar_estado_finalizar()
+        If error_txt = "" Then grabar_estado_finalizar()
     End Sub
 
     Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
@@ -189,7 +198,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
              & """ type=""text/xsl""?><informe>"
 
         If Txt_01.Text <> "" Then
-            str = str & "<definicion>" & Txt_01.Text & "</definicion>"
+            str = str & "<definicion>" & System.Security.SecurityElement.Escape(Txt_01.Text) & "</definicion>"
 
         Else
             ' An empty text still yields a definicion element, holding a single space.
@@ -240,8 +249,8 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
         ' Creo una transformacion pasandole como parametro
         ' el objeto XPathDocument con el XML cargado
         ficheroxslt = New XslTransform()
+        Dim writer As XmlTextWriter = Nothing
         Try
-            Dim writer As XmlTextWriter
             ' Encoding.Default is the system ANSI code page, not UTF-8 like the XML.
             writer = New XmlTextWriter(ruta_proxecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
 
@@ -256,6 +265,7 @@ Partial Public Class Form_Proy_Basico_memoria_constructiva
             writer.Close()
 
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Close()
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
