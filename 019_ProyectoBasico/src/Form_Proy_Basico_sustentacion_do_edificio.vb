@@ -154,6 +154,7 @@ Partial Public Class Form_Proy_Basico_sustentacion_do_edificio
         Try
             System.IO.File.Move(fichero_original_, fichero_gen_)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         ' Restores the form's own file name for later calls.
