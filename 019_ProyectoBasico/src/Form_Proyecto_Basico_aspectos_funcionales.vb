@@ -43,6 +43,7 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
     Private paneles(2) As Panel
     Private panel_actual As Integer
     Private modificado As Boolean = False
+    Private rtf_correcto As Boolean = False
     Private func As New funciones.funciones
     Public fichero As String
     Public directorio As String
@@ -159,7 +160,7 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
     ''' </summary>
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         grabar_textos()
-        grabar_estado()
+        If rtf_correcto Then grabar_estado()
 
     End Sub
 
@@ -223,6 +224,7 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
         Dim par As String
         Dim doc As XmlDocument
         Dim xslt As XslTransform
+        rtf_correcto = False
         ' Must run before the transform, which loads fichero.xslt from this same folder.
         func.gen_xslt(fichero & ".rtf", directorio, fichero, ruta_proyecto, System.IO.Directory.GetCurrentDirectory().ToString)
 
@@ -236,16 +238,18 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
 
         ' Se crea el objeto que crea las transformaciones XSLT
         xslt = New XslTransform
+        Dim writer As XmlTextWriter = Nothing
         Try
             ' The RTF is written in the system default encoding, not UTF-8 like the XML. If
             ' anything fails here, the method exits and no texts are inserted.
-            Dim writer As New XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
+            writer = New XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
             'cargar el documento xslt
             xslt.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
             'realizar la transformación
             xslt.Transform(doc, Nothing, writer, Nothing)
             writer.Close()
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Close()
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
@@ -262,6 +266,7 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
         nombres(2) = "mem_aspectos_tecnicos_mem"
         controles(2) = TextControl_03
         funciones.funciones.Insertar_textos_TXTextControl(nombres, controles, par, TextControl_invisible.TextControl, "_gen.rtf")
+        rtf_correcto = True
 
     End Sub
 
@@ -275,7 +280,7 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
     ''' </summary>
     Private Sub btn_finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_finalizar.Click
         grabar_textos()
-        grabar_estado_finalizar()
+        If rtf_correcto Then grabar_estado_finalizar()
 
     End Sub
 
