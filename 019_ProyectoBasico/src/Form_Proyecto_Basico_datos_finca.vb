@@ -133,6 +133,8 @@ Public Class Form_Proyecto_Basico_datos_finca
 
             End If
         End If
+        Dim error_guardado As String = error_txt
+        If error_guardado <> "" Then mostrar_mensaje(error_guardado, MsgBoxStyle.Exclamation)
         acceso = Nothing
 
         'gerenadmos los ficheros de texto para los textos enriquecidos
@@ -154,8 +156,8 @@ Public Class Form_Proyecto_Basico_datos_finca
         'Leemos el xslt y el xml y generamos un rtf temporal
         genera_rtf()
 
-        ' Cleared only after every step above has run.
-        modificado = False
+        ' Cleared only after every step above has run and the parcel data was saved.
+        If error_guardado = "" Then modificado = False
     End Sub
     Private Sub grabar_estado()
         funciones.funciones.grabar_estado(Me.Id_Form, idiomaToInt, 1, oConn_P)
@@ -313,6 +315,7 @@ Public Class Form_Proyecto_Basico_datos_finca
         Dim linea As String
         Dim ruta_parcela, numero_parcela, municipio_parcela, provincia_parcela As String
         sw = New StreamWriter(Me.ruta_proyecto + directorio + Path.DirectorySeparatorChar + fichero + ".xml", False, System.Text.Encoding.UTF8)
+        Try
 
         acceso_bd.conexion = Me.oConn_P
         oDataSetDatos = acceso_bd.ejecuta_consulta("SELECT * FROM Datos_Proyecto where ruta_proyecto = """ & Me.ruta_proyecto & """", error_txt)
@@ -379,7 +382,9 @@ Public Class Form_Proyecto_Basico_datos_finca
         sw.WriteLine(linea)
         sw.WriteLine("</informe>")
 
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
     End Sub
 
     Private Sub genera_rtf()
@@ -404,14 +409,16 @@ Public Class Form_Proyecto_Basico_datos_finca
         End Try
 
         Dim ObjTransformador As New System.Xml.Xsl.XslTransform
+        Dim direc As System.Xml.XmlTextWriter = Nothing
         Try
             ' The RTF output uses the system ANSI encoding, not the UTF-8 used for the XML.
-            Dim direc As New System.Xml.XmlTextWriter(ruta_proyecto + directorio + Path.DirectorySeparatorChar + fichero + "_gen.rtf", System.Text.Encoding.Default)
+            direc = New System.Xml.XmlTextWriter(ruta_proyecto + directorio + Path.DirectorySeparatorChar + fichero + "_gen.rtf", System.Text.Encoding.Default)
             ObjTransformador.Load(ruta_proyecto + directorio + Path.DirectorySeparatorChar + fichero + ".xslt")
             ObjTransformador.Transform(xmlDoc, Nothing, direc, Nothing)
             direc.Close()
             funciones.funciones.Quitar_marcas_en_RTF(ruta_salida + "_gen.rtf")
         Catch ex As Exception
+            If direc IsNot Nothing Then direc.Close()
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
 
             Exit Sub
