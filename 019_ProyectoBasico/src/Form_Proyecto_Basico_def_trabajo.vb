@@ -179,7 +179,7 @@ Partial Public Class Form_Proyecto_Basico_def_trabajo
         Try
             ' creo el lector y le paso la dirección del documento
             '   que contendrá el XML.
-            Dim xmlReader As New System.Xml.XmlTextWriter(Me.ruta_proyecto & Me.directorio & [Char].Parse(System.IO.Path.DirectorySeparatorChar) & Me.fichero & "_gen.rtf", System.Text.Encoding.Default)
+            Using xmlReader As New System.Xml.XmlTextWriter(Me.ruta_proyecto & Me.directorio & [Char].Parse(System.IO.Path.DirectorySeparatorChar) & Me.fichero & "_gen.rtf", System.Text.Encoding.Default)
 
             ' indico que el XSLT debe colocar los elementos en 
             '   el archivo XML.
@@ -192,6 +192,7 @@ Partial Public Class Form_Proyecto_Basico_def_trabajo
 
             ' limpio los elementos
             xmlReader.Close()
+            End Using
 
         Catch ex As Exception
             ' Transform errors are only shown; the text insertion and the file swap below still
@@ -222,15 +223,17 @@ Partial Public Class Form_Proyecto_Basico_def_trabajo
             Try
                 System.IO.File.Delete(fichero_rtf_original)
             Catch ex As Exception
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
 
         ' sustituyendo el fichero rtf
         Try
-            ' Move errors are swallowed; the old report may already be gone at this point.
+            ' Move errors are shown; the old report may already be gone at this point.
             System.IO.File.Move(fichero_rtf_sustituto, fichero_rtf_original)
 
         Catch ex As Exception
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         ' Restores the real name so later saves and paths use it again.
