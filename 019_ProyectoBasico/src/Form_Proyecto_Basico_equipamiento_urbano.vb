@@ -35,6 +35,7 @@ Public Class Form_Proyecto_Basico_equipamiento_urbano
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         grabar_datos()
+        If Not String.IsNullOrEmpty(error_txt) Then Exit Sub
 
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
@@ -71,6 +72,10 @@ Public Class Form_Proyecto_Basico_equipamiento_urbano
             error_txt = acceso_bd.ejecuta_actualizacion(cons)
         End If
         dataset = Nothing
+        If Not String.IsNullOrEmpty(error_txt) Then
+            mostrar_mensaje(error_txt, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
         'Grabamos todos los Texcontrols de la actuacion
         Dim list_TC(0) As controles.TextControl_01
@@ -252,14 +257,16 @@ Public Class Form_Proyecto_Basico_equipamiento_urbano
         End Try
 
         miXSLT = New System.Xml.Xsl.XslTransform
+        Dim miXMLwrite As Xml.XmlTextWriter = Nothing
         Try
             ' The RTF is written in the system default code page, while the XML source is UTF-8.
-            Dim miXMLwrite As New Xml.XmlTextWriter(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
+            miXMLwrite = New Xml.XmlTextWriter(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
             miXSLT.Load(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & ".xslt")
             miXSLT.Transform(miXML, Nothing, miXMLwrite, Nothing)
             miXMLwrite.Close()
 
         Catch ee As Exception
+            If miXMLwrite IsNot Nothing Then miXMLwrite.Close()
             mostrar_mensaje(ee.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
@@ -279,6 +286,7 @@ Public Class Form_Proyecto_Basico_equipamiento_urbano
         ' Finalizar saves the data and rebuilds the XML and RTF first, so a finished section
         ' always matches the last saved choices.
         grabar_datos()
+        If Not String.IsNullOrEmpty(error_txt) Then Exit Sub
 
         grabar_estado_finalizar()
     End Sub
