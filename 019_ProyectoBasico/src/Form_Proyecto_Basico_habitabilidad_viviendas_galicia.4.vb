@@ -41,7 +41,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
         Dim width_barra As Double
 
         'calculo la cantidad de píxeles que corresponden a cada paso
-        width_barra = System.Math.Round(CDbl(size_x - location_x) / pasos)
+        width_barra = System.Math.Round(CDbl(size_x) / pasos)
 
         ' Example: a bar 600 px wide at x = 0 with 12 steps gives 50 px per step, so a click at
         ' e.X = 120 gives 2.4. If width_barra rounds to 0, the quotient is infinite or NaN and the
@@ -50,7 +50,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
         ' The result becomes an index into paneles, so PasosTotales must not exceed the number of
         ' panels.
         If width_step < progressCaracteristicas.PasosTotales And width_step >= 0 Then
-            panel_actual = width_step
+            panel_actual = CInt(System.Math.Floor(width_step))
 
             For i = 0 To paneles.Length - 1
                 paneles(i).Visible = False
@@ -97,6 +97,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
                     Dim actual As CheckedListBox
                     actual = coleccion_controles(i)
                     AddHandler actual.SelectedValueChanged, AddressOf ck_ListBox_modificado
+                    AddHandler actual.ItemCheck, AddressOf ck_ListBox_modificado
 
             End Select
         Next
@@ -181,6 +182,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
                 Dim valor As Double = Double.Parse(tb_temp)
             Catch ex As Exception
                 array_textbox(indice).textbox.Undo()
+                Exit Sub
             End Try
 
 
