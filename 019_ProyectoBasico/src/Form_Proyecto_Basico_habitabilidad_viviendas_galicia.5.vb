@@ -357,6 +357,7 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
         Dim sw As System.IO.StreamWriter
         ' The second argument False overwrites any earlier XML file instead of appending to it.
         sw = New System.IO.StreamWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xml", False, System.Text.Encoding.UTF8)
+        Try
         Dim tabla As DataTable
         Dim c As Integer
         Dim dato As String
@@ -424,7 +425,9 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
 
         sw.WriteLine(codigo)
         sw.WriteLine("</informe>")
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
     End Sub
     Private Sub genera_rtf()
         Dim ruta_aplicacion As String
@@ -450,9 +453,12 @@ Partial Public Class Form_Proyecto_Basico_habitabilidad_viviendas_galicia
 
             ' Encoding.Default is the system ANSI code page, not UTF-8.
             Dim escritor As XmlTextWriter = New XmlTextWriter(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
-            xsl.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
-            xsl.Transform(doc, Nothing, escritor, Nothing)
-            escritor.Close()
+            Try
+                xsl.Load(ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & ".xslt")
+                xsl.Transform(doc, Nothing, escritor, Nothing)
+            Finally
+                escritor.Close()
+            End Try
         Catch ex As Exception
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
