@@ -37,12 +37,12 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
         Dim ancho_total As Integer = sender.size.width
         Dim pasos_totales As Integer = progressCaracteristicas.PasosTotales
         Dim paso As Double
-        ' The width of one step is the control width minus its left position, split over
-        ' PasosTotales and rounded. For example, width 400, x 20 and 4 steps give round(380 / 4) =
-        ' 95. A click at e.X = 200 gives 200 \ 95 = 2, so the third panel is shown.
-        Dim ancho_paso As Double = Math.Round(CDbl(ancho_total - x) / pasos_totales)
+        ' The width of one step is the control width split over PasosTotales and rounded. For
+        ' example, width 400 and 4 steps give round(400 / 4) = 100. A click at e.X = 200 gives
+        ' 200 \ 100 = 2, so the third panel is shown.
+        Dim ancho_paso As Double = Math.Round(CDbl(ancho_total) / pasos_totales)
         ' The \ operator turns both sides into whole numbers. ancho_paso must round to at least 1,
-        ' which needs (ancho_total - x) to be at least half of pasos_totales. Otherwise the
+        ' which needs ancho_total to be at least half of pasos_totales. Otherwise the
         ' division by zero throws.
         paso = e.X \ ancho_paso
         ' A click past the last step leaves panel_actual as it was. The position is still written
@@ -97,10 +97,12 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
     End Sub
     Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Pnl_04.Paint
         Dim g As Graphics
-        g = Pnl_04.CreateGraphics()
+        g = e.Graphics
         ' The separator is drawn on every Paint of Pnl_04, so it comes back after the panel is
         ' repainted. Coordinates are in the panel's own space.
-        g.DrawLine(New Pen(Color.Black, 2), 24, 224, 680, 224)
+        Using lapiz As New Pen(Color.Black, 2)
+            g.DrawLine(lapiz, 24, 224, 680, 224)
+        End Using
     End Sub
     Private Sub asigna_eventos(ByVal coleccion_controles As Control.ControlCollection)
         'Descripcion: Se asignan los eventos de cambio a los controles de la coleccion de controles pasada por parámetro
@@ -474,7 +476,7 @@ Partial Public Class Form_Proyecto_Basico_presupuesto
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
     tb34.KeyPress, tb42.KeyPress, tb36.KeyPress, tb43.KeyPress, tb41.KeyPress, tb40.KeyPress, tb39.KeyPress, tb38.KeyPress, _
     tb37.KeyPress, tb35.KeyPress, tb33.KeyPress, tb32.KeyPress, tb16.KeyPress, tb31.KeyPress, tb30.KeyPress, tb29.KeyPress, _
-    tb28.KeyPress, tb27.KeyPress, tb26.KeyPress, tb25.KeyPress, tb24.KeyPress, tb23.KeyPress, tb22.KeyPress, tb20.KeyPress, _
+    tb28.KeyPress, tb27.KeyPress, tb26.KeyPress, tb25.KeyPress, tb24.KeyPress, tb23.KeyPress, tb22.KeyPress, tb21.KeyPress, tb20.KeyPress, _
     tb19.KeyPress, tb18.KeyPress, tb17.KeyPress, tb15.KeyPress, tb14.KeyPress, tb13.KeyPress, tb12.KeyPress, tb11.KeyPress, _
     tb10.KeyPress, tb9.KeyPress, tb7.KeyPress, tb8.KeyPress, tb5.KeyPress, tb6.KeyPress, tb3.KeyPress, tb4.KeyPress, _
     tb2.KeyPress, tb1.KeyPress, tb61.KeyPress, tb60.KeyPress, tb59.KeyPress, tb58.KeyPress, tb57.KeyPress, tb56.KeyPress, _
