@@ -26,6 +26,7 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
     'Nombre de la plantilla de este formulario
     Public Plantilla As String = "Plantilla"
     Private fich_aux As String
+    Private rtf_grabado As Boolean = True
 
 
     Public Sub New()
@@ -50,7 +51,7 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
 
         generar_rtf(fichero, directorio)
-        grabar_estado()
+        If rtf_grabado Then grabar_estado()
         '-----------------------------
 
     End Sub
@@ -93,7 +94,7 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
         grabar_datos()
         ' modificado is already cleared inside grabar_datos.
         modificado = False
-        grabar_estado_finalizar()
+        If rtf_grabado Then grabar_estado_finalizar()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -139,6 +140,8 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
 
         Dim dir_aplicacion As String = System.IO.Directory.GetCurrentDirectory().ToString
 
+        rtf_grabado = True
+
         'generar xslt
         func.gen_xslt(fichero & ".rtf", directorio, fichero, ruta_proyecto, dir_aplicacion)
 
@@ -157,9 +160,10 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
         End Try
 
         Dim x As New Xml.Xsl.XslTransform
+        Dim rtfWriter As XmlTextWriter = Nothing
         '‘cargar la hoja de estilos
         Try
-            Dim rtfWriter As XmlTextWriter = New XmlTextWriter(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
+            rtfWriter = New XmlTextWriter(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf", System.Text.Encoding.Default)
             'Load the XSLT stylesheet. 
             Dim xt_a_grabar = New XslTransform
             xt_a_grabar.Load(ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & ".xslt")
@@ -167,6 +171,7 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
             xt_a_grabar.Transform(XmlDoc_a_grabar, Nothing, rtfWriter, Nothing)
             rtfWriter.Close()
         Catch Ex As Exception
+            If rtfWriter IsNot Nothing Then rtfWriter.Close()
             mostrar_mensaje(Ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
@@ -196,18 +201,20 @@ Partial Public Class Form_Proyecto_Basico_servidumbres_aparentes
         funciones.funciones.Insertar_textos_TXTextControl(campos, mis_text, dir_proyecto_y_fich, Me.TextControl_invisible.TextControl, "_gen.rtf")
 
         ' File.Move throws if the target exists, so an old output file is deleted first. Errors
-        ' from the delete and the move are ignored.
+        ' from the delete and the move are shown and keep the state from being recorded.
         If System.IO.File.Exists(fich_ren) Then
             Try
                 System.IO.File.Delete(fich_ren)
             Catch ex As Exception
-
+                rtf_grabado = False
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
         Try
             System.IO.File.Move(fich_orig, fich_ren)
         Catch ex As Exception
-
+            rtf_grabado = False
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
 
