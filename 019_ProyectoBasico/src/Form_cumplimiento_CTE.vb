@@ -82,7 +82,9 @@ Partial Public Class Form_cumplimiento_CTE
 
             Dim sr_texto As String
 
-            sr_texto = New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("cumprimento_cte" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas)))).ReadToEnd
+            Using lector As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("cumprimento_cte" & IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, IdiomasUtilidades.Idiomas))))
+                sr_texto = lector.ReadToEnd
+            End Using
             TextControl_011.TextControl.Load(sr_texto, TXTextControl.StringStreamType.RichTextFormat)
 
         Catch ex As Exception
@@ -164,7 +166,7 @@ Partial Public Class Form_cumplimiento_CTE
         End Try
 
         Dim transformer As XslTransform = New XslTransform
-        Dim writer As XmlTextWriter
+        Dim writer As XmlTextWriter = Nothing
 
         Try
 
@@ -176,6 +178,7 @@ Partial Public Class Form_cumplimiento_CTE
             transformer.Transform(doc, Nothing, writer, Nothing)
             writer.Close()
         Catch ex As System.Exception
+            If writer IsNot Nothing Then writer.Close()
             mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             Return
         End Try
@@ -195,7 +198,7 @@ Partial Public Class Form_cumplimiento_CTE
         funciones.funciones.Insertar_textos_TXTextControl(lista_nom_textos, lista_obj_textos, fichero_control, TextControl_invisible.TextControl, "_gen.rtf")
 
         ' File.Move throws if the destination already exists, so the old output is deleted first.
-        ' Both steps ignore their own errors.
+        ' The delete ignores its own errors; a failed rename is reported.
         If System.IO.File.Exists(fichero1) Then
             Try
                 System.IO.File.Delete(fichero1)
@@ -207,7 +210,7 @@ Partial Public Class Form_cumplimiento_CTE
 
             System.IO.File.Move(fichero2, fichero1)
         Catch ex As System.Exception
-
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
         fichero = fich_aux
 
