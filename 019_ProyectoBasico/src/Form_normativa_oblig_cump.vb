@@ -335,7 +335,7 @@ Public Class Form_normativa_oblig_cump
         If error_txt = "" Then
             If ds.Tables(0).Rows.Count > 0 Then
                 ' Only the first Datos_Proyecto row is read.
-                str_provincia = ds.Tables(0).Rows(0).Item("provincia")
+                str_provincia = ds.Tables(0).Rows(0).Item("provincia").ToString()
                 acceso_bd.conexion = _conexionCAT
                 ' Single quotes in the province name are doubled so the value stays inside the SQL
                 ' literal.
@@ -634,7 +634,7 @@ Public Class Form_normativa_oblig_cump
         ' Splits the bar into equal slices and floors the click offset to a zero-based step.
         ' Example: a width of 809 with 3 steps gives slices of about 269.7 px, so an offset of 300
         ' px gives step 1, the second panel.
-        Dim nPaso As Integer = Math.Floor((e.X - sender.location.x) / (nAnchoKnob / nPasosTotales))
+        Dim nPaso As Integer = Math.Floor(e.X / (nAnchoKnob / nPasosTotales))
 
         'Comprobamos se o numero de paso é maior ou igual que 0 o menor que o limite maximo de pasos
         'se non acontece ningunha destas condicions, non realiza ningunha acción
