@@ -75,7 +75,7 @@ Public Class texbox7
             total += subtot
          Next
       Catch ex As Exception
-
+         MsgBox("Valor no numérico: " & ex.Message, MsgBoxStyle.Exclamation)
       End Try
 
    End Sub
