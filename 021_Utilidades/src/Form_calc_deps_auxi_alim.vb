@@ -22,8 +22,8 @@ Partial Public Class Form_calc_deps_auxi_alim
   Private Sub Txt_Q_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Q.TextChanged
     Dim s As Double = 0
     Try
-      ' Dots become commas before parsing with the current culture.
-      s = Double.Parse(Me.Txt_Q.Text.Replace(".", ","))
+      ' Dots and commas become the current culture's decimal separator before parsing.
+      s = Double.Parse(Me.Txt_Q.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
       Q = s
       Call calcular_V()
     Catch ex As Exception
@@ -36,7 +36,7 @@ Partial Public Class Form_calc_deps_auxi_alim
   Private Sub Txt_t_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_t.TextChanged
     Dim s As Double = 0
     Try
-      s = Double.Parse(Me.Txt_t.Text.Replace(".", ","))
+      s = Double.Parse(Me.Txt_t.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
       t = s
       Call calcular_V()
     Catch ex As Exception
