@@ -31,9 +31,9 @@ Public Class Form_calc_deps_pres
         Dim val_numerico As Double = 0
 
         Try
-            ' Dots become commas before parsing with the current culture. Empty or invalid text
+            ' Dots and commas become the current culture's decimal separator before parsing. Empty or invalid text
             ' throws, and the last accepted value is written back, which raises TextChanged again.
-            val_numerico = Double.Parse(Me.Txt_Pb.Text.Replace(".", ","))
+            val_numerico = Double.Parse(Me.Txt_Pb.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
             Pb = val_numerico
             Calcular_Vn()
         Catch ex As Exception
@@ -45,7 +45,7 @@ Public Class Form_calc_deps_pres
         Dim val_numerico As Double = 0
 
         Try
-            val_numerico = Double.Parse(Me.Txt_Va.Text.Replace(".", ","))
+            val_numerico = Double.Parse(Me.Txt_Va.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
             Va = val_numerico
             Calcular_Vn()
         Catch ex As Exception
@@ -67,7 +67,7 @@ Public Class Form_calc_deps_pres
         Dim val_numerico As Double = 0
 
         Try
-            val_numerico = Double.Parse(Me.Txt_Pa.Text.Replace(".", ","))
+            val_numerico = Double.Parse(Me.Txt_Pa.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
             Pa = val_numerico
             Calcular_Vn()
         Catch ex As Exception
