@@ -15,8 +15,9 @@ Public Class Form_Estudio_Previo_advertencias
         ' Resolves against the current working directory, which can differ from the executable's
         ' folder.
         Dim dir_real As String = System.IO.Directory.GetCurrentDirectory().ToString
-        Dim lector As New System.IO.StreamReader(dir_real & "\" & ruta)
-        res = lector.ReadToEnd()
+        Using lector As New System.IO.StreamReader(dir_real & "\" & ruta)
+            res = lector.ReadToEnd()
+        End Using
         Me.tbRTF_memoria.Rtf = res
     End Sub
 
@@ -24,8 +25,9 @@ Public Class Form_Estudio_Previo_advertencias
     Public Sub carga_rtf_plano(ByVal ruta As String)
         Dim res As String
         Dim dir_real As String = System.IO.Directory.GetCurrentDirectory().ToString
-        Dim lector As New System.IO.StreamReader(dir_real & "\" & ruta)
-        res = lector.ReadToEnd()
+        Using lector As New System.IO.StreamReader(dir_real & "\" & ruta)
+            res = lector.ReadToEnd()
+        End Using
         Me.tbRTF_planos.Rtf = res
     End Sub
 
