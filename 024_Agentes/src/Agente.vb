@@ -570,9 +570,8 @@ Public Class Agente
                     If ds_P.Tables(0).Rows.Count = 0 Then
 
                         Agente_G.cargar_dataset(ds_G, 0, 0)
-                        ' The string returned by gardar_en_bd is not read here.
-                        Agente_G.gardar_en_bd(oConn_P, Agente.tipo_sentencia_sql.Insert, "Agentes_LOE")
-                        bInsertado = True
+                        ' An empty string from gardar_en_bd means the insert succeeded.
+                        bInsertado = (Agente_G.gardar_en_bd(oConn_P, Agente.tipo_sentencia_sql.Insert, "Agentes_LOE") = "")
 
                     End If
 
