@@ -195,6 +195,7 @@ Public Class Clase_estructuras_axente
                         sql = "INSERT INTO " & taboa & " (id_agente, nom_control, nom_documento) VALUES (" & axs(i).axente.id & _
                             ", '" & Replace(control, "'", "''") & "', '" & Replace(formulario, "'", "''") & "')"
                         strerror = acces.ejecuta_actualizacion(sql)
+                        If strerror <> "" Then Exit For
                     Next
                 End If
             End If
@@ -203,6 +204,7 @@ Public Class Clase_estructuras_axente
             Catch ex
 
             End Try
+            If strerror <> "" Then Idiomas.IdiomasUtilidades.mostrar_mensaxe(strerror, MsgBoxStyle.Exclamation, False)
         End If
     End Sub
 End Class
