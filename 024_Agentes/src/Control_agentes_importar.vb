@@ -71,6 +71,7 @@ Public Class Control_agentes_importar
         For i = 0 To Me._num_elementos
 
             Me.pnl_principal.Controls.Remove(Me._controis(i))
+            Me._controis(i).Dispose()
         Next
         Me.TPanel_tipos_axentes.ocultar_des()
         Me.TPanel_tipos_axentes.Visible = False
@@ -78,6 +79,7 @@ Public Class Control_agentes_importar
         Me._controis = New Control_agentes_importar_item() {}
         Me._elementos = New Clase_estructuras_axente.Estructura_axente() {}
         Me._posicion_control_actual = -1
+        Me._num_axentes_seleccionados = 0
 
     End Sub
 
