@@ -59,6 +59,7 @@ Public Class Control_lista_axentes
             Return _idioma
         End Get
         Set(ByVal value As Idiomas.IdiomasUtilidades.Idiomas)
+            _idioma = value
             Cargar_idioma(value)
         End Set
     End Property
@@ -190,6 +191,8 @@ Public Class Control_lista_axentes
             Dim i As Integer
             Dim pos_ini As Point = Controis(pos).Location
             Me.pnl_principal.Controls.Remove(Controis(pos))
+            RemoveHandler Controis(pos).Evento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
+            Controis(pos).Dispose()
             _num_elementos = _num_elementos - 1
             If _num_elementos >= 0 Then
                 ' Moves each later item up one slot, renumbering Posicion so it keeps matching the
@@ -228,7 +231,7 @@ Public Class Control_lista_axentes
     End Sub
 
     Private Sub Lkl_Engadir_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_Engadir.LinkClicked
-        Dim w As New Form_engadir_axentes_proxecto
+        Using w As New Form_engadir_axentes_proxecto
         ' The dialog speaks the language of the window that holds the list.
         Dim dono As formulario_resx.form_resx = CType(FindForm(), formulario_resx.form_resx)
         w.add_dir_idiomas(dono.dir_idiomas)
@@ -246,6 +249,7 @@ Public Class Control_lista_axentes
                 Me.Modificado = True
             End If
         End If
+        End Using
 
     End Sub
 
