@@ -82,6 +82,9 @@ Partial Public Class Form_DB_HE
         sSentencia(UBound(sSentencia)) = sSentencia(UBound(sSentencia)) & "'" & Replace(temperatura_referencia, "'", "''") & "'," & is_gas & "," & is_elec & ",'" & d_contribucion_solar & "','" & d_contribucion_solar_piscina & "','" & Replace(Me.RichTb_justificacion_imposibilidad_contribucion_solar.Text, "'", "''") & "')"
         acceso_bd.conexion = oconn_P
         error_txt = acceso_bd.ejecuta_multiples_actualizaciones(sSentencia)
+        If error_txt <> "" Then
+            Throw New Exception(error_txt)
+        End If
     End Sub
 #End Region
 #Region "Cargar criterios"
