@@ -36,6 +36,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         ' comes before the figures.
         arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_riscos_propagacion_horizontal" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
         Cadena_texto = arquivo_reader.ReadToEnd()
+        arquivo_reader.Close()
 
         AuxTexto &= "<risco_propagacion_horizontal_01>" & funciones.clase_xml.pasar_texto_a_texto_xml(Cadena_texto) & "</risco_propagacion_horizontal_01>"
 
@@ -50,6 +51,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             ' already used for that kind of source.
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal1.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal1.CumpleRequisistos) Then
@@ -74,6 +76,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal>"
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal2.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal2.CumpleRequisistos) Then
@@ -96,6 +99,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal>"
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal3.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal3.CumpleRequisistos) Then
@@ -118,6 +122,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal>"
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal4.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal4.CumpleRequisistos) Then
@@ -139,6 +144,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal>"
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal5.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal5.CumpleRequisistos) Then
@@ -160,6 +166,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal>"
             AuxTexto &= "<situacion_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.Lbl_Titulo.Text) & "</situacion_horizontal>"
             AuxTexto &= "<grafico_horizontal>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_angulo.Text) & "</angulo_horizontal>"
             AuxTexto &= "<distancia_horizontal>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_horizontal6.lbl_Distancia_Minima.Text) & "</distancia_horizontal>"
             If (Control_riscos_propagacion_horizontal6.CumpleRequisistos) Then
@@ -219,6 +226,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal_02>"
             AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_angulo.Text) & "</angulo_horizontal_02>"
             AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_01.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_01.CumpleRequisistos) Then
@@ -239,6 +247,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal_02>"
             AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
             AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_02.CumpleRequisistos) Then
@@ -259,6 +268,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal_02>"
             AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
             AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06C_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06C_03.CumpleRequisistos) Then
@@ -278,6 +288,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal_02>"
             AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_angulo.Text) & "</angulo_horizontal_02>"
             AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_02.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06D_02.CumpleRequisistos) Then
@@ -297,6 +308,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_horizontal_02>"
             AuxTexto &= "<situacion_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.Lbl_Titulo.Text) & "</situacion_horizontal_02>"
             AuxTexto &= "<grafico_horizontal_02>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_horizontal_02>"
+            arquivo_reader.Close()
             AuxTexto &= "<angulo_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_angulo.Text) & "</angulo_horizontal_02>"
             AuxTexto &= "<distancia_horizontal_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Ctrl_riscos_propagacion_horizontal_P06D_03.lbl_Distancia_Minima.Text) & "</distancia_horizontal_02>"
             If (Ctrl_riscos_propagacion_horizontal_P06D_03.CumpleRequisistos) Then
@@ -350,6 +362,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         ' fragment.
         arquivo_reader = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_riscos_propagacion_vertical" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt())))
         Cadena_texto = arquivo_reader.ReadToEnd()
+        arquivo_reader.Close()
 
         AuxTexto &= "<risco_propagacion_vertical>" & funciones.clase_xml.pasar_texto_a_texto_xml(Cadena_texto) & "</risco_propagacion_vertical>"
 
@@ -362,6 +375,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_vertical>"
             AuxTexto &= "<situacion_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.Lbl_Titulo.Text) & "</situacion_vertical>"
             AuxTexto &= "<grafico_vertical>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_vertical>"
+            arquivo_reader.Close()
             ' Vertical cases report a conditions label instead of an angle and a distance.
             AuxTexto &= "<condicions_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical1.lbl_Condicions.Text) & "</condicions_vertical>"
             If (Control_riscos_propagacion_vertical1.CumpleRequisistos = True) Then
@@ -382,6 +396,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             AuxTexto &= "<risco_vertical>"
             AuxTexto &= "<situacion_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.Lbl_Titulo.Text) & "</situacion_vertical>"
             AuxTexto &= "<grafico_vertical>" & funciones.clase_xml.pasar_texto_a_texto_xml(arquivo_reader.ReadToEnd()) & "</grafico_vertical>"
+            arquivo_reader.Close()
             AuxTexto &= "<condicions_vertical>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Control_riscos_propagacion_vertical2.lbl_Condicions.Text) & "</condicions_vertical>"
             If (Control_riscos_propagacion_vertical2.CumpleRequisistos = True) Then
                 AuxTexto &= "<cumpre_forxado_fachada>" & cumpre & "</cumpre_forxado_fachada>"
