@@ -455,6 +455,7 @@ Inherits formulario_resx.form_resx
                         cadena &= "<calculo_da_ocupacion> </calculo_da_ocupacion>"
                     Else
                         cadena &= "<calculo_da_ocupacion>" & txt.ReadToEnd & "</calculo_da_ocupacion>"
+                        txt.Close()
 
 
 
@@ -477,6 +478,7 @@ Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_saidas_reci
                         ' "@nome_recinto_saidas!". Each appended copy can then be renamed for its
                         ' own room.
                         Dim saidas_recinto As String = txt.ReadToEnd
+                        txt.Close()
 
 
                         txt = New IO.StreamReader( _
@@ -986,6 +988,7 @@ Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_lonxitudes_
                 cadena &= XML_Sinalizacions()
 
         End Select
+        txt.Close()
         Return cadena
     End Function
 
