@@ -36,6 +36,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         ' xml texto col versión resumida do campo longo
         sLectura = comprobar_dotacions.ReadToEnd
+        comprobar_dotacions.Close()
         ' This header is kept in taboa_dotacions, so it only reaches the result when the element
         ' list exists.
         taboa_dotacions = taboa_dotacions & "<dotacions_vivenda>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("dotacions_vivenda", Me.idiomaToInt, "textos_xml", True) & "</dotacions_vivenda>"
