@@ -238,11 +238,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                     If es_baleiro Then
                         Texto &= "<locais_vivenda> </locais_vivenda>"
                     Else
+                        sr.Close()
                         sr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_locais_vivenda" & get_extension_del_idioma(idiomaToInt)))
                         Texto &= "<locais_vivenda>" & sr.ReadToEnd() & "</locais_vivenda>"
                         Texto &= XML_locais()
                         ' The info table is added only when every entry meets its conditions.
                         If Not hai_algun_local_que_non_cumpre_condicions Then
+                            sr.Close()
                             sr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SI_taboa_info_locais" & get_extension_del_idioma(idiomaToInt)))
                             Texto &= "<taboa_info_locais>" & sr.ReadToEnd() & "</taboa_info_locais>"
                         End If
@@ -306,6 +308,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
         Texto &= "</cuberta_reaccion_ao_lume>"
 
+        sr.Close()
         Return Texto
     End Function
     ''' <summary>
