@@ -310,6 +310,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         f.pe_de_paxina = ""
         f.Cargar_rtf(Get_Stream_Recurso_Incrustado(RTF_P28_01 & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>
