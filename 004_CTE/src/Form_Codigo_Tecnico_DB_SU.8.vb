@@ -262,6 +262,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         visorRTF.pe_de_paxina = ""
         visorRTF.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P01_01" & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
         visorRTF.ShowDialog()
+        visorRTF.Dispose()
     End Sub
 
     Private Sub Lkl_P01_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P01_03.LinkClicked
@@ -272,6 +273,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         visorRTF.pe_de_paxina = ""
         visorRTF.Cargar_rtf(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_Info_P01_03" & get_extenxion_rtf_del_idioma(idiomaToInt)), RichTextBoxStreamType.RichText)
         visorRTF.ShowDialog()
+        visorRTF.Dispose()
     End Sub
 
     ''' <summary>
@@ -393,6 +395,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             visor.Texto = mostrar_mensaje(codigo_mensaxe, False)
         End If
         visor.ShowDialog()
+        visor.Dispose()
     End Sub
 
     Private Sub Lkl_P02_01_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P02_01.LinkClicked
