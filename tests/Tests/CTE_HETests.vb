@@ -428,6 +428,25 @@ Public Class CTE_HETests
         Assert.Equal({"Viviendas multifamiliares", "4"}, {Programa.Control(criterios, "ccf_DB_HE4_criterio_demanda").Text, Programa.Control(criterios, "tb_num_unidades").Text})
     End Sub
 
+    <Fact>
+    Public Sub O_aviso_das_zonas_visibles_dos_vasos_de_expansion_sae_co_Non()
+        principal.Novo_proxecto("Vasos HE")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE_S4")
+        ' HE4 applies, its components from Memorias; closed expansion vessels whose heat transfer medium can evaporate.
+        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_componentes_vasos_expansion_cerrados_si", "quavirix_componentes_vasos_expansion_cerrados_transferencia_si"}
+            CType(Programa.Control(f, opcion), RadioButton).Checked = True
+        Next
+        Dim seguinte As LinkLabel = CType(Programa.Control(f, "link_siguiente"), LinkLabel)
+        Do While seguinte.Visible AndAlso Not Programa.Control(f, "pnl_HE_Seccion4_41").Visible
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
+        Loop
+        ' Insulation that leaves no pipes visible: no warning; insulation that leaves some: the warning beside it.
+        CType(Programa.Control(f, "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"), RadioButton).Checked = True
+        Assert.False(Programa.Control(f, "Control_advertencia96").Visible)
+        CType(Programa.Control(f, "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "Control_advertencia96").Visible)
+    End Sub
+
     ''' <summary>The selected HE3 room's length, width, luminaire height 2 m, illuminance and power.</summary>
     Private Shared Sub Local(ByVal f As Form, ByVal lonxitude As String, ByVal anchura As String, ByVal em As String, ByVal potencia As String)
         Programa.Control(f, "tb_Lonxitude").Text = lonxitude
