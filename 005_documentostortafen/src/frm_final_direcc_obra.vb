@@ -192,6 +192,10 @@ Public Class frm_final_direcc_obra
         Catch ex As Exception
             a = ex
         End Try
+        If error_txt <> "" Then
+            MsgBox(error_txt, MsgBoxStyle.Critical, Nothing)
+            Exit Sub
+        End If
 
 
         'Informe , insertamos nese documento
