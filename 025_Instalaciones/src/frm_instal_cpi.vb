@@ -103,7 +103,7 @@ Public Class frm_instal_cpi
         x_fin = sender.size.width
 
         pasos_tot = progressCaracteristicas.PasosTotales
-        width_pasos = CLng((x_fin - x_inicio) / pasos_tot)
+        width_pasos = CLng(x_fin / pasos_tot)
         posicion = Math.Floor(e.X / width_pasos)
         ' Positions beyond the last step are discarded, so panel_actual keeps its old value.
         If posicion < progressCaracteristicas.PasosTotales And posicion >= 0 Then
