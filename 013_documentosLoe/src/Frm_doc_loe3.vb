@@ -80,9 +80,9 @@ Partial Public Class Frm_doc_loe3
     End Sub
 
     ''' <summary>
-    ''' Picks the panel from where the bar is clicked. Its width minus its left offset is split into
+    ''' Picks the panel from where the bar is clicked. Its width is split into
     ''' PasosTotales equal steps, and the click X is divided by that step width. With the designer
-    ''' values, (809 - 12) / 2 = 398.5 rounds to 398, so a click at X = 500 gives 500 \ 398 = 1, the
+    ''' values, 809 / 2 = 404.5 rounds to 404, so a click at X = 500 gives 500 \ 404 = 1, the
     ''' second panel.
     ''' </summary>
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
@@ -94,7 +94,7 @@ Partial Public Class Frm_doc_loe3
         ' ancho_paso holds the number of steps, not a width.
         ancho_paso = progressCaracteristicas.PasosTotales
         Dim pasos_tot, x As Double
-        pasos_tot = Math.Round((ancho_barra - x_inicio) / ancho_paso)
+        pasos_tot = Math.Round(ancho_barra / ancho_paso)
         ' The backslash truncates to a whole step index, so a click inside step 1 never selects a
         ' fractional panel.
         x = e.X \ pasos_tot
