@@ -69,6 +69,15 @@ Public Class PanelCircular
         imageAttributes.Dispose()
         'Le pasamos el región al control para que solo se vea lo que lleva el path
         Me.Region = New System.Drawing.Region(path)
+        path.Dispose()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            timer_parpadeo.Stop()
+            timer_parpadeo.Dispose()
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 
     'Crearemos un método indicandole las coordenadas a dibujar
