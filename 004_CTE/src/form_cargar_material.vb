@@ -58,8 +58,8 @@ Public Class form_cargar_material
 
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     tipo_material = CType(DS.Tables(0).Rows(i)("tipo_material"), String)
-                    If combo_tipo_materiales.Text.Length < tipo_material.Length Then
-                        combo_tipo_materiales.DropDownWidth = tipo_material.Length
+                    If combo_tipo_materiales.DropDownWidth < System.Windows.Forms.TextRenderer.MeasureText(tipo_material, combo_tipo_materiales.Font).Width Then
+                        combo_tipo_materiales.DropDownWidth = System.Windows.Forms.TextRenderer.MeasureText(tipo_material, combo_tipo_materiales.Font).Width
                     End If
                     combo_tipo_materiales.Items.Add(tipo_material)
                 Next
@@ -110,8 +110,8 @@ Public Class form_cargar_material
                 DS = acceso_bd.ejecuta_consulta(consulta, error_txt)
                 For i = 0 To DS.Tables(0).Rows.Count - 1
                     nombre = CType(DS.Tables(0).Rows(i)("nombre"), String)
-                    If combo_materiales.Text.Length < nombre.Length Then
-                        combo_materiales.DropDownWidth = nombre.Length
+                    If combo_materiales.DropDownWidth < System.Windows.Forms.TextRenderer.MeasureText(nombre, combo_materiales.Font).Width Then
+                        combo_materiales.DropDownWidth = System.Windows.Forms.TextRenderer.MeasureText(nombre, combo_materiales.Font).Width
                     End If
                     combo_materiales.Items.Add(nombre)
                 Next
