@@ -25,6 +25,20 @@ Public Class clasesresxTests
     End Sub
 
     <Fact>
+    Public Sub Un_texto_que_di_texto_volve_ao_seu_control()
+        Dim arquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".resx")
+        Dim clase As New funciones_resx
+        Using orixe As Form = Fiestra("Orixe do texto")
+            clase.crear_plantilla_resx(arquivo, clase.crear_string_resx(orixe, ""))
+        End Using
+        Using destino As Form = Fiestra("Destino")
+            clase.cambiar_idioma(destino, arquivo, False)
+            Assert.Equal("Orixe do texto", destino.Text)
+            Assert.Equal("Orixe do texto opción", destino.Controls("pnl").Controls("chk").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_etiqueta_medra_coas_liñas_do_texto_traducido()
         Dim clase As New funciones_resx
         Using f As New Form

@@ -193,6 +193,18 @@ Public Class formscomunesTests
     End Sub
 
     <Fact>
+    Public Sub Cargar_material_amosa_os_datos_do_material_escollido()
+        ' A name with "_" and another that the same name read as a pattern would match, stored first.
+        BD_temporal.Executar(programa.xeral, "INSERT INTO material (nombre, conductividad) VALUES ('BloqueX1', 0.9)")
+        BD_temporal.Executar(programa.xeral, "INSERT INTO material (nombre, conductividad) VALUES ('Bloque_1', 0.5)")
+        Using f As New forms_comunes.form_cargar_material(programa.xeral, Nothing)
+            f.Show()
+            Buscar(Of ComboBox)(f, "combo_materiales").SelectedItem = "Bloque_1"
+            Assert.Equal("0,5", Buscar(Of TextBox)(f, "txt_valor_conductividad").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_xestion_de_materiais_garda_un_material_novo_e_borra_outro()
         ' In Galician, in Galician.
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
