@@ -296,7 +296,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' The same rule applies here. The other boxes are cleared first and the values are set
     ''' afterwards, and unchecking gives _opcion 0 and "E".
     ''' </summary>
-    Private Sub ck_panel1_edif_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_panel1_edif.CheckedChanged
+    Private Sub ck_panel1_edif_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_panel1_edif.CheckedChanged, ck_panel2_edif.CheckedChanged, ck_panel3_edif.CheckedChanged
 
 
 
