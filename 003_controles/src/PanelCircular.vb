@@ -21,6 +21,14 @@ Public Class PanelCircular
         MyBase.New()
         timer_parpadeo.Interval = 500
     End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            timer_parpadeo.Stop()
+            timer_parpadeo.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Dim color As Brush
         Dim g As Graphics
