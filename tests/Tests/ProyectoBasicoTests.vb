@@ -414,6 +414,18 @@ Public Class ProyectoBasicoTests
         Assert.Equal({"1000", pem}, {Caixa(f, "tb61_bis").Text, Caixa(f, "lb_pem").Text})
     End Sub
 
+    ''' <summary>A click on the budget's progress bar shows the chapter under it: the bar's four steps span its whole width.</summary>
+    <Fact>
+    Public Sub Un_clic_na_barra_do_orzamento_mostra_o_capitulo_baixo_el()
+        principal.Novo_proxecto("Obra da barra")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
+        Dim barra As Control = Caixa(f, "progressCaracteristicas")
+        For Each clic As Integer() In {New Integer() {barra.Width - 4, 4}, New Integer() {600, 3}}
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New MouseEventArgs(MouseButtons.Left, 1, clic(0), 5, 0)})
+            Assert.Equal({"Pnl_0" & clic(1)}, {"Pnl_01", "Pnl_02", "Pnl_03", "Pnl_04"}.Where(Function(p) Caixa(f, p).Visible).ToArray())
+        Next
+    End Sub
+
     <Fact>
     Public Sub O_orzamento_do_estudo_previo_recarga_as_porcentaxes_gardadas()
         principal.Novo_proxecto("Obra do estudo")
