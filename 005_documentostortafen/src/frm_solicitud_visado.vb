@@ -94,11 +94,11 @@ Partial Public Class frm_solicitud_visado
         Dim i As Integer
         margen_izquierdo = CType(sender.location.x, Integer)
         ancho = CType(sender.size.width, Integer)
-        ' Width of one step in pixels, e.g. (809 - 12) / 2 = 398.5, which Math.Round (banker's
-        ' rounding) turns into 398.
-        ancho_cada_paso = Math.Round((ancho - margen_izquierdo) / progressCaracteristicas.PasosTotales)
+        ' Width of one step in pixels, e.g. 809 / 2 = 404.5, which Math.Round (banker's
+        ' rounding) turns into 404.
+        ancho_cada_paso = Math.Round(ancho / progressCaracteristicas.PasosTotales)
 
-        ' Integer division turns the click x into a zero-based step, e.g. x = 500 \ 398 = 1,
+        ' Integer division turns the click x into a zero-based step, e.g. x = 500 \ 404 = 1,
         ' the second panel. Clicks past the last step give an index the check below rejects.
         posicion_click = e.X \ CType(ancho_cada_paso, Long)
         If posicion_click < progressCaracteristicas.PasosTotales And posicion_click >= 0 Then
