@@ -73,9 +73,9 @@ Partial Public Class Frm_doc_loe10
         ' sender is typed Object, so these reads are late-bound and need Option Strict Off.
         posicion_x_barra = CType(sender.location.x, Integer)
         ancho_barra = CType(sender.size.width, Integer)
-        ' Example with the designer values: (809 - 12) / 2 = 398.5, which Math.Round takes to 398
-        ' (round half to even). A click at e.X = 500 then gives 500 \ 398 = 1, the second panel.
-        ancho_paso = Math.Round((ancho_barra - posicion_x_barra) / progressCaracteristicas.PasosTotales)
+        ' Example with the designer values: 809 / 2 = 404.5, which Math.Round takes to 404
+        ' (round half to even). A click at e.X = 500 then gives 500 \ 404 = 1, the second panel.
+        ancho_paso = Math.Round(ancho_barra / progressCaracteristicas.PasosTotales)
         cuentaPaso = e.X \ ancho_paso
         'si has hecho click dentro de alguna de las posiciones que tengas
         If cuentaPaso < progressCaracteristicas.PasosTotales And cuentaPaso >= 0 Then
