@@ -95,9 +95,9 @@ Public Class Frm_doc_loe2
     End Sub
 
     ''' <summary>
-    ''' Turns a click on the progress bar into a zero-based step. With the designer values (left 12,
-    ''' width 809, 5 steps), Round((809 - 12) / 5) = 159. A click at X = 400 gives 400 \ 159 = 2,
-    ''' which shows Panel3. Clicks from X = 795 onward give 5 and are dropped by the range check.
+    ''' Turns a click on the progress bar into a zero-based step. With the designer values (width
+    ''' 809, 5 steps), Round(809 / 5) = 162. A click at X = 400 gives 400 \ 162 = 2,
+    ''' which shows Panel3.
     ''' </summary>
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         ' This local inicio hides the form field of the same name.
@@ -109,7 +109,7 @@ Public Class Frm_doc_loe2
 
         Dim posicion_seleccionada As Double 'el paso en el que se hizo click
         Dim alto_paso_dec As Double
-        alto_paso_dec = Math.Round((alto_paso - inicio) / pasos)
+        alto_paso_dec = Math.Round(alto_paso / pasos)
 
         posicion_seleccionada = e.X \ alto_paso_dec
 
