@@ -50,13 +50,12 @@ Partial Public Class Frm_doc_loe4
 
         nCoordenadaX = CType(sender.location.x, Integer)
         nSizeWidth = CType(sender.size.width, Integer)
-        ' The segment width is the control's width minus its X position, split into PasosTotales
-        ' steps. With the designer values this is (809 - 12) / 5 = 159.4, which rounds to 159.
-        nDepX = Math.Round((nSizeWidth - nCoordenadaX) / progressCaracteristicas.PasosTotales)
+        ' The segment width is the control's width, split into PasosTotales
+        ' steps. With the designer values this is 809 / 5 = 161.8, which rounds to 162.
+        nDepX = Math.Round(nSizeWidth / progressCaracteristicas.PasosTotales)
 
-        ' The backslash operator divides whole numbers. A click at e.X = 400 gives 400 \ 159 = 2,
-        ' which shows the third panel. Clicks at e.X of 795 or more give 5, which fails the range
-        ' check below and leaves the current panel unchanged.
+        ' The backslash operator divides whole numbers. A click at e.X = 400 gives 400 \ 162 = 2,
+        ' which shows the third panel.
         nValor = e.X \ nDepX
         ' The bound comes from PasosTotales, not from paneles.Length. Both must stay at 5, or a
         ' click could index past the panel array.
