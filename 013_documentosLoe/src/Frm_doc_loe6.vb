@@ -95,12 +95,12 @@ Partial Public Class Frm_doc_loe6
         Dim pos_mouse As Double
         l = sender.location.x
         w = sender.size.width
-        ' The step width subtracts the bar's left edge from its width: with the designer's width
-        ' 809 and left 12 it is Math.Round(797 / 2), and 398.5 rounds to even, giving 398.
-        Dim tam_paso As Double = Math.Round((w - l) / progressCaracteristicas.PasosTotales)
+        ' The step width splits the bar's own width: with the designer's width
+        ' 809 it is Math.Round(809 / 2), and 404.5 rounds to even, giving 404.
+        Dim tam_paso As Double = Math.Round(w / progressCaracteristicas.PasosTotales)
 
         ' The \ operator rounds the Double step to a whole number and divides without remainder,
-        ' so X = 500 gives 500 \ 398 = 1, the second panel.
+        ' so X = 500 gives 500 \ 404 = 1, the second panel.
         pos_mouse = e.X \ (tam_paso)
 
         ' A click past the last step (X = 797 gives 2) or at a negative X leaves the current panel
