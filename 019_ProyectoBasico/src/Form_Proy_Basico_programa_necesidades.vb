@@ -158,9 +158,9 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
         Dim PasosTotales As Integer = Me.progressCaracteristicas.PasosTotales
 
         ' This is the width of one step of the bar, in pixels, and the step under the click.
-        ' Example: width 808 at x 12 with 4 steps gives Round(796 / 4) = 199, and a click at e.X =
-        ' 450 gives 450 \ 199 = 2, the third panel.
-        Dim ancho_for_paso As Double = Math.Round((ancho_control - posicion_controll_x) / PasosTotales)
+        ' Example: width 808 with 4 steps gives Round(808 / 4) = 202, and a click at e.X =
+        ' 450 gives 450 \ 202 = 2, the third panel.
+        Dim ancho_for_paso As Double = Math.Round(ancho_control / PasosTotales)
         Dim iPaso_int As Double = e.X \ ancho_for_paso
 
         ' A click past the last step leaves panel_actual as it was, but the bar position is still
