@@ -85,11 +85,11 @@ Partial Public Class Form_Proyecto_Basico_aspectos_funcionales
         Dim X As Integer = sender.location.x
         Dim Largo As Integer = sender.size.width
         Dim pasostotales As Integer = progressCaracteristicas.PasosTotales
-        ' The bar's width minus its left offset is split into one slice per step. With the
-        ' designer values, (809 - 12) / 3 = 265.67, rounded to 266.
-        Dim l_per_pas As Double = Math.Round((Largo - X) / pasostotales)
-        ' e.X is relative to the bar. A click at 0-265 gives page 0, 266-531 gives page 1 and
-        ' 532-797 gives page 2. From 798 on the result is 3, which the check below rejects.
+        ' The bar's own width, on which e.X is measured, is split into one slice per step. With
+        ' the designer values, 809 / 3 = 269.67, rounded to 270.
+        Dim l_per_pas As Double = Math.Round(Largo / pasostotales)
+        ' e.X is relative to the bar. A click at 0-269 gives page 0, 270-539 gives page 1 and
+        ' 540-808 gives page 2.
         Dim l_pas_actual As Double = e.X \ l_per_pas
         Dim i As Integer
         If l_pas_actual < progressCaracteristicas.PasosTotales And l_pas_actual >= 0 Then
