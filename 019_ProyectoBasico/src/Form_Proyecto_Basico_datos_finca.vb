@@ -75,10 +75,10 @@ Public Class Form_Proyecto_Basico_datos_finca
 
         widthContrtol = sender.location.x
         widthVentana = sender.size.width
-        AnchoOperativo = widthVentana - widthContrtol
+        AnchoOperativo = widthVentana
         AnchoPaso = Math.Round(AnchoOperativo / progressCaracteristicas.PasosTotales)
-        ' Integer division picks the step under the click. With Location.X 12 and width 809, (809
-        ' - 12) / 2 = 398.5 rounds to 398, so a click at X 500 gives step 1, the second panel.
+        ' Integer division picks the step under the click. With width 809, 809 / 2 = 404.5
+        ' rounds to 404, so a click at X 500 gives step 1, the second panel.
         pasoActual = e.X \ AnchoPaso
         ' Keeps the index inside paneles; PasosTotales is 2, matching its two panels.
         If (pasoActual < (progressCaracteristicas.PasosTotales) And pasoActual >= 0) Then
