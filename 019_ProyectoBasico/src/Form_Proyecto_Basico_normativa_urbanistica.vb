@@ -69,10 +69,10 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         Dim desde_posicion_x As Integer = CInt(sender.location.x)
         Dim anchura_total As Integer = CInt(sender.size.width)
         Dim pasos As Integer = progressCaracteristicas.PasosTotales
-        ' Splits the bar into equal steps. For example, width 809, x 12 and 3 steps give round(797
-        ' / 3) = 266. A click at X = 600 gives 600 \ 266 = 2, the third panel. A click at X = 800
-        ' gives 3 and is ignored by the range check.
-        Dim anchura_paso As Double = Math.Round(((anchura_total - desde_posicion_x) / pasos))
+        ' Splits the bar into equal steps. For example, width 809 and 3 steps give round(809
+        ' / 3) = 270. A click at X = 600 gives 600 \ 270 = 2, the third panel, and so does a
+        ' click at X = 800.
+        Dim anchura_paso As Double = Math.Round((anchura_total / pasos))
         Dim panel_x As Double = e.X \ anchura_paso
         If panel_x < progressCaracteristicas.PasosTotales And panel_x >= 0 Then
             panel_actual = CInt(panel_x)
