@@ -130,10 +130,10 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
         desplazamiento_x = CInt(sender.location.x)
         TamanhoTotalBarra = CInt(sender.size.width)
         PasosTotales = progressCaracteristicas.PasosTotales
-        ' Computes the step width in pixels, then the step index of the click. With width 809,
-        ' left 12 and 5 steps, the width is round(797 / 5) = 159, and a click at X = 400 selects
-        ' panel 400 \ 159 = 2.
-        pos_paso = Math.Round((TamanhoTotalBarra - desplazamiento_x) / PasosTotales)
+        ' Computes the step width in pixels, then the step index of the click. With width 809
+        ' and 5 steps, the width is round(809 / 5) = 162, and a click at X = 400 selects
+        ' panel 400 \ 162 = 2.
+        pos_paso = Math.Round(TamanhoTotalBarra / PasosTotales)
         pos_radical = e.X \ pos_paso
         Dim i As Integer
         ' Clicks beyond the last step leave panel_actual unchanged.
