@@ -90,9 +90,9 @@ Public Class frm_instal_cpi
     End Sub
 
     ''' <summary>
-    ''' Maps the click to a step. Step width is (width - left) / PasosTotales, rounded by CLng.
-    ''' Example: left 12, width 809, 6 steps gives 797 / 6 = 132.8, so width 133. A click at e.X =
-    ''' 300 gives Floor(300 / 133) = 2, which selects paneles(2).
+    ''' Maps the click to a step. Step width is width / PasosTotales, rounded by CLng.
+    ''' Example: width 809, 6 steps gives 809 / 6 = 134.8, so width 135. A click at e.X =
+    ''' 300 gives Floor(300 / 135) = 2, which selects paneles(2).
     ''' </summary>
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         Dim x_inicio, x_fin As Integer
