@@ -217,7 +217,7 @@ Public Class frm_instal_teleco
         pasos = progressCaracteristicas.PasosTotales
 
         'comprobamos a que paso corresponde el punto donde se ha hecho el click:
-        size_item = Math.Round((w_control - x_control) / pasos)
+        size_item = Math.Round(w_control / pasos)
         numero = e.X \ size_item
         'evaluamos cual de los pasos es el resultado.
 
