@@ -178,9 +178,17 @@ Public Class Control_vivendas_item
         ' Deselects only when no other part still holds focus, so moving focus within the row
         ' keeps it highlighted.
         If Not _focos(1) And Not _focos(2) And Not _focos(3) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
+    End Sub
+
+    ' LostFocus runs before the next part's GotFocus, so the slots are checked again once
+    ' pending messages have been handled.
+    Private Sub Deseleccionar_se_sen_foco()
+        If Not (_focos(0) Or _focos(1) Or _focos(2) Or _focos(3) Or _focos(4) Or _focos(5)) Then
+            Me.Seleccionado = False
+        End If
     End Sub
 
 
@@ -193,7 +201,7 @@ Public Class Control_vivendas_item
     Private Sub Control_advertencia_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Control_advertencia.LostFocus
         _focos(1) = False
         If Not _focos(0) And Not _focos(2) And Not _focos(3) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -208,7 +216,7 @@ Public Class Control_vivendas_item
     Private Sub Txt_01_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_01.LostFocus
         _focos(2) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(3) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -223,7 +231,7 @@ Public Class Control_vivendas_item
     Private Sub Txt_02_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_02.LostFocus
         _focos(3) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(4) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -238,7 +246,7 @@ Public Class Control_vivendas_item
     Private Sub Txt_03_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_03.LostFocus
         _focos(4) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(3) And Not _focos(5) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
@@ -253,7 +261,7 @@ Public Class Control_vivendas_item
     Private Sub Txt_04_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_04.LostFocus
         _focos(5) = False
         If Not _focos(0) And Not _focos(1) And Not _focos(2) And Not _focos(4) And Not _focos(3) Then
-            Me.Seleccionado = False
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Deseleccionar_se_sen_foco))
         End If
 
     End Sub
