@@ -398,13 +398,15 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
             Try
                 System.IO.File.Delete(fichero_entrada)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
         Try
             ' File.Move fails when the target exists, which is why fichero_entrada is deleted
-            ' first. Both steps swallow errors, so an older report can stay in place.
+            ' first. Both steps show their errors to the user.
             System.IO.File.Move(fichero_gen, fichero_entrada)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Restores the document name, so btn_visualizar_Click opens "<fichero_salida>_gen.rtf" and
         ' not the template's output.
