@@ -484,6 +484,16 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub Na_xanela_de_obra_nova_un_clic_na_barra_de_pasos_amosa_o_paso_premido()
+        Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
+        Dim barra As controles.BarraProgreso = CType(Control(CType(Campo("ofrmtipo_obra"), Form), "progressCaracteristicas"), controles.BarraProgreso)
+        ' The bar's 3 steps share its width: a click just inside the second one, in the bar's own coordinates, shows the second step.
+        Dim x As Integer = CInt(barra.Width / 3) + 8
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, 5, 0)})
+        Assert.Equal(2, barra.PosicionActual)
+    End Sub
+
+    <Fact>
     Public Sub Un_proxecto_copiase_co_seu_cartafol_e_os_seus_datos()
         Novo_proxecto("Outra obra")
         Dim ruta As String = Novo_proxecto("Obra orixinal & Cía")
