@@ -297,6 +297,19 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?<!\\par)\{\\b C\\'d3DIGO", documento)
     End Sub
 
+    ''' <summary>A click on the annex's step bar shows the step under it: with the national rules ticked (two steps), a click
+    ''' just past the bar's middle shows the second step (before: the bar's left offset was taken off the click, and the first stayed).</summary>
+    <Fact>
+    Public Sub A_barra_de_pasos_do_anexo_de_normativa_abre_o_paso_premido()
+        principal.Novo_proxecto("Obra dos pasos da normativa")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel29")
+        CType(Caixa(f, "Ckb_P01_01"), CheckBox).Checked = True
+        Dim barra As Object = Caixa(f, "progressCaracteristicas")
+        Assert.Equal(2, barra.PasosTotales)
+        Premer_barra(barra, barra.Width \ 2 + 4)
+        Assert.Equal(2, barra.PosicionActual)
+    End Sub
+
     ''' <summary>The habitability sheet's link, for a work type it does not open for (a dwelling), says so.</summary>
     <Fact>
     Public Sub A_ficha_de_habitabilidade_di_que_non_se_abre_para_este_tipo_de_obra()
@@ -424,6 +437,22 @@ Public Class ProyectoBasicoTests
             GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New MouseEventArgs(MouseButtons.Left, 1, clic(0), 5, 0)})
             Assert.Equal({"Pnl_0" & clic(1)}, {"Pnl_01", "Pnl_02", "Pnl_03", "Pnl_04"}.Where(Function(p) Caixa(f, p).Visible).ToArray())
         Next
+    End Sub
+
+    ''' <summary>A click on the execution project's budget step bar shows the step under it: four steps over the bar, a click
+    ''' just short of the last quarter shows the third (before: the step width was taken from the bar's width less its left offset,
+    ''' and the fourth came up).</summary>
+    <Fact>
+    Public Sub A_barra_de_pasos_do_orzamento_da_execucion_abre_o_paso_premido()
+        principal.Novo_proxecto("Obra dos pasos do orzamento")
+        Programa.Clic(Caixa(principal.f, "lb_proyecto_ejecucion"))
+        Programa.Clic(Caixa(principal.f.m_frmmenu_actual, "Lkl_presupuesto"))
+        Dim f As Form = principal.f.m_frm_actual
+        Dim barra As Object = Caixa(f, "progressCaracteristicas")
+        Assert.Equal(4, barra.PasosTotales)
+        Premer_barra(barra, barra.Width * 3 \ 4 - 6)
+        Assert.Equal(3, barra.PosicionActual)
+        Assert.True(Caixa(f, "Pnl_03").Visible)
     End Sub
 
     <Fact>
@@ -624,6 +653,11 @@ Public Class ProyectoBasicoTests
 
     Friend Shared Sub Premer(ByVal f As Form, ByVal boton As String)
         CType(f.Controls.Find(boton, True)(0), Button).PerformClick()
+    End Sub
+
+    ''' <summary>Presses a window's step bar x pixels from its left edge, as the mouse does.</summary>
+    Private Shared Sub Premer_barra(ByVal barra As Control, ByVal x As Integer)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, 10, 0)})
     End Sub
 #End Region
 End Class
