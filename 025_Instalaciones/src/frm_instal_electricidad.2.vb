@@ -128,10 +128,10 @@ Partial Public Class frm_instal_electricidad
         Dim Width As Integer = sender.size.width
         Dim Pasos_totales As Integer = progressCaracteristicas.PasosTotales
         Dim porcentaje As Double
-        ' Width of one step in pixels, rounded to a whole number. Example: Location.X 10, Width
-        ' 610 and 6 steps give (610 - 10) / 6 = 100, so a click at e.X 250 gives 250 \ 100 = 2,
+        ' Width of one step in pixels, rounded to a whole number. Example: Width 610 and 6 steps
+        ' give 610 / 6 = 101.67, rounded to 102, so a click at e.X 250 gives 250 \ 102 = 2,
         ' the third panel.
-        Dim Step_width As Double = CInt((Width - Pos_X) / Pasos_totales)
+        Dim Step_width As Double = CInt(Width / Pasos_totales)
 
         porcentaje = e.X \ Step_width
 
