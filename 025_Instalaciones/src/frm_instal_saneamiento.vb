@@ -156,10 +156,10 @@ Handles Lkl_Anterior.LinkClicked
         Dim x_posicion_panel As Integer = sender.location.x
         Dim ancho_panel As Integer = sender.size.width
         Dim numero_total_pasos As Integer = progressCaracteristicas.PasosTotales
-        ' Width of one step in pixels, from the bar's width minus its left offset. Example: with
-        ' width 809, x 12 and 11 steps, Math.Round(797 / 11) = 72. A click at e.X = 150 then
-        ' selects step 150 \ 72 = 2, which is paneles(2).
-        Dim local_de_cada_paso As Double = Math.Round((ancho_panel - x_posicion_panel) / numero_total_pasos)
+        ' Width of one step in pixels, from the bar's own width. Example: with
+        ' width 809 and 11 steps, Math.Round(809 / 11) = 74. A click at e.X = 150 then
+        ' selects step 150 \ 74 = 2, which is paneles(2).
+        Dim local_de_cada_paso As Double = Math.Round(ancho_panel / numero_total_pasos)
         Dim paso_seleccionado As Double = e.X \ CLng(local_de_cada_paso)
 
         ' Clicks past the last step change nothing, but the position and link labels below are
