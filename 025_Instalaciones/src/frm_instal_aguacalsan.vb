@@ -774,8 +774,8 @@ Public Class frm_instal_aguacalsan
         comprobar_lb_siguiente_y_anterior()
     End Sub
     ''' <summary>
-    ''' Maps the click X to a page. With width 809, X 12 and five steps: step = Round(797 / 5) =
-    ''' 159; a click at e.X 400 gives 2.52, floor 2, the third page.
+    ''' Maps the click X to a page. With width 809 and five steps: step = Round(809 / 5) =
+    ''' 162; a click at e.X 400 gives 2.47, floor 2, the third page.
     ''' </summary>
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
@@ -783,7 +783,7 @@ Public Class frm_instal_aguacalsan
         Dim width As Integer = sender.size.width
         Dim t_pos As Integer = progressCaracteristicas.PasosTotales
 
-        Dim paso As Double = Math.Round((width - newx) / t_pos)
+        Dim paso As Double = Math.Round(width / t_pos)
         Dim posicion As Double = e.X / CLng(paso)
 
         If posicion < CInt(progressCaracteristicas.PasosTotales) And posicion >= 0 Then
