@@ -200,10 +200,10 @@ Partial Public Class frm_instal_calefaccion_CTE
 
         Dim anchoModulo As Integer = sender.size.width
 
-        ' The step width is measured from the control's own Left, not from 0. Example: width 800,
-        ' Left 40 and 8 steps give Math.Round(760 / 8) = 95, so a click at e.X = 300 gives 300 \
-        ' 95 = 3.
-        octavoAnchura = Math.Round((anchoModulo - posicion_inicial) / numModulos)
+        ' The step width is the control's own width over its steps. Example: width 800
+        ' and 8 steps give Math.Round(800 / 8) = 100, so a click at e.X = 300 gives 300 \
+        ' 100 = 3.
+        octavoAnchura = Math.Round(anchoModulo / numModulos)
 
         ' Both operands of \ are converted to Long before dividing. A step width of 0, or
         ' PasosTotales of 0 (which makes the width infinite), makes this division throw.
