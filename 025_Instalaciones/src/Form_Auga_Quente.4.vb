@@ -96,13 +96,13 @@ Partial Public Class Form_Auga_Quente
 
         medidas = progressCaracteristicas.PasosTotales
 
-        ' Step width is the bar's width minus its left offset, split evenly over the steps. With a
-        ' width of 600, a left of 20 and 4 steps, that is Round(580 / 4) = 145. A step width of 0
+        ' Step width is the bar's width, split evenly over the steps. With a
+        ' width of 600 and 4 steps, that is Round(600 / 4) = 150. A step width of 0
         ' makes the integer division below throw.
-        longitud_pasos = System.Math.Round((tamañobarra - posicion_click) / medidas)
+        longitud_pasos = System.Math.Round(tamañobarra / medidas)
 
         ' Integer division of the click's X by the step width gives a 0-based step. With a width
-        ' of 145, a click at X = 300 gives step 2.
+        ' of 150, a click at X = 300 gives step 2.
         nEle_pasos = e.X \ longitud_pasos
 
         ' The click is ignored when it lands past the last step. The progress position is
