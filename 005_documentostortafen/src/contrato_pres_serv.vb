@@ -63,13 +63,13 @@ Public Class contrato_pres_serv
 
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
-        ' This maps the click position to a step. With width 809, left 12 and 2 steps, s =
-        ' Round(797 / 2) = 398, because Math.Round rounds half to even. A click at x = 500 gives
-        ' 500 \ 398 = 1, which shows the second panel.
+        ' This maps the click position to a step. With width 809 and 2 steps, s =
+        ' Round(809 / 2) = 404, because Math.Round rounds half to even. A click at x = 500 gives
+        ' 500 \ 404 = 1, which shows the second panel.
         Dim lx As Integer = sender.location.x
         Dim w As Integer = sender.size.width
         Dim num_pasos As Integer = Me.progressCaracteristicas.PasosTotales
-        Dim s As Double = Math.Round((w - lx) / num_pasos)
+        Dim s As Double = Math.Round(w / num_pasos)
         Dim eX As Double = e.X \ s
 
         ' A quotient at or beyond PasosTotales, such as a click near the right end, is ignored and
