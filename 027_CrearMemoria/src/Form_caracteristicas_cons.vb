@@ -538,9 +538,9 @@ Partial Public Class Form_caracteristicas_cons
 
         width_b = progressCaracteristicas.PasosTotales
 
-        ' salto is the pixel width of one step. For example, with width 809, left 12 and 4 steps,
-        ' Math.Round(797 / 4) = 199, and a click at X = 450 gives 450 \ 199 = 2, the third panel.
-        salto = Math.Round((w - x_p) / width_b)
+        ' salto is the pixel width of one step. For example, with width 809 and 4 steps,
+        ' Math.Round(809 / 4) = 202, and a click at X = 450 gives 450 \ 202 = 2, the third panel.
+        salto = Math.Round(w / width_b)
         ' The backslash is integer division, so donde is a whole step index starting at 0.
         donde = e.X \ (CLng(salto))
 
