@@ -206,12 +206,12 @@ Partial Public Class Form_instal_calefaccion_CT79
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
         ' Maps the click position to a zero-based step index, the same base as panel_actual.
-        ' Example: width 600, left 0, 6 steps gives a 100-pixel step, and a click at e.X 250 gives
+        ' Example: width 600 and 6 steps give a 100-pixel step, and a click at e.X 250 gives
         ' 250 \ 100 = 2, the third panel.
         Dim progresX As Integer = sender.location.x()
         Dim progresWidth As Integer = sender.size.width()
         Dim totalSteps As Integer = progressCaracteristicas.PasosTotales
-        Dim stepLocation As Double = Math.Round((progresWidth - progresX) / totalSteps)
+        Dim stepLocation As Double = Math.Round(progresWidth / totalSteps)
         ' \ is integer division, so any click within a step picks that step. If the step width
         ' rounds to 0 (more steps than pixels), this division throws.
         Dim newValueProgress As Double = e.X \ Math.Round(stepLocation)
