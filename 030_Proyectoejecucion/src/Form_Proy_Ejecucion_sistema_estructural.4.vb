@@ -49,10 +49,9 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         Dim ancho_barra As Double
         Dim diferencial As Double
         Dim handle As Double
-        ' Each step's width is the bar's right edge minus its left edge, split evenly across the
-        ' steps. Example: width 400, left 40 and 4 steps give 360 / 4 = 90, so a click at e.X =
-        ' 200 selects index 2.
-        diferencial = (img_width - x)
+        ' Each step's width is the bar's whole width, split evenly across the steps. Example:
+        ' width 400 and 4 steps give 400 / 4 = 100, so a click at e.X = 200 selects index 2.
+        diferencial = img_width
         ancho_barra = Math.Round(diferencial / numbar)
         ' Integer division, so a click anywhere inside a segment maps to that segment's zero-based
         ' panel index.
