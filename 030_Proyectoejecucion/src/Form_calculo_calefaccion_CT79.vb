@@ -150,13 +150,13 @@ Partial Public Class Form_calculo_calefaccion_CT79
     End Sub
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
-        ' The step width is (width - left) / steps, rounded, and the panel is the click's X
-        ' divided by that width, rounded to nearest by CInt. With left 10, width 410 and 4 steps,
+        ' The step width is width / steps, rounded, and the panel is the click's X
+        ' divided by that width, rounded to nearest by CInt. With width 400 and 4 steps,
         ' the width is 100: a click at X 230 opens panel 2, and one at X 260 opens panel 3.
         Dim pos_inicial As Integer = sender.location.x
         Dim pos_final As Integer = sender.size.width
         Dim num_pasos As Integer = progressCaracteristicas.PasosTotales
-        Dim longitud_paso As Double = pos_final - pos_inicial
+        Dim longitud_paso As Double = pos_final
         longitud_paso = longitud_paso / num_pasos
         longitud_paso = Math.Round(longitud_paso)
         Dim posicion As Double
