@@ -88,13 +88,13 @@ Public Class Form_Proy_Ejecucion_envolvinte_compartimentacion
         Dim fin As Integer = sender.size.width
         Dim totalpaso As Integer = progressCaracteristicas.PasosTotales
 
-        ' Each step's width is (809 - 12) / 2 = 398.5, which Math.Round makes 398 with the
-        ' designer size and position. The \ divisor must not round to zero, or it throws
+        ' Each step's width is 809 / 2 = 404.5, which Math.Round makes 404 with the
+        ' designer size. The \ divisor must not round to zero, or it throws
         ' DivideByZeroException.
-        Dim longitud As Double = Math.Round(CDbl(CDbl(fin - inicio) / CDbl(totalpaso)))
+        Dim longitud As Double = Math.Round(CDbl(CDbl(fin) / CDbl(totalpaso)))
         Dim pos_clic As Double
         ' Integer division maps the click to a step. X = 500 gives step 1, the second panel. X =
-        ' 797 gives 2, which the range check then ignores.
+        ' 808, the bar's last pixel, gives 2, which the range check then ignores.
         pos_clic = e.X \ longitud
         ' The step is checked against PasosTotales but used to index paneles, so both counts must
         ' stay equal (two each now).
