@@ -80,16 +80,15 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
         Dim width As Integer = sender.size.width
 
         Dim num_pasos As Integer = progressCaracteristicas.PasosTotales
-        ' The step width is measured from the bar's left offset on the form to its width, not
-        ' across the whole width. With the designer values, (809 - 12) / 6 = 132.8, which rounds
-        ' to 133. A click at e.X = 700 gives 700 \ 133 = 5, the last step. A click at e.X = 805
-        ' gives 6, which the range check below discards.
-        Dim tamaño_paso_individual As Double = ((width - x) / num_pasos)
+        ' The step width is measured across the bar's whole width, as e.X is. With the designer
+        ' values, 809 / 6 = 134.8, which rounds to 135. A click at e.X = 700 gives 700 \ 135 = 5,
+        ' the last step, and so does a click at e.X = 805.
+        Dim tamaño_paso_individual As Double = (width / num_pasos)
 
         Dim opcion_selecionada As Double
         Dim tamaño_paso_in_entero = Math.Round(tamaño_paso_individual)
         opcion_selecionada = e.X \ tamaño_paso_in_entero
-        ' Rejects clicks beyond the last step that the narrowed step width can produce.
+        ' Rejects clicks beyond the last step, which a step width rounded down can produce.
         If opcion_selecionada < progressCaracteristicas.PasosTotales And opcion_selecionada >= 0 Then
             panel_actual = opcion_selecionada
             For i = 0 To paneles.Length - 1
