@@ -95,14 +95,14 @@ Public Class Frm_doc_loe5
         margenIzquierda = sender.location.x
         anchoProgress = sender.size.width
         i = progressCaracteristicas.PasosTotales
-        ' Slot width in pixels is the control width minus its left position, split over
-        ' PasosTotales. With width 809, left 12 and 2 steps, (809 - 12) / 2 = 398.5, which
-        ' Math.Round rounds to the even value 398.
-        farg = System.Math.Round((anchoProgress - margenIzquierda) / i)
-        ' Integer division picks the slot. e.X is relative to the control, so e.X of 397 gives 0
-        ' (first panel) and 400 gives 1 (second panel).
+        ' Slot width in pixels is the control width, split over
+        ' PasosTotales. With width 809 and 2 steps, 809 / 2 = 404.5, which
+        ' Math.Round rounds to the even value 404.
+        farg = System.Math.Round(anchoProgress / i)
+        ' Integer division picks the slot. e.X is relative to the control, so e.X of 403 gives 0
+        ' (first panel) and 404 gives 1 (second panel).
         paso = e.X \ farg
-        ' A click past the last slot is ignored; e.X of 796 or more gives 2 here. The bar is still
+        ' A click past the last slot is ignored; e.X of 808 or more gives 2 here. The bar is still
         ' reset to the current panel below.
         If paso < progressCaracteristicas.PasosTotales And paso >= 0 Then
             panel_actual = paso
