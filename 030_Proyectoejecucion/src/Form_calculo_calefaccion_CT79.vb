@@ -151,8 +151,8 @@ Partial Public Class Form_calculo_calefaccion_CT79
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
 
         ' The step width is width / steps, rounded, and the panel is the click's X
-        ' divided by that width, rounded to nearest by CInt. With width 400 and 4 steps,
-        ' the width is 100: a click at X 230 opens panel 2, and one at X 260 opens panel 3.
+        ' divided by that width, rounded down. With width 400 and 4 steps, the width is 100:
+        ' a click at X 230 and one at X 260 both open panel 2.
         Dim pos_inicial As Integer = sender.location.x
         Dim pos_final As Integer = sender.size.width
         Dim num_pasos As Integer = progressCaracteristicas.PasosTotales
@@ -161,7 +161,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
         longitud_paso = Math.Round(longitud_paso)
         Dim posicion As Double
         posicion = e.X / CLng(longitud_paso)
-        mostrar_panel(CInt(posicion))
+        mostrar_panel(CInt(Math.Floor(posicion)))
     End Sub
 
     ''' <summary>
