@@ -99,6 +99,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             'abre taboa dos elementos de evacuación
             reader_elemntos_de_evacuacion = New StreamReader(Get_Stream_Recurso_Incrustado("DB_SI_taboa_elementos_de_evacuacion" & get_extension_del_idioma(idiomaToInt)))
             elementos_de_evacuacion = elementos_de_evacuacion & "<elementos_de_evacuacion>" & clase_xml.pasar_texto_a_texto_xml(reader_elemntos_de_evacuacion.ReadToEnd) & "</elementos_de_evacuacion>"
+            reader_elemntos_de_evacuacion.Close()
 
             For Each elemento_de_evacuacion As Tipos_de_datos.Estructuras.Elemento_de_evacuacion In Ctrl_Elementos_de_evacuacion.Elementos_de_evacuacion.Elementos_de_evacuacion
                 ' Elements with an empty name are left out. Only a named element clears the flag.
@@ -128,7 +129,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             elementos_de_evacuacion = "<db_si_3_4>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_seccion_3_4", idiomaToInt, "textos_xml", True) & Idiomas.IdiomasUtilidades.leer_arquivo_resx("3_4_unifamiliar", idiomaToInt, "textos_xml", True) & "</db_si_3_4>"
         End If
 
-        reader_elemntos_de_evacuacion.Close()
         XML_resultado = elementos_de_evacuacion
 
         Return XML_resultado
