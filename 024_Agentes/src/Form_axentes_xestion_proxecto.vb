@@ -99,7 +99,7 @@ Public Class Form_axentes_xestion_proxecto
         ' row-by-row path below only touches Agentes_LOE.
         If numero_axentes = 0 Then
           fallo = lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_LOE")
-          fallo = lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_Documentos_LOE")
+          fallo = fallo & lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_Documentos_LOE")
         Else
           ' Existing ids are read once here and reused by both passes.
           tabla = lentas_dat.ejecuta_consulta("SELECT * FROM Agentes_LOE", fallo)
@@ -118,7 +118,7 @@ Public Class Form_axentes_xestion_proxecto
                 End If
               Next
               If flag = False Then
-                fallo = lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_LOE WHERE id = " & CStr(pk))
+                fallo = fallo & lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_LOE WHERE id = " & CStr(pk))
               End If
             Next
 
@@ -145,7 +145,7 @@ Public Class Form_axentes_xestion_proxecto
         End If
       Else
         fallo = lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_LOE")
-        fallo = lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_Documentos_LOE")
+        fallo = fallo & lentas_dat.ejecuta_actualizacion("DELETE * FROM Agentes_Documentos_LOE")
       End If
 
       ' Any exception from closing the connection is swallowed, so the Closing handler always
@@ -155,10 +155,11 @@ Public Class Form_axentes_xestion_proxecto
       Catch ex As Exception
 
       End Try
+      If fallo <> "" Then Idiomas.IdiomasUtilidades.mostrar_mensaxe(fallo, MsgBoxStyle.Exclamation, False)
     End If
 
-    ' Reset even when no connection was set and nothing was written.
-    _modificado = False
+    ' Reset even when no connection was set and nothing was written; stays set when a write failed.
+    _modificado = (fallo <> "")
   End Sub
 
   ''' <summary>
