@@ -113,7 +113,7 @@ Public Class Form_xestion_axentes_estudo
                             Next
 
                             If existe_axente = False Then
-                                erro = acceso_principal.ejecuta_actualizacion("DELETE * FROM Agentes_LOE WHERE id = " & id_axente_bd)
+                                erro = erro & acceso_principal.ejecuta_actualizacion("DELETE * FROM Agentes_LOE WHERE id = " & id_axente_bd)
                             End If
                         Next
 
@@ -151,10 +151,11 @@ Public Class Form_xestion_axentes_estudo
             Catch ex As Exception
 
             End Try
+            If erro <> "" Then Idiomas.IdiomasUtilidades.mostrar_mensaxe(erro, MsgBoxStyle.Exclamation, False)
         End If
 
         ' Cleared even when no connection was set and nothing was written.
-        _modificado = False
+        If erro = "" Then _modificado = False
     End Sub
 
     ''' <summary>
