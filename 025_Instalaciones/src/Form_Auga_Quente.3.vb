@@ -714,15 +714,15 @@ Partial Public Class Form_Auga_Quente
         Dim texto_xml As String
         texto_xml = ""
         Dim iii As Integer
-        ' One <Aparatos> element per row, blank rows included, with the control text inserted as
-        ' is.
+        ' One <Aparatos> element per row, blank rows included, with the control text escaped for
+        ' XML.
         For iii = 0 To ArrayAparatos.Length - 1
 
             texto_xml = texto_xml & "<Aparatos>"
 
-            texto_xml = texto_xml & "<Aparato>" & ArrayAparatos(iii).aparato.Text & "</Aparato>"
-            texto_xml = texto_xml & "<Caudal>" & ArrayAparatos(iii).caudal.Text & "</Caudal>"
-            texto_xml = texto_xml & "<Ubicacion>" & ArrayAparatos(iii).ubicacion.Text & "</Ubicacion>"
+            texto_xml = texto_xml & "<Aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ArrayAparatos(iii).aparato.Text) & "</Aparato>"
+            texto_xml = texto_xml & "<Caudal>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ArrayAparatos(iii).caudal.Text) & "</Caudal>"
+            texto_xml = texto_xml & "<Ubicacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(ArrayAparatos(iii).ubicacion.Text) & "</Ubicacion>"
 
             texto_xml = texto_xml & "</Aparatos>"
         Next
