@@ -155,7 +155,7 @@ Partial Public Class Form_Auga_Quente
         quavirix_estaticos(27).quavirix = quavirix_combustible_gasnatural_7
         quavirix_estaticos(27).quavirix.Name = "combustible"
         quavirix_estaticos(27).nombre = "combustible"
-        quavirix_estaticos(27).tabla = "Ins_Agu_Fri_Cal_Pre_"
+        quavirix_estaticos(27).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
         quavirix_estaticos(28).quavirix = quavirix_ubicacion_local_7
         quavirix_estaticos(28).quavirix.Name = "ubicacion"
