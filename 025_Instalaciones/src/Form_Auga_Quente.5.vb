@@ -566,6 +566,7 @@ Partial Public Class Form_Auga_Quente
             .rutaImagen = IO.Directory.GetCurrentDirectory & IO.Path.DirectorySeparatorChar & "documentacion" & IO.Path.DirectorySeparatorChar & "vaillant" & IO.Path.DirectorySeparatorChar & "Calentadores.png"
         End With
         documentos.ShowDialog()
+        documentos.Dispose()
     End Sub
 
 End Class

@@ -62,6 +62,7 @@ Partial Public Class Form_Auga_Quente
             obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "uniSTOR VIH.png"
         End If
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub Pict_modelo3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pict_modelo3.Click
@@ -69,6 +70,7 @@ Partial Public Class Form_Auga_Quente
         obj.StartPosition = FormStartPosition.CenterScreen
         obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "ecoTEC.png"
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub Pict_modelo4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pict_modelo4.Click
@@ -76,6 +78,7 @@ Partial Public Class Form_Auga_Quente
         obj.StartPosition = FormStartPosition.CenterScreen
         obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "acumulacion_mixtas.png"
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     ''' <summary>
@@ -86,6 +89,7 @@ Partial Public Class Form_Auga_Quente
         obj.StartPosition = FormStartPosition.CenterScreen
         obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "acumulacion_mixtas.png"
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub Pict_modelo6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pict_modelo6.Click
@@ -93,6 +97,7 @@ Partial Public Class Form_Auga_Quente
         obj.StartPosition = FormStartPosition.CenterScreen
         obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "atmoSTOR3.png"
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     ''' <summary>
@@ -103,5 +108,6 @@ Partial Public Class Form_Auga_Quente
         obj.StartPosition = FormStartPosition.CenterScreen
         obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "atmoSTOR3.png"
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 End Class
