@@ -16,7 +16,7 @@ Partial Public Class Form_engadir_radiador
     End Sub
 
     Private Sub txt_nombre_radiador_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nombre_radiador.LostFocus
-        ' The caller reads nombre_radiador, which is only refreshed when the textbox loses focus.
+        ' The caller reads nombre_radiador, which is refreshed when the textbox loses focus and on Aceptar.
         nombre_radiador = txt_nombre_radiador.Text
     End Sub
 
@@ -55,6 +55,7 @@ Partial Public Class Form_engadir_radiador
             txt_w_h.Focus()
             Exit Sub
         End If
+        nombre_radiador = txt_nombre_radiador.Text
         ' Setting DialogResult closes the modal dialog.
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
