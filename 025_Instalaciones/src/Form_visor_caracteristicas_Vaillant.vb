@@ -36,7 +36,9 @@ Public Class Form_visor_caracteristicas_Vaillant
             With Me.PictureBox1
                 Try
 
+                    Dim anterior As Image = .Image
                     .Image = imaxen
+                    If anterior IsNot Nothing Then anterior.Dispose()
                     ' Sizing the picture box to the image lets the panel's AutoScroll show it at
                     ' full size with scrollbars.
                     .Height = imaxen.Height
