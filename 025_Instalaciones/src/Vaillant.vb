@@ -123,6 +123,7 @@ Public Class Vaillant
         End Select
         Dim Valoranterior As String
         For i As Integer = 0 To controles.Length - 1
+            If tabla = "" Then Exit For
 
             ' Controls of any other tipo, and unchecked "r" controls, leave their slot as
             ' Nothing.
@@ -212,6 +213,7 @@ Public Class Vaillant
         Dim Valoranterior As String
         ' Loops to longitud, which matches the slots reserved by the ReDim.
         For i As Integer = 0 To longitud - 1
+            If tabla = "" Then Exit For
 
             Select Case controles(i).tipo
                 Case "t"
