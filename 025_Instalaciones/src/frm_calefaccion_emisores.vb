@@ -318,11 +318,15 @@ Partial Public Class frm_calefaccion_emisores
                         Else
                             MI_imagen = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\imagenes\calefaccion\img_defecto_esp.bmp")
                         End If
+                        Dim imaxe_anterior As System.Drawing.Image = Me.PictureBox_emisor.Image
                         Me.PictureBox_emisor.Image = MI_imagen
+                        If imaxe_anterior IsNot Nothing Then imaxe_anterior.Dispose()
                     Else
                         Dim MI_imagen As System.Drawing.Image
                         MI_imagen = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\imagenes\calefaccion\img_defecto_esp.bmp")
+                        Dim imaxe_anterior As System.Drawing.Image = Me.PictureBox_emisor.Image
                         Me.PictureBox_emisor.Image = MI_imagen
+                        If imaxe_anterior IsNot Nothing Then imaxe_anterior.Dispose()
                     End If
                     nombre_marca = ccf_marcas.Text
                     ' The returned name joins series and model with a space; for example, series
