@@ -50,7 +50,7 @@ Public Class frm_calefaccion_emisoresPrueba
         Else
             cb_marca.SelectedIndex = -1
         End If
-        If id_modelo <> 0 Then
+        If id_modelo <> 0 AndAlso ds_emisores IsNot Nothing Then
             ' Row i matches combo item i because cb_modelo is filled in row order.
             For i = 0 To ds_emisores.Tables(0).Rows.Count - 1
                 If ds_emisores.Tables(0).Rows(i).Item("id") = id_modelo Then
@@ -152,10 +152,14 @@ Public Class frm_calefaccion_emisoresPrueba
                 Else
                     imagen = Image.FromFile(IO.Directory.GetCurrentDirectory & "\imagenes\calefaccion\imagen_default.JPG")
                 End If
+                Dim anterior As Image = PictureBox_emisor.Image
                 PictureBox_emisor.Image = imagen
+                If anterior IsNot Nothing Then anterior.Dispose()
             Else
                 imagen = Image.FromFile(IO.Directory.GetCurrentDirectory & "\imagenes\calefaccion\imagen_default.JPG")
+                Dim anterior As Image = PictureBox_emisor.Image
                 PictureBox_emisor.Image = imagen
+                If anterior IsNot Nothing Then anterior.Dispose()
             End If
         End If
     End Sub
