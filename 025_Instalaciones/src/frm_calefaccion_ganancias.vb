@@ -97,9 +97,10 @@ Public Class frm_calefaccion_ganancias
     Public uso_local As String
 
     Private Sub tb_num_personas_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_num_personas.TextChanged
-        If tb_num_personas.Text <> "" Then
+        Dim n As Integer
+        If tb_num_personas.Text <> "" AndAlso Integer.TryParse(tb_num_personas.Text, n) Then
             ' When the box is emptied, num_personas keeps its previous value.
-            num_personas = tb_num_personas.Text
+            num_personas = n
             calcula_gan_ocupacion()
         End If
     End Sub
