@@ -117,11 +117,10 @@ Public Class frm_calefaccion_perdidas
                 array_cerramientos(i).control = ctrl
 
             Next
-            ' Reached only when rows exist; with none the box stays empty and Aceptar then stores
-            ' 0.
-            tb_renovaciones.Text = dRenovaciones.ToString
         Else
         End If
+        ' Filled whether or not rows exist, so Aceptar keeps the value passed in.
+        tb_renovaciones.Text = dRenovaciones.ToString
     End Sub
 
     Private Sub cargar_elementos_ubicacion(ByVal cb As controles.control_combo_flat)
@@ -248,32 +247,34 @@ Public Class frm_calefaccion_perdidas
         miarray1(2) = New Point(140, 50)
         miarray1(3) = New Point(72, 85)
 
-        mygraphics.FillPolygon(New SolidBrush(Color.FromArgb(226, 236, 242)), miarray)
-        mygraphics.FillPolygon(New SolidBrush(Color.FromArgb(226, 236, 242)), miarray1)
-        If opcion = 1 Then mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray)
-        If opcion = 2 Then mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray1)
+        Dim fondo As New SolidBrush(Color.FromArgb(226, 236, 242))
+        Dim naranja As New SolidBrush(Color.Orange)
+        mygraphics.FillPolygon(fondo, miarray)
+        mygraphics.FillPolygon(fondo, miarray1)
+        If opcion = 1 Then mygraphics.FillPolygon(naranja, miarray)
+        If opcion = 2 Then mygraphics.FillPolygon(naranja, miarray1)
         If opcion = 3 Then
             Dim miarray2(3) As Point
             miarray2(0) = New Point(2, 50)
             miarray2(1) = New Point(2, 85)
             miarray2(2) = New Point(72, 120)
             miarray2(3) = New Point(72, 85)
-            mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray2)
+            mygraphics.FillPolygon(naranja, miarray2)
             miarray2(0) = New Point(72, 85)
             miarray2(1) = New Point(72, 120)
             miarray2(2) = New Point(140, 85)
             miarray2(3) = New Point(140, 50)
-            mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray2)
+            mygraphics.FillPolygon(naranja, miarray2)
             miarray2(0) = New Point(72, 15)
             miarray2(1) = New Point(72, 50)
             miarray2(2) = New Point(140, 85)
             miarray2(3) = New Point(140, 50)
-            mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray2)
+            mygraphics.FillPolygon(naranja, miarray2)
             miarray2(0) = New Point(72, 15)
             miarray2(1) = New Point(72, 50)
             miarray2(2) = New Point(2, 85)
             miarray2(3) = New Point(2, 50)
-            mygraphics.FillPolygon(New SolidBrush(Color.Orange), miarray2)
+            mygraphics.FillPolygon(naranja, miarray2)
         End If
         ' Outlines go last so the edges stay visible over the fills.
         mygraphics.DrawPolygon(mypen, miarray1)
@@ -282,6 +283,10 @@ Public Class frm_calefaccion_perdidas
         mygraphics.DrawLine(mypen, 72, 120, 72, 85)
         mygraphics.DrawLine(mypen, 140, 85, 140, 50)
         mygraphics.DrawLine(mypen, 72, 50, 72, 15)
+        mygraphics.Dispose()
+        mypen.Dispose()
+        fondo.Dispose()
+        naranja.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -293,10 +298,19 @@ Public Class frm_calefaccion_perdidas
                 .sOrientacion = .control.lk_orientacion.Text
                 .sDescripcion = .control.tb_descripcion.Text
                 If .control.tb_superficie.Text <> "" Then
-                    .dSuperficie = CDbl(Replace(.control.tb_superficie.Text, ".", ","))
+                    Try
+                        .dSuperficie = CDbl(Replace(.control.tb_superficie.Text, ".", ","))
+                    Catch ex As Exception
+                        mostrar_mensaje(126, True, MsgBoxStyle.Exclamation, "")
+                        .dSuperficie = 0
+                    End Try
                 End If
                 .sNombre_cerr = .control.cbox_cerramiento.Text
-                .dKc = .control.cbox_cerramiento.SelectedValue
+                If TypeOf .control.cbox_cerramiento.SelectedValue Is DBNull Then
+                    .dKc = 0
+                Else
+                    .dKc = .control.cbox_cerramiento.SelectedValue
+                End If
                 .iExterior = .control.cb_temp_ext.SelectedIndex
                 .iUbicacion = .control.cb_ubicacion.SelectedIndex
             End With
@@ -373,7 +387,7 @@ Public Class frm_calefaccion_perdidas
         End With
 
         'inicializo el dKc con el valor del combo, ponemos el id del control
-        array_cerramientos(long_array).dKc = CDbl(array_cerramientos(long_array).control.cbox_cerramiento.SelectedValue)
+        If Not IsDBNull(array_cerramientos(long_array).control.cbox_cerramiento.SelectedValue) Then array_cerramientos(long_array).dKc = CDbl(array_cerramientos(long_array).control.cbox_cerramiento.SelectedValue)
         array_cerramientos(long_array).sNombre_cerr = array_cerramientos(long_array).control.cbox_cerramiento.Text
         ctrl.id_array = long_array
         AddHandler ctrl.lk_orientacion.LinkClicked, AddressOf LinkClicked
@@ -391,6 +405,7 @@ Public Class frm_calefaccion_perdidas
             ' Only the last row is removed, so every remaining row keeps an id_array equal to its
             ' array position.
             Panel_controles.Controls.Remove(array_cerramientos(array_cerramientos.Length - 1).control)
+            array_cerramientos(array_cerramientos.Length - 1).control.Dispose()
             ' Shrinks the array by one; with a single row the upper bound becomes -1, leaving an
             ' empty array.
             ReDim Preserve array_cerramientos(array_cerramientos.Length - 2)
