@@ -110,10 +110,10 @@ Public Class frm_calefaccion_perdidas_CTE
                 ' Button1_Click reads every field back through this reference.
                 array_cerramientos(i).control = control_cerramiento
             Next i
-            tb_renovaciones.Text = dRenovaciones.ToString
         Else
 
         End If
+        tb_renovaciones.Text = dRenovaciones.ToString
     End Sub
 
     Private Sub cargar_elementos_ubicacion(ByVal cb As controles.control_combo_flat)
@@ -148,6 +148,7 @@ Public Class frm_calefaccion_perdidas_CTE
             sender.text = txt1
             array_cerramientos(idx).sOrientacion = txt1
         End If
+        form_brujula.Dispose()
     End Sub
 
     Private Sub cambia_ubicacion(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -233,6 +234,8 @@ Public Class frm_calefaccion_perdidas_CTE
         ' wall faces. Drawing goes straight to the panel, so the highlight is lost on repaint,
         ' when Panel1_Paint redraws with option 0.
         Dim lapiz As New Pen(Color.FromArgb(46, 94, 124), 2)
+        Dim brocha_fondo As New SolidBrush(Color.FromArgb(226, 236, 242))
+        Dim brocha_naranja As New SolidBrush(Color.Orange)
         Dim grafico As Graphics = Panel1.CreateGraphics
         grafico.Clear(Color.White)
 
@@ -251,11 +254,11 @@ Public Class frm_calefaccion_perdidas_CTE
         puntos2(2) = New Point(140, 50)
         puntos2(3) = New Point(72, 85)
 
-        grafico.FillPolygon(New SolidBrush(Color.FromArgb(226, 236, 242)), puntos1)
-        grafico.FillPolygon(New SolidBrush(Color.FromArgb(226, 236, 242)), puntos2)
+        grafico.FillPolygon(brocha_fondo, puntos1)
+        grafico.FillPolygon(brocha_fondo, puntos2)
 
-        If opcion = 1 Then grafico.FillPolygon(New SolidBrush(Color.Orange), puntos1) 'solo
-        If opcion = 2 Then grafico.FillPolygon(New SolidBrush(Color.Orange), puntos2) 'teito
+        If opcion = 1 Then grafico.FillPolygon(brocha_naranja, puntos1) 'solo
+        If opcion = 2 Then grafico.FillPolygon(brocha_naranja, puntos2) 'teito
         If opcion = 3 Then
             Dim puntos3(3) As Point
 
@@ -265,28 +268,28 @@ Public Class frm_calefaccion_perdidas_CTE
             puntos3(2) = New Point(72, 120)
             puntos3(3) = New Point(72, 85)
 
-            grafico.FillPolygon(New SolidBrush(Color.Orange), puntos3)
+            grafico.FillPolygon(brocha_naranja, puntos3)
 
             puntos3(0) = New Point(72, 85)
             puntos3(1) = New Point(72, 120)
             puntos3(2) = New Point(140, 85)
             puntos3(3) = New Point(140, 50)
 
-            grafico.FillPolygon(New SolidBrush(Color.Orange), puntos3)
+            grafico.FillPolygon(brocha_naranja, puntos3)
 
             puntos3(0) = New Point(72, 15)
             puntos3(1) = New Point(72, 50)
             puntos3(2) = New Point(140, 85)
             puntos3(3) = New Point(140, 50)
 
-            grafico.FillPolygon(New SolidBrush(Color.Orange), puntos3)
+            grafico.FillPolygon(brocha_naranja, puntos3)
 
             puntos3(0) = New Point(72, 15)
             puntos3(1) = New Point(72, 50)
             puntos3(2) = New Point(2, 85)
             puntos3(3) = New Point(2, 50)
 
-            grafico.FillPolygon(New SolidBrush(Color.Orange), puntos3)
+            grafico.FillPolygon(brocha_naranja, puntos3)
         End If
 
 
@@ -298,6 +301,11 @@ Public Class frm_calefaccion_perdidas_CTE
         grafico.DrawLine(lapiz, 72, 120, 72, 85)
         grafico.DrawLine(lapiz, 140, 85, 140, 50)
         grafico.DrawLine(lapiz, 72, 50, 72, 15)
+
+        brocha_fondo.Dispose()
+        brocha_naranja.Dispose()
+        lapiz.Dispose()
+        grafico.Dispose()
     End Sub
 
 #End Region
@@ -311,9 +319,20 @@ Public Class frm_calefaccion_perdidas_CTE
                 .sUbicacion = .control.cb_ubicacion.Text
                 .sOrientacion = .control.lk_orientacion.Text
                 .sDescripcion = .control.tb_descripcion.Text
-                If .control.tb_superficie.Text <> "" Then .dSuperficie = CDbl(Replace(.control.tb_superficie.Text, ".", ","))
+                If .control.tb_superficie.Text <> "" Then
+                    Try
+                        .dSuperficie = CDbl(Replace(.control.tb_superficie.Text, ".", ","))
+                    Catch ex As Exception
+                        Call mostrar_mensaje(126, True, MsgBoxStyle.Exclamation, "")
+                        .dSuperficie = 0
+                    End Try
+                End If
                 .sNombre_cerr = .control.cbox_cerramiento.Text
-                .dKc = CDbl(.control.cbox_cerramiento.SelectedValue)
+                If IsDBNull(.control.cbox_cerramiento.SelectedValue) Then
+                    .dKc = 0
+                Else
+                    .dKc = CDbl(.control.cbox_cerramiento.SelectedValue)
+                End If
                 .iExterior = .control.cb_temp_ext.SelectedIndex
                 .iUbicacion = .control.cb_ubicacion.SelectedIndex
             End With
@@ -367,7 +386,7 @@ Public Class frm_calefaccion_perdidas_CTE
         ReDim Preserve array_cerramientos(idx)
         Dim control_cerramiento As New controles.control_perdidas
         Panel_controles.Controls.Add(control_cerramiento)
-        control_cerramiento.Location = New Point(0, idx * 28)
+        control_cerramiento.Location = New Point(0, idx * 28 + Panel_controles.AutoScrollPosition.Y)
         'Value asign to control of the array that includes the data of each controls
         array_cerramientos(idx).control = control_cerramiento
         With control_cerramiento
@@ -387,8 +406,8 @@ Public Class frm_calefaccion_perdidas_CTE
         End With
         With array_cerramientos(idx)
             ' Read after DataSource is set, so the first row's Kc is stored. With an empty table,
-            ' SelectedValue is Nothing and converts to 0.
-            .dKc = .control.cbox_cerramiento.SelectedValue
+            ' SelectedValue is Nothing and converts to 0; a null Kc leaves 0.
+            If Not IsDBNull(.control.cbox_cerramiento.SelectedValue) Then .dKc = .control.cbox_cerramiento.SelectedValue
             .sNombre_cerr = .control.cbox_cerramiento.Text
         End With
         'Post instruction related with the control after load each value in the array

@@ -90,6 +90,15 @@ Public Class InstalacionesTests
         CType(locais.Controls(0), controles.control_locales_calefaccion).tb_volumen.Text = "50"
         ' 20 degrees inside, 0 outside: a wall of 50 m2 with U = 1 to the south loses 1.1 x 1000 W.
         Dim salon As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        ' Air changes typed for a room with no walls yet stay when its losses are accepted again (1 x 50 m3 x 20 degrees
+        ' x 0,24 x 1,24 / 0,86, times 1,1), then go back to none.
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas) Programa.Control(perdas, "tb_renovaciones").Text = "1")
+        salon.btn_perdida.PerformClick()
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas) CType(Programa.Control(perdas, "Button1"), Button).PerformClick())
+        salon.btn_perdida.PerformClick()
+        Assert.Equal("380,651", salon.txt_perdidas.Text)
+        Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas) Programa.Control(perdas, "tb_renovaciones").Text = "0")
+        salon.btn_perdida.PerformClick()
         Responder(Of Instalaciones.frm_calefaccion_perdidas_CTE)(Sub(perdas)
                                                                    ReDim perdas.array_cerramientos(0)
                                                                    perdas.array_cerramientos(0).sNombre_cerr = "Muro"
