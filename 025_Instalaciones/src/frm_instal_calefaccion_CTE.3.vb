@@ -412,8 +412,8 @@ Partial Public Class frm_instal_calefaccion_CTE
             AddHandler c_perdidas.btn_perdida.Click, AddressOf perdidas_Click
             AddHandler c_perdidas.btn_ganancia.Click, AddressOf ganancias_Click
             AddHandler c_perdidas.btn_emisor.Click, AddressOf emisores_Click
-            ' An exception here leaves carga_valores True for this room and its remaining fields
-            ' unset, and the loop goes on with the next row.
+            ' An exception here is reported and leaves this room's remaining fields unset;
+            ' carga_valores is cleared and the loop goes on with the next row.
             Try
                 Dim j As Integer = array_locales.Length - 1
                 ' pos_local is the row index and id is the array index. They only agree when
@@ -461,6 +461,8 @@ Partial Public Class frm_instal_calefaccion_CTE
                 End If
                 array_locales(array_locales.Length - 1).control_local.carga_valores = False
             Catch ex As System.Exception
+                array_locales(array_locales.Length - 1).control_local.carga_valores = False
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
 
 
             End Try
