@@ -115,6 +115,9 @@ Partial Public Class frm_instal_calefaccion_CTE
                                 " " & numero_sql(txt_exterior_temp_terreno.Text) & ")"
             End If
             sError = acceso_bd_P.ejecuta_actualizacion(sSQL)
+            If sError <> "" Then
+                mostrar_mensaje(sError, MsgBoxStyle.Exclamation)
+            End If
         Else
 
             ' When the read fails nothing is written. The user only sees message 116.
