@@ -421,6 +421,8 @@ Public Class frm_instal_cpi
                 Try
                     IO.File.Delete(fich_rtf)
                 Catch exc1
+                    mostrar_mensaje(exc1.Message, MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End Try
 
             End If
@@ -428,6 +430,7 @@ Public Class frm_instal_cpi
                 IO.File.Move(fich_rtf_pen_eje, fich_rtf)
 
             Catch exc2
+                mostrar_mensaje(exc2.Message, MsgBoxStyle.Exclamation)
             End Try
 
             arch_rtf = nombre_rtf
