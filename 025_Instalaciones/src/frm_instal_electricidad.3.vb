@@ -294,18 +294,20 @@ Partial Public Class frm_instal_electricidad
             Insertar_textos_TXTextControl(nombres_controles_string, controles_textos_acuerdo, _
                                                    NombreDocumento, Me.TextControl_08_invisible.TextControl, "_gen.rtf")
             ' File.Move throws when the destination exists, so any previous output is deleted
-            ' first. Both failures are swallowed. If the move fails, the result stays under the
-            ' template name.
+            ' first. Either failure is shown to the user. If the move fails, the result stays
+            ' under the template name.
             If IO.File.Exists(fichero_bueno) Then
                 Try
                     IO.File.Delete(fichero_bueno)
                 Catch ex As Exception
+                    mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End Try
             End If
             Try
                 IO.File.Move(fichero_malo, fichero_bueno)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             aux_nombre_fichero = ruta_padre
 
