@@ -366,7 +366,7 @@ Partial Public Class Form_caracteristicas_cons
                 texto_cod = Replace(texto_cod, """", """""")
                 ' Id_Relacionado is the phase index plus one, so phases 1 to 7 follow the checkbox
                 ' order. Only an Update is issued, so the row must already exist.
-                acceso.ejecuta_actualizacion("Update Car_Con_Val_Idioma SET Valor=""" & texto_cod & """ where Id_Relacionado=" & (cont + 1).ToString)
+                acceso.ejecuta_actualizacion("Update Car_Con_Val_Idioma SET Valor=""" & texto_cod & """ where Id_Relacionado=" & (cont + 1).ToString & " and idioma = " & idiomaToInt)
 
             End If
 
@@ -593,7 +593,9 @@ Partial Public Class Form_caracteristicas_cons
                 ' caracteristicas_constructivas7, so the stylesheet can address each phase.
                 cadena = cadena & "<caracteristicas_constructivas" & (cont + 1).ToString & ">"
                 cadena = cadena & " \par "
-                texto = Replace(tb_caracteristicas(cont).Text, Chr(34), Chr(34) & Chr(34), , , CompareMethod.Binary)
+                texto = Replace(tb_caracteristicas(cont).Text, "&", "&amp;", , , CompareMethod.Binary)
+                texto = Replace(texto, "<", "&lt;", , , CompareMethod.Binary)
+                texto = Replace(texto, ">", "&gt;", , , CompareMethod.Binary)
                 cadena = cadena & texto
                 ' Only CR is turned into \par, so the LF of each CRLF stays in the text. The
                 ' replace runs over the whole accumulated string, which means earlier phases are
@@ -621,7 +623,7 @@ Partial Public Class Form_caracteristicas_cons
         funciones.gen_xslt(fichero & ".rtf", directorio, fichero, ruta_proyecto, dir_inicio)
         Dim xmlDoc As New Xml.XmlDocument
         Dim xslt_version As Xml.Xsl.XslTransform
-        Dim xw As Xml.XmlTextWriter
+        Dim xw As Xml.XmlTextWriter = Nothing
         dir_inicio = IO.Directory.GetCurrentDirectory.ToString
 
         ' With no resolver, XmlDocument does not fetch external resources while loading.
@@ -650,9 +652,12 @@ Partial Public Class Form_caracteristicas_cons
             'Cambia el documento xml en documento rtf usando el procedimiento
             ' xslt y lo escribe en  el objeto guardar
             xslFile2.Transform(xmlDoc, Nothing, xw, Nothing)
-            xw.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
+        Finally
+            If xw IsNot Nothing Then
+                xw.Close()
+            End If
         End Try
     End Sub
 
