@@ -608,6 +608,7 @@ Partial Public Class Form_memoria_visado
                 ' passing False creates a new document based on T2.dot.
                 Documento = vWord.Documents.Add(FileName, Visible)
             Catch ex1 As Exception
+                Throw
             End Try
 
             ' rango holds wdMainTextStory (1), so the selection starts at the beginning of the
