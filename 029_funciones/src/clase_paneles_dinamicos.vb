@@ -703,7 +703,11 @@ Public Class clase_paneles_dinamicos
                     padre = Sender.parent.parent
                 End If
                 If padre Is Nothing Then Return
-                mira_controles_rb_click(padre, padre.sTabla, Sender, clave)
+                If padre.Tag Is Nothing Then
+                    mira_controles_rb_click(padre, padre.sTabla, Sender, clave)
+                Else
+                    mira_controles_rb_click(padre, paneles_control(CInt(padre.Tag)).tabla, Sender, clave)
+                End If
             End If
         Else
             Dim indice As Integer = Sender.parent.tag
@@ -1610,6 +1614,7 @@ Public Class clase_paneles_dinamicos
                 linea += " "
             End If
         Next i
+        g.Dispose()
 
         Return lin
 

@@ -152,6 +152,28 @@ Public Class FuncionesTests
     End Sub
 
     <Fact>
+    Public Sub Un_boton_dun_grupo_do_panel_marcase_e_gardase()
+        Dim cat As OleDbConnection = Base("CREATE TABLE Probaidioma (id INT, idioma INT, Tipo TEXT, Texto_Form TEXT, Texto_xml TEXT, Texto_Doc TEXT, Tabla TEXT)",
+            "INSERT INTO Probaidioma VALUES (1, 1, 'R1', 'Unifamiliar', 'pro_uni', '', 'No')",
+            "INSERT INTO Probaidioma VALUES (2, 1, 'R1', 'Colectiva', 'pro_col', '', 'No')")
+        Dim p As OleDbConnection = Base("CREATE TABLE ProbaVal (Id_Relacionado INT, Valor TEXT)")
+        Using formulario As New Form
+            Dim panel As New Panel With {.Name = "Panel_proba", .Width = 400, .Height = 300}
+            formulario.Controls.Add(panel)
+            Dim paneis(0) As funciones.clase_paneles_dinamicos.Controles_paneles
+            paneis(0).panel = panel
+            paneis(0).tabla = "Proba"
+            Dim dinamicos As New funciones.clase_paneles_dinamicos(p, cat, 1, paneis, 1)
+            dinamicos.carga_panel_form(panel, "Proba")
+
+            ' A click on a button of a group on the form's own panel, as the user makes it.
+            panel.Controls.OfType(Of controles.Groupb)().Single().Controls.OfType(Of RadioButton)().Last().Checked = True
+            dinamicos.salva_paneles(panel, "Proba")
+            Assert.Equal(2, CInt(Ler(p, "SELECT * FROM ProbaVal").Rows(0).Item("Id_Relacionado")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Os_textos_dos_TextControl_gardanse_e_cargan_como_RTF_no_cartafol_do_formulario()
         Dim ruta As String = Cartafol()
         Dim controis() As controles.TextControl_01 = {New controles.TextControl_01 With {.Name = "TextControl_011"}}
