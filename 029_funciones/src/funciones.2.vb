@@ -319,8 +319,11 @@ Partial Public Class funciones
         If txt_error = "" Then
             consulta = "delete * from " & tabla_nueva
             txt_error = oAD.ejecuta_actualizacion(consulta)
+            If txt_error = "" Then
+                despuesBorrado = True
+            End If
         End If
-        ' Returns False in every case.
+        ' Returns True only when both the copy and the delete succeeded.
         Return despuesBorrado
     End Function
     'Función para copiar una tabla a otra
@@ -428,12 +431,14 @@ Partial Public Class funciones
         ' There is no WHERE clause, so every row of Datos_Proyecto gets the value.
         Dim consulta As String = "UPDATE Datos_Proyecto SET " & campo & " = " & Chr(34) & Replace(valor, Chr(34), Chr(34) & Chr(34)) & Chr(34)
         txt_error = oAD.ejecuta_actualizacion(consulta)
-        ' This overwrites the error from the update. The Proyectos row is then updated whenever
-        ' the re-read succeeds.
-        ds_comp = oAD.ejecuta_consulta("SELECT * FROM Datos_Proyecto", txt_error)
+        ' The re-read runs only when the update succeeded. The Proyectos row is then updated
+        ' whenever the re-read succeeds and returns a row.
+        If txt_error = "" Then
+            ds_comp = oAD.ejecuta_consulta("SELECT * FROM Datos_Proyecto", txt_error)
+        End If
         Dim err_camp As System.Data.DataColumn
         Dim resultado As String
-        If txt_error = "" Then
+        If txt_error = "" AndAlso ds_comp.Tables(0).Rows.Count > 0 Then
 
             oAD.conexion = conexionG
             ' The row in the general database is found through the ruta_proyecto stored in the
