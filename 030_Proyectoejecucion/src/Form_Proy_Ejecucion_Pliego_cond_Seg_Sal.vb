@@ -45,8 +45,12 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         ' Data is written before the state so the state never claims a save that did not happen.
-        grabar_datos()
-        grabar_estado()
+        Try
+            grabar_datos()
+            grabar_estado()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub grabar_datos()
@@ -113,8 +117,12 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
 
 
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
-        grabar_datos()
-        grabar_estado_finalizar()
+        Try
+            grabar_datos()
+            grabar_estado_finalizar()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -129,7 +137,11 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
 
         fichero = get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
-        Me.Xerar_rtf(fichero, directorio)
+        Try
+            Me.Xerar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -197,7 +209,7 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
         funciones.funciones.Insertar_textos_TXTextControl(campos_bd, paneles, path_fich_gen, TextControl_08_invisible.TextControl, "_gen.rtf")
 
         ' File.Move fails when the destination exists, so the old document is deleted first;
-        ' failures in either step are ignored.
+        ' a failed delete is ignored here, but a failed move is passed on to the caller.
         If System.IO.File.Exists(dest_gen) Then
             Try
                 System.IO.File.Delete(dest_gen)
@@ -209,7 +221,8 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
         Try
             System.IO.File.Move(origen_gen, dest_gen)
         Catch ex As System.Exception
-
+            fichero = documento
+            Throw
         End Try
 
 
@@ -254,8 +267,12 @@ Public Class Form_Proy_Ejecucion_Pliego_cond_Seg_Sal
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
-            grabar_estado()
+            Try
+                grabar_datos()
+                grabar_estado()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 End Class
