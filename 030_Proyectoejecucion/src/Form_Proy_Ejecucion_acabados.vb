@@ -56,10 +56,14 @@ Partial Public Class Form_Proy_Ejecucion_acabados
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
-        grabar_datos()
-        ' State 1 marks the section as saved. Btn_rematar writes state 2 instead to mark it as
-        ' finished.
-        grabar_estado()
+        Try
+            grabar_datos()
+            ' State 1 marks the section as saved. Btn_rematar writes state 2 instead to mark it as
+            ' finished.
+            grabar_estado()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
     Private Sub grabar_datos()
 
@@ -114,8 +118,12 @@ Partial Public Class Form_Proy_Ejecucion_acabados
 
     End Sub
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
-        grabar_datos()
-        grabar_estado_finalizar()
+        Try
+            grabar_datos()
+            grabar_estado_finalizar()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
@@ -128,7 +136,11 @@ Partial Public Class Form_Proy_Ejecucion_acabados
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
 
-        generar_rtf(fichero, directorio)
+        Try
+            generar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
     Private Sub montar_xml()
         Dim nom_xml As String
@@ -192,6 +204,8 @@ Partial Public Class Form_Proy_Ejecucion_acabados
                 File.Delete(nom_RTF)
             Catch FileDoesntExist As Exception
                 miException = FileDoesntExist
+                fichero = nombre_fich_sin_sufixo
+                Throw
             End Try
 
         End If
@@ -203,6 +217,8 @@ Partial Public Class Form_Proy_Ejecucion_acabados
 
         Catch miException22 As Exception
             miException2 = miException22
+            fichero = nombre_fich_sin_sufixo
+            Throw
         End Try
 
         ' The section name is put back so that later saves and previews rebuild their paths from
@@ -241,8 +257,12 @@ Partial Public Class Form_Proy_Ejecucion_acabados
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
-            grabar_estado()
+            Try
+                grabar_datos()
+                grabar_estado()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 End Class
