@@ -38,10 +38,14 @@ Public Class Form_Proy_Ejecucion_control_obra
 
 #Region "Funcion para grabar os valores actuales dos controis do formulario"
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
-        grabar_datos()
+        Try
+            grabar_datos()
 
-        ' Raise the event with the new value.
-        grabar_estado()
+            ' Raise the event with the new value.
+            grabar_estado()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
 #Region "Gardar copias da información"
@@ -105,10 +109,14 @@ Public Class Form_Proy_Ejecucion_control_obra
 
         'Se asigna valor ao evento estado añadindo estado finalizado
 
-        grabar_datos()
-        ' The data is saved before the section is marked finished, so the finished state always
-        ' follows a save.
-        grabar_estado_finalizar()
+        Try
+            grabar_datos()
+            ' The data is saved before the section is marked finished, so the finished state always
+            ' follows a save.
+            grabar_estado_finalizar()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
 #End Region
@@ -125,7 +133,11 @@ Public Class Form_Proy_Ejecucion_control_obra
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, oConn_Cat, "documentos")
 
-        Me.Xerar_rtf(fichero, directorio)
+        Try
+            Me.Xerar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -191,7 +203,8 @@ Public Class Form_Proy_Ejecucion_control_obra
             Try
                 System.IO.File.Delete(id_1)
             Catch ex As Exception
-
+                fichero = fich_gen
+                Throw
             End Try
         End If
 
@@ -201,7 +214,8 @@ Public Class Form_Proy_Ejecucion_control_obra
             ' replaces the copy deleted above.
             System.IO.File.Move(id_2, id_1)
         Catch ex As Exception
-
+            fichero = fich_gen
+            Throw
         End Try
 
 #End Region
@@ -243,8 +257,12 @@ Public Class Form_Proy_Ejecucion_control_obra
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
-            grabar_estado()
+            Try
+                grabar_datos()
+                grabar_estado()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 End Class
