@@ -94,6 +94,7 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
             ' found, the error is swallowed and the control stays empty.
             reader = New StreamReader(Get_Stream_Recurso_Incrustado("Control_calidade_galiza" & get_extenxion_rtf_del_idioma(idiomaToInt)))
             Dim temporal As String = reader.ReadToEnd
+            reader.Close()
             TextControl_011.TextControl.Load(temporal, TXTextControl.StringStreamType.RichTextFormat)
         Catch ex As Exception
         End Try
