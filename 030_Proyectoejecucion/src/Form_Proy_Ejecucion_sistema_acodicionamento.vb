@@ -34,8 +34,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
     Private Sub btn_grabar_datos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         ' Data is saved before the state is recorded; grabar_estado stores 1 and the finish button
         ' stores 2.
-        grabar_datos()
-        grabar_estado()
+        Try
+            grabar_datos()
+            grabar_estado()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
     Private Sub grabar_datos()
 
@@ -84,7 +88,10 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
 
             ' The empty template for the current language is loaded first; the saved texts loaded
             ' below then replace it. If the resource is missing, the editor stays empty.
-            Dim texto_rtf As String = New StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Acondicionamento_ambiental" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt))).ReadToEnd()
+            Dim texto_rtf As String
+            Using lector As New StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("Acondicionamento_ambiental" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(Me.idiomaToInt)))
+                texto_rtf = lector.ReadToEnd()
+            End Using
             TextControl_011.TextControl.Load(texto_rtf, TXTextControl.StringStreamType.RichTextFormat)
 
         Catch ex As Exception
@@ -99,8 +106,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
     End Sub
 
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
-        grabar_datos()
-        grabar_estado_finalizar()
+        Try
+            grabar_datos()
+            grabar_estado_finalizar()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Btn_visualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_visualizar.Click
@@ -113,7 +124,11 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 
-        Xerar_rtf(fichero, directorio)
+        Try
+            Xerar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -177,14 +192,15 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
             End Try
         End If
 
-        ' If the move fails, the output stays named after the template, and an old form RTF
-        ' deleted above is not restored.
+        ' If the move fails, the output stays named after the template, an old form RTF deleted
+        ' above is not restored, and the error is passed on to the caller.
         Try
             '//Renombramos o ficheiro xerado da plantilla co nome do formulario, 
             '//para que sexa igual ao que abre o formulario 
             IO.File.Move(ruta_xml_plantilla, ruta_xml_gen)
         Catch ex As Exception
-
+            Me.fichero = fichero
+            Throw
         End Try
 
         '//recuperamos o nome
@@ -215,8 +231,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_acodicionamento
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
-            grabar_estado()
+            Try
+                grabar_datos()
+                grabar_estado()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 End Class
