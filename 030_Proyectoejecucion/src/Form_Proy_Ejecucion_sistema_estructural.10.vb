@@ -239,7 +239,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             End If
         Next
 
-        Return rbt_aux
+        Return Nothing
     End Function
 
     Private Sub radio_comp_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles estructura_resistente_comp1.CheckedChanged, estructura_resistente_comp2.CheckedChanged, estructura_resistente_comp3.CheckedChanged, estructura_resistente_comp4.CheckedChanged, estructura_resistente_comp5.CheckedChanged, estructura_resistente_comp6.CheckedChanged, estructura_resistente_comp7.CheckedChanged
