@@ -184,9 +184,10 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
                     AddHandler rd.CheckedChanged, AddressOf evento_modificado
                 Case "system.windows.forms.checkedlistbox"
                     Dim rd As CheckedListBox = c
-                    ' CheckedListBox is wired through SelectedValueChanged, so changes are marked
-                    ' when the selection changes.
+                    ' CheckedListBox is wired through SelectedValueChanged and ItemCheck, so changes
+                    ' are marked when the selection or an item's check state changes.
                     AddHandler rd.SelectedValueChanged, AddressOf evento_modificado
+                    AddHandler rd.ItemCheck, AddressOf evento_modificado
                 Case "system.windows.forms.datetimepicker"
                     Dim dt As DateTimePicker = c
                     AddHandler dt.ValueChanged, AddressOf evento_modificado
