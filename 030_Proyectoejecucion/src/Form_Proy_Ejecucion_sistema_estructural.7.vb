@@ -111,7 +111,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                     If iestruc = 3 Then
                         sConsulta = "select * from Est_Caract_Acero where idioma=" & idiomaToInt()
                         dt_cat = .ejecuta_consulta(sConsulta, error_txt)
-                        If error_txt = "" Or Not dt_cat Is Nothing Then
+                        If error_txt = "" And Not dt_cat Is Nothing AndAlso dt_cat.Tables(0).Rows.Count > 0 Then
                             rellenar &= "<tabla_acero2>"
                             rellenar &= FixNull(dt_cat.Tables(0).Rows(0).Item("tabla_acero"))
                             rellenar &= "</tabla_acero2>"
