@@ -130,11 +130,11 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                         If i = 0 Then
                             ' Index 0 always gets tipo_planta "c" here, the same value the loop
                             ' computed for it.
-                            sql = "insert into " & tabla & " (id_nivel,forjado,forjado_tags,canto,espesor_CC,espesor_tablero,cargas_muertas,sobrecarga,tipo_planta,ancho_vigueta,intereje_vigueta,peso_propio,bloque_aligerante,bloque_aligerante_ret,tabiqueria,index_forjado) values (999," & texto_sql(forjado_aux) & "," & texto_sql(id_forjado_aux) & "," & texto_sql(canto_aux) & "," & texto_sql(espesor_CC_aux) & "," & texto_sql(espesor_tablero_aux) & "," & texto_sql(carga_muerta_aux) & "," & texto_sql(sobrecarga_aux) & ",""c"", "
-                            sql = sql & texto_sql(ancho_aux) & "," & texto_sql(intereje_aux) & "," & numero_sql(peso_propio_aux) & "," & texto_sql(bloque_aux) & "," & texto_sql(bloque_aux_ret) & "," & numero_sql(tabiqueria_aux) & "," & numero_sql(index_forjado_aux) & ") "
+                            sql = "insert into " & tabla & " (id_nivel,forjado,forjado_tags,canto,espesor_CC,espesor_tablero,cargas_muertas,sobrecarga,tipo_planta,ancho_vigueta,intereje_vigueta,peso_propio,bloque_aligerante,bloque_aligerante_ret,tabiqueria,index_forjado,concarga) values (999," & texto_sql(forjado_aux) & "," & texto_sql(id_forjado_aux) & "," & texto_sql(canto_aux) & "," & texto_sql(espesor_CC_aux) & "," & texto_sql(espesor_tablero_aux) & "," & texto_sql(carga_muerta_aux) & "," & texto_sql(sobrecarga_aux) & ",""c"", "
+                            sql = sql & texto_sql(ancho_aux) & "," & texto_sql(intereje_aux) & "," & numero_sql(peso_propio_aux) & "," & texto_sql(bloque_aux) & "," & texto_sql(bloque_aux_ret) & "," & numero_sql(tabiqueria_aux) & "," & numero_sql(index_forjado_aux) & "," & numero_sql(carga_muerta_aux) & ") "
                         Else
-                            sql = "insert into " & tabla & " (id_nivel,forjado,forjado_tags,canto,espesor_CC,espesor_tablero,cargas_muertas,sobrecarga,tipo_planta,ancho_vigueta,intereje_vigueta,peso_propio,bloque_aligerante,bloque_aligerante_ret,tabiqueria,index_forjado) values (" & (numero_plantas - i).ToString & "," & texto_sql(forjado_aux) & "," & texto_sql(id_forjado_aux) & "," & texto_sql(canto_aux) & "," & texto_sql(espesor_CC_aux) & "," & texto_sql(espesor_tablero_aux) & "," & texto_sql(carga_muerta_aux) & "," & texto_sql(sobrecarga_aux) & "," & texto_sql(tipo_planta) & ", "
-                            sql = sql & texto_sql(ancho_aux) & "," & texto_sql(intereje_aux) & "," & numero_sql(peso_propio_aux) & "," & texto_sql(bloque_aux) & "," & texto_sql(bloque_aux_ret) & "," & numero_sql(tabiqueria_aux) & "," & numero_sql(index_forjado_aux) & ") "
+                            sql = "insert into " & tabla & " (id_nivel,forjado,forjado_tags,canto,espesor_CC,espesor_tablero,cargas_muertas,sobrecarga,tipo_planta,ancho_vigueta,intereje_vigueta,peso_propio,bloque_aligerante,bloque_aligerante_ret,tabiqueria,index_forjado,concarga) values (" & (numero_plantas - i).ToString & "," & texto_sql(forjado_aux) & "," & texto_sql(id_forjado_aux) & "," & texto_sql(canto_aux) & "," & texto_sql(espesor_CC_aux) & "," & texto_sql(espesor_tablero_aux) & "," & texto_sql(carga_muerta_aux) & "," & texto_sql(sobrecarga_aux) & "," & texto_sql(tipo_planta) & ", "
+                            sql = sql & texto_sql(ancho_aux) & "," & texto_sql(intereje_aux) & "," & numero_sql(peso_propio_aux) & "," & texto_sql(bloque_aux) & "," & texto_sql(bloque_aux_ret) & "," & numero_sql(tabiqueria_aux) & "," & numero_sql(index_forjado_aux) & "," & numero_sql(carga_muerta_aux) & ") "
                         End If
                     End If
                     ' error_txt is overwritten on each pass, so after the loop it only reflects
@@ -185,6 +185,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         mi_string = mi_string.Replace("<NewDataSet>", "")
         mi_string = mi_string.Replace("</NewDataSet>", "")
         mi_string = mi_string.Replace("<NewDataSet/>", "")
+        mi_string = mi_string.Replace("<NewDataSet />", "")
         Return mi_string
 
     End Function
