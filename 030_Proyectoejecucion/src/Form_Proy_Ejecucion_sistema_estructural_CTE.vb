@@ -38,7 +38,12 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
     End Sub
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
-        grabar_datos()
+        Try
+            grabar_datos()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         grabar_estado()
     End Sub
 
@@ -85,7 +90,12 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
 
 
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
-        grabar_datos()
+        Try
+            grabar_datos()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         grabar_estado_finalizar()
     End Sub
 
@@ -99,7 +109,11 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, Me.idiomaToInt, Me.oConn_Cat, "documentos")
 
-        Xerar_rtf(fichero, directorio)
+        Try
+            Xerar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -152,18 +166,20 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
         If System.IO.File.Exists(ficheiro) Then
             Try
                 ' File.Move throws if the target already exists, so the old report is removed
-                ' first. Errors are swallowed, so a locked file leaves the previous report in
-                ' place.
+                ' first. Errors are passed to the caller, so a locked file is not recorded as
+                ' saved.
                 System.IO.File.Delete(ficheiro)
             Catch ex As Exception
-
+                fichero = nombre_virtual_rtf_anterior
+                Throw
             End Try
         End If
 
         Try
             System.IO.File.Move(orixe, ficheiro)
         Catch ex As Exception
-
+            fichero = nombre_virtual_rtf_anterior
+            Throw
         End Try
         '''''''''''''''''''''''''''''''''''''''''
         fichero = nombre_virtual_rtf_anterior
@@ -199,7 +215,12 @@ Public Class Form_Proy_Ejecucion_sistema_estructural_CTE
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
+            Try
+                grabar_datos()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
             grabar_estado()
         End If
     End Sub
