@@ -199,6 +199,9 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
             End If
             error_a = acceso_bd_P.ejecuta_actualizacion(sSql)
+            If error_a <> "" Then
+                mostrar_mensaje(error_a, MsgBoxStyle.Exclamation)
+            End If
         Else
             mostrar_mensaje(116, True, MsgBoxStyle.Information, "")
 
@@ -446,7 +449,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
         For i = 0 To array_locales.Length - 1
             If array_locales(i).control_local.ck.Checked = True Then
                 Lbox_local.Items.Add(array_locales(i).sNombre_local.ToString)
-                Lbox_modelo.Items.Add(array_locales(i).sNom_Emisor.ToString)
+                Lbox_modelo.Items.Add("" & array_locales(i).sNom_Emisor)
                 Lbox_elementos.Items.Add(array_locales(i).iNum_elementos.ToString)
 
             End If
