@@ -317,6 +317,7 @@ Partial Public Class Form_instal_calefaccion_CT79
 
                 End If
             Catch ex As Exception
+                mostrar_mensaje(FixNull(datos_Consulta.Tables(0).Rows(i).Item("nombre_local")) & ": " & ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
 
@@ -467,7 +468,7 @@ Partial Public Class Form_instal_calefaccion_CT79
                 If division > 0 Then
                     resultado = num_elementos + 1
                 Else
-                    resultado = num_elementos + 1
+                    resultado = num_elementos
                 End If
             End If
             ' With dW_emitido of 0 or less, resultado stays 0, and the stored count and the text

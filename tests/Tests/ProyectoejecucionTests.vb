@@ -484,6 +484,31 @@ Public Class ProyectoejecucionTests
         Assert.Equal("Panel 600", salon.txt_emisores.Text)
     End Sub
 
+    ''' <summary>A room whose demand is an exact multiple of its radiator's output gets that many elements, none more.</summary>
+    <Fact>
+    Public Sub A_calefaccion_NBE_CT_79_conta_os_elementos_do_emisor_sen_un_de_mais()
+        principal.Novo_proxecto("Obra elementos CT-79")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        Dim radiadores As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "bd", "bd_radiadores.mdb"))
+        BD_temporal.Executar(radiadores, "DELETE FROM radiadores_usuario")
+        BD_temporal.Executar(radiadores, "INSERT INTO radiadores_usuario (nombre, w_h) VALUES (?, ?)", "Panel 500", "500")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        local.ck.Checked = True
+        local.tb_volumen.Text = "50"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        ' The room's demand, 2000 W, as its losses would give it.
+        BD_temporal.Executar(principal.P(), "UPDATE Ins_Cal_Loc_Tab SET Demanda = 2000")
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim salon As controles.control_perdidas_local = CType(Programa.Control(f, "Panel_perdidas").Controls(0), controles.control_perdidas_local)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub() Application.OpenForms.OfType(Of Instalaciones.frm_calefaccion_emisores)().Where(Function(o) o.Enabled).ToList().ForEach(Sub(x) x.DialogResult = DialogResult.OK)
+            reloxo.Start()
+            salon.btn_emisor.PerformClick()
+        End Using
+        Assert.Equal("4", salon.txt_num_elementos.Text)
+    End Sub
+
     ''' <summary>The execution project's budget (its link answers Click): the rates typed are the work's, whichever language.</summary>
     <Fact>
     Public Sub O_orzamento_garda_as_porcentaxes_tecleadas_ao_cambiar_de_lingua()
