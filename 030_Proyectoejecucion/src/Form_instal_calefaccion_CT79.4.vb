@@ -474,13 +474,17 @@ Partial Public Class Form_instal_calefaccion_CT79
             ' or more than one, a new row is inserted.
             If dts.Tables(0).Rows.Count = 1 Then
                 ' The text box contents go into the SQL unquoted, so they must hold plain numbers.
-                ' That depends on the LostFocus checks having run.
-                sSQL = "UPDATE Datos_Localizacion SET temp_grados_dia = " & txt_exterior_temp_grados_dia.Text & ", temp_minima = " & txt_exterior_temp_exterior.Text & ", temp_local_no_calefactado = " & txt_exterior_temp_locales_no_calefactados.Text & ", temp_interior = " & txt_interior_local_calefactado.Text & ", temp_terreno = " & txt_exterior_temp_terreno.Text
+                ' The degree-day value is read with Val first, since its LostFocus check does not
+                ' revert the text. The others depend on the LostFocus checks having run.
+                sSQL = "UPDATE Datos_Localizacion SET temp_grados_dia = " & Val(txt_exterior_temp_grados_dia.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", temp_minima = " & txt_exterior_temp_exterior.Text & ", temp_local_no_calefactado = " & txt_exterior_temp_locales_no_calefactados.Text & ", temp_interior = " & txt_interior_local_calefactado.Text & ", temp_terreno = " & txt_exterior_temp_terreno.Text
             Else
-                sSQL = "INSERT INTO Datos_Localizacion (temp_grados_dia, temp_minima,temp_local_no_calefactado,temp_interior, temp_terreno) VALUES (" & txt_exterior_temp_grados_dia.Text & ",  " & txt_exterior_temp_exterior.Text & ",  " & txt_exterior_temp_locales_no_calefactados.Text & ",  " & txt_interior_local_calefactado.Text & ",  " & txt_exterior_temp_terreno.Text & ")"
+                sSQL = "INSERT INTO Datos_Localizacion (temp_grados_dia, temp_minima,temp_local_no_calefactado,temp_interior, temp_terreno) VALUES (" & Val(txt_exterior_temp_grados_dia.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",  " & txt_exterior_temp_exterior.Text & ",  " & txt_exterior_temp_locales_no_calefactados.Text & ",  " & txt_interior_local_calefactado.Text & ",  " & txt_exterior_temp_terreno.Text & ")"
             End If
 
             Error_ = acceso_bd_P.ejecuta_actualizacion(sSQL)
+            If Error_ <> "" Then
+                mostrar_mensaje(Error_, MsgBoxStyle.Exclamation)
+            End If
 
         Else
             mostrar_mensaje(116, True, MsgBoxStyle.Information)
