@@ -247,8 +247,9 @@ Public Class Form_proy_ejec_PGCSSE
         Dim contenido_RTF As String = ""
         ' Resource name is RTF_P02_01 plus the language's RTF extension, so each language has its
         ' own template.
-        Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P02_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt)))
-        contenido_RTF = sr.ReadToEnd()
+        Using sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P02_01 & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idiomaToInt)))
+            contenido_RTF = sr.ReadToEnd()
+        End Using
 
         'Copiamos el contenido
         Me.TextControl_08_invisible.TextControl.Text = ""
@@ -315,7 +316,7 @@ Public Class Form_proy_ejec_PGCSSE
         'copiamos el archivo nuevo rtf en la ruta original
         If IO.File.Exists(ruta_salida) Then
             ' File.Move throws when the destination exists, so any earlier output is deleted
-            ' first. Errors from both steps are swallowed, so the caller never sees a failure.
+            ' first. A failed delete makes the move fail too, and that failure is shown to the user.
             Try
                 IO.File.Delete(ruta_salida)
             Catch ex As Exception
@@ -326,6 +327,7 @@ Public Class Form_proy_ejec_PGCSSE
         Try
             IO.File.Move(ruta_entrada, ruta_salida)
         Catch ex As Exception
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         ' Puts the field back to the name passed in, matching what was read at the start of
