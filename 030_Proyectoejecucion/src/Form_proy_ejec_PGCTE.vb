@@ -262,6 +262,7 @@ Public Class Form_proy_ejec_PGCTE
       Dim rtf As String = ""
       Dim s As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado((RTF_P02_01) & (get_extenxion_rtf_del_idioma(idiomaToInt()))))
       rtf = s.ReadToEnd
+      s.Close()
       With Me.TextControl_08_invisible
 
          ' Cleared first so the template is not appended to earlier content.
