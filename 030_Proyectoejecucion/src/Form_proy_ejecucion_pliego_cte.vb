@@ -247,7 +247,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         ' If neither mode radio is checked, only the control values are saved and no document is
         ' generated.
         If Quavirix_01_asistencia.Checked Then
-            recollerValorArbol()
+            If Quavirix_vista_arbol.Checked Then recollerValorArbol()
             grabar_datos_estructuras()
             Xerar_rtf_asistencia()
         ElseIf Quavirix_01_texto.Checked Then
@@ -400,7 +400,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     End Sub
 
     Private Sub Xerar_rtf_asistencia()
-        recollerValorArbol()
+        If Quavirix_vista_arbol.Checked Then recollerValorArbol()
         Dim dir_tipo As String
         Dim ruta_gen As String
         Dim ruta_rtf As String
@@ -853,9 +853,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         If e.Tag IsNot Nothing Then
             Dim pos As Integer = CInt(e.Tag)
             arrayNodos(pos).boolChecked = e.EstadoCkb
-            If e.EstadoCkb = CheckState.Checked Or e.EstadoCkb = CheckState.Indeterminate Then
-                comprobarCheckPai(pos)
-            End If
+            comprobarCheckPai(pos)
         End If
     End Sub
     ''' <summary>

@@ -284,6 +284,20 @@ Public Class ProyectoejecucionTests
         End Try
     End Sub
 
+    ''' <summary>The specifications' path view: an item ticked there is what Grabar saves, not the tree's state left from before.</summary>
+    <Fact>
+    Public Sub O_prego_de_condicions_garda_o_marcado_na_vista_de_camino()
+        principal.Novo_proxecto("Obra prego camino")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Quavirix_vista_caminho"), RadioButton).Checked = True
+        Dim elemento As controles.Ctrl_Elem_lista_pliego_cte = Programa.Control(f, "Panel_polgarinho").Controls.OfType(Of controles.Ctrl_Elem_lista_pliego_cte)().First(Function(c) Not c.OcultaCheck)
+        elemento.EstadoCkb = CheckState.Checked
+        CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
+        f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
+        Assert.True(Arbore(f).Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = elemento.Texto).Checked)
+    End Sub
+
     <Fact>
     Public Sub O_sistema_estrutural_garda_os_porticos_o_formigon_e_o_forxado_escollidos_e_o_documento_os_nomea()
         principal.Novo_proxecto("Obra porticos")
