@@ -197,7 +197,7 @@ Public Class Form_Visualizador_RTF_TXC
             sFilename = sFilename.ToLower
             If sFilename.EndsWith(".rtf") _
             Or sFilename.EndsWith(".doc") _
-            Or sFilename.EndsWith("txt") _
+            Or sFilename.EndsWith(".txt") _
             Or sFilename.EndsWith(".htm") _
             Or sFilename.EndsWith(".html") _
             Or sFilename.EndsWith(".xml") Then
