@@ -84,6 +84,18 @@ Public Class frmImage
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
+        Dim parsedDistance As Double
+        Dim parsedResolution As Short
+        If (CType(Image, ImageFrame).InsertionMode <> ImageInsertionMode.AsCharacter AndAlso _
+            Not (Double.TryParse(Me.txtLeftBorder.Text, parsedDistance) AndAlso _
+                 Double.TryParse(Me.txtTopBorder.Text, parsedDistance) AndAlso _
+                 Double.TryParse(Me.txtRightBorder.Text, parsedDistance) AndAlso _
+                 Double.TryParse(Me.txtBottomBorder.Text, parsedDistance))) OrElse _
+           (Me.radioImageResolutionChangeTo.Checked AndAlso _
+            Not Short.TryParse(Me.txtMaxResolution.Text, parsedResolution)) Then
+            Exit Sub
+        End If
+
         If CType(Image, ImageFrame).InsertionMode <> ImageInsertionMode.AsCharacter Then
             CType(Image, ImageFrame).TextDistances = _
             New Integer() {CType(Me.MillimetersStringToTwips(Me.txtLeftBorder.Text), Integer), _
