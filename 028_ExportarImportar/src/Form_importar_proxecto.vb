@@ -111,7 +111,13 @@ Partial Public Class Form_importar_proxecto
     End Sub
 
     Private Sub descomprimir()
-        zip.Descomprimir(path_directorio_a_importar_proxecto, nome_arquivo, False, False, True)
+        Try
+            zip.Descomprimir(path_directorio_a_importar_proxecto, nome_arquivo, False, False, True)
+        Catch ex As Exception When Not abortar
+            ' An archive that can't be read is told, and the import doesn't open what it left.
+            abortar = True
+            mostrar_mensaje(123, True, MsgBoxStyle.Exclamation, " " & nome_arquivo)
+        End Try
     End Sub
 
     ''' <summary>

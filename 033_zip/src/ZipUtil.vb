@@ -98,7 +98,7 @@ Public Class ZipUtil
             ' The list starts with directorio itself, seeded by getSubdirectories, unless a filter
             ' excludes it.
             directorios_t = filtrar_ficheros(directorios_t, filtro)
-            numero_directorios = directorios_t.Length
+            If Not directorios_t Is Nothing Then numero_directorios = directorios_t.Length
 
             ' The manifest lines are, in order: the key, the root, the folder name, the manifest
             ' name relative to the root, the total size, then one subfolder per line. Descomprimir
@@ -131,6 +131,7 @@ Public Class ZipUtil
                     fh.Close()
                     IO.File.Delete(arquivo_ruta)
                     Me.parado = True
+                    comprimindo = False
                     Exit Sub
                 Else
                     fh.Write(directorios_t(i))
@@ -188,14 +189,15 @@ Public Class ZipUtil
             Return 0
         End If
 
-        If System.IO.Directory.Exists(dir) Then
+        If System.IO.Directory.Exists(dir) AndAlso Not ficheiros Is Nothing Then
             For i As Integer = 0 To ficheiros.Length - 1
                 Try
                     Dim fs As System.IO.FileStream
                     fs = System.IO.File.OpenRead(ficheiros(i))
                     ' Each file adds its length minus one, so files of 100 and 50 bytes give 148.
-                    ' CInt throws OverflowException once the sum passes Integer.MaxValue.
-                    tam = CInt(tam + (fs.Length - 1))
+                    ' The sum stops at Integer.MaxValue.
+                    tam = CInt(Math.Min(tam + (fs.Length - 1), Integer.MaxValue))
+                    fs.Close()
                 Catch excepcion As Exception
                     Dim f As New Idiomas.Form_mensaxe(IdiomasUtilidades.cargar_mensaxe(123, lingua) & " " & ficheiros(i) & IdiomasUtilidades.cargar_mensaxe(124, lingua), "&Aceptar", "&Cancelar", "", MsgBoxStyle.DefaultButton2)
                     If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -417,7 +419,7 @@ Public Class ZipUtil
 
         Dim tamTotal As Integer = 0
         porcentaxe = 0
-        Dim tamInicial As Integer = tamTotal
+        Dim tamInicial As Long = tamTotal
         If progressBar Then
             tamTotal = tam_arquivos
         End If
@@ -443,6 +445,7 @@ Public Class ZipUtil
 
         salida = New ZipOutputStream(File.Create(zipFic))
         salida.SetLevel(6)
+        Try
         For Each Ficheiro In fileNames
             ' The file is opened before the stop check, which is why the stop branch closes it.
             ' Stopping still finishes the archive with the entries written so far and deletes the
@@ -483,10 +486,14 @@ Public Class ZipUtil
             salida.PutNextEntry(entrada)
             salida.Write(buffer, 0, buffer.Length)
 
-            If progressBar Then
-                porcentaxe = tamInicial / tamTotal * 100
+            If progressBar And tamTotal > 0 Then
+                porcentaxe = Math.Min(tamInicial / tamTotal * 100, 100)
             End If
         Next
+        Catch
+            salida.Close()
+            Throw
+        End Try
         salida.Finish()
         salida.Close()
         ' The manifest is removed from disk once packed, so it exists only inside the archive.
@@ -507,7 +514,7 @@ Public Class ZipUtil
         Dim dir As String
         Dim rutas() As String = Nothing
 
-        Dim numero_bytes As Integer
+        Dim numero_bytes As Long
         Dim tam As Integer = 0
 
         Dim getEntrada As New ZipInputStream(File.OpenRead(zipFic))
@@ -524,10 +531,10 @@ Public Class ZipUtil
                     dir = directorio & System.IO.Path.DirectorySeparatorChar & IO.Path.GetFileName(direc.Name)
                 End If
 
-                ' In the first pass only entries whose target path contains nom_fich_ruta are
+                ' In the first pass only entries whose file name contains nom_fich_ruta are
                 ' written. Each is flattened to its file name directly under directorio, so the
                 ' manifest is found before any real file is created.
-                If dir.IndexOf(nom_fich_ruta) > -1 Then
+                If IO.Path.GetFileName(direc.Name).IndexOf(nom_fich_ruta) > -1 Then
 
                     If rutas Is Nothing Then
                         ReDim rutas(0) : rutas(0) = dir
@@ -612,6 +619,7 @@ Public Class ZipUtil
                     Me.flag_continuar = False
                     While Not Me.flag_continuar
                         If parar = True Then Exit While
+                        System.Threading.Thread.Sleep(1)
                     End While
                 End If
 
@@ -641,6 +649,8 @@ Public Class ZipUtil
 
                 End While
                 rutastream.Close()
+            Else
+                Exit Sub
             End If
 
         Else
@@ -704,9 +714,10 @@ Public Class ZipUtil
                     '# necesario Form_copyDialog
                     Me.esperando = True
                     Do While Me.esperando
+                        System.Threading.Thread.Sleep(1)
                     Loop
 
-                    If parar = True Then Exit Sub
+                    If parar = True Then getEntrada.Close() : Exit Sub
                 End If
 
                 If Me.saltar_arquivo = False Then
@@ -726,6 +737,10 @@ Public Class ZipUtil
 
                         Catch e As Exception
                             numbytes_anterior = 0
+                            streamwriter.Close()
+                            getEntrada.Close()
+                            Me.descomprimindo = False
+                            Throw
                         End Try
 
                         If numbytes_anterior > 0 Then
@@ -761,11 +776,11 @@ Public Class ZipUtil
 
         ' The archive is copied, not moved; combined with eliminar the net effect is a rename.
         ' File.Copy throws if the ".descomprimido" file already exists.
-        If renombrar Then
+        If renombrar And Not Me.parar Then
             IO.File.Copy(zipFic, zipFic & ".descomprimido")
         End If
 
-        If eliminar Then
+        If eliminar And Not Me.parar Then
             IO.File.Delete(zipFic)
         End If
 

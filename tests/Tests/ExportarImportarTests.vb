@@ -257,4 +257,36 @@ Public Class ExportarImportarTests
         Assert.Equal(1, avisos)
         Assert.Equal("cambiada", IO.File.ReadAllText(memoria))
     End Sub
+
+    <Fact>
+    Public Sub Importar_nun_cartafol_rutas_e_dun_mem_danado()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
+        ' In a folder whose name holds the manifest's, "ruta", the files land in the work's folder only (before: each also flat in that folder, over a file of its name).
+        Dim destino As String = IO.Path.Combine(raiz, "rutas")
+        IO.Directory.CreateDirectory(destino)
+        Assert.Equal(IO.Path.Combine(destino, "Casa"), Importar(mem, destino))
+        Assert.Empty(IO.Directory.GetFiles(destino))
+        IO.Directory.Delete(IO.Path.Combine(destino, "Casa"), True)
+        ' A byte of the database's packed data changed, as a bad copy leaves it.
+        Dim bytes As Byte() = IO.File.ReadAllBytes(mem)
+        Dim texto As String = Text.Encoding.GetEncoding(28591).GetString(bytes)
+        Dim nome As Integer = texto.IndexOf("P_000001.mdb") + 12
+        Dim datos As Integer = nome + BitConverter.ToUInt16(bytes, texto.LastIndexOf("PK" & Chr(3) & Chr(4), nome) + 28)
+        bytes(datos + 20) = bytes(datos + 20) Xor CByte(&HFF)
+        IO.File.WriteAllBytes(mem, bytes)
+        Dim avisos As New List(Of String)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each f As Idiomas.Form_mensaxe In Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToArray()
+                                            avisos.Add(f.lbl_mensaxe.Text)
+                                            f.Close()
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            ' It is told and not opened (before: the work opened with its database damaged).
+            Assert.Equal("", Importar(mem, destino))
+        End Using
+        Assert.Equal({"No se puede leer el archivo " & mem}, avisos)
+    End Sub
 End Class
