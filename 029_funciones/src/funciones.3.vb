@@ -83,12 +83,15 @@ Partial Public Class funciones
     Public Sub reemplaza_simbolo_en_rtf(ByVal archivo As String, ByVal simbolo As String, ByVal reemplazo As String)
         Dim rrtb As New RichTextBox
 
-        If System.IO.File.Exists(archivo) Then
-            rrtb.LoadFile(archivo, RichTextBoxStreamType.RichText)
-            rrtb.Rtf = rrtb.Rtf.Replace(simbolo, reemplazo)
-            rrtb.SaveFile(archivo, RichTextBoxStreamType.RichText)
+        Try
+            If System.IO.File.Exists(archivo) Then
+                rrtb.LoadFile(archivo, RichTextBoxStreamType.RichText)
+                rrtb.Rtf = rrtb.Rtf.Replace(simbolo, reemplazo)
+                rrtb.SaveFile(archivo, RichTextBoxStreamType.RichText)
+            End If
+        Finally
             rrtb.Dispose()
-        End If
+        End Try
     End Sub
 
     ''' <summary>
@@ -99,14 +102,17 @@ Partial Public Class funciones
     Public Shared Sub reemplaza_simbolo_rtf(ByVal archivo As String, ByVal simbolo() As String, ByVal reemplazo() As String)
         Dim rrtb As New RichTextBox
         Dim i As Integer
-        If System.IO.File.Exists(archivo) Then
-            rrtb.Text = IO.File.ReadAllText(archivo, System.Text.Encoding.Default)
-            For i = 0 To simbolo.Length - 1
-                rrtb.Text = rrtb.Text.Replace(simbolo(i), reemplazo(i))
-            Next
-            IO.File.WriteAllText(archivo, rrtb.Text, System.Text.Encoding.Default)
+        Try
+            If System.IO.File.Exists(archivo) Then
+                rrtb.Text = IO.File.ReadAllText(archivo, System.Text.Encoding.Default)
+                For i = 0 To simbolo.Length - 1
+                    rrtb.Text = rrtb.Text.Replace(simbolo(i), reemplazo(i))
+                Next
+                IO.File.WriteAllText(archivo, rrtb.Text, System.Text.Encoding.Default)
+            End If
+        Finally
             rrtb.Dispose()
-        End If
+        End Try
     End Sub
 
     ''' <summary>
