@@ -847,11 +847,10 @@ Public Class Form_crear_memoria
                 Templates = True
                 Try
 
-                    ' A failure here is swallowed, leaving oWordDoc as the DocumentClass created
-                    ' above.
+                    ' A failure here is shown by the Catch below, which saves nothing.
                     oWordDoc = .Documents.Add(template, NewTemp)
                 Catch ex As Exception
-
+                    Throw
                 End Try
                 ' The wait cursor is restored on both exit paths, in the catch and at the end.
                 Cursor = Cursors.WaitCursor
