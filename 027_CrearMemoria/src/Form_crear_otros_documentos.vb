@@ -603,10 +603,11 @@ Public Class Form_crear_otros_documentos
                 Dim visible_doc As Object
                 visible_doc = True
                 ' With docnew False the template is added as a document, not a new template. A
-                ' failure here is ignored and oDOC keeps the document created in the Select above.
+                ' failure here is shown by the Catch below, which saves nothing.
                 Try
                     oDOC = .Documents.Add(newtempl, docnew)
                 Catch ex2 As Exception
+                    Throw
                 End Try
 
                 Me.Cursor = Cursors.WaitCursor
