@@ -708,11 +708,10 @@ Partial Public Class Form_crear_libro_edificio
 
                 Try
                     ' The second argument is NewTemplate, so False opens an ordinary document
-                    ' based on T2.dot. If Add fails, objDoc keeps the DocumentClass created
-                    ' above.
+                    ' based on T2.dot. If Add fails, the Catch below shows it and saves nothing.
                     objDoc = .Documents.Add(nNomeDocumento, documento_portada)
                 Catch ex_doc As Exception
-
+                    Throw
                 End Try
 
                 Dim fich_portada As String
