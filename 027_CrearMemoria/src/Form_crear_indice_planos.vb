@@ -796,7 +796,7 @@ Public Class Form_crear_indice_planos
                     WordDoc = .Documents.Add(DOCXIndice, Visible)
 
                 Catch exc As Exception
-
+                    Throw
                 End Try
 
 
