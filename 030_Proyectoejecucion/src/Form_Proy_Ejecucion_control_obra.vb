@@ -89,7 +89,9 @@ Public Class Form_Proy_Ejecucion_control_obra
         textcontrol(0) = TextControl_011
         Dim fr As String
         Try
-            fr = New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("control_de_obra" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas)))).ReadToEnd
+            Using lector As New System.IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("control_de_obra" & Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
+                fr = lector.ReadToEnd
+            End Using
             TextControl_011.TextControl.Load(fr, TXTextControl.StringStreamType.RichTextFormat)
         Catch ex As Exception
         End Try
