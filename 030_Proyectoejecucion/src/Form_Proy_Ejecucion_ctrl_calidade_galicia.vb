@@ -51,8 +51,12 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
 
     '*************** Grabar datos *****************
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
-        grabar_datos()
-        grabar_estado()
+        Try
+            grabar_datos()
+            grabar_estado()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub grabar_datos()
@@ -114,8 +118,12 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
 
 
     Private Sub Btn_rematar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
-        grabar_datos()
-        grabar_estado_finalizar()
+        Try
+            grabar_datos()
+            grabar_estado_finalizar()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     '************ INFORMES XERAR (rtf) ******************
@@ -128,7 +136,11 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
 
         fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
-        Xerar_rtf(fichero, directorio)
+        Try
+            Xerar_rtf(fichero, directorio)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub montar_xml()
@@ -177,7 +189,7 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
 
 
         ' File.Move throws if the target already exists, so the previous output is deleted first.
-        ' Errors are swallowed, so a locked old file makes the move below fail too.
+        ' A failed delete is ignored, so a locked old file makes the move below fail too.
         If System.IO.File.Exists(fich_gen_ant) Then
             Try
                 System.IO.File.Delete(fich_gen_ant)
@@ -191,9 +203,11 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
             ' ruta_proxecto\docs\Plantilla_gen.rtf instead of X_gen.rtf.
             System.IO.File.Move(fich_gen, fich_gen_ant)
         Catch ex As Exception
+            fichero = fich_ant
+            Throw
         End Try
-        ' The saved name is put back only here, so an exception thrown above leaves fichero
-        ' holding the template name.
+        ' The saved name is put back here, as it is when the move fails; an exception thrown
+        ' earlier leaves fichero holding the template name.
         fichero = fich_ant
     End Sub
 
@@ -233,8 +247,12 @@ Partial Public Class Form_Proy_Ejecucion_ctrl_calidade_galicia
 
     Private Sub Form_Proy_Ejecucion_envolvinte_compartimentacion_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
-            grabar_datos()
-            grabar_estado()
+            Try
+                grabar_datos()
+                grabar_estado()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
     End Sub
 End Class
