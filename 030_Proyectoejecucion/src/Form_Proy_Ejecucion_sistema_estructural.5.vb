@@ -292,7 +292,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             form_visualizador.Close()
             form_visualizador = Nothing
         End If
-        generar_rtf()
+        Try
+            generar_rtf()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         Dim f As New VisualizadorRTF.visualizadorRTF
         ' The viewer opens the file that generar_rtf has just written, so that call must come

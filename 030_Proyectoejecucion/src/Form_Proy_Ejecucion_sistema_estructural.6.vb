@@ -32,8 +32,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             funciones.funciones.Insertar_textos_TXTextControl({"mem_texto_rtf_mem"}, {TextControl_011}, ruta_fich, TextControl_invisible.TextControl, "_gen.rtf")
 
             ' If the old output cannot be deleted, File.Move throws because the destination
-            ' already exists. That exception is swallowed, so the previous "_gen.rtf" stays in
-            ' place and the template output keeps its own name.
+            ' already exists. That error is passed to the caller, so the state is not recorded.
             If System.IO.File.Exists(fichero_gen_originaL) Then
                 Try
                     System.IO.File.Delete(fichero_gen_originaL)
@@ -47,7 +46,8 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                 ' so the rest of the program finds it in the usual place.
                 System.IO.File.Move(fichero_gen_final, fichero_gen_originaL)
             Catch ex As Exception
-
+                fichero = fichero_original
+                Throw
             End Try
 
             fichero = fichero_original

@@ -193,7 +193,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_grabar_datos.Click
         ' Data is written before the form state, so the state records a save that has already run.
-        Me.grabar_datos()
+        Try
+            Me.grabar_datos()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.grabar_estado()
     End Sub
 
@@ -577,7 +582,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
         ' Saves the data exactly as Btn_grabar_datos does before recording the finished state.
-        Me.grabar_datos()
+        Try
+            Me.grabar_datos()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         Me.grabar_estado_finalizar()
 
     End Sub
@@ -653,7 +663,12 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
     Private Sub Form_Proy_Ejecucion_sistema_estructural_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If modificado Then
-            grabar_datos()
+            Try
+                grabar_datos()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
             grabar_estado()
         End If
     End Sub
