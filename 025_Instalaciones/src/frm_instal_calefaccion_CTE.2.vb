@@ -700,9 +700,8 @@ Partial Public Class frm_instal_calefaccion_CTE
         Next i
 
 
-        ' No query runs in this function, so this tests the error_txt left by the last database
-        ' call.
-        If error_txt = "" Then
+        ' No query runs in this function; the list is built only from array_locales.
+        If cerramientos.Length > 0 Then
             For cc As Integer = 0 To cerramientos.Length - 1
                 XML_Cerramientos = XML_Cerramientos & "<" & nombre & ">"
                 XML_Cerramientos = XML_Cerramientos & "<cerramiento>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(funciones.funciones.FixNull(cerramientos(cc).sNombre_cerr)) & "</cerramiento>"
