@@ -110,7 +110,7 @@ Partial Public Class frm_instal_calefaccion_CTE
             Try
                 System.IO.File.Move(sRuta_orig, sRuta_nueva)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             fich_rtf_2 = fich_cat_rtf
         End If
