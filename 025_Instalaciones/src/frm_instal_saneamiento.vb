@@ -357,7 +357,8 @@ Handles Lkl_Anterior.LinkClicked
             ' tag, with the hidden text control used as a work area.
             funciones.funciones.Insertar_textos_TXTextControl(etiqueta, caja, txt_box, Me.TextControl_08_invisible.TextControl, "_gen.rtf")
             ' File.Move fails if the target exists, so any earlier title_gen.rtf is deleted first.
-            ' Errors from either step are swallowed and leave the files as they were.
+            ' Errors from either step leave the files as they were; the failed move, which a failed
+            ' delete also causes, is shown.
             If File.Exists(origen) Then
                 Try
                     File.Delete(origen)
@@ -369,7 +370,7 @@ Handles Lkl_Anterior.LinkClicked
             Try
                 File.Move(destino, origen)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             formato_texto = title
         End If
