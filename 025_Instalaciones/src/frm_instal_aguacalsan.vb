@@ -591,7 +591,7 @@ Public Class frm_instal_aguacalsan
             funciones.funciones.Insertar_textos_TXTextControl(tex_box_no_generados, text_controles, ruta_completa, TextControl_08_invisible.TextControl, "_gen.rtf")
 
             ' File.Move fails when the destination exists, so the previous output is deleted
-            ' first. Failures in both steps are swallowed.
+            ' first. The failed move, which a failed delete also causes, is shown.
             If System.IO.File.Exists(fichero_rtf) Then
                 Try
                     System.IO.File.Delete(fichero_rtf)
@@ -603,7 +603,7 @@ Public Class frm_instal_aguacalsan
 
                 System.IO.File.Move(fichero_rtf_bak, fichero_rtf)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             ficherortf_word = nombre_plantilla
