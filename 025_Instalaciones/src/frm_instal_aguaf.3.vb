@@ -136,8 +136,8 @@ Partial Public Class frm_instal_aguaf
             Insertar_textos_TXTextControl(nom_text_cont, text_cont, ruta_fich_text_base, Me.TextControl_08_invisible.TextControl, "_gen.rtf")
 
             ' File.Move throws when the destination exists, so the old base "_gen.rtf" is deleted
-            ' first. Failures here and in the move are swallowed, so a locked file leaves the
-            ' previous document in place without any message.
+            ' first. A locked file leaves the previous document in place, and the move that then
+            ' fails is shown.
             If (IO.File.Exists(documento_old)) Then
 
                 Try
@@ -155,7 +155,7 @@ Partial Public Class frm_instal_aguaf
                 IO.File.Move(documento_new, documento_old)
 
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             ' Restores the base name so fichero matches the document the rest of the form expects.
