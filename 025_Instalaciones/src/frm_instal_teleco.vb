@@ -483,8 +483,8 @@ Public Class frm_instal_teleco
 
                 Try
                     ' IO.File.Move fails when the destination exists, so the old output is deleted
-                    ' first. Failures of the delete and the move are swallowed, leaving either the
-                    ' previous file or the temporary one in place.
+                    ' first. A failure of either leaves the previous file or the temporary one in
+                    ' place; the failed move, which a failed delete also causes, is shown.
                     IO.File.Delete(ruta_rtf)
                 Catch ex As Exception
                 End Try
@@ -496,6 +496,7 @@ Public Class frm_instal_teleco
                 ' template, the same name the asistencia mode produces.
                 IO.File.Move(ruta_rtf_temp, ruta_rtf)
             Catch ex As Exception
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             ' Only restores the local variable; nothing after this reads it.
