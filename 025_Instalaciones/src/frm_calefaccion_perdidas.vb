@@ -156,6 +156,7 @@ Public Class frm_calefaccion_perdidas
                 array_cerramientos(id).sOrientacion = sOpcion
             End If
         End With
+        frm_verificacion.Dispose()
     End Sub
     Private Sub cambia_ubicacion(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim id As Integer
@@ -364,7 +365,7 @@ Public Class frm_calefaccion_perdidas
         Panel_controles.Controls.Add(ctrl)
 
         ' Rows are stacked 28 px apart by index, the same spacing used when loading.
-        ctrl.Location = New Point(0, long_array * 28)
+        ctrl.Location = New Point(0, long_array * 28 + Panel_controles.AutoScrollPosition.Y)
         array_cerramientos(long_array).control = ctrl
         With ctrl
 
