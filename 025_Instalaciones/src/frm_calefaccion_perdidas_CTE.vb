@@ -428,6 +428,7 @@ Public Class frm_calefaccion_perdidas_CTE
     Private Sub link_eliminar_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_eliminar.LinkClicked
         If array_cerramientos.Length > 0 Then
             Panel_controles.Controls.Remove(array_cerramientos(array_cerramientos.Length - 1).control)
+            array_cerramientos(array_cerramientos.Length - 1).control.Dispose()
             ' Only the last row is removed. With one row, ReDim to -1 leaves an empty array. The
             ' Length check avoids a ReDim to -2.
             ReDim Preserve array_cerramientos(array_cerramientos.Length - 2)
