@@ -489,7 +489,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
 
             ' The old file is deleted before the move because File.Move throws when the
-            ' destination exists. Either failure is caught and leaves the files as they were.
+            ' destination exists. A failed move is shown to the user.
             If System.IO.File.Exists(nombre_fichero_origen) Then
                 Try
                     System.IO.File.Delete(nombre_fichero_origen)
@@ -500,7 +500,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             Try
                 System.IO.File.Move(nombre_fichero_destino, nombre_fichero_origen)
             Catch ex As Exception
-
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             nombre_fichero_rtf_original = contenido_a_insertar_al_final
         End If
