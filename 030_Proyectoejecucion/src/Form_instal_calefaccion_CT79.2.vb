@@ -669,8 +669,8 @@ Partial Public Class Form_instal_calefaccion_CT79
             If System.IO.File.Exists(nombre_rtf_gen) Then
                 Try
                     ' File.Move fails when the target exists, so the old file is deleted first.
-                    ' Failures in the delete and the move are ignored, which can leave the
-                    ' previous file in place.
+                    ' A failed delete makes the move fail too, and that failure is shown
+                    ' to the user; the previous file can then remain in place.
                     System.IO.File.Delete(nombre_rtf_gen)
                 Catch ex As Exception
                 End Try
@@ -678,6 +678,7 @@ Partial Public Class Form_instal_calefaccion_CT79
             Try
                 System.IO.File.Move(nombre_rtf_gen2, nombre_rtf_gen)
             Catch ex As Exception
+                mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
             End Try
             subruta = subruta_bak
         End If
