@@ -159,8 +159,8 @@ Partial Public Class Form_calculo_calefaccion_CT79
             AddHandler control_perdidas.btn_ganancia.Click, AddressOf ganancias_Click
             AddHandler control_perdidas.btn_emisor.Click, AddressOf emisores_Click
 
-            ' A value that fails to convert ends the load for that room. The room stays in the
-            ' list with the fields read before the failure.
+            ' A value that fails to convert ends the load for that room, and the failure is shown.
+            ' The room stays in the list with the fields read before the failure.
             Try
 
                 indice_local = array_locales.Length - 1
@@ -210,6 +210,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
                 End If
             Catch ex As Exception
+                mostrar_mensaje(funciones.funciones.FixNull(ds_Datos.Tables(0).Rows(i)("nombre_local")) & ": " & ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
 
@@ -345,7 +346,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             If valor_resto > 0 Then
                 num_elementos = valor + 1
             Else
-                num_elementos = valor + 1
+                num_elementos = valor
             End If
         End If
         array_locales(posicion).iNum_elementos = num_elementos
