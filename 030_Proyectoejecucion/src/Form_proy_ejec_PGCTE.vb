@@ -314,8 +314,8 @@ Public Class Form_proy_ejec_PGCTE
       'Convertimos el rtf anterior en el nuevo insertandole los valores de memoria
 
       If System.IO.File.Exists(fich_old) Then
-         ' File.Move does not overwrite, so the old file is deleted first. Errors from both steps
-         ' are swallowed.
+         ' File.Move does not overwrite, so the old file is deleted first. A failed delete makes
+         ' the move fail too, and that failure is shown to the user.
          Try
             System.IO.File.Delete(fich_old)
          Catch ex As Exception
@@ -324,6 +324,7 @@ Public Class Form_proy_ejec_PGCTE
       Try
          System.IO.File.Move(fich_new, fich_old)
       Catch ex As Exception
+         mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
       End Try
       fichero = old_fichero
    End Sub
