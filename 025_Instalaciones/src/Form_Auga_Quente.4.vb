@@ -21,6 +21,9 @@ Partial Public Class Form_Auga_Quente
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).aparato)
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).caudal)
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).ubicacion)
+                ArrayAparatos(ArrayAparatos.Length - 1).aparato.Dispose()
+                ArrayAparatos(ArrayAparatos.Length - 1).caudal.Dispose()
+                ArrayAparatos(ArrayAparatos.Length - 1).ubicacion.Dispose()
                 ' ReDim Preserve with upper bound Length - 2 drops exactly the last row. Five rows
                 ' become upper bound 3, which is four rows.
                 ReDim Preserve ArrayAparatos([long] - 2)
@@ -41,6 +44,9 @@ Partial Public Class Form_Auga_Quente
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).aparato)
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).caudal)
                 Me.Panel_aparatos.Controls.Remove(ArrayAparatos(ArrayAparatos.Length - 1).ubicacion)
+                ArrayAparatos(ArrayAparatos.Length - 1).aparato.Dispose()
+                ArrayAparatos(ArrayAparatos.Length - 1).caudal.Dispose()
+                ArrayAparatos(ArrayAparatos.Length - 1).ubicacion.Dispose()
                 ReDim Preserve ArrayAparatos([long] - 2)
             End If
         End If
@@ -300,8 +306,8 @@ Partial Public Class Form_Auga_Quente
             index = CInt(sender.tag)
             aparato_seleccionado = index
 
-            Dim fuente_actual As New Font("Tahoma", 9)
-            Dim fuente_negrita As New Font("Tahoma", 9, FontStyle.Bold)
+            Static fuente_actual As New Font("Tahoma", 9)
+            Static fuente_negrita As New Font("Tahoma", 9, FontStyle.Bold)
             Dim i As Integer
             For i = 0 To ArrayAparatos.Length - 1
                 ArrayAparatos(i).aparato.Font = fuente_actual
