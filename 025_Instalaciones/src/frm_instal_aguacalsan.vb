@@ -713,6 +713,9 @@ Public Class frm_instal_aguacalsan
             Panel_aparatos.Controls.Remove(ArrayAparatos(aparato_seleccionado).aparato)
             Panel_aparatos.Controls.Remove(ArrayAparatos(aparato_seleccionado).caudal)
             Panel_aparatos.Controls.Remove(ArrayAparatos(aparato_seleccionado).ubicacion)
+            ArrayAparatos(aparato_seleccionado).aparato.Dispose()
+            ArrayAparatos(aparato_seleccionado).caudal.Dispose()
+            ArrayAparatos(aparato_seleccionado).ubicacion.Dispose()
             Dim i As Integer
             For i = aparato_seleccionado To cantidad_total - 2
                 ArrayAparatos(i) = ArrayAparatos(i + 1)
@@ -997,9 +1000,8 @@ Public Class frm_instal_aguacalsan
         If Not sender.tag Is Nothing Then
             Dim pos As Integer = sender.tag
             aparato_seleccionado = pos
-            Dim font_selec, font_normal As Font
-            font_normal = New Font("Tahoma", 9)
-            font_selec = New Font("Tahoma", 9, FontStyle.Bold)
+            Static font_normal As New Font("Tahoma", 9)
+            Static font_selec As New Font("Tahoma", 9, FontStyle.Bold)
             Dim n As Integer
             For n = 0 To ArrayAparatos.Length - 1
                 ArrayAparatos(n).aparato.Font = font_normal
