@@ -659,8 +659,8 @@ Partial Public Class frm_instal_aguaf
             valor = sender.tag
             Me.aparato_seleccionado = valor
 
-            Dim font_normal As New Font("Tahoma", 9)
-            Dim font_negrita As New Font("Tahoma", 9, FontStyle.Bold)
+            Static font_normal As New Font("Tahoma", 9)
+            Static font_negrita As New Font("Tahoma", 9, FontStyle.Bold)
 
             ' Resets every row before highlighting the selected one, so only one row is ever shown
             ' bold with the darker border.
@@ -727,6 +727,9 @@ Partial Public Class frm_instal_aguaf
             Me.Panel_aparatos.Controls.Remove(Me.ArrayAparatos(Me.aparato_seleccionado).aparato)
             Me.Panel_aparatos.Controls.Remove(Me.ArrayAparatos(Me.aparato_seleccionado).caudal)
             Me.Panel_aparatos.Controls.Remove(Me.ArrayAparatos(Me.aparato_seleccionado).ubicacion)
+            Me.ArrayAparatos(Me.aparato_seleccionado).aparato.Dispose()
+            Me.ArrayAparatos(Me.aparato_seleccionado).caudal.Dispose()
+            Me.ArrayAparatos(Me.aparato_seleccionado).ubicacion.Dispose()
 
 
             For contador = Me.aparato_seleccionado To size_array - 2
