@@ -593,9 +593,7 @@ Partial Public Class Form_caracteristicas_cons
                 ' caracteristicas_constructivas7, so the stylesheet can address each phase.
                 cadena = cadena & "<caracteristicas_constructivas" & (cont + 1).ToString & ">"
                 cadena = cadena & " \par "
-                texto = Replace(tb_caracteristicas(cont).Text, "&", "&amp;", , , CompareMethod.Binary)
-                texto = Replace(texto, "<", "&lt;", , , CompareMethod.Binary)
-                texto = Replace(texto, ">", "&gt;", , , CompareMethod.Binary)
+                texto = Global.funciones.clase_xml.pasar_texto_a_texto_xml(tb_caracteristicas(cont).Text)
                 cadena = cadena & texto
                 ' Only CR is turned into \par, so the LF of each CRLF stays in the text. The
                 ' replace runs over the whole accumulated string, which means earlier phases are
